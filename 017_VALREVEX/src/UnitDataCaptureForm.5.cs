@@ -1,0 +1,133 @@
+#region
+
+using System.Collections.Generic;
+using System.IO;
+using System.Windows.Forms;
+using VALREVEX.Logging;
+using VALREVEX.UnitCapture;
+using ControlPanel = VALREVEX.ControlPanel;
+using ControlValrevexNetwork = VALREVEX.ControlValrevexNetwork;
+using UnitCapture = VALREVEX.UnitCapture;
+
+#endregion
+
+namespace VALREVEX
+{
+    public partial class UnitDataCaptureForm : Form
+    {
+        /// <summary>
+        /// Not read or written anywhere in this file.
+        /// </summary>
+        private static int _run_capture_loc = -1;
+
+        /// <summary>
+        /// Whole-job status plus an attempt count and per-unit results keyed by string. A new
+        /// instance starts as Retry with zero attempts and no units, so it counts as retryable
+        /// until the flag changes.
+        /// </summary>
+        private class CaptureStatus
+        {
+            public StatusFlag Flag;
+            public string StatusText;
+
+            public int Attempts;
+            public Dictionary<string, UnitStatus> Units;
+
+            /// <summary>
+            /// Retry is the only value that makes ShouldRetry true. Skip, Fail and Success all end
+            /// retrying, and only Success satisfies IsSuccess.
+            /// </summary>
+            public enum StatusFlag
+            {
+                Retry,
+                Skip,
+                Fail,
+                Success,
+            }
+
+            public class UnitStatus
+            {
+                public StatusFlag Flag;
+                public string StatusText;
+
+                public int Attempts;
+
+                public UnitStatus()
+                {
+                    StatusText = "";
+                    Flag = StatusFlag.Retry;
+                    Attempts = 0;
+                }
+
+                public bool ShouldRetry()
+                {
+                    return Flag == StatusFlag.Retry;
+                }
+
+                public bool IsSuccess()
+                {
+                    return Flag == StatusFlag.Success;
+                }
+
+                /// <summary>
+                /// Replaces any earlier text rather than appending to it. Each call adds a "
+                /// (message #...)" suffix holding the value of L().
+                /// </summary>
+                public void SetStatusText(string text)
+                {
+                    StatusText = text + " (message #" + L() + ")";
+                }
+            }
+
+            public CaptureStatus()
+            {
+                StatusText = "";
+                Flag = StatusFlag.Retry;
+                Attempts = 0;
+                Units = new Dictionary<string, UnitStatus>();
+            }
+
+            public bool ShouldRetry()
+            {
+                return Flag == StatusFlag.Retry;
+            }
+
+            public bool IsSuccess()
+            {
+                return Flag == StatusFlag.Success;
+            }
+        }
+
+        /// <summary>
+        /// Starts as a failure with no warning and an empty message, so a result nobody fills in
+        /// reads as failed.
+        /// </summary>
+        private class SaveUCFResult
+        {
+            public SaveUCFResult()
+            {
+                Success = false;
+                Warning = false;
+                Message = "";
+            }
+
+            public bool Success { get; set; }
+            public bool Warning { get; set; }
+            public string Message { get; set; }
+        }
+
+        private enum CaptureFields
+        {
+            Name,
+            Schedule,
+            LastRun
+        }
+
+        private enum LogWriteTarget
+        {
+            File,
+            Window,
+            Both
+        }
+    }
+}

@@ -1,0 +1,1326 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Vc4Container
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblVc4 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.lblVc4_4 = New System.Windows.Forms.Label()
+        Me.lblVc4_3 = New System.Windows.Forms.Label()
+        Me.lblVc4_2 = New System.Windows.Forms.Label()
+        Me.lblVc4_1 = New System.Windows.Forms.Label()
+        Me.lblVC4_4_Tug3_3 = New System.Windows.Forms.Label()
+        Me.lblVC4_4_Tug3_2 = New System.Windows.Forms.Label()
+        Me.lblVC4_4_Tug3_1 = New System.Windows.Forms.Label()
+        Me.lblVC4_3_Tug3_3 = New System.Windows.Forms.Label()
+        Me.lblVC4_3_Tug3_2 = New System.Windows.Forms.Label()
+        Me.lblVC4_3_Tug3_1 = New System.Windows.Forms.Label()
+        Me.lblVC4_2_Tug3_3 = New System.Windows.Forms.Label()
+        Me.lblVC4_2_Tug3_2 = New System.Windows.Forms.Label()
+        Me.lblVC4_2_Tug3_1 = New System.Windows.Forms.Label()
+        Me.grpAUG4 = New System.Windows.Forms.GroupBox()
+        Me.lblVC4_1_Tug3_3 = New System.Windows.Forms.Label()
+        Me.lblVC4_1_Tug3_2 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.lblVC4_1_Tug3_1 = New System.Windows.Forms.Label()
+        Me.Vc4Type4 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Type3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Type2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Type1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.lblVc4Type = New Global.VALREVEX.VALREVEX.valrevexHeader()
+        Me.lblTug3Type = New Global.VALREVEX.VALREVEX.valrevexHeader()
+        Me.lblVc4Status = New Global.VALREVEX.VALREVEX.valrevexHeader()
+        Me.Vc4Status4 = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4Status3 = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4Status2 = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4Status1 = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4ForceAis4 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Loopback4 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4ForceAis3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Loopback3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4ForceAis2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Loopback2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4ForceAis1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4Loopback1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.lblForceAis = New Global.VALREVEX.VALREVEX.valrevexHeader()
+        Me.lblLoopback = New Global.VALREVEX.VALREVEX.valrevexHeader()
+        Me.Vc4_4_Tug3_Type_3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_4_Tug3_Type_2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_4_Tug3_Type_1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_3_Tug3_Type_3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_3_Tug3_Type_2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_3_Tug3_Type_1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_2_Tug3_Type_3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_2_Tug3_Type_2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_2_Tug3_Type_1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_1_Tug3_Type_3 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_1_Tug3_Type_2 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_1_Tug3_Type_1 = New Global.VALREVEX.VALREVEX.valrevexComboBox()
+        Me.Vc4_4_Tug3_Type_3lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_4_Tug3_Type_2lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_4_Tug3_Type_1lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_3_Tug3_Type_3lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_3_Tug3_Type_2lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_3_Tug3_Type_1lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_2_Tug3_Type_3lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_2_Tug3_Type_2lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_2_Tug3_Type_1lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_1_Tug3_Type_3lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_1_Tug3_Type_2lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.Vc4_1_Tug3_Type_1lbl = New Global.VALREVEX.VALREVEX.valrevexLabel()
+        Me.grpAUG4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblVc4
+        '
+        Me.lblVc4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4.Location = New System.Drawing.Point(4, 30)
+        Me.lblVc4.Name = "lblVc4"
+        Me.lblVc4.Size = New System.Drawing.Size(48, 18)
+        Me.lblVc4.TabIndex = 172
+        Me.lblVc4.Text = "VC-4"
+        Me.lblVc4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label45
+        '
+        Me.Label45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label45.Location = New System.Drawing.Point(8, 352)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(600, 2)
+        Me.Label45.TabIndex = 166
+        '
+        'Label44
+        '
+        Me.Label44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label44.Location = New System.Drawing.Point(8, 248)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(600, 2)
+        Me.Label44.TabIndex = 165
+        '
+        'lblVc4_4
+        '
+        Me.lblVc4_4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4_4.Location = New System.Drawing.Point(10, 392)
+        Me.lblVc4_4.Name = "lblVc4_4"
+        Me.lblVc4_4.Size = New System.Drawing.Size(28, 21)
+        Me.lblVc4_4.TabIndex = 163
+        Me.lblVc4_4.Text = "#4"
+        Me.lblVc4_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVc4_3
+        '
+        Me.lblVc4_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4_3.Location = New System.Drawing.Point(10, 287)
+        Me.lblVc4_3.Name = "lblVc4_3"
+        Me.lblVc4_3.Size = New System.Drawing.Size(28, 21)
+        Me.lblVc4_3.TabIndex = 162
+        Me.lblVc4_3.Text = "#3"
+        Me.lblVc4_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVc4_2
+        '
+        Me.lblVc4_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4_2.Location = New System.Drawing.Point(10, 182)
+        Me.lblVc4_2.Name = "lblVc4_2"
+        Me.lblVc4_2.Size = New System.Drawing.Size(28, 21)
+        Me.lblVc4_2.TabIndex = 161
+        Me.lblVc4_2.Text = "#2"
+        Me.lblVc4_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVc4_1
+        '
+        Me.lblVc4_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4_1.Location = New System.Drawing.Point(10, 79)
+        Me.lblVc4_1.Name = "lblVc4_1"
+        Me.lblVc4_1.Size = New System.Drawing.Size(28, 21)
+        Me.lblVc4_1.TabIndex = 160
+        Me.lblVc4_1.Text = "#1"
+        Me.lblVc4_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_4_Tug3_3
+        '
+        Me.lblVC4_4_Tug3_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_4_Tug3_3.Location = New System.Drawing.Point(216, 424)
+        Me.lblVC4_4_Tug3_3.Name = "lblVC4_4_Tug3_3"
+        Me.lblVC4_4_Tug3_3.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_4_Tug3_3.TabIndex = 153
+        Me.lblVC4_4_Tug3_3.Text = "TUG-3 #3"
+        Me.lblVC4_4_Tug3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_4_Tug3_2
+        '
+        Me.lblVC4_4_Tug3_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_4_Tug3_2.Location = New System.Drawing.Point(216, 392)
+        Me.lblVC4_4_Tug3_2.Name = "lblVC4_4_Tug3_2"
+        Me.lblVC4_4_Tug3_2.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_4_Tug3_2.TabIndex = 146
+        Me.lblVC4_4_Tug3_2.Text = "TUG-3 #2"
+        Me.lblVC4_4_Tug3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_4_Tug3_1
+        '
+        Me.lblVC4_4_Tug3_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_4_Tug3_1.Location = New System.Drawing.Point(216, 360)
+        Me.lblVC4_4_Tug3_1.Name = "lblVC4_4_Tug3_1"
+        Me.lblVC4_4_Tug3_1.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_4_Tug3_1.TabIndex = 139
+        Me.lblVC4_4_Tug3_1.Text = "TUG-3 #1"
+        Me.lblVC4_4_Tug3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_3_Tug3_3
+        '
+        Me.lblVC4_3_Tug3_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_3_Tug3_3.Location = New System.Drawing.Point(216, 320)
+        Me.lblVC4_3_Tug3_3.Name = "lblVC4_3_Tug3_3"
+        Me.lblVC4_3_Tug3_3.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_3_Tug3_3.TabIndex = 132
+        Me.lblVC4_3_Tug3_3.Text = "TUG-3 #3"
+        Me.lblVC4_3_Tug3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_3_Tug3_2
+        '
+        Me.lblVC4_3_Tug3_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_3_Tug3_2.Location = New System.Drawing.Point(216, 288)
+        Me.lblVC4_3_Tug3_2.Name = "lblVC4_3_Tug3_2"
+        Me.lblVC4_3_Tug3_2.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_3_Tug3_2.TabIndex = 125
+        Me.lblVC4_3_Tug3_2.Text = "TUG-3 #2"
+        Me.lblVC4_3_Tug3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_3_Tug3_1
+        '
+        Me.lblVC4_3_Tug3_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_3_Tug3_1.Location = New System.Drawing.Point(216, 256)
+        Me.lblVC4_3_Tug3_1.Name = "lblVC4_3_Tug3_1"
+        Me.lblVC4_3_Tug3_1.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_3_Tug3_1.TabIndex = 118
+        Me.lblVC4_3_Tug3_1.Text = "TUG-3 #1"
+        Me.lblVC4_3_Tug3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_2_Tug3_3
+        '
+        Me.lblVC4_2_Tug3_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_2_Tug3_3.Location = New System.Drawing.Point(216, 216)
+        Me.lblVC4_2_Tug3_3.Name = "lblVC4_2_Tug3_3"
+        Me.lblVC4_2_Tug3_3.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_2_Tug3_3.TabIndex = 111
+        Me.lblVC4_2_Tug3_3.Text = "TUG-3 #3"
+        Me.lblVC4_2_Tug3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_2_Tug3_2
+        '
+        Me.lblVC4_2_Tug3_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_2_Tug3_2.Location = New System.Drawing.Point(216, 184)
+        Me.lblVC4_2_Tug3_2.Name = "lblVC4_2_Tug3_2"
+        Me.lblVC4_2_Tug3_2.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_2_Tug3_2.TabIndex = 104
+        Me.lblVC4_2_Tug3_2.Text = "TUG-3 #2"
+        Me.lblVC4_2_Tug3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_2_Tug3_1
+        '
+        Me.lblVC4_2_Tug3_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_2_Tug3_1.Location = New System.Drawing.Point(216, 152)
+        Me.lblVC4_2_Tug3_1.Name = "lblVC4_2_Tug3_1"
+        Me.lblVC4_2_Tug3_1.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_2_Tug3_1.TabIndex = 97
+        Me.lblVC4_2_Tug3_1.Text = "TUG-3 #1"
+        Me.lblVC4_2_Tug3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'grpAUG4
+        '
+        Me.grpAUG4.Controls.Add(Me.lblVc4)
+        Me.grpAUG4.Controls.Add(Me.Vc4Type4)
+        Me.grpAUG4.Controls.Add(Me.Vc4Type3)
+        Me.grpAUG4.Controls.Add(Me.Vc4Type2)
+        Me.grpAUG4.Controls.Add(Me.Vc4Type1)
+        Me.grpAUG4.Controls.Add(Me.Label45)
+        Me.grpAUG4.Controls.Add(Me.Label44)
+        Me.grpAUG4.Controls.Add(Me.lblVc4_4)
+        Me.grpAUG4.Controls.Add(Me.lblVc4_3)
+        Me.grpAUG4.Controls.Add(Me.lblVc4_2)
+        Me.grpAUG4.Controls.Add(Me.lblVc4_1)
+        Me.grpAUG4.Controls.Add(Me.lblVc4Type)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_4_Tug3_3)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_4_Tug3_2)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_4_Tug3_1)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_3_Tug3_3)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_3_Tug3_2)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_3_Tug3_1)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_2_Tug3_3)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_2_Tug3_2)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_2_Tug3_1)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_1_Tug3_3)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_1_Tug3_2)
+        Me.grpAUG4.Controls.Add(Me.lblTug3Type)
+        Me.grpAUG4.Controls.Add(Me.lblVc4Status)
+        Me.grpAUG4.Controls.Add(Me.Vc4Status4)
+        Me.grpAUG4.Controls.Add(Me.Vc4Status3)
+        Me.grpAUG4.Controls.Add(Me.Vc4Status2)
+        Me.grpAUG4.Controls.Add(Me.Vc4Status1)
+        Me.grpAUG4.Controls.Add(Me.Vc4ForceAis4)
+        Me.grpAUG4.Controls.Add(Me.Vc4Loopback4)
+        Me.grpAUG4.Controls.Add(Me.Vc4ForceAis3)
+        Me.grpAUG4.Controls.Add(Me.Vc4Loopback3)
+        Me.grpAUG4.Controls.Add(Me.Vc4ForceAis2)
+        Me.grpAUG4.Controls.Add(Me.Vc4Loopback2)
+        Me.grpAUG4.Controls.Add(Me.Vc4ForceAis1)
+        Me.grpAUG4.Controls.Add(Me.Vc4Loopback1)
+        Me.grpAUG4.Controls.Add(Me.lblForceAis)
+        Me.grpAUG4.Controls.Add(Me.lblLoopback)
+        Me.grpAUG4.Controls.Add(Me.Label43)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_3)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_2)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_1)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_3)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_2)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_1)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_3)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_2)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_1)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_3)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_2)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_1)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_3lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_2lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_4_Tug3_Type_1lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_3lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_2lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_3_Tug3_Type_1lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_3lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_2lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_2_Tug3_Type_1lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_3lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_2lbl)
+        Me.grpAUG4.Controls.Add(Me.Vc4_1_Tug3_Type_1lbl)
+        Me.grpAUG4.Controls.Add(Me.lblVC4_1_Tug3_1)
+        Me.grpAUG4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grpAUG4.Location = New System.Drawing.Point(0, 0)
+        Me.grpAUG4.Name = "grpAUG4"
+        Me.grpAUG4.Size = New System.Drawing.Size(616, 456)
+        Me.grpAUG4.TabIndex = 72
+        Me.grpAUG4.TabStop = False
+        Me.grpAUG4.Text = "AUG-4 #1 Information"
+        '
+        'lblVC4_1_Tug3_3
+        '
+        Me.lblVC4_1_Tug3_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_1_Tug3_3.Location = New System.Drawing.Point(216, 112)
+        Me.lblVC4_1_Tug3_3.Name = "lblVC4_1_Tug3_3"
+        Me.lblVC4_1_Tug3_3.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_1_Tug3_3.TabIndex = 90
+        Me.lblVC4_1_Tug3_3.Text = "TUG-3 #3"
+        Me.lblVC4_1_Tug3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblVC4_1_Tug3_2
+        '
+        Me.lblVC4_1_Tug3_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_1_Tug3_2.Location = New System.Drawing.Point(216, 80)
+        Me.lblVC4_1_Tug3_2.Name = "lblVC4_1_Tug3_2"
+        Me.lblVC4_1_Tug3_2.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_1_Tug3_2.TabIndex = 83
+        Me.lblVC4_1_Tug3_2.Text = "TUG-3 #2"
+        Me.lblVC4_1_Tug3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label43
+        '
+        Me.Label43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label43.Location = New System.Drawing.Point(8, 144)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(600, 2)
+        Me.Label43.TabIndex = 164
+        '
+        'lblVC4_1_Tug3_1
+        '
+        Me.lblVC4_1_Tug3_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVC4_1_Tug3_1.Location = New System.Drawing.Point(216, 51)
+        Me.lblVC4_1_Tug3_1.Name = "lblVC4_1_Tug3_1"
+        Me.lblVC4_1_Tug3_1.Size = New System.Drawing.Size(60, 21)
+        Me.lblVC4_1_Tug3_1.TabIndex = 76
+        Me.lblVC4_1_Tug3_1.Text = "TUG-3 #1"
+        Me.lblVC4_1_Tug3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Vc4Type4
+        '
+        Me.Vc4Type4.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Type4.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Type4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Type4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Type4.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Type4.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Type4.ItemHeight = 13
+        Me.Vc4Type4.Location = New System.Drawing.Point(43, 392)
+        Me.Vc4Type4.MaxDropDownItems = 15
+        Me.Vc4Type4.Name = "Vc4Type4"
+        Me.Vc4Type4.Size = New System.Drawing.Size(76, 21)
+        Me.Vc4Type4.TabIndex = 170
+        Me.Vc4Type4.Text = "-"
+        Me.Vc4Type4.valrevexDisableText = True
+        Me.Vc4Type4.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Type4.valrevexDpArrayIndex = 2
+        Me.Vc4Type4.valrevexDpMax = 0
+        Me.Vc4Type4.valrevexDpMin = 0
+        Me.Vc4Type4.valrevexDpName = "Vc4Type2to4"
+        Me.Vc4Type4.valrevexGrpIndex = 2
+        '
+        'Vc4Type3
+        '
+        Me.Vc4Type3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Type3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Type3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Type3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Type3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Type3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Type3.ItemHeight = 13
+        Me.Vc4Type3.Location = New System.Drawing.Point(43, 287)
+        Me.Vc4Type3.MaxDropDownItems = 15
+        Me.Vc4Type3.Name = "Vc4Type3"
+        Me.Vc4Type3.Size = New System.Drawing.Size(76, 21)
+        Me.Vc4Type3.TabIndex = 169
+        Me.Vc4Type3.Text = "-"
+        Me.Vc4Type3.valrevexDisableText = True
+        Me.Vc4Type3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Type3.valrevexDpArrayIndex = 1
+        Me.Vc4Type3.valrevexDpMax = 0
+        Me.Vc4Type3.valrevexDpMin = 0
+        Me.Vc4Type3.valrevexDpName = "Vc4Type2to4"
+        Me.Vc4Type3.valrevexGrpIndex = 2
+        '
+        'Vc4Type2
+        '
+        Me.Vc4Type2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Type2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Type2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Type2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Type2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Type2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Type2.ItemHeight = 13
+        Me.Vc4Type2.Location = New System.Drawing.Point(43, 183)
+        Me.Vc4Type2.MaxDropDownItems = 15
+        Me.Vc4Type2.Name = "Vc4Type2"
+        Me.Vc4Type2.Size = New System.Drawing.Size(76, 21)
+        Me.Vc4Type2.TabIndex = 168
+        Me.Vc4Type2.Text = "-"
+        Me.Vc4Type2.valrevexDisableText = True
+        Me.Vc4Type2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Type2.valrevexDpMax = 0
+        Me.Vc4Type2.valrevexDpMin = 0
+        Me.Vc4Type2.valrevexDpName = "Vc4Type2to4"
+        Me.Vc4Type2.valrevexGrpIndex = 2
+        '
+        'Vc4Type1
+        '
+        Me.Vc4Type1.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4Type1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Type1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Type1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Type1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Type1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Type1.ItemHeight = 13
+        Me.Vc4Type1.Location = New System.Drawing.Point(43, 79)
+        Me.Vc4Type1.MaxDropDownItems = 15
+        Me.Vc4Type1.Name = "Vc4Type1"
+        Me.Vc4Type1.Size = New System.Drawing.Size(76, 21)
+        Me.Vc4Type1.TabIndex = 167
+        Me.Vc4Type1.valrevexDisableText = False
+        Me.Vc4Type1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Type1.valrevexDpMax = 0
+        Me.Vc4Type1.valrevexDpMin = 0
+        Me.Vc4Type1.valrevexDpName = "Vc4Type"
+        Me.Vc4Type1.valrevexGrpIndex = 2
+        '
+        'lblVc4Type
+        '
+        Me.lblVc4Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4Type.Location = New System.Drawing.Point(47, 30)
+        Me.lblVc4Type.Name = "lblVc4Type"
+        Me.lblVc4Type.Size = New System.Drawing.Size(81, 18)
+        Me.lblVc4Type.TabIndex = 159
+        Me.lblVc4Type.Text = "Type"
+        Me.lblVc4Type.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblVc4Type.valrevexDpName = "Vc4Type"
+        Me.lblVc4Type.valrevexGrpIndex = 2
+        '
+        'lblTug3Type
+        '
+        Me.lblTug3Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTug3Type.Location = New System.Drawing.Point(280, 30)
+        Me.lblTug3Type.Name = "lblTug3Type"
+        Me.lblTug3Type.Size = New System.Drawing.Size(81, 18)
+        Me.lblTug3Type.TabIndex = 71
+        Me.lblTug3Type.Text = "Type"
+        Me.lblTug3Type.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblTug3Type.valrevexDpName = "Tug3Type"
+        Me.lblTug3Type.valrevexGrpIndex = 2
+        '
+        'lblVc4Status
+        '
+        Me.lblVc4Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVc4Status.Location = New System.Drawing.Point(127, 30)
+        Me.lblVc4Status.Name = "lblVc4Status"
+        Me.lblVc4Status.Size = New System.Drawing.Size(81, 18)
+        Me.lblVc4Status.TabIndex = 70
+        Me.lblVc4Status.Text = "Status"
+        Me.lblVc4Status.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblVc4Status.valrevexDpName = "Vc4Status"
+        Me.lblVc4Status.valrevexGrpIndex = 2
+        '
+        'Vc4Status4
+        '
+        Me.Vc4Status4.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Status4.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Status4.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4Status4.Location = New System.Drawing.Point(124, 392)
+        Me.Vc4Status4.Name = "Vc4Status4"
+        Me.Vc4Status4.Size = New System.Drawing.Size(88, 21)
+        Me.Vc4Status4.TabIndex = 147
+        Me.Vc4Status4.Text = "-"
+        Me.Vc4Status4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4Status4.valrevexDisableBackColor = False
+        Me.Vc4Status4.valrevexDisableText = True
+        Me.Vc4Status4.valrevexDpArrayIndex = 3
+        Me.Vc4Status4.valrevexDpName = "Vc4Status"
+        Me.Vc4Status4.valrevexGrpIndex = 2
+        '
+        'Vc4Status3
+        '
+        Me.Vc4Status3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Status3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Status3.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4Status3.Location = New System.Drawing.Point(124, 287)
+        Me.Vc4Status3.Name = "Vc4Status3"
+        Me.Vc4Status3.Size = New System.Drawing.Size(88, 21)
+        Me.Vc4Status3.TabIndex = 126
+        Me.Vc4Status3.Text = "-"
+        Me.Vc4Status3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4Status3.valrevexDisableBackColor = False
+        Me.Vc4Status3.valrevexDisableText = True
+        Me.Vc4Status3.valrevexDpArrayIndex = 2
+        Me.Vc4Status3.valrevexDpName = "Vc4Status"
+        Me.Vc4Status3.valrevexGrpIndex = 2
+        '
+        'Vc4Status2
+        '
+        Me.Vc4Status2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Status2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Status2.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4Status2.Location = New System.Drawing.Point(124, 183)
+        Me.Vc4Status2.Name = "Vc4Status2"
+        Me.Vc4Status2.Size = New System.Drawing.Size(88, 21)
+        Me.Vc4Status2.TabIndex = 105
+        Me.Vc4Status2.Text = "-"
+        Me.Vc4Status2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4Status2.valrevexDisableBackColor = False
+        Me.Vc4Status2.valrevexDisableText = True
+        Me.Vc4Status2.valrevexDpArrayIndex = 1
+        Me.Vc4Status2.valrevexDpName = "Vc4Status"
+        Me.Vc4Status2.valrevexGrpIndex = 2
+        '
+        'Vc4Status1
+        '
+        Me.Vc4Status1.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Status1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Status1.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4Status1.Location = New System.Drawing.Point(124, 79)
+        Me.Vc4Status1.Name = "Vc4Status1"
+        Me.Vc4Status1.Size = New System.Drawing.Size(88, 21)
+        Me.Vc4Status1.TabIndex = 84
+        Me.Vc4Status1.Text = "-"
+        Me.Vc4Status1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4Status1.valrevexDisableBackColor = False
+        Me.Vc4Status1.valrevexDisableText = True
+        Me.Vc4Status1.valrevexDpName = "Vc4Status"
+        Me.Vc4Status1.valrevexGrpIndex = 2
+        '
+        'Vc4ForceAis4
+        '
+        Me.Vc4ForceAis4.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4ForceAis4.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4ForceAis4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4ForceAis4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4ForceAis4.ForeColor = System.Drawing.Color.Black
+        Me.Vc4ForceAis4.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4ForceAis4.ItemHeight = 13
+        Me.Vc4ForceAis4.Location = New System.Drawing.Point(488, 392)
+        Me.Vc4ForceAis4.MaxDropDownItems = 15
+        Me.Vc4ForceAis4.Name = "Vc4ForceAis4"
+        Me.Vc4ForceAis4.Size = New System.Drawing.Size(111, 21)
+        Me.Vc4ForceAis4.TabIndex = 150
+        Me.Vc4ForceAis4.valrevexDisableText = False
+        Me.Vc4ForceAis4.valrevexDpAdditionalValue = Nothing
+        Me.Vc4ForceAis4.valrevexDpMax = 0
+        Me.Vc4ForceAis4.valrevexDpMin = 0
+        Me.Vc4ForceAis4.valrevexDpName = "Vc4ForceAis"
+        Me.Vc4ForceAis4.valrevexGrpIndex = 2
+        '
+        'Vc4Loopback4
+        '
+        Me.Vc4Loopback4.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4Loopback4.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Loopback4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Loopback4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Loopback4.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Loopback4.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Loopback4.ItemHeight = 13
+        Me.Vc4Loopback4.Location = New System.Drawing.Point(368, 392)
+        Me.Vc4Loopback4.MaxDropDownItems = 15
+        Me.Vc4Loopback4.Name = "Vc4Loopback4"
+        Me.Vc4Loopback4.Size = New System.Drawing.Size(112, 21)
+        Me.Vc4Loopback4.TabIndex = 149
+        Me.Vc4Loopback4.valrevexDisableText = False
+        Me.Vc4Loopback4.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Loopback4.valrevexDpMax = 0
+        Me.Vc4Loopback4.valrevexDpMin = 0
+        Me.Vc4Loopback4.valrevexDpName = "Vc4Loopback"
+        Me.Vc4Loopback4.valrevexGrpIndex = 2
+        '
+        'Vc4ForceAis3
+        '
+        Me.Vc4ForceAis3.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4ForceAis3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4ForceAis3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4ForceAis3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4ForceAis3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4ForceAis3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4ForceAis3.ItemHeight = 13
+        Me.Vc4ForceAis3.Location = New System.Drawing.Point(488, 288)
+        Me.Vc4ForceAis3.MaxDropDownItems = 15
+        Me.Vc4ForceAis3.Name = "Vc4ForceAis3"
+        Me.Vc4ForceAis3.Size = New System.Drawing.Size(111, 21)
+        Me.Vc4ForceAis3.TabIndex = 129
+        Me.Vc4ForceAis3.valrevexDisableText = False
+        Me.Vc4ForceAis3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4ForceAis3.valrevexDpMax = 0
+        Me.Vc4ForceAis3.valrevexDpMin = 0
+        Me.Vc4ForceAis3.valrevexDpName = "Vc4ForceAis"
+        Me.Vc4ForceAis3.valrevexGrpIndex = 2
+        '
+        'Vc4Loopback3
+        '
+        Me.Vc4Loopback3.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4Loopback3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Loopback3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Loopback3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Loopback3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Loopback3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Loopback3.ItemHeight = 13
+        Me.Vc4Loopback3.Location = New System.Drawing.Point(368, 288)
+        Me.Vc4Loopback3.MaxDropDownItems = 15
+        Me.Vc4Loopback3.Name = "Vc4Loopback3"
+        Me.Vc4Loopback3.Size = New System.Drawing.Size(112, 21)
+        Me.Vc4Loopback3.TabIndex = 128
+        Me.Vc4Loopback3.valrevexDisableText = False
+        Me.Vc4Loopback3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Loopback3.valrevexDpMax = 0
+        Me.Vc4Loopback3.valrevexDpMin = 0
+        Me.Vc4Loopback3.valrevexDpName = "Vc4Loopback"
+        Me.Vc4Loopback3.valrevexGrpIndex = 2
+        '
+        'Vc4ForceAis2
+        '
+        Me.Vc4ForceAis2.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4ForceAis2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4ForceAis2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4ForceAis2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4ForceAis2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4ForceAis2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4ForceAis2.ItemHeight = 13
+        Me.Vc4ForceAis2.Location = New System.Drawing.Point(488, 184)
+        Me.Vc4ForceAis2.MaxDropDownItems = 15
+        Me.Vc4ForceAis2.Name = "Vc4ForceAis2"
+        Me.Vc4ForceAis2.Size = New System.Drawing.Size(111, 21)
+        Me.Vc4ForceAis2.TabIndex = 108
+        Me.Vc4ForceAis2.valrevexDisableText = False
+        Me.Vc4ForceAis2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4ForceAis2.valrevexDpMax = 0
+        Me.Vc4ForceAis2.valrevexDpMin = 0
+        Me.Vc4ForceAis2.valrevexDpName = "Vc4ForceAis"
+        Me.Vc4ForceAis2.valrevexGrpIndex = 2
+        '
+        'Vc4Loopback2
+        '
+        Me.Vc4Loopback2.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4Loopback2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Loopback2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Loopback2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Loopback2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Loopback2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Loopback2.ItemHeight = 13
+        Me.Vc4Loopback2.Location = New System.Drawing.Point(368, 184)
+        Me.Vc4Loopback2.MaxDropDownItems = 15
+        Me.Vc4Loopback2.Name = "Vc4Loopback2"
+        Me.Vc4Loopback2.Size = New System.Drawing.Size(112, 21)
+        Me.Vc4Loopback2.TabIndex = 107
+        Me.Vc4Loopback2.valrevexDisableText = False
+        Me.Vc4Loopback2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Loopback2.valrevexDpMax = 0
+        Me.Vc4Loopback2.valrevexDpMin = 0
+        Me.Vc4Loopback2.valrevexDpName = "Vc4Loopback"
+        Me.Vc4Loopback2.valrevexGrpIndex = 2
+        '
+        'Vc4ForceAis1
+        '
+        Me.Vc4ForceAis1.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4ForceAis1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4ForceAis1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4ForceAis1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4ForceAis1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4ForceAis1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4ForceAis1.ItemHeight = 13
+        Me.Vc4ForceAis1.Location = New System.Drawing.Point(488, 80)
+        Me.Vc4ForceAis1.MaxDropDownItems = 15
+        Me.Vc4ForceAis1.Name = "Vc4ForceAis1"
+        Me.Vc4ForceAis1.Size = New System.Drawing.Size(111, 21)
+        Me.Vc4ForceAis1.TabIndex = 87
+        Me.Vc4ForceAis1.valrevexDisableText = False
+        Me.Vc4ForceAis1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4ForceAis1.valrevexDpMax = 0
+        Me.Vc4ForceAis1.valrevexDpMin = 0
+        Me.Vc4ForceAis1.valrevexDpName = "Vc4ForceAis"
+        Me.Vc4ForceAis1.valrevexGrpIndex = 2
+        '
+        'Vc4Loopback1
+        '
+        Me.Vc4Loopback1.BackColor = System.Drawing.SystemColors.Window
+        Me.Vc4Loopback1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4Loopback1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4Loopback1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4Loopback1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4Loopback1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4Loopback1.ItemHeight = 13
+        Me.Vc4Loopback1.Location = New System.Drawing.Point(368, 80)
+        Me.Vc4Loopback1.MaxDropDownItems = 15
+        Me.Vc4Loopback1.Name = "Vc4Loopback1"
+        Me.Vc4Loopback1.Size = New System.Drawing.Size(112, 21)
+        Me.Vc4Loopback1.TabIndex = 86
+        Me.Vc4Loopback1.valrevexDisableText = False
+        Me.Vc4Loopback1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4Loopback1.valrevexDpMax = 0
+        Me.Vc4Loopback1.valrevexDpMin = 0
+        Me.Vc4Loopback1.valrevexDpName = "Vc4Loopback"
+        Me.Vc4Loopback1.valrevexGrpIndex = 2
+        '
+        'lblForceAis
+        '
+        Me.lblForceAis.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblForceAis.Location = New System.Drawing.Point(488, 30)
+        Me.lblForceAis.Name = "lblForceAis"
+        Me.lblForceAis.Size = New System.Drawing.Size(111, 18)
+        Me.lblForceAis.TabIndex = 73
+        Me.lblForceAis.Text = "Force AIS"
+        Me.lblForceAis.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblForceAis.valrevexDpName = "ForceAisPath"
+        Me.lblForceAis.valrevexGrpIndex = 2
+        '
+        'lblLoopback
+        '
+        Me.lblLoopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLoopback.Location = New System.Drawing.Point(368, 30)
+        Me.lblLoopback.Name = "lblLoopback"
+        Me.lblLoopback.Size = New System.Drawing.Size(112, 18)
+        Me.lblLoopback.TabIndex = 72
+        Me.lblLoopback.Text = "Loopback"
+        Me.lblLoopback.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblLoopback.valrevexDpName = "LoopbackPath"
+        Me.lblLoopback.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_3
+        '
+        Me.Vc4_4_Tug3_Type_3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_4_Tug3_Type_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_4_Tug3_Type_3.ItemHeight = 13
+        Me.Vc4_4_Tug3_Type_3.Location = New System.Drawing.Point(280, 424)
+        Me.Vc4_4_Tug3_Type_3.MaxDropDownItems = 15
+        Me.Vc4_4_Tug3_Type_3.Name = "Vc4_4_Tug3_Type_3"
+        Me.Vc4_4_Tug3_Type_3.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_3.TabIndex = 155
+        Me.Vc4_4_Tug3_Type_3.Text = "-"
+        Me.Vc4_4_Tug3_Type_3.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_4_Tug3_Type_3.valrevexDpMax = 0
+        Me.Vc4_4_Tug3_Type_3.valrevexDpMin = 0
+        Me.Vc4_4_Tug3_Type_3.valrevexDpName = "Tug3Type12"
+        Me.Vc4_4_Tug3_Type_3.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_2
+        '
+        Me.Vc4_4_Tug3_Type_2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_4_Tug3_Type_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_4_Tug3_Type_2.ItemHeight = 13
+        Me.Vc4_4_Tug3_Type_2.Location = New System.Drawing.Point(280, 392)
+        Me.Vc4_4_Tug3_Type_2.MaxDropDownItems = 15
+        Me.Vc4_4_Tug3_Type_2.Name = "Vc4_4_Tug3_Type_2"
+        Me.Vc4_4_Tug3_Type_2.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_2.TabIndex = 148
+        Me.Vc4_4_Tug3_Type_2.Text = "-"
+        Me.Vc4_4_Tug3_Type_2.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_4_Tug3_Type_2.valrevexDpMax = 0
+        Me.Vc4_4_Tug3_Type_2.valrevexDpMin = 0
+        Me.Vc4_4_Tug3_Type_2.valrevexDpName = "Tug3Type11"
+        Me.Vc4_4_Tug3_Type_2.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_1
+        '
+        Me.Vc4_4_Tug3_Type_1.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_4_Tug3_Type_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_4_Tug3_Type_1.ItemHeight = 13
+        Me.Vc4_4_Tug3_Type_1.Location = New System.Drawing.Point(280, 360)
+        Me.Vc4_4_Tug3_Type_1.MaxDropDownItems = 15
+        Me.Vc4_4_Tug3_Type_1.Name = "Vc4_4_Tug3_Type_1"
+        Me.Vc4_4_Tug3_Type_1.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_1.TabIndex = 141
+        Me.Vc4_4_Tug3_Type_1.Text = "-"
+        Me.Vc4_4_Tug3_Type_1.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_4_Tug3_Type_1.valrevexDpMax = 0
+        Me.Vc4_4_Tug3_Type_1.valrevexDpMin = 0
+        Me.Vc4_4_Tug3_Type_1.valrevexDpName = "Tug3Type10"
+        Me.Vc4_4_Tug3_Type_1.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_3
+        '
+        Me.Vc4_3_Tug3_Type_3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_3_Tug3_Type_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_3_Tug3_Type_3.ItemHeight = 13
+        Me.Vc4_3_Tug3_Type_3.Location = New System.Drawing.Point(280, 320)
+        Me.Vc4_3_Tug3_Type_3.MaxDropDownItems = 15
+        Me.Vc4_3_Tug3_Type_3.Name = "Vc4_3_Tug3_Type_3"
+        Me.Vc4_3_Tug3_Type_3.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_3.TabIndex = 134
+        Me.Vc4_3_Tug3_Type_3.Text = "-"
+        Me.Vc4_3_Tug3_Type_3.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_3_Tug3_Type_3.valrevexDpMax = 0
+        Me.Vc4_3_Tug3_Type_3.valrevexDpMin = 0
+        Me.Vc4_3_Tug3_Type_3.valrevexDpName = "Tug3Type9"
+        Me.Vc4_3_Tug3_Type_3.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_2
+        '
+        Me.Vc4_3_Tug3_Type_2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_3_Tug3_Type_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_3_Tug3_Type_2.ItemHeight = 13
+        Me.Vc4_3_Tug3_Type_2.Location = New System.Drawing.Point(280, 288)
+        Me.Vc4_3_Tug3_Type_2.MaxDropDownItems = 15
+        Me.Vc4_3_Tug3_Type_2.Name = "Vc4_3_Tug3_Type_2"
+        Me.Vc4_3_Tug3_Type_2.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_2.TabIndex = 127
+        Me.Vc4_3_Tug3_Type_2.Text = "-"
+        Me.Vc4_3_Tug3_Type_2.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_3_Tug3_Type_2.valrevexDpMax = 0
+        Me.Vc4_3_Tug3_Type_2.valrevexDpMin = 0
+        Me.Vc4_3_Tug3_Type_2.valrevexDpName = "Tug3Type8"
+        Me.Vc4_3_Tug3_Type_2.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_1
+        '
+        Me.Vc4_3_Tug3_Type_1.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_3_Tug3_Type_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_3_Tug3_Type_1.ItemHeight = 13
+        Me.Vc4_3_Tug3_Type_1.Location = New System.Drawing.Point(280, 256)
+        Me.Vc4_3_Tug3_Type_1.MaxDropDownItems = 15
+        Me.Vc4_3_Tug3_Type_1.Name = "Vc4_3_Tug3_Type_1"
+        Me.Vc4_3_Tug3_Type_1.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_1.TabIndex = 120
+        Me.Vc4_3_Tug3_Type_1.Text = "-"
+        Me.Vc4_3_Tug3_Type_1.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_3_Tug3_Type_1.valrevexDpMax = 0
+        Me.Vc4_3_Tug3_Type_1.valrevexDpMin = 0
+        Me.Vc4_3_Tug3_Type_1.valrevexDpName = "Tug3Type7"
+        Me.Vc4_3_Tug3_Type_1.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_3
+        '
+        Me.Vc4_2_Tug3_Type_3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_2_Tug3_Type_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_2_Tug3_Type_3.ItemHeight = 13
+        Me.Vc4_2_Tug3_Type_3.Location = New System.Drawing.Point(280, 216)
+        Me.Vc4_2_Tug3_Type_3.MaxDropDownItems = 15
+        Me.Vc4_2_Tug3_Type_3.Name = "Vc4_2_Tug3_Type_3"
+        Me.Vc4_2_Tug3_Type_3.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_3.TabIndex = 113
+        Me.Vc4_2_Tug3_Type_3.Text = "-"
+        Me.Vc4_2_Tug3_Type_3.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_2_Tug3_Type_3.valrevexDpMax = 0
+        Me.Vc4_2_Tug3_Type_3.valrevexDpMin = 0
+        Me.Vc4_2_Tug3_Type_3.valrevexDpName = "Tug3Type6"
+        Me.Vc4_2_Tug3_Type_3.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_2
+        '
+        Me.Vc4_2_Tug3_Type_2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_2_Tug3_Type_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_2_Tug3_Type_2.ItemHeight = 13
+        Me.Vc4_2_Tug3_Type_2.Location = New System.Drawing.Point(280, 184)
+        Me.Vc4_2_Tug3_Type_2.MaxDropDownItems = 15
+        Me.Vc4_2_Tug3_Type_2.Name = "Vc4_2_Tug3_Type_2"
+        Me.Vc4_2_Tug3_Type_2.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_2.TabIndex = 106
+        Me.Vc4_2_Tug3_Type_2.Text = "-"
+        Me.Vc4_2_Tug3_Type_2.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_2_Tug3_Type_2.valrevexDpMax = 0
+        Me.Vc4_2_Tug3_Type_2.valrevexDpMin = 0
+        Me.Vc4_2_Tug3_Type_2.valrevexDpName = "Tug3Type5"
+        Me.Vc4_2_Tug3_Type_2.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_1
+        '
+        Me.Vc4_2_Tug3_Type_1.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_2_Tug3_Type_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_2_Tug3_Type_1.ItemHeight = 13
+        Me.Vc4_2_Tug3_Type_1.Location = New System.Drawing.Point(280, 152)
+        Me.Vc4_2_Tug3_Type_1.MaxDropDownItems = 15
+        Me.Vc4_2_Tug3_Type_1.Name = "Vc4_2_Tug3_Type_1"
+        Me.Vc4_2_Tug3_Type_1.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_1.TabIndex = 99
+        Me.Vc4_2_Tug3_Type_1.Text = "-"
+        Me.Vc4_2_Tug3_Type_1.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_2_Tug3_Type_1.valrevexDpMax = 0
+        Me.Vc4_2_Tug3_Type_1.valrevexDpMin = 0
+        Me.Vc4_2_Tug3_Type_1.valrevexDpName = "Tug3Type4"
+        Me.Vc4_2_Tug3_Type_1.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_3
+        '
+        Me.Vc4_1_Tug3_Type_3.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_3.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_1_Tug3_Type_3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_3.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_3.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_1_Tug3_Type_3.ItemHeight = 13
+        Me.Vc4_1_Tug3_Type_3.Location = New System.Drawing.Point(280, 112)
+        Me.Vc4_1_Tug3_Type_3.MaxDropDownItems = 15
+        Me.Vc4_1_Tug3_Type_3.Name = "Vc4_1_Tug3_Type_3"
+        Me.Vc4_1_Tug3_Type_3.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_3.TabIndex = 92
+        Me.Vc4_1_Tug3_Type_3.Text = "-"
+        Me.Vc4_1_Tug3_Type_3.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_3.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_1_Tug3_Type_3.valrevexDpMax = 0
+        Me.Vc4_1_Tug3_Type_3.valrevexDpMin = 0
+        Me.Vc4_1_Tug3_Type_3.valrevexDpName = "Tug3Type3"
+        Me.Vc4_1_Tug3_Type_3.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_2
+        '
+        Me.Vc4_1_Tug3_Type_2.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_2.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_1_Tug3_Type_2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_2.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_2.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_1_Tug3_Type_2.ItemHeight = 13
+        Me.Vc4_1_Tug3_Type_2.Location = New System.Drawing.Point(280, 80)
+        Me.Vc4_1_Tug3_Type_2.MaxDropDownItems = 15
+        Me.Vc4_1_Tug3_Type_2.Name = "Vc4_1_Tug3_Type_2"
+        Me.Vc4_1_Tug3_Type_2.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_2.TabIndex = 85
+        Me.Vc4_1_Tug3_Type_2.Text = "-"
+        Me.Vc4_1_Tug3_Type_2.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_2.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_1_Tug3_Type_2.valrevexDpMax = 0
+        Me.Vc4_1_Tug3_Type_2.valrevexDpMin = 0
+        Me.Vc4_1_Tug3_Type_2.valrevexDpName = "Tug3Type2"
+        Me.Vc4_1_Tug3_Type_2.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_1
+        '
+        Me.Vc4_1_Tug3_Type_1.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_1.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.Vc4_1_Tug3_Type_1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_1.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_1.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
+        Me.Vc4_1_Tug3_Type_1.ItemHeight = 13
+        Me.Vc4_1_Tug3_Type_1.Location = New System.Drawing.Point(280, 51)
+        Me.Vc4_1_Tug3_Type_1.MaxDropDownItems = 15
+        Me.Vc4_1_Tug3_Type_1.Name = "Vc4_1_Tug3_Type_1"
+        Me.Vc4_1_Tug3_Type_1.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_1.TabIndex = 78
+        Me.Vc4_1_Tug3_Type_1.Text = "-"
+        Me.Vc4_1_Tug3_Type_1.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_1.valrevexDpAdditionalValue = Nothing
+        Me.Vc4_1_Tug3_Type_1.valrevexDpMax = 0
+        Me.Vc4_1_Tug3_Type_1.valrevexDpMin = 0
+        Me.Vc4_1_Tug3_Type_1.valrevexDpName = "Tug3Type1"
+        Me.Vc4_1_Tug3_Type_1.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_3lbl
+        '
+        Me.Vc4_4_Tug3_Type_3lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_3lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_4_Tug3_Type_3lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_3lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_3lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_3lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_4_Tug3_Type_3lbl.Location = New System.Drawing.Point(280, 424)
+        Me.Vc4_4_Tug3_Type_3lbl.Name = "Vc4_4_Tug3_Type_3lbl"
+        Me.Vc4_4_Tug3_Type_3lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_3lbl.TabIndex = 185
+        Me.Vc4_4_Tug3_Type_3lbl.Text = "-"
+        Me.Vc4_4_Tug3_Type_3lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_4_Tug3_Type_3lbl.valrevexDisableBackColor = False
+        Me.Vc4_4_Tug3_Type_3lbl.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_3lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_4_Tug3_Type_3lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_2lbl
+        '
+        Me.Vc4_4_Tug3_Type_2lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_2lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_4_Tug3_Type_2lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_2lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_2lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_2lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_4_Tug3_Type_2lbl.Location = New System.Drawing.Point(280, 392)
+        Me.Vc4_4_Tug3_Type_2lbl.Name = "Vc4_4_Tug3_Type_2lbl"
+        Me.Vc4_4_Tug3_Type_2lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_2lbl.TabIndex = 184
+        Me.Vc4_4_Tug3_Type_2lbl.Text = "-"
+        Me.Vc4_4_Tug3_Type_2lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_4_Tug3_Type_2lbl.valrevexDisableBackColor = False
+        Me.Vc4_4_Tug3_Type_2lbl.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_2lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_4_Tug3_Type_2lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_4_Tug3_Type_1lbl
+        '
+        Me.Vc4_4_Tug3_Type_1lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_4_Tug3_Type_1lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_4_Tug3_Type_1lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_4_Tug3_Type_1lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_4_Tug3_Type_1lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_4_Tug3_Type_1lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_4_Tug3_Type_1lbl.Location = New System.Drawing.Point(280, 360)
+        Me.Vc4_4_Tug3_Type_1lbl.Name = "Vc4_4_Tug3_Type_1lbl"
+        Me.Vc4_4_Tug3_Type_1lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_4_Tug3_Type_1lbl.TabIndex = 183
+        Me.Vc4_4_Tug3_Type_1lbl.Text = "-"
+        Me.Vc4_4_Tug3_Type_1lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_4_Tug3_Type_1lbl.valrevexDisableBackColor = False
+        Me.Vc4_4_Tug3_Type_1lbl.valrevexDisableText = True
+        Me.Vc4_4_Tug3_Type_1lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_4_Tug3_Type_1lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_3lbl
+        '
+        Me.Vc4_3_Tug3_Type_3lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_3lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_3_Tug3_Type_3lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_3lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_3lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_3lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_3_Tug3_Type_3lbl.Location = New System.Drawing.Point(280, 320)
+        Me.Vc4_3_Tug3_Type_3lbl.Name = "Vc4_3_Tug3_Type_3lbl"
+        Me.Vc4_3_Tug3_Type_3lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_3lbl.TabIndex = 182
+        Me.Vc4_3_Tug3_Type_3lbl.Text = "-"
+        Me.Vc4_3_Tug3_Type_3lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_3_Tug3_Type_3lbl.valrevexDisableBackColor = False
+        Me.Vc4_3_Tug3_Type_3lbl.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_3lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_3_Tug3_Type_3lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_2lbl
+        '
+        Me.Vc4_3_Tug3_Type_2lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_2lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_3_Tug3_Type_2lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_2lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_2lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_2lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_3_Tug3_Type_2lbl.Location = New System.Drawing.Point(280, 288)
+        Me.Vc4_3_Tug3_Type_2lbl.Name = "Vc4_3_Tug3_Type_2lbl"
+        Me.Vc4_3_Tug3_Type_2lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_2lbl.TabIndex = 181
+        Me.Vc4_3_Tug3_Type_2lbl.Text = "-"
+        Me.Vc4_3_Tug3_Type_2lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_3_Tug3_Type_2lbl.valrevexDisableBackColor = False
+        Me.Vc4_3_Tug3_Type_2lbl.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_2lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_3_Tug3_Type_2lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_3_Tug3_Type_1lbl
+        '
+        Me.Vc4_3_Tug3_Type_1lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_3_Tug3_Type_1lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_3_Tug3_Type_1lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_3_Tug3_Type_1lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_3_Tug3_Type_1lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_3_Tug3_Type_1lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_3_Tug3_Type_1lbl.Location = New System.Drawing.Point(280, 256)
+        Me.Vc4_3_Tug3_Type_1lbl.Name = "Vc4_3_Tug3_Type_1lbl"
+        Me.Vc4_3_Tug3_Type_1lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_3_Tug3_Type_1lbl.TabIndex = 180
+        Me.Vc4_3_Tug3_Type_1lbl.Text = "-"
+        Me.Vc4_3_Tug3_Type_1lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_3_Tug3_Type_1lbl.valrevexDisableBackColor = False
+        Me.Vc4_3_Tug3_Type_1lbl.valrevexDisableText = True
+        Me.Vc4_3_Tug3_Type_1lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_3_Tug3_Type_1lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_3lbl
+        '
+        Me.Vc4_2_Tug3_Type_3lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_3lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_2_Tug3_Type_3lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_3lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_3lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_3lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_2_Tug3_Type_3lbl.Location = New System.Drawing.Point(280, 216)
+        Me.Vc4_2_Tug3_Type_3lbl.Name = "Vc4_2_Tug3_Type_3lbl"
+        Me.Vc4_2_Tug3_Type_3lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_3lbl.TabIndex = 179
+        Me.Vc4_2_Tug3_Type_3lbl.Text = "-"
+        Me.Vc4_2_Tug3_Type_3lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_2_Tug3_Type_3lbl.valrevexDisableBackColor = False
+        Me.Vc4_2_Tug3_Type_3lbl.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_3lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_2_Tug3_Type_3lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_2lbl
+        '
+        Me.Vc4_2_Tug3_Type_2lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_2lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_2_Tug3_Type_2lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_2lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_2lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_2lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_2_Tug3_Type_2lbl.Location = New System.Drawing.Point(280, 184)
+        Me.Vc4_2_Tug3_Type_2lbl.Name = "Vc4_2_Tug3_Type_2lbl"
+        Me.Vc4_2_Tug3_Type_2lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_2lbl.TabIndex = 178
+        Me.Vc4_2_Tug3_Type_2lbl.Text = "-"
+        Me.Vc4_2_Tug3_Type_2lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_2_Tug3_Type_2lbl.valrevexDisableBackColor = False
+        Me.Vc4_2_Tug3_Type_2lbl.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_2lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_2_Tug3_Type_2lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_2_Tug3_Type_1lbl
+        '
+        Me.Vc4_2_Tug3_Type_1lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_2_Tug3_Type_1lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_2_Tug3_Type_1lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_2_Tug3_Type_1lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_2_Tug3_Type_1lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_2_Tug3_Type_1lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_2_Tug3_Type_1lbl.Location = New System.Drawing.Point(280, 152)
+        Me.Vc4_2_Tug3_Type_1lbl.Name = "Vc4_2_Tug3_Type_1lbl"
+        Me.Vc4_2_Tug3_Type_1lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_2_Tug3_Type_1lbl.TabIndex = 177
+        Me.Vc4_2_Tug3_Type_1lbl.Text = "-"
+        Me.Vc4_2_Tug3_Type_1lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_2_Tug3_Type_1lbl.valrevexDisableBackColor = False
+        Me.Vc4_2_Tug3_Type_1lbl.valrevexDisableText = True
+        Me.Vc4_2_Tug3_Type_1lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_2_Tug3_Type_1lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_3lbl
+        '
+        Me.Vc4_1_Tug3_Type_3lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_3lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_1_Tug3_Type_3lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_3lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_3lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_3lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_1_Tug3_Type_3lbl.Location = New System.Drawing.Point(280, 112)
+        Me.Vc4_1_Tug3_Type_3lbl.Name = "Vc4_1_Tug3_Type_3lbl"
+        Me.Vc4_1_Tug3_Type_3lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_3lbl.TabIndex = 176
+        Me.Vc4_1_Tug3_Type_3lbl.Text = "-"
+        Me.Vc4_1_Tug3_Type_3lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_1_Tug3_Type_3lbl.valrevexDisableBackColor = False
+        Me.Vc4_1_Tug3_Type_3lbl.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_3lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_1_Tug3_Type_3lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_2lbl
+        '
+        Me.Vc4_1_Tug3_Type_2lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_2lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_1_Tug3_Type_2lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_2lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_2lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_2lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_1_Tug3_Type_2lbl.Location = New System.Drawing.Point(280, 80)
+        Me.Vc4_1_Tug3_Type_2lbl.Name = "Vc4_1_Tug3_Type_2lbl"
+        Me.Vc4_1_Tug3_Type_2lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_2lbl.TabIndex = 175
+        Me.Vc4_1_Tug3_Type_2lbl.Text = "-"
+        Me.Vc4_1_Tug3_Type_2lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_1_Tug3_Type_2lbl.valrevexDisableBackColor = False
+        Me.Vc4_1_Tug3_Type_2lbl.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_2lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_1_Tug3_Type_2lbl.valrevexGrpIndex = 2
+        '
+        'Vc4_1_Tug3_Type_1lbl
+        '
+        Me.Vc4_1_Tug3_Type_1lbl.BackColor = System.Drawing.SystemColors.Control
+        Me.Vc4_1_Tug3_Type_1lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Vc4_1_Tug3_Type_1lbl.Cursor = System.Windows.Forms.Cursors.Arrow
+        Me.Vc4_1_Tug3_Type_1lbl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Vc4_1_Tug3_Type_1lbl.ForeColor = System.Drawing.Color.Black
+        Me.Vc4_1_Tug3_Type_1lbl.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
+        Me.Vc4_1_Tug3_Type_1lbl.Location = New System.Drawing.Point(280, 51)
+        Me.Vc4_1_Tug3_Type_1lbl.Name = "Vc4_1_Tug3_Type_1lbl"
+        Me.Vc4_1_Tug3_Type_1lbl.Size = New System.Drawing.Size(81, 21)
+        Me.Vc4_1_Tug3_Type_1lbl.TabIndex = 174
+        Me.Vc4_1_Tug3_Type_1lbl.Text = "-"
+        Me.Vc4_1_Tug3_Type_1lbl.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Vc4_1_Tug3_Type_1lbl.valrevexDisableBackColor = False
+        Me.Vc4_1_Tug3_Type_1lbl.valrevexDisableText = True
+        Me.Vc4_1_Tug3_Type_1lbl.valrevexDpName = "Sts1Type13to48"
+        Me.Vc4_1_Tug3_Type_1lbl.valrevexGrpIndex = 2
+        '
+        'Vc4Container
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.grpAUG4)
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Name = "Vc4Container"
+        Me.Size = New System.Drawing.Size(617, 457)
+        Me.grpAUG4.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblVc4 As System.Windows.Forms.Label
+    Friend WithEvents Vc4Type4 As valrevexComboBox
+    Friend WithEvents Vc4Type3 As valrevexComboBox
+    Friend WithEvents Vc4Type2 As valrevexComboBox
+    Friend WithEvents Vc4Type1 As valrevexComboBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents lblVc4_4 As System.Windows.Forms.Label
+    Friend WithEvents lblVc4_3 As System.Windows.Forms.Label
+    Friend WithEvents lblVc4_2 As System.Windows.Forms.Label
+    Friend WithEvents lblVc4_1 As System.Windows.Forms.Label
+    Friend WithEvents lblVc4Type As valrevexHeader
+    Friend WithEvents lblVC4_4_Tug3_3 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_4_Tug3_2 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_4_Tug3_1 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_3_Tug3_3 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_3_Tug3_2 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_3_Tug3_1 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_2_Tug3_3 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_2_Tug3_2 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_2_Tug3_1 As System.Windows.Forms.Label
+    Friend WithEvents lblTug3Type As valrevexHeader
+    Friend WithEvents lblVc4Status As valrevexHeader
+    Friend WithEvents Vc4Status4 As valrevexLabel
+    Friend WithEvents grpAUG4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Vc4Status3 As valrevexLabel
+    Friend WithEvents Vc4Status2 As valrevexLabel
+    Friend WithEvents Vc4Status1 As valrevexLabel
+    Friend WithEvents Vc4ForceAis4 As valrevexComboBox
+    Friend WithEvents Vc4Loopback4 As valrevexComboBox
+    Friend WithEvents Vc4ForceAis3 As valrevexComboBox
+    Friend WithEvents Vc4Loopback3 As valrevexComboBox
+    Friend WithEvents Vc4ForceAis2 As valrevexComboBox
+    Friend WithEvents Vc4Loopback2 As valrevexComboBox
+    Friend WithEvents Vc4ForceAis1 As valrevexComboBox
+    Friend WithEvents Vc4Loopback1 As valrevexComboBox
+    Friend WithEvents lblForceAis As valrevexHeader
+    Friend WithEvents lblLoopback As valrevexHeader
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Vc4_4_Tug3_Type_3 As valrevexComboBox
+    Friend WithEvents Vc4_4_Tug3_Type_2 As valrevexComboBox
+    Friend WithEvents Vc4_4_Tug3_Type_1 As valrevexComboBox
+    Friend WithEvents Vc4_3_Tug3_Type_3 As valrevexComboBox
+    Friend WithEvents Vc4_3_Tug3_Type_2 As valrevexComboBox
+    Friend WithEvents Vc4_3_Tug3_Type_1 As valrevexComboBox
+    Friend WithEvents Vc4_2_Tug3_Type_3 As valrevexComboBox
+    Friend WithEvents Vc4_2_Tug3_Type_2 As valrevexComboBox
+    Friend WithEvents Vc4_2_Tug3_Type_1 As valrevexComboBox
+    Friend WithEvents Vc4_1_Tug3_Type_3 As valrevexComboBox
+    Friend WithEvents Vc4_1_Tug3_Type_2 As valrevexComboBox
+    Friend WithEvents Vc4_1_Tug3_Type_1 As valrevexComboBox
+    Friend WithEvents Vc4_4_Tug3_Type_3lbl As valrevexLabel
+    Friend WithEvents Vc4_4_Tug3_Type_2lbl As valrevexLabel
+    Friend WithEvents Vc4_4_Tug3_Type_1lbl As valrevexLabel
+    Friend WithEvents Vc4_3_Tug3_Type_3lbl As valrevexLabel
+    Friend WithEvents Vc4_3_Tug3_Type_2lbl As valrevexLabel
+    Friend WithEvents Vc4_3_Tug3_Type_1lbl As valrevexLabel
+    Friend WithEvents Vc4_2_Tug3_Type_3lbl As valrevexLabel
+    Friend WithEvents Vc4_2_Tug3_Type_2lbl As valrevexLabel
+    Friend WithEvents Vc4_2_Tug3_Type_1lbl As valrevexLabel
+    Friend WithEvents Vc4_1_Tug3_Type_3lbl As valrevexLabel
+    Friend WithEvents Vc4_1_Tug3_Type_2lbl As valrevexLabel
+    Friend WithEvents Vc4_1_Tug3_Type_1lbl As valrevexLabel
+    Friend WithEvents lblVC4_1_Tug3_3 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_1_Tug3_2 As System.Windows.Forms.Label
+    Friend WithEvents lblVC4_1_Tug3_1 As System.Windows.Forms.Label
+
+End Class

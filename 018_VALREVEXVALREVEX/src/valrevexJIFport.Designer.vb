@@ -1,0 +1,489 @@
+Partial Class valrevexJIFport
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnlJIFport = New System.Windows.Forms.Panel()
+        Me.vtClear = New System.Windows.Forms.Button()
+        Me.lblLine2 = New System.Windows.Forms.Label()
+        Me.vt1 = New System.Windows.Forms.Button()
+        Me.vt28 = New System.Windows.Forms.Button()
+        Me.vt27 = New System.Windows.Forms.Button()
+        Me.vt26 = New System.Windows.Forms.Button()
+        Me.vt25 = New System.Windows.Forms.Button()
+        Me.vt24 = New System.Windows.Forms.Button()
+        Me.vt23 = New System.Windows.Forms.Button()
+        Me.vt22 = New System.Windows.Forms.Button()
+        Me.vt21 = New System.Windows.Forms.Button()
+        Me.vt20 = New System.Windows.Forms.Button()
+        Me.vt19 = New System.Windows.Forms.Button()
+        Me.vt18 = New System.Windows.Forms.Button()
+        Me.vt17 = New System.Windows.Forms.Button()
+        Me.vt16 = New System.Windows.Forms.Button()
+        Me.vt15 = New System.Windows.Forms.Button()
+        Me.vt14 = New System.Windows.Forms.Button()
+        Me.vt13 = New System.Windows.Forms.Button()
+        Me.vt12 = New System.Windows.Forms.Button()
+        Me.vt11 = New System.Windows.Forms.Button()
+        Me.vt10 = New System.Windows.Forms.Button()
+        Me.vt9 = New System.Windows.Forms.Button()
+        Me.vt8 = New System.Windows.Forms.Button()
+        Me.vt7 = New System.Windows.Forms.Button()
+        Me.vt6 = New System.Windows.Forms.Button()
+        Me.vt5 = New System.Windows.Forms.Button()
+        Me.vt4 = New System.Windows.Forms.Button()
+        Me.vt3 = New System.Windows.Forms.Button()
+        Me.vt2 = New System.Windows.Forms.Button()
+        Me.Unassign = New System.Windows.Forms.Label()
+        Me.lblLine = New System.Windows.Forms.Label()
+        Me.pnlJIFport.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlJIFport
+        '
+        Me.pnlJIFport.AllowDrop = True
+        Me.pnlJIFport.Controls.Add(Me.vtClear)
+        Me.pnlJIFport.Controls.Add(Me.lblLine2)
+        Me.pnlJIFport.Controls.Add(Me.vt1)
+        Me.pnlJIFport.Controls.Add(Me.vt28)
+        Me.pnlJIFport.Controls.Add(Me.vt27)
+        Me.pnlJIFport.Controls.Add(Me.vt26)
+        Me.pnlJIFport.Controls.Add(Me.vt25)
+        Me.pnlJIFport.Controls.Add(Me.vt24)
+        Me.pnlJIFport.Controls.Add(Me.vt23)
+        Me.pnlJIFport.Controls.Add(Me.vt22)
+        Me.pnlJIFport.Controls.Add(Me.vt21)
+        Me.pnlJIFport.Controls.Add(Me.vt20)
+        Me.pnlJIFport.Controls.Add(Me.vt19)
+        Me.pnlJIFport.Controls.Add(Me.vt18)
+        Me.pnlJIFport.Controls.Add(Me.vt17)
+        Me.pnlJIFport.Controls.Add(Me.vt16)
+        Me.pnlJIFport.Controls.Add(Me.vt15)
+        Me.pnlJIFport.Controls.Add(Me.vt14)
+        Me.pnlJIFport.Controls.Add(Me.vt13)
+        Me.pnlJIFport.Controls.Add(Me.vt12)
+        Me.pnlJIFport.Controls.Add(Me.vt11)
+        Me.pnlJIFport.Controls.Add(Me.vt10)
+        Me.pnlJIFport.Controls.Add(Me.vt9)
+        Me.pnlJIFport.Controls.Add(Me.vt8)
+        Me.pnlJIFport.Controls.Add(Me.vt7)
+        Me.pnlJIFport.Controls.Add(Me.vt6)
+        Me.pnlJIFport.Controls.Add(Me.vt5)
+        Me.pnlJIFport.Controls.Add(Me.vt4)
+        Me.pnlJIFport.Controls.Add(Me.vt3)
+        Me.pnlJIFport.Controls.Add(Me.vt2)
+        Me.pnlJIFport.Controls.Add(Me.Unassign)
+        Me.pnlJIFport.Controls.Add(Me.lblLine)
+        Me.pnlJIFport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.pnlJIFport.Location = New System.Drawing.Point(0, 3)
+        Me.pnlJIFport.Name = "pnlJIFport"
+        Me.pnlJIFport.Size = New System.Drawing.Size(500, 253)
+        Me.pnlJIFport.TabIndex = 99
+        '
+        'vtClear
+        '
+        Me.vtClear.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vtClear.Location = New System.Drawing.Point(398, 229)
+        Me.vtClear.Name = "vtClear"
+        Me.vtClear.Size = New System.Drawing.Size(82, 23)
+        Me.vtClear.TabIndex = 59
+        Me.vtClear.Text = "Clear All"
+        '
+        'lblLine2
+        '
+        Me.lblLine2.BackColor = System.Drawing.SystemColors.Control
+        Me.lblLine2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblLine2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLine2.Location = New System.Drawing.Point(0, 75)
+        Me.lblLine2.Name = "lblLine2"
+        Me.lblLine2.Size = New System.Drawing.Size(500, 2)
+        Me.lblLine2.TabIndex = 58
+        '
+        'vt1
+        '
+        Me.vt1.AllowDrop = True
+        Me.vt1.Enabled = False
+        Me.vt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt1.Location = New System.Drawing.Point(4, 26)
+        Me.vt1.Name = "vt1"
+        Me.vt1.Size = New System.Drawing.Size(35, 22)
+        Me.vt1.TabIndex = 1
+        Me.vt1.Text = "1"
+        '
+        'vt28
+        '
+        Me.vt28.AllowDrop = True
+        Me.vt28.Enabled = False
+        Me.vt28.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt28.Location = New System.Drawing.Point(459, 48)
+        Me.vt28.Name = "vt28"
+        Me.vt28.Size = New System.Drawing.Size(35, 22)
+        Me.vt28.TabIndex = 28
+        Me.vt28.Text = "28"
+        '
+        'vt27
+        '
+        Me.vt27.AllowDrop = True
+        Me.vt27.Enabled = False
+        Me.vt27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt27.Location = New System.Drawing.Point(424, 48)
+        Me.vt27.Name = "vt27"
+        Me.vt27.Size = New System.Drawing.Size(35, 22)
+        Me.vt27.TabIndex = 27
+        Me.vt27.Text = "27"
+        '
+        'vt26
+        '
+        Me.vt26.AllowDrop = True
+        Me.vt26.Enabled = False
+        Me.vt26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt26.Location = New System.Drawing.Point(389, 48)
+        Me.vt26.Name = "vt26"
+        Me.vt26.Size = New System.Drawing.Size(35, 22)
+        Me.vt26.TabIndex = 26
+        Me.vt26.Text = "26"
+        '
+        'vt25
+        '
+        Me.vt25.AllowDrop = True
+        Me.vt25.Enabled = False
+        Me.vt25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt25.Location = New System.Drawing.Point(354, 48)
+        Me.vt25.Name = "vt25"
+        Me.vt25.Size = New System.Drawing.Size(35, 22)
+        Me.vt25.TabIndex = 25
+        Me.vt25.Text = "25"
+        '
+        'vt24
+        '
+        Me.vt24.AllowDrop = True
+        Me.vt24.Enabled = False
+        Me.vt24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt24.Location = New System.Drawing.Point(319, 48)
+        Me.vt24.Name = "vt24"
+        Me.vt24.Size = New System.Drawing.Size(35, 22)
+        Me.vt24.TabIndex = 24
+        Me.vt24.Text = "24"
+        '
+        'vt23
+        '
+        Me.vt23.AllowDrop = True
+        Me.vt23.Enabled = False
+        Me.vt23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt23.Location = New System.Drawing.Point(284, 48)
+        Me.vt23.Name = "vt23"
+        Me.vt23.Size = New System.Drawing.Size(35, 22)
+        Me.vt23.TabIndex = 23
+        Me.vt23.Text = "23"
+        '
+        'vt22
+        '
+        Me.vt22.AllowDrop = True
+        Me.vt22.Enabled = False
+        Me.vt22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt22.Location = New System.Drawing.Point(249, 48)
+        Me.vt22.Name = "vt22"
+        Me.vt22.Size = New System.Drawing.Size(35, 22)
+        Me.vt22.TabIndex = 22
+        Me.vt22.Text = "22"
+        '
+        'vt21
+        '
+        Me.vt21.AllowDrop = True
+        Me.vt21.Enabled = False
+        Me.vt21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt21.Location = New System.Drawing.Point(214, 48)
+        Me.vt21.Name = "vt21"
+        Me.vt21.Size = New System.Drawing.Size(35, 22)
+        Me.vt21.TabIndex = 21
+        Me.vt21.Text = "21"
+        '
+        'vt20
+        '
+        Me.vt20.AllowDrop = True
+        Me.vt20.Enabled = False
+        Me.vt20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt20.Location = New System.Drawing.Point(179, 48)
+        Me.vt20.Name = "vt20"
+        Me.vt20.Size = New System.Drawing.Size(35, 22)
+        Me.vt20.TabIndex = 20
+        Me.vt20.Text = "20"
+        '
+        'vt19
+        '
+        Me.vt19.AllowDrop = True
+        Me.vt19.Enabled = False
+        Me.vt19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt19.Location = New System.Drawing.Point(144, 48)
+        Me.vt19.Name = "vt19"
+        Me.vt19.Size = New System.Drawing.Size(35, 22)
+        Me.vt19.TabIndex = 19
+        Me.vt19.Text = "19"
+        '
+        'vt18
+        '
+        Me.vt18.AllowDrop = True
+        Me.vt18.Enabled = False
+        Me.vt18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt18.Location = New System.Drawing.Point(109, 48)
+        Me.vt18.Name = "vt18"
+        Me.vt18.Size = New System.Drawing.Size(35, 22)
+        Me.vt18.TabIndex = 18
+        Me.vt18.Text = "18"
+        '
+        'vt17
+        '
+        Me.vt17.AllowDrop = True
+        Me.vt17.Enabled = False
+        Me.vt17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt17.Location = New System.Drawing.Point(74, 48)
+        Me.vt17.Name = "vt17"
+        Me.vt17.Size = New System.Drawing.Size(35, 22)
+        Me.vt17.TabIndex = 17
+        Me.vt17.Text = "17"
+        '
+        'vt16
+        '
+        Me.vt16.AllowDrop = True
+        Me.vt16.Enabled = False
+        Me.vt16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt16.Location = New System.Drawing.Point(39, 48)
+        Me.vt16.Name = "vt16"
+        Me.vt16.Size = New System.Drawing.Size(35, 22)
+        Me.vt16.TabIndex = 16
+        Me.vt16.Text = "16"
+        '
+        'vt15
+        '
+        Me.vt15.AllowDrop = True
+        Me.vt15.Enabled = False
+        Me.vt15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt15.Location = New System.Drawing.Point(4, 48)
+        Me.vt15.Name = "vt15"
+        Me.vt15.Size = New System.Drawing.Size(35, 22)
+        Me.vt15.TabIndex = 15
+        Me.vt15.Text = "15"
+        '
+        'vt14
+        '
+        Me.vt14.AllowDrop = True
+        Me.vt14.Enabled = False
+        Me.vt14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt14.Location = New System.Drawing.Point(459, 26)
+        Me.vt14.Name = "vt14"
+        Me.vt14.Size = New System.Drawing.Size(35, 22)
+        Me.vt14.TabIndex = 14
+        Me.vt14.Text = "14"
+        '
+        'vt13
+        '
+        Me.vt13.AllowDrop = True
+        Me.vt13.Enabled = False
+        Me.vt13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt13.Location = New System.Drawing.Point(424, 26)
+        Me.vt13.Name = "vt13"
+        Me.vt13.Size = New System.Drawing.Size(35, 22)
+        Me.vt13.TabIndex = 13
+        Me.vt13.Text = "13"
+        '
+        'vt12
+        '
+        Me.vt12.AllowDrop = True
+        Me.vt12.Enabled = False
+        Me.vt12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt12.Location = New System.Drawing.Point(389, 26)
+        Me.vt12.Name = "vt12"
+        Me.vt12.Size = New System.Drawing.Size(35, 22)
+        Me.vt12.TabIndex = 12
+        Me.vt12.Text = "12"
+        '
+        'vt11
+        '
+        Me.vt11.AllowDrop = True
+        Me.vt11.Enabled = False
+        Me.vt11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt11.Location = New System.Drawing.Point(354, 26)
+        Me.vt11.Name = "vt11"
+        Me.vt11.Size = New System.Drawing.Size(35, 22)
+        Me.vt11.TabIndex = 11
+        Me.vt11.Text = "11"
+        '
+        'vt10
+        '
+        Me.vt10.AllowDrop = True
+        Me.vt10.Enabled = False
+        Me.vt10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt10.Location = New System.Drawing.Point(319, 26)
+        Me.vt10.Name = "vt10"
+        Me.vt10.Size = New System.Drawing.Size(35, 22)
+        Me.vt10.TabIndex = 10
+        Me.vt10.Text = "10"
+        '
+        'vt9
+        '
+        Me.vt9.AllowDrop = True
+        Me.vt9.Enabled = False
+        Me.vt9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt9.Location = New System.Drawing.Point(284, 26)
+        Me.vt9.Name = "vt9"
+        Me.vt9.Size = New System.Drawing.Size(35, 22)
+        Me.vt9.TabIndex = 9
+        Me.vt9.Text = "9"
+        '
+        'vt8
+        '
+        Me.vt8.AllowDrop = True
+        Me.vt8.Enabled = False
+        Me.vt8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt8.Location = New System.Drawing.Point(249, 26)
+        Me.vt8.Name = "vt8"
+        Me.vt8.Size = New System.Drawing.Size(35, 22)
+        Me.vt8.TabIndex = 8
+        Me.vt8.Text = "8"
+        '
+        'vt7
+        '
+        Me.vt7.AllowDrop = True
+        Me.vt7.Enabled = False
+        Me.vt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt7.Location = New System.Drawing.Point(214, 26)
+        Me.vt7.Name = "vt7"
+        Me.vt7.Size = New System.Drawing.Size(35, 22)
+        Me.vt7.TabIndex = 7
+        Me.vt7.Text = "7"
+        '
+        'vt6
+        '
+        Me.vt6.AllowDrop = True
+        Me.vt6.Enabled = False
+        Me.vt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt6.Location = New System.Drawing.Point(179, 26)
+        Me.vt6.Name = "vt6"
+        Me.vt6.Size = New System.Drawing.Size(35, 22)
+        Me.vt6.TabIndex = 6
+        Me.vt6.Text = "6"
+        '
+        'vt5
+        '
+        Me.vt5.AllowDrop = True
+        Me.vt5.Enabled = False
+        Me.vt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt5.Location = New System.Drawing.Point(144, 26)
+        Me.vt5.Name = "vt5"
+        Me.vt5.Size = New System.Drawing.Size(35, 22)
+        Me.vt5.TabIndex = 5
+        Me.vt5.Text = "5"
+        '
+        'vt4
+        '
+        Me.vt4.AllowDrop = True
+        Me.vt4.Enabled = False
+        Me.vt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt4.Location = New System.Drawing.Point(109, 26)
+        Me.vt4.Name = "vt4"
+        Me.vt4.Size = New System.Drawing.Size(35, 22)
+        Me.vt4.TabIndex = 4
+        Me.vt4.Text = "4"
+        '
+        'vt3
+        '
+        Me.vt3.AllowDrop = True
+        Me.vt3.Enabled = False
+        Me.vt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt3.Location = New System.Drawing.Point(74, 26)
+        Me.vt3.Name = "vt3"
+        Me.vt3.Size = New System.Drawing.Size(35, 22)
+        Me.vt3.TabIndex = 3
+        Me.vt3.Text = "3"
+        '
+        'vt2
+        '
+        Me.vt2.AllowDrop = True
+        Me.vt2.Enabled = False
+        Me.vt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.vt2.Location = New System.Drawing.Point(39, 26)
+        Me.vt2.Name = "vt2"
+        Me.vt2.Size = New System.Drawing.Size(35, 22)
+        Me.vt2.TabIndex = 2
+        Me.vt2.Text = "2"
+        '
+        'Unassign
+        '
+        Me.Unassign.Location = New System.Drawing.Point(148, 1)
+        Me.Unassign.Name = "Unassign"
+        Me.Unassign.Size = New System.Drawing.Size(176, 20)
+        Me.Unassign.TabIndex = 60
+        Me.Unassign.Text = " Unassigned VTs"
+        Me.Unassign.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblLine
+        '
+        Me.lblLine.BackColor = System.Drawing.SystemColors.Control
+        Me.lblLine.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLine.Location = New System.Drawing.Point(0, 8)
+        Me.lblLine.Name = "lblLine"
+        Me.lblLine.Size = New System.Drawing.Size(500, 2)
+        Me.lblLine.TabIndex = 57
+        '
+        'valrevexJIFport
+        '
+        Me.Controls.Add(Me.pnlJIFport)
+        Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Name = "valrevexJIFport"
+        Me.Size = New System.Drawing.Size(501, 255)
+        Me.pnlJIFport.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents pnlJIFport As System.Windows.Forms.Panel
+    Friend WithEvents vt1 As System.Windows.Forms.Button
+    Friend WithEvents vt28 As System.Windows.Forms.Button
+    Friend WithEvents vt27 As System.Windows.Forms.Button
+    Friend WithEvents vt26 As System.Windows.Forms.Button
+    Friend WithEvents vt25 As System.Windows.Forms.Button
+    Friend WithEvents vt24 As System.Windows.Forms.Button
+    Friend WithEvents vt23 As System.Windows.Forms.Button
+    Friend WithEvents vt22 As System.Windows.Forms.Button
+    Friend WithEvents vt21 As System.Windows.Forms.Button
+    Friend WithEvents vt20 As System.Windows.Forms.Button
+    Friend WithEvents vt19 As System.Windows.Forms.Button
+    Friend WithEvents vt18 As System.Windows.Forms.Button
+    Friend WithEvents vt17 As System.Windows.Forms.Button
+    Friend WithEvents vt16 As System.Windows.Forms.Button
+    Friend WithEvents vt15 As System.Windows.Forms.Button
+    Friend WithEvents vt14 As System.Windows.Forms.Button
+    Friend WithEvents vt13 As System.Windows.Forms.Button
+    Friend WithEvents vt12 As System.Windows.Forms.Button
+    Friend WithEvents vt11 As System.Windows.Forms.Button
+    Friend WithEvents vt10 As System.Windows.Forms.Button
+    Friend WithEvents vt9 As System.Windows.Forms.Button
+    Friend WithEvents vt8 As System.Windows.Forms.Button
+    Friend WithEvents vt7 As System.Windows.Forms.Button
+    Friend WithEvents vt6 As System.Windows.Forms.Button
+    Friend WithEvents vt5 As System.Windows.Forms.Button
+    Friend WithEvents vt4 As System.Windows.Forms.Button
+    Friend WithEvents vt3 As System.Windows.Forms.Button
+    Friend WithEvents vt2 As System.Windows.Forms.Button
+    Friend WithEvents vtClear As System.Windows.Forms.Button
+    Friend WithEvents Unassign As System.Windows.Forms.Label
+    Friend WithEvents lblLine2 As System.Windows.Forms.Label
+    Friend WithEvents lblLine As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,66 @@
+Partial Class valrevexTsiOC12
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents cbwE3 As System.Windows.Forms.Label
+    Friend WithEvents cbwE4 As System.Windows.Forms.Label
+    Friend WithEvents cbwE5 As System.Windows.Forms.Label
+    Friend WithEvents cbwE2 As System.Windows.Forms.Label
+    Friend WithEvents cbwE1 As System.Windows.Forms.Label
+    Friend WithEvents cbwD28 As System.Windows.Forms.Label
+    Friend WithEvents cbwD27 As System.Windows.Forms.Label
+    Friend WithEvents cbwD26 As System.Windows.Forms.Label
+    Friend WithEvents cbwD23 As System.Windows.Forms.Label
+    Friend WithEvents cbwD24 As System.Windows.Forms.Label
+    Friend WithEvents cbwD25 As System.Windows.Forms.Label
+    Friend WithEvents cbwD22 As System.Windows.Forms.Label
+    Friend WithEvents cbwD21 As System.Windows.Forms.Label
+    Friend WithEvents cbwD18 As System.Windows.Forms.Label
+    Friend WithEvents cbwD19 As System.Windows.Forms.Label
+    Friend WithEvents cbwD20 As System.Windows.Forms.Label
+    Friend WithEvents cbwD17 As System.Windows.Forms.Label
+    Friend WithEvents cbwD16 As System.Windows.Forms.Label
+    Friend WithEvents cbwD13 As System.Windows.Forms.Label
+    Friend WithEvents cbwD14 As System.Windows.Forms.Label
+    Friend WithEvents cbwD15 As System.Windows.Forms.Label
+    Friend WithEvents cbwD12 As System.Windows.Forms.Label
+    Friend WithEvents cbwD11 As System.Windows.Forms.Label
+    Friend WithEvents cbwD8 As System.Windows.Forms.Label
+    Friend WithEvents cbwD9 As System.Windows.Forms.Label
+    Friend WithEvents cbwD10 As System.Windows.Forms.Label
+    Friend WithEvents cbwD7 As System.Windows.Forms.Label
+    Friend WithEvents cbwD6 As System.Windows.Forms.Label
+    Friend WithEvents cbwD3 As System.Windows.Forms.Label
+    Friend WithEvents cbwD4 As System.Windows.Forms.Label
+    Friend WithEvents cbwD5 As System.Windows.Forms.Label
+    Friend WithEvents cbwD2 As System.Windows.Forms.Label
+    Friend WithEvents cbwD1 As System.Windows.Forms.Label
+    Friend WithEvents cbwC28 As System.Windows.Forms.Label
+    Friend WithEvents cbwC27 As System.Windows.Forms.Label
+    Friend WithEvents cbwC26 As System.Windows.Forms.Label
+    Friend WithEvents cbwC23 As System.Windows.Forms.Label
+    Friend WithEvents cbwC24 As System.Windows.Forms.Label
+    Friend WithEvents cbwC25 As System.Windows.Forms.Label
+    Friend WithEvents cbwC22 As System.Windows.Forms.Label
+    Friend WithEvents cbwC21 As System.Windows.Forms.Label
+    Friend WithEvents cbwC18 As System.Windows.Forms.Label
+    Friend WithEvents cbwC19 As System.Windows.Forms.Label
+    Friend WithEvents cbwC20 As System.Windows.Forms.Label
+    Friend WithEvents cbwC17 As System.Windows.Forms.Label
+    Friend WithEvents cbwC16 As System.Windows.Forms.Label
+    Friend WithEvents cbwC13 As System.Windows.Forms.Label
+    Friend WithEvents cbwC14 As System.Windows.Forms.Label
+    Friend WithEvents cbwC15 As System.Windows.Forms.Label
+    Friend WithEvents cbwC12 As System.Windows.Forms.Label
+    Friend WithEvents cbwC11 As System.Windows.Forms.Label
+    Friend WithEvents cbwC8 As System.Windows.Forms.Label
+    Friend WithEvents cbwC9 As System.Windows.Forms.Label
+    Friend WithEvents cbwC10 As System.Windows.Forms.Label
+    Friend WithEvents cbwC7 As System.Windows.Forms.Label
+    Friend WithEvents cbwC6 As System.Windows.Forms.Label
+    Friend WithEvents cbwC3 As System.Windows.Forms.Label
+    Friend WithEvents cbwC4 As System.Windows.Forms.Label
+    Friend WithEvents cbwC5 As System.Windows.Forms.Label
+    Friend WithEvents cbwC2 As System.Windows.Forms.Label
+    Friend WithEvents cbwC1 As System.Windows.Forms.Label
+
+End Class

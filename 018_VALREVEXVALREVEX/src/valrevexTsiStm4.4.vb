@@ -1,0 +1,11 @@
+#Region "Imports"
+
+Imports valrevexObjects
+
+#End Region
+
+Partial Public Class valrevexTsiStm4
+    Inherits System.Windows.Forms.UserControl
+    Implements VALREVEX.VALREVEX.DatapointCustomControl
+
+End Class

@@ -1,0 +1,5 @@
+<CLSCompliant(False)> _
+Partial Public Class CDAX
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,92 @@
+Imports VALREVEX.Layouts
+Imports VALREVEX.ControlGlobals
+
+
+Partial Class CDAX
+    Inherits UnitBaseControl
+
+    Friend WithEvents T1StatusR As valrevexLabel
+    Friend WithEvents T1StatusS As valrevexLabel
+    Friend WithEvents lblT1Status As valrevexHeader
+    Friend WithEvents lblBpv As valrevexHeader
+    Friend WithEvents PRBSTestS As valrevexComboBox
+    Friend WithEvents PRBSCountP As valrevexLabel
+    Friend WithEvents PRBSCountQ As valrevexLabel
+    Friend WithEvents PRBSCountR As valrevexLabel
+    Friend WithEvents PRBSCountS As valrevexLabel
+    Friend WithEvents lblPRBSCount As valrevexHeader
+    Friend WithEvents PRBSTestP As valrevexComboBox
+    Friend WithEvents PRBSTestQ As valrevexComboBox
+    Friend WithEvents PRBSTestR As valrevexComboBox
+    Friend WithEvents lblPRBSTest As valrevexHeader
+    Friend WithEvents PRBSPatternS As valrevexComboBox
+    Friend WithEvents PRBSPatternP As valrevexComboBox
+    Friend WithEvents PRBSPatternQ As valrevexComboBox
+    Friend WithEvents PRBSPatternR As valrevexComboBox
+    Friend WithEvents lblPRBSPattern As valrevexHeader
+    Friend WithEvents ClearCounts As valrevexCheckBox
+    Friend WithEvents AlertEnableS As valrevexComboBox
+    Friend WithEvents AlertEnableP As valrevexComboBox
+    Friend WithEvents AlertEnableQ As valrevexComboBox
+    Friend WithEvents AlertEnableR As valrevexComboBox
+    Friend WithEvents lblAlertEnable As valrevexHeader
+    Friend WithEvents SetAllToCleared As System.Windows.Forms.MenuItem
+    Friend WithEvents ResetAllCleared As System.Windows.Forms.MenuItem
+    Friend WithEvents ClearXConnect As valrevexCheckBox
+    Friend WithEvents HpPtmChA As System.Windows.Forms.MenuItem
+    Friend WithEvents PtmSiteChA As System.Windows.Forms.MenuItem
+    Friend WithEvents EndPtmPortQChA As System.Windows.Forms.MenuItem
+    Friend WithEvents EndPtmPortPChA As System.Windows.Forms.MenuItem
+    Friend WithEvents PtmSiteChACh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents PortQChACh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents PortPChACh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents HpPtmChB As System.Windows.Forms.MenuItem
+    Friend WithEvents PtmSiteChB As System.Windows.Forms.MenuItem
+    Friend WithEvents PtmSiteChBCh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents EndPtmPortQChB As System.Windows.Forms.MenuItem
+    Friend WithEvents PortQChBCh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents EndPtmPortPChB As System.Windows.Forms.MenuItem
+    Friend WithEvents PortPChBCh1 As System.Windows.Forms.MenuItem
+    Friend WithEvents InsertErrorS As valrevexCheckBox
+    Friend WithEvents InsertErrorR As valrevexCheckBox
+    Friend WithEvents InsertErrorQ As valrevexCheckBox
+    Friend WithEvents InsertErrorP As valrevexCheckBox
+    Friend WithEvents ResetAllPRBS As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents SetAllToPRBS As System.Windows.Forms.MenuItem
+    Friend WithEvents SetToPRBS As System.Windows.Forms.MenuItem
+    Friend WithEvents TimingModeDrop As valrevexCheckBox
+    Friend WithEvents TabSfp As System.Windows.Forms.TabPage
+    Friend WithEvents SFPStatusP As valrevexLabel
+    Friend WithEvents lblSFPStatusP As valrevexHeader
+    Friend WithEvents SFPStatusQ As valrevexLabel
+    Friend WithEvents lblSFPStatusQ As valrevexHeader
+    Friend WithEvents SfpCodeP As valrevexLabel
+    Friend WithEvents SfpWavelengthP As valrevexLabel
+    Friend WithEvents lblSfpCodeP As valrevexHeader
+    Friend WithEvents lblSfpDistanceP As valrevexHeader
+    Friend WithEvents lblSfpFiberP As valrevexHeader
+    Friend WithEvents SfpConnectorP As valrevexLabel
+    Friend WithEvents lblSfpConnectorP As valrevexHeader
+    Friend WithEvents lblSfpWavelengthP As valrevexHeader
+    Friend WithEvents SfpDistanceP As valrevexLabel
+    Friend WithEvents SfpFiberP As valrevexLabel
+    Friend WithEvents SfpTemperatureP As valrevexLabel
+    Friend WithEvents lblsfpTemperatureP As valrevexHeader
+    Friend WithEvents SfpLaserCurrentP As valrevexLabel
+    Friend WithEvents lblSfpLaserCurrentP As valrevexHeader
+    Friend WithEvents SfpOpticRcvLevelP As valrevexLabel
+    Friend WithEvents lblSfpOpticRcvLevelP As valrevexHeader
+    Friend WithEvents SfpOpticSigStatusP As valrevexLabel
+    Friend WithEvents lblSfpOpticSigStatusP As valrevexHeader
+    Friend WithEvents SfpOpticXmtLevelP As valrevexLabel
+    Friend WithEvents lblSfpOpticXmtLevelP As valrevexHeader
+    Friend WithEvents SfpVendorRevisionP As valrevexLabel
+    Friend WithEvents SfpVendorPartNumP As valrevexLabel
+    Friend WithEvents lblSfpVendorPartNumP As valrevexHeader
+    Friend WithEvents SfpVendorNameP As valrevexLabel
+    Friend WithEvents lblSfpVendorNameP As valrevexHeader
+    Friend WithEvents SfpCodeQ As valrevexLabel
+    Friend WithEvents sfpWavelengthQ As valrevexLabel
+    Friend WithEvents lblSfpCodeQ As valrevexHeader
+End Class

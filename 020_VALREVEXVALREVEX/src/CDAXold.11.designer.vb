@@ -1,0 +1,610 @@
+Partial Class CDAXold
+  Inherits UnitBaseControl
+
+  <System.Diagnostics.DebuggerStepThrough()> _
+  Private Sub InitializeComponentPart8()
+    '
+    'TieCableQ
+    '
+    Me.TieCableQ.Location = New System.Drawing.Point(289, Me.NumOfRowsE1)
+    Me.TieCableQ.Name = "TieCableQ"
+    Me.TieCableQ.Size = New System.Drawing.Size(94, 20)
+    Me.TieCableQ.TabIndex = 111
+    Me.TieCableQ.Text = "-"
+    Me.TieCableQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieCableQ.valrevexDisableBackColor = False
+    Me.TieCableQ.valrevexDisableText = False
+    Me.TieCableQ.valrevexDpArrayIndex = 2
+    Me.TieCableQ.valrevexDpName = "TieCable"
+    Me.TieCableQ.valrevexGrpIndex = 5
+    '
+    'TieCableR
+    '
+    Me.TieCableR.BackColor = System.Drawing.SystemColors.Control
+    Me.TieCableR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieCableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieCableR.ForeColor = System.Drawing.Color.Black
+    Me.TieCableR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieCableR.Location = New System.Drawing.Point(192, Me.NumOfRowsE1)
+    Me.TieCableR.Name = "TieCableR"
+    Me.TieCableR.Size = New System.Drawing.Size(94, 20)
+    Me.TieCableR.TabIndex = 110
+    Me.TieCableR.Text = "-"
+    Me.TieCableR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieCableR.valrevexDisableBackColor = False
+    Me.TieCableR.valrevexDisableText = False
+    Me.TieCableR.valrevexDpArrayIndex = 1
+    Me.TieCableR.valrevexDpName = "TieCable"
+    Me.TieCableR.valrevexGrpIndex = 5
+    '
+    'TieCableS
+    '
+    Me.TieCableS.BackColor = System.Drawing.SystemColors.Control
+    Me.TieCableS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieCableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieCableS.ForeColor = System.Drawing.Color.Black
+    Me.TieCableS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieCableS.Location = New System.Drawing.Point(95, Me.NumOfRowsE1)
+    Me.TieCableS.Name = "TieCableS"
+    Me.TieCableS.Size = New System.Drawing.Size(94, 20)
+    Me.TieCableS.TabIndex = 109
+    Me.TieCableS.Text = "-"
+    Me.TieCableS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieCableS.valrevexDisableBackColor = False
+    Me.TieCableS.valrevexDisableText = False
+    Me.TieCableS.valrevexDpName = "TieCable"
+    Me.TieCableS.valrevexGrpIndex = 5
+    '
+    'lblTieCable
+    '
+    Me.lblTieCable.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblTieCable.Location = New System.Drawing.Point(6, Me.NumOfRowsE1)
+    Me.lblTieCable.Name = "lblTieCable"
+    Me.lblTieCable.Size = New System.Drawing.Size(88, 20)
+    Me.lblTieCable.TabIndex = 108
+    Me.lblTieCable.Text = "Cable Status"
+    Me.lblTieCable.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.lblTieCable.valrevexDpName = "TieCable"
+    Me.lblTieCable.valrevexGrpIndex = 5
+    '
+    'FarJvtP
+    '
+    Me.FarJvtP.BackColor = System.Drawing.SystemColors.Control
+    Me.FarJvtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.FarJvtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.FarJvtP.ForeColor = System.Drawing.Color.Black
+    Me.FarJvtP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtP.Location = New System.Drawing.Point(386, 135)
+    Me.FarJvtP.Name = "FarJvtP"
+    Me.FarJvtP.Size = New System.Drawing.Size(94, 20)
+    Me.FarJvtP.TabIndex = 137
+    Me.FarJvtP.Text = "-"
+    Me.FarJvtP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.FarJvtP.valrevexDisableBackColor = False
+    Me.FarJvtP.valrevexDisableText = False
+    Me.FarJvtP.valrevexDpArrayIndex = 3
+    Me.FarJvtP.valrevexDpName = "TieJvt"
+    Me.FarJvtP.valrevexGrpIndex = 5
+    '
+    'FarJvtQ
+    '
+    Me.FarJvtQ.BackColor = System.Drawing.SystemColors.Control
+    Me.FarJvtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.FarJvtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.FarJvtQ.ForeColor = System.Drawing.Color.Black
+    Me.FarJvtQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtQ.Location = New System.Drawing.Point(289, 135)
+    Me.FarJvtQ.Name = "FarJvtQ"
+    Me.FarJvtQ.Size = New System.Drawing.Size(94, 20)
+    Me.FarJvtQ.TabIndex = 136
+    Me.FarJvtQ.Text = "-"
+    Me.FarJvtQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.FarJvtQ.valrevexDisableBackColor = False
+    Me.FarJvtQ.valrevexDisableText = False
+    Me.FarJvtQ.valrevexDpArrayIndex = 2
+    Me.FarJvtQ.valrevexDpName = "TieJvt"
+    Me.FarJvtQ.valrevexGrpIndex = 5
+    '
+    'FarJvtR
+    '
+    Me.FarJvtR.BackColor = System.Drawing.SystemColors.Control
+    Me.FarJvtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.FarJvtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.FarJvtR.ForeColor = System.Drawing.Color.Black
+    Me.FarJvtR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtR.Location = New System.Drawing.Point(192, 135)
+    Me.FarJvtR.Name = "FarJvtR"
+    Me.FarJvtR.Size = New System.Drawing.Size(94, 20)
+    Me.FarJvtR.TabIndex = 135
+    Me.FarJvtR.Text = "-"
+    Me.FarJvtR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.FarJvtR.valrevexDisableBackColor = False
+    Me.FarJvtR.valrevexDisableText = False
+    Me.FarJvtR.valrevexDpArrayIndex = 1
+    Me.FarJvtR.valrevexDpName = "TieJvt"
+    Me.FarJvtR.valrevexGrpIndex = 5
+    '
+    'lblFarJvt
+    '
+    Me.lblFarJvt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblFarJvt.Location = New System.Drawing.Point(6, 135)
+    Me.lblFarJvt.Name = "lblFarJvt"
+    Me.lblFarJvt.Size = New System.Drawing.Size(88, 20)
+    Me.lblFarJvt.TabIndex = 133
+    Me.lblFarJvt.Text = "Far Port"
+    Me.lblFarJvt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.lblFarJvt.valrevexDpName = "TieJvt"
+    Me.lblFarJvt.valrevexGrpIndex = 5
+    '
+    'FarJvtS
+    '
+    Me.FarJvtS.BackColor = System.Drawing.SystemColors.Control
+    Me.FarJvtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.FarJvtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.FarJvtS.ForeColor = System.Drawing.Color.Black
+    Me.FarJvtS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtS.Location = New System.Drawing.Point(95, 135)
+    Me.FarJvtS.Name = "FarJvtS"
+    Me.FarJvtS.Size = New System.Drawing.Size(94, 20)
+    Me.FarJvtS.TabIndex = 134
+    Me.FarJvtS.Text = "-"
+    Me.FarJvtS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.FarJvtS.valrevexDisableBackColor = False
+    Me.FarJvtS.valrevexDisableText = False
+    Me.FarJvtS.valrevexDpName = "TieJvt"
+    Me.FarJvtS.valrevexGrpIndex = 5
+    '
+    'TieNodeP
+    '
+    Me.TieNodeP.BackColor = System.Drawing.SystemColors.Control
+    Me.TieNodeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieNodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieNodeP.ForeColor = System.Drawing.Color.Black
+    Me.TieNodeP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeP.Location = New System.Drawing.Point(386, 72)
+    Me.TieNodeP.Name = "TieNodeP"
+    Me.TieNodeP.Size = New System.Drawing.Size(94, 20)
+    Me.TieNodeP.TabIndex = 122
+    Me.TieNodeP.Text = "-"
+    Me.TieNodeP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieNodeP.valrevexDisableBackColor = False
+    Me.TieNodeP.valrevexDisableText = False
+    Me.TieNodeP.valrevexDpArrayIndex = 3
+    Me.TieNodeP.valrevexDpName = "TieNode"
+    Me.TieNodeP.valrevexGrpIndex = 5
+    '
+    'TieNodeQ
+    '
+    Me.TieNodeQ.BackColor = System.Drawing.SystemColors.Control
+    Me.TieNodeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieNodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieNodeQ.ForeColor = System.Drawing.Color.Black
+    Me.TieNodeQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeQ.Location = New System.Drawing.Point(289, 72)
+    Me.TieNodeQ.Name = "TieNodeQ"
+    Me.TieNodeQ.Size = New System.Drawing.Size(94, 20)
+    Me.TieNodeQ.TabIndex = 121
+    Me.TieNodeQ.Text = "-"
+    Me.TieNodeQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieNodeQ.valrevexDisableBackColor = False
+    Me.TieNodeQ.valrevexDisableText = False
+    Me.TieNodeQ.valrevexDpArrayIndex = 2
+    Me.TieNodeQ.valrevexDpName = "TieNode"
+    Me.TieNodeQ.valrevexGrpIndex = 5
+    '
+    'TieNodeR
+    '
+    Me.TieNodeR.BackColor = System.Drawing.SystemColors.Control
+    Me.TieNodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieNodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieNodeR.ForeColor = System.Drawing.Color.Black
+    Me.TieNodeR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeR.Location = New System.Drawing.Point(192, 72)
+    Me.TieNodeR.Name = "TieNodeR"
+    Me.TieNodeR.Size = New System.Drawing.Size(94, 20)
+    Me.TieNodeR.TabIndex = 120
+    Me.TieNodeR.Text = "-"
+    Me.TieNodeR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieNodeR.valrevexDisableBackColor = False
+    Me.TieNodeR.valrevexDisableText = False
+    Me.TieNodeR.valrevexDpArrayIndex = 1
+    Me.TieNodeR.valrevexDpName = "TieNode"
+    Me.TieNodeR.valrevexGrpIndex = 5
+    '
+    'lblFarNode
+    '
+    Me.lblFarNode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblFarNode.Location = New System.Drawing.Point(6, 72)
+    Me.lblFarNode.Name = "lblFarNode"
+    Me.lblFarNode.Size = New System.Drawing.Size(88, 20)
+    Me.lblFarNode.TabIndex = 118
+    Me.lblFarNode.Text = "Far Node#"
+    Me.lblFarNode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.lblFarNode.valrevexDpName = "TieNode"
+    Me.lblFarNode.valrevexGrpIndex = 5
+    '
+    'TieNodeS
+    '
+    Me.TieNodeS.BackColor = System.Drawing.SystemColors.Control
+    Me.TieNodeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieNodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieNodeS.ForeColor = System.Drawing.Color.Black
+    Me.TieNodeS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeS.Location = New System.Drawing.Point(95, 72)
+    Me.TieNodeS.Name = "TieNodeS"
+    Me.TieNodeS.Size = New System.Drawing.Size(94, 20)
+    Me.TieNodeS.TabIndex = 119
+    Me.TieNodeS.Text = "-"
+    Me.TieNodeS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieNodeS.valrevexDisableBackColor = False
+    Me.TieNodeS.valrevexDisableText = False
+    Me.TieNodeS.valrevexDpName = "TieNode"
+    Me.TieNodeS.valrevexGrpIndex = 5
+    '
+    'TieRingP
+    '
+    Me.TieRingP.BackColor = System.Drawing.SystemColors.Control
+    Me.TieRingP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieRingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieRingP.ForeColor = System.Drawing.Color.Black
+    Me.TieRingP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingP.Location = New System.Drawing.Point(386, 51)
+    Me.TieRingP.Name = "TieRingP"
+    Me.TieRingP.Size = New System.Drawing.Size(94, 20)
+    Me.TieRingP.TabIndex = 117
+    Me.TieRingP.Text = "-"
+    Me.TieRingP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieRingP.valrevexDisableBackColor = False
+    Me.TieRingP.valrevexDisableText = False
+    Me.TieRingP.valrevexDpArrayIndex = 3
+    Me.TieRingP.valrevexDpName = "TieRing"
+    Me.TieRingP.valrevexGrpIndex = 5
+    '
+    'TieRingQ
+    '
+    Me.TieRingQ.BackColor = System.Drawing.SystemColors.Control
+    Me.TieRingQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieRingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieRingQ.ForeColor = System.Drawing.Color.Black
+    Me.TieRingQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingQ.Location = New System.Drawing.Point(289, 51)
+    Me.TieRingQ.Name = "TieRingQ"
+    Me.TieRingQ.Size = New System.Drawing.Size(94, 20)
+    Me.TieRingQ.TabIndex = 116
+    Me.TieRingQ.Text = "-"
+    Me.TieRingQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieRingQ.valrevexDisableBackColor = False
+    Me.TieRingQ.valrevexDisableText = False
+    Me.TieRingQ.valrevexDpArrayIndex = 2
+    Me.TieRingQ.valrevexDpName = "TieRing"
+    Me.TieRingQ.valrevexGrpIndex = 5
+    '
+    'TieRingR
+    '
+    Me.TieRingR.BackColor = System.Drawing.SystemColors.Control
+    Me.TieRingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieRingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieRingR.ForeColor = System.Drawing.Color.Black
+    Me.TieRingR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingR.Location = New System.Drawing.Point(192, 51)
+    Me.TieRingR.Name = "TieRingR"
+    Me.TieRingR.Size = New System.Drawing.Size(94, 20)
+    Me.TieRingR.TabIndex = 115
+    Me.TieRingR.Text = "-"
+    Me.TieRingR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieRingR.valrevexDisableBackColor = False
+    Me.TieRingR.valrevexDisableText = False
+    Me.TieRingR.valrevexDpArrayIndex = 1
+    Me.TieRingR.valrevexDpName = "TieRing"
+    Me.TieRingR.valrevexGrpIndex = 5
+    '
+    'lblFarRing
+    '
+    Me.lblFarRing.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblFarRing.Location = New System.Drawing.Point(6, 51)
+    Me.lblFarRing.Name = "lblFarRing"
+    Me.lblFarRing.Size = New System.Drawing.Size(88, 20)
+    Me.lblFarRing.TabIndex = 113
+    Me.lblFarRing.Text = "Far Ring#"
+    Me.lblFarRing.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.lblFarRing.valrevexDpName = "TieRing"
+    Me.lblFarRing.valrevexGrpIndex = 5
+    '
+    'TieRingS
+    '
+    Me.TieRingS.BackColor = System.Drawing.SystemColors.Control
+    Me.TieRingS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.TieRingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.TieRingS.ForeColor = System.Drawing.Color.Black
+    Me.TieRingS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingS.Location = New System.Drawing.Point(95, 51)
+    Me.TieRingS.Name = "TieRingS"
+    Me.TieRingS.Size = New System.Drawing.Size(94, 20)
+    Me.TieRingS.TabIndex = 114
+    Me.TieRingS.Text = "-"
+    Me.TieRingS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.TieRingS.valrevexDisableBackColor = False
+    Me.TieRingS.valrevexDisableText = False
+    Me.TieRingS.valrevexDpName = "TieRing"
+    Me.TieRingS.valrevexGrpIndex = 5
+    '
+    'lblTieP
+    '
+    Me.lblTieP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblTieP.Location = New System.Drawing.Point(386, 16)
+    Me.lblTieP.Name = "lblTieP"
+    Me.lblTieP.Size = New System.Drawing.Size(94, Me.AlertsGroupIndex)
+    Me.lblTieP.TabIndex = 107
+    Me.lblTieP.Text = "Port P"
+    Me.lblTieP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    '
+    'lblTieQ
+    '
+    Me.lblTieQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblTieQ.Location = New System.Drawing.Point(289, 16)
+    Me.lblTieQ.Name = "lblTieQ"
+    Me.lblTieQ.Size = New System.Drawing.Size(94, Me.AlertsGroupIndex)
+    Me.lblTieQ.TabIndex = 106
+    Me.lblTieQ.Text = "Port Q"
+    Me.lblTieQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    '
+    'lblTieR
+    '
+    Me.lblTieR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblTieR.Location = New System.Drawing.Point(192, 16)
+    Me.lblTieR.Name = "lblTieR"
+    Me.lblTieR.Size = New System.Drawing.Size(94, Me.AlertsGroupIndex)
+    Me.lblTieR.TabIndex = 105
+    Me.lblTieR.Text = "Port R"
+    Me.lblTieR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    '
+    'lblTieS
+    '
+    Me.lblTieS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblTieS.Location = New System.Drawing.Point(95, 16)
+    Me.lblTieS.Name = "lblTieS"
+    Me.lblTieS.Size = New System.Drawing.Size(94, Me.AlertsGroupIndex)
+    Me.lblTieS.TabIndex = 104
+    Me.lblTieS.Text = "Port S"
+    Me.lblTieS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    '
+    'TabJvtData
+    '
+    Me.TabJvtData.Controls.Add(Me.grbSlotFrameData)
+    Me.TabJvtData.Controls.Add(Me.pnlLegend)
+    Me.TabJvtData.Controls.Add(Me.grbSlotSelect)
+    Me.TabJvtData.Location = New System.Drawing.Point(4, 23)
+    Me.TabJvtData.Name = "TabJvtData"
+    Me.TabJvtData.Size = New System.Drawing.Size(594, 453)
+    Me.TabJvtData.TabIndex = 3
+    Me.TabJvtData.Text = "Show VT"
+    Me.TabJvtData.ToolTipText = "JVT Traffic Data"
+    Me.TabJvtData.Visible = False
+    '
+    'grbSlotFrameData
+    '
+    Me.grbSlotFrameData.Controls.Add(Me.jvtDataTable)
+    Me.grbSlotFrameData.Controls.Add(Me.lblNoAssigned)
+    Me.grbSlotFrameData.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.grbSlotFrameData.Location = New System.Drawing.Point(48, 88)
+    Me.grbSlotFrameData.Name = "grbSlotFrameData"
+    Me.grbSlotFrameData.Size = New System.Drawing.Size(488, 272)
+    Me.grbSlotFrameData.TabIndex = 78
+    Me.grbSlotFrameData.TabStop = False
+    Me.grbSlotFrameData.Text = "VT Superframe"
+    '
+    'jvtDataTable
+    '
+    Me.jvtDataTable.Location = New System.Drawing.Point(61, 32)
+    Me.jvtDataTable.Name = "jvtDataTable"
+    Me.jvtDataTable.Size = New System.Drawing.Size(366, 212)
+    Me.jvtDataTable.TabIndex = 1
+    Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
+    Me.jvtDataTable.valrevexDpName = "JvtDataTable"
+    Me.jvtDataTable.valrevexDpV5Location = ""
+    Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.Framed
+    Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
+    Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
+    Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab
+    Me.jvtDataTable.valrevexV5Color = System.Drawing.Color.Blue
+    '
+    'lblNoAssigned
+    '
+    Me.lblNoAssigned.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.lblNoAssigned.Location = New System.Drawing.Point(144, 130)
+    Me.lblNoAssigned.Name = "lblNoAssigned"
+    Me.lblNoAssigned.Size = New System.Drawing.Size(200, Me.AlertsGroupIndex)
+    Me.lblNoAssigned.TabIndex = 478
+    Me.lblNoAssigned.Text = "There are no VT slots assigned"
+    Me.lblNoAssigned.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+    Me.lblNoAssigned.Visible = False
+    '
+    'pnlLegend
+    '
+    Me.pnlLegend.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+    Me.pnlLegend.Controls.Add(Me.lblCh1)
+    Me.pnlLegend.Controls.Add(Me.lblPsfr)
+    Me.pnlLegend.Controls.Add(Me.lblV5)
+    Me.pnlLegend.Controls.Add(Me.lblV2)
+    Me.pnlLegend.Controls.Add(Me.lblV1)
+    Me.pnlLegend.Location = New System.Drawing.Point(48, 376)
+    Me.pnlLegend.Name = "pnlLegend"
+    Me.pnlLegend.Size = New System.Drawing.Size(488, 22)
+    Me.pnlLegend.TabIndex = 77
+    '
+    'lblCh1
+    '
+    Me.lblCh1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+    Me.lblCh1.ForeColor = System.Drawing.Color.SaddleBrown
+    Me.lblCh1.Location = New System.Drawing.Point(424, 2)
+    Me.lblCh1.Name = "lblCh1"
+    Me.lblCh1.Size = New System.Drawing.Size(48, 16)
+    Me.lblCh1.TabIndex = 273
+    Me.lblCh1.Text = "Ch. 1"
+    Me.lblCh1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    '
+    'lblPsfr
+    '
+    Me.lblPsfr.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+    Me.lblPsfr.ForeColor = System.Drawing.Color.Magenta
+    Me.lblPsfr.Location = New System.Drawing.Point(376, 2)
+    Me.lblPsfr.Name = "lblPsfr"
+    Me.lblPsfr.Size = New System.Drawing.Size(56, 16)
+    Me.lblPsfr.TabIndex = 272
+    Me.lblPsfr.Text = "PSFR"
+    Me.lblPsfr.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    '
+    'lblV5
+    '
+    Me.lblV5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+    Me.lblV5.ForeColor = System.Drawing.Color.Blue
+    Me.lblV5.Location = New System.Drawing.Point(200, 2)
+    Me.lblV5.Name = "lblV5"
+    Me.lblV5.Size = New System.Drawing.Size(164, 16)
+    Me.lblV5.TabIndex = 271
+    Me.lblV5.Text = "V5 = Start of VT Payload"
+    Me.lblV5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    '
+    'lblV2
+    '
+    Me.lblV2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+    Me.lblV2.ForeColor = System.Drawing.Color.OliveDrab
+    Me.lblV2.Location = New System.Drawing.Point(64, 2)
+    Me.lblV2.Name = "lblV2"
+    Me.lblV2.Size = New System.Drawing.Size(136, 16)
+    Me.lblV2.TabIndex = 270
+    Me.lblV2.Text = "V2 = Pointer to V5"
+    Me.lblV2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    '
+    'lblV1
+    '
+    Me.lblV1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+    Me.lblV1.ForeColor = System.Drawing.Color.Red
+    Me.lblV1.Location = New System.Drawing.Point(4, 2)
+    Me.lblV1.Name = "lblV1"
+    Me.lblV1.Size = New System.Drawing.Size(60, 16)
+    Me.lblV1.TabIndex = 269
+    Me.lblV1.Text = "V1 = 6C"
+    Me.lblV1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    '
+    'grbSlotSelect
+    '
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot7)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot6)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot2)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot5)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot4)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot3)
+    Me.grbSlotSelect.Controls.Add(Me.JvtSlot1)
+    Me.grbSlotSelect.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.grbSlotSelect.Location = New System.Drawing.Point(48, 8)
+    Me.grbSlotSelect.Name = "grbSlotSelect"
+    Me.grbSlotSelect.Size = New System.Drawing.Size(488, 72)
+    Me.grbSlotSelect.TabIndex = 75
+    Me.grbSlotSelect.TabStop = False
+    Me.grbSlotSelect.Text = "VT"
+    '
+    'JvtSlot7
+    '
+    Me.JvtSlot7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot7.Location = New System.Drawing.Point(383, 16)
+    Me.JvtSlot7.Name = "JvtSlot7"
+    Me.JvtSlot7.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot7.TabIndex = 6
+    Me.JvtSlot7.Text = "Slot 7  (VT#)"
+    '
+    'JvtSlot6
+    '
+    Me.JvtSlot6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot6.Location = New System.Drawing.Point(258, 40)
+    Me.JvtSlot6.Name = "JvtSlot6"
+    Me.JvtSlot6.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot6.TabIndex = 5
+    Me.JvtSlot6.Text = "Slot 6  (VT#)"
+    '
+    'JvtSlot2
+    '
+    Me.JvtSlot2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot2.Location = New System.Drawing.Point(8, 40)
+    Me.JvtSlot2.Name = "JvtSlot2"
+    Me.JvtSlot2.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot2.TabIndex = 4
+    Me.JvtSlot2.Text = "Slot 2  (VT#)"
+    '
+    'JvtSlot5
+    '
+    Me.JvtSlot5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot5.Location = New System.Drawing.Point(258, 16)
+    Me.JvtSlot5.Name = "JvtSlot5"
+    Me.JvtSlot5.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot5.TabIndex = 3
+    Me.JvtSlot5.Text = "Slot 5  (VT#)"
+    '
+    'JvtSlot4
+    '
+    Me.JvtSlot4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot4.Location = New System.Drawing.Point(133, 40)
+    Me.JvtSlot4.Name = "JvtSlot4"
+    Me.JvtSlot4.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot4.TabIndex = 2
+    Me.JvtSlot4.Text = "Slot 4  (VT#)"
+    '
+    'JvtSlot3
+    '
+    Me.JvtSlot3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot3.Location = New System.Drawing.Point(133, 16)
+    Me.JvtSlot3.Name = "JvtSlot3"
+    Me.JvtSlot3.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot3.TabIndex = 1
+    Me.JvtSlot3.Text = "Slot 3  (VT#)"
+    '
+    'JvtSlot1
+    '
+    Me.JvtSlot1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.JvtSlot1.Location = New System.Drawing.Point(8, 16)
+    Me.JvtSlot1.Name = "JvtSlot1"
+    Me.JvtSlot1.Size = New System.Drawing.Size(100, 22)
+    Me.JvtSlot1.TabIndex = 0
+    Me.JvtSlot1.TabStop = True
+    Me.JvtSlot1.Text = "Slot 1 (VT#)"
+    '
+    'CDAXold
+    '
+    Me.Controls.Add(Me.MainTabControl)
+    Me.Name = "CDAXold"
+    Me.Size = New System.Drawing.Size(602, 606)
+    Me.Controls.SetChildIndex(Me.MainTabControl, 0)
+    Me.Controls.SetChildIndex(Me.lblUnitName, 0)
+    Me.Controls.SetChildIndex(Me.lblHelp, 0)
+    Me.MainTabControl.ResumeLayout(False)
+    Me.TabMain.ResumeLayout(False)
+    Me.grbTiming.ResumeLayout(False)
+    Me.grbTiming.PerformLayout()
+    Me.grbDropPortInfo.ResumeLayout(False)
+    Me.grbSlotInfo.ResumeLayout(False)
+    Me.grbLocation.ResumeLayout(False)
+    CType(Me.Slot, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.Shelf, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.Rack, System.ComponentModel.ISupportInitialize).EndInit()
+    Me.grbUnit.ResumeLayout(False)
+    Me.grbMode.ResumeLayout(False)
+    Me.TabCrossConnect.ResumeLayout(False)
+    Me.grbCrossConnect.ResumeLayout(False)
+    Me.TabChannels.ResumeLayout(False)
+    Me.grbChans.ResumeLayout(False)
+    Me.grbPortSelection.ResumeLayout(False)
+    Me.TabT1.ResumeLayout(False)
+    Me.grbT1Setup.ResumeLayout(False)
+    Me.grbT1Test.ResumeLayout(False)
+    Me.grbT1Monitor.ResumeLayout(False)
+    Me.TabTieInfo.ResumeLayout(False)
+    Me.grbTie.ResumeLayout(False)
+    Me.TabJvtData.ResumeLayout(False)
+    Me.grbSlotFrameData.ResumeLayout(False)
+    Me.pnlLegend.ResumeLayout(False)
+    Me.grbSlotSelect.ResumeLayout(False)
+    Me.ResumeLayout(False)
+
+  End Sub
+
+End Class

@@ -1,0 +1,5 @@
+<CLSCompliant(False)> _
+Partial Public Class CDAXold
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,5 @@
+<CLSCompliant(False)>
+Partial Public Class CDAXold
+    Inherits UnitBaseControl
+
+End Class

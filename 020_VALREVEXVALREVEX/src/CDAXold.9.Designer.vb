@@ -1,0 +1,1200 @@
+Partial Public Class CDAXold
+    Inherits UnitBaseControl
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+
+        '
+        'ClearCh
+        '
+        Me.ClearCh.Index = 0
+        Me.ClearCh.Text = "Clear x,x"
+        '
+        'ConnectCh
+        '
+        Me.ConnectCh.Index = 1
+        Me.ConnectCh.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.vc1})
+        Me.ConnectCh.Text = "Connect x,x"
+        '
+        'vc1
+        '
+        Me.vc1.Index = 0
+        Me.vc1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.Ch1, Me.Ch2, Me.Ch3, Me.Ch4, Me.Ch5, Me.Ch6, Me.Ch7, Me.Ch8, Me.Ch9, Me.Ch10, Me.Ch11, Me.Ch12, Me.Ch13, Me.Ch14, Me.Ch15, Me.Ch16, Me.Ch17, Me.Ch18, Me.Ch19, Me.Ch20, Me.Ch21, Me.Ch22, Me.Ch23, Me.Ch24})
+        Me.vc1.Text = "Slot 1"
+        '
+        'Ch1
+        '
+        Me.Ch1.Index = 0
+        Me.Ch1.Text = "Ch 1"
+        '
+        'Ch2
+        '
+        Me.Ch2.Index = 1
+        Me.Ch2.Text = "Ch 2"
+        '
+        'Ch3
+        '
+        Me.Ch3.Index = 2
+        Me.Ch3.Text = "Ch 3"
+        '
+        'Ch4
+        '
+        Me.Ch4.Index = 3
+        Me.Ch4.Text = "Ch 4"
+        '
+        'Ch5
+        '
+        Me.Ch5.Index = 4
+        Me.Ch5.Text = "Ch 5"
+        '
+        'Ch6
+        '
+        Me.Ch6.Index = 5
+        Me.Ch6.Text = "Ch 6"
+        '
+        'Ch7
+        '
+        Me.Ch7.Index = 6
+        Me.Ch7.Text = "Ch 7"
+        '
+        'Ch8
+        '
+        Me.Ch8.Index = 7
+        Me.Ch8.Text = "Ch 8"
+        '
+        'Ch9
+        '
+        Me.Ch9.Index = 8
+        Me.Ch9.Text = "Ch 9"
+        '
+        'Ch10
+        '
+        Me.Ch10.Index = 9
+        Me.Ch10.Text = "Ch 10"
+        '
+        'Ch11
+        '
+        Me.Ch11.Index = 10
+        Me.Ch11.Text = "Ch 11"
+        '
+        'Ch12
+        '
+        Me.Ch12.Index = 11
+        Me.Ch12.Text = "Ch 12"
+        '
+        'Ch13
+        '
+        Me.Ch13.Index = 12
+        Me.Ch13.Text = "Ch 13"
+        '
+        'Ch14
+        '
+        Me.Ch14.Index = 13
+        Me.Ch14.Text = "Ch 14"
+        '
+        'Ch15
+        '
+        Me.Ch15.Index = 14
+        Me.Ch15.Text = "Ch 15"
+        '
+        'Ch16
+        '
+        Me.Ch16.Index = 15
+        Me.Ch16.Text = "Ch 16"
+        '
+        'Ch17
+        '
+        Me.Ch17.Index = 16
+        Me.Ch17.Text = "Ch 17"
+        '
+        'Ch18
+        '
+        Me.Ch18.Index = 17
+        Me.Ch18.Text = "Ch 18"
+        '
+        'Ch19
+        '
+        Me.Ch19.Index = 18
+        Me.Ch19.Text = "Ch 19"
+        '
+        'Ch20
+        '
+        Me.Ch20.Index = 19
+        Me.Ch20.Text = "Ch 20"
+        '
+        'Ch21
+        '
+        Me.Ch21.Index = 20
+        Me.Ch21.Text = "Ch 21"
+        '
+        'Ch22
+        '
+        Me.Ch22.Index = 21
+        Me.Ch22.Text = "Ch 22"
+        '
+        'Ch23
+        '
+        Me.Ch23.Index = 22
+        Me.Ch23.Text = "Ch 23"
+        '
+        'Ch24
+        '
+        Me.Ch24.Index = 23
+        Me.Ch24.Text = "Ch 24"
+        '
+        'HpCh
+        '
+        Me.HpCh.Index = 2
+        Me.HpCh.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.hp1})
+        Me.HpCh.Text = "Hairpin x,x"
+        '
+        'hp1
+        '
+        Me.hp1.Index = 0
+        Me.hp1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.Chp1, Me.Chp2, Me.Chp3, Me.Chp4, Me.Chp5, Me.Chp6, Me.Chp7, Me.Chp8, Me.Chp9, Me.Chp10, Me.Chp11, Me.Chp12, Me.Chp13, Me.Chp14, Me.Chp15, Me.Chp16, Me.Chp17, Me.Chp18, Me.Chp19, Me.Chp20, Me.Chp21, Me.Chp22, Me.Chp23, Me.Chp24, Me.Chp25, Me.Chp26, Me.Chp27, Me.Chp28, Me.Chp29, Me.Chp30})
+        Me.hp1.Text = "Port S"
+        '
+        'Chp1
+        '
+        Me.Chp1.Index = 0
+        Me.Chp1.Text = "Ch 1"
+        '
+        'Chp2
+        '
+        Me.Chp2.Index = 1
+        Me.Chp2.Text = "Ch 2"
+        '
+        'Chp3
+        '
+        Me.Chp3.Index = 2
+        Me.Chp3.Text = "Ch 3"
+        '
+        'Chp4
+        '
+        Me.Chp4.Index = 3
+        Me.Chp4.Text = "Ch 4"
+        '
+        'Chp5
+        '
+        Me.Chp5.Index = 4
+        Me.Chp5.Text = "Ch 5"
+        '
+        'Chp6
+        '
+        Me.Chp6.Index = 5
+        Me.Chp6.Text = "Ch 6"
+        '
+        'Chp7
+        '
+        Me.Chp7.Index = 6
+        Me.Chp7.Text = "Ch 7"
+        '
+        'Chp8
+        '
+        Me.Chp8.Index = 7
+        Me.Chp8.Text = "Ch 8"
+        '
+        'Chp9
+        '
+        Me.Chp9.Index = 8
+        Me.Chp9.Text = "Ch 9"
+        '
+        'Chp10
+        '
+        Me.Chp10.Index = 9
+        Me.Chp10.Text = "Ch 10"
+        '
+        'Chp11
+        '
+        Me.Chp11.Index = 10
+        Me.Chp11.Text = "Ch 11"
+        '
+        'Chp12
+        '
+        Me.Chp12.Index = 11
+        Me.Chp12.Text = "Ch 12"
+        '
+        'Chp13
+        '
+        Me.Chp13.Index = 12
+        Me.Chp13.Text = "Ch 13"
+        '
+        'Chp14
+        '
+        Me.Chp14.Index = 13
+        Me.Chp14.Text = "Ch 14"
+        '
+        'Chp15
+        '
+        Me.Chp15.Index = 14
+        Me.Chp15.Text = "Ch 15"
+        '
+        'Chp16
+        '
+        Me.Chp16.Index = 15
+        Me.Chp16.Text = "Ch 16"
+        '
+        'Chp17
+        '
+        Me.Chp17.Index = 16
+        Me.Chp17.Text = "Ch 17"
+        '
+        'Chp18
+        '
+        Me.Chp18.Index = 17
+        Me.Chp18.Text = "Ch 18"
+        '
+        'Chp19
+        '
+        Me.Chp19.Index = 18
+        Me.Chp19.Text = "Ch 19"
+        '
+        'Chp20
+        '
+        Me.Chp20.Index = 19
+        Me.Chp20.Text = "Ch 20"
+        '
+        'Chp21
+        '
+        Me.Chp21.Index = 20
+        Me.Chp21.Text = "Ch 21"
+        '
+        'Chp22
+        '
+        Me.Chp22.Index = 21
+        Me.Chp22.Text = "Ch 22"
+        '
+        'Chp23
+        '
+        Me.Chp23.Index = 22
+        Me.Chp23.Text = "Ch 23"
+        '
+        'Chp24
+        '
+        Me.Chp24.Index = 23
+        Me.Chp24.Text = "Ch 24"
+        '
+        'Chp25
+        '
+        Me.Chp25.Index = 24
+        Me.Chp25.Text = "Ch 25"
+        '
+        'Chp26
+        '
+        Me.Chp26.Index = 25
+        Me.Chp26.Text = "Ch 26"
+        '
+        'Chp27
+        '
+        Me.Chp27.Index = 26
+        Me.Chp27.Text = "Ch 27"
+        '
+        'Chp28
+        '
+        Me.Chp28.Index = 27
+        Me.Chp28.Text = "Ch 28"
+        '
+        'Chp29
+        '
+        Me.Chp29.Index = 28
+        Me.Chp29.Text = "Ch 29"
+        '
+        'Chp30
+        '
+        Me.Chp30.Index = 29
+        Me.Chp30.Text = "Ch 30"
+        '
+        'sep1
+        '
+        Me.sep1.Index = 3
+        Me.sep1.Text = "-"
+        '
+        'ClearPort
+        '
+        Me.ClearPort.Index = 4
+        Me.ClearPort.Text = "Clear Port"
+        '
+        'ConnectPort
+        '
+        Me.ConnectPort.Index = 5
+        Me.ConnectPort.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.Slot1, Me.Slot2, Me.Slot3, Me.Slot4, Me.Slot5, Me.Slot6, Me.Slot7})
+        Me.ConnectPort.Text = "Connect Port"
+        '
+        'Slot1
+        '
+        Me.Slot1.Index = 0
+        Me.Slot1.Text = "Slot 1"
+        '
+        'Slot2
+        '
+        Me.Slot2.Index = 1
+        Me.Slot2.Text = "Slot 2"
+        '
+        'Slot3
+        '
+        Me.Slot3.Index = 2
+        Me.Slot3.Text = "Slot 3"
+        '
+        'Slot4
+        '
+        Me.Slot4.Index = 3
+        Me.Slot4.Text = "Slot 4"
+        '
+        'Slot5
+        '
+        Me.Slot5.Index = 4
+        Me.Slot5.Text = "Slot 5"
+        '
+        'Slot6
+        '
+        Me.Slot6.Index = 5
+        Me.Slot6.Text = "Slot 6"
+        '
+        'Slot7
+        '
+        Me.Slot7.Index = 6
+        Me.Slot7.Text = "Slot 7"
+        '
+        'HpPort
+        '
+        Me.HpPort.Index = 6
+        Me.HpPort.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.HpS, Me.HpR, Me.HpQ, Me.HpP})
+        Me.HpPort.Text = "Hairpin Port"
+        '
+        'HpS
+        '
+        Me.HpS.Index = 0
+        Me.HpS.Text = "Port-S"
+        '
+        'HpR
+        '
+        Me.HpR.Index = 1
+        Me.HpR.Text = "Port-R"
+        '
+        'HpQ
+        '
+        Me.HpQ.Index = 2
+        Me.HpQ.Text = "Port-Q"
+        '
+        'HpP
+        '
+        Me.HpP.Index = 3
+        Me.HpP.Text = "Port-P"
+        '
+        'HpPtmChA
+        '
+        Me.HpPtmChA.Index = 7
+        Me.HpPtmChA.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PtmSiteChA, Me.EndPtmPortQChA, Me.EndPtmPortPChA})
+        Me.HpPtmChA.Text = "Hairpin-PTM (Channel A)"
+        '
+        'PtmSiteChA
+        '
+        Me.PtmSiteChA.Index = 0
+        Me.PtmSiteChA.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PtmSiteChACh1})
+        Me.PtmSiteChA.Text = "Intermediate PTM site"
+        '
+        'PtmSiteChACh1
+        '
+        Me.PtmSiteChACh1.Index = 0
+        Me.PtmSiteChACh1.Text = "Ports Q&P, Ch 1"
+        '
+        'EndPtmPortQChA
+        '
+        Me.EndPtmPortQChA.Index = 1
+        Me.EndPtmPortQChA.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PortQChACh1})
+        Me.EndPtmPortQChA.Text = "End PTM site connected through Port Q" & Global.Microsoft.VisualBasic.ChrW(9)
+        '
+        'PortQChACh1
+        '
+        Me.PortQChACh1.Index = 0
+        Me.PortQChACh1.Text = "Port Q, Ch 1"
+        '
+        'EndPtmPortPChA
+        '
+        Me.EndPtmPortPChA.Index = 2
+        Me.EndPtmPortPChA.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PortPChACh1})
+        Me.EndPtmPortPChA.Text = "End PTM site connected through Port P"
+        '
+        'PortPChACh1
+        '
+        Me.PortPChACh1.Index = 0
+        Me.PortPChACh1.Text = "Port P, Ch 1"
+        '
+        'HpPtmChB
+        '
+        Me.HpPtmChB.Index = 8
+        Me.HpPtmChB.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PtmSiteChB, Me.EndPtmPortQChB, Me.EndPtmPortPChB})
+        Me.HpPtmChB.Text = "Hairpin-PTM (Channel B)"
+        '
+        'PtmSiteChB
+        '
+        Me.PtmSiteChB.Index = 0
+        Me.PtmSiteChB.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PtmSiteChBCh1})
+        Me.PtmSiteChB.Text = "Intermediate PTM site"
+        '
+        'PtmSiteChBCh1
+        '
+        Me.PtmSiteChBCh1.Index = 0
+        Me.PtmSiteChBCh1.Text = "Ports Q&P, Ch 1"
+        '
+        'EndPtmPortQChB
+        '
+        Me.EndPtmPortQChB.Index = 1
+        Me.EndPtmPortQChB.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PortQChBCh1})
+        Me.EndPtmPortQChB.Text = "End PTM site connected through Port Q" & Global.Microsoft.VisualBasic.ChrW(9)
+        '
+        'PortQChBCh1
+        '
+        Me.PortQChBCh1.Index = 0
+        Me.PortQChBCh1.Text = "Port Q, Ch 1"
+        '
+        'EndPtmPortPChB
+        '
+        Me.EndPtmPortPChB.Index = 2
+        Me.EndPtmPortPChB.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.PortPChBCh1})
+        Me.EndPtmPortPChB.Text = "End PTM site connected through Port P"
+        '
+        'PortPChBCh1
+        '
+        Me.PortPChBCh1.Index = 0
+        Me.PortPChBCh1.Text = "Port P, Ch 1"
+        '
+        'MenuItem4
+        '
+        Me.MenuItem4.Index = 9
+        Me.MenuItem4.Text = "-"
+        '
+        'SetToNMS
+        '
+        Me.SetToNMS.Index = 10
+        Me.SetToNMS.Text = "Set to NMS"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Index = 11
+        Me.MenuItem2.Text = "-"
+        '
+        'SetToCleared
+        '
+        Me.SetToCleared.Index = 12
+        Me.SetToCleared.Text = "Set to Cleared"
+        '
+        'SetAllToCleared
+        '
+        Me.SetAllToCleared.Index = 13
+        Me.SetAllToCleared.Text = "Set All to Cleared"
+        '
+        'ResetAllCleared
+        '
+        Me.ResetAllCleared.Index = 14
+        Me.ResetAllCleared.Text = "Reset All Cleared"
+        '
+        'MenuItem6
+        '
+        Me.MenuItem6.Index = 15
+        Me.MenuItem6.Text = "-"
+        '
+        'SetToPRBS
+        '
+        Me.SetToPRBS.Index = 16
+        Me.SetToPRBS.Text = "Set as PRBS Channel"
+        '
+        'SetAllToPRBS
+        '
+        Me.SetAllToPRBS.Index = 17
+        Me.SetAllToPRBS.Text = "Set All as PRBS Channel"
+        '
+        'ResetAllPRBS
+        '
+        Me.ResetAllPRBS.Index = 18
+        Me.ResetAllPRBS.Text = "Reset All PRBS Channels"
+        '
+        'MenuItem5
+        '
+        Me.MenuItem5.Index = 19
+        Me.MenuItem5.Text = "-"
+        '
+        'ClearTable
+        '
+        Me.ClearTable.Index = 20
+        Me.ClearTable.Text = "Clear All Channel Connections"
+        '
+        'PortQColumn
+        '
+        Me.PortQColumn.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PortQColumn.BackColor = System.Drawing.SystemColors.Control
+        Me.PortQColumn.ContextMenu = Me.cmSlot
+        Me.PortQColumn.ContextMenuChan = Me.cmPort
+        Me.PortQColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PortQColumn.Location = New System.Drawing.Point(317, 24)
+        Me.PortQColumn.Name = "PortQColumn"
+        Me.PortQColumn.Size = New System.Drawing.Size(136, 408)
+        Me.PortQColumn.SlotsAssigned = False
+        Me.PortQColumn.TabIndex = 3
+        Me.PortQColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortQColumn.valrevexDpArrayIndex = 2
+        Me.PortQColumn.valrevexDpName = "PortQ"
+        Me.PortQColumn.valrevexGrpIndex = 3
+        '
+        'PortRColumn
+        '
+        Me.PortRColumn.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PortRColumn.BackColor = System.Drawing.SystemColors.Control
+        Me.PortRColumn.ContextMenu = Me.cmSlot
+        Me.PortRColumn.ContextMenuChan = Me.cmPort
+        Me.PortRColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PortRColumn.Location = New System.Drawing.Point(181, 24)
+        Me.PortRColumn.Name = "PortRColumn"
+        Me.PortRColumn.Size = New System.Drawing.Size(136, 408)
+        Me.PortRColumn.SlotsAssigned = False
+        Me.PortRColumn.TabIndex = 2
+        Me.PortRColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortRColumn.valrevexDpArrayIndex = 1
+        Me.PortRColumn.valrevexDpName = "PortR"
+        Me.PortRColumn.valrevexGrpIndex = 3
+        '
+        'PortSColumn
+        '
+        Me.PortSColumn.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PortSColumn.BackColor = System.Drawing.SystemColors.Control
+        Me.PortSColumn.ContextMenu = Me.cmSlot
+        Me.PortSColumn.ContextMenuChan = Me.cmPort
+        Me.PortSColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PortSColumn.Location = New System.Drawing.Point(45, 24)
+        Me.PortSColumn.Name = "PortSColumn"
+        Me.PortSColumn.Size = New System.Drawing.Size(136, 408)
+        Me.PortSColumn.SlotsAssigned = False
+        Me.PortSColumn.TabIndex = 1
+        Me.PortSColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortSColumn.valrevexDpArrayIndex = 0
+        Me.PortSColumn.valrevexDpName = "PortS"
+        Me.PortSColumn.valrevexGrpIndex = 3
+        '
+        'Label6
+        '
+        Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(2, 30)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(48, 16)
+        Me.Label6.TabIndex = 578
+        Me.Label6.Text = "Channel"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TabChannels
+        '
+        Me.TabChannels.Controls.Add(Me.grbChans)
+        Me.TabChannels.Controls.Add(Me.grbPortSelection)
+        Me.TabChannels.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TabChannels.Location = New System.Drawing.Point(4, 23)
+        Me.TabChannels.Name = "TabChannels"
+        Me.TabChannels.Size = New System.Drawing.Size(594, 579)
+        Me.TabChannels.TabIndex = 2
+        Me.TabChannels.Text = "DS0 Channels"
+        Me.TabChannels.ToolTipText = "DS0 Channel Information"
+        Me.TabChannels.Visible = False
+        '
+        'grbChans
+        '
+        Me.grbChans.Controls.Add(Me.DS0ChannelsS)
+        Me.grbChans.Controls.Add(Me.DS0ChannelsP)
+        Me.grbChans.Controls.Add(Me.DS0ChannelsQ)
+        Me.grbChans.Controls.Add(Me.DS0ChannelsR)
+        Me.grbChans.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grbChans.Location = New System.Drawing.Point(72, 57)
+        Me.grbChans.Name = "grbChans"
+        Me.grbChans.Size = New System.Drawing.Size(443, 435)
+        Me.grbChans.TabIndex = 78
+        Me.grbChans.TabStop = False
+        Me.grbChans.Text = "Channel Unit Information"
+        '
+        'DS0ChannelsS
+        '
+        Me.DS0ChannelsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DS0ChannelsS.IsSdh = False
+        Me.DS0ChannelsS.Location = New System.Drawing.Point(8, 17)
+        Me.DS0ChannelsS.Name = "DS0ChannelsS"
+        Me.DS0ChannelsS.Size = New System.Drawing.Size(400, 412)
+        Me.DS0ChannelsS.TabIndex = 2
+        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsS.valrevexGrpIndex = 4
+        Me.DS0ChannelsS.Visible = False
+        '
+        'DS0ChannelsP
+        '
+        Me.DS0ChannelsP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DS0ChannelsP.IsSdh = False
+        Me.DS0ChannelsP.Location = New System.Drawing.Point(8, 17)
+        Me.DS0ChannelsP.Name = "DS0ChannelsP"
+        Me.DS0ChannelsP.PortIndex = 3
+        Me.DS0ChannelsP.Size = New System.Drawing.Size(400, 336)
+        Me.DS0ChannelsP.TabIndex = 5
+        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsP.valrevexGrpIndex = 4
+        Me.DS0ChannelsP.Visible = False
+        '
+        'DS0ChannelsQ
+        '
+        Me.DS0ChannelsQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DS0ChannelsQ.IsSdh = False
+        Me.DS0ChannelsQ.Location = New System.Drawing.Point(8, 17)
+        Me.DS0ChannelsQ.Name = "DS0ChannelsQ"
+        Me.DS0ChannelsQ.PortIndex = 2
+        Me.DS0ChannelsQ.Size = New System.Drawing.Size(400, 336)
+        Me.DS0ChannelsQ.TabIndex = 4
+        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsQ.valrevexGrpIndex = 4
+        Me.DS0ChannelsQ.Visible = False
+        '
+        'DS0ChannelsR
+        '
+        Me.DS0ChannelsR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DS0ChannelsR.IsSdh = False
+        Me.DS0ChannelsR.Location = New System.Drawing.Point(8, 17)
+        Me.DS0ChannelsR.Name = "DS0ChannelsR"
+        Me.DS0ChannelsR.PortIndex = 1
+        Me.DS0ChannelsR.Size = New System.Drawing.Size(400, 336)
+        Me.DS0ChannelsR.TabIndex = 3
+        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsR.valrevexGrpIndex = 4
+        Me.DS0ChannelsR.Visible = False
+        '
+        'grbPortSelection
+        '
+        Me.grbPortSelection.Controls.Add(Me.JvtPortP)
+        Me.grbPortSelection.Controls.Add(Me.JvtPortQ)
+        Me.grbPortSelection.Controls.Add(Me.JvtPortR)
+        Me.grbPortSelection.Controls.Add(Me.JvtPortS)
+        Me.grbPortSelection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grbPortSelection.Location = New System.Drawing.Point(72, 8)
+        Me.grbPortSelection.Name = "grbPortSelection"
+        Me.grbPortSelection.Size = New System.Drawing.Size(443, 44)
+        Me.grbPortSelection.TabIndex = 77
+        Me.grbPortSelection.TabStop = False
+        Me.grbPortSelection.Text = "JVT"
+        '
+        'JvtPortP
+        '
+        Me.JvtPortP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JvtPortP.Location = New System.Drawing.Point(340, 16)
+        Me.JvtPortP.Name = "JvtPortP"
+        Me.JvtPortP.Size = New System.Drawing.Size(62, 22)
+        Me.JvtPortP.TabIndex = 3
+        Me.JvtPortP.TabStop = True
+        Me.JvtPortP.Text = "Port P"
+        '
+        'JvtPortQ
+        '
+        Me.JvtPortQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JvtPortQ.Location = New System.Drawing.Point(240, 16)
+        Me.JvtPortQ.Name = "JvtPortQ"
+        Me.JvtPortQ.Size = New System.Drawing.Size(62, 22)
+        Me.JvtPortQ.TabIndex = 2
+        Me.JvtPortQ.TabStop = True
+        Me.JvtPortQ.Text = "Port Q"
+        '
+        'JvtPortR
+        '
+        Me.JvtPortR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JvtPortR.Location = New System.Drawing.Point(140, 16)
+        Me.JvtPortR.Name = "JvtPortR"
+        Me.JvtPortR.Size = New System.Drawing.Size(62, 22)
+        Me.JvtPortR.TabIndex = 1
+        Me.JvtPortR.TabStop = True
+        Me.JvtPortR.Text = "Port R"
+        '
+        'JvtPortS
+        '
+        Me.JvtPortS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JvtPortS.Location = New System.Drawing.Point(40, 16)
+        Me.JvtPortS.Name = "JvtPortS"
+        Me.JvtPortS.Size = New System.Drawing.Size(62, 22)
+        Me.JvtPortS.TabIndex = 0
+        Me.JvtPortS.TabStop = True
+        Me.JvtPortS.Text = "Port S"
+        '
+        'TabT1
+        '
+        Me.TabT1.Controls.Add(Me.grbT1Setup)
+        Me.TabT1.Controls.Add(Me.grbT1Test)
+        Me.TabT1.Controls.Add(Me.grbT1Monitor)
+        Me.TabT1.Location = New System.Drawing.Point(4, 23)
+        Me.TabT1.Name = "TabT1"
+        Me.TabT1.Size = New System.Drawing.Size(594, 453)
+        Me.TabT1.TabIndex = 4
+        Me.TabT1.Text = " T1"
+        Me.TabT1.ToolTipText = "TIE Connection Information"
+        '
+        'grbT1Setup
+        '
+        Me.grbT1Setup.Controls.Add(Me.FramingUS)
+        Me.grbT1Setup.Controls.Add(Me.FramingS)
+        Me.grbT1Setup.Controls.Add(Me.FramingUP)
+        Me.grbT1Setup.Controls.Add(Me.FramingUQ)
+        Me.grbT1Setup.Controls.Add(Me.FramingUR)
+        Me.grbT1Setup.Controls.Add(Me.PdhTimingS)
+        Me.grbT1Setup.Controls.Add(Me.PdhTimingQ)
+        Me.grbT1Setup.Controls.Add(Me.PdhTimingR)
+        Me.grbT1Setup.Controls.Add(Me.PdhTimingP)
+        Me.grbT1Setup.Controls.Add(Me.lblPdhTiming)
+        Me.grbT1Setup.Controls.Add(Me.LBOS)
+        Me.grbT1Setup.Controls.Add(Me.LBOQ)
+        Me.grbT1Setup.Controls.Add(Me.LBOR)
+        Me.grbT1Setup.Controls.Add(Me.LBOP)
+        Me.grbT1Setup.Controls.Add(Me.LineCodeS)
+        Me.grbT1Setup.Controls.Add(Me.LineCodeQ)
+        Me.grbT1Setup.Controls.Add(Me.LineCodeR)
+        Me.grbT1Setup.Controls.Add(Me.LineCodeP)
+        Me.grbT1Setup.Controls.Add(Me.lblLineCode)
+        Me.grbT1Setup.Controls.Add(Me.lblLBO)
+        Me.grbT1Setup.Controls.Add(Me.FramingQ)
+        Me.grbT1Setup.Controls.Add(Me.FramingR)
+        Me.grbT1Setup.Controls.Add(Me.FramingP)
+        Me.grbT1Setup.Controls.Add(Me.lblT1P)
+        Me.grbT1Setup.Controls.Add(Me.lblT1Q)
+        Me.grbT1Setup.Controls.Add(Me.lblT1R)
+        Me.grbT1Setup.Controls.Add(Me.lblFraming)
+        Me.grbT1Setup.Controls.Add(Me.lblT1S)
+        Me.grbT1Setup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.grbT1Setup.Location = New System.Drawing.Point(12, 6)
+        Me.grbT1Setup.Name = "grbT1Setup"
+        Me.grbT1Setup.Size = New System.Drawing.Size(570, 116)
+        Me.grbT1Setup.TabIndex = 77
+        Me.grbT1Setup.TabStop = False
+        Me.grbT1Setup.Text = "Setup"
+        '
+        'FramingUS
+        '
+        Me.FramingUS.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.FramingUS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FramingUS.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.FramingUS.ForeColor = System.Drawing.Color.Black
+        Me.FramingUS.Location = New System.Drawing.Point(96, 24)
+        Me.FramingUS.Name = "FramingUS"
+        Me.FramingUS.Size = New System.Drawing.Size(116, 21)
+        Me.FramingUS.TabIndex = 578
+        Me.FramingUS.Text = "Unframed"
+        Me.FramingUS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'FramingS
+        '
+        Me.FramingS.BackColor = System.Drawing.SystemColors.Control
+        Me.FramingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.FramingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FramingS.ForeColor = System.Drawing.Color.Black
+        Me.FramingS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.FramingS.ItemHeight = 13
+        Me.FramingS.Items.AddRange(New Object() {"ESF", "SF"})
+        Me.FramingS.Location = New System.Drawing.Point(96, 24)
+        Me.FramingS.MaxDropDownItems = 15
+        Me.FramingS.Name = "FramingS"
+        Me.FramingS.Size = New System.Drawing.Size(116, 21)
+        Me.FramingS.TabIndex = 564
+        Me.FramingS.Text = "-"
+        Me.FramingS.ValuesToDiscard = Nothing
+        Me.FramingS.ValuesToKeep = Nothing
+        Me.FramingS.valrevexDisableText = True
+        Me.FramingS.valrevexDpAdditionalValue = Nothing
+        Me.FramingS.valrevexDpMax = 0
+        Me.FramingS.valrevexDpMin = 0
+        Me.FramingS.valrevexDpName = "Framing"
+        Me.FramingS.valrevexGrpIndex = 2
+        '
+        'FramingUP
+        '
+        Me.FramingUP.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.FramingUP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FramingUP.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.FramingUP.ForeColor = System.Drawing.Color.Black
+        Me.FramingUP.Location = New System.Drawing.Point(447, 24)
+        Me.FramingUP.Name = "FramingUP"
+        Me.FramingUP.Size = New System.Drawing.Size(116, 21)
+        Me.FramingUP.TabIndex = 581
+        Me.FramingUP.Text = "Unframed"
+        Me.FramingUP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'FramingUQ
+        '
+        Me.FramingUQ.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.FramingUQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FramingUQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.FramingUQ.ForeColor = System.Drawing.Color.Black
+        Me.FramingUQ.Location = New System.Drawing.Point(330, 24)
+        Me.FramingUQ.Name = "FramingUQ"
+        Me.FramingUQ.Size = New System.Drawing.Size(116, 21)
+        Me.FramingUQ.TabIndex = 580
+        Me.FramingUQ.Text = "Unframed"
+        Me.FramingUQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'FramingUR
+        '
+        Me.FramingUR.BackColor = System.Drawing.Color.LightSkyBlue
+        Me.FramingUR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FramingUR.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.FramingUR.ForeColor = System.Drawing.Color.Black
+        Me.FramingUR.Location = New System.Drawing.Point(213, 24)
+        Me.FramingUR.Name = "FramingUR"
+        Me.FramingUR.Size = New System.Drawing.Size(116, 21)
+        Me.FramingUR.TabIndex = 579
+        Me.FramingUR.Text = "Unframed"
+        Me.FramingUR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PdhTimingS
+        '
+        Me.PdhTimingS.BackColor = System.Drawing.SystemColors.Control
+        Me.PdhTimingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.PdhTimingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PdhTimingS.ForeColor = System.Drawing.Color.Black
+        Me.PdhTimingS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingS.ItemHeight = 13
+        Me.PdhTimingS.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.PdhTimingS.Location = New System.Drawing.Point(96, 88)
+        Me.PdhTimingS.MaxDropDownItems = 15
+        Me.PdhTimingS.Name = "PdhTimingS"
+        Me.PdhTimingS.Size = New System.Drawing.Size(116, 21)
+        Me.PdhTimingS.TabIndex = 569
+        Me.PdhTimingS.Text = "-"
+        Me.PdhTimingS.ValuesToDiscard = Nothing
+        Me.PdhTimingS.ValuesToKeep = Nothing
+        Me.PdhTimingS.valrevexDisableText = True
+        Me.PdhTimingS.valrevexDpAdditionalValue = Nothing
+        Me.PdhTimingS.valrevexDpMax = 0
+        Me.PdhTimingS.valrevexDpMin = 0
+        Me.PdhTimingS.valrevexDpName = "PdhTiming"
+        Me.PdhTimingS.valrevexGrpIndex = 2
+        '
+        'PdhTimingQ
+        '
+        Me.PdhTimingQ.BackColor = System.Drawing.SystemColors.Control
+        Me.PdhTimingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.PdhTimingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PdhTimingQ.ForeColor = System.Drawing.Color.Black
+        Me.PdhTimingQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingQ.ItemHeight = 13
+        Me.PdhTimingQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.PdhTimingQ.Location = New System.Drawing.Point(330, 88)
+        Me.PdhTimingQ.MaxDropDownItems = 15
+        Me.PdhTimingQ.Name = "PdhTimingQ"
+        Me.PdhTimingQ.Size = New System.Drawing.Size(116, 21)
+        Me.PdhTimingQ.TabIndex = 571
+        Me.PdhTimingQ.Text = "-"
+        Me.PdhTimingQ.ValuesToDiscard = Nothing
+        Me.PdhTimingQ.ValuesToKeep = Nothing
+        Me.PdhTimingQ.valrevexDisableText = True
+        Me.PdhTimingQ.valrevexDpAdditionalValue = Nothing
+        Me.PdhTimingQ.valrevexDpArrayIndex = 2
+        Me.PdhTimingQ.valrevexDpMax = 0
+        Me.PdhTimingQ.valrevexDpMin = 0
+        Me.PdhTimingQ.valrevexDpName = "PdhTiming"
+        Me.PdhTimingQ.valrevexGrpIndex = 2
+        '
+        'PdhTimingR
+        '
+        Me.PdhTimingR.BackColor = System.Drawing.SystemColors.Control
+        Me.PdhTimingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.PdhTimingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PdhTimingR.ForeColor = System.Drawing.Color.Black
+        Me.PdhTimingR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingR.ItemHeight = 13
+        Me.PdhTimingR.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.PdhTimingR.Location = New System.Drawing.Point(213, 88)
+        Me.PdhTimingR.MaxDropDownItems = 15
+        Me.PdhTimingR.Name = "PdhTimingR"
+        Me.PdhTimingR.Size = New System.Drawing.Size(116, 21)
+        Me.PdhTimingR.TabIndex = 570
+        Me.PdhTimingR.Text = "-"
+        Me.PdhTimingR.ValuesToDiscard = Nothing
+        Me.PdhTimingR.ValuesToKeep = Nothing
+        Me.PdhTimingR.valrevexDisableText = True
+        Me.PdhTimingR.valrevexDpAdditionalValue = Nothing
+        Me.PdhTimingR.valrevexDpArrayIndex = 1
+        Me.PdhTimingR.valrevexDpMax = 0
+        Me.PdhTimingR.valrevexDpMin = 0
+        Me.PdhTimingR.valrevexDpName = "PdhTiming"
+        Me.PdhTimingR.valrevexGrpIndex = 2
+        '
+        'PdhTimingP
+        '
+        Me.PdhTimingP.BackColor = System.Drawing.SystemColors.Control
+        Me.PdhTimingP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.PdhTimingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PdhTimingP.ForeColor = System.Drawing.Color.Black
+        Me.PdhTimingP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingP.ItemHeight = 13
+        Me.PdhTimingP.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.PdhTimingP.Location = New System.Drawing.Point(447, 88)
+        Me.PdhTimingP.MaxDropDownItems = 15
+        Me.PdhTimingP.Name = "PdhTimingP"
+        Me.PdhTimingP.Size = New System.Drawing.Size(116, 21)
+        Me.PdhTimingP.TabIndex = 572
+        Me.PdhTimingP.Text = "-"
+        Me.PdhTimingP.ValuesToDiscard = Nothing
+        Me.PdhTimingP.ValuesToKeep = Nothing
+        Me.PdhTimingP.valrevexDisableText = True
+        Me.PdhTimingP.valrevexDpAdditionalValue = Nothing
+        Me.PdhTimingP.valrevexDpArrayIndex = 3
+        Me.PdhTimingP.valrevexDpMax = 0
+        Me.PdhTimingP.valrevexDpMin = 0
+        Me.PdhTimingP.valrevexDpName = "PdhTiming"
+        Me.PdhTimingP.valrevexGrpIndex = 2
+        '
+        'lblPdhTiming
+        '
+        Me.lblPdhTiming.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPdhTiming.Location = New System.Drawing.Point(8, 88)
+        Me.lblPdhTiming.Name = "lblPdhTiming"
+        Me.lblPdhTiming.Size = New System.Drawing.Size(104, 21)
+        Me.lblPdhTiming.TabIndex = 568
+        Me.lblPdhTiming.Text = "Timing"
+        Me.lblPdhTiming.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblPdhTiming.valrevexDpName = "PdhTiming"
+        Me.lblPdhTiming.valrevexGrpIndex = 2
+        '
+        'LBOS
+        '
+        Me.LBOS.BackColor = System.Drawing.SystemColors.Control
+        Me.LBOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LBOS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBOS.ForeColor = System.Drawing.Color.Black
+        Me.LBOS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOS.ItemHeight = 13
+        Me.LBOS.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
+        Me.LBOS.Location = New System.Drawing.Point(96, 66)
+        Me.LBOS.MaxDropDownItems = 15
+        Me.LBOS.Name = "LBOS"
+        Me.LBOS.Size = New System.Drawing.Size(116, 21)
+        Me.LBOS.TabIndex = 559
+        Me.LBOS.Text = "-"
+        Me.LBOS.ValuesToDiscard = Nothing
+        Me.LBOS.ValuesToKeep = Nothing
+        Me.LBOS.valrevexDisableText = True
+        Me.LBOS.valrevexDpAdditionalValue = Nothing
+        Me.LBOS.valrevexDpMax = 0
+        Me.LBOS.valrevexDpMin = 0
+        Me.LBOS.valrevexDpName = "LBO"
+        Me.LBOS.valrevexGrpIndex = 2
+        '
+        'LBOQ
+        '
+        Me.LBOQ.BackColor = System.Drawing.SystemColors.Control
+        Me.LBOQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LBOQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBOQ.ForeColor = System.Drawing.Color.Black
+        Me.LBOQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOQ.ItemHeight = 13
+        Me.LBOQ.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
+        Me.LBOQ.Location = New System.Drawing.Point(330, 66)
+        Me.LBOQ.MaxDropDownItems = 15
+        Me.LBOQ.Name = "LBOQ"
+        Me.LBOQ.Size = New System.Drawing.Size(116, 21)
+        Me.LBOQ.TabIndex = 561
+        Me.LBOQ.Text = "-"
+        Me.LBOQ.ValuesToDiscard = Nothing
+        Me.LBOQ.ValuesToKeep = Nothing
+        Me.LBOQ.valrevexDisableText = True
+        Me.LBOQ.valrevexDpAdditionalValue = Nothing
+        Me.LBOQ.valrevexDpArrayIndex = 2
+        Me.LBOQ.valrevexDpMax = 0
+        Me.LBOQ.valrevexDpMin = 0
+        Me.LBOQ.valrevexDpName = "LBO"
+        Me.LBOQ.valrevexGrpIndex = 2
+        '
+        'LBOR
+        '
+        Me.LBOR.BackColor = System.Drawing.SystemColors.Control
+        Me.LBOR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LBOR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBOR.ForeColor = System.Drawing.Color.Black
+        Me.LBOR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOR.ItemHeight = 13
+        Me.LBOR.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
+        Me.LBOR.Location = New System.Drawing.Point(213, 66)
+        Me.LBOR.MaxDropDownItems = 15
+        Me.LBOR.Name = "LBOR"
+        Me.LBOR.Size = New System.Drawing.Size(116, 21)
+        Me.LBOR.TabIndex = 560
+        Me.LBOR.Text = "-"
+        Me.LBOR.ValuesToDiscard = Nothing
+        Me.LBOR.ValuesToKeep = Nothing
+        Me.LBOR.valrevexDisableText = True
+        Me.LBOR.valrevexDpAdditionalValue = Nothing
+        Me.LBOR.valrevexDpArrayIndex = 1
+        Me.LBOR.valrevexDpMax = 0
+        Me.LBOR.valrevexDpMin = 0
+        Me.LBOR.valrevexDpName = "LBO"
+        Me.LBOR.valrevexGrpIndex = 2
+        '
+        'LBOP
+        '
+        Me.LBOP.BackColor = System.Drawing.SystemColors.Control
+        Me.LBOP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LBOP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBOP.ForeColor = System.Drawing.Color.Black
+        Me.LBOP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOP.ItemHeight = 13
+        Me.LBOP.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
+        Me.LBOP.Location = New System.Drawing.Point(447, 66)
+        Me.LBOP.MaxDropDownItems = 15
+        Me.LBOP.Name = "LBOP"
+        Me.LBOP.Size = New System.Drawing.Size(116, 21)
+        Me.LBOP.TabIndex = 562
+        Me.LBOP.Text = "-"
+        Me.LBOP.ValuesToDiscard = Nothing
+        Me.LBOP.ValuesToKeep = Nothing
+        Me.LBOP.valrevexDisableText = True
+        Me.LBOP.valrevexDpAdditionalValue = Nothing
+        Me.LBOP.valrevexDpArrayIndex = 3
+        Me.LBOP.valrevexDpMax = 0
+        Me.LBOP.valrevexDpMin = 0
+        Me.LBOP.valrevexDpName = "LBO"
+        Me.LBOP.valrevexGrpIndex = 2
+        '
+        'LineCodeS
+        '
+        Me.LineCodeS.BackColor = System.Drawing.SystemColors.Control
+        Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LineCodeS.ForeColor = System.Drawing.Color.Black
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeS.ItemHeight = 13
+        Me.LineCodeS.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.LineCodeS.Location = New System.Drawing.Point(96, 45)
+        Me.LineCodeS.MaxDropDownItems = 15
+        Me.LineCodeS.Name = "LineCodeS"
+        Me.LineCodeS.Size = New System.Drawing.Size(116, 21)
+        Me.LineCodeS.TabIndex = 555
+        Me.LineCodeS.Text = "-"
+        Me.LineCodeS.ValuesToDiscard = Nothing
+        Me.LineCodeS.ValuesToKeep = Nothing
+        Me.LineCodeS.valrevexDisableText = True
+        Me.LineCodeS.valrevexDpAdditionalValue = Nothing
+        Me.LineCodeS.valrevexDpMax = 0
+        Me.LineCodeS.valrevexDpMin = 0
+        Me.LineCodeS.valrevexDpName = "LineCode"
+        Me.LineCodeS.valrevexGrpIndex = 2
+        '
+        'LineCodeQ
+        '
+        Me.LineCodeQ.BackColor = System.Drawing.SystemColors.Control
+        Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeQ.ItemHeight = 13
+        Me.LineCodeQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.LineCodeQ.Location = New System.Drawing.Point(330, 45)
+        Me.LineCodeQ.MaxDropDownItems = 15
+        Me.LineCodeQ.Name = "LineCodeQ"
+        Me.LineCodeQ.Size = New System.Drawing.Size(116, 21)
+        Me.LineCodeQ.TabIndex = 557
+        Me.LineCodeQ.Text = "-"
+        Me.LineCodeQ.ValuesToDiscard = Nothing
+        Me.LineCodeQ.ValuesToKeep = Nothing
+        Me.LineCodeQ.valrevexDisableText = True
+        Me.LineCodeQ.valrevexDpAdditionalValue = Nothing
+        Me.LineCodeQ.valrevexDpArrayIndex = 2
+        Me.LineCodeQ.valrevexDpMax = 0
+        Me.LineCodeQ.valrevexDpMin = 0
+        Me.LineCodeQ.valrevexDpName = "LineCode"
+        Me.LineCodeQ.valrevexGrpIndex = 2
+        '
+        'LineCodeR
+        '
+        Me.LineCodeR.BackColor = System.Drawing.SystemColors.Control
+        Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LineCodeR.ForeColor = System.Drawing.Color.Black
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeR.ItemHeight = 13
+        Me.LineCodeR.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.LineCodeR.Location = New System.Drawing.Point(213, 45)
+        Me.LineCodeR.MaxDropDownItems = 15
+        Me.LineCodeR.Name = "LineCodeR"
+        Me.LineCodeR.Size = New System.Drawing.Size(116, 21)
+        Me.LineCodeR.TabIndex = 556
+        Me.LineCodeR.Text = "-"
+        Me.LineCodeR.ValuesToDiscard = Nothing
+        Me.LineCodeR.ValuesToKeep = Nothing
+        Me.LineCodeR.valrevexDisableText = True
+        Me.LineCodeR.valrevexDpAdditionalValue = Nothing
+        Me.LineCodeR.valrevexDpArrayIndex = 1
+        Me.LineCodeR.valrevexDpMax = 0
+        Me.LineCodeR.valrevexDpMin = 0
+        Me.LineCodeR.valrevexDpName = "LineCode"
+        Me.LineCodeR.valrevexGrpIndex = 2
+        '
+        'LineCodeP
+        '
+        Me.LineCodeP.BackColor = System.Drawing.SystemColors.Control
+        Me.LineCodeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.LineCodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LineCodeP.ForeColor = System.Drawing.Color.Black
+        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeP.ItemHeight = 13
+        Me.LineCodeP.Items.AddRange(New Object() {"AMI", "B8ZS"})
+        Me.LineCodeP.Location = New System.Drawing.Point(447, 45)
+        Me.LineCodeP.MaxDropDownItems = 15
+        Me.LineCodeP.Name = "LineCodeP"
+        Me.LineCodeP.Size = New System.Drawing.Size(116, 21)
+        Me.LineCodeP.TabIndex = 558
+        Me.LineCodeP.Text = "-"
+        Me.LineCodeP.ValuesToDiscard = Nothing
+        Me.LineCodeP.ValuesToKeep = Nothing
+        Me.LineCodeP.valrevexDisableText = True
+        Me.LineCodeP.valrevexDpAdditionalValue = Nothing
+        Me.LineCodeP.valrevexDpArrayIndex = 3
+        Me.LineCodeP.valrevexDpMax = 0
+        Me.LineCodeP.valrevexDpMin = 0
+        Me.LineCodeP.valrevexDpName = "LineCode"
+        Me.LineCodeP.valrevexGrpIndex = 2
+        '
+        'lblLineCode
+        '
+        Me.lblLineCode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLineCode.Location = New System.Drawing.Point(8, 45)
+        Me.lblLineCode.Name = "lblLineCode"
+        Me.lblLineCode.Size = New System.Drawing.Size(104, 21)
+        Me.lblLineCode.TabIndex = 488
+        Me.lblLineCode.Text = "Line Code"
+        Me.lblLineCode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblLineCode.valrevexDpName = "LineCode"
+        Me.lblLineCode.valrevexGrpIndex = 2
+        '
+        'lblLBO
+        '
+        Me.lblLBO.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLBO.Location = New System.Drawing.Point(8, 66)
+        Me.lblLBO.Name = "lblLBO"
+        Me.lblLBO.Size = New System.Drawing.Size(104, 21)
+        Me.lblLBO.TabIndex = 487
+        Me.lblLBO.Text = "LBO (ft)"
+        Me.lblLBO.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblLBO.valrevexDpName = "LBO"
+        Me.lblLBO.valrevexGrpIndex = 2
+        '
+        'FramingQ
+        '
+        Me.FramingQ.BackColor = System.Drawing.SystemColors.Control
+        Me.FramingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.FramingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FramingQ.ForeColor = System.Drawing.Color.Black
+        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.FramingQ.ItemHeight = 13
+        Me.FramingQ.Items.AddRange(New Object() {"ESF", "SF"})
+        Me.FramingQ.Location = New System.Drawing.Point(330, 24)
+        Me.FramingQ.MaxDropDownItems = 15
+        Me.FramingQ.Name = "FramingQ"
+        Me.FramingQ.Size = New System.Drawing.Size(116, 21)
+        Me.FramingQ.TabIndex = 566
+        Me.FramingQ.Text = "-"
+        Me.FramingQ.ValuesToDiscard = Nothing
+        Me.FramingQ.ValuesToKeep = Nothing
+        Me.FramingQ.valrevexDisableText = True
+        Me.FramingQ.valrevexDpAdditionalValue = Nothing
+        Me.FramingQ.valrevexDpArrayIndex = 2
+        Me.FramingQ.valrevexDpMax = 0
+        Me.FramingQ.valrevexDpMin = 0
+        Me.FramingQ.valrevexDpName = "Framing"
+        Me.FramingQ.valrevexGrpIndex = 2
+        '
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+<System.CLSCompliant(False)> _
+Partial Class CDAXv3
+    Inherits UnitBaseControl
+End Class

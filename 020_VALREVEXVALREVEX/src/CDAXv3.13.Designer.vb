@@ -1,0 +1,5 @@
+<Global.System.CLSCompliant(False)> _
+Partial Class CDAXv3
+    Inherits UnitBaseControl
+
+End Class

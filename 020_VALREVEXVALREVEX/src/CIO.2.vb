@@ -1,0 +1,3 @@
+Partial Class CIO
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ET10
+
+
+End Class

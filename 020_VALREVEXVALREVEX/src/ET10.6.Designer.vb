@@ -1,0 +1,4 @@
+Partial Class ET10
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class Eth100
+
+End Class

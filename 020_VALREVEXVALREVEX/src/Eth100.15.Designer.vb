@@ -1,0 +1,4 @@
+Partial Class Eth100
+    Inherits VALREVEX.UnitBaseControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Eth100
+    Inherits UnitBaseControl
+
+End Class

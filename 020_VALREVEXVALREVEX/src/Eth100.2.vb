@@ -1,0 +1,2 @@
+Partial Public Class Eth100
+End Class

@@ -1,0 +1,9 @@
+Imports valrevexControls
+Imports valrevexObjects
+Imports Defs
+
+
+Partial Public Class Eth100
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class Eth100
+    Inherits UnitBaseControl
+
+
+End Class

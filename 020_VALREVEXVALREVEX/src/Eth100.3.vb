@@ -1,0 +1,3 @@
+Partial Public Class Eth100
+	Inherits UnitBaseControl
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Eth100
+    Inherits UnitBaseControl
+
+End Class

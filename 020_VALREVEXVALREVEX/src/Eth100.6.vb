@@ -1,0 +1,5 @@
+Option Explicit On
+
+Partial Public Class Eth100
+
+End Class

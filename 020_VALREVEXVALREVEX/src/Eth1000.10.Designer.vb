@@ -1,0 +1,13 @@
+Imports ValrevexObjects
+
+Partial Class Eth1000
+    Inherits UnitBaseControl
+
+    'UserControl overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

@@ -1,0 +1,69 @@
+Imports VALREVEX.cEth1000.UnitFunc
+
+Partial Class Eth1000
+    Inherits UnitBaseControl
+
+    Friend WithEvents MacTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabMain As System.Windows.Forms.TabPage
+    Friend WithEvents TabSummary As System.Windows.Forms.TabPage
+    Friend WithEvents grbEdit As System.Windows.Forms.GroupBox
+    Friend WithEvents GbeAddressToAdd1 As Global.VALREVEX.gbeAddressToAdd
+    Friend WithEvents ValrevexGbePortInfo1 As valrevexGbePortInfo
+    Friend WithEvents ValrevexGbeStats1 As valrevexGbeStats
+    Friend WithEvents Multi As System.Windows.Forms.PictureBox
+    Friend WithEvents TabTraffPass As System.Windows.Forms.TabPage
+    Friend WithEvents TabTraffLost As System.Windows.Forms.TabPage
+    Friend WithEvents grbTrafficPassed As System.Windows.Forms.GroupBox
+    Friend WithEvents ValrevexGbeTraffPassed1 As valrevexGbeTraffPassed
+    Friend WithEvents grbTdmSel As System.Windows.Forms.GroupBox
+    Friend WithEvents TdmSel4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TdmSel3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TdmSel2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TdmSel1 As System.Windows.Forms.RadioButton
+    Friend WithEvents clrQueueCounts As valrevexCheckBox
+    Friend WithEvents grbTrafficLost As System.Windows.Forms.GroupBox
+    Friend WithEvents ValrevexGbeTraffLost1 As valrevexGbeTraffLost
+    Friend WithEvents grbTdmSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents Tdm4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tdm3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tdm2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tdm1 As System.Windows.Forms.RadioButton
+    Friend WithEvents clrQueueCounts1 As valrevexCheckBox
+    Friend WithEvents tpMacTable As System.Windows.Forms.TabPage
+    Friend WithEvents grbMacTable As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdNext As System.Windows.Forms.Button
+    Friend WithEvents cmdPrev As System.Windows.Forms.Button
+    Friend WithEvents PvIdSelect As System.Windows.Forms.Label
+    Friend WithEvents ValrevexGbeMacTable1 As valrevexGbeMacTable
+    Friend WithEvents clrMacTbl As valrevexCheckBox
+    Friend WithEvents grbTdmMonitor As System.Windows.Forms.GroupBox
+    Friend WithEvents lblFarMacAddr As valrevexHeader
+    Friend WithEvents lblFarUnit As valrevexHeader
+    Friend WithEvents lblHopsSeen As valrevexHeader
+    Friend WithEvents lblLatencyPk As valrevexHeader
+    Friend WithEvents lblLatencyNow As valrevexHeader
+    Friend WithEvents ValrevexGbeLatency4 As valrevexGbeLatency
+    Friend WithEvents ValrevexGbeLatency3 As valrevexGbeLatency
+    Friend WithEvents ValrevexGbeLatency2 As valrevexGbeLatency
+    Friend WithEvents ValrevexGbeLatency1 As valrevexGbeLatency
+    Friend WithEvents Topology4 As valrevexComboBox
+    Friend WithEvents Topology3 As valrevexComboBox
+    Friend WithEvents Topology2 As valrevexComboBox
+    Friend WithEvents lblTopology As valrevexHeader
+    Friend WithEvents Topology1x As valrevexComboBox
+    Friend WithEvents lblHopLimit As valrevexHeader
+    Friend WithEvents FrameMode As valrevexComboBox
+    Friend WithEvents lblFrameMode As valrevexHeader
+    Friend WithEvents lblPortMode As valrevexHeader
+    Friend WithEvents lblTdm1 As System.Windows.Forms.Label
+    Friend WithEvents lblTdm2 As System.Windows.Forms.Label
+    Friend WithEvents lblTdm3 As System.Windows.Forms.Label
+    Friend WithEvents lblTdm4 As System.Windows.Forms.Label
+    Friend WithEvents grbTdmSetup As System.Windows.Forms.GroupBox
+    Friend WithEvents grbNetworkSetup As System.Windows.Forms.GroupBox
+    Friend WithEvents GbeTdmSlotsContainer As GbeTdmSlots
+    Friend WithEvents HopLimit1 As valrevexLabel
+    Friend WithEvents HopLimit2 As valrevexLabel
+    Friend WithEvents HopLimit3 As valrevexLabel
+    Friend WithEvents HopLimit4 As valrevexLabel
+End Class

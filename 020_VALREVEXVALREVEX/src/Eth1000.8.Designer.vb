@@ -1,0 +1,5 @@
+<CLSCompliant(False)> _
+Partial Class Eth1000
+    Inherits UnitBaseControl
+
+End Class

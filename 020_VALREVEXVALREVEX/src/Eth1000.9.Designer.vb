@@ -1,0 +1,4 @@
+Partial Class Eth1000
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Evolution
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,6 @@
+Imports ValrevexObjects
+
+Partial Public Class Evolution2
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,5 @@
+Imports ValrevexControls.Serialization.All
+Partial Public Class Evolution
+    Inherits UnitBaseControl
+
+End Class

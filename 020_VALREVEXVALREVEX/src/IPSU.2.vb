@@ -1,0 +1,2 @@
+Partial Class IPSU
+End Class

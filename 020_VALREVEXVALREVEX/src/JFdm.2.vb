@@ -1,0 +1,7 @@
+Option Explicit On
+Option Strict On
+
+Partial Public Class JFdm
+    Inherits UnitBaseControl
+
+End Class

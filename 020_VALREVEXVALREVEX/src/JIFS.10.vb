@@ -1,0 +1,5 @@
+Partial Public Class JIFS
+
+    Inherits UnitBaseControl
+
+End Class

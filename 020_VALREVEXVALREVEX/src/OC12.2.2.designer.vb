@@ -1,0 +1,4 @@
+Partial Class OC12
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class OC12
+    Inherits UnitBaseControl
+
+End Class

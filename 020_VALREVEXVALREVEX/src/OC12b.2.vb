@@ -1,0 +1,3 @@
+Partial Public Class OC12b
+
+End Class

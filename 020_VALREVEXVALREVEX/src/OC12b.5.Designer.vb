@@ -1,0 +1,4 @@
+Partial Class OC12b
+    Inherits ValrevexControls.UnitBaseControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class OC3cbw
+    Inherits UnitBaseControl
+
+End Class

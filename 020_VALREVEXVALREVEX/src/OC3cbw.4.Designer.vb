@@ -1,0 +1,6 @@
+Imports ValrevexControls
+
+Partial Public Class OC3cbw
+    Inherits UnitBaseControl
+
+End Class

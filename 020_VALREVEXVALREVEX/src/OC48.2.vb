@@ -1,0 +1,4 @@
+Partial Public Class OC48
+    Inherits UnitBaseControl
+
+End Class

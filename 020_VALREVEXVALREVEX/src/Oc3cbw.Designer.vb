@@ -1,0 +1,88 @@
+Partial Class OC3cbw
+    Inherits UnitBaseControl
+
+    'UserControl overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso Not (components Is Nothing) Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents grbSync As System.Windows.Forms.GroupBox
+    Friend WithEvents grbSonet As System.Windows.Forms.GroupBox
+    Friend WithEvents grbOptics As System.Windows.Forms.GroupBox
+    Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents grbTrace As System.Windows.Forms.GroupBox
+    Friend WithEvents grbSSM As System.Windows.Forms.GroupBox
+    Friend WithEvents TraceRcv As valrevexTextBox
+    Friend WithEvents SsmInternal As valrevexComboBox
+    Friend WithEvents Clk2kAdvance As valrevexComboBox
+    Friend WithEvents SyncType As valrevexComboBox
+    Friend WithEvents SyncPriority As valrevexComboBox
+    Friend WithEvents lblSignalStatus As valrevexHeader
+    Friend WithEvents SignalStatus As valrevexLabel
+    Friend WithEvents OpticRcvLevel As valrevexLabel
+    Friend WithEvents lblOpticRcvLevel As valrevexHeader
+    Friend WithEvents LaserCurrent As valrevexLabel
+    Friend WithEvents lblLaserCurrent As valrevexHeader
+    Friend WithEvents lblFotId As valrevexHeader
+    Friend WithEvents UnitStatus As valrevexLabel
+    Friend WithEvents lblClk2kAdvance As valrevexHeader
+    Friend WithEvents UnitTemperature As valrevexLabel
+    Friend WithEvents lblUnitTemperature As valrevexHeader
+    Friend WithEvents lblUnitStatus As valrevexHeader
+    Friend WithEvents lblOpticLevelFail As valrevexHeader
+    Friend WithEvents lblOpticLevelAlm As valrevexHeader
+    Friend WithEvents lblSyncType As valrevexHeader
+    Friend WithEvents lblSyncPriority As valrevexHeader
+    Friend WithEvents lblSsmReceive As valrevexHeader
+    Friend WithEvents SsmTransmit As valrevexLabel
+    Friend WithEvents lblSsmTransmit As valrevexHeader
+    Friend WithEvents SsmReceive As valrevexLabel
+    Friend WithEvents lblSsmInternal As valrevexHeader
+    Friend WithEvents TraceXmt As valrevexLabel
+    Friend WithEvents lblTraceRcv As valrevexHeader
+    Friend WithEvents lblTraceXmt As valrevexHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents B1History As System.Windows.Forms.ListView
+    Friend WithEvents grpB1Hist As System.Windows.Forms.GroupBox
+    Friend WithEvents grpSTS As System.Windows.Forms.GroupBox
+    Friend WithEvents ValrevexHeader6 As valrevexHeader
+    Friend WithEvents ValrevexHeader4 As valrevexHeader
+    Friend WithEvents ValrevexHeader5 As valrevexHeader
+    Friend WithEvents lblLoopbackPath As valrevexHeader
+    Friend WithEvents lblB1BerThreshold As valrevexHeader
+    Friend WithEvents B1BerThreshold As valrevexComboBox
+    Friend WithEvents lblPmDataClear As valrevexHeader
+    Friend WithEvents PmDataClear As valrevexComboBox
+    Friend WithEvents SesL As valrevexLabel
+    Friend WithEvents EsL As valrevexLabel
+    Friend WithEvents SesS As valrevexLabel
+    Friend WithEvents EsS As valrevexLabel
+    Friend WithEvents CvL As valrevexLabel
+    Friend WithEvents CvS As valrevexLabel
+    Friend WithEvents BerL As valrevexLabel
+    Friend WithEvents BerS As valrevexLabel
+    Friend WithEvents TabHistory As System.Windows.Forms.TabPage
+    Friend WithEvents TabVT As System.Windows.Forms.TabPage
+    Friend WithEvents B3BerThreshold As valrevexComboBox
+    Friend WithEvents grpPathErrors As System.Windows.Forms.GroupBox
+    Friend WithEvents ValrevexHistOc121 As valrevexHistOc12
+    Friend WithEvents B1CellPeriod As valrevexComboBox
+    Friend WithEvents lblB1CellPeriod As valrevexHeader
+    Friend WithEvents TabTsi As System.Windows.Forms.TabPage
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents ststype3 As valrevexComboBox
+    Friend WithEvents ststype2 As valrevexComboBox
+    Friend WithEvents ststype1 As valrevexComboBox
+    Friend WithEvents NmsMode As valrevexComboBox
+    Friend WithEvents lblNmsMode As valrevexHeader
+    Friend WithEvents TabJifport As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class STM1cbw : Inherits UnitBaseControl
+
+End Class

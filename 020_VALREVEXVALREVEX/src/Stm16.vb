@@ -1,0 +1,2 @@
+Partial Public Class Stm16
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class T1NMS
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class VIDEO_I
+
+End Class

@@ -1,0 +1,95 @@
+Imports ValrevexControls
+
+Partial Class VIDEO_O
+    Inherits UnitBaseControl
+
+    Friend WithEvents grbDynamicMB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ESC2MB2 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents ESC1MB2 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents lblESC2MB2 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblESC1MB2 As ValrevexControls.valrevexHeader
+    Friend WithEvents grbBasicSetupMB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents InterfaceTypeMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblInterfaceTypeMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents AddressModeMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents lblAddressModeMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents FarVnaMultMB1 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents FarVportBrdcMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents FarVportVnaMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents FarVnaNumMB1 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents rbVnaMB1 As ValrevexControls.RadioButtonColored
+    Friend WithEvents rbBroadcastMB1 As ValrevexControls.RadioButtonColored
+    Friend WithEvents lblFarVnaNumMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVnaMultMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVportBrdcMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVportVnaMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents grbDynamicMB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ESC2MB1 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents ESC1MB1 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents lblESC2MB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblESC1MB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents grbEchoMB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupEnabledMB1 As ValrevexControls.valrevexCheckBox
+    Friend WithEvents EchoGroupMB1 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents lblEchoGroupMB1 As ValrevexControls.valrevexHeader
+    Friend WithEvents tpDataPortsMB As System.Windows.Forms.TabPage
+    Friend WithEvents grbDataPortsMB As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents InterfaceTypeMB2Data As ValrevexControls.valrevexHeader
+    Friend WithEvents InterfaceTypeMB1Data As ValrevexControls.valrevexHeader
+    Friend WithEvents EchoVportMB2 As ValrevexControls.valrevexLabel
+    Friend WithEvents EchoVportMB1 As ValrevexControls.valrevexLabel
+    Friend WithEvents ParityStopBitsMB2 As ValrevexControls.valrevexComboBox
+    Friend WithEvents ParityStopBitsMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents HeadersEnabledMB2 As ValrevexControls.valrevexCheckBox
+    Friend WithEvents HeadersEnabledMB1 As ValrevexControls.valrevexCheckBox
+    Friend WithEvents XmtTestMB2 As ValrevexControls.valrevexComboBox
+    Friend WithEvents XmtTestMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents TimeoutMB2 As ValrevexControls.valrevexComboBox
+    Friend WithEvents TimeoutMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents ParityMB2 As ValrevexControls.valrevexComboBox
+    Friend WithEvents ParityMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents BitRateMB2 As ValrevexControls.valrevexComboBox
+    Friend WithEvents BitRateMB1 As ValrevexControls.valrevexComboBox
+    Friend WithEvents PeriodMB2 As ValrevexControls.valrevexLabel
+    Friend WithEvents AgeMB2 As ValrevexControls.valrevexLabel
+    Friend WithEvents EchoVnaMB2 As ValrevexControls.valrevexLabel
+    Friend WithEvents PeriodMB1 As ValrevexControls.valrevexLabel
+    Friend WithEvents AgeMB1 As ValrevexControls.valrevexLabel
+    Friend WithEvents EchoVnaMB1 As ValrevexControls.valrevexLabel
+    Friend WithEvents lblPeriodMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblAgeMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblEchoVnaMB As ValrevexControls.valrevexHeader
+    Friend WithEvents ParityErrorCountMB2 As ValrevexControls.valrevexLabel
+    Friend WithEvents ParityErrorCountMB1 As ValrevexControls.valrevexLabel
+    Friend WithEvents lblDataPortsMB2 As System.Windows.Forms.Label
+    Friend WithEvents lblHeadersEnabledMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblXmtTestMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblTimeoutMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblParityErrorCountMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblBitRateMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblInterfaceTypeMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblDataPortsMB1 As System.Windows.Forms.Label
+    Friend WithEvents lblParityStopBitsMB As ValrevexControls.valrevexHeader
+    Friend WithEvents lblParityMB As ValrevexControls.valrevexHeader
+
+    Friend WithEvents tcSB As System.Windows.Forms.TabControl
+    Friend WithEvents tpBasicSetupSB As System.Windows.Forms.TabPage
+    Friend WithEvents FarVnaMultSB4 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents FarVportBrdcSB4 As valrevexComboBox
+    Friend WithEvents FarVportVnaSB4 As valrevexComboBox
+    Friend WithEvents FarVnaNumSB4 As ValrevexControls.valrevexSpinBoxInt
+    Friend WithEvents rbVnaSB4 As ValrevexControls.RadioButtonColored
+    Friend WithEvents rbBroadcastSB4 As ValrevexControls.RadioButtonColored
+    Friend WithEvents lblFarVnaNumSB4 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVportVnaSB4 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVnaMultSB4 As ValrevexControls.valrevexHeader
+    Friend WithEvents lblFarVportBrdcSB4 As ValrevexControls.valrevexHeader
+    Friend WithEvents grbDynamicSB4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ESC2SB4 As valrevexSpinBoxInt
+    Friend WithEvents ESC1SB4 As valrevexSpinBoxInt
+    Friend WithEvents lblESC2SB4 As valrevexHeader
+
+End Class

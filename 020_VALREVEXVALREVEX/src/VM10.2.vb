@@ -1,0 +1,4 @@
+Option Strict Off
+
+Partial Public Class VM10
+End Class

@@ -1,0 +1,4 @@
+Partial Class VM10
+    Inherits UnitBaseControl
+
+End Class

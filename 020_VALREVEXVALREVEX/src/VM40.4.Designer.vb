@@ -1,0 +1,4 @@
+Partial Class VM40
+    Inherits VALREVEX.VALREVEX.UnitBaseControl
+
+End Class

@@ -1,0 +1,9 @@
+Imports VALREVEX.Defs
+Imports VALREVEX.Convert
+''' <summary>
+''' No members here; the designer part sets the base class and labels.
+''' </summary>
+Public Class VM40
+
+
+End Class

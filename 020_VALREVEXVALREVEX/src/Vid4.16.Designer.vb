@@ -1,0 +1,4 @@
+Partial Class Vid4
+    Inherits Global.VALREVEX.DotNet.UnitBaseControl
+
+End Class

@@ -1,0 +1,72 @@
+Partial Public Class Vid4
+    Inherits UnitBaseControl
+
+    Friend WithEvents rbBroadcastSB1 As RadioButtonColored
+    Friend WithEvents FarVnaNumSB1 As valrevexSpinBoxInt
+    Friend WithEvents FarVportVnaSB1 As valrevexComboBox
+    Friend WithEvents FarVnaMultSB1 As valrevexSpinBoxInt
+    Friend WithEvents FarVportBrdcSB1 As valrevexComboBox
+    Friend WithEvents lblFarVnaNumSB1 As valrevexHeader
+    Friend WithEvents lblFarVportVnaSB1 As valrevexHeader
+    Friend WithEvents lblFarVnaMultSB1 As valrevexHeader
+    Friend WithEvents lblFarVportBrdcSB1 As valrevexHeader
+    Friend WithEvents grbEchoSB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupEnabledSB1 As valrevexCheckBox
+    Friend WithEvents EchoGroupSB1 As valrevexSpinBoxInt
+    Friend WithEvents lblEchoGroupSB1 As valrevexHeader
+    Friend WithEvents grbDynamicSB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ESC1SB1 As valrevexSpinBoxInt
+    Friend WithEvents ESC2SB1 As valrevexSpinBoxInt
+    Friend WithEvents lblESC2SB1 As valrevexHeader
+    Friend WithEvents lblESC1SB1 As valrevexHeader
+    Friend WithEvents grbBasicSetupSB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents InterfaceTypeSB2 As valrevexComboBox
+    Friend WithEvents AddressModeSB2 As valrevexComboBox
+    Friend WithEvents AddressModeCinSB2 As valrevexComboBox
+    Friend WithEvents AddressModeCoutSB2 As valrevexComboBox
+    Friend WithEvents lblInterfaceTypeSB2 As valrevexHeader
+    Friend WithEvents lblAddressModeSB2 As valrevexHeader
+    Friend WithEvents rbVnaSB2 As RadioButtonColored
+    Friend WithEvents rbBroadcastSB2 As RadioButtonColored
+    Friend WithEvents FarVnaNumSB2 As valrevexSpinBoxInt
+    Friend WithEvents FarVportVnaSB2 As valrevexComboBox
+    Friend WithEvents FarVnaMultSB2 As valrevexSpinBoxInt
+    Friend WithEvents FarVportBrdcSB2 As valrevexComboBox
+    Friend WithEvents lblFarVnaNumSB2 As valrevexHeader
+    Friend WithEvents lblFarVportVnaSB2 As valrevexHeader
+    Friend WithEvents lblFarVnaMultSB2 As valrevexHeader
+    Friend WithEvents lblFarVportBrdcSB2 As valrevexHeader
+
+    Friend WithEvents grbEchoSB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupEnabledSB2 As valrevexCheckBox
+    Friend WithEvents EchoGroupSB2 As valrevexSpinBoxInt
+    Friend WithEvents lblEchoGroupSB2 As valrevexHeader
+    Friend WithEvents grbDynamicSB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ESC1SB2 As valrevexSpinBoxInt
+    Friend WithEvents ESC2SB2 As valrevexSpinBoxInt
+    Friend WithEvents lblESC2SB2 As valrevexHeader
+    Friend WithEvents lblESC1SB2 As valrevexHeader
+
+    Friend WithEvents grbBasicSetupSB3 As System.Windows.Forms.GroupBox
+    Friend WithEvents InterfaceTypeSB3 As valrevexComboBox
+    Friend WithEvents AddressModeSB3 As valrevexComboBox
+    Friend WithEvents AddressModeCinSB3 As valrevexComboBox
+    Friend WithEvents AddressModeCoutSB3 As valrevexComboBox
+    Friend WithEvents lblInterfaceTypeSB3 As valrevexHeader
+    Friend WithEvents lblAddressModeSB3 As valrevexHeader
+    Friend WithEvents rbVnaSB3 As RadioButtonColored
+    Friend WithEvents rbBroadcastSB3 As RadioButtonColored
+    Friend WithEvents FarVnaNumSB3 As valrevexSpinBoxInt
+    Friend WithEvents FarVportVnaSB3 As valrevexComboBox
+    Friend WithEvents FarVnaMultSB3 As valrevexSpinBoxInt
+    Friend WithEvents FarVportBrdcSB3 As valrevexComboBox
+    Friend WithEvents lblFarVnaNumSB3 As valrevexHeader
+    Friend WithEvents lblFarVportVnaSB3 As valrevexHeader
+    Friend WithEvents lblFarVportBrdcSB3 As valrevexHeader
+    Friend WithEvents lblFarVnaMultSB3 As valrevexHeader
+    Friend WithEvents grbEchoSB3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupEnabledSB3 As valrevexCheckBox
+    Friend WithEvents EchoGroupSB3 As valrevexSpinBoxInt
+    Friend WithEvents lblEchoGroupSB3 As valrevexHeader
+    Friend WithEvents grbDynamicSB3 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Vid4
+    Inherits UnitBaseControl
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class Vid4
+    Inherits UnitBaseControl
+
+    Friend WithEvents FarVNANow As valrevexSpinBoxInt
+    Friend WithEvents FarVNAboot As valrevexSpinBoxInt
+    Friend WithEvents StreamRateWant As valrevexComboBox
+    Friend WithEvents VideoSourceWant As valrevexComboBox
+    Friend WithEvents StreamRateBootWant As valrevexComboBox
+    Friend WithEvents StreamRateFarEnd As valrevexLabel
+    Friend WithEvents ValrevexHeader16 As valrevexHeader
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents VideoSourceBootWant As valrevexComboBox
+    Friend WithEvents VideoSourceFarEnd As valrevexLabel
+    Friend WithEvents ValrevexHeader17 As valrevexHeader
+    Friend WithEvents FarEndVideoStatus As valrevexLabel
+    Friend WithEvents lblFarEndVideoStatus As valrevexHeader
+    Friend WithEvents ValrevexComboBox1 As valrevexComboBox
+    Friend WithEvents ValrevexHeader1 As valrevexHeader
+    Friend WithEvents ValrevexCheckBox1 As valrevexCheckBox
+    Friend WithEvents CC2 As valrevexTextBox
+    Friend WithEvents CC1 As valrevexTextBox
+    Friend WithEvents CC2Line As valrevexComboBox
+    Friend WithEvents CC2Left As valrevexComboBox
+    Friend WithEvents farCC2 As valrevexLabel
+    Friend WithEvents farCC1 As valrevexLabel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ResetCodec As valrevexCheckBox
+    Friend WithEvents VstreamPkt As valrevexLabel
+    Friend WithEvents VstreamCv As valrevexLabel
+    Friend WithEvents lblVstreamCv As valrevexHeader
+    Friend WithEvents lblVstreamPkt As valrevexHeader
+    Friend WithEvents lblClosedCaption As valrevexHeader
+    Friend WithEvents ClosedCaption As valrevexComboBox
+    Friend WithEvents pAssignedModeTypeMB1 As valrevexRadioGroupBox
+    Friend WithEvents pAssignedModeTypeMB2 As valrevexRadioGroupBox
+    Friend WithEvents pAssignedModeTypeSB1 As valrevexRadioGroupBox
+    Friend WithEvents pAssignedModeTypeSB2 As valrevexRadioGroupBox
+    Friend WithEvents pAssignedModeTypeSB3 As valrevexRadioGroupBox
+    Friend WithEvents pAssignedModeTypeSB4 As valrevexRadioGroupBox
+    Friend WithEvents AssignedModeTypeMB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents AssignedModeTypeMB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents AssignedModeTypeSB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents AssignedModeTypeSB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents AssignedModeTypeSB3 As System.Windows.Forms.GroupBox
+    Friend WithEvents AssignedModeTypeSB4 As System.Windows.Forms.GroupBox
+    Friend WithEvents grbUpdatePeriodSB1 As System.Windows.Forms.GroupBox
+    Friend WithEvents pUpdatePeriodSB1 As valrevexRadioGroupBox
+    Friend WithEvents grbUpdatePeriodSB2 As System.Windows.Forms.GroupBox
+    Friend WithEvents pUpdatePeriodSB2 As valrevexRadioGroupBox
+    Friend WithEvents grbUpdatePeriodSB3 As System.Windows.Forms.GroupBox
+    Friend WithEvents grbUpdatePeriodSB4 As System.Windows.Forms.GroupBox
+    Friend WithEvents pUpdatePeriodSB3 As valrevexRadioGroupBox
+    Friend WithEvents pUpdatePeriodSB4 As valrevexRadioGroupBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class CDAX
+    Inherits UnitBaseControl
+
+End Class

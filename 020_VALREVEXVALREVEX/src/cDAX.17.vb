@@ -1,0 +1,6 @@
+Imports System.Windows.Forms
+
+<System.CLSCompliant(False)> _
+Partial Public Class CDAX
+    Inherits UnitBaseControl
+End Class

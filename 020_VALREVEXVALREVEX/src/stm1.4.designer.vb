@@ -1,0 +1,4 @@
+Partial Class STM1
+    Inherits UnitBaseControl
+
+End Class
