@@ -156,31 +156,32 @@ namespace TrafficAnalyser
             }
             finally 
             {
-                if (BeginnigCellRange != null) 
+                // Only COM objects are released; a managed automation server (the Excel stand-in) is not one.
+                if (BeginnigCellRange != null && System.Runtime.InteropServices.Marshal.IsComObject(BeginnigCellRange)) 
                 {
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(BeginnigCellRange);
                     BeginnigCellRange = null;
                 }
 
-                if (EndCellRange != null) 
+                if (EndCellRange != null && System.Runtime.InteropServices.Marshal.IsComObject(EndCellRange)) 
                 {
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(EndCellRange);
                     EndCellRange = null;
                 }
 
-                if (ExcelWorkSheet != null)
+                if (ExcelWorkSheet != null && System.Runtime.InteropServices.Marshal.IsComObject(ExcelWorkSheet))
                 {
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelWorkSheet);
                     ExcelWorkSheet = null;
                 }
 
-                if (ExcelWorkBook != null)
+                if (ExcelWorkBook != null && System.Runtime.InteropServices.Marshal.IsComObject(ExcelWorkBook))
                 {
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelWorkBook);
                     ExcelWorkBook = null;
                 }
 
-                if (ExcelApp != null)
+                if (ExcelApp != null && System.Runtime.InteropServices.Marshal.IsComObject(ExcelApp))
                 {
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApp);
                     ExcelApp = null;

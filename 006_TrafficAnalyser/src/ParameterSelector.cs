@@ -89,7 +89,7 @@ namespace TrafficAnalyser
             }
         }
 
-        public System.Collections.IEnumerable SelectedItems { get { return lstItems.SelectedItems; } }
+        public System.Collections.IList SelectedItems { get { return lstItems.SelectedItems; } }
         public int TotalItemsCount { get { return lstItems.Items.Count; } }
 
         /// <summary>

@@ -19,6 +19,7 @@ namespace TrafficAnalyser
       Ether,
       Video,
       JvtPortsOnly,
+      Jvt,
       Invalid
     };
 

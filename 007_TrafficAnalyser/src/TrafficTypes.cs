@@ -11,5 +11,6 @@ namespace TrafficAnalyser
 		STS1_Bulk = 3,		// SONET STS 1 - not payload mapped
 		STS1_VT = 4,		// SONET STS 1 - Virtual Tributary payload defined
 		DS0 = 5,			// DS0 - 64k digital signal
+		SpeTug3 = 6,		// SDH TUG-3 traffic
 		};
 }

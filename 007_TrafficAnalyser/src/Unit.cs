@@ -9,7 +9,7 @@ namespace TrafficAnalyser
         /// All = 0 is the default level for SideAsString; None is what UnitLevelByUnitType returns
         /// for types that have no level, such as Invalid.
         /// </summary>
-        public enum UnitLevels { All = 0, Service, Sync, Optic, Spe, SpeJif, Jif, Video, Channel, None }
+        public enum UnitLevels { All = 0, Service, Sync, Optic, Spe, SpeJif, Jif, Video, Channel, ETH, VT, Physical, None }
         /// <summary>
         /// Invalid must stay last and means "no mapping"; the Is*UnitType helpers test against it,
         /// so adding members after it changes nothing there, but every new type needs matching
@@ -71,6 +71,16 @@ namespace TrafficAnalyser
             Vm40,
             Ether100,
             SpeJifTug3,
+            // Types of the newer table the loader (013) names; no type ID for them exists in the
+            // repository, so UnitTypeByUnitTypeID never returns them.
+            OC1_JIF, OC3_JIF, OC3_FE, JVT, JVT_JIF, JSCC_XPORT, McmJvt, CdaxJvt, JIF1560Ether, JIF1560Ether_LED,
+            EtherJvtJif, EtherMrjJvtJif, EthernetController, EthernetAdaptor1In2, ETHMGMT, COPPERGATE4, Mux4x4,
+            VMapper4x4, VMapper8x8, VMapper16x8, VMapperDual, VMicroMapTwoEast, PMAHost, MFS1Plus1, MFS2,
+            MFS3BandCodec, MFS4WireAudioD4, MFS4WireAudioTd2Ameo, MFS6AuxiliaryChannel, MFSAuxiliaryChannel,
+            MFSDataChannel, MFSDropAndInsert1To2, MFSDropAndInsert1To4, MFSDropAndInsert3To4, MFSDropAndInsert5To6,
+            MFSDropAndInsert5To8, MFSDropAndInsert7To8, MFSDropAndInsert9To10, MFSDropAndInsert9To12,
+            MFSDropAndInsert11To12, MFSDropAndInsert13To14, MFSDropAndInsert13To16, MFSDropAndInsert15To16,
+            MFSMultiDropAudio, MFSOrderWire, MFSOrderWireA, MFSOrderWireAB,
             Invalid
         }
 
@@ -230,6 +240,20 @@ namespace TrafficAnalyser
                         case UnitTypes.Tie:
                         case UnitTypes.E1:
                         case UnitTypes.QuadDs1:
+                            return unitType;
+
+                        default:
+                            return Unit.UnitTypes.Invalid;
+                    }
+
+                case JifUnit.JifUnitCategories.Jvt:
+                    switch (unitType)
+                    {
+                        case UnitTypes.JVT:
+                        case UnitTypes.JVT_JIF:
+                        case UnitTypes.JSCC_XPORT:
+                        case UnitTypes.McmJvt:
+                        case UnitTypes.CdaxJvt:
                             return unitType;
 
                         default:

@@ -247,6 +247,31 @@ namespace Microsoft.ManagementConsole.VistaNET
 				node.OnClearYellow(system, SessionID);
 		}
 
+		/// <summary>
+		/// Opens the local unit's window; nodes without one (SupportsLeftUnitWindow false) do nothing.
+		/// </summary>
+		public override void OnOpenLeftUnitWindow(VALREVEX.UnitControlForm control) { }
+		/// <summary>
+		/// Opens the remote unit's window; nodes without one (SupportsRightUnitWindow false) do nothing.
+		/// </summary>
+		public override void OnOpenRightUnitWindow(VALREVEX.UnitControlForm control) { }
+		/// <summary>
+		/// Saves the UCF tree; nodes that do not save (SupportsSaveUCF false) do nothing.
+		/// </summary>
+		public override void OnSaveUCF(VALREVEX.UnitControlForm UnitControlForm, System.Windows.Forms.TreeNode SelectedNode, string Name) { }
+		/// <summary>
+		/// Resets the service unit; nodes without one (SupportsResetSU false) do nothing.
+		/// </summary>
+		public override void OnResetSU(int SessionID, string Message, string Caption) { }
+		/// <summary>
+		/// Logs in to a secure unit; nodes without login (SupportsLogin false) do nothing.
+		/// </summary>
+		public override void OnLogin(VALREVEX.Service.Data.IServer H7System, int SessionID, string Name, VALREVEX.CSSULoginDlg cssuLoginDlg) { }
+		/// <summary>
+		/// Logs out of a secure unit; nodes without login (SupportsLogin false) do nothing.
+		/// </summary>
+		public override void OnLogout(VALREVEX.Service.Data.IServer H7System, int SessionID, string Name) { }
+
 		// editable properties
 		/// <summary>
 		/// Gets a value indicating whether this node supports user aliases

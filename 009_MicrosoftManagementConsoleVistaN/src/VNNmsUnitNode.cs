@@ -144,6 +144,11 @@ namespace Microsoft.ManagementConsole.VistaNET
             control.Activate();
         }
 
+        public override bool SupportsSaveUCF
+        {
+            get { return true; }
+        }
+
         /// <summary>
         /// Child units are saved first, each under this node's text with "\" and "/" replaced by
         /// "-" so the text stays a single path segment. Both sides of this unit are then saved to

@@ -9,9 +9,10 @@ namespace Microsoft.ManagementConsole.VistaNET
     /// This is the base for every equipment tree node. Each Supports* member decides whether the
     /// matching On* operation is offered for that node.
     /// </summary>
-    public abstract class VNNode : TreeNode
+    public abstract class VNNode : Microsoft.ManagementConsole.ScopeNode
     {
         public VNNode(bool hideExpandIcon)
+            : base(hideExpandIcon)
         {
             
         }
@@ -21,10 +22,15 @@ namespace Microsoft.ManagementConsole.VistaNET
         /// </summary>
         public void UpdateMMC()
         {
+            // A new node registers its views with the console once; the tree shows the node as
+            // soon as it is in its parent's Nodes.
+            if (ViewDescriptions.Count == 0)
+                AddViews();
         }
 
         public void AddView(string DisplayName, Type ViewType, Type ControlType)
         {
+            ViewDescriptions.Add(new FormViewDescription(ControlType) { DisplayName = DisplayName, ViewType = ViewType });
         }
 
         /// <summary>

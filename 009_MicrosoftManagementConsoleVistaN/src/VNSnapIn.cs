@@ -96,11 +96,11 @@ namespace Microsoft.ManagementConsole.VistaNET
                 return true;
             if (this.m_Host != null && this.m_Host != "")
             {
-                Type remote = Type.GetTypeFromProgID("HC16Server.HC16Comm", this.m_Host);
+                Type remote = VNSystem.GetTypeFromProgID("HC16Server.HC16Comm", this.m_Host);
             }
             else
             {
-                Type local = Type.GetTypeFromProgID("HC16Server.HC16Comm");
+                Type local = VNSystem.GetTypeFromProgID("HC16Server.HC16Comm");
             }
 
             // Any exception from VNSystem is swallowed, and m_System stays null, so the check
@@ -108,6 +108,7 @@ namespace Microsoft.ManagementConsole.VistaNET
             try
             {
                 m_System = new VNSystem(this.m_Host);
+                m_Server = m_System.Server;
             }
             catch (Exception)
             {
@@ -115,6 +116,9 @@ namespace Microsoft.ManagementConsole.VistaNET
 
             if (m_Server == null || m_System == null)
                 return false;            
+
+            RootNode = m_System.Root;
+            m_System.Refresh();
 
             IPassport passport = m_Server.Passport;
  
@@ -184,8 +188,22 @@ namespace Microsoft.ManagementConsole.VistaNET
             this.SmallImages.Add(VistaNETMMC.VNResource._40_bmp);			// PC Exclusive
             this.SmallImages.Add(VistaNETMMC.VNResource._41_bmp);			// Node
         }
+        /// <summary>
+        /// The unit window the nodes open their units in: one for the snap-in, made on first use.
+        /// </summary>
+        public UnitControlForm UnitWindow
+        {
+            get
+            {
+                if (m_UnitWindow == null || m_UnitWindow.IsDisposed)
+                    m_UnitWindow = new UnitControlForm(m_Server);
+                return m_UnitWindow;
+            }
+        }
+
         public IServer m_Server;
         public VNSystem m_System;
+        UnitControlForm m_UnitWindow;
         
         bool m_Initialized;
         string m_Host;

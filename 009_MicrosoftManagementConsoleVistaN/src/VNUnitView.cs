@@ -21,20 +21,13 @@ namespace Microsoft.ManagementConsole.VistaNET {
         }
 
         /// <summary>
-        /// Calling action.ToString() has no effect, so actions in this view do nothing.
-        /// </summary>
-        protected override void OnAction(Microsoft.ManagementConsole.Action action, AsyncStatus status) {
-            action.ToString();
-        }
-
-        /// <summary>
         /// The Set Alias entries use tag -1, which is outside the range 31 to 41 used by the shared
         /// actions.
         /// </summary>
         protected override void AddActions() {
             base.AddActions();
-            this.ModeActionsPaneItems.Add(new Action("Set Alias mode", "Set Alias",-1));
-            this.ActionsPaneItems.Add(new Action("Set Alias action","Set Alias", -1));
+            this.ModeActionsPaneItems.Add(new Action("Set Alias mode", "Set Alias", -1, -1));
+            this.ActionsPaneItems.Add(new Action("Set Alias action","Set Alias", -1, -1));
 
         }
     }

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 using Microsoft.ManagementConsole;
 using VALREVEX;
 using System.IO;
+using VALREVEX.Service.Extensions;
 
 namespace Microsoft.ManagementConsole.VistaNET {
     internal class VNView : FormView {
@@ -17,6 +18,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
         #region Protected overrides
         protected override void OnInitialize(AsyncStatus status) {
             base.OnInitialize(status);
+            this.AddNodeActions();
         }
 
         protected override void OnShutdown(SyncStatus status) {
@@ -26,6 +28,27 @@ namespace Microsoft.ManagementConsole.VistaNET {
         }
 
         protected override void OnHide() {
+        }
+
+        /// <summary>
+        /// Passes an action of the actions pane to the operation it names on the selected node.
+        /// </summary>
+        protected override void OnAction(Action action, AsyncStatus status) {
+            VNNode node = ScopeNode as VNNode;
+            VNSnapIn snapIn = SnapIn as VNSnapIn;
+            if (node == null || snapIn == null || snapIn.m_Server == null || !(action.Tag is int))
+                return;
+            if ((int)action.Tag == VNActions.Print) {
+                // Prints the grid of the view's control (the alarms and log views have one).
+                AlarmsView alarms = Control as AlarmsView;
+                if (alarms != null)
+                    alarms.Print();
+                ConfigHistory log = Control as ConfigHistory;
+                if (log != null)
+                    log.Print();
+                return;
+            }
+            VNActions.Execute(snapIn, node, (int)action.Tag);
         }
         #endregion
 
@@ -37,28 +60,45 @@ namespace Microsoft.ManagementConsole.VistaNET {
         /// </summary>
         protected virtual void AddActions() {
             this.ActionsPaneItems.Clear();
-            // The numbers after the labels are the action tags; OnAction handlers tell the actions
-            // apart by these values.
-            this.ActionsPaneItems.Add(new Action("Start Discovery", "Discover Units", 31));
-            this.ActionsPaneItems.Add(new Action("Stop Discovery", "Stop Units Discovery", 32));
+            // The last numbers are the action tags; OnAction tells the actions apart by these
+            // values. The actions show no image (-1).
+            this.ActionsPaneItems.Add(new Action("Start Discovery", "Discover Units", -1, 31));
+            this.ActionsPaneItems.Add(new Action("Stop Discovery", "Stop Units Discovery", -1, 32));
             this.ActionsPaneItems.Add(new ActionSeparator());
-            this.ActionsPaneItems.Add(new Action("Collapse Tree", "Collapse Tree from Selection", 33));
-            this.ActionsPaneItems.Add(new Action("Expand Tree", "Expand Tree from Selection", 34));
-            this.ActionsPaneItems.Add(new Action("Expand to Units with Alarms", "Expand Units with Alarms", 35));
+            this.ActionsPaneItems.Add(new Action("Collapse Tree", "Collapse Tree from Selection", -1, 33));
+            this.ActionsPaneItems.Add(new Action("Expand Tree", "Expand Tree from Selection", -1, 34));
+            this.ActionsPaneItems.Add(new Action("Expand to Units with Alarms", "Expand Units with Alarms", -1, 35));
             this.ActionsPaneItems.Add(new ActionSeparator());
-            this.ActionsPaneItems.Add(new Action("Log In", "Toggle User Session", 36));
-            this.ActionsPaneItems.Add(new Action("Active Services", "Display Active Services", 37));
-            this.ActionsPaneItems.Add(new Action("Connections", "Display Serial, XPort and Modem Connections", 38));
+            this.ActionsPaneItems.Add(new Action("Log In", "Toggle User Session", -1, 36));
+            this.ActionsPaneItems.Add(new Action("Active Services", "Display Active Services", -1, 37));
+            this.ActionsPaneItems.Add(new Action("Connections", "Display Serial, XPort and Modem Connections", -1, 38));
             this.ActionsPaneItems.Add(new ActionSeparator());
             // File menu items
-            this.ActionsPaneItems.Add(new Action("Print", "Print", 39));
-            this.ActionsPaneItems.Add(new Action("Save", "Save", 40));
-            this.ActionsPaneItems.Add(new Action("Restore", "Restore", 41));
+            this.ActionsPaneItems.Add(new Action("Print", "Print", -1, 39));
+            this.ActionsPaneItems.Add(new Action("Save", "Save", -1, 40));
+            this.ActionsPaneItems.Add(new Action("Restore", "Restore", -1, 41));
+        }
+
+        /// <summary>
+        /// Adds the operations the selected node supports (tags 42 and up).
+        /// </summary>
+        protected virtual void AddNodeActions() {
+            VNNode node = ScopeNode as VNNode;
+            VNSnapIn snapIn = SnapIn as VNSnapIn;
+            if (node == null || snapIn == null)
+                return;
+            bool first = true;
+            foreach (var item in VNActions.NodeActions(snapIn, node)) {
+                if (first)
+                    this.ActionsPaneItems.Add(new ActionSeparator());
+                first = false;
+                this.ActionsPaneItems.Add(new Action(item.Value, item.Value, -1, item.Key));
+            }
         }
 
         /// <summary>
         /// Fills the view with the hosted control and gives it the snap-in's server; the view's
-        /// snap-in must be a VNSnapIn or the cast throws.
+        /// snap-in must be a VNSnapIn or the cast throws. The control shows the node's entity.
         /// </summary>
         protected virtual void InitializeControl<T>() 
             where T: Control, IViewControl {
@@ -66,6 +106,9 @@ namespace Microsoft.ManagementConsole.VistaNET {
             T control = (T)Control;
             if (control != null) {
                 control.Dock = DockStyle.Fill;
+                VNNode node = ScopeNode as VNNode;
+                if (node != null && node.Data != null)
+                    control.Entity = node.Data.LeftMost();
                 control.H7System = ((VNSnapIn)SnapIn).m_Server;
             }
         }

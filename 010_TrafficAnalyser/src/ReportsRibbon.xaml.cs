@@ -6,7 +6,7 @@ using System.Linq;
 using System.Reflection;
 using System.Windows;
 using System.Windows.Controls;
-using Microsoft.Windows.Controls.Ribbon;
+using System.Windows.Controls.Ribbon;
 using TrafficAnalyser.ReportBase;
 using TrafficAnalyser.Helpers;
 
@@ -313,6 +313,14 @@ namespace TrafficAnalyser
         private void ChkRingAlias_Unchecked(object sender, RoutedEventArgs e)
         {
             OnRingAliasVisibilityChanged(false);
+        }
+
+        private void ExitClick(object sender, RoutedEventArgs e)
+        {
+            // Closing the main window runs its Closing handler, which stores the window position.
+            Window window = Window.GetWindow(this);
+            if (window != null)
+                window.Close();
         }
 
         private void ExportToExcelAllClick(object sender, RoutedEventArgs e)

@@ -266,7 +266,17 @@ namespace VALREVEX
             int iInter = 1200;
             while (true)
             {
-                Win32.sndPlaySound(Application.StartupPath + @"\" + "Alarms.wav", 16u);
+                try
+                {
+                    Win32.sndPlaySound(Application.StartupPath + @"\" + "Alarms.wav", 16u);
+                }
+                catch (DllNotFoundException)
+                {
+                    // No winmm (Mono): the loop keeps its timing without sound.
+                }
+                catch (EntryPointNotFoundException)
+                {
+                }
                 Thread.Sleep(iInter);
                 if (iInter < 7000)
                     iInter += 50;
@@ -376,6 +386,29 @@ namespace VALREVEX
             {
                 H7System.LogFile.LogError(e);
             }
+        }
+
+        /// <summary>
+        /// The chat window is created on first use and reused until it is closed.
+        /// </summary>
+        public ChatForm ShowChat()
+        {
+            try
+            {
+                if (RemoteChatForm == null)
+                {
+                    RemoteChatForm = new ChatForm(BTSynchro);
+                }
+                RemoteChatForm.Show();
+                if (RemoteChatForm.WindowState == FormWindowState.Minimized)
+                    RemoteChatForm.WindowState = FormWindowState.Normal;
+                RemoteChatForm.BringToFront();
+            }
+            catch (Exception e)
+            {
+                H7System.LogFile.LogError(e);
+            }
+            return RemoteChatForm;
         }
 
         public void ShowOptions()

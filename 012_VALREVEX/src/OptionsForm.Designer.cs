@@ -1562,5 +1562,143 @@ namespace VALREVEX
             this.ResumeLayout(false);
 
         }
+
+        /// <summary>
+        /// Clean up any resources being used.
+        /// </summary>
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && (components != null))
+            {
+                components.Dispose();
+            }
+            base.Dispose(disposing);
+        }
+
+        private System.ComponentModel.IContainer components = null;
+        private System.Windows.Forms.TabControl TabControl1;
+        private System.Windows.Forms.TabPage StartTabPage;
+        private System.Windows.Forms.CheckBox A24_7PCCheckBox;
+        private System.Windows.Forms.GroupBox StPortGroupBox;
+        private System.Windows.Forms.Button SynchronizationButton;
+        private System.Windows.Forms.Label lblSynchronizationDefault;
+        private System.Windows.Forms.Label lblRemoteDataDefault;
+        private System.Windows.Forms.Button RemoteDataButton;
+        private System.Windows.Forms.TextBox SynchronizationTextBox;
+        private System.Windows.Forms.TextBox RemoteDataTextBox;
+        private System.Windows.Forms.Label lblSynchronization;
+        private System.Windows.Forms.Label lblRemoteData;
+        private System.Windows.Forms.CheckBox AlarmsSoundCheckBox;
+        private System.Windows.Forms.GroupBox StConnGroupBox;
+        private System.Windows.Forms.Label Label1;
+        private System.Windows.Forms.Button EraseServButton;
+        private System.Windows.Forms.Button AddButton;
+        private System.Windows.Forms.TextBox IpTextBox;
+        private System.Windows.Forms.ListView ServList;
+        private System.Windows.Forms.ColumnHeader ColumnHeader1;
+        private System.Windows.Forms.CheckBox VSAConnectCheckBox;
+        private System.Windows.Forms.TabPage SysTabPage;
+        private System.Windows.Forms.GroupBox groupBox4;
+        private System.Windows.Forms.Button buttonSelectIP;
+        private System.Windows.Forms.GroupBox groupBox3;
+        private System.Windows.Forms.TextBox SelectedRingNumber;
+        private System.Windows.Forms.Label lblRingNumber;
+        private System.Windows.Forms.ComboBox StartViewComboBox;
+        private System.Windows.Forms.Label lblViewAtStartup;
+        private System.Windows.Forms.GroupBox grbLanguageSupport;
+        private System.Windows.Forms.ComboBox LangComboBox;
+        private System.Windows.Forms.Label lblUILanguage;
+        private System.Windows.Forms.TabPage UsersTabPage;
+        private System.Windows.Forms.TextBox textUserSID;
+        private System.Windows.Forms.TextBox textEmail;
+        private System.Windows.Forms.Label label3;
+        private System.Windows.Forms.Label label4;
+        private System.Windows.Forms.ListView listViewUsers;
+        private System.Windows.Forms.CheckBox checkShowOldUsers;
+        private System.Windows.Forms.Label labelDomain;
+        private System.Windows.Forms.Label label2;
+        private System.Windows.Forms.ListView listViewUserProperties;
+        private System.Windows.Forms.ColumnHeader columnAttribute;
+        private System.Windows.Forms.ColumnHeader columnValue;
+        private System.Windows.Forms.ComboBox comboSelectUserGroup;
+        private System.Windows.Forms.Button buttonDeleteUser;
+        private System.Windows.Forms.Button buttonAddUser;
+        private System.Windows.Forms.Button buttonChangeUser;
+        private System.Windows.Forms.TextBox textDisplayName;
+        private System.Windows.Forms.Label lblGroup;
+        private System.Windows.Forms.Label lblFullName;
+        private System.Windows.Forms.TabPage GroupsTabPage;
+        private System.Windows.Forms.Button btnSave;
+        private System.Windows.Forms.Button btnPrint;
+        private System.Windows.Forms.Button btnCancel;
+        private System.Windows.Forms.CheckBox chkSelectAll;
+        private System.Windows.Forms.TreeView TreeView;
+        private System.Windows.Forms.Label label8;
+        private System.Windows.Forms.ListView UnitTypesListView;
+        private System.Windows.Forms.ColumnHeader UnitTypesList;
+        private System.Windows.Forms.Label label10;
+        private System.Windows.Forms.Button AddGroupButton;
+        private System.Windows.Forms.Button DelGroupButton;
+        private System.Windows.Forms.CheckBox LocalDiscovCheckBox;
+        private System.Windows.Forms.ComboBox comboGroups;
+        private System.Windows.Forms.TabPage CertificatesTabPage;
+        private System.Windows.Forms.GroupBox groupBox1;
+        private System.Windows.Forms.CheckBox chkScheduler;
+        private System.Windows.Forms.Label lblDhFileName;
+        private System.Windows.Forms.Label lblServerFileName;
+        private System.Windows.Forms.Label lblCaFileName;
+        private System.Windows.Forms.Label lblScheduleDate;
+        private System.Windows.Forms.Button btnSetSchedule;
+        private System.Windows.Forms.CheckBox chkDh;
+        private System.Windows.Forms.Button btnDhBrowse;
+        private System.Windows.Forms.Label label11;
+        private System.Windows.Forms.Label label5;
+        private System.Windows.Forms.CheckBox chkServer;
+        private System.Windows.Forms.Button btnServerBrowse;
+        private System.Windows.Forms.Button btnServerDetails;
+        private System.Windows.Forms.Button btnServerSelect;
+        private System.Windows.Forms.Label lblServer;
+        private System.Windows.Forms.Button btnDhSelect;
+        private System.Windows.Forms.Label lblDh;
+        private System.Windows.Forms.Label label9;
+        private System.Windows.Forms.CheckBox chkCa;
+        private System.Windows.Forms.Button btnCaBrowse;
+        private System.Windows.Forms.Button btnCaDetails;
+        private System.Windows.Forms.Button btnCaSelect;
+        private System.Windows.Forms.Label label6;
+        private System.Windows.Forms.Label lblCa;
+        private System.Windows.Forms.TabPage SnmpTab;
+        private System.Windows.Forms.CheckBox SnmpV2Enabled;
+        private System.Windows.Forms.CheckBox SnmpV3Enabled;
+        private System.Windows.Forms.GroupBox groupBox2;
+        private System.Windows.Forms.TableLayoutPanel tableLayoutPanel3;
+        private System.Windows.Forms.Button SnmpEngineIDButton;
+        private System.Windows.Forms.CheckBox SnmpEngineIDCheckBox;
+        private System.Windows.Forms.Panel panel1;
+        private System.Windows.Forms.TextBox SnmpEngineID;
+        private System.Windows.Forms.Panel panel2;
+        private System.Windows.Forms.CheckBox SnmpSendTrapsCheckBox;
+        private System.Windows.Forms.GroupBox SnmpV3Group;
+        private System.Windows.Forms.TableLayoutPanel tableLayoutPanel4;
+        private System.Windows.Forms.Label label7;
+        private System.Windows.Forms.Button SnmpV3UserEditButton;
+        private System.Windows.Forms.GroupBox SnmpV2Group;
+        private System.Windows.Forms.TableLayoutPanel tableLayoutPanel2;
+        private System.Windows.Forms.Label GETCommunity;
+        private System.Windows.Forms.TextBox GCommunityTextBox;
+        private System.Windows.Forms.Button GCommunityButton;
+        private System.Windows.Forms.GroupBox SnmpTrapDestinationGroup;
+        private System.Windows.Forms.TableLayoutPanel tableLayoutPanel1;
+        private System.Windows.Forms.FlowLayoutPanel flowLayoutPanel1;
+        private System.Windows.Forms.Button AddDestButton;
+        private System.Windows.Forms.Button EditDestButton;
+        private System.Windows.Forms.Button DelDestButton;
+        private System.Windows.Forms.DataGridView TrapDestinations;
+        private System.Windows.Forms.DataGridViewTextBoxColumn TrapVersionColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn TrapTypeColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn TrapHostColumn;
+        private System.Windows.Forms.ToolTip toolTip1;
+        private System.ComponentModel.BackgroundWorker bgLoadUserInfo;
+        private System.Windows.Forms.FlowLayoutPanel flowLayoutPanelStartup;
     }
 }

@@ -22,6 +22,9 @@ using TaskScheduler;
 
 using System.Security.Cryptography.X509Certificates;
 
+// Windows Forms' TreeNode, not VALREVEX.Service.Structs.TreeNode (both namespaces are imported).
+using TreeNode = System.Windows.Forms.TreeNode;
+
 
 namespace VALREVEX
 {
@@ -285,7 +288,7 @@ namespace VALREVEX
 
         static string GetNodeType(ulong NodeID)
         {
-            if (VALREVEX.Service.Structs.NodeID.GetType(NodeID) == PathType.Local)
+            if (global::VALREVEX.Service.Structs.NodeID.GetType(NodeID) == PathType.Local)
             {
                 return "LOCAL";
             }
@@ -299,7 +302,7 @@ namespace VALREVEX
         {
             // The start node decides whether an ID string is returned. A local start node gives an
             // empty string.
-            if (VALREVEX.Service.Structs.NodeID.GetType(StartNodeID) != PathType.Local)
+            if (global::VALREVEX.Service.Structs.NodeID.GetType(StartNodeID) != PathType.Local)
             {
                 return Static.GetNodeIDString(NodeID);
             }

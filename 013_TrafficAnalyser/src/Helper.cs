@@ -9,7 +9,7 @@ namespace TrafficAnalyser
     /// </summary>
     public static class Helper
     {
-        public static Group GroupByGroupName(Unit externalUnit, string groupName)
+        public static Group GroupByGroupName(ExternalNetworkStructure.Unit externalUnit, string groupName)
         {
             if (externalUnit.Groups == null || externalUnit.Groups.Count < 1)
             {

@@ -50,22 +50,22 @@ namespace TrafficAnalyser
         /// Any failure while opening or reading, including a missing file or bad XML, surfaces as
         /// an InvalidOperationException and the original exception is not kept.
         /// </summary>
-        private static Network DeserializeData(string fileName)
+        private static ExternalNetworkStructure.Network DeserializeData(string fileName)
         {
-            Network externalNetwork = null;
+            ExternalNetworkStructure.Network externalNetwork = null;
             FileStream fileStream = null;
 
             try
             {
-                var xmlSerializer = new XmlSerializer(typeof(Network));
-                fileStream = new FileStream(fileName, FileMode.Open);
+                var xmlSerializer = new XmlSerializer(typeof(ExternalNetworkStructure.Network));
+                fileStream = new FileStream(fileName, FileMode.Open, FileAccess.Read);
 
                 // DTDs are refused and no external resolver is set, so the XML cannot pull in
                 // external entities or documents.
                 var readerSettings = new XmlReaderSettings { DtdProcessing = DtdProcessing.Prohibit, XmlResolver = null };
                 using (var xmlReader = XmlReader.Create(fileStream, readerSettings))
                 {
-                    externalNetwork = (Network)xmlSerializer.Deserialize(xmlReader); // Possible InvalidCastException when cast from object to Network.
+                    externalNetwork = (ExternalNetworkStructure.Network)xmlSerializer.Deserialize(xmlReader); // Possible InvalidCastException when cast from object to Network.
                 }
                 return externalNetwork;
             }
@@ -87,7 +87,7 @@ namespace TrafficAnalyser
         /// Builds ring ID to Ring, each ring holding node ID to Node and each node holding its
         /// units; null rings and nodes are skipped.
         /// </summary>
-        private static Dictionary<ulong, Ring> PopulateRings(Network network)
+        private static Dictionary<ulong, Ring> PopulateRings(ExternalNetworkStructure.Network network)
         {
             var rings = new Dictionary<ulong, Ring>();
 
@@ -151,13 +151,13 @@ namespace TrafficAnalyser
 
                                     switch (unitLevel)
                                     {
-                                        case Unit.UnitLevels.OPTICAL:
+                                        case Unit.UnitLevels.Optic:
                                             unit = UnitCreator.CreateOpticUnit(externalUnit);
                                             break;
-                                        case Unit.UnitLevels.SPEJIF:
+                                        case Unit.UnitLevels.SpeJif:
                                             unit = UnitCreator.CreateSpeJifUnit(externalUnit);
                                             break;
-                                        case Unit.UnitLevels.JIF:
+                                        case Unit.UnitLevels.Jif:
                                             switch (unitType)
                                             {
                                                 // Ether JIF types and VMapper4x4 get dedicated
@@ -195,7 +195,7 @@ namespace TrafficAnalyser
                                                     break;
                                             }
                                             break;
-                                        case Unit.UnitLevels.CHL16:
+                                        case Unit.UnitLevels.Channel:
                                             unit = UnitCreator.CreateChannelUnit(externalUnit, unitLevel);
                                             break;
                                         default:

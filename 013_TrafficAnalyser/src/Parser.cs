@@ -100,7 +100,7 @@ namespace TrafficAnalyser
         /// defaultValue.
         /// </summary>
         [SuppressMessage("Microsoft.Design", "CA1031:DoNotCatchGeneralExceptionTypes")]
-        public static uint StringToUInt(string value, uint defaultValue)
+        public static uint StringToUInt(string value, uint defaultValue = 0)
         {
             uint result;
 

@@ -193,18 +193,18 @@ namespace TrafficAnalyser
             // with an Option above 3; other types keep BackupConfigImage null.
             switch (Unit.UnitTypeByUnitTypeID(opticUnit.TypeID))
             {
-                case Unit.UnitTypes.OC3:
+                case Unit.UnitTypes.Oc3:
                     if (opticUnit.Option > 3)
                         atrEnabled = true;
                     break;
-                case Unit.UnitTypes.OC12:
+                case Unit.UnitTypes.Oc12:
                     if (opticUnit.Option > 3)
                         atrEnabled = true;
                     break;
-                case Unit.UnitTypes.OC48:
+                case Unit.UnitTypes.Oc48:
                     atrEnabled = true;
                     break;
-                case Unit.UnitTypes.OC1:
+                case Unit.UnitTypes.Oc1:
                 default:
                     break;
             }
@@ -817,13 +817,13 @@ namespace TrafficAnalyser
                 case Unit.UnitTypes.OC3_JIF:
                 case Unit.UnitTypes.OC3_FE:
                     return;
-                case Unit.UnitTypes.OC1:
+                case Unit.UnitTypes.Oc1:
                     // OC1 error counts come from the "Base" group, as older OC3 ones do; the other
                     // types use "Errors".
                     LoadOpticErrorCountInfo(internalUnit, opticStatusDataGroup);
                     LoadOc1PortInfo(internalUnit, externalUnit, opticType);
                     break;
-                case Unit.UnitTypes.OC3:
+                case Unit.UnitTypes.Oc3:
                     // Option above 3 selects the newer datapoint layout and must agree with the
                     // ATR check in CreateOpticUnit, which creates the backup image that the new
                     // path fills.
@@ -839,7 +839,7 @@ namespace TrafficAnalyser
                         LoadOc3OldPortInfo(internalUnit, externalUnit, opticType);
                     }
                     break;
-                case Unit.UnitTypes.OC12:
+                case Unit.UnitTypes.Oc12:
                     {
                         Group opticErrorDataGroup = Helper.GroupByGroupName(externalUnit, "Errors");
                         LoadOpticErrorCountInfo(internalUnit, opticErrorDataGroup);
@@ -850,7 +850,7 @@ namespace TrafficAnalyser
                             LoadOc12OldPortInfo(internalUnit, externalUnit, opticType);
                     }
                     break;
-                case Unit.UnitTypes.OC48:
+                case Unit.UnitTypes.Oc48:
                     {
                         Group opticErrorDataGroup = Helper.GroupByGroupName(externalUnit, "Errors");
                         LoadOpticErrorCountInfo(internalUnit, opticErrorDataGroup);
@@ -1277,7 +1277,7 @@ namespace TrafficAnalyser
             {
                 // After an error the active and backup port lists can be partly filled and of
                 // different lengths.
-                System.Windows.MessageBox.Show(e.Message);
+                System.Windows.Forms.MessageBox.Show(e.Message);
             }
         }
 
@@ -1339,7 +1339,7 @@ namespace TrafficAnalyser
             }
             catch (Exception e)
             {
-                System.Windows.MessageBox.Show(e.Message);
+                System.Windows.Forms.MessageBox.Show(e.Message);
             }
         }
 
@@ -1401,7 +1401,7 @@ namespace TrafficAnalyser
             }
             catch (Exception e)
             {
-                System.Windows.MessageBox.Show(e.Message);
+                System.Windows.Forms.MessageBox.Show(e.Message);
             }
         }
 
@@ -1430,7 +1430,7 @@ namespace TrafficAnalyser
             }
             catch (Exception e)
             {
-                System.Windows.MessageBox.Show(e.Message);
+                System.Windows.Forms.MessageBox.Show(e.Message);
             }
         }
 
@@ -1656,12 +1656,12 @@ namespace TrafficAnalyser
                 case Unit.UnitTypes.OC3_JIF:
                 case Unit.UnitTypes.OC3_FE:
                     break;
-                case Unit.UnitTypes.OC1:
+                case Unit.UnitTypes.Oc1:
                     // Older units have no STS datapoints, so a fixed number of zero-valued STS-1
                     // entries is made: 1 for OC1 and 3 for OC3.
                     internalUnit.ActiveConfigImage.STS1s = CreateOldOpticSts1s(1, opticType, internalUnit.Option);
                     break;
-                case Unit.UnitTypes.OC3:
+                case Unit.UnitTypes.Oc3:
                     if (internalUnit.Option > 3)
                     {
                         internalUnit.ActiveConfigImage.STS1s = CreateNewOpticSts1s(externalUnit, "Base", "StsTypeValue", opticType, internalUnit.Option);
@@ -1672,7 +1672,7 @@ namespace TrafficAnalyser
                         internalUnit.ActiveConfigImage.STS1s = CreateOldOpticSts1s(3, opticType, internalUnit.Option);
                     }
                     break;
-                case Unit.UnitTypes.OC12:
+                case Unit.UnitTypes.Oc12:
                     if (internalUnit.Option > 3)
                     {
                         internalUnit.ActiveConfigImage.STS1s = CreateNewOpticSts1s(externalUnit, "Sts", "StsTypeValue", opticType, internalUnit.Option);
@@ -1702,7 +1702,7 @@ namespace TrafficAnalyser
                                                                     .ToList();
                     }
                     break;
-                case Unit.UnitTypes.OC48:
+                case Unit.UnitTypes.Oc48:
                     internalUnit.ActiveConfigImage.STS1s = CreateNewOpticSts1s(externalUnit, "Sts", "Sts1TypeValue", opticType, internalUnit.Option);
                     internalUnit.BackupConfigImage.STS1s = CreateNewOpticSts1s(externalUnit, "BackupSts", "Sts1TypeValue", opticType, internalUnit.Option);
                     break;

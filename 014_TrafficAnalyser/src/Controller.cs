@@ -1,5 +1,5 @@
 using TrafficAnalyser.ReportBase;
-using Microsoft.Windows.Controls.Ribbon;
+using System.Windows.Controls.Ribbon;
 using System;
 using System.Collections.Generic;
 using System.Linq;
@@ -37,7 +37,7 @@ namespace TrafficAnalyser
         {
             try
             {
-                // Cancel ends the export with no message. Only Grid reports are collected below,
+                // Cancel ends the export with no message. Only grid reports (Grid and NodeDetails) are collected below,
                 // in both the single and the all-reports mode.
                 DialogResult dlgResult = System.Windows.Forms.MessageBox.Show("Note: Only grid-based reports will be exported to Excel. Pie Charts are not exported.", "Note", MessageBoxButtons.OKCancel, MessageBoxIcon.Information);
 
@@ -47,13 +47,13 @@ namespace TrafficAnalyser
 
                     if (e.ExportAll)
                     {
-                        items.AddRange(reportsManager.Documents.Select(t => (ReportViewDocument)t).Where(report => report != null && report.ReportType == ReportAnalyserBase.ReportTypes.Grid).Select(report => new ExportItem(report.ReportTitle) { Grid = report.Grid }));
+                        items.AddRange(reportsManager.Documents.Select(t => (ReportViewDocument)t).Where(report => report != null && report.ReportType != ReportAnalyserBase.ReportTypes.PieChart).Select(report => new ExportItem(report.ReportTitle) { Grid = report.Grid }));
                     }
                     else
                     {
                         ReportViewDocument activeReport = (ReportViewDocument)reportsManager.ActiveDocument;
 
-                        if (activeReport != null && activeReport.ReportType == ReportAnalyserBase.ReportTypes.Grid)
+                        if (activeReport != null && activeReport.ReportType != ReportAnalyserBase.ReportTypes.PieChart)
                             items.Add(new ExportItem(activeReport.ReportTitle) { Grid = activeReport.Grid });
                     }
 
@@ -89,7 +89,7 @@ namespace TrafficAnalyser
                             ReportViewDocument doc = content as ReportViewDocument;
                             // Each item carries both the grid and the pie chart visual, and its
                             // print type follows the report's type.
-                            printItems.Add(new PrintItem(doc.ReportType == ReportAnalyserBase.ReportTypes.Grid ? PrintItem.PrintTypes.Grid : PrintItem.PrintTypes.PieChart, doc.Title) { GridData = doc.Grid, VisualData = doc.PieChartVisual });
+                            printItems.Add(new PrintItem(doc.ReportType != ReportAnalyserBase.ReportTypes.PieChart ? PrintItem.PrintTypes.Table : PrintItem.PrintTypes.Visual, doc.Title) { GridData = doc.Grid, VisualData = doc.PieChartVisual });
                         }
                     }
                     else
@@ -97,7 +97,7 @@ namespace TrafficAnalyser
                         ReportViewDocument report = (ReportViewDocument)reportsManager.ActiveDocument;
 
                         if (report != null)
-                            printItems.Add(new PrintItem(report.ReportType == ReportAnalyserBase.ReportTypes.Grid ? PrintItem.PrintTypes.Grid : PrintItem.PrintTypes.PieChart, report.Title) { GridData = report.Grid, VisualData = report.PieChartVisual });
+                            printItems.Add(new PrintItem(report.ReportType != ReportAnalyserBase.ReportTypes.PieChart ? PrintItem.PrintTypes.Table : PrintItem.PrintTypes.Visual, report.Title) { GridData = report.Grid, VisualData = report.PieChartVisual });
                     }
 
                     if (printItems.Count > 0)

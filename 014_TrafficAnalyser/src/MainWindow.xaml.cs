@@ -2,7 +2,7 @@ using System;
 using System.ComponentModel;
 using System.Windows;
 using System.Windows.Controls;
-using Microsoft.Windows.Controls.Ribbon;
+using System.Windows.Controls.Ribbon;
 using TrafficAnalyser.Registry;
 using System.Linq;
 using AvalonDock;
@@ -193,8 +193,8 @@ namespace TrafficAnalyser
         {
             int reportsNumber = dockingManager.Documents.Count;
 
-            MainRibbon.SetTabVisibility(ReportsRibbon.MainRibbonTabs.Export, reportsNumber > 0);
-            MainRibbon.SetTabVisibility(ReportsRibbon.MainRibbonTabs.Quickview, reportsNumber > 0);
+            MainRibbon.SetTabVisibility(ReportsRibbon.MainRibbonTabs.PrintExport, reportsNumber > 0);
+            MainRibbon.SetTabVisibility(ReportsRibbon.MainRibbonTabs.View, reportsNumber > 0);
         }
 
         private void RibbonWindow_ImageFailed(object sender, ExceptionRoutedEventArgs e)

@@ -249,7 +249,8 @@ namespace TrafficAnalyser
                         lblTitle.Content = string.Empty;
                         reportDataGrid.Visibility = Visibility.Hidden;
                         break;
-                    case ReportAnalyserBase.ReportTypes.DataGrid:
+                    case ReportAnalyserBase.ReportTypes.Grid:
+                    case ReportAnalyserBase.ReportTypes.NodeDetails:
                         reportPieChart.Visibility = Visibility.Hidden;
                         lblTitle.Visibility = Visibility.Hidden;
                         lblTitle.Content = string.Empty;

@@ -1,6 +1,7 @@
 using System;
 using System.Text;
 using System.Resources;
+using VALREVEX.Service.Enums;
 
 namespace VALREVEX
 {

@@ -1,5 +1,6 @@
 using System;
 using System.Resources;
+using VALREVEX.Service.Enums;
 
 namespace VALREVEX
 {

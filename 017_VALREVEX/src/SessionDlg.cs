@@ -60,10 +60,10 @@ namespace VALREVEX
 			UInt32 expireTime = 0;
 			try
 			{
-				m_Admin = VALREVEX.Registry.Login.Admin;
-				m_User = VALREVEX.Registry.Login.User;
-				expireTime = VALREVEX.Registry.Login.Time;
-				m_MaxSessionHours = VALREVEX.Registry.Login.MaxSessionHours;
+				m_Admin = global::VALREVEX.Registry.Login.Admin;
+				m_User = global::VALREVEX.Registry.Login.User;
+				expireTime = global::VALREVEX.Registry.Login.Time;
+				m_MaxSessionHours = global::VALREVEX.Registry.Login.MaxSessionHours;
 
 				// The registry's maximum is overridden right away: 9999 hours on a 24/7 PC,
 				// otherwise 9. A registry failure skips this and leaves the field default of 9.

@@ -7,6 +7,7 @@ using System.Windows.Forms;
 using VALREVEX.Service.Data;
 using VALREVEX.Service.Enums;
 using VALREVEX.Service.Extensions;
+using VALREVEX.Service.Structs;
 using MapView;
 
 namespace VALREVEX

@@ -97,7 +97,7 @@ namespace VALREVEX
                 // unit of model M with serial "AB12 rev3" gives "M (Left, AB12)".
                 string[] sn = unit.SerialNumber.Split(' ');
                 // Any side other than LeftSide is shown as Right.
-                string str = unit.Side == UnitSideTypes.LeftSide ? "Left" : "Right";
+                string str = (UnitSideTypes)unit.Side == UnitSideTypes.LeftSide ? "Left" : "Right";
 
                 if (sn.Length > 0 && sn[0].Length > 0)
                 {

@@ -30,15 +30,15 @@ Partial Class CBWPort
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents CbwCombo As VALREVEX.valrevexComboBox
-    Friend WithEvents PortVT As VALREVEX.valrevexVtPort
-    Friend WithEvents PortSlot As VALREVEX.valrevexSlots
+    Friend WithEvents PortVT As Global.VALREVEX.valrevexVtPort
+    Friend WithEvents PortSlot As Global.VALREVEX.valrevexSlots
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.PortVT = New VALREVEX.valrevexVtPort()
-        Me.PortSlot = New VALREVEX.valrevexSlots()
+        Me.PortVT = New Global.VALREVEX.valrevexVtPort()
+        Me.PortSlot = New Global.VALREVEX.valrevexSlots()
         Me.CbwCombo = New VALREVEX.valrevexComboBox()
         Me.SuspendLayout()
         '
@@ -46,9 +46,9 @@ Partial Class CBWPort
         '
         Me.PortVT.BackColor = System.Drawing.SystemColors.Control
         Me.PortVT.BlockMode = False
-        Me.PortVT.CbwMode = ValrevexObjects.CbwModes.None
+        Me.PortVT.CbwMode = CbwModes.None
         Me.PortVT.ColumnHeight = 420
-        Me.PortVT.ConfigTab = VALREVEX.valrevexVtPort.ConfigTabs.ENABLED
+        Me.PortVT.ConfigTab = Global.VALREVEX.valrevexVtPort.ConfigTabs.ENABLED
         Me.PortVT.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortVT.ItemHeight = 15
         Me.PortVT.Location = New System.Drawing.Point(0, 23)
@@ -66,7 +66,7 @@ Partial Class CBWPort
         '
         Me.PortSlot.BackColor = System.Drawing.SystemColors.Control
         Me.PortSlot.BlockMode = True
-        Me.PortSlot.CbwMode = ValrevexObjects.CbwModes.None
+        Me.PortSlot.CbwMode = CbwModes.None
         Me.PortSlot.ColumnHeight = 420
         Me.PortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot.ItemHeight = 15

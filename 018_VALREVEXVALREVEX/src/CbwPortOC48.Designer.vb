@@ -30,15 +30,15 @@ Partial Public Class CBWPortOc48
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents CbwCombo As valrevexComboBox
-    Friend WithEvents PortSlot As VALREVEX.valrevexSlotsOC48
-    Friend WithEvents PortVT As VALREVEX.valrevexVtPortOC48
+    Friend WithEvents PortSlot As Global.VALREVEX.valrevexSlotsOC48
+    Friend WithEvents PortVT As Global.VALREVEX.valrevexVtPortOC48
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         CbwCombo = New VALREVEX.valrevexComboBox()
-        Me.PortSlot = New VALREVEX.valrevexSlotsOC48()
-        Me.PortVT = New VALREVEX.valrevexVtPortOC48()
+        Me.PortSlot = New Global.VALREVEX.valrevexSlotsOC48()
+        Me.PortVT = New Global.VALREVEX.valrevexVtPortOC48()
         Me.SuspendLayout()
         '
         'CbwCombo
@@ -86,7 +86,7 @@ Partial Public Class CBWPortOc48
         Me.PortVT.BlockMode = False
         Me.PortVT.CbwMode = CbwModes.CbwPortA
         Me.PortVT.ColumnHeight = 504
-        Me.PortVT.ConfigTab = VALREVEX.valrevexVtPortOC48.ConfigTabs.ConfigTabB
+        Me.PortVT.ConfigTab = Global.VALREVEX.valrevexVtPortOC48.ConfigTabs.ConfigTabB
         Me.PortVT.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortVT.ItemHeight = 18
         Me.PortVT.Location = New System.Drawing.Point(0, 23)

@@ -12,6 +12,7 @@ Partial Public Class GridColumn
   Public Event RowTextChanged As RowEventHandler
 
   Private m_BlockRect As RectangleF
+  Private m_Rect As Rectangle
   Private m_IsBlockMode As Boolean = True
   ''' <summary>
   ''' -1 means nothing is hovered, 0 means the whole block, and 1 and up is a row.
@@ -257,6 +258,15 @@ Partial Public Class GridColumn
       End If
     End Set
   End Property
+  ' The row text under the name the grid controls use.
+  Property Item(Row As Integer) As String
+    Get
+      Return RowText(Row)
+    End Get
+    Set(value As String)
+      RowText(Row) = value
+    End Set
+  End Property
   Property RowEdited(Row As Integer) As Boolean
     Get
       Return m_RowEdited(Row)
@@ -337,6 +347,13 @@ Partial Public Class GridColumn
     Next
   End Sub
 #End Region
+
+  ' The border and the block-mode text area follow the control's size.
+  Private Sub Column_Resize(sender As Object, e As EventArgs)
+    m_Rect = New Rectangle(0, 0, Width - 1, Height - 1)
+    m_BlockRect = New RectangleF(0, 0, Width, Height)
+    Invalidate()
+  End Sub
 
   Private Sub PrintStackTrace(st As StackTrace)
   End Sub

@@ -161,4 +161,265 @@ Partial Public Class StsContainer
         m_Sts1LblArray(11) = lblSts3_4_Sts1_3
     End Sub
 
+    ' The STS-3 SPE type selectors update the STS-1 rows as in StsBckpContainer, whose handlers these are.
+
+    ''' <summary>
+    ''' Runs on TextChanged, so it fires for programmatic text changes as well as user picks. An
+    ''' empty text leaves every control as it was.
+    ''' </summary>
+    Private Sub Sts3Type_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts3Type1.TextChanged
+        ' Any exception ends the update silently, and the steps already applied stay in place.
+        Try
+            If Sts3Type1 Is Nothing OrElse Sts3Type1.Text = "" Then
+                Exit Sub
+            End If
+            Dim value As Integer = Sts3Type1.ValueTag(Sts3Type1.Text)
+
+            ' A type value above 2 disables the other three STS-3 selectors. Sts3Type3 and
+            ' Sts3Type4 always copy the state of Sts3Type2.
+            Sts3Type2.valrevexDisableText = value > 2
+            Sts3Type3.valrevexDisableText = Sts3Type2.valrevexDisableText
+            Sts3Type4.valrevexDisableText = Sts3Type2.valrevexDisableText
+
+            ' This resets all 12 slots to the current bulk mode before the cases below override
+            ' parts of it. Without the reset, a slot collapsed by an earlier value would stay
+            ' collapsed.
+            For sts1Index As Int16 = 0 To 11
+                m_SPETypeCbArray(sts1Index).Visible = Not m_SpeTypeIsBulk
+                m_SPETypeLblArray(sts1Index).Visible = m_SpeTypeIsBulk
+
+                If m_SpeTypeIsBulk Then
+                    m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                Else
+                    m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                End If
+            Next
+
+            Select Case value
+                ' Value 3 disables all 12 slots, and only slot 0's label is left enabled. The
+                ' other three selectors are not refreshed here, and their handlers exit early
+                ' while disabled.
+                Case 3
+                    For sts1Index As Int16 = 0 To 11
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = False
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            If m_SpeTypeIsBulk Then
+                                m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                            Else
+                                m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            End If
+                        End If
+                    Next
+
+                    ' Slot 0 shows the label even when bulk mode is off.
+                    m_SPETypeCbArray(0).Visible = False
+                    m_SPETypeLblArray(0).Visible = True
+                    m_SPETypeLblArray(0).valrevexDisableText = False
+
+                ' Value 2 collapses only the first STS-3 row (slots 0 to 2) onto slot 0's label.
+                ' The other rows are then re-evaluated from their own selectors.
+                Case 2
+                    For sts1Index As Int16 = 0 To 2
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = False
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            If m_SpeTypeIsBulk Then
+                                m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                            Else
+                                m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            End If
+                        End If
+                    Next
+                    m_SPETypeCbArray(0).Visible = False
+                    m_SPETypeLblArray(0).Visible = True
+                    m_SPETypeLblArray(0).valrevexDisableText = False
+
+                    'update of sts2,3,4
+                    Sts3Type2_SelectedIndexChanged(Nothing, Nothing)
+                    Sts3Type3_SelectedIndexChanged(Nothing, Nothing)
+                    Sts3Type4_SelectedIndexChanged(Nothing, Nothing)
+                ' Any other value restores slots 0 to 2. It also restores the slot 0 visibility
+                ' that case 2 or 3 may have switched to the label.
+                Case Else
+                    For sts1Index As Int16 = 0 To 2
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = True
+                        End If
+                    Next
+                    m_SPETypeCbArray(0).Visible = Not m_SpeTypeIsBulk
+                    m_SPETypeLblArray(0).Visible = m_SpeTypeIsBulk
+                    For sts1Index As Int16 = 0 To 2
+                        If m_SpeTypeIsBulk Then
+                            m_SPETypeLblArray(sts1Index).valrevexDisableText = False
+                        Else
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = False
+                        End If
+                    Next
+
+                    'update of sts2,3,4
+                    Sts3Type2_SelectedIndexChanged(Nothing, Nothing)
+                    Sts3Type3_SelectedIndexChanged(Nothing, Nothing)
+                    Sts3Type4_SelectedIndexChanged(Nothing, Nothing)
+            End Select
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Sts3Type2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts3Type2.TextChanged
+        Try
+            ' This exit fires while Sts3Type1's value is above 2, so slots 3 to 11 keep the state
+            ' set by case 3.
+            If Sts3Type2.valrevexDisableText = True Then Exit Sub
+            If Sts3Type2 Is Nothing OrElse Sts3Type2.Text = "" Then
+                Exit Sub
+            End If
+            Dim value As Integer = Sts3Type2.ValueTag(Sts3Type2.Text)
+
+            ' Value 2 collapses slots 3 to 5 onto slot 3's label. Any other value restores them to
+            ' the current bulk mode.
+            Select Case value
+                Case 2
+                    For sts1Index As Int16 = 3 To 5
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = False
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            If m_SpeTypeIsBulk Then
+                                m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                            Else
+                                m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            End If
+                        End If
+                    Next
+                    m_SPETypeCbArray(3).Visible = False
+                    m_SPETypeLblArray(3).Visible = True
+                    m_SPETypeLblArray(3).valrevexDisableText = False
+                Case Else
+                    If m_Sts1LblArray IsNot Nothing Then
+                        For sts1Index As Int16 = 3 To 5
+                            If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                                m_Sts1LblArray(sts1Index).Enabled = True
+                            End If
+                        Next
+                    End If
+
+                    If m_SPETypeCbArray(3) IsNot Nothing Then m_SPETypeCbArray(3).Visible = Not m_SpeTypeIsBulk
+                    If m_SPETypeLblArray(3) IsNot Nothing Then m_SPETypeLblArray(3).Visible = m_SpeTypeIsBulk
+
+                    For sts1Index As Int16 = 3 To 5
+                        If m_SpeTypeIsBulk Then
+                            If m_SPETypeLblArray(sts1Index) IsNot Nothing Then m_SPETypeLblArray(sts1Index).valrevexDisableText = False
+                        Else
+                            If m_SPETypeCbArray(sts1Index) IsNot Nothing Then m_SPETypeCbArray(sts1Index).valrevexDisableText = False
+                        End If
+                    Next
+            End Select
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Sts3Type3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts3Type3.TextChanged
+        Try
+            ' This exit fires while Sts3Type1's value is above 2, so slots 6 to 8 keep the state
+            ' set by case 3.
+            If Sts3Type3.valrevexDisableText = True Then Exit Sub
+            If Sts3Type3 Is Nothing OrElse Sts3Type3.Text = "" Then
+                Exit Sub
+            End If
+            Dim value As Integer = Sts3Type3.ValueTag(Sts3Type3.Text)
+
+            ' Value 2 collapses slots 6 to 8 onto slot 6's label. Any other value restores them.
+            Select Case value
+                Case 2
+                    For sts1Index As Int16 = 6 To 8
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = False
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            If m_SpeTypeIsBulk Then
+                                m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                            Else
+                                m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            End If
+                        End If
+                    Next
+                    m_SPETypeCbArray(6).Visible = False
+                    m_SPETypeLblArray(6).Visible = True
+                    m_SPETypeLblArray(6).valrevexDisableText = False
+                Case Else
+                    If m_Sts1LblArray IsNot Nothing Then
+                        For sts1Index As Int16 = 6 To 8
+                            If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                                m_Sts1LblArray(sts1Index).Enabled = True
+                            End If
+                        Next
+                    End If
+                    If m_SPETypeCbArray(6) IsNot Nothing Then m_SPETypeCbArray(6).Visible = Not m_SpeTypeIsBulk
+                    If m_SPETypeLblArray(6) IsNot Nothing Then m_SPETypeLblArray(6).Visible = m_SpeTypeIsBulk
+
+                    For sts1Index As Int16 = 6 To 8
+                        If m_SpeTypeIsBulk Then
+                            If m_SPETypeLblArray(sts1Index) IsNot Nothing Then m_SPETypeLblArray(sts1Index).valrevexDisableText = False
+                        Else
+                            If m_SPETypeCbArray(sts1Index) IsNot Nothing Then m_SPETypeCbArray(sts1Index).valrevexDisableText = False
+                        End If
+                    Next
+            End Select
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Sts3Type4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts3Type4.TextChanged
+        Try
+            ' This exit fires while Sts3Type1's value is above 2, so slots 9 to 11 keep the state
+            ' set by case 3.
+            If Sts3Type4.valrevexDisableText = True Then Exit Sub
+            If Sts3Type4 Is Nothing OrElse Sts3Type4.Text = "" Then
+                Exit Sub
+            End If
+            Dim value As Integer = Sts3Type4.ValueTag(Sts3Type4.Text)
+
+            ' Value 2 collapses slots 9 to 11 onto slot 9's label. Any other value restores them.
+            Select Case value
+                Case 2
+                    For sts1Index As Int16 = 9 To 11
+                        If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                            m_Sts1LblArray(sts1Index).Enabled = False
+                            m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            If m_SpeTypeIsBulk Then
+                                m_SPETypeLblArray(sts1Index).valrevexDisableText = True
+                            Else
+                                m_SPETypeCbArray(sts1Index).valrevexDisableText = True
+                            End If
+                        End If
+                    Next
+                    m_SPETypeCbArray(9).Visible = False
+                    m_SPETypeLblArray(9).Visible = True
+                    m_SPETypeLblArray(9).valrevexDisableText = False
+                Case Else
+                    If m_Sts1LblArray IsNot Nothing Then
+                        For sts1Index As Int16 = 9 To 11
+                            If m_Sts1LblArray(sts1Index) IsNot Nothing Then
+                                m_Sts1LblArray(sts1Index).Enabled = True
+                            End If
+                        Next
+                    End If
+                    If m_SPETypeCbArray(9) IsNot Nothing Then m_SPETypeCbArray(9).Visible = Not m_SpeTypeIsBulk
+                    If m_SPETypeLblArray(9) IsNot Nothing Then m_SPETypeLblArray(9).Visible = m_SpeTypeIsBulk
+
+                    For sts1Index As Int16 = 9 To 11
+                        If m_SpeTypeIsBulk Then
+                            If m_SPETypeLblArray(sts1Index) IsNot Nothing Then m_SPETypeLblArray(sts1Index).valrevexDisableText = False
+                        Else
+                            If m_SPETypeCbArray(sts1Index) IsNot Nothing Then m_SPETypeCbArray(sts1Index).valrevexDisableText = False
+                        End If
+                    Next
+            End Select
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class

@@ -303,7 +303,7 @@ Partial Public Class valrevexGbeInRateLimit
     End Sub
 
 	Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-	Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+	Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 	Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     ''' <summary>
@@ -322,7 +322,7 @@ Partial Public Class valrevexGbeInRateLimit
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get

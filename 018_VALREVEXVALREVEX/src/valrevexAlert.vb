@@ -15,7 +15,7 @@ Public Class valrevexAlert
 
     Private ValueChangeAlert As ValueAlert
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Public Sub New(ByVal GroupIndex As Integer, ByVal DpName As String, ByVal ArrayIndex As Integer, ByVal AlertProc As ValueAlert)
         MyBase.New()
@@ -41,16 +41,14 @@ Public Class valrevexAlert
             Access = DatapointAccess.accGroup
         End Get
     End Property
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             IsEdited = False
         End Get
     End Property
-    Private ReadOnly Property ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
-        Get
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
             ConfigureCount = 0
-        End Get
-    End Property
+    End Function
     Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             UndoCount = 0
@@ -123,10 +121,10 @@ Public Class valrevexAlert
         End Try
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
 
     End Sub
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Try
             ' Reset clears state without calling the alert, so listeners see the next change
             ' only on the next Init or refresh.
@@ -136,7 +134,7 @@ Public Class valrevexAlert
         End Try
     End Sub
 
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             Base.ResetData()
         Catch ex As Exception
@@ -147,10 +145,10 @@ Public Class valrevexAlert
     ''' <summary>
     ''' Returning Nothing tells callers this control has no values to write back.
     ''' </summary>
-    Private Sub GetValueArray(ByRef Values As Array) Implements DatapointCustomControl.GetValueArray    ' not common
+    Private Sub GetValueArray(ByRef Values As Array)    ' not common
         Values = Nothing
     End Sub
-    Private Sub GetIndicesArray(ByRef ArrayIndices As Array) Implements DatapointCustomControl.GetIndicesArray ' not common
+    Private Sub GetIndicesArray(ByRef ArrayIndices As Array) ' not common
 
         ArrayIndices = Nothing
     End Sub

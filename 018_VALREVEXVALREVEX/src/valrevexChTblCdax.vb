@@ -115,7 +115,7 @@ Public Class valrevexChTblCdax
     ' raised when a datapoint value is edited
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     ' help text for the selected cell
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
 #Region " Interface Members to CONTROL - general functions/properties implementation"
     '=====================================================================================================================================
@@ -261,7 +261,7 @@ Public Class valrevexChTblCdax
     ' Implementation of DatapointCustomControl.ValueTag
     ' Function to covert a value to be used for setting a datapoint value
     '   Provide facility to substitute value in table (eg. X to 0)
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ' Always 0. No value substitution is done.
         Return 0
     End Function
@@ -860,7 +860,7 @@ Public Class valrevexChTblCdax
     ' Implementations of DatapointCustomControl.SerValue
     ' set internal variables for configure function and performs 
     ' data validation/verification before sent Values to data table.
-    Private Sub IDatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub IDatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim strVal As String
         Dim pbulkVal As String
         ' DatapointIndex arrives one-based, matching the + 1 in DatapointAndArrayIndices.
@@ -927,7 +927,7 @@ Public Class valrevexChTblCdax
 
     ' Implementations of DatapointCustomControl.Reset
     ' trap error and ensure that control is reset to a state with "No Units"
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Dim i As Integer
         Dim ch As Integer
         Try
@@ -987,7 +987,7 @@ Public Class valrevexChTblCdax
 
     ' Implementations of DatapointCustomControl.ResetData
     ' reset the data without change visual appearance
-    Private Sub IDatapointCustomControl_ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub IDatapointCustomControl_ResetData()
         ' Clears only the Val arrays and the cell contents. The Now arrays and m_IsEdited stay as
         ' they are.
         Dim i As Integer

@@ -29,7 +29,7 @@ Public Class valrevexChTblJif
 #End Region
 
 #Region "Public Properties"
-    <System.ComponentModel.Description("The datapoint name from units.xml this control binds to"), System.ComponentModel.Category("_VistaNET")> Public Property valrevexDpName() As String Implements valrevexCustomControl.valrevexDpName
+    <System.ComponentModel.Description("The datapoint name from units.xml this control binds to"), System.ComponentModel.Category("_VistaNET")> Public Property valrevexDpName() As String
         Get
             Return m_dpName
         End Get
@@ -41,7 +41,7 @@ Public Class valrevexChTblJif
     ''' <summary>
     ''' Must be set before Init, which derives the lookup group from it.
     ''' </summary>
-    <System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("The subscription group index for this datapoint"), System.ComponentModel.Category("_VistaNET")> Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.valrevexGrpIndex
+    <System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("The subscription group index for this datapoint"), System.ComponentModel.Category("_VistaNET")> Public Property valrevexGrpIndex() As Integer
         Get
             Return m_grpIndex
         End Get
@@ -67,18 +67,18 @@ Public Class valrevexChTblJif
     ' Values - array of values to set this datapoint
     '	input:	[byRef] array object
     ' 	output:	Changes the the values array of values for this datapoint
-    Public Sub GetValueArray(ByRef Values As Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As Array)
         ' This control sends values only through Configure.
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As Array)
         ArrayIndices = Nothing
     End Sub
 
     ' OnValueChange - Event raised when a user makes a change to this datapoint through the UI
     Private Event OnValueChange() Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal Value As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal Value As String) Implements valrevexCustomControl.OnHelpDescriptionChange
 
 
     ' PassError - Event raised when this user control raises an error 
@@ -98,7 +98,7 @@ Public Class valrevexChTblJif
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean Implements valrevexCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get
@@ -307,14 +307,14 @@ Public Class valrevexChTblJif
         End Try
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
     ''' <summary>
     ''' Returns the columns to visible and empty, hides the notice and drops any pending clear
     ''' request.
     ''' </summary>
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Try
             lblMessage.Visible = False
             UnitTypeColumn.Reset()
@@ -336,7 +336,7 @@ Public Class valrevexChTblJif
     ''' <summary>
     ''' Clears the column contents only; edit state and visibility are left as they are.
     ''' </summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
 
             UnitTypeColumn.Reset()

@@ -104,7 +104,7 @@ Public Class valrevexChTblJifs
     Private m_IsSdh As Boolean = False
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     <CategoryAttribute("_VistaNET")> _
@@ -137,7 +137,7 @@ Public Class valrevexChTblJifs
     End Property
     '
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' Values are supplied only through Configure and Undo.
         Values = Nothing
     End Sub
@@ -156,7 +156,7 @@ Public Class valrevexChTblJifs
     End Property
 
     '------------------------------------------------------------------------------------
-    Private ReadOnly Property ControlType() As valrevexObjects.DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.JifsClrChTbls
         End Get
@@ -229,7 +229,7 @@ Public Class valrevexChTblJifs
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return CByte(0)
     End Function
     '------------------------------------------------------------------------------------
@@ -826,7 +826,7 @@ Public Class valrevexChTblJifs
         End Try
     End Function
     '-------------------------------------------------------------------------------
-    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements valrevexObjects.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             If m_IsEdited = True Then
                 Select Case Result
@@ -862,7 +862,7 @@ Public Class valrevexChTblJifs
         End Try
     End Sub
     '-------------------------------------------------------------------------------
-    Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements valrevexObjects.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements DatapointCustomControl.Undo
         Values = Nothing
         ArrayIndices = Nothing
         Try
@@ -893,7 +893,7 @@ Public Class valrevexChTblJifs
     End Sub
 
     '-------------------------------------------------------------------------------
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexObjects.DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' If the control has been totally Initialized  then proceed
             If (Me.Enabled = True) Then
@@ -961,7 +961,7 @@ Public Class valrevexChTblJifs
         End Try
     End Sub
     '-------------------------------------------------------------------------------------------------
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Try
 
             VersionVal = 0
@@ -1021,7 +1021,7 @@ Public Class valrevexChTblJifs
 
     End Sub
     '-------------------------------------------------------------------------------
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         ' Only the device values and columns are cleared. The Now arrays and m_IsEdited keep their
         ' state.
         Try

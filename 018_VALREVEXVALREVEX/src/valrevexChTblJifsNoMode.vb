@@ -135,7 +135,7 @@ Partial Public Class valrevexChTblJifsNoMode
 #Region " Custom Control Events "
     ' Events to control value change, edit condition change, and error passing
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 #End Region
 
@@ -204,7 +204,7 @@ Partial Public Class valrevexChTblJifsNoMode
             End Try
         End Get
     End Property
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ValueTag = 0
     End Function
     Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
@@ -631,7 +631,7 @@ Partial Public Class valrevexChTblJifsNoMode
     End Sub
 
     'Sets the values back to sender's status
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             If Me.Enabled Then
                 ' Incoming datapoint indices are one-based, matching the +1 in
@@ -683,7 +683,7 @@ Partial Public Class valrevexChTblJifsNoMode
     ''' Returns the control to its unloaded state with every priority at Left (True). m_Initialized
     ''' is cleared in Finally even if a step fails.
     ''' </summary>
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         'change these values to the original state
         Try
             'Turn these off
@@ -733,7 +733,7 @@ Partial Public Class valrevexChTblJifsNoMode
     End Sub
 
     'Draws the OK condition.  Group specific
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         ' Clears received values and the grid, but keeps PriorityNow, ForceNow and the edit flag.
         Try
             For idx As Integer = 0 To 23

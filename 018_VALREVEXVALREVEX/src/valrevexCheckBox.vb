@@ -127,7 +127,7 @@ Public Class valrevexCheckBox
 
 #Region " DatapointCustomControl Implementation "
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
@@ -283,7 +283,7 @@ Public Class valrevexCheckBox
         End Try
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             If Not Me.Enabled Then Exit Sub
             If Base.IsReadOnly Then Exit Sub
@@ -310,7 +310,7 @@ Public Class valrevexCheckBox
             m_EnableOnReset = value
         End Set
     End Property
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
 
         Try
             Base.Reset()

@@ -140,17 +140,17 @@ Public Class valrevexColourLabel
 
 #Region " DatapointCustomControl implementations "
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Call Base.GetValueArray(Values)
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Call Base.GetIndicesArray(ArrayIndices)
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -198,7 +198,7 @@ Public Class valrevexColourLabel
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ValueTag = Base.ValueTag(Val)
     End Function
 
@@ -258,18 +258,18 @@ Public Class valrevexColourLabel
         End If
     End Sub
 
-    Private Sub iSetValue(ByVal Dpi As Short, ByVal Ai As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub iSetValue(ByVal Dpi As Short, ByVal Ai As Short, ByVal Value As Object)
         If Not Me.Enabled Then Exit Sub
         If Base.IsReadOnly Then Exit Sub
         Base.SetValue(Dpi, Ai, Value)
         Call ReDraw()
     End Sub
 
-    Private Sub iReset() Implements valrevexCustomControl.Reset
+    Private Sub iReset()
         Call Base.Reset()
     End Sub
 
-    Private Sub iResetData() Implements valrevexCustomControl.ResetData
+    Private Sub iResetData()
         Call Base.ResetData()
     End Sub
 #End Region

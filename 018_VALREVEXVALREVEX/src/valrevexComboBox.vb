@@ -465,7 +465,7 @@ Imports VALREVEX.Service.Extensions
     ' in the combo box, the combo box control will still do a local configure
     ' so that the value is not incorrectly displayed.  Also note that the value
     ' sent to the set value method will include the units.
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
 
             ' make sure the control is enabled
@@ -512,7 +512,7 @@ Imports VALREVEX.Service.Extensions
         End Try
     End Sub
 
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Try
             ' The control stays disabled if any later step throws, because the Catch does not
             ' re-enable it.
@@ -543,7 +543,7 @@ Imports VALREVEX.Service.Extensions
         End Try
     End Sub
 
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             Base.ResetData()
             ' disable the selected index changed event

@@ -161,11 +161,11 @@ Public Class valrevexCrossConnect
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -173,7 +173,7 @@ Public Class valrevexCrossConnect
 
     Public Event OnPortModeChanged(ByVal port As Int32, ByVal ch As Int32, ByVal clear As Boolean)
     Public Event OnPtmHelpChanged(ByVal port As Int32, ByVal ch As Int32)
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -275,11 +275,9 @@ Public Class valrevexCrossConnect
         End Get
     End Property
 
-    Private ReadOnly Property ConfigureCount(ByVal BothSides As Boolean) As Int16 Implements DatapointCustomControl.ConfigureCount
-        Get
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Int16 Implements DatapointCustomControl.ConfigureCount
             Return GetConfigureCount(BothSides)
-        End Get
-    End Property
+    End Function
 
     Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
@@ -293,7 +291,7 @@ Public Class valrevexCrossConnect
         End Get
     End Property
 
-    Private ReadOnly Property ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Private ReadOnly Property ValueTag(ByVal Val As Object) As Byte
         Get
             Return 0
         End Get
@@ -733,7 +731,7 @@ Public Class valrevexCrossConnect
         End Try
     End Sub
 
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Dim I As Int32
 
         Try
@@ -770,7 +768,7 @@ Public Class valrevexCrossConnect
         End Try
     End Sub
 
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             If Not m_Port Is Nothing Then
                 m_Port.ResetData()
@@ -781,7 +779,7 @@ Public Class valrevexCrossConnect
         End Try
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object)
         Dim DpIndex As Int32
         Dim tempString As String
         Dim FoundIndex As Int32

@@ -102,7 +102,7 @@ Public Class valrevexCrossConnectOld
     Public Event OnPtmHelpChanged(ByVal port As Integer, ByVal ch As Integer)
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     <System.ComponentModel.Description("The datapoint name from units.xml this control binds to"), System.ComponentModel.Category("_VistaNET")> _
@@ -247,7 +247,7 @@ Public Class valrevexCrossConnectOld
         End Get
     End Property
 
-    Private Function DatapointCustomControl_ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Private Function DatapointCustomControl_ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -548,7 +548,7 @@ Public Class valrevexCrossConnectOld
         End Try
     End Sub
 
-    Private Sub valrevexCustomControl_Reset() Implements valrevexCustomControl.Reset
+    Private Sub valrevexCustomControl_Reset()
         Try
             m_PortModePrevIndex = -1
             PortModeComboBox.SelectedIndex = -1
@@ -573,7 +573,7 @@ Public Class valrevexCrossConnectOld
         End Try
     End Sub
 
-    Private Sub valrevexCustomControl_ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub valrevexCustomControl_ResetData()
         Try
             If m_Port IsNot Nothing Then m_Port.ResetData()
             PortColumn.Text = "-"
@@ -581,7 +581,7 @@ Public Class valrevexCrossConnectOld
         End Try
     End Sub
 
-    Private Sub DatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub DatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' Incoming datapoint indices are 1-based, while the stored m_dp* indices are 0-based.
             Dim DpIndex As Integer = DatapointIndex - 1

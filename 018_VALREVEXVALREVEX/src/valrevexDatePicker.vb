@@ -91,11 +91,11 @@ Public Class valrevexDatePicker
         End Set
     End Property
 
-    Sub GetValueArray(ByRef Values As System.Array) Implements valrevexCustomControl.GetValueArray
+    Sub GetValueArray(ByRef Values As System.Array)
         Base.GetValueArray(Values)
     End Sub
 
-    Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements valrevexCustomControl.GetIndicesArray
+    Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Base.GetIndicesArray(ArrayIndices)
     End Sub
 
@@ -147,7 +147,7 @@ Public Class valrevexDatePicker
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return Base.ValueTag(Val)
     End Function
     Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init

@@ -72,7 +72,7 @@ Public Class valrevexEnableCombo
 #Region "Control Events"
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #End Region
@@ -166,11 +166,11 @@ Public Class valrevexEnableCombo
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As Array)
         Me.Base.GetValueArray(Values)
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As Array)
         Me.Base.GetIndicesArray(ArrayIndices)
     End Sub
 
@@ -441,7 +441,7 @@ Public Class valrevexEnableCombo
 
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             Select Case DatapointIndex
                 ' Matches against the stored one-based indices, and the first matching case wins.

@@ -43,57 +43,57 @@ Partial Class valrevexFormCRelay
     Friend WithEvents lblFC1 As System.Windows.Forms.Label
     Friend WithEvents lblFC2 As System.Windows.Forms.Label
     Friend WithEvents pCdaxAlarm As valrevexRadioGroupBox
-    Friend WithEvents CdaxAlarm1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents CdaxAlarm2 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxAlarm1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxAlarm2 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents pCdaxAlert As valrevexRadioGroupBox
-    Friend WithEvents CdaxAlert3 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents CdaxAlert1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents CdaxAlert2 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxAlert3 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxAlert1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxAlert2 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents CdaxTest As valrevexRadioGroupBox
-    Friend WithEvents CdaxTest2 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents CdaxTest1 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxTest2 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CdaxTest1 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents Ds0UnitAlarm As valrevexRadioGroupBox
-    Friend WithEvents Ds0UnitAlarm1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents Ds0UnitAlarm2 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents Ds0UnitAlarm1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents Ds0UnitAlarm2 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents Ds0UnitTest As valrevexRadioGroupBox
-    Friend WithEvents Ds0UnitTest2 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents Ds0UnitTest1 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents Ds0UnitTest2 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents Ds0UnitTest1 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents PowerAlarm As valrevexRadioGroupBox
-    Friend WithEvents PowerAlarm1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents PowerAlarm2 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents PowerAlarm1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents PowerAlarm2 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents AuxAlarm As valrevexRadioGroupBox
-    Friend WithEvents AuxAlarm3 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents AuxAlarm1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents AuxAlarm2 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents AuxAlarm3 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents AuxAlarm1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents AuxAlarm2 As Global.VALREVEX.VALREVEX.RadioButtonColored
     Friend WithEvents CompanionAlarm As valrevexRadioGroupBox
-    Friend WithEvents CompanionAlarm1 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents CompanionAlarm2 As VALREVEX.VALREVEX.RadioButtonColored
-    Friend WithEvents EnableAlarmCutoff As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents CdaxAlarmSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents CdaxAlertSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents CdaxTestSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents Ds0UnitAlarmSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents Ds0UnitTestSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents PowerAlarmSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents AuxAlarmSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents CompAlarmSentinelSet As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents AlertOnLocalAuxAlarm As VALREVEX.VALREVEX.CheckBoxColored
-    Friend WithEvents CompanionAlarm3 As VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CompanionAlarm1 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents CompanionAlarm2 As Global.VALREVEX.VALREVEX.RadioButtonColored
+    Friend WithEvents EnableAlarmCutoff As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents CdaxAlarmSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents CdaxAlertSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents CdaxTestSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents Ds0UnitAlarmSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents Ds0UnitTestSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents PowerAlarmSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents AuxAlarmSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents CompAlarmSentinelSet As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents AlertOnLocalAuxAlarm As Global.VALREVEX.VALREVEX.CheckBoxColored
+    Friend WithEvents CompanionAlarm3 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.grbFormC = New System.Windows.Forms.GroupBox
-        Me.AlertOnLocalAuxAlarm = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.CompAlarmSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.AuxAlarmSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.PowerAlarmSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.Ds0UnitTestSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.Ds0UnitAlarmSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.CdaxTestSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.CdaxAlertSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.CdaxAlarmSentinelSet = New VALREVEX.VALREVEX.CheckBoxColored
-        Me.EnableAlarmCutoff = New VALREVEX.VALREVEX.CheckBoxColored
+        Me.AlertOnLocalAuxAlarm = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.CompAlarmSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.AuxAlarmSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.PowerAlarmSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.Ds0UnitTestSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.Ds0UnitAlarmSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.CdaxTestSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.CdaxAlertSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.CdaxAlarmSentinelSet = New Global.VALREVEX.VALREVEX.CheckBoxColored
+        Me.EnableAlarmCutoff = New Global.VALREVEX.VALREVEX.CheckBoxColored
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label21 = New System.Windows.Forms.Label
         Me.Label20 = New System.Windows.Forms.Label
@@ -116,24 +116,24 @@ Partial Class valrevexFormCRelay
         Me.lblFC1 = New System.Windows.Forms.Label
         Me.lblFC2 = New System.Windows.Forms.Label
         Me.pCdaxAlarm = New valrevexRadioGroupBox
-        Me.CdaxAlarm1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CdaxAlarm2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxAlarm1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxAlarm2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.pCdaxAlert = New valrevexRadioGroupBox
-        Me.CdaxAlert3 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CdaxAlert1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CdaxAlert2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxAlert3 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxAlert1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxAlert2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.CdaxTest = New valrevexRadioGroupBox
-        Me.CdaxTest2 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CdaxTest1 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxTest2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CdaxTest1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.Ds0UnitAlarm = New valrevexRadioGroupBox
-        Me.Ds0UnitAlarm1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.Ds0UnitAlarm2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.Ds0UnitAlarm1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.Ds0UnitAlarm2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.Ds0UnitTest = New valrevexRadioGroupBox
-        Me.Ds0UnitTest2 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.Ds0UnitTest1 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.Ds0UnitTest2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.Ds0UnitTest1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.PowerAlarm = New valrevexRadioGroupBox
-        Me.PowerAlarm1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.PowerAlarm2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.PowerAlarm1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.PowerAlarm2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.lblPowerAlarm = New System.Windows.Forms.Label
         Me.lblCdaxTest = New System.Windows.Forms.Label
         Me.lblDs0UnitAlarm = New System.Windows.Forms.Label
@@ -141,13 +141,13 @@ Partial Class valrevexFormCRelay
         Me.lblCdaxAlert = New System.Windows.Forms.Label
         Me.lblCdaxAlarm = New System.Windows.Forms.Label
         Me.CompanionAlarm = New valrevexRadioGroupBox
-        Me.CompanionAlarm3 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CompanionAlarm1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.CompanionAlarm2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.CompanionAlarm3 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CompanionAlarm1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.CompanionAlarm2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.AuxAlarm = New valrevexRadioGroupBox
-        Me.AuxAlarm3 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.AuxAlarm1 = New VALREVEX.VALREVEX.RadioButtonColored
-        Me.AuxAlarm2 = New VALREVEX.VALREVEX.RadioButtonColored
+        Me.AuxAlarm3 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.AuxAlarm1 = New Global.VALREVEX.VALREVEX.RadioButtonColored
+        Me.AuxAlarm2 = New Global.VALREVEX.VALREVEX.RadioButtonColored
         Me.lblAuxAlarm = New System.Windows.Forms.Label
         Me.lblCompanionAlarm = New System.Windows.Forms.Label
         Me.grbFormC.SuspendLayout()

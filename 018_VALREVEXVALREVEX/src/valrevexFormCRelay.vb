@@ -9,7 +9,7 @@ Public Class valrevexFormCRelay
     Inherits System.Windows.Forms.UserControl
 #Region "Declarations"
 #Region "Interface Implementation"
-    Implements Service.DatapointCustomControl
+    Implements DatapointCustomControl
 #End Region
 
     Private m_grpindex As Integer = 0       'group index for each command
@@ -60,7 +60,7 @@ Public Class valrevexFormCRelay
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 #End Region
-    Public Event OnHelpDescriptionChange(ByVal sender As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal sender As String) Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #End Region
@@ -132,10 +132,10 @@ Public Class valrevexFormCRelay
     ' these are needed because the custom control has more than one datapoint; doing
     ' single datapoint configuration commands for these is dangerous, because some of the
     ' underlying datapoints have restricted access (RO, RW, WO)
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 #End Region
@@ -157,7 +157,7 @@ Public Class valrevexFormCRelay
         End Set
     End Property
 
-    Public ReadOnly Property ControlType() As DatapointCustomControlTypes Implements DatapointCustomControl.ControlType
+    Public ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.FormCRelay
         End Get
@@ -221,7 +221,7 @@ Public Class valrevexFormCRelay
         Return CShort(GetConfigureCount(BothSides))
     End Function
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -493,7 +493,7 @@ Public Class valrevexFormCRelay
     ''' <summary>called when a datapoint in the same group was committed without error but not by our control</summary>
     ''' <remarks>valrevexFormManager will assign each control in the same group the new data that was committed</remarks>
     Private Sub SetValue(ByVal DatapointIndex As Short, _
-            ByVal ArrayIndex As Short, ByVal value As Object) Implements DatapointCustomControl.SetValue
+            ByVal ArrayIndex As Short, ByVal value As Object)
         Try
             ' DatapointIndex arrives one-based, and the cases compare it against the zero-based
             ' indices found in Init. If two lookups returned the same index, only the first
@@ -539,7 +539,7 @@ Public Class valrevexFormCRelay
     End Sub
 
     ''' <summary>called to reset the control values back to their defaults</summary>
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Try
             ' Unlike ResetData, this also drops pending edits and the undo history.
             m_MaskMajorNow = m_MaskMajorVal
@@ -590,7 +590,7 @@ Public Class valrevexFormCRelay
         End Try
     End Sub
     ''' <summary>called to reset the control values back to their defaults</summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             ' This clears the display only; Val, Now and the undo entries are kept.
             m_Defaults = False

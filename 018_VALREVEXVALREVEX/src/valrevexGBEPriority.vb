@@ -123,7 +123,7 @@ Public Class valrevexGbePriority
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
 
         If m_IsEdited = True Then
             Dim counter As Integer
@@ -179,7 +179,7 @@ Public Class valrevexGbePriority
 
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
 
         If m_IsEdited = True Then
             Dim counter As Integer
@@ -239,7 +239,7 @@ Public Class valrevexGbePriority
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -344,7 +344,7 @@ Public Class valrevexGbePriority
         End Get
     End Property
 
-    Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Function ValueTag(ByVal Val As Object) As Byte
         ' Returns 0 for any value.
         ValueTag = 0
     End Function
@@ -757,7 +757,7 @@ Public Class valrevexGbePriority
             RaiseEvent PassError(ex, Me.Name & ".UpdateArrays")
         End Try
     End Sub
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' DatapointIndex arrives 1-based, as DatapointAndArrayIndices hands it out, while
             ' SourceIndex, MapIndex and DefaultIndex are 0-based group positions. ArrayIndex picks

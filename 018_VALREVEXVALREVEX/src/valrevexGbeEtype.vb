@@ -131,31 +131,31 @@ Public Class valrevexGbeEType
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    Private ReadOnly Property ControlType() As VALREVEX.VALREVEX.DatapointCustomControlTypes Implements VALREVEX.VALREVEX.valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.CustomControlGbeEType
         End Get
     End Property
 
-    Private ReadOnly Property GroupIndex() As Integer Implements VALREVEX.VALREVEX.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             Return grpindex
         End Get
     End Property
-    Public ReadOnly Property IsEdited() As Boolean Implements VALREVEX.VALREVEX.DatapointCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get
     End Property
-    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements VALREVEX.VALREVEX.DatapointCustomControl.ConfigureCount
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         'The BothSides parameter is always true for the UDT control. Therefore nothing is done with this parameter.
         Return GetConfigureCount()
     End Function
 
-    Private ReadOnly Property UndoCount() As Short Implements VALREVEX.VALREVEX.DatapointCustomControl.UndoCount
+    Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             If UndoValuesCollection.Count = 0 Then
                 Return 0
@@ -165,7 +165,7 @@ Public Class valrevexGbeEType
         End Get
     End Property
 
-    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements VALREVEX.VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             'Fill the datapointandarrayindices array
             Try
@@ -191,11 +191,11 @@ Public Class valrevexGbeEType
     ''' <summary>
     ''' Every value gets tag 0.
     ''' </summary>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements VALREVEX.VALREVEX.DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
-    Private ReadOnly Property Access() As VALREVEX.VALREVEX.DatapointAccess Implements VALREVEX.VALREVEX.DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             ' The control reports read access.
             Return DatapointAccess.AccessRead
@@ -203,7 +203,7 @@ Public Class valrevexGbeEType
     End Property
 
 
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements VALREVEX.VALREVEX.valrevexCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         ' Initialize the control
 
         Try
@@ -269,7 +269,7 @@ Public Class valrevexGbeEType
     ''' This restores every slot from the device values without sending anything. Undo history is
     ''' untouched.
     ''' </summary>
-    Private Sub Cancel() Implements VALREVEX.VALREVEX.DatapointCustomControl.Cancel
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
         ' Cancel all changes that were not configured to the device yet
         ' i.e. Undo all edits that were done so far on the dialog itself
         If m_IsEdited Then
@@ -282,7 +282,7 @@ Public Class valrevexGbeEType
         End If
     End Sub
 
-    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements VALREVEX.VALREVEX.DatapointCustomControl.Configure
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
         ' Configure all the changes done so far on the dialog  to the device
         ' assemble two arrays with values
         ' one for the edited values, the other one for the undo edits
@@ -377,7 +377,7 @@ Public Class valrevexGbeEType
         Return UndoCount
     End Function
 
-    Private Sub ConfigureDone(ByVal Result As VALREVEX.VALREVEX.ConfigureResult) Implements VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
 
             ' Set all configured changes as undoable
@@ -399,7 +399,7 @@ Public Class valrevexGbeEType
         End Try
     End Sub
 
-    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements VALREVEX.VALREVEX.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         ' Undo the last configuration
         ' i.e. configure the edits recovered from the undo list
         ' the values to set this undo are located in the values array and the undo indices
@@ -423,7 +423,7 @@ Public Class valrevexGbeEType
         End Try
     End Sub
 
-    Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements VALREVEX.VALREVEX.DatapointCustomControl.RefreshFromArray
+    Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements DatapointCustomControl.RefreshFromArray
 
         Try
             ' Device updates are ignored while edits are pending, so a refresh cannot overwrite a
@@ -451,7 +451,7 @@ Public Class valrevexGbeEType
 
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements VALREVEX.VALREVEX.DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         ' Set one datapoint's value from the device database
         Dim tmpEval As String
         Try
@@ -473,7 +473,7 @@ Public Class valrevexGbeEType
         End Try
     End Sub
 
-    Public Sub Reset() Implements VALREVEX.VALREVEX.DatapointCustomControl.Reset
+    Public Sub Reset()
         'This resets the custom control to the original (default) empty state.  This is called
         ' If a device is disconnected
         Try
@@ -490,7 +490,7 @@ Public Class valrevexGbeEType
     End Sub
 
 
-    Public Sub ResetData() Implements VALREVEX.VALREVEX.DatapointCustomControl.ResetData
+    Public Sub ResetData()
         'This resets the custom control to the original (default) empty state.  This is called
         ' If a device is disconnected
         Try

@@ -32,7 +32,7 @@ Partial Class valrevexGbeInRateLimit
 #Region "Datapoint-handling"
     Private m_IsEdited As Boolean
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             Select Case DatapointIndex - 1
                 Case LimitUni1Index
@@ -210,7 +210,7 @@ Partial Class valrevexGbeInRateLimit
         End Try
     End Sub
 
-    Public Sub Reset() Implements DatapointCustomControl.Reset
+    Public Sub Reset()
         Try
             Dim ArrayIndex As Integer
             For ArrayIndex = 0 To 7
@@ -243,7 +243,7 @@ Partial Class valrevexGbeInRateLimit
         End Try
     End Sub
 
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Dim ArrayIndex As Integer
             For ArrayIndex = 0 To 7

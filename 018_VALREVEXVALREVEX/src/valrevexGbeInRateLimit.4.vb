@@ -198,7 +198,7 @@ Partial Public Class valrevexGbeInRateLimit
     End Property
     ' tag value 0 means that value must be shown
     ' tag value <> 0 means that value must be hidden
-    Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Function ValueTag(ByVal Val As Object) As Byte
         ' Always 0, so every value is shown.
         ValueTag = CType(0, Byte)
     End Function

@@ -163,7 +163,7 @@ Partial Public Class valrevexGbeInRateLimit
 
 #Region "Datapoint interface "
 
-    Private Sub ConfigureDone(ByVal Result As valrevexEnums.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
 
         Try
 
@@ -171,14 +171,14 @@ Partial Public Class valrevexGbeInRateLimit
                 Select Case Result
                     ' On failure the edited flag stays set, so refreshes stay blocked and the
                     ' pending edits are kept.
-                    Case valrevexEnums.ConfigureResult.fail
+                    Case ConfigureResult.fail
                         'no changes
-                    Case valrevexEnums.ConfigureResult.success
+                    Case ConfigureResult.success
                         ' Clearing the flag lets the next RefreshFromArray load the values the
                         ' device now reports.
                         m_IsEdited = False
 
-                    Case valrevexEnums.ConfigureResult.ReadNeeded
+                    Case ConfigureResult.ReadNeeded
                         ' A read-needed result drops only the newest undo values entry, and the
                         ' edited flag stays set.
                         If UndoValuesCollection.Count > 0 Then

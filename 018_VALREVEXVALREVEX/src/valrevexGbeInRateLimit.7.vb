@@ -132,8 +132,8 @@ Implements DatapointCustomControl
 #End Region
 
 #Region " Public Event Declarations here"
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.OnPassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 #End Region
 
 End Class

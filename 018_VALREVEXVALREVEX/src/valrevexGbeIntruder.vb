@@ -144,19 +144,19 @@ Public Class valrevexGbeIntruder
     ''' This control passes no values or indices through these two methods; changes go out through
     ''' Configure.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
-    Private Event PassError As PassErrorHandler Implements DatapointCustomControl.OnError
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements DatapointCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             ControlType = DatapointCustomControlTypes.ValrevexGbeIntruder
         End Get
@@ -216,7 +216,7 @@ Public Class valrevexGbeIntruder
     ''' <summary>
     ''' The body is empty, so every value gets the Byte default of 0.
     ''' </summary>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
 
     End Function
 
@@ -226,7 +226,7 @@ Public Class valrevexGbeIntruder
         End Get
     End Property
 
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements DatapointCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Try
             Dim un As IUnit = Obj
             If un Is Nothing Then Exit Sub
@@ -477,7 +477,7 @@ Public Class valrevexGbeIntruder
         LongToMac += ":" & CStr((val \ &H100) And &HFF)
         LongToMac += ":" & CStr(val And &HFF)
     End Function
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' DatapointIndex arrives one higher than the stored index, matching the +1 in
             ' DatapointAndArrayIndices1.

@@ -119,32 +119,32 @@ Public Class valrevexGbeLatency
         ArrayIndices = Nothing
     End Sub
 
-    Public Event OnValueChange As ValueChangeHandler Implements Defs.DatapointCustomControl.OnValueChanged
+    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     Public Event OnHelpDescriptionChange(ByVal NewHelpString As String) Implements valrevexCustomControl.OnHelpDescriptionChange
-    Public Event OnError(ByVal Ex As System.Exception, ByVal Source As String) Implements Defs.valrevexCustomControl.OnError
+    Public Event OnError(ByVal Ex As System.Exception, ByVal Source As String) Implements valrevexCustomControl.OnError
 
-    Public ReadOnly Property ControlType() As Defs.DatapointCustomControlTypes Implements Defs.valrevexCustomControl.ControlType
+    Public ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
-            Return Defs.DatapointCustomControlTypes.valrevexCCRingHops
+            Return DatapointCustomControlTypes.valrevexCCRingHops
         End Get
     End Property
 
-    Public ReadOnly Property GroupIndex() As Integer Implements Defs.DatapointCustomControl.GroupIndex
+    Public ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             Return grpindex
         End Get
 
     End Property
-    Public Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Defs.DatapointCustomControl.ConfigureCount
+    Public Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         Return 0
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean Implements Defs.DatapointCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return False
         End Get
     End Property
-    Public ReadOnly Property UndoCount() As Short Implements Defs.DatapointCustomControl.UndoCount
+    Public ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             Return 0
         End Get
@@ -154,17 +154,17 @@ Public Class valrevexGbeLatency
         Return 0 'Nothing
     End Function
 
-    Public ReadOnly Property DatapointAndArrayIndices() As System.Array Implements Defs.DatapointCustomControl.DatapointAndArrayIndices
+    Public ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Nothing
         End Get
     End Property
 
-    Public ReadOnly Property Access() As Defs.DatapointAccess Implements Defs.DatapointCustomControl.Access
+    Public ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             ' The control only displays values. The Configure, Undo and value-array members
             ' therefore return Nothing or 0.
-            Return Defs.DatapointAccess.ReadOnlyAccess
+            Return DatapointAccess.ReadOnlyAccess
         End Get
     End Property
 #End Region
@@ -237,32 +237,32 @@ Public Class valrevexGbeLatency
         End Try
     End Sub
 
-    Public Sub RefreshFromArray(ByVal Va As System.Array) Implements Defs.DatapointCustomControl.RefreshFromArray
+    Public Sub RefreshFromArray(ByVal Va As System.Array) Implements DatapointCustomControl.RefreshFromArray
         If Me.Enabled Then
             ReDraw(Va)
         End If
     End Sub
 
-    Public Sub Cancel() Implements Defs.DatapointCustomControl.Cancel
+    Public Sub Cancel() Implements DatapointCustomControl.Cancel
 
     End Sub
 
-    Public Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements Defs.DatapointCustomControl.Configure
+    Public Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
         ConfigValues = Nothing
         ConfigIndices = Nothing
     End Sub
 
-    Public Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements Defs.DatapointCustomControl.Undo
+    Public Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Values = Nothing
         ArrayIndices = Nothing
     End Sub
 
 
-    Public Sub ConfigureDone(ByVal Result As Defs.ConfigureResult) Implements Defs.DatapointCustomControl.ConfigureDone
+    Public Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
 
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements Defs.DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
 
     End Sub
 
@@ -289,7 +289,7 @@ Public Class valrevexGbeLatency
     ''' <summary>
     ''' Unlike Reset, this leaves m_Initialized as it is, so the datapoint bindings remain in use.
     ''' </summary>
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Dim daLabel As Label
             For Each daLabel In pnlLatency.Controls

@@ -191,7 +191,7 @@ Public Class valrevexGbeLearn
     <DefaultValue(0), _
      Description("The subscription group index for this datapoint"), _
      Category("_VistaNET")> _
-     Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.SubcriptionGroupIndex
+     Public Property valrevexGrpIndex() As Integer
         Get
             valrevexGrpIndex = grpindex
         End Get
@@ -274,7 +274,7 @@ Public Class valrevexGbeLearn
     ''' <summary>
     ''' Idx runs 0 to 9, since the array has ten slots. Only 0 to 7 have a label in SetPortLabels.
     ''' </summary>
-    Default Public Property PortEnabled(ByVal Idx As Integer) As Boolean Implements valrevexCustomControl.PortEnabled
+    Default Public Property PortEnabled(ByVal Idx As Integer) As Boolean
         Get
             PortEnabled = m_PortEnabled(Idx)
         End Get
@@ -291,7 +291,7 @@ Public Class valrevexGbeLearn
         End Get
     End Property
 
-    Public Property Paddleboard() As Integer Implements valrevexCustomControl.Paddleboard
+    Public Property Paddleboard() As Integer
         Get
             Paddleboard = m_Pdlbrd
         End Get
@@ -300,7 +300,7 @@ Public Class valrevexGbeLearn
         End Set
     End Property
 
-    Public Property ModA() As Integer Implements valrevexCustomControl.ModuleA
+    Public Property ModA() As Integer
         Get
             ModA = m_ModA
         End Get
@@ -309,7 +309,7 @@ Public Class valrevexGbeLearn
         End Set
     End Property
 
-    Public Property ModB() As Integer Implements valrevexCustomControl.ModuleB
+    Public Property ModB() As Integer
         Get
             ModB = m_ModB
         End Get
@@ -325,7 +325,7 @@ Public Class valrevexGbeLearn
     '''''' control has modified for a Configure command.  This is only called if
     '''''' the control has been modified (IsEdited returned true).
     '''''' </SUMMARY>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' Values here are the raw Boolean, String and Integer settings, not the "Enable"/"-"
         ' strings that Configure sends. Entry n pairs with row n of GetIndicesArray, so both must
         ' walk the datapoints and ports in the same order.
@@ -388,7 +388,7 @@ Public Class valrevexGbeLearn
     '' control has modified for a Configure command.  This is only called if
     '' the control has been modified (IsEdited returned true).
     '' </SUMMARY>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         If m_IsEdited Then
             ' create an array that is large enough for all possible config values
             Dim TempArray As Object = Array.CreateInstance(System.Type.GetType("System.Object"), 126, 2)
@@ -552,7 +552,7 @@ Public Class valrevexGbeLearn
     ''' <summary>
     ''' Always 0, whatever the value.
     ''' </summary>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 

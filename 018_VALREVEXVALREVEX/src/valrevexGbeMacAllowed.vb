@@ -53,7 +53,7 @@ Public Class valrevexGbeMacAllowed
     Private m_PortMode As String = ""
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal Desc As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal Desc As String) Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Public Event onTableStateChanged(ByVal sender As Object, ByVal State As String)
 
@@ -247,10 +247,10 @@ Public Class valrevexGbeMacAllowed
     ''' <summary>
     ''' Always returns Nothing. Values leave this control through Configure and Undo.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 

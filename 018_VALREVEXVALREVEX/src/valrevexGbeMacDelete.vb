@@ -182,7 +182,7 @@ Public Class valrevexGbeMacDelete
     End Function
 
     ' Returns a reference to an array of data objects to be sent
-    Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Sub GetValueArray(ByRef Values As System.Array)
         Dim vals As Object
         If m_IsEdited Then
             Dim Idx As Integer
@@ -213,7 +213,7 @@ Public Class valrevexGbeMacDelete
     End Sub
 
     'Returns a 2 dimensional array of indices
-    Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Dim vals As Object
         If m_IsEdited Then
             Dim Idx As Integer
@@ -242,7 +242,7 @@ Public Class valrevexGbeMacDelete
     End Sub
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange(ByVal msg As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal msg As String) Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -305,7 +305,7 @@ Public Class valrevexGbeMacDelete
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -339,7 +339,7 @@ Public Class valrevexGbeMacDelete
     ''' Discards local edits by copying back the device values. ProcessComplete is raised whether or
     ''' not anything was edited.
     ''' </summary>
-    Public Sub Cancel()
+    Public Sub Cancel() Implements DatapointCustomControl.Cancel
         If m_IsEdited Then
             m_IsEdited = False
             For i As Integer = 0 To 22

@@ -128,7 +128,7 @@ Public Class valrevexGbeMacTable
 
     'events
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Public Event OnTableEmpty(ByVal TableState As String)
     Public Event OnMacSelected(ByVal idx As Integer, ByVal MacAddress As String, ByVal toDelete As Boolean)
@@ -137,7 +137,7 @@ Public Class valrevexGbeMacTable
 #Region "Property Declarations "
     <System.ComponentModel.Category("_VistaNET")> _
      <System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
-     Public Property valrevexDpName() As String Implements DatapointCustomControl.valrevexDpName
+     Public Property valrevexDpName() As String
         Get
             Return dpname
         End Get
@@ -150,7 +150,7 @@ Public Class valrevexGbeMacTable
     <System.ComponentModel.Category("_VistaNET")> _
     <System.ComponentModel.Description("The subscription group index for this datapoint")> _
     <System.ComponentModel.DefaultValue(0)> _
-    Public Property valrevexGrpIndex() As Integer Implements DatapointCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex
         End Get
@@ -316,7 +316,7 @@ Public Class valrevexGbeMacTable
     ''' Read-only custom control get array of values for current datapoint.
     ''' </summary>
     ''' <param name="Values">Array of values for the current datapoint.</param>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' The control hands out no values or indices through these calls.
         Values = Nothing
     End Sub
@@ -325,7 +325,7 @@ Public Class valrevexGbeMacTable
     ''' Read-only custom control get array of indices for current datapoint.
     ''' </summary>
     ''' <param name="ArrayIndices">Array indices for the current datapoint.</param>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 #End Region
@@ -577,7 +577,7 @@ Public Class valrevexGbeMacTable
         End Try
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object)
     End Sub
 
     ''' <summary>

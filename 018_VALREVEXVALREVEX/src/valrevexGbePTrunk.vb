@@ -148,7 +148,7 @@ Public Class valrevexGbePTrunk
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -425,7 +425,7 @@ Public Class valrevexGbePTrunk
         End Try
     End Sub
 
-    Public Sub Reset() Implements DatapointCustomControl.Reset
+    Public Sub Reset()
         Try
             Dim idx As Int32
             For idx = 0 To 59
@@ -440,7 +440,7 @@ Public Class valrevexGbePTrunk
         End Try
     End Sub
 
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Dim idx As Int32
             For idx = 0 To 59

@@ -286,10 +286,10 @@ Public Class valrevexGbePortInfo
     ''' <summary>
     ''' No values are exposed, since the control edits nothing.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements valrevexCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements valrevexCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -302,7 +302,7 @@ Public Class valrevexGbePortInfo
     ''' Raised with the help text for the control under the mouse, and with an empty string when the
     ''' mouse leaves.
     ''' </summary>
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #End Region
@@ -325,7 +325,7 @@ Public Class valrevexGbePortInfo
         Return 0
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return False
         End Get
@@ -343,7 +343,7 @@ Public Class valrevexGbePortInfo
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements valrevexCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -481,10 +481,10 @@ Public Class valrevexGbePortInfo
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
-    Public Sub Reset() Implements DatapointCustomControl.Reset
+    Public Sub Reset()
         Try
 
             ' Loop to clear all labels
@@ -505,7 +505,7 @@ Public Class valrevexGbePortInfo
         End Try
     End Sub
 
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             ' Loop to clear all datafields, but not CBW settings
             For Each ct As Control In pnlPortInfo.Controls

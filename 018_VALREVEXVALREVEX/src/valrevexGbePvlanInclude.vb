@@ -184,7 +184,7 @@ Public Class valrevexGbePvlanInclude
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    ReadOnly Property IsEdited() As Boolean Implements valrevexCustomControl.IsEdited
+    ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return Me.m_IsEdited
         End Get
@@ -267,7 +267,7 @@ Public Class valrevexGbePvlanInclude
     ''' <param name="Val">The Value to test for</param>
     ''' <returns>0</returns>
     ''' <remarks></remarks>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements valrevexCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 

@@ -1,7 +1,7 @@
 Imports valrevexObjects
 
 Partial Public Class valrevexGbePvlanMembers
-    Implements VALREVEX.DatapointCustomControl
+    Implements DatapointCustomControl
 
     ''' <summary>
     ''' Grid of fifteen VID cells for private-VLAN member ports, filled from the "Default Qvlan" and
@@ -150,13 +150,13 @@ Partial Public Class valrevexGbePvlanMembers
     'Datapoint level changes
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    ReadOnly Property ControlType() As VALREVEX.DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+    ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
-            ControlType = VALREVEX.DatapointCustomControlTypes.VALREVEX_pCC_GbePvlan
+            ControlType = DatapointCustomControlTypes.VALREVEX_pCC_GbePvlan
         End Get
     End Property
 
@@ -172,11 +172,11 @@ Partial Public Class valrevexGbePvlanMembers
         End Get
     End Property
 
-    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements VALREVEX.DatapointCustomControl.ConfigureCount
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         ConfigureCount = GetConfigureCount()
     End Function
 
-    Private ReadOnly Property UndoCount() As Short Implements VALREVEX.DatapointCustomControl.UndoCount
+    Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             If UndoValuesCollection.Count = 0 Then
                 UndoCount = 0
@@ -188,7 +188,7 @@ Partial Public Class valrevexGbePvlanMembers
         End Get
     End Property
 
-    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             'how many maximum indices will we need
             Dim ucount As Integer = 121
@@ -208,9 +208,9 @@ Partial Public Class valrevexGbePvlanMembers
         Return 0
     End Function
 
-    Private ReadOnly Property Access() As VALREVEX.DatapointAccess Implements VALREVEX.DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
-            Return VALREVEX.DatapointAccess.valrevexReadWrite
+            Return DatapointAccess.valrevexReadWrite
         End Get
     End Property
 
@@ -241,7 +241,7 @@ Partial Public Class valrevexGbePvlanMembers
         End Try
     End Sub
 
-    Private Sub Cancel() Implements VALREVEX.DatapointCustomControl.Cancel
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
         If m_IsEdited Then
             m_IsEdited = False
             Dim i As Integer
@@ -253,7 +253,7 @@ Partial Public Class valrevexGbePvlanMembers
         End If
     End Sub
 
-    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements VALREVEX.DatapointCustomControl.Configure
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
 
         ConfigValues = Nothing
         ConfigIndices = Nothing

@@ -397,7 +397,7 @@ Public Class valrevexGbeQvFilter
 
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType

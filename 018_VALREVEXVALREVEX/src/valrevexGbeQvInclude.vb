@@ -161,7 +161,7 @@ Public Class valrevexGbeQvInclude
   End Sub
 
   Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-  Public Event OnHelpDescriptionChange As HelpChangeHandler
+  Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
   Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -222,7 +222,7 @@ Public Class valrevexGbeQvInclude
     End Get
   End Property
 
-  Public Function ValueTag(ByVal Val As Object) As Byte Implements valrevexCustomControl.ValueTag
+  Public Function ValueTag(ByVal Val As Object) As Byte
     Return 0
   End Function
 

@@ -373,7 +373,7 @@ Partial Public Class valrevexGbeQvLanMembers
             dpQVLan = oGroup.Datapoints.Item(QVIndex)
             dpEMode = oGroup.Datapoints.Item(EModeIndex)
 
-            Dim bCanWrite As Boolean = DirectCast(myUnit, Service.Data.IPhysicalEntity).IsLocal()
+            Dim bCanWrite As Boolean = DirectCast(myUnit, Service.Data.IUnit).IsLocal()
             Dim nAccess As Short = dpQVLan.Access
             ' Read-only when access is 1 or less, or when bit 4 is set and the unit is not local.
             ' For example, access 5 is read-only on a remote unit but writable on a local one;
@@ -383,7 +383,7 @@ Partial Public Class valrevexGbeQvLanMembers
             m_IsEdited = False
 
             If Not Data Is Nothing Then
-                RefreshFromArray(Data)
+                DatapointCustomControl_RefreshFromArray(Data)
             End If
 
         Catch ex As Exception
@@ -625,7 +625,7 @@ Partial Public Class valrevexGbeQvLanMembers
         End Try
     End Sub
 
-    Private Sub DatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub DatapointCustomControl_SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' The incoming datapoint index is one-based, as reported by DatapointAndArrayIndices
             ' (QVIndex + 1), so one is taken off before matching against the zero-based indices
@@ -677,7 +677,7 @@ Partial Public Class valrevexGbeQvLanMembers
     ''' The device values are kept, so the next refresh copies them back into the working copies and
     ''' redraws.
     ''' </summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         For x As Integer = 0 To 49
             QVLanNow(x) = 0
             EModeNow(x) = ""

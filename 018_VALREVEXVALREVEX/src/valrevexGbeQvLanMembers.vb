@@ -135,8 +135,8 @@ Partial Public Class valrevexGbeQvLanMembers
     ''' only through a DatapointCustomControl reference, not through the concrete class type. Inside
     ''' the class they are raised with RaiseEvent as usual.
     ''' </summary>
-    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Private Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
-    Private Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Private Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    ' repeated on another piece of this class: Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 #End Region
 End Class

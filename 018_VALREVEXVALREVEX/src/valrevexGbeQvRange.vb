@@ -201,7 +201,7 @@ Public Class valrevexGbeQvRange
     '  interactively changes the control 
     '
     Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     '
     '  OnError event occurs whenever an error happens.
@@ -278,9 +278,9 @@ Public Class valrevexGbeQvRange
         Return 0
     End Function
 
-    Public ReadOnly Property Access() As Defs.DatapointAccess Implements DatapointCustomControl.Access
+    Public ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
-            Return Defs.DatapointAccess.ReadWrite
+            Return DatapointAccess.ReadWrite
         End Get
     End Property
 
@@ -420,7 +420,7 @@ Public Class valrevexGbeQvRange
     End Function
 
 
-    Public Sub ConfigureDone(ByVal Result As Defs.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Public Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             '
             '  if successfull then there is nothing more to do
@@ -430,10 +430,10 @@ Public Class valrevexGbeQvRange
                 Select Case Result
                     ' Completed keeps the undo entry. Failed falls through and drops it. Any other
                     ' result leaves both the entry and the edited flag unchanged.
-                    Case Defs.ConfigureResult.Completed
+                    Case ConfigureResult.Completed
                         m_IsEdited = False
                         Exit Sub
-                    Case Defs.ConfigureResult.Failed
+                    Case ConfigureResult.Failed
                     Case Else
                         Exit Sub
                 End Select

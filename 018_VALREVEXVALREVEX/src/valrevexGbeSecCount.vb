@@ -102,7 +102,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
     ''' Returns one value for each port whose pending clear flag differs from the read value, in
     ''' port order. It returns Nothing when there are no edits.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As Array)
 
         If m_IsEdited = True Then
             Dim ListCount As Integer
@@ -137,7 +137,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
     ''' <summary>
     ''' Each row pairs ClearIndex with the port number, in the same order as GetValueArray.
     ''' </summary>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
 
         If m_IsEdited = True Then
 
@@ -181,7 +181,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
     ' discrete region of the control, and is fired with an empty string when
     ' the mouse leaves the region.  This event is used to display help in the
     ' form designer.
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     ' Event which is fired when an error occurs and is used to notify the
     ' containng form of the error.
@@ -264,7 +264,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return CByte(0)
     End Function
 
@@ -615,7 +615,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
 
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
 
         Try
 

@@ -142,7 +142,7 @@ Public Class valrevexGbeSfpStatus
 #Region "DatapointCustomControl implementation"
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -234,7 +234,7 @@ Public Class valrevexGbeSfpStatus
         ConfigIndices = Nothing
     End Sub
 
-    Private Sub ConfigureDone(ByVal Result As Service.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
     End Sub
 
     Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo

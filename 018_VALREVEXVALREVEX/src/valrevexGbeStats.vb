@@ -172,7 +172,7 @@ Public Class valrevexGbeStats
     <System.ComponentModel.Description("The subscription group index for this datapoint"), _
     System.ComponentModel.Category("_VistaNET"), _
     System.ComponentModel.DefaultValue(0)> _
-    Public Property valrevexGrpIndex() As Integer Implements DatapointCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex
         End Get
@@ -223,11 +223,11 @@ Public Class valrevexGbeStats
     ''' Access is ReadOnly, so the value, index, configure and undo members hand back Nothing, 0 or
     ''' False.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' Not used
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ' Not used
         ArrayIndices = Nothing
     End Sub
@@ -436,7 +436,7 @@ Public Class valrevexGbeStats
     End Sub
 
     ' General pure virtual functions common to datapoint & sub group UserControls
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Exit Sub
     End Sub
 
@@ -472,7 +472,7 @@ Public Class valrevexGbeStats
     ''' This does the same clearing as Reset but keeps m_Initialized, so a later group index change
     ''' still triggers Reset.
     ''' </summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Try
             Dim lb As Label
             For Each lb In grbFrameCounts.Controls

@@ -106,7 +106,7 @@ Partial Public Class valrevexGbeStatus
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         'This control does not have value array
         Values = Nothing
     End Sub
@@ -117,7 +117,7 @@ Partial Public Class valrevexGbeStatus
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -133,7 +133,7 @@ Partial Public Class valrevexGbeStatus
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean Implements valrevexCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get
@@ -158,7 +158,7 @@ Partial Public Class valrevexGbeStatus
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val) As Byte Implements valrevexCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val) As Byte
         'This control does not have value tag
         Return CByte(0)
     End Function
@@ -275,7 +275,7 @@ Partial Public Class valrevexGbeStatus
     ''' <summary>
     ''' Values are only taken in through RefreshFromArray, so this call has no effect.
     ''' </summary>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             'This control does not allow setting of values
         Catch ex As Exception
@@ -283,7 +283,7 @@ Partial Public Class valrevexGbeStatus
         End Try
     End Sub
 
-    Public Sub Reset() Implements DatapointCustomControl.Reset
+    Public Sub Reset()
         Try
             'This sub will force the control into state #0 by clearing it's internal arrays (values from server...)
             Dim i As Integer
@@ -304,7 +304,7 @@ Partial Public Class valrevexGbeStatus
         End Try
     End Sub
 
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             'This sub will reset the memberdata array to default values, thus emulating that
             'a value changed event has occured (after reset)

@@ -111,7 +111,7 @@ Imports System.ComponentModel
     Private m_UnitOption As Int32 = 0
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Public Sub New()
@@ -413,7 +413,7 @@ Imports System.ComponentModel
     End Sub
 
     <Category("_VistaNET"), Description("Disable the text painting for this control.  Used to disable the control text output.")> _
-    Public Property valrevexDisableText() As Boolean Implements valrevexCustomControl.valrevexDisableText
+    Public Property valrevexDisableText() As Boolean
         Get
             Return Me.IsNotActive
         End Get
@@ -701,7 +701,7 @@ Imports System.ComponentModel
     End Property
 
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -1297,7 +1297,7 @@ Imports System.ComponentModel
 
 
 
-    Public Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Int16, ByVal ArrayIndex As Int16, ByVal Value As Object)
 
         'sets a datapoint in this control
 

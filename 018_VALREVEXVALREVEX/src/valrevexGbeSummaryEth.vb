@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 Partial Public Class valrevexGbeSummaryEth
     Inherits System.Windows.Forms.UserControl
-    Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl
+    Implements DatapointCustomControl
 
     Public Sub New()
         MyBase.New()
@@ -189,41 +189,41 @@ Partial Public Class valrevexGbeSummaryEth
         ArrayIndices = Nothing
     End Sub
 
-    Public Event OnValueChange(ByVal Value() As String, ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal IsEdited As Boolean) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.OnValueChanged
+    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange(ByVal value As String) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal value As String) Implements valrevexCustomControl.OnHelpDescriptionChange
 
-    Public Event PassError(ByVal ex As System.Exception, ByVal location As String) Implements Global.VALREVEX.Service.Interfaces.valrevexCustomControl.OnError
+    Public Event PassError(ByVal ex As System.Exception, ByVal location As String) Implements valrevexCustomControl.OnError
 
-    Public ReadOnly Property ControlType() As Global.VALREVEX.Service.Enums.DatapointCustomControlTypes Implements Global.VALREVEX.Service.Interfaces.valrevexCustomControl.ControlType
+    Public ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             ControlType = 57 'ControlType_SummaryEth
         End Get
     End Property
 
-    Public ReadOnly Property GroupIndex() As Integer Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.GroupIndex
+    Public ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             GroupIndex = grpindex
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             IsEdited = m_IsEdited
         End Get
     End Property
 
-    Public Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.ConfigureCount
+    Public Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         ConfigureCount = 0
     End Function
 
-    Public ReadOnly Property UndoCount() As Short Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.UndoCount
+    Public ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             UndoCount = 0
         End Get
     End Property
 
-    Public ReadOnly Property DatapointAndArrayIndices() As System.Array Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.DatapointAndArrayIndices
+    Public ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return (Nothing)
         End Get
@@ -233,7 +233,7 @@ Partial Public Class valrevexGbeSummaryEth
         Return (0)
     End Function
 
-    Public ReadOnly Property Access() As Global.VALREVEX.Service.Enums.DatapointAccess Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.Access
+    Public ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             Return (1)
         End Get
@@ -250,7 +250,7 @@ Partial Public Class valrevexGbeSummaryEth
     ''' Looks up the datapoint indices by name once. RefreshFromArray depends on them on every later
     ''' update.
     ''' </summary>
-    Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements Global.VALREVEX.Service.Interfaces.valrevexCustomControl.Init
+    Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Dim dsGroup As Service.Data.IGroup
         Try
 
@@ -304,7 +304,7 @@ Partial Public Class valrevexGbeSummaryEth
 
     End Sub
 
-    Sub Cancel() Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.Cancel
+    Sub Cancel() Implements DatapointCustomControl.Cancel
 
         ' Nothing is stored while editing, so cancelling only repaints from the last refreshed
         ' values.
@@ -315,16 +315,16 @@ Partial Public Class valrevexGbeSummaryEth
 
     End Sub
 
-    Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.Configure
+    Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
         ConfigValues = Nothing
         ConfigIndices = Nothing
     End Sub
 
-    Sub ConfigureDone(ByVal Result As Global.VALREVEX.Service.Enums.ConfigureResult) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.ConfigureDone
+    Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
 
     End Sub
 
-    Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.Undo
+    Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Values = Nothing
         ArrayIndices = Nothing
     End Sub
@@ -335,7 +335,7 @@ Partial Public Class valrevexGbeSummaryEth
     ''' ports copied before that keep their new values, Redraw is skipped, and the error goes out
     ''' through PassError.
     ''' </summary>
-    Sub RefreshFromArray(ByVal GroupData As System.Array) Implements Global.VALREVEX.Service.Interfaces.DatapointCustomControl.RefreshFromArray
+    Sub RefreshFromArray(ByVal GroupData As System.Array) Implements DatapointCustomControl.RefreshFromArray
         Dim tmpAssigned As Array
         Dim tmpAlmEnable As Array
         Dim tmpPortStatus As Array

@@ -101,7 +101,7 @@ Partial Public Class valrevexGbeTdmIn
     'ValueChange Event 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     ' HelpDescriptionChange Event 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     ' ErrorEvent
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
@@ -197,7 +197,7 @@ Partial Public Class valrevexGbeTdmIn
     <[Category]("_VistaNET"), _
     Description("The subscription group index for this datapoint"), _
     System.ComponentModel.DefaultValue(0)> _
-    Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex
         End Get
@@ -210,7 +210,7 @@ Partial Public Class valrevexGbeTdmIn
     <[Category]("_VistaNET"), _
     Description("Indicates whether or not we are in power user mode"), _
     System.ComponentModel.DefaultValue(True)> _
-    Public Property valrevexPowerMode() As Boolean Implements valrevexCustomControl.valrevexPowerMode
+    Public Property valrevexPowerMode() As Boolean
         Get
             Return m_PowerMode
         End Get
@@ -443,7 +443,7 @@ Partial Public Class valrevexGbeTdmIn
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -1004,7 +1004,7 @@ Partial Public Class valrevexGbeTdmIn
         End Try
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim tempVal As Integer
         Dim tempBool As Boolean
         Try
@@ -1106,7 +1106,7 @@ Partial Public Class valrevexGbeTdmIn
     ''' Clears both Val and Now, so nothing reads as pending. m_IsEdited and the display are left as
     ''' they are.
     ''' </summary>
-    Public Sub [Reset]() Implements DatapointCustomControl.Reset
+    Public Sub [Reset]()
         Try
 
             Dim i As Int32, j As Int32

@@ -94,11 +94,11 @@ Partial Public Class valrevexGbeTdmSlots
     Private nslots As Integer = 99
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Public Event KickCancel()
 
-    Private ReadOnly Property ControlType() As Service.DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.ATMTDMSlots
         End Get
@@ -216,7 +216,7 @@ Partial Public Class valrevexGbeTdmSlots
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -473,7 +473,7 @@ Partial Public Class valrevexGbeTdmSlots
         Return TotalCount
     End Function
 
-    Private Sub ConfigureDone(ByVal Result As Service.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             If Not m_IsEdited Then Exit Sub
             Select Case Result
@@ -510,7 +510,7 @@ Partial Public Class valrevexGbeTdmSlots
         End Try
     End Sub
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         If m_IsEdited Then
             Dim j As Integer
             Dim k As Integer
@@ -547,7 +547,7 @@ Partial Public Class valrevexGbeTdmSlots
     End Sub
 
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         If m_IsEdited Then
             Dim j As Integer
             Dim k As Integer
@@ -643,7 +643,7 @@ Partial Public Class valrevexGbeTdmSlots
 
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             Dim IsAssigned As Boolean
             ' Incoming datapoint indices are one above those stored by Init. ArrayIndex is used
@@ -698,7 +698,7 @@ Partial Public Class valrevexGbeTdmSlots
     ''' <summary>
     ''' Zeroes both Val and Now without redrawing or touching m_IsEdited.
     ''' </summary>
-    Public Sub Reset() Implements DatapointCustomControl.Reset
+    Public Sub Reset()
         Try
             Dim Tdm As Integer
             Dim Slot As Integer
@@ -717,7 +717,7 @@ Partial Public Class valrevexGbeTdmSlots
     End Sub
 
 
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Dim Tdm As Integer
             Dim Slot As Integer
@@ -738,7 +738,7 @@ Partial Public Class valrevexGbeTdmSlots
     ''' <summary>
     ''' Rebuilds the text, help tag, highlight and context menu of every cell from Now and Val.
     ''' </summary>
-    Public Sub Redraw() Implements DatapointCustomControl.Redraw
+    Public Sub Redraw()
         Try
             Dim txt As String
             Dim cid As Integer

@@ -173,7 +173,7 @@ Public Class valrevexGbeTraffLost
     ''' stream. The passed array is loaded with the values for the specific group.  This routine is not used by this control.
     ''' </remarks>
     ''' <param name="Values"></param>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
@@ -183,7 +183,7 @@ Public Class valrevexGbeTraffLost
     ''' This routine is not used by this control.
     ''' </remarks>
     ''' <paramref name="ArrayIndices">Array containing the object's View datapoint indices</paramref>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -196,7 +196,7 @@ Public Class valrevexGbeTraffLost
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
     ''' <summary>Links a Form's event handler to the class's help description change event.</summary>
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     ''' <summary>Links a Form's event handler to the class's custom control error event.</summary>
     ''' <remarks>This control is not used.  It simply passes along the custom control error event to the parent process.</remarks>
@@ -351,11 +351,11 @@ Public Class valrevexGbeTraffLost
     ''' <param name="DatapointIndex">Datapoint index to be set.</param>
     ''' <param name="ArrayIndex">Datapoint array index to be set. ArrayIndex ranges from 0 to 255.</param>
     ''' <param name="Value">Value of the datapoint.</param>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
     ''' <summary>Resets this instance of the control.</summary>
-    Public Sub Reset() Implements valrevexCustomControl.Reset
+    Public Sub Reset()
         ' The 64 test splits grid cells (TabIndex 0 to 47) from designer labels (70 and up). Cells
         ' lose their text and help tag, while headings and queue names keep their text and are
         ' only tagged "disabled".
@@ -376,7 +376,7 @@ Public Class valrevexGbeTraffLost
     End Sub
 
     ''' <summary>Resets the datapoint data for the current instance of the control.</summary>
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
         ' Unlike Reset, only cell text is cleared here. Tags stay, so hovering a cell still
         ' reports its last description.
         Dim Box As Label

@@ -24,7 +24,7 @@ Public Class valrevexGbeTraffPassed
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged      'Value Changed
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError                             'Pass error message back
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange                  'pass description when mouse enters cell
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange                  'pass description when mouse enters cell
 #End Region
 
 #Region "Declarations"
@@ -182,7 +182,7 @@ Public Class valrevexGbeTraffPassed
     ''' msgbox cstr(values(1,0))   'display 1st  datapoints 1st element
     ''' </code>
     ''' </example>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' No values are exposed. The host reads this control's data only through
         ' RefreshFromArray.
         Values = Nothing
@@ -206,7 +206,7 @@ Public Class valrevexGbeTraffPassed
     ''' msgbox cstr(values(1,0))   'display 1st  datapoints 1st element
     '''</code>
     ''' </example>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ' No indices are exposed because the control writes no datapoints.
         ArrayIndices = Nothing
     End Sub
@@ -233,7 +233,7 @@ Public Class valrevexGbeTraffPassed
     ''' Value = ValueTag(Cdb.DataPoints("SomeName").Value)
     '''</code>
     ''' </example>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ' The control holds no datapoint of its own. 0S converts to Byte 0, so this always
         ' returns 0.
         Return 0S                                           'Not used with this type
@@ -438,7 +438,7 @@ Public Class valrevexGbeTraffPassed
     ''' SetValue(index, 0, value)   'Change the array value
     '''</code>
     ''' </example>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
     ''' <summary>
@@ -454,7 +454,7 @@ Public Class valrevexGbeTraffPassed
     ''' Reset()
     '''</code>
     ''' </example>
-    Sub Reset() Implements valrevexCustomControl.Reset
+    Sub Reset()
         ' Resets the control: clears data cell text and all Tags. Every control is cast to
         ' Label, so a non-Label child would throw here; this method has no Try.
         Dim c As Control
@@ -485,7 +485,7 @@ Public Class valrevexGbeTraffPassed
     ''' ResetData()
     ''' </code>
     ''' </example>
-    Sub ResetData() Implements valrevexCustomControl.ResetData
+    Sub ResetData()
         ' Clears the data cell text only. Tags are kept, so hover help still works until the
         ' following RefreshFromArray.
         Dim c As Control
@@ -698,7 +698,7 @@ Public Class valrevexGbeTraffPassed
         Return 0S
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean Implements valrevexCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return False                      'Not used, always read only
         End Get

@@ -42,7 +42,7 @@ Partial Public Class valrevexGbeTrunkIn
 
     ' raised when the value has changed
     Private Event OnValueChange() Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal Desc As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal Desc As String) Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError(ByVal Exception As System.Exception, ByVal Where As String) Implements valrevexCustomControl.OnError
 
     Public Sub New()
@@ -270,7 +270,7 @@ Partial Public Class valrevexGbeTrunkIn
     End Property
 
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return Nothing
     End Function
 

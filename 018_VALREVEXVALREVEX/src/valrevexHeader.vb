@@ -11,7 +11,7 @@ Imports VALREVEX.Service.Extensions
     Private m_Unit As IUnit
     Private m_Datapoint As IDatapoint = Nothing
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Public Sub New()
@@ -116,7 +116,7 @@ Imports VALREVEX.Service.Extensions
         End Try
     End Sub
 
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
 
     End Sub
 End Class

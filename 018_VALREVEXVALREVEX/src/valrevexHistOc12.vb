@@ -109,7 +109,7 @@ Public Class valrevexHistOc12
 
 #Region " IValrevexCustomControl "
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal NewValue As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal NewValue As String) Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Private ReadOnly Property eControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
@@ -139,7 +139,7 @@ Public Class valrevexHistOc12
             Return Nothing
         End Get
     End Property
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 #End Region
@@ -252,7 +252,7 @@ Public Class valrevexHistOc12
         End Try
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
     Sub Reset()

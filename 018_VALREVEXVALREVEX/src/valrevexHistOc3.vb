@@ -106,64 +106,64 @@ Public Class valrevexHistOc3
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements VALREVEX.DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements VALREVEX.DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
-    Private Event OnValueChange As ValueChangeHandler Implements VALREVEX.DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements VALREVEX.DatapointCustomControl.OnHelpDescriptionChange
-    Private Event PassError As PassErrorHandler Implements VALREVEX.valrevexCustomControl.OnError
+    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    Private ReadOnly Property ControlType() As VALREVEX.DatapointCustomControlTypes Implements VALREVEX.valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
-            ControlType = VALREVEX.DatapointCustomControlTypes.valrevexDatapointBinaryArray
+            ControlType = DatapointCustomControlTypes.valrevexDatapointBinaryArray
         End Get
     End Property
 
-    Private ReadOnly Property GroupIndex() As Integer Implements VALREVEX.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             GroupIndex = grpindex
         End Get
     End Property
 
-    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements VALREVEX.DatapointCustomControl.ConfigureCount
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         ConfigureCount = 0
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean Implements VALREVEX.DatapointCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return False
         End Get
     End Property
 
-    Private ReadOnly Property UndoCount() As Short Implements VALREVEX.DatapointCustomControl.UndoCount
+    Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             Return 0
         End Get
     End Property
 
-    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Nothing
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements VALREVEX.DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
-    Private ReadOnly Property Access() As VALREVEX.DatapointAccess Implements VALREVEX.DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             ' The control only displays datapoints, so the edit, undo and configure members return
             ' nothing.
-            Return VALREVEX.DatapointAccess.valrevexDatapointAccessRO
+            Return DatapointAccess.valrevexDatapointAccessRO
         End Get
     End Property
 
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements VALREVEX.valrevexCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Try
             Dim Unit As Service.Data.IUnit = DirectCast(Obj, Service.Data.IUnit)
             If Unit Is Nothing Then Return
@@ -181,7 +181,7 @@ Public Class valrevexHistOc3
         End Try
     End Sub
 
-    Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements VALREVEX.DatapointCustomControl.RefreshFromArray
+    Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements DatapointCustomControl.RefreshFromArray
         Dim Start As Integer
         Dim Period As Integer
         Dim Completed As Integer
@@ -273,18 +273,18 @@ Public Class valrevexHistOc3
         End Try
     End Sub
 
-    Private Sub Cancel() Implements VALREVEX.DatapointCustomControl.Cancel
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
     End Sub
 
-    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements VALREVEX.DatapointCustomControl.Configure
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
         ConfigValues = Nothing
         ConfigIndices = Nothing
     End Sub
 
-    Private Sub ConfigureDone(ByVal Result As VALREVEX.ConfigureResult) Implements VALREVEX.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
     End Sub
 
-    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements VALREVEX.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Values = Nothing
         ArrayIndices = Nothing
     End Sub

@@ -108,16 +108,16 @@ Public Class valrevexIP
 #End Region
 
 #Region "DatapointCustomControl Implementation"
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Base.GetValueArray(Values)
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Base.GetIndicesArray(ArrayIndices)
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
@@ -259,7 +259,7 @@ Public Class valrevexIP
     ''' <summary>
     ''' Like Reset, this does not redraw; the boxes keep their text until the next ReDraw.
     ''' </summary>
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Base.Reset()
         Catch

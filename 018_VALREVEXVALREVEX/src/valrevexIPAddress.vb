@@ -104,7 +104,7 @@ Public Class valrevexIPAddress
     'Created:       
     'LastEdit:      
     '=========================================================
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     '=========================================================
     'Visibility:    Private
@@ -653,7 +653,7 @@ Public Class valrevexIPAddress
     'Created:       
     'LastEdit:      
     '=========================================================
-    Public Sub ResetData() Implements DatapointCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Base.Reset()
         Catch

@@ -108,7 +108,7 @@ Public Class valrevexJIFport
     ' These are the only classroom events that the CustomControl should implement
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     ' Grid coordinates
     Const jpX As Integer = 95, jpY As Integer = 150, jpW As Integer = 266, jpH As Integer = 100
@@ -286,7 +286,7 @@ Public Class valrevexJIFport
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -594,7 +594,7 @@ Public Class valrevexJIFport
     ''' <param name="Value">The new value of the array index.</param>
     ''' <remarks>REQUIREMENT: all Grid dps are in same group</remarks>
     ''' <remarks>From VALREVEXDesigner - UpdateFromVALREVEX(DatapointIndex,ArrayIndex,Data)</remarks>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim val As Integer
         Dim but As Control
         Dim BtnSel As Integer

@@ -392,7 +392,7 @@ Partial Public Class valrevexJvtData
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
     End Sub
 
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
 
 #End Region
@@ -401,7 +401,7 @@ Partial Public Class valrevexJvtData
     ''' Clears the data cells and marks the control unbound. valrevexGrpIndex and valrevexJifMode then
     ''' skip their own Reset until Init runs again.
     ''' </summary>
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Dim ctrl As Label
 
         Try
@@ -425,7 +425,7 @@ Partial Public Class valrevexJvtData
     ''' Clears the data cells like Reset but keeps m_Initialized, so later property changes still
     ''' clear the grid.
     ''' </summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Dim ctrl As Label
 
         Try

@@ -101,9 +101,9 @@ Partial Public Class valrevexJvtData
 #Region " Event Definitions "
 
     'The Event
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #End Region
 

@@ -173,12 +173,12 @@ Public Class valrevexLabel
 #Region " VistaControl Interface "
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes _
-        Implements DatapointCustomControl.ControlType
+        Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.Label
         End Get

@@ -178,22 +178,22 @@ Public Class valrevexMAC
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    Private ReadOnly Property valrevexCustomControl_ControlType() As Service.VUC.DatapointCustomControlTypes Implements Service.VUC.valrevexCustomControl.ControlType
+    Private ReadOnly Property valrevexCustomControl_ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.valrevexMAC
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_GroupIndex() As Integer Implements Service.VUC.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property DatapointCustomControl_GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             Return Base.GroupIndex
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_Access() As Service.VUC.DatapointAccess Implements Service.VUC.DatapointCustomControl.Access
+    Private ReadOnly Property DatapointCustomControl_Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             Return Base.Access
         End Get
@@ -202,23 +202,23 @@ Public Class valrevexMAC
     ''' <summary>
     ''' BothSides is not passed on; the count comes from Base alone.
     ''' </summary>
-    Private Function DatapointCustomControl_ConfigureCount(ByVal BothSides As Boolean) As Short Implements Service.VUC.DatapointCustomControl.ConfigureCount
+    Private Function DatapointCustomControl_ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         Return Base.ConfigureCount()
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean Implements Service.VUC.DatapointCustomControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return Base.IsEdited
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_UndoCount() As Short Implements Service.VUC.DatapointCustomControl.UndoCount
+    Private ReadOnly Property DatapointCustomControl_UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             Return Base.UndoCount
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_DatapointAndArrayIndices() As System.Array Implements Service.VUC.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointCustomControl_DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Base.DatapointAndArrayIndices
         End Get
@@ -233,7 +233,7 @@ Public Class valrevexMAC
     ''' RefreshFromArray, SetValue and ReDraw all check Me.Enabled first, so after a failed Init
     ''' they do nothing.
     ''' </summary>
-    Private Sub valrevexCustomControl_Init(ByVal Obj As Object, ByVal Data As System.Array) Implements Service.VUC.valrevexCustomControl.Init
+    Private Sub valrevexCustomControl_Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Dim myUnit As IUnit
 
         Try
@@ -259,7 +259,7 @@ Public Class valrevexMAC
         End Try
     End Sub
 
-    Private Sub Cancel() Implements Service.VUC.DatapointCustomControl.Cancel
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
         Try
             If Me.Enabled Then
                 'Reinit values
@@ -271,7 +271,7 @@ Public Class valrevexMAC
         End Try
     End Sub
 
-    Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements Service.VUC.DatapointCustomControl.Configure
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Configure
         Try
             If Me.Enabled AndAlso Not (Me.Base.IsReadOnly) Then
                 'Configure datapoint
@@ -281,7 +281,7 @@ Public Class valrevexMAC
         End Try
     End Sub
 
-    Private Sub ConfigureDone(ByVal Result As Service.VUC.ConfigureResult) Implements Service.VUC.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             If Me.Enabled Then
                 Base.ConfigureDone(Result)
@@ -292,7 +292,7 @@ Public Class valrevexMAC
         End Try
     End Sub
 
-    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements Service.VUC.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Try
             If Me.Enabled Then
                 Base.Undo(Values, ArrayIndices)
@@ -303,7 +303,7 @@ Public Class valrevexMAC
         End Try
     End Sub
 
-    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements Service.VUC.DatapointCustomControl.RefreshFromArray
+    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements DatapointCustomControl.RefreshFromArray
         Try
             If Me.Enabled AndAlso Va IsNot Nothing Then
                 ' Redraw only when Base reports that it took a value from the array.

@@ -107,7 +107,7 @@ Public Class valrevexOverheadAlloc
 		End Set
 	End Property
 
-	<Category("_VistaNET"), Description("The subscription group index for this datapoint"), DefaultValue(0)> Public Property valrevexGrpIndex() As Integer Implements DatapointCustomControl.valrevexGrpIndex, valrevexCustomControl.valrevexGrpIndex
+	<Category("_VistaNET"), Description("The subscription group index for this datapoint"), DefaultValue(0)> Public Property valrevexGrpIndex() As Integer
 		Get
 			Return m_grpIndex
 		End Get
@@ -116,7 +116,7 @@ Public Class valrevexOverheadAlloc
 		End Set
 	End Property
 
-	<Category("_VistaNET"), Description("The colunm number in the set of columns (if more than 1), zero-based")> Public Property valrevexDpArrayIndex() As Short Implements DatapointCustomControl.valrevexDpArrayIndex
+	<Category("_VistaNET"), Description("The colunm number in the set of columns (if more than 1), zero-based")> Public Property valrevexDpArrayIndex() As Short
 		Get
 			Return m_dpArrayIndex
 		End Get
@@ -125,19 +125,19 @@ Public Class valrevexOverheadAlloc
 		End Set
 	End Property
 
-	Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+	Public Sub GetValueArray(ByRef Values As System.Array)
 		' Values live in the checkboxes and the combo, not in an array handed to the host.
 		Values = Nothing
 		'No values stored in the control
 	End Sub
 
-	Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+	Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
 		ArrayIndices = Nothing
 		'No exact indices in array
 	End Sub
 
 	Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-	Public Event OnHelpDescriptionChange As HelpChangeHandler
+	Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
 	Public Event OnError(ByVal ex As System.Exception, ByVal Source As String) Implements valrevexCustomControl.OnError
 
@@ -207,7 +207,7 @@ Public Class valrevexOverheadAlloc
 		End Get
 	End Property
 
-	Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+	Function ValueTag(ByVal Val As Object) As Byte
 		Return Nothing
 	End Function
 
@@ -487,7 +487,7 @@ Public Class valrevexOverheadAlloc
 		End Try
 	End Sub
 
-	Public Sub Reset() Implements valrevexCustomControl.Reset
+	Public Sub Reset()
 		Dim icount As Integer
 		Try
 			m_NMSLocPrevIndex = -1
@@ -523,7 +523,7 @@ Public Class valrevexOverheadAlloc
 		End Try
 	End Sub
 
-	Public Sub ResetData() Implements valrevexCustomControl.ResetData
+	Public Sub ResetData()
 		Dim icount As Integer
 		Try
 			Me.NmsModeComboBox.SelectedIndex = -1
@@ -539,7 +539,7 @@ Public Class valrevexOverheadAlloc
 		End Try
 	End Sub
 
-	Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+	Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
 		Dim _DpIndex As Integer
 		Dim sIndex As Integer
 		Dim state As Boolean

@@ -98,63 +98,63 @@ Public Class valrevexQTraffLost
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements VALREVEX.valrevexCustomControl.OnHelpDescriptionChange
-    Private Event PassError As PassErrorHandler Implements VALREVEX.valrevexCustomControl.OnError
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-    Private ReadOnly Property valrevexCustomControl_ControlType() As VALREVEX.DatapointCustomControlTypes Implements VALREVEX.valrevexCustomControl.ControlType
+    Private ReadOnly Property valrevexCustomControl_ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             valrevexCustomControl_ControlType = DatapointCustomControlTypes.valrevexQueueFramesLost
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_GroupIndex() As Integer Implements VALREVEX.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property DatapointCustomControl_GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             DatapointCustomControl_GroupIndex = grpindex
         End Get
     End Property
 
-    Private Function DatapointCustomControl_ConfigureCount(ByVal BothSides As Boolean) As Short Implements VALREVEX.DatapointCustomControl.ConfigureCount
+    Private Function DatapointCustomControl_ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         Return 0
     End Function
 
-    Public ReadOnly Property IsEdited() As Boolean Implements VALREVEX.CommandControl.IsEdited
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             IsEdited = False
         End Get
     End Property
 
-    Private ReadOnly Property DatapointCustomControl_UndoCount() As Short Implements VALREVEX.DatapointCustomControl.UndoCount
+    Private ReadOnly Property DatapointCustomControl_UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             DatapointCustomControl_UndoCount = 0
         End Get
     End Property
-    Private ReadOnly Property DatapointCustomControl_DatapointAndArrayIndices() As System.Array Implements VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointCustomControl_DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Nothing
         End Get
     End Property
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements VALREVEX.DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ValueTag = 0
     End Function
     ''' <summary>
     ''' The control only displays values, so the configure, undo and value members return empty
     ''' results.
     ''' </summary>
-    Private ReadOnly Property DatapointCustomControl_Access() As VALREVEX.DatapointAccess Implements VALREVEX.DatapointCustomControl.Access
+    Private ReadOnly Property DatapointCustomControl_Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             Return DatapointAccess.Read_Only
         End Get
     End Property
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements VALREVEX.valrevexCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Try
             Dim Unit As IUnit
             Dim Grp As IGroup
@@ -180,22 +180,22 @@ Public Class valrevexQTraffLost
 
     End Sub
 
-    Private Sub Cancel() Implements VALREVEX.DatapointCustomControl.Cancel
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
         'do nothing since this control has no configure buttons
     End Sub
-    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements VALREVEX.DatapointCustomControl.Configure
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
         ConfigValues = Nothing
         ConfigIndices = Nothing
     End Sub
 
-    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements VALREVEX.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Values = Nothing
         ArrayIndices = Nothing
     End Sub
-    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements VALREVEX.DatapointCustomControl.RefreshFromArray
+    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements DatapointCustomControl.RefreshFromArray
         If Me.Enabled Then ReDraw(Va)
     End Sub
-    Private Sub ConfigureDone(ByVal Result As VALREVEX.ConfigureResult) Implements VALREVEX.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         'do nothing since this control has no configure buttons
     End Sub
     Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)

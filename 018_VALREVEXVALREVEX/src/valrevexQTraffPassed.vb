@@ -154,12 +154,12 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
     '=================================================================
     'If a control uses more Datapoint Values it suppose to fill "Values" and "ArrayIndices" to the value array,
     'and array index to VALREVEX.Service.Data the neccessary values of its properties. (e.g.: if it contains 2 datapoints).
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
         ' valrevexCustomControls(None) should implement this individualy
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
         ' valrevexCustomControls(None) should implement this individualy
     End Sub
@@ -168,12 +168,12 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
 
 #Region " Datapoint handling "
 
-    Private Event OnValueChange As ValueChangeHandler Implements Service.Data.DatapointCustomControl.OnValueChanged
+    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements Service.Data.DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     'If error occus
-    Private Event PassError As PassErrorHandler Implements Service.Data.valrevexCustomControl.OnError
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #End Region ' Datapoint handling
 
@@ -183,10 +183,10 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
     'Get control type
     'This property is NOT belongs to the object property list
     'In runmode only
-    Private ReadOnly Property ControlType() As Service.Data.DatapointCustomControlTypes _
-         Implements Service.Data.valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes _
+         Implements valrevexCustomControl.ControlType
         Get
-            Return VALREVEXDatapointCustomControlTypes.Driver_OBC_QNE_TTN_CountersOutCommon
+            Return DatapointCustomControlTypes.Driver_OBC_QNE_TTN_CountersOutCommon
         End Get
     End Property
 
@@ -194,7 +194,7 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
     'Get one channel's - half (only array part) - Data tab
     'This property is NOT belongs to the object property list
     'In runmode only
-    Private ReadOnly Property GroupIndex() As Integer Implements Service.Data.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             Return CInt(grpindex)
         End Get
@@ -221,19 +221,19 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
         End Get
     End Property
 
-    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements Service.Data.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Nothing
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
     'Indicates the data is read or write
-    Private ReadOnly Property Access() As Service.Data.DatapointAccess Implements _
-        Service.Data.DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements _
+        DatapointCustomControl.Access
         Get
             ' The control only reads values. The configure, undo and set-value members
             ' therefore return Nothing or zero, or do nothing.
@@ -304,7 +304,7 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
         If Me.Enabled Then ReDraw(Va) 'Refrash only if in datapoints are active
     End Sub
 
-    Private Sub ConfigureDone(ByVal Result As Service.ConfigureResult) Implements Service.Data.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         'Bo need, if set value not exists
     End Sub
 
@@ -318,7 +318,7 @@ Public Class valrevexQTraffPassed : Inherits System.Windows.Forms.UserControl
 #Region " Set value "
 
     Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) _
- Implements Service.Data.DatapointCustomControl.SetValue
+
         'Not need, ity only for set one value only!
     End Sub
 

@@ -45,7 +45,7 @@ Public Class valrevexQvLanMembers
 
     'Interface events
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal desc As String) Implements valrevexCustomControl.OnHelpDescriptionChanged
+    Public Event OnHelpDescriptionChange(ByVal desc As String) Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     ''' <summary>
@@ -166,7 +166,7 @@ Public Class valrevexQvLanMembers
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 
@@ -180,7 +180,7 @@ Public Class valrevexQvLanMembers
     ''' grpindex is 1-based, and dpindex is stored 1-based as well (name lookup + 1). Any
     ''' failure here disables the whole control.
     ''' </summary>
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements DatapointCustomControl.Init, valrevexCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Try
             Dim tmpAccess As Short
             Dim tmpLocal As Boolean
@@ -435,7 +435,7 @@ Public Class valrevexQvLanMembers
     <System.ComponentModel.Category("_VistaNET"), _
 System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
     Public Property valrevexDpName() As String _
-        Implements valrevexCustomControl.DpName
+
 
         Get
             Return (Me.dpname)
@@ -447,8 +447,8 @@ System.ComponentModel.Description("The datapoint name from units.xml this contro
     <System.ComponentModel.DefaultValue(0), _
     System.ComponentModel.Description("The subscription group index for this datapoint"), _
     System.ComponentModel.Category("_VistaNET")> _
-    Public Property valrevexGrpIndex() As Integer _
-        Implements valrevexCustomControl.GroupIndex
+    Public Property valrevexGrpIndex() As Integer
+
 
         Get
             Return (grpindex)

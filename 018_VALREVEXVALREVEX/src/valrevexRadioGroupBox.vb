@@ -106,7 +106,7 @@ Public Class valrevexRadioGroupBox
     Private useOwnStatusColor As Boolean = False
 
     <Category("_VistaNET"), Description("Disable the text painting for this control.  Used to disable the control text output.")> _
-    Property valrevexDisableText() As Boolean Implements valrevexCustomControl.valrevexDisableText
+    Property valrevexDisableText() As Boolean
         Get
             Return Base.CtrlIsNotActive
         End Get
@@ -124,7 +124,7 @@ Public Class valrevexRadioGroupBox
         Base.GetIndicesArray(ArrayIndices)
     End Sub
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
@@ -160,7 +160,7 @@ Public Class valrevexRadioGroupBox
             Return Base.DatapointAndArrayIndices
         End Get
     End Property
-    Function ValueTag(ByVal Val As Object) As Byte Implements valrevexCustomControl.ValueTag
+    Function ValueTag(ByVal Val As Object) As Byte
         Return Base.ValueTag(Val)
     End Function
     Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
@@ -258,7 +258,7 @@ Public Class valrevexRadioGroupBox
             If Base.GetValueFromArray(Va) Then ReDraw()
         End If
     End Sub
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         If Me.Enabled AndAlso Not Base.IsReadOnly Then
             Base.SetValue(DatapointIndex, ArrayIndex, Value)
             ReDraw()

@@ -70,7 +70,7 @@ Public Class valrevexSpinBoxInt
 
 
     <Description("The datapoint name from units.xml this control binds to"), Category("_VistaNET")> _
-    Public Property valrevexDpName() As String Implements DatapointCustomControl.valrevexDpName
+    Public Property valrevexDpName() As String
         Get
             Return Base.dpname
         End Get
@@ -81,7 +81,7 @@ Public Class valrevexSpinBoxInt
 
 
     <Description("The array index of the datapoint this control binds to"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexDpArrayIndex() As Integer Implements DatapointCustomControl.valrevexDpArrayIndex
+    Public Property valrevexDpArrayIndex() As Integer
         Get
             Return Base.DpArrayIndex
         End Get
@@ -92,7 +92,7 @@ Public Class valrevexSpinBoxInt
 
 
     <Description("The subscription group index for this datapoint"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexGrpIndex() As Integer Implements DatapointCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return Base.GroupIndex
         End Get
@@ -125,7 +125,7 @@ Public Class valrevexSpinBoxInt
 
 
     <Description("The datapoint value can be taken only from specified group or from any available"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexSpareGroupIndex() As Integer Implements DatapointCustomControl.valrevexSpareGroupIndex
+    Public Property valrevexSpareGroupIndex() As Integer
         Get
             Return Base.SpareGroupIndex
         End Get
@@ -135,7 +135,7 @@ Public Class valrevexSpinBoxInt
     End Property
 
     <Category("_VistaNET"), Description("Disable the text painting for this control.  Used to disable the control text output."), DefaultValue(False)> _
-    Public Property valrevexDisableText() As Boolean Implements DatapointCustomControl.valrevexDisableText
+    Public Property valrevexDisableText() As Boolean
         Get
             Return Base.CtrlIsNotActive
         End Get
@@ -161,11 +161,11 @@ Public Class valrevexSpinBoxInt
 
 #Region "Custom Control Interfaces"
 
-    Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Sub GetValueArray(ByRef Values As System.Array)
         Base.GetValueArray(Values)
     End Sub
 
-    Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Base.GetIndicesArray(ArrayIndices)
     End Sub
 
@@ -341,7 +341,7 @@ Public Class valrevexSpinBoxInt
     ''' <summary>
     ''' Shadows any inherited member of this name.
     ''' </summary>
-    Shadows Event OnHelpDescriptionChange As HelpChangeHandler
+    Shadows Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
 #End Region
 

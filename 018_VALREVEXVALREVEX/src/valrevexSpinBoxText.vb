@@ -15,7 +15,7 @@ Public Class valrevexSpinBoxText
     Private Base As New valrevexDatapointBase(Me, True)
 
     <Description("The datapoint name from units.xml this control binds to"), Category("_VistaNET")> _
-    Public Property valrevexDpName() As String Implements valrevexCustomControl.valrevexDpName
+    Public Property valrevexDpName() As String
         Get
             ' Each bound property forwards to Base, so designer values are held there and not in
             ' this control.
@@ -27,7 +27,7 @@ Public Class valrevexSpinBoxText
     End Property
 
     <Description("The array index of the datapoint this control binds to"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexDpArrayIndex() As Integer Implements valrevexCustomControl.valrevexDpArrayIndex
+    Public Property valrevexDpArrayIndex() As Integer
         Get
             Return Base.DpArrayIndex
         End Get
@@ -37,7 +37,7 @@ Public Class valrevexSpinBoxText
     End Property
 
     <Description("The subscription group index for this datapoint"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return Base.GroupIndex
         End Get
@@ -47,7 +47,7 @@ Public Class valrevexSpinBoxText
     End Property
 
     <Description("The datapoint value can be taken only from specified group or from any available"), Category("_VistaNET"), DefaultValue(0)> _
-    Public Property valrevexSpareGroupIndex() As Integer Implements valrevexCustomControl.valrevexSpareGroupIndex
+    Public Property valrevexSpareGroupIndex() As Integer
         Get
             Return Base.SpareGroupIndex
         End Get
@@ -60,7 +60,7 @@ Public Class valrevexSpinBoxText
     ''' Besides hiding the text, True also makes the control read-only and sends focus past it.
     ''' </summary>
     <Description("Disable the text painting for this control.  Used to disable the control text output."), Category("_VistaNET"), DefaultValue(False)> _
-    Public Property valrevexDisableText() As Boolean Implements valrevexCustomControl.valrevexDisableText
+    Public Property valrevexDisableText() As Boolean
         Get
             Return Base.CtrlIsNotActive
         End Get
@@ -84,11 +84,11 @@ Public Class valrevexSpinBoxText
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As Array) Implements valrevexCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As Array)
         Base.GetValueArray(Values)
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As Array) Implements valrevexCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As Array)
         Base.GetIndicesArray(ArrayIndices)
     End Sub
 
@@ -114,7 +114,7 @@ Public Class valrevexSpinBoxText
         End Get
     End Property
 
-    Private ReadOnly Property Access() As Service.Data.DatapointAccess Implements DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             Return Base.Access
         End Get
@@ -142,7 +142,7 @@ Public Class valrevexSpinBoxText
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return Base.ValueTag(Val)
     End Function
 
@@ -230,7 +230,7 @@ Public Class valrevexSpinBoxText
     End Sub
 
     'SET VALUE TO DATAPOINT VALUE ARRAY
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         If Enabled = False Then Exit Sub
         If Not Base.IsReadOnly Then
             Base.SetValue(DatapointIndex, ArrayIndex, Value)
@@ -239,7 +239,7 @@ Public Class valrevexSpinBoxText
     End Sub
 
     'Reset
-    Public Sub Reset() Implements valrevexCustomControl.Reset
+    Public Sub Reset()
         Base.Reset()
         RemoveHandler TextChanged, AddressOf valrevexTextChanged
         ' Unlike ResetData, this also drops the selected item.
@@ -248,7 +248,7 @@ Public Class valrevexSpinBoxText
         AddHandler TextChanged, AddressOf valrevexTextChanged
     End Sub
 
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
         Base.ResetData()
         RemoveHandler TextChanged, AddressOf valrevexTextChanged
         Text = ""

@@ -159,32 +159,32 @@ Partial Public Class valrevexSpinBoxDec
         End Get
     End Property
 
-    Sub GetValueArray(ByRef Values As System.Array) Implements Interfaces.DatapointCustomControl.GetValueArray
+    Sub GetValueArray(ByRef Values As System.Array)
         Base.GetValueArray(Values)
     End Sub
 
-    Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements Interfaces.DatapointCustomControl.GetIndicesArray
+    Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         Base.GetIndicesArray(ArrayIndices)
     End Sub
     ''' <summary>
     ''' These members are private and reached only through the interfaces they implement.
     ''' </summary>
-    Private Event OnValueChange As ValueChangeHandler Implements Interfaces.DatapointCustomControl.OnValueChanged
-    Event OnHelpDescriptionChange(ByVal HelpDescription As String) Implements Interfaces.DatapointCustomControl.OnHelpDescriptionChange
-    Private Event PassError As PassErrorHandler Implements Interfaces.valrevexCustomControl.OnError
-    Private ReadOnly Property ControlType() As Interfaces.DatapointCustomControlTypes Implements Interfaces.valrevexCustomControl.ControlType
+    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    Event OnHelpDescriptionChange(ByVal HelpDescription As String) Implements valrevexCustomControl.OnHelpDescriptionChange
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return DatapointCustomControlTypes.SpinBox2
         End Get
     End Property
 
-    Private ReadOnly Property GroupIndex() As Integer Implements Interfaces.DatapointCustomControl.GroupIndex
+    Private ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
         Get
             Return Base.GroupIndex
         End Get
     End Property
 
-    Private ReadOnly Property Access() As DatapointAccess Implements Interfaces.DatapointCustomControl.Access
+    Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
             Return Base.Access
         End Get
@@ -196,7 +196,7 @@ Partial Public Class valrevexSpinBoxDec
         End Get
     End Property
 
-    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Interfaces.DatapointCustomControl.ConfigureCount
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
         ' While the user is typing, the text is not yet in Base. Reporting 1 lets the host treat
         ' the control as having a pending change before ValueChanged commits it.
         If isTyping = True Then
@@ -207,13 +207,13 @@ Partial Public Class valrevexSpinBoxDec
 
     End Function
 
-    Private ReadOnly Property UndoCount() As Short Implements Interfaces.DatapointCustomControl.UndoCount
+    Private ReadOnly Property UndoCount() As Short Implements DatapointCustomControl.UndoCount
         Get
             Return Base.UndoCount
         End Get
     End Property
 
-    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements Interfaces.DatapointCustomControl.DatapointAndArrayIndices
+    Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
             Return Base.DatapointAndArrayIndices
         End Get
@@ -230,7 +230,7 @@ Partial Public Class valrevexSpinBoxDec
         End Try
     End Function
 
-    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements Interfaces.valrevexCustomControl.Init
+    Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Dim sdk_Datapoint As Global.VALREVEX.Service.Data.IUnit
         Try
             ' Obj is converted implicitly to IUnit. An object of another type throws and is
@@ -280,7 +280,7 @@ Partial Public Class valrevexSpinBoxDec
     End Sub
 
 
-    Private Sub ConfigureDone1(ByVal Result As valrevexCustomControl.ConfigureResult) Implements Interfaces.DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone1(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             If Me.Enabled = True Then
                 Base.ConfigureDone(Result)
@@ -292,7 +292,7 @@ Partial Public Class valrevexSpinBoxDec
         End Try
     End Sub
 
-    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements Interfaces.DatapointCustomControl.Undo
+    Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
         Try
             If Me.Enabled = True AndAlso Base.IsReadOnly = False Then
                 Base.Undo(Values, ArrayIndices)
@@ -304,7 +304,7 @@ Partial Public Class valrevexSpinBoxDec
         End Try
     End Sub
 
-    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements Interfaces.DatapointCustomControl.RefreshFromArray
+    Private Sub RefreshFromArray(ByVal Va As System.Array) Implements DatapointCustomControl.RefreshFromArray
         Try
             If Me.Enabled = True AndAlso Not Va Is Nothing Then
                 ' Redraw only when Base reports that the array held a value for this control.
@@ -318,7 +318,7 @@ Partial Public Class valrevexSpinBoxDec
         End Try
     End Sub
 
-    Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             If Me.Enabled = True AndAlso Base.IsReadOnly = False Then
 
@@ -331,7 +331,7 @@ Partial Public Class valrevexSpinBoxDec
         End Try
     End Sub
 
-    Public Sub Reset() Implements Interfaces.valrevexCustomControl.Reset
+    Public Sub Reset()
         Try
             Base.Reset()
             Me.Enabled = True
@@ -346,7 +346,7 @@ Partial Public Class valrevexSpinBoxDec
 
     End Sub
 
-    Public Sub ResetData() Implements Interfaces.valrevexCustomControl.ResetData
+    Public Sub ResetData()
         Try
             Base.ResetData()
             Me.Enabled = True

@@ -112,7 +112,7 @@ Public Class valrevexStm4Nms
 
     <System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
     <System.ComponentModel.Category("_VistaNET")> _
-    Public Property valrevexDpName() As String Implements valrevexCustomControl.valrevexDpName
+    Public Property valrevexDpName() As String
         Get
             valrevexDpName = dpname
         End Get
@@ -123,7 +123,7 @@ Public Class valrevexStm4Nms
     <System.ComponentModel.DefaultValue(0)> _
     <System.ComponentModel.Description("The subscription group index for this datapoint")> _
     <System.ComponentModel.Category("_VistaNET")> _
-    Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             valrevexGrpIndex = grpindex
         End Get
@@ -176,15 +176,15 @@ Public Class valrevexStm4Nms
 #Region " Not needed "
 
     Sub GetValueArray(ByRef Values As _
-     System.Array) Implements _
-     DatapointCustomControl.GetValueArray
+     System.Array)
+
         ' This always returns Nothing; values leave this control only through Configure.
         Values = Nothing
     End Sub
 
     Sub GetIndicesArray(ByRef ArrayIndices As _
-     System.Array) Implements _
-     DatapointCustomControl.GetIndicesArray
+     System.Array)
+
         ArrayIndices = Nothing
     End Sub
 
@@ -207,7 +207,7 @@ Public Class valrevexStm4Nms
     Private Function ConfigureCount(ByVal BothSides As Boolean) As Int16 Implements DatapointCustomControl.ConfigureCount
         ConfigureCount = GetConfigureCount()
     End Function
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get
@@ -531,7 +531,7 @@ Public Class valrevexStm4Nms
         End Try
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             ' Values pushed in from outside are dropped while the control is read-only.
             If m_IsReadOnly Then Exit Sub
@@ -562,7 +562,7 @@ Public Class valrevexStm4Nms
     End Sub
 #End Region
 
-    Public Sub Reset() Implements valrevexCustomControl.Reset
+    Public Sub Reset()
         Try
             ' Assigning Nothing to an Integer gives 0. Reset clears both the current and the
             ' baseline values, and the display shows "-" until the next refresh.
@@ -588,7 +588,7 @@ Public Class valrevexStm4Nms
             RaiseEvent PassError(ex, Me.Name + ".Reset")
         End Try
     End Sub
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
         Try
             ' Only the baseline is cleared. The current values remain, so a Redraw before the next
             ' refresh can show them as changed.

@@ -284,7 +284,7 @@ Public Class valrevexTIFport
     ''' </summary>
     ''' <param name="Values"></param>
     ''' <remarks></remarks>
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
@@ -293,7 +293,7 @@ Public Class valrevexTIFport
     ''' </summary>
     ''' <param name="ArrayIndices"></param>
     ''' <remarks></remarks>
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -312,7 +312,7 @@ Public Class valrevexTIFport
     ''' Raised when the control wishes to update the parent's help description text
     ''' </summary>
     ''' <remarks></remarks>
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     ''' <summary>
     ''' Raised when the control wishes to send error information to the application
@@ -351,7 +351,7 @@ Public Class valrevexTIFport
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return m_IsEdited
         End Get
@@ -433,7 +433,7 @@ Public Class valrevexTIFport
     ''' <param name="Val">An object whose type is to be converted</param>
     ''' <returns>A "Vista" type to be passed into the virtual unit.  Null if the type cannot be converted</returns>
     ''' <remarks></remarks>
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         ' Nothing converts to 0 for Byte, so this always returns 0.
         Return Nothing
     End Function
@@ -480,7 +480,7 @@ Public Class valrevexTIFport
 
             ' Only a local unit may change the NMS TU. The cast throws when the unit does not
             ' implement IPhysicalEntity, which disables the control.
-            If Not CType(o, IPhysicalEntity).IsLocal Then
+            If Not CType(o, IUnit).IsLocal Then
                 Me.cbNMS.Enabled = False
             End If
 
@@ -774,7 +774,7 @@ Public Class valrevexTIFport
     ''' <param name="ArrayIndex">This is the object array index passed in Refresh</param>
     ''' <param name="Value">The data value to set</param>
     ''' <remarks></remarks>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim Val As Integer
         Dim tuSlot As Integer
         Dim jif As Integer

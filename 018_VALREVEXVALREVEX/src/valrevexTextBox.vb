@@ -29,7 +29,7 @@ Partial Public Class valrevexTextBox
     ''' </summary>
     Public valrevexFormatType As FormatType
     Private Event OnValueChange() Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError(ByVal ex As Exception, ByVal text As String) Implements valrevexCustomControl.OnError
 
 
@@ -137,7 +137,7 @@ Partial Public Class valrevexTextBox
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return Base.IsEdited
         End Get
@@ -437,7 +437,7 @@ Public Class valrevexTextLabel
     Dim Base As New valrevexDatapointBase(Me, False)
 
     Private Event OnValueChange() Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError(ByVal ex As Exception, ByVal text As String) Implements valrevexCustomControl.OnError
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -511,7 +511,7 @@ Public Class valrevexTextLabel
         End Get
     End Property
 
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             Return Base.IsEdited
         End Get

@@ -127,7 +127,7 @@ Partial Public Class valrevexTimePicker
 
 #Region "DatapointCustomControl"
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
@@ -252,7 +252,7 @@ Partial Public Class valrevexTimePicker
         Catch
         End Try
     End Sub
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
             If Me.Enabled Then
                 If Not Base.IsReadOnly Then

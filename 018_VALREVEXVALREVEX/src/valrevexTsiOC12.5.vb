@@ -25,11 +25,11 @@ Partial Public Class valrevexTsiOC12
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements valrevexCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements valrevexCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public Class valrevexTsiOC12
         End Get
     End Property
 
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements valrevexCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return &H0
     End Function
 
@@ -425,7 +425,7 @@ Partial Public Class valrevexTsiOC12
         End Try
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements valrevexCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim vtIndex As Integer = -1
         Try
             ' Incoming datapoint numbers are one-based, as in DatapointAndArrayIndices. Select
@@ -664,7 +664,7 @@ Partial Public Class valrevexTsiOC12
         GetUndoCount = UndoCount
     End Function 'GetUndoCount()
 
-    Public Sub Reset() Implements valrevexCustomControl.Reset
+    Public Sub Reset()
         'reset the val and now arrays for VT, CWB and SPEs, also .Text and .color
         For i As Integer = 0 To 27
             For j As Integer = 0 To 6
@@ -705,7 +705,7 @@ Partial Public Class valrevexTsiOC12
         Next
     End Sub
 
-    Public Sub ResetData() Implements valrevexCustomControl.ResetData
+    Public Sub ResetData()
         'reset the val arrays for VT, CWB and SPEs, also .Text and .color
         For i As Integer = 0 To 27
             For j As Integer = 0 To 6

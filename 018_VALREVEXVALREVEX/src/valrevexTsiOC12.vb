@@ -245,8 +245,8 @@ Partial Public Class valrevexTsiOC12
     ''' RaiseEvent on these does nothing when no handler is attached, so the control runs even when
     ''' no host is listening.
     ''' </summary>
-    Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
-    Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    ' repeated on another piece of this class: Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 End Class

@@ -84,7 +84,7 @@ Public Class valrevexTsiOC12b
     ''' <summary>
     ''' Raised with help text for the hovered item; an empty string clears it.
     ''' </summary>
-    Public Event OnHelpDescriptionChange As HelpChangeHandler
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     ''' <summary>
     ''' Errors are reported through this event rather than thrown to the host.
@@ -166,7 +166,7 @@ Public Class valrevexTsiOC12b
 #Region " To satisfy the compiler only (not used for a analog output control) "
 
     ' Get Value populates the values to be sent to the driver/device 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         'Nothing to do in this case
         Values = Nothing
     End Sub
@@ -271,7 +271,7 @@ Public Class valrevexTsiOC12b
         End Get
     End Property
 
-    Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Function ValueTag(ByVal Val As Object) As Byte
         ' not sure of this value -- will depend on datadictionary
         Return 0
     End Function
@@ -756,7 +756,7 @@ Public Class valrevexTsiOC12b
     ''' Applies pasted values. Only a VT whose value changes is touched, marked HasBeenPasted and
     ''' redrawn. OnValueChange fires only when that VT then reports Edited.
     ''' </summary>
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim portIndex As Integer
         Dim cbwIndex As Integer
         Dim tsiVal As Integer
@@ -913,7 +913,7 @@ Public Class valrevexTsiOC12b
     ''' BulkSpe. No selection, or a tag outside 1 to 9, gives Disabled. If the allowed values repeat
     ''' a text, the tag of the first match wins.
     ''' </summary>
-    Private Default ReadOnly Property SelectedCbwMode(ByVal portIndex As Integer) As CbwModes
+    Friend Default ReadOnly Property SelectedCbwMode(ByVal portIndex As Integer) As CbwModes
         Get
             ' highwaycom is port A
             If portIndex < 0 Then

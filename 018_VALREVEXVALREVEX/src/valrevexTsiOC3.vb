@@ -42,7 +42,7 @@ Public Class valrevexTsiOC3
     Private UndoValuesCollection As New Microsoft.VisualBasic.Collection
     Private m_IsEdited As Boolean
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange(ByVal message As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange(ByVal message As String) Implements valrevexCustomControl.OnHelpDescriptionChange
 
 
 #Region " Windows Forms Designer generated code "
@@ -119,7 +119,7 @@ Public Class valrevexTsiOC3
 
     <System.ComponentModel.Description("The datapoint name from units.xml this control binds to") _
      , System.ComponentModel.Category("_VistaNET")> _
-     Public Property valrevexDpName() As String Implements valrevexCustomControl.valrevexDpName
+     Public Property valrevexDpName() As String
         Get
             Return dpname
         End Get
@@ -131,7 +131,7 @@ Public Class valrevexTsiOC3
     <System.ComponentModel.Description("The subscription group index for this datapoint") _
      , System.ComponentModel.DefaultValue(0) _
      , System.ComponentModel.Category("_VistaNET")> _
-     Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.valrevexGrpIndex
+     Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex
         End Get
@@ -139,15 +139,15 @@ Public Class valrevexTsiOC3
             grpindex = Value
         End Set
     End Property
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
 
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
-    Private ReadOnly Property ControlType() As Service.DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+    Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
             Return 1 'no idea what this number means could not find an enumerated type for this
         End Get
@@ -204,7 +204,7 @@ Public Class valrevexTsiOC3
             End Try
         End Get
     End Property
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
     Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
@@ -220,7 +220,7 @@ Public Class valrevexTsiOC3
             ' and configure indices.
             Me.dpindex = grp.DatapointIndexByName(Me.dpname) + 1
 
-            Dim local As Boolean = CType(Obj, Service.Data.IPhysicalEntity).IsLocal()
+            Dim local As Boolean = CType(Obj, Service.Data.IUnit).IsLocal()
 
             ClearTableIndex = grp.DatapointIndexByName("ClrTsiCfg")
             PortYindex = grp.DatapointIndexByName("TsiY")
@@ -373,7 +373,7 @@ Public Class valrevexTsiOC3
     End Function
 
 
-    Private Sub ConfigureDone(ByVal Result As Service.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
 
         If Not m_IsEdited Then Exit Sub
 
@@ -449,7 +449,7 @@ Public Class valrevexTsiOC3
         Redraw()
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
 
         Dim iPort As Integer = -1
         Try

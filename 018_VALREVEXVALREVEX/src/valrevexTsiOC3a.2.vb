@@ -98,7 +98,7 @@ Partial Public Class valrevexTsiOC3a
     End Property
 
     'Give the value tag of value Val
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
 

@@ -6,8 +6,8 @@ Partial Public Class valrevexTsiOC3a
     Dim StsTypeNow(), StsTypeVal() As Integer
     Dim bulkcolor As Color
     Dim CbwSlotLabels, BulkLabels, CbwCombos As Collection
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     '------- leave above line unchanged ------
 
     Friend WithEvents pnlTsi As System.Windows.Forms.Panel
@@ -72,7 +72,7 @@ Partial Public Class valrevexTsiOC3a
 
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Try
 
             Dim port As Integer = -1

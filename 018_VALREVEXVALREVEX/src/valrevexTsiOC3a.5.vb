@@ -13,10 +13,10 @@ Partial Public Class valrevexTsiOC3a
     '------------------------------------------
     '   Standard components
     '------------------------------------------
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
 
     '------------------------------------------
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Friend WithEvents ClearPort As System.Windows.Forms.MenuItem
     Friend WithEvents ClearVt As System.Windows.Forms.MenuItem

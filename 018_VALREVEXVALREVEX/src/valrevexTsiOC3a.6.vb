@@ -2,8 +2,8 @@ Partial Public Class valrevexTsiOC3a
     Inherits System.Windows.Forms.UserControl
     Implements DatapointCustomControl
 
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     Private Sub cbwSlotSpe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
      CbwSlotSpeA.Click, CbwSlotSpeB.Click

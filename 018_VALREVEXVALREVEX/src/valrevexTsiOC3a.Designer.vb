@@ -89,4 +89,19 @@ Partial Public Class valrevexTsiOC3a
     Friend WithEvents SpePortSlot3B As System.Windows.Forms.MenuItem
     Friend WithEvents SpePortSlot4B As System.Windows.Forms.MenuItem
     Friend WithEvents SlotB2 As System.Windows.Forms.MenuItem
+    ' Created by InitializeComponent; declared here.
+    Friend WithEvents BulkB As System.Windows.Forms.Label
+    Friend WithEvents BulkA As System.Windows.Forms.Label
+    Friend WithEvents EditVT As System.Windows.Forms.MenuItem
+    Friend WithEvents sep1 As System.Windows.Forms.MenuItem
+    Friend WithEvents DropSts As System.Windows.Forms.MenuItem
+    Friend WithEvents Sts1 As System.Windows.Forms.MenuItem
+    Friend WithEvents Sts2 As System.Windows.Forms.MenuItem
+    Friend WithEvents Sts3 As System.Windows.Forms.MenuItem
+    Friend WithEvents HpPort As System.Windows.Forms.MenuItem
+    Friend WithEvents HpX As System.Windows.Forms.MenuItem
+    Friend WithEvents HpA As System.Windows.Forms.MenuItem
+    Friend WithEvents HpB As System.Windows.Forms.MenuItem
+    Friend WithEvents sep2 As System.Windows.Forms.MenuItem
+    Friend WithEvents ClearTable As System.Windows.Forms.MenuItem
 End Class

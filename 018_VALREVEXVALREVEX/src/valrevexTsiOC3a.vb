@@ -788,7 +788,7 @@ Partial Public Class valrevexTsiOC3a
     ' Allow developer to override the Datapoint name
     <System.ComponentModel.Category("_VistaNET"), _
 System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
-    Public Property valrevexDpName() As String Implements valrevexCustomControl.valrevexDpName
+    Public Property valrevexDpName() As String
         Get
             Return dpname
         End Get
@@ -833,12 +833,12 @@ Public Property valrevexConfigTab() As valrevexVtPort.ConfigTabs
     '   The actual format and content of other formats will vary and will need to be defined
     '    by the control developer and obtained from the control user
     '   There are no restrictions on the format of the data returned
-    Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Sub GetValueArray(ByRef Values As System.Array)
         '   Single value index types should always return Nothing for the array
         Values = Nothing
     End Sub
     ' Ditto for indices
-    Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ' Nothing tells the host that no indices array is returned, matching GetValueArray.
         ArrayIndices = Nothing
     End Sub
@@ -846,13 +846,13 @@ Public Property valrevexConfigTab() As valrevexVtPort.ConfigTabs
     '====================================================
     ' Pass events to the Parent
     '
-    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     ''' <summary>
     ''' These events are declared Private, so a host can subscribe only through the interface
     ''' reference, not through this class.
     ''' </summary>
-    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    ' repeated on another piece of this class: Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
 
     '=================================================================================
     '   Interface methods that are handled in the partial code located elsewhere

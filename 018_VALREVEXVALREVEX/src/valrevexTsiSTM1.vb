@@ -131,25 +131,25 @@ Public Property valrevexDpName() As String
       Me.grpindex = Value
     End Set
   End Property
-  Public Sub GetValueArray(ByRef Values As System.Array) Implements valrevexObjects.DatapointCustomControl.GetValueArray
+  Public Sub GetValueArray(ByRef Values As System.Array)
     Values = Nothing  'No values found
   End Sub
 
-  Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements valrevexObjects.DatapointCustomControl.GetIndicesArray
+  Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
     ArrayIndices = Nothing
   End Sub
 
   Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-  Public Event OnHelpDescriptionChange(ByVal helpString As String) Implements DatapointCustomControl.OnHelpDescriptionChange
+  Public Event OnHelpDescriptionChange(ByVal helpString As String) Implements valrevexCustomControl.OnHelpDescriptionChange
   Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
-  Private ReadOnly Property ControlType() As valrevexObjects.DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+  Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
     Get
       Return DatapointCustomControlTypes.STM1vcSelector
     End Get
   End Property
 
-  Private ReadOnly Property GroupIndex() As Integer Implements valrevexObjects.DatapointCustomControl.GroupIndex
+  Private ReadOnly Property GroupIndex() As Integer Implements DatapointCustomControl.GroupIndex
     Get
       Return Me.grpindex
     End Get
@@ -161,7 +161,7 @@ Public Property valrevexDpName() As String
     End Get
   End Property
 
-  Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements valrevexObjects.DatapointCustomControl.ConfigureCount
+  Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
     Return GetConfigureCount() 'Counts how many ports have been edited
   End Function
 
@@ -175,7 +175,7 @@ Public Property valrevexDpName() As String
     End Get
   End Property
   'Sets the array indices to be used when writing the control data to the transport array.
-  Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements valrevexObjects.DatapointCustomControl.DatapointAndArrayIndices
+  Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
     Get
       Dim ArrayIndices As System.Array = Nothing          'Two dimensional array holding the datapoint and array indices
       Try
@@ -199,11 +199,11 @@ Public Property valrevexDpName() As String
   End Property
 
   'Returns a byte tag that represents the datatype of the object
-  Public Function ValueTag(ByVal Val As Object) As Byte Implements valrevexObjects.DatapointCustomControl.ValueTag
+  Public Function ValueTag(ByVal Val As Object) As Byte
     Return 0
   End Function
 
-  Private ReadOnly Property Access() As valrevexObjects.DatapointAccess Implements valrevexObjects.DatapointCustomControl.Access
+  Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
     Get
       Return DatapointAccess.ReadWrite
     End Get
@@ -263,7 +263,7 @@ Public Property valrevexDpName() As String
   End Sub
 
   'Performs all of the required configure actions
-  Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements valrevexObjects.DatapointCustomControl.Configure
+  Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
     ConfigValues = Nothing
     ConfigIndices = Nothing
     If Not m_IsEdited Then Exit Sub
@@ -387,7 +387,7 @@ Public Property valrevexDpName() As String
   End Sub
 
   'Undos the current edit
-  Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements valrevexObjects.DatapointCustomControl.Undo
+  Private Sub Undo(ByRef Values As System.Array, ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.Undo
     Values = Nothing
     ArrayIndices = Nothing
     'Undo only if there are undo buffer
@@ -404,7 +404,7 @@ Public Property valrevexDpName() As String
     End If
   End Sub
 
-  Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements valrevexObjects.DatapointCustomControl.RefreshFromArray
+  Private Sub RefreshFromArray(ByVal GroupData As System.Array) Implements DatapointCustomControl.RefreshFromArray
     If Me.Enabled = False Then Exit Sub
     ' Server data is ignored while edited so that pending edits in VtNow are not overwritten.
     If m_IsEdited = True Then Exit Sub

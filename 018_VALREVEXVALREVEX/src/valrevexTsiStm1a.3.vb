@@ -702,7 +702,7 @@ Partial Public Class valrevexTsiStm1a
     End Sub
 
     <System.ComponentModel.Category("_VistaNET"), System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
-    Public Property valrevexDpName() As String Implements DatapointCustomControl.valrevexDpName
+    Public Property valrevexDpName() As String
         Get
             Return dpname
         End Get
@@ -711,7 +711,7 @@ Partial Public Class valrevexTsiStm1a
         End Set
     End Property
     <System.ComponentModel.Category("_VistaNET"), System.ComponentModel.DefaultValue(0), System.ComponentModel.Description("The subscription group index for this datapoint")> _
-    Public Property valrevexGrpIndex() As Short Implements DatapointCustomControl.valrevexGrpIndex
+    Public Property valrevexGrpIndex() As Short
         Get
             Return grpindex
         End Get
@@ -728,11 +728,11 @@ Partial Public Class valrevexTsiStm1a
             m_ConfigImage = Value
         End Set
     End Property
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         ' This control exposes no value array, so callers always receive Nothing.
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ' No index array either; callers always receive Nothing.
         ArrayIndices = Nothing
     End Sub
@@ -741,7 +741,7 @@ Partial Public Class valrevexTsiStm1a
     ''' DatapointCustomControl.
     ''' </summary>
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.valrevexOnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     Public ReadOnly Property ControlType() As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
         Get
@@ -753,7 +753,7 @@ Partial Public Class valrevexTsiStm1a
             Return grpindex
         End Get
     End Property
-    Public ReadOnly Property IsEdited() As Boolean
+    Public ReadOnly Property IsEdited() As Boolean Implements DatapointCustomControl.IsEdited
         Get
             IsEdited = m_IsEdited
         End Get

@@ -72,7 +72,7 @@ Partial Public Class valrevexTsiStm1a
 #End Region
 
 #Region " ValueTag "
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements VALREVEX.DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return CByte(0)
     End Function
 

@@ -29,27 +29,27 @@ Partial Public Class valrevexTsiStm1a
 
     'Bulk Labels for pop up menu
 
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     ''' <summary>
     ''' Acts only while an edit is pending. Applied makes the current settings the baseline, lifting
     ''' TU greying and clearing the edited flag. Cancelled drops the newest undo value snapshot.
     ''' </summary>
-    Public Sub ConfigureDone(ByVal Result As DatapointCustomControl.ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    Public Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
             If m_IsEdited Then
                 Select Case Result
-                    Case DatapointCustomControl.ConfigureResult.Applied
+                    Case ConfigureResult.Applied
                         Array.Clear(DisableTu, 0, DisableTu.Length)
                         DisableTable = False
                         m_IsEdited = False
-                    Case DatapointCustomControl.ConfigureResult.Cancelled
+                    Case ConfigureResult.Cancelled
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
-                    Case DatapointCustomControl.ConfigureResult.ApplyError
+                    Case ConfigureResult.ApplyError
                         'Probably don't need to do anything here, just let the post_qadbp4_show
                         'Exit early error messages do the work.
                 End Select

@@ -2,8 +2,8 @@ Partial Public Class valrevexTsiStm1a
     Inherits UserControl
     Implements DatapointCustomControl
 
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     ''' <summary>
     ''' Links a card slot to a line slot chosen from a context menu. Both sides are written so each

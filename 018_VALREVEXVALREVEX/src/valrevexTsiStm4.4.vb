@@ -6,6 +6,6 @@ Imports valrevexObjects
 
 Partial Public Class valrevexTsiStm4
     Inherits System.Windows.Forms.UserControl
-    Implements VALREVEX.VALREVEX.DatapointCustomControl
+    Implements DatapointCustomControl
 
 End Class

@@ -14,12 +14,12 @@ Partial Public Class valrevexTsiStm4
     'selection.    09/13/09
 
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
-    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements DatapointCustomControl.OnHelpDescriptionChange
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
     Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
     <System.ComponentModel.Category("_VistaNET"), _
     System.ComponentModel.Description("The datapoint name from units.xml this control binds to")> _
-    Public Property valrevexDpName() As String Implements valrevexCustomControl.Name
+    Public Property valrevexDpName() As String
         Get
             Return dpname
         End Get
@@ -31,7 +31,7 @@ Partial Public Class valrevexTsiStm4
     <System.ComponentModel.DefaultValue(0), _
     System.ComponentModel.Description("The subscription group index for this datapoint"), _
     System.ComponentModel.Category("_VistaNET")> _
-    Public Property valrevexGrpIndex() As Integer Implements valrevexCustomControl.GroupIndex
+    Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex
         End Get
@@ -50,10 +50,10 @@ Partial Public Class valrevexTsiStm4
         End Set
     End Property
 
-    Public Sub GetValueArray(ByRef Values As System.Array) Implements valrevexCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As System.Array)
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array) Implements valrevexCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As System.Array)
         ArrayIndices = Nothing
     End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class valrevexTsiStm4
             End If
         End Get
     End Property
-    Public Function ValueTag(ByVal Val As Object) As Byte Implements DatapointCustomControl.ValueTag
+    Public Function ValueTag(ByVal Val As Object) As Byte
         Return 0
     End Function
     Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access

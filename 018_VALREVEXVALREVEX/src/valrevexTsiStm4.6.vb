@@ -32,7 +32,7 @@ Partial Public Class valrevexTsiStm4
     ''' and stored with flag bits. CBW, TUG type and VC4 bypass values are compared whole and stored
     ''' as given. Any change sets m_IsEdited and raises OnValueChange once.
     ''' </summary>
-    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Private Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         Dim vcPort As Integer = -1
         Dim newTugType As Integer
         Dim newVc4bypass As String
@@ -166,7 +166,7 @@ Partial Public Class valrevexTsiStm4
     ''' none of them reads as edited afterwards. The empty Catch ends the reset at the first failing
     ''' step without a report.
     ''' </summary>
-    Private Sub Reset() Implements valrevexCustomControl.Reset
+    Private Sub Reset()
         Dim p As Integer
         Dim col As GridColumn
         Dim row As GridColumn
@@ -230,7 +230,7 @@ Partial Public Class valrevexTsiStm4
     ''' then reads as edited. Slots differ, because ResetSlotValues clears both current and stored
     ''' values.
     ''' </summary>
-    Private Sub ResetData() Implements valrevexCustomControl.ResetData
+    Private Sub ResetData()
         Dim tugIndex As Integer
         Dim vt As Integer
         Dim port As Integer
@@ -268,6 +268,12 @@ Partial Public Class valrevexTsiStm4
 
 #Region "VT State Column Indexing properties and methods"
 
+    ''' <summary>The default indexed property Me(col, tu): whether that TU is in use (TuAssigned).</summary>
+    Default Friend ReadOnly Property Item(ByVal col As Integer, ByVal tu As Integer) As Boolean
+        Get
+            Return TuAssigned(col, tu)
+        End Get
+    End Property
     Private ReadOnly Property TuAssigned(ByVal col As Integer, ByVal tu As Integer) As Boolean
         Get
             ' A TU is unassigned when every bit under the &H7F7F mask is set. Both the reset value

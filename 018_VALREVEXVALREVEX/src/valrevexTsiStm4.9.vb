@@ -6,8 +6,8 @@ Partial Public Class valrevexTsiStm4
 
 
 
-    Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChange
-    Public Event PassError As PassErrorHandler Implements DatapointCustomControl.PassError
+    ' repeated on another piece of this class: Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+    ' repeated on another piece of this class: Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
 
 #Region "SPE Context Menu"
     Private Sub cmSlotConfig_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmSlotConfig.Popup

@@ -186,17 +186,17 @@ Partial Public Class valrevexTsiStm4
     ''' These GridColumn fields are WithEvents as well, so replacing a column object at run time
     ''' moves its Handles-clause handlers to the new instance.
     ''' </summary>
-    Friend WithEvents BulkA As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents BulkC As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents BulkD As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents BulkE As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents BulkB As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortX As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortA As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortC As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortD As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortB As VALREVEX.VALREVEX.GridColumn
-    Friend WithEvents PortE As VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents BulkA As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents BulkC As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents BulkD As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents BulkE As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents BulkB As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortX As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortA As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortC As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortD As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortB As Global.VALREVEX.VALREVEX.GridColumn
+    Friend WithEvents PortE As Global.VALREVEX.VALREVEX.GridColumn
 
 #End Region
 

@@ -137,10 +137,10 @@ Public Property valrevexCh1Color() As Color
     ''' The control only displays data, so the value, configure and undo members hand back Nothing,
     ''' zero or False.
     ''' </summary>
-    Public Sub GetValueArray(ByRef Values As Array) Implements DatapointCustomControl.GetValueArray
+    Public Sub GetValueArray(ByRef Values As Array)
         Values = Nothing
     End Sub
-    Public Sub GetIndicesArray(ByRef ArrayIndices As Array) Implements DatapointCustomControl.GetIndicesArray
+    Public Sub GetIndicesArray(ByRef ArrayIndices As Array)
         ArrayIndices = Nothing
     End Sub
     Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
@@ -306,7 +306,7 @@ Public Property valrevexCh1Color() As Color
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
     End Sub
 
-    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object) Implements DatapointCustomControl.SetValue
+    Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
     End Sub
     'resets text in this control
     Public Sub Reset()

@@ -2,7 +2,7 @@ using System;
 using System.Drawing.Drawing2D;
 using System.Drawing.Imaging;
 using System.Windows.Forms;
-using Defs;
+// using Defs; (namespace exists nowhere; nothing from it is used)
 
 namespace VALREVEX
 {

@@ -2,7 +2,7 @@ using System;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
-using ValrevexTools;
+// using ValrevexTools; (namespace exists nowhere; nothing from it is used)
 
 #pragma warning disable 169, 649
 

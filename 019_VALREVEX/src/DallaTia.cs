@@ -2,7 +2,7 @@ using System;
 using System.Drawing;
 using Microsoft.Win32;
 using System.Windows.Forms;
-using VALREVEX.Views.Common.Common;
+// using VALREVEX.Views.Common.Common; (namespace exists nowhere; nothing from it is used)
 
 namespace VALREVEX
 {
@@ -17,7 +17,37 @@ namespace VALREVEX
         CBW_4,
         CBW_6,
         CBW_12,
-        CBW_24
+        CBW_24,
+        // The OC-12 CBW port columns name the same tags of the CbwMode datapoint (1 to 9) by the
+        // mode they show: 1 none, 2 bitwise, 3 character, 4/5 SPE send/receive, 6-9 (no) CBW
+        // digital/analog.
+        None = 1,
+        Bitwise = 2,
+        Character = 3,
+        Spe_Send = 4,
+        Spe_Receive = 5,
+        Cbw_Dig = 6,
+        Cbw_Ana = 7,
+        NoCbw_Dig = 8,
+        NoCbw_Ana = 9,
+        // The OC-12 TSI control's names of the same modes (its help texts: VT1.5 drop, VT1.5
+        // tie, bulk STS-1 drop, bulk STS-1 tie, CBW ports of 3, 4, 6 and 12 STS-1s).
+        VT15 = VT_Drop,
+        StaticTie = Vt_Tie,
+        BulkSpe = SPE_Drop,
+        StaticCbwCross = SPE_Tie,
+        CbwCross3 = CBW_3,
+        CbwCross4 = CBW_4,
+        CbwCross6 = CBW_6,
+        StsMap = CBW_12,
+        // Modes the OC-12 TSI sets or tests for but that no CbwMode tag gives (VT is Port X,
+        // which has no CBW mode).
+        VT = 15,
+        Not_Set = 16,
+        UnAssigned,
+        OneSts1,
+        STS3c,
+        UnChannelized
     }
     public enum CbwModesSdh
     {
@@ -41,7 +71,23 @@ namespace VALREVEX
         OpticPdhMixE1,
         PdhPdhOrOpticOpticE1,
         JvtOpticMixE1,
-        JvtJvtE1
+        JvtJvtE1,
+        // Names the cross-connect controls use. No hairpin is the plain JIF port. The bulk codes
+        // they send (T1 12/20/28 = 8 x field + 4, E1 12..28 = 4 x field) give the hairpin fields
+        // the other names stand for.
+        Off = JifPort,
+        None = JifPort,
+        Branched = JvtPdhMix,
+        Proxy = JvtTieMix,
+        Payload = PdhToPdh,
+        DropHairPin = JvtPdhMix,
+        NoHairPin = JvtTieMix,
+        RevHairPin = PdhToPdh,
+        E1_Branched = JvtPdhE1,
+        E1_Proxy = OpticPdhMixE1,
+        E1_WithAcs = PdhPdhOrOpticOpticE1,
+        E1_Payload = JvtOpticMixE1,
+        E1_WithAcsLine = JvtJvtE1
     }
     public class C_Vt
     {
@@ -334,19 +380,28 @@ namespace VALREVEX
         JifPort,
         HairPin,
         NMS,
-        PTM
+        PTM,
+        // Names the cross-connect controls use for the same modes.
+        Noraml = JifPort,
+        PotsHairPinned = HairPin,
+        PtmHairPinned = PTM,
+        PtmData = PTM
     }
 
     public enum ChannelDataMode
     {
         Signaling,
-        Clear
+        Clear,
+        // A clear channel carries data without a robbed bit.
+        Data = Clear
     }
 
     public enum ChannelPrbsMode
     {
         Prbs,
-        NonPrbs
+        NonPrbs,
+        // The channel carries the static PRBS test pattern.
+        Static = Prbs
     }
 
     public enum PtmChannels
@@ -372,7 +427,8 @@ namespace VALREVEX
     {
         None,
         Some,
-        All
+        All,
+        Completed = All
     }
 
     public enum SlotTypes
@@ -398,14 +454,30 @@ namespace VALREVEX
         Some,
         AllOrderedSlot,
         AllOrderedPort,
-        AllMixed
+        AllMixed,
+        // State of a VT column: every VT free (the whole port can be connected), or some free.
+        Connected,
+        Available,
+        // Names the cross-connect controls use: a cleared port, a port assigned in order to one
+        // slot (bulk/share), a port hairpinned in order to one port.
+        BulkClear = None,
+        OffClear = None,
+        Unassigned = None,
+        ShareMode = AllOrderedSlot,
+        AreaAssigned = AllOrderedSlot,
+        Transitional = AllOrderedPort,
+        Assigned = AllOrderedPort,
+        // Only the NMS channel is left on the port; the drop port has no such state of its own.
+        NmsAssigned = 8
     }
 
     public enum UnitPdhMode
     {
         None,
         T1,
-        E1
+        E1,
+        // Neither T1 nor E1: the unit runs in its SONET (optic) mode.
+        Sonet = None
     }
 
     public enum UnitE1Protection
@@ -413,7 +485,10 @@ namespace VALREVEX
         None,
         E1_Unprotected,
         E1_RingMaster,
-        E1_RingNormal
+        E1_RingNormal,
+        // The dual-terminal E1 protections the CDAX cross-connect tests for.
+        E1_dt1,
+        E1_dt2
     }
 
     public delegate void IsEditedHandler(bool IsEdited);

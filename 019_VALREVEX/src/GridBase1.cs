@@ -1,7 +1,7 @@
 using System;
 using System.ComponentModel;
 using System.Windows.Forms;
-using Defs;
+// using Defs; (namespace exists nowhere; nothing from it is used)
 using System.Drawing;
 
 namespace VALREVEX

@@ -151,7 +151,7 @@ Partial Class ATUR
         Me.ActualRcvdBC96.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ActualRcvdBC96.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActualRcvdBC96.ForeColor = System.Drawing.Color.Black
-        Me.ActualRcvdBC96.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ActualRcvdBC96.FormatToType = valrevexLabel.FormatType.None
         Me.ActualRcvdBC96.Location = New System.Drawing.Point(120, 43)
         Me.ActualRcvdBC96.Name = "ActualRcvdBC96"
         Me.ActualRcvdBC96.Size = New System.Drawing.Size(88, 21)
@@ -209,7 +209,7 @@ Partial Class ATUR
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(120, 43)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(88, 21)
@@ -242,7 +242,7 @@ Partial Class ATUR
         Me.LinkStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LinkStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinkStatus.ForeColor = System.Drawing.Color.Black
-        Me.LinkStatus.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LinkStatus.FormatToType = valrevexLabel.FormatType.None
         Me.LinkStatus.Location = New System.Drawing.Point(120, 15)
         Me.LinkStatus.Name = "LinkStatus"
         Me.LinkStatus.Size = New System.Drawing.Size(88, 21)
@@ -271,7 +271,7 @@ Partial Class ATUR
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 39)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 21)
@@ -312,7 +312,7 @@ Partial Class ATUR
         Me.ValrevexComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(120, 20)
         Me.ValrevexComboBox1.MaxDropDownItems = 26
@@ -369,7 +369,7 @@ Partial Class ATUR
         Me.TestStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus4.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus4.Location = New System.Drawing.Point(148, 112)
         Me.TestStatus4.Name = "TestStatus4"
         Me.TestStatus4.Size = New System.Drawing.Size(104, 21)
@@ -387,7 +387,7 @@ Partial Class ATUR
         Me.TestStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus3.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus3.Location = New System.Drawing.Point(148, 88)
         Me.TestStatus3.Name = "TestStatus3"
         Me.TestStatus3.Size = New System.Drawing.Size(104, 21)
@@ -405,7 +405,7 @@ Partial Class ATUR
         Me.TestStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus2.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus2.Location = New System.Drawing.Point(148, 64)
         Me.TestStatus2.Name = "TestStatus2"
         Me.TestStatus2.Size = New System.Drawing.Size(104, 21)
@@ -423,7 +423,7 @@ Partial Class ATUR
         Me.TestStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus1.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus1.Location = New System.Drawing.Point(148, 40)
         Me.TestStatus1.Name = "TestStatus1"
         Me.TestStatus1.Size = New System.Drawing.Size(104, 21)
@@ -440,7 +440,7 @@ Partial Class ATUR
         Me.TripStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus4.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus4.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TripStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.TripStatus4.Location = New System.Drawing.Point(58, 112)
         Me.TripStatus4.Name = "TripStatus4"
         Me.TripStatus4.Size = New System.Drawing.Size(85, 21)
@@ -457,7 +457,7 @@ Partial Class ATUR
         Me.TripStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus3.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus3.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TripStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.TripStatus3.Location = New System.Drawing.Point(58, 88)
         Me.TripStatus3.Name = "TripStatus3"
         Me.TripStatus3.Size = New System.Drawing.Size(85, 21)
@@ -474,7 +474,7 @@ Partial Class ATUR
         Me.TripStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus2.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus2.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TripStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.TripStatus2.Location = New System.Drawing.Point(58, 64)
         Me.TripStatus2.Name = "TripStatus2"
         Me.TripStatus2.Size = New System.Drawing.Size(85, 21)
@@ -491,7 +491,7 @@ Partial Class ATUR
         Me.TripStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus1.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus1.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TripStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.TripStatus1.Location = New System.Drawing.Point(58, 40)
         Me.TripStatus1.Name = "TripStatus1"
         Me.TripStatus1.Size = New System.Drawing.Size(85, 21)
@@ -597,7 +597,7 @@ Partial Class ATUR
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(58, 112)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(85, 21)
@@ -614,7 +614,7 @@ Partial Class ATUR
         Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel3.Location = New System.Drawing.Point(58, 88)
         Me.ValrevexLabel3.Name = "ValrevexLabel3"
         Me.ValrevexLabel3.Size = New System.Drawing.Size(85, 21)
@@ -631,7 +631,7 @@ Partial Class ATUR
         Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel4.Location = New System.Drawing.Point(58, 64)
         Me.ValrevexLabel4.Name = "ValrevexLabel4"
         Me.ValrevexLabel4.Size = New System.Drawing.Size(85, 21)
@@ -648,7 +648,7 @@ Partial Class ATUR
         Me.ValrevexLabel5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel5.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel5.Location = New System.Drawing.Point(58, 40)
         Me.ValrevexLabel5.Name = "ValrevexLabel5"
         Me.ValrevexLabel5.Size = New System.Drawing.Size(85, 21)
@@ -689,7 +689,7 @@ Partial Class ATUR
         Me.TimerMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode4.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode4.ItemHeight = 13
         Me.TimerMode4.Location = New System.Drawing.Point(148, 112)
         Me.TimerMode4.MaxDropDownItems = 15
@@ -709,7 +709,7 @@ Partial Class ATUR
         Me.TimerMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode3.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode3.ItemHeight = 13
         Me.TimerMode3.Location = New System.Drawing.Point(148, 88)
         Me.TimerMode3.MaxDropDownItems = 15
@@ -729,7 +729,7 @@ Partial Class ATUR
         Me.TimerMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode2.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode2.ItemHeight = 13
         Me.TimerMode2.Location = New System.Drawing.Point(148, 64)
         Me.TimerMode2.MaxDropDownItems = 15
@@ -749,7 +749,7 @@ Partial Class ATUR
         Me.TimerMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode1.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode1.ItemHeight = 13
         Me.TimerMode1.Location = New System.Drawing.Point(148, 40)
         Me.TimerMode1.MaxDropDownItems = 15

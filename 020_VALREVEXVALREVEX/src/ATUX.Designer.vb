@@ -138,7 +138,7 @@ Partial Public Class ATUX
         Me.TestStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus4.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.String
+        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus4.Location = New System.Drawing.Point(176, 104)
         Me.TestStatus4.Name = "TestStatus4"
         Me.TestStatus4.Size = New System.Drawing.Size(64, 21)
@@ -155,7 +155,7 @@ Partial Public Class ATUX
         Me.TestStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus3.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.String
+        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus3.Location = New System.Drawing.Point(176, 80)
         Me.TestStatus3.Name = "TestStatus3"
         Me.TestStatus3.Size = New System.Drawing.Size(64, 21)
@@ -172,7 +172,7 @@ Partial Public Class ATUX
         Me.TestStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus2.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.String
+        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus2.Location = New System.Drawing.Point(176, 56)
         Me.TestStatus2.Name = "TestStatus2"
         Me.TestStatus2.Size = New System.Drawing.Size(64, 21)
@@ -189,7 +189,7 @@ Partial Public Class ATUX
         Me.TestStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus1.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.String
+        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.TestStatus1.Location = New System.Drawing.Point(176, 32)
         Me.TestStatus1.Name = "TestStatus1"
         Me.TestStatus1.Size = New System.Drawing.Size(64, 21)
@@ -206,7 +206,7 @@ Partial Public Class ATUX
         Me.AtoD4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtoD4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtoD4.ForeColor = System.Drawing.Color.Black
-        Me.AtoD4.FormatToType = valrevexLabel.FormatType.String
+        Me.AtoD4.FormatToType = valrevexLabel.FormatType.None
         Me.AtoD4.Location = New System.Drawing.Point(80, 104)
         Me.AtoD4.Name = "AtoD4"
         Me.AtoD4.Size = New System.Drawing.Size(90, 21)
@@ -223,7 +223,7 @@ Partial Public Class ATUX
         Me.AtoD3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtoD3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtoD3.ForeColor = System.Drawing.Color.Black
-        Me.AtoD3.FormatToType = valrevexLabel.FormatType.String
+        Me.AtoD3.FormatToType = valrevexLabel.FormatType.None
         Me.AtoD3.Location = New System.Drawing.Point(80, 80)
         Me.AtoD3.Name = "AtoD3"
         Me.AtoD3.Size = New System.Drawing.Size(90, 21)
@@ -240,7 +240,7 @@ Partial Public Class ATUX
         Me.AtoD2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtoD2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtoD2.ForeColor = System.Drawing.Color.Black
-        Me.AtoD2.FormatToType = valrevexLabel.FormatType.String
+        Me.AtoD2.FormatToType = valrevexLabel.FormatType.None
         Me.AtoD2.Location = New System.Drawing.Point(80, 56)
         Me.AtoD2.Name = "AtoD2"
         Me.AtoD2.Size = New System.Drawing.Size(90, 21)
@@ -257,7 +257,7 @@ Partial Public Class ATUX
         Me.AtoD1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtoD1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtoD1.ForeColor = System.Drawing.Color.Black
-        Me.AtoD1.FormatToType = valrevexLabel.FormatType.String
+        Me.AtoD1.FormatToType = valrevexLabel.FormatType.None
         Me.AtoD1.Location = New System.Drawing.Point(80, 32)
         Me.AtoD1.Name = "AtoD1"
         Me.AtoD1.Size = New System.Drawing.Size(90, 21)
@@ -350,7 +350,7 @@ Partial Public Class ATUX
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.String
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.ImeMode = System.Windows.Forms.ImeMode.[NoControl]
         Me.Channel.ItemHeight = 13
         Me.Channel.Location = New System.Drawing.Point(120, 24)
@@ -399,7 +399,7 @@ Partial Public Class ATUX
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(120, 41)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(80, 21)
@@ -428,7 +428,7 @@ Partial Public Class ATUX
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.String
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 18)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(80, 21)
@@ -518,7 +518,7 @@ Partial Public Class ATUX
         Me.TimerMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode4.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.String
+        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode4.ItemHeight = 13
         Me.TimerMode4.Location = New System.Drawing.Point(112, 94)
         Me.TimerMode4.MaxDropDownItems = 15
@@ -538,7 +538,7 @@ Partial Public Class ATUX
         Me.TimerMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode3.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.String
+        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode3.ItemHeight = 13
         Me.TimerMode3.Location = New System.Drawing.Point(112, 71)
         Me.TimerMode3.MaxDropDownItems = 15
@@ -558,7 +558,7 @@ Partial Public Class ATUX
         Me.TimerMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode2.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.String
+        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode2.ItemHeight = 13
         Me.TimerMode2.Location = New System.Drawing.Point(112, 48)
         Me.TimerMode2.MaxDropDownItems = 15
@@ -578,7 +578,7 @@ Partial Public Class ATUX
         Me.TimerMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode1.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.String
+        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode1.ItemHeight = 13
         Me.TimerMode1.Location = New System.Drawing.Point(112, 25)
         Me.TimerMode1.MaxDropDownItems = 15

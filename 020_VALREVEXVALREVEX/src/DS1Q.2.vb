@@ -9,7 +9,7 @@ Partial Public Class DS1Q
         Me.FarBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBerR.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerR.Location = New System.Drawing.Point(192, 241)
         Me.FarBerR.Name = "FarBerR"
         Me.FarBerR.Size = New System.Drawing.Size(55, 18)
@@ -28,7 +28,7 @@ Partial Public Class DS1Q
         Me.FarBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerS.ForeColor = System.Drawing.Color.Black
-        Me.FarBerS.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBerS.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerS.Location = New System.Drawing.Point(95, 241)
         Me.FarBerS.Name = "FarBerS"
         Me.FarBerS.Size = New System.Drawing.Size(55, 18)
@@ -134,7 +134,7 @@ Partial Public Class DS1Q
         Me.VtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtP.ForeColor = System.Drawing.Color.Black
-        Me.VtP.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtP.FormatToType = valrevexLabel.FormatType.None
         Me.VtP.Location = New System.Drawing.Point(386, 61)
         Me.VtP.Name = "VtP"
         Me.VtP.Size = New System.Drawing.Size(94, 18)
@@ -153,7 +153,7 @@ Partial Public Class DS1Q
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.None
         Me.StatusP.Location = New System.Drawing.Point(386, 25)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(94, 18)
@@ -172,7 +172,7 @@ Partial Public Class DS1Q
         Me.OutputP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputP.ForeColor = System.Drawing.Color.Black
-        Me.OutputP.FormatToType = valrevexLabel.FormatType.Text
+        Me.OutputP.FormatToType = valrevexLabel.FormatType.None
         Me.OutputP.Location = New System.Drawing.Point(386, 43)
         Me.OutputP.Name = "OutputP"
         Me.OutputP.Size = New System.Drawing.Size(94, 18)
@@ -191,7 +191,7 @@ Partial Public Class DS1Q
         Me.VtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtQ.ForeColor = System.Drawing.Color.Black
-        Me.VtQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtQ.FormatToType = valrevexLabel.FormatType.None
         Me.VtQ.Location = New System.Drawing.Point(289, 61)
         Me.VtQ.Name = "VtQ"
         Me.VtQ.Size = New System.Drawing.Size(94, 18)
@@ -210,7 +210,7 @@ Partial Public Class DS1Q
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(289, 220)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -233,7 +233,7 @@ Partial Public Class DS1Q
         Me.LocCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntQ.ForeColor = System.Drawing.Color.Black
-        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntQ.Location = New System.Drawing.Point(344, 202)
         Me.LocCntQ.Name = "LocCntQ"
         Me.LocCntQ.Size = New System.Drawing.Size(39, 18)
@@ -252,7 +252,7 @@ Partial Public Class DS1Q
         Me.LocBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerQ.ForeColor = System.Drawing.Color.Black
-        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerQ.Location = New System.Drawing.Point(289, 202)
         Me.LocBerQ.Name = "LocBerQ"
         Me.LocBerQ.Size = New System.Drawing.Size(55, 18)
@@ -271,7 +271,7 @@ Partial Public Class DS1Q
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.StatusQ.Location = New System.Drawing.Point(289, 25)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(94, 18)
@@ -290,7 +290,7 @@ Partial Public Class DS1Q
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.None
         Me.OutputQ.Location = New System.Drawing.Point(289, 43)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(94, 18)
@@ -309,7 +309,7 @@ Partial Public Class DS1Q
         Me.RcvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvQ.ForeColor = System.Drawing.Color.Black
-        Me.RcvQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvQ.FormatToType = valrevexLabel.FormatType.None
         Me.RcvQ.Location = New System.Drawing.Point(289, 184)
         Me.RcvQ.Name = "RcvQ"
         Me.RcvQ.Size = New System.Drawing.Size(94, 18)
@@ -327,7 +327,7 @@ Partial Public Class DS1Q
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(289, 100)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -350,7 +350,7 @@ Partial Public Class DS1Q
         Me.VtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtR.ForeColor = System.Drawing.Color.Black
-        Me.VtR.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtR.FormatToType = valrevexLabel.FormatType.None
         Me.VtR.Location = New System.Drawing.Point(192, 61)
         Me.VtR.Name = "VtR"
         Me.VtR.Size = New System.Drawing.Size(94, 18)
@@ -369,7 +369,7 @@ Partial Public Class DS1Q
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(192, 220)
         Me.ThreshR.MaxDropDownItems = 15
@@ -392,7 +392,7 @@ Partial Public Class DS1Q
         Me.LocCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntR.ForeColor = System.Drawing.Color.Black
-        Me.LocCntR.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCntR.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntR.Location = New System.Drawing.Point(247, 202)
         Me.LocCntR.Name = "LocCntR"
         Me.LocCntR.Size = New System.Drawing.Size(39, 18)
@@ -411,7 +411,7 @@ Partial Public Class DS1Q
         Me.LocBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerR.ForeColor = System.Drawing.Color.Black
-        Me.LocBerR.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBerR.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerR.Location = New System.Drawing.Point(192, 202)
         Me.LocBerR.Name = "LocBerR"
         Me.LocBerR.Size = New System.Drawing.Size(55, 18)
@@ -430,7 +430,7 @@ Partial Public Class DS1Q
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(192, 25)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(94, 18)
@@ -449,7 +449,7 @@ Partial Public Class DS1Q
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.Text
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.None
         Me.OutputR.Location = New System.Drawing.Point(192, 43)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(94, 18)
@@ -468,7 +468,7 @@ Partial Public Class DS1Q
         Me.RcvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvR.ForeColor = System.Drawing.Color.Black
-        Me.RcvR.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvR.FormatToType = valrevexLabel.FormatType.None
         Me.RcvR.Location = New System.Drawing.Point(192, 184)
         Me.RcvR.Name = "RcvR"
         Me.RcvR.Size = New System.Drawing.Size(94, 18)
@@ -486,7 +486,7 @@ Partial Public Class DS1Q
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(192, 100)
         Me.PriorityR.MaxDropDownItems = 15
@@ -521,7 +521,7 @@ Partial Public Class DS1Q
         Me.VtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtS.ForeColor = System.Drawing.Color.Black
-        Me.VtS.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtS.FormatToType = valrevexLabel.FormatType.None
         Me.VtS.Location = New System.Drawing.Point(95, 61)
         Me.VtS.Name = "VtS"
         Me.VtS.Size = New System.Drawing.Size(94, 18)
@@ -551,7 +551,7 @@ Partial Public Class DS1Q
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(95, 220)
         Me.ThreshS.MaxDropDownItems = 15
@@ -573,7 +573,7 @@ Partial Public Class DS1Q
         Me.LocCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntS.ForeColor = System.Drawing.Color.Black
-        Me.LocCntS.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCntS.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntS.Location = New System.Drawing.Point(150, 202)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(39, 18)
@@ -591,7 +591,7 @@ Partial Public Class DS1Q
         Me.LocBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerS.ForeColor = System.Drawing.Color.Black
-        Me.LocBerS.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBerS.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerS.Location = New System.Drawing.Point(95, 202)
         Me.LocBerS.Name = "LocBerS"
         Me.LocBerS.Size = New System.Drawing.Size(55, 18)
@@ -609,7 +609,7 @@ Partial Public Class DS1Q
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.StatusS.Location = New System.Drawing.Point(95, 25)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(94, 18)
@@ -627,7 +627,7 @@ Partial Public Class DS1Q
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.Text
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.None
         Me.OutputS.Location = New System.Drawing.Point(95, 43)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(94, 18)
@@ -645,7 +645,7 @@ Partial Public Class DS1Q
         Me.RcvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvS.ForeColor = System.Drawing.Color.Black
-        Me.RcvS.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvS.FormatToType = valrevexLabel.FormatType.None
         Me.RcvS.Location = New System.Drawing.Point(95, 184)
         Me.RcvS.Name = "RcvS"
         Me.RcvS.Size = New System.Drawing.Size(94, 18)
@@ -735,7 +735,7 @@ Partial Public Class DS1Q
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(95, 100)
         Me.PriorityS.MaxDropDownItems = 15
@@ -757,7 +757,7 @@ Partial Public Class DS1Q
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(95, 121)
         Me.SoyS.MaxDropDownItems = 15
@@ -779,7 +779,7 @@ Partial Public Class DS1Q
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(192, 121)
         Me.SoyR.MaxDropDownItems = 15
@@ -802,7 +802,7 @@ Partial Public Class DS1Q
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(289, 121)
         Me.SoyQ.MaxDropDownItems = 15
@@ -825,7 +825,7 @@ Partial Public Class DS1Q
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(95, 142)
         Me.ForceS.MaxDropDownItems = 15
@@ -847,7 +847,7 @@ Partial Public Class DS1Q
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(192, 142)
         Me.ForceR.MaxDropDownItems = 15

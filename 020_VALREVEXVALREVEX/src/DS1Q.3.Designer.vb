@@ -20,7 +20,7 @@ Partial Class DS1Q
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(289, 142)
         Me.ForceQ.MaxDropDownItems = 15
@@ -43,7 +43,7 @@ Partial Class DS1Q
         Me.XmtS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtS.ForeColor = System.Drawing.Color.Black
-        Me.XmtS.FormatToType = valrevexComboBox.FormatType.U32
+        Me.XmtS.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtS.ItemHeight = 13
         Me.XmtS.Location = New System.Drawing.Point(95, 163)
         Me.XmtS.MaxDropDownItems = 20
@@ -65,7 +65,7 @@ Partial Class DS1Q
         Me.XmtR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtR.ForeColor = System.Drawing.Color.Black
-        Me.XmtR.FormatToType = valrevexComboBox.FormatType.U32
+        Me.XmtR.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtR.ItemHeight = 13
         Me.XmtR.Location = New System.Drawing.Point(192, 163)
         Me.XmtR.MaxDropDownItems = 20
@@ -87,7 +87,7 @@ Partial Class DS1Q
         Me.XmtQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtQ.ForeColor = System.Drawing.Color.Black
-        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtQ.ItemHeight = 13
         Me.XmtQ.Location = New System.Drawing.Point(289, 163)
         Me.XmtQ.MaxDropDownItems = 20
@@ -152,7 +152,7 @@ Partial Class DS1Q
         Me.Lbo1P.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lbo1P.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Lbo1P.ForeColor = System.Drawing.Color.Black
-        Me.Lbo1P.FormatToType = valrevexLabel.FormatType.U32
+        Me.Lbo1P.FormatToType = valrevexLabel.FormatType.Int
         Me.Lbo1P.Location = New System.Drawing.Point(390, 76)
         Me.Lbo1P.Name = "Lbo1P"
         Me.Lbo1P.Size = New System.Drawing.Size(90, 21)
@@ -171,7 +171,7 @@ Partial Class DS1Q
         Me.Lbo1Q.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lbo1Q.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Lbo1Q.ForeColor = System.Drawing.Color.Black
-        Me.Lbo1Q.FormatToType = valrevexLabel.FormatType.U32
+        Me.Lbo1Q.FormatToType = valrevexLabel.FormatType.Int
         Me.Lbo1Q.Location = New System.Drawing.Point(294, 76)
         Me.Lbo1Q.Name = "Lbo1Q"
         Me.Lbo1Q.Size = New System.Drawing.Size(90, 21)
@@ -190,7 +190,7 @@ Partial Class DS1Q
         Me.Lbo1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lbo1R.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Lbo1R.ForeColor = System.Drawing.Color.Black
-        Me.Lbo1R.FormatToType = valrevexLabel.FormatType.U32
+        Me.Lbo1R.FormatToType = valrevexLabel.FormatType.Int
         Me.Lbo1R.Location = New System.Drawing.Point(198, 76)
         Me.Lbo1R.Name = "Lbo1R"
         Me.Lbo1R.Size = New System.Drawing.Size(90, 21)
@@ -209,7 +209,7 @@ Partial Class DS1Q
         Me.Lbo1S.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lbo1S.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Lbo1S.ForeColor = System.Drawing.Color.Black
-        Me.Lbo1S.FormatToType = valrevexLabel.FormatType.U32
+        Me.Lbo1S.FormatToType = valrevexLabel.FormatType.Int
         Me.Lbo1S.Location = New System.Drawing.Point(102, 76)
         Me.Lbo1S.Name = "Lbo1S"
         Me.Lbo1S.Size = New System.Drawing.Size(90, 21)
@@ -227,7 +227,7 @@ Partial Class DS1Q
         Me.LboP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboP.ForeColor = System.Drawing.Color.Black
-        Me.LboP.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LboP.FormatToType = valrevexComboBox.FormatType.None
         Me.LboP.ItemHeight = 13
         Me.LboP.Location = New System.Drawing.Point(390, 52)
         Me.LboP.MaxDropDownItems = 15
@@ -250,7 +250,7 @@ Partial Class DS1Q
         Me.LineCodeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeP.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeP.ItemHeight = 13
         Me.LineCodeP.Location = New System.Drawing.Point(390, 28)
         Me.LineCodeP.MaxDropDownItems = 15
@@ -283,7 +283,7 @@ Partial Class DS1Q
         Me.LboQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboQ.ForeColor = System.Drawing.Color.Black
-        Me.LboQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LboQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LboQ.ItemHeight = 13
         Me.LboQ.Location = New System.Drawing.Point(294, 52)
         Me.LboQ.MaxDropDownItems = 15
@@ -306,7 +306,7 @@ Partial Class DS1Q
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 13
         Me.LineCodeQ.Location = New System.Drawing.Point(294, 28)
         Me.LineCodeQ.MaxDropDownItems = 15
@@ -339,7 +339,7 @@ Partial Class DS1Q
         Me.LboR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboR.ForeColor = System.Drawing.Color.Black
-        Me.LboR.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LboR.FormatToType = valrevexComboBox.FormatType.None
         Me.LboR.ItemHeight = 13
         Me.LboR.Location = New System.Drawing.Point(198, 52)
         Me.LboR.MaxDropDownItems = 15
@@ -362,7 +362,7 @@ Partial Class DS1Q
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 13
         Me.LineCodeR.Location = New System.Drawing.Point(198, 28)
         Me.LineCodeR.MaxDropDownItems = 15
@@ -395,7 +395,7 @@ Partial Class DS1Q
         Me.LboS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboS.ForeColor = System.Drawing.Color.Black
-        Me.LboS.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LboS.FormatToType = valrevexComboBox.FormatType.None
         Me.LboS.ItemHeight = 13
         Me.LboS.Location = New System.Drawing.Point(102, 52)
         Me.LboS.MaxDropDownItems = 15
@@ -417,7 +417,7 @@ Partial Class DS1Q
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.U32
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 13
         Me.LineCodeS.Location = New System.Drawing.Point(102, 28)
         Me.LineCodeS.MaxDropDownItems = 15
@@ -509,7 +509,7 @@ Partial Class DS1Q
         Me.DS1ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.DS1ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1ForceP.ForeColor = System.Drawing.Color.Black
-        Me.DS1ForceP.FormatToType = valrevexComboBox.FormatType.U32
+        Me.DS1ForceP.FormatToType = valrevexComboBox.FormatType.None
         Me.DS1ForceP.ItemHeight = 13
         Me.DS1ForceP.Location = New System.Drawing.Point(389, 52)
         Me.DS1ForceP.MaxDropDownItems = 15
@@ -531,7 +531,7 @@ Partial Class DS1Q
         Me.DS1ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.DS1ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.DS1ForceQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.DS1ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.DS1ForceQ.ItemHeight = 13
         Me.DS1ForceQ.Location = New System.Drawing.Point(293, 52)
         Me.DS1ForceQ.MaxDropDownItems = 15
@@ -553,7 +553,7 @@ Partial Class DS1Q
         Me.DS1ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.DS1ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1ForceR.ForeColor = System.Drawing.Color.Black
-        Me.DS1ForceR.FormatToType = valrevexComboBox.FormatType.U32
+        Me.DS1ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.DS1ForceR.ItemHeight = 13
         Me.DS1ForceR.Location = New System.Drawing.Point(197, 52)
         Me.DS1ForceR.MaxDropDownItems = 15
@@ -575,7 +575,7 @@ Partial Class DS1Q
         Me.DS1ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.DS1ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1ForceS.ForeColor = System.Drawing.Color.Black
-        Me.DS1ForceS.FormatToType = valrevexComboBox.FormatType.U32
+        Me.DS1ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.DS1ForceS.ItemHeight = 13
         Me.DS1ForceS.Location = New System.Drawing.Point(102, 52)
         Me.DS1ForceS.MaxDropDownItems = 15
@@ -609,7 +609,7 @@ Partial Class DS1Q
         Me.OpModeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeP.ForeColor = System.Drawing.Color.Black
-        Me.OpModeP.FormatToType = valrevexComboBox.FormatType.U32
+        Me.OpModeP.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeP.ItemHeight = 13
         Me.OpModeP.Location = New System.Drawing.Point(389, 28)
         Me.OpModeP.MaxDropDownItems = 15
@@ -632,7 +632,7 @@ Partial Class DS1Q
         Me.OpModeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeQ.ForeColor = System.Drawing.Color.Black
-        Me.OpModeQ.FormatToType = valrevexComboBox.FormatType.U32
+        Me.OpModeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeQ.ItemHeight = 13
         Me.OpModeQ.Location = New System.Drawing.Point(293, 28)
         Me.OpModeQ.MaxDropDownItems = 15
@@ -655,7 +655,7 @@ Partial Class DS1Q
         Me.OpModeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeR.ForeColor = System.Drawing.Color.Black
-        Me.OpModeR.FormatToType = valrevexComboBox.FormatType.U32
+        Me.OpModeR.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeR.ItemHeight = 13
         Me.OpModeR.Location = New System.Drawing.Point(197, 28)
         Me.OpModeR.MaxDropDownItems = 15
@@ -678,7 +678,7 @@ Partial Class DS1Q
         Me.OpModeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeS.ForeColor = System.Drawing.Color.Black
-        Me.OpModeS.FormatToType = valrevexComboBox.FormatType.U32
+        Me.OpModeS.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeS.ItemHeight = 13
         Me.OpModeS.Location = New System.Drawing.Point(102, 28)
         Me.OpModeS.MaxDropDownItems = 15

@@ -13,7 +13,7 @@ Partial Class DS1Q
         Me.BpvP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvP.ForeColor = System.Drawing.Color.Black
-        Me.BpvP.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.BpvP.FormatToType = valrevexLabel.FormatType.None
         Me.BpvP.Location = New System.Drawing.Point(390, 76)
         Me.BpvP.Name = "BpvP"
         Me.BpvP.Size = New System.Drawing.Size(90, 21)
@@ -33,7 +33,7 @@ Partial Class DS1Q
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.BpvQ.FormatToType = valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(294, 76)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(90, 21)
@@ -53,7 +53,7 @@ Partial Class DS1Q
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.BpvR.FormatToType = valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(198, 76)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(90, 21)
@@ -73,7 +73,7 @@ Partial Class DS1Q
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.BpvS.FormatToType = valrevexLabel.FormatType.None
         Me.BpvS.Location = New System.Drawing.Point(102, 76)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(90, 21)
@@ -105,7 +105,7 @@ Partial Class DS1Q
         Me.Ds1StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Ds1StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1StatusP.ForeColor = System.Drawing.Color.Black
-        Me.Ds1StatusP.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.Ds1StatusP.FormatToType = valrevexLabel.FormatType.None
         Me.Ds1StatusP.Location = New System.Drawing.Point(390, 52)
         Me.Ds1StatusP.Name = "Ds1StatusP"
         Me.Ds1StatusP.Size = New System.Drawing.Size(90, 21)
@@ -124,7 +124,7 @@ Partial Class DS1Q
         Me.Ds1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Ds1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.Ds1StatusQ.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.Ds1StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.Ds1StatusQ.Location = New System.Drawing.Point(294, 52)
         Me.Ds1StatusQ.Name = "Ds1StatusQ"
         Me.Ds1StatusQ.Size = New System.Drawing.Size(90, 21)
@@ -143,7 +143,7 @@ Partial Class DS1Q
         Me.Ds1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Ds1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.Ds1StatusR.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.Ds1StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.Ds1StatusR.Location = New System.Drawing.Point(198, 52)
         Me.Ds1StatusR.Name = "Ds1StatusR"
         Me.Ds1StatusR.Size = New System.Drawing.Size(90, 21)
@@ -162,7 +162,7 @@ Partial Class DS1Q
         Me.Ds1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Ds1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.Ds1StatusS.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.Ds1StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.Ds1StatusS.Location = New System.Drawing.Point(102, 52)
         Me.Ds1StatusS.Name = "Ds1StatusS"
         Me.Ds1StatusS.Size = New System.Drawing.Size(90, 21)
@@ -193,7 +193,7 @@ Partial Class DS1Q
         Me.Ds1AlmEnableP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableP.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableP.FormatToType = valrevexComboBox.FormatType.Automatic
+        Me.Ds1AlmEnableP.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableP.ItemHeight = 13
         Me.Ds1AlmEnableP.Location = New System.Drawing.Point(390, 28)
         Me.Ds1AlmEnableP.MaxDropDownItems = 15
@@ -217,7 +217,7 @@ Partial Class DS1Q
         Me.Ds1AlmEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.Automatic
+        Me.Ds1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableQ.ItemHeight = 13
         Me.Ds1AlmEnableQ.Location = New System.Drawing.Point(294, 28)
         Me.Ds1AlmEnableQ.MaxDropDownItems = 15
@@ -241,7 +241,7 @@ Partial Class DS1Q
         Me.Ds1AlmEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableR.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableR.FormatToType = valrevexComboBox.FormatType.Automatic
+        Me.Ds1AlmEnableR.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableR.ItemHeight = 13
         Me.Ds1AlmEnableR.Location = New System.Drawing.Point(198, 28)
         Me.Ds1AlmEnableR.MaxDropDownItems = 15
@@ -265,7 +265,7 @@ Partial Class DS1Q
         Me.Ds1AlmEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableS.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableS.FormatToType = valrevexComboBox.FormatType.Automatic
+        Me.Ds1AlmEnableS.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableS.ItemHeight = 13
         Me.Ds1AlmEnableS.Location = New System.Drawing.Point(102, 28)
         Me.Ds1AlmEnableS.MaxDropDownItems = 15
@@ -487,7 +487,7 @@ Partial Class DS1Q
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Automatic
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

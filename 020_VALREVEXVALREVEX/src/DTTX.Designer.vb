@@ -274,7 +274,7 @@ Partial Class DTTX
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Channel.ItemHeight = 13
         Me.Channel.Location = New System.Drawing.Point(136, 24)
@@ -343,7 +343,7 @@ Partial Class DTTX
         Me.Timer4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Timer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Timer4.ForeColor = System.Drawing.Color.Black
-        Me.Timer4.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.Timer4.FormatToType = valrevexComboBox.FormatType.None
         Me.Timer4.ItemHeight = 13
         Me.Timer4.Location = New System.Drawing.Point(182, 91)
         Me.Timer4.MaxDropDownItems = 15
@@ -363,7 +363,7 @@ Partial Class DTTX
         Me.Timer3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Timer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Timer3.ForeColor = System.Drawing.Color.Black
-        Me.Timer3.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.Timer3.FormatToType = valrevexComboBox.FormatType.None
         Me.Timer3.ItemHeight = 13
         Me.Timer3.Location = New System.Drawing.Point(182, 69)
         Me.Timer3.MaxDropDownItems = 15
@@ -383,7 +383,7 @@ Partial Class DTTX
         Me.Timer2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Timer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Timer2.ForeColor = System.Drawing.Color.Black
-        Me.Timer2.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.Timer2.FormatToType = valrevexComboBox.FormatType.None
         Me.Timer2.ItemHeight = 13
         Me.Timer2.Location = New System.Drawing.Point(182, 47)
         Me.Timer2.MaxDropDownItems = 15
@@ -403,7 +403,7 @@ Partial Class DTTX
         Me.Timer1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Timer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Timer1.ForeColor = System.Drawing.Color.Black
-        Me.Timer1.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.Timer1.FormatToType = valrevexComboBox.FormatType.None
         Me.Timer1.ItemHeight = 13
         Me.Timer1.Location = New System.Drawing.Point(182, 25)
         Me.Timer1.MaxDropDownItems = 15
@@ -423,7 +423,7 @@ Partial Class DTTX
         Me.TimerMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode4.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.TimerMode4.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode4.ItemHeight = 13
         Me.TimerMode4.Location = New System.Drawing.Point(47, 91)
         Me.TimerMode4.MaxDropDownItems = 15
@@ -444,7 +444,7 @@ Partial Class DTTX
         Me.TimerMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode3.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.TimerMode3.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode3.ItemHeight = 13
         Me.TimerMode3.Location = New System.Drawing.Point(47, 69)
         Me.TimerMode3.MaxDropDownItems = 15
@@ -465,7 +465,7 @@ Partial Class DTTX
         Me.TimerMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode2.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.TimerMode2.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode2.ItemHeight = 13
         Me.TimerMode2.Location = New System.Drawing.Point(47, 47)
         Me.TimerMode2.MaxDropDownItems = 15
@@ -486,7 +486,7 @@ Partial Class DTTX
         Me.TimerMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimerMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimerMode1.ForeColor = System.Drawing.Color.Black
-        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.Numeric_Integer
+        Me.TimerMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.TimerMode1.ItemHeight = 13
         Me.TimerMode1.Location = New System.Drawing.Point(47, 25)
         Me.TimerMode1.MaxDropDownItems = 15
@@ -761,7 +761,7 @@ Partial Class DTTX
         Me.TestStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus4.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TestStatus4.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TestStatus4.Location = New System.Drawing.Point(163, 98)
         Me.TestStatus4.Name = "TestStatus4"
         Me.TestStatus4.Size = New System.Drawing.Size(83, 21)
@@ -779,7 +779,7 @@ Partial Class DTTX
         Me.TestStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus3.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TestStatus3.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TestStatus3.Location = New System.Drawing.Point(163, 76)
         Me.TestStatus3.Name = "TestStatus3"
         Me.TestStatus3.Size = New System.Drawing.Size(83, 21)
@@ -797,7 +797,7 @@ Partial Class DTTX
         Me.TestStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus2.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TestStatus2.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TestStatus2.Location = New System.Drawing.Point(163, 54)
         Me.TestStatus2.Name = "TestStatus2"
         Me.TestStatus2.Size = New System.Drawing.Size(83, 21)
@@ -815,7 +815,7 @@ Partial Class DTTX
         Me.TestStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestStatus1.ForeColor = System.Drawing.Color.Black
-        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TestStatus1.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TestStatus1.Location = New System.Drawing.Point(163, 32)
         Me.TestStatus1.Name = "TestStatus1"
         Me.TestStatus1.Size = New System.Drawing.Size(83, 21)
@@ -832,7 +832,7 @@ Partial Class DTTX
         Me.TripStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus4.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus4.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TripStatus4.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TripStatus4.Location = New System.Drawing.Point(57, 98)
         Me.TripStatus4.Name = "TripStatus4"
         Me.TripStatus4.Size = New System.Drawing.Size(100, 21)
@@ -850,7 +850,7 @@ Partial Class DTTX
         Me.TripStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus3.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus3.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TripStatus3.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TripStatus3.Location = New System.Drawing.Point(57, 76)
         Me.TripStatus3.Name = "TripStatus3"
         Me.TripStatus3.Size = New System.Drawing.Size(100, 21)
@@ -868,7 +868,7 @@ Partial Class DTTX
         Me.TripStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus2.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus2.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TripStatus2.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TripStatus2.Location = New System.Drawing.Point(57, 54)
         Me.TripStatus2.Name = "TripStatus2"
         Me.TripStatus2.Size = New System.Drawing.Size(100, 21)
@@ -886,7 +886,7 @@ Partial Class DTTX
         Me.TripStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TripStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TripStatus1.ForeColor = System.Drawing.Color.Black
-        Me.TripStatus1.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.TripStatus1.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.TripStatus1.Location = New System.Drawing.Point(57, 32)
         Me.TripStatus1.Name = "TripStatus1"
         Me.TripStatus1.Size = New System.Drawing.Size(100, 21)
@@ -1036,7 +1036,7 @@ Partial Class DTTX
         Me.SelfTest.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SelfTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelfTest.ForeColor = System.Drawing.Color.Black
-        Me.SelfTest.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.SelfTest.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.SelfTest.Location = New System.Drawing.Point(125, 16)
         Me.SelfTest.Name = "SelfTest"
         Me.SelfTest.Size = New System.Drawing.Size(120, 21)
@@ -1065,7 +1065,7 @@ Partial Class DTTX
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.UnitTemperature.Location = New System.Drawing.Point(125, 38)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(120, 21)

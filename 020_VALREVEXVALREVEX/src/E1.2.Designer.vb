@@ -7,7 +7,7 @@ Partial Public Class E1
         'LocCntS
         '
         Me.LocCntS.ForeColor = System.Drawing.Color.Black
-        Me.LocCntS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LocCntS.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntS.Location = New System.Drawing.Point(150, 201)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(39, 18)
@@ -24,7 +24,7 @@ Partial Public Class E1
         Me.FarBerP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerP.ForeColor = System.Drawing.Color.Black
-        Me.FarBerP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarBerP.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerP.Location = New System.Drawing.Point(386, 240)
         Me.FarBerP.Name = "FarBerP"
         Me.FarBerP.Size = New System.Drawing.Size(55, 18)
@@ -42,7 +42,7 @@ Partial Public Class E1
         Me.FarBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerQ.ForeColor = System.Drawing.Color.Black
-        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerQ.Location = New System.Drawing.Point(289, 240)
         Me.FarBerQ.Name = "FarBerQ"
         Me.FarBerQ.Size = New System.Drawing.Size(55, 18)
@@ -60,7 +60,7 @@ Partial Public Class E1
         Me.FarBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarBerR.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerR.Location = New System.Drawing.Point(192, 240)
         Me.FarBerR.Name = "FarBerR"
         Me.FarBerR.Size = New System.Drawing.Size(55, 18)
@@ -78,7 +78,7 @@ Partial Public Class E1
         Me.FarBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerS.ForeColor = System.Drawing.Color.Black
-        Me.FarBerS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarBerS.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerS.Location = New System.Drawing.Point(95, 240)
         Me.FarBerS.Name = "FarBerS"
         Me.FarBerS.Size = New System.Drawing.Size(55, 18)
@@ -95,7 +95,7 @@ Partial Public Class E1
         Me.LocBerP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerP.ForeColor = System.Drawing.Color.Black
-        Me.LocBerP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LocBerP.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerP.Location = New System.Drawing.Point(386, 201)
         Me.LocBerP.Name = "LocBerP"
         Me.LocBerP.Size = New System.Drawing.Size(55, 18)
@@ -113,7 +113,7 @@ Partial Public Class E1
         Me.LocBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerQ.ForeColor = System.Drawing.Color.Black
-        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerQ.Location = New System.Drawing.Point(289, 201)
         Me.LocBerQ.Name = "LocBerQ"
         Me.LocBerQ.Size = New System.Drawing.Size(55, 18)
@@ -131,7 +131,7 @@ Partial Public Class E1
         Me.LocBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerR.ForeColor = System.Drawing.Color.Black
-        Me.LocBerR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LocBerR.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerR.Location = New System.Drawing.Point(192, 201)
         Me.LocBerR.Name = "LocBerR"
         Me.LocBerR.Size = New System.Drawing.Size(55, 18)
@@ -149,7 +149,7 @@ Partial Public Class E1
         Me.LocBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerS.ForeColor = System.Drawing.Color.Black
-        Me.LocBerS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LocBerS.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerS.Location = New System.Drawing.Point(95, 201)
         Me.LocBerS.Name = "LocBerS"
         Me.LocBerS.Size = New System.Drawing.Size(55, 18)
@@ -166,7 +166,7 @@ Partial Public Class E1
         Me.VtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtP.ForeColor = System.Drawing.Color.Black
-        Me.VtP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.VtP.FormatToType = valrevexLabel.FormatType.None
         Me.VtP.Location = New System.Drawing.Point(386, 60)
         Me.VtP.Name = "VtP"
         Me.VtP.Size = New System.Drawing.Size(94, 18)
@@ -184,7 +184,7 @@ Partial Public Class E1
         Me.VtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtQ.ForeColor = System.Drawing.Color.Black
-        Me.VtQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.VtQ.FormatToType = valrevexLabel.FormatType.None
         Me.VtQ.Location = New System.Drawing.Point(289, 60)
         Me.VtQ.Name = "VtQ"
         Me.VtQ.Size = New System.Drawing.Size(94, 18)
@@ -202,7 +202,7 @@ Partial Public Class E1
         Me.VtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtR.ForeColor = System.Drawing.Color.Black
-        Me.VtR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.VtR.FormatToType = valrevexLabel.FormatType.None
         Me.VtR.Location = New System.Drawing.Point(192, 60)
         Me.VtR.Name = "VtR"
         Me.VtR.Size = New System.Drawing.Size(94, 18)
@@ -220,7 +220,7 @@ Partial Public Class E1
         Me.VtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtS.ForeColor = System.Drawing.Color.Black
-        Me.VtS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.VtS.FormatToType = valrevexLabel.FormatType.None
         Me.VtS.Location = New System.Drawing.Point(95, 60)
         Me.VtS.Name = "VtS"
         Me.VtS.Size = New System.Drawing.Size(94, 18)
@@ -237,7 +237,7 @@ Partial Public Class E1
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.None
         Me.StatusP.Location = New System.Drawing.Point(386, 24)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(94, 18)
@@ -255,7 +255,7 @@ Partial Public Class E1
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.StatusQ.Location = New System.Drawing.Point(289, 24)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(94, 18)
@@ -273,7 +273,7 @@ Partial Public Class E1
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(192, 24)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(94, 18)
@@ -291,7 +291,7 @@ Partial Public Class E1
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.StatusS.Location = New System.Drawing.Point(95, 24)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(94, 18)
@@ -308,7 +308,7 @@ Partial Public Class E1
         Me.PriorityP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityP.ForeColor = System.Drawing.Color.Black
-        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityP.ItemHeight = 13
         Me.PriorityP.Location = New System.Drawing.Point(386, 99)
         Me.PriorityP.MaxDropDownItems = 15
@@ -329,7 +329,7 @@ Partial Public Class E1
         Me.SoyP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyP.ForeColor = System.Drawing.Color.Black
-        Me.SoyP.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SoyP.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyP.ItemHeight = 13
         Me.SoyP.Location = New System.Drawing.Point(386, 120)
         Me.SoyP.MaxDropDownItems = 15
@@ -350,7 +350,7 @@ Partial Public Class E1
         Me.ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceP.ForeColor = System.Drawing.Color.Black
-        Me.ForceP.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ForceP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceP.ItemHeight = 13
         Me.ForceP.Location = New System.Drawing.Point(386, 141)
         Me.ForceP.MaxDropDownItems = 15
@@ -388,7 +388,7 @@ Partial Public Class E1
         Me.ThreshP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshP.ForeColor = System.Drawing.Color.Black
-        Me.ThreshP.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ThreshP.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshP.ItemHeight = 13
         Me.ThreshP.Location = New System.Drawing.Point(386, 219)
         Me.ThreshP.MaxDropDownItems = 15
@@ -497,7 +497,7 @@ Partial Public Class E1
         Me.OutputP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputP.ForeColor = System.Drawing.Color.Black
-        Me.OutputP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.OutputP.FormatToType = valrevexLabel.FormatType.None
         Me.OutputP.Location = New System.Drawing.Point(386, 42)
         Me.OutputP.Name = "OutputP"
         Me.OutputP.Size = New System.Drawing.Size(94, 18)
@@ -515,7 +515,7 @@ Partial Public Class E1
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(289, 219)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -536,7 +536,7 @@ Partial Public Class E1
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.None
         Me.OutputQ.Location = New System.Drawing.Point(289, 42)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(94, 18)
@@ -554,7 +554,7 @@ Partial Public Class E1
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(289, 99)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -575,7 +575,7 @@ Partial Public Class E1
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(192, 219)
         Me.ThreshR.MaxDropDownItems = 15
@@ -596,7 +596,7 @@ Partial Public Class E1
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.None
         Me.OutputR.Location = New System.Drawing.Point(192, 42)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(94, 18)
@@ -614,7 +614,7 @@ Partial Public Class E1
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(192, 99)
         Me.PriorityR.MaxDropDownItems = 15
@@ -659,7 +659,7 @@ Partial Public Class E1
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(95, 219)
         Me.ThreshS.MaxDropDownItems = 15
@@ -679,7 +679,7 @@ Partial Public Class E1
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.None
         Me.OutputS.Location = New System.Drawing.Point(95, 42)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(94, 18)
@@ -768,7 +768,7 @@ Partial Public Class E1
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(95, 99)
         Me.PriorityS.MaxDropDownItems = 15
@@ -788,7 +788,7 @@ Partial Public Class E1
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(95, 120)
         Me.SoyS.MaxDropDownItems = 15
@@ -808,7 +808,7 @@ Partial Public Class E1
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(192, 120)
         Me.SoyR.MaxDropDownItems = 15
@@ -829,7 +829,7 @@ Partial Public Class E1
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(289, 120)
         Me.SoyQ.MaxDropDownItems = 15
@@ -850,7 +850,7 @@ Partial Public Class E1
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(95, 141)
         Me.ForceS.MaxDropDownItems = 15

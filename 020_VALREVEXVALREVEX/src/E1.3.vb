@@ -399,7 +399,7 @@ Partial Public Class E1
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(93, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(124, 19)
@@ -416,7 +416,7 @@ Partial Public Class E1
         Me.PdlBrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PdlBrd.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdlBrd.ForeColor = System.Drawing.Color.Black
-        Me.PdlBrd.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.PdlBrd.FormatToType = valrevexLabel.FormatType.None
         Me.PdlBrd.Location = New System.Drawing.Point(93, 34)
         Me.PdlBrd.Name = "PdlBrd"
         Me.PdlBrd.Size = New System.Drawing.Size(124, 19)
@@ -433,7 +433,7 @@ Partial Public Class E1
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(93, 54)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(124, 19)
@@ -537,7 +537,7 @@ Partial Public Class E1
         Me.SlotP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotP.ForeColor = System.Drawing.Color.Black
-        Me.SlotP.FormatToType = valrevexComboBox.FormatType.valrevexFTString
+        Me.SlotP.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotP.ItemHeight = 13
         Me.SlotP.Location = New System.Drawing.Point(386, 78)
         Me.SlotP.MaxDropDownItems = 15
@@ -558,7 +558,7 @@ Partial Public Class E1
         Me.SlotQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotQ.ForeColor = System.Drawing.Color.Black
-        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.valrevexFTString
+        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotQ.ItemHeight = 13
         Me.SlotQ.Location = New System.Drawing.Point(289, 78)
         Me.SlotQ.MaxDropDownItems = 15
@@ -579,7 +579,7 @@ Partial Public Class E1
         Me.SlotR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotR.ForeColor = System.Drawing.Color.Black
-        Me.SlotR.FormatToType = valrevexComboBox.FormatType.valrevexFTString
+        Me.SlotR.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotR.ItemHeight = 13
         Me.SlotR.Location = New System.Drawing.Point(192, 78)
         Me.SlotR.MaxDropDownItems = 15
@@ -600,7 +600,7 @@ Partial Public Class E1
         Me.SlotS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotS.ForeColor = System.Drawing.Color.Black
-        Me.SlotS.FormatToType = valrevexComboBox.FormatType.valrevexFTString
+        Me.SlotS.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotS.ItemHeight = 13
         Me.SlotS.Location = New System.Drawing.Point(95, 78)
         Me.SlotS.MaxDropDownItems = 15
@@ -711,7 +711,7 @@ Partial Public Class E1
         Me.RcvByteP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByteP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByteP.ForeColor = System.Drawing.Color.Black
-        Me.RcvByteP.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.RcvByteP.FormatToType = valrevexLabel.FormatType.None
         Me.RcvByteP.Location = New System.Drawing.Point(386, 183)
         Me.RcvByteP.Name = "RcvByteP"
         Me.RcvByteP.Size = New System.Drawing.Size(94, 18)
@@ -729,7 +729,7 @@ Partial Public Class E1
         Me.RcvByteQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByteQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByteQ.ForeColor = System.Drawing.Color.Black
-        Me.RcvByteQ.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.RcvByteQ.FormatToType = valrevexLabel.FormatType.None
         Me.RcvByteQ.Location = New System.Drawing.Point(289, 183)
         Me.RcvByteQ.Name = "RcvByteQ"
         Me.RcvByteQ.Size = New System.Drawing.Size(94, 18)
@@ -747,7 +747,7 @@ Partial Public Class E1
         Me.RcvByteR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByteR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByteR.ForeColor = System.Drawing.Color.Black
-        Me.RcvByteR.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.RcvByteR.FormatToType = valrevexLabel.FormatType.None
         Me.RcvByteR.Location = New System.Drawing.Point(192, 183)
         Me.RcvByteR.Name = "RcvByteR"
         Me.RcvByteR.Size = New System.Drawing.Size(94, 18)
@@ -765,7 +765,7 @@ Partial Public Class E1
         Me.RcvByteS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByteS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByteS.ForeColor = System.Drawing.Color.Black
-        Me.RcvByteS.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.RcvByteS.FormatToType = valrevexLabel.FormatType.None
         Me.RcvByteS.Location = New System.Drawing.Point(95, 183)
         Me.RcvByteS.Name = "RcvByteS"
         Me.RcvByteS.Size = New System.Drawing.Size(94, 18)
@@ -782,7 +782,7 @@ Partial Public Class E1
         Me.FarCntP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntP.ForeColor = System.Drawing.Color.Black
-        Me.FarCntP.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.FarCntP.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntP.Location = New System.Drawing.Point(441, 240)
         Me.FarCntP.Name = "FarCntP"
         Me.FarCntP.Size = New System.Drawing.Size(39, 18)
@@ -800,7 +800,7 @@ Partial Public Class E1
         Me.FarCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntQ.ForeColor = System.Drawing.Color.Black
-        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntQ.Location = New System.Drawing.Point(344, 240)
         Me.FarCntQ.Name = "FarCntQ"
         Me.FarCntQ.Size = New System.Drawing.Size(39, 18)
@@ -818,7 +818,7 @@ Partial Public Class E1
         Me.FarCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntR.ForeColor = System.Drawing.Color.Black
-        Me.FarCntR.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.FarCntR.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntR.Location = New System.Drawing.Point(247, 240)
         Me.FarCntR.Name = "FarCntR"
         Me.FarCntR.Size = New System.Drawing.Size(39, 18)
@@ -836,7 +836,7 @@ Partial Public Class E1
         Me.FarCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntS.ForeColor = System.Drawing.Color.Black
-        Me.FarCntS.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.FarCntS.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntS.Location = New System.Drawing.Point(150, 240)
         Me.FarCntS.Name = "FarCntS"
         Me.FarCntS.Size = New System.Drawing.Size(39, 18)
@@ -853,7 +853,7 @@ Partial Public Class E1
         Me.LocCntP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntP.ForeColor = System.Drawing.Color.Black
-        Me.LocCntP.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.LocCntP.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntP.Location = New System.Drawing.Point(441, 201)
         Me.LocCntP.Name = "LocCntP"
         Me.LocCntP.Size = New System.Drawing.Size(39, 18)
@@ -871,7 +871,7 @@ Partial Public Class E1
         Me.LocCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntQ.ForeColor = System.Drawing.Color.Black
-        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntQ.Location = New System.Drawing.Point(344, 201)
         Me.LocCntQ.Name = "LocCntQ"
         Me.LocCntQ.Size = New System.Drawing.Size(39, 18)
@@ -889,7 +889,7 @@ Partial Public Class E1
         Me.LocCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntR.ForeColor = System.Drawing.Color.Black
-        Me.LocCntR.FormatToType = valrevexLabel.FormatType.valrevexFTString
+        Me.LocCntR.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntR.Location = New System.Drawing.Point(247, 201)
         Me.LocCntR.Name = "LocCntR"
         Me.LocCntR.Size = New System.Drawing.Size(39, 18)

@@ -38,7 +38,7 @@ Partial Public Class E1
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.BpvQ.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.BpvQ.Location = New System.Drawing.Point(294, 72)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(90, 21)
@@ -55,7 +55,7 @@ Partial Public Class E1
         Me.E1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusQ.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.E1StatusQ.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusQ.Location = New System.Drawing.Point(294, 50)
         Me.E1StatusQ.Name = "E1StatusQ"
         Me.E1StatusQ.Size = New System.Drawing.Size(90, 21)
@@ -91,7 +91,7 @@ Partial Public Class E1
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.BpvR.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.BpvR.Location = New System.Drawing.Point(198, 72)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(90, 21)
@@ -108,7 +108,7 @@ Partial Public Class E1
         Me.E1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusR.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.E1StatusR.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusR.Location = New System.Drawing.Point(198, 50)
         Me.E1StatusR.Name = "E1StatusR"
         Me.E1StatusR.Size = New System.Drawing.Size(90, 21)
@@ -163,7 +163,7 @@ Partial Public Class E1
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.BpvS.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.BpvS.Location = New System.Drawing.Point(102, 72)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(90, 21)
@@ -180,7 +180,7 @@ Partial Public Class E1
         Me.E1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusS.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.E1StatusS.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusS.Location = New System.Drawing.Point(102, 50)
         Me.E1StatusS.Name = "E1StatusS"
         Me.E1StatusS.Size = New System.Drawing.Size(90, 21)
@@ -221,7 +221,7 @@ Partial Public Class E1
         Me.E1AlmEnableP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableP.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableP.FormatToType = ValrevexComboBox.FormatType.HEX
+        Me.E1AlmEnableP.FormatToType = ValrevexComboBox.FormatType.None
         Me.E1AlmEnableP.ItemHeight = 13
         Me.E1AlmEnableP.Location = New System.Drawing.Point(390, 28)
         Me.E1AlmEnableP.MaxDropDownItems = 15
@@ -242,7 +242,7 @@ Partial Public Class E1
         Me.E1AlmEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableQ.FormatToType = ValrevexComboBox.FormatType.HEX
+        Me.E1AlmEnableQ.FormatToType = ValrevexComboBox.FormatType.None
         Me.E1AlmEnableQ.ItemHeight = 13
         Me.E1AlmEnableQ.Location = New System.Drawing.Point(294, 28)
         Me.E1AlmEnableQ.MaxDropDownItems = 15
@@ -263,7 +263,7 @@ Partial Public Class E1
         Me.E1AlmEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableR.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableR.FormatToType = ValrevexComboBox.FormatType.HEX
+        Me.E1AlmEnableR.FormatToType = ValrevexComboBox.FormatType.None
         Me.E1AlmEnableR.ItemHeight = 13
         Me.E1AlmEnableR.Location = New System.Drawing.Point(198, 28)
         Me.E1AlmEnableR.MaxDropDownItems = 15
@@ -284,7 +284,7 @@ Partial Public Class E1
         Me.E1AlmEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableS.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableS.FormatToType = ValrevexComboBox.FormatType.HEX
+        Me.E1AlmEnableS.FormatToType = ValrevexComboBox.FormatType.None
         Me.E1AlmEnableS.ItemHeight = 13
         Me.E1AlmEnableS.Location = New System.Drawing.Point(102, 28)
         Me.E1AlmEnableS.MaxDropDownItems = 15
@@ -502,7 +502,7 @@ Partial Public Class E1
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexLabel.FormatType.HEX
+        Me.UnitTemperature.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

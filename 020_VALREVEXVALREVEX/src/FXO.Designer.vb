@@ -149,7 +149,7 @@ Partial Class FXO
         Me.Nboc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Nboc.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Nboc.ForeColor = System.Drawing.Color.Black
-        Me.Nboc.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Nboc.FormatToType = valrevexComboBox.FormatType.None
         Me.Nboc.Location = New System.Drawing.Point(127, 36)
         Me.Nboc.MaxDropDownItems = 10
         Me.Nboc.Name = "Nboc"
@@ -168,7 +168,7 @@ Partial Class FXO
         Me.Impedance.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Impedance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Impedance.ForeColor = System.Drawing.Color.Black
-        Me.Impedance.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Impedance.FormatToType = valrevexComboBox.FormatType.None
         Me.Impedance.Location = New System.Drawing.Point(127, 14)
         Me.Impedance.MaxDropDownItems = 10
         Me.Impedance.Name = "Impedance"
@@ -378,7 +378,7 @@ Partial Class FXO
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.Location = New System.Drawing.Point(157, 24)
         Me.Channel.MaxDropDownItems = 26
         Me.Channel.Name = "Channel"
@@ -423,7 +423,7 @@ Partial Class FXO
         Me.SignallingMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingMode.ForeColor = System.Drawing.Color.Black
-        Me.SignallingMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SignallingMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingMode.Location = New System.Drawing.Point(157, 24)
         Me.SignallingMode.MaxDropDownItems = 10
         Me.SignallingMode.Name = "SignallingMode"
@@ -454,7 +454,7 @@ Partial Class FXO
         Me.XmtSigStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.XmtSigStatus.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatus.Location = New System.Drawing.Point(128, 24)
         Me.XmtSigStatus.Name = "XmtSigStatus"
         Me.XmtSigStatus.Size = New System.Drawing.Size(110, 21)
@@ -471,7 +471,7 @@ Partial Class FXO
         Me.RcvSigStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvSigStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatus.Location = New System.Drawing.Point(128, 48)
         Me.RcvSigStatus.Name = "RcvSigStatus"
         Me.RcvSigStatus.Size = New System.Drawing.Size(110, 21)
@@ -531,7 +531,7 @@ Partial Class FXO
         Me.XmtTestSig.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSig.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSig.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSig.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XmtTestSig.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSig.Location = New System.Drawing.Point(112, 61)
         Me.XmtTestSig.Name = "XmtTestSig"
         Me.XmtTestSig.Size = New System.Drawing.Size(130, 21)
@@ -561,7 +561,7 @@ Partial Class FXO
         Me.RcvTestSig.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSig.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSig.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSig.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RcvTestSig.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSig.Location = New System.Drawing.Point(112, 83)
         Me.RcvTestSig.MaxDropDownItems = 7
         Me.RcvTestSig.Name = "RcvTestSig"
@@ -592,7 +592,7 @@ Partial Class FXO
         Me.Access.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Access.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access.ForeColor = System.Drawing.Color.Black
-        Me.Access.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Access.FormatToType = valrevexComboBox.FormatType.None
         Me.Access.Location = New System.Drawing.Point(112, 17)
         Me.Access.MaxDropDownItems = 15
         Me.Access.Name = "Access"
@@ -611,7 +611,7 @@ Partial Class FXO
         Me.Loopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.Location = New System.Drawing.Point(112, 39)
         Me.Loopback.MaxDropDownItems = 15
         Me.Loopback.Name = "Loopback"
@@ -669,7 +669,7 @@ Partial Class FXO
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Text
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(128, 24)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(110, 21)
@@ -698,7 +698,7 @@ Partial Class FXO
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 48)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(110, 21)

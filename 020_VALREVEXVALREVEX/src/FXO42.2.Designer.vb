@@ -322,7 +322,7 @@ Partial Class FXO42
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(114, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(106, 21)
@@ -351,7 +351,7 @@ Partial Class FXO42
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(114, 38)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(106, 21)
@@ -422,7 +422,7 @@ Partial Class FXO42
         Me.ImpedanceA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceA.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ImpedanceA.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceA.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceA.MaxDropDownItems = 10
         Me.ImpedanceA.Name = "ImpedanceA"
@@ -536,7 +536,7 @@ Partial Class FXO42
         Me.XmtTestSigA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigA.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.XmtTestSigA.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigA.Location = New System.Drawing.Point(102, 62)
         Me.XmtTestSigA.MaxDropDownItems = 5
         Me.XmtTestSigA.Name = "XmtTestSigA"
@@ -567,7 +567,7 @@ Partial Class FXO42
         Me.RcvTestSigA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigA.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.RcvTestSigA.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigA.Location = New System.Drawing.Point(102, 84)
         Me.RcvTestSigA.MaxDropDownItems = 5
         Me.RcvTestSigA.Name = "RcvTestSigA"
@@ -598,7 +598,7 @@ Partial Class FXO42
         Me.AccessA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessA.ForeColor = System.Drawing.Color.Black
-        Me.AccessA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.AccessA.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessA.Location = New System.Drawing.Point(102, 18)
         Me.AccessA.MaxDropDownItems = 5
         Me.AccessA.Name = "AccessA"
@@ -617,7 +617,7 @@ Partial Class FXO42
         Me.LoopbackA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackA.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.LoopbackA.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackA.Location = New System.Drawing.Point(102, 40)
         Me.LoopbackA.MaxDropDownItems = 5
         Me.LoopbackA.Name = "LoopbackA"
@@ -675,7 +675,7 @@ Partial Class FXO42
         Me.XmtSigStatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusA.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusA.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.XmtSigStatusA.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusA.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusA.Name = "XmtSigStatusA"
         Me.XmtSigStatusA.Size = New System.Drawing.Size(106, 21)
@@ -704,7 +704,7 @@ Partial Class FXO42
         Me.RcvSigStatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusA.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusA.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.RcvSigStatusA.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusA.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusA.Name = "RcvSigStatusA"
         Me.RcvSigStatusA.Size = New System.Drawing.Size(106, 21)
@@ -746,7 +746,7 @@ Partial Class FXO42
         Me.SignalingModeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeA.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.SignalingModeA.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeA.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeA.MaxDropDownItems = 5
         Me.SignalingModeA.Name = "SignalingModeA"
@@ -806,7 +806,7 @@ Partial Class FXO42
         Me.PCMcodeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeA.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.PCMcodeA.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeA.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeA.MaxDropDownItems = 5
         Me.PCMcodeA.Name = "PCMcodeA"
@@ -837,7 +837,7 @@ Partial Class FXO42
         Me.ChannelA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelA.ForeColor = System.Drawing.Color.Black
-        Me.ChannelA.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ChannelA.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelA.Location = New System.Drawing.Point(142, 16)
         Me.ChannelA.MaxDropDownItems = 26
         Me.ChannelA.Name = "ChannelA"
@@ -899,7 +899,7 @@ Partial Class FXO42
         Me.ImpedanceB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceB.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ImpedanceB.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceB.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceB.MaxDropDownItems = 10
         Me.ImpedanceB.Name = "ImpedanceB"
@@ -1009,7 +1009,7 @@ Partial Class FXO42
         Me.XmtSigStatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusB.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusB.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.XmtSigStatusB.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusB.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusB.Name = "XmtSigStatusB"
         Me.XmtSigStatusB.Size = New System.Drawing.Size(106, 21)
@@ -1038,7 +1038,7 @@ Partial Class FXO42
         Me.RcvSigStatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusB.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusB.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.RcvSigStatusB.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusB.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusB.Name = "RcvSigStatusB"
         Me.RcvSigStatusB.Size = New System.Drawing.Size(106, 21)
@@ -1086,7 +1086,7 @@ Partial Class FXO42
         Me.XmtTestSigB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigB.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.XmtTestSigB.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigB.Location = New System.Drawing.Point(102, 62)
         Me.XmtTestSigB.MaxDropDownItems = 5
         Me.XmtTestSigB.Name = "XmtTestSigB"
@@ -1117,7 +1117,7 @@ Partial Class FXO42
         Me.RcvTestSigB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigB.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.RcvTestSigB.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigB.Location = New System.Drawing.Point(102, 84)
         Me.RcvTestSigB.MaxDropDownItems = 5
         Me.RcvTestSigB.Name = "RcvTestSigB"
@@ -1148,7 +1148,7 @@ Partial Class FXO42
         Me.AccessB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessB.ForeColor = System.Drawing.Color.Black
-        Me.AccessB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.AccessB.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessB.Location = New System.Drawing.Point(102, 18)
         Me.AccessB.MaxDropDownItems = 5
         Me.AccessB.Name = "AccessB"
@@ -1167,7 +1167,7 @@ Partial Class FXO42
         Me.LoopbackB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackB.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.LoopbackB.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackB.Location = New System.Drawing.Point(102, 40)
         Me.LoopbackB.MaxDropDownItems = 5
         Me.LoopbackB.Name = "LoopbackB"
@@ -1225,7 +1225,7 @@ Partial Class FXO42
         Me.SignalingModeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeB.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.SignalingModeB.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeB.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeB.MaxDropDownItems = 5
         Me.SignalingModeB.Name = "SignalingModeB"
@@ -1286,7 +1286,7 @@ Partial Class FXO42
         Me.PCMcodeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeB.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.PCMcodeB.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeB.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeB.MaxDropDownItems = 5
         Me.PCMcodeB.Name = "PCMcodeB"
@@ -1319,7 +1319,7 @@ Partial Class FXO42
         Me.ChannelB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelB.ForeColor = System.Drawing.Color.Black
-        Me.ChannelB.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ChannelB.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelB.Location = New System.Drawing.Point(142, 16)
         Me.ChannelB.MaxDropDownItems = 26
         Me.ChannelB.Name = "ChannelB"
@@ -1383,7 +1383,7 @@ Partial Class FXO42
         Me.ImpedanceC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceC.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ImpedanceC.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceC.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceC.MaxDropDownItems = 10
         Me.ImpedanceC.Name = "ImpedanceC"
@@ -1493,7 +1493,7 @@ Partial Class FXO42
         Me.XmtSigStatusC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusC.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusC.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.XmtSigStatusC.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusC.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusC.Name = "XmtSigStatusC"
         Me.XmtSigStatusC.Size = New System.Drawing.Size(106, 21)
@@ -1522,7 +1522,7 @@ Partial Class FXO42
         Me.RcvSigStatusC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusC.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusC.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.RcvSigStatusC.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusC.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusC.Name = "RcvSigStatusC"
         Me.RcvSigStatusC.Size = New System.Drawing.Size(106, 21)
@@ -1570,7 +1570,7 @@ Partial Class FXO42
         Me.XmtTestSigC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigC.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.XmtTestSigC.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigC.Location = New System.Drawing.Point(102, 62)
         Me.XmtTestSigC.MaxDropDownItems = 5
         Me.XmtTestSigC.Name = "XmtTestSigC"
@@ -1601,7 +1601,7 @@ Partial Class FXO42
         Me.RcvTestSigC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigC.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.RcvTestSigC.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigC.Location = New System.Drawing.Point(102, 84)
         Me.RcvTestSigC.MaxDropDownItems = 5
         Me.RcvTestSigC.Name = "RcvTestSigC"
@@ -1632,7 +1632,7 @@ Partial Class FXO42
         Me.AccessC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessC.ForeColor = System.Drawing.Color.Black
-        Me.AccessC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.AccessC.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessC.Location = New System.Drawing.Point(102, 18)
         Me.AccessC.MaxDropDownItems = 5
         Me.AccessC.Name = "AccessC"
@@ -1651,7 +1651,7 @@ Partial Class FXO42
         Me.LoopbackC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackC.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.LoopbackC.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackC.Location = New System.Drawing.Point(102, 40)
         Me.LoopbackC.MaxDropDownItems = 5
         Me.LoopbackC.Name = "LoopbackC"
@@ -1709,7 +1709,7 @@ Partial Class FXO42
         Me.SignalingModeC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeC.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.SignalingModeC.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeC.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeC.MaxDropDownItems = 5
         Me.SignalingModeC.Name = "SignalingModeC"
@@ -1770,7 +1770,7 @@ Partial Class FXO42
         Me.PCMcodeC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeC.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.PCMcodeC.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeC.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeC.MaxDropDownItems = 5
         Me.PCMcodeC.Name = "PCMcodeC"
@@ -1803,7 +1803,7 @@ Partial Class FXO42
         Me.ChannelC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelC.ForeColor = System.Drawing.Color.Black
-        Me.ChannelC.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ChannelC.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelC.Location = New System.Drawing.Point(142, 16)
         Me.ChannelC.MaxDropDownItems = 26
         Me.ChannelC.Name = "ChannelC"
@@ -1867,7 +1867,7 @@ Partial Class FXO42
         Me.ImpedanceD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceD.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ImpedanceD.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceD.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceD.MaxDropDownItems = 10
         Me.ImpedanceD.Name = "ImpedanceD"
@@ -1977,7 +1977,7 @@ Partial Class FXO42
         Me.XmtSigStatusD.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusD.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusD.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.XmtSigStatusD.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusD.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusD.Name = "XmtSigStatusD"
         Me.XmtSigStatusD.Size = New System.Drawing.Size(106, 21)
@@ -2006,7 +2006,7 @@ Partial Class FXO42
         Me.RcvSigStatusD.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusD.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusD.FormatToType = valrevexLabel.FormatType.AsIs
+        Me.RcvSigStatusD.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusD.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusD.Name = "RcvSigStatusD"
         Me.RcvSigStatusD.Size = New System.Drawing.Size(106, 21)
@@ -2054,7 +2054,7 @@ Partial Class FXO42
         Me.XmtTestSigD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigD.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.XmtTestSigD.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigD.Location = New System.Drawing.Point(102, 62)
         Me.XmtTestSigD.MaxDropDownItems = 5
         Me.XmtTestSigD.Name = "XmtTestSigD"
@@ -2085,7 +2085,7 @@ Partial Class FXO42
         Me.RcvTestSigD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigD.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.RcvTestSigD.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigD.Location = New System.Drawing.Point(102, 84)
         Me.RcvTestSigD.MaxDropDownItems = 5
         Me.RcvTestSigD.Name = "RcvTestSigD"
@@ -2116,7 +2116,7 @@ Partial Class FXO42
         Me.AccessD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessD.ForeColor = System.Drawing.Color.Black
-        Me.AccessD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.AccessD.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessD.Location = New System.Drawing.Point(102, 18)
         Me.AccessD.MaxDropDownItems = 5
         Me.AccessD.Name = "AccessD"
@@ -2135,7 +2135,7 @@ Partial Class FXO42
         Me.LoopbackD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackD.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.LoopbackD.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackD.Location = New System.Drawing.Point(102, 40)
         Me.LoopbackD.MaxDropDownItems = 5
         Me.LoopbackD.Name = "LoopbackD"
@@ -2193,7 +2193,7 @@ Partial Class FXO42
         Me.SignalingModeD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeD.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.SignalingModeD.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeD.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeD.MaxDropDownItems = 5
         Me.SignalingModeD.Name = "SignalingModeD"
@@ -2254,7 +2254,7 @@ Partial Class FXO42
         Me.PCMcodeD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeD.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.PCMcodeD.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeD.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeD.MaxDropDownItems = 5
         Me.PCMcodeD.Name = "PCMcodeD"
@@ -2287,7 +2287,7 @@ Partial Class FXO42
         Me.ChannelD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelD.ForeColor = System.Drawing.Color.Black
-        Me.ChannelD.FormatToType = valrevexComboBox.FormatType.AsIs
+        Me.ChannelD.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelD.Location = New System.Drawing.Point(142, 16)
         Me.ChannelD.MaxDropDownItems = 26
         Me.ChannelD.Name = "ChannelD"

@@ -17,106 +17,106 @@ Partial Class FXS
     ' It can be modified using the Windows Form Designer.  
     ' Do not modify it using the code editor.
     Friend WithEvents grbAddress As System.Windows.Forms.GroupBox
-    Friend WithEvents lblSlot As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblShelf As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblRack As Global.VALREVEX.valrevexHeader
+    Friend WithEvents lblSlot As valrevexHeader
+    Friend WithEvents lblShelf As valrevexHeader
+    Friend WithEvents lblRack As valrevexHeader
     Friend WithEvents grbVFSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents lblRLevel As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblNboc As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblImpedance As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblAccess As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblSource As Global.VALREVEX.valrevexHeader
+    Friend WithEvents lblRLevel As valrevexHeader
+    Friend WithEvents lblNboc As valrevexHeader
+    Friend WithEvents lblImpedance As valrevexHeader
+    Friend WithEvents lblAccess As valrevexHeader
+    Friend WithEvents lblSource As valrevexHeader
     Friend WithEvents grbSignalMonitor As System.Windows.Forms.GroupBox
     Friend WithEvents grbTalkBattery As System.Windows.Forms.GroupBox
     Friend WithEvents grbSignalSetup As System.Windows.Forms.GroupBox
     Friend WithEvents grbTestSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents lblChannel As Global.VALREVEX.valrevexHeader
-    Friend WithEvents Channel As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents Rack As Global.VALREVEX.valrevexSpinBoxInt
-    Friend WithEvents Slot As Global.VALREVEX.valrevexSpinBoxInt
-    Friend WithEvents Shelf As Global.VALREVEX.valrevexSpinBoxInt
-    Friend WithEvents Nboc As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents Impedance As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents lblXmtLevel As Global.VALREVEX.valrevexHeader
-    Friend WithEvents RcvLevel As Global.VALREVEX.valrevexSpinBoxDec
-    Friend WithEvents XmtLevel As Global.VALREVEX.valrevexSpinBoxDec
-    Friend WithEvents SignallingMode As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents lblSignallingMode As Global.VALREVEX.valrevexHeader
-    Friend WithEvents Access As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents Loopback As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents XmtTestSig As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents lblXmtTestSig As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblRcvTestSig As Global.VALREVEX.valrevexHeader
-    Friend WithEvents RcvTestSig As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents Battery As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents lblBattery As Global.VALREVEX.valrevexHeader
-    Friend WithEvents XmtSigStatus As Global.VALREVEX.valrevexLabel
-    Friend WithEvents RcvSigStatus As Global.VALREVEX.valrevexLabel
-    Friend WithEvents lblRcvSigStatus As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblXmtSigStatus As Global.VALREVEX.valrevexHeader
-    Friend WithEvents UnitTemperature As Global.VALREVEX.valrevexLabel
-    Friend WithEvents lblUnitTemperature As Global.VALREVEX.valrevexHeader
-    Friend WithEvents Source As Global.VALREVEX.valrevexLabel
-    Friend WithEvents lblLoopback As Global.VALREVEX.valrevexHeader
+    Friend WithEvents lblChannel As valrevexHeader
+    Friend WithEvents Channel As valrevexComboBox
+    Friend WithEvents Rack As valrevexSpinBoxInt
+    Friend WithEvents Slot As valrevexSpinBoxInt
+    Friend WithEvents Shelf As valrevexSpinBoxInt
+    Friend WithEvents Nboc As valrevexComboBox
+    Friend WithEvents Impedance As valrevexComboBox
+    Friend WithEvents lblXmtLevel As valrevexHeader
+    Friend WithEvents RcvLevel As valrevexSpinBoxDec
+    Friend WithEvents XmtLevel As valrevexSpinBoxDec
+    Friend WithEvents SignallingMode As valrevexComboBox
+    Friend WithEvents lblSignallingMode As valrevexHeader
+    Friend WithEvents Access As valrevexComboBox
+    Friend WithEvents Loopback As valrevexComboBox
+    Friend WithEvents XmtTestSig As valrevexComboBox
+    Friend WithEvents lblXmtTestSig As valrevexHeader
+    Friend WithEvents lblRcvTestSig As valrevexHeader
+    Friend WithEvents RcvTestSig As valrevexComboBox
+    Friend WithEvents Battery As valrevexComboBox
+    Friend WithEvents lblBattery As valrevexHeader
+    Friend WithEvents XmtSigStatus As valrevexLabel
+    Friend WithEvents RcvSigStatus As valrevexLabel
+    Friend WithEvents lblRcvSigStatus As valrevexHeader
+    Friend WithEvents lblXmtSigStatus As valrevexHeader
+    Friend WithEvents UnitTemperature As valrevexLabel
+    Friend WithEvents lblUnitTemperature As valrevexHeader
+    Friend WithEvents Source As valrevexLabel
+    Friend WithEvents lblLoopback As valrevexHeader
     Friend WithEvents grbChannelSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents RingTime As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents lblRingTime As Global.VALREVEX.valrevexHeader
-    Friend WithEvents lblRingCadence As Global.VALREVEX.valrevexHeader
-    Friend WithEvents RingCadence As Global.VALREVEX.valrevexComboBox
-    Friend WithEvents ValrevexLabel1 As Global.VALREVEX.valrevexLabel
-    Friend WithEvents ValrevexHeader1 As Global.VALREVEX.valrevexHeader
+    Friend WithEvents RingTime As valrevexComboBox
+    Friend WithEvents lblRingTime As valrevexHeader
+    Friend WithEvents lblRingCadence As valrevexHeader
+    Friend WithEvents RingCadence As valrevexComboBox
+    Friend WithEvents ValrevexLabel1 As valrevexLabel
+    Friend WithEvents ValrevexHeader1 As valrevexHeader
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.grbAddress = New System.Windows.Forms.GroupBox
-        Me.Slot = New Global.VALREVEX.valrevexSpinBoxInt
-        Me.Shelf = New Global.VALREVEX.valrevexSpinBoxInt
-        Me.Rack = New Global.VALREVEX.valrevexSpinBoxInt
-        Me.lblSlot = New Global.VALREVEX.valrevexHeader
-        Me.lblShelf = New Global.VALREVEX.valrevexHeader
-        Me.lblRack = New Global.VALREVEX.valrevexHeader
-        Me.Channel = New Global.VALREVEX.valrevexComboBox
-        Me.lblChannel = New Global.VALREVEX.valrevexHeader
+        Me.Slot = New valrevexSpinBoxInt
+        Me.Shelf = New valrevexSpinBoxInt
+        Me.Rack = New valrevexSpinBoxInt
+        Me.lblSlot = New valrevexHeader
+        Me.lblShelf = New valrevexHeader
+        Me.lblRack = New valrevexHeader
+        Me.Channel = New valrevexComboBox
+        Me.lblChannel = New valrevexHeader
         Me.grbVFSetup = New System.Windows.Forms.GroupBox
-        Me.Nboc = New Global.VALREVEX.valrevexComboBox
-        Me.Impedance = New Global.VALREVEX.valrevexComboBox
-        Me.lblNboc = New Global.VALREVEX.valrevexHeader
-        Me.lblImpedance = New Global.VALREVEX.valrevexHeader
-        Me.RcvLevel = New Global.VALREVEX.valrevexSpinBoxDec
-        Me.XmtLevel = New Global.VALREVEX.valrevexSpinBoxDec
-        Me.lblRLevel = New Global.VALREVEX.valrevexHeader
-        Me.lblXmtLevel = New Global.VALREVEX.valrevexHeader
+        Me.Nboc = New valrevexComboBox
+        Me.Impedance = New valrevexComboBox
+        Me.lblNboc = New valrevexHeader
+        Me.lblImpedance = New valrevexHeader
+        Me.RcvLevel = New valrevexSpinBoxDec
+        Me.XmtLevel = New valrevexSpinBoxDec
+        Me.lblRLevel = New valrevexHeader
+        Me.lblXmtLevel = New valrevexHeader
         Me.grbTestSetup = New System.Windows.Forms.GroupBox
-        Me.XmtTestSig = New Global.VALREVEX.valrevexComboBox
-        Me.lblXmtTestSig = New Global.VALREVEX.valrevexHeader
-        Me.RcvTestSig = New Global.VALREVEX.valrevexComboBox
-        Me.lblRcvTestSig = New Global.VALREVEX.valrevexHeader
-        Me.Access = New Global.VALREVEX.valrevexComboBox
-        Me.Loopback = New Global.VALREVEX.valrevexComboBox
-        Me.lblAccess = New Global.VALREVEX.valrevexHeader
-        Me.lblLoopback = New Global.VALREVEX.valrevexHeader
+        Me.XmtTestSig = New valrevexComboBox
+        Me.lblXmtTestSig = New valrevexHeader
+        Me.RcvTestSig = New valrevexComboBox
+        Me.lblRcvTestSig = New valrevexHeader
+        Me.Access = New valrevexComboBox
+        Me.Loopback = New valrevexComboBox
+        Me.lblAccess = New valrevexHeader
+        Me.lblLoopback = New valrevexHeader
         Me.grbSignalSetup = New System.Windows.Forms.GroupBox
-        Me.SignallingMode = New Global.VALREVEX.valrevexComboBox
-        Me.lblSignallingMode = New Global.VALREVEX.valrevexHeader
+        Me.SignallingMode = New valrevexComboBox
+        Me.lblSignallingMode = New valrevexHeader
         Me.grbSignalMonitor = New System.Windows.Forms.GroupBox
-        Me.ValrevexLabel1 = New Global.VALREVEX.valrevexLabel
-        Me.ValrevexHeader1 = New Global.VALREVEX.valrevexHeader
-        Me.UnitTemperature = New Global.VALREVEX.valrevexLabel
-        Me.lblUnitTemperature = New Global.VALREVEX.valrevexHeader
-        Me.XmtSigStatus = New Global.VALREVEX.valrevexLabel
-        Me.RcvSigStatus = New Global.VALREVEX.valrevexLabel
-        Me.lblRcvSigStatus = New Global.VALREVEX.valrevexHeader
-        Me.lblXmtSigStatus = New Global.VALREVEX.valrevexHeader
+        Me.ValrevexLabel1 = New valrevexLabel
+        Me.ValrevexHeader1 = New valrevexHeader
+        Me.UnitTemperature = New valrevexLabel
+        Me.lblUnitTemperature = New valrevexHeader
+        Me.XmtSigStatus = New valrevexLabel
+        Me.RcvSigStatus = New valrevexLabel
+        Me.lblRcvSigStatus = New valrevexHeader
+        Me.lblXmtSigStatus = New valrevexHeader
         Me.grbTalkBattery = New System.Windows.Forms.GroupBox
-        Me.Battery = New Global.VALREVEX.valrevexComboBox
-        Me.lblBattery = New Global.VALREVEX.valrevexHeader
-        Me.Source = New Global.VALREVEX.valrevexLabel
-        Me.lblSource = New Global.VALREVEX.valrevexHeader
-        Me.RingCadence = New Global.VALREVEX.valrevexComboBox
-        Me.RingTime = New Global.VALREVEX.valrevexComboBox
-        Me.lblRingCadence = New Global.VALREVEX.valrevexHeader
-        Me.lblRingTime = New Global.VALREVEX.valrevexHeader
+        Me.Battery = New valrevexComboBox
+        Me.lblBattery = New valrevexHeader
+        Me.Source = New valrevexLabel
+        Me.lblSource = New valrevexHeader
+        Me.RingCadence = New valrevexComboBox
+        Me.RingTime = New valrevexComboBox
+        Me.lblRingCadence = New valrevexHeader
+        Me.lblRingTime = New valrevexHeader
         Me.grbChannelSetup = New System.Windows.Forms.GroupBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.grbAddress.SuspendLayout()
@@ -254,7 +254,7 @@ Partial Class FXS
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.Location = New System.Drawing.Point(162, 20)
         Me.Channel.MaxDropDownItems = 26
         Me.Channel.Name = "Channel"
@@ -305,7 +305,7 @@ Partial Class FXS
         Me.Nboc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Nboc.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Nboc.ForeColor = System.Drawing.Color.Black
-        Me.Nboc.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Nboc.FormatToType = valrevexComboBox.FormatType.None
         Me.Nboc.Location = New System.Drawing.Point(136, 44)
         Me.Nboc.MaxDropDownItems = 10
         Me.Nboc.Name = "Nboc"
@@ -324,7 +324,7 @@ Partial Class FXS
         Me.Impedance.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Impedance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Impedance.ForeColor = System.Drawing.Color.Black
-        Me.Impedance.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Impedance.FormatToType = valrevexComboBox.FormatType.None
         Me.Impedance.Location = New System.Drawing.Point(136, 22)
         Me.Impedance.MaxDropDownItems = 10
         Me.Impedance.Name = "Impedance"
@@ -450,7 +450,7 @@ Partial Class FXS
         Me.XmtTestSig.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSig.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSig.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSig.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.XmtTestSig.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSig.Location = New System.Drawing.Point(120, 59)
         Me.XmtTestSig.Name = "XmtTestSig"
         Me.XmtTestSig.Size = New System.Drawing.Size(130, 21)
@@ -480,7 +480,7 @@ Partial Class FXS
         Me.RcvTestSig.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSig.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSig.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSig.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.RcvTestSig.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSig.Location = New System.Drawing.Point(120, 80)
         Me.RcvTestSig.MaxDropDownItems = 7
         Me.RcvTestSig.Name = "RcvTestSig"
@@ -511,7 +511,7 @@ Partial Class FXS
         Me.Access.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Access.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access.ForeColor = System.Drawing.Color.Black
-        Me.Access.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Access.FormatToType = valrevexComboBox.FormatType.None
         Me.Access.Location = New System.Drawing.Point(120, 17)
         Me.Access.MaxDropDownItems = 15
         Me.Access.Name = "Access"
@@ -530,7 +530,7 @@ Partial Class FXS
         Me.Loopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.Location = New System.Drawing.Point(120, 38)
         Me.Loopback.MaxDropDownItems = 15
         Me.Loopback.Name = "Loopback"
@@ -586,7 +586,7 @@ Partial Class FXS
         Me.SignallingMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingMode.ForeColor = System.Drawing.Color.Black
-        Me.SignallingMode.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.SignallingMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingMode.Location = New System.Drawing.Point(162, 18)
         Me.SignallingMode.MaxDropDownItems = 10
         Me.SignallingMode.Name = "SignallingMode"
@@ -632,7 +632,7 @@ Partial Class FXS
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = Global.VALREVEX.valrevexLabel.FormatType.Dec
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(140, 14)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(110, 21)
@@ -661,7 +661,7 @@ Partial Class FXS
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = Global.VALREVEX.valrevexLabel.FormatType.Dec
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(140, 37)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(110, 21)
@@ -690,7 +690,7 @@ Partial Class FXS
         Me.XmtSigStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatus.FormatToType = Global.VALREVEX.valrevexLabel.FormatType.Dec
+        Me.XmtSigStatus.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatus.Location = New System.Drawing.Point(140, 15)
         Me.XmtSigStatus.Name = "XmtSigStatus"
         Me.XmtSigStatus.Size = New System.Drawing.Size(110, 21)
@@ -707,7 +707,7 @@ Partial Class FXS
         Me.RcvSigStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatus.FormatToType = Global.VALREVEX.valrevexLabel.FormatType.Dec
+        Me.RcvSigStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatus.Location = New System.Drawing.Point(140, 38)
         Me.RcvSigStatus.Name = "RcvSigStatus"
         Me.RcvSigStatus.Size = New System.Drawing.Size(110, 21)
@@ -767,7 +767,7 @@ Partial Class FXS
         Me.Battery.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Battery.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Battery.ForeColor = System.Drawing.Color.Black
-        Me.Battery.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.Battery.FormatToType = valrevexComboBox.FormatType.None
         Me.Battery.Location = New System.Drawing.Point(140, 41)
         Me.Battery.MaxDropDownItems = 10
         Me.Battery.Name = "Battery"
@@ -798,7 +798,7 @@ Partial Class FXS
         Me.Source.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Source.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Source.ForeColor = System.Drawing.Color.Black
-        Me.Source.FormatToType = Global.VALREVEX.valrevexLabel.FormatType.Dec
+        Me.Source.FormatToType = valrevexLabel.FormatType.None
         Me.Source.Location = New System.Drawing.Point(140, 17)
         Me.Source.Name = "Source"
         Me.Source.Size = New System.Drawing.Size(110, 21)
@@ -827,7 +827,7 @@ Partial Class FXS
         Me.RingCadence.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RingCadence.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingCadence.ForeColor = System.Drawing.Color.Black
-        Me.RingCadence.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.RingCadence.FormatToType = valrevexComboBox.FormatType.None
         Me.RingCadence.Location = New System.Drawing.Point(140, 62)
         Me.RingCadence.MaxDropDownItems = 10
         Me.RingCadence.Name = "RingCadence"
@@ -846,7 +846,7 @@ Partial Class FXS
         Me.RingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingTime.ForeColor = System.Drawing.Color.Black
-        Me.RingTime.FormatToType = Global.VALREVEX.valrevexComboBox.FormatType.Dec
+        Me.RingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.RingTime.Location = New System.Drawing.Point(140, 83)
         Me.RingTime.MaxDropDownItems = 10
         Me.RingTime.Name = "RingTime"

@@ -349,7 +349,7 @@ Partial Class FXS32
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(114, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(106, 21)
@@ -378,7 +378,7 @@ Partial Class FXS32
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(114, 36)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(106, 21)
@@ -449,7 +449,7 @@ Partial Class FXS32
         Me.NbocA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.NbocA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NbocA.ForeColor = System.Drawing.Color.Black
-        Me.NbocA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.NbocA.FormatToType = valrevexComboBox.FormatType.None
         Me.NbocA.Location = New System.Drawing.Point(110, 38)
         Me.NbocA.MaxDropDownItems = 10
         Me.NbocA.Name = "NbocA"
@@ -468,7 +468,7 @@ Partial Class FXS32
         Me.ImpedanceA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceA.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ImpedanceA.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceA.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceA.MaxDropDownItems = 10
         Me.ImpedanceA.Name = "ImpedanceA"
@@ -594,7 +594,7 @@ Partial Class FXS32
         Me.XmtTestSigA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigA.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XmtTestSigA.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigA.Location = New System.Drawing.Point(102, 60)
         Me.XmtTestSigA.MaxDropDownItems = 5
         Me.XmtTestSigA.Name = "XmtTestSigA"
@@ -625,7 +625,7 @@ Partial Class FXS32
         Me.RcvTestSigA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigA.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RcvTestSigA.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigA.Location = New System.Drawing.Point(102, 82)
         Me.RcvTestSigA.MaxDropDownItems = 5
         Me.RcvTestSigA.Name = "RcvTestSigA"
@@ -656,7 +656,7 @@ Partial Class FXS32
         Me.AccessA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessA.ForeColor = System.Drawing.Color.Black
-        Me.AccessA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AccessA.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessA.Location = New System.Drawing.Point(102, 16)
         Me.AccessA.MaxDropDownItems = 5
         Me.AccessA.Name = "AccessA"
@@ -675,7 +675,7 @@ Partial Class FXS32
         Me.LoopbackA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackA.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LoopbackA.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackA.Location = New System.Drawing.Point(102, 38)
         Me.LoopbackA.MaxDropDownItems = 5
         Me.LoopbackA.Name = "LoopbackA"
@@ -733,7 +733,7 @@ Partial Class FXS32
         Me.XmtSigStatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusA.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusA.FormatToType = valrevexLabel.FormatType.Text
+        Me.XmtSigStatusA.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusA.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusA.Name = "XmtSigStatusA"
         Me.XmtSigStatusA.Size = New System.Drawing.Size(106, 21)
@@ -762,7 +762,7 @@ Partial Class FXS32
         Me.RcvSigStatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusA.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusA.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvSigStatusA.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusA.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusA.Name = "RcvSigStatusA"
         Me.RcvSigStatusA.Size = New System.Drawing.Size(106, 21)
@@ -806,7 +806,7 @@ Partial Class FXS32
         Me.RingTimeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RingTimeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingTimeA.ForeColor = System.Drawing.Color.Black
-        Me.RingTimeA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RingTimeA.FormatToType = valrevexComboBox.FormatType.None
         Me.RingTimeA.Location = New System.Drawing.Point(142, 38)
         Me.RingTimeA.MaxDropDownItems = 5
         Me.RingTimeA.Name = "RingTimeA"
@@ -837,7 +837,7 @@ Partial Class FXS32
         Me.SignalingModeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeA.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SignalingModeA.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeA.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeA.MaxDropDownItems = 5
         Me.SignalingModeA.Name = "SignalingModeA"
@@ -897,7 +897,7 @@ Partial Class FXS32
         Me.PCMcodeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeA.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PCMcodeA.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeA.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeA.MaxDropDownItems = 5
         Me.PCMcodeA.Name = "PCMcodeA"
@@ -928,7 +928,7 @@ Partial Class FXS32
         Me.ChannelA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelA.ForeColor = System.Drawing.Color.Black
-        Me.ChannelA.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ChannelA.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelA.Location = New System.Drawing.Point(142, 16)
         Me.ChannelA.MaxDropDownItems = 26
         Me.ChannelA.Name = "ChannelA"
@@ -992,7 +992,7 @@ Partial Class FXS32
         Me.NbocB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.NbocB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NbocB.ForeColor = System.Drawing.Color.Black
-        Me.NbocB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.NbocB.FormatToType = valrevexComboBox.FormatType.None
         Me.NbocB.Location = New System.Drawing.Point(110, 38)
         Me.NbocB.MaxDropDownItems = 10
         Me.NbocB.Name = "NbocB"
@@ -1012,7 +1012,7 @@ Partial Class FXS32
         Me.ImpedanceB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ImpedanceB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImpedanceB.ForeColor = System.Drawing.Color.Black
-        Me.ImpedanceB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ImpedanceB.FormatToType = valrevexComboBox.FormatType.None
         Me.ImpedanceB.Location = New System.Drawing.Point(110, 16)
         Me.ImpedanceB.MaxDropDownItems = 10
         Me.ImpedanceB.Name = "ImpedanceB"
@@ -1137,7 +1137,7 @@ Partial Class FXS32
         Me.XmtSigStatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtSigStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigStatusB.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigStatusB.FormatToType = valrevexLabel.FormatType.Text
+        Me.XmtSigStatusB.FormatToType = valrevexLabel.FormatType.None
         Me.XmtSigStatusB.Location = New System.Drawing.Point(124, 16)
         Me.XmtSigStatusB.Name = "XmtSigStatusB"
         Me.XmtSigStatusB.Size = New System.Drawing.Size(106, 21)
@@ -1166,7 +1166,7 @@ Partial Class FXS32
         Me.RcvSigStatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvSigStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigStatusB.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigStatusB.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvSigStatusB.FormatToType = valrevexLabel.FormatType.None
         Me.RcvSigStatusB.Location = New System.Drawing.Point(124, 40)
         Me.RcvSigStatusB.Name = "RcvSigStatusB"
         Me.RcvSigStatusB.Size = New System.Drawing.Size(106, 21)
@@ -1214,7 +1214,7 @@ Partial Class FXS32
         Me.XmtTestSigB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSigB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSigB.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSigB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XmtTestSigB.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestSigB.Location = New System.Drawing.Point(102, 60)
         Me.XmtTestSigB.MaxDropDownItems = 5
         Me.XmtTestSigB.Name = "XmtTestSigB"
@@ -1245,7 +1245,7 @@ Partial Class FXS32
         Me.RcvTestSigB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvTestSigB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestSigB.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestSigB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RcvTestSigB.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvTestSigB.Location = New System.Drawing.Point(102, 82)
         Me.RcvTestSigB.MaxDropDownItems = 5
         Me.RcvTestSigB.Name = "RcvTestSigB"
@@ -1276,7 +1276,7 @@ Partial Class FXS32
         Me.AccessB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AccessB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccessB.ForeColor = System.Drawing.Color.Black
-        Me.AccessB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AccessB.FormatToType = valrevexComboBox.FormatType.None
         Me.AccessB.Location = New System.Drawing.Point(102, 16)
         Me.AccessB.MaxDropDownItems = 5
         Me.AccessB.Name = "AccessB"
@@ -1296,7 +1296,7 @@ Partial Class FXS32
         Me.LoopbackB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackB.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LoopbackB.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackB.Location = New System.Drawing.Point(102, 38)
         Me.LoopbackB.MaxDropDownItems = 5
         Me.LoopbackB.Name = "LoopbackB"
@@ -1357,7 +1357,7 @@ Partial Class FXS32
         Me.RingTimeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RingTimeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingTimeB.ForeColor = System.Drawing.Color.Black
-        Me.RingTimeB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RingTimeB.FormatToType = valrevexComboBox.FormatType.None
         Me.RingTimeB.Location = New System.Drawing.Point(142, 38)
         Me.RingTimeB.MaxDropDownItems = 5
         Me.RingTimeB.Name = "RingTimeB"
@@ -1390,7 +1390,7 @@ Partial Class FXS32
         Me.SignalingModeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignalingModeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalingModeB.ForeColor = System.Drawing.Color.Black
-        Me.SignalingModeB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SignalingModeB.FormatToType = valrevexComboBox.FormatType.None
         Me.SignalingModeB.Location = New System.Drawing.Point(142, 16)
         Me.SignalingModeB.MaxDropDownItems = 5
         Me.SignalingModeB.Name = "SignalingModeB"
@@ -1452,7 +1452,7 @@ Partial Class FXS32
         Me.PCMcodeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcodeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcodeB.ForeColor = System.Drawing.Color.Black
-        Me.PCMcodeB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PCMcodeB.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcodeB.Location = New System.Drawing.Point(142, 38)
         Me.PCMcodeB.MaxDropDownItems = 5
         Me.PCMcodeB.Name = "PCMcodeB"
@@ -1483,7 +1483,7 @@ Partial Class FXS32
         Me.ChannelB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ChannelB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChannelB.ForeColor = System.Drawing.Color.Black
-        Me.ChannelB.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ChannelB.FormatToType = valrevexComboBox.FormatType.None
         Me.ChannelB.Location = New System.Drawing.Point(142, 16)
         Me.ChannelB.MaxDropDownItems = 26
         Me.ChannelB.Name = "ChannelB"

@@ -264,7 +264,7 @@ Partial Class HS
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Channel.ItemHeight = 13
         Me.Channel.Location = New System.Drawing.Point(153, 24)
@@ -314,7 +314,7 @@ Partial Class HS
         Me.RcvStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvStatus.Location = New System.Drawing.Point(132, 40)
         Me.RcvStatus.Name = "RcvStatus"
         Me.RcvStatus.Size = New System.Drawing.Size(90, 21)
@@ -332,7 +332,7 @@ Partial Class HS
         Me.XmtStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.XmtStatus.Location = New System.Drawing.Point(132, 17)
         Me.XmtStatus.Name = "XmtStatus"
         Me.XmtStatus.Size = New System.Drawing.Size(90, 21)
@@ -374,7 +374,7 @@ Partial Class HS
         Me.RcvCtrlStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvCtrlStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvCtrlStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvCtrlStatus.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvCtrlStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvCtrlStatus.Location = New System.Drawing.Point(132, 40)
         Me.RcvCtrlStatus.Name = "RcvCtrlStatus"
         Me.RcvCtrlStatus.Size = New System.Drawing.Size(90, 21)
@@ -392,7 +392,7 @@ Partial Class HS
         Me.XmtCtrlStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtCtrlStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtCtrlStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtCtrlStatus.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.XmtCtrlStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.XmtCtrlStatus.Location = New System.Drawing.Point(132, 17)
         Me.XmtCtrlStatus.Name = "XmtCtrlStatus"
         Me.XmtCtrlStatus.Size = New System.Drawing.Size(90, 21)
@@ -466,7 +466,7 @@ Partial Class HS
         Me.RcvCtrlMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvCtrlMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvCtrlMode.ForeColor = System.Drawing.Color.Black
-        Me.RcvCtrlMode.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.RcvCtrlMode.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvCtrlMode.ItemHeight = 13
         Me.RcvCtrlMode.Location = New System.Drawing.Point(134, 115)
         Me.RcvCtrlMode.MaxDropDownItems = 15
@@ -488,7 +488,7 @@ Partial Class HS
         Me.Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Mode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Mode.ForeColor = System.Drawing.Color.Black
-        Me.Mode.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.Mode.FormatToType = valrevexComboBox.FormatType.None
         Me.Mode.ItemHeight = 13
         Me.Mode.Location = New System.Drawing.Point(134, 46)
         Me.Mode.MaxDropDownItems = 15
@@ -510,7 +510,7 @@ Partial Class HS
         Me.RcvClkPolarity.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvClkPolarity.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvClkPolarity.ForeColor = System.Drawing.Color.Black
-        Me.RcvClkPolarity.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.RcvClkPolarity.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvClkPolarity.ItemHeight = 13
         Me.RcvClkPolarity.Location = New System.Drawing.Point(134, 92)
         Me.RcvClkPolarity.MaxDropDownItems = 15
@@ -544,7 +544,7 @@ Partial Class HS
         Me.XmtClkPolarity.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtClkPolarity.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtClkPolarity.ForeColor = System.Drawing.Color.Black
-        Me.XmtClkPolarity.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.XmtClkPolarity.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtClkPolarity.ItemHeight = 13
         Me.XmtClkPolarity.Location = New System.Drawing.Point(134, 69)
         Me.XmtClkPolarity.MaxDropDownItems = 15
@@ -578,7 +578,7 @@ Partial Class HS
         Me.LinkMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LinkMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinkMode.ForeColor = System.Drawing.Color.Black
-        Me.LinkMode.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LinkMode.FormatToType = valrevexComboBox.FormatType.None
         Me.LinkMode.ItemHeight = 13
         Me.LinkMode.Location = New System.Drawing.Point(134, 23)
         Me.LinkMode.MaxDropDownItems = 15
@@ -643,7 +643,7 @@ Partial Class HS
         Me.Loopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.ItemHeight = 13
         Me.Loopback.Location = New System.Drawing.Point(112, 19)
         Me.Loopback.MaxDropDownItems = 15
@@ -677,7 +677,7 @@ Partial Class HS
         Me.PrbsCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.Int
         Me.PrbsCount.Location = New System.Drawing.Point(112, 85)
         Me.PrbsCount.Name = "PrbsCount"
         Me.PrbsCount.Size = New System.Drawing.Size(112, 21)
@@ -707,7 +707,7 @@ Partial Class HS
         Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.AnalyzerMode.ItemHeight = 13
         Me.AnalyzerMode.Location = New System.Drawing.Point(112, 63)
         Me.AnalyzerMode.MaxDropDownItems = 15
@@ -741,7 +741,7 @@ Partial Class HS
         Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.GenStatusEnabled.ItemHeight = 13
         Me.GenStatusEnabled.Location = New System.Drawing.Point(112, 41)
         Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -811,7 +811,7 @@ Partial Class HS
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Int
         Me.UnitTemperature.Location = New System.Drawing.Point(112, 40)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(111, 21)
@@ -841,7 +841,7 @@ Partial Class HS
         Me.ShelfClock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClock.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.Int
         Me.ShelfClock.Location = New System.Drawing.Point(112, 17)
         Me.ShelfClock.Name = "ShelfClock"
         Me.ShelfClock.Size = New System.Drawing.Size(111, 21)
@@ -917,7 +917,7 @@ Partial Class HS
         Me.RcvdAddress.Enabled = False
         Me.RcvdAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvdAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvdAddress.Location = New System.Drawing.Point(155, 88)
         Me.RcvdAddress.Name = "RcvdAddress"
         Me.RcvdAddress.Size = New System.Drawing.Size(92, 21)
@@ -1020,7 +1020,7 @@ Partial Class HS
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.AIS.FormatToType = valrevexLabel.FormatType.Int
         Me.AIS.Location = New System.Drawing.Point(155, 88)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(92, 21)

@@ -215,7 +215,7 @@ Partial Class JDS1
         Me.V5Label.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.V5Label.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V5Label.ForeColor = System.Drawing.Color.Black
-        Me.V5Label.FormatToType = valrevexComboBox.FormatType.String
+        Me.V5Label.FormatToType = valrevexComboBox.FormatType.None
         Me.V5Label.ItemHeight = 13
         Me.V5Label.Location = New System.Drawing.Point(98, 15)
         Me.V5Label.MaxDropDownItems = 15
@@ -388,7 +388,7 @@ Partial Class JDS1
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.String
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(88, 16)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(126, 20)
@@ -405,7 +405,7 @@ Partial Class JDS1
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.String
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(88, 37)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(126, 20)
@@ -490,7 +490,7 @@ Partial Class JDS1
         Me.SlotQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotQ.ForeColor = System.Drawing.Color.Black
-        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotQ.ItemHeight = 13
         Me.SlotQ.Location = New System.Drawing.Point(366, 80)
         Me.SlotQ.MaxDropDownItems = 15
@@ -511,7 +511,7 @@ Partial Class JDS1
         Me.SlotR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotR.ForeColor = System.Drawing.Color.Black
-        Me.SlotR.FormatToType = valrevexComboBox.FormatType.String
+        Me.SlotR.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotR.ItemHeight = 13
         Me.SlotR.Location = New System.Drawing.Point(245, 80)
         Me.SlotR.MaxDropDownItems = 15
@@ -532,7 +532,7 @@ Partial Class JDS1
         Me.SlotS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotS.ForeColor = System.Drawing.Color.Black
-        Me.SlotS.FormatToType = valrevexComboBox.FormatType.String
+        Me.SlotS.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotS.ItemHeight = 13
         Me.SlotS.Location = New System.Drawing.Point(124, 80)
         Me.SlotS.MaxDropDownItems = 15
@@ -571,7 +571,7 @@ Partial Class JDS1
         Me.FarCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntQ.ForeColor = System.Drawing.Color.Black
-        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.String
+        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntQ.Location = New System.Drawing.Point(421, 240)
         Me.FarCntQ.Name = "FarCntQ"
         Me.FarCntQ.Size = New System.Drawing.Size(39, 18)
@@ -589,7 +589,7 @@ Partial Class JDS1
         Me.FarBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerQ.ForeColor = System.Drawing.Color.Black
-        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.String
+        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerQ.Location = New System.Drawing.Point(366, 240)
         Me.FarBerQ.Name = "FarBerQ"
         Me.FarBerQ.Size = New System.Drawing.Size(55, 18)
@@ -607,7 +607,7 @@ Partial Class JDS1
         Me.FarCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntR.ForeColor = System.Drawing.Color.Black
-        Me.FarCntR.FormatToType = valrevexLabel.FormatType.String
+        Me.FarCntR.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntR.Location = New System.Drawing.Point(300, 240)
         Me.FarCntR.Name = "FarCntR"
         Me.FarCntR.Size = New System.Drawing.Size(39, 18)
@@ -625,7 +625,7 @@ Partial Class JDS1
         Me.FarBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR.FormatToType = valrevexLabel.FormatType.String
+        Me.FarBerR.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerR.Location = New System.Drawing.Point(245, 240)
         Me.FarBerR.Name = "FarBerR"
         Me.FarBerR.Size = New System.Drawing.Size(55, 18)
@@ -643,7 +643,7 @@ Partial Class JDS1
         Me.FarCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntS.ForeColor = System.Drawing.Color.Black
-        Me.FarCntS.FormatToType = valrevexLabel.FormatType.String
+        Me.FarCntS.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntS.Location = New System.Drawing.Point(179, 240)
         Me.FarCntS.Name = "FarCntS"
         Me.FarCntS.Size = New System.Drawing.Size(39, 18)
@@ -660,7 +660,7 @@ Partial Class JDS1
         Me.FarBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerS.ForeColor = System.Drawing.Color.Black
-        Me.FarBerS.FormatToType = valrevexLabel.FormatType.String
+        Me.FarBerS.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerS.Location = New System.Drawing.Point(124, 240)
         Me.FarBerS.Name = "FarBerS"
         Me.FarBerS.Size = New System.Drawing.Size(55, 18)
@@ -737,7 +737,7 @@ Partial Class JDS1
         Me.VtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtQ.ForeColor = System.Drawing.Color.Black
-        Me.VtQ.FormatToType = valrevexLabel.FormatType.String
+        Me.VtQ.FormatToType = valrevexLabel.FormatType.None
         Me.VtQ.Location = New System.Drawing.Point(366, 61)
         Me.VtQ.Name = "VtQ"
         Me.VtQ.Size = New System.Drawing.Size(94, 18)
@@ -755,7 +755,7 @@ Partial Class JDS1
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(366, 218)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -776,7 +776,7 @@ Partial Class JDS1
         Me.LocCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntQ.ForeColor = System.Drawing.Color.Black
-        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.String
+        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntQ.Location = New System.Drawing.Point(421, 199)
         Me.LocCntQ.Name = "LocCntQ"
         Me.LocCntQ.Size = New System.Drawing.Size(39, 18)
@@ -794,7 +794,7 @@ Partial Class JDS1
         Me.LocBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerQ.ForeColor = System.Drawing.Color.Black
-        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.String
+        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerQ.Location = New System.Drawing.Point(366, 199)
         Me.LocBerQ.Name = "LocBerQ"
         Me.LocBerQ.Size = New System.Drawing.Size(55, 18)
@@ -812,7 +812,7 @@ Partial Class JDS1
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.String
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.StatusQ.Location = New System.Drawing.Point(366, 25)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(94, 18)
@@ -830,7 +830,7 @@ Partial Class JDS1
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.None
         Me.OutputQ.Location = New System.Drawing.Point(366, 43)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(94, 18)
@@ -848,7 +848,7 @@ Partial Class JDS1
         Me.RcvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvQ.ForeColor = System.Drawing.Color.Black
-        Me.RcvQ.FormatToType = valrevexLabel.FormatType.String
+        Me.RcvQ.FormatToType = valrevexLabel.FormatType.None
         Me.RcvQ.Location = New System.Drawing.Point(366, 181)
         Me.RcvQ.Name = "RcvQ"
         Me.RcvQ.Size = New System.Drawing.Size(94, 18)
@@ -865,7 +865,7 @@ Partial Class JDS1
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(366, 100)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -896,7 +896,7 @@ Partial Class JDS1
         Me.VtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtR.ForeColor = System.Drawing.Color.Black
-        Me.VtR.FormatToType = valrevexLabel.FormatType.String
+        Me.VtR.FormatToType = valrevexLabel.FormatType.None
         Me.VtR.Location = New System.Drawing.Point(245, 61)
         Me.VtR.Name = "VtR"
         Me.VtR.Size = New System.Drawing.Size(94, 18)
@@ -914,7 +914,7 @@ Partial Class JDS1
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.String
+        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(245, 218)
         Me.ThreshR.MaxDropDownItems = 15
@@ -935,7 +935,7 @@ Partial Class JDS1
         Me.LocCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntR.ForeColor = System.Drawing.Color.Black
-        Me.LocCntR.FormatToType = valrevexLabel.FormatType.String
+        Me.LocCntR.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntR.Location = New System.Drawing.Point(300, 199)
         Me.LocCntR.Name = "LocCntR"
         Me.LocCntR.Size = New System.Drawing.Size(39, 18)
@@ -953,7 +953,7 @@ Partial Class JDS1
         Me.LocBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerR.ForeColor = System.Drawing.Color.Black
-        Me.LocBerR.FormatToType = valrevexLabel.FormatType.String
+        Me.LocBerR.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerR.Location = New System.Drawing.Point(245, 199)
         Me.LocBerR.Name = "LocBerR"
         Me.LocBerR.Size = New System.Drawing.Size(55, 18)
@@ -971,7 +971,7 @@ Partial Class JDS1
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.String
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(245, 25)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(94, 18)
@@ -989,7 +989,7 @@ Partial Class JDS1
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.None
         Me.OutputR.Location = New System.Drawing.Point(245, 43)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(94, 18)
@@ -1007,7 +1007,7 @@ Partial Class JDS1
         Me.RcvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvR.ForeColor = System.Drawing.Color.Black
-        Me.RcvR.FormatToType = valrevexLabel.FormatType.String
+        Me.RcvR.FormatToType = valrevexLabel.FormatType.None
         Me.RcvR.Location = New System.Drawing.Point(245, 181)
         Me.RcvR.Name = "RcvR"
         Me.RcvR.Size = New System.Drawing.Size(94, 18)
@@ -1024,7 +1024,7 @@ Partial Class JDS1
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.String
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(245, 100)
         Me.PriorityR.MaxDropDownItems = 15
@@ -1055,7 +1055,7 @@ Partial Class JDS1
         Me.VtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtS.ForeColor = System.Drawing.Color.Black
-        Me.VtS.FormatToType = valrevexLabel.FormatType.String
+        Me.VtS.FormatToType = valrevexLabel.FormatType.None
         Me.VtS.Location = New System.Drawing.Point(124, 61)
         Me.VtS.Name = "VtS"
         Me.VtS.Size = New System.Drawing.Size(94, 18)
@@ -1084,7 +1084,7 @@ Partial Class JDS1
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.String
+        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(124, 218)
         Me.ThreshS.MaxDropDownItems = 15
@@ -1104,7 +1104,7 @@ Partial Class JDS1
         Me.LocCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntS.ForeColor = System.Drawing.Color.Black
-        Me.LocCntS.FormatToType = valrevexLabel.FormatType.String
+        Me.LocCntS.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntS.Location = New System.Drawing.Point(179, 199)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(39, 18)
@@ -1121,7 +1121,7 @@ Partial Class JDS1
         Me.LocBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerS.ForeColor = System.Drawing.Color.Black
-        Me.LocBerS.FormatToType = valrevexLabel.FormatType.String
+        Me.LocBerS.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerS.Location = New System.Drawing.Point(124, 199)
         Me.LocBerS.Name = "LocBerS"
         Me.LocBerS.Size = New System.Drawing.Size(55, 18)
@@ -1138,7 +1138,7 @@ Partial Class JDS1
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.String
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.StatusS.Location = New System.Drawing.Point(124, 25)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(94, 18)
@@ -1155,7 +1155,7 @@ Partial Class JDS1
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.None
         Me.OutputS.Location = New System.Drawing.Point(124, 43)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(94, 18)
@@ -1172,7 +1172,7 @@ Partial Class JDS1
         Me.RcvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvS.ForeColor = System.Drawing.Color.Black
-        Me.RcvS.FormatToType = valrevexLabel.FormatType.String
+        Me.RcvS.FormatToType = valrevexLabel.FormatType.None
         Me.RcvS.Location = New System.Drawing.Point(124, 181)
         Me.RcvS.Name = "RcvS"
         Me.RcvS.Size = New System.Drawing.Size(94, 18)
@@ -1189,7 +1189,7 @@ Partial Class JDS1
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.String
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(124, 100)
         Me.PriorityS.MaxDropDownItems = 15
@@ -1291,7 +1291,7 @@ Partial Class JDS1
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.String
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(124, 120)
         Me.SoyS.MaxDropDownItems = 15
@@ -1311,7 +1311,7 @@ Partial Class JDS1
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.String
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(245, 120)
         Me.SoyR.MaxDropDownItems = 15
@@ -1332,7 +1332,7 @@ Partial Class JDS1
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(366, 120)
         Me.SoyQ.MaxDropDownItems = 15
@@ -1353,7 +1353,7 @@ Partial Class JDS1
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(366, 140)
         Me.ForceQ.MaxDropDownItems = 15
@@ -1374,7 +1374,7 @@ Partial Class JDS1
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(245, 140)
         Me.ForceR.MaxDropDownItems = 15
@@ -1395,7 +1395,7 @@ Partial Class JDS1
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(124, 140)
         Me.ForceS.MaxDropDownItems = 15
@@ -1415,7 +1415,7 @@ Partial Class JDS1
         Me.XmtS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtS.ForeColor = System.Drawing.Color.Black
-        Me.XmtS.FormatToType = valrevexComboBox.FormatType.String
+        Me.XmtS.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtS.ItemHeight = 13
         Me.XmtS.Location = New System.Drawing.Point(124, 160)
         Me.XmtS.MaxDropDownItems = 20
@@ -1435,7 +1435,7 @@ Partial Class JDS1
         Me.XmtR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtR.ForeColor = System.Drawing.Color.Black
-        Me.XmtR.FormatToType = valrevexComboBox.FormatType.String
+        Me.XmtR.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtR.ItemHeight = 13
         Me.XmtR.Location = New System.Drawing.Point(245, 160)
         Me.XmtR.MaxDropDownItems = 20
@@ -1456,7 +1456,7 @@ Partial Class JDS1
         Me.XmtQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtQ.ForeColor = System.Drawing.Color.Black
-        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtQ.ItemHeight = 13
         Me.XmtQ.Location = New System.Drawing.Point(366, 160)
         Me.XmtQ.MaxDropDownItems = 20
@@ -1520,7 +1520,7 @@ Partial Class JDS1
         Me.Ds1AlmEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.Ds1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableQ.ItemHeight = 13
         Me.Ds1AlmEnableQ.Location = New System.Drawing.Point(366, 25)
         Me.Ds1AlmEnableQ.MaxDropDownItems = 15
@@ -1541,7 +1541,7 @@ Partial Class JDS1
         Me.Ds1AlmEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableR.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableR.FormatToType = valrevexComboBox.FormatType.String
+        Me.Ds1AlmEnableR.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableR.ItemHeight = 13
         Me.Ds1AlmEnableR.Location = New System.Drawing.Point(245, 25)
         Me.Ds1AlmEnableR.MaxDropDownItems = 15
@@ -1562,7 +1562,7 @@ Partial Class JDS1
         Me.Ds1AlmEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Ds1AlmEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1AlmEnableS.ForeColor = System.Drawing.Color.Black
-        Me.Ds1AlmEnableS.FormatToType = valrevexComboBox.FormatType.String
+        Me.Ds1AlmEnableS.FormatToType = valrevexComboBox.FormatType.None
         Me.Ds1AlmEnableS.ItemHeight = 13
         Me.Ds1AlmEnableS.Location = New System.Drawing.Point(124, 25)
         Me.Ds1AlmEnableS.MaxDropDownItems = 15
@@ -1602,7 +1602,7 @@ Partial Class JDS1
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = valrevexLabel.FormatType.String
+        Me.BpvQ.FormatToType = valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(366, 68)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(90, 18)
@@ -1620,7 +1620,7 @@ Partial Class JDS1
         Me.Ds1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Ds1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ds1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.Ds1StatusQ.FormatToType = valrevexLabel.FormatType.String
+        Me.Ds1StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.Ds1StatusQ.Location = New System.Drawing.Point(366, 48)
         Me.Ds1StatusQ.Name = "Ds1StatusQ"
         Me.Ds1StatusQ.Size = New System.Drawing.Size(90, 18)
@@ -1657,7 +1657,7 @@ Partial Class JDS1
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = valrevexLabel.FormatType.String
+        Me.BpvR.FormatToType = valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(245, 68)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(90, 18)
@@ -1675,7 +1675,7 @@ Partial Class JDS1
         Me.DS1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DS1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.DS1StatusR.FormatToType = valrevexLabel.FormatType.String
+        Me.DS1StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.DS1StatusR.Location = New System.Drawing.Point(245, 48)
         Me.DS1StatusR.Name = "DS1StatusR"
         Me.DS1StatusR.Size = New System.Drawing.Size(90, 18)
@@ -1730,7 +1730,7 @@ Partial Class JDS1
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = valrevexLabel.FormatType.String
+        Me.BpvS.FormatToType = valrevexLabel.FormatType.None
         Me.BpvS.Location = New System.Drawing.Point(124, 68)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(90, 18)
@@ -1747,7 +1747,7 @@ Partial Class JDS1
         Me.DS1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DS1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DS1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.DS1StatusS.FormatToType = valrevexLabel.FormatType.String
+        Me.DS1StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.DS1StatusS.Location = New System.Drawing.Point(124, 48)
         Me.DS1StatusS.Name = "DS1StatusS"
         Me.DS1StatusS.Size = New System.Drawing.Size(90, 18)
@@ -1877,7 +1877,7 @@ Partial Class JDS1
         Me.OpModeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeQ.ForeColor = System.Drawing.Color.Black
-        Me.OpModeQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.OpModeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeQ.ItemHeight = 13
         Me.OpModeQ.Location = New System.Drawing.Point(366, 25)
         Me.OpModeQ.MaxDropDownItems = 15
@@ -1897,7 +1897,7 @@ Partial Class JDS1
         Me.OpModeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeR.ForeColor = System.Drawing.Color.Black
-        Me.OpModeR.FormatToType = valrevexComboBox.FormatType.String
+        Me.OpModeR.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeR.ItemHeight = 13
         Me.OpModeR.Location = New System.Drawing.Point(245, 25)
         Me.OpModeR.MaxDropDownItems = 15
@@ -1918,7 +1918,7 @@ Partial Class JDS1
         Me.OpModeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeS.ForeColor = System.Drawing.Color.Black
-        Me.OpModeS.FormatToType = valrevexComboBox.FormatType.String
+        Me.OpModeS.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeS.ItemHeight = 13
         Me.OpModeS.Location = New System.Drawing.Point(124, 25)
         Me.OpModeS.MaxDropDownItems = 15
@@ -2072,7 +2072,7 @@ Partial Class JDS1
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.String
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 13
         Me.LineCodeS.Location = New System.Drawing.Point(124, 25)
         Me.LineCodeS.MaxDropDownItems = 15
@@ -2093,7 +2093,7 @@ Partial Class JDS1
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.String
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 13
         Me.LineCodeR.Location = New System.Drawing.Point(245, 25)
         Me.LineCodeR.MaxDropDownItems = 15
@@ -2114,7 +2114,7 @@ Partial Class JDS1
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 13
         Me.LineCodeQ.Location = New System.Drawing.Point(366, 25)
         Me.LineCodeQ.MaxDropDownItems = 15
@@ -2134,7 +2134,7 @@ Partial Class JDS1
         Me.LboQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboQ.ForeColor = System.Drawing.Color.Black
-        Me.LboQ.FormatToType = valrevexComboBox.FormatType.String
+        Me.LboQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LboQ.ItemHeight = 13
         Me.LboQ.Location = New System.Drawing.Point(366, 46)
         Me.LboQ.MaxDropDownItems = 15
@@ -2154,7 +2154,7 @@ Partial Class JDS1
         Me.LboR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboR.ForeColor = System.Drawing.Color.Black
-        Me.LboR.FormatToType = valrevexComboBox.FormatType.String
+        Me.LboR.FormatToType = valrevexComboBox.FormatType.None
         Me.LboR.ItemHeight = 13
         Me.LboR.Location = New System.Drawing.Point(245, 46)
         Me.LboR.MaxDropDownItems = 15
@@ -2175,7 +2175,7 @@ Partial Class JDS1
         Me.LboS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboS.ForeColor = System.Drawing.Color.Black
-        Me.LboS.FormatToType = valrevexComboBox.FormatType.String
+        Me.LboS.FormatToType = valrevexComboBox.FormatType.None
         Me.LboS.ItemHeight = 13
         Me.LboS.Location = New System.Drawing.Point(124, 46)
         Me.LboS.MaxDropDownItems = 15
@@ -2332,7 +2332,7 @@ Partial Class JDS1
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.String
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

@@ -387,7 +387,7 @@ Partial Class JFdm
         Me.Loopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Loopback.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Loopback.ItemHeight = 13
         Me.Loopback.Location = New System.Drawing.Point(70, 16)
         Me.Loopback.MaxDropDownItems = 15
@@ -429,7 +429,7 @@ Partial Class JFdm
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.UnitStatus.Location = New System.Drawing.Point(102, 18)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(110, 21)
@@ -458,7 +458,7 @@ Partial Class JFdm
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Temperature.Location = New System.Drawing.Point(102, 123)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(110, 21)
@@ -475,7 +475,7 @@ Partial Class JFdm
         Me.V15Volts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.V15Volts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V15Volts.ForeColor = System.Drawing.Color.Black
-        Me.V15Volts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.V15Volts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.V15Volts.Location = New System.Drawing.Point(102, 102)
         Me.V15Volts.Name = "V15Volts"
         Me.V15Volts.Size = New System.Drawing.Size(110, 21)
@@ -504,7 +504,7 @@ Partial Class JFdm
         Me.V5Volts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.V5Volts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V5Volts.ForeColor = System.Drawing.Color.Black
-        Me.V5Volts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.V5Volts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.V5Volts.Location = New System.Drawing.Point(102, 81)
         Me.V5Volts.Name = "V5Volts"
         Me.V5Volts.Size = New System.Drawing.Size(110, 21)
@@ -545,7 +545,7 @@ Partial Class JFdm
         Me.VcxoVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VcxoVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VcxoVolts.ForeColor = System.Drawing.Color.Black
-        Me.VcxoVolts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VcxoVolts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VcxoVolts.Location = New System.Drawing.Point(102, 60)
         Me.VcxoVolts.Name = "VcxoVolts"
         Me.VcxoVolts.Size = New System.Drawing.Size(110, 21)
@@ -574,7 +574,7 @@ Partial Class JFdm
         Me.VcoVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VcoVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VcoVolts.ForeColor = System.Drawing.Color.Black
-        Me.VcoVolts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VcoVolts.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VcoVolts.Location = New System.Drawing.Point(102, 39)
         Me.VcoVolts.Name = "VcoVolts"
         Me.VcoVolts.Size = New System.Drawing.Size(110, 21)
@@ -630,7 +630,7 @@ Partial Class JFdm
         Me.PortSlots.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlots.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlots.ForeColor = System.Drawing.Color.Black
-        Me.PortSlots.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PortSlots.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PortSlots.ItemHeight = 13
         Me.PortSlots.Location = New System.Drawing.Point(92, 109)
         Me.PortSlots.MaxDropDownItems = 15
@@ -694,7 +694,7 @@ Partial Class JFdm
         Me.Output.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output.ForeColor = System.Drawing.Color.Black
-        Me.Output.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Output.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Output.Location = New System.Drawing.Point(92, 46)
         Me.Output.Name = "Output"
         Me.Output.Size = New System.Drawing.Size(146, 21)
@@ -724,7 +724,7 @@ Partial Class JFdm
         Me.SuperGroup.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SuperGroup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SuperGroup.ForeColor = System.Drawing.Color.Black
-        Me.SuperGroup.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.SuperGroup.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SuperGroup.ItemHeight = 13
         Me.SuperGroup.Location = New System.Drawing.Point(92, 88)
         Me.SuperGroup.MaxDropDownItems = 15
@@ -792,7 +792,7 @@ Partial Class JFdm
         Me.Priority.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority.ForeColor = System.Drawing.Color.Black
-        Me.Priority.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Priority.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Priority.ItemHeight = 13
         Me.Priority.Location = New System.Drawing.Point(92, 130)
         Me.Priority.MaxDropDownItems = 15
@@ -824,7 +824,7 @@ Partial Class JFdm
         Me.Soy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy.ForeColor = System.Drawing.Color.Black
-        Me.Soy.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Soy.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Soy.ItemHeight = 13
         Me.Soy.Location = New System.Drawing.Point(92, 151)
         Me.Soy.MaxDropDownItems = 15
@@ -844,7 +844,7 @@ Partial Class JFdm
         Me.Force.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force.ForeColor = System.Drawing.Color.Black
-        Me.Force.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Force.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Force.ItemHeight = 13
         Me.Force.Location = New System.Drawing.Point(92, 172)
         Me.Force.MaxDropDownItems = 15
@@ -889,7 +889,7 @@ Partial Class JFdm
         Me.v6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v6.ForeColor = System.Drawing.Color.Black
-        Me.v6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v6.Location = New System.Drawing.Point(88, 32)
         Me.v6.Name = "v6"
         Me.v6.Size = New System.Drawing.Size(10, 10)
@@ -908,7 +908,7 @@ Partial Class JFdm
         Me.v4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v4.ForeColor = System.Drawing.Color.Black
-        Me.v4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v4.Location = New System.Drawing.Point(56, 32)
         Me.v4.Name = "v4"
         Me.v4.Size = New System.Drawing.Size(10, 10)
@@ -927,7 +927,7 @@ Partial Class JFdm
         Me.v2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v2.ForeColor = System.Drawing.Color.Black
-        Me.v2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v2.Location = New System.Drawing.Point(24, 32)
         Me.v2.Name = "v2"
         Me.v2.Size = New System.Drawing.Size(10, 10)
@@ -946,7 +946,7 @@ Partial Class JFdm
         Me.v7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v7.ForeColor = System.Drawing.Color.Black
-        Me.v7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v7.Location = New System.Drawing.Point(104, 32)
         Me.v7.Name = "v7"
         Me.v7.Size = New System.Drawing.Size(10, 10)
@@ -965,7 +965,7 @@ Partial Class JFdm
         Me.v5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v5.ForeColor = System.Drawing.Color.Black
-        Me.v5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v5.Location = New System.Drawing.Point(72, 32)
         Me.v5.Name = "v5"
         Me.v5.Size = New System.Drawing.Size(10, 10)
@@ -984,7 +984,7 @@ Partial Class JFdm
         Me.v3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v3.ForeColor = System.Drawing.Color.Black
-        Me.v3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v3.Location = New System.Drawing.Point(40, 32)
         Me.v3.Name = "v3"
         Me.v3.Size = New System.Drawing.Size(10, 10)
@@ -1003,7 +1003,7 @@ Partial Class JFdm
         Me.v1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.v1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v1.ForeColor = System.Drawing.Color.Black
-        Me.v1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.v1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.v1.Location = New System.Drawing.Point(8, 32)
         Me.v1.Name = "v1"
         Me.v1.Size = New System.Drawing.Size(10, 10)
@@ -1021,7 +1021,7 @@ Partial Class JFdm
         Me.vs6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs6.ForeColor = System.Drawing.Color.Black
-        Me.vs6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs6.Location = New System.Drawing.Point(88, 16)
         Me.vs6.Name = "vs6"
         Me.vs6.Size = New System.Drawing.Size(10, 10)
@@ -1040,7 +1040,7 @@ Partial Class JFdm
         Me.vs4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs4.ForeColor = System.Drawing.Color.Black
-        Me.vs4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs4.Location = New System.Drawing.Point(56, 16)
         Me.vs4.Name = "vs4"
         Me.vs4.Size = New System.Drawing.Size(10, 10)
@@ -1059,7 +1059,7 @@ Partial Class JFdm
         Me.vs2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs2.ForeColor = System.Drawing.Color.Black
-        Me.vs2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs2.Location = New System.Drawing.Point(24, 16)
         Me.vs2.Name = "vs2"
         Me.vs2.Size = New System.Drawing.Size(10, 10)
@@ -1078,7 +1078,7 @@ Partial Class JFdm
         Me.vs7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs7.ForeColor = System.Drawing.Color.Black
-        Me.vs7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs7.Location = New System.Drawing.Point(104, 16)
         Me.vs7.Name = "vs7"
         Me.vs7.Size = New System.Drawing.Size(10, 10)
@@ -1097,7 +1097,7 @@ Partial Class JFdm
         Me.vs5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs5.ForeColor = System.Drawing.Color.Black
-        Me.vs5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs5.Location = New System.Drawing.Point(72, 16)
         Me.vs5.Name = "vs5"
         Me.vs5.Size = New System.Drawing.Size(10, 10)
@@ -1116,7 +1116,7 @@ Partial Class JFdm
         Me.vs3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs3.ForeColor = System.Drawing.Color.Black
-        Me.vs3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs3.Location = New System.Drawing.Point(40, 16)
         Me.vs3.Name = "vs3"
         Me.vs3.Size = New System.Drawing.Size(10, 10)
@@ -1135,7 +1135,7 @@ Partial Class JFdm
         Me.vs1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs1.ForeColor = System.Drawing.Color.Black
-        Me.vs1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.vs1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.vs1.Location = New System.Drawing.Point(8, 16)
         Me.vs1.Name = "vs1"
         Me.vs1.Size = New System.Drawing.Size(10, 10)
@@ -1253,7 +1253,7 @@ Partial Class JFdm
         Me.Thresh2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh2.ForeColor = System.Drawing.Color.Black
-        Me.Thresh2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Thresh2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Thresh2.ItemHeight = 13
         Me.Thresh2.Location = New System.Drawing.Point(237, 192)
         Me.Thresh2.MaxDropDownItems = 15
@@ -1303,7 +1303,7 @@ Partial Class JFdm
         Me.FarCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount7.Location = New System.Drawing.Point(416, 164)
         Me.FarCount7.Name = "FarCount7"
         Me.FarCount7.Size = New System.Drawing.Size(44, 21)
@@ -1321,7 +1321,7 @@ Partial Class JFdm
         Me.FarCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount6.Location = New System.Drawing.Point(416, 143)
         Me.FarCount6.Name = "FarCount6"
         Me.FarCount6.Size = New System.Drawing.Size(44, 21)
@@ -1339,7 +1339,7 @@ Partial Class JFdm
         Me.FarCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount5.Location = New System.Drawing.Point(416, 122)
         Me.FarCount5.Name = "FarCount5"
         Me.FarCount5.Size = New System.Drawing.Size(44, 21)
@@ -1357,7 +1357,7 @@ Partial Class JFdm
         Me.FarCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount4.Location = New System.Drawing.Point(416, 101)
         Me.FarCount4.Name = "FarCount4"
         Me.FarCount4.Size = New System.Drawing.Size(44, 21)
@@ -1375,7 +1375,7 @@ Partial Class JFdm
         Me.FarBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer7.ForeColor = System.Drawing.Color.Black
-        Me.FarBer7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer7.Location = New System.Drawing.Point(349, 164)
         Me.FarBer7.Name = "FarBer7"
         Me.FarBer7.Size = New System.Drawing.Size(66, 21)
@@ -1393,7 +1393,7 @@ Partial Class JFdm
         Me.FarBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer6.ForeColor = System.Drawing.Color.Black
-        Me.FarBer6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer6.Location = New System.Drawing.Point(349, 143)
         Me.FarBer6.Name = "FarBer6"
         Me.FarBer6.Size = New System.Drawing.Size(66, 21)
@@ -1411,7 +1411,7 @@ Partial Class JFdm
         Me.FarBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer5.ForeColor = System.Drawing.Color.Black
-        Me.FarBer5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer5.Location = New System.Drawing.Point(349, 122)
         Me.FarBer5.Name = "FarBer5"
         Me.FarBer5.Size = New System.Drawing.Size(66, 21)
@@ -1429,7 +1429,7 @@ Partial Class JFdm
         Me.FarBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer4.ForeColor = System.Drawing.Color.Black
-        Me.FarBer4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer4.Location = New System.Drawing.Point(349, 101)
         Me.FarBer4.Name = "FarBer4"
         Me.FarBer4.Size = New System.Drawing.Size(66, 21)
@@ -1459,7 +1459,7 @@ Partial Class JFdm
         Me.LocCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount7.ForeColor = System.Drawing.Color.Black
-        Me.LocCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount7.Location = New System.Drawing.Point(304, 164)
         Me.LocCount7.Name = "LocCount7"
         Me.LocCount7.Size = New System.Drawing.Size(44, 21)
@@ -1477,7 +1477,7 @@ Partial Class JFdm
         Me.LocCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount6.ForeColor = System.Drawing.Color.Black
-        Me.LocCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount6.Location = New System.Drawing.Point(304, 143)
         Me.LocCount6.Name = "LocCount6"
         Me.LocCount6.Size = New System.Drawing.Size(44, 21)
@@ -1495,7 +1495,7 @@ Partial Class JFdm
         Me.LocCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount5.ForeColor = System.Drawing.Color.Black
-        Me.LocCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount5.Location = New System.Drawing.Point(304, 122)
         Me.LocCount5.Name = "LocCount5"
         Me.LocCount5.Size = New System.Drawing.Size(44, 21)
@@ -1513,7 +1513,7 @@ Partial Class JFdm
         Me.LocCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount4.ForeColor = System.Drawing.Color.Black
-        Me.LocCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount4.Location = New System.Drawing.Point(304, 101)
         Me.LocCount4.Name = "LocCount4"
         Me.LocCount4.Size = New System.Drawing.Size(44, 21)
@@ -1531,7 +1531,7 @@ Partial Class JFdm
         Me.LocBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer7.ForeColor = System.Drawing.Color.Black
-        Me.LocBer7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer7.Location = New System.Drawing.Point(237, 164)
         Me.LocBer7.Name = "LocBer7"
         Me.LocBer7.Size = New System.Drawing.Size(66, 21)
@@ -1549,7 +1549,7 @@ Partial Class JFdm
         Me.LocBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer6.ForeColor = System.Drawing.Color.Black
-        Me.LocBer6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer6.Location = New System.Drawing.Point(237, 143)
         Me.LocBer6.Name = "LocBer6"
         Me.LocBer6.Size = New System.Drawing.Size(66, 21)
@@ -1567,7 +1567,7 @@ Partial Class JFdm
         Me.LocBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer5.ForeColor = System.Drawing.Color.Black
-        Me.LocBer5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer5.Location = New System.Drawing.Point(237, 122)
         Me.LocBer5.Name = "LocBer5"
         Me.LocBer5.Size = New System.Drawing.Size(66, 21)
@@ -1585,7 +1585,7 @@ Partial Class JFdm
         Me.LocBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer4.ForeColor = System.Drawing.Color.Black
-        Me.LocBer4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer4.Location = New System.Drawing.Point(237, 101)
         Me.LocBer4.Name = "LocBer4"
         Me.LocBer4.Size = New System.Drawing.Size(66, 21)
@@ -1635,7 +1635,7 @@ Partial Class JFdm
         Me.RcvByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte7.Location = New System.Drawing.Point(208, 164)
         Me.RcvByte7.Name = "RcvByte7"
         Me.RcvByte7.Size = New System.Drawing.Size(28, 21)
@@ -1652,7 +1652,7 @@ Partial Class JFdm
         Me.RcvByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte6.Location = New System.Drawing.Point(208, 143)
         Me.RcvByte6.Name = "RcvByte6"
         Me.RcvByte6.Size = New System.Drawing.Size(28, 21)
@@ -1669,7 +1669,7 @@ Partial Class JFdm
         Me.RcvByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte5.Location = New System.Drawing.Point(208, 122)
         Me.RcvByte5.Name = "RcvByte5"
         Me.RcvByte5.Size = New System.Drawing.Size(28, 21)
@@ -1686,7 +1686,7 @@ Partial Class JFdm
         Me.RcvByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte4.Location = New System.Drawing.Point(208, 101)
         Me.RcvByte4.Name = "RcvByte4"
         Me.RcvByte4.Size = New System.Drawing.Size(28, 21)
@@ -1703,7 +1703,7 @@ Partial Class JFdm
         Me.RcvByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte3.Location = New System.Drawing.Point(208, 80)
         Me.RcvByte3.Name = "RcvByte3"
         Me.RcvByte3.Size = New System.Drawing.Size(28, 21)
@@ -1720,7 +1720,7 @@ Partial Class JFdm
         Me.RcvByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte2.Location = New System.Drawing.Point(208, 59)
         Me.RcvByte2.Name = "RcvByte2"
         Me.RcvByte2.Size = New System.Drawing.Size(28, 21)
@@ -1737,7 +1737,7 @@ Partial Class JFdm
         Me.RcvByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvByte1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvByte1.Location = New System.Drawing.Point(208, 38)
         Me.RcvByte1.Name = "RcvByte1"
         Me.RcvByte1.Size = New System.Drawing.Size(28, 21)
@@ -1882,7 +1882,7 @@ Partial Class JFdm
         Me.VtStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus7.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus7.Location = New System.Drawing.Point(76, 164)
         Me.VtStatus7.Name = "VtStatus7"
         Me.VtStatus7.Size = New System.Drawing.Size(90, 21)
@@ -1900,7 +1900,7 @@ Partial Class JFdm
         Me.VtStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus6.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus6.Location = New System.Drawing.Point(76, 143)
         Me.VtStatus6.Name = "VtStatus6"
         Me.VtStatus6.Size = New System.Drawing.Size(90, 21)
@@ -1918,7 +1918,7 @@ Partial Class JFdm
         Me.VtStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus5.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus5.Location = New System.Drawing.Point(76, 122)
         Me.VtStatus5.Name = "VtStatus5"
         Me.VtStatus5.Size = New System.Drawing.Size(90, 21)
@@ -1936,7 +1936,7 @@ Partial Class JFdm
         Me.VtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus4.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus4.Location = New System.Drawing.Point(76, 101)
         Me.VtStatus4.Name = "VtStatus4"
         Me.VtStatus4.Size = New System.Drawing.Size(90, 21)
@@ -1954,7 +1954,7 @@ Partial Class JFdm
         Me.VtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus3.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus3.Location = New System.Drawing.Point(76, 80)
         Me.VtStatus3.Name = "VtStatus3"
         Me.VtStatus3.Size = New System.Drawing.Size(90, 21)
@@ -1972,7 +1972,7 @@ Partial Class JFdm
         Me.VtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus2.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus2.Location = New System.Drawing.Point(76, 59)
         Me.VtStatus2.Name = "VtStatus2"
         Me.VtStatus2.Size = New System.Drawing.Size(90, 21)
@@ -1990,7 +1990,7 @@ Partial Class JFdm
         Me.VtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus1.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.VtStatus1.Location = New System.Drawing.Point(76, 38)
         Me.VtStatus1.Name = "VtStatus1"
         Me.VtStatus1.Size = New System.Drawing.Size(90, 21)
@@ -2007,7 +2007,7 @@ Partial Class JFdm
         Me.Vt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt7.ForeColor = System.Drawing.Color.Black
-        Me.Vt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt7.Location = New System.Drawing.Point(35, 164)
         Me.Vt7.Name = "Vt7"
         Me.Vt7.Size = New System.Drawing.Size(40, 21)
@@ -2025,7 +2025,7 @@ Partial Class JFdm
         Me.Vt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt6.ForeColor = System.Drawing.Color.Black
-        Me.Vt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt6.Location = New System.Drawing.Point(35, 143)
         Me.Vt6.Name = "Vt6"
         Me.Vt6.Size = New System.Drawing.Size(40, 21)
@@ -2043,7 +2043,7 @@ Partial Class JFdm
         Me.Vt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt5.ForeColor = System.Drawing.Color.Black
-        Me.Vt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt5.Location = New System.Drawing.Point(35, 122)
         Me.Vt5.Name = "Vt5"
         Me.Vt5.Size = New System.Drawing.Size(40, 21)
@@ -2061,7 +2061,7 @@ Partial Class JFdm
         Me.Vt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt4.ForeColor = System.Drawing.Color.Black
-        Me.Vt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt4.Location = New System.Drawing.Point(35, 101)
         Me.Vt4.Name = "Vt4"
         Me.Vt4.Size = New System.Drawing.Size(40, 21)
@@ -2079,7 +2079,7 @@ Partial Class JFdm
         Me.Vt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt3.ForeColor = System.Drawing.Color.Black
-        Me.Vt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt3.Location = New System.Drawing.Point(35, 80)
         Me.Vt3.Name = "Vt3"
         Me.Vt3.Size = New System.Drawing.Size(40, 21)
@@ -2097,7 +2097,7 @@ Partial Class JFdm
         Me.Vt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt2.ForeColor = System.Drawing.Color.Black
-        Me.Vt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt2.Location = New System.Drawing.Point(35, 59)
         Me.Vt2.Name = "Vt2"
         Me.Vt2.Size = New System.Drawing.Size(40, 21)
@@ -2115,7 +2115,7 @@ Partial Class JFdm
         Me.Vt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt1.ForeColor = System.Drawing.Color.Black
-        Me.Vt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Vt1.Location = New System.Drawing.Point(35, 38)
         Me.Vt1.Name = "Vt1"
         Me.Vt1.Size = New System.Drawing.Size(40, 21)
@@ -2192,7 +2192,7 @@ Partial Class JFdm
         Me.FarCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount3.Location = New System.Drawing.Point(416, 80)
         Me.FarCount3.Name = "FarCount3"
         Me.FarCount3.Size = New System.Drawing.Size(44, 21)
@@ -2210,7 +2210,7 @@ Partial Class JFdm
         Me.FarBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer3.ForeColor = System.Drawing.Color.Black
-        Me.FarBer3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer3.Location = New System.Drawing.Point(349, 80)
         Me.FarBer3.Name = "FarBer3"
         Me.FarBer3.Size = New System.Drawing.Size(66, 21)
@@ -2228,7 +2228,7 @@ Partial Class JFdm
         Me.FarCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount2.Location = New System.Drawing.Point(416, 59)
         Me.FarCount2.Name = "FarCount2"
         Me.FarCount2.Size = New System.Drawing.Size(44, 21)
@@ -2246,7 +2246,7 @@ Partial Class JFdm
         Me.FarBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer2.ForeColor = System.Drawing.Color.Black
-        Me.FarBer2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer2.Location = New System.Drawing.Point(349, 59)
         Me.FarBer2.Name = "FarBer2"
         Me.FarBer2.Size = New System.Drawing.Size(66, 21)
@@ -2264,7 +2264,7 @@ Partial Class JFdm
         Me.FarCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarCount1.Location = New System.Drawing.Point(416, 38)
         Me.FarCount1.Name = "FarCount1"
         Me.FarCount1.Size = New System.Drawing.Size(44, 21)
@@ -2281,7 +2281,7 @@ Partial Class JFdm
         Me.FarBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer1.ForeColor = System.Drawing.Color.Black
-        Me.FarBer1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.FarBer1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.FarBer1.Location = New System.Drawing.Point(349, 38)
         Me.FarBer1.Name = "FarBer1"
         Me.FarBer1.Size = New System.Drawing.Size(66, 21)
@@ -2334,7 +2334,7 @@ Partial Class JFdm
         Me.LocCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount3.ForeColor = System.Drawing.Color.Black
-        Me.LocCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount3.Location = New System.Drawing.Point(304, 80)
         Me.LocCount3.Name = "LocCount3"
         Me.LocCount3.Size = New System.Drawing.Size(44, 21)
@@ -2352,7 +2352,7 @@ Partial Class JFdm
         Me.LocBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer3.ForeColor = System.Drawing.Color.Black
-        Me.LocBer3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer3.Location = New System.Drawing.Point(237, 80)
         Me.LocBer3.Name = "LocBer3"
         Me.LocBer3.Size = New System.Drawing.Size(66, 21)
@@ -2370,7 +2370,7 @@ Partial Class JFdm
         Me.LocCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount2.ForeColor = System.Drawing.Color.Black
-        Me.LocCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount2.Location = New System.Drawing.Point(304, 59)
         Me.LocCount2.Name = "LocCount2"
         Me.LocCount2.Size = New System.Drawing.Size(44, 21)
@@ -2388,7 +2388,7 @@ Partial Class JFdm
         Me.LocBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer2.ForeColor = System.Drawing.Color.Black
-        Me.LocBer2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer2.Location = New System.Drawing.Point(237, 59)
         Me.LocBer2.Name = "LocBer2"
         Me.LocBer2.Size = New System.Drawing.Size(66, 21)
@@ -2416,7 +2416,7 @@ Partial Class JFdm
         Me.LocCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount1.ForeColor = System.Drawing.Color.Black
-        Me.LocCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocCount1.Location = New System.Drawing.Point(304, 38)
         Me.LocCount1.Name = "LocCount1"
         Me.LocCount1.Size = New System.Drawing.Size(44, 21)
@@ -2433,7 +2433,7 @@ Partial Class JFdm
         Me.LocBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer1.ForeColor = System.Drawing.Color.Black
-        Me.LocBer1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.LocBer1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.LocBer1.Location = New System.Drawing.Point(237, 38)
         Me.LocBer1.Name = "LocBer1"
         Me.LocBer1.Size = New System.Drawing.Size(66, 21)
@@ -2521,7 +2521,7 @@ Partial Class JFdm
         Me.Quantization.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Quantization.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Quantization.ForeColor = System.Drawing.Color.Black
-        Me.Quantization.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Quantization.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.Quantization.Location = New System.Drawing.Point(180, 37)
         Me.Quantization.Name = "Quantization"
         Me.Quantization.Size = New System.Drawing.Size(140, 21)
@@ -2538,7 +2538,7 @@ Partial Class JFdm
         Me.SuperGroup2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SuperGroup2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SuperGroup2.ForeColor = System.Drawing.Color.Black
-        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.SuperGroup2.Location = New System.Drawing.Point(180, 16)
         Me.SuperGroup2.Name = "SuperGroup2"
         Me.SuperGroup2.Size = New System.Drawing.Size(140, 21)
@@ -2661,7 +2661,7 @@ Partial Class JFdm
         Me.RcvOpStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvOpStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvOpStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvOpStatus.Location = New System.Drawing.Point(300, 175)
         Me.RcvOpStatus.Name = "RcvOpStatus"
         Me.RcvOpStatus.Size = New System.Drawing.Size(94, 21)
@@ -2678,7 +2678,7 @@ Partial Class JFdm
         Me.RcvForceStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvForceStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvForceStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvForceStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvForceStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvForceStatus.Location = New System.Drawing.Point(300, 132)
         Me.RcvForceStatus.Name = "RcvForceStatus"
         Me.RcvForceStatus.Size = New System.Drawing.Size(94, 21)
@@ -2695,7 +2695,7 @@ Partial Class JFdm
         Me.XmtForceStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtForceStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtForceStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtForceStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.XmtForceStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.XmtForceStatus.Location = New System.Drawing.Point(180, 132)
         Me.XmtForceStatus.Name = "XmtForceStatus"
         Me.XmtForceStatus.Size = New System.Drawing.Size(94, 21)
@@ -2736,7 +2736,7 @@ Partial Class JFdm
         Me.RcvMargin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvMargin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvMargin.ForeColor = System.Drawing.Color.Black
-        Me.RcvMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.RcvMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvMargin.Location = New System.Drawing.Point(300, 47)
         Me.RcvMargin.Name = "RcvMargin"
         Me.RcvMargin.Size = New System.Drawing.Size(94, 21)
@@ -2775,7 +2775,7 @@ Partial Class JFdm
         Me.XmtMargin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtMargin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtMargin.ForeColor = System.Drawing.Color.Black
-        Me.XmtMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.XmtMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.XmtMargin.Location = New System.Drawing.Point(180, 47)
         Me.XmtMargin.Name = "XmtMargin"
         Me.XmtMargin.Size = New System.Drawing.Size(94, 21)
@@ -2792,7 +2792,7 @@ Partial Class JFdm
         Me.AlarmEnable.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.AlarmEnable.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlarmEnable.ItemHeight = 13
         Me.AlarmEnable.Location = New System.Drawing.Point(180, 90)
         Me.AlarmEnable.MaxDropDownItems = 15
@@ -2870,7 +2870,7 @@ Partial Class JFdm
         Me.ForceAis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
         Me.ForceAis.Location = New System.Drawing.Point(180, 111)
         Me.ForceAis.MaxDropDownItems = 15
@@ -2890,7 +2890,7 @@ Partial Class JFdm
         Me.RcvOpMute.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvOpMute.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvOpMute.ForeColor = System.Drawing.Color.Black
-        Me.RcvOpMute.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.RcvOpMute.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RcvOpMute.ItemHeight = 13
         Me.RcvOpMute.Location = New System.Drawing.Point(300, 154)
         Me.RcvOpMute.MaxDropDownItems = 15
@@ -3084,7 +3084,7 @@ Partial Class JFdm
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

@@ -219,7 +219,7 @@ Partial Class JIF
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(91, 16)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(126, 21)
@@ -236,7 +236,7 @@ Partial Class JIF
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(91, 37)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(126, 21)
@@ -424,7 +424,7 @@ Partial Class JIF
         Me.SlotR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotR.ForeColor = System.Drawing.Color.Black
-        Me.SlotR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SlotR.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotR.ItemHeight = 13
         Me.SlotR.Location = New System.Drawing.Point(231, 80)
         Me.SlotR.MaxDropDownItems = 15
@@ -445,7 +445,7 @@ Partial Class JIF
         Me.SlotQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotQ.ForeColor = System.Drawing.Color.Black
-        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotQ.ItemHeight = 13
         Me.SlotQ.Location = New System.Drawing.Point(352, 80)
         Me.SlotQ.MaxDropDownItems = 15
@@ -466,7 +466,7 @@ Partial Class JIF
         Me.SlotS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotS.ForeColor = System.Drawing.Color.Black
-        Me.SlotS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SlotS.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotS.ItemHeight = 13
         Me.SlotS.Location = New System.Drawing.Point(110, 80)
         Me.SlotS.MaxDropDownItems = 15
@@ -506,7 +506,7 @@ Partial Class JIF
         Me.LocCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntQ.ForeColor = System.Drawing.Color.Black
-        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntQ.Location = New System.Drawing.Point(407, 199)
         Me.LocCntQ.Name = "LocCntQ"
         Me.LocCntQ.Size = New System.Drawing.Size(39, 18)
@@ -524,7 +524,7 @@ Partial Class JIF
         Me.FarBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerQ.ForeColor = System.Drawing.Color.Black
-        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerQ.Location = New System.Drawing.Point(352, 239)
         Me.FarBerQ.Name = "FarBerQ"
         Me.FarBerQ.Size = New System.Drawing.Size(55, 18)
@@ -542,7 +542,7 @@ Partial Class JIF
         Me.FarCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntR.ForeColor = System.Drawing.Color.Black
-        Me.FarCntR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarCntR.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntR.Location = New System.Drawing.Point(286, 239)
         Me.FarCntR.Name = "FarCntR"
         Me.FarCntR.Size = New System.Drawing.Size(39, 18)
@@ -560,7 +560,7 @@ Partial Class JIF
         Me.FarBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarBerR.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerR.Location = New System.Drawing.Point(231, 239)
         Me.FarBerR.Name = "FarBerR"
         Me.FarBerR.Size = New System.Drawing.Size(55, 18)
@@ -578,7 +578,7 @@ Partial Class JIF
         Me.FarCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntS.ForeColor = System.Drawing.Color.Black
-        Me.FarCntS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarCntS.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntS.Location = New System.Drawing.Point(165, 239)
         Me.FarCntS.Name = "FarCntS"
         Me.FarCntS.Size = New System.Drawing.Size(39, 18)
@@ -595,7 +595,7 @@ Partial Class JIF
         Me.FarBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerS.ForeColor = System.Drawing.Color.Black
-        Me.FarBerS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarBerS.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerS.Location = New System.Drawing.Point(110, 239)
         Me.FarBerS.Name = "FarBerS"
         Me.FarBerS.Size = New System.Drawing.Size(55, 18)
@@ -672,7 +672,7 @@ Partial Class JIF
         Me.VtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtQ.ForeColor = System.Drawing.Color.Black
-        Me.VtQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.VtQ.FormatToType = valrevexLabel.FormatType.None
         Me.VtQ.Location = New System.Drawing.Point(352, 61)
         Me.VtQ.Name = "VtQ"
         Me.VtQ.Size = New System.Drawing.Size(94, 18)
@@ -690,7 +690,7 @@ Partial Class JIF
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(352, 218)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -711,7 +711,7 @@ Partial Class JIF
         Me.FarCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntQ.ForeColor = System.Drawing.Color.Black
-        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarCntQ.Location = New System.Drawing.Point(407, 239)
         Me.FarCntQ.Name = "FarCntQ"
         Me.FarCntQ.Size = New System.Drawing.Size(39, 18)
@@ -729,7 +729,7 @@ Partial Class JIF
         Me.LocBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerQ.ForeColor = System.Drawing.Color.Black
-        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerQ.Location = New System.Drawing.Point(352, 199)
         Me.LocBerQ.Name = "LocBerQ"
         Me.LocBerQ.Size = New System.Drawing.Size(55, 18)
@@ -747,7 +747,7 @@ Partial Class JIF
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.StatusQ.Location = New System.Drawing.Point(352, 25)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(94, 18)
@@ -765,7 +765,7 @@ Partial Class JIF
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.None
         Me.OutputQ.Location = New System.Drawing.Point(352, 43)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(94, 18)
@@ -783,7 +783,7 @@ Partial Class JIF
         Me.RcvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvQ.ForeColor = System.Drawing.Color.Black
-        Me.RcvQ.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.RcvQ.FormatToType = valrevexLabel.FormatType.None
         Me.RcvQ.Location = New System.Drawing.Point(352, 181)
         Me.RcvQ.Name = "RcvQ"
         Me.RcvQ.Size = New System.Drawing.Size(94, 18)
@@ -800,7 +800,7 @@ Partial Class JIF
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(352, 100)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -831,7 +831,7 @@ Partial Class JIF
         Me.VtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtR.ForeColor = System.Drawing.Color.Black
-        Me.VtR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.VtR.FormatToType = valrevexLabel.FormatType.None
         Me.VtR.Location = New System.Drawing.Point(231, 61)
         Me.VtR.Name = "VtR"
         Me.VtR.Size = New System.Drawing.Size(94, 18)
@@ -849,7 +849,7 @@ Partial Class JIF
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(231, 218)
         Me.ThreshR.MaxDropDownItems = 15
@@ -870,7 +870,7 @@ Partial Class JIF
         Me.LocCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntR.ForeColor = System.Drawing.Color.Black
-        Me.LocCntR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocCntR.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntR.Location = New System.Drawing.Point(286, 199)
         Me.LocCntR.Name = "LocCntR"
         Me.LocCntR.Size = New System.Drawing.Size(39, 18)
@@ -888,7 +888,7 @@ Partial Class JIF
         Me.LocBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerR.ForeColor = System.Drawing.Color.Black
-        Me.LocBerR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocBerR.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerR.Location = New System.Drawing.Point(231, 199)
         Me.LocBerR.Name = "LocBerR"
         Me.LocBerR.Size = New System.Drawing.Size(55, 18)
@@ -906,7 +906,7 @@ Partial Class JIF
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(231, 25)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(94, 18)
@@ -924,7 +924,7 @@ Partial Class JIF
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.None
         Me.OutputR.Location = New System.Drawing.Point(231, 43)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(94, 18)
@@ -942,7 +942,7 @@ Partial Class JIF
         Me.RcvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvR.ForeColor = System.Drawing.Color.Black
-        Me.RcvR.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.RcvR.FormatToType = valrevexLabel.FormatType.None
         Me.RcvR.Location = New System.Drawing.Point(231, 181)
         Me.RcvR.Name = "RcvR"
         Me.RcvR.Size = New System.Drawing.Size(94, 18)
@@ -959,7 +959,7 @@ Partial Class JIF
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(231, 100)
         Me.PriorityR.MaxDropDownItems = 15
@@ -990,7 +990,7 @@ Partial Class JIF
         Me.VtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtS.ForeColor = System.Drawing.Color.Black
-        Me.VtS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.VtS.FormatToType = valrevexLabel.FormatType.None
         Me.VtS.Location = New System.Drawing.Point(110, 61)
         Me.VtS.Name = "VtS"
         Me.VtS.Size = New System.Drawing.Size(94, 18)
@@ -1019,7 +1019,7 @@ Partial Class JIF
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(110, 218)
         Me.ThreshS.MaxDropDownItems = 15
@@ -1039,7 +1039,7 @@ Partial Class JIF
         Me.LocCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntS.ForeColor = System.Drawing.Color.Black
-        Me.LocCntS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocCntS.FormatToType = valrevexLabel.FormatType.None
         Me.LocCntS.Location = New System.Drawing.Point(165, 199)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(39, 18)
@@ -1056,7 +1056,7 @@ Partial Class JIF
         Me.LocBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerS.ForeColor = System.Drawing.Color.Black
-        Me.LocBerS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.LocBerS.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerS.Location = New System.Drawing.Point(110, 199)
         Me.LocBerS.Name = "LocBerS"
         Me.LocBerS.Size = New System.Drawing.Size(55, 18)
@@ -1073,7 +1073,7 @@ Partial Class JIF
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.StatusS.Location = New System.Drawing.Point(110, 25)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(94, 18)
@@ -1090,7 +1090,7 @@ Partial Class JIF
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.None
         Me.OutputS.Location = New System.Drawing.Point(110, 43)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(94, 18)
@@ -1107,7 +1107,7 @@ Partial Class JIF
         Me.RcvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvS.ForeColor = System.Drawing.Color.Black
-        Me.RcvS.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.RcvS.FormatToType = valrevexLabel.FormatType.None
         Me.RcvS.Location = New System.Drawing.Point(110, 181)
         Me.RcvS.Name = "RcvS"
         Me.RcvS.Size = New System.Drawing.Size(94, 18)
@@ -1124,7 +1124,7 @@ Partial Class JIF
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(110, 100)
         Me.PriorityS.MaxDropDownItems = 15
@@ -1226,7 +1226,7 @@ Partial Class JIF
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(110, 120)
         Me.SoyS.MaxDropDownItems = 15
@@ -1246,7 +1246,7 @@ Partial Class JIF
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(110, 140)
         Me.ForceS.MaxDropDownItems = 15
@@ -1266,7 +1266,7 @@ Partial Class JIF
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(231, 120)
         Me.SoyR.MaxDropDownItems = 15
@@ -1287,7 +1287,7 @@ Partial Class JIF
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(231, 140)
         Me.ForceR.MaxDropDownItems = 15
@@ -1308,7 +1308,7 @@ Partial Class JIF
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(352, 120)
         Me.SoyQ.MaxDropDownItems = 15
@@ -1329,7 +1329,7 @@ Partial Class JIF
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(352, 140)
         Me.ForceQ.MaxDropDownItems = 15
@@ -1350,7 +1350,7 @@ Partial Class JIF
         Me.XmtS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtS.ForeColor = System.Drawing.Color.Black
-        Me.XmtS.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.XmtS.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtS.ItemHeight = 13
         Me.XmtS.Location = New System.Drawing.Point(110, 160)
         Me.XmtS.MaxDropDownItems = 20
@@ -1370,7 +1370,7 @@ Partial Class JIF
         Me.XmtR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtR.ForeColor = System.Drawing.Color.Black
-        Me.XmtR.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.XmtR.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtR.ItemHeight = 13
         Me.XmtR.Location = New System.Drawing.Point(231, 160)
         Me.XmtR.MaxDropDownItems = 20
@@ -1391,7 +1391,7 @@ Partial Class JIF
         Me.XmtQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtQ.ForeColor = System.Drawing.Color.Black
-        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.TextToValue
+        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtQ.ItemHeight = 13
         Me.XmtQ.Location = New System.Drawing.Point(352, 160)
         Me.XmtQ.MaxDropDownItems = 20
@@ -1637,7 +1637,7 @@ Partial Class JIF
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.NyDs0
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIF
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab
@@ -1660,7 +1660,7 @@ Partial Class JIF
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.TextToString
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

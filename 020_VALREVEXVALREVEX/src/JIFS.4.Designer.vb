@@ -288,7 +288,7 @@ Partial Public Class JIFS
         Me.OpModeAwake.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeAwake.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeAwake.ForeColor = System.Drawing.Color.Black
-        Me.OpModeAwake.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.OpModeAwake.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeAwake.ItemHeight = 13
         Me.OpModeAwake.Location = New System.Drawing.Point(152, 15)
         Me.OpModeAwake.MaxDropDownItems = 20
@@ -310,7 +310,7 @@ Partial Public Class JIFS
         Me.OpModeSleep.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeSleep.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeSleep.ForeColor = System.Drawing.Color.Black
-        Me.OpModeSleep.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.OpModeSleep.FormatToType = valrevexComboBox.FormatType.None
         Me.OpModeSleep.ItemHeight = 13
         Me.OpModeSleep.Location = New System.Drawing.Point(152, 15)
         Me.OpModeSleep.MaxDropDownItems = 20
@@ -358,7 +358,7 @@ Partial Public Class JIFS
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(93, 24)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(136, 21)
@@ -376,7 +376,7 @@ Partial Public Class JIFS
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(93, 47)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(136, 21)
@@ -648,7 +648,7 @@ Partial Public Class JIFS
         Me.ModeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ModeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeS.ForeColor = System.Drawing.Color.Black
-        Me.ModeS.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.ModeS.FormatToType = valrevexComboBox.FormatType.None
         Me.ModeS.ItemHeight = 13
         Me.ModeS.Location = New System.Drawing.Point(99, 88)
         Me.ModeS.MaxDropDownItems = 15
@@ -687,7 +687,7 @@ Partial Public Class JIFS
         Me.LocBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerS.ForeColor = System.Drawing.Color.Black
-        Me.LocBerS.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.LocBerS.FormatToType = valrevexLabel.FormatType.None
         Me.LocBerS.Location = New System.Drawing.Point(99, 236)
         Me.LocBerS.Name = "LocBerS"
         Me.LocBerS.Size = New System.Drawing.Size(57, 21)
@@ -705,7 +705,7 @@ Partial Public Class JIFS
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.ThreshS.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(99, 257)
         Me.ThreshS.MaxDropDownItems = 15
@@ -728,7 +728,7 @@ Partial Public Class JIFS
         Me.ModeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ModeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeP.ForeColor = System.Drawing.Color.Black
-        Me.ModeP.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.ModeP.FormatToType = valrevexComboBox.FormatType.None
         Me.ModeP.ItemHeight = 13
         Me.ModeP.Location = New System.Drawing.Point(402, 88)
         Me.ModeP.MaxDropDownItems = 15
@@ -750,7 +750,7 @@ Partial Public Class JIFS
         Me.ModeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ModeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeQ.ForeColor = System.Drawing.Color.Black
-        Me.ModeQ.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.ModeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ModeQ.ItemHeight = 13
         Me.ModeQ.Location = New System.Drawing.Point(301, 88)
         Me.ModeQ.MaxDropDownItems = 15
@@ -772,7 +772,7 @@ Partial Public Class JIFS
         Me.ModeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ModeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeR.ForeColor = System.Drawing.Color.Black
-        Me.ModeR.FormatToType = valrevexComboBox.FormatType.DataTable
+        Me.ModeR.FormatToType = valrevexComboBox.FormatType.None
         Me.ModeR.ItemHeight = 13
         Me.ModeR.Location = New System.Drawing.Point(200, 88)
         Me.ModeR.MaxDropDownItems = 15
@@ -812,7 +812,7 @@ Partial Public Class JIFS
         Me.FarBerP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerP.ForeColor = System.Drawing.Color.Black
-        Me.FarBerP.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.FarBerP.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerP.Location = New System.Drawing.Point(402, 278)
         Me.FarBerP.Name = "FarBerP"
         Me.FarBerP.Size = New System.Drawing.Size(57, 21)
@@ -849,7 +849,7 @@ Partial Public Class JIFS
         Me.FarBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerQ.ForeColor = System.Drawing.Color.Black
-        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.FarBerQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerQ.Location = New System.Drawing.Point(301, 278)
         Me.FarBerQ.Name = "FarBerQ"
         Me.FarBerQ.Size = New System.Drawing.Size(57, 21)
@@ -886,7 +886,7 @@ Partial Public Class JIFS
         Me.FarBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR.FormatToType = valrevexLabel.FormatType.DataTable
+        Me.FarBerR.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerR.Location = New System.Drawing.Point(200, 278)
         Me.FarBerR.Name = "FarBerR"
         Me.FarBerR.Size = New System.Drawing.Size(57, 21)

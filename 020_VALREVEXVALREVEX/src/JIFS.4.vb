@@ -38,7 +38,7 @@ Partial Public Class JIFS
         Me.FarCntP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntP.ForeColor = System.Drawing.Color.Black
-        Me.FarCntP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCntP.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCntP.Location = New System.Drawing.Point(459, 278)
         Me.FarCntP.Name = "FarCntP"
         Me.FarCntP.Size = New System.Drawing.Size(41, 21)
@@ -76,7 +76,7 @@ Partial Public Class JIFS
         Me.FarCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntQ.ForeColor = System.Drawing.Color.Black
-        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCntQ.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCntQ.Location = New System.Drawing.Point(358, 278)
         Me.FarCntQ.Name = "FarCntQ"
         Me.FarCntQ.Size = New System.Drawing.Size(41, 21)
@@ -114,7 +114,7 @@ Partial Public Class JIFS
         Me.FarCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntR.ForeColor = System.Drawing.Color.Black
-        Me.FarCntR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCntR.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCntR.Location = New System.Drawing.Point(257, 278)
         Me.FarCntR.Name = "FarCntR"
         Me.FarCntR.Size = New System.Drawing.Size(41, 21)
@@ -157,7 +157,7 @@ Partial Public Class JIFS
         Me.VtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtP.ForeColor = System.Drawing.Color.Black
-        Me.VtP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.VtP.FormatToType = valrevexLabel.FormatType.Int
         Me.VtP.Location = New System.Drawing.Point(402, 67)
         Me.VtP.Name = "VtP"
         Me.VtP.Size = New System.Drawing.Size(98, 21)
@@ -175,7 +175,7 @@ Partial Public Class JIFS
         Me.VtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtQ.ForeColor = System.Drawing.Color.Black
-        Me.VtQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.VtQ.FormatToType = valrevexLabel.FormatType.Int
         Me.VtQ.Location = New System.Drawing.Point(301, 67)
         Me.VtQ.Name = "VtQ"
         Me.VtQ.Size = New System.Drawing.Size(98, 21)
@@ -193,7 +193,7 @@ Partial Public Class JIFS
         Me.VtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtR.ForeColor = System.Drawing.Color.Black
-        Me.VtR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.VtR.FormatToType = valrevexLabel.FormatType.Int
         Me.VtR.Location = New System.Drawing.Point(200, 67)
         Me.VtR.Name = "VtR"
         Me.VtR.Size = New System.Drawing.Size(98, 21)
@@ -211,7 +211,7 @@ Partial Public Class JIFS
         Me.VtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtS.ForeColor = System.Drawing.Color.Black
-        Me.VtS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.VtS.FormatToType = valrevexLabel.FormatType.Int
         Me.VtS.Location = New System.Drawing.Point(99, 67)
         Me.VtS.Name = "VtS"
         Me.VtS.Size = New System.Drawing.Size(98, 21)
@@ -229,7 +229,7 @@ Partial Public Class JIFS
         Me.OutputP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputP.ForeColor = System.Drawing.Color.Black
-        Me.OutputP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.OutputP.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputP.Location = New System.Drawing.Point(402, 46)
         Me.OutputP.Name = "OutputP"
         Me.OutputP.Size = New System.Drawing.Size(98, 21)
@@ -247,7 +247,7 @@ Partial Public Class JIFS
         Me.RcvP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvP.ForeColor = System.Drawing.Color.Black
-        Me.RcvP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvP.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvP.Location = New System.Drawing.Point(402, 215)
         Me.RcvP.Name = "RcvP"
         Me.RcvP.Size = New System.Drawing.Size(98, 21)
@@ -283,7 +283,7 @@ Partial Public Class JIFS
         Me.LocCntP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntP.ForeColor = System.Drawing.Color.Black
-        Me.LocCntP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCntP.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCntP.Location = New System.Drawing.Point(459, 236)
         Me.LocCntP.Name = "LocCntP"
         Me.LocCntP.Size = New System.Drawing.Size(41, 21)
@@ -320,7 +320,7 @@ Partial Public Class JIFS
         Me.LocBerP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerP.ForeColor = System.Drawing.Color.Black
-        Me.LocBerP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBerP.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBerP.Location = New System.Drawing.Point(402, 236)
         Me.LocBerP.Name = "LocBerP"
         Me.LocBerP.Size = New System.Drawing.Size(57, 21)
@@ -339,7 +339,7 @@ Partial Public Class JIFS
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusP.Location = New System.Drawing.Point(402, 25)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(98, 21)
@@ -357,7 +357,7 @@ Partial Public Class JIFS
         Me.ThreshP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshP.ForeColor = System.Drawing.Color.Black
-        Me.ThreshP.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ThreshP.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshP.ItemHeight = 13
         Me.ThreshP.Location = New System.Drawing.Point(402, 257)
         Me.ThreshP.MaxDropDownItems = 15
@@ -381,7 +381,7 @@ Partial Public Class JIFS
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputQ.Location = New System.Drawing.Point(301, 46)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(98, 21)
@@ -399,7 +399,7 @@ Partial Public Class JIFS
         Me.RcvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvQ.ForeColor = System.Drawing.Color.Black
-        Me.RcvQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvQ.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvQ.Location = New System.Drawing.Point(301, 215)
         Me.RcvQ.Name = "RcvQ"
         Me.RcvQ.Size = New System.Drawing.Size(98, 21)
@@ -435,7 +435,7 @@ Partial Public Class JIFS
         Me.LocCntQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntQ.ForeColor = System.Drawing.Color.Black
-        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCntQ.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCntQ.Location = New System.Drawing.Point(358, 236)
         Me.LocCntQ.Name = "LocCntQ"
         Me.LocCntQ.Size = New System.Drawing.Size(41, 21)
@@ -472,7 +472,7 @@ Partial Public Class JIFS
         Me.LocBerQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerQ.ForeColor = System.Drawing.Color.Black
-        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBerQ.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBerQ.Location = New System.Drawing.Point(301, 236)
         Me.LocBerQ.Name = "LocBerQ"
         Me.LocBerQ.Size = New System.Drawing.Size(57, 21)
@@ -491,7 +491,7 @@ Partial Public Class JIFS
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusQ.Location = New System.Drawing.Point(301, 25)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(98, 21)
@@ -509,7 +509,7 @@ Partial Public Class JIFS
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ThreshQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(301, 257)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -533,7 +533,7 @@ Partial Public Class JIFS
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputR.Location = New System.Drawing.Point(200, 46)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(98, 21)
@@ -551,7 +551,7 @@ Partial Public Class JIFS
         Me.RcvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvR.ForeColor = System.Drawing.Color.Black
-        Me.RcvR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvR.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvR.Location = New System.Drawing.Point(200, 215)
         Me.RcvR.Name = "RcvR"
         Me.RcvR.Size = New System.Drawing.Size(98, 21)
@@ -587,7 +587,7 @@ Partial Public Class JIFS
         Me.LocCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntR.ForeColor = System.Drawing.Color.Black
-        Me.LocCntR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCntR.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCntR.Location = New System.Drawing.Point(257, 236)
         Me.LocCntR.Name = "LocCntR"
         Me.LocCntR.Size = New System.Drawing.Size(41, 21)
@@ -624,7 +624,7 @@ Partial Public Class JIFS
         Me.LocBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerR.ForeColor = System.Drawing.Color.Black
-        Me.LocBerR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBerR.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBerR.Location = New System.Drawing.Point(200, 236)
         Me.LocBerR.Name = "LocBerR"
         Me.LocBerR.Size = New System.Drawing.Size(57, 21)
@@ -643,7 +643,7 @@ Partial Public Class JIFS
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusR.Location = New System.Drawing.Point(200, 25)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(98, 21)
@@ -661,7 +661,7 @@ Partial Public Class JIFS
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ThreshR.FormatToType = valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(200, 257)
         Me.ThreshR.MaxDropDownItems = 15
@@ -685,7 +685,7 @@ Partial Public Class JIFS
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputS.Location = New System.Drawing.Point(99, 46)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(98, 21)
@@ -715,7 +715,7 @@ Partial Public Class JIFS
         Me.RcvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvS.ForeColor = System.Drawing.Color.Black
-        Me.RcvS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.RcvS.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvS.Location = New System.Drawing.Point(99, 215)
         Me.RcvS.Name = "RcvS"
         Me.RcvS.Size = New System.Drawing.Size(98, 21)
@@ -750,7 +750,7 @@ Partial Public Class JIFS
         Me.FarBerS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerS.ForeColor = System.Drawing.Color.Black
-        Me.FarBerS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarBerS.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBerS.Location = New System.Drawing.Point(99, 278)
         Me.FarBerS.Name = "FarBerS"
         Me.FarBerS.Size = New System.Drawing.Size(57, 21)

@@ -60,7 +60,7 @@ Partial Public Class JIFS
         Me.LocCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCntS.ForeColor = System.Drawing.Color.Black
-        Me.LocCntS.FormatToType = valrevexLabel.FormatType.AsInteger
+        Me.LocCntS.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCntS.Location = New System.Drawing.Point(156, 236)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(41, 21)
@@ -78,7 +78,7 @@ Partial Public Class JIFS
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.AsInteger
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusS.Location = New System.Drawing.Point(99, 25)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(98, 21)
@@ -125,7 +125,7 @@ Partial Public Class JIFS
         Me.FarCntS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCntS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCntS.ForeColor = System.Drawing.Color.Black
-        Me.FarCntS.FormatToType = valrevexLabel.FormatType.AsInteger
+        Me.FarCntS.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCntS.Location = New System.Drawing.Point(156, 278)
         Me.FarCntS.Name = "FarCntS"
         Me.FarCntS.Size = New System.Drawing.Size(41, 21)
@@ -195,7 +195,7 @@ Partial Public Class JIFS
         Me.SlotP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotP.ForeColor = System.Drawing.Color.Black
-        Me.SlotP.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SlotP.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotP.ItemHeight = 13
         Me.SlotP.Location = New System.Drawing.Point(402, 109)
         Me.SlotP.MaxDropDownItems = 15
@@ -218,7 +218,7 @@ Partial Public Class JIFS
         Me.SlotQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotQ.ForeColor = System.Drawing.Color.Black
-        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SlotQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotQ.ItemHeight = 13
         Me.SlotQ.Location = New System.Drawing.Point(301, 109)
         Me.SlotQ.MaxDropDownItems = 15
@@ -241,7 +241,7 @@ Partial Public Class JIFS
         Me.SlotR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotR.ForeColor = System.Drawing.Color.Black
-        Me.SlotR.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SlotR.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotR.ItemHeight = 13
         Me.SlotR.Location = New System.Drawing.Point(200, 109)
         Me.SlotR.MaxDropDownItems = 15
@@ -264,7 +264,7 @@ Partial Public Class JIFS
         Me.SlotS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotS.ForeColor = System.Drawing.Color.Black
-        Me.SlotS.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SlotS.FormatToType = valrevexComboBox.FormatType.None
         Me.SlotS.ItemHeight = 13
         Me.SlotS.Location = New System.Drawing.Point(99, 109)
         Me.SlotS.MaxDropDownItems = 15
@@ -286,7 +286,7 @@ Partial Public Class JIFS
         Me.PriorityP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityP.ForeColor = System.Drawing.Color.Black
-        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityP.ItemHeight = 13
         Me.PriorityP.Location = New System.Drawing.Point(402, 130)
         Me.PriorityP.MaxDropDownItems = 15
@@ -309,7 +309,7 @@ Partial Public Class JIFS
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(301, 130)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -332,7 +332,7 @@ Partial Public Class JIFS
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(200, 130)
         Me.PriorityR.MaxDropDownItems = 15
@@ -355,7 +355,7 @@ Partial Public Class JIFS
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(99, 130)
         Me.PriorityS.MaxDropDownItems = 15
@@ -378,7 +378,7 @@ Partial Public Class JIFS
         Me.SoyP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyP.ForeColor = System.Drawing.Color.Black
-        Me.SoyP.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SoyP.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyP.ItemHeight = 13
         Me.SoyP.Location = New System.Drawing.Point(402, 151)
         Me.SoyP.MaxDropDownItems = 15
@@ -402,7 +402,7 @@ Partial Public Class JIFS
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(301, 151)
         Me.SoyQ.MaxDropDownItems = 15
@@ -426,7 +426,7 @@ Partial Public Class JIFS
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(200, 151)
         Me.SoyR.MaxDropDownItems = 15
@@ -450,7 +450,7 @@ Partial Public Class JIFS
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(99, 151)
         Me.SoyS.MaxDropDownItems = 15
@@ -473,7 +473,7 @@ Partial Public Class JIFS
         Me.ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceP.ForeColor = System.Drawing.Color.Black
-        Me.ForceP.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.ForceP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceP.ItemHeight = 13
         Me.ForceP.Location = New System.Drawing.Point(402, 172)
         Me.ForceP.MaxDropDownItems = 15
@@ -497,7 +497,7 @@ Partial Public Class JIFS
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(301, 172)
         Me.ForceQ.MaxDropDownItems = 15
@@ -521,7 +521,7 @@ Partial Public Class JIFS
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(200, 172)
         Me.ForceR.MaxDropDownItems = 15
@@ -545,7 +545,7 @@ Partial Public Class JIFS
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(99, 172)
         Me.ForceS.MaxDropDownItems = 15
@@ -568,7 +568,7 @@ Partial Public Class JIFS
         Me.XmtS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtS.ForeColor = System.Drawing.Color.Black
-        Me.XmtS.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.XmtS.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtS.ItemHeight = 13
         Me.XmtS.Location = New System.Drawing.Point(99, 193)
         Me.XmtS.MaxDropDownItems = 20
@@ -591,7 +591,7 @@ Partial Public Class JIFS
         Me.XmtP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtP.ForeColor = System.Drawing.Color.Black
-        Me.XmtP.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.XmtP.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtP.ItemHeight = 13
         Me.XmtP.Location = New System.Drawing.Point(402, 193)
         Me.XmtP.MaxDropDownItems = 20
@@ -615,7 +615,7 @@ Partial Public Class JIFS
         Me.XmtQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtQ.ForeColor = System.Drawing.Color.Black
-        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.XmtQ.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtQ.ItemHeight = 13
         Me.XmtQ.Location = New System.Drawing.Point(301, 193)
         Me.XmtQ.MaxDropDownItems = 20
@@ -639,7 +639,7 @@ Partial Public Class JIFS
         Me.XmtR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtR.ForeColor = System.Drawing.Color.Black
-        Me.XmtR.FormatToType = valrevexComboBox.FormatType.AsInteger
+        Me.XmtR.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtR.ItemHeight = 13
         Me.XmtR.Location = New System.Drawing.Point(200, 193)
         Me.XmtR.MaxDropDownItems = 20

@@ -40,7 +40,7 @@ Partial Public Class JIFS
         Me.FarVtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtP.ForeColor = System.Drawing.Color.Black
-        Me.FarVtP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarVtP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarVtP.Location = New System.Drawing.Point(398, 114)
         Me.FarVtP.Name = "FarVtP"
         Me.FarVtP.Size = New System.Drawing.Size(98, 21)
@@ -59,7 +59,7 @@ Partial Public Class JIFS
         Me.FarVtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtQ.ForeColor = System.Drawing.Color.Black
-        Me.FarVtQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarVtQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarVtQ.Location = New System.Drawing.Point(297, 114)
         Me.FarVtQ.Name = "FarVtQ"
         Me.FarVtQ.Size = New System.Drawing.Size(98, 21)
@@ -78,7 +78,7 @@ Partial Public Class JIFS
         Me.FarVtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtR.ForeColor = System.Drawing.Color.Black
-        Me.FarVtR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarVtR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarVtR.Location = New System.Drawing.Point(196, 114)
         Me.FarVtR.Name = "FarVtR"
         Me.FarVtR.Size = New System.Drawing.Size(98, 21)
@@ -109,7 +109,7 @@ Partial Public Class JIFS
         Me.FarVtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtS.ForeColor = System.Drawing.Color.Black
-        Me.FarVtS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarVtS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarVtS.Location = New System.Drawing.Point(95, 114)
         Me.FarVtS.Name = "FarVtS"
         Me.FarVtS.Size = New System.Drawing.Size(98, 21)
@@ -127,7 +127,7 @@ Partial Public Class JIFS
         Me.FarSpeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeP.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarSpeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarSpeP.Location = New System.Drawing.Point(398, 93)
         Me.FarSpeP.Name = "FarSpeP"
         Me.FarSpeP.Size = New System.Drawing.Size(98, 21)
@@ -146,7 +146,7 @@ Partial Public Class JIFS
         Me.FarSpeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeQ.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarSpeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarSpeQ.Location = New System.Drawing.Point(297, 93)
         Me.FarSpeQ.Name = "FarSpeQ"
         Me.FarSpeQ.Size = New System.Drawing.Size(98, 21)
@@ -165,7 +165,7 @@ Partial Public Class JIFS
         Me.FarSpeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeR.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarSpeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarSpeR.Location = New System.Drawing.Point(196, 93)
         Me.FarSpeR.Name = "FarSpeR"
         Me.FarSpeR.Size = New System.Drawing.Size(98, 21)
@@ -196,7 +196,7 @@ Partial Public Class JIFS
         Me.FarSpeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeS.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarSpeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarSpeS.Location = New System.Drawing.Point(95, 93)
         Me.FarSpeS.Name = "FarSpeS"
         Me.FarSpeS.Size = New System.Drawing.Size(98, 21)
@@ -214,7 +214,7 @@ Partial Public Class JIFS
         Me.TieCableP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableP.ForeColor = System.Drawing.Color.Black
-        Me.TieCableP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieCableP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieCableP.Location = New System.Drawing.Point(398, 30)
         Me.TieCableP.Name = "TieCableP"
         Me.TieCableP.Size = New System.Drawing.Size(98, 21)
@@ -233,7 +233,7 @@ Partial Public Class JIFS
         Me.TieCableQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableQ.ForeColor = System.Drawing.Color.Black
-        Me.TieCableQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieCableQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieCableQ.Location = New System.Drawing.Point(297, 30)
         Me.TieCableQ.Name = "TieCableQ"
         Me.TieCableQ.Size = New System.Drawing.Size(98, 21)
@@ -252,7 +252,7 @@ Partial Public Class JIFS
         Me.TieCableR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableR.ForeColor = System.Drawing.Color.Black
-        Me.TieCableR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieCableR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieCableR.Location = New System.Drawing.Point(196, 30)
         Me.TieCableR.Name = "TieCableR"
         Me.TieCableR.Size = New System.Drawing.Size(98, 21)
@@ -271,7 +271,7 @@ Partial Public Class JIFS
         Me.TieCableS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableS.ForeColor = System.Drawing.Color.Black
-        Me.TieCableS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieCableS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieCableS.Location = New System.Drawing.Point(95, 30)
         Me.TieCableS.Name = "TieCableS"
         Me.TieCableS.Size = New System.Drawing.Size(98, 21)
@@ -301,7 +301,7 @@ Partial Public Class JIFS
         Me.FarJvtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJvtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJvtP.ForeColor = System.Drawing.Color.Black
-        Me.FarJvtP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarJvtP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarJvtP.Location = New System.Drawing.Point(398, 135)
         Me.FarJvtP.Name = "FarJvtP"
         Me.FarJvtP.Size = New System.Drawing.Size(98, 21)
@@ -320,7 +320,7 @@ Partial Public Class JIFS
         Me.FarJvtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJvtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJvtQ.ForeColor = System.Drawing.Color.Black
-        Me.FarJvtQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarJvtQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarJvtQ.Location = New System.Drawing.Point(297, 135)
         Me.FarJvtQ.Name = "FarJvtQ"
         Me.FarJvtQ.Size = New System.Drawing.Size(98, 21)
@@ -339,7 +339,7 @@ Partial Public Class JIFS
         Me.FarJvtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJvtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJvtR.ForeColor = System.Drawing.Color.Black
-        Me.FarJvtR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarJvtR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarJvtR.Location = New System.Drawing.Point(196, 135)
         Me.FarJvtR.Name = "FarJvtR"
         Me.FarJvtR.Size = New System.Drawing.Size(98, 21)
@@ -370,7 +370,7 @@ Partial Public Class JIFS
         Me.FarJvtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJvtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJvtS.ForeColor = System.Drawing.Color.Black
-        Me.FarJvtS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.FarJvtS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FarJvtS.Location = New System.Drawing.Point(95, 135)
         Me.FarJvtS.Name = "FarJvtS"
         Me.FarJvtS.Size = New System.Drawing.Size(98, 21)
@@ -388,7 +388,7 @@ Partial Public Class JIFS
         Me.TieNodeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieNodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieNodeP.ForeColor = System.Drawing.Color.Black
-        Me.TieNodeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieNodeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieNodeP.Location = New System.Drawing.Point(398, 72)
         Me.TieNodeP.Name = "TieNodeP"
         Me.TieNodeP.Size = New System.Drawing.Size(98, 21)
@@ -407,7 +407,7 @@ Partial Public Class JIFS
         Me.TieNodeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieNodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieNodeQ.ForeColor = System.Drawing.Color.Black
-        Me.TieNodeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieNodeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieNodeQ.Location = New System.Drawing.Point(297, 72)
         Me.TieNodeQ.Name = "TieNodeQ"
         Me.TieNodeQ.Size = New System.Drawing.Size(98, 21)
@@ -426,7 +426,7 @@ Partial Public Class JIFS
         Me.TieNodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieNodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieNodeR.ForeColor = System.Drawing.Color.Black
-        Me.TieNodeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieNodeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieNodeR.Location = New System.Drawing.Point(196, 72)
         Me.TieNodeR.Name = "TieNodeR"
         Me.TieNodeR.Size = New System.Drawing.Size(98, 21)
@@ -457,7 +457,7 @@ Partial Public Class JIFS
         Me.TieNodeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieNodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieNodeS.ForeColor = System.Drawing.Color.Black
-        Me.TieNodeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieNodeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieNodeS.Location = New System.Drawing.Point(95, 72)
         Me.TieNodeS.Name = "TieNodeS"
         Me.TieNodeS.Size = New System.Drawing.Size(98, 21)
@@ -475,7 +475,7 @@ Partial Public Class JIFS
         Me.TieRingP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieRingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieRingP.ForeColor = System.Drawing.Color.Black
-        Me.TieRingP.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieRingP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieRingP.Location = New System.Drawing.Point(398, 51)
         Me.TieRingP.Name = "TieRingP"
         Me.TieRingP.Size = New System.Drawing.Size(98, 21)
@@ -494,7 +494,7 @@ Partial Public Class JIFS
         Me.TieRingQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieRingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieRingQ.ForeColor = System.Drawing.Color.Black
-        Me.TieRingQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieRingQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieRingQ.Location = New System.Drawing.Point(297, 51)
         Me.TieRingQ.Name = "TieRingQ"
         Me.TieRingQ.Size = New System.Drawing.Size(98, 21)
@@ -513,7 +513,7 @@ Partial Public Class JIFS
         Me.TieRingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieRingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieRingR.ForeColor = System.Drawing.Color.Black
-        Me.TieRingR.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieRingR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieRingR.Location = New System.Drawing.Point(196, 51)
         Me.TieRingR.Name = "TieRingR"
         Me.TieRingR.Size = New System.Drawing.Size(98, 21)
@@ -544,7 +544,7 @@ Partial Public Class JIFS
         Me.TieRingS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieRingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieRingS.ForeColor = System.Drawing.Color.Black
-        Me.TieRingS.FormatToType = ValrevexControls.valrevexLabel.FormatType.ALr
+        Me.TieRingS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieRingS.Location = New System.Drawing.Point(95, 51)
         Me.TieRingS.Name = "TieRingS"
         Me.TieRingS.Size = New System.Drawing.Size(98, 21)

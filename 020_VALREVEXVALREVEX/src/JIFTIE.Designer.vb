@@ -1506,7 +1506,7 @@ Partial Class JIFTIE
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JifTie
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.TIE
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

@@ -335,7 +335,7 @@ Partial Class JifE1
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(95, 56)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(122, 21)
@@ -350,7 +350,7 @@ Partial Class JifE1
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(95, 15)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(122, 20)
@@ -365,7 +365,7 @@ Partial Class JifE1
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(95, 35)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(122, 21)
@@ -380,7 +380,7 @@ Partial Class JifE1
         Me.ValidSlots.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValidSlots.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValidSlots.ForeColor = System.Drawing.Color.Black
-        Me.ValidSlots.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Enumerated
+        Me.ValidSlots.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValidSlots.ItemHeight = 13
         Me.ValidSlots.Location = New System.Drawing.Point(112, 24)
         Me.ValidSlots.MaxDropDownItems = 15
@@ -545,7 +545,7 @@ Partial Class JifE1
         Me.SlotQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotQ.ForeColor = System.Drawing.Color.Black
-        Me.SlotQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Enumerated
+        Me.SlotQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SlotQ.ItemHeight = 13
         Me.SlotQ.Location = New System.Drawing.Point(356, 88)
         Me.SlotQ.MaxDropDownItems = 15
@@ -564,7 +564,7 @@ Partial Class JifE1
         Me.SlotR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotR.ForeColor = System.Drawing.Color.Black
-        Me.SlotR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Enumerated
+        Me.SlotR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SlotR.ItemHeight = 13
         Me.SlotR.Location = New System.Drawing.Point(235, 88)
         Me.SlotR.MaxDropDownItems = 15
@@ -583,7 +583,7 @@ Partial Class JifE1
         Me.SlotS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SlotS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotS.ForeColor = System.Drawing.Color.Black
-        Me.SlotS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Enumerated
+        Me.SlotS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SlotS.ItemHeight = 13
         Me.SlotS.Location = New System.Drawing.Point(114, 88)
         Me.SlotS.MaxDropDownItems = 15
@@ -601,7 +601,7 @@ Partial Class JifE1
         Me.Vvt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt7.ForeColor = System.Drawing.Color.Black
-        Me.Vvt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt7.Location = New System.Drawing.Point(472, 128)
         Me.Vvt7.Name = "Vvt7"
         Me.Vvt7.Size = New System.Drawing.Size(12, 12)
@@ -618,7 +618,7 @@ Partial Class JifE1
         Me.Vvt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt6.ForeColor = System.Drawing.Color.Black
-        Me.Vvt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt6.Location = New System.Drawing.Point(472, 112)
         Me.Vvt6.Name = "Vvt6"
         Me.Vvt6.Size = New System.Drawing.Size(12, 12)
@@ -635,7 +635,7 @@ Partial Class JifE1
         Me.Vvt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt5.ForeColor = System.Drawing.Color.Black
-        Me.Vvt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt5.Location = New System.Drawing.Point(472, 96)
         Me.Vvt5.Name = "Vvt5"
         Me.Vvt5.Size = New System.Drawing.Size(12, 12)
@@ -652,7 +652,7 @@ Partial Class JifE1
         Me.Vvt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt4.ForeColor = System.Drawing.Color.Black
-        Me.Vvt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt4.Location = New System.Drawing.Point(456, 144)
         Me.Vvt4.Name = "Vvt4"
         Me.Vvt4.Size = New System.Drawing.Size(12, 12)
@@ -669,7 +669,7 @@ Partial Class JifE1
         Me.Vvt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt3.ForeColor = System.Drawing.Color.Black
-        Me.Vvt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt3.Location = New System.Drawing.Point(456, 128)
         Me.Vvt3.Name = "Vvt3"
         Me.Vvt3.Size = New System.Drawing.Size(12, 12)
@@ -686,7 +686,7 @@ Partial Class JifE1
         Me.Vvt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt2.ForeColor = System.Drawing.Color.Black
-        Me.Vvt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt2.Location = New System.Drawing.Point(456, 112)
         Me.Vvt2.Name = "Vvt2"
         Me.Vvt2.Size = New System.Drawing.Size(12, 12)
@@ -703,7 +703,7 @@ Partial Class JifE1
         Me.Vvt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vvt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vvt1.ForeColor = System.Drawing.Color.Black
-        Me.Vvt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vvt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vvt1.Location = New System.Drawing.Point(456, 96)
         Me.Vvt1.Name = "Vvt1"
         Me.Vvt1.Size = New System.Drawing.Size(12, 12)
@@ -756,7 +756,7 @@ Partial Class JifE1
         Me.Vts7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts7.ForeColor = System.Drawing.Color.Black
-        Me.Vts7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts7.Location = New System.Drawing.Point(472, 56)
         Me.Vts7.Name = "Vts7"
         Me.Vts7.Size = New System.Drawing.Size(12, 12)
@@ -773,7 +773,7 @@ Partial Class JifE1
         Me.Vts6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts6.ForeColor = System.Drawing.Color.Black
-        Me.Vts6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts6.Location = New System.Drawing.Point(472, 40)
         Me.Vts6.Name = "Vts6"
         Me.Vts6.Size = New System.Drawing.Size(12, 12)
@@ -790,7 +790,7 @@ Partial Class JifE1
         Me.Vts5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts5.ForeColor = System.Drawing.Color.Black
-        Me.Vts5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts5.Location = New System.Drawing.Point(472, 24)
         Me.Vts5.Name = "Vts5"
         Me.Vts5.Size = New System.Drawing.Size(12, 12)
@@ -807,7 +807,7 @@ Partial Class JifE1
         Me.Vts4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts4.ForeColor = System.Drawing.Color.Black
-        Me.Vts4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts4.Location = New System.Drawing.Point(456, 72)
         Me.Vts4.Name = "Vts4"
         Me.Vts4.Size = New System.Drawing.Size(12, 12)
@@ -824,7 +824,7 @@ Partial Class JifE1
         Me.Vts3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts3.ForeColor = System.Drawing.Color.Black
-        Me.Vts3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts3.Location = New System.Drawing.Point(456, 56)
         Me.Vts3.Name = "Vts3"
         Me.Vts3.Size = New System.Drawing.Size(12, 12)
@@ -841,7 +841,7 @@ Partial Class JifE1
         Me.Vts2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts2.ForeColor = System.Drawing.Color.Black
-        Me.Vts2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts2.Location = New System.Drawing.Point(456, 40)
         Me.Vts2.Name = "Vts2"
         Me.Vts2.Size = New System.Drawing.Size(12, 12)
@@ -858,7 +858,7 @@ Partial Class JifE1
         Me.Vts1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vts1.ForeColor = System.Drawing.Color.Black
-        Me.Vts1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Enumerated
+        Me.Vts1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vts1.Location = New System.Drawing.Point(456, 24)
         Me.Vts1.Name = "Vts1"
         Me.Vts1.Size = New System.Drawing.Size(12, 12)

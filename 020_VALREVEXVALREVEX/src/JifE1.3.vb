@@ -72,7 +72,7 @@ Partial Public Class JifE1
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.OutputQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputQ.Location = New System.Drawing.Point(356, 46)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(94, 21)
@@ -100,7 +100,7 @@ Partial Public Class JifE1
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.OutputR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputR.Location = New System.Drawing.Point(235, 46)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(94, 21)
@@ -140,7 +140,7 @@ Partial Public Class JifE1
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.OutputS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputS.Location = New System.Drawing.Point(114, 46)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(94, 21)
@@ -215,7 +215,7 @@ Partial Public Class JifE1
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.SoyS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyS.ItemHeight = 13
         Me.SoyS.Location = New System.Drawing.Point(114, 130)
         Me.SoyS.MaxDropDownItems = 15
@@ -235,7 +235,7 @@ Partial Public Class JifE1
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.SoyR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyR.ItemHeight = 13
         Me.SoyR.Location = New System.Drawing.Point(235, 130)
         Me.SoyR.MaxDropDownItems = 15
@@ -256,7 +256,7 @@ Partial Public Class JifE1
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.SoyQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyQ.ItemHeight = 13
         Me.SoyQ.Location = New System.Drawing.Point(356, 130)
         Me.SoyQ.MaxDropDownItems = 15
@@ -277,7 +277,7 @@ Partial Public Class JifE1
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(356, 151)
         Me.ForceQ.MaxDropDownItems = 15
@@ -298,7 +298,7 @@ Partial Public Class JifE1
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(235, 151)
         Me.ForceR.MaxDropDownItems = 15
@@ -319,7 +319,7 @@ Partial Public Class JifE1
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ForceS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(114, 151)
         Me.ForceS.MaxDropDownItems = 15
@@ -339,7 +339,7 @@ Partial Public Class JifE1
         Me.ThreshQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshQ.ForeColor = System.Drawing.Color.Black
-        Me.ThreshQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ThreshQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ThreshQ.ItemHeight = 13
         Me.ThreshQ.Location = New System.Drawing.Point(356, 172)
         Me.ThreshQ.MaxDropDownItems = 15
@@ -359,7 +359,7 @@ Partial Public Class JifE1
         Me.ThreshR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshR.ForeColor = System.Drawing.Color.Black
-        Me.ThreshR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ThreshR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ThreshR.ItemHeight = 13
         Me.ThreshR.Location = New System.Drawing.Point(235, 172)
         Me.ThreshR.MaxDropDownItems = 15
@@ -379,7 +379,7 @@ Partial Public Class JifE1
         Me.ThreshS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ThreshS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ThreshS.ForeColor = System.Drawing.Color.Black
-        Me.ThreshS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.ThreshS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ThreshS.ItemHeight = 13
         Me.ThreshS.Location = New System.Drawing.Point(114, 172)
         Me.ThreshS.MaxDropDownItems = 15
@@ -399,7 +399,7 @@ Partial Public Class JifE1
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.PriorityQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(356, 109)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -420,7 +420,7 @@ Partial Public Class JifE1
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.PriorityR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(235, 109)
         Me.PriorityR.MaxDropDownItems = 15
@@ -441,7 +441,7 @@ Partial Public Class JifE1
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.PriorityS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(114, 109)
         Me.PriorityS.MaxDropDownItems = 15
@@ -509,7 +509,7 @@ Partial Public Class JifE1
         Me.E1ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.E1ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.E1ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.E1ForceQ.ItemHeight = 13
         Me.E1ForceQ.Location = New System.Drawing.Point(363, 46)
         Me.E1ForceQ.MaxDropDownItems = 15
@@ -529,7 +529,7 @@ Partial Public Class JifE1
         Me.E1ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1ForceR.ForeColor = System.Drawing.Color.Black
-        Me.E1ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.E1ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.E1ForceR.ItemHeight = 13
         Me.E1ForceR.Location = New System.Drawing.Point(242, 46)
         Me.E1ForceR.MaxDropDownItems = 15
@@ -549,7 +549,7 @@ Partial Public Class JifE1
         Me.E1ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1ForceS.ForeColor = System.Drawing.Color.Black
-        Me.E1ForceS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.E1ForceS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.E1ForceS.ItemHeight = 13
         Me.E1ForceS.Location = New System.Drawing.Point(121, 46)
         Me.E1ForceS.MaxDropDownItems = 15
@@ -569,7 +569,7 @@ Partial Public Class JifE1
         Me.OpModeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeQ.ForeColor = System.Drawing.Color.Black
-        Me.OpModeQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.OpModeQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeQ.ItemHeight = 13
         Me.OpModeQ.Location = New System.Drawing.Point(363, 25)
         Me.OpModeQ.MaxDropDownItems = 15
@@ -590,7 +590,7 @@ Partial Public Class JifE1
         Me.OpModeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeR.ForeColor = System.Drawing.Color.Black
-        Me.OpModeR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.OpModeR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeR.ItemHeight = 13
         Me.OpModeR.Location = New System.Drawing.Point(242, 25)
         Me.OpModeR.MaxDropDownItems = 15
@@ -611,7 +611,7 @@ Partial Public Class JifE1
         Me.OpModeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeS.ForeColor = System.Drawing.Color.Black
-        Me.OpModeS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.OpModeS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeS.ItemHeight = 13
         Me.OpModeS.Location = New System.Drawing.Point(121, 25)
         Me.OpModeS.MaxDropDownItems = 15
@@ -705,7 +705,7 @@ Partial Public Class JifE1
         Me.jsq.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jsq.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jsq.ForeColor = System.Drawing.Color.Black
-        Me.jsq.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.jsq.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jsq.ItemHeight = 13
         Me.jsq.Location = New System.Drawing.Point(64, 104)
         Me.jsq.MaxDropDownItems = 15
@@ -727,7 +727,7 @@ Partial Public Class JifE1
         Me.jsr.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jsr.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jsr.ForeColor = System.Drawing.Color.Black
-        Me.jsr.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.jsr.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jsr.ItemHeight = 13
         Me.jsr.Location = New System.Drawing.Point(40, 104)
         Me.jsr.MaxDropDownItems = 15
@@ -749,7 +749,7 @@ Partial Public Class JifE1
         Me.jss.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jss.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jss.ForeColor = System.Drawing.Color.Black
-        Me.jss.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Off
+        Me.jss.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jss.ItemHeight = 13
         Me.jss.Location = New System.Drawing.Point(16, 104)
         Me.jss.MaxDropDownItems = 15
@@ -848,7 +848,7 @@ Partial Public Class JifE1
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.BpvQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(362, 64)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(90, 18)
@@ -866,7 +866,7 @@ Partial Public Class JifE1
         Me.E1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.E1StatusQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.E1StatusQ.Location = New System.Drawing.Point(362, 46)
         Me.E1StatusQ.Name = "E1StatusQ"
         Me.E1StatusQ.Size = New System.Drawing.Size(90, 18)
@@ -883,7 +883,7 @@ Partial Public Class JifE1
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.BpvR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(241, 64)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(90, 18)
@@ -901,7 +901,7 @@ Partial Public Class JifE1
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = ValrevexControls.valrevexLabel.FormatType.Off
+        Me.BpvS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
     End Sub
 
 End Class

@@ -23,7 +23,7 @@ Private Sub InitializeComponentPart3()
         Me.E1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.E1StatusR.FormatToType = valrevexLabel.FormatType.Int
         Me.E1StatusR.Location = New System.Drawing.Point(241, 46)
         Me.E1StatusR.Name = "E1StatusR"
         Me.E1StatusR.Size = New System.Drawing.Size(90, 18)
@@ -40,7 +40,7 @@ Private Sub InitializeComponentPart3()
         Me.E1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.E1StatusS.FormatToType = valrevexLabel.FormatType.Int
         Me.E1StatusS.Location = New System.Drawing.Point(121, 46)
         Me.E1StatusS.Name = "E1StatusS"
         Me.E1StatusS.Size = New System.Drawing.Size(90, 18)
@@ -93,7 +93,7 @@ Private Sub InitializeComponentPart3()
         Me.E1AlmEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableS.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableS.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.E1AlmEnableS.FormatToType = valrevexComboBox.FormatType.None
         Me.E1AlmEnableS.ItemHeight = 13
         Me.E1AlmEnableS.Location = New System.Drawing.Point(121, 25)
         Me.E1AlmEnableS.MaxDropDownItems = 15
@@ -113,7 +113,7 @@ Private Sub InitializeComponentPart3()
         Me.E1AlmEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableR.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableR.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.E1AlmEnableR.FormatToType = valrevexComboBox.FormatType.None
         Me.E1AlmEnableR.ItemHeight = 13
         Me.E1AlmEnableR.Location = New System.Drawing.Point(241, 25)
         Me.E1AlmEnableR.MaxDropDownItems = 15
@@ -134,7 +134,7 @@ Private Sub InitializeComponentPart3()
         Me.E1AlmEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.E1AlmEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1AlmEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.E1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.E1AlmEnableQ.FormatToType = valrevexComboBox.FormatType.None
         Me.E1AlmEnableQ.ItemHeight = 13
         Me.E1AlmEnableQ.Location = New System.Drawing.Point(362, 25)
         Me.E1AlmEnableQ.MaxDropDownItems = 15
@@ -206,7 +206,7 @@ Private Sub InitializeComponentPart3()
         Me.FarFofsQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarFofsQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarFofsQ.ForeColor = System.Drawing.Color.Black
-        Me.FarFofsQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarFofsQ.FormatToType = valrevexLabel.FormatType.Int
         Me.FarFofsQ.Location = New System.Drawing.Point(363, 48)
         Me.FarFofsQ.Name = "FarFofsQ"
         Me.FarFofsQ.Size = New System.Drawing.Size(90, 18)
@@ -224,7 +224,7 @@ Private Sub InitializeComponentPart3()
         Me.FarFofsR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarFofsR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarFofsR.ForeColor = System.Drawing.Color.Black
-        Me.FarFofsR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarFofsR.FormatToType = valrevexLabel.FormatType.Int
         Me.FarFofsR.Location = New System.Drawing.Point(242, 48)
         Me.FarFofsR.Name = "FarFofsR"
         Me.FarFofsR.Size = New System.Drawing.Size(90, 18)
@@ -242,7 +242,7 @@ Private Sub InitializeComponentPart3()
         Me.FarFofsS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarFofsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarFofsS.ForeColor = System.Drawing.Color.Black
-        Me.FarFofsS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarFofsS.FormatToType = valrevexLabel.FormatType.Int
         Me.FarFofsS.Location = New System.Drawing.Point(121, 48)
         Me.FarFofsS.Name = "FarFofsS"
         Me.FarFofsS.Size = New System.Drawing.Size(90, 18)
@@ -271,7 +271,7 @@ Private Sub InitializeComponentPart3()
         Me.FofsQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FofsQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FofsQ.ForeColor = System.Drawing.Color.Black
-        Me.FofsQ.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FofsQ.FormatToType = valrevexLabel.FormatType.Int
         Me.FofsQ.Location = New System.Drawing.Point(363, 28)
         Me.FofsQ.Name = "FofsQ"
         Me.FofsQ.Size = New System.Drawing.Size(90, 18)
@@ -289,7 +289,7 @@ Private Sub InitializeComponentPart3()
         Me.FofsR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FofsR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FofsR.ForeColor = System.Drawing.Color.Black
-        Me.FofsR.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FofsR.FormatToType = valrevexLabel.FormatType.Int
         Me.FofsR.Location = New System.Drawing.Point(242, 28)
         Me.FofsR.Name = "FofsR"
         Me.FofsR.Size = New System.Drawing.Size(90, 18)
@@ -319,7 +319,7 @@ Private Sub InitializeComponentPart3()
         Me.FofsS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FofsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FofsS.ForeColor = System.Drawing.Color.Black
-        Me.FofsS.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FofsS.FormatToType = valrevexLabel.FormatType.Int
         Me.FofsS.Location = New System.Drawing.Point(121, 28)
         Me.FofsS.Name = "FofsS"
         Me.FofsS.Size = New System.Drawing.Size(90, 18)
@@ -425,7 +425,7 @@ Private Sub InitializeComponentPart3()
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 13
         Me.LineCodeS.Location = New System.Drawing.Point(121, 25)
         Me.LineCodeS.MaxDropDownItems = 15
@@ -445,7 +445,7 @@ Private Sub InitializeComponentPart3()
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 13
         Me.LineCodeR.Location = New System.Drawing.Point(242, 25)
         Me.LineCodeR.MaxDropDownItems = 15
@@ -466,7 +466,7 @@ Private Sub InitializeComponentPart3()
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 13
         Me.LineCodeQ.Location = New System.Drawing.Point(363, 25)
         Me.LineCodeQ.MaxDropDownItems = 15
@@ -601,7 +601,7 @@ Private Sub InitializeComponentPart3()
         Me.FarCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarCount7.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCount7.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount7.Location = New System.Drawing.Point(388, 160)
         Me.FarCount7.Name = "FarCount7"
         Me.FarCount7.Size = New System.Drawing.Size(44, 21)
@@ -619,7 +619,7 @@ Private Sub InitializeComponentPart3()
         Me.FarCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarCount6.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCount6.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount6.Location = New System.Drawing.Point(388, 139)
         Me.FarCount6.Name = "FarCount6"
         Me.FarCount6.Size = New System.Drawing.Size(44, 21)
@@ -637,7 +637,7 @@ Private Sub InitializeComponentPart3()
         Me.FarCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarCount5.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCount5.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount5.Location = New System.Drawing.Point(388, 118)
         Me.FarCount5.Name = "FarCount5"
         Me.FarCount5.Size = New System.Drawing.Size(44, 21)
@@ -655,7 +655,7 @@ Private Sub InitializeComponentPart3()
         Me.FarCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarCount4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarCount4.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount4.Location = New System.Drawing.Point(388, 97)
         Me.FarCount4.Name = "FarCount4"
         Me.FarCount4.Size = New System.Drawing.Size(44, 21)
@@ -673,7 +673,7 @@ Private Sub InitializeComponentPart3()
         Me.FarBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer7.ForeColor = System.Drawing.Color.Black
-        Me.FarBer7.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarBer7.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer7.Location = New System.Drawing.Point(332, 160)
         Me.FarBer7.Name = "FarBer7"
         Me.FarBer7.Size = New System.Drawing.Size(55, 21)
@@ -691,7 +691,7 @@ Private Sub InitializeComponentPart3()
         Me.FarBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer6.ForeColor = System.Drawing.Color.Black
-        Me.FarBer6.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarBer6.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer6.Location = New System.Drawing.Point(332, 139)
         Me.FarBer6.Name = "FarBer6"
         Me.FarBer6.Size = New System.Drawing.Size(55, 21)
@@ -709,7 +709,7 @@ Private Sub InitializeComponentPart3()
         Me.FarBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer5.ForeColor = System.Drawing.Color.Black
-        Me.FarBer5.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarBer5.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer5.Location = New System.Drawing.Point(332, 118)
         Me.FarBer5.Name = "FarBer5"
         Me.FarBer5.Size = New System.Drawing.Size(55, 21)
@@ -727,7 +727,7 @@ Private Sub InitializeComponentPart3()
         Me.FarBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer4.ForeColor = System.Drawing.Color.Black
-        Me.FarBer4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.FarBer4.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer4.Location = New System.Drawing.Point(332, 97)
         Me.FarBer4.Name = "FarBer4"
         Me.FarBer4.Size = New System.Drawing.Size(55, 21)
@@ -757,7 +757,7 @@ Private Sub InitializeComponentPart3()
         Me.LocCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount7.ForeColor = System.Drawing.Color.Black
-        Me.LocCount7.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCount7.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount7.Location = New System.Drawing.Point(287, 160)
         Me.LocCount7.Name = "LocCount7"
         Me.LocCount7.Size = New System.Drawing.Size(44, 21)
@@ -775,7 +775,7 @@ Private Sub InitializeComponentPart3()
         Me.LocCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount6.ForeColor = System.Drawing.Color.Black
-        Me.LocCount6.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCount6.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount6.Location = New System.Drawing.Point(287, 139)
         Me.LocCount6.Name = "LocCount6"
         Me.LocCount6.Size = New System.Drawing.Size(44, 21)
@@ -793,7 +793,7 @@ Private Sub InitializeComponentPart3()
         Me.LocCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount5.ForeColor = System.Drawing.Color.Black
-        Me.LocCount5.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCount5.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount5.Location = New System.Drawing.Point(287, 118)
         Me.LocCount5.Name = "LocCount5"
         Me.LocCount5.Size = New System.Drawing.Size(44, 21)
@@ -811,7 +811,7 @@ Private Sub InitializeComponentPart3()
         Me.LocCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount4.ForeColor = System.Drawing.Color.Black
-        Me.LocCount4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocCount4.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount4.Location = New System.Drawing.Point(287, 97)
         Me.LocCount4.Name = "LocCount4"
         Me.LocCount4.Size = New System.Drawing.Size(44, 21)
@@ -829,7 +829,7 @@ Private Sub InitializeComponentPart3()
         Me.LocBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer7.ForeColor = System.Drawing.Color.Black
-        Me.LocBer7.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBer7.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer7.Location = New System.Drawing.Point(231, 160)
         Me.LocBer7.Name = "LocBer7"
         Me.LocBer7.Size = New System.Drawing.Size(55, 21)
@@ -847,7 +847,7 @@ Private Sub InitializeComponentPart3()
         Me.LocBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer6.ForeColor = System.Drawing.Color.Black
-        Me.LocBer6.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBer6.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer6.Location = New System.Drawing.Point(231, 139)
         Me.LocBer6.Name = "LocBer6"
         Me.LocBer6.Size = New System.Drawing.Size(55, 21)
@@ -865,7 +865,7 @@ Private Sub InitializeComponentPart3()
         Me.LocBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer5.ForeColor = System.Drawing.Color.Black
-        Me.LocBer5.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LocBer5.FormatToType = valrevexLabel.FormatType.Int
     End Sub
 
 End Class

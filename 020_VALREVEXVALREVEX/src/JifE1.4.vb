@@ -86,7 +86,7 @@ Partial Public Class JifE1
         Me.jvq.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jvq.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jvq.ForeColor = System.Drawing.Color.Black
-        Me.jvq.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.jvq.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jvq.ItemHeight = 13
         Me.jvq.Location = New System.Drawing.Point(52, 12)
         Me.jvq.MaxDropDownItems = 15
@@ -107,7 +107,7 @@ Partial Public Class JifE1
         Me.jvr.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jvr.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jvr.ForeColor = System.Drawing.Color.Black
-        Me.jvr.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.jvr.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jvr.ItemHeight = 13
         Me.jvr.Location = New System.Drawing.Point(28, 12)
         Me.jvr.MaxDropDownItems = 15
@@ -128,7 +128,7 @@ Partial Public Class JifE1
         Me.jvs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.jvs.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.jvs.ForeColor = System.Drawing.Color.Black
-        Me.jvs.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.jvs.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.jvs.ItemHeight = 13
         Me.jvs.Location = New System.Drawing.Point(4, 12)
         Me.jvs.MaxDropDownItems = 15
@@ -421,7 +421,7 @@ Partial Public Class JifE1
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(128, 108)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(88, 22)

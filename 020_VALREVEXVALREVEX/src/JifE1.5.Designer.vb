@@ -17,7 +17,7 @@ Partial Public Class JifE1
         Me.LocBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer4.ForeColor = System.Drawing.Color.Black
-        Me.LocBer4.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocBer4.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer4.Location = New System.Drawing.Point(231, 97)
         Me.LocBer4.Name = "LocBer4"
         Me.LocBer4.Size = New System.Drawing.Size(55, 21)
@@ -55,7 +55,7 @@ Partial Public Class JifE1
         Me.RcvByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte7.Location = New System.Drawing.Point(202, 160)
         Me.RcvByte7.Name = "RcvByte7"
         Me.RcvByte7.Size = New System.Drawing.Size(28, 21)
@@ -69,7 +69,7 @@ Partial Public Class JifE1
         Me.RcvByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte6.Location = New System.Drawing.Point(202, 139)
         Me.RcvByte6.Name = "RcvByte6"
         Me.RcvByte6.Size = New System.Drawing.Size(28, 21)
@@ -83,7 +83,7 @@ Partial Public Class JifE1
         Me.RcvByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte5.Location = New System.Drawing.Point(202, 118)
         Me.RcvByte5.Name = "RcvByte5"
         Me.RcvByte5.Size = New System.Drawing.Size(28, 21)
@@ -97,7 +97,7 @@ Partial Public Class JifE1
         Me.RcvByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte4.Location = New System.Drawing.Point(202, 97)
         Me.RcvByte4.Name = "RcvByte4"
         Me.RcvByte4.Size = New System.Drawing.Size(28, 21)
@@ -111,7 +111,7 @@ Partial Public Class JifE1
         Me.RcvByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte3.Location = New System.Drawing.Point(202, 76)
         Me.RcvByte3.Name = "RcvByte3"
         Me.RcvByte3.Size = New System.Drawing.Size(28, 21)
@@ -125,7 +125,7 @@ Partial Public Class JifE1
         Me.RcvByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte2.Location = New System.Drawing.Point(202, 55)
         Me.RcvByte2.Name = "RcvByte2"
         Me.RcvByte2.Size = New System.Drawing.Size(28, 21)
@@ -139,7 +139,7 @@ Partial Public Class JifE1
         Me.RcvByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte1.Location = New System.Drawing.Point(202, 34)
         Me.RcvByte1.Name = "RcvByte1"
         Me.RcvByte1.Size = New System.Drawing.Size(28, 21)
@@ -257,7 +257,7 @@ Partial Public Class JifE1
         Me.VtStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus7.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus7.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus7.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus7.Location = New System.Drawing.Point(70, 160)
         Me.VtStatus7.Name = "VtStatus7"
         Me.VtStatus7.Size = New System.Drawing.Size(90, 21)
@@ -272,7 +272,7 @@ Partial Public Class JifE1
         Me.VtStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus6.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus6.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus6.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus6.Location = New System.Drawing.Point(70, 139)
         Me.VtStatus6.Name = "VtStatus6"
         Me.VtStatus6.Size = New System.Drawing.Size(90, 21)
@@ -287,7 +287,7 @@ Partial Public Class JifE1
         Me.VtStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus5.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus5.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus5.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus5.Location = New System.Drawing.Point(70, 118)
         Me.VtStatus5.Name = "VtStatus5"
         Me.VtStatus5.Size = New System.Drawing.Size(90, 21)
@@ -302,7 +302,7 @@ Partial Public Class JifE1
         Me.VtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus4.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus4.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus4.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus4.Location = New System.Drawing.Point(70, 97)
         Me.VtStatus4.Name = "VtStatus4"
         Me.VtStatus4.Size = New System.Drawing.Size(90, 21)
@@ -317,7 +317,7 @@ Partial Public Class JifE1
         Me.VtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus3.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus3.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus3.Location = New System.Drawing.Point(70, 76)
         Me.VtStatus3.Name = "VtStatus3"
         Me.VtStatus3.Size = New System.Drawing.Size(90, 21)
@@ -332,7 +332,7 @@ Partial Public Class JifE1
         Me.VtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus2.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus2.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus2.Location = New System.Drawing.Point(70, 55)
         Me.VtStatus2.Name = "VtStatus2"
         Me.VtStatus2.Size = New System.Drawing.Size(90, 21)
@@ -347,7 +347,7 @@ Partial Public Class JifE1
         Me.VtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus1.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.VtStatus1.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus1.Location = New System.Drawing.Point(70, 34)
         Me.VtStatus1.Name = "VtStatus1"
         Me.VtStatus1.Size = New System.Drawing.Size(90, 21)
@@ -361,7 +361,7 @@ Partial Public Class JifE1
         Me.Vt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt7.ForeColor = System.Drawing.Color.Black
-        Me.Vt7.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt7.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt7.Location = New System.Drawing.Point(35, 160)
         Me.Vt7.Name = "Vt7"
         Me.Vt7.Size = New System.Drawing.Size(34, 21)
@@ -376,7 +376,7 @@ Partial Public Class JifE1
         Me.Vt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt6.ForeColor = System.Drawing.Color.Black
-        Me.Vt6.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt6.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt6.Location = New System.Drawing.Point(35, 139)
         Me.Vt6.Name = "Vt6"
         Me.Vt6.Size = New System.Drawing.Size(34, 21)
@@ -391,7 +391,7 @@ Partial Public Class JifE1
         Me.Vt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt5.ForeColor = System.Drawing.Color.Black
-        Me.Vt5.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt5.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt5.Location = New System.Drawing.Point(35, 118)
         Me.Vt5.Name = "Vt5"
         Me.Vt5.Size = New System.Drawing.Size(34, 21)
@@ -406,7 +406,7 @@ Partial Public Class JifE1
         Me.Vt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt4.ForeColor = System.Drawing.Color.Black
-        Me.Vt4.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt4.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt4.Location = New System.Drawing.Point(35, 97)
         Me.Vt4.Name = "Vt4"
         Me.Vt4.Size = New System.Drawing.Size(34, 21)
@@ -421,7 +421,7 @@ Partial Public Class JifE1
         Me.Vt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt3.ForeColor = System.Drawing.Color.Black
-        Me.Vt3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt3.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt3.Location = New System.Drawing.Point(35, 76)
         Me.Vt3.Name = "Vt3"
         Me.Vt3.Size = New System.Drawing.Size(34, 21)
@@ -436,7 +436,7 @@ Partial Public Class JifE1
         Me.Vt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt2.ForeColor = System.Drawing.Color.Black
-        Me.Vt2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt2.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt2.Location = New System.Drawing.Point(35, 55)
         Me.Vt2.Name = "Vt2"
         Me.Vt2.Size = New System.Drawing.Size(34, 21)
@@ -451,7 +451,7 @@ Partial Public Class JifE1
         Me.Vt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt1.ForeColor = System.Drawing.Color.Black
-        Me.Vt1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.Vt1.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt1.Location = New System.Drawing.Point(35, 34)
         Me.Vt1.Name = "Vt1"
         Me.Vt1.Size = New System.Drawing.Size(34, 21)
@@ -507,7 +507,7 @@ Partial Public Class JifE1
         Me.FarCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarCount3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarCount3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount3.Location = New System.Drawing.Point(388, 76)
         Me.FarCount3.Name = "FarCount3"
         Me.FarCount3.Size = New System.Drawing.Size(44, 21)
@@ -522,7 +522,7 @@ Partial Public Class JifE1
         Me.FarBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer3.ForeColor = System.Drawing.Color.Black
-        Me.FarBer3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarBer3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer3.Location = New System.Drawing.Point(332, 76)
         Me.FarBer3.Name = "FarBer3"
         Me.FarBer3.Size = New System.Drawing.Size(55, 21)
@@ -537,7 +537,7 @@ Partial Public Class JifE1
         Me.FarCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarCount2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarCount2.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount2.Location = New System.Drawing.Point(388, 55)
         Me.FarCount2.Name = "FarCount2"
         Me.FarCount2.Size = New System.Drawing.Size(44, 21)
@@ -552,7 +552,7 @@ Partial Public Class JifE1
         Me.FarBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer2.ForeColor = System.Drawing.Color.Black
-        Me.FarBer2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarBer2.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer2.Location = New System.Drawing.Point(332, 55)
         Me.FarBer2.Name = "FarBer2"
         Me.FarBer2.Size = New System.Drawing.Size(55, 21)
@@ -567,7 +567,7 @@ Partial Public Class JifE1
         Me.FarCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarCount1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarCount1.FormatToType = valrevexLabel.FormatType.Int
         Me.FarCount1.Location = New System.Drawing.Point(388, 34)
         Me.FarCount1.Name = "FarCount1"
         Me.FarCount1.Size = New System.Drawing.Size(44, 21)
@@ -581,7 +581,7 @@ Partial Public Class JifE1
         Me.FarBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer1.ForeColor = System.Drawing.Color.Black
-        Me.FarBer1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarBer1.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBer1.Location = New System.Drawing.Point(332, 34)
         Me.FarBer1.Name = "FarBer1"
         Me.FarBer1.Size = New System.Drawing.Size(55, 21)
@@ -622,7 +622,7 @@ Partial Public Class JifE1
         Me.LocCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount3.ForeColor = System.Drawing.Color.Black
-        Me.LocCount3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocCount3.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount3.Location = New System.Drawing.Point(287, 76)
         Me.LocCount3.Name = "LocCount3"
         Me.LocCount3.Size = New System.Drawing.Size(44, 21)
@@ -637,7 +637,7 @@ Partial Public Class JifE1
         Me.LocBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer3.ForeColor = System.Drawing.Color.Black
-        Me.LocBer3.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocBer3.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer3.Location = New System.Drawing.Point(231, 76)
         Me.LocBer3.Name = "LocBer3"
         Me.LocBer3.Size = New System.Drawing.Size(55, 21)
@@ -652,7 +652,7 @@ Partial Public Class JifE1
         Me.LocCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount2.ForeColor = System.Drawing.Color.Black
-        Me.LocCount2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocCount2.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount2.Location = New System.Drawing.Point(287, 55)
         Me.LocCount2.Name = "LocCount2"
         Me.LocCount2.Size = New System.Drawing.Size(44, 21)
@@ -667,7 +667,7 @@ Partial Public Class JifE1
         Me.LocBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer2.ForeColor = System.Drawing.Color.Black
-        Me.LocBer2.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocBer2.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer2.Location = New System.Drawing.Point(231, 55)
         Me.LocBer2.Name = "LocBer2"
         Me.LocBer2.Size = New System.Drawing.Size(55, 21)
@@ -689,7 +689,7 @@ Partial Public Class JifE1
         Me.LocCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount1.ForeColor = System.Drawing.Color.Black
-        Me.LocCount1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocCount1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCount1.Location = New System.Drawing.Point(287, 34)
         Me.LocCount1.Name = "LocCount1"
         Me.LocCount1.Size = New System.Drawing.Size(44, 21)
@@ -703,7 +703,7 @@ Partial Public Class JifE1
         Me.LocBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer1.ForeColor = System.Drawing.Color.Black
-        Me.LocBer1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocBer1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBer1.Location = New System.Drawing.Point(231, 34)
         Me.LocBer1.Name = "LocBer1"
         Me.LocBer1.Size = New System.Drawing.Size(55, 21)

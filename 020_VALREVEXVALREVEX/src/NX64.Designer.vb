@@ -229,7 +229,7 @@ Partial Class NX64
         Me.PrbsResult.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsResult.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsResult.ForeColor = System.Drawing.Color.Black
-        Me.PrbsResult.FormatToType = valrevexLabel.FormatType.text
+        Me.PrbsResult.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsResult.Location = New System.Drawing.Point(106, 91)
         Me.PrbsResult.Name = "PrbsResult"
         Me.PrbsResult.Size = New System.Drawing.Size(100, 21)
@@ -259,7 +259,7 @@ Partial Class NX64
         Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.text
+        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.AnalyzerMode.ItemHeight = 13
         Me.AnalyzerMode.Location = New System.Drawing.Point(106, 68)
         Me.AnalyzerMode.MaxDropDownItems = 15
@@ -293,7 +293,7 @@ Partial Class NX64
         Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.text
+        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.GenStatusEnabled.ItemHeight = 13
         Me.GenStatusEnabled.Location = New System.Drawing.Point(106, 45)
         Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -348,7 +348,7 @@ Partial Class NX64
         Me.PortMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortMode.ForeColor = System.Drawing.Color.Black
-        Me.PortMode.FormatToType = valrevexComboBox.FormatType.text
+        Me.PortMode.FormatToType = valrevexComboBox.FormatType.None
         Me.PortMode.ItemHeight = 13
         Me.PortMode.Location = New System.Drawing.Point(106, 22)
         Me.PortMode.MaxDropDownItems = 15
@@ -397,7 +397,7 @@ Partial Class NX64
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(86, 42)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(118, 21)
@@ -415,7 +415,7 @@ Partial Class NX64
         Me.ShelfClock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClock.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.text
+        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.None
         Me.ShelfClock.Location = New System.Drawing.Point(86, 18)
         Me.ShelfClock.Name = "ShelfClock"
         Me.ShelfClock.Size = New System.Drawing.Size(118, 21)
@@ -457,7 +457,7 @@ Partial Class NX64
         Me.RcvStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.text
+        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus.Location = New System.Drawing.Point(105, 48)
         Me.RcvStatus.Name = "RcvStatus"
         Me.RcvStatus.Size = New System.Drawing.Size(100, 21)
@@ -475,7 +475,7 @@ Partial Class NX64
         Me.XmtStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.text
+        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.None
         Me.XmtStatus.Location = New System.Drawing.Point(105, 24)
         Me.XmtStatus.Name = "XmtStatus"
         Me.XmtStatus.Size = New System.Drawing.Size(100, 21)
@@ -539,7 +539,7 @@ Partial Class NX64
         Me.RcvClk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvClk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvClk.ForeColor = System.Drawing.Color.Black
-        Me.RcvClk.FormatToType = valrevexLabel.FormatType.text
+        Me.RcvClk.FormatToType = valrevexLabel.FormatType.None
         Me.RcvClk.Location = New System.Drawing.Point(82, 85)
         Me.RcvClk.Name = "RcvClk"
         Me.RcvClk.Size = New System.Drawing.Size(75, 21)
@@ -557,7 +557,7 @@ Partial Class NX64
         Me.RcvPol.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvPol.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvPol.ForeColor = System.Drawing.Color.Black
-        Me.RcvPol.FormatToType = valrevexComboBox.FormatType.text
+        Me.RcvPol.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvPol.ItemHeight = 13
         Me.RcvPol.Location = New System.Drawing.Point(158, 85)
         Me.RcvPol.MaxDropDownItems = 15
@@ -579,7 +579,7 @@ Partial Class NX64
         Me.XmtPol.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtPol.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtPol.ForeColor = System.Drawing.Color.Black
-        Me.XmtPol.FormatToType = valrevexComboBox.FormatType.text
+        Me.XmtPol.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtPol.ItemHeight = 13
         Me.XmtPol.Location = New System.Drawing.Point(158, 62)
         Me.XmtPol.MaxDropDownItems = 15
@@ -601,7 +601,7 @@ Partial Class NX64
         Me.PortInterface.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortInterface.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortInterface.ForeColor = System.Drawing.Color.Black
-        Me.PortInterface.FormatToType = valrevexComboBox.FormatType.text
+        Me.PortInterface.FormatToType = valrevexComboBox.FormatType.None
         Me.PortInterface.ItemHeight = 13
         Me.PortInterface.Location = New System.Drawing.Point(158, 39)
         Me.PortInterface.MaxDropDownItems = 15
@@ -623,7 +623,7 @@ Partial Class NX64
         Me.ControlLinesChange.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ControlLinesChange.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ControlLinesChange.ForeColor = System.Drawing.Color.Black
-        Me.ControlLinesChange.FormatToType = valrevexComboBox.FormatType.text
+        Me.ControlLinesChange.FormatToType = valrevexComboBox.FormatType.None
         Me.ControlLinesChange.ItemHeight = 13
         Me.ControlLinesChange.Location = New System.Drawing.Point(82, 108)
         Me.ControlLinesChange.MaxDropDownItems = 15
@@ -669,7 +669,7 @@ Partial Class NX64
         Me.XmtClk.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtClk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtClk.ForeColor = System.Drawing.Color.Black
-        Me.XmtClk.FormatToType = valrevexComboBox.FormatType.text
+        Me.XmtClk.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtClk.ItemHeight = 13
         Me.XmtClk.Location = New System.Drawing.Point(82, 62)
         Me.XmtClk.MaxDropDownItems = 15
@@ -703,7 +703,7 @@ Partial Class NX64
         Me.Rate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Rate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rate.ForeColor = System.Drawing.Color.Black
-        Me.Rate.FormatToType = valrevexComboBox.FormatType.text
+        Me.Rate.FormatToType = valrevexComboBox.FormatType.None
         Me.Rate.ItemHeight = 13
         Me.Rate.Location = New System.Drawing.Point(158, 16)
         Me.Rate.MaxDropDownItems = 15
@@ -826,7 +826,7 @@ Partial Class NX64
         Me.RcvdAddress.Enabled = False
         Me.RcvdAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvdAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.text
+        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.None
         Me.RcvdAddress.Location = New System.Drawing.Point(184, 88)
         Me.RcvdAddress.Name = "RcvdAddress"
         Me.RcvdAddress.Size = New System.Drawing.Size(88, 21)
@@ -930,7 +930,7 @@ Partial Class NX64
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.text
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(184, 88)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(88, 21)

@@ -9,23 +9,23 @@ Partial Class PLVF
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents grbChannelSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents Channel As VRConfig.Parts.valrevexComboBox
+    Friend WithEvents Channel As valrevexComboBox
     Friend WithEvents lblChannel As VRConfig.valrevexHeader
     Friend WithEvents grbUnitSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents ValrevexSpinBoxInt1 As VRConfig.Parts.valrevexSpinBoxInt
+    Friend WithEvents ValrevexSpinBoxInt1 As valrevexSpinBoxInt
     Friend WithEvents ValrevexHeader1 As VRConfig.valrevexHeader
-    Friend WithEvents Access As VRConfig.Parts.valrevexComboBox
-    Friend WithEvents Loopback As VRConfig.Parts.valrevexComboBox
+    Friend WithEvents Access As valrevexComboBox
+    Friend WithEvents Loopback As valrevexComboBox
     Friend WithEvents lblAccess As VRConfig.valrevexHeader
     Friend WithEvents lblLoopback As VRConfig.valrevexHeader
     Friend WithEvents grbUnitMonitor As System.Windows.Forms.GroupBox
-    Friend WithEvents M_Status As VRConfig.Parts.valrevexLabel
-    Friend WithEvents E_Status As VRConfig.Parts.valrevexLabel
+    Friend WithEvents M_Status As valrevexLabel
+    Friend WithEvents E_Status As valrevexLabel
     Friend WithEvents lblM_Status As VRConfig.valrevexHeader
     Friend WithEvents lblE_Status As VRConfig.valrevexHeader
     Friend WithEvents grbVFSetup As System.Windows.Forms.GroupBox
-    Friend WithEvents RcvLevel As VRConfig.Parts.valrevexSpinBoxDec
-    Friend WithEvents XmtLevel As VRConfig.Parts.valrevexSpinBoxDec
+    Friend WithEvents RcvLevel As valrevexSpinBoxDec
+    Friend WithEvents XmtLevel As valrevexSpinBoxDec
     Friend WithEvents lblRcvLevel As VRConfig.valrevexHeader
     Friend WithEvents lblXmtLevel As VRConfig.valrevexHeader
     Friend WithEvents grbRingBreak As System.Windows.Forms.GroupBox
@@ -39,23 +39,23 @@ Partial Class PLVF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.grbChannelSetup = New System.Windows.Forms.GroupBox()
-        Me.Channel = New VRConfig.Parts.valrevexComboBox()
+        Me.Channel = New valrevexComboBox()
         Me.lblChannel = New VRConfig.valrevexHeader()
         Me.grbUnitSetup = New System.Windows.Forms.GroupBox()
-        Me.ValrevexSpinBoxInt1 = New VRConfig.Parts.valrevexSpinBoxInt()
+        Me.ValrevexSpinBoxInt1 = New valrevexSpinBoxInt()
         Me.ValrevexHeader1 = New VRConfig.valrevexHeader()
-        Me.Loopback = New VRConfig.Parts.valrevexComboBox()
+        Me.Loopback = New valrevexComboBox()
         Me.lblLoopback = New VRConfig.valrevexHeader()
-        Me.Access = New VRConfig.Parts.valrevexComboBox()
+        Me.Access = New valrevexComboBox()
         Me.lblAccess = New VRConfig.valrevexHeader()
         Me.grbUnitMonitor = New System.Windows.Forms.GroupBox()
-        Me.M_Status = New VRConfig.Parts.valrevexLabel()
-        Me.E_Status = New VRConfig.Parts.valrevexLabel()
+        Me.M_Status = New valrevexLabel()
+        Me.E_Status = New valrevexLabel()
         Me.lblM_Status = New VRConfig.valrevexHeader()
         Me.lblE_Status = New VRConfig.valrevexHeader()
         Me.grbVFSetup = New System.Windows.Forms.GroupBox()
-        Me.RcvLevel = New VRConfig.Parts.valrevexSpinBoxDec()
-        Me.XmtLevel = New VRConfig.Parts.valrevexSpinBoxDec()
+        Me.RcvLevel = New valrevexSpinBoxDec()
+        Me.XmtLevel = New valrevexSpinBoxDec()
         Me.lblRcvLevel = New VRConfig.valrevexHeader()
         Me.lblXmtLevel = New VRConfig.valrevexHeader()
         Me.grbRingBreak = New System.Windows.Forms.GroupBox()
@@ -99,7 +99,7 @@ Partial Class PLVF
         Me.Channel.BackColor = System.Drawing.SystemColors.Window
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = VRConfig.Parts.valrevexComboBox.FormatType.Hexadecimal
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.Location = New System.Drawing.Point(128, 22)
         Me.Channel.MaxDropDownItems = 26
         Me.Channel.Name = "Channel"
@@ -174,7 +174,7 @@ Partial Class PLVF
         Me.Loopback.BackColor = System.Drawing.SystemColors.Window
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = VRConfig.Parts.valrevexComboBox.FormatType.Hexadecimal
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.Location = New System.Drawing.Point(152, 24)
         Me.Loopback.MaxDropDownItems = 10
         Me.Loopback.Name = "Loopback"
@@ -204,7 +204,7 @@ Partial Class PLVF
         Me.Access.BackColor = System.Drawing.SystemColors.Window
         Me.Access.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access.ForeColor = System.Drawing.Color.Black
-        Me.Access.FormatToType = VRConfig.Parts.valrevexComboBox.FormatType.Hexadecimal
+        Me.Access.FormatToType = valrevexComboBox.FormatType.None
         Me.Access.Location = New System.Drawing.Point(128, 24)
         Me.Access.MaxDropDownItems = 10
         Me.Access.Name = "Access"
@@ -250,7 +250,7 @@ Partial Class PLVF
         Me.M_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status.ForeColor = System.Drawing.Color.Black
-        Me.M_Status.FormatToType = VRConfig.Parts.valrevexLabel.FormatType.HH_DD
+        Me.M_Status.FormatToType = valrevexLabel.FormatType.None
         Me.M_Status.Location = New System.Drawing.Point(152, 48)
         Me.M_Status.Name = "M_Status"
         Me.M_Status.Size = New System.Drawing.Size(80, 21)
@@ -267,7 +267,7 @@ Partial Class PLVF
         Me.E_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status.ForeColor = System.Drawing.Color.Black
-        Me.E_Status.FormatToType = VRConfig.Parts.valrevexLabel.FormatType.HH_DD
+        Me.E_Status.FormatToType = valrevexLabel.FormatType.None
         Me.E_Status.Location = New System.Drawing.Point(152, 23)
         Me.E_Status.Name = "E_Status"
         Me.E_Status.Size = New System.Drawing.Size(80, 21)

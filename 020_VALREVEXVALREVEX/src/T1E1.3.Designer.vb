@@ -21,7 +21,7 @@ Partial Class T1E1
         Me.PortSlot4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlot4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot4.ForeColor = System.Drawing.Color.Black
-        Me.PortSlot4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PortSlot4.FormatToType = valrevexComboBox.FormatType.None
         Me.PortSlot4.ItemHeight = 13
         Me.PortSlot4.Location = New System.Drawing.Point(337, 104)
         Me.PortSlot4.MaxDropDownItems = 15
@@ -44,7 +44,7 @@ Partial Class T1E1
         Me.PortSlot3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlot3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot3.ForeColor = System.Drawing.Color.Black
-        Me.PortSlot3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PortSlot3.FormatToType = valrevexComboBox.FormatType.None
         Me.PortSlot3.ItemHeight = 13
         Me.PortSlot3.Location = New System.Drawing.Point(256, 104)
         Me.PortSlot3.MaxDropDownItems = 15
@@ -67,7 +67,7 @@ Partial Class T1E1
         Me.PortSlot2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlot2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot2.ForeColor = System.Drawing.Color.Black
-        Me.PortSlot2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PortSlot2.FormatToType = valrevexComboBox.FormatType.None
         Me.PortSlot2.ItemHeight = 13
         Me.PortSlot2.Location = New System.Drawing.Point(175, 104)
         Me.PortSlot2.MaxDropDownItems = 15
@@ -90,7 +90,7 @@ Partial Class T1E1
         Me.PortSlot1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlot1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot1.ForeColor = System.Drawing.Color.Black
-        Me.PortSlot1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PortSlot1.FormatToType = valrevexComboBox.FormatType.None
         Me.PortSlot1.ItemHeight = 13
         Me.PortSlot1.Location = New System.Drawing.Point(94, 104)
         Me.PortSlot1.MaxDropDownItems = 15
@@ -133,7 +133,7 @@ Partial Class T1E1
         Me.Priority4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority4.ForeColor = System.Drawing.Color.Black
-        Me.Priority4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Priority4.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority4.ItemHeight = 13
         Me.Priority4.Location = New System.Drawing.Point(337, 125)
         Me.Priority4.MaxDropDownItems = 15
@@ -156,7 +156,7 @@ Partial Class T1E1
         Me.Soy4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy4.ForeColor = System.Drawing.Color.Black
-        Me.Soy4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Soy4.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy4.ItemHeight = 13
         Me.Soy4.Location = New System.Drawing.Point(337, 146)
         Me.Soy4.MaxDropDownItems = 15
@@ -179,7 +179,7 @@ Partial Class T1E1
         Me.Force4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force4.ForeColor = System.Drawing.Color.Black
-        Me.Force4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Force4.FormatToType = valrevexComboBox.FormatType.None
         Me.Force4.ItemHeight = 13
         Me.Force4.Location = New System.Drawing.Point(337, 167)
         Me.Force4.MaxDropDownItems = 15
@@ -202,7 +202,7 @@ Partial Class T1E1
         Me.Xmt4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Xmt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Xmt4.ForeColor = System.Drawing.Color.Black
-        Me.Xmt4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Xmt4.FormatToType = valrevexComboBox.FormatType.None
         Me.Xmt4.ItemHeight = 13
         Me.Xmt4.Location = New System.Drawing.Point(337, 188)
         Me.Xmt4.MaxDropDownItems = 20
@@ -224,7 +224,7 @@ Partial Class T1E1
         Me.Rcv4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Rcv4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rcv4.ForeColor = System.Drawing.Color.Black
-        Me.Rcv4.FormatToType = valrevexLabel.FormatType.Text
+        Me.Rcv4.FormatToType = valrevexLabel.FormatType.None
         Me.Rcv4.Location = New System.Drawing.Point(337, 209)
         Me.Rcv4.Name = "Rcv4"
         Me.Rcv4.Size = New System.Drawing.Size(80, 18)
@@ -242,7 +242,7 @@ Partial Class T1E1
         Me.LocCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCnt4.ForeColor = System.Drawing.Color.Black
-        Me.LocCnt4.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCnt4.FormatToType = valrevexLabel.FormatType.None
         Me.LocCnt4.Location = New System.Drawing.Point(337, 227)
         Me.LocCnt4.Name = "LocCnt4"
         Me.LocCnt4.Size = New System.Drawing.Size(80, 18)
@@ -261,7 +261,7 @@ Partial Class T1E1
         Me.LocBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer4.ForeColor = System.Drawing.Color.Black
-        Me.LocBer4.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBer4.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer4.Location = New System.Drawing.Point(337, 245)
         Me.LocBer4.Name = "LocBer4"
         Me.LocBer4.Size = New System.Drawing.Size(80, 18)
@@ -280,7 +280,7 @@ Partial Class T1E1
         Me.Thresh4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh4.ForeColor = System.Drawing.Color.Black
-        Me.Thresh4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Thresh4.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh4.ItemHeight = 13
         Me.Thresh4.Location = New System.Drawing.Point(337, 263)
         Me.Thresh4.MaxDropDownItems = 15
@@ -303,7 +303,7 @@ Partial Class T1E1
         Me.FarCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCnt4.ForeColor = System.Drawing.Color.Black
-        Me.FarCnt4.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarCnt4.FormatToType = valrevexLabel.FormatType.None
         Me.FarCnt4.Location = New System.Drawing.Point(337, 285)
         Me.FarCnt4.Name = "FarCnt4"
         Me.FarCnt4.Size = New System.Drawing.Size(80, 18)
@@ -322,7 +322,7 @@ Partial Class T1E1
         Me.FarBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer4.ForeColor = System.Drawing.Color.Black
-        Me.FarBer4.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBer4.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer4.Location = New System.Drawing.Point(337, 303)
         Me.FarBer4.Name = "FarBer4"
         Me.FarBer4.Size = New System.Drawing.Size(80, 18)
@@ -341,7 +341,7 @@ Partial Class T1E1
         Me.FarCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCnt3.ForeColor = System.Drawing.Color.Black
-        Me.FarCnt3.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarCnt3.FormatToType = valrevexLabel.FormatType.None
         Me.FarCnt3.Location = New System.Drawing.Point(256, 285)
         Me.FarCnt3.Name = "FarCnt3"
         Me.FarCnt3.Size = New System.Drawing.Size(80, 18)
@@ -360,7 +360,7 @@ Partial Class T1E1
         Me.FarCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCnt2.ForeColor = System.Drawing.Color.Black
-        Me.FarCnt2.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarCnt2.FormatToType = valrevexLabel.FormatType.None
         Me.FarCnt2.Location = New System.Drawing.Point(175, 285)
         Me.FarCnt2.Name = "FarCnt2"
         Me.FarCnt2.Size = New System.Drawing.Size(80, 18)
@@ -379,7 +379,7 @@ Partial Class T1E1
         Me.FarCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCnt1.ForeColor = System.Drawing.Color.Black
-        Me.FarCnt1.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarCnt1.FormatToType = valrevexLabel.FormatType.None
         Me.FarCnt1.Location = New System.Drawing.Point(94, 285)
         Me.FarCnt1.Name = "FarCnt1"
         Me.FarCnt1.Size = New System.Drawing.Size(80, 18)
@@ -397,7 +397,7 @@ Partial Class T1E1
         Me.FarBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer3.ForeColor = System.Drawing.Color.Black
-        Me.FarBer3.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBer3.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer3.Location = New System.Drawing.Point(256, 303)
         Me.FarBer3.Name = "FarBer3"
         Me.FarBer3.Size = New System.Drawing.Size(80, 18)
@@ -416,7 +416,7 @@ Partial Class T1E1
         Me.FarBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer2.ForeColor = System.Drawing.Color.Black
-        Me.FarBer2.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBer2.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer2.Location = New System.Drawing.Point(175, 303)
         Me.FarBer2.Name = "FarBer2"
         Me.FarBer2.Size = New System.Drawing.Size(80, 18)
@@ -435,7 +435,7 @@ Partial Class T1E1
         Me.FarBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer1.ForeColor = System.Drawing.Color.Black
-        Me.FarBer1.FormatToType = valrevexLabel.FormatType.Text
+        Me.FarBer1.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer1.Location = New System.Drawing.Point(94, 303)
         Me.FarBer1.Name = "FarBer1"
         Me.FarBer1.Size = New System.Drawing.Size(80, 18)
@@ -553,7 +553,7 @@ Partial Class T1E1
         Me.VtTu4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtTu4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtTu4.ForeColor = System.Drawing.Color.Black
-        Me.VtTu4.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtTu4.FormatToType = valrevexLabel.FormatType.None
         Me.VtTu4.Location = New System.Drawing.Point(337, 86)
         Me.VtTu4.Name = "VtTu4"
         Me.VtTu4.Size = New System.Drawing.Size(80, 18)
@@ -572,7 +572,7 @@ Partial Class T1E1
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.Text
+        Me.Status4.FormatToType = valrevexLabel.FormatType.None
         Me.Status4.Location = New System.Drawing.Point(337, 50)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(80, 18)
@@ -591,7 +591,7 @@ Partial Class T1E1
         Me.Output4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output4.ForeColor = System.Drawing.Color.Black
-        Me.Output4.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output4.FormatToType = valrevexLabel.FormatType.None
         Me.Output4.Location = New System.Drawing.Point(337, 68)
         Me.Output4.Name = "Output4"
         Me.Output4.Size = New System.Drawing.Size(80, 18)
@@ -610,7 +610,7 @@ Partial Class T1E1
         Me.VtTu3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtTu3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtTu3.ForeColor = System.Drawing.Color.Black
-        Me.VtTu3.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtTu3.FormatToType = valrevexLabel.FormatType.None
         Me.VtTu3.Location = New System.Drawing.Point(256, 86)
         Me.VtTu3.Name = "VtTu3"
         Me.VtTu3.Size = New System.Drawing.Size(80, 18)
@@ -629,7 +629,7 @@ Partial Class T1E1
         Me.Thresh3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh3.ForeColor = System.Drawing.Color.Black
-        Me.Thresh3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Thresh3.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh3.ItemHeight = 13
         Me.Thresh3.Location = New System.Drawing.Point(256, 263)
         Me.Thresh3.MaxDropDownItems = 15
@@ -652,7 +652,7 @@ Partial Class T1E1
         Me.LocCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCnt3.ForeColor = System.Drawing.Color.Black
-        Me.LocCnt3.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCnt3.FormatToType = valrevexLabel.FormatType.None
         Me.LocCnt3.Location = New System.Drawing.Point(256, 227)
         Me.LocCnt3.Name = "LocCnt3"
         Me.LocCnt3.Size = New System.Drawing.Size(80, 18)
@@ -671,7 +671,7 @@ Partial Class T1E1
         Me.LocBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer3.ForeColor = System.Drawing.Color.Black
-        Me.LocBer3.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBer3.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer3.Location = New System.Drawing.Point(256, 245)
         Me.LocBer3.Name = "LocBer3"
         Me.LocBer3.Size = New System.Drawing.Size(80, 18)
@@ -690,7 +690,7 @@ Partial Class T1E1
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.Text
+        Me.Status3.FormatToType = valrevexLabel.FormatType.None
         Me.Status3.Location = New System.Drawing.Point(256, 50)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(80, 18)
@@ -709,7 +709,7 @@ Partial Class T1E1
         Me.Output3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output3.ForeColor = System.Drawing.Color.Black
-        Me.Output3.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output3.FormatToType = valrevexLabel.FormatType.None
         Me.Output3.Location = New System.Drawing.Point(256, 68)
         Me.Output3.Name = "Output3"
         Me.Output3.Size = New System.Drawing.Size(80, 18)
@@ -728,7 +728,7 @@ Partial Class T1E1
         Me.Rcv3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Rcv3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rcv3.ForeColor = System.Drawing.Color.Black
-        Me.Rcv3.FormatToType = valrevexLabel.FormatType.Text
+        Me.Rcv3.FormatToType = valrevexLabel.FormatType.None
         Me.Rcv3.Location = New System.Drawing.Point(256, 209)
         Me.Rcv3.Name = "Rcv3"
         Me.Rcv3.Size = New System.Drawing.Size(80, 18)
@@ -746,7 +746,7 @@ Partial Class T1E1
         Me.Priority3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority3.ForeColor = System.Drawing.Color.Black
-        Me.Priority3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Priority3.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority3.ItemHeight = 13
         Me.Priority3.Location = New System.Drawing.Point(256, 125)
         Me.Priority3.MaxDropDownItems = 15
@@ -769,7 +769,7 @@ Partial Class T1E1
         Me.VtTu2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtTu2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtTu2.ForeColor = System.Drawing.Color.Black
-        Me.VtTu2.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtTu2.FormatToType = valrevexLabel.FormatType.None
         Me.VtTu2.Location = New System.Drawing.Point(175, 86)
         Me.VtTu2.Name = "VtTu2"
         Me.VtTu2.Size = New System.Drawing.Size(80, 18)
@@ -788,7 +788,7 @@ Partial Class T1E1
         Me.Thresh2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh2.ForeColor = System.Drawing.Color.Black
-        Me.Thresh2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Thresh2.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh2.ItemHeight = 13
         Me.Thresh2.Location = New System.Drawing.Point(175, 263)
         Me.Thresh2.MaxDropDownItems = 15
@@ -811,7 +811,7 @@ Partial Class T1E1
         Me.LocCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCnt2.ForeColor = System.Drawing.Color.Black
-        Me.LocCnt2.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCnt2.FormatToType = valrevexLabel.FormatType.None
         Me.LocCnt2.Location = New System.Drawing.Point(175, 227)
         Me.LocCnt2.Name = "LocCnt2"
         Me.LocCnt2.Size = New System.Drawing.Size(80, 18)
@@ -830,7 +830,7 @@ Partial Class T1E1
         Me.LocBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer2.ForeColor = System.Drawing.Color.Black
-        Me.LocBer2.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBer2.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer2.Location = New System.Drawing.Point(175, 245)
         Me.LocBer2.Name = "LocBer2"
         Me.LocBer2.Size = New System.Drawing.Size(80, 18)
@@ -849,7 +849,7 @@ Partial Class T1E1
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.Text
+        Me.Status2.FormatToType = valrevexLabel.FormatType.None
         Me.Status2.Location = New System.Drawing.Point(175, 50)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(80, 18)

@@ -16,7 +16,7 @@ Partial Public Class T1E1
         Me.Output2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output2.ForeColor = System.Drawing.Color.Black
-        Me.Output2.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output2.FormatToType = valrevexLabel.FormatType.None
         Me.Output2.Location = New System.Drawing.Point(175, 68)
         Me.Output2.Name = "Output2"
         Me.Output2.Size = New System.Drawing.Size(80, 18)
@@ -32,7 +32,7 @@ Partial Public Class T1E1
         Me.Rcv2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Rcv2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rcv2.ForeColor = System.Drawing.Color.Black
-        Me.Rcv2.FormatToType = valrevexLabel.FormatType.Text
+        Me.Rcv2.FormatToType = valrevexLabel.FormatType.None
         Me.Rcv2.Location = New System.Drawing.Point(175, 209)
         Me.Rcv2.Name = "Rcv2"
         Me.Rcv2.Size = New System.Drawing.Size(80, 18)
@@ -47,7 +47,7 @@ Partial Public Class T1E1
         Me.Priority2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority2.ForeColor = System.Drawing.Color.Black
-        Me.Priority2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Priority2.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority2.ItemHeight = 13
         Me.Priority2.Location = New System.Drawing.Point(175, 125)
         Me.Priority2.MaxDropDownItems = 15
@@ -76,7 +76,7 @@ Partial Public Class T1E1
         Me.VtTu1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtTu1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtTu1.ForeColor = System.Drawing.Color.Black
-        Me.VtTu1.FormatToType = valrevexLabel.FormatType.Text
+        Me.VtTu1.FormatToType = valrevexLabel.FormatType.None
         Me.VtTu1.Location = New System.Drawing.Point(94, 86)
         Me.VtTu1.Name = "VtTu1"
         Me.VtTu1.Size = New System.Drawing.Size(80, 18)
@@ -100,7 +100,7 @@ Partial Public Class T1E1
         Me.Thresh1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh1.ForeColor = System.Drawing.Color.Black
-        Me.Thresh1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Thresh1.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh1.ItemHeight = 13
         Me.Thresh1.Location = New System.Drawing.Point(94, 263)
         Me.Thresh1.MaxDropDownItems = 15
@@ -119,7 +119,7 @@ Partial Public Class T1E1
         Me.LocCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCnt1.ForeColor = System.Drawing.Color.Black
-        Me.LocCnt1.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocCnt1.FormatToType = valrevexLabel.FormatType.None
         Me.LocCnt1.Location = New System.Drawing.Point(94, 227)
         Me.LocCnt1.Name = "LocCnt1"
         Me.LocCnt1.Size = New System.Drawing.Size(80, 18)
@@ -134,7 +134,7 @@ Partial Public Class T1E1
         Me.LocBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer1.ForeColor = System.Drawing.Color.Black
-        Me.LocBer1.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocBer1.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer1.Location = New System.Drawing.Point(94, 245)
         Me.LocBer1.Name = "LocBer1"
         Me.LocBer1.Size = New System.Drawing.Size(80, 18)
@@ -149,7 +149,7 @@ Partial Public Class T1E1
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.Text
+        Me.Status1.FormatToType = valrevexLabel.FormatType.None
         Me.Status1.Location = New System.Drawing.Point(94, 50)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(80, 18)
@@ -164,7 +164,7 @@ Partial Public Class T1E1
         Me.Output1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output1.ForeColor = System.Drawing.Color.Black
-        Me.Output1.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output1.FormatToType = valrevexLabel.FormatType.None
         Me.Output1.Location = New System.Drawing.Point(94, 68)
         Me.Output1.Name = "Output1"
         Me.Output1.Size = New System.Drawing.Size(80, 18)
@@ -179,7 +179,7 @@ Partial Public Class T1E1
         Me.Rcv1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Rcv1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rcv1.ForeColor = System.Drawing.Color.Black
-        Me.Rcv1.FormatToType = valrevexLabel.FormatType.Text
+        Me.Rcv1.FormatToType = valrevexLabel.FormatType.None
         Me.Rcv1.Location = New System.Drawing.Point(94, 209)
         Me.Rcv1.Name = "Rcv1"
         Me.Rcv1.Size = New System.Drawing.Size(80, 18)
@@ -257,7 +257,7 @@ Partial Public Class T1E1
         Me.Priority1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority1.ForeColor = System.Drawing.Color.Black
-        Me.Priority1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Priority1.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority1.ItemHeight = 13
         Me.Priority1.Location = New System.Drawing.Point(94, 125)
         Me.Priority1.MaxDropDownItems = 15
@@ -276,7 +276,7 @@ Partial Public Class T1E1
         Me.Soy1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy1.ForeColor = System.Drawing.Color.Black
-        Me.Soy1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Soy1.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy1.ItemHeight = 13
         Me.Soy1.Location = New System.Drawing.Point(94, 146)
         Me.Soy1.MaxDropDownItems = 15
@@ -295,7 +295,7 @@ Partial Public Class T1E1
         Me.Soy2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy2.ForeColor = System.Drawing.Color.Black
-        Me.Soy2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Soy2.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy2.ItemHeight = 13
         Me.Soy2.Location = New System.Drawing.Point(175, 146)
         Me.Soy2.MaxDropDownItems = 15
@@ -315,7 +315,7 @@ Partial Public Class T1E1
         Me.Soy3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy3.ForeColor = System.Drawing.Color.Black
-        Me.Soy3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Soy3.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy3.ItemHeight = 13
         Me.Soy3.Location = New System.Drawing.Point(256, 146)
         Me.Soy3.MaxDropDownItems = 15
@@ -335,7 +335,7 @@ Partial Public Class T1E1
         Me.Force1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force1.ForeColor = System.Drawing.Color.Black
-        Me.Force1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Force1.FormatToType = valrevexComboBox.FormatType.None
         Me.Force1.ItemHeight = 13
         Me.Force1.Location = New System.Drawing.Point(94, 167)
         Me.Force1.MaxDropDownItems = 15
@@ -354,7 +354,7 @@ Partial Public Class T1E1
         Me.Force2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force2.ForeColor = System.Drawing.Color.Black
-        Me.Force2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Force2.FormatToType = valrevexComboBox.FormatType.None
         Me.Force2.ItemHeight = 13
         Me.Force2.Location = New System.Drawing.Point(175, 167)
         Me.Force2.MaxDropDownItems = 15
@@ -374,7 +374,7 @@ Partial Public Class T1E1
         Me.Force3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force3.ForeColor = System.Drawing.Color.Black
-        Me.Force3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Force3.FormatToType = valrevexComboBox.FormatType.None
         Me.Force3.ItemHeight = 13
         Me.Force3.Location = New System.Drawing.Point(256, 167)
         Me.Force3.MaxDropDownItems = 15
@@ -394,7 +394,7 @@ Partial Public Class T1E1
         Me.Xmt1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Xmt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Xmt1.ForeColor = System.Drawing.Color.Black
-        Me.Xmt1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Xmt1.FormatToType = valrevexComboBox.FormatType.None
         Me.Xmt1.ItemHeight = 13
         Me.Xmt1.Location = New System.Drawing.Point(94, 188)
         Me.Xmt1.MaxDropDownItems = 20
@@ -413,7 +413,7 @@ Partial Public Class T1E1
         Me.Xmt2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Xmt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Xmt2.ForeColor = System.Drawing.Color.Black
-        Me.Xmt2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Xmt2.FormatToType = valrevexComboBox.FormatType.None
         Me.Xmt2.ItemHeight = 13
         Me.Xmt2.Location = New System.Drawing.Point(175, 188)
         Me.Xmt2.MaxDropDownItems = 20
@@ -432,7 +432,7 @@ Partial Public Class T1E1
         Me.Xmt3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Xmt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Xmt3.ForeColor = System.Drawing.Color.Black
-        Me.Xmt3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Xmt3.FormatToType = valrevexComboBox.FormatType.None
         Me.Xmt3.ItemHeight = 13
         Me.Xmt3.Location = New System.Drawing.Point(256, 188)
         Me.Xmt3.MaxDropDownItems = 20
@@ -500,7 +500,7 @@ Partial Public Class T1E1
         Me.LboFt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt7.ForeColor = System.Drawing.Color.Black
-        Me.LboFt7.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt7.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt7.Location = New System.Drawing.Point(587, 70)
         Me.LboFt7.Name = "LboFt7"
         Me.LboFt7.Size = New System.Drawing.Size(80, 21)
@@ -517,7 +517,7 @@ Partial Public Class T1E1
         Me.LboFt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt6.ForeColor = System.Drawing.Color.Black
-        Me.LboFt6.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt6.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt6.Location = New System.Drawing.Point(506, 70)
         Me.LboFt6.Name = "LboFt6"
         Me.LboFt6.Size = New System.Drawing.Size(80, 21)
@@ -534,7 +534,7 @@ Partial Public Class T1E1
         Me.LboFt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt5.ForeColor = System.Drawing.Color.Black
-        Me.LboFt5.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt5.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt5.Location = New System.Drawing.Point(425, 70)
         Me.LboFt5.Name = "LboFt5"
         Me.LboFt5.Size = New System.Drawing.Size(80, 21)
@@ -551,7 +551,7 @@ Partial Public Class T1E1
         Me.LboFt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt4.ForeColor = System.Drawing.Color.Black
-        Me.LboFt4.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt4.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt4.Location = New System.Drawing.Point(344, 70)
         Me.LboFt4.Name = "LboFt4"
         Me.LboFt4.Size = New System.Drawing.Size(80, 21)
@@ -568,7 +568,7 @@ Partial Public Class T1E1
         Me.LboFt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt3.ForeColor = System.Drawing.Color.Black
-        Me.LboFt3.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt3.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt3.Location = New System.Drawing.Point(263, 70)
         Me.LboFt3.Name = "LboFt3"
         Me.LboFt3.Size = New System.Drawing.Size(80, 21)
@@ -585,7 +585,7 @@ Partial Public Class T1E1
         Me.LboFt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt2.ForeColor = System.Drawing.Color.Black
-        Me.LboFt2.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt2.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt2.Location = New System.Drawing.Point(182, 70)
         Me.LboFt2.Name = "LboFt2"
         Me.LboFt2.Size = New System.Drawing.Size(80, 21)
@@ -602,7 +602,7 @@ Partial Public Class T1E1
         Me.LboFt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LboFt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboFt1.ForeColor = System.Drawing.Color.Black
-        Me.LboFt1.FormatToType = valrevexLabel.FormatType.Text
+        Me.LboFt1.FormatToType = valrevexLabel.FormatType.None
         Me.LboFt1.Location = New System.Drawing.Point(101, 70)
         Me.LboFt1.Name = "LboFt1"
         Me.LboFt1.Size = New System.Drawing.Size(80, 21)
@@ -618,7 +618,7 @@ Partial Public Class T1E1
         Me.LboM7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM7.ForeColor = System.Drawing.Color.Black
-        Me.LboM7.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LboM7.FormatToType = valrevexComboBox.FormatType.None
         Me.LboM7.ItemHeight = 13
         Me.LboM7.Location = New System.Drawing.Point(587, 49)
         Me.LboM7.MaxDropDownItems = 15
@@ -639,7 +639,7 @@ Partial Public Class T1E1
         Me.LineCode7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode7.ForeColor = System.Drawing.Color.Black
-        Me.LineCode7.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LineCode7.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCode7.ItemHeight = 13
         Me.LineCode7.Location = New System.Drawing.Point(587, 28)
         Me.LineCode7.MaxDropDownItems = 15
@@ -666,7 +666,7 @@ Partial Public Class T1E1
         Me.LboM6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM6.ForeColor = System.Drawing.Color.Black
-        Me.LboM6.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LboM6.FormatToType = valrevexComboBox.FormatType.None
         Me.LboM6.ItemHeight = 13
         Me.LboM6.Location = New System.Drawing.Point(506, 49)
         Me.LboM6.MaxDropDownItems = 15
@@ -687,7 +687,7 @@ Partial Public Class T1E1
         Me.LineCode6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode6.ForeColor = System.Drawing.Color.Black
-        Me.LineCode6.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LineCode6.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCode6.ItemHeight = 13
         Me.LineCode6.Location = New System.Drawing.Point(506, 28)
         Me.LineCode6.MaxDropDownItems = 15
@@ -714,7 +714,7 @@ Partial Public Class T1E1
         Me.LboM5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM5.ForeColor = System.Drawing.Color.Black
-        Me.LboM5.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LboM5.FormatToType = valrevexComboBox.FormatType.None
         Me.LboM5.ItemHeight = 13
         Me.LboM5.Location = New System.Drawing.Point(425, 49)
         Me.LboM5.MaxDropDownItems = 15

@@ -10,7 +10,7 @@ Partial Class T1E1
         '
         Me.LineCode5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode5.ForeColor = System.Drawing.Color.Black
-        Me.LineCode5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LineCode5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCode5.ItemHeight = 13
         Me.LineCode5.Location = New System.Drawing.Point(425, 28)
         Me.LineCode5.MaxDropDownItems = 15
@@ -43,7 +43,7 @@ Partial Class T1E1
         Me.LboM4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM4.ForeColor = System.Drawing.Color.Black
-        Me.LboM4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LboM4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LboM4.ItemHeight = 13
         Me.LboM4.Location = New System.Drawing.Point(344, 49)
         Me.LboM4.MaxDropDownItems = 15
@@ -67,7 +67,7 @@ Partial Class T1E1
         Me.LineCode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode4.ForeColor = System.Drawing.Color.Black
-        Me.LineCode4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LineCode4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCode4.ItemHeight = 13
         Me.LineCode4.Location = New System.Drawing.Point(344, 28)
         Me.LineCode4.MaxDropDownItems = 15
@@ -100,7 +100,7 @@ Partial Class T1E1
         Me.LboM3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM3.ForeColor = System.Drawing.Color.Black
-        Me.LboM3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LboM3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LboM3.ItemHeight = 13
         Me.LboM3.Location = New System.Drawing.Point(263, 49)
         Me.LboM3.MaxDropDownItems = 15
@@ -124,7 +124,7 @@ Partial Class T1E1
         Me.LineCode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode3.ForeColor = System.Drawing.Color.Black
-        Me.LineCode3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LineCode3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCode3.ItemHeight = 13
         Me.LineCode3.Location = New System.Drawing.Point(263, 28)
         Me.LineCode3.MaxDropDownItems = 15
@@ -157,7 +157,7 @@ Partial Class T1E1
         Me.LboM2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM2.ForeColor = System.Drawing.Color.Black
-        Me.LboM2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LboM2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LboM2.ItemHeight = 13
         Me.LboM2.Location = New System.Drawing.Point(182, 49)
         Me.LboM2.MaxDropDownItems = 15
@@ -181,7 +181,7 @@ Partial Class T1E1
         Me.LineCode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode2.ForeColor = System.Drawing.Color.Black
-        Me.LineCode2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LineCode2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCode2.ItemHeight = 13
         Me.LineCode2.Location = New System.Drawing.Point(182, 28)
         Me.LineCode2.MaxDropDownItems = 15
@@ -214,7 +214,7 @@ Partial Class T1E1
         Me.LboM1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboM1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboM1.ForeColor = System.Drawing.Color.Black
-        Me.LboM1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LboM1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LboM1.ItemHeight = 13
         Me.LboM1.Location = New System.Drawing.Point(101, 49)
         Me.LboM1.MaxDropDownItems = 15
@@ -237,7 +237,7 @@ Partial Class T1E1
         Me.LineCode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCode1.ForeColor = System.Drawing.Color.Black
-        Me.LineCode1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.LineCode1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCode1.ItemHeight = 13
         Me.LineCode1.Location = New System.Drawing.Point(101, 28)
         Me.LineCode1.MaxDropDownItems = 15
@@ -378,7 +378,7 @@ Partial Class T1E1
         Me.PrbsCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount7.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount7.Location = New System.Drawing.Point(619, 116)
         Me.PrbsCount7.Name = "PrbsCount7"
         Me.PrbsCount7.Size = New System.Drawing.Size(48, 21)
@@ -396,7 +396,7 @@ Partial Class T1E1
         Me.PrbsCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount6.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount6.Location = New System.Drawing.Point(538, 116)
         Me.PrbsCount6.Name = "PrbsCount6"
         Me.PrbsCount6.Size = New System.Drawing.Size(48, 21)
@@ -414,7 +414,7 @@ Partial Class T1E1
         Me.PrbsCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount5.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount5.Location = New System.Drawing.Point(457, 116)
         Me.PrbsCount5.Name = "PrbsCount5"
         Me.PrbsCount5.Size = New System.Drawing.Size(48, 21)
@@ -432,7 +432,7 @@ Partial Class T1E1
         Me.PrbsCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount4.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount4.Location = New System.Drawing.Point(376, 116)
         Me.PrbsCount4.Name = "PrbsCount4"
         Me.PrbsCount4.Size = New System.Drawing.Size(48, 21)
@@ -450,7 +450,7 @@ Partial Class T1E1
         Me.PrbsCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount3.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount3.Location = New System.Drawing.Point(295, 116)
         Me.PrbsCount3.Name = "PrbsCount3"
         Me.PrbsCount3.Size = New System.Drawing.Size(48, 21)
@@ -468,7 +468,7 @@ Partial Class T1E1
         Me.PrbsCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount2.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount2.Location = New System.Drawing.Point(214, 116)
         Me.PrbsCount2.Name = "PrbsCount2"
         Me.PrbsCount2.Size = New System.Drawing.Size(48, 21)
@@ -486,7 +486,7 @@ Partial Class T1E1
         Me.PrbsCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount1.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsCount1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsCount1.Location = New System.Drawing.Point(133, 116)
         Me.PrbsCount1.Name = "PrbsCount1"
         Me.PrbsCount1.Size = New System.Drawing.Size(48, 21)
@@ -570,7 +570,7 @@ Partial Class T1E1
         Me.PrbsAnalyzer7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsAnalyzer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsAnalyzer7.ForeColor = System.Drawing.Color.Black
-        Me.PrbsAnalyzer7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsAnalyzer7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsAnalyzer7.ItemHeight = 13
         Me.PrbsAnalyzer7.Location = New System.Drawing.Point(587, 94)
         Me.PrbsAnalyzer7.MaxDropDownItems = 15
@@ -593,7 +593,7 @@ Partial Class T1E1
         Me.PrbsAnalyzer6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsAnalyzer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsAnalyzer6.ForeColor = System.Drawing.Color.Black
-        Me.PrbsAnalyzer6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsAnalyzer6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsAnalyzer6.ItemHeight = 13
         Me.PrbsAnalyzer6.Location = New System.Drawing.Point(506, 94)
         Me.PrbsAnalyzer6.MaxDropDownItems = 15
@@ -616,7 +616,7 @@ Partial Class T1E1
         Me.PrbsAnalyzer5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsAnalyzer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsAnalyzer5.ForeColor = System.Drawing.Color.Black
-        Me.PrbsAnalyzer5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsAnalyzer5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsAnalyzer5.ItemHeight = 13
         Me.PrbsAnalyzer5.Location = New System.Drawing.Point(425, 94)
         Me.PrbsAnalyzer5.MaxDropDownItems = 15
@@ -639,7 +639,7 @@ Partial Class T1E1
         Me.PrbsStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus7.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsStatus7.Location = New System.Drawing.Point(587, 116)
         Me.PrbsStatus7.Name = "PrbsStatus7"
         Me.PrbsStatus7.Size = New System.Drawing.Size(32, 21)
@@ -658,7 +658,7 @@ Partial Class T1E1
         Me.PrbsStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus6.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsStatus6.Location = New System.Drawing.Point(506, 116)
         Me.PrbsStatus6.Name = "PrbsStatus6"
         Me.PrbsStatus6.Size = New System.Drawing.Size(32, 21)
@@ -677,7 +677,7 @@ Partial Class T1E1
         Me.PrbsStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus5.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PrbsStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PrbsStatus5.Location = New System.Drawing.Point(425, 116)
         Me.PrbsStatus5.Name = "PrbsStatus5"
         Me.PrbsStatus5.Size = New System.Drawing.Size(32, 21)
@@ -696,7 +696,7 @@ Partial Class T1E1
         Me.PrbsGenerator7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsGenerator7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsGenerator7.ForeColor = System.Drawing.Color.Black
-        Me.PrbsGenerator7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsGenerator7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsGenerator7.ItemHeight = 13
         Me.PrbsGenerator7.Location = New System.Drawing.Point(587, 72)
         Me.PrbsGenerator7.MaxDropDownItems = 15
@@ -718,7 +718,7 @@ Partial Class T1E1
         Me.PrbsGenerator6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsGenerator6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsGenerator6.ForeColor = System.Drawing.Color.Black
-        Me.PrbsGenerator6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsGenerator6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsGenerator6.ItemHeight = 13
         Me.PrbsGenerator6.Location = New System.Drawing.Point(506, 72)
         Me.PrbsGenerator6.MaxDropDownItems = 15
@@ -740,7 +740,7 @@ Partial Class T1E1
         Me.PrbsGenerator5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PrbsGenerator5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsGenerator5.ForeColor = System.Drawing.Color.Black
-        Me.PrbsGenerator5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.PrbsGenerator5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PrbsGenerator5.ItemHeight = 13
         Me.PrbsGenerator5.Location = New System.Drawing.Point(425, 72)
         Me.PrbsGenerator5.MaxDropDownItems = 15
@@ -762,7 +762,7 @@ Partial Class T1E1
         Me.ForceAis7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis7.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.ForceAis7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis7.ItemHeight = 13
         Me.ForceAis7.Location = New System.Drawing.Point(587, 49)
         Me.ForceAis7.MaxDropDownItems = 15
@@ -785,7 +785,7 @@ Partial Class T1E1
         Me.ForceAis6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis6.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.ForceAis6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis6.ItemHeight = 13
         Me.ForceAis6.Location = New System.Drawing.Point(506, 49)
         Me.ForceAis6.MaxDropDownItems = 15
@@ -808,7 +808,7 @@ Partial Class T1E1
         Me.ForceAis5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis5.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.ForceAis5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis5.ItemHeight = 13
         Me.ForceAis5.Location = New System.Drawing.Point(425, 49)
         Me.ForceAis5.MaxDropDownItems = 15
@@ -831,7 +831,7 @@ Partial Class T1E1
         Me.Loopback7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback7.ForeColor = System.Drawing.Color.Black
-        Me.Loopback7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.Loopback7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.Loopback7.ItemHeight = 13
         Me.Loopback7.Location = New System.Drawing.Point(587, 28)
     End Sub

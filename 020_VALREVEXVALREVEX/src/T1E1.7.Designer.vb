@@ -26,7 +26,7 @@ Partial Class T1E1
         Me.BpvSeconds7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds7.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds7.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds7.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds7.Location = New System.Drawing.Point(587, 71)
         Me.BpvSeconds7.Name = "BpvSeconds7"
         Me.BpvSeconds7.Size = New System.Drawing.Size(80, 21)
@@ -45,7 +45,7 @@ Partial Class T1E1
         Me.BpvSeconds6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds6.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds6.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds6.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds6.Location = New System.Drawing.Point(506, 71)
         Me.BpvSeconds6.Name = "BpvSeconds6"
         Me.BpvSeconds6.Size = New System.Drawing.Size(80, 21)
@@ -64,7 +64,7 @@ Partial Class T1E1
         Me.BpvSeconds5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds5.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds5.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds5.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds5.Location = New System.Drawing.Point(425, 71)
         Me.BpvSeconds5.Name = "BpvSeconds5"
         Me.BpvSeconds5.Size = New System.Drawing.Size(80, 21)
@@ -83,7 +83,7 @@ Partial Class T1E1
         Me.T1E1Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status7.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status7.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status7.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status7.Location = New System.Drawing.Point(587, 50)
         Me.T1E1Status7.Name = "T1E1Status7"
         Me.T1E1Status7.Size = New System.Drawing.Size(80, 21)
@@ -101,7 +101,7 @@ Partial Class T1E1
         Me.T1E1Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status6.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status6.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status6.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status6.Location = New System.Drawing.Point(506, 50)
         Me.T1E1Status6.Name = "T1E1Status6"
         Me.T1E1Status6.Size = New System.Drawing.Size(80, 21)
@@ -119,7 +119,7 @@ Partial Class T1E1
         Me.T1E1Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status5.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status5.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status5.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status5.Location = New System.Drawing.Point(425, 50)
         Me.T1E1Status5.Name = "T1E1Status5"
         Me.T1E1Status5.Size = New System.Drawing.Size(80, 21)
@@ -137,7 +137,7 @@ Partial Class T1E1
         Me.AlarmEnable7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable7.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable7.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable7.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable7.ItemHeight = 13
         Me.AlarmEnable7.Location = New System.Drawing.Point(587, 29)
         Me.AlarmEnable7.MaxDropDownItems = 15
@@ -160,7 +160,7 @@ Partial Class T1E1
         Me.AlarmEnable6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable6.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable6.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable6.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable6.ItemHeight = 13
         Me.AlarmEnable6.Location = New System.Drawing.Point(506, 29)
         Me.AlarmEnable6.MaxDropDownItems = 15
@@ -183,7 +183,7 @@ Partial Class T1E1
         Me.AlarmEnable5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable5.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable5.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable5.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable5.ItemHeight = 13
         Me.AlarmEnable5.Location = New System.Drawing.Point(425, 29)
         Me.AlarmEnable5.MaxDropDownItems = 15
@@ -344,7 +344,7 @@ Partial Class T1E1
         Me.BpvSeconds4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds4.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds4.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds4.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds4.Location = New System.Drawing.Point(344, 70)
         Me.BpvSeconds4.Name = "BpvSeconds4"
         Me.BpvSeconds4.Size = New System.Drawing.Size(80, 21)
@@ -363,7 +363,7 @@ Partial Class T1E1
         Me.BpvSeconds3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds3.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds3.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds3.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds3.Location = New System.Drawing.Point(263, 70)
         Me.BpvSeconds3.Name = "BpvSeconds3"
         Me.BpvSeconds3.Size = New System.Drawing.Size(80, 21)
@@ -382,7 +382,7 @@ Partial Class T1E1
         Me.BpvSeconds2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds2.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds2.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds2.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds2.Location = New System.Drawing.Point(182, 70)
         Me.BpvSeconds2.Name = "BpvSeconds2"
         Me.BpvSeconds2.Size = New System.Drawing.Size(80, 21)
@@ -401,7 +401,7 @@ Partial Class T1E1
         Me.BpvSeconds1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvSeconds1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvSeconds1.ForeColor = System.Drawing.Color.Black
-        Me.BpvSeconds1.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvSeconds1.FormatToType = valrevexLabel.FormatType.None
         Me.BpvSeconds1.Location = New System.Drawing.Point(101, 70)
         Me.BpvSeconds1.Name = "BpvSeconds1"
         Me.BpvSeconds1.Size = New System.Drawing.Size(80, 21)
@@ -431,7 +431,7 @@ Partial Class T1E1
         Me.T1E1Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status4.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status4.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status4.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status4.Location = New System.Drawing.Point(344, 49)
         Me.T1E1Status4.Name = "T1E1Status4"
         Me.T1E1Status4.Size = New System.Drawing.Size(80, 21)
@@ -449,7 +449,7 @@ Partial Class T1E1
         Me.T1E1Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status3.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status3.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status3.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status3.Location = New System.Drawing.Point(263, 49)
         Me.T1E1Status3.Name = "T1E1Status3"
         Me.T1E1Status3.Size = New System.Drawing.Size(80, 21)
@@ -467,7 +467,7 @@ Partial Class T1E1
         Me.T1E1Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status2.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status2.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status2.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status2.Location = New System.Drawing.Point(182, 49)
         Me.T1E1Status2.Name = "T1E1Status2"
         Me.T1E1Status2.Size = New System.Drawing.Size(80, 21)
@@ -485,7 +485,7 @@ Partial Class T1E1
         Me.T1E1Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1E1Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1E1Status1.ForeColor = System.Drawing.Color.Black
-        Me.T1E1Status1.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1E1Status1.FormatToType = valrevexLabel.FormatType.None
         Me.T1E1Status1.Location = New System.Drawing.Point(101, 49)
         Me.T1E1Status1.Name = "T1E1Status1"
         Me.T1E1Status1.Size = New System.Drawing.Size(80, 21)
@@ -515,7 +515,7 @@ Partial Class T1E1
         Me.AlarmEnable4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable4.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable4.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable4.ItemHeight = 13
         Me.AlarmEnable4.Location = New System.Drawing.Point(344, 28)
         Me.AlarmEnable4.MaxDropDownItems = 15
@@ -538,7 +538,7 @@ Partial Class T1E1
         Me.AlarmEnable3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable3.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable3.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable3.ItemHeight = 13
         Me.AlarmEnable3.Location = New System.Drawing.Point(263, 28)
         Me.AlarmEnable3.MaxDropDownItems = 15
@@ -561,7 +561,7 @@ Partial Class T1E1
         Me.AlarmEnable2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable2.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable2.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable2.ItemHeight = 13
         Me.AlarmEnable2.Location = New System.Drawing.Point(182, 28)
         Me.AlarmEnable2.MaxDropDownItems = 15
@@ -584,7 +584,7 @@ Partial Class T1E1
         Me.AlarmEnable1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmEnable1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmEnable1.ForeColor = System.Drawing.Color.Black
-        Me.AlarmEnable1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlarmEnable1.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmEnable1.ItemHeight = 13
         Me.AlarmEnable1.Location = New System.Drawing.Point(101, 28)
         Me.AlarmEnable1.MaxDropDownItems = 15

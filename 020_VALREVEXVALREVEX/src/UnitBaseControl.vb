@@ -41,7 +41,7 @@ Public Partial Class UnitBaseControl
     <CLSCompliant(False)>
     Private Event Navigate As NavigateHandler Implements IUnitCustomControl.OnNavigate
 
-    Protected Overridable Property H7System() As Service.Data.IServer
+    Protected Overridable Property H7System() As Service.Data.IServer Implements IUnitCustomControl.H7System
         Get
             Return Me.m_H7System
         End Get
@@ -54,7 +54,7 @@ Public Partial Class UnitBaseControl
     ''' Setting a unit first resets everything from the previous one. Setting Nothing leaves the
     ''' control reset and inactive.
     ''' </summary>
-    Protected Overridable Property Unit() As Service.Data.IUnit
+    Protected Overridable Property Unit() As Service.Data.IUnit Implements IUnitCustomControl.Unit
         Set(ByVal Value As Service.Data.IUnit)
             Try
                 GUIDebug.AddMessage(Function() Me.m_Active, "CDAXv3", Nothing)
@@ -135,13 +135,13 @@ Public Partial Class UnitBaseControl
         End Get
     End Property
 
-    Protected Overridable ReadOnly Property CanConfigure() As Boolean
+    Protected Overridable ReadOnly Property CanConfigure() As Boolean Implements IUnitCustomControl.CanConfigure
         Get
             Return Me.m_CanConfig
         End Get
     End Property
 
-    Protected Overridable ReadOnly Property CanUndo() As Boolean
+    Protected Overridable ReadOnly Property CanUndo() As Boolean Implements IUnitCustomControl.CanUndo
         Get
             Return Me.m_UndoIndicesCollection.Count > 0
         End Get
@@ -150,7 +150,7 @@ Public Partial Class UnitBaseControl
     ''' <summary>
     ''' Requires a companion with a nonzero ID and the same Option and Version as this unit.
     ''' </summary>
-    Protected Overridable ReadOnly Property CanConfigureBothSides() As Boolean
+    Protected Overridable ReadOnly Property CanConfigureBothSides() As Boolean Implements IUnitCustomControl.CanConfigureBothSides
         Get
             Try
                 If Me.m_Unit Is Nothing Then
@@ -221,12 +221,12 @@ Public Partial Class UnitBaseControl
         ' does nothing, subclasses override this mostly
     End Sub
 
-    Public Overridable Function GetDebugInfo(category As String) As String
+    Public Overridable Function GetDebugInfo(category As String) As String Implements IUnitCustomControl.GetDebugInfo
         Return ""
     End Function
 
 
-    Public Overridable Function GetDebugInfoCategories() As IList(Of String)
+    Public Overridable Function GetDebugInfoCategories() As IList(Of String) Implements IUnitCustomControl.GetDebugInfoCategories
         Dim categories as New List(Of String)
         categories.Add("default")
         categories.Add("vcicollections")
@@ -298,7 +298,7 @@ Public Partial Class UnitBaseControl
     ''' datapoint with NumberOfItems 3 yields three items with ArrayIndex 0, 1 and 2. Data is
     ''' Nothing when no unit is set or reading fails.
     ''' </summary>
-    Protected Overridable Sub Copy(ByRef Data As IList(Of InventoryItem))
+    Protected Overridable Sub Copy(ByRef Data As IList(Of InventoryItem)) Implements IUnitCustomControl.Copy
         Try
             Data = Nothing
             If Me.m_Unit IsNot Nothing Then
@@ -397,7 +397,9 @@ Public Partial Class UnitBaseControl
                                                         Try
                                                             ' A value the control rejects is skipped, and the
                                                             ' paste continues with the next match.
-                                                            dp.SetValue(CShort(dpInd), CShort(ArrInd), dpVal)
+                                                            ' SetValue is not part of the datapoint-control contract (about half the
+                                                            ' controls have it): called late-bound, a control without it throws here.
+                                                            CObj(dp).SetValue(CShort(dpInd), CShort(ArrInd), dpVal)
                                                         Catch
                                                         End Try
                                                         Exit For
@@ -473,7 +475,7 @@ Public Partial Class UnitBaseControl
     ''' sits at the same row of ValuesArray. With BothSides, each row is followed by one for the
     ''' companion, so the row count doubles. One undo entry is pushed per call that sends anything.
     ''' </summary>
-    Protected Overridable Sub Configure(ByVal BothSides As Boolean, ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array)
+    Protected Overridable Sub Configure(ByVal BothSides As Boolean, ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array) Implements IUnitCustomControl.Configure
         Dim ticktimerenb As Boolean = Me.m_TickTimer.Enabled
         Try
             Me.m_TickTimer.Enabled = False
@@ -589,7 +591,7 @@ Public Partial Class UnitBaseControl
     ''' Pops the latest Configure entry and asks each control listed in it for its undo values. The
     ''' arrays produced use the same row layout as Configure.
     ''' </summary>
-    Protected Overridable Sub Undo(ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array)
+    Protected Overridable Sub Undo(ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array) Implements IUnitCustomControl.Undo
 
         Dim ticktimerenb As Boolean = Me.m_TickTimer.Enabled
         Try
@@ -616,7 +618,7 @@ Public Partial Class UnitBaseControl
                 Dim grpIndex As Integer = CInt(IndicesFol.GetValue(fl, 0))
                 Dim dpCol As ValrevexControlsSet = Me.CollectionAt(collIndex)
                 If dpCol IsNot Nothing AndAlso dpCol.Enabled Then
-                    Dim dpCtrl As DatapointCustomControl = dpCol.Item(grpIndex)
+                    Dim dpCtrl As DatapointCustomControl = dpCol.ControlAt(grpIndex)
                     If dpCtrl IsNot Nothing AndAlso dpCtrl.UndoCount > 0 Then
                         NumOfUnds += dpCtrl.UndoCount
                     End If
@@ -641,7 +643,7 @@ Public Partial Class UnitBaseControl
                     Dim grpIndex As Integer = CInt(IndicesFol.GetValue(fl, 0))
                     Dim dpCol As ValrevexControlsSet = Me.CollectionAt(collIndex)
                     If dpCol IsNot Nothing AndAlso dpCol.Enabled Then
-                        Dim dpCtrl As DatapointCustomControl = dpCol.Item(grpIndex)
+                        Dim dpCtrl As DatapointCustomControl = dpCol.ControlAt(grpIndex)
                         Dim indices As Array = Nothing
                         Dim values As Array = Nothing
                         dpCtrl.Undo(values, indices)
@@ -816,7 +818,7 @@ Public Partial Class UnitBaseControl
 
     End Sub
 
-    Protected Property UnitCompanion() As Service.Data.IUnit
+    Protected Property UnitCompanion() As Service.Data.IUnit Implements IUnitCustomControl.UnitCompanion
         Get
             Return Me.m_UnitCompanion
         End Get
@@ -832,7 +834,11 @@ Public Partial Class UnitBaseControl
     Public Sub SuspendDrawing()
 
         If Me.SuspendCounter = 0 Then
-            SendMessage(CInt(Me.Handle), WM_SETREDRAW, 0, 0)
+            Try
+                SendMessage(CInt(Me.Handle), WM_SETREDRAW, 0, 0)
+            Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+                ' No user32 here: drawing is not suspended, the final Refresh repaints.
+            End Try
         End If
         Me.SuspendCounter += 1
 
@@ -843,7 +849,10 @@ Public Partial Class UnitBaseControl
         Me.SuspendCounter -= 1
 
         If Me.SuspendCounter = 0 Then
-            SendMessage(CInt(Me.Handle), WM_SETREDRAW, -1, 0)
+            Try
+                SendMessage(CInt(Me.Handle), WM_SETREDRAW, -1, 0)
+            Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            End Try
             Me.Refresh()
         End If
 
@@ -891,7 +900,7 @@ Public Partial Class UnitBaseControl
 
                 ' Controls added after a unit is set are initialised at once.
                 If Me.m_Unit IsNot Nothing Then
-                    ValrevexCtrl.Init(Me.m_Unit)
+                    ValrevexCtrl.Init(Me.m_Unit, Nothing)
                 End If
 
             End If
@@ -1061,9 +1070,31 @@ Public Partial Class UnitBaseControl
     Private m_PrintPen As Drawing.Pen = Nothing
     Private m_PrintSf As Drawing.StringFormat = Nothing
     Private m_HeaderFont As Font = Nothing
-    Private m_UnitId As ULong = 0
-    Private m_UnitOption As Integer = -1
+    Protected m_UnitId As ULong = 0
+    Protected m_UnitOption As Integer = -1
     Private m_ResetState As Boolean = True
+    Private m_Unit As Service.Data.IUnit = Nothing
+    Private m_UnitCompanion As Service.Data.IUnit = Nothing
+    Private m_H7System As Service.Data.IServer = Nothing
+    Private m_UnitType As String = Nothing
+    Protected m_Local As Boolean = False
+    Private m_PathElements As Integer() = Nothing
+    Private m_ClearedPathElements As Boolean() = Nothing
+    Protected m_ValrevexCollections As ArrayList
+    Private m_SelectedCollectionIndex As Integer = 0
+    Private m_Active As Boolean = False
+    Protected m_CanConfig As Boolean = False
+    Protected m_Configuring As Boolean = False
+    Private m_Refreshing As Boolean = False
+    Protected m_UndoIndicesCollection As Collection
+    Protected m_UndoBothSidesCollection As Collection
+    Private m_NoDataTime As Date = Date.MaxValue
+
+    ' Windows DLLs: CaptureImage copies the screen with BitBlt, Suspend/ResumeDrawing send
+    ' WM_SETREDRAW. Where they are missing (no user32/gdi32), the callers fall back.
+    Private Declare Function BitBlt Lib "gdi32" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
+    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Const WM_SETREDRAW As Integer = &HB
 
     Private ReadOnly Property SelectedCollection() As ValrevexControlsSet
         Get
@@ -1113,10 +1144,18 @@ Public Partial Class UnitBaseControl
 
             Dim srcHDC As IntPtr = OldG.GetHdc()
             Dim trgtHDC As IntPtr = NewG.GetHdc()
-            BitBlt(trgtHDC, 0, 0, Me.Width, Me.Height, srcHDC, 0, 0, 13369376)
+            Dim copied As Boolean = False
+            Try
+                copied = BitBlt(trgtHDC, 0, 0, Me.Width, Me.Height, srcHDC, 0, 0, 13369376)
+            Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            End Try
             ' The device contexts are released before the Graphics objects are disposed.
             OldG.ReleaseHdc(srcHDC)
             NewG.ReleaseHdc(trgtHDC)
+            If Not copied Then
+                ' No gdi32 here: the control draws itself into the bitmap.
+                Me.DrawToBitmap(CType(retImage, Bitmap), New Rectangle(0, 0, Me.Width, Me.Height))
+            End If
         Finally
             If OldG IsNot Nothing Then
                 OldG.Dispose()

@@ -163,7 +163,7 @@ Public Class ValrevexControlsSet
     ''' <param name="ResetControls">Boolean To reconstrain the Set to any controls (closing the shared control usually)</param>
     ''' <param name="ResetDataOnly">Boolean To reset the DATA only, without reinitialize the show tree</param>
     ''' <remarks>ResetDataOnly apply only on Datapoints Controls</remarks>
-    Public Sub Reset(ByVal ResetControls As Boolean, ByVal ResetDataOnly As Boolean)
+    Public Sub Reset(Optional ByVal ResetControls As Boolean = True, Optional ByVal ResetDataOnly As Boolean = False)
         Try
             ' Reset the Set
             m_Enabled = True
@@ -174,10 +174,12 @@ Public Class ValrevexControlsSet
             If ResetControls Then
                 For Each Ctrl As DatapointCustomControl In Controls
                     Try
+                        ' Reset and ResetData are not part of the datapoint-control contract (not
+                        ' every control has them): called by name, a control without them throws.
                         If ResetDataOnly Then
-                            CType(Ctrl, valrevexCustomControl).ResetData()
+                            CallByName(Ctrl, "ResetData", CallType.Method)
                         Else
-                            CType(Ctrl, valrevexCustomControl).Reset()
+                            CallByName(Ctrl, "Reset", CallType.Method)
                         End If
                     Catch
                     End Try
@@ -186,7 +188,7 @@ Public Class ValrevexControlsSet
                 If Not (ResetDataOnly) Then
                     For Each Ctrl As valrevexCustomControl In Headers
                         Try
-                            Ctrl.Reset()
+                            CallByName(Ctrl, "Reset", CallType.Method)
                         Catch
                         End Try
                     Next

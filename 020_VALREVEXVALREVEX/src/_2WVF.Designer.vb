@@ -239,7 +239,7 @@ Partial Class _2WVF
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.Location = New System.Drawing.Point(157, 20)
         Me.Channel.MaxDropDownItems = 26
         Me.Channel.Name = "Channel"
@@ -290,7 +290,7 @@ Partial Class _2WVF
         Me.Nboc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Nboc.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Nboc.ForeColor = System.Drawing.Color.Black
-        Me.Nboc.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Nboc.FormatToType = valrevexComboBox.FormatType.None
         Me.Nboc.Location = New System.Drawing.Point(128, 43)
         Me.Nboc.MaxDropDownItems = 10
         Me.Nboc.Name = "Nboc"
@@ -309,7 +309,7 @@ Partial Class _2WVF
         Me.Impedance.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Impedance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Impedance.ForeColor = System.Drawing.Color.Black
-        Me.Impedance.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Impedance.FormatToType = valrevexComboBox.FormatType.None
         Me.Impedance.Location = New System.Drawing.Point(128, 20)
         Me.Impedance.MaxDropDownItems = 10
         Me.Impedance.Name = "Impedance"
@@ -416,7 +416,7 @@ Partial Class _2WVF
         Me.M_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status.ForeColor = System.Drawing.Color.Black
-        Me.M_Status.FormatToType = valrevexLabel.FormatType.Switch
+        Me.M_Status.FormatToType = valrevexLabel.FormatType.None
         Me.M_Status.Location = New System.Drawing.Point(112, 48)
         Me.M_Status.Name = "M_Status"
         Me.M_Status.Size = New System.Drawing.Size(110, 21)
@@ -434,7 +434,7 @@ Partial Class _2WVF
         Me.E_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status.ForeColor = System.Drawing.Color.Black
-        Me.E_Status.FormatToType = valrevexLabel.FormatType.Switch
+        Me.E_Status.FormatToType = valrevexLabel.FormatType.None
         Me.E_Status.Location = New System.Drawing.Point(112, 24)
         Me.E_Status.Name = "E_Status"
         Me.E_Status.Size = New System.Drawing.Size(110, 21)
@@ -491,7 +491,7 @@ Partial Class _2WVF
         Me.SignallingMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingMode.ForeColor = System.Drawing.Color.Black
-        Me.SignallingMode.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.SignallingMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingMode.Location = New System.Drawing.Point(157, 20)
         Me.SignallingMode.MaxDropDownItems = 10
         Me.SignallingMode.Name = "SignallingMode"
@@ -522,7 +522,7 @@ Partial Class _2WVF
         Me.XmtSigTestMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtSigTestMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigTestMode.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigTestMode.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtSigTestMode.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtSigTestMode.Location = New System.Drawing.Point(144, 64)
         Me.XmtSigTestMode.MaxDropDownItems = 10
         Me.XmtSigTestMode.Name = "XmtSigTestMode"
@@ -553,7 +553,7 @@ Partial Class _2WVF
         Me.RcvSigTestMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvSigTestMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigTestMode.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigTestMode.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.RcvSigTestMode.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvSigTestMode.ItemHeight = 13
         Me.RcvSigTestMode.Location = New System.Drawing.Point(144, 88)
         Me.RcvSigTestMode.MaxDropDownItems = 10
@@ -606,7 +606,7 @@ Partial Class _2WVF
         Me.NeedClearTest.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NeedClearTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NeedClearTest.ForeColor = System.Drawing.Color.Black
-        Me.NeedClearTest.FormatToType = valrevexLabel.FormatType.Integer
+        Me.NeedClearTest.FormatToType = valrevexLabel.FormatType.Int
         Me.NeedClearTest.Location = New System.Drawing.Point(12, 12)
         Me.NeedClearTest.Name = "NeedClearTest"
         Me.NeedClearTest.Size = New System.Drawing.Size(12, 12)
@@ -625,7 +625,7 @@ Partial Class _2WVF
         Me.Access.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Access.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access.ForeColor = System.Drawing.Color.Black
-        Me.Access.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Access.FormatToType = valrevexComboBox.FormatType.None
         Me.Access.Location = New System.Drawing.Point(144, 20)
         Me.Access.MaxDropDownItems = 10
         Me.Access.Name = "Access"
@@ -644,7 +644,7 @@ Partial Class _2WVF
         Me.Loopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.Location = New System.Drawing.Point(144, 42)
         Me.Loopback.MaxDropDownItems = 10
         Me.Loopback.Name = "Loopback"
@@ -722,7 +722,7 @@ Partial Class _2WVF
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Int
         Me.ValrevexLabel1.Location = New System.Drawing.Point(114, 20)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(110, 21)
@@ -751,7 +751,7 @@ Partial Class _2WVF
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Integer
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Int
         Me.UnitTemperature.Location = New System.Drawing.Point(114, 44)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(110, 21)

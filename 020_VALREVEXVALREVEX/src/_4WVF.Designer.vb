@@ -431,7 +431,7 @@ Partial Class _4WVF
         Me.Channel2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel2.ForeColor = System.Drawing.Color.Black
-        Me.Channel2.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.Channel2.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel2.Location = New System.Drawing.Point(163, 18)
         Me.Channel2.MaxDropDownItems = 26
         Me.Channel2.Name = "Channel2"
@@ -465,7 +465,7 @@ Partial Class _4WVF
         Me.Channel1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel1.ForeColor = System.Drawing.Color.Black
-        Me.Channel1.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.Channel1.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel1.Location = New System.Drawing.Point(40, 18)
         Me.Channel1.MaxDropDownItems = 26
         Me.Channel1.Name = "Channel1"
@@ -528,7 +528,7 @@ Partial Class _4WVF
         Me.NeedClearTest.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NeedClearTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NeedClearTest.ForeColor = System.Drawing.Color.Black
-        Me.NeedClearTest.FormatToType = VALREVEX.valrevexLabel.FormatType.Uint32
+        Me.NeedClearTest.FormatToType = valrevexLabel.FormatType.None
         Me.NeedClearTest.Location = New System.Drawing.Point(16, 16)
         Me.NeedClearTest.Name = "NeedClearTest"
         Me.NeedClearTest.Size = New System.Drawing.Size(12, 12)
@@ -547,7 +547,7 @@ Partial Class _4WVF
         Me.cbLoopback2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.cbLoopback2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbLoopback2.ForeColor = System.Drawing.Color.Black
-        Me.cbLoopback2.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.cbLoopback2.FormatToType = valrevexComboBox.FormatType.None
         Me.cbLoopback2.Location = New System.Drawing.Point(174, 53)
         Me.cbLoopback2.MaxDropDownItems = 10
         Me.cbLoopback2.Name = "cbLoopback2"
@@ -568,7 +568,7 @@ Partial Class _4WVF
         Me.cbLoopback.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.cbLoopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbLoopback.ForeColor = System.Drawing.Color.Black
-        Me.cbLoopback.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.cbLoopback.FormatToType = valrevexComboBox.FormatType.None
         Me.cbLoopback.Location = New System.Drawing.Point(94, 53)
         Me.cbLoopback.MaxDropDownItems = 10
         Me.cbLoopback.Name = "cbLoopback"
@@ -609,7 +609,7 @@ Partial Class _4WVF
         Me.Access2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Access2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access2.ForeColor = System.Drawing.Color.Black
-        Me.Access2.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.Access2.FormatToType = valrevexComboBox.FormatType.None
         Me.Access2.Location = New System.Drawing.Point(174, 28)
         Me.Access2.MaxDropDownItems = 10
         Me.Access2.Name = "Access2"
@@ -630,7 +630,7 @@ Partial Class _4WVF
         Me.Access1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Access1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access1.ForeColor = System.Drawing.Color.Black
-        Me.Access1.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.Access1.FormatToType = valrevexComboBox.FormatType.None
         Me.Access1.Location = New System.Drawing.Point(94, 28)
         Me.Access1.MaxDropDownItems = 10
         Me.Access1.Name = "Access1"
@@ -663,7 +663,7 @@ Partial Class _4WVF
         Me.RcvSigTestMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvSigTestMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigTestMode1.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigTestMode1.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.RcvSigTestMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvSigTestMode1.ItemHeight = 13
         Me.RcvSigTestMode1.Location = New System.Drawing.Point(94, 103)
         Me.RcvSigTestMode1.MaxDropDownItems = 10
@@ -685,7 +685,7 @@ Partial Class _4WVF
         Me.RcvSigTestMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvSigTestMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigTestMode2.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigTestMode2.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.RcvSigTestMode2.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvSigTestMode2.Location = New System.Drawing.Point(174, 103)
         Me.RcvSigTestMode2.MaxDropDownItems = 10
         Me.RcvSigTestMode2.Name = "RcvSigTestMode2"
@@ -706,7 +706,7 @@ Partial Class _4WVF
         Me.XmtSigTestMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtSigTestMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigTestMode1.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigTestMode1.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.XmtSigTestMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtSigTestMode1.Location = New System.Drawing.Point(94, 78)
         Me.XmtSigTestMode1.MaxDropDownItems = 10
         Me.XmtSigTestMode1.Name = "XmtSigTestMode1"
@@ -727,7 +727,7 @@ Partial Class _4WVF
         Me.XmtSigTestMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtSigTestMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigTestMode2.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigTestMode2.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.XmtSigTestMode2.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtSigTestMode2.Location = New System.Drawing.Point(174, 78)
         Me.XmtSigTestMode2.MaxDropDownItems = 10
         Me.XmtSigTestMode2.Name = "XmtSigTestMode2"
@@ -847,7 +847,7 @@ Partial Class _4WVF
         Me.SignallingType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingType.ForeColor = System.Drawing.Color.Black
-        Me.SignallingType.FormatToType = VALREVEX.valrevexComboBox.FormatType.Uint32
+        Me.SignallingType.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingType.Location = New System.Drawing.Point(108, 28)
         Me.SignallingType.MaxDropDownItems = 10
         Me.SignallingType.Name = "SignallingType"
@@ -900,7 +900,7 @@ Partial Class _4WVF
         Me.E_Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status2.ForeColor = System.Drawing.Color.Black
-        Me.E_Status2.FormatToType = VALREVEX.valrevexLabel.FormatType.Hex
+        Me.E_Status2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.E_Status2.Location = New System.Drawing.Point(174, 29)
         Me.E_Status2.Name = "E_Status2"
         Me.E_Status2.Size = New System.Drawing.Size(75, 21)
@@ -938,7 +938,7 @@ Partial Class _4WVF
         Me.M_Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status2.ForeColor = System.Drawing.Color.Black
-        Me.M_Status2.FormatToType = VALREVEX.valrevexLabel.FormatType.Hex
+        Me.M_Status2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.M_Status2.Location = New System.Drawing.Point(174, 53)
         Me.M_Status2.Name = "M_Status2"
         Me.M_Status2.Size = New System.Drawing.Size(75, 21)
@@ -956,7 +956,7 @@ Partial Class _4WVF
         Me.E_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status1.ForeColor = System.Drawing.Color.Black
-        Me.E_Status1.FormatToType = VALREVEX.valrevexLabel.FormatType.Hex
+        Me.E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.E_Status1.Location = New System.Drawing.Point(94, 29)
         Me.E_Status1.Name = "E_Status1"
         Me.E_Status1.Size = New System.Drawing.Size(75, 21)
@@ -974,7 +974,7 @@ Partial Class _4WVF
         Me.M_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status1.ForeColor = System.Drawing.Color.Black
-        Me.M_Status1.FormatToType = VALREVEX.valrevexLabel.FormatType.Hex
+        Me.M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.M_Status1.Location = New System.Drawing.Point(94, 53)
         Me.M_Status1.Name = "M_Status1"
         Me.M_Status1.Size = New System.Drawing.Size(75, 21)
@@ -1016,7 +1016,7 @@ Partial Class _4WVF
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = VALREVEX.valrevexLabel.FormatType.Uint32
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(94, 43)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(154, 21)
@@ -1133,7 +1133,7 @@ Partial Class _4WVF
         Me.RcvdAddress.Enabled = False
         Me.RcvdAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvdAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvdAddress.FormatToType = VALREVEX.valrevexLabel.FormatType.Uint32
+        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.None
         Me.RcvdAddress.Location = New System.Drawing.Point(163, 80)
         Me.RcvdAddress.Name = "RcvdAddress"
         Me.RcvdAddress.Size = New System.Drawing.Size(68, 21)
@@ -1213,7 +1213,7 @@ Partial Class _4WVF
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = VALREVEX.valrevexLabel.FormatType.Uint32
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(94, 19)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(154, 21)

@@ -273,8 +273,8 @@ Public Partial Class _4WVF
             grbSignallingMonitor.Enabled = False
             lblE_Status.Text = "E Lead"
             lblM_Status.Text = "M Lead"
-            E_Status1.FormatToType = valrevexLabel.FormatType.Hex
-            M_Status1.FormatToType = valrevexLabel.FormatType.Hex
+            E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
+            M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
             DisableCtrlAndColor(E_Status1)
             DisableCtrlAndColor(E_Status2)
             DisableCtrlAndColor(M_Status1)
@@ -344,8 +344,8 @@ Public Partial Class _4WVF
 
             lblCh2M.Enabled = False
 
-            E_Status1.FormatToType = valrevexLabel.FormatType.Hex
-            M_Status1.FormatToType = valrevexLabel.FormatType.Hex
+            E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
+            M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
             DisableCtrlAndColor(E_Status2)
             DisableCtrlAndColor(M_Status2)
 
@@ -390,8 +390,8 @@ Public Partial Class _4WVF
             lblM_Status.Text = "M Lead"
 
             lblCh2M.Enabled = False
-            E_Status1.FormatToType = valrevexLabel.FormatType.Hex
-            M_Status1.FormatToType = valrevexLabel.FormatType.Hex
+            E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
+            M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
             DisableCtrlAndColor(E_Status2)
             DisableCtrlAndColor(M_Status2)
 
@@ -439,8 +439,8 @@ Public Partial Class _4WVF
 
             lblE_Status.Text = "XMT Signaling"
             lblM_Status.Text = "RCV Signaling"
-            E_Status1.FormatToType = valrevexLabel.FormatType.Uint32
-            M_Status1.FormatToType = valrevexLabel.FormatType.Uint32
+            E_Status1.FormatToType = valrevexLabel.FormatType.None
+            M_Status1.FormatToType = valrevexLabel.FormatType.None
             DisableCtrlAndColor(E_Status2)
             DisableCtrlAndColor(M_Status2)
             ' Clears text shown under the previous format.
@@ -534,8 +534,8 @@ Public Partial Class _4WVF
             lblE_Status.Text = "E Lead"
             lblM_Status.Text = "M Lead"
             lblCh2M.Enabled = True
-            E_Status1.FormatToType = valrevexLabel.FormatType.Hex
-            M_Status1.FormatToType = valrevexLabel.FormatType.Hex
+            E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
+            M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
             E_Status2.Enabled = True
             M_Status2.Enabled = True
 
@@ -582,8 +582,8 @@ Public Partial Class _4WVF
             lblE_Status.Text = "E Lead"
             lblM_Status.Text = "M Lead"
             lblCh2M.Enabled = True
-            E_Status1.FormatToType = valrevexLabel.FormatType.Hex
-            M_Status1.FormatToType = valrevexLabel.FormatType.Hex
+            E_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
+            M_Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
             E_Status2.Enabled = True
             M_Status2.Enabled = True
 

@@ -318,7 +318,7 @@ Partial Class _4WVF08
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(124, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(106, 21)
@@ -348,7 +348,7 @@ Partial Class _4WVF08
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(124, 38)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(106, 21)
@@ -448,7 +448,7 @@ Partial Class _4WVF08
         Me.RcvAddress1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvAddress1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvAddress1.ForeColor = System.Drawing.Color.Black
-        Me.RcvAddress1.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvAddress1.FormatToType = valrevexLabel.FormatType.None
         Me.RcvAddress1.Location = New System.Drawing.Point(134, 91)
         Me.RcvAddress1.Name = "RcvAddress1"
         Me.RcvAddress1.Size = New System.Drawing.Size(80, 21)
@@ -606,7 +606,7 @@ Partial Class _4WVF08
         Me.E_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status1.ForeColor = System.Drawing.Color.Black
-        Me.E_Status1.FormatToType = valrevexLabel.FormatType.Bits
+        Me.E_Status1.FormatToType = valrevexLabel.FormatType.None
         Me.E_Status1.Location = New System.Drawing.Point(124, 17)
         Me.E_Status1.Name = "E_Status1"
         Me.E_Status1.Size = New System.Drawing.Size(106, 21)
@@ -624,7 +624,7 @@ Partial Class _4WVF08
         Me.M_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status1.ForeColor = System.Drawing.Color.Black
-        Me.M_Status1.FormatToType = valrevexLabel.FormatType.Bits
+        Me.M_Status1.FormatToType = valrevexLabel.FormatType.None
         Me.M_Status1.Location = New System.Drawing.Point(124, 41)
         Me.M_Status1.Name = "M_Status1"
         Me.M_Status1.Size = New System.Drawing.Size(106, 21)
@@ -685,7 +685,7 @@ Partial Class _4WVF08
         Me.OffHookPattern1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OffHookPattern1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OffHookPattern1.ForeColor = System.Drawing.Color.Black
-        Me.OffHookPattern1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.OffHookPattern1.FormatToType = valrevexComboBox.FormatType.None
         Me.OffHookPattern1.Location = New System.Drawing.Point(124, 63)
         Me.OffHookPattern1.MaxDropDownItems = 5
         Me.OffHookPattern1.Name = "OffHookPattern1"
@@ -720,7 +720,7 @@ Partial Class _4WVF08
         Me.OnHookPattern1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OnHookPattern1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OnHookPattern1.ForeColor = System.Drawing.Color.Black
-        Me.OnHookPattern1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.OnHookPattern1.FormatToType = valrevexComboBox.FormatType.None
         Me.OnHookPattern1.Location = New System.Drawing.Point(124, 41)
         Me.OnHookPattern1.MaxDropDownItems = 5
         Me.OnHookPattern1.Name = "OnHookPattern1"
@@ -755,7 +755,7 @@ Partial Class _4WVF08
         Me.SignallingType1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingType1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingType1.ForeColor = System.Drawing.Color.Black
-        Me.SignallingType1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SignallingType1.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingType1.Location = New System.Drawing.Point(124, 19)
         Me.SignallingType1.MaxDropDownItems = 5
         Me.SignallingType1.Name = "SignallingType1"
@@ -803,7 +803,7 @@ Partial Class _4WVF08
         Me.PCMcode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcode1.ForeColor = System.Drawing.Color.Black
-        Me.PCMcode1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PCMcode1.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcode1.Location = New System.Drawing.Point(118, 43)
         Me.PCMcode1.MaxDropDownItems = 5
         Me.PCMcode1.Name = "PCMcode1"
@@ -836,7 +836,7 @@ Partial Class _4WVF08
         Me.Channel1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel1.ForeColor = System.Drawing.Color.Black
-        Me.Channel1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Channel1.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel1.Location = New System.Drawing.Point(118, 19)
         Me.Channel1.MaxDropDownItems = 26
         Me.Channel1.Name = "Channel1"
@@ -889,7 +889,7 @@ Partial Class _4WVF08
         Me.cb1kHz0dBmTone1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.cb1kHz0dBmTone1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cb1kHz0dBmTone1.ForeColor = System.Drawing.Color.Black
-        Me.cb1kHz0dBmTone1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.cb1kHz0dBmTone1.FormatToType = valrevexComboBox.FormatType.None
         Me.cb1kHz0dBmTone1.Location = New System.Drawing.Point(124, 39)
         Me.cb1kHz0dBmTone1.MaxDropDownItems = 5
         Me.cb1kHz0dBmTone1.Name = "cb1kHz0dBmTone1"
@@ -922,7 +922,7 @@ Partial Class _4WVF08
         Me.Loopback1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback1.ForeColor = System.Drawing.Color.Black
-        Me.Loopback1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Loopback1.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback1.Location = New System.Drawing.Point(124, 16)
         Me.Loopback1.MaxDropDownItems = 5
         Me.Loopback1.Name = "Loopback1"
@@ -955,7 +955,7 @@ Partial Class _4WVF08
         Me.XmtSigTestMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtSigTestMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigTestMode1.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigTestMode1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XmtSigTestMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtSigTestMode1.Location = New System.Drawing.Point(124, 62)
         Me.XmtSigTestMode1.MaxDropDownItems = 5
         Me.XmtSigTestMode1.Name = "XmtSigTestMode1"
@@ -990,7 +990,7 @@ Partial Class _4WVF08
         Me.RcvSigTestMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvSigTestMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigTestMode1.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigTestMode1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RcvSigTestMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvSigTestMode1.Location = New System.Drawing.Point(124, 85)
         Me.RcvSigTestMode1.MaxDropDownItems = 5
         Me.RcvSigTestMode1.Name = "RcvSigTestMode1"
@@ -1135,7 +1135,7 @@ Partial Class _4WVF08
         Me.Package2Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Status.ForeColor = System.Drawing.Color.Black
-        Me.Package2Status.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package2Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Status.Location = New System.Drawing.Point(74, 43)
         Me.Package2Status.Name = "Package2Status"
         Me.Package2Status.Size = New System.Drawing.Size(132, 21)
@@ -1166,7 +1166,7 @@ Partial Class _4WVF08
         Me.Package2Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Version.ForeColor = System.Drawing.Color.Black
-        Me.Package2Version.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package2Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Version.Location = New System.Drawing.Point(74, 20)
         Me.Package2Version.Name = "Package2Version"
         Me.Package2Version.Size = New System.Drawing.Size(132, 21)
@@ -1256,7 +1256,7 @@ Partial Class _4WVF08
         Me.Package1Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Status.ForeColor = System.Drawing.Color.Black
-        Me.Package1Status.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package1Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Status.Location = New System.Drawing.Point(74, 43)
         Me.Package1Status.Name = "Package1Status"
         Me.Package1Status.Size = New System.Drawing.Size(132, 21)
@@ -1287,7 +1287,7 @@ Partial Class _4WVF08
         Me.Package1Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Version.ForeColor = System.Drawing.Color.Black
-        Me.Package1Version.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package1Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Version.Location = New System.Drawing.Point(74, 20)
         Me.Package1Version.Name = "Package1Version"
         Me.Package1Version.Size = New System.Drawing.Size(132, 21)

@@ -273,7 +273,7 @@ Public Class _4WVF08
         Try
             ' The on-hook and off-hook patterns must differ. A value equal to the other pattern is
             ' cancelled.
-            If (cb.Text = OffHookPattern1.Text) Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+            If (cb.Text = OffHookPattern1.Text) Then CType(cb, DatapointCustomControl).Cancel()
 
         Catch ex As Exception
             TransferError(ex, Me.Name & ".OnHookPattern_OnCbValueChanged")
@@ -284,7 +284,7 @@ Public Class _4WVF08
     Private Sub OffHookPattern_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles OffHookPattern1.OnCbValueChanged
 
         Try
-            If (cb.Text = OnHookPattern1.Text) Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+            If (cb.Text = OnHookPattern1.Text) Then CType(cb, DatapointCustomControl).Cancel()
 
         Catch ex As Exception
             TransferError(ex, Me.Name & ".OffHookPattern_OnCbValueChanged")

@@ -393,13 +393,13 @@ Partial Public Class _4WVF28
             ' patterns never match.
             Select Case cb.valrevexDpArrayIndex
                 Case 0
-                    If cb.Text = OffHookPattern1.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OffHookPattern1.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 1
-                    If cb.Text = OffHookPattern2.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OffHookPattern2.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 2
-                    If cb.Text = OffHookPattern3.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OffHookPattern3.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 3
-                    If cb.Text = OffHookPattern4.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OffHookPattern4.Text Then CType(cb, DatapointCustomControl).Cancel()
             End Select
         Catch ex As Exception
             TransferError(ex, Name & ".OnHookPattern_OnCbValueChanged")
@@ -413,13 +413,13 @@ Partial Public Class _4WVF28
             ' patterns never match.
             Select Case cb.valrevexDpArrayIndex
                 Case 0
-                    If cb.Text = OnHookPattern1.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OnHookPattern1.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 1
-                    If cb.Text = OnHookPattern2.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OnHookPattern2.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 2
-                    If cb.Text = OnHookPattern3.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OnHookPattern3.Text Then CType(cb, DatapointCustomControl).Cancel()
                 Case 3
-                    If cb.Text = OnHookPattern4.Text Then CType(cb, Global.VALREVEX.DatapointCustomControl).Cancel()
+                    If cb.Text = OnHookPattern4.Text Then CType(cb, DatapointCustomControl).Cancel()
             End Select
         Catch ex As Exception
             TransferError(ex, Name & ".OffHookPattern_OnCbValueChanged")

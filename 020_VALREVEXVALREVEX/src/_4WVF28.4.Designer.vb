@@ -606,7 +606,7 @@ Partial Class _4WVF28
         Me.E_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status1.ForeColor = System.Drawing.Color.Black
-        Me.E_Status1.FormatToType = valrevexLabel.FormatType.FormatStrNth
+        Me.E_Status1.FormatToType = valrevexLabel.FormatType.None
         Me.E_Status1.Location = New System.Drawing.Point(124, 17)
         Me.E_Status1.Name = "E_Status1"
         Me.E_Status1.Size = New System.Drawing.Size(106, 21)
@@ -624,7 +624,7 @@ Partial Class _4WVF28
         Me.M_Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status1.ForeColor = System.Drawing.Color.Black
-        Me.M_Status1.FormatToType = valrevexLabel.FormatType.FormatStrNth
+        Me.M_Status1.FormatToType = valrevexLabel.FormatType.None
         Me.M_Status1.Location = New System.Drawing.Point(124, 41)
         Me.M_Status1.Name = "M_Status1"
         Me.M_Status1.Size = New System.Drawing.Size(106, 21)

@@ -13,7 +13,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.SignallingType1, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.SignallingType1, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.SignallingType1, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.SignallingType1.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.SignallingType1.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.SignallingType1, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 19)
         DirectCast(Me.SignallingType1, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.SignallingType1, Global.System.Windows.Forms.Control).Name = "SignallingType1"
@@ -195,7 +195,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.RcvAddress1, Global.System.Windows.Forms.Label).BorderStyle = Global.System.Windows.Forms.BorderStyle.Fixed3D
         CType(Me.RcvAddress1, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CType(Me.RcvAddress1, Global.System.Windows.Forms.Control).ForeColor = Global.System.Drawing.Color.Black
-        Me.RcvAddress1.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.[String]
+        Me.RcvAddress1.FormatToType = valrevexLabel.FormatType.None
         CType(Me.RcvAddress1, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(134, 91)
         CType(Me.RcvAddress1, Global.System.Windows.Forms.Control).Name = "RcvAddress1"
         CType(Me.RcvAddress1, Global.System.Windows.Forms.Control).Size = New Global.System.Drawing.Size(80, 21)
@@ -348,7 +348,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.RcvAddress2, Global.System.Windows.Forms.Label).BorderStyle = Global.System.Windows.Forms.BorderStyle.Fixed3D
         CType(Me.RcvAddress2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CType(Me.RcvAddress2, Global.System.Windows.Forms.Control).ForeColor = Global.System.Drawing.Color.Black
-        Me.RcvAddress2.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.[String]
+        Me.RcvAddress2.FormatToType = valrevexLabel.FormatType.None
         CType(Me.RcvAddress2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(134, 91)
         CType(Me.RcvAddress2, Global.System.Windows.Forms.Control).Name = "RcvAddress2"
         CType(Me.RcvAddress2, Global.System.Windows.Forms.Control).Size = New Global.System.Drawing.Size(80, 21)
@@ -431,7 +431,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.PCMcode2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.PCMcode2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.PCMcode2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.PCMcode2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.PCMcode2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.PCMcode2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(118, 43)
         DirectCast(Me.PCMcode2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.PCMcode2, Global.System.Windows.Forms.Control).Name = "PCMcode2"
@@ -464,7 +464,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.Channel2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.Channel2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.Channel2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.Channel2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.Channel2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.Channel2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(118, 19)
         DirectCast(Me.Channel2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 26
         CType(Me.Channel2, Global.System.Windows.Forms.Control).Name = "Channel2"
@@ -602,7 +602,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.cb1kHz0dBmTone2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.cb1kHz0dBmTone2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 39)
         DirectCast(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.cb1kHz0dBmTone2, Global.System.Windows.Forms.Control).Name = "cb1kHz0dBmTone2"
@@ -637,7 +637,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.Loopback2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.Loopback2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.Loopback2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.Loopback2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.Loopback2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.Loopback2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 16)
         DirectCast(Me.Loopback2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.Loopback2, Global.System.Windows.Forms.Control).Name = "Loopback2"
@@ -672,7 +672,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.XmtSigTestMode2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.XmtSigTestMode2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.XmtSigTestMode2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.XmtSigTestMode2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.XmtSigTestMode2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.XmtSigTestMode2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 62)
         DirectCast(Me.XmtSigTestMode2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.XmtSigTestMode2, Global.System.Windows.Forms.Control).Name = "XmtSigTestMode2"
@@ -709,7 +709,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.RcvSigTestMode2, Global.System.Windows.Forms.ComboBox).DropDownStyle = Global.System.Windows.Forms.ComboBoxStyle.Simple
         CType(Me.RcvSigTestMode2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DirectCast(Me.RcvSigTestMode2, Global.System.Windows.Forms.ComboBox).ForeColor = Global.System.Drawing.Color.Black
-        Me.RcvSigTestMode2.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.[String]
+        Me.RcvSigTestMode2.FormatToType = valrevexComboBox.FormatType.None
         CType(Me.RcvSigTestMode2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 85)
         DirectCast(Me.RcvSigTestMode2, Global.System.Windows.Forms.ComboBox).MaxDropDownItems = 5
         CType(Me.RcvSigTestMode2, Global.System.Windows.Forms.Control).Name = "RcvSigTestMode2"
@@ -761,7 +761,7 @@ Partial Public Class _4WVF28
         DirectCast(Me.E_Status2, Global.System.Windows.Forms.Label).BorderStyle = Global.System.Windows.Forms.BorderStyle.Fixed3D
         CType(Me.E_Status2, Global.System.Windows.Forms.Control).Font = New Global.System.Drawing.Font("Tahoma", 8.25!, Global.System.Drawing.FontStyle.Regular, Global.System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CType(Me.E_Status2, Global.System.Windows.Forms.Control).ForeColor = Global.System.Drawing.Color.Black
-        Me.E_Status2.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Binary
+        Me.E_Status2.FormatToType = valrevexLabel.FormatType.None
         CType(Me.E_Status2, Global.System.Windows.Forms.Control).Location = New Global.System.Drawing.Point(124, 17)
         CType(Me.E_Status2, Global.System.Windows.Forms.Control).Name = "E_Status2"
         CType(Me.E_Status2, Global.System.Windows.Forms.Control).Size = New Global.System.Drawing.Size(106, 21)

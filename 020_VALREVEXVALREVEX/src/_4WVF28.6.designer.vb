@@ -583,7 +583,7 @@ Partial Public Class _4WVF28
         Me.E_Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status4.ForeColor = System.Drawing.Color.Black
-        Me.E_Status4.FormatToType = valrevexLabel.FormatType.ShowAsBoolean
+        Me.E_Status4.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.E_Status4.Location = New System.Drawing.Point(124, 17)
         Me.E_Status4.Name = "E_Status4"
         Me.E_Status4.Size = New System.Drawing.Size(106, 21)
@@ -602,7 +602,7 @@ Partial Public Class _4WVF28
         Me.M_Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status4.ForeColor = System.Drawing.Color.Black
-        Me.M_Status4.FormatToType = valrevexLabel.FormatType.ShowAsBoolean
+        Me.M_Status4.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.M_Status4.Location = New System.Drawing.Point(124, 41)
         Me.M_Status4.Name = "M_Status4"
         Me.M_Status4.Size = New System.Drawing.Size(106, 21)

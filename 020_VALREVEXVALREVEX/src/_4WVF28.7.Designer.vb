@@ -50,7 +50,7 @@ Partial Public Class _4WVF28
         Me.Package2Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Status.ForeColor = System.Drawing.Color.Black
-        Me.Package2Status.FormatToType = valrevexLabel.FormatType.String
+        Me.Package2Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Status.Location = New System.Drawing.Point(74, 43)
         Me.Package2Status.Name = "Package2Status"
         Me.Package2Status.Size = New System.Drawing.Size(132, 21)
@@ -81,7 +81,7 @@ Partial Public Class _4WVF28
         Me.Package2Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Version.ForeColor = System.Drawing.Color.Black
-        Me.Package2Version.FormatToType = valrevexLabel.FormatType.String
+        Me.Package2Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Version.Location = New System.Drawing.Point(74, 20)
         Me.Package2Version.Name = "Package2Version"
         Me.Package2Version.Size = New System.Drawing.Size(132, 21)
@@ -171,7 +171,7 @@ Partial Public Class _4WVF28
         Me.Package1Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Status.ForeColor = System.Drawing.Color.Black
-        Me.Package1Status.FormatToType = valrevexLabel.FormatType.String
+        Me.Package1Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Status.Location = New System.Drawing.Point(74, 43)
         Me.Package1Status.Name = "Package1Status"
         Me.Package1Status.Size = New System.Drawing.Size(132, 21)
@@ -202,7 +202,7 @@ Partial Public Class _4WVF28
         Me.Package1Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Version.ForeColor = System.Drawing.Color.Black
-        Me.Package1Version.FormatToType = valrevexLabel.FormatType.String
+        Me.Package1Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Version.Location = New System.Drawing.Point(74, 20)
         Me.Package1Version.Name = "Package1Version"
         Me.Package1Version.Size = New System.Drawing.Size(132, 21)

@@ -242,7 +242,7 @@ Partial Class _64K_G703
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(108, 44)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(118, 21)
@@ -272,7 +272,7 @@ Partial Class _64K_G703
         Me.ShelfClock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClock.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.None
         Me.ShelfClock.Location = New System.Drawing.Point(108, 20)
         Me.ShelfClock.Name = "ShelfClock"
         Me.ShelfClock.Size = New System.Drawing.Size(118, 21)
@@ -302,7 +302,7 @@ Partial Class _64K_G703
         Me.RcvStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus.Location = New System.Drawing.Point(108, 43)
         Me.RcvStatus.Name = "RcvStatus"
         Me.RcvStatus.Size = New System.Drawing.Size(118, 21)
@@ -332,7 +332,7 @@ Partial Class _64K_G703
         Me.XmtStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.None
         Me.XmtStatus.Location = New System.Drawing.Point(108, 19)
         Me.XmtStatus.Name = "XmtStatus"
         Me.XmtStatus.Size = New System.Drawing.Size(118, 21)
@@ -381,7 +381,7 @@ Partial Class _64K_G703
         Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.AllAdded
+        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.GenStatusEnabled.ItemHeight = 13
         Me.GenStatusEnabled.Location = New System.Drawing.Point(105, 40)
         Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -415,7 +415,7 @@ Partial Class _64K_G703
         Me.PortMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortMode.ForeColor = System.Drawing.Color.Black
-        Me.PortMode.FormatToType = valrevexComboBox.FormatType.AllAdded
+        Me.PortMode.FormatToType = valrevexComboBox.FormatType.None
         Me.PortMode.ItemHeight = 13
         Me.PortMode.Location = New System.Drawing.Point(105, 18)
         Me.PortMode.MaxDropDownItems = 15
@@ -470,7 +470,7 @@ Partial Class _64K_G703
         Me.PrbsCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsCount.Location = New System.Drawing.Point(105, 84)
         Me.PrbsCount.Name = "PrbsCount"
         Me.PrbsCount.Size = New System.Drawing.Size(120, 21)
@@ -500,7 +500,7 @@ Partial Class _64K_G703
         Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.AllAdded
+        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.AnalyzerMode.ItemHeight = 13
         Me.AnalyzerMode.Location = New System.Drawing.Point(105, 62)
         Me.AnalyzerMode.MaxDropDownItems = 15
@@ -546,7 +546,7 @@ Partial Class _64K_G703
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.AllAdded
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.ItemHeight = 13
         Me.Channel.Location = New System.Drawing.Point(148, 20)
         Me.Channel.MaxDropDownItems = 26
@@ -672,7 +672,7 @@ Partial Class _64K_G703
         Me.RcvdAddress.Enabled = False
         Me.RcvdAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvdAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.None
         Me.RcvdAddress.Location = New System.Drawing.Point(148, 88)
         Me.RcvdAddress.Name = "RcvdAddress"
         Me.RcvdAddress.Size = New System.Drawing.Size(80, 21)
@@ -724,7 +724,7 @@ Partial Class _64K_G703
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.NofFd
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(148, 88)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(80, 21)

@@ -17,7 +17,7 @@ Partial Public Class pTie
         Me.Priority3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority3.ForeColor = System.Drawing.Color.Black
-        Me.Priority3.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.Priority3.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority3.ItemHeight = 13
         Me.Priority3.Location = New System.Drawing.Point(227, 87)
         Me.Priority3.MaxDropDownItems = 15
@@ -37,7 +37,7 @@ Partial Public Class pTie
         Me.Priority2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority2.ForeColor = System.Drawing.Color.Black
-        Me.Priority2.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.Priority2.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority2.ItemHeight = 13
         Me.Priority2.Location = New System.Drawing.Point(227, 66)
         Me.Priority2.MaxDropDownItems = 15
@@ -113,7 +113,7 @@ Partial Public Class pTie
         Me.Slot7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot7.ForeColor = System.Drawing.Color.Black
-        Me.Slot7.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot7.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot7.ItemHeight = 13
         Me.Slot7.Location = New System.Drawing.Point(35, 171)
         Me.Slot7.MaxDropDownItems = 15
@@ -132,7 +132,7 @@ Partial Public Class pTie
         Me.XmtByte7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtByte7.ForeColor = System.Drawing.Color.Black
-        Me.XmtByte7.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtByte7.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtByte7.ItemHeight = 13
         Me.XmtByte7.Location = New System.Drawing.Point(392, 171)
         Me.XmtByte7.MaxDropDownItems = 20
@@ -152,7 +152,7 @@ Partial Public Class pTie
         Me.RcvByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte7.Location = New System.Drawing.Point(438, 171)
         Me.RcvByte7.Name = "RcvByte7"
         Me.RcvByte7.Size = New System.Drawing.Size(32, 21)
@@ -167,7 +167,7 @@ Partial Public Class pTie
         Me.TU7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU7.ForeColor = System.Drawing.Color.Black
-        Me.TU7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU7.FormatToType = valrevexLabel.FormatType.Int
         Me.TU7.Location = New System.Drawing.Point(79, 171)
         Me.TU7.Name = "TU7"
         Me.TU7.Size = New System.Drawing.Size(36, 21)
@@ -183,7 +183,7 @@ Partial Public Class pTie
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7.Location = New System.Drawing.Point(116, 171)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(60, 21)
@@ -199,7 +199,7 @@ Partial Public Class pTie
         Me.Output7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output7.ForeColor = System.Drawing.Color.Black
-        Me.Output7.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output7.FormatToType = valrevexLabel.FormatType.None
         Me.Output7.Location = New System.Drawing.Point(177, 171)
         Me.Output7.Name = "Output7"
         Me.Output7.Size = New System.Drawing.Size(49, 21)
@@ -215,7 +215,7 @@ Partial Public Class pTie
         Me.Slot6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot6.ForeColor = System.Drawing.Color.Black
-        Me.Slot6.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot6.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot6.ItemHeight = 13
         Me.Slot6.Location = New System.Drawing.Point(35, 150)
         Me.Slot6.MaxDropDownItems = 15
@@ -234,7 +234,7 @@ Partial Public Class pTie
         Me.XmtByte6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtByte6.ForeColor = System.Drawing.Color.Black
-        Me.XmtByte6.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtByte6.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtByte6.ItemHeight = 13
         Me.XmtByte6.Location = New System.Drawing.Point(392, 150)
         Me.XmtByte6.MaxDropDownItems = 20
@@ -254,7 +254,7 @@ Partial Public Class pTie
         Me.RcvByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte6.Location = New System.Drawing.Point(438, 150)
         Me.RcvByte6.Name = "RcvByte6"
         Me.RcvByte6.Size = New System.Drawing.Size(32, 21)
@@ -269,7 +269,7 @@ Partial Public Class pTie
         Me.TU6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU6.ForeColor = System.Drawing.Color.Black
-        Me.TU6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU6.FormatToType = valrevexLabel.FormatType.Int
         Me.TU6.Location = New System.Drawing.Point(79, 150)
         Me.TU6.Name = "TU6"
         Me.TU6.Size = New System.Drawing.Size(36, 21)
@@ -285,7 +285,7 @@ Partial Public Class pTie
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6.Location = New System.Drawing.Point(116, 150)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(60, 21)
@@ -301,7 +301,7 @@ Partial Public Class pTie
         Me.Output6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output6.ForeColor = System.Drawing.Color.Black
-        Me.Output6.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output6.FormatToType = valrevexLabel.FormatType.None
         Me.Output6.Location = New System.Drawing.Point(177, 150)
         Me.Output6.Name = "Output6"
         Me.Output6.Size = New System.Drawing.Size(49, 21)
@@ -317,7 +317,7 @@ Partial Public Class pTie
         Me.Slot5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot5.ForeColor = System.Drawing.Color.Black
-        Me.Slot5.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot5.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot5.ItemHeight = 13
         Me.Slot5.Location = New System.Drawing.Point(35, 129)
         Me.Slot5.MaxDropDownItems = 15
@@ -336,7 +336,7 @@ Partial Public Class pTie
         Me.XmtByte5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtByte5.ForeColor = System.Drawing.Color.Black
-        Me.XmtByte5.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtByte5.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtByte5.ItemHeight = 13
         Me.XmtByte5.Location = New System.Drawing.Point(392, 129)
         Me.XmtByte5.MaxDropDownItems = 20
@@ -356,7 +356,7 @@ Partial Public Class pTie
         Me.RcvByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte5.Location = New System.Drawing.Point(438, 129)
         Me.RcvByte5.Name = "RcvByte5"
         Me.RcvByte5.Size = New System.Drawing.Size(32, 21)
@@ -371,7 +371,7 @@ Partial Public Class pTie
         Me.TU5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU5.ForeColor = System.Drawing.Color.Black
-        Me.TU5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU5.FormatToType = valrevexLabel.FormatType.Int
         Me.TU5.Location = New System.Drawing.Point(79, 129)
         Me.TU5.Name = "TU5"
         Me.TU5.Size = New System.Drawing.Size(36, 21)
@@ -387,7 +387,7 @@ Partial Public Class pTie
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5.Location = New System.Drawing.Point(116, 129)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(60, 21)
@@ -403,7 +403,7 @@ Partial Public Class pTie
         Me.Output5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output5.ForeColor = System.Drawing.Color.Black
-        Me.Output5.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output5.FormatToType = valrevexLabel.FormatType.None
         Me.Output5.Location = New System.Drawing.Point(177, 129)
         Me.Output5.Name = "Output5"
         Me.Output5.Size = New System.Drawing.Size(49, 21)
@@ -419,7 +419,7 @@ Partial Public Class pTie
         Me.Slot4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot4.ForeColor = System.Drawing.Color.Black
-        Me.Slot4.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot4.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot4.ItemHeight = 13
         Me.Slot4.Location = New System.Drawing.Point(35, 108)
         Me.Slot4.MaxDropDownItems = 15
@@ -438,7 +438,7 @@ Partial Public Class pTie
         Me.XmtByte4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtByte4.ForeColor = System.Drawing.Color.Black
-        Me.XmtByte4.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtByte4.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtByte4.ItemHeight = 13
         Me.XmtByte4.Location = New System.Drawing.Point(392, 108)
         Me.XmtByte4.MaxDropDownItems = 20
@@ -458,7 +458,7 @@ Partial Public Class pTie
         Me.RcvByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte4.Location = New System.Drawing.Point(438, 108)
         Me.RcvByte4.Name = "RcvByte4"
         Me.RcvByte4.Size = New System.Drawing.Size(32, 21)
@@ -491,7 +491,7 @@ Partial Public Class pTie
         Me.TU4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU4.ForeColor = System.Drawing.Color.Black
-        Me.TU4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU4.FormatToType = valrevexLabel.FormatType.Int
         Me.TU4.Location = New System.Drawing.Point(79, 108)
         Me.TU4.Name = "TU4"
         Me.TU4.Size = New System.Drawing.Size(36, 21)
@@ -507,7 +507,7 @@ Partial Public Class pTie
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4.Location = New System.Drawing.Point(116, 108)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(60, 21)
@@ -523,7 +523,7 @@ Partial Public Class pTie
         Me.Output4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output4.ForeColor = System.Drawing.Color.Black
-        Me.Output4.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output4.FormatToType = valrevexLabel.FormatType.None
         Me.Output4.Location = New System.Drawing.Point(177, 108)
         Me.Output4.Name = "Output4"
         Me.Output4.Size = New System.Drawing.Size(49, 21)
@@ -539,7 +539,7 @@ Partial Public Class pTie
         Me.Slot3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot3.ForeColor = System.Drawing.Color.Black
-        Me.Slot3.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot3.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot3.ItemHeight = 13
         Me.Slot3.Location = New System.Drawing.Point(35, 87)
         Me.Slot3.MaxDropDownItems = 15
@@ -558,7 +558,7 @@ Partial Public Class pTie
         Me.TU3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU3.ForeColor = System.Drawing.Color.Black
-        Me.TU3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU3.FormatToType = valrevexLabel.FormatType.Int
         Me.TU3.Location = New System.Drawing.Point(79, 87)
         Me.TU3.Name = "TU3"
         Me.TU3.Size = New System.Drawing.Size(36, 21)
@@ -574,7 +574,7 @@ Partial Public Class pTie
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3.Location = New System.Drawing.Point(116, 87)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(60, 21)
@@ -590,7 +590,7 @@ Partial Public Class pTie
         Me.Output3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output3.ForeColor = System.Drawing.Color.Black
-        Me.Output3.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output3.FormatToType = valrevexLabel.FormatType.None
         Me.Output3.Location = New System.Drawing.Point(177, 87)
         Me.Output3.Name = "Output3"
         Me.Output3.Size = New System.Drawing.Size(49, 21)
@@ -606,7 +606,7 @@ Partial Public Class pTie
         Me.RcvByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte3.Location = New System.Drawing.Point(438, 87)
         Me.RcvByte3.Name = "RcvByte3"
         Me.RcvByte3.Size = New System.Drawing.Size(32, 21)
@@ -621,7 +621,7 @@ Partial Public Class pTie
         Me.Slot2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot2.ForeColor = System.Drawing.Color.Black
-        Me.Slot2.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot2.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot2.ItemHeight = 13
         Me.Slot2.Location = New System.Drawing.Point(35, 66)
         Me.Slot2.MaxDropDownItems = 15
@@ -640,7 +640,7 @@ Partial Public Class pTie
         Me.TU2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU2.ForeColor = System.Drawing.Color.Black
-        Me.TU2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU2.FormatToType = valrevexLabel.FormatType.Int
         Me.TU2.Location = New System.Drawing.Point(79, 66)
         Me.TU2.Name = "TU2"
         Me.TU2.Size = New System.Drawing.Size(36, 21)
@@ -656,7 +656,7 @@ Partial Public Class pTie
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Int
         Me.Status2.Location = New System.Drawing.Point(116, 66)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(60, 21)
@@ -672,7 +672,7 @@ Partial Public Class pTie
         Me.Output2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output2.ForeColor = System.Drawing.Color.Black
-        Me.Output2.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output2.FormatToType = valrevexLabel.FormatType.None
         Me.Output2.Location = New System.Drawing.Point(177, 66)
         Me.Output2.Name = "Output2"
         Me.Output2.Size = New System.Drawing.Size(49, 21)
@@ -688,7 +688,7 @@ Partial Public Class pTie
         Me.RcvByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte2.Location = New System.Drawing.Point(438, 66)
         Me.RcvByte2.Name = "RcvByte2"
         Me.RcvByte2.Size = New System.Drawing.Size(32, 21)
@@ -703,7 +703,7 @@ Partial Public Class pTie
         Me.Slot1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Slot1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Slot1.ForeColor = System.Drawing.Color.Black
-        Me.Slot1.FormatToType = valrevexComboBox.FormatType.Text7Integer
+        Me.Slot1.FormatToType = valrevexComboBox.FormatType.None
         Me.Slot1.ItemHeight = 13
         Me.Slot1.Location = New System.Drawing.Point(35, 45)
         Me.Slot1.MaxDropDownItems = 15
@@ -722,7 +722,7 @@ Partial Public Class pTie
         Me.TU1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TU1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TU1.ForeColor = System.Drawing.Color.Black
-        Me.TU1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TU1.FormatToType = valrevexLabel.FormatType.Int
         Me.TU1.Location = New System.Drawing.Point(79, 45)
         Me.TU1.Name = "TU1"
         Me.TU1.Size = New System.Drawing.Size(36, 21)
@@ -737,7 +737,7 @@ Partial Public Class pTie
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Int
         Me.Status1.Location = New System.Drawing.Point(116, 45)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(60, 21)
@@ -752,7 +752,7 @@ Partial Public Class pTie
         Me.Output1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Output1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Output1.ForeColor = System.Drawing.Color.Black
-        Me.Output1.FormatToType = valrevexLabel.FormatType.Text
+        Me.Output1.FormatToType = valrevexLabel.FormatType.None
         Me.Output1.Location = New System.Drawing.Point(177, 45)
         Me.Output1.Name = "Output1"
         Me.Output1.Size = New System.Drawing.Size(49, 21)

@@ -560,7 +560,7 @@ Partial Public Class pTie
         Me.Priority7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority7.ForeColor = System.Drawing.Color.Black
-        Me.Priority7.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Priority7.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority7.ItemHeight = 13
         Me.Priority7.Location = New System.Drawing.Point(227, 171)
         Me.Priority7.MaxDropDownItems = 15
@@ -583,7 +583,7 @@ Partial Public Class pTie
         Me.Soy7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy7.ForeColor = System.Drawing.Color.Black
-        Me.Soy7.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy7.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy7.ItemHeight = 13
         Me.Soy7.Location = New System.Drawing.Point(282, 171)
         Me.Soy7.MaxDropDownItems = 15
@@ -606,7 +606,7 @@ Partial Public Class pTie
         Me.Force7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force7.ForeColor = System.Drawing.Color.Black
-        Me.Force7.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force7.FormatToType = valrevexComboBox.FormatType.None
         Me.Force7.ItemHeight = 13
         Me.Force7.Location = New System.Drawing.Point(337, 171)
         Me.Force7.MaxDropDownItems = 15
@@ -629,7 +629,7 @@ Partial Public Class pTie
         Me.Priority6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority6.ForeColor = System.Drawing.Color.Black
-        Me.Priority6.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Priority6.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority6.ItemHeight = 13
         Me.Priority6.Location = New System.Drawing.Point(227, 150)
         Me.Priority6.MaxDropDownItems = 15
@@ -652,7 +652,7 @@ Partial Public Class pTie
         Me.Soy6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy6.ForeColor = System.Drawing.Color.Black
-        Me.Soy6.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy6.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy6.ItemHeight = 13
         Me.Soy6.Location = New System.Drawing.Point(282, 150)
         Me.Soy6.MaxDropDownItems = 15
@@ -675,7 +675,7 @@ Partial Public Class pTie
         Me.Force6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force6.ForeColor = System.Drawing.Color.Black
-        Me.Force6.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force6.FormatToType = valrevexComboBox.FormatType.None
         Me.Force6.ItemHeight = 13
         Me.Force6.Location = New System.Drawing.Point(337, 150)
         Me.Force6.MaxDropDownItems = 15
@@ -698,7 +698,7 @@ Partial Public Class pTie
         Me.Priority5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority5.ForeColor = System.Drawing.Color.Black
-        Me.Priority5.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Priority5.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority5.ItemHeight = 13
         Me.Priority5.Location = New System.Drawing.Point(227, 129)
         Me.Priority5.MaxDropDownItems = 15
@@ -721,7 +721,7 @@ Partial Public Class pTie
         Me.Soy5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy5.ForeColor = System.Drawing.Color.Black
-        Me.Soy5.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy5.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy5.ItemHeight = 13
         Me.Soy5.Location = New System.Drawing.Point(282, 129)
         Me.Soy5.MaxDropDownItems = 15
@@ -744,7 +744,7 @@ Partial Public Class pTie
         Me.Force5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force5.ForeColor = System.Drawing.Color.Black
-        Me.Force5.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force5.FormatToType = valrevexComboBox.FormatType.None
         Me.Force5.ItemHeight = 13
         Me.Force5.Location = New System.Drawing.Point(337, 129)
         Me.Force5.MaxDropDownItems = 15
@@ -767,7 +767,7 @@ Partial Public Class pTie
         Me.Soy4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy4.ForeColor = System.Drawing.Color.Black
-        Me.Soy4.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy4.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy4.ItemHeight = 13
         Me.Soy4.Location = New System.Drawing.Point(282, 108)
         Me.Soy4.MaxDropDownItems = 15
@@ -790,7 +790,7 @@ Partial Public Class pTie
         Me.Force4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force4.ForeColor = System.Drawing.Color.Black
-        Me.Force4.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force4.FormatToType = valrevexComboBox.FormatType.None
         Me.Force4.ItemHeight = 13
         Me.Force4.Location = New System.Drawing.Point(337, 108)
         Me.Force4.MaxDropDownItems = 15
@@ -825,7 +825,7 @@ Partial Public Class pTie
         Me.Priority1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority1.ForeColor = System.Drawing.Color.Black
-        Me.Priority1.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Priority1.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority1.ItemHeight = 13
         Me.Priority1.Location = New System.Drawing.Point(227, 45)
         Me.Priority1.MaxDropDownItems = 15
@@ -847,7 +847,7 @@ Partial Public Class pTie
         Me.Soy1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy1.ForeColor = System.Drawing.Color.Black
-        Me.Soy1.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy1.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy1.ItemHeight = 13
         Me.Soy1.Location = New System.Drawing.Point(282, 45)
         Me.Soy1.MaxDropDownItems = 15
@@ -869,7 +869,7 @@ Partial Public Class pTie
         Me.Soy2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy2.ForeColor = System.Drawing.Color.Black
-        Me.Soy2.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy2.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy2.ItemHeight = 13
         Me.Soy2.Location = New System.Drawing.Point(282, 66)
         Me.Soy2.MaxDropDownItems = 15
@@ -892,7 +892,7 @@ Partial Public Class pTie
         Me.Soy3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Soy3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Soy3.ForeColor = System.Drawing.Color.Black
-        Me.Soy3.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Soy3.FormatToType = valrevexComboBox.FormatType.None
         Me.Soy3.ItemHeight = 13
         Me.Soy3.Location = New System.Drawing.Point(282, 87)
         Me.Soy3.MaxDropDownItems = 15
@@ -915,7 +915,7 @@ Partial Public Class pTie
         Me.Force1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force1.ForeColor = System.Drawing.Color.Black
-        Me.Force1.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force1.FormatToType = valrevexComboBox.FormatType.None
         Me.Force1.ItemHeight = 13
         Me.Force1.Location = New System.Drawing.Point(337, 45)
         Me.Force1.MaxDropDownItems = 15
@@ -937,7 +937,7 @@ Partial Public Class pTie
         Me.Force2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force2.ForeColor = System.Drawing.Color.Black
-        Me.Force2.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force2.FormatToType = valrevexComboBox.FormatType.None
         Me.Force2.ItemHeight = 13
         Me.Force2.Location = New System.Drawing.Point(337, 66)
         Me.Force2.MaxDropDownItems = 15
@@ -960,7 +960,7 @@ Partial Public Class pTie
         Me.Force3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Force3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Force3.ForeColor = System.Drawing.Color.Black
-        Me.Force3.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Force3.FormatToType = valrevexComboBox.FormatType.None
         Me.Force3.ItemHeight = 13
         Me.Force3.Location = New System.Drawing.Point(337, 87)
         Me.Force3.MaxDropDownItems = 15
@@ -983,7 +983,7 @@ Partial Public Class pTie
         Me.Priority4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Priority4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Priority4.ForeColor = System.Drawing.Color.Black
-        Me.Priority4.FormatToType = valrevexComboBox.FormatType.DEFAULT_TEXT
+        Me.Priority4.FormatToType = valrevexComboBox.FormatType.None
         Me.Priority4.ItemHeight = 13
         Me.Priority4.Location = New System.Drawing.Point(227, 108)
         Me.Priority4.MaxDropDownItems = 15

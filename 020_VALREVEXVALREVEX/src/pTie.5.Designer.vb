@@ -19,7 +19,7 @@ Partial Class pTie
         Me.FarNode5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarNode5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarNode5.ForeColor = System.Drawing.Color.Black
-        Me.FarNode5.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarNode5.FormatToType = valrevexLabel.FormatType.Int
         Me.FarNode5.Location = New System.Drawing.Point(306, 77)
         Me.FarNode5.Name = "FarNode5"
         Me.FarNode5.Size = New System.Drawing.Size(54, 21)
@@ -38,7 +38,7 @@ Partial Class pTie
         Me.FarNode4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarNode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarNode4.ForeColor = System.Drawing.Color.Black
-        Me.FarNode4.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarNode4.FormatToType = valrevexLabel.FormatType.Int
         Me.FarNode4.Location = New System.Drawing.Point(250, 77)
         Me.FarNode4.Name = "FarNode4"
         Me.FarNode4.Size = New System.Drawing.Size(54, 21)
@@ -57,7 +57,7 @@ Partial Class pTie
         Me.FarNode3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarNode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarNode3.ForeColor = System.Drawing.Color.Black
-        Me.FarNode3.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarNode3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarNode3.Location = New System.Drawing.Point(194, 77)
         Me.FarNode3.Name = "FarNode3"
         Me.FarNode3.Size = New System.Drawing.Size(54, 21)
@@ -76,7 +76,7 @@ Partial Class pTie
         Me.FarNode2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarNode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarNode2.ForeColor = System.Drawing.Color.Black
-        Me.FarNode2.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarNode2.FormatToType = valrevexLabel.FormatType.Int
         Me.FarNode2.Location = New System.Drawing.Point(138, 77)
         Me.FarNode2.Name = "FarNode2"
         Me.FarNode2.Size = New System.Drawing.Size(54, 21)
@@ -95,7 +95,7 @@ Partial Class pTie
         Me.FarNode1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarNode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarNode1.ForeColor = System.Drawing.Color.Black
-        Me.FarNode1.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarNode1.FormatToType = valrevexLabel.FormatType.Int
         Me.FarNode1.Location = New System.Drawing.Point(82, 77)
         Me.FarNode1.Name = "FarNode1"
         Me.FarNode1.Size = New System.Drawing.Size(54, 21)
@@ -125,7 +125,7 @@ Partial Class pTie
         Me.FarRing7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing7.ForeColor = System.Drawing.Color.Black
-        Me.FarRing7.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing7.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing7.Location = New System.Drawing.Point(418, 56)
         Me.FarRing7.Name = "FarRing7"
         Me.FarRing7.Size = New System.Drawing.Size(54, 21)
@@ -144,7 +144,7 @@ Partial Class pTie
         Me.FarRing6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing6.ForeColor = System.Drawing.Color.Black
-        Me.FarRing6.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing6.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing6.Location = New System.Drawing.Point(362, 56)
         Me.FarRing6.Name = "FarRing6"
         Me.FarRing6.Size = New System.Drawing.Size(54, 21)
@@ -163,7 +163,7 @@ Partial Class pTie
         Me.FarRing5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing5.ForeColor = System.Drawing.Color.Black
-        Me.FarRing5.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing5.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing5.Location = New System.Drawing.Point(306, 56)
         Me.FarRing5.Name = "FarRing5"
         Me.FarRing5.Size = New System.Drawing.Size(54, 21)
@@ -182,7 +182,7 @@ Partial Class pTie
         Me.FarRing4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing4.ForeColor = System.Drawing.Color.Black
-        Me.FarRing4.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing4.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing4.Location = New System.Drawing.Point(250, 56)
         Me.FarRing4.Name = "FarRing4"
         Me.FarRing4.Size = New System.Drawing.Size(54, 21)
@@ -201,7 +201,7 @@ Partial Class pTie
         Me.FarRing3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing3.ForeColor = System.Drawing.Color.Black
-        Me.FarRing3.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing3.Location = New System.Drawing.Point(194, 56)
         Me.FarRing3.Name = "FarRing3"
         Me.FarRing3.Size = New System.Drawing.Size(54, 21)
@@ -220,7 +220,7 @@ Partial Class pTie
         Me.FarRing2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing2.ForeColor = System.Drawing.Color.Black
-        Me.FarRing2.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing2.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing2.Location = New System.Drawing.Point(138, 56)
         Me.FarRing2.Name = "FarRing2"
         Me.FarRing2.Size = New System.Drawing.Size(54, 21)
@@ -239,7 +239,7 @@ Partial Class pTie
         Me.FarRing1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarRing1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarRing1.ForeColor = System.Drawing.Color.Black
-        Me.FarRing1.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarRing1.FormatToType = valrevexLabel.FormatType.Int
         Me.FarRing1.Location = New System.Drawing.Point(82, 56)
         Me.FarRing1.Name = "FarRing1"
         Me.FarRing1.Size = New System.Drawing.Size(54, 21)
@@ -349,7 +349,7 @@ Partial Class pTie
         Me.TieCable7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable7.ForeColor = System.Drawing.Color.Black
-        Me.TieCable7.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable7.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable7.Location = New System.Drawing.Point(418, 35)
         Me.TieCable7.Name = "TieCable7"
         Me.TieCable7.Size = New System.Drawing.Size(54, 21)
@@ -368,7 +368,7 @@ Partial Class pTie
         Me.TieCable6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable6.ForeColor = System.Drawing.Color.Black
-        Me.TieCable6.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable6.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable6.Location = New System.Drawing.Point(362, 35)
         Me.TieCable6.Name = "TieCable6"
         Me.TieCable6.Size = New System.Drawing.Size(54, 21)
@@ -387,7 +387,7 @@ Partial Class pTie
         Me.TieCable5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable5.ForeColor = System.Drawing.Color.Black
-        Me.TieCable5.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable5.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable5.Location = New System.Drawing.Point(306, 35)
         Me.TieCable5.Name = "TieCable5"
         Me.TieCable5.Size = New System.Drawing.Size(54, 21)
@@ -406,7 +406,7 @@ Partial Class pTie
         Me.TieCable4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable4.ForeColor = System.Drawing.Color.Black
-        Me.TieCable4.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable4.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable4.Location = New System.Drawing.Point(250, 35)
         Me.TieCable4.Name = "TieCable4"
         Me.TieCable4.Size = New System.Drawing.Size(54, 21)
@@ -425,7 +425,7 @@ Partial Class pTie
         Me.TieCable3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable3.ForeColor = System.Drawing.Color.Black
-        Me.TieCable3.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable3.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable3.Location = New System.Drawing.Point(194, 35)
         Me.TieCable3.Name = "TieCable3"
         Me.TieCable3.Size = New System.Drawing.Size(54, 21)
@@ -444,7 +444,7 @@ Partial Class pTie
         Me.TieCable2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable2.ForeColor = System.Drawing.Color.Black
-        Me.TieCable2.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable2.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable2.Location = New System.Drawing.Point(138, 35)
         Me.TieCable2.Name = "TieCable2"
         Me.TieCable2.Size = New System.Drawing.Size(54, 21)
@@ -463,7 +463,7 @@ Partial Class pTie
         Me.TieCable1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable1.ForeColor = System.Drawing.Color.Black
-        Me.TieCable1.FormatToType = valrevexLabel.FormatType.Number
+        Me.TieCable1.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable1.Location = New System.Drawing.Point(82, 35)
         Me.TieCable1.Name = "TieCable1"
         Me.TieCable1.Size = New System.Drawing.Size(54, 21)
@@ -493,7 +493,7 @@ Partial Class pTie
         Me.FarTif3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarTif3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarTif3.ForeColor = System.Drawing.Color.Black
-        Me.FarTif3.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarTif3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarTif3.Location = New System.Drawing.Point(194, 119)
         Me.FarTif3.Name = "FarTif3"
         Me.FarTif3.Size = New System.Drawing.Size(54, 21)
@@ -512,7 +512,7 @@ Partial Class pTie
         Me.FarPort3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarPort3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarPort3.ForeColor = System.Drawing.Color.Black
-        Me.FarPort3.FormatToType = valrevexLabel.FormatType.Number
+        Me.FarPort3.FormatToType = valrevexLabel.FormatType.Int
         Me.FarPort3.Location = New System.Drawing.Point(194, 161)
         Me.FarPort3.Name = "FarPort3"
         Me.FarPort3.Size = New System.Drawing.Size(54, 21)
@@ -627,7 +627,7 @@ Partial Class pTie
         Me.Loopback7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback7.ForeColor = System.Drawing.Color.Black
-        Me.Loopback7.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback7.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback7.ItemHeight = 13
         Me.Loopback7.Location = New System.Drawing.Point(132, 175)
         Me.Loopback7.MaxDropDownItems = 15
@@ -650,7 +650,7 @@ Partial Class pTie
         Me.Loopback6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback6.ForeColor = System.Drawing.Color.Black
-        Me.Loopback6.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback6.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback6.ItemHeight = 13
         Me.Loopback6.Location = New System.Drawing.Point(132, 154)
         Me.Loopback6.MaxDropDownItems = 15
@@ -673,7 +673,7 @@ Partial Class pTie
         Me.Loopback5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback5.ForeColor = System.Drawing.Color.Black
-        Me.Loopback5.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback5.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback5.ItemHeight = 13
         Me.Loopback5.Location = New System.Drawing.Point(132, 133)
         Me.Loopback5.MaxDropDownItems = 15
@@ -696,7 +696,7 @@ Partial Class pTie
         Me.Loopback4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback4.ForeColor = System.Drawing.Color.Black
-        Me.Loopback4.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback4.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback4.ItemHeight = 13
         Me.Loopback4.Location = New System.Drawing.Point(132, 112)
         Me.Loopback4.MaxDropDownItems = 15
@@ -719,7 +719,7 @@ Partial Class pTie
         Me.Loopback1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback1.ForeColor = System.Drawing.Color.Black
-        Me.Loopback1.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback1.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback1.ItemHeight = 13
         Me.Loopback1.Location = New System.Drawing.Point(132, 49)
         Me.Loopback1.MaxDropDownItems = 15
@@ -741,7 +741,7 @@ Partial Class pTie
         Me.Loopback2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback2.ForeColor = System.Drawing.Color.Black
-        Me.Loopback2.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback2.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback2.ItemHeight = 13
         Me.Loopback2.Location = New System.Drawing.Point(132, 70)
         Me.Loopback2.MaxDropDownItems = 15
@@ -764,7 +764,7 @@ Partial Class pTie
         Me.Loopback3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback3.ForeColor = System.Drawing.Color.Black
-        Me.Loopback3.FormatToType = valrevexComboBox.FormatType.String
+        Me.Loopback3.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback3.ItemHeight = 13
         Me.Loopback3.Location = New System.Drawing.Point(132, 91)
         Me.Loopback3.MaxDropDownItems = 15
@@ -799,7 +799,7 @@ Partial Class pTie
         Me.Status7a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7a.ForeColor = System.Drawing.Color.Black
-        Me.Status7a.FormatToType = valrevexLabel.FormatType.Number
+        Me.Status7a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7a.Location = New System.Drawing.Point(69, 175)
         Me.Status7a.Name = "Status7a"
         Me.Status7a.Size = New System.Drawing.Size(63, 21)
@@ -818,7 +818,7 @@ Partial Class pTie
         Me.Status6a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6a.ForeColor = System.Drawing.Color.Black
-        Me.Status6a.FormatToType = valrevexLabel.FormatType.Number
+        Me.Status6a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6a.Location = New System.Drawing.Point(69, 154)
         Me.Status6a.Name = "Status6a"
         Me.Status6a.Size = New System.Drawing.Size(63, 21)
@@ -837,7 +837,7 @@ Partial Class pTie
         Me.Status5a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5a.ForeColor = System.Drawing.Color.Black
-        Me.Status5a.FormatToType = valrevexLabel.FormatType.Number
+        Me.Status5a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5a.Location = New System.Drawing.Point(69, 133)
         Me.Status5a.Name = "Status5a"
         Me.Status5a.Size = New System.Drawing.Size(63, 21)
@@ -856,7 +856,7 @@ Partial Class pTie
         Me.Status4a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4a.ForeColor = System.Drawing.Color.Black
-        Me.Status4a.FormatToType = valrevexLabel.FormatType.Number
+        Me.Status4a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4a.Location = New System.Drawing.Point(69, 112)
         Me.Status4a.Name = "Status4a"
         Me.Status4a.Size = New System.Drawing.Size(63, 21)
@@ -875,7 +875,7 @@ Partial Class pTie
         Me.Status3a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3a.ForeColor = System.Drawing.Color.Black
-        Me.Status3a.FormatToType = valrevexLabel.FormatType.Number
+        Me.Status3a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3a.Location = New System.Drawing.Point(69, 91)
         Me.Status3a.Name = "Status3a"
     End Sub

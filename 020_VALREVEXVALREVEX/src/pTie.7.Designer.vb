@@ -65,7 +65,7 @@ Partial Public Class pTie
         Me.LocCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount7.ForeColor = System.Drawing.Color.Black
-        Me.LocCount7.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount7.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount7.Location = New System.Drawing.Point(316, 175)
         Me.LocCount7.Name = "LocCount7"
         Me.LocCount7.Size = New System.Drawing.Size(54, 21)
@@ -84,7 +84,7 @@ Partial Public Class pTie
         Me.LocCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount6.ForeColor = System.Drawing.Color.Black
-        Me.LocCount6.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount6.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount6.Location = New System.Drawing.Point(316, 154)
         Me.LocCount6.Name = "LocCount6"
         Me.LocCount6.Size = New System.Drawing.Size(54, 21)
@@ -103,7 +103,7 @@ Partial Public Class pTie
         Me.LocCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount5.ForeColor = System.Drawing.Color.Black
-        Me.LocCount5.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount5.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount5.Location = New System.Drawing.Point(316, 133)
         Me.LocCount5.Name = "LocCount5"
         Me.LocCount5.Size = New System.Drawing.Size(54, 21)
@@ -122,7 +122,7 @@ Partial Public Class pTie
         Me.LocCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount4.ForeColor = System.Drawing.Color.Black
-        Me.LocCount4.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount4.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount4.Location = New System.Drawing.Point(316, 112)
         Me.LocCount4.Name = "LocCount4"
         Me.LocCount4.Size = New System.Drawing.Size(54, 21)
@@ -141,7 +141,7 @@ Partial Public Class pTie
         Me.LocCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount3.ForeColor = System.Drawing.Color.Black
-        Me.LocCount3.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount3.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount3.Location = New System.Drawing.Point(316, 91)
         Me.LocCount3.Name = "LocCount3"
         Me.LocCount3.Size = New System.Drawing.Size(54, 21)
@@ -160,7 +160,7 @@ Partial Public Class pTie
         Me.LocCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount2.ForeColor = System.Drawing.Color.Black
-        Me.LocCount2.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount2.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount2.Location = New System.Drawing.Point(316, 70)
         Me.LocCount2.Name = "LocCount2"
         Me.LocCount2.Size = New System.Drawing.Size(54, 21)
@@ -179,7 +179,7 @@ Partial Public Class pTie
         Me.LocCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCount1.ForeColor = System.Drawing.Color.Black
-        Me.LocCount1.FormatToType = valrevexLabel.FormatType.PassThru
+        Me.LocCount1.FormatToType = valrevexLabel.FormatType.None
         Me.LocCount1.Location = New System.Drawing.Point(316, 49)
         Me.LocCount1.Name = "LocCount1"
         Me.LocCount1.Size = New System.Drawing.Size(54, 21)
@@ -386,7 +386,7 @@ Partial Public Class pTie
 		Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitTemperature.Font = New Font("Tahoma", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitTemperature.ForeColor = Color.Black
-		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.PassThru
+		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
 		Me.UnitTemperature.Location = New Point(128, 108)
 		Me.UnitTemperature.Name = "UnitTemperature"
 		Me.UnitTemperature.Size = New Size(88, 22)

@@ -2,7 +2,6 @@ using System;
 using System.Runtime.InteropServices;
 using System.IO;
 using VALREVEX.Extensions;
-using VALREVEX.Data;
 using System.Diagnostics;
 using System.Configuration;
 using System.Windows.Forms;
@@ -77,7 +76,7 @@ namespace VALREVEX
 	    try
 	    {
 		var parentDirectory = Path.GetDirectoryName(Assembly.GetEntryAssembly().Location);
-		VALREVEX.Extensions.ServiceCheck.SCRun.Run(parentDirectory);
+		global::VALREVEX.Extensions.ServiceCheck.SCRun.Run(parentDirectory);
 	    }
 	    catch (Exception)
 	    {

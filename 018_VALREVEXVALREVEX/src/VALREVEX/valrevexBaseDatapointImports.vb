@@ -136,8 +136,8 @@ Public Class valrevexDatapointBase
             ' An assignment is ignored until a value has been loaded, unless access is Write or
             ' Action. Such datapoints may have no value to start from.
             If ValueBeforeChange IsNot Nothing OrElse _
-               m_Access = Service.Enums.DatapointAccess.Write OrElse _
-               m_Access = Service.Enums.DatapointAccess.Action Then
+               m_Access = DatapointAccess.Write OrElse _
+               m_Access = DatapointAccess.Action Then
                 If val Is Nothing Then
                     m_IsEdited = (ValueBeforeChange IsNot Nothing)
                 ElseIf VarType(val) = VarType(ValueBeforeChange) Then
@@ -182,9 +182,9 @@ Public Class valrevexDatapointBase
         End If
     End Function
 
-    <CLSCompliant(False)> Public ReadOnly Property Access() As Service.Enums.DatapointAccess
+    <CLSCompliant(False)> Public ReadOnly Property Access() As DatapointAccess
         Get
-            Return CType(m_Access, Service.Enums.DatapointAccess)
+            Return CType(m_Access, DatapointAccess)
         End Get
     End Property
     ' ///ReadOnly Property implementation
@@ -387,7 +387,7 @@ Public Class valrevexDatapointBase
                     IsUInt = (m_Datapoint.Type = Service.Enums.DatapointTypes.dtUInt)
                     ' And binds tighter than Or. The control is read-only when access is at most
                     ' Read, or when the unit is remote and the datapoint needs a password.
-                    IsReadOnly = (m_Access <= Service.Enums.DatapointAccess.Read Or _
+                    IsReadOnly = (m_Access <= DatapointAccess.Read Or _
                                   Not Unit.IsLocal() And _
                                   (m_Access And DatapointAccess.NeedsPassword) <> 0)
                     dpunits = m_Datapoint.Units

@@ -16,6 +16,9 @@ using System.Xml.Linq;
 
 namespace VALREVEX.VALREVEXDebug
 {
+	// "VALREVEX." below is this product's root namespace, not the controls library's VALREVEX.VALREVEX.
+	using VALREVEX = global::VALREVEX;
+
 	[System.Diagnostics.CodeAnalysis.SuppressMessage("Style", "IDE1006:Naming Styles")]
 	public sealed partial class GUIDebugForm : Form, IGUIDebugForm
 	{

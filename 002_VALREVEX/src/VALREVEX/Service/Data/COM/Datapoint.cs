@@ -20,7 +20,7 @@ namespace VALREVEX.Service.Data.COM
 		/// </summary>
 		~Datapoint()
 		{
-			if( m_H7Datapoint != null )
+			if( m_H7Datapoint != null && System.Runtime.InteropServices.Marshal.IsComObject( m_H7Datapoint ) )
 				System.Runtime.InteropServices.Marshal.ReleaseComObject( m_H7Datapoint );
 			m_H7Datapoint = null;
 		}

@@ -16,7 +16,7 @@ namespace VALREVEX.Service.Data.COM
 	{
 		~Group()
 		{
-			if( m_H7Group != null )
+			if( m_H7Group != null && System.Runtime.InteropServices.Marshal.IsComObject( m_H7Group ) )
 				System.Runtime.InteropServices.Marshal.ReleaseComObject( m_H7Group );
 			m_H7Group = null;
 		}
@@ -91,9 +91,18 @@ namespace VALREVEX.Service.Data.COM
 			return null;
 		}
 
+		/// <summary>
+		/// Index of the datapoint with this name in Datapoints, or -1.
+		/// </summary>
 		public int DatapointIndexByName( string name )
 		{
-			throw new NotImplementedException();
+			var points = Datapoints;
+			if( points == null )
+				return -1;
+			for( int i = 0; i < points.Count; i++ )
+				if( points[ i ].Name == name )
+					return i;
+			return -1;
 		}
 	}
 }

@@ -87,7 +87,7 @@ namespace VALREVEX.Service.Data.COM
 
 		~Node()
 		{
-			if( m_H7Node_ != null )
+			if( m_H7Node_ != null && System.Runtime.InteropServices.Marshal.IsComObject( m_H7Node_ ) )
 				System.Runtime.InteropServices.Marshal.ReleaseComObject( m_H7Node_ );
 
 			m_H7Node_ = null;
@@ -280,6 +280,19 @@ namespace VALREVEX.Service.Data.COM
 		public void ResetServUnit( int SessionID )
 		{
 			H7Node.ResetServUnit( SessionID );
+		}
+
+		/// <summary>
+		/// Clears the node's yellow (acknowledge) alarm.
+		/// </summary>
+		public void ClearAck( int SessionID )
+		{
+			H7Node.ClearAck( SessionID );
+		}
+
+		public void SetMaxHops( int MaxHops, int SessionID )
+		{
+			H7Node.SetMaxHops( MaxHops, SessionID );
 		}
 	}
 }

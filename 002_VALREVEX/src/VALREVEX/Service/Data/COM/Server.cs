@@ -113,8 +113,9 @@ namespace VALREVEX.Service.Data.COM
 				return new NetworkRoute
 				{
 					AdapterID = AdapterID,
-					IP = new IPAddress(IP),
-					SubnetMask = new IPAddress(SubnetMask)
+					// The service keeps host byte order (as the setter sends it); IPAddress takes network order.
+					IP = new IPAddress((uint)IPAddress.HostToNetworkOrder((int)IP)),
+					SubnetMask = new IPAddress((uint)IPAddress.HostToNetworkOrder((int)SubnetMask))
 				};
 			}
 			set

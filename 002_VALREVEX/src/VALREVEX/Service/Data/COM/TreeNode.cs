@@ -36,7 +36,7 @@ namespace VALREVEX.Service.Data.COM
 		/// </summary>
 		~TreeNode()
 		{
-			if (m_H7TreeNode != null)
+			if (m_H7TreeNode != null && Marshal.IsComObject(m_H7TreeNode))
 				Marshal.ReleaseComObject(m_H7TreeNode);
 			m_H7TreeNode = null;
 			m_Server = null;

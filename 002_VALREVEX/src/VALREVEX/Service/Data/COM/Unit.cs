@@ -76,7 +76,8 @@ namespace VALREVEX.Service.Data.COM
         {
             if (null != m_H7Unit)
             {
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_H7Unit);
+                if (System.Runtime.InteropServices.Marshal.IsComObject(m_H7Unit))
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_H7Unit);
                 m_H7Unit = null;
             }
             m_Server = null;
@@ -345,6 +346,33 @@ namespace VALREVEX.Service.Data.COM
         }
 
         private IList<IGroup> m_Groups = null;
+
+        /// <summary>
+        /// The inventory entity of a COM unit handed out by the service (tree nodes, ports), found
+        /// by its physical ID; null when the COM unit is null or not in the inventory.
+        /// </summary>
+        public static IUnit Create(Server server, CH7Unit v)
+        {
+            if (v == null)
+                return null;
+            return server.GetEntityByID(v.PhysicalID) as IUnit;
+        }
+
+        /// <summary>
+        /// Wraps the unit's COM groups, in the service's order.
+        /// </summary>
+        private IList<IGroup> CreateGroups()
+        {
+            return H7Unit.Groups.Cast<CH7Group>().Select(g => Group.Create(g)).ToList();
+        }
+
+        /// <summary>
+        /// The unit's fibre format: the system format looked up for an SDH or a non-SDH unit.
+        /// </summary>
+        public FibreFormats FibreDataFormat
+        {
+            get { return LookupSonetType(m_Server.FibreDataFormat(), Sdh()); }
+        }
         #endregion
     }
 }

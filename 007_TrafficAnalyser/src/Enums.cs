@@ -1,0 +1,4 @@
+// The namespace the model files import (JifSlot, JifUnit, JvtPort, Node); it holds no type of its own.
+namespace TrafficAnalyser.Enums
+{
+}

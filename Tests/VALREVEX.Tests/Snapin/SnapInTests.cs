@@ -1,0 +1,228 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Threading;
+using System.Windows.Forms;
+using Microsoft.ManagementConsole;
+using Microsoft.ManagementConsole.Host;
+using Microsoft.ManagementConsole.VistaNET;
+using VALREVEX.Service.Data;
+using VALREVEX.Service.Enums;
+using VALREVEX.Service.Extensions;
+using Xunit;
+
+namespace VALREVEX.Tests.Snapin
+{
+    /// <summary>
+    /// The console snap-in (009) run from the console stand-in's host on the service stand-in: one
+    /// test per job of the issue "Console snap-in (009)".
+    /// </summary>
+    [Collection("WinForms")]
+    public class SnapInTests
+    {
+        const int SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ClearYellow = 48, FindNode = 49;
+
+        static Microsoft.ManagementConsole.View Select(ConsoleWindow window, VNNode node, string view)
+        {
+            window.Select(node);
+            int index = window.Views.TabPages.Cast<TabPage>().ToList().FindIndex(p => p.Text == view);
+            Assert.True(index >= 0, view + " view of " + node.Text);
+            window.ShowView(index);
+            return window.ActiveView;
+        }
+
+        static void Answer(TextInputBox box, string text)
+        {
+            box.Result = text;
+            box.DialogResult = DialogResult.OK;
+        }
+
+        static bool WaitFor(Func<bool> condition)
+        {
+            for (int i = 0; i < 100 && !condition(); i++)
+            {
+                Application.DoEvents();
+                Thread.Sleep(50);
+            }
+            return condition();
+        }
+
+        [Fact]
+        public void Wizard_ConnectsToTheServiceAndNamesTheRootAfterTheCustomer()
+        {
+            bool initialized;
+            VNSnapIn snapIn = ConsoleRun.Start("", out initialized);
+
+            Assert.True(initialized);
+            Assert.NotNull(snapIn.m_Server);
+            Assert.Equal(snapIn.m_Server.Passport.Customer(), snapIn.RootNode.DisplayName);
+        }
+
+        [Fact]
+        public void Wizard_WithAnUnknownHostName_FailsAndTheSnapInIsNotAdded()
+        {
+            bool initialized;
+            VNSnapIn snapIn = ConsoleRun.Start("no-such-host.invalid", out initialized);
+
+            Assert.False(initialized);
+            Assert.Null(snapIn.m_Server);
+            Assert.Null(snapIn.RootNode);
+        }
+
+        [Fact]
+        public void ScopeTree_ShowsTheNetworkWithCaptionsAndIconsByState()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                Assert.Same(snapIn.RootNode, window.ScopeTree.Nodes[0]);
+                VNNode ring = ConsoleRun.Node(snapIn, "Ring 1");
+                Assert.Equal(new[] { "R1N1", "R1N2" }, ring.Nodes.Cast<TreeNode>().Select(n => n.Text));
+                // R1N2 carries a major alarm, R1N1 none.
+                Assert.Equal((int)TreeNodeImages.Circle, ConsoleRun.Node(snapIn, "R1N1").ImageIndex);
+                Assert.Equal((int)TreeNodeImages.OrangeCircle, ConsoleRun.Node(snapIn, "R1N2").ImageIndex);
+                // A unit with a left and a right side is one element with the double icon (left
+                // normal, right with a major alarm).
+                Assert.Equal((int)TreeNodeImages.Yellow2, ConsoleRun.Node(snapIn, "OC192 [R1.N2.U1]").ImageIndex);
+                Assert.Equal("Local - CSSU at COM1", ConsoleRun.Node(snapIn, "Local").Text);
+                Assert.Equal(42, window.ScopeTree.ImageList.Images.Count);
+            }
+        }
+
+        [Fact]
+        public void Views_EachViewOpensForItsNode()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var map = (SystemMap)((FormView)Select(window, ConsoleRun.Node(snapIn, "SONET network"), "Map")).Control;
+                Assert.Equal(2, map.Icons.OfType<T1GroupIcon>().Count());
+                var ringMap = (SystemMap)((FormView)Select(window, ConsoleRun.Node(snapIn, "Ring 2"), "Map")).Control;
+                Assert.Equal(new[] { "R2N1", "R2N2", "R2N3" }, ringMap.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name));
+
+                VNNode r1n2 = ConsoleRun.Node(snapIn, "R1N2");
+                var node = (NodeControl)((FormView)Select(window, r1n2, "Node")).Control;
+                Assert.StartsWith("R1N2", node.Header);
+                var alarms = (AlarmsView)((FormView)Select(window, r1n2, "Alarms")).Control;
+                Assert.Equal(new[] { "R1N2-R" }, alarms.GetAlarms().Select(a => a.UnitPhysicalName));
+                var inventory = (InventoryView)((FormView)Select(window, r1n2, "Inventory")).Control;
+                Assert.Equal(4, inventory.List.Items.Count);
+                var log = (ConfigHistory)((FormView)Select(window, r1n2, "Log")).Control;
+                Assert.NotNull(log.GetActivities());
+
+                var unit = (UnitDataContainer)((FormView)Select(window, ConsoleRun.Node(snapIn, "OC192 [R1.N2.U1]"), "Unit")).Control;
+                Assert.Equal("R1N2-L", unit.Unit.Name);
+                Assert.True(unit.ControlPanel.Items.Count > 0);
+            }
+        }
+
+        [Fact]
+        public void SetAlias_Action_SetsTheAliasOfTheNode()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                VNNode node = ConsoleRun.Node(snapIn, "R1N2");
+                var view = Select(window, node, "Node");
+                try
+                {
+                    ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, SetAlias)), box => Answer(box, "North"));
+
+                    Assert.Equal("North (R1N2)", node.Text);
+                    Assert.True(WaitFor(() => snapIn.m_Server.GetEntityByID(101).Alias == "North"));
+                }
+                finally
+                {
+                    snapIn.m_Server.SetAlias(101, "");
+                }
+            }
+        }
+
+        [Fact]
+        public void Rediscover_Action_QueuesADiscoveryOfTheRing()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            ConsoleRun.LogIn(snapIn);
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                int before = snapIn.m_Server.Discoveries().Count(d => d.Range == "Ring 1");
+                var view = Select(window, ConsoleRun.Node(snapIn, "Ring 1"), "Map");
+
+                window.DoAction(ConsoleRun.Action(view, Rediscover));
+
+                Assert.Equal(before + 1, snapIn.m_Server.Discoveries().Count(d => d.Range == "Ring 1"));
+            }
+        }
+
+        [Fact]
+        public void UnitWindows_OpenTheLeftAndTheRightUnit()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var view = Select(window, ConsoleRun.Node(snapIn, "OC192 [R1.N2.U1]"), "Unit");
+
+                window.DoAction(ConsoleRun.Action(view, OpenLeftUnitWindow));
+                Assert.True(snapIn.UnitWindow.Visible);
+                Assert.Equal("R1N2-L", snapIn.UnitWindow.UnitView.Unit.Name);
+
+                window.DoAction(ConsoleRun.Action(view, OpenRightUnitWindow));
+                Assert.Equal("R1N2-R", snapIn.UnitWindow.UnitView.Unit.Name);
+                snapIn.UnitWindow.Close();
+            }
+        }
+
+        [Fact]
+        public void SaveUCF_OfANode_WritesAFileForEachSideOfEachUnit()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            string dir = Path.Combine(Path.GetTempPath(), "vnucf-" + Guid.NewGuid().ToString("N"));
+            try
+            {
+                VNNode node = ConsoleRun.Node(snapIn, "R1N2");
+                Assert.True(node.SupportsSaveUCF);
+
+                node.OnSaveUCF(snapIn.UnitWindow, node, dir);
+
+                string[] files = Directory.GetFiles(Path.Combine(dir, "R1N2")).Select(Path.GetFileName).OrderBy(f => f).ToArray();
+                Assert.Equal(new[] { "OC192 [R1_N2_U1].vux", "OC192 [R1_N2_U2].vux", "SERV [R1_N2_U3].vux", "T1MX [R1_N2_U4].vux" }, files);
+                Assert.StartsWith("VUX 2", File.ReadAllLines(Path.Combine(dir, "R1N2", files[0]))[0]);
+            }
+            finally
+            {
+                if (Directory.Exists(dir))
+                    Directory.Delete(dir, true);
+            }
+        }
+
+        [Fact]
+        public void ClearYellow_Action_ClearsTheYellowAlarmOfTheNode()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            ConsoleRun.LogIn(snapIn);
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                VNNode node = ConsoleRun.Node(snapIn, "R2N1");
+                var view = Select(window, node, "Node");
+
+                window.DoAction(ConsoleRun.Action(view, ClearYellow));
+
+                Assert.True(WaitFor(() => (snapIn.m_Server.GetEntityByID(110).AlarmStatus & EntityAlarmStatus.yellow) == 0));
+            }
+        }
+
+        [Fact]
+        public void FindNode_Action_SelectsTheNodeWithThePhysicalID()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var view = Select(window, snapIn.RootNode as VNNode, "Empty View");
+
+                ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, FindNode)), box => Answer(box, "101"));
+
+                Assert.Equal("R1N2", window.ScopeTree.SelectedNode.Text);
+            }
+        }
+    }
+}

@@ -1,0 +1,141 @@
+Imports VALREVEX.VALREVEX
+
+Namespace Controls
+
+    ''' <summary>
+    ''' The datapoint-control job on the stand-in unit: Init shows the datapoint's value, a user
+    ''' change is reported through OnValueChanged, Configure hands the new value out and Undo hands
+    ''' the old one back.
+    ''' </summary>
+    Public Class DatapointControlTests
+
+        Private Shared Function MakeUnit(dp As StandInDatapoint, ByRef grp As StandInGroup) As StandInUnit
+            Dim unit As New StandInUnit()
+            grp = New StandInGroup()
+            grp.Points.Add(New StandInDatapoint("Other", Nothing, "0"))
+            grp.Points.Add(dp)
+            unit.GroupList.Add(grp)
+            Return unit
+        End Function
+
+        Private Shared Sub CheckConfigureAndUndo(ctrl As DatapointCustomControl, newValue As Object, oldValue As Object)
+            Assert.True(ctrl.IsEdited)
+            Assert.Equal(Of Integer)(1, ctrl.ConfigureCount(False))
+            Dim values As Array = Nothing, indices As Array = Nothing
+            ctrl.Configure(False, values, indices)
+            Assert.Equal(CStr(newValue), CStr(values.GetValue(0)))
+            Assert.Equal(Of Integer)(1, CInt(indices.GetValue(0, 0)))   ' zero-based datapoint index
+            Assert.Equal(Of Integer)(1, CInt(indices.GetValue(0, 1)))   ' array index
+            ctrl.ConfigureDone(ConfigureResult.Failed)
+            Assert.Equal(Of Integer)(1, ctrl.UndoCount)
+            ctrl.Undo(values, indices)
+            Assert.Equal(CStr(oldValue), CStr(values.GetValue(0)))
+        End Sub
+
+        <Fact>
+        Public Sub ComboBox_ShowsValue_ReportsChange_ConfiguresAndUndoes()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Mode", {"Off", "On", "Auto"}, "Off", "On"), grp)
+            Dim cb As New valrevexComboBox()
+            cb.valrevexDpName = "Mode" : cb.valrevexGrpIndex = 1 : cb.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = cb
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal("On", cb.Text)
+            Assert.False(ctrl.IsEdited)
+
+            cb.SelectedIndex = cb.Items.IndexOf("Auto")
+            Assert.Equal(Of Integer)(1, changes)
+            CheckConfigureAndUndo(ctrl, "Auto", "On")
+        End Sub
+
+        <Fact>
+        Public Sub CheckBox_ShowsValue_ReportsChange_ConfiguresAndUndoes()
+            Dim grp As StandInGroup = Nothing
+            ' Allowed value 0 is the checked state and value 1 the unchecked one.
+            Dim unit = MakeUnit(New StandInDatapoint("Enable", {"Enabled", "Disabled"}, "Enabled", "Disabled") With {.DpType = Global.VALREVEX.Service.Enums.DatapointTypes.EDITTEXT}, grp)
+            Dim chk As New valrevexCheckBox()
+            chk.valrevexDpName = "Enable" : chk.valrevexGrpIndex = 1 : chk.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = chk
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+            Assert.False(chk.Checked)
+
+            chk.Checked = True
+            Assert.Equal(Of Integer)(1, changes)
+            CheckConfigureAndUndo(ctrl, "Enabled", "Disabled")
+        End Sub
+
+        <Fact>
+        Public Sub SpinBoxInt_ShowsValue_ReportsChange_ConfiguresAndUndoes()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Level", Nothing, "0", "12"), grp)
+            Dim spin As New valrevexSpinBoxInt()
+            spin.valrevexDpName = "Level" : spin.valrevexGrpIndex = 1 : spin.valrevexDpArrayIndex = 1
+            spin.valrevexDpMin = 0 : spin.valrevexDpMax = 100
+            spin.Maximum = 100
+            Dim ctrl As DatapointCustomControl = spin
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal(12D, spin.Value)
+
+            spin.Value = 20
+            Assert.True(changes >= 1)
+            CheckConfigureAndUndo(ctrl, 20, 12)
+        End Sub
+
+        <Fact>
+        Public Sub SpinBoxInt_ValueOutsideDatapointRange_IsRolledBack()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Level", Nothing, "0", "12"), grp)
+            Dim spin As New valrevexSpinBoxInt()
+            spin.valrevexDpName = "Level" : spin.valrevexGrpIndex = 1 : spin.valrevexDpArrayIndex = 1
+            spin.valrevexDpMin = 0 : spin.valrevexDpMax = 50
+            spin.Maximum = 100
+            Dim ctrl As DatapointCustomControl = spin
+            ctrl.Init(unit, grp.Data())
+            spin.Value = 60
+            Assert.Equal(12D, spin.Value)
+            Assert.False(ctrl.IsEdited)
+        End Sub
+
+        <Fact>
+        Public Sub TextBox_ShowsValue_ReportsChange_ConfiguresAndUndoes()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Name", Nothing, "", "North"), grp)
+            Dim txt As New valrevexTextBox()
+            txt.valrevexDpName = "Name" : txt.valrevexGrpIndex = 1 : txt.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = txt
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal("North", txt.Text)
+
+            txt.Text = "South"
+            Assert.True(changes >= 1)
+            CheckConfigureAndUndo(ctrl, "South", "North")
+        End Sub
+
+        <Fact>
+        Public Sub Label_ShowsValueAndFollowsRefresh_WithoutEdits()
+            Dim grp As StandInGroup = Nothing
+            Dim dp As New StandInDatapoint("Status", Nothing, "0", "Alarm")
+            Dim unit = MakeUnit(dp, grp)
+            Dim lbl As New valrevexLabel()
+            lbl.valrevexDpName = "Status" : lbl.valrevexGrpIndex = 1 : lbl.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = lbl
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal("Alarm", lbl.Text)
+            dp.DpValues = {"0", "OK"}
+            ctrl.RefreshFromArray(grp.Data())
+            Assert.Equal("OK", lbl.Text)
+            Assert.False(ctrl.IsEdited)
+            Assert.Equal(Of Integer)(0, ctrl.ConfigureCount(False))
+        End Sub
+
+    End Class
+
+End Namespace
