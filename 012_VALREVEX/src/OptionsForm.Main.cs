@@ -153,13 +153,18 @@ namespace VALREVEX
         }
 
         /// <summary>
-        /// A configuration session of administrator rank; SessionDlg asks for a login when there is
-        /// none. 0 when the user cancels. Raises OnSessionChanged when this opened or lost one.
+        /// A configuration session of administrator rank: the open one when it ranks so, otherwise
+        /// SessionDlg's login (licence expiry warning, PIN check, login dialog). 0 when there is none.
+        /// Raises OnSessionChanged when this opened or lost one.
         /// </summary>
         int GetAdminSession()
         {
             int before = m_H7System.SessionID;
-            int id = m_SessionDlg.GetSessionID(SessionType.Admin);
+            int id = m_SessionDlg.GetSessionID(SessionType.Admin, false);
+            if (id == 0)
+            {
+                id = m_SessionDlg.GetSessionID(SessionType.Admin);
+            }
             if ((before != 0) != (id != 0) && OnSessionChanged != null)
             {
                 OnSessionChanged(id != 0);

@@ -435,6 +435,12 @@ namespace VALREVEX
             UnitTypesListView.ItemChecked += new ItemCheckedEventHandler(UnitTypesListView_ItemChecked);
         }
 
+    }
+
+    // The capture node check-tree below (Networks ... TreeView_Load) is UnitDataCaptureNodeForm's logic
+    // (issue "Unit data capture"); the form itself is 017_VALREVEX/src/UnitDataCaptureNodeForm.cs.
+    public partial class UnitDataCaptureNodeForm
+    {
         public List<UnitCapture.Network> Networks { get; set; }
 
         void UnhookTreeCheckEvent()
@@ -670,6 +676,38 @@ namespace VALREVEX
             }
             finally
             {
+                HookTreeCheckEvent();
+            }
+        }
+    }
+
+    public partial class OptionsForm
+    {
+        // The Groups tab's node tree: a check sets the node's subtree, parents follow their children.
+        void UnhookTreeCheckEvent()
+        {
+            TreeView.AfterCheck -= new TreeViewEventHandler(GroupsTree_AfterCheck);
+        }
+
+        void HookTreeCheckEvent()
+        {
+            UnhookTreeCheckEvent();
+            TreeView.AfterCheck += new TreeViewEventHandler(GroupsTree_AfterCheck);
+        }
+
+        void GroupsTree_AfterCheck(object sender, TreeViewEventArgs e)
+        {
+            UnhookTreeCheckEvent();
+            try
+            {
+                SetAllTreeNodeChecks(e.Node, e.Node.Checked);
+                for (var p = e.Node.Parent; p != null; p = p.Parent)
+                    p.Checked = p.Nodes.Cast<TreeNode>().All(n => n.Checked);
+            }
+            finally
+            {
+                btnSave.Enabled = true;
+                btnCancel.Enabled = true;
                 HookTreeCheckEvent();
             }
         }

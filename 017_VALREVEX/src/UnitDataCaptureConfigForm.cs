@@ -7,7 +7,6 @@ using System.Linq;
 using System.Windows.Forms;
 using VALREVEX.Logging;
 using VALREVEX.UnitCapture;
-using ControlValrevexNetwork = VALREVEX.ControlValrevexNetwork;
 
 #endregion
 

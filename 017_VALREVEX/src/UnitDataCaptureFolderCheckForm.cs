@@ -24,7 +24,7 @@ namespace VALREVEX
             Results
         }
 
-        private VALREVEX.Service.Data.IServer m_system = null;
+        private global::VALREVEX.Service.Data.IServer m_system = null;
         private string m_BasePath = null;
         private int m_LicenceCount = 0;
 
@@ -63,7 +63,7 @@ namespace VALREVEX
         private System.Windows.Forms.Label labelResult;
         private System.Windows.Forms.Label label4;
 
-        public UnitDataCaptureFolderCheckForm(VALREVEX.Service.Data.IServer system, string base_capture_path)
+        public UnitDataCaptureFolderCheckForm(global::VALREVEX.Service.Data.IServer system, string base_capture_path)
         {
             InitializeComponent();
 
@@ -123,7 +123,7 @@ namespace VALREVEX
         /// </summary>
         private class CheckParameters
         {
-            public CheckParameters(VALREVEX.Service.Data.IServer _h7server, string _BasePath, bool _CheckMissing, bool _CheckObsolete)
+            public CheckParameters(global::VALREVEX.Service.Data.IServer _h7server, string _BasePath, bool _CheckMissing, bool _CheckObsolete)
             {
                 // Rejects a missing server, root or base path before the worker is started.
                 if (_h7server == null) { throw new ArgumentException("CheckParameters.h7server"); }
@@ -135,7 +135,7 @@ namespace VALREVEX
                 BasePath = _BasePath;
             }
 
-            public VALREVEX.Service.Data.IServer H7Server { get; set; }
+            public global::VALREVEX.Service.Data.IServer H7Server { get; set; }
             public bool CheckMissing { get; set; }
             public bool CheckObsolete { get; set; }
             public string BasePath { get; set; }
@@ -286,7 +286,7 @@ namespace VALREVEX
 
             foreach (var kvp in scNode.Children)
             {
-                var scNetwork = kvp.Value as VALREVEX.Service.Data.INetwork;
+                var scNetwork = kvp.Value as global::VALREVEX.Service.Data.INetwork;
                 if (scNetwork != null)
                 {
                     string networkName = "(unknown)";
@@ -294,13 +294,13 @@ namespace VALREVEX
                     {
                         networkName = scNetwork.DisplayName();
 
-                        string networkFolderName = VALREVEX.UnitCapture.Utility.GetFolderName(scNetwork);
+                        string networkFolderName = global::VALREVEX.UnitCapture.Utility.GetFolderName(scNetwork);
 
                         // get returns null for a null dictionary. A missing network folder
                         // therefore makes the ring and node lookups null instead of throwing.
                         var capturedFolderNetwork = get(capturedFileTree, networkFolderName) as Dictionary<string, object>;
 
-                        var cap_network = new VALREVEX.UnitCapture.Network();
+                        var cap_network = new global::VALREVEX.UnitCapture.Network();
                         cap_network.Checked = false;
                         // Name is the key for the licence match below; DisplayName is used only in
                         // messages.
@@ -309,7 +309,7 @@ namespace VALREVEX
 
                         foreach (var kvp2 in scNetwork.Children)
                         {
-                            var scRing = kvp2.Value as VALREVEX.Service.Data.IRing;
+                            var scRing = kvp2.Value as global::VALREVEX.Service.Data.IRing;
                             if (scRing != null)
                             {
                                 string ringName = "(unknown)";
@@ -317,18 +317,18 @@ namespace VALREVEX
                                 {
                                     ringName = scRing.DisplayName();
 
-                                    string ringFolderName = VALREVEX.UnitCapture.Utility.GetFolderName(scRing);
+                                    string ringFolderName = global::VALREVEX.UnitCapture.Utility.GetFolderName(scRing);
 
                                     var capturedFolderRing = get(capturedFolderNetwork, ringFolderName) as Dictionary<string, object>;
 
-                                    var cap_ring = new VALREVEX.UnitCapture.Ring();
+                                    var cap_ring = new global::VALREVEX.UnitCapture.Ring();
                                     cap_ring.Checked = false;
                                     cap_ring.DisplayName = ringName;
                                     cap_ring.Number = (int)scRing.RingNo();
 
                                     foreach (var kvp3 in scRing.Children)
                                     {
-                                        var scNode2 = kvp3.Value as VALREVEX.Service.Data.INode;
+                                        var scNode2 = kvp3.Value as global::VALREVEX.Service.Data.INode;
                                         if (scNode2 != null)
                                         {
                                             string nodeName = "(unknown)";
@@ -336,11 +336,11 @@ namespace VALREVEX
                                             {
                                                 nodeName = scNode2.DisplayName();
 
-                                                string nodeFolderName = VALREVEX.UnitCapture.Utility.GetFolderName(scNode2);
+                                                string nodeFolderName = global::VALREVEX.UnitCapture.Utility.GetFolderName(scNode2);
 
                                                 var capturedFolderNode= get(capturedFolderRing, nodeFolderName) as Dictionary<string, object>;
 
-                                                var cap_node = new VALREVEX.UnitCapture.Node();
+                                                var cap_node = new global::VALREVEX.UnitCapture.Node();
                                                 cap_node.Checked = false;
                                                 cap_node.Number = (int)(scNode2.NodeNo());
                                                 cap_node.DisplayName = nodeName;
@@ -379,7 +379,7 @@ namespace VALREVEX
                                                             // file name can therefore depend on the units before
                                                             // it in the same node, and reordering or skipping
                                                             // the Add changes which file a unit is matched to.
-                                                            string fileName = VALREVEX.UnitCapture.Utility.GetFileName(scUnit, namesUsed);
+                                                            string fileName = global::VALREVEX.UnitCapture.Utility.GetFileName(scUnit, namesUsed);
 
                                                             namesUsed.Add(fileName); 
 
@@ -519,7 +519,7 @@ namespace VALREVEX
                         }
                         try
                         {
-                            VALREVEX.UnitCapture.Utility.MoveToArchive(basePath, itemPath, true);
+                            global::VALREVEX.UnitCapture.Utility.MoveToArchive(basePath, itemPath, true);
                             cr.FilesArchived.Add(itemPath);
                         }
                         catch (Exception x)

@@ -541,10 +541,7 @@ namespace VALREVEX
                                                         curExtNode.LeftOpticID = unit_OpticLeft != null ? unit_OpticLeft.ID() : 0;
                                                         curExtNode.RightOpticID = unit_OpticRight != null ? unit_OpticRight.ID() : 0;
                                                         curExtNode.LeftSyncID = unit_SyncLeft != null ? unit_SyncLeft.ID() : 0;
-                                                        // LeftSyncID is assigned twice here and RightSyncID
-                                                        // is not set, so the right sync unit's ID replaces
-                                                        // the left one.
-                                                        curExtNode.LeftSyncID = unit_SyncRight != null ? unit_SyncRight.ID() : 0;
+                                                        curExtNode.RightSyncID = unit_SyncRight != null ? unit_SyncRight.ID() : 0;
                                                         Checkpoint(16);
                                                         var node_dir_name = UnitCapture.Utility.GetFolderName(h7_node, false);
 
@@ -636,7 +633,7 @@ namespace VALREVEX
                                                                     var ucf_succcess = false;
                                                                     var ti_success = false;
 
-                                                                    var serial_number = 0u;
+                                                                    var serial_number = 0ul;
                                                                     try
                                                                     {
                                                                         serial_number = Static.PackSerialNumber(h7_unit.SerialNumber);

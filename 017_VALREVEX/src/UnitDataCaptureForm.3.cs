@@ -23,7 +23,7 @@ namespace VALREVEX
 			return ((uint)(value >> 28) & 0xF);
 		}
 
-		private SaveUCFResult SaveUCF(VALREVEX.Service.Data.IUnit unit, List<InventoryItem> data, string filename, string timestamp)
+		private SaveUCFResult SaveUCF(global::VALREVEX.Service.Data.IUnit unit, List<InventoryItem> data, string filename, string timestamp)
 		{
 			SaveUCFResult res = new SaveUCFResult();
 

@@ -5,8 +5,6 @@ using System.IO;
 using System.Windows.Forms;
 using VALREVEX.Logging;
 using VALREVEX.UnitCapture;
-using ControlPanel = VALREVEX.ControlPanel;
-using ControlValrevexNetwork = VALREVEX.ControlValrevexNetwork;
 using UnitCapture = VALREVEX.UnitCapture;
 
 #endregion
@@ -15,10 +13,12 @@ namespace VALREVEX
 {
     public partial class UnitDataCaptureForm : Form
     {
+#if UNITDATACAPTUREFORM_OLD_COPY // older copy: UnitDataCaptureForm.cs holds _run_capture_loc (read by Checkpoint())
         /// <summary>
         /// Not read or written anywhere in this file.
         /// </summary>
         private static int _run_capture_loc = -1;
+#endif
 
         /// <summary>
         /// Whole-job status plus an attempt count and per-unit results keyed by string. A new
@@ -39,6 +39,7 @@ namespace VALREVEX
             /// </summary>
             public enum StatusFlag
             {
+                Undefined,
                 Retry,
                 Skip,
                 Fail,
@@ -71,11 +72,11 @@ namespace VALREVEX
 
                 /// <summary>
                 /// Replaces any earlier text rather than appending to it. Each call adds a "
-                /// (message #...)" suffix holding the value of L().
+                /// (message #...)" suffix holding the value of Checkpoint().
                 /// </summary>
                 public void SetStatusText(string text)
                 {
-                    StatusText = text + " (message #" + L() + ")";
+                    StatusText = text + " (message #" + Checkpoint() + ")";
                 }
             }
 
@@ -119,15 +120,17 @@ namespace VALREVEX
         private enum CaptureFields
         {
             Name,
-            Schedule,
-            LastRun
+            ScheduleSummary,
+            LastCapture
         }
 
+#if UNITDATACAPTUREFORM_OLD_COPY // older copy: UnitDataCaptureForm.cs holds the public LogWriteTarget
         private enum LogWriteTarget
         {
             File,
             Window,
             Both
         }
+#endif
     }
 }

@@ -427,12 +427,12 @@ namespace VALREVEX
         /// Stores a shared static marker of the current step; it is shared across all form
         /// instances, not per capture.
         /// </summary>
-        private static void L(int location)
+        private static void Checkpoint(int location)
         {
             _run_capture_loc = location;
         }
 
-        private static int L()
+        private static int Checkpoint()
         {
             return _run_capture_loc;
         }

@@ -226,7 +226,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub Rcv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Rcv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvS.TextChanged, RcvR.TextChanged, RcvQ.TextChanged, RcvP.TextChanged
         Try
             Dim c As valrevexLabel = CType(sender, valrevexLabel)
             ' Disabled or empty labels keep their current color.
@@ -244,7 +244,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotS_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotS_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotS.TextChanged
         Try
             If SlotS Is Nothing Then Exit Sub
             If SlotS.Text = "" Then Exit Sub
@@ -277,7 +277,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotR_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotR_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotR.TextChanged
         Try
             If SlotR Is Nothing Then Exit Sub
             If SlotR.Text = "" Then Exit Sub
@@ -305,7 +305,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotQ_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotQ_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotQ.TextChanged
         Try
             If SlotQ Is Nothing Then Exit Sub
             If SlotQ.Text = "" Then Exit Sub
@@ -333,7 +333,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotP_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotP_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotP.TextChanged
         Try
             If SlotP Is Nothing Then Exit Sub
             If SlotP.Text = "" Then Exit Sub
@@ -361,7 +361,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(ByVal cb As valrevexObjects.valrevexComboBox)
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexObjects.valrevexComboBox) Handles SlotS.OnCbValueChanged, SlotR.OnCbValueChanged, SlotQ.OnCbValueChanged, SlotP.OnCbValueChanged
         Try
             ' The index of cb in SlotComboboxesArray identifies the path element. A combo box not
             ' in that array gives the array's lower bound minus one.
@@ -372,7 +372,7 @@ Partial Public Class DS1Q
     End Sub
 
     'Status below 4 disables Loc, status 8 disables Far Ber / Cnt boxes:
-    Private Sub StatusS_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusS_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusS.TextChanged
         Try
             If StatusS.valrevexDisableText = True Then Exit Sub
             If StatusS.Text = "" Then Exit Sub
@@ -390,7 +390,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub StatusR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusR.TextChanged
         Try
             If StatusR.valrevexDisableText = True Then Exit Sub
             If StatusR.Text = "" Then Exit Sub
@@ -406,7 +406,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub StatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusQ.TextChanged
         Try
             If StatusQ.valrevexDisableText = True Then Exit Sub
             If StatusQ.Text = "" Then Exit Sub
@@ -422,7 +422,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub StatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusP.TextChanged
         Try
             If StatusP.valrevexDisableText = True Then Exit Sub
             If StatusP.Text = "" Then Exit Sub
@@ -445,7 +445,7 @@ Partial Public Class DS1Q
 
 #Region " Get current selection "
 
-    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotS.DropDown
         Try
             If SlotS Is Nothing Then Exit Sub
             If SlotS.Text = "" Then Exit Sub
@@ -474,7 +474,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotR.DropDown
         Try
             If SlotR Is Nothing Then Exit Sub
             If SlotR.Text = "" Then Exit Sub
@@ -499,7 +499,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotQ.DropDown
         Try
             If SlotQ Is Nothing Then Exit Sub
             If SlotQ.Text = "" Then Exit Sub
@@ -524,7 +524,7 @@ Partial Public Class DS1Q
         End Try
     End Sub
 
-    Private Sub SlotP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotP.DropDown
         Try
             If SlotP Is Nothing Then Exit Sub
             If SlotP.Text = "" Then Exit Sub

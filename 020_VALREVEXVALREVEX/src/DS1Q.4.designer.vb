@@ -464,7 +464,7 @@ Partial Class DS1Q
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = ""
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.VT2Mode
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.DS1Q
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

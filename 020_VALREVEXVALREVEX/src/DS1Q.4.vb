@@ -65,7 +65,7 @@ Partial Public Class DS1Q
     ''' The group index is the port index plus 3, so S passes 3 and P passes 6.
     ''' </summary>
     Private Sub JvtS_CheckedChanged(ByVal sender As Object, _
-                                    ByVal e As System.EventArgs)
+                                    ByVal e As System.EventArgs) Handles JvtS.CheckedChanged
         Try
             RefreshJvtDataTable(JvtS, 3)
         Catch ex As Exception
@@ -74,7 +74,7 @@ Partial Public Class DS1Q
     End Sub
 
     Private Sub JvtR_CheckedChanged(ByVal sender As Object, _
-                                   ByVal e As System.EventArgs)
+                                   ByVal e As System.EventArgs) Handles JvtR.CheckedChanged
         Try
             RefreshJvtDataTable(JvtR, 4)
         Catch ex As Exception
@@ -83,7 +83,7 @@ Partial Public Class DS1Q
     End Sub
 
     Private Sub JvtQ_CheckedChanged(ByVal sender As Object, _
-                                  ByVal e As System.EventArgs)
+                                  ByVal e As System.EventArgs) Handles JvtQ.CheckedChanged
         Try
             RefreshJvtDataTable(JvtQ, 5)
         Catch ex As Exception
@@ -92,7 +92,7 @@ Partial Public Class DS1Q
     End Sub
 
     Private Sub JvtP_CheckedChanged(ByVal sender As Object, _
-                                 ByVal e As System.EventArgs)
+                                 ByVal e As System.EventArgs) Handles JvtP.CheckedChanged
         Try
             RefreshJvtDataTable(JvtP, 6)
         Catch ex As Exception

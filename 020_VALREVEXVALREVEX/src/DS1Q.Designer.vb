@@ -1,6 +1,8 @@
 Partial Public Class DS1Q
     Inherits UnitBaseControl
 
+    Private components As System.ComponentModel.IContainer
+
     Friend WithEvents XmtP As valrevexComboBox
     Friend WithEvents XmtQ As valrevexComboBox
     Friend WithEvents XmtR As valrevexComboBox

@@ -12,7 +12,7 @@ Partial Public Class DS1Q
     ''' <summary>
     ''' The four entries are filled in the order S, R, Q, P.
     ''' </summary>
-    Private SlotComboboxesArray(3) As valrevexControls.VALREVEX.valrevexComboBox
+    Private SlotComboboxesArray(3) As valrevexControls.valrevexComboBox
     Private VTSlotRadioButtons(3) As System.Windows.Forms.RadioButton
     ''' <summary>
     ''' The starting value -1 lies outside 0 to 3, the index range of VTSlotRadioButtons.
@@ -40,13 +40,13 @@ Partial Public Class DS1Q
         ' The page count is passed before any control is registered, and every AddDpControl call
         ' below uses a tab page position (0, 1 or 2) as its collection index.
         SetCollectionsNumber(MainTabControl.TabPages.Count)
-        ' This registers twelve alerts: for each index 0 to 3, one from each of LS1, LS2 and OPT.
+        ' This registers twelve alerts: for each index 0 to 3, one from each of groups 1, 2 and 6.
         ' Each port's alerts go to its own collection, and all of them call OnSlotAssignedAlert.
         For i As Integer = 0 To 3
 
-            Me.AddDpControl(New valrevexAlert(Defs.UnitPort.LS1, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 0)
-            Me.AddDpControl(New valrevexAlert(Defs.UnitPort.LS2, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 1)
-            Me.AddDpControl(New valrevexAlert(Defs.UnitPort.OPT, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 2)
+            Me.AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 0)
+            Me.AddDpControl(New valrevexAlert(2, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 1)
+            Me.AddDpControl(New valrevexAlert(6, "JvtSlotAssigned", i, New ValueAlert(AddressOf OnSlotAssignedAlert)), 2)
         Next
         ' The page position p doubles as the collection index, so the order of TabPages decides
         ' which collection each control joins.
@@ -102,84 +102,84 @@ Partial Public Class DS1Q
     Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents TabJvtStatus As System.Windows.Forms.TabPage
     Friend WithEvents TabDS1Status As System.Windows.Forms.TabPage
-    Friend WithEvents lblPriority As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblOutput As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblStatus As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblLocBer As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblThreshold As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents PriorityS As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents OutputS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents StatusS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents LocBerS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents LocCntS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents ThreshS As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents lblPriority As valrevexControls.valrevexHeader
+    Friend WithEvents lblOutput As valrevexControls.valrevexHeader
+    Friend WithEvents lblStatus As valrevexControls.valrevexHeader
+    Friend WithEvents lblLocBer As valrevexControls.valrevexHeader
+    Friend WithEvents lblThreshold As valrevexControls.valrevexHeader
+    Friend WithEvents PriorityS As valrevexControls.valrevexComboBox
+    Friend WithEvents OutputS As valrevexControls.valrevexLabel
+    Friend WithEvents StatusS As valrevexControls.valrevexLabel
+    Friend WithEvents LocBerS As valrevexControls.valrevexLabel
+    Friend WithEvents LocCntS As valrevexControls.valrevexLabel
+    Friend WithEvents ThreshS As valrevexControls.valrevexComboBox
     Friend WithEvents grbJvtS As System.Windows.Forms.GroupBox
     Friend WithEvents lblDs1S As System.Windows.Forms.Label
-    Friend WithEvents lblLineCode As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblLbo As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblLbo1 As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents LineCodeS As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LboS As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents VtS As valrevexControls.VALREVEX.valrevexLabel
+    Friend WithEvents lblLineCode As valrevexControls.valrevexHeader
+    Friend WithEvents lblLbo As valrevexControls.valrevexHeader
+    Friend WithEvents lblLbo1 As valrevexControls.valrevexHeader
+    Friend WithEvents LineCodeS As valrevexControls.valrevexComboBox
+    Friend WithEvents LboS As valrevexControls.valrevexComboBox
+    Friend WithEvents VtS As valrevexControls.valrevexLabel
     Friend WithEvents grbDs1X As System.Windows.Forms.GroupBox
-    Friend WithEvents LboR As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LineCodeR As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents LboR As valrevexControls.valrevexComboBox
+    Friend WithEvents LineCodeR As valrevexControls.valrevexComboBox
     Friend WithEvents lblDs1R As System.Windows.Forms.Label
-    Friend WithEvents LboQ As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LineCodeQ As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents LboQ As valrevexControls.valrevexComboBox
+    Friend WithEvents LineCodeQ As valrevexControls.valrevexComboBox
     Friend WithEvents lblDs1Q As System.Windows.Forms.Label
-    Friend WithEvents LboP As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LineCodeP As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents LboP As valrevexControls.valrevexComboBox
+    Friend WithEvents LineCodeP As valrevexControls.valrevexComboBox
     Friend WithEvents lblDS1P As System.Windows.Forms.Label
-    Friend WithEvents lblJvtSlot As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblForce As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents VtR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents ThreshR As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LocCntR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents LocBerR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents StatusR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents OutputR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents PriorityR As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents VtQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents ThreshQ As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LocCntQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents LocBerQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents StatusQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents OutputQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents PriorityQ As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents VtP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents ThreshP As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents LocCntP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents LocBerP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents StatusP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents OutputP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents PriorityP As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents lblJvtSlot As valrevexControls.valrevexHeader
+    Friend WithEvents lblForce As valrevexControls.valrevexHeader
+    Friend WithEvents VtR As valrevexControls.valrevexLabel
+    Friend WithEvents ThreshR As valrevexControls.valrevexComboBox
+    Friend WithEvents LocCntR As valrevexControls.valrevexLabel
+    Friend WithEvents LocBerR As valrevexControls.valrevexLabel
+    Friend WithEvents StatusR As valrevexControls.valrevexLabel
+    Friend WithEvents OutputR As valrevexControls.valrevexLabel
+    Friend WithEvents PriorityR As valrevexControls.valrevexComboBox
+    Friend WithEvents VtQ As valrevexControls.valrevexLabel
+    Friend WithEvents ThreshQ As valrevexControls.valrevexComboBox
+    Friend WithEvents LocCntQ As valrevexControls.valrevexLabel
+    Friend WithEvents LocBerQ As valrevexControls.valrevexLabel
+    Friend WithEvents StatusQ As valrevexControls.valrevexLabel
+    Friend WithEvents OutputQ As valrevexControls.valrevexLabel
+    Friend WithEvents PriorityQ As valrevexControls.valrevexComboBox
+    Friend WithEvents VtP As valrevexControls.valrevexLabel
+    Friend WithEvents ThreshP As valrevexControls.valrevexComboBox
+    Friend WithEvents LocCntP As valrevexControls.valrevexLabel
+    Friend WithEvents LocBerP As valrevexControls.valrevexLabel
+    Friend WithEvents StatusP As valrevexControls.valrevexLabel
+    Friend WithEvents OutputP As valrevexControls.valrevexLabel
+    Friend WithEvents PriorityP As valrevexControls.valrevexComboBox
     Friend WithEvents lblJvtS As System.Windows.Forms.Label
     Friend WithEvents lblJvtR As System.Windows.Forms.Label
     Friend WithEvents lblJvtQ As System.Windows.Forms.Label
     Friend WithEvents lblJvtP As System.Windows.Forms.Label
-    Friend WithEvents ForceS As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents ForceR As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents ForceQ As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents ForceP As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents lblVt As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblSoy As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents SoyS As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents SoyR As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents SoyQ As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents SoyP As valrevexControls.VALREVEX.valrevexComboBox
-    Friend WithEvents lblXTest As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents lblRTest As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents FarBerP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarBerQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarBerR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarBerS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents lblFarBer As valrevexControls.VALREVEX.valrevexHeader
-    Friend WithEvents FarCntP As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarCntQ As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarCntR As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents FarCntS As valrevexControls.VALREVEX.valrevexLabel
-    Friend WithEvents XmtS As valrevexControls.VALREVEX.valrevexComboBox
+    Friend WithEvents ForceS As valrevexControls.valrevexComboBox
+    Friend WithEvents ForceR As valrevexControls.valrevexComboBox
+    Friend WithEvents ForceQ As valrevexControls.valrevexComboBox
+    Friend WithEvents ForceP As valrevexControls.valrevexComboBox
+    Friend WithEvents lblVt As valrevexControls.valrevexHeader
+    Friend WithEvents lblSoy As valrevexControls.valrevexHeader
+    Friend WithEvents SoyS As valrevexControls.valrevexComboBox
+    Friend WithEvents SoyR As valrevexControls.valrevexComboBox
+    Friend WithEvents SoyQ As valrevexControls.valrevexComboBox
+    Friend WithEvents SoyP As valrevexControls.valrevexComboBox
+    Friend WithEvents lblXTest As valrevexControls.valrevexHeader
+    Friend WithEvents lblRTest As valrevexControls.valrevexHeader
+    Friend WithEvents FarBerP As valrevexControls.valrevexLabel
+    Friend WithEvents FarBerQ As valrevexControls.valrevexLabel
+    Friend WithEvents FarBerR As valrevexControls.valrevexLabel
+    Friend WithEvents FarBerS As valrevexControls.valrevexLabel
+    Friend WithEvents lblFarBer As valrevexControls.valrevexHeader
+    Friend WithEvents FarCntP As valrevexControls.valrevexLabel
+    Friend WithEvents FarCntQ As valrevexControls.valrevexLabel
+    Friend WithEvents FarCntR As valrevexControls.valrevexLabel
+    Friend WithEvents FarCntS As valrevexControls.valrevexLabel
+    Friend WithEvents XmtS As valrevexControls.valrevexComboBox
 
 
 End Class

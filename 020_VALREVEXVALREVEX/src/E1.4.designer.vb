@@ -480,7 +480,7 @@ Partial Public Class E1
         Me.JvtDataTable.valrevexCustomMap = Nothing
         Me.JvtDataTable.valrevexDpName = "DataTable"
         Me.JvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
-        Me.JvtDataTable.valrevexTifMode = ValrevexTtuData.TifModes.V1_V2_V5
+        Me.JvtDataTable.valrevexTifMode = ValrevexTtuData.TifModes.E1
         Me.JvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.JvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab
         Me.JvtDataTable.valrevexV5Color = System.Drawing.Color.Blue

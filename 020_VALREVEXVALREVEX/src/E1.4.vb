@@ -255,7 +255,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub Rcv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Rcv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvByteS.TextChanged, RcvByteR.TextChanged, RcvByteQ.TextChanged, RcvByteP.TextChanged
         Try
             ' A disabled or empty label keeps its color. "-" means no value and gets the normal
             ' background; any other value is highlighted.
@@ -273,7 +273,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub RcvTestS_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestS_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestS.CheckedChanged
         Try
             ' The receive byte takes input only when the channel has a slot and its receive test
             ' is checked; recolor afterwards to match.
@@ -283,7 +283,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub RcvTestR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestR.CheckedChanged
         Try
             RcvByteR.valrevexDisableText = (SlotR.Text = "-") Or (Not DirectCast(RcvTestR, CheckBox).Checked)
             Rcv_TextChanged(RcvByteR, Nothing)
@@ -291,7 +291,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub RcvTestQ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestQ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestQ.CheckedChanged
         Try
             RcvByteQ.valrevexDisableText = (SlotQ.Text = "-") Or (Not DirectCast(RcvTestQ, CheckBox).Checked)
             Rcv_TextChanged(RcvByteQ, Nothing)
@@ -299,7 +299,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub RcvTestP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestP.CheckedChanged
         Try
             RcvByteP.valrevexDisableText = (SlotP.Text = "-") Or (Not DirectCast(RcvTestP, CheckBox).Checked)
             Rcv_TextChanged(RcvByteP, Nothing)
@@ -312,7 +312,7 @@ Partial Public Class E1
     ''' choices unique. Example: valid "-","1","2","3" with S="1", R="2", Q="-", P="-" gives S the
     ''' list "-","1","3". Empty text means no value loaded yet, so the list is left alone.
     ''' </summary>
-    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotS.DropDown
         Dim Slot As String
         Try
             If SlotS Is Nothing OrElse SlotS.Text = "" Then Exit Sub
@@ -335,7 +335,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotR.DropDown
         Dim Slot As String
         Try
             If SlotR Is Nothing OrElse SlotR.Text = "" Then Exit Sub
@@ -355,7 +355,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotQ.DropDown
         Dim Slot As String
         Try
             If SlotQ Is Nothing OrElse SlotQ.Text = "" Then Exit Sub
@@ -375,7 +375,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub SlotP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotP.DropDown
         Dim Slot As String
         Try
             If SlotP Is Nothing OrElse SlotP.Text = "" Then Exit Sub
@@ -395,7 +395,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub StatusS_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusS_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusS.TextChanged
         Try
             If Not StatusS.valrevexDisableText AndAlso StatusS.Text <> "" Then
                 Dim Slot_Status As Integer
@@ -416,7 +416,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub StatusR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusR.TextChanged
         Try
             If Not StatusR.valrevexDisableText AndAlso StatusR.Text <> "" Then
                 Dim Slot_Status As Integer
@@ -433,7 +433,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub StatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusQ.TextChanged
         Try
             If Not StatusQ.valrevexDisableText AndAlso StatusQ.Text <> "" Then
                 Dim Slot_Status As Integer
@@ -450,7 +450,7 @@ Partial Public Class E1
         End Try
     End Sub
 
-    Private Sub StatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusP.TextChanged
         Try
             If Not StatusP.valrevexDisableText AndAlso StatusP.Text <> "" Then
                 Dim Slot_Status As Integer
@@ -521,6 +521,225 @@ Partial Public Class E1
                 Rcv_TextChanged(RcvByteR, Nothing)
             End If
         Catch ex As Exception : TransferError(ex, Name & ".SlotR_Changed")
+        End Try
+    End Sub
+
+    Private Sub SlotQ_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            If Not SlotQ Is Nothing AndAlso SlotQ.Text <> "" Then
+                AssignSlot(SlotQ)
+                Dim setenable As Boolean = (SlotQ.Text = "-")
+                StatusQ.valrevexDisableText = setenable
+                OutputQ.valrevexDisableText = setenable
+                VtQ.valrevexDisableText = setenable
+                XmtByteQ.valrevexDisableText = setenable
+                RcvByteQ.valrevexDisableText = setenable Or (Not RcvTestQ.Checked)
+                ThreshQ.valrevexDisableText = setenable
+                PriorityQ.valrevexDisableText = setenable
+                ForceQ.valrevexDisableText = setenable
+                SoyQ.valrevexDisableText = setenable
+                LocBerQ.valrevexDisableText = setenable
+                LocCntQ.valrevexDisableText = setenable
+                FarBerQ.valrevexDisableText = setenable
+                FarCntQ.valrevexDisableText = setenable
+                StatusQ_TextChanged(Nothing, Nothing)
+                Rcv_TextChanged(RcvByteQ, Nothing)
+            End If
+        Catch ex As Exception : TransferError(ex, Name & ".SlotQ_Changed")
+        End Try
+    End Sub
+
+    Private Sub SlotP_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            If Not SlotP Is Nothing AndAlso SlotP.Text <> "" Then
+                AssignSlot(SlotP)
+                Dim setenable As Boolean = (SlotP.Text = "-")
+                StatusP.valrevexDisableText = setenable
+                OutputP.valrevexDisableText = setenable
+                VtP.valrevexDisableText = setenable
+                XmtByteP.valrevexDisableText = setenable
+                RcvByteP.valrevexDisableText = setenable Or (Not RcvTestP.Checked)
+                ThreshP.valrevexDisableText = setenable
+                PriorityP.valrevexDisableText = setenable
+                ForceP.valrevexDisableText = setenable
+                SoyP.valrevexDisableText = setenable
+                LocBerP.valrevexDisableText = setenable
+                LocCntP.valrevexDisableText = setenable
+                FarBerP.valrevexDisableText = setenable
+                FarCntP.valrevexDisableText = setenable
+                StatusP_TextChanged(Nothing, Nothing)
+                Rcv_TextChanged(RcvByteP, Nothing)
+            End If
+        Catch ex As Exception : TransferError(ex, Name & ".SlotP_Changed")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A slot taken by one channel is no longer offered by the other three (the rule of the
+    ''' DropDown handlers). A channel showing the same slot keeps it in its list.
+    ''' </summary>
+    Private Sub AssignSlot(ByVal cb As valrevexComboBox)
+        Try
+            If cb.Text = "-" OrElse cb.Text = "" Then Exit Sub
+            For Each other As valrevexComboBox In SlotComboboxesArray
+                If other IsNot cb AndAlso other.Text <> cb.Text AndAlso other.Items.Contains(cb.Text) Then
+                    other.Items.Remove(cb.Text)
+                End If
+            Next
+        Catch ex As Exception : TransferError(ex, Name & ".AssignSlot")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The index of cb in SlotComboboxesArray (0 = S ... 3 = P) is the path element it releases.
+    ''' </summary>
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexComboBox) Handles SlotS.OnCbValueChanged, SlotR.OnCbValueChanged, SlotQ.OnCbValueChanged, SlotP.OnCbValueChanged
+        Try
+            ClearPathElement(cb, Array.IndexOf(SlotComboboxesArray, cb))
+        Catch ex As Exception : TransferError(ex, Name & ".ReassignCommPathElement")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 = S ... 3 = P. The E1 line controls of a channel without a slot are disabled.
+    ''' </summary>
+    Private Sub RefreshDS1Port(ByVal Assigned As Boolean, ByVal Index As Integer)
+        Try
+            Dim disable As Boolean = Not Assigned
+            Select Case Index
+                Case 0
+                    LineCodeS.valrevexDisableText = disable
+                    E1AlmEnableS.valrevexDisableText = disable
+                    E1StatusS.valrevexDisableText = disable
+                    E1ForceS.valrevexDisableText = disable
+                    LoopbackS.valrevexDisableText = disable
+                    BpvS.valrevexDisableText = disable
+                    clrBpvS.valrevexDisableText = disable
+                    PrbsGenS.valrevexDisableText = disable
+                    PrbsAnalS.valrevexDisableText = disable
+                    PrbsStatusS.valrevexDisableText = disable
+                Case 1
+                    LineCodeR.valrevexDisableText = disable
+                    E1AlmEnableR.valrevexDisableText = disable
+                    E1StatusR.valrevexDisableText = disable
+                    E1ForceR.valrevexDisableText = disable
+                    LoopbackR.valrevexDisableText = disable
+                    BpvR.valrevexDisableText = disable
+                    clrBpvR.valrevexDisableText = disable
+                    PrbsGenR.valrevexDisableText = disable
+                    PrbsAnalR.valrevexDisableText = disable
+                    PrbsStatusR.valrevexDisableText = disable
+                Case 2
+                    LineCodeQ.valrevexDisableText = disable
+                    E1AlmEnableQ.valrevexDisableText = disable
+                    E1StatusQ.valrevexDisableText = disable
+                    E1ForceQ.valrevexDisableText = disable
+                    LoopbackQ.valrevexDisableText = disable
+                    BpvQ.valrevexDisableText = disable
+                    clrBpvQ.valrevexDisableText = disable
+                    PrbsGenQ.valrevexDisableText = disable
+                    PrbsAnalQ.valrevexDisableText = disable
+                    PrbsStatusQ.valrevexDisableText = disable
+                Case 3
+                    LineCodeP.valrevexDisableText = disable
+                    E1AlmEnableP.valrevexDisableText = disable
+                    E1StatusP.valrevexDisableText = disable
+                    E1ForceP.valrevexDisableText = disable
+                    LoopbackP.valrevexDisableText = disable
+                    BpvP.valrevexDisableText = disable
+                    clrBpvP.valrevexDisableText = disable
+                    PrbsGenP.valrevexDisableText = disable
+                    PrbsAnalP.valrevexDisableText = disable
+                    PrbsStatusP.valrevexDisableText = disable
+            End Select
+        Catch ex As Exception : TransferError(ex, Name & ".RefreshDS1Port")
+        End Try
+    End Sub
+
+    Private Sub RefreshDS1Tab()
+        For i As Integer = 0 To m_AssignedSlots.GetUpperBound(0)
+            RefreshDS1Port(m_AssignedSlots(i), i)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A channel is selectable when it is assigned and its path element is &amp;HFF or 1 to 28;
+    ''' at most one is checked, and the notice replaces the table when none is.
+    ''' </summary>
+    Private Sub RefreshJvtDataSlots()
+        Try
+            Dim doCheck As Boolean = True
+            For k As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
+                Dim rb As RadioButton = VTSlotRadioButtons(k)
+                Dim value As Byte = Me(k)
+                rb.Enabled = m_AssignedSlots(k) AndAlso (value = &HFF OrElse value > 0 AndAlso value < 29)
+                If rb.Checked Then
+                    If rb.Enabled Then
+                        doCheck = False
+                        m_VTSlotCheckedIndex = k
+                    Else
+                        rb.Checked = False
+                        m_VTSlotCheckedIndex = -1
+                    End If
+                End If
+            Next
+            If doCheck Then
+                m_VTSlotCheckedIndex = -1
+                For k As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
+                    If VTSlotRadioButtons(k).Enabled Then
+                        VTSlotRadioButtons(k).Checked = True
+                        m_VTSlotCheckedIndex = k
+                        Exit For
+                    End If
+                Next
+            End If
+            Dim checkedSlotsExists As Boolean = m_VTSlotCheckedIndex >= 0
+            JvtDataTable.Visible = checkedSlotsExists
+            pnlLegend.Visible = checkedSlotsExists
+            lblNoAssigned.Visible = Not checkedSlotsExists
+        Catch ex As Exception : TransferError(ex, Name & ".RefreshJvtDataSlots")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 = S ... 3 = P; the channel's group is its index plus 3 (S 3 ... P 6).
+    ''' </summary>
+    Private Sub RefreshJvtDataTable(ByVal rb As RadioButton, ByVal Index As Integer)
+        m_VTSlotCheckedIndex = -1
+        If rb.Checked Then
+            m_VTSlotCheckedIndex = Index
+            If MainTabControl.SelectedIndex = 2 Then
+                JvtDataTable.valrevexGrpIndex = Index + 3
+                ResetCollection(2, True)
+            End If
+        End If
+    End Sub
+
+    Private Sub JvtS_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtS.CheckedChanged
+        Try
+            RefreshJvtDataTable(JvtS, 0)
+        Catch ex As Exception : TransferError(ex, Name & ".JvtS_CheckedChanged")
+        End Try
+    End Sub
+
+    Private Sub JvtR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtR.CheckedChanged
+        Try
+            RefreshJvtDataTable(JvtR, 1)
+        Catch ex As Exception : TransferError(ex, Name & ".JvtR_CheckedChanged")
+        End Try
+    End Sub
+
+    Private Sub JvtQ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtQ.CheckedChanged
+        Try
+            RefreshJvtDataTable(JvtQ, 2)
+        Catch ex As Exception : TransferError(ex, Name & ".JvtQ_CheckedChanged")
+        End Try
+    End Sub
+
+    Private Sub JvtP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtP.CheckedChanged
+        Try
+            RefreshJvtDataTable(JvtP, 3)
+        Catch ex As Exception : TransferError(ex, Name & ".JvtP_CheckedChanged")
         End Try
     End Sub
 

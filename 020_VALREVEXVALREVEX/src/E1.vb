@@ -34,12 +34,12 @@ Partial Public Class E1
         For i As Integer = 0 To 3
             ' Each slot index 0 to 3 registers the same alert once per tab collection, so every
             ' listed tab gets its own update.
-            AddDpControl(New valrevexAlert(valrevexWorkSpace.StatusType.OFF_LINE, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 0) 'This code only for enable/disable visibility of Jvt in Unit status tab
-            AddDpControl(New valrevexAlert(valrevexWorkSpace.StatusType.OFF_LINE, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 1) 'This code only for enable/disable visibility of Jvt in DS1 status tab
-            AddDpControl(New valrevexAlert(valrevexWorkSpace.StatusType.WARNING_1, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 2) 'This code only for Jvt insert/omit label in Data tab
+            AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 0) 'This code only for enable/disable visibility of Jvt in Unit status tab
+            AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 1) 'This code only for enable/disable visibility of Jvt in DS1 status tab
+            AddDpControl(New valrevexAlert(6, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 2) 'This code only for Jvt insert/omit label in Data tab
 
-            AddDpControl(New valrevexAlert(valrevexWorkSpace.StatusType.OFF_LINE, "JvtSlotValue", i, AddressOf OnSlotAssignedValueAlert), 0) 'This code only for call Jvt Data update
-            AddDpControl(New valrevexAlert(valrevexWorkSpace.StatusType.WARNING_1, "JvtSlotValue", i, AddressOf OnSlotAssignedValueAlert), 2) 'This code only for call Jvt Data update
+            AddDpControl(New valrevexAlert(1, "JvtSlotValue", i, AddressOf OnSlotAssignedValueAlert), 0) 'This code only for call Jvt Data update
+            AddDpControl(New valrevexAlert(6, "JvtSlotValue", i, AddressOf OnSlotAssignedValueAlert), 2) 'This code only for call Jvt Data update
         Next
 
         Dim TabCount As Integer = 0

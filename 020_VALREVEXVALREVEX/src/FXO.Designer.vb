@@ -10,6 +10,9 @@ Partial Class FXO
         End If
         MyBase.Dispose(disposing)
     End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents grbVFSetup As System.Windows.Forms.GroupBox
     Friend WithEvents Nboc As valrevexComboBox
     Friend WithEvents Impedance As valrevexComboBox

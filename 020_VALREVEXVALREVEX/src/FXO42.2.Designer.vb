@@ -845,7 +845,7 @@ Partial Class FXO42
         Me.ChannelA.TabIndex = 4
         Me.ChannelA.valrevexDisableText = False
         Me.ChannelA.valrevexDpAdditionalValue = "-"
-        Me.ChannelA.valrevexDpFillType = valrevexComboBox.FillType.RangeAdditional
+        Me.ChannelA.valrevexDpFillType = valrevexComboBox.DpFillType.FromMinToMax
         Me.ChannelA.valrevexDpMax = 24
         Me.ChannelA.valrevexDpMin = 1
         Me.ChannelA.valrevexDpName = "Channel"
@@ -1328,7 +1328,7 @@ Partial Class FXO42
         Me.ChannelB.valrevexDisableText = False
         Me.ChannelB.valrevexDpAdditionalValue = "-"
         Me.ChannelB.valrevexDpArrayIndex = 1
-        Me.ChannelB.valrevexDpFillType = valrevexComboBox.FillType.RangeAdditional
+        Me.ChannelB.valrevexDpFillType = valrevexComboBox.DpFillType.FromMinToMax
         Me.ChannelB.valrevexDpMax = 24
         Me.ChannelB.valrevexDpMin = 1
         Me.ChannelB.valrevexDpName = "Channel"
@@ -1812,7 +1812,7 @@ Partial Class FXO42
         Me.ChannelC.valrevexDisableText = False
         Me.ChannelC.valrevexDpAdditionalValue = "-"
         Me.ChannelC.valrevexDpArrayIndex = 2
-        Me.ChannelC.valrevexDpFillType = valrevexComboBox.FillType.RangeAdditional
+        Me.ChannelC.valrevexDpFillType = valrevexComboBox.DpFillType.FromMinToMax
         Me.ChannelC.valrevexDpMax = 24
         Me.ChannelC.valrevexDpMin = 1
         Me.ChannelC.valrevexDpName = "Channel"
@@ -2296,7 +2296,7 @@ Partial Class FXO42
         Me.ChannelD.valrevexDisableText = False
         Me.ChannelD.valrevexDpAdditionalValue = "-"
         Me.ChannelD.valrevexDpArrayIndex = 3
-        Me.ChannelD.valrevexDpFillType = valrevexComboBox.FillType.RangeAdditional
+        Me.ChannelD.valrevexDpFillType = valrevexComboBox.DpFillType.FromMinToMax
         Me.ChannelD.valrevexDpMax = 24
         Me.ChannelD.valrevexDpMin = 1
         Me.ChannelD.valrevexDpName = "Channel"

@@ -105,4 +105,50 @@ Partial Class FXO42
   Friend WithEvents LoopbackC As valrevexComboBox
   Friend WithEvents lblAccessC As valrevexHeader
   Friend WithEvents lblLoopbackC As valrevexHeader
+  Friend WithEvents lblulawA As valrevexHeader
+  Friend WithEvents PCMcodeA As valrevexComboBox
+  Friend WithEvents lblPCMcodeA As valrevexHeader
+  Friend WithEvents lblulawB As valrevexHeader
+  Friend WithEvents PCMcodeB As valrevexComboBox
+  Friend WithEvents lblPCMcodeB As valrevexHeader
+  Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+  Friend WithEvents SignalingModeC As valrevexComboBox
+  Friend WithEvents lblSignalingModeC As valrevexHeader
+  Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+  Friend WithEvents lblulawC As valrevexHeader
+  Friend WithEvents PCMcodeC As valrevexComboBox
+  Friend WithEvents lblPCMcodeC As valrevexHeader
+  Friend WithEvents ChannelC As valrevexComboBox
+  Friend WithEvents lblChannelC As valrevexHeader
+  Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+  Friend WithEvents ImpedanceD As valrevexComboBox
+  Friend WithEvents lblImpedanceD As valrevexHeader
+  Friend WithEvents RcvLevelD As valrevexSpinBoxDec
+  Friend WithEvents XmtLevelD As valrevexSpinBoxDec
+  Friend WithEvents lblRcvLevelD As valrevexHeader
+  Friend WithEvents lblXmtLevelD As valrevexHeader
+  Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+  Friend WithEvents XmtSigStatusD As valrevexLabel
+  Friend WithEvents lblXmtSigStatusD As valrevexHeader
+  Friend WithEvents RcvSigStatusD As valrevexLabel
+  Friend WithEvents lblRcvSigStatusD As valrevexHeader
+  Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+  Friend WithEvents XmtTestSigD As valrevexComboBox
+  Friend WithEvents lblXmtTestSigD As valrevexHeader
+  Friend WithEvents RcvTestSigD As valrevexComboBox
+  Friend WithEvents lblRcvTestSigD As valrevexHeader
+  Friend WithEvents AccessD As valrevexComboBox
+  Friend WithEvents LoopbackD As valrevexComboBox
+  Friend WithEvents lblAccessD As valrevexHeader
+  Friend WithEvents lblLoopbackD As valrevexHeader
+  Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+  Friend WithEvents SignalingModeD As valrevexComboBox
+  Friend WithEvents lblSignalingModeD As valrevexHeader
+  Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+  Friend WithEvents lblulawD As valrevexHeader
+  Friend WithEvents PCMcodeD As valrevexComboBox
+  Friend WithEvents lblPCMcodeD As valrevexHeader
+  Friend WithEvents ChannelD As valrevexComboBox
+  Friend WithEvents lblChannelD As valrevexHeader
+
 End Class

@@ -29,6 +29,12 @@ Public Class HS
     ''' </summary>
     Private m_UnitOption As Integer = 0
 
+    ' The RcvCtrlMode datapoint's allowed values and their tags, read in FillRcvCtrlModeArray.
+    Private RcvCtrlModeValuesArray As Array
+    Private RcvCtrlModeTagsArray As Array
+    ' The loopback control's name and datapoint, and the RcvCtrlMode item of the same name.
+    Private Const strLoopback As String = "Loopback"
+
 #End Region
 
 #Region "Unit Property"

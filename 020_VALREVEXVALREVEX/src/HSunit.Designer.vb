@@ -276,7 +276,7 @@ Partial Class HS
         Me.Channel.ValuesToKeep = Nothing
         Me.Channel.valrevexDisableText = False
         Me.Channel.valrevexDpAdditionalValue = "-"
-        Me.Channel.valrevexDpFillType = valrevexComboBox.enumFillType.List_n_DpAllUnitAddr
+        Me.Channel.valrevexDpFillType = valrevexComboBox.DpFillType.FromMinToMax
         Me.Channel.valrevexDpMax = 24
         Me.Channel.valrevexDpMin = 1
         Me.Channel.valrevexDpName = "Channel"

@@ -205,7 +205,7 @@ End Sub
 #End Region
 
 #Region "Section (DS1) tab"
-  Private Sub Rcv_TextChanged(ByVal sender As Object, e As System.EventArgs)
+  Private Sub Rcv_TextChanged(ByVal sender As Object, e As System.EventArgs) Handles RcvS.TextChanged, RcvR.TextChanged, RcvQ.TextChanged
     Try
       Dim r As valrevexLabel = DirectCast(sender, valrevexLabel)
       ' Empty text leaves the colour unchanged. "-" goes back to the default colour, and any
@@ -222,7 +222,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub StatusS_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub StatusS_TextChanged(sender As Object, e As System.EventArgs) Handles StatusS.TextChanged
     Try
       If Not StatusS.valrevexDisableText AndAlso StatusS.Text <> "" Then
         ' Status below 4 disables the local BER and count fields, and status equal to 8 disables
@@ -240,7 +240,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub StatusR_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub StatusR_TextChanged(sender As Object, e As System.EventArgs) Handles StatusR.TextChanged
     Try
       If Not StatusR.valrevexDisableText AndAlso StatusR.Text <> "" Then
         Dim Status As Integer = StatusR.ValueTag(StatusR.Text)
@@ -256,7 +256,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub StatusQ_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub StatusQ_TextChanged(sender As Object, e As System.EventArgs) Handles StatusQ.TextChanged
     Try
       If Not StatusQ.valrevexDisableText AndAlso StatusQ.Text <> "" Then
         Dim Status As Integer = StatusQ.ValueTag(StatusQ.Text)
@@ -276,7 +276,7 @@ End Sub
   ''' The list is rebuilt on every opening. It holds "-", this combo's own slot, and every valid
   ''' slot that SlotR and SlotQ do not hold, so no two combos can pick the same slot.
   ''' </summary>
-  Private Sub SlotS_DropDown(ByVal sender As Object, e As System.EventArgs)
+  Private Sub SlotS_DropDown(ByVal sender As Object, e As System.EventArgs) Handles SlotS.DropDown
     Dim sSlot As String
     Try
       If SlotS Is Nothing OrElse SlotS.Text = "" OrElse ValidSlotsArray Is Nothing Then Exit Sub
@@ -300,7 +300,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub SlotR_DropDown(ByVal sender As Object, e As System.EventArgs)
+  Private Sub SlotR_DropDown(ByVal sender As Object, e As System.EventArgs) Handles SlotR.DropDown
     Dim sSlot As String
     Try
       If SlotR Is Nothing OrElse SlotR.Text = "" OrElse ValidSlotsArray Is Nothing Then Exit Sub
@@ -322,7 +322,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub SlotQ_DropDown(ByVal sender As Object, e As System.EventArgs)
+  Private Sub SlotQ_DropDown(ByVal sender As Object, e As System.EventArgs) Handles SlotQ.DropDown
     Dim sSlot As String
     Try
       If SlotQ Is Nothing OrElse SlotQ.Text = "" OrElse ValidSlotsArray Is Nothing Then Exit Sub
@@ -348,7 +348,7 @@ End Sub
   ''' "-" disables every field of this slot. The error counters are only forced off here;
   ''' otherwise the status handler below decides them.
   ''' </summary>
-  Private Sub SlotS_Changed(sender As Object, e As System.EventArgs)
+  Private Sub SlotS_Changed(sender As Object, e As System.EventArgs) Handles SlotS.TextChanged
     Try
       If SlotS Is Nothing OrElse SlotS.Text = "" Then Exit Sub
       Dim Disabled As Boolean = (SlotS.Text = "-")
@@ -376,7 +376,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub SlotR_Changed(sender As Object, e As System.EventArgs)
+  Private Sub SlotR_Changed(sender As Object, e As System.EventArgs) Handles SlotR.TextChanged
     Try
       If SlotR Is Nothing OrElse SlotR.Text = "" Then Exit Sub
       Dim Disabled As Boolean = (SlotR.Text = "-")
@@ -402,7 +402,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub SlotQ_Changed(sender As Object, e As System.EventArgs)
+  Private Sub SlotQ_Changed(sender As Object, e As System.EventArgs) Handles SlotQ.TextChanged
     Try
       If SlotQ Is Nothing OrElse SlotQ.Text = "" Then Exit Sub
       Dim Disabled As Boolean = (SlotQ.Text = "-")
@@ -428,7 +428,7 @@ End Sub
     End Try
   End Sub
 
-  Private Sub ReassignCommPathElement(cb As valrevexComboBox)
+  Private Sub ReassignCommPathElement(cb As valrevexComboBox) Handles SlotS.OnCbValueChanged, SlotR.OnCbValueChanged, SlotQ.OnCbValueChanged
     Try
       ' IndexOf gives -1 when cb is not in SlotComboboxesArray.
       ClearPathElement(cb, Array.IndexOf(SlotComboboxesArray, cb))
@@ -440,7 +440,7 @@ End Sub
   ''' Each metre band has a fixed feet label, matched by the end of the text. For example "0-40 m"
   ''' shows "0-133 ft". Text that matches no band shows "changed".
   ''' </summary>
-  Private Sub LboS_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub LboS_TextChanged(sender As Object, e As System.EventArgs) Handles LboS.TextChanged
     Try
       ' When disabled, the label shows "-", which the help text reports as "Disabled".
       If LboS.valrevexDisableText = True Then
@@ -463,7 +463,7 @@ End Sub
     Catch
     End Try
   End Sub
-  Private Sub LboR_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub LboR_TextChanged(sender As Object, e As System.EventArgs) Handles LboR.TextChanged
     Try
       If LboR.valrevexDisableText = True Then
         Lbo1R.Text = "-"
@@ -484,7 +484,7 @@ End Sub
     Catch
     End Try
   End Sub
-  Private Sub LboQ_TextChanged(sender As Object, e As System.EventArgs)
+  Private Sub LboQ_TextChanged(sender As Object, e As System.EventArgs) Handles LboQ.TextChanged
     Try
       If LboQ.valrevexDisableText = True Then
         Lbo1Q.Text = "-"
@@ -546,7 +546,7 @@ End Sub
 #End Region
 
 #Region "Table JVT"
-  Private Sub JvtS_CheckedChanged(sender As Object, e As System.EventArgs)
+  Private Sub JvtS_CheckedChanged(sender As Object, e As System.EventArgs) Handles JvtS.CheckedChanged
     Try
       RefreshJvtDataTable(JvtS, 3)
     Catch ex As Exception
@@ -555,7 +555,7 @@ End Sub
   End Sub
 #End Region
 
-Private Sub Lbo1_MouseEnter(sender As Object, e As System.EventArgs)
+Private Sub Lbo1_MouseEnter(sender As Object, e As System.EventArgs) Handles Lbo1S.MouseEnter, Lbo1R.MouseEnter, Lbo1Q.MouseEnter
   Try
     ' DirectCast throws if the sender is not a Label. The Catch then clears the help text.
     Dim lbo1 As Label = DirectCast(sender, Label)
@@ -573,7 +573,7 @@ Private Sub Lbo1_MouseEnter(sender As Object, e As System.EventArgs)
   End Try
 End Sub
 
-Private Sub Lbo1_MouseLeave(sender As Object, e As System.EventArgs)
+Private Sub Lbo1_MouseLeave(sender As Object, e As System.EventArgs) Handles Lbo1S.MouseLeave, Lbo1R.MouseLeave, Lbo1Q.MouseLeave
   Try
     lblHelp.Text = ""
   Catch

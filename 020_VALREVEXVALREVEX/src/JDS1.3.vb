@@ -8,7 +8,7 @@ Partial Public Class JDS1
 
 #Region "Multipack Kits Event Handlers"
 
-  Private Sub JvtR_CheckedChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub JvtR_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles JvtR.CheckedChanged
 
     Try
 
@@ -20,7 +20,7 @@ Partial Public Class JDS1
 
   End Sub ' JvtR_CheckedChanged
 
-  Private Sub JvtQ_CheckedChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub JvtQ_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles JvtQ.CheckedChanged
 
     Try
 
@@ -41,7 +41,7 @@ Partial Public Class JDS1
 
     Try
 
-      Dim T As ValrevexUnitDatagrid = Me.jvtDataTable
+      Dim T As valrevexJvtData = Me.jvtDataTable
       Dim rb As RadioButton
       Dim slotIndex As Integer
       Dim jviIndex As Byte
@@ -52,9 +52,9 @@ Partial Public Class JDS1
       For slotIndex = 0 To Me.VTSlotRadioButtons.GetUpperBound(0)
 
         rb = Me.VTSlotRadioButtons(slotIndex)
-        jviIndex = Me.JviIndexes(slotIndex)
+        jviIndex = Me.PathElement(slotIndex)
         ' A slot is usable only if it is assigned and its index is &HFF or lies from &H01 to &H1C.
-        ' JviIndexes and m_AssignedSlots must be at least as long as VTSlotRadioButtons.
+        ' m_AssignedSlots must be at least as long as VTSlotRadioButtons.
         rb.Enabled = (Me.m_AssignedSlots(slotIndex) AndAlso ((jviIndex = &HFF) OrElse ((jviIndex > &H0) AndAlso (jviIndex < &H1D))))
 
         If rb.Checked Then

@@ -3061,7 +3061,7 @@ Partial Class JFdm
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = ValrevexControls.valrevexJvtData.JifModes.JIF_JVT
+        Me.jvtDataTable.valrevexJifMode = ValrevexControls.valrevexJvtData.JifModes.FDM
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

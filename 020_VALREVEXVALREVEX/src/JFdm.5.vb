@@ -248,7 +248,7 @@ Partial Class JFdm
     ''' Paints the SuperGroup items that do not fit the current comma count in PortSlots red. It
     ''' uses the same rule as CheckMismatch, so change both together.
     ''' </summary>
-    Private Sub SuperGroup_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub SuperGroup_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles SuperGroup.DrawItem
 
         Try
             Dim flag As Integer = (-2)
@@ -298,7 +298,7 @@ Partial Class JFdm
     ''' Item 0 is always black. Items 1-6 fit only SuperGroup index 0, items 7-11 only index 2 or
     ''' higher, and items 12 and up any index above 0.
     ''' </summary>
-    Private Sub PortSlots_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub PortSlots_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles PortSlots.DrawItem
 
         Try
             Dim index As Integer
@@ -338,7 +338,7 @@ Partial Class JFdm
         End Try
     End Sub
 
-    Private Sub Slots_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Slots_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles PortSlots.TextChanged
         Try
             If PortSlots.Text = "" Then Exit Sub
 
@@ -376,7 +376,7 @@ Partial Class JFdm
         End Try
     End Sub
 
-    Private Sub SuperGroup_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SuperGroup_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SuperGroup.TextChanged
         Try
             If Not PortSlots.DroppedDown And Not SuperGroup.DroppedDown Then CheckMismatch()
         Catch
@@ -463,7 +463,7 @@ Partial Class JFdm
     ''' "1","-","3","-","-","-","-" gives "1, 3". If every label is "-", the first loop leaves a
     ''' single "-".
     ''' </summary>
-    Private Sub vt_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub vt_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles v1.TextChanged, v2.TextChanged, v3.TextChanged, v4.TextChanged, v5.TextChanged, v6.TextChanged, v7.TextChanged
         Try
             Dim test As String
             If Unit Is Nothing Then Exit Sub
@@ -486,7 +486,7 @@ Partial Class JFdm
         End Try
     End Sub
 
-    Private Sub vs_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub vs_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles vs1.TextChanged, vs2.TextChanged, vs3.TextChanged, vs4.TextChanged, vs5.TextChanged, vs6.TextChanged, vs7.TextChanged
         Try
             Dim test(7) As String
             Dim x As Integer
@@ -647,7 +647,7 @@ Partial Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Jvt1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Jvt1.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt1, 3)
         Catch ex As Exception

@@ -8,7 +8,7 @@ Partial Public Class JFdm
     ''' <summary>
     ''' Each slot button passes its fixed group index, which is its own number plus 2.
     ''' </summary>
-    Private Sub Jvt2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt2.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt2, 4)
         Catch ex As Exception
@@ -16,7 +16,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt3.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt3, 5)
         Catch ex As Exception
@@ -24,7 +24,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt4.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt4, 6)
         Catch ex As Exception
@@ -32,7 +32,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt5.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt5, 7)
         Catch ex As Exception
@@ -40,7 +40,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt6.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt6, 8)
         Catch ex As Exception
@@ -48,7 +48,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub Jvt7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Jvt7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Jvt7.CheckedChanged
         Try
             RefreshJvtDataTable(Jvt7, 9)
         Catch ex As Exception
@@ -119,7 +119,7 @@ Partial Public Class JFdm
         End If
     End Sub
 
-    Private Sub lblVtsEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtsEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVts.MouseEnter
         Try
             If CurrMode = Mode.VT Then
                 lblHelp.Text = "Selected VTs for this JIF-FDM unit"
@@ -130,7 +130,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub VtsEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VtsEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vts.MouseEnter
         Try
             If CurrMode = Mode.VT Then
                 ' A "-" in PortSlots means no port slots are assigned, so the help explains
@@ -151,7 +151,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub lblVtStatusEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtStatusEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVtStatus.MouseEnter
         Try
             If CurrMode = Mode.VT Then
                 lblHelp.Text = "Status of worst configured VT"
@@ -162,7 +162,7 @@ Partial Public Class JFdm
         End Try
     End Sub
 
-    Private Sub VtStatusEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VtStatusEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtStatus.MouseEnter
         Try
             If CurrMode = Mode.VT Then
                 If PortSlots.Text = "-" Then
@@ -185,7 +185,7 @@ Partial Public Class JFdm
     ''' <summary>
     ''' Clears the help text when focus leaves a field.
     ''' </summary>
-    Private Sub lblVtsExit(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtsExit(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtStatus.MouseLeave, Vts.MouseLeave, lblVtStatus.MouseLeave, lblVts.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception

@@ -6,6 +6,7 @@ Partial Public Class JFdm
         VT
         SOY
         FORCE
+        TU
     End Enum
     Private CurrMode As Mode = Mode.VT
 #End Region

@@ -72,7 +72,7 @@ Partial Public Class JifE1
         Dim i As Integer, j As Integer, E1Selected As Integer
         Try
             If IndicesArray Is Nothing OrElse ValuesArray Is Nothing Then Exit Sub
-            E1Selected = Unit.DatapointIndexByName(, "E1Selected")
+            E1Selected = Unit.DatapointIndexByName(0, "E1Selected")
             i = IndicesArray.GetUpperBound(0) 'note: 0 index is not used since it is a command and a command does not have an index.
             'loop through and move command strings to end of the array for proper sequence
             For j = IndicesArray.GetLowerBound(0) To i - 1
@@ -141,7 +141,7 @@ Partial Public Class JifE1
 
 #End Region
 
-    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvByte1.TextChanged, RcvByte2.TextChanged, RcvByte3.TextChanged, RcvByte4.TextChanged, RcvByte5.TextChanged, RcvByte6.TextChanged, RcvByte7.TextChanged
         Dim ctl As valrevexLabel
         Try
             ctl = DirectCast(sender, valrevexLabel)
@@ -225,7 +225,7 @@ Partial Public Class JifE1
         End Try
     End Sub
 
-    Private Sub Slot_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Slot_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotS.TextChanged, SlotR.TextChanged, SlotQ.TextChanged
         Dim ctl As valrevexComboBox
         Dim NoSTSSelected As Boolean
         Try
@@ -268,7 +268,7 @@ Partial Public Class JifE1
     ''' For the other two, the value is the number after the comma less one, e.g. text ending ",4"
     ''' gives 3. It is -1 when nothing is chosen or there is no comma.
     ''' </summary>
-    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotS.DropDown
         Dim spnum As Integer, snum As Integer, pos As Integer
         Try
             'determine what is selected for other two slots when slot dropdown is opened.
@@ -300,7 +300,7 @@ Partial Public Class JifE1
     ''' This combo's own module is passed as -1. The S and Q choices are parsed as in
     ''' SlotS_DropDown.
     ''' </summary>
-    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotR.DropDown
         Dim spnum As Integer, fsnum As Integer, pos As Integer
         Try
             'determine what is selected for other two slots when slot dropdown is opened.
@@ -331,7 +331,7 @@ Partial Public Class JifE1
     ''' <summary>
     ''' This combo's own module is passed as -1 when calling FillList.
     ''' </summary>
-    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotQ.DropDown
         Dim pos As Integer, fsnum As Integer, fpsnum As Integer
         'determine what is selected for other two slots when slot dropdown is opened.
         Try
@@ -460,7 +460,7 @@ Partial Public Class JifE1
         End Try
     End Sub
 
-    Private Sub Stat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Stat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vts1.TextChanged, Vts2.TextChanged, Vts3.TextChanged, Vts4.TextChanged, Vts5.TextChanged, Vts6.TextChanged, Vts7.TextChanged
         Dim ctl As valrevexLabel
         Dim s As String
         Try
@@ -480,7 +480,7 @@ Partial Public Class JifE1
         End Try
     End Sub
 
-    Private Sub Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtStatus1.TextChanged, VtStatus2.TextChanged, VtStatus3.TextChanged, VtStatus4.TextChanged, VtStatus5.TextChanged, VtStatus6.TextChanged, VtStatus7.TextChanged
         'This Event is called whenever the Alignment or Line Code textboxes change.
         Dim ctl As valrevexLabel
         Dim NoJtSelected As Boolean, AISR As Boolean, RDIR As Boolean

@@ -350,7 +350,7 @@ Partial Public Class JIFS
     ''' Shows the channel group of the checked port and hides all the others. m_UnitLowerOption
     ''' below 2 uses DS0Channels, otherwise DS0Channels2.
     ''' </summary>
-    Private Sub JvtS1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtS1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtS1.CheckedChanged, JvtR1.CheckedChanged, JvtQ1.CheckedChanged, JvtP1.CheckedChanged
         Dim i As Integer
         Dim rb As RadioButton
         Try

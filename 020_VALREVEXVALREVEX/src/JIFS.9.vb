@@ -55,7 +55,7 @@ Partial Public Class JIFS
 
 #Region "jvtSelect Change"
 
-  Private Sub JvtS_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub JvtS_CheckedChanged(sender As Object, e As EventArgs) Handles JvtS.CheckedChanged
     Try
       RefreshJvtDataTable(JvtS, 5)
     Catch ex As Exception
@@ -63,7 +63,7 @@ Partial Public Class JIFS
     End Try
   End Sub
 
-  Private Sub JvtR_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub JvtR_CheckedChanged(sender As Object, e As EventArgs) Handles JvtR.CheckedChanged
     Try
       RefreshJvtDataTable(JvtR, 6)
     Catch ex As Exception
@@ -71,7 +71,7 @@ Partial Public Class JIFS
     End Try
   End Sub
 
-  Private Sub JvtQ_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub JvtQ_CheckedChanged(sender As Object, e As EventArgs) Handles JvtQ.CheckedChanged
     Try
       RefreshJvtDataTable(JvtQ, 7)
     Catch ex As Exception
@@ -79,7 +79,7 @@ Partial Public Class JIFS
     End Try
   End Sub
 
-  Private Sub JvtP_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub JvtP_CheckedChanged(sender As Object, e As EventArgs) Handles JvtP.CheckedChanged
     Try
       RefreshJvtDataTable(JvtP, 8)
     Catch ex As Exception

@@ -255,6 +255,37 @@ Public Class JIFS
         Me.m_ErrorFieldsBerCvs(14) = Me.FarCntQ2
         Me.m_ErrorFieldsBerCvs(15) = Me.FarCntP2
 
+        ' The handlers the two AddHandler fragments (JIFS.2.vb, JIFS.3.vb) attached; each Mode
+        ' handler reads its Mode label, so it is attached to that label's TextChanged.
+        AddHandler ModeP.TextChanged, AddressOf ModeP_Changed
+        AddHandler RcvP.TextChanged, AddressOf Rcv_TextChanged
+        AddHandler StatusP.TextChanged, AddressOf StatusP_TextChanged
+        AddHandler ModeQ.TextChanged, AddressOf ModeQ_Changed
+        AddHandler RcvQ.TextChanged, AddressOf Rcv_TextChanged
+        AddHandler StatusQ.TextChanged, AddressOf StatusQ_TextChanged
+        AddHandler ModeR.TextChanged, AddressOf ModeR_Changed
+        AddHandler RcvR.TextChanged, AddressOf Rcv_TextChanged
+        AddHandler StatusR.TextChanged, AddressOf StatusR_TextChanged
+        AddHandler ModeS.TextChanged, AddressOf ModeS_Changed
+        AddHandler RcvS.TextChanged, AddressOf Rcv_TextChanged
+        AddHandler StatusS.TextChanged, AddressOf StatusS_TextChanged
+        AddHandler TieCableP.TextChanged, AddressOf TieCableP_TextChanged
+        AddHandler TieCableQ.TextChanged, AddressOf TieCableQ_TextChanged
+        AddHandler TieCableR.TextChanged, AddressOf TieCableR_TextChanged
+        AddHandler TieCableS.TextChanged, AddressOf TieCableS_TextChanged
+        AddHandler SlotS.DropDown, AddressOf SlotS_DropDown
+        AddHandler SlotS.OnCbValueChanged, AddressOf ReassignCommPathElement
+        AddHandler SlotS.TextChanged, AddressOf SlotS_Changed
+        AddHandler SlotR.DropDown, AddressOf SlotR_DropDown
+        AddHandler SlotR.OnCbValueChanged, AddressOf ReassignCommPathElement
+        AddHandler SlotR.TextChanged, AddressOf SlotR_Changed
+        AddHandler SlotQ.DropDown, AddressOf SlotQ_DropDown
+        AddHandler SlotQ.OnCbValueChanged, AddressOf ReassignCommPathElement
+        AddHandler SlotQ.TextChanged, AddressOf SlotQ_Changed
+        AddHandler SlotP.DropDown, AddressOf SlotP_DropDown
+        AddHandler SlotP.OnCbValueChanged, AddressOf ReassignCommPathElement
+        AddHandler SlotP.TextChanged, AddressOf SlotP_Changed
+
         ' Attached last, so the handler only runs once every array above is filled.
         AddHandler Me.MainTabControl.SelectedIndexChanged, AddressOf Me.MainTabControl_SelectedIndexChanged
     End Sub

@@ -109,7 +109,7 @@ Partial Public Class JifE1
     ''' Refreshes the VT pair text of the E1 carried by the VT label that changed. Empty label text
     ''' is ignored.
     ''' </summary>
-    Private Sub VVt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VVt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vvt1.TextChanged, Vvt2.TextChanged, Vvt3.TextChanged, Vvt4.TextChanged, Vvt5.TextChanged, Vvt6.TextChanged, Vvt7.TextChanged
         Try
             Dim L As ValrevexControls.valrevexLabel = CType(sender, ValrevexControls.valrevexLabel)
             If L.Text = "" Then Exit Sub
@@ -197,19 +197,19 @@ Partial Public Class JifE1
         End Try
     End Sub
 
-    Private Sub StatusS_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusS_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusS.MouseEnter
         Try
             ShowStat(StatusS.Text, "S")
         Catch
         End Try
     End Sub
-    Private Sub StatusR_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusR_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusR.MouseEnter
         Try
             ShowStat(StatusR.Text, "R")
         Catch
         End Try
     End Sub
-    Private Sub StatusQ_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusQ_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusQ.MouseEnter
         Try
             ShowStat(StatusQ.Text, "Q")
         Catch
@@ -242,19 +242,19 @@ Partial Public Class JifE1
         Catch
         End Try
     End Sub
-    Private Sub VtsS_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VtsS_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtsS.MouseEnter
         Try
             lblHelp.Text = "E1-S is carried on VT#s : " & VtsS.Text
         Catch
         End Try
     End Sub
-    Private Sub VtsR_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VtsR_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtsR.MouseEnter
         Try
             lblHelp.Text = "E1-R is carried on VT#s : " & VtsR.Text
         Catch
         End Try
     End Sub
-    Private Sub VtsQ_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VtsQ_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles VtsQ.MouseEnter
         Try
             lblHelp.Text = "E1-Q is carried on VT#s : " & VtsQ.Text
         Catch
@@ -264,7 +264,7 @@ Partial Public Class JifE1
     ''' Leaving the status box clears the help text so it does not describe a box that no longer has
     ''' focus.
     ''' </summary>
-    Private Sub StatusS_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusS_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusS.MouseLeave, StatusR.MouseLeave, StatusQ.MouseLeave, VtsS.MouseLeave, VtsR.MouseLeave, VtsQ.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -272,7 +272,7 @@ Partial Public Class JifE1
     End Sub
 
 
-    Private Sub jss_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub jss_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jss.SelectedValueChanged
         ' " -, -" marks the E1 as unassigned. Its nine setting controls then show disabled text,
         ' and they show normal text again once a slot is assigned.
         Dim b As Boolean = jss.Text = " -, -"
@@ -286,7 +286,7 @@ Partial Public Class JifE1
         FofsS.valrevexDisableText = b
         FarFofsS.valrevexDisableText = b
     End Sub
-    Private Sub jsr_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub jsr_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jsr.SelectedValueChanged
         Dim b As Boolean = jsr.Text = " -, -"
         OpModeR.valrevexDisableText = b
         LineCodeR.valrevexDisableText = b
@@ -298,7 +298,7 @@ Partial Public Class JifE1
         FofsR.valrevexDisableText = b
         FarFofsR.valrevexDisableText = b
     End Sub
-    Private Sub jsq_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub jsq_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jsq.SelectedValueChanged
         Dim b As Boolean = jsq.Text = " -, -"
         OpModeQ.valrevexDisableText = b
         LineCodeQ.valrevexDisableText = b
@@ -314,7 +314,7 @@ Partial Public Class JifE1
     ''' <summary>
     ''' Acts only when all three slot texts are filled, so VTs are not disabled on a partial update.
     ''' </summary>
-    Private Sub jvslots_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub jvslots_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jvs.SelectedValueChanged, jvr.SelectedValueChanged
         Try
             If jvs.Text = "" Then Exit Sub
             If jvr.Text = "" Then Exit Sub

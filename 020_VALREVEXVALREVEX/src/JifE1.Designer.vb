@@ -2,6 +2,9 @@
 Partial Class JifE1
     Inherits UnitBaseControl
 
+    Private components As System.ComponentModel.IContainer
+    Private first As Integer
+
     'Control overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

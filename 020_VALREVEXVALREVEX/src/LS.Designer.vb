@@ -10,6 +10,9 @@ Partial Class LS
         End If
         MyBase.Dispose(disposing)
     End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents grbUnitMonitor As System.Windows.Forms.GroupBox
     Friend WithEvents UnitTemperature As valrevexLabel
     Friend WithEvents lblUnitTemperature As valrevexHeader

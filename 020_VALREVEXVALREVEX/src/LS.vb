@@ -20,6 +20,14 @@ Public Class LS
 
     End Sub
 
+    ' The unit options the Unit setter tells apart, in the order its comment names them
+    ' ({All, MonitOnly, ConfigOnly}).
+    Private Enum CtlUnitOption
+        All
+        MonitoringOnly
+        ConfigOnly
+    End Enum
+
 #Region "UnitBaseControl Overrides"
     <CLSCompliant(False)> _
     Protected Overrides Property Unit() As Service.Data.IUnit
@@ -34,14 +42,14 @@ Public Class LS
                 If Value Is Nothing Then Return
 
                 ' Determine physical location
-                Dim boolLocal As Boolean = Service.Extensions.PhysicalEntityExtensions.IsLocal(Value)
+                Dim boolLocal As Boolean = Service.Extensions.EntityExtensions.IsLocal(Value)
 
                 'Choose Control characteristics based on UnitOption {All, MonitOnly, ConfigOnly}
                 Select Case Me.UnitOption
-                    Case Enums.CtlUnitOption.All
+                    Case CtlUnitOption.All
                         'Invoke Refresh Enabling both Loopback & PRBS functions
                         RefreshControls(True, True)
-                    Case Enums.CtlUnitOption.MonitoringOnly
+                    Case CtlUnitOption.MonitoringOnly
                         'Invoke Refresh Enabling Loopback functions only
                         RefreshControls(True, False)
                     ' Every other option disables both sections.

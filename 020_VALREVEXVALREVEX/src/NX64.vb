@@ -37,7 +37,7 @@ Public Class NX64
             Try
                 If Not value Is Nothing Then
                     Try
-                        m_UnitVersion = Global.VALREVEX.Service.Extensions.UnitExtensions.Version(value)
+                        m_UnitVersion = Global.VALREVEX.Service.Extensions.EntityExtensions.Version(value)
                     Catch
                         ' A value of -1 makes UpdateCctAddrControls return without changing any
                         ' control state.
@@ -275,7 +275,7 @@ Public Class NX64
                 Case 0, 1
                     If Rate.IsEdited = False Then
                         If Me.EnableChannelMismatch.IsEdited Then
-                            Me.EnableChannelMismatch.Cancel()
+                            CType(Me.EnableChannelMismatch, DatapointCustomControl).Cancel()
                         End If
                     End If
                 Case Else

@@ -127,7 +127,7 @@ Public Class NX64F
             ' edited. For more channels, editing Rate forces the check on.
             Select Case value
                 Case 0, 1
-                    If Not Rate.IsEdited AndAlso EnableChannelMismatch.IsEdited Then EnableChannelMismatch.Cancel()
+                    If Not Rate.IsEdited AndAlso EnableChannelMismatch.IsEdited Then CType(EnableChannelMismatch, DatapointCustomControl).Cancel()
                 Case Else
                     If Rate.IsEdited Then EnableChannelMismatch.Checked = True
             End Select

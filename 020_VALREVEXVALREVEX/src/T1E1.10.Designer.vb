@@ -1,5 +1,5 @@
 Imports ValrevexControls
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+' repeated on another piece of this class: <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class T1E1
     Inherits UnitBaseControl
 

@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+' repeated on another piece of this class: <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class T1E1
     Inherits UnitBaseControl
 

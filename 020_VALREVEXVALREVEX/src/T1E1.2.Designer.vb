@@ -527,7 +527,7 @@ Partial Class T1E1
         Me.lblT1E1Main_6.Location = New System.Drawing.Point(499, 11)
         Me.lblT1E1Main_6.Name = "lblT1E1Main_6"
         Me.lblT1E1Main_6.Size = New System.Drawing.Size(80, 13)
-        Me.lblT1E1Main_6.TabIndex = AlertsGroupIndex
+        Me.lblT1E1Main_6.TabIndex = 10
         Me.lblT1E1Main_6.Text = "T1/E1 #6"
         Me.lblT1E1Main_6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -193,7 +193,7 @@ Partial Class T1E1
         Me.jvtDataTableT1.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTableT1.valrevexDpName = "DataTable"
         Me.jvtDataTableT1.valrevexDpV5Location = ""
-        Me.jvtDataTableT1.valrevexJifMode = valrevexJvtData.JifModes.Jif_8
+        Me.jvtDataTableT1.valrevexJifMode = valrevexJvtData.JifModes.T1E1
         Me.jvtDataTableT1.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTableT1.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTableT1.valrevexV2Color = System.Drawing.Color.OliveDrab
@@ -221,7 +221,7 @@ Partial Class T1E1
         Me.jvtDataTableE1.valrevexCustomMap = Nothing
         Me.jvtDataTableE1.valrevexDpName = "DataTable"
         Me.jvtDataTableE1.valrevexPsfrColor = System.Drawing.Color.Magenta
-        Me.jvtDataTableE1.valrevexTifMode = valrevexTtuData.TifModes.TUG_2
+        Me.jvtDataTableE1.valrevexTifMode = valrevexTtuData.TifModes.T1E1
         Me.jvtDataTableE1.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTableE1.valrevexV2Color = System.Drawing.Color.OliveDrab
         Me.jvtDataTableE1.valrevexV5Color = System.Drawing.Color.Blue

@@ -389,7 +389,7 @@ Partial Class T1E1
         Me.OpModeAwake.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeAwake.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeAwake.ForeColor = System.Drawing.Color.Black
-        Me.OpModeAwake.FormatToType = VALREVEX.valrevexComboBox.FormatType.[Integer]
+        Me.OpModeAwake.FormatToType = VALREVEX.valrevexComboBox.FormatType.None
         Me.OpModeAwake.ItemHeight = 13
         Me.OpModeAwake.Location = New System.Drawing.Point(188, 17)
         Me.OpModeAwake.MaxDropDownItems = 20
@@ -411,7 +411,7 @@ Partial Class T1E1
         Me.OpModeSleep.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeSleep.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeSleep.ForeColor = System.Drawing.Color.Black
-        Me.OpModeSleep.FormatToType = VALREVEX.valrevexComboBox.FormatType.[Integer]
+        Me.OpModeSleep.FormatToType = VALREVEX.valrevexComboBox.FormatType.None
         Me.OpModeSleep.ItemHeight = 13
         Me.OpModeSleep.Location = New System.Drawing.Point(188, 17)
         Me.OpModeSleep.MaxDropDownItems = 20
@@ -433,7 +433,7 @@ Partial Class T1E1
         Me.UnitMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.UnitMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitMode.ForeColor = System.Drawing.Color.Black
-        Me.UnitMode.FormatToType = VALREVEX.valrevexComboBox.FormatType.[Integer]
+        Me.UnitMode.FormatToType = VALREVEX.valrevexComboBox.FormatType.None
         Me.UnitMode.ItemHeight = 13
         Me.UnitMode.Location = New System.Drawing.Point(44, 18)
         Me.UnitMode.MaxDropDownItems = 20
@@ -634,7 +634,7 @@ Partial Class T1E1
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = VALREVEX.valrevexLabel.FormatType.[String]
+        Me.Temperature.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(93, 61)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(233, 19)
@@ -652,7 +652,7 @@ Partial Class T1E1
         Me.PdlBrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PdlBrd.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdlBrd.ForeColor = System.Drawing.Color.Black
-        Me.PdlBrd.FormatToType = VALREVEX.valrevexLabel.FormatType.[String]
+        Me.PdlBrd.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.PdlBrd.Location = New System.Drawing.Point(93, 40)
         Me.PdlBrd.Name = "PdlBrd"
         Me.PdlBrd.Size = New System.Drawing.Size(233, 19)
@@ -670,7 +670,7 @@ Partial Class T1E1
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = VALREVEX.valrevexLabel.FormatType.[String]
+        Me.ValrevexLabel1.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(93, 19)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(233, 19)
@@ -936,7 +936,7 @@ Partial Class T1E1
         Me.PortSlot7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSlot7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSlot7.ForeColor = System.Drawing.Color.Black
-        Me.PortSlot7.FormatToType = VALREVEX.valrevexComboBox.FormatType.[Integer]
+        Me.PortSlot7.FormatToType = VALREVEX.valrevexComboBox.FormatType.None
         Me.PortSlot7.ItemHeight = 13
         Me.PortSlot7.Location = New System.Drawing.Point(580, 104)
         Me.PortSlot7.MaxDropDownItems = 15

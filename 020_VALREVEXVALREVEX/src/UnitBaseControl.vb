@@ -69,7 +69,9 @@ Public Partial Class UnitBaseControl
                     Exit Property
                 End If
 
-                m_UnitId = Me.m_Unit.ID
+                ' The configure rows address the unit as the server does: by its physical ID
+                ' (IServer.SetDatapointValue looks the unit up with GetEntityByID).
+                m_UnitId = CULng(Me.m_Unit.PhysicalID)
                 m_UnitOption = CInt(Me.m_Unit.Option)
                 m_UnitType = m_Unit.ModelName
 
@@ -544,7 +546,7 @@ Public Partial Class UnitBaseControl
                                         IndicesArray.SetValue(1, cfgNum, 2)
                                         IndicesArray.SetValue(0, cfgNum, 3)
                                     Else
-                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, CType(0, ValrevexIDs), Me.m_UnitCompanion.ID), cfgNum, 0)
+                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, CType(0, ValrevexIDs), CULng(Me.m_UnitCompanion.PhysicalID)), cfgNum, 0)
                                         IndicesArray.SetValue(grp, cfgNum, 1)
                                         IndicesArray.SetValue(dpIndex, cfgNum, 2)
                                         IndicesArray.SetValue(ArInd, cfgNum, 3)
@@ -666,7 +668,7 @@ Public Partial Class UnitBaseControl
                                         IndicesArray.SetValue(1, NumOfUnds, 2)
                                         IndicesArray.SetValue(0, NumOfUnds, 3)
                                     Else
-                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, CULng(0), Me.m_UnitCompanion.ID), NumOfUnds, 0)
+                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, CULng(0), CULng(Me.m_UnitCompanion.PhysicalID)), NumOfUnds, 0)
                                         IndicesArray.SetValue(grp, NumOfUnds, 1)
                                         IndicesArray.SetValue(dpIndex, NumOfUnds, 2)
                                         IndicesArray.SetValue(ArInd, NumOfUnds, 3)

@@ -88,7 +88,7 @@ Partial Public Class FXO42
     ''' Each test signalling list is rebuilt as it opens, so it matches the current signalling
     ''' mode of the same channel letter.
     ''' </summary>
-    Private Sub XmtTestSigA_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtTestSigA_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtTestSigA.DropDown
         Try
             PopulateTestSignalling(XmtTestSigA, SignalingModeA)
         Catch ex As Exception
@@ -96,7 +96,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub XmtTestSigB_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub XmtTestSigB_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XmtTestSigB.DropDown
         Try
             PopulateTestSignalling(XmtTestSigB, SignalingModeB)
         Catch ex As Exception
@@ -104,7 +104,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub XmtTestSigC_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub XmtTestSigC_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XmtTestSigC.DropDown
         Try
             PopulateTestSignalling(XmtTestSigC, SignalingModeC)
         Catch ex As Exception
@@ -112,7 +112,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub XmtTestSigD_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub XmtTestSigD_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XmtTestSigD.DropDown
         Try
             PopulateTestSignalling(XmtTestSigD, SignalingModeD)
         Catch ex As Exception
@@ -120,7 +120,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub RcvTestSigA_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestSigA_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RcvTestSigA.DropDown
         Try
             PopulateTestSignalling(RcvTestSigA, SignalingModeA)
         Catch ex As Exception
@@ -128,7 +128,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub RcvTestSigB_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestSigB_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RcvTestSigB.DropDown
         Try
             PopulateTestSignalling(RcvTestSigB, SignalingModeB)
         Catch ex As Exception
@@ -136,7 +136,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub RcvTestSigC_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestSigC_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RcvTestSigC.DropDown
         Try
             PopulateTestSignalling(RcvTestSigC, SignalingModeC)
         Catch ex As Exception
@@ -144,7 +144,7 @@ Partial Public Class FXO42
         End Try
     End Sub
 
-    Private Sub RcvTestSigD_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestSigD_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RcvTestSigD.DropDown
         Try
             PopulateTestSignalling(RcvTestSigD, SignalingModeD)
         Catch ex As Exception

@@ -35,7 +35,7 @@ Public Class _2WVF
                 If Value IsNot Nothing Then
                     ' Signaling controls are enabled only when DisplayOption exceeds 4. With
                     ' Nothing they keep their previous state.
-                    AdjustControls(Value.DisplayOption > 4)
+                    AdjustControls(Global.VALREVEX.Service.Extensions.EntityExtensions.DisplayOption(Value) > 4)
                 End If
 
                 MyBase.Unit = Value

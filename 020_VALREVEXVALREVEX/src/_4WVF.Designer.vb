@@ -8,6 +8,9 @@ Partial Class _4WVF
         End If
         MyBase.Dispose(disposing)
     End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents lblRack As VALREVEX.valrevexHeader
     Friend WithEvents grbAddress As System.Windows.Forms.GroupBox
     Friend WithEvents lblSlot As VALREVEX.valrevexHeader

@@ -645,7 +645,7 @@ Public Partial Class _4WVF
                 If pvIsDigital Then
                     ' The other channel now shows as Digital, so any pending edit on it is
                     ' dropped.
-                    If cbControlled.IsEdited Then cbControlled.Cancel()
+                    If cbControlled.IsEdited Then CType(cbControlled, DatapointCustomControl).Cancel()
                 Else
                     ' This channel is leaving Digital. If the other channel was never edited and
                     ' still reads Digital, it is set to None so both channels don't keep Digital.
@@ -659,13 +659,13 @@ Public Partial Class _4WVF
                     If cbEdited.Text = "Digital" Then
                         ' This channel is back on Digital, so the other channel's own edit is
                         ' undone and it is forced back to Digital if the undo left it different.
-                        cbControlled.Cancel()
+                        CType(cbControlled, DatapointCustomControl).Cancel()
                         If cbControlled.Text <> cbEdited.Text Then
                             cbControlled.Text = "Digital"
                         End If
                     End If
                 ElseIf cbControlled.Text = "Digital" And cbControlled.Text <> cbEdited.Text Then
-                    cbControlled.Cancel()
+                    CType(cbControlled, DatapointCustomControl).Cancel()
                     lbLoopback.Visible = False
                     cbControlled.Visible = True
                 End If

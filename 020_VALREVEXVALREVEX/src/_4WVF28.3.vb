@@ -89,7 +89,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Addressable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Addressable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Addressable1.CheckedChanged, Addressable2.CheckedChanged, Addressable3.CheckedChanged, Addressable4.CheckedChanged
         Try
             Dim CB As valrevexCheckBox = CType(sender, valrevexCheckBox)
             Dim ena As Boolean = CB.Checked
@@ -184,13 +184,15 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub OffHookPattern1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OffHookPattern1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles OffHookPattern1.DropDown, OffHookPattern2.DropDown, OffHookPattern3.DropDown, OffHookPattern4.DropDown, _
+        OnHookPattern1.DropDown, OnHookPattern2.DropDown, OnHookPattern3.DropDown, OnHookPattern4.DropDown
         If Unit Is Nothing Then Exit Sub
         Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
         PopulateHookPattern(cb)
     End Sub
 
-    Private Sub SignallingType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignallingType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SignallingType1.TextChanged, SignallingType2.TextChanged, SignallingType3.TextChanged, SignallingType4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim disable As Boolean
@@ -267,7 +269,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Channel1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Channel1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Channel1.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             ' Nothing is rebuilt while this channel's text is empty or no valid channel list
@@ -301,7 +303,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Channel2_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Channel2_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Channel2.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Channel2 Is Nothing AndAlso Channel2.Text <> "" AndAlso Not ValidChannelsArray Is Nothing Then
@@ -329,7 +331,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Channel3_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Channel3_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Channel3.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Channel3 Is Nothing AndAlso Channel3.Text <> "" AndAlso Not ValidChannelsArray Is Nothing Then
@@ -357,7 +359,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Channel4_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Channel4_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Channel4.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Channel4 Is Nothing AndAlso Channel4.Text <> "" AndAlso Not ValidChannelsArray Is Nothing Then
@@ -386,7 +388,7 @@ Partial Public Class _4WVF28
     End Sub
 
     ' validate the On Hook value
-    Private Sub OnHookPattern_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub OnHookPattern_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles OnHookPattern1.OnCbValueChanged, OnHookPattern2.OnCbValueChanged, OnHookPattern3.OnCbValueChanged, OnHookPattern4.OnCbValueChanged
         Try
             ' The array index ties this control to its channel, 0 to 3 for channels 1 to 4. A
             ' value equal to the same channel's off hook pattern is rejected, so on and off
@@ -407,7 +409,7 @@ Partial Public Class _4WVF28
     End Sub
 
     ' validate the Off Hook value
-    Private Sub OffHookPattern_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub OffHookPattern_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles OffHookPattern1.OnCbValueChanged, OffHookPattern2.OnCbValueChanged, OffHookPattern3.OnCbValueChanged, OffHookPattern4.OnCbValueChanged
         Try
             ' A value equal to the same channel's on hook pattern is rejected, so on and off
             ' patterns never match.
@@ -429,7 +431,7 @@ Partial Public Class _4WVF28
     ''' <summary>
     ''' The PCM code is one shared setting, and any change is copied to all four channel fields.
     ''' </summary>
-    Private Sub PCMcode_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub PCMcode_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles PCMcode1.OnCbValueChanged, PCMcode2.OnCbValueChanged, PCMcode3.OnCbValueChanged, PCMcode4.OnCbValueChanged
         Try
             Dim Txt As String = cb.Text
             PCMcode1.Text = Txt
@@ -441,7 +443,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package1Version.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Package1Version Is Nothing Then
@@ -456,7 +458,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Package2Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package2Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package2Version.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Package2Version Is Nothing Then
@@ -469,7 +471,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Package1Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Package1Status Is Nothing Then
@@ -509,7 +511,7 @@ Partial Public Class _4WVF28
         End Try
     End Sub
 
-    Private Sub Package2Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Not Package2Status Is Nothing Then

@@ -10,6 +10,9 @@ Partial Class _4WVF28
         End If
         MyBase.Dispose(disposing)
     End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents grbAddress As System.Windows.Forms.GroupBox
     Friend WithEvents lblSlot As valrevexHeader
     Friend WithEvents lblShelf As valrevexHeader

@@ -19,7 +19,7 @@ Partial Public Class pTie
         Me.Status2a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2a.ForeColor = System.Drawing.Color.Black
-        Me.Status2a.FormatToType = valrevexLabel.FormatType.[String]
+        Me.Status2a.FormatToType = valrevexLabel.FormatType.None
         Me.Status2a.Location = New System.Drawing.Point(69, 70)
         Me.Status2a.Name = "Status2a"
         Me.Status2a.Size = New System.Drawing.Size(63, 21)
@@ -35,7 +35,7 @@ Partial Public Class pTie
         Me.Status1a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1a.ForeColor = System.Drawing.Color.Black
-        Me.Status1a.FormatToType = valrevexLabel.FormatType.[String]
+        Me.Status1a.FormatToType = valrevexLabel.FormatType.None
         Me.Status1a.Location = New System.Drawing.Point(69, 49)
         Me.Status1a.Name = "Status1a"
         Me.Status1a.Size = New System.Drawing.Size(63, 21)
@@ -131,7 +131,7 @@ Partial Public Class pTie
         Me.LocBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer7.ForeColor = System.Drawing.Color.Black
-        Me.LocBer7.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer7.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer7.Location = New System.Drawing.Point(262, 175)
         Me.LocBer7.Name = "LocBer7"
         Me.LocBer7.Size = New System.Drawing.Size(54, 21)
@@ -147,7 +147,7 @@ Partial Public Class pTie
         Me.LocBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer6.ForeColor = System.Drawing.Color.Black
-        Me.LocBer6.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer6.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer6.Location = New System.Drawing.Point(262, 154)
         Me.LocBer6.Name = "LocBer6"
         Me.LocBer6.Size = New System.Drawing.Size(54, 21)
@@ -163,7 +163,7 @@ Partial Public Class pTie
         Me.LocBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer5.ForeColor = System.Drawing.Color.Black
-        Me.LocBer5.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer5.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer5.Location = New System.Drawing.Point(262, 133)
         Me.LocBer5.Name = "LocBer5"
         Me.LocBer5.Size = New System.Drawing.Size(54, 21)
@@ -179,7 +179,7 @@ Partial Public Class pTie
         Me.LocBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer4.ForeColor = System.Drawing.Color.Black
-        Me.LocBer4.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer4.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer4.Location = New System.Drawing.Point(262, 112)
         Me.LocBer4.Name = "LocBer4"
         Me.LocBer4.Size = New System.Drawing.Size(54, 21)
@@ -195,7 +195,7 @@ Partial Public Class pTie
         Me.LocBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer3.ForeColor = System.Drawing.Color.Black
-        Me.LocBer3.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer3.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer3.Location = New System.Drawing.Point(262, 91)
         Me.LocBer3.Name = "LocBer3"
         Me.LocBer3.Size = New System.Drawing.Size(54, 21)
@@ -211,7 +211,7 @@ Partial Public Class pTie
         Me.LocBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer2.ForeColor = System.Drawing.Color.Black
-        Me.LocBer2.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer2.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer2.Location = New System.Drawing.Point(262, 70)
         Me.LocBer2.Name = "LocBer2"
         Me.LocBer2.Size = New System.Drawing.Size(54, 21)
@@ -227,7 +227,7 @@ Partial Public Class pTie
         Me.LocBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBer1.ForeColor = System.Drawing.Color.Black
-        Me.LocBer1.FormatToType = valrevexLabel.FormatType.[String]
+        Me.LocBer1.FormatToType = valrevexLabel.FormatType.None
         Me.LocBer1.Location = New System.Drawing.Point(262, 49)
         Me.LocBer1.Name = "LocBer1"
         Me.LocBer1.Size = New System.Drawing.Size(54, 21)
@@ -256,7 +256,7 @@ Partial Public Class pTie
         Me.BerThresh7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh7.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh7.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh7.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh7.ItemHeight = 13
         Me.BerThresh7.Location = New System.Drawing.Point(198, 175)
         Me.BerThresh7.MaxDropDownItems = 15
@@ -276,7 +276,7 @@ Partial Public Class pTie
         Me.TuB7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB7.ForeColor = System.Drawing.Color.Black
-        Me.TuB7.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB7.FormatToType = valrevexLabel.FormatType.None
         Me.TuB7.Location = New System.Drawing.Point(32, 175)
         Me.TuB7.Name = "TuB7"
         Me.TuB7.Size = New System.Drawing.Size(36, 21)
@@ -292,7 +292,7 @@ Partial Public Class pTie
         Me.FarCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarCount7.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount7.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount7.Location = New System.Drawing.Point(424, 175)
         Me.FarCount7.Name = "FarCount7"
         Me.FarCount7.Size = New System.Drawing.Size(54, 21)
@@ -308,7 +308,7 @@ Partial Public Class pTie
         Me.FarBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer7.ForeColor = System.Drawing.Color.Black
-        Me.FarBer7.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer7.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer7.Location = New System.Drawing.Point(370, 175)
         Me.FarBer7.Name = "FarBer7"
         Me.FarBer7.Size = New System.Drawing.Size(54, 21)
@@ -324,7 +324,7 @@ Partial Public Class pTie
         Me.BerThresh6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh6.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh6.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh6.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh6.ItemHeight = 13
         Me.BerThresh6.Location = New System.Drawing.Point(198, 154)
         Me.BerThresh6.MaxDropDownItems = 15
@@ -344,7 +344,7 @@ Partial Public Class pTie
         Me.TuB6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB6.ForeColor = System.Drawing.Color.Black
-        Me.TuB6.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB6.FormatToType = valrevexLabel.FormatType.None
         Me.TuB6.Location = New System.Drawing.Point(32, 154)
         Me.TuB6.Name = "TuB6"
         Me.TuB6.Size = New System.Drawing.Size(36, 21)
@@ -360,7 +360,7 @@ Partial Public Class pTie
         Me.FarCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarCount6.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount6.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount6.Location = New System.Drawing.Point(424, 154)
         Me.FarCount6.Name = "FarCount6"
         Me.FarCount6.Size = New System.Drawing.Size(54, 21)
@@ -376,7 +376,7 @@ Partial Public Class pTie
         Me.FarBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer6.ForeColor = System.Drawing.Color.Black
-        Me.FarBer6.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer6.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer6.Location = New System.Drawing.Point(370, 154)
         Me.FarBer6.Name = "FarBer6"
         Me.FarBer6.Size = New System.Drawing.Size(54, 21)
@@ -392,7 +392,7 @@ Partial Public Class pTie
         Me.BerThresh5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh5.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh5.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh5.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh5.ItemHeight = 13
         Me.BerThresh5.Location = New System.Drawing.Point(198, 133)
         Me.BerThresh5.MaxDropDownItems = 15
@@ -412,7 +412,7 @@ Partial Public Class pTie
         Me.TuB5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB5.ForeColor = System.Drawing.Color.Black
-        Me.TuB5.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB5.FormatToType = valrevexLabel.FormatType.None
         Me.TuB5.Location = New System.Drawing.Point(32, 133)
         Me.TuB5.Name = "TuB5"
         Me.TuB5.Size = New System.Drawing.Size(36, 21)
@@ -428,7 +428,7 @@ Partial Public Class pTie
         Me.FarCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarCount5.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount5.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount5.Location = New System.Drawing.Point(424, 133)
         Me.FarCount5.Name = "FarCount5"
         Me.FarCount5.Size = New System.Drawing.Size(54, 21)
@@ -444,7 +444,7 @@ Partial Public Class pTie
         Me.FarBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer5.ForeColor = System.Drawing.Color.Black
-        Me.FarBer5.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer5.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer5.Location = New System.Drawing.Point(370, 133)
         Me.FarBer5.Name = "FarBer5"
         Me.FarBer5.Size = New System.Drawing.Size(54, 21)
@@ -460,7 +460,7 @@ Partial Public Class pTie
         Me.BerThresh4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh4.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh4.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh4.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh4.ItemHeight = 13
         Me.BerThresh4.Location = New System.Drawing.Point(198, 112)
         Me.BerThresh4.MaxDropDownItems = 15
@@ -480,7 +480,7 @@ Partial Public Class pTie
         Me.BerThresh3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh3.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh3.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh3.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh3.ItemHeight = 13
         Me.BerThresh3.Location = New System.Drawing.Point(198, 91)
         Me.BerThresh3.MaxDropDownItems = 15
@@ -500,7 +500,7 @@ Partial Public Class pTie
         Me.BerThresh2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh2.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh2.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh2.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh2.ItemHeight = 13
         Me.BerThresh2.Location = New System.Drawing.Point(198, 70)
         Me.BerThresh2.MaxDropDownItems = 15
@@ -520,7 +520,7 @@ Partial Public Class pTie
         Me.BerThresh1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh1.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh1.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.BerThresh1.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThresh1.ItemHeight = 13
         Me.BerThresh1.Location = New System.Drawing.Point(198, 49)
         Me.BerThresh1.MaxDropDownItems = 15
@@ -548,7 +548,7 @@ Partial Public Class pTie
         Me.TuB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB4.ForeColor = System.Drawing.Color.Black
-        Me.TuB4.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB4.FormatToType = valrevexLabel.FormatType.None
         Me.TuB4.Location = New System.Drawing.Point(32, 112)
         Me.TuB4.Name = "TuB4"
         Me.TuB4.Size = New System.Drawing.Size(36, 21)
@@ -564,7 +564,7 @@ Partial Public Class pTie
         Me.FarCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarCount4.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount4.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount4.Location = New System.Drawing.Point(424, 112)
         Me.FarCount4.Name = "FarCount4"
         Me.FarCount4.Size = New System.Drawing.Size(54, 21)
@@ -580,7 +580,7 @@ Partial Public Class pTie
         Me.FarBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer4.ForeColor = System.Drawing.Color.Black
-        Me.FarBer4.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer4.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer4.Location = New System.Drawing.Point(370, 112)
         Me.FarBer4.Name = "FarBer4"
         Me.FarBer4.Size = New System.Drawing.Size(54, 21)
@@ -596,7 +596,7 @@ Partial Public Class pTie
         Me.TuB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB3.ForeColor = System.Drawing.Color.Black
-        Me.TuB3.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB3.FormatToType = valrevexLabel.FormatType.None
         Me.TuB3.Location = New System.Drawing.Point(32, 91)
         Me.TuB3.Name = "TuB3"
         Me.TuB3.Size = New System.Drawing.Size(36, 21)
@@ -612,7 +612,7 @@ Partial Public Class pTie
         Me.FarCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarCount3.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount3.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount3.Location = New System.Drawing.Point(424, 91)
         Me.FarCount3.Name = "FarCount3"
         Me.FarCount3.Size = New System.Drawing.Size(54, 21)
@@ -628,7 +628,7 @@ Partial Public Class pTie
         Me.FarBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer3.ForeColor = System.Drawing.Color.Black
-        Me.FarBer3.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer3.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer3.Location = New System.Drawing.Point(370, 91)
         Me.FarBer3.Name = "FarBer3"
         Me.FarBer3.Size = New System.Drawing.Size(54, 21)
@@ -644,7 +644,7 @@ Partial Public Class pTie
         Me.TuB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB2.ForeColor = System.Drawing.Color.Black
-        Me.TuB2.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB2.FormatToType = valrevexLabel.FormatType.None
         Me.TuB2.Location = New System.Drawing.Point(32, 70)
         Me.TuB2.Name = "TuB2"
         Me.TuB2.Size = New System.Drawing.Size(36, 21)
@@ -660,7 +660,7 @@ Partial Public Class pTie
         Me.FarCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarCount2.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount2.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount2.Location = New System.Drawing.Point(424, 70)
         Me.FarCount2.Name = "FarCount2"
         Me.FarCount2.Size = New System.Drawing.Size(54, 21)
@@ -676,7 +676,7 @@ Partial Public Class pTie
         Me.FarBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer2.ForeColor = System.Drawing.Color.Black
-        Me.FarBer2.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer2.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer2.Location = New System.Drawing.Point(370, 70)
         Me.FarBer2.Name = "FarBer2"
         Me.FarBer2.Size = New System.Drawing.Size(54, 21)
@@ -692,7 +692,7 @@ Partial Public Class pTie
         Me.TuB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TuB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuB1.ForeColor = System.Drawing.Color.Black
-        Me.TuB1.FormatToType = valrevexLabel.FormatType.[String]
+        Me.TuB1.FormatToType = valrevexLabel.FormatType.None
         Me.TuB1.Location = New System.Drawing.Point(32, 49)
         Me.TuB1.Name = "TuB1"
         Me.TuB1.Size = New System.Drawing.Size(36, 21)
@@ -716,7 +716,7 @@ Partial Public Class pTie
         Me.FarCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCount1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarCount1.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarCount1.FormatToType = valrevexLabel.FormatType.None
         Me.FarCount1.Location = New System.Drawing.Point(424, 49)
         Me.FarCount1.Name = "FarCount1"
         Me.FarCount1.Size = New System.Drawing.Size(54, 21)
@@ -731,7 +731,7 @@ Partial Public Class pTie
         Me.FarBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBer1.ForeColor = System.Drawing.Color.Black
-        Me.FarBer1.FormatToType = valrevexLabel.FormatType.[String]
+        Me.FarBer1.FormatToType = valrevexLabel.FormatType.None
         Me.FarBer1.Location = New System.Drawing.Point(370, 49)
         Me.FarBer1.Name = "FarBer1"
         Me.FarBer1.Size = New System.Drawing.Size(54, 21)

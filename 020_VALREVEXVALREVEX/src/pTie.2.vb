@@ -6,12 +6,12 @@ Imports VALREVEX.VALREVEXTestTypeDef
 Imports VALREVEX.VALREVEXTestDisplayDef
 Imports VALREVEX.VALREVEXConnectorDef
 
-Imports Valrevex.Controls.UnitTypeDeclaration
+Imports ValrevexControls.UnitTypeDeclaration
 Imports VALREVEX.DiscoveryTestGroupDef
 
-Imports Valrevex.Controls.UnitComponent
-Imports Valrevex.Controls.UnitCard
-Imports Valrevex.Controls.UnitBaseControl
+Imports ValrevexControls.UnitComponent
+Imports ValrevexControls.UnitCard
+Imports ValrevexControls.UnitBaseControl
 
 
 Partial Public Class pTie

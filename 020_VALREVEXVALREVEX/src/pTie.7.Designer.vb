@@ -364,7 +364,7 @@ Partial Public Class pTie
 		Me.jvtDataTable.valrevexCustomMap = Nothing
 		Me.jvtDataTable.valrevexDpName = "DataTable"
 		Me.jvtDataTable.valrevexPsfrColor = Color.Magenta
-		Me.jvtDataTable.valrevexTifMode = valrevexTtuData.TifModes.DS1_Tie_Port
+		Me.jvtDataTable.valrevexTifMode = valrevexTtuData.TifModes.TIE
 		Me.jvtDataTable.valrevexV1Color = Color.Red
 		Me.jvtDataTable.valrevexV2Color = Color.OliveDrab
 		Me.jvtDataTable.valrevexV5Color = Color.Blue

@@ -21,11 +21,11 @@ Partial Public Class pTie
         'Configure Dp structure to listen for slot assigned alerts.
         For i = 0 To 6
             ' Each of the seven channel indexes gets an alert on all four tabs. Tabs 0 and 2 use
-            ' wclAlert, and tabs 1 and 3 use drTableAlert.
-            AddDpControl(New valrevexAlert(AlertTypes.wclAlert, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 0)
-            AddDpControl(New valrevexAlert(AlertTypes.wclAlert, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 2)
-            AddDpControl(New valrevexAlert(AlertTypes.drTableAlert, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 1)
-            AddDpControl(New valrevexAlert(AlertTypes.drTableAlert, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 3)
+            ' group 1, and tabs 1 and 3 use group 10.
+            AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 0)
+            AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 2)
+            AddDpControl(New valrevexAlert(10, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 1)
+            AddDpControl(New valrevexAlert(10, "JvtSlotAssigned", i, AddressOf OnSlotAssignedAlert), 3)
         Next
 
         ' Tab position picks the case below, so reordering tabs in the designer changes which

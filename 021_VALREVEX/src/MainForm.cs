@@ -15,7 +15,7 @@ namespace VALREVEX
     /// windows, and the service's discovery and unit commands. The views of the main area
     /// (map, alarms, inventory, configuration history, unit windows) are shown in MainPanel.
     /// </summary>
-    public class MainForm : Form, IClientForm
+    public partial class MainForm : Form, IClientForm
     {
         private const int WM_COPYDATA = 0x004A;
         private const string SelectUnitCommand = "select-unit:";
@@ -58,7 +58,7 @@ namespace VALREVEX
         private ToolStripMenuItem UserSessionMenuItem;
         private ToolStripMenuItem CloseVistaNETMenuItem;
         private ContextMenuStrip TreeContextMenu;
-        private SplitContainer MainSplit;
+        private Splitter MainSplit;
         private TreeView NetworkTree;
         private Panel MainPanel;
         private StatusStrip MainStatus;
@@ -83,6 +83,8 @@ namespace VALREVEX
             MainPanel.Controls.Add(m_MainControl);
             m_MainControl.H7System = m_H7System;
             NetworkTree.AfterSelect += (s, e) => m_MainControl.Entity = SelectedEntity;
+            InitializeUnitWindow();   // the unit window (src/UnitWindow/MainForm.UnitWindow.cs)
+            InitializeCapture();      // unit data capture (src/MainForm.Capture.cs)
 
             PopulateNetworkTree();
             OnSessionChanged(m_H7System.SessionID != 0);
@@ -682,7 +684,7 @@ namespace VALREVEX
         {
             MainMenu = new MenuStrip();
             TreeContextMenu = new ContextMenuStrip();
-            MainSplit = new SplitContainer();
+            MainSplit = new Splitter();
             NetworkTree = new TreeView();
             MainPanel = new Panel();
             MainStatus = new StatusStrip();
@@ -745,7 +747,8 @@ namespace VALREVEX
                 Item(MainFormStrings.ResetSU, ResetSU_Click),
                 Item(MainFormStrings.Rediscover, (s, e) => Run(() => Discover(false, true, false))) });
 
-            NetworkTree.Dock = DockStyle.Fill;
+            NetworkTree.Dock = DockStyle.Left;
+            NetworkTree.Width = 260;
             NetworkTree.HideSelection = false;
             NetworkTree.Name = "NetworkTree";
             NetworkTree.ContextMenuStrip = TreeContextMenu;
@@ -754,11 +757,10 @@ namespace VALREVEX
             MainPanel.Dock = DockStyle.Fill;
             MainPanel.Name = "MainPanel";
 
-            MainSplit.Dock = DockStyle.Fill;
+            // MainPanel is a child of the form itself: GUIDebugForm finds the unit screen along
+            // MainForm -> MainPanel -> MainControl -> ... (its UnitControlPath).
+            MainSplit.Dock = DockStyle.Left;
             MainSplit.Name = "MainSplit";
-            MainSplit.SplitterDistance = 260;
-            MainSplit.Panel1.Controls.Add(NetworkTree);
-            MainSplit.Panel2.Controls.Add(MainPanel);
 
             SessionStatusLabel.Name = "SessionStatusLabel";
             MessageStatusLabel.Name = "MessageStatusLabel";
@@ -766,7 +768,9 @@ namespace VALREVEX
             MainStatus.Name = "MainStatus";
 
             ClientSize = new Size(900, 600);
+            Controls.Add(MainPanel);
             Controls.Add(MainSplit);
+            Controls.Add(NetworkTree);
             Controls.Add(MainStatus);
             Controls.Add(MainMenu);
             MainMenuStrip = MainMenu;

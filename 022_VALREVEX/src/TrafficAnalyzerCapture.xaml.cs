@@ -357,19 +357,17 @@ namespace VALREVEX {
                     Timestamp = DateTime.Now
                 };
                 var nodeties = h7Node.GetNodeTies(h7Node.DefaultNodeTieID);
-                Array nodeTies = nodeties as Array;
-                if (nodeTies != null) {
+                if (nodeties != null) {
                     node.NodeTies = new List<NodeTie>();
-                    // Each row of the 2-D tie array holds near unit, near port, far unit and far
-                    // port, in that order.
-                    for (int i = 0; i < nodeTies.GetUpperBound(0); ++i) {
+                    // Each tie holds near unit, near port, far unit and far port.
+                    foreach (var nti in nodeties) {
                         var tie = new NodeTie
                         {
                             NodeID = node.ID,
-                            UnitIdNear = (int)nodeTies.GetValue(i, 0),
-                            PortIdNear = (int)nodeTies.GetValue(i, 1),
-                            UnitIdFar =  (int)nodeTies.GetValue(i, 2),
-                            PortIdFar = (int)nodeTies.GetValue(i, 3),
+                            UnitIdNear = (int)nti.UnitIdNear,
+                            PortIdNear = nti.PortIdNear,
+                            UnitIdFar =  (int)nti.UnitIdFar,
+                            PortIdFar = nti.PortIdFar,
                         };
                         node.NodeTies.Add(tie);
                     }
@@ -383,7 +381,7 @@ namespace VALREVEX {
                 node.LeftOpticID = opticlef==null ? 0 : opticlef.ID();
                 node.RightOpticID = opticright == null ? 0 : opticright.ID();
                 node.LeftSyncID = synclef == null ? 0 : synclef.ID();
-                node.LeftSyncID = syncright == null ? 0 : syncright.ID();
+                node.RightSyncID = syncright == null ? 0 : syncright.ID();
 
     
                 IEnumerable<IUnit> units = h7Node.GetUnits();

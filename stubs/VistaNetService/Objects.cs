@@ -768,25 +768,15 @@ namespace VistaNetService
 			}
 		}
 
-		/// <summary>Whether a licence PIN is bound: state setting "LicensePINBound" (absent: no). This stand-in
-		/// binds none itself (LicensePIN refuses every PIN); a test starts behind the PIN check by setting it.</summary>
-		public bool HasValidLicensePIN { get { lock (m_State.Sync) return m_State.Setting("LicensePINBound", "0") == "1"; } }
+		/// <summary>No licence PIN is bound, and none can be (LicensePIN refuses every PIN).</summary>
+		public bool HasValidLicensePIN { get { return false; } }
 
 		public string LicensePIN
 		{
 			set { throw CHC16Comm.Error("Invalid licence PIN", CHC16Comm.E_ACCESSDENIED); }
 		}
 
-		/// <summary>State setting "LicensePINExpiry" (unix seconds; absent: MinValue, i.e. expired).</summary>
-		public DateTime LicensePINExpiryDate
-		{
-			get
-			{
-				ulong s;
-				lock (m_State.Sync)
-					return ulong.TryParse(m_State.Setting("LicensePINExpiry", ""), out s) ? new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(s).ToLocalTime() : DateTime.MinValue;
-			}
-		}
+		public DateTime LicensePINExpiryDate { get { return DateTime.MinValue; } }
 		public DateTime LicenseExpiryDate { get { return DateTime.MinValue; } }
 		public string Customer { get { lock (m_State.Sync) return m_State.Setting("Customer", ""); } }
 		public int NumberOfSnmpLicenses { get { return 0; } }

@@ -66,6 +66,7 @@ namespace VALREVEX
 				Text = unit.DisplayName() + " - " + unit.ModelName;
 			}
 			m_UnitView.Entity = unit;
+			m_UnitView.Companion = m_TreeNode == null ? null : (SelectedRightSide ? m_TreeNode.Left : m_TreeNode.Right) as IUnit;
 			m_UnitView.H7System = m_H7System;
 			if (!Visible)
 				Show();

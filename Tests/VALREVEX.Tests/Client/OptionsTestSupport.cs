@@ -30,35 +30,13 @@ namespace VALREVEX.Tests.Client
 			get { return "L/NT/" + Environment.MachineName + "\\" + Environment.UserName; }
 		}
 
-		static object StandInState(out IDictionary<string, string> settings)
-		{
-			var type = typeof(VistaNetService.CHC16Comm).Assembly.GetType("VistaNetService.ServiceState");
-			var state = type.GetProperty("Instance").GetValue(null);
-			settings = (IDictionary<string, string>)type.GetField("Settings").GetValue(state);
-			return type.GetField("Sync").GetValue(state);
-		}
-
 		/// <summary>
-		/// The stand-in passport with a licence PIN bound (or not) and a PIN expiry 30 days ahead: the
-		/// state SessionDlg's PIN check lets a login through. The stand-in refuses every PIN itself.
-		/// </summary>
-		public static void SetPinState(bool bound)
-		{
-			IDictionary<string, string> settings;
-			lock (StandInState(out settings))
-			{
-				settings["LicensePINBound"] = bound ? "1" : "0";
-				settings["LicensePINExpiry"] = ((long)(DateTime.UtcNow.AddDays(30) - new DateTime(1970, 1, 1)).TotalSeconds).ToString();
-			}
-		}
-
-		/// <summary>
-		/// Starts behind the licence and PIN checks: a PIN is bound, this machine's account is a linked
-		/// VistaNET administrator, and it has an admin session open (as after SessionDlg's login).
+		/// Starts behind the licence and PIN checks: this machine's account is a linked VistaNET
+		/// administrator with an admin session open, through IServer.CreateConfigSession as SessionDlg
+		/// opens it after its checks. (The stand-in binds no PIN, so SessionDlg's own check refuses.)
 		/// </summary>
 		public static int LogInBehindLicenceCheck(IServer server)
 		{
-			SetPinState(true);
 			if (!server.Passport.Users.Any(u => u.Name == LinkedName))
 			{
 				int id = server.CreateConfigSessionOld("admin", Static.GetPsw("admin"), 600);
@@ -192,6 +170,22 @@ namespace VALREVEX.Tests.Client
 		{
 			var onClick = typeof(Control).GetMethod("OnClick", BindingFlags.Instance | BindingFlags.NonPublic);
 			c.BeginInvoke(new Action(() => onClick.Invoke(c, new object[] { EventArgs.Empty })));
+		}
+
+		/// <summary>A step that picks that file in the open or save file dialog on screen.</summary>
+		public static Func<bool> ChooseFile(string path)
+		{
+			return () =>
+			{
+				var form = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Visible && f.GetType().GetField("owner", BindingFlags.Instance | BindingFlags.NonPublic) != null);
+				var dialog = form == null ? null : form.GetType().GetField("owner", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(form) as FileDialog;
+				if (dialog == null)
+					return false;
+				var combo = (Control)typeof(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(dialog);
+				combo.Text = path;
+				typeof(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(dialog, new object[] { null, EventArgs.Empty });
+				return true;
+			};
 		}
 
 		/// <summary>Closes a dialog with that result.</summary>

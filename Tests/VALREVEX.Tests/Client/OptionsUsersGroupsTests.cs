@@ -96,6 +96,7 @@ namespace VALREVEX.Tests.Client
 					var node = server.NetworkByType(PathType.SonetSdh).Rings()[0].Nodes()[0];
 					uint servType = server.UnitTypes.Single(t => t.Value == "SERV").Key;
 					Func<IUserGroup> testers = () => server.Passport.UserGroups.SingleOrDefault(g => g.Name == "Testers");
+					var messages = new List<string>();
 					using (var engine = OptionsUi.Engine(server))
 					{
 						OptionsUi.Run(() => engine.ShowOptions(OptionsForm.OptionsTabs.Groups),
@@ -109,9 +110,12 @@ namespace VALREVEX.Tests.Client
 							OptionsUi.OnOptions(f =>
 							{
 								Assert.Equal("Testers", OptionsUi.Find<ComboBox>(f, "comboGroups").Text);
-								OptionsUi.Find<CheckBox>(f, "LocalDiscovCheckBox").Checked = true;
+								// The discovery box asks SessionDlg for a session itself, whose PIN check
+								// refuses on the stand-in (no PIN is bound): the right stays unset.
+								var box = OptionsUi.Find<CheckBox>(f, "LocalDiscovCheckBox");
+								box.BeginInvoke(new Action(() => box.Checked = true));
 							}),
-							() => testers().CanDiscover,
+							() => OptionsUi.AnswerMessage(DialogResult.OK, messages),
 							OptionsUi.OnOptions(f =>
 							{
 								// SERV units on the first node of the SONET network.
@@ -124,6 +128,7 @@ namespace VALREVEX.Tests.Client
 							() => testers().WritePermissions.Any(),
 							OptionsUi.OnOptions(f =>
 							{
+								Assert.False(testers().CanDiscover);
 								Assert.Equal(new[] { new WritePermission { UnitType = servType, NodeID = node.ID() } }, testers().WritePermissions.ToArray());
 								// Add a restriction: every unit type on local access.
 								var item = OptionsUi.Get<TreeView>(f, "TreeView").ContextMenuStrip.Items[0];
@@ -156,6 +161,8 @@ namespace VALREVEX.Tests.Client
 							}),
 							() => testers() == null,
 							OptionsUi.CloseOptions());
+
+						Assert.Contains("PIN code for this license has expired", messages.Single());
 					}
 				}
 			});

@@ -66,6 +66,26 @@ namespace VALREVEX.Tests.Snapin
             Answer<TForm, bool>(() => { action(); return true; }, answer);
         }
 
+        /// <summary>Runs action; the message box it shows is answered with the button of that text.</summary>
+        public static void AnswerMessageBox(System.Action action, string button)
+        {
+            bool answered = false;
+            using (Timer timer = new Timer { Interval = 50 })
+            {
+                timer.Tick += (s, e) =>
+                {
+                    Form box = Application.OpenForms.OfType<Form>().FirstOrDefault(f => f.Visible && f.Modal);
+                    if (box == null || answered)
+                        return;
+                    answered = true;
+                    timer.Stop();
+                    box.Controls.OfType<Button>().First(b => b.Text.Replace("&", "") == button).PerformClick();
+                };
+                timer.Start();
+                action();
+            }
+        }
+
         /// <summary>The console window showing the snap-in, its tree created.</summary>
         public static ConsoleWindow Show(VNSnapIn snapIn)
         {
@@ -86,7 +106,8 @@ namespace VALREVEX.Tests.Snapin
 
         public static VNNode Node(VNSnapIn snapIn, string text)
         {
-            return All(snapIn.RootNode).First(n => n.Text == text || n.Text.StartsWith(text + " "));
+            // Also with an alias another test set: "alias (text)".
+            return All(snapIn.RootNode).First(n => n.Text == text || n.Text.StartsWith(text + " ") || n.Text.Contains("(" + text + ")"));
         }
 
         public static Microsoft.ManagementConsole.Action Action(Microsoft.ManagementConsole.View view, int tag)

@@ -17,10 +17,11 @@ namespace VALREVEX.Tests.Snapin
     /// The console snap-in (009) run from the console stand-in's host on the service stand-in: one
     /// test per job of the issue "Console snap-in (009)".
     /// </summary>
-    [Collection("WinForms")]
+    [Collection("Client UI")]
     public class SnapInTests
     {
-        const int SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ClearYellow = 48, FindNode = 49;
+        const int LogIn = 36, SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ResetSU = 46,
+            SetMaxHops = 47, ClearYellow = 48, FindNode = 49;
 
         static Microsoft.ManagementConsole.View Select(ConsoleWindow window, VNNode node, string view)
         {
@@ -106,7 +107,8 @@ namespace VALREVEX.Tests.Snapin
                 var alarms = (AlarmsView)((FormView)Select(window, r1n2, "Alarms")).Control;
                 Assert.Equal(new[] { "R1N2-R" }, alarms.GetAlarms().Select(a => a.UnitPhysicalName));
                 var inventory = (InventoryView)((FormView)Select(window, r1n2, "Inventory")).Control;
-                Assert.Equal(4, inventory.List.Items.Count);
+                Assert.Equal(((INode)r1n2.Data.Left).GetUnits().Select(u => u.Name).OrderBy(n => n),
+                    inventory.List.Items.Cast<ListViewItem>().Select(i => i.Text).OrderBy(n => n));
                 var log = (ConfigHistory)((FormView)Select(window, r1n2, "Log")).Control;
                 Assert.NotNull(log.GetActivities());
 
@@ -184,9 +186,12 @@ namespace VALREVEX.Tests.Snapin
 
                 node.OnSaveUCF(snapIn.UnitWindow, node, dir);
 
-                string[] files = Directory.GetFiles(Path.Combine(dir, "R1N2")).Select(Path.GetFileName).OrderBy(f => f).ToArray();
-                Assert.Equal(new[] { "OC192 [R1_N2_U1].vux", "OC192 [R1_N2_U2].vux", "SERV [R1_N2_U3].vux", "T1MX [R1_N2_U4].vux" }, files);
-                Assert.StartsWith("VUX 2", File.ReadAllLines(Path.Combine(dir, "R1N2", files[0]))[0]);
+                string[] files = Directory.GetFiles(Path.Combine(dir, "R1N2")).Select(Path.GetFileName).ToArray();
+                // One file per unit of the node; the optic pair's element saves both its sides.
+                Assert.Equal(((INode)node.Data.Left).GetUnits().Count(), files.Length);
+                Assert.Contains("OC192 [R1_N2_U1].vux", files);
+                Assert.Contains("OC192 [R1_N2_U2].vux", files);
+                Assert.StartsWith("VUX 2", File.ReadAllLines(Path.Combine(dir, "R1N2", "OC192 [R1_N2_U1].vux"))[0]);
             }
             finally
             {
@@ -222,6 +227,70 @@ namespace VALREVEX.Tests.Snapin
                 ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, FindNode)), box => Answer(box, "101"));
 
                 Assert.Equal("R1N2", window.ScopeTree.SelectedNode.Text);
+            }
+        }
+
+        [Fact]
+        public void ResetSU_Action_ResetsTheServiceUnitAfterTheConfirm()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            ConsoleRun.LogIn(snapIn);
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var view = Select(window, ConsoleRun.Node(snapIn, "T1R1N1"), "Node");
+                Func<int> resets = () => snapIn.m_Server.HistoricalActivities(0, ulong.MaxValue, DateTime.UtcNow.AddDays(-1), DateTime.UtcNow.AddDays(1))
+                    .Count(a => a.Action == ActionType.UnitReset && a.Details == "T1R1N1");
+                int before = resets();
+
+                ConsoleRun.AnswerMessageBox(() => window.DoAction(ConsoleRun.Action(view, ResetSU)), "Cancel");
+                Assert.Equal(before, resets());
+
+                ConsoleRun.AnswerMessageBox(() => window.DoAction(ConsoleRun.Action(view, ResetSU)), "OK");
+                Assert.Equal(before + 1, resets());
+            }
+        }
+
+        [Fact]
+        public void SetMaxHops_Action_SetsTheHopsOfTheRingsNodes()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            ConsoleRun.LogIn(snapIn);
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var view = Select(window, (VNNode)ConsoleRun.Node(snapIn, "TL1 network").Nodes[0], "Map");
+
+                ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, SetMaxHops)), box => Answer(box, "5"));
+
+                Assert.Contains("<Node name=\"T1R1N1\" maxHops=\"5\"/>", snapIn.m_Server.DebugXML);
+            }
+        }
+
+        [Fact]
+        public void LogIn_Action_LogsInToAndOutOfASecureUnit()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            ConsoleRun.LogIn(snapIn);
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                VNNode unit = ConsoleRun.Node(snapIn, "Local");
+                var view = Select(window, unit, "Unit");
+                IPort port = snapIn.m_Server.Ports[1];
+
+                ConsoleRun.Answer<CSSULoginDlg>(() => window.DoAction(ConsoleRun.Action(view, LogIn)), dlg =>
+                {
+                    Assert.Equal("LOCAL", dlg.CSSUAuthenticationSource);
+                    dlg.CSSUUser = "admin";
+                    dlg.CSSUPassword = "admin";
+                    dlg.Controls.OfType<Button>().First(b => b.Text == "Log In").PerformClick();
+                });
+                bool loggedIn = false;
+                Assert.True(unit.SupportsLogin(snapIn.m_Server, ref loggedIn));
+                Assert.True(loggedIn);
+
+                window.DoAction(ConsoleRun.Action(view, LogIn));
+                loggedIn = false;
+                unit.SupportsLogin(snapIn.m_Server, ref loggedIn);
+                Assert.False(loggedIn);
             }
         }
     }

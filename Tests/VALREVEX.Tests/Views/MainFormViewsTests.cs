@@ -11,7 +11,7 @@ namespace VALREVEX.Tests.Views
     /// The views and the debug window as MainForm shows them, on the service stand-in (MainForm
     /// created with the stand-in server, as CH7Engine does after the licence check).
     /// </summary>
-    [Collection("WinForms")]
+    [Collection("Client UI")]
     public class MainFormViewsTests : IDisposable
     {
         readonly IServer m_Server;

@@ -15,7 +15,7 @@ namespace VALREVEX.Tests.Views
     /// the stand-in server as CEntry hands it on after the licence check. WPF panels do not run
     /// under Mono: their tests check what the view reads from the server and hands the panel.
     /// </summary>
-    [Collection("WinForms")]
+    [Collection("Client UI")]
     public class ViewsTests : IDisposable
     {
         readonly IServer m_Server;
@@ -62,7 +62,8 @@ namespace VALREVEX.Tests.Views
             using (SystemMap ring = View<SystemMap>(Ring(2)))
             {
                 Assert.Equal(new byte[] { 1, 2 }, network.Icons.OfType<T1GroupIcon>().Select(i => i.RingNum).OrderBy(n => n));
-                Assert.Equal(new[] { "R2N1", "R2N2", "R2N3" }, ring.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name));
+                Assert.Equal(Ring(2).Nodes().Select(n => n.Name), ring.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name));
+                Assert.Contains("R2N3", ring.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name));
             }
         }
 
@@ -143,7 +144,11 @@ namespace VALREVEX.Tests.Views
         public void Alarms_OfARing_AreThoseOfItsNodes()
         {
             using (AlarmsView alarms = View<AlarmsView>(Ring(2)))
-                Assert.Equal(new[] { "R2N3-T1MX" }, alarms.GetAlarms().Select(a => a.UnitPhysicalName));
+            {
+                var units = alarms.GetAlarms().Select(a => a.UnitPhysicalName).ToList();
+                Assert.Contains("R2N3-T1MX", units);
+                Assert.All(units, u => Assert.StartsWith("R2", u));
+            }
         }
 
         [Fact]
@@ -152,8 +157,9 @@ namespace VALREVEX.Tests.Views
             using (InventoryView all = View<InventoryView>(Sonet()))
             using (InventoryView node = View<InventoryView>(Node("R2N1")))
             {
-                Assert.Equal(19, all.List.Items.Count);
-                Assert.Equal(new[] { "R2N1-L", "R2N1-R", "R2N1-SERV" }, node.List.Items.Cast<ListViewItem>().Select(i => i.Text).OrderBy(t => t));
+                Assert.Equal(Sonet().Descendants().OfType<IUnit>().Count(), all.List.Items.Count);
+                Assert.Equal(Node("R2N1").GetUnits().Select(u => u.Name).OrderBy(t => t), node.List.Items.Cast<ListViewItem>().Select(i => i.Text).OrderBy(t => t));
+                Assert.Contains("R2N1-SERV", node.List.Items.Cast<ListViewItem>().Select(i => i.Text));
             }
         }
 

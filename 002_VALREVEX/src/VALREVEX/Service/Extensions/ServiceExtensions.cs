@@ -68,9 +68,12 @@ namespace VALREVEX.Service.Extensions
 			}
 		}
 
-		public static string DisplayName(this IPhysicalEntity e)
+		/// <summary>The alias, else the name; withName adds the name to an alias (the capture's log, issue 7).</summary>
+		public static string DisplayName(this IPhysicalEntity e, bool withName = false)
 		{
-			return string.IsNullOrWhiteSpace(e.Alias) ? e.Name : e.Alias;
+			if (string.IsNullOrWhiteSpace(e.Alias))
+				return e.Name;
+			return withName ? e.Alias + " (" + e.Name + ")" : e.Alias;
 		}
 
 		public static string DisplayNameShort(this IPhysicalEntity e)

@@ -1,0 +1,210 @@
+using System;
+using System.Diagnostics;
+using System.IO;
+using System.Reflection;
+using System.Runtime.InteropServices;
+using System.Security.Cryptography;
+using System.Security.Cryptography.Xml;
+using System.Threading;
+using System.Windows.Forms;
+using System.Xml;
+using Xunit;
+
+namespace VALREVEX.Tests.Client
+{
+  [CollectionDefinition("ClientLicence", DisableParallelization = true)]
+  public class ClientLicenceCollection { }
+
+  /// <summary>
+  /// The start of the client (CEntry.Main, as the exe runs it) up to the licence check, which stops it here.
+  /// </summary>
+  [Collection("ClientLicence")]
+  public class ClientStartTests : IDisposable
+  {
+    [DllImport("libc", SetLastError = true)]
+    static extern int seteuid(uint euid);
+
+    readonly string m_Licence = Static.GetLicensePath();
+    readonly string m_Saved;
+
+    public ClientStartTests()
+    {
+      // Any licence already installed is put aside for the test.
+      if (File.Exists(m_Licence))
+      {
+        m_Saved = m_Licence + ".test-saved";
+        File.Copy(m_Licence, m_Saved, true);
+        File.Delete(m_Licence);
+      }
+    }
+
+    public void Dispose()
+    {
+      if (File.Exists(m_Licence)) File.Delete(m_Licence);
+      if (m_Saved != null) File.Move(m_Saved, m_Licence);
+    }
+
+    static int RunMain(params string[] args)
+    {
+      var main = typeof(CEntry).GetMethod("Main", BindingFlags.NonPublic | BindingFlags.Static);
+      return (int)main.Invoke(null, new object[] { args });
+    }
+
+    static string Temp(string text)
+    {
+      string file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") + ".lic");
+      File.WriteAllText(file, text);
+      return file;
+    }
+
+    [Fact]
+    public void LicenseOptionCopiesTheFileForAnAdministratorAndFailsWithExitOneForOthers()
+    {
+      string file = Temp("<Licence />");
+      try
+      {
+        // The test runs as root, which Mono counts as administrator.
+        Assert.True(Static.IsAdministrator());
+        Assert.Equal(0, RunMain("--license", file));
+        Assert.Equal("<Licence />", File.ReadAllText(m_Licence));
+        File.Delete(m_Licence);
+
+        using (var driver = new FormDriver().OnMessageBox())
+        {
+          using (var form = new Form()) { var handle = form.Handle; }  // the display is opened as root
+          int code;
+          Assert.Equal(0, seteuid(65534));  // nobody
+          try
+          {
+            code = RunMain("--license", file);
+          }
+          finally
+          {
+            seteuid(0);
+          }
+          Assert.Equal(1, code);
+          Assert.Equal(new[] { "Failed to get administrative acccess." }, driver.Seen);
+        }
+        Assert.False(File.Exists(m_Licence));
+      }
+      finally
+      {
+        File.Delete(file);
+      }
+    }
+
+    [Fact]
+    public void AnUnknownOptionShowsTheOptionsAndEndsWithExitOne()
+    {
+      using (var driver = new FormDriver().OnMessageBox())
+      {
+        Assert.Equal(1, RunMain("--bogus", "x"));
+        Assert.Single(driver.Seen);
+        Assert.StartsWith("Invalid or unknown command line option.", driver.Seen[0]);
+        Assert.EndsWith("--bogus x", driver.Seen[0]);
+      }
+    }
+
+    [Fact]
+    public void PlainStartAsksForTheLicenceAndCancelEndsWithExitZero()
+    {
+      string prompt = null;
+      using (var driver = new FormDriver()
+        .On<LocalSync>(f => { prompt = FormDriver.Find<Label>(f, "PromptLabel").Text; f.DialogResult = DialogResult.Cancel; })
+        .OnMessageBox())
+      {
+        Assert.Equal(0, RunMain());
+        Assert.Equal("Licence file not found. Please select your valid licence file (*.lic)", prompt);
+        Assert.Equal(new[] { "VistaNET Licence", new System.Resources.ResourceManager("VALREVEX.H7EngStrings", typeof(CH7Engine).Assembly).GetString("MsgSyncWithMaster") }, driver.Seen);
+      }
+      Assert.False(File.Exists(m_Licence));
+    }
+
+    /// <summary>A licence signed with any key but the program's is refused and not installed.</summary>
+    [Fact]
+    public void ALicenceSignedWithAnotherKeyIsRefused()
+    {
+      var doc = new XmlDocument { PreserveWhitespace = true };
+      doc.LoadXml("<Licence><Customer>Test</Customer><LicenseExpiryDate>" + DateTime.Now.AddYears(1).ToString() + "</LicenseExpiryDate></Licence>");
+      using (var key = new RSACryptoServiceProvider(2048))
+      {
+        var signed = new SignedXml(doc) { SigningKey = key };
+        var reference = new Reference("");
+        reference.AddTransform(new XmlDsigEnvelopedSignatureTransform());
+        signed.AddReference(reference);
+        signed.ComputeSignature();
+        doc.DocumentElement.AppendChild(doc.ImportNode(signed.GetXml(), true));
+      }
+      string file = Temp(doc.OuterXml);
+      var prompts = new System.Collections.Generic.List<string>();
+      try
+      {
+        using (var driver = new FormDriver()
+          .On<LocalSync>(f =>
+          {
+            prompts.Add(FormDriver.Find<Label>(f, "PromptLabel").Text);
+            if (prompts.Count == 1) { f.Filename = file; f.DialogResult = DialogResult.OK; }
+            else f.DialogResult = DialogResult.Cancel;
+          })
+          .OnMessageBox())
+        {
+          Assert.False(CH7Engine.CheckLicense());
+        }
+        Assert.Equal(2, prompts.Count);
+        Assert.Equal("That file is corrupt or not a valid licence. Please select another licence or close this window to exit.", prompts[1]);
+        Assert.False(File.Exists(m_Licence));
+      }
+      finally
+      {
+        File.Delete(file);
+      }
+    }
+  }
+
+  /// <summary>
+  /// The exe started as the README says: the service check runs and the start stops at the licence prompt.
+  /// </summary>
+  [Collection("ServiceRegistration")]
+  public class ClientProcessTests
+  {
+    static bool LicenceWindowShown()
+    {
+      var info = new ProcessStartInfo("xwininfo", "-root -tree") { UseShellExecute = false, RedirectStandardOutput = true };
+      using (var p = Process.Start(info))
+      {
+        string output = p.StandardOutput.ReadToEnd();
+        p.WaitForExit();
+        return output.Contains("\"VistaNET Licence\"");
+      }
+    }
+
+    [Theory]
+    [InlineData("")]
+    [InlineData("--select-unit R1N1-L")]
+    public void TheStartRunsTheServiceCheckAndStopsAtTheLicencePrompt(string args)
+    {
+      Assert.False(File.Exists(Static.GetLicensePath()), "a licence is installed");
+      var info = new ProcessStartInfo("mono", string.Format("\"{0}\" {1}", Path.Combine(ProgramRunner.OutDir, "VALREVEX.exe"), args)) { UseShellExecute = false };
+      info.EnvironmentVariables["MONO_IOMAP"] = "all";
+      info.EnvironmentVariables["PATH"] = Path.Combine(ProgramRunner.RepoDir, "stubs", "cmd") + Path.PathSeparator + Environment.GetEnvironmentVariable("PATH");
+      using (var process = Process.Start(info))
+      {
+        try
+        {
+          bool shown = false;
+          for (int i = 0; i < 600 && !shown && !process.HasExited; i++)
+          {
+            Thread.Sleep(100);
+            shown = LicenceWindowShown();
+          }
+          Assert.True(shown, "the licence prompt did not show");
+          Assert.True(new global::VALREVEX.Extensions.ServiceCheck.ServiceRegInfo(Path.Combine(ProgramRunner.OutDir, "VistaNetService.exe")).IsReggedProperly);
+        }
+        finally
+        {
+          if (!process.HasExited) process.Kill();
+        }
+      }
+    }
+  }
+}

@@ -1,0 +1,83 @@
+Imports System.Threading
+Imports VALREVEX.Service.Data
+Imports VALREVEX.Service.Extensions
+
+Namespace UnitScreens
+
+    ''' <summary>
+    ''' The client's unit window on the service stand-in, opened as the unit-host tests open it:
+    ''' MainForm created with the stand-in server (as CH7Engine does after the licence check), the
+    ''' unit selected, the unit window opened; configuration sessions are opened directly, behind
+    ''' the login dialog's PIN check.
+    ''' </summary>
+    Public Class UnitWindowOnStandIn
+        Implements IDisposable
+
+        Public ReadOnly Server As IServer
+        Public ReadOnly Main As Global.VALREVEX.MainForm
+        Private m_Session As Integer
+
+        Public Sub New()
+            Server = New Global.VALREVEX.Service.Data.COM.Server(New Global.VALREVEX.TextLogProvider(Nothing))
+            For i As Integer = 1 To 200
+                If Server.Root IsNot Nothing Then Exit For
+                Thread.Sleep(50)
+            Next
+            Main = New Global.VALREVEX.MainForm(Server, Nothing, Nothing)
+            Main.Show()
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Opens the unit window of the unit and returns the screen it shows.</summary>
+        Public Function Open(unitName As String) As Control
+            Assert.True(Main.SelectUnit(unitName))
+            Assert.True(Main.OpenUnitWindow())
+            Application.DoEvents()
+            Return CType(Main.UnitView.Screen, Control)
+        End Function
+
+        Public ReadOnly Property Unit As IUnit
+            Get
+                Return Main.UnitView.Unit
+            End Get
+        End Property
+
+        Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+            Return CType(parent.Controls.Find(name, True).Single(), T)
+        End Function
+
+        ''' <summary>Opens a configuration session (closed again by Dispose).</summary>
+        Public Sub OpenSession()
+            m_Session = Server.CreateConfigSessionOld("admin", Global.VALREVEX.Static.GetPsw("admin"), 600)
+            Assert.NotEqual(0, m_Session)
+        End Sub
+
+        ''' <summary>The unit's value of a datapoint item as the service has it now (read by another connection).</summary>
+        Public Function ServiceValue(group As Integer, datapoint As String, Optional item As Integer = 0) As String
+            Using other As New Global.VALREVEX.Service.Data.COM.Server(New Global.VALREVEX.TextLogProvider(Nothing))
+                For i As Integer = 1 To 200
+                    If other.Root IsNot Nothing Then Exit For
+                    Thread.Sleep(50)
+                Next
+                Dim u As IUnit = CType(other.GetEntityByID(Unit.PhysicalID), IUnit)
+                Dim g As IGroup = u.Groups()(group)
+                u.RefreshSubscription(group)
+                Return g.Datapoints.Single(Function(d) d.Name = datapoint).Value(item)
+            End Using
+        End Function
+
+        ''' <summary>Writes a value straight to the service (to put back what a test changed).</summary>
+        Public Sub Restore(group As Integer, datapoint As String, value As String, Optional item As Integer = 0)
+            Dim dp As Integer = Unit.Groups()(group).DatapointIndexByName(datapoint)
+            Server.SetDatapointValue(CULng(Unit.PhysicalID), CUInt(group), CUInt(dp), CUInt(item), m_Session, value)
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If m_Session <> 0 Then Server.KillConfigSession()
+            ' Not Close(): closing the main window ends the application (Application.Exit).
+            Main.Dispose()
+            Server.Dispose()
+        End Sub
+    End Class
+
+End Namespace
