@@ -29,6 +29,9 @@ Public Class valrevexCrossConnect
         _91 = 1
         _95 = 2
         None = 3
+        ' Boards the CDAX screen also tests for (port disabling, the Form C relay).
+        Saas = 4
+        OC3Optic = 5
     End Enum
 
     Private m_dpname        As String

@@ -14,7 +14,6 @@ Imports VALREVEX.Service.Extensions
 
 #End Region
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAX
     Inherits UnitBaseControl
 
@@ -27,6 +26,8 @@ Partial Public Class CDAX
     '''<remarks>
     ''' this event passes on a Port Changed alert to event subscribers.
     '''</remarks>
+    ' The delegate of PortChanged (the name VB gives an event's own delegate); nothing raises the event yet.
+    Public Delegate Sub PortChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Event PortChanged As PortChangedEventHandler
 
 #End Region
@@ -104,7 +105,7 @@ Partial Public Class CDAX
                 Next
 
                 ' Unit now returns the new value because MyBase.Unit was assigned above.
-                Dim isSdh As Boolean = CType(Unit, IPhysicalEntity).Sdh
+                Dim isSdh As Boolean = Unit.Sdh()
                 If isSdh Then ShowSdh() Else ShowSonet()
 
                 Dim ch As valrevexChTblCdax
@@ -359,16 +360,16 @@ Partial Public Class CDAX
             ' ValueTag turns the alert value into a numeric code, and any code not listed maps to
             ' pbtNone.
             Dim ppm As Integer = sender.ValueTag(Value)
-            Dim ptTmp As valrevexCrossConnect.PaddleBoardTypes = valrevexCrossConnect.PaddleBoardTypes.pbtNone
+            Dim ptTmp As valrevexCrossConnect.PaddleBoardTypes = valrevexCrossConnect.PaddleBoardTypes.None
             Select Case ppm
-                Case 80 : ptTmp = valrevexCrossConnect.PaddleBoardTypes.pbt20
-                Case 91 : ptTmp = valrevexCrossConnect.PaddleBoardTypes.pbt40_Alt
-                Case 95 : ptTmp = valrevexCrossConnect.PaddleBoardTypes.pbt40
-                Case Else : ptTmp = valrevexCrossConnect.PaddleBoardTypes.pbtNone
+                Case 80 : ptTmp = valrevexCrossConnect.PaddleBoardTypes._80
+                Case 91 : ptTmp = valrevexCrossConnect.PaddleBoardTypes._91
+                Case 95 : ptTmp = valrevexCrossConnect.PaddleBoardTypes._95
+                Case Else : ptTmp = valrevexCrossConnect.PaddleBoardTypes.None
             End Select
             ' While the type is pbtNone it is reapplied even when unchanged. Only the visible tab
             ' is refreshed; tab 1 also picks up the type when it is next selected.
-            If m_PaddleboardType <> ptTmp OrElse m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.pbtNone Then
+            If m_PaddleboardType <> ptTmp OrElse m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None Then
                 m_PaddleboardType = ptTmp
                 Select Case MainTabControl.SelectedIndex
                     Case 1
@@ -428,7 +429,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotAssigned1.CheckedChanged, SlotAssigned2.CheckedChanged, SlotAssigned3.CheckedChanged, SlotAssigned4.CheckedChanged, SlotAssigned5.CheckedChanged, SlotAssigned6.CheckedChanged, SlotAssigned7.CheckedChanged
         Try
             Dim valrevexCB As valrevexCheckBox = CType(sender, valrevexCheckBox)
             UpdateSlots(valrevexCB)
@@ -469,7 +470,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotStatus1.TextChanged, SlotStatus2.TextChanged, SlotStatus3.TextChanged, SlotStatus4.TextChanged, SlotStatus5.TextChanged, SlotStatus6.TextChanged, SlotStatus7.TextChanged
         Try
             Dim slotStatusLbl As valrevexLabel = CType(sender, valrevexLabel)
             ' Leaves when the slot array or the checkbox at the label's index is missing. The

@@ -1,5 +1,4 @@
 Imports VALREVEX
-<CLSCompliant(False)> _
 Partial Public Class CDAX : Inherits UnitBaseControl
 
 #Region "Timing Mode Tab Code"
@@ -27,7 +26,7 @@ Private Sub UpdateTimingMode(ByVal resetEdited As Boolean, Optional ByVal hasBee
         ' TimingMode3 is left as it is.
         If hasPdh And Not aSlotIsEdited Then
             If TimingMode.IsEdited Then
-                TimingMode.Cancel()
+                DirectCast(TimingMode, DatapointCustomControl).Cancel()
             End If
             Return
         End If
@@ -55,13 +54,13 @@ Private Sub UpdateTimingMode(ByVal resetEdited As Boolean, Optional ByVal hasBee
         Else
             If resetEdited Then
                 If TimingMode.IsEdited Then
-                    TimingMode.Cancel()
+                    DirectCast(TimingMode, DatapointCustomControl).Cancel()
                 End If
             End If
             TimingModeDrop.Checked = False
         End If
         If TimingMode3.IsEdited Then
-            TimingMode3.Cancel()
+            DirectCast(TimingMode3, DatapointCustomControl).Cancel()
         End If
     Catch
     End Try
@@ -94,8 +93,9 @@ Private Sub UpdateTimingModeDp(Optional ByVal doReset As Boolean = False)
         ' matching the firmware.
         If doReset Then
             With TimingMode
-                .Reset()
-                .Init(Unit, Nothing)
+                ' Reset and Init are private implementations of the combo box: called the way the host calls them.
+                .GetType().GetMethod("Reset", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(TimingMode, Nothing)
+                DirectCast(TimingMode, valrevexCustomControl).Init(Unit, Nothing)
             End With
         End If
     Catch ex As Exception
@@ -107,7 +107,7 @@ End Sub
 
 #Region "Datapoint Custom State Change Events"
 
-Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestByte1.TextChanged, RcvTestByte2.TextChanged, RcvTestByte3.TextChanged, RcvTestByte4.TextChanged, RcvTestByte5.TextChanged, RcvTestByte6.TextChanged, RcvTestByte7.TextChanged
     Try
         Dim ctrl As valrevexLabel = DirectCast(sender, valrevexLabel)
         ' Colour is left alone while the label's text is disabled or empty. "-" restores the
@@ -126,7 +126,7 @@ Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.Ev
     End Try
 End Sub
 
-Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeP.TextChanged, ModeQ.TextChanged, ModeR.TextChanged, ModeS.TextChanged
     Try
         Dim cbMode As valrevexLabel = DirectCast(sender, valrevexLabel)
         If cbMode.Text = "" Then Return
@@ -186,13 +186,13 @@ Public Sub OnTimingModeChanged(ByVal sender As valrevexAlert, ByVal Value As Obj
             ' enabled". For example, T1, local, timing allowed and bits off leaves the box
             ' enabled, and turning bits on disables it. Unlike UpdateT1Ports, an SFP port gets
             ' no exemption here.
-            PdhTimingS.valrevexDisableText = Not ((m_PortFormat(0) = XpMode.T1) And (m_PdhMode = UnitPdhMode.Local) And _
+            PdhTimingS.valrevexDisableText = Not ((m_PortFormat(0) = XpMode.T1) And (m_PdhMode = UnitPdhMode.T1) And _
                 Not m_PdhTimingDisable) Or (m_PortT1BitsEnabled(0))
-            PdhTimingR.valrevexDisableText = Not ((m_PortFormat(1) = XpMode.T1) And (m_PdhMode = UnitPdhMode.Local) And _
+            PdhTimingR.valrevexDisableText = Not ((m_PortFormat(1) = XpMode.T1) And (m_PdhMode = UnitPdhMode.T1) And _
                 Not m_PdhTimingDisable) Or (m_PortT1BitsEnabled(1))
-            PdhTimingQ.valrevexDisableText = Not ((m_PortFormat(2) = XpMode.T1) And (m_PdhMode = UnitPdhMode.Local) And _
+            PdhTimingQ.valrevexDisableText = Not ((m_PortFormat(2) = XpMode.T1) And (m_PdhMode = UnitPdhMode.T1) And _
                 Not m_PdhTimingDisable) Or (m_PortT1BitsEnabled(2))
-            PdhTimingP.valrevexDisableText = Not ((m_PortFormat(3) = XpMode.T1) And (m_PdhMode = UnitPdhMode.Local) And _
+            PdhTimingP.valrevexDisableText = Not ((m_PortFormat(3) = XpMode.T1) And (m_PdhMode = UnitPdhMode.T1) And _
                 Not m_PdhTimingDisable) Or (m_PortT1BitsEnabled(3))
         End If
     Catch ex As Exception
@@ -258,7 +258,7 @@ Public Sub UpdateT1Ports(ByVal index As Integer)
     Try
         ' A port is disabled unless it is in T1 format and the unit's PDH mode is local. Port
         ' 0 is also disabled on a Saas paddleboard.
-        Dim disablePort As Boolean = (Not (m_PortFormat(index) = XpMode.T1) Or (Not m_PdhMode = UnitPdhMode.Local))
+        Dim disablePort As Boolean = (Not (m_PortFormat(index) = XpMode.T1) Or (Not m_PdhMode = UnitPdhMode.T1))
         Dim advancedBitsSet As Boolean = m_PortT1BitsEnabled(index)
         Dim disableFramingU As Boolean = m_PortFormat(index) <> XpMode.SFP
         Select Case index
@@ -534,7 +534,7 @@ End Sub
 'NOTE: All these functions are subroutines that take the sender valrevexCombobox and send it to the next function. 
 '      each function represents each valrevexCombobox invoking the changed on click event
 '      the function called onwards iterates through each of the possible option combinations 
-Private Sub ForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox)
+Private Sub ForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles ForceAisP.OnCbValueChanged, ForceAisQ.OnCbValueChanged, ForceAisR.OnCbValueChanged, ForceAisS.OnCbValueChanged
     Try
         ' Forced AIS, loopback and PRBS test each pass the other two boxes of the same port,
         ' so an active one resets the others.
@@ -580,7 +580,7 @@ Private Sub UpdateTests(ByVal cb As valrevexComboBox, ByVal cbTest1 As valrevexC
     End Try
 End Sub
 
-Private Sub PRBSTest_OnCbValueChanged(ByVal cb As valrevexComboBox)
+Private Sub PRBSTest_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles PRBSTestP.OnCbValueChanged, PRBSTestQ.OnCbValueChanged, PRBSTestR.OnCbValueChanged, PRBSTestS.OnCbValueChanged
     Try
         Select Case cb.valrevexDpArrayIndex
             Case 0
@@ -597,7 +597,7 @@ Private Sub PRBSTest_OnCbValueChanged(ByVal cb As valrevexComboBox)
     End Try
 End Sub
 
-Private Sub Loopback_OnCbValueChanged(ByVal cb As valrevexComboBox)
+Private Sub Loopback_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles LoopbackP.OnCbValueChanged, LoopbackQ.OnCbValueChanged, LoopbackR.OnCbValueChanged, LoopbackS.OnCbValueChanged
     Try
         Select Case cb.valrevexDpArrayIndex
             Case 0
@@ -618,7 +618,7 @@ End Sub
 ''' Rebuilds the list so it offers only priorities no other port holds. Nothing happens while
 ''' the box has no text or no priorities are loaded.
 ''' </summary>
-Private Sub PdhTimingS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+Private Sub PdhTimingS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingS.DropDown
     Try
         'NOTE:
         'If anyone can figure out how to display the dropdown arrow without a mouse entering the control, 
@@ -662,7 +662,7 @@ End Sub
 ''' Same filtering as PdhTimingS_SelectedIndexChanged, seen from port R, so S, Q and P values
 ''' are the ones excluded.
 ''' </summary>
-Private Sub PdhTimingR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+Private Sub PdhTimingR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingR.DropDown
     Try
         'NOTE:
         'If anyone can figure out how to display the dropdown arrow without a mouse entering the control, 

@@ -6,7 +6,7 @@ Imports VALREVEX.Service.Data
 Imports VALREVEX.Service.Extensions
 Imports VALREVEX.Defs
 
-<System.CLSCompliant(False)> Partial Public Class CDAX
+Partial Public Class CDAX
     Inherits UnitBaseControl
 
 #Region "  sPDH Timing/Framing..."
@@ -15,7 +15,7 @@ Imports VALREVEX.Defs
     ''' Rebuilds Q's choices from ValidPrioritiesArray, leaving out any priority already picked on
     ''' R, S or P. Each priority can then be held by only one port, apart from "do not use".
     ''' </summary>
-    Private Sub PdhTimingQ_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub PdhTimingQ_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles PdhTimingQ.DropDown
         Try
             If PdhTimingQ IsNot Nothing Then
                 ' Empty text means the box is being reset, so the item list is left alone.
@@ -58,7 +58,7 @@ Imports VALREVEX.Defs
     ''' Rebuilds P's choices from ValidPrioritiesArray, leaving out any priority already picked on
     ''' R, Q or S. Each priority can then be held by only one port, apart from "do not use".
     ''' </summary>
-    Private Sub PdhTimingP_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub PdhTimingP_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles PdhTimingP.DropDown
         Try
             If PdhTimingP IsNot Nothing Then
                 If PdhTimingP.Text <> "" Then
@@ -100,24 +100,24 @@ Imports VALREVEX.Defs
 
 #Region "  Handle disabling logic..."
 
-    Private Sub Framing_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub Framing_TextChanged(sender As Object, e As System.EventArgs) Handles FramingP.TextChanged, FramingQ.TextChanged, FramingR.TextChanged, FramingS.TextChanged, FramingP.VisibleChanged, FramingQ.VisibleChanged, FramingR.VisibleChanged, FramingS.VisibleChanged
         Try
             Select Case True
                 ' CRC enabling is decided only for a T1 port in primary-rate mode. Any other port
                 ' leaves its CRC box as it is.
-                Case Me.m_PortFormat(DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDpArrayIndex) <> XpMode.T1
+                Case Me.m_PortFormat(DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDpArrayIndex) <> XpMode.T1
                     Exit Sub
-                Case Me.m_PdhMode <> UnitPdhMode.PrimaryRate
+                Case Me.m_PdhMode <> UnitPdhMode.T1
                     Exit Sub
-                Case DirectCast(sender, Global.ValrevexControls.valrevexComboBox).Text = "" 'check for reset
+                Case DirectCast(sender, ValrevexControls.valrevexComboBox).Text = "" 'check for reset
                     Exit Sub
             End Select
-            Dim Tag As Integer = DirectCast(sender, Global.ValrevexControls.valrevexComboBox).ValueTag(DirectCast(sender, Global.ValrevexControls.valrevexComboBox).Text)
+            Dim Tag As Integer = DirectCast(sender, ValrevexControls.valrevexComboBox).ValueTag(DirectCast(sender, ValrevexControls.valrevexComboBox).Text)
             ' And/Or evaluate both sides, so m_PortT1BitsEnabled is read for this port index even
             ' when the first term is already True.
-            Dim DisableIt As Boolean = ((DirectCast(sender, Global.ValrevexControls.valrevexComboBox).Visible = True) And (Tag = 2)) Or Me.m_PortT1BitsEnabled(DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDpArrayIndex)
+            Dim DisableIt As Boolean = ((DirectCast(sender, ValrevexControls.valrevexComboBox).Visible = True) And (Tag = 2)) Or Me.m_PortT1BitsEnabled(DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDpArrayIndex)
             ' Array index to port: 0 = S, 1 = R, 2 = Q, 3 = P.
-            Select Case DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDpArrayIndex
+            Select Case DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDpArrayIndex
                 Case 0 : CrcS.valrevexDisableText = DisableIt
                 Case 1 : CrcR.valrevexDisableText = DisableIt
                 Case 2 : CrcQ.valrevexDisableText = DisableIt
@@ -135,22 +135,22 @@ Imports VALREVEX.Defs
         End Try
     End Sub
 
-    Private Sub LineCode_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub LineCode_TextChanged(sender As Object, e As System.EventArgs) Handles LineCodeP.TextChanged, LineCodeQ.TextChanged, LineCodeR.TextChanged, LineCodeS.TextChanged
         Try
             Select Case True
-                Case DirectCast(sender, Global.ValrevexControls.valrevexComboBox).Text = ""  'check for reset
+                Case DirectCast(sender, ValrevexControls.valrevexComboBox).Text = ""  'check for reset
                     Exit Sub
                 ' A box whose text is already disabled is not allowed to drive the EXZ box for its
                 ' port.
-                Case DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDisableText = True  'check for reset
+                Case DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDisableText = True  'check for reset
                     Exit Sub
             End Select
-            Dim Tag As Integer = DirectCast(sender, Global.ValrevexControls.valrevexComboBox).ValueTag(DirectCast(sender, Global.ValrevexControls.valrevexComboBox).Text)
+            Dim Tag As Integer = DirectCast(sender, ValrevexControls.valrevexComboBox).ValueTag(DirectCast(sender, ValrevexControls.valrevexComboBox).Text)
             ' Line codes tagged 0 or 1 disable EXZ; tag 2 or higher enables it, unless T1 bits are
             ' enabled on the port. Unlike framing, this is not limited to T1 or primary-rate mode.
-            Dim DisableIt As Boolean = (Tag < 2) Or Me.m_PortT1BitsEnabled(DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDpArrayIndex)
+            Dim DisableIt As Boolean = (Tag < 2) Or Me.m_PortT1BitsEnabled(DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDpArrayIndex)
             ' Array index to port: 0 = S, 1 = R, 2 = Q, 3 = P.
-            Select Case DirectCast(sender, Global.ValrevexControls.valrevexComboBox).valrevexDpArrayIndex
+            Select Case DirectCast(sender, ValrevexControls.valrevexComboBox).valrevexDpArrayIndex
                 Case 0 : ExzS.valrevexDisableText = DisableIt
                 Case 1 : ExzR.valrevexDisableText = DisableIt
                 Case 2 : ExzQ.valrevexDisableText = DisableIt
@@ -175,7 +175,7 @@ Imports VALREVEX.Defs
     ''' </summary>
     Private Function AllPortsDisabled() As Boolean
         Try
-            If Me.m_PdhMode <> UnitPdhMode.PrimaryRate Then Return False
+            If Me.m_PdhMode <> UnitPdhMode.T1 Then Return False
             For i As Integer = 0 To 3
                 If Me.m_PortFormat(i) = XpMode.T1 Then Return False
             Next
@@ -222,7 +222,7 @@ Imports VALREVEX.Defs
     ''' The list is rebuilt on every drop-down, so it always reflects whether the unit is local and
     ''' the port's current mode.
     ''' </summary>
-    Private Sub UpdatePRBSTest(PRBSTest As Global.ValrevexControls.valrevexComboBox)
+    Private Sub UpdatePRBSTest(PRBSTest As ValrevexControls.valrevexComboBox)
         Try
             If PRBSTest Is Nothing Then Exit Sub
             ' The arrays are loaded on first use, or again whenever either one is missing.
@@ -258,19 +258,19 @@ Imports VALREVEX.Defs
         End Try
     End Sub
 
-    Private Sub PRBSTestS_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub PRBSTestS_DropDown(sender As Object, e As System.EventArgs) Handles PRBSTestS.DropDown
         UpdatePRBSTest(PRBSTestS)
     End Sub
 
-    Private Sub PRBSTestR_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub PRBSTestR_DropDown(sender As Object, e As System.EventArgs) Handles PRBSTestR.DropDown
         UpdatePRBSTest(PRBSTestR)
     End Sub
 
-    Private Sub PRBSTestQ_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub PRBSTestQ_DropDown(sender As Object, e As System.EventArgs) Handles PRBSTestQ.DropDown
         UpdatePRBSTest(PRBSTestQ)
     End Sub
 
-    Private Sub PRBSTestP_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub PRBSTestP_DropDown(sender As Object, e As System.EventArgs) Handles PRBSTestP.DropDown
         UpdatePRBSTest(PRBSTestP)
     End Sub
 
@@ -289,7 +289,7 @@ Imports VALREVEX.Defs
         End Try
     End Sub
 
-    Public Sub SfpPortModeAlert(sender As Global.ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+    Public Sub SfpPortModeAlert(sender As ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             ' The port format is stored for every port, even when no SFP panel is redrawn. A Value
             ' that cannot convert to Integer throws and is reported.
@@ -311,7 +311,7 @@ Imports VALREVEX.Defs
     ''' <summary>
     ''' Sleep affects both SFP panels, so both are refreshed.
     ''' </summary>
-    Public Sub ModeIsAsleepAlert(sender As Global.ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+    Public Sub ModeIsAsleepAlert(sender As ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             Me.m_UnitIsAsleep = CType(Value, Boolean)
             If Me.MainTabControl.SelectedIndex = 4 Then
@@ -326,7 +326,7 @@ Imports VALREVEX.Defs
     ''' <summary>
     ''' Companion state affects both SFP panels, so both are refreshed.
     ''' </summary>
-    Public Sub SfpCompanionAlert(sender As Global.ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+    Public Sub SfpCompanionAlert(sender As ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             Me.m_IsCompanion = CType(Value, Boolean)
             If Me.MainTabControl.SelectedIndex = 4 Then
@@ -539,7 +539,7 @@ Imports VALREVEX.Defs
         End Try
     End Sub
 
-    Public Sub OnSfpPresentAlert(sender As Global.ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+    Public Sub OnSfpPresentAlert(sender As ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             If Me.Unit Is Nothing Then Exit Sub
             Dim pres As Boolean = CType(Value, Boolean)
@@ -564,7 +564,7 @@ Imports VALREVEX.Defs
         End Try
     End Sub
 
-    Public Sub OnOpticLevelAlarmAlertQ(sender As Global.ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+    Public Sub OnOpticLevelAlarmAlertQ(sender As ValrevexObjects.valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             Dim NewValue As Boolean = CType(Value, Boolean)
             ' Only a change is acted on. A change that arrives while tab 4 is not shown is cached

@@ -9,7 +9,7 @@ Partial Class CDAX
         'TieRingR
         '
         Me.TieRingR.ForeColor = System.Drawing.Color.Black
-        Me.TieRingR.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.TieRingR.FormatToType = valrevexLabel.FormatType.Int
         Me.TieRingR.Location = New System.Drawing.Point(192, 51)
         Me.TieRingR.Name = "TieRingR"
         Me.TieRingR.Size = New System.Drawing.Size(94, 20)
@@ -40,7 +40,7 @@ Partial Class CDAX
         Me.TieRingS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieRingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieRingS.ForeColor = System.Drawing.Color.Black
-        Me.TieRingS.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.TieRingS.FormatToType = valrevexLabel.FormatType.Int
         Me.TieRingS.Location = New System.Drawing.Point(95, 51)
         Me.TieRingS.Name = "TieRingS"
         Me.TieRingS.Size = New System.Drawing.Size(94, 20)
@@ -176,7 +176,7 @@ Partial Class CDAX
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = ""
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.v1600_AsV35
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIF
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

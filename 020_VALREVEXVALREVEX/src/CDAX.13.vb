@@ -16,7 +16,6 @@ Imports VALREVEX.ValrevexDefs
 
 #Region "    CdaxHwFilters"
 
-<CLSCompliant(False)> _
 Partial Public Class CDAX
     Inherits UnitBaseControl
 
@@ -155,21 +154,21 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SignalStatusQ_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SignalStatusQ_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SfpOpticSigStatusQ.TextChanged
         Try
             UpdateOpticLevelReceivedBackColor(0)
         Catch
         End Try
     End Sub
 
-    Private Sub SignalStatusP_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SignalStatusP_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SfpOpticSigStatusP.TextChanged
         Try
             UpdateOpticLevelReceivedBackColor(1)
         Catch
         End Try
     End Sub
 
-    Private Sub SFPStatusQ_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SFPStatusQ_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SFPStatusQ.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If SFPStatusQ Is Nothing OrElse SFPStatusQ.Text = "" Then Exit Sub
@@ -213,7 +212,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SFPStatusP_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SFPStatusP_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SFPStatusP.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If SFPStatusP Is Nothing OrElse SFPStatusP.Text = "" Then Exit Sub
@@ -256,7 +255,7 @@ Partial Public Class CDAX
     ''' <summary>
     ''' valrevexDpArrayIndex 0 is port Q and 1 is port P. Any other index does nothing.
     ''' </summary>
-    Private Sub SfpLoopback_OnCbValueChanged(ByVal cb As valrevexControls.valrevexComboBox)
+    Private Sub SfpLoopback_OnCbValueChanged(ByVal cb As valrevexControls.valrevexComboBox) Handles SfpLoopbackP.OnCbValueChanged, SfpLoopbackQ.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -269,7 +268,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SfpForceAis_OnCbValueChanged(ByVal cb As valrevexControls.valrevexComboBox)
+    Private Sub SfpForceAis_OnCbValueChanged(ByVal cb As valrevexControls.valrevexComboBox) Handles SfpForceAISP.OnCbValueChanged, SfpForceAISQ.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -363,7 +362,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub TieCable_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TieCable_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TieCableP.TextChanged, TieCableQ.TextChanged, TieCableR.TextChanged, TieCableS.TextChanged
         Dim noEnable As Boolean
         Try
             Dim lbl As valrevexLabel = CType(sender, valrevexLabel)
@@ -478,12 +477,12 @@ Partial Public Class CDAX
                     Case 2
                         xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.NONE
                     Case 3, 4
-                        xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.TX_RX
+                        xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.All
                     Case Else
-                        xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.RX
+                        xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.Channel
                 End Select
             Else
-                xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.RX
+                xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.Channel
             End If
         Catch ex As Exception
             TransferError(ex, Me.Name & ".OnPRBSChanTestAlert")
@@ -551,7 +550,7 @@ Partial Public Class CDAX
 
             ' Only Data_n and Ptm_Group_A channels on ports 0, 2 and 3 get a description. Port
             ' 1 and other PtmChannel values show just the port and channel.
-            If (cn.PtmChannel = PtmChannels.Data_n) Then
+            If (cn.PtmChannel = PtmChannels.B) Then
                 Select Case port
                     Case 0
                         helpText = helpText & " is receiving data from Port P, Ch " & cn.ToChan & " and sending data to Port Q, Ch " & cn.ToChan & ". Used as a Channel " & cn.PtmChannel.ToString & " for an intermediate Data-PTM unit."
@@ -571,7 +570,7 @@ Partial Public Class CDAX
                         End If
                         helpText = helpText & " is receiving data from Port Q, Ch " & cn.ToChan & " and sending data to Port S, Ch " & source & ". Used as a Channel " & cn.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                 End Select
-            ElseIf (cn.PtmChannel = PtmChannels.Ptm_Group_A) Then
+            ElseIf (cn.PtmChannel = PtmChannels.A) Then
 
                 Select Case port
                     Case 0
@@ -619,7 +618,7 @@ Partial Public Class CDAX
     ''' Shows only the channel panel of the checked port radio button. DS0Channels must have at
     ''' least as many entries as DS0PortRadioButtons.
     ''' </summary>
-    Private Sub Jvt_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Jvt_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles JvtPortS.CheckedChanged, JvtPortR.CheckedChanged, JvtPortQ.CheckedChanged, JvtPortP.CheckedChanged
         Dim i As Integer
         Dim j As System.Windows.Forms.RadioButton
         Try

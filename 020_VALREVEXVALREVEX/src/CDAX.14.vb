@@ -1,7 +1,6 @@
 Imports ValrevexControls
 Imports ValrevexControls.ValrevexCollapsiblePanel
 
-<CLSCompliant(False)>
 Partial Public Class CDAX
     Inherits UnitBaseControl
 
@@ -75,7 +74,7 @@ Partial Public Class CDAX
     ''' Handlers for JvtSlot1 to JvtSlot7 pass group indices 6 to 12. Exceptions from
     ''' RefreshJvtDataTable are reported here, since it has no handler of its own.
     ''' </summary>
-    Private Sub JvtSlot1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot1.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot1, 6)
         Catch ex As Exception
@@ -83,7 +82,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot2.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot2, 7)
         Catch ex As Exception
@@ -91,7 +90,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot3.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot3, 8)
         Catch ex As Exception
@@ -99,7 +98,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot4.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot4, 9)
         Catch ex As Exception
@@ -107,7 +106,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot5.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot5, 10)
         Catch ex As Exception
@@ -115,7 +114,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot6.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot6, 11)
         Catch ex As Exception
@@ -123,7 +122,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub JvtSlot7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot7.CheckedChanged
         Try
             RefreshJvtDataTable(JvtSlot7, 12)
         Catch ex As Exception
@@ -158,7 +157,7 @@ Partial Public Class CDAX
             Dim tByte As Byte
             For nCnt As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
                 rb = VTSlotRadioButtons(nCnt)
-                tByte = Me.Item(nCnt)
+                tByte = m_AssignedVts(nCnt)
                 ' A slot is selectable only when assigned and its Item byte is &HFF or 1 to
                 ' 28. A zero byte disables it.
                 rb.Enabled = m_AssignedSlots(nCnt) AndAlso _
@@ -200,7 +199,7 @@ Partial Public Class CDAX
 
 #Region " Event Handlers "
 
-    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmSlot.Popup
         Try
             SetAvailableSlots(cmSlot)
         Catch ex As Exception
@@ -208,7 +207,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmPort.Popup
         Try
             With CType(cmPort.SourceControl.Parent, valrevexCrossConnect)
                 ' Chr(83 - index) gives the port letter counting down from S: index 0 is "S",
@@ -220,7 +219,7 @@ Partial Public Class CDAX
                 Dim Channel As PortChannel = .Port.Channel(.ClickedRow - 1)
                 ' Any state other than dpsCrossConnectNew counts as transparent here and
                 ' blocks whole-port connect and hairpin.
-                Dim SrcPortIsTransparentPort As Boolean = (.Port.State <> DropPortState.dpsCrossConnectNew)
+                Dim SrcPortIsTransparentPort As Boolean = (.Port.State <> DropPortState.None)
 
                 ClearCh.Text = "Clear " & PortLabel & ", " & ChannelLabel
                 ClearCh.Enabled = True
@@ -251,11 +250,11 @@ Partial Public Class CDAX
                 ' clear-channel-over-OCn or DS3 channels with PRBS unused.
                 SetToCleared.Enabled = _
                     (.PdhModeAny And Channel.Assigned And _
-                    (Channel.Mode = PortChannelMode.pcmClearChOverOcn _
-                    Or Channel.Mode = PortChannelMode.pcmClearChOverDs3) _
-                    And Channel.PrbsMode = ChannelPrbsMode.pcmPrbsNotUsed)
+                    (Channel.Mode = PortChannelMode.JifPort _
+                    Or Channel.Mode = PortChannelMode.JifPort) _
+                    And Channel.PrbsMode = ChannelPrbsMode.NonPrbs)
                 ' The check mark reflects the data mode even when the entry is disabled.
-                SetToCleared.Checked = (Channel.DMode = ChannelDataMode.cdmClear)
+                SetToCleared.Checked = (Channel.DMode = ChannelDataMode.Clear)
 
                 SetAllToCleared.Text = _
                     "Set " & PortLabel & " Channels as " & _
@@ -273,8 +272,8 @@ Partial Public Class CDAX
 
                 SetToPRBS.Text = "Set " & PortLabel & ", " & ChannelLabel & " as PRBS Channel"
                 SetToPRBS.Enabled = (.PdhModeAny And _
-                    Channel.Mode <> PortChannelMode.pcmOpen)
-                SetToPRBS.Checked = (Channel.PrbsMode = ChannelPrbsMode.pcmPrbsInUse)
+                    Channel.Mode <> PortChannelMode.JifPort)
+                SetToPRBS.Checked = (Channel.PrbsMode = ChannelPrbsMode.Prbs)
 
                 SetAllToPRBS.Text = "Set " & PortLabel & " Channels as PRBS Channels"
                 SetAllToPRBS.Enabled = .PdhModeAny
@@ -291,15 +290,15 @@ Partial Public Class CDAX
                     HpPtmChB.Visible = True
 
                     EndPtmPortQChA.Enabled = _
-                        (xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmT1 Or _
-                         xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmT3) And _
-                        (xConnectCols(2).Port.State = DropPortState.dpsCrossConnectNew Or _
-                         xConnectCols(2).Port.State = DropPortState.dpsCrossConnectTransparent)
+                        (xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1 Or _
+                         xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1) And _
+                        (xConnectCols(2).Port.State = DropPortState.None Or _
+                         xConnectCols(2).Port.State = DropPortState.AllOrderedPort)
                     EndPtmPortPChA.Enabled = _
-                        (xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmT1 Or _
-                         xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmT3) And _
-                        (xConnectCols(3).Port.State = DropPortState.dpsCrossConnectNew Or _
-                         xConnectCols(3).Port.State = DropPortState.dpsCrossConnectTransparent)
+                        (xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1 Or _
+                         xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1) And _
+                        (xConnectCols(3).Port.State = DropPortState.None Or _
+                         xConnectCols(3).Port.State = DropPortState.AllOrderedPort)
                     ' These lines read the Enabled values set just above, so they must stay
                     ' after them.
                     EndPtmPortQChB.Enabled = EndPtmPortQChA.Enabled
@@ -312,7 +311,7 @@ Partial Public Class CDAX
                     ' The source must be in telecom port mux mode and at least one PTM target
                     ' must be open.
                     HpPtmChA.Enabled = _
-                        (.SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmTelecomPortMux And _
+                        (.SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop And _
                         (EndPtmPortQChA.Enabled Or EndPtmPortPChA.Enabled Or PtmSiteChA.Enabled))
                     HpPtmChB.Enabled = HpPtmChA.Enabled
                 Else
@@ -335,7 +334,7 @@ Partial Public Class CDAX
             Dim pc As PortChannel
             For ch As Integer = 0 To port.NumberOfChannels - 1
                 pc = port.Channel(ch)
-                If pc.DMode = ChannelDataMode.cdmData OrElse _
+                If pc.DMode = ChannelDataMode.Data OrElse _
                   Not pc.Assigned Then Return False
             Next
         Catch
@@ -381,7 +380,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectPort.Popup
         Try
             SetAvailableSlots(ConnectPort)
         Catch ex As Exception
@@ -389,7 +388,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpCh.Popup
         Try
             Dim Index As Integer
             Dim MenuItem As MenuItem
@@ -414,7 +413,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpPort.Popup
         Try
             SetAvailablePorts(HpPort, False)
 
@@ -439,20 +438,20 @@ Partial Public Class CDAX
             For Column As Integer = 0 To xConnectCols.Length - 1
                 If SourcePort.valrevexDpArrayIndex = Column Then
                     menu.MenuItems(Column).Enabled = False
-                ElseIf xConnectCols(Column).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmNotAssigned Then
+                ElseIf xConnectCols(Column).SelectedPortMode = valrevexCrossConnect.UnitPortModes.None Then
                     menu.MenuItems(Column).Enabled = False
-                ElseIf xConnectCols(Column).SelectedPortMode = valrevexCrossConnect.UnitPortModes.upmNms Then
+                ElseIf xConnectCols(Column).SelectedPortMode = valrevexCrossConnect.UnitPortModes.BITS Then
                     menu.MenuItems(Column).Enabled = False
                 ElseIf GetHairPinMode(SourcePort, xConnectCols(Column)) = _
-                  HairPinMode.hpmNone Then
+                  HairPinMode.None Then
                     menu.MenuItems(Column).Enabled = False
                 ElseIf Not CheckChannels Then
                     menu.MenuItems(Column).Enabled = _
-                      (xConnectCols(Column).Port.State = DropPortState.dpsCrossConnectNew)
+                      (xConnectCols(Column).Port.State = DropPortState.None)
                 Else
                     With xConnectCols(Column)
                         menu.MenuItems(Column).Enabled = _
-                          (.Port.State <> DropPortState.dpsDeleted)
+                          (.Port.State <> DropPortState.Disabled)
                         If menu.MenuItems(Column).Enabled Then
                             For ch = 0 To menu.MenuItems(Column).MenuItems.Count - 1
                                 menu.MenuItems(Column).MenuItems(ch).Enabled = _
@@ -516,7 +515,7 @@ Partial Public Class CDAX
                                     col.Port.ChannelsUsedForSlot(i + 1, singleChanUsedArray)
                                 ' A layer conflict on any column disables every sub-item and
                                 ' skips the per-channel pass below.
-                                If srcChannelsResult = SetResult.LayerConflict Then
+                                If srcChannelsResult = SetResult.All Then
                                     For Each srcSingleCh As MenuItem In .MenuItems
                                         srcSingleCh.Enabled = False
                                     Next
@@ -542,7 +541,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChA.Popup
         Try
             ' Builds the 24 channel items once. "&&" shows a literal ampersand, because a
             ' single "&" marks a menu mnemonic.
@@ -561,7 +560,7 @@ Partial Public Class CDAX
             TransferError(ex, Me.Name & ".PtmSiteChA_Popup")
         End Try
     End Sub
-    Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChB.Popup
         Try
             If PtmSiteChB.MenuItems.Count <= 1 Then
                 For i As Integer = 0 To 23

@@ -1,7 +1,6 @@
 Imports Utilities
 Imports ValrevexControls
 
-<CLSCompliant(False)>
 Partial Public Class CDAX
     Inherits UnitBaseControl
 
@@ -14,7 +13,7 @@ Partial Public Class CDAX
     ''' Once built, the count is 24, so later popups skip the loop and the Click handler is
     ''' never attached twice.
     ''' </summary>
-    Private Sub EndPtmPortQChA_Popup(sender As Object, e As EventArgs)
+    Private Sub EndPtmPortQChA_Popup(sender As Object, e As EventArgs) Handles EndPtmPortQChA.Popup
         Try
             ' Item 0 must already exist. With an empty menu, MenuItems(0) throws and the error
             ' goes to TransferError.
@@ -41,7 +40,7 @@ Partial Public Class CDAX
     ''' <summary>
     ''' Same as EndPtmPortQChA_Popup, for the Port Q channel B items.
     ''' </summary>
-    Private Sub EndPtmPortQChB_Popup(sender As Object, e As EventArgs)
+    Private Sub EndPtmPortQChB_Popup(sender As Object, e As EventArgs) Handles EndPtmPortQChB.Popup
         Try
             If EndPtmPortQChB.MenuItems.Count <= 1 Then
                 For i = 0 To 23
@@ -62,7 +61,7 @@ Partial Public Class CDAX
     ''' <summary>
     ''' Same build for Port P channel A. Its click handler links to column 3, hence the 3 below.
     ''' </summary>
-    Private Sub EndPtmPortPChA_Popup(sender As Object, e As EventArgs)
+    Private Sub EndPtmPortPChA_Popup(sender As Object, e As EventArgs) Handles EndPtmPortPChA.Popup
         Try
             If EndPtmPortPChA.MenuItems.Count <= 1 Then
                 For i = 0 To 23
@@ -83,7 +82,7 @@ Partial Public Class CDAX
     ''' <summary>
     ''' Same build for Port P channel B.
     ''' </summary>
-    Private Sub EndPtmPortPChB_Popup(sender As Object, e As EventArgs)
+    Private Sub EndPtmPortPChB_Popup(sender As Object, e As EventArgs) Handles EndPtmPortPChB.Popup
         Try
             If EndPtmPortPChB.MenuItems.Count <= 1 Then
                 For i = 0 To 23
@@ -102,7 +101,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub BulkClear_Click(sender As Object, e As EventArgs)
+    Private Sub BulkClear_Click(sender As Object, e As EventArgs) Handles bulkslotClear.Click
         Try
             ' The menu is opened on a child of the cross-connect column, so
             ' SourceControl.Parent is the column. If it is anything else, the implicit cast
@@ -113,7 +112,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".BulkClear_Click")
         End Try
     End Sub
-    Private Sub ClearCh_Click(sender As Object, e As EventArgs)
+    Private Sub ClearCh_Click(sender As Object, e As EventArgs) Handles ClearCh.Click
         Try
             Dim cClick As valrevexCrossConnect = ClearCh.GetContextMenu.SourceControl.Parent
             ' ClickedRow is 1-based while channel indexes are 0-based, so row 1 is channel 0.
@@ -128,7 +127,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".ClearCh_Click")
         End Try
     End Sub
-    Private Sub ClearPort_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPort_Click(sender As Object, e As EventArgs) Handles ClearPort.Click
         Try
             ' The column is found through ClearCh's context menu rather than the sender, so
             ' this item has to sit in the same menu as ClearCh.
@@ -141,7 +140,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".ClearPort_Click")
         End Try
     End Sub
-    Private Sub ClearTable_Click(sender As Object, e As EventArgs)
+    Private Sub ClearTable_Click(sender As Object, e As EventArgs) Handles ClearTable.Click
         Try
             ' Every column is emptied, so no partner cleanup is needed.
             For Each xConnCol As valrevexCrossConnect In xConnectCols
@@ -163,11 +162,11 @@ Partial Public Class CDAX
                 Dim toColIdx As Integer = PortChan.ToChan - 1
                 Dim toPortIdx As Integer = PortChan.ToPort - 1
 
-                If PortChan.Mode = PortChannelMode.CHANNELMODE_HAIRPIN_CONNECT Then
+                If PortChan.Mode = PortChannelMode.HairPin Then
                     If toPortIdx >= 0 AndAlso toColIdx >= 0 Then
                         xConnectCols(toPortIdx).UnassignChannel(toColIdx)
                     End If
-                ElseIf PortChan.Mode = PortChannelMode.CHANNELMODE_PTM_CONNECT Then
+                ElseIf PortChan.Mode = PortChannelMode.PTM Then
                     If toPortIdx >= 0 AndAlso toColIdx >= 0 Then
                         ' A terminating PTM link is a single hop, so only the partner is
                         ' cleared.
@@ -198,7 +197,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub BulkSlot_Click(sender As Object, e As EventArgs)
+    Private Sub BulkSlot_Click(sender As Object, e As EventArgs) Handles bulkslot1.Click, bulkslot2.Click, bulkslot3.Click, bulkslot4.Click, bulkslot5.Click, bulkslot6.Click, bulkslot7.Click
         Try
             Dim cClick As System.Windows.Forms.MenuItem = sender
 
@@ -229,7 +228,7 @@ Partial Public Class CDAX
             ' new link is made.
             ClearHairpinnedChannel(PortChan, cConnect.Port.PortNumber)
             'Assign the cross connect port, channel etc.
-            cConnect.AssignChannel(clickRow, pClick.Index, cClick.Index, HairPinMode.NO_HAIRPIN)
+            cConnect.AssignChannel(clickRow, pClick.Index, cClick.Index, HairPinMode.None)
         Catch ex As Exception
             TransferError(ex, Name & ".ConnectCh_Click")
         End Try
@@ -268,49 +267,49 @@ Partial Public Class CDAX
     Private Function GetHairPinMode(xCCNear As valrevexCrossConnect, xCCFar As valrevexCrossConnect) As HairPinMode
         Try
             Select Case xCCNear.SelectedPortMode
-                Case valrevexCrossConnect.UnitPortModes.OCn
+                Case valrevexCrossConnect.UnitPortModes.Optic
                     Select Case xCCFar.SelectedPortMode
-                        Case valrevexCrossConnect.UnitPortModes.OCn
-                            Return HairPinMode.OUT_PUMA_IN_OCn
-                        Case valrevexCrossConnect.UnitPortModes.DS3, valrevexCrossConnect.UnitPortModes.Puma, valrevexCrossConnect.UnitPortModes.Tunable
-                            Return HairPinMode.OUT_CARIB_IN_OCn
+                        Case valrevexCrossConnect.UnitPortModes.Optic
+                            Return HairPinMode.PdhPdhOrOpticOpticE1
+                        Case valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1
+                            Return HairPinMode.OpticPdhMixE1
                         Case Else
-                            Return HairPinMode.NO_HAIRPIN
+                            Return HairPinMode.None
                     End Select
-                Case valrevexCrossConnect.UnitPortModes.DS3
+                Case valrevexCrossConnect.UnitPortModes.T1E1
                     Select Case xCCFar.SelectedPortMode
-                        Case valrevexCrossConnect.UnitPortModes.OCn
-                            Return HairPinMode.OUT_CARIB_IN_OCn
-                        Case valrevexCrossConnect.UnitPortModes.Puma, valrevexCrossConnect.UnitPortModes.Tunable
-                            Return HairPinMode.OUT_CARIB_IN_PUMA
+                        Case valrevexCrossConnect.UnitPortModes.Optic
+                            Return HairPinMode.OpticPdhMixE1
+                        Case valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1
+                            Return HairPinMode.PdhToPdh
                         Case Else
-                            Return HairPinMode.NO_HAIRPIN
+                            Return HairPinMode.None
                     End Select
-                Case valrevexCrossConnect.UnitPortModes.Puma
+                Case valrevexCrossConnect.UnitPortModes.T1E1
                     Select Case xCCFar.SelectedPortMode
-                        Case valrevexCrossConnect.UnitPortModes.OCn
-                            Return HairPinMode.OUT_CARIB_IN_OCn
-                        Case valrevexCrossConnect.UnitPortModes.DS3, valrevexCrossConnect.UnitPortModes.Tunable
-                            Return HairPinMode.OUT_CARIB_IN_PUMA
+                        Case valrevexCrossConnect.UnitPortModes.Optic
+                            Return HairPinMode.OpticPdhMixE1
+                        Case valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1
+                            Return HairPinMode.PdhToPdh
                         Case Else
-                            Return HairPinMode.NO_HAIRPIN
+                            Return HairPinMode.None
                     End Select
-                Case valrevexCrossConnect.UnitPortModes.Tunable
+                Case valrevexCrossConnect.UnitPortModes.T1E1
                     Select Case xCCFar.SelectedPortMode
-                        Case valrevexCrossConnect.UnitPortModes.OCn
-                            Return HairPinMode.OUT_CARIB_IN_OCn
-                        Case valrevexCrossConnect.UnitPortModes.DS3, valrevexCrossConnect.UnitPortModes.Puma, valrevexCrossConnect.UnitPortModes.Tunable
-                            Return HairPinMode.OUT_CARIB_IN_PUMA
+                        Case valrevexCrossConnect.UnitPortModes.Optic
+                            Return HairPinMode.OpticPdhMixE1
+                        Case valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1, valrevexCrossConnect.UnitPortModes.T1E1
+                            Return HairPinMode.PdhToPdh
                         Case Else
-                            Return HairPinMode.NO_HAIRPIN
+                            Return HairPinMode.None
                     End Select
                 Case Else
-                    Return HairPinMode.NO_HAIRPIN
+                    Return HairPinMode.None
             End Select
         Catch ex As Exception
             TransferError(ex, Name & ".GetHairPinMode")
         End Try
-        Return HairPinMode.NO_HAIRPIN
+        Return HairPinMode.None
     End Function
     ''' <summary>
     ''' Releases links on other columns before this column is reassigned or emptied. DS3-line
@@ -319,11 +318,11 @@ Partial Public Class CDAX
     ''' </summary>
     Private Sub CheckPortStatus(xColumn As valrevexCrossConnect)
         Try
-            If xColumn.Port.State = DropPortState.DATAFORMAT_DS3_LINE OrElse xColumn.Port.State = DropPortState.DATAFORMAT_NONE Then
+            If xColumn.Port.State = DropPortState.AllOrderedSlot OrElse xColumn.Port.State = DropPortState.Disabled Then
                 Return
             End If
 
-            If xColumn.Port.State = DropPortState.DATAFORMAT_OCn_LINE Then
+            If xColumn.Port.State = DropPortState.AllOrderedPort Then
                 ' For an OCn line, only channel 0's link is read. If channel 0 has no link,
                 ' nothing is cleared.
                 Dim PortChan As Global.VALREVEX.PortChannel = xColumn.Port.Channel(0)
@@ -332,7 +331,7 @@ Partial Public Class CDAX
                 If toPort >= 0 Then
                     ' OCn to OCn is a whole-port link, so the other port is emptied outright.
                     ' Otherwise each channel's partner is released one by one.
-                    If xConnectCols(toPort).Port.State = DropPortState.DATAFORMAT_OCn_LINE Then
+                    If xConnectCols(toPort).Port.State = DropPortState.AllOrderedPort Then
                         xConnectCols(toPort).UnassignPort()
                     Else
                         For i = 0 To xColumn.Port.NumberOfChannels - 1
@@ -352,7 +351,7 @@ Partial Public Class CDAX
         Catch
         End Try
     End Sub
-    Private Sub ConnectSlot_Click(sender As Object, e As EventArgs)
+    Private Sub ConnectSlot_Click(sender As Object, e As EventArgs) Handles Slot1.Click, Slot2.Click, Slot3.Click, Slot4.Click, Slot5.Click, Slot6.Click, Slot7.Click
         Try
             Dim cClick As System.Windows.Forms.MenuItem = sender
 
@@ -364,7 +363,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub HpPort_Click(sender As Object, e As EventArgs)
+    Private Sub HpPort_Click(sender As Object, e As EventArgs) Handles HpS.Click, HpR.Click, HpQ.Click, HpP.Click
         Try
             Dim cClick As System.Windows.Forms.MenuItem = sender
 
@@ -391,7 +390,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".HpPort_Click")
         End Try
     End Sub
-    Private Sub SetToNMS_Click(sender As Object, e As EventArgs)
+    Private Sub SetToNMS_Click(sender As Object, e As EventArgs) Handles SetToNMS.Click
         Try
             Dim cClick As System.Windows.Forms.MenuItem = sender
             Dim cConnect As valrevexCrossConnect = cClick.GetContextMenu.SourceControl.Parent
@@ -404,7 +403,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".HpCh_Click")
         End Try
     End Sub
-    Private Sub SetToCleared_Click(sender As Object, e As EventArgs)
+    Private Sub SetToCleared_Click(sender As Object, e As EventArgs) Handles SetToCleared.Click
         Try
             ' Checked is toggled first, and the new state is the one applied.
             SetToCleared.Checked = Not SetToCleared.Checked
@@ -414,7 +413,7 @@ Partial Public Class CDAX
 
             'If the clicked channel is doing a hairpin connect then auto update
             '   the lower channel as well
-            If PortChan.Mode = PortChannelMode.CHANNELMODE_HAIRPIN_CONNECT AndAlso PortChan.HMode = HairPinMode.OUT_PUMA_IN_OCn Then
+            If PortChan.Mode = PortChannelMode.HairPin AndAlso PortChan.HMode = HairPinMode.PdhPdhOrOpticOpticE1 Then
                 ' Only this hairpin mode is mirrored. Other hairpins and PTM links leave the
                 ' partner's cleared state as it is, and the partner is updated before this
                 ' channel.
@@ -431,7 +430,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".SetToCleared_Click")
         End Try
     End Sub
-    Private Sub SetAllToCleared_Click(sender As Object, e As EventArgs)
+    Private Sub SetAllToCleared_Click(sender As Object, e As EventArgs) Handles SetAllToCleared.Click
         Try
             Dim cConnect As valrevexCrossConnect = SetAllToCleared.GetContextMenu.SourceControl.Parent
             UpdateAllClearedChans(cConnect, True)
@@ -439,7 +438,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".SetAllToCleared_Click")
         End Try
     End Sub
-    Private Sub ResetAllToCleared_Click(sender As Object, e As EventArgs)
+    Private Sub ResetAllToCleared_Click(sender As Object, e As EventArgs) Handles ResetAllCleared.Click
         Try
             Dim cConnect As valrevexCrossConnect = ResetAllCleared.GetContextMenu.SourceControl.Parent
             UpdateAllClearedChans(cConnect, False)
@@ -459,18 +458,18 @@ Partial Public Class CDAX
                 If PortChan.Assigned Then
                     'If the clicked channel is doing a hairpin connect then auto update
                     '   the lower channel as well
-                    If PortChan.Mode = PortChannelMode.CHANNELMODE_HAIRPIN_CONNECT AndAlso PortChan.HMode = HairPinMode.OUT_PUMA_IN_OCn Then
+                    If PortChan.Mode = PortChannelMode.HairPin AndAlso PortChan.HMode = HairPinMode.PdhPdhOrOpticOpticE1 Then
                         Dim toPort As Int32 = PortChan.ToPort - 1
                         Dim toChan As Int32 = PortChan.ToChan - 1
 
                         If toPort >= 0 AndAlso toChan >= 0 Then
                             Dim belowPortChan As Global.VALREVEX.PortChannel = xConnectCols(toPort).Port.Channel(toChan)
-                            If belowPortChan.PrbsMode = ChannelPrbsMode.PRBS_OFF AndAlso belowPortChan.Mode <> PortChannelMode.CHANNELMODE_NMSCONNECT Then
+                            If belowPortChan.PrbsMode = ChannelPrbsMode.NonPrbs AndAlso belowPortChan.Mode <> PortChannelMode.NMS Then
                                 If clear Then
 
                                     xConnectCols(toPort).UpdateChanDataMode(toChan, clear)
                                 Else
-                                    If xConnectCols(toPort).Port.Channel(toChan).Mode <> PortChannelMode.CHANNELMODE_PTM_CONNECT Then
+                                    If xConnectCols(toPort).Port.Channel(toChan).Mode <> PortChannelMode.PTM Then
                                         xConnectCols(toPort).UpdateChanDataMode(toChan, clear)
                                     End If
 
@@ -479,12 +478,12 @@ Partial Public Class CDAX
 
                         End If
                     End If
-                    If PortChan.PrbsMode = ChannelPrbsMode.PRBS_OFF AndAlso PortChan.Mode <> PortChannelMode.CHANNELMODE_NMSCONNECT Then
+                    If PortChan.PrbsMode = ChannelPrbsMode.NonPrbs AndAlso PortChan.Mode <> PortChannelMode.NMS Then
                         If clear Then
 
                             xConnCol.UpdateChanDataMode(i, clear)
                         Else
-                            If PortChan.Mode <> PortChannelMode.CHANNELMODE_PTM_CONNECT Then
+                            If PortChan.Mode <> PortChannelMode.PTM Then
                                 xConnCol.UpdateChanDataMode(i, clear)
                             End If
 
@@ -497,7 +496,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub SetToPRBS_Click(sender As Object, e As EventArgs)
+    Private Sub SetToPRBS_Click(sender As Object, e As EventArgs) Handles SetToPRBS.Click
         Try
             ' Checked is toggled first, and the new state is the one applied.
             SetToPRBS.Checked = Not SetToPRBS.Checked
@@ -507,7 +506,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".SetToPRBS_Click")
         End Try
     End Sub
-    Private Sub SetAllToPRBS_Click(sender As Object, e As EventArgs)
+    Private Sub SetAllToPRBS_Click(sender As Object, e As EventArgs) Handles SetAllToPRBS.Click
         Try
             Dim cConnect As valrevexCrossConnect = SetAllToPRBS.GetContextMenu.SourceControl.Parent
             UpdateAllPrbsChans(cConnect, True)
@@ -515,7 +514,7 @@ Partial Public Class CDAX
             TransferError(ex, Name & ".SetAllToPRBS_Click")
         End Try
     End Sub
-    Private Sub ResetAllPRBS_Click(sender As Object, e As EventArgs)
+    Private Sub ResetAllPRBS_Click(sender As Object, e As EventArgs) Handles ResetAllPRBS.Click
         Try
             Dim cConnect As valrevexCrossConnect = ResetAllPRBS.GetContextMenu.SourceControl.Parent
             UpdateAllPrbsChans(cConnect, False)
@@ -531,7 +530,7 @@ Partial Public Class CDAX
         Try
             For i As Integer = 0 To xConnCol.Port.NumberOfChannels - 1
                 Dim PortChan As Global.VALREVEX.PortChannel = xConnCol.Port.Channel(i)
-                If PortChan.Mode <> PortChannelMode.CHANNELMODE_NMSCONNECT Then
+                If PortChan.Mode <> PortChannelMode.NMS Then
                     xConnCol.UpdateChanPrbsMode(i, setPrbs)
                 End If
             Next

@@ -1,4 +1,3 @@
-<System.CLSCompliant(False)>
 Partial Public Class CDAX
   Inherits UnitBaseControl
 

@@ -1,4 +1,3 @@
-<CLSCompliant(False)> _
 Partial Public Class CDAX
     Inherits UnitBaseControl
 

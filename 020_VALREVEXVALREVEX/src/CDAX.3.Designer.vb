@@ -1,4 +1,3 @@
-<System.CLSCompliant(False)>
 Partial Class CDAX
     Inherits UnitBaseControl
 

@@ -1,4 +1,3 @@
-<System.CLSCompliant(False)> _
 Partial Public Class CDAX
     Inherits UnitBaseControl
 

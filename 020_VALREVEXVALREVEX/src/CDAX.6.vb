@@ -8,7 +8,6 @@ Imports Defs = VALREVEX.VALREVEX.Defs
 #End Region
 #Region "CDAX Custom Class"
 
-<CLSCompliant(False)>
 Partial Public Class CDAX
     Inherits UnitBaseControl
 #Region "InitializeComponent"

@@ -22,7 +22,7 @@ Partial Public Class CDAX
         Me.XmtTestByte1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte1.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte1.FormatToType = valrevexComboBox.FormatType.DecOrHEX16
+        Me.XmtTestByte1.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte1.ItemHeight = 13
         Me.XmtTestByte1.Location = New System.Drawing.Point(461, 33)
         Me.XmtTestByte1.MaxDropDownItems = 20
@@ -45,7 +45,7 @@ Partial Public Class CDAX
         Me.RcvTestByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte7.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte7.Location = New System.Drawing.Point(508, 159)
         Me.RcvTestByte7.Name = "RcvTestByte7"
         Me.RcvTestByte7.Size = New System.Drawing.Size(26, 21)
@@ -64,7 +64,7 @@ Partial Public Class CDAX
         Me.RcvTestByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte6.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte6.Location = New System.Drawing.Point(508, 138)
         Me.RcvTestByte6.Name = "RcvTestByte6"
         Me.RcvTestByte6.Size = New System.Drawing.Size(26, 21)
@@ -83,7 +83,7 @@ Partial Public Class CDAX
         Me.RcvTestByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte5.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte5.Location = New System.Drawing.Point(508, 117)
         Me.RcvTestByte5.Name = "RcvTestByte5"
         Me.RcvTestByte5.Size = New System.Drawing.Size(26, 21)
@@ -102,7 +102,7 @@ Partial Public Class CDAX
         Me.RcvTestByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte4.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte4.Location = New System.Drawing.Point(508, 96)
         Me.RcvTestByte4.Name = "RcvTestByte4"
         Me.RcvTestByte4.Size = New System.Drawing.Size(26, 21)
@@ -121,7 +121,7 @@ Partial Public Class CDAX
         Me.RcvTestByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte3.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte3.Location = New System.Drawing.Point(508, 75)
         Me.RcvTestByte3.Name = "RcvTestByte3"
         Me.RcvTestByte3.Size = New System.Drawing.Size(26, 21)
@@ -140,7 +140,7 @@ Partial Public Class CDAX
         Me.RcvTestByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte2.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte2.Location = New System.Drawing.Point(508, 54)
         Me.RcvTestByte2.Name = "RcvTestByte2"
         Me.RcvTestByte2.Size = New System.Drawing.Size(26, 21)
@@ -159,7 +159,7 @@ Partial Public Class CDAX
         Me.RcvTestByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte1.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.RcvTestByte1.FormatToType = valrevexLabel.FormatType.None
         Me.RcvTestByte1.Location = New System.Drawing.Point(508, 33)
         Me.RcvTestByte1.Name = "RcvTestByte1"
         Me.RcvTestByte1.Size = New System.Drawing.Size(26, 21)
@@ -177,7 +177,7 @@ Partial Public Class CDAX
         Me.FarBerCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount7.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount7.Location = New System.Drawing.Point(398, 159)
         Me.FarBerCount7.Name = "FarBerCount7"
         Me.FarBerCount7.Size = New System.Drawing.Size(61, 21)
@@ -196,7 +196,7 @@ Partial Public Class CDAX
         Me.FarBerCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount6.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount6.Location = New System.Drawing.Point(398, 138)
         Me.FarBerCount6.Name = "FarBerCount6"
         Me.FarBerCount6.Size = New System.Drawing.Size(61, 21)
@@ -215,7 +215,7 @@ Partial Public Class CDAX
         Me.FarBerCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount5.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount5.Location = New System.Drawing.Point(398, 117)
         Me.FarBerCount5.Name = "FarBerCount5"
         Me.FarBerCount5.Size = New System.Drawing.Size(61, 21)
@@ -234,7 +234,7 @@ Partial Public Class CDAX
         Me.FarBerCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount4.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount4.Location = New System.Drawing.Point(398, 96)
         Me.FarBerCount4.Name = "FarBerCount4"
         Me.FarBerCount4.Size = New System.Drawing.Size(61, 21)
@@ -253,7 +253,7 @@ Partial Public Class CDAX
         Me.FarBerCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount3.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount3.Location = New System.Drawing.Point(398, 75)
         Me.FarBerCount3.Name = "FarBerCount3"
         Me.FarBerCount3.Size = New System.Drawing.Size(61, 21)
@@ -272,7 +272,7 @@ Partial Public Class CDAX
         Me.FarBerCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount2.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount2.Location = New System.Drawing.Point(398, 54)
         Me.FarBerCount2.Name = "FarBerCount2"
         Me.FarBerCount2.Size = New System.Drawing.Size(61, 21)
@@ -291,7 +291,7 @@ Partial Public Class CDAX
         Me.FarBerCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount1.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarBerCount1.FormatToType = valrevexLabel.FormatType.None
         Me.FarBerCount1.Location = New System.Drawing.Point(398, 33)
         Me.FarBerCount1.Name = "FarBerCount1"
         Me.FarBerCount1.Size = New System.Drawing.Size(61, 21)
@@ -309,7 +309,7 @@ Partial Public Class CDAX
         Me.FarCvCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount7.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount7.Location = New System.Drawing.Point(342, 159)
         Me.FarCvCount7.Name = "FarCvCount7"
         Me.FarCvCount7.Size = New System.Drawing.Size(54, 21)
@@ -328,7 +328,7 @@ Partial Public Class CDAX
         Me.FarCvCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount6.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount6.Location = New System.Drawing.Point(342, 138)
         Me.FarCvCount6.Name = "FarCvCount6"
         Me.FarCvCount6.Size = New System.Drawing.Size(54, 21)
@@ -347,7 +347,7 @@ Partial Public Class CDAX
         Me.FarCvCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount5.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount5.Location = New System.Drawing.Point(342, 117)
         Me.FarCvCount5.Name = "FarCvCount5"
         Me.FarCvCount5.Size = New System.Drawing.Size(54, 21)
@@ -366,7 +366,7 @@ Partial Public Class CDAX
         Me.FarCvCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount4.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount4.Location = New System.Drawing.Point(342, 96)
         Me.FarCvCount4.Name = "FarCvCount4"
         Me.FarCvCount4.Size = New System.Drawing.Size(54, 21)
@@ -385,7 +385,7 @@ Partial Public Class CDAX
         Me.FarCvCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount3.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount3.Location = New System.Drawing.Point(342, 75)
         Me.FarCvCount3.Name = "FarCvCount3"
         Me.FarCvCount3.Size = New System.Drawing.Size(54, 21)
@@ -404,7 +404,7 @@ Partial Public Class CDAX
         Me.FarCvCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount2.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount2.Location = New System.Drawing.Point(342, 54)
         Me.FarCvCount2.Name = "FarCvCount2"
         Me.FarCvCount2.Size = New System.Drawing.Size(54, 21)
@@ -423,7 +423,7 @@ Partial Public Class CDAX
         Me.FarCvCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount1.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.FarCvCount1.FormatToType = valrevexLabel.FormatType.None
         Me.FarCvCount1.Location = New System.Drawing.Point(342, 33)
         Me.FarCvCount1.Name = "FarCvCount1"
         Me.FarCvCount1.Size = New System.Drawing.Size(54, 21)
@@ -441,7 +441,7 @@ Partial Public Class CDAX
         Me.BerCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount7.ForeColor = System.Drawing.Color.Black
-        Me.BerCount7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount7.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount7.Location = New System.Drawing.Point(205, 159)
         Me.BerCount7.Name = "BerCount7"
         Me.BerCount7.Size = New System.Drawing.Size(61, 21)
@@ -460,7 +460,7 @@ Partial Public Class CDAX
         Me.BerCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount6.ForeColor = System.Drawing.Color.Black
-        Me.BerCount6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount6.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount6.Location = New System.Drawing.Point(205, 138)
         Me.BerCount6.Name = "BerCount6"
         Me.BerCount6.Size = New System.Drawing.Size(61, 21)
@@ -479,7 +479,7 @@ Partial Public Class CDAX
         Me.BerCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount5.ForeColor = System.Drawing.Color.Black
-        Me.BerCount5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount5.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount5.Location = New System.Drawing.Point(205, 117)
         Me.BerCount5.Name = "BerCount5"
         Me.BerCount5.Size = New System.Drawing.Size(61, 21)
@@ -498,7 +498,7 @@ Partial Public Class CDAX
         Me.BerCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount4.ForeColor = System.Drawing.Color.Black
-        Me.BerCount4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount4.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount4.Location = New System.Drawing.Point(205, 96)
         Me.BerCount4.Name = "BerCount4"
         Me.BerCount4.Size = New System.Drawing.Size(61, 21)
@@ -517,7 +517,7 @@ Partial Public Class CDAX
         Me.BerCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount3.ForeColor = System.Drawing.Color.Black
-        Me.BerCount3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount3.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount3.Location = New System.Drawing.Point(205, 75)
         Me.BerCount3.Name = "BerCount3"
         Me.BerCount3.Size = New System.Drawing.Size(61, 21)
@@ -536,7 +536,7 @@ Partial Public Class CDAX
         Me.BerCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount2.ForeColor = System.Drawing.Color.Black
-        Me.BerCount2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount2.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount2.Location = New System.Drawing.Point(205, 54)
         Me.BerCount2.Name = "BerCount2"
         Me.BerCount2.Size = New System.Drawing.Size(61, 21)
@@ -555,7 +555,7 @@ Partial Public Class CDAX
         Me.BerCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount1.ForeColor = System.Drawing.Color.Black
-        Me.BerCount1.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.BerCount1.FormatToType = valrevexLabel.FormatType.None
         Me.BerCount1.Location = New System.Drawing.Point(205, 33)
         Me.BerCount1.Name = "BerCount1"
         Me.BerCount1.Size = New System.Drawing.Size(61, 21)
@@ -573,7 +573,7 @@ Partial Public Class CDAX
         Me.CvCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount7.ForeColor = System.Drawing.Color.Black
-        Me.CvCount7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount7.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount7.Location = New System.Drawing.Point(149, 159)
         Me.CvCount7.Name = "CvCount7"
         Me.CvCount7.Size = New System.Drawing.Size(54, 21)
@@ -592,7 +592,7 @@ Partial Public Class CDAX
         Me.CvCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount6.ForeColor = System.Drawing.Color.Black
-        Me.CvCount6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount6.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount6.Location = New System.Drawing.Point(149, 138)
         Me.CvCount6.Name = "CvCount6"
         Me.CvCount6.Size = New System.Drawing.Size(54, 21)
@@ -611,7 +611,7 @@ Partial Public Class CDAX
         Me.CvCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount5.ForeColor = System.Drawing.Color.Black
-        Me.CvCount5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount5.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount5.Location = New System.Drawing.Point(149, 117)
         Me.CvCount5.Name = "CvCount5"
         Me.CvCount5.Size = New System.Drawing.Size(54, 21)
@@ -630,7 +630,7 @@ Partial Public Class CDAX
         Me.CvCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount4.ForeColor = System.Drawing.Color.Black
-        Me.CvCount4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount4.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount4.Location = New System.Drawing.Point(149, 96)
         Me.CvCount4.Name = "CvCount4"
         Me.CvCount4.Size = New System.Drawing.Size(54, 21)
@@ -649,7 +649,7 @@ Partial Public Class CDAX
         Me.CvCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount3.ForeColor = System.Drawing.Color.Black
-        Me.CvCount3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount3.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount3.Location = New System.Drawing.Point(149, 75)
         Me.CvCount3.Name = "CvCount3"
         Me.CvCount3.Size = New System.Drawing.Size(54, 21)
@@ -668,7 +668,7 @@ Partial Public Class CDAX
         Me.CvCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount2.ForeColor = System.Drawing.Color.Black
-        Me.CvCount2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount2.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount2.Location = New System.Drawing.Point(149, 54)
         Me.CvCount2.Name = "CvCount2"
         Me.CvCount2.Size = New System.Drawing.Size(54, 21)
@@ -687,7 +687,7 @@ Partial Public Class CDAX
         Me.CvCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount1.ForeColor = System.Drawing.Color.Black
-        Me.CvCount1.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.CvCount1.FormatToType = valrevexLabel.FormatType.None
         Me.CvCount1.Location = New System.Drawing.Point(149, 33)
         Me.CvCount1.Name = "CvCount1"
         Me.CvCount1.Size = New System.Drawing.Size(54, 21)
@@ -705,7 +705,7 @@ Partial Public Class CDAX
         Me.SlotStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus7.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus7.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus7.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus7.Location = New System.Drawing.Point(57, 159)
         Me.SlotStatus7.Name = "SlotStatus7"
         Me.SlotStatus7.Size = New System.Drawing.Size(90, 21)
@@ -724,7 +724,7 @@ Partial Public Class CDAX
         Me.SlotStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus6.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus6.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus6.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus6.Location = New System.Drawing.Point(57, 138)
         Me.SlotStatus6.Name = "SlotStatus6"
         Me.SlotStatus6.Size = New System.Drawing.Size(90, 21)
@@ -743,7 +743,7 @@ Partial Public Class CDAX
         Me.SlotStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus5.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus5.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus5.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus5.Location = New System.Drawing.Point(57, 117)
         Me.SlotStatus5.Name = "SlotStatus5"
         Me.SlotStatus5.Size = New System.Drawing.Size(90, 21)
@@ -762,7 +762,7 @@ Partial Public Class CDAX
         Me.SlotStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus4.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus4.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus4.Location = New System.Drawing.Point(57, 96)
         Me.SlotStatus4.Name = "SlotStatus4"
         Me.SlotStatus4.Size = New System.Drawing.Size(90, 21)
@@ -781,7 +781,7 @@ Partial Public Class CDAX
         Me.SlotStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus3.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus3.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus3.Location = New System.Drawing.Point(57, 75)
         Me.SlotStatus3.Name = "SlotStatus3"
         Me.SlotStatus3.Size = New System.Drawing.Size(90, 21)
@@ -800,7 +800,7 @@ Partial Public Class CDAX
         Me.SlotStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus2.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus2.FormatToType = valrevexLabel.FormatType.DecOrHEX16
+        Me.SlotStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus2.Location = New System.Drawing.Point(57, 54)
         Me.SlotStatus2.Name = "SlotStatus2"
         Me.SlotStatus2.Size = New System.Drawing.Size(90, 21)

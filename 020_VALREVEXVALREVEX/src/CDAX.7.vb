@@ -22,7 +22,7 @@ Partial Public Class CDAX
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.Location = New System.Drawing.Point(100, 118)
         Me.SoyS.Name = "SoyS"
         Me.SoyS.Size = New System.Drawing.Size(104, 21)
@@ -40,7 +40,7 @@ Partial Public Class CDAX
         Me.ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceP.ForeColor = System.Drawing.Color.Black
-        Me.ForceP.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.ForceP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceP.ItemHeight = 13
         Me.ForceP.Location = New System.Drawing.Point(430, 97)
         Me.ForceP.MaxDropDownItems = 15
@@ -61,7 +61,7 @@ Partial Public Class CDAX
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(320, 97)
         Me.ForceQ.MaxDropDownItems = 15
@@ -82,7 +82,7 @@ Partial Public Class CDAX
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.ForceR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(210, 97)
         Me.ForceR.MaxDropDownItems = 15
@@ -103,7 +103,7 @@ Partial Public Class CDAX
         Me.ForceS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceS.ForeColor = System.Drawing.Color.Black
-        Me.ForceS.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.ForceS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceS.ItemHeight = 13
         Me.ForceS.Location = New System.Drawing.Point(100, 97)
         Me.ForceS.MaxDropDownItems = 15
@@ -132,7 +132,7 @@ Partial Public Class CDAX
         Me.OutputP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputP.ForeColor = System.Drawing.Color.Black
-        Me.OutputP.FormatToType = valrevexLabel.FormatType.Int32
+        Me.OutputP.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputP.Location = New System.Drawing.Point(430, 58)
         Me.OutputP.Name = "OutputP"
         Me.OutputP.Size = New System.Drawing.Size(104, 18)
@@ -147,7 +147,7 @@ Partial Public Class CDAX
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.Int32
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusP.Location = New System.Drawing.Point(430, 40)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(104, 18)
@@ -162,7 +162,7 @@ Partial Public Class CDAX
         Me.OutputQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputQ.ForeColor = System.Drawing.Color.Black
-        Me.OutputQ.FormatToType = valrevexLabel.FormatType.Int32
+        Me.OutputQ.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputQ.Location = New System.Drawing.Point(320, 58)
         Me.OutputQ.Name = "OutputQ"
         Me.OutputQ.Size = New System.Drawing.Size(104, 18)
@@ -177,7 +177,7 @@ Partial Public Class CDAX
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Int32
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusQ.Location = New System.Drawing.Point(320, 40)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(104, 18)
@@ -192,7 +192,7 @@ Partial Public Class CDAX
         Me.OutputR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputR.ForeColor = System.Drawing.Color.Black
-        Me.OutputR.FormatToType = valrevexLabel.FormatType.Int32
+        Me.OutputR.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputR.Location = New System.Drawing.Point(210, 58)
         Me.OutputR.Name = "OutputR"
         Me.OutputR.Size = New System.Drawing.Size(104, 18)
@@ -207,7 +207,7 @@ Partial Public Class CDAX
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.Int32
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusR.Location = New System.Drawing.Point(210, 40)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(104, 18)
@@ -222,7 +222,7 @@ Partial Public Class CDAX
         Me.OutputS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputS.ForeColor = System.Drawing.Color.Black
-        Me.OutputS.FormatToType = valrevexLabel.FormatType.Int32
+        Me.OutputS.FormatToType = valrevexLabel.FormatType.Int
         Me.OutputS.Location = New System.Drawing.Point(100, 58)
         Me.OutputS.Name = "OutputS"
         Me.OutputS.Size = New System.Drawing.Size(104, 18)
@@ -237,7 +237,7 @@ Partial Public Class CDAX
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.Int32
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusS.Location = New System.Drawing.Point(100, 40)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(104, 18)
@@ -435,7 +435,7 @@ Partial Public Class CDAX
         Me.BerThreshold3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold3.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold3.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold3.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold3.ItemHeight = 13
         Me.BerThreshold3.Location = New System.Drawing.Point(268, 75)
         Me.BerThreshold3.MaxDropDownItems = 20
@@ -456,7 +456,7 @@ Partial Public Class CDAX
         Me.BerThreshold4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold4.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold4.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold4.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold4.ItemHeight = 13
         Me.BerThreshold4.Location = New System.Drawing.Point(268, 96)
         Me.BerThreshold4.MaxDropDownItems = 20
@@ -477,7 +477,7 @@ Partial Public Class CDAX
         Me.BerThreshold5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold5.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold5.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold5.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold5.ItemHeight = 13
         Me.BerThreshold5.Location = New System.Drawing.Point(268, 117)
         Me.BerThreshold5.MaxDropDownItems = 20
@@ -498,7 +498,7 @@ Partial Public Class CDAX
         Me.BerThreshold6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold6.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold6.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold6.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold6.ItemHeight = 13
         Me.BerThreshold6.Location = New System.Drawing.Point(268, 138)
         Me.BerThreshold6.MaxDropDownItems = 20
@@ -519,7 +519,7 @@ Partial Public Class CDAX
         Me.BerThreshold7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold7.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold7.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold7.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold7.ItemHeight = 13
         Me.BerThreshold7.Location = New System.Drawing.Point(268, 159)
         Me.BerThreshold7.MaxDropDownItems = 20
@@ -540,7 +540,7 @@ Partial Public Class CDAX
         Me.BerThreshold2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold2.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold2.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold2.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold2.ItemHeight = 13
         Me.BerThreshold2.Location = New System.Drawing.Point(268, 54)
         Me.BerThreshold2.MaxDropDownItems = 20
@@ -561,7 +561,7 @@ Partial Public Class CDAX
         Me.BerThreshold1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThreshold1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThreshold1.ForeColor = System.Drawing.Color.Black
-        Me.BerThreshold1.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.BerThreshold1.FormatToType = valrevexComboBox.FormatType.None
         Me.BerThreshold1.ItemHeight = 13
         Me.BerThreshold1.Location = New System.Drawing.Point(268, 33)
         Me.BerThreshold1.MaxDropDownItems = 20
@@ -588,7 +588,7 @@ Partial Public Class CDAX
         Me.XmtTestByte3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte3.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte3.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte3.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte3.ItemHeight = 13
         Me.XmtTestByte3.Location = New System.Drawing.Point(461, 75)
         Me.XmtTestByte3.MaxDropDownItems = 20
@@ -609,7 +609,7 @@ Partial Public Class CDAX
         Me.XmtTestByte4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte4.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte4.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte4.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte4.ItemHeight = 13
         Me.XmtTestByte4.Location = New System.Drawing.Point(461, 96)
         Me.XmtTestByte4.MaxDropDownItems = 20
@@ -630,7 +630,7 @@ Partial Public Class CDAX
         Me.XmtTestByte5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte5.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte5.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte5.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte5.ItemHeight = 13
         Me.XmtTestByte5.Location = New System.Drawing.Point(461, 117)
         Me.XmtTestByte5.MaxDropDownItems = 20
@@ -651,7 +651,7 @@ Partial Public Class CDAX
         Me.XmtTestByte6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte6.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte6.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte6.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte6.ItemHeight = 13
         Me.XmtTestByte6.Location = New System.Drawing.Point(461, 138)
         Me.XmtTestByte6.MaxDropDownItems = 20
@@ -672,7 +672,7 @@ Partial Public Class CDAX
         Me.XmtTestByte7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte7.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte7.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte7.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte7.ItemHeight = 13
         Me.XmtTestByte7.Location = New System.Drawing.Point(461, 159)
         Me.XmtTestByte7.MaxDropDownItems = 20
@@ -693,7 +693,7 @@ Partial Public Class CDAX
         Me.XmtTestByte2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte2.FormatToType = valrevexComboBox.FormatType.Int32
+        Me.XmtTestByte2.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTestByte2.ItemHeight = 13
         Me.XmtTestByte2.Location = New System.Drawing.Point(461, 54)
         Me.XmtTestByte2.MaxDropDownItems = 20

@@ -8,7 +8,7 @@ Partial Public Class CDAX
         Me.SlotStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus1.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.SlotStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SlotStatus1.Location = New System.Drawing.Point(57, 33)
         Me.SlotStatus1.Name = "SlotStatus1"
         Me.SlotStatus1.Size = New System.Drawing.Size(90, 21)
@@ -26,7 +26,7 @@ Partial Public Class CDAX
         Me.JvtVt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt7.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt7.Location = New System.Drawing.Point(33, 159)
         Me.JvtVt7.Name = "JvtVt7"
         Me.JvtVt7.Size = New System.Drawing.Size(22, 21)
@@ -45,7 +45,7 @@ Partial Public Class CDAX
         Me.JvtVt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt6.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt6.Location = New System.Drawing.Point(33, 138)
         Me.JvtVt6.Name = "JvtVt6"
         Me.JvtVt6.Size = New System.Drawing.Size(22, 21)
@@ -64,7 +64,7 @@ Partial Public Class CDAX
         Me.JvtVt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt5.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt5.Location = New System.Drawing.Point(33, 117)
         Me.JvtVt5.Name = "JvtVt5"
         Me.JvtVt5.Size = New System.Drawing.Size(22, 21)
@@ -83,7 +83,7 @@ Partial Public Class CDAX
         Me.JvtVt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt4.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt4.Location = New System.Drawing.Point(33, 96)
         Me.JvtVt4.Name = "JvtVt4"
         Me.JvtVt4.Size = New System.Drawing.Size(22, 21)
@@ -102,7 +102,7 @@ Partial Public Class CDAX
         Me.JvtVt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt3.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt3.Location = New System.Drawing.Point(33, 75)
         Me.JvtVt3.Name = "JvtVt3"
         Me.JvtVt3.Size = New System.Drawing.Size(22, 21)
@@ -121,7 +121,7 @@ Partial Public Class CDAX
         Me.JvtVt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt2.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt2.Location = New System.Drawing.Point(33, 54)
         Me.JvtVt2.Name = "JvtVt2"
         Me.JvtVt2.Size = New System.Drawing.Size(22, 21)
@@ -140,7 +140,7 @@ Partial Public Class CDAX
         Me.JvtVt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt1.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.JvtVt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt1.Location = New System.Drawing.Point(33, 33)
         Me.JvtVt1.Name = "JvtVt1"
         Me.JvtVt1.Size = New System.Drawing.Size(22, 21)
@@ -667,7 +667,7 @@ Partial Public Class CDAX
         Me.VCXOVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VCXOVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VCXOVoltage.ForeColor = System.Drawing.Color.Black
-        Me.VCXOVoltage.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.VCXOVoltage.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VCXOVoltage.Location = New System.Drawing.Point(91, 74)
         Me.VCXOVoltage.Name = "VCXOVoltage"
         Me.VCXOVoltage.Size = New System.Drawing.Size(114, 21)
@@ -697,7 +697,7 @@ Partial Public Class CDAX
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(91, 100)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(114, 21)
@@ -715,7 +715,7 @@ Partial Public Class CDAX
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(91, 22)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(114, 21)
@@ -733,7 +733,7 @@ Partial Public Class CDAX
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.Normal
+        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(91, 48)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(114, 21)
@@ -802,7 +802,7 @@ Partial Public Class CDAX
         Me.OpModeAwake.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeAwake.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeAwake.ForeColor = System.Drawing.Color.Black
-        Me.OpModeAwake.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Normal
+        Me.OpModeAwake.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeAwake.ItemHeight = AlertsGroupIndex
         Me.OpModeAwake.Location = New System.Drawing.Point(67, 17)
         Me.OpModeAwake.MaxDropDownItems = 20

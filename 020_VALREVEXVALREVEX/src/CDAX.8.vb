@@ -21,7 +21,7 @@ Partial Public Class CDAX
         Me.UnitMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitMode.ForeColor = System.Drawing.Color.Black
-        Me.UnitMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitMode.Location = New System.Drawing.Point(67, 39)
         Me.UnitMode.Name = "UnitMode"
         Me.UnitMode.Size = New System.Drawing.Size(85, 21)
@@ -51,7 +51,7 @@ Partial Public Class CDAX
         Me.OpModeSleep.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeSleep.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeSleep.ForeColor = System.Drawing.Color.Black
-        Me.OpModeSleep.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.OpModeSleep.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeSleep.ItemHeight = 13
         Me.OpModeSleep.Location = New System.Drawing.Point(67, 17)
         Me.OpModeSleep.MaxDropDownItems = 20
@@ -171,7 +171,7 @@ Partial Public Class CDAX
         Me.PortPColumn.CDAX_E1_v2_Firmware = False
         Me.PortPColumn.ContextMenu = Me.cmSlot
         Me.PortPColumn.ContextMenuChan = Me.cmPort
-        Me.PortPColumn.E1Protection = Global.VALREVEX.UnitE1Protection.pT1
+        Me.PortPColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortPColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortPColumn.GetDropPorts = Nothing
         Me.PortPColumn.Location = New System.Drawing.Point(453, 24)
@@ -179,7 +179,7 @@ Partial Public Class CDAX
         Me.PortPColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortPColumn.SlotsAssigned = False
         Me.PortPColumn.TabIndex = 4
-        Me.PortPColumn.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.PortPColumn.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.PortPColumn.valrevexDpArrayIndex = 3
         Me.PortPColumn.valrevexDpName = "PortP"
         Me.PortPColumn.valrevexGrpIndex = 3
@@ -758,7 +758,7 @@ Partial Public Class CDAX
         Me.PortQColumn.CDAX_E1_v2_Firmware = False
         Me.PortQColumn.ContextMenu = Me.cmSlot
         Me.PortQColumn.ContextMenuChan = Me.cmPort
-        Me.PortQColumn.E1Protection = Global.VALREVEX.UnitE1Protection.pT1
+        Me.PortQColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortQColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortQColumn.GetDropPorts = Nothing
         Me.PortQColumn.Location = New System.Drawing.Point(317, 24)
@@ -766,7 +766,7 @@ Partial Public Class CDAX
         Me.PortQColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortQColumn.SlotsAssigned = False
         Me.PortQColumn.TabIndex = 3
-        Me.PortQColumn.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.PortQColumn.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.PortQColumn.valrevexDpArrayIndex = 2
         Me.PortQColumn.valrevexDpName = "PortQ"
         Me.PortQColumn.valrevexGrpIndex = 3
@@ -778,7 +778,7 @@ Partial Public Class CDAX
         Me.PortRColumn.CDAX_E1_v2_Firmware = False
         Me.PortRColumn.ContextMenu = Me.cmSlot
         Me.PortRColumn.ContextMenuChan = Me.cmPort
-        Me.PortRColumn.E1Protection = Global.VALREVEX.UnitE1Protection.pT1
+        Me.PortRColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortRColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortRColumn.GetDropPorts = Nothing
         Me.PortRColumn.Location = New System.Drawing.Point(181, 24)
@@ -786,7 +786,7 @@ Partial Public Class CDAX
         Me.PortRColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortRColumn.SlotsAssigned = False
         Me.PortRColumn.TabIndex = 2
-        Me.PortRColumn.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.PortRColumn.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.PortRColumn.valrevexDpArrayIndex = 1
         Me.PortRColumn.valrevexDpName = "PortR"
         Me.PortRColumn.valrevexGrpIndex = 3
@@ -798,7 +798,7 @@ Partial Public Class CDAX
         Me.PortSColumn.CDAX_E1_v2_Firmware = False
         Me.PortSColumn.ContextMenu = Me.cmSlot
         Me.PortSColumn.ContextMenuChan = Me.cmPort
-        Me.PortSColumn.E1Protection = Global.VALREVEX.UnitE1Protection.pT1
+        Me.PortSColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortSColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSColumn.GetDropPorts = Nothing
         Me.PortSColumn.Location = New System.Drawing.Point(45, 24)
@@ -806,7 +806,7 @@ Partial Public Class CDAX
         Me.PortSColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortSColumn.SlotsAssigned = False
         Me.PortSColumn.TabIndex = 1
-        Me.PortSColumn.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.PortSColumn.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.PortSColumn.valrevexDpArrayIndex = 0
         Me.PortSColumn.valrevexDpName = "PortS"
         Me.PortSColumn.valrevexGrpIndex = 3
@@ -856,7 +856,7 @@ Partial Public Class CDAX
         Me.DS0ChannelsS.Name = "DS0ChannelsS"
         Me.DS0ChannelsS.Size = New System.Drawing.Size(400, 409)
         Me.DS0ChannelsS.TabIndex = 2
-        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.DS0ChannelsS.valrevexGrpIndex = 4
         Me.DS0ChannelsS.Visible = False
         '
@@ -869,7 +869,7 @@ Partial Public Class CDAX
         Me.DS0ChannelsP.PortIndex = 3
         Me.DS0ChannelsP.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsP.TabIndex = 5
-        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.DS0ChannelsP.valrevexGrpIndex = 4
         Me.DS0ChannelsP.Visible = False
         '
@@ -882,7 +882,7 @@ Partial Public Class CDAX
         Me.DS0ChannelsQ.PortIndex = 2
         Me.DS0ChannelsQ.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsQ.TabIndex = 4
-        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.DS0ChannelsQ.valrevexGrpIndex = 4
         Me.DS0ChannelsQ.Visible = False
         '
@@ -895,7 +895,7 @@ Partial Public Class CDAX
         Me.DS0ChannelsR.PortIndex = 1
         Me.DS0ChannelsR.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsR.TabIndex = 3
-        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.pE1
+        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.E1
         Me.DS0ChannelsR.valrevexGrpIndex = 4
         Me.DS0ChannelsR.Visible = False
         '
@@ -1022,7 +1022,7 @@ Partial Public Class CDAX
         Me.FramingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingS.ForeColor = System.Drawing.Color.Black
-        Me.FramingS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.FramingS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.FramingS.ItemHeight = 13
         Me.FramingS.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingS.Location = New System.Drawing.Point(96, 24)
@@ -1085,7 +1085,7 @@ Partial Public Class CDAX
         Me.PdhTimingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingS.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.PdhTimingS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingS.ItemHeight = 13
         Me.PdhTimingS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingS.Location = New System.Drawing.Point(96, 88)
@@ -1109,7 +1109,7 @@ Partial Public Class CDAX
         Me.PdhTimingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingQ.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.PdhTimingQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingQ.ItemHeight = 13
         Me.PdhTimingQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingQ.Location = New System.Drawing.Point(330, 88)
@@ -1134,7 +1134,7 @@ Partial Public Class CDAX
         Me.PdhTimingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingR.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.PdhTimingR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingR.ItemHeight = 13
         Me.PdhTimingR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingR.Location = New System.Drawing.Point(213, 88)
@@ -1159,7 +1159,7 @@ Partial Public Class CDAX
         Me.PdhTimingP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingP.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.PdhTimingP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingP.ItemHeight = 13
         Me.PdhTimingP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingP.Location = New System.Drawing.Point(447, 88)
@@ -1196,7 +1196,7 @@ Partial Public Class CDAX
         Me.LBOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOS.ForeColor = System.Drawing.Color.Black
-        Me.LBOS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.LBOS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LBOS.ItemHeight = 13
         Me.LBOS.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOS.Location = New System.Drawing.Point(96, 66)
@@ -1220,7 +1220,7 @@ Partial Public Class CDAX
         Me.LBOQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOQ.ForeColor = System.Drawing.Color.Black
-        Me.LBOQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.LBOQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LBOQ.ItemHeight = 13
         Me.LBOQ.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOQ.Location = New System.Drawing.Point(330, 66)

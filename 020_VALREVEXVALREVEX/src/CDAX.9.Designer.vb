@@ -12,7 +12,7 @@ Partial Class CDAX
         Me.LBOR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOR.ForeColor = System.Drawing.Color.Black
-        Me.LBOR.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LBOR.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOR.ItemHeight = 13
         Me.LBOR.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOR.Location = New System.Drawing.Point(213, 66)
@@ -37,7 +37,7 @@ Partial Class CDAX
         Me.LBOP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOP.ForeColor = System.Drawing.Color.Black
-        Me.LBOP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LBOP.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOP.ItemHeight = 13
         Me.LBOP.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOP.Location = New System.Drawing.Point(447, 66)
@@ -62,7 +62,7 @@ Partial Class CDAX
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 13
         Me.LineCodeS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeS.Location = New System.Drawing.Point(96, 45)
@@ -86,7 +86,7 @@ Partial Class CDAX
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 13
         Me.LineCodeQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeQ.Location = New System.Drawing.Point(330, 45)
@@ -111,7 +111,7 @@ Partial Class CDAX
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 13
         Me.LineCodeR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeR.Location = New System.Drawing.Point(213, 45)
@@ -136,7 +136,7 @@ Partial Class CDAX
         Me.LineCodeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeP.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeP.ItemHeight = 13
         Me.LineCodeP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeP.Location = New System.Drawing.Point(447, 45)
@@ -185,7 +185,7 @@ Partial Class CDAX
         Me.FramingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingQ.ForeColor = System.Drawing.Color.Black
-        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingQ.ItemHeight = 13
         Me.FramingQ.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingQ.Location = New System.Drawing.Point(330, 24)
@@ -210,7 +210,7 @@ Partial Class CDAX
         Me.FramingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingR.ForeColor = System.Drawing.Color.Black
-        Me.FramingR.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.FramingR.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingR.ItemHeight = 13
         Me.FramingR.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingR.Location = New System.Drawing.Point(213, 24)
@@ -235,7 +235,7 @@ Partial Class CDAX
         Me.FramingP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingP.ForeColor = System.Drawing.Color.Black
-        Me.FramingP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.FramingP.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingP.ItemHeight = 13
         Me.FramingP.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingP.Location = New System.Drawing.Point(447, 24)
@@ -440,7 +440,7 @@ Partial Class CDAX
         Me.PRBSTestS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestS.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSTestS.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestS.ItemHeight = 13
         Me.PRBSTestS.Location = New System.Drawing.Point(96, 57)
         Me.PRBSTestS.MaxDropDownItems = 15
@@ -463,7 +463,7 @@ Partial Class CDAX
         Me.ForceAisS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisS.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisS.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.ForceAisS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisS.ItemHeight = 13
         Me.ForceAisS.Location = New System.Drawing.Point(96, 36)
         Me.ForceAisS.MaxDropDownItems = 15
@@ -486,7 +486,7 @@ Partial Class CDAX
         Me.LoopbackS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackS.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackS.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.LoopbackS.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackS.ItemHeight = 13
         Me.LoopbackS.Location = New System.Drawing.Point(96, 15)
         Me.LoopbackS.MaxDropDownItems = 15
@@ -509,7 +509,7 @@ Partial Class CDAX
         Me.PRBSCountP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountP.FormatToType = valrevexLabel.FormatType.NoChange
+        Me.PRBSCountP.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountP.Location = New System.Drawing.Point(447, 99)
         Me.PRBSCountP.Name = "PRBSCountP"
         Me.PRBSCountP.Size = New System.Drawing.Size(116, 21)
@@ -528,7 +528,7 @@ Partial Class CDAX
         Me.PRBSCountQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountQ.FormatToType = valrevexLabel.FormatType.NoChange
+        Me.PRBSCountQ.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountQ.Location = New System.Drawing.Point(330, 99)
         Me.PRBSCountQ.Name = "PRBSCountQ"
         Me.PRBSCountQ.Size = New System.Drawing.Size(116, 21)
@@ -547,7 +547,7 @@ Partial Class CDAX
         Me.PRBSCountR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountR.FormatToType = valrevexLabel.FormatType.NoChange
+        Me.PRBSCountR.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountR.Location = New System.Drawing.Point(213, 99)
         Me.PRBSCountR.Name = "PRBSCountR"
         Me.PRBSCountR.Size = New System.Drawing.Size(116, 21)
@@ -566,7 +566,7 @@ Partial Class CDAX
         Me.PRBSCountS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountS.FormatToType = valrevexLabel.FormatType.NoChange
+        Me.PRBSCountS.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountS.Location = New System.Drawing.Point(96, 99)
         Me.PRBSCountS.Name = "PRBSCountS"
         Me.PRBSCountS.Size = New System.Drawing.Size(116, 21)
@@ -596,7 +596,7 @@ Partial Class CDAX
         Me.PRBSTestP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSTestP.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestP.ItemHeight = 13
         Me.PRBSTestP.Location = New System.Drawing.Point(447, 57)
         Me.PRBSTestP.MaxDropDownItems = 15
@@ -620,7 +620,7 @@ Partial Class CDAX
         Me.PRBSTestQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestQ.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSTestQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestQ.ItemHeight = 13
         Me.PRBSTestQ.Location = New System.Drawing.Point(330, 57)
         Me.PRBSTestQ.MaxDropDownItems = 15
@@ -644,7 +644,7 @@ Partial Class CDAX
         Me.PRBSTestR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestR.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSTestR.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestR.ItemHeight = 13
         Me.PRBSTestR.Location = New System.Drawing.Point(213, 57)
         Me.PRBSTestR.MaxDropDownItems = 15
@@ -680,7 +680,7 @@ Partial Class CDAX
         Me.PRBSPatternS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternS.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSPatternS.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternS.ItemHeight = 13
         Me.PRBSPatternS.Location = New System.Drawing.Point(96, 78)
         Me.PRBSPatternS.MaxDropDownItems = 15
@@ -703,7 +703,7 @@ Partial Class CDAX
         Me.PRBSPatternP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSPatternP.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternP.ItemHeight = 13
         Me.PRBSPatternP.Location = New System.Drawing.Point(447, 78)
         Me.PRBSPatternP.MaxDropDownItems = 15
@@ -727,7 +727,7 @@ Partial Class CDAX
         Me.PRBSPatternQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternQ.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSPatternQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternQ.ItemHeight = 13
         Me.PRBSPatternQ.Location = New System.Drawing.Point(330, 78)
         Me.PRBSPatternQ.MaxDropDownItems = 15
@@ -751,7 +751,7 @@ Partial Class CDAX
         Me.PRBSPatternR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternR.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.PRBSPatternR.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternR.ItemHeight = 13
         Me.PRBSPatternR.Location = New System.Drawing.Point(213, 78)
         Me.PRBSPatternR.MaxDropDownItems = 15
@@ -787,7 +787,7 @@ Partial Class CDAX
         Me.ForceAisP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisP.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisP.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.ForceAisP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisP.ItemHeight = 13
         Me.ForceAisP.Location = New System.Drawing.Point(447, 36)
         Me.ForceAisP.MaxDropDownItems = 15
@@ -811,7 +811,7 @@ Partial Class CDAX
         Me.ForceAisQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisQ.FormatToType = valrevexComboBox.FormatType.NoChange
+        Me.ForceAisQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisQ.ItemHeight = 13
         Me.ForceAisQ.Location = New System.Drawing.Point(330, 36)
         Me.ForceAisQ.MaxDropDownItems = 15

@@ -36,7 +36,7 @@ Partial Public Class CDAX
         Me.ForceAisR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisR.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisR.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.ForceAisR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAisR.ItemHeight = Me.AlertsGroupIndex
         Me.ForceAisR.Location = New System.Drawing.Point(213, 36)
         Me.ForceAisR.MaxDropDownItems = 15
@@ -60,7 +60,7 @@ Partial Public Class CDAX
         Me.LoopbackP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackP.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackP.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.LoopbackP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackP.ItemHeight = Me.AlertsGroupIndex
         Me.LoopbackP.Location = New System.Drawing.Point(447, 15)
         Me.LoopbackP.MaxDropDownItems = 15
@@ -84,7 +84,7 @@ Partial Public Class CDAX
         Me.LoopbackQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackQ.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackQ.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.LoopbackQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackQ.ItemHeight = Me.AlertsGroupIndex
         Me.LoopbackQ.Location = New System.Drawing.Point(330, 15)
         Me.LoopbackQ.MaxDropDownItems = 15
@@ -108,7 +108,7 @@ Partial Public Class CDAX
         Me.LoopbackR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackR.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackR.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.LoopbackR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackR.ItemHeight = Me.AlertsGroupIndex
         Me.LoopbackR.Location = New System.Drawing.Point(213, 15)
         Me.LoopbackR.MaxDropDownItems = 15
@@ -156,7 +156,7 @@ Partial Public Class CDAX
         Me.PRBSPatternQ_Lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSPatternQ_Lbl.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSPatternQ_Lbl.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternQ_Lbl.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.PRBSPatternQ_Lbl.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PRBSPatternQ_Lbl.Location = New System.Drawing.Point(330, 78)
         Me.PRBSPatternQ_Lbl.Name = "PRBSPatternQ_Lbl"
         Me.PRBSPatternQ_Lbl.Size = New System.Drawing.Size(116, 21)
@@ -176,7 +176,7 @@ Partial Public Class CDAX
         Me.PRBSPatternP_Lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSPatternP_Lbl.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSPatternP_Lbl.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternP_Lbl.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.PRBSPatternP_Lbl.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PRBSPatternP_Lbl.Location = New System.Drawing.Point(447, 78)
         Me.PRBSPatternP_Lbl.Name = "PRBSPatternP_Lbl"
         Me.PRBSPatternP_Lbl.Size = New System.Drawing.Size(116, 21)
@@ -237,7 +237,7 @@ Partial Public Class CDAX
         Me.CrcP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcP.ForeColor = System.Drawing.Color.Black
-        Me.CrcP.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.CrcP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CrcP.Location = New System.Drawing.Point(447, 116)
         Me.CrcP.Name = "CrcP"
         Me.CrcP.Size = New System.Drawing.Size(116, 20)
@@ -256,7 +256,7 @@ Partial Public Class CDAX
         Me.CrcQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcQ.ForeColor = System.Drawing.Color.Black
-        Me.CrcQ.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.CrcQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CrcQ.Location = New System.Drawing.Point(330, 116)
         Me.CrcQ.Name = "CrcQ"
         Me.CrcQ.Size = New System.Drawing.Size(116, 20)
@@ -275,7 +275,7 @@ Partial Public Class CDAX
         Me.CrcR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcR.ForeColor = System.Drawing.Color.Black
-        Me.CrcR.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.CrcR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CrcR.Location = New System.Drawing.Point(213, 116)
         Me.CrcR.Name = "CrcR"
         Me.CrcR.Size = New System.Drawing.Size(116, 20)
@@ -294,7 +294,7 @@ Partial Public Class CDAX
         Me.CrcS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcS.ForeColor = System.Drawing.Color.Black
-        Me.CrcS.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.CrcS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CrcS.Location = New System.Drawing.Point(96, 116)
         Me.CrcS.Name = "CrcS"
         Me.CrcS.Size = New System.Drawing.Size(116, 20)
@@ -312,7 +312,7 @@ Partial Public Class CDAX
         Me.FasP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasP.ForeColor = System.Drawing.Color.Black
-        Me.FasP.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.FasP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FasP.Location = New System.Drawing.Point(447, 96)
         Me.FasP.Name = "FasP"
         Me.FasP.Size = New System.Drawing.Size(116, 20)
@@ -331,7 +331,7 @@ Partial Public Class CDAX
         Me.FasQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasQ.ForeColor = System.Drawing.Color.Black
-        Me.FasQ.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.FasQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FasQ.Location = New System.Drawing.Point(330, 96)
         Me.FasQ.Name = "FasQ"
         Me.FasQ.Size = New System.Drawing.Size(116, 20)
@@ -350,7 +350,7 @@ Partial Public Class CDAX
         Me.FasR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasR.ForeColor = System.Drawing.Color.Black
-        Me.FasR.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.FasR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FasR.Location = New System.Drawing.Point(213, 96)
         Me.FasR.Name = "FasR"
         Me.FasR.Size = New System.Drawing.Size(116, 20)
@@ -369,7 +369,7 @@ Partial Public Class CDAX
         Me.FasS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasS.ForeColor = System.Drawing.Color.Black
-        Me.FasS.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.FasS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FasS.Location = New System.Drawing.Point(96, 96)
         Me.FasS.Name = "FasS"
         Me.FasS.Size = New System.Drawing.Size(116, 20)
@@ -387,7 +387,7 @@ Partial Public Class CDAX
         Me.ExzP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzP.ForeColor = System.Drawing.Color.Black
-        Me.ExzP.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.ExzP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExzP.Location = New System.Drawing.Point(447, 76)
         Me.ExzP.Name = "ExzP"
         Me.ExzP.Size = New System.Drawing.Size(116, 20)
@@ -406,7 +406,7 @@ Partial Public Class CDAX
         Me.ExzQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzQ.ForeColor = System.Drawing.Color.Black
-        Me.ExzQ.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.ExzQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExzQ.Location = New System.Drawing.Point(330, 76)
         Me.ExzQ.Name = "ExzQ"
         Me.ExzQ.Size = New System.Drawing.Size(116, 20)
@@ -425,7 +425,7 @@ Partial Public Class CDAX
         Me.ExzR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzR.ForeColor = System.Drawing.Color.Black
-        Me.ExzR.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.ExzR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExzR.Location = New System.Drawing.Point(213, 76)
         Me.ExzR.Name = "ExzR"
         Me.ExzR.Size = New System.Drawing.Size(116, 20)
@@ -444,7 +444,7 @@ Partial Public Class CDAX
         Me.ExzS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzS.ForeColor = System.Drawing.Color.Black
-        Me.ExzS.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.ExzS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExzS.Location = New System.Drawing.Point(96, 76)
         Me.ExzS.Name = "ExzS"
         Me.ExzS.Size = New System.Drawing.Size(116, 20)
@@ -483,7 +483,7 @@ Partial Public Class CDAX
         Me.BpvP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvP.ForeColor = System.Drawing.Color.Black
-        Me.BpvP.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.BpvP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvP.Location = New System.Drawing.Point(447, 56)
         Me.BpvP.Name = "BpvP"
         Me.BpvP.Size = New System.Drawing.Size(116, 20)
@@ -502,7 +502,7 @@ Partial Public Class CDAX
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.BpvQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(330, 56)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(116, 20)
@@ -521,7 +521,7 @@ Partial Public Class CDAX
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.BpvR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(213, 56)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(116, 20)
@@ -540,7 +540,7 @@ Partial Public Class CDAX
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.BpvS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BpvS.Location = New System.Drawing.Point(96, 56)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(116, 20)
@@ -558,7 +558,7 @@ Partial Public Class CDAX
         Me.T1StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusP.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusP.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.T1StatusP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T1StatusP.Location = New System.Drawing.Point(447, 36)
         Me.T1StatusP.Name = "T1StatusP"
         Me.T1StatusP.Size = New System.Drawing.Size(116, 20)
@@ -577,7 +577,7 @@ Partial Public Class CDAX
         Me.T1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusQ.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.T1StatusQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T1StatusQ.Location = New System.Drawing.Point(330, 36)
         Me.T1StatusQ.Name = "T1StatusQ"
         Me.T1StatusQ.Size = New System.Drawing.Size(116, 20)
@@ -596,7 +596,7 @@ Partial Public Class CDAX
         Me.T1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusR.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.T1StatusR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T1StatusR.Location = New System.Drawing.Point(213, 36)
         Me.T1StatusR.Name = "T1StatusR"
         Me.T1StatusR.Size = New System.Drawing.Size(116, 20)
@@ -615,7 +615,7 @@ Partial Public Class CDAX
         Me.T1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusS.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.None
+        Me.T1StatusS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T1StatusS.Location = New System.Drawing.Point(96, 36)
         Me.T1StatusS.Name = "T1StatusS"
         Me.T1StatusS.Size = New System.Drawing.Size(116, 20)
@@ -633,7 +633,7 @@ Partial Public Class CDAX
         Me.AlertEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableS.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableS.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.AlertEnableS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlertEnableS.ItemHeight = Me.AlertsGroupIndex
         Me.AlertEnableS.Location = New System.Drawing.Point(96, 15)
         Me.AlertEnableS.MaxDropDownItems = 15
@@ -656,7 +656,7 @@ Partial Public Class CDAX
         Me.AlertEnableP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableP.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableP.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.AlertEnableP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlertEnableP.ItemHeight = Me.AlertsGroupIndex
         Me.AlertEnableP.Location = New System.Drawing.Point(447, 15)
         Me.AlertEnableP.MaxDropDownItems = 15
@@ -680,7 +680,7 @@ Partial Public Class CDAX
         Me.AlertEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableQ.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.AlertEnableQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlertEnableQ.ItemHeight = Me.AlertsGroupIndex
         Me.AlertEnableQ.Location = New System.Drawing.Point(330, 15)
         Me.AlertEnableQ.MaxDropDownItems = 15
@@ -704,7 +704,7 @@ Partial Public Class CDAX
         Me.AlertEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableR.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableR.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.None
+        Me.AlertEnableR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlertEnableR.ItemHeight = Me.AlertsGroupIndex
         Me.AlertEnableR.Location = New System.Drawing.Point(213, 15)
         Me.AlertEnableR.MaxDropDownItems = 15

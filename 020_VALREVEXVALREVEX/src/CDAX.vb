@@ -17,6 +17,20 @@ Imports VALREVEX.PaddleboardTypes
 	Private xConnectCols(3) As valrevexCrossConnect
 	Private SlotAlertsArray(6) As valrevexAlert
 	Private VtAlertsArray(6) As valrevexAlert
+	' Values that stand in the designers and the code where literals belong: the T1 and E1 channel
+	' counts of the cross-connect columns (valrevexCrossConnect has the same 24 and 30), and 13, the
+	' item height of the combo boxes and the group of the slot alerts of the Jvt data tab.
+	Private Const NumOfRowsT1 As Integer = 24
+	Private Const NumOfRowsE1 As Integer = 30
+	Private Const AlertsGroupIndex As Integer = 13
+	' The priority that takes a port out of the timing list, and the timing texts shown for a unit
+	' timed from its drop ports or from its JIF port.
+	Private Const msgDoNotUse As String = "Do Not Use"
+	Private Const m_msgDropPorts As String = "Drop Ports"
+	Private Const m_msgJifPort As String = "JIF Port"
+	' The PRBS test datapoint's allowed values and tags (LoadPrbsTestArray).
+	Private PrbsTestValuesArray As String()
+	Private PrbsTestTagsArray As Byte()
 	Private m_FlashVersion As Integer = 0
 	Private m_IsLocal As Boolean = True
 	''' <summary>
@@ -26,6 +40,14 @@ Imports VALREVEX.PaddleboardTypes
 	Private ValidPrioritiesArray(4) As String
 	Private m_PdhTimingDisable As Boolean = False
 	Private m_PortT1BitsEnabled(3) As Boolean
+	''' <summary>The port formats GetPortFormat reads from a port's XpFormat code.</summary>
+	Public Enum XpMode
+		Off
+		T1
+		SFP
+		Tie
+		Other
+	End Enum
 	Private m_PortFormat(3) As XpMode
 	Private m_IsCompanion As Boolean = False
 	Private m_UnitIsAsleep As Boolean = False

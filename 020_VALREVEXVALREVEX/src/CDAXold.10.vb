@@ -1,6 +1,5 @@
 Imports VALREVEX.VALREVEXDefs
 
-<CLSCompliant(False)>
 Partial Public Class CDAXold
 	Inherits UnitBaseControl
 

@@ -4,7 +4,6 @@ Imports ValrevexControls.valrevexPanel
 Imports Defs
 Imports valrevexObjects.valrevexPopupItem
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

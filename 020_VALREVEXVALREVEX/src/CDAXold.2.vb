@@ -3,7 +3,6 @@ Imports VALREVEX.Defs.Belneren.CDAXold
 Imports VALREVEX.Defs.Belneren.CDAXold.HwDefs
 Imports VALREVEX.Defs.Belneren.CDAXold.HwDefsQcx
 
-<CLSCompliant(False)> _
 Partial Public Class CDAXold
 
     ''' <summary>

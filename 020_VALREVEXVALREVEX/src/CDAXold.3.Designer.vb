@@ -1,4 +1,3 @@
-<System.CLSCompliant(False)> _
 Partial Class CDAXold
     Inherits UnitBaseControl
 

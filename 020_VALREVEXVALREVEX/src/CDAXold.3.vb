@@ -1,4 +1,3 @@
-<CLSCompliant(False)> _
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

@@ -1,4 +1,3 @@
-<CLSCompliant(False)>
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

@@ -2,7 +2,6 @@ Imports ValrevexControls
 Imports ValrevexDefs
 Imports ValrevexObjects
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

@@ -1,10 +1,11 @@
 Imports VALREVEX.Service.Data
 Imports VALREVEX.Service.Extensions
 
-<CLSCompliant(False)> _
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 
+    ' The delegate of PortChanged (the name VB gives an event's own delegate); nothing raises the event yet.
+    Public Delegate Sub PortChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Event PortChanged As PortChangedEventHandler
 
 #Region "Properties"
@@ -432,7 +433,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SlotStatus1.TextChanged, SlotStatus2.TextChanged, SlotStatus3.TextChanged, SlotStatus4.TextChanged, SlotStatus5.TextChanged, SlotStatus6.TextChanged, SlotStatus7.TextChanged
         Try
             Dim v As valrevexLabel = CType(sender, valrevexLabel)
             If SlotCheckboxesArray Is Nothing OrElse SlotCheckboxesArray(v.valrevexDpArrayIndex) Is Nothing Then Exit Sub

@@ -3,7 +3,6 @@ Option Explicit On
 
 Imports Errs = VALREVEX.ErrHandler
 
-<CLSCompliant(False)> _
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

@@ -4,7 +4,6 @@ Imports valrevexObjects.valrevexTools
 Imports VALREVEX
 Imports VALREVEXDefinitions
 
-<CLSCompliant(False)>
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

@@ -8,6 +8,8 @@ Imports ValrevexDevControls
 
 #Region "Properties"
     'Port Expansion, Digital
+    ' The delegate of PortChanged (the name VB gives an event's own delegate); nothing raises the event yet.
+    Public Delegate Sub PortChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Event PortChanged As PortChangedEventHandler
 
 #End Region ' Propeties

@@ -265,7 +265,7 @@ Partial Class CDR
         Me.FarPwVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarPwVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarPwVolts.ForeColor = System.Drawing.Color.Black
-        Me.FarPwVolts.FormatToType = valrevexLabel.FormatType.[DateTime]
+        Me.FarPwVolts.FormatToType = valrevexLabel.FormatType.None
         Me.FarPwVolts.Location = New System.Drawing.Point(176, 56)
         Me.FarPwVolts.Name = "FarPwVolts"
         Me.FarPwVolts.Size = New System.Drawing.Size(75, 21)
@@ -282,7 +282,7 @@ Partial Class CDR
         Me.PwVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PwVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwVolts.ForeColor = System.Drawing.Color.Black
-        Me.PwVolts.FormatToType = valrevexLabel.FormatType.[DateTime]
+        Me.PwVolts.FormatToType = valrevexLabel.FormatType.None
         Me.PwVolts.Location = New System.Drawing.Point(96, 56)
         Me.PwVolts.Name = "PwVolts"
         Me.PwVolts.Size = New System.Drawing.Size(75, 21)
@@ -311,7 +311,7 @@ Partial Class CDR
         Me.FarPwCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarPwCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarPwCurrent.ForeColor = System.Drawing.Color.Black
-        Me.FarPwCurrent.FormatToType = valrevexLabel.FormatType.Float
+        Me.FarPwCurrent.FormatToType = valrevexLabel.FormatType.None
         Me.FarPwCurrent.Location = New System.Drawing.Point(176, 33)
         Me.FarPwCurrent.Name = "FarPwCurrent"
         Me.FarPwCurrent.Size = New System.Drawing.Size(75, 21)
@@ -328,7 +328,7 @@ Partial Class CDR
         Me.FarCdrVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCdrVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCdrVolts.ForeColor = System.Drawing.Color.Black
-        Me.FarCdrVolts.FormatToType = valrevexLabel.FormatType.DistancePosition
+        Me.FarCdrVolts.FormatToType = valrevexLabel.FormatType.None
         Me.FarCdrVolts.Location = New System.Drawing.Point(176, 79)
         Me.FarCdrVolts.Name = "FarCdrVolts"
         Me.FarCdrVolts.Size = New System.Drawing.Size(75, 21)
@@ -345,7 +345,7 @@ Partial Class CDR
         Me.CdrVolts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CdrVolts.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CdrVolts.ForeColor = System.Drawing.Color.Black
-        Me.CdrVolts.FormatToType = valrevexLabel.FormatType.DistancePosition
+        Me.CdrVolts.FormatToType = valrevexLabel.FormatType.None
         Me.CdrVolts.Location = New System.Drawing.Point(96, 79)
         Me.CdrVolts.Name = "CdrVolts"
         Me.CdrVolts.Size = New System.Drawing.Size(75, 21)
@@ -362,7 +362,7 @@ Partial Class CDR
         Me.PwCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PwCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwCurrent.ForeColor = System.Drawing.Color.Black
-        Me.PwCurrent.FormatToType = valrevexLabel.FormatType.Float
+        Me.PwCurrent.FormatToType = valrevexLabel.FormatType.None
         Me.PwCurrent.Location = New System.Drawing.Point(96, 33)
         Me.PwCurrent.Name = "PwCurrent"
         Me.PwCurrent.Size = New System.Drawing.Size(75, 21)
@@ -440,7 +440,7 @@ Partial Class CDR
         Me.BER.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BER.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BER.ForeColor = System.Drawing.Color.Black
-        Me.BER.FormatToType = valrevexLabel.FormatType.Integer
+        Me.BER.FormatToType = valrevexLabel.FormatType.Int
         Me.BER.Location = New System.Drawing.Point(136, 45)
         Me.BER.Name = "BER"
         Me.BER.Size = New System.Drawing.Size(112, 21)
@@ -469,7 +469,7 @@ Partial Class CDR
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Float
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(136, 69)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(112, 21)
@@ -498,7 +498,7 @@ Partial Class CDR
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Float
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(136, 21)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(112, 21)
@@ -527,7 +527,7 @@ Partial Class CDR
         Me.KeyingLoopOptos.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.KeyingLoopOptos.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KeyingLoopOptos.ForeColor = System.Drawing.Color.Black
-        Me.KeyingLoopOptos.FormatToType = valrevexLabel.FormatType.Float
+        Me.KeyingLoopOptos.FormatToType = valrevexLabel.FormatType.None
         Me.KeyingLoopOptos.Location = New System.Drawing.Point(320, 43)
         Me.KeyingLoopOptos.Name = "KeyingLoopOptos"
         Me.KeyingLoopOptos.Size = New System.Drawing.Size(120, 21)
@@ -567,7 +567,7 @@ Partial Class CDR
         Me.Channels.BackColor = System.Drawing.SystemColors.Window
         Me.Channels.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channels.ForeColor = System.Drawing.Color.Black
-        Me.Channels.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.Channels.FormatToType = valrevexComboBox.FormatType.None
         Me.Channels.ItemHeight = 13
         Me.Channels.Location = New System.Drawing.Point(120, 18)
         Me.Channels.MaxDropDownItems = 26
@@ -645,7 +645,7 @@ Partial Class CDR
         Me.ActualBC96.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ActualBC96.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActualBC96.ForeColor = System.Drawing.Color.Black
-        Me.ActualBC96.FormatToType = valrevexLabel.FormatType.Float
+        Me.ActualBC96.FormatToType = valrevexLabel.FormatType.None
         Me.ActualBC96.Location = New System.Drawing.Point(120, 60)
         Me.ActualBC96.Name = "ActualBC96"
         Me.ActualBC96.Size = New System.Drawing.Size(82, 21)
@@ -691,7 +691,7 @@ Partial Class CDR
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.Float
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(120, 60)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(82, 21)
@@ -748,7 +748,7 @@ Partial Class CDR
         Me.OutputTimer.BackColor = System.Drawing.SystemColors.Window
         Me.OutputTimer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputTimer.ForeColor = System.Drawing.Color.Black
-        Me.OutputTimer.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.OutputTimer.FormatToType = valrevexComboBox.FormatType.None
         Me.OutputTimer.ItemHeight = 13
         Me.OutputTimer.Location = New System.Drawing.Point(224, 60)
         Me.OutputTimer.MaxDropDownItems = 15
@@ -767,7 +767,7 @@ Partial Class CDR
         Me.OutputTimerMode.BackColor = System.Drawing.SystemColors.Window
         Me.OutputTimerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputTimerMode.ForeColor = System.Drawing.Color.Black
-        Me.OutputTimerMode.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.OutputTimerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.OutputTimerMode.ItemHeight = 13
         Me.OutputTimerMode.Location = New System.Drawing.Point(96, 60)
         Me.OutputTimerMode.MaxDropDownItems = 15
@@ -786,7 +786,7 @@ Partial Class CDR
         Me.KeyingTimer.BackColor = System.Drawing.SystemColors.Window
         Me.KeyingTimer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KeyingTimer.ForeColor = System.Drawing.Color.Black
-        Me.KeyingTimer.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.KeyingTimer.FormatToType = valrevexComboBox.FormatType.None
         Me.KeyingTimer.ItemHeight = 13
         Me.KeyingTimer.Location = New System.Drawing.Point(224, 37)
         Me.KeyingTimer.MaxDropDownItems = 15
@@ -805,7 +805,7 @@ Partial Class CDR
         Me.KeyingTimerMode.BackColor = System.Drawing.SystemColors.Window
         Me.KeyingTimerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KeyingTimerMode.ForeColor = System.Drawing.Color.Black
-        Me.KeyingTimerMode.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.KeyingTimerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.KeyingTimerMode.ItemHeight = 13
         Me.KeyingTimerMode.Location = New System.Drawing.Point(96, 37)
         Me.KeyingTimerMode.MaxDropDownItems = 15
@@ -1004,7 +1004,7 @@ Partial Class CDR
         Me.OutputDriverStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputDriverStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputDriverStatus.ForeColor = System.Drawing.Color.Black
-        Me.OutputDriverStatus.FormatToType = valrevexLabel.FormatType.Float
+        Me.OutputDriverStatus.FormatToType = valrevexLabel.FormatType.None
         Me.OutputDriverStatus.Location = New System.Drawing.Point(212, 104)
         Me.OutputDriverStatus.Name = "OutputDriverStatus"
         Me.OutputDriverStatus.Size = New System.Drawing.Size(80, 21)
@@ -1021,7 +1021,7 @@ Partial Class CDR
         Me.FarLoopStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarLoopStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarLoopStatus.ForeColor = System.Drawing.Color.Black
-        Me.FarLoopStatus.FormatToType = valrevexLabel.FormatType.Float
+        Me.FarLoopStatus.FormatToType = valrevexLabel.FormatType.None
         Me.FarLoopStatus.Location = New System.Drawing.Point(104, 104)
         Me.FarLoopStatus.Name = "FarLoopStatus"
         Me.FarLoopStatus.Size = New System.Drawing.Size(80, 21)
@@ -1038,7 +1038,7 @@ Partial Class CDR
         Me.KeyingLoopStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.KeyingLoopStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.KeyingLoopStatus.ForeColor = System.Drawing.Color.Black
-        Me.KeyingLoopStatus.FormatToType = valrevexLabel.FormatType.Float
+        Me.KeyingLoopStatus.FormatToType = valrevexLabel.FormatType.None
         Me.KeyingLoopStatus.Location = New System.Drawing.Point(104, 43)
         Me.KeyingLoopStatus.Name = "KeyingLoopStatus"
         Me.KeyingLoopStatus.Size = New System.Drawing.Size(80, 21)
@@ -1099,7 +1099,7 @@ Partial Class CDR
         Me.FetStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FetStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FetStatus.ForeColor = System.Drawing.Color.Black
-        Me.FetStatus.FormatToType = valrevexLabel.FormatType.Float
+        Me.FetStatus.FormatToType = valrevexLabel.FormatType.None
         Me.FetStatus.Location = New System.Drawing.Point(320, 104)
         Me.FetStatus.Name = "FetStatus"
         Me.FetStatus.Size = New System.Drawing.Size(120, 21)
@@ -1160,7 +1160,7 @@ Partial Class CDR
         Me.RelayType.BackColor = System.Drawing.SystemColors.Window
         Me.RelayType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RelayType.ForeColor = System.Drawing.Color.Black
-        Me.RelayType.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.RelayType.FormatToType = valrevexComboBox.FormatType.None
         Me.RelayType.ItemHeight = 13
         Me.RelayType.Location = New System.Drawing.Point(160, 16)
         Me.RelayType.MaxDropDownItems = 15
@@ -1210,7 +1210,7 @@ Partial Class CDR
         Me.InitialCircuitFailAction.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InitialCircuitFailAction.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InitialCircuitFailAction.ForeColor = System.Drawing.Color.Black
-        Me.InitialCircuitFailAction.FormatToType = valrevexLabel.FormatType.Float
+        Me.InitialCircuitFailAction.FormatToType = valrevexLabel.FormatType.None
         Me.InitialCircuitFailAction.Location = New System.Drawing.Point(112, 40)
         Me.InitialCircuitFailAction.Name = "InitialCircuitFailAction"
         Me.InitialCircuitFailAction.Size = New System.Drawing.Size(90, 21)
@@ -1227,7 +1227,7 @@ Partial Class CDR
         Me.CircuitFailAction.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CircuitFailAction.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CircuitFailAction.ForeColor = System.Drawing.Color.Black
-        Me.CircuitFailAction.FormatToType = valrevexLabel.FormatType.Float
+        Me.CircuitFailAction.FormatToType = valrevexLabel.FormatType.None
         Me.CircuitFailAction.Location = New System.Drawing.Point(112, 84)
         Me.CircuitFailAction.Name = "CircuitFailAction"
         Me.CircuitFailAction.Size = New System.Drawing.Size(90, 21)
@@ -1243,7 +1243,7 @@ Partial Class CDR
         Me.ProtDelay.BackColor = System.Drawing.SystemColors.Window
         Me.ProtDelay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ProtDelay.ForeColor = System.Drawing.Color.Black
-        Me.ProtDelay.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.ProtDelay.FormatToType = valrevexComboBox.FormatType.None
         Me.ProtDelay.ItemHeight = 13
         Me.ProtDelay.Location = New System.Drawing.Point(112, 62)
         Me.ProtDelay.MaxDropDownItems = 15
@@ -1262,7 +1262,7 @@ Partial Class CDR
         Me.ProtMode.BackColor = System.Drawing.SystemColors.Window
         Me.ProtMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ProtMode.ForeColor = System.Drawing.Color.Black
-        Me.ProtMode.FormatToType = valrevexComboBox.FormatType.[String]
+        Me.ProtMode.FormatToType = valrevexComboBox.FormatType.None
         Me.ProtMode.ItemHeight = 13
         Me.ProtMode.Location = New System.Drawing.Point(112, 18)
         Me.ProtMode.MaxDropDownItems = 15

@@ -349,7 +349,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
     ''' Chooses between showing the reported number and the AIS alarm indicator, based on the value
     ''' in ActualBC96.
     ''' </summary>
-    Private Sub ActualBC96_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActualBC96.ValueChanged
+    Private Sub ActualBC96_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActualBC96.TextChanged
         '**** The Value sent to call this sub is always an integer ****
         Try
 

@@ -183,7 +183,7 @@ Partial Public Class CIO
         Me.CctDelay16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay16.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay16.ItemHeight = 13
         Me.CctDelay16.Location = New System.Drawing.Point(308, 356)
         Me.CctDelay16.MaxDropDownItems = 15
@@ -205,7 +205,7 @@ Partial Public Class CIO
         Me.CctDelay15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay15.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay15.ItemHeight = 13
         Me.CctDelay15.Location = New System.Drawing.Point(308, 335)
         Me.CctDelay15.MaxDropDownItems = 15
@@ -227,7 +227,7 @@ Partial Public Class CIO
         Me.CctDelay14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay14.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay14.ItemHeight = 13
         Me.CctDelay14.Location = New System.Drawing.Point(308, 314)
         Me.CctDelay14.MaxDropDownItems = 15
@@ -249,7 +249,7 @@ Partial Public Class CIO
         Me.CctDelay13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay13.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay13.ItemHeight = 13
         Me.CctDelay13.Location = New System.Drawing.Point(308, 293)
         Me.CctDelay13.MaxDropDownItems = 15
@@ -271,7 +271,7 @@ Partial Public Class CIO
         Me.CctDelay12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay12.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay12.ItemHeight = 13
         Me.CctDelay12.Location = New System.Drawing.Point(308, 268)
         Me.CctDelay12.MaxDropDownItems = 15
@@ -293,7 +293,7 @@ Partial Public Class CIO
         Me.CctDelay11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay11.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay11.ItemHeight = 13
         Me.CctDelay11.Location = New System.Drawing.Point(308, 247)
         Me.CctDelay11.MaxDropDownItems = 15
@@ -315,7 +315,7 @@ Partial Public Class CIO
         Me.CctDelay10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay10.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay10.ItemHeight = 13
         Me.CctDelay10.Location = New System.Drawing.Point(308, 226)
         Me.CctDelay10.MaxDropDownItems = 15
@@ -337,7 +337,7 @@ Partial Public Class CIO
         Me.CctDelay9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay9.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay9.ItemHeight = 13
         Me.CctDelay9.Location = New System.Drawing.Point(308, 205)
         Me.CctDelay9.MaxDropDownItems = 15
@@ -359,7 +359,7 @@ Partial Public Class CIO
         Me.CctDelay8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay8.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay8.ItemHeight = 13
         Me.CctDelay8.Location = New System.Drawing.Point(308, 180)
         Me.CctDelay8.MaxDropDownItems = 15
@@ -381,7 +381,7 @@ Partial Public Class CIO
         Me.CctDelay7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay7.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay7.ItemHeight = 13
         Me.CctDelay7.Location = New System.Drawing.Point(308, 159)
         Me.CctDelay7.MaxDropDownItems = 15
@@ -403,7 +403,7 @@ Partial Public Class CIO
         Me.CctDelay6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay6.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay6.ItemHeight = 13
         Me.CctDelay6.Location = New System.Drawing.Point(308, 138)
         Me.CctDelay6.MaxDropDownItems = 15
@@ -425,7 +425,7 @@ Partial Public Class CIO
         Me.CctDelay5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay5.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay5.ItemHeight = 13
         Me.CctDelay5.Location = New System.Drawing.Point(308, 117)
         Me.CctDelay5.MaxDropDownItems = 15
@@ -447,7 +447,7 @@ Partial Public Class CIO
         Me.CctDelay4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay4.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay4.ItemHeight = 13
         Me.CctDelay4.Location = New System.Drawing.Point(308, 92)
         Me.CctDelay4.MaxDropDownItems = 15
@@ -469,7 +469,7 @@ Partial Public Class CIO
         Me.CctDelay3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay3.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay3.ItemHeight = 13
         Me.CctDelay3.Location = New System.Drawing.Point(308, 71)
         Me.CctDelay3.MaxDropDownItems = 15
@@ -491,7 +491,7 @@ Partial Public Class CIO
         Me.CctDelay2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay2.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay2.ItemHeight = 13
         Me.CctDelay2.Location = New System.Drawing.Point(308, 50)
         Me.CctDelay2.MaxDropDownItems = 15
@@ -513,7 +513,7 @@ Partial Public Class CIO
         Me.CctDelay1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelay1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelay1.ForeColor = System.Drawing.Color.Black
-        Me.CctDelay1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.d
+        Me.CctDelay1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctDelay1.ItemHeight = 13
         Me.CctDelay1.Location = New System.Drawing.Point(308, 29)
         Me.CctDelay1.MaxDropDownItems = 15
@@ -534,7 +534,7 @@ Partial Public Class CIO
         Me.InputStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus3.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus3.Location = New System.Drawing.Point(244, 71)
         Me.InputStatus3.Name = "InputStatus3"
         Me.InputStatus3.Size = New System.Drawing.Size(54, 21)
@@ -553,7 +553,7 @@ Partial Public Class CIO
         Me.InputStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus4.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus4.Location = New System.Drawing.Point(244, 92)
         Me.InputStatus4.Name = "InputStatus4"
         Me.InputStatus4.Size = New System.Drawing.Size(54, 21)
@@ -572,7 +572,7 @@ Partial Public Class CIO
         Me.InputStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus5.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus5.Location = New System.Drawing.Point(244, 117)
         Me.InputStatus5.Name = "InputStatus5"
         Me.InputStatus5.Size = New System.Drawing.Size(54, 21)
@@ -591,7 +591,7 @@ Partial Public Class CIO
         Me.InputStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus6.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus6.Location = New System.Drawing.Point(244, 138)
         Me.InputStatus6.Name = "InputStatus6"
         Me.InputStatus6.Size = New System.Drawing.Size(54, 21)
@@ -610,7 +610,7 @@ Partial Public Class CIO
         Me.InputStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus7.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus7.Location = New System.Drawing.Point(244, 159)
         Me.InputStatus7.Name = "InputStatus7"
         Me.InputStatus7.Size = New System.Drawing.Size(54, 21)
@@ -629,7 +629,7 @@ Partial Public Class CIO
         Me.InputStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus8.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus8.Location = New System.Drawing.Point(244, 180)
         Me.InputStatus8.Name = "InputStatus8"
         Me.InputStatus8.Size = New System.Drawing.Size(54, 21)
@@ -648,7 +648,7 @@ Partial Public Class CIO
         Me.InputStatus9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus9.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus9.Location = New System.Drawing.Point(244, 205)
         Me.InputStatus9.Name = "InputStatus9"
         Me.InputStatus9.Size = New System.Drawing.Size(54, 21)
@@ -667,7 +667,7 @@ Partial Public Class CIO
         Me.InputStatus10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus10.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus10.Location = New System.Drawing.Point(244, 226)
         Me.InputStatus10.Name = "InputStatus10"
         Me.InputStatus10.Size = New System.Drawing.Size(54, 21)
@@ -686,7 +686,7 @@ Partial Public Class CIO
         Me.InputStatus11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus11.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus11.Location = New System.Drawing.Point(244, 247)
         Me.InputStatus11.Name = "InputStatus11"
         Me.InputStatus11.Size = New System.Drawing.Size(54, 21)
@@ -705,7 +705,7 @@ Partial Public Class CIO
         Me.InputStatus12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus12.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus12.Location = New System.Drawing.Point(244, 268)
         Me.InputStatus12.Name = "InputStatus12"
         Me.InputStatus12.Size = New System.Drawing.Size(54, 21)
@@ -724,7 +724,7 @@ Partial Public Class CIO
         Me.InputStatus13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus13.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus13.Location = New System.Drawing.Point(244, 293)
         Me.InputStatus13.Name = "InputStatus13"
         Me.InputStatus13.Size = New System.Drawing.Size(54, 21)
@@ -743,7 +743,7 @@ Partial Public Class CIO
         Me.InputStatus14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus14.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus14.Location = New System.Drawing.Point(244, 314)
         Me.InputStatus14.Name = "InputStatus14"
         Me.InputStatus14.Size = New System.Drawing.Size(54, 21)
@@ -762,7 +762,7 @@ Partial Public Class CIO
         Me.InputStatus15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus15.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus15.Location = New System.Drawing.Point(244, 335)
         Me.InputStatus15.Name = "InputStatus15"
         Me.InputStatus15.Size = New System.Drawing.Size(54, 21)
@@ -781,7 +781,7 @@ Partial Public Class CIO
         Me.InputStatus16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus16.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus16.Location = New System.Drawing.Point(244, 356)
         Me.InputStatus16.Name = "InputStatus16"
         Me.InputStatus16.Size = New System.Drawing.Size(54, 21)
@@ -800,7 +800,7 @@ Partial Public Class CIO
         Me.InputStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus2.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus2.Location = New System.Drawing.Point(244, 50)
         Me.InputStatus2.Name = "InputStatus2"
         Me.InputStatus2.Size = New System.Drawing.Size(54, 21)
@@ -819,7 +819,7 @@ Partial Public Class CIO
         Me.InputStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputStatus1.ForeColor = System.Drawing.Color.Black
-        Me.InputStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.d
+        Me.InputStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InputStatus1.Location = New System.Drawing.Point(244, 29)
         Me.InputStatus1.Name = "InputStatus1"
         Me.InputStatus1.Size = New System.Drawing.Size(54, 21)

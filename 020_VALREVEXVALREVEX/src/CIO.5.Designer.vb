@@ -21,7 +21,7 @@ Partial Public Class CIO
         Me.ExtInput13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput13.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput13.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput13.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput13.Location = New System.Drawing.Point(56, 293)
         Me.ExtInput13.Name = "ExtInput13"
         Me.ExtInput13.Size = New System.Drawing.Size(54, 21)
@@ -40,7 +40,7 @@ Partial Public Class CIO
         Me.ExtInput14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput14.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput14.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput14.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput14.Location = New System.Drawing.Point(56, 314)
         Me.ExtInput14.Name = "ExtInput14"
         Me.ExtInput14.Size = New System.Drawing.Size(54, 21)
@@ -59,7 +59,7 @@ Partial Public Class CIO
         Me.ExtInput15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput15.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput15.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput15.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput15.Location = New System.Drawing.Point(56, 335)
         Me.ExtInput15.Name = "ExtInput15"
         Me.ExtInput15.Size = New System.Drawing.Size(54, 21)
@@ -78,7 +78,7 @@ Partial Public Class CIO
         Me.ExtInput16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput16.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput16.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput16.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput16.Location = New System.Drawing.Point(56, 356)
         Me.ExtInput16.Name = "ExtInput16"
         Me.ExtInput16.Size = New System.Drawing.Size(54, 21)
@@ -97,7 +97,7 @@ Partial Public Class CIO
         Me.ExtInput2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput2.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput2.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput2.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput2.Location = New System.Drawing.Point(56, 50)
         Me.ExtInput2.Name = "ExtInput2"
         Me.ExtInput2.Size = New System.Drawing.Size(54, 21)
@@ -116,7 +116,7 @@ Partial Public Class CIO
         Me.ExtInput1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput1.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput1.FormatToType = valrevexObjects.valrevexLabel.FormatType.Undefined
+        Me.ExtInput1.FormatToType = valrevexObjects.valrevexLabel.FormatType.None
         Me.ExtInput1.Location = New System.Drawing.Point(56, 29)
         Me.ExtInput1.Name = "ExtInput1"
         Me.ExtInput1.Size = New System.Drawing.Size(54, 21)
@@ -541,7 +541,7 @@ Partial Public Class CIO
         Me.CctFailMode16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode16.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode16.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode16.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode16.ItemHeight = 13
         Me.CctFailMode16.Location = New System.Drawing.Point(336, 356)
         Me.CctFailMode16.MaxDropDownItems = 15
@@ -563,7 +563,7 @@ Partial Public Class CIO
         Me.CctFailMode15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode15.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode15.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode15.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode15.ItemHeight = 13
         Me.CctFailMode15.Location = New System.Drawing.Point(336, 335)
         Me.CctFailMode15.MaxDropDownItems = 15
@@ -585,7 +585,7 @@ Partial Public Class CIO
         Me.CctFailMode14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode14.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode14.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode14.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode14.ItemHeight = 13
         Me.CctFailMode14.Location = New System.Drawing.Point(336, 314)
         Me.CctFailMode14.MaxDropDownItems = 15
@@ -607,7 +607,7 @@ Partial Public Class CIO
         Me.CctFailMode13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode13.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode13.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode13.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode13.ItemHeight = 13
         Me.CctFailMode13.Location = New System.Drawing.Point(336, 293)
         Me.CctFailMode13.MaxDropDownItems = 15
@@ -629,7 +629,7 @@ Partial Public Class CIO
         Me.CctFailMode12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode12.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode12.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode12.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode12.ItemHeight = 13
         Me.CctFailMode12.Location = New System.Drawing.Point(336, 268)
         Me.CctFailMode12.MaxDropDownItems = 15
@@ -651,7 +651,7 @@ Partial Public Class CIO
         Me.CctFailMode11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode11.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode11.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode11.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode11.ItemHeight = 13
         Me.CctFailMode11.Location = New System.Drawing.Point(336, 247)
         Me.CctFailMode11.MaxDropDownItems = 15
@@ -673,7 +673,7 @@ Partial Public Class CIO
         Me.CctFailMode10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode10.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode10.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode10.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode10.ItemHeight = 13
         Me.CctFailMode10.Location = New System.Drawing.Point(336, 226)
         Me.CctFailMode10.MaxDropDownItems = 15
@@ -695,7 +695,7 @@ Partial Public Class CIO
         Me.CctFailMode9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode9.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode9.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode9.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode9.ItemHeight = 13
         Me.CctFailMode9.Location = New System.Drawing.Point(336, 205)
         Me.CctFailMode9.MaxDropDownItems = 15
@@ -717,7 +717,7 @@ Partial Public Class CIO
         Me.CctFailMode8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode8.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode8.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode8.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode8.ItemHeight = 13
         Me.CctFailMode8.Location = New System.Drawing.Point(336, 180)
         Me.CctFailMode8.MaxDropDownItems = 15
@@ -739,7 +739,7 @@ Partial Public Class CIO
         Me.CctFailMode7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode7.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode7.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode7.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode7.ItemHeight = 13
         Me.CctFailMode7.Location = New System.Drawing.Point(336, 159)
         Me.CctFailMode7.MaxDropDownItems = 15
@@ -761,7 +761,7 @@ Partial Public Class CIO
         Me.CctFailMode6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode6.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode6.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode6.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode6.ItemHeight = 13
         Me.CctFailMode6.Location = New System.Drawing.Point(336, 138)
         Me.CctFailMode6.MaxDropDownItems = 15
@@ -783,7 +783,7 @@ Partial Public Class CIO
         Me.CctFailMode5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode5.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode5.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode5.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode5.ItemHeight = 13
         Me.CctFailMode5.Location = New System.Drawing.Point(336, 117)
         Me.CctFailMode5.MaxDropDownItems = 15
@@ -805,7 +805,7 @@ Partial Public Class CIO
         Me.CctFailMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode4.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode4.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode4.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode4.ItemHeight = 13
         Me.CctFailMode4.Location = New System.Drawing.Point(336, 92)
         Me.CctFailMode4.MaxDropDownItems = 15
@@ -827,7 +827,7 @@ Partial Public Class CIO
         Me.CctFailMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode3.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode3.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode3.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode3.ItemHeight = 13
         Me.CctFailMode3.Location = New System.Drawing.Point(336, 71)
         Me.CctFailMode3.MaxDropDownItems = 15
@@ -849,7 +849,7 @@ Partial Public Class CIO
         Me.CctFailMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctFailMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctFailMode2.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode2.FormatToType = valrevexObjects.valrevexComboBox.FormatType.undefined
+        Me.CctFailMode2.FormatToType = valrevexObjects.valrevexComboBox.FormatType.None
         Me.CctFailMode2.ItemHeight = 13
         Me.CctFailMode2.Location = New System.Drawing.Point(336, 50)
         Me.CctFailMode2.MaxDropDownItems = 15

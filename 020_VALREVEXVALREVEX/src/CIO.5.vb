@@ -15,7 +15,7 @@ Partial Public Class CIO
         Me.XmtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus3.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus3.Location = New System.Drawing.Point(384, 71)
         Me.XmtStatus3.Name = "XmtStatus3"
         Me.XmtStatus3.Size = New System.Drawing.Size(54, 21)
@@ -34,7 +34,7 @@ Partial Public Class CIO
         Me.XmtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus4.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus4.Location = New System.Drawing.Point(384, 92)
         Me.XmtStatus4.Name = "XmtStatus4"
         Me.XmtStatus4.Size = New System.Drawing.Size(54, 21)
@@ -53,7 +53,7 @@ Partial Public Class CIO
         Me.XmtStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus5.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus5.Location = New System.Drawing.Point(384, 117)
         Me.XmtStatus5.Name = "XmtStatus5"
         Me.XmtStatus5.Size = New System.Drawing.Size(54, 21)
@@ -72,7 +72,7 @@ Partial Public Class CIO
         Me.XmtStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus6.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus6.Location = New System.Drawing.Point(384, 138)
         Me.XmtStatus6.Name = "XmtStatus6"
         Me.XmtStatus6.Size = New System.Drawing.Size(54, 21)
@@ -91,7 +91,7 @@ Partial Public Class CIO
         Me.XmtStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus7.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus7.Location = New System.Drawing.Point(384, 159)
         Me.XmtStatus7.Name = "XmtStatus7"
         Me.XmtStatus7.Size = New System.Drawing.Size(54, 21)
@@ -110,7 +110,7 @@ Partial Public Class CIO
         Me.XmtStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus8.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus8.Location = New System.Drawing.Point(384, 180)
         Me.XmtStatus8.Name = "XmtStatus8"
         Me.XmtStatus8.Size = New System.Drawing.Size(54, 21)
@@ -129,7 +129,7 @@ Partial Public Class CIO
         Me.XmtStatus9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus9.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus9.Location = New System.Drawing.Point(384, 205)
         Me.XmtStatus9.Name = "XmtStatus9"
         Me.XmtStatus9.Size = New System.Drawing.Size(54, 21)
@@ -148,7 +148,7 @@ Partial Public Class CIO
         Me.XmtStatus10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus10.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus10.Location = New System.Drawing.Point(384, 226)
         Me.XmtStatus10.Name = "XmtStatus10"
         Me.XmtStatus10.Size = New System.Drawing.Size(54, 21)
@@ -167,7 +167,7 @@ Partial Public Class CIO
         Me.XmtStatus11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus11.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus11.Location = New System.Drawing.Point(384, 247)
         Me.XmtStatus11.Name = "XmtStatus11"
         Me.XmtStatus11.Size = New System.Drawing.Size(54, 21)
@@ -186,7 +186,7 @@ Partial Public Class CIO
         Me.XmtStatus12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus12.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus12.Location = New System.Drawing.Point(384, 268)
         Me.XmtStatus12.Name = "XmtStatus12"
         Me.XmtStatus12.Size = New System.Drawing.Size(54, 21)
@@ -205,7 +205,7 @@ Partial Public Class CIO
         Me.XmtStatus13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus13.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus13.Location = New System.Drawing.Point(384, 293)
         Me.XmtStatus13.Name = "XmtStatus13"
         Me.XmtStatus13.Size = New System.Drawing.Size(54, 21)
@@ -224,7 +224,7 @@ Partial Public Class CIO
         Me.XmtStatus14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus14.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus14.Location = New System.Drawing.Point(384, 314)
         Me.XmtStatus14.Name = "XmtStatus14"
         Me.XmtStatus14.Size = New System.Drawing.Size(54, 21)
@@ -243,7 +243,7 @@ Partial Public Class CIO
         Me.XmtStatus15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus15.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus15.Location = New System.Drawing.Point(384, 335)
         Me.XmtStatus15.Name = "XmtStatus15"
         Me.XmtStatus15.Size = New System.Drawing.Size(54, 21)
@@ -262,7 +262,7 @@ Partial Public Class CIO
         Me.XmtStatus16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus16.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus16.Location = New System.Drawing.Point(384, 356)
         Me.XmtStatus16.Name = "XmtStatus16"
         Me.XmtStatus16.Size = New System.Drawing.Size(54, 21)
@@ -281,7 +281,7 @@ Partial Public Class CIO
         Me.XmtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus2.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus2.Location = New System.Drawing.Point(384, 50)
         Me.XmtStatus2.Name = "XmtStatus2"
         Me.XmtStatus2.Size = New System.Drawing.Size(54, 21)
@@ -300,7 +300,7 @@ Partial Public Class CIO
         Me.XmtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus1.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.XmtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtStatus1.Location = New System.Drawing.Point(384, 29)
         Me.XmtStatus1.Name = "XmtStatus1"
         Me.XmtStatus1.Size = New System.Drawing.Size(54, 21)
@@ -330,7 +330,7 @@ Partial Public Class CIO
         Me.CctForce16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce16.ForeColor = System.Drawing.Color.Black
-        Me.CctForce16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce16.ItemHeight = 13
         Me.CctForce16.Location = New System.Drawing.Point(120, 356)
         Me.CctForce16.MaxDropDownItems = 15
@@ -351,7 +351,7 @@ Partial Public Class CIO
         Me.CctForce15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce15.ForeColor = System.Drawing.Color.Black
-        Me.CctForce15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce15.ItemHeight = 13
         Me.CctForce15.Location = New System.Drawing.Point(120, 335)
         Me.CctForce15.MaxDropDownItems = 15
@@ -372,7 +372,7 @@ Partial Public Class CIO
         Me.CctForce14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce14.ForeColor = System.Drawing.Color.Black
-        Me.CctForce14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce14.ItemHeight = 13
         Me.CctForce14.Location = New System.Drawing.Point(120, 314)
         Me.CctForce14.MaxDropDownItems = 15
@@ -393,7 +393,7 @@ Partial Public Class CIO
         Me.CctForce13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce13.ForeColor = System.Drawing.Color.Black
-        Me.CctForce13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce13.ItemHeight = 13
         Me.CctForce13.Location = New System.Drawing.Point(120, 293)
         Me.CctForce13.MaxDropDownItems = 15
@@ -414,7 +414,7 @@ Partial Public Class CIO
         Me.CctForce12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce12.ForeColor = System.Drawing.Color.Black
-        Me.CctForce12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce12.ItemHeight = 13
         Me.CctForce12.Location = New System.Drawing.Point(120, 268)
         Me.CctForce12.MaxDropDownItems = 15
@@ -435,7 +435,7 @@ Partial Public Class CIO
         Me.CctForce11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce11.ForeColor = System.Drawing.Color.Black
-        Me.CctForce11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce11.ItemHeight = 13
         Me.CctForce11.Location = New System.Drawing.Point(120, 247)
         Me.CctForce11.MaxDropDownItems = 15
@@ -456,7 +456,7 @@ Partial Public Class CIO
         Me.CctForce10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce10.ForeColor = System.Drawing.Color.Black
-        Me.CctForce10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce10.ItemHeight = 13
         Me.CctForce10.Location = New System.Drawing.Point(120, 226)
         Me.CctForce10.MaxDropDownItems = 15
@@ -477,7 +477,7 @@ Partial Public Class CIO
         Me.CctForce9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce9.ForeColor = System.Drawing.Color.Black
-        Me.CctForce9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce9.ItemHeight = 13
         Me.CctForce9.Location = New System.Drawing.Point(120, 205)
         Me.CctForce9.MaxDropDownItems = 15
@@ -498,7 +498,7 @@ Partial Public Class CIO
         Me.CctForce8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce8.ForeColor = System.Drawing.Color.Black
-        Me.CctForce8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce8.ItemHeight = 13
         Me.CctForce8.Location = New System.Drawing.Point(120, 180)
         Me.CctForce8.MaxDropDownItems = 15
@@ -519,7 +519,7 @@ Partial Public Class CIO
         Me.CctForce7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce7.ForeColor = System.Drawing.Color.Black
-        Me.CctForce7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce7.ItemHeight = 13
         Me.CctForce7.Location = New System.Drawing.Point(120, 159)
         Me.CctForce7.MaxDropDownItems = 15
@@ -540,7 +540,7 @@ Partial Public Class CIO
         Me.CctForce6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce6.ForeColor = System.Drawing.Color.Black
-        Me.CctForce6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce6.ItemHeight = 13
         Me.CctForce6.Location = New System.Drawing.Point(120, 138)
         Me.CctForce6.MaxDropDownItems = 15
@@ -561,7 +561,7 @@ Partial Public Class CIO
         Me.CctForce5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce5.ForeColor = System.Drawing.Color.Black
-        Me.CctForce5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce5.ItemHeight = 13
         Me.CctForce5.Location = New System.Drawing.Point(120, 117)
         Me.CctForce5.MaxDropDownItems = 15
@@ -582,7 +582,7 @@ Partial Public Class CIO
         Me.CctForce4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce4.ForeColor = System.Drawing.Color.Black
-        Me.CctForce4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce4.ItemHeight = 13
         Me.CctForce4.Location = New System.Drawing.Point(120, 92)
         Me.CctForce4.MaxDropDownItems = 15
@@ -603,7 +603,7 @@ Partial Public Class CIO
         Me.CctForce3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce3.ForeColor = System.Drawing.Color.Black
-        Me.CctForce3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce3.ItemHeight = 13
         Me.CctForce3.Location = New System.Drawing.Point(120, 71)
         Me.CctForce3.MaxDropDownItems = 15
@@ -624,7 +624,7 @@ Partial Public Class CIO
         Me.CctForce2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce2.ForeColor = System.Drawing.Color.Black
-        Me.CctForce2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce2.ItemHeight = 13
         Me.CctForce2.Location = New System.Drawing.Point(120, 50)
         Me.CctForce2.MaxDropDownItems = 15
@@ -645,7 +645,7 @@ Partial Public Class CIO
         Me.CctForce1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForce1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForce1.ForeColor = System.Drawing.Color.Black
-        Me.CctForce1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Amperes
+        Me.CctForce1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForce1.ItemHeight = 13
         Me.CctForce1.Location = New System.Drawing.Point(120, 29)
         Me.CctForce1.MaxDropDownItems = 15
@@ -677,7 +677,7 @@ Partial Public Class CIO
         Me.ExtInput3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput3.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput3.Location = New System.Drawing.Point(56, 71)
         Me.ExtInput3.Name = "ExtInput3"
         Me.ExtInput3.Size = New System.Drawing.Size(54, 21)
@@ -696,7 +696,7 @@ Partial Public Class CIO
         Me.ExtInput4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput4.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput4.Location = New System.Drawing.Point(56, 92)
         Me.ExtInput4.Name = "ExtInput4"
         Me.ExtInput4.Size = New System.Drawing.Size(54, 21)
@@ -715,7 +715,7 @@ Partial Public Class CIO
         Me.ExtInput5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput5.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput5.Location = New System.Drawing.Point(56, 117)
         Me.ExtInput5.Name = "ExtInput5"
         Me.ExtInput5.Size = New System.Drawing.Size(54, 21)
@@ -734,7 +734,7 @@ Partial Public Class CIO
         Me.ExtInput6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput6.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput6.Location = New System.Drawing.Point(56, 138)
         Me.ExtInput6.Name = "ExtInput6"
         Me.ExtInput6.Size = New System.Drawing.Size(54, 21)
@@ -753,7 +753,7 @@ Partial Public Class CIO
         Me.ExtInput7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput7.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput7.Location = New System.Drawing.Point(56, 159)
         Me.ExtInput7.Name = "ExtInput7"
         Me.ExtInput7.Size = New System.Drawing.Size(54, 21)
@@ -772,7 +772,7 @@ Partial Public Class CIO
         Me.ExtInput8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput8.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput8.Location = New System.Drawing.Point(56, 180)
         Me.ExtInput8.Name = "ExtInput8"
         Me.ExtInput8.Size = New System.Drawing.Size(54, 21)
@@ -791,7 +791,7 @@ Partial Public Class CIO
         Me.ExtInput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput9.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput9.Location = New System.Drawing.Point(56, 205)
         Me.ExtInput9.Name = "ExtInput9"
         Me.ExtInput9.Size = New System.Drawing.Size(54, 21)
@@ -810,7 +810,7 @@ Partial Public Class CIO
         Me.ExtInput10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput10.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput10.Location = New System.Drawing.Point(56, 226)
         Me.ExtInput10.Name = "ExtInput10"
         Me.ExtInput10.Size = New System.Drawing.Size(54, 21)
@@ -829,7 +829,7 @@ Partial Public Class CIO
         Me.ExtInput11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput11.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ExtInput11.Location = New System.Drawing.Point(56, 247)
         Me.ExtInput11.Name = "ExtInput11"
         Me.ExtInput11.Size = New System.Drawing.Size(54, 21)
@@ -848,7 +848,7 @@ Partial Public Class CIO
         Me.ExtInput12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput12.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.Ampere
+        Me.ExtInput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
 
     End Sub
 

@@ -8,7 +8,7 @@ Partial Class CIO
     Private Sub InitializeComponentPart6()
         'CctFailMode1
         Me.CctFailMode1.ForeColor = System.Drawing.Color.Black
-        Me.CctFailMode1.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctFailMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.CctFailMode1.ItemHeight = 13
         Me.CctFailMode1.Location = New System.Drawing.Point(336, 29)
         Me.CctFailMode1.MaxDropDownItems = 15
@@ -300,7 +300,7 @@ Partial Class CIO
         Me.CctDelayOut16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut16.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut16.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut16.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut16.ItemHeight = 13
         Me.CctDelayOut16.Location = New System.Drawing.Point(128, 356)
         Me.CctDelayOut16.MaxDropDownItems = 15
@@ -322,7 +322,7 @@ Partial Class CIO
         Me.CctDelayOut15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut15.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut15.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut15.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut15.ItemHeight = 13
         Me.CctDelayOut15.Location = New System.Drawing.Point(128, 335)
         Me.CctDelayOut15.MaxDropDownItems = 15
@@ -344,7 +344,7 @@ Partial Class CIO
         Me.CctDelayOut14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut14.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut14.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut14.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut14.ItemHeight = 13
         Me.CctDelayOut14.Location = New System.Drawing.Point(128, 314)
         Me.CctDelayOut14.MaxDropDownItems = 15
@@ -366,7 +366,7 @@ Partial Class CIO
         Me.CctDelayOut13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut13.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut13.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut13.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut13.ItemHeight = 13
         Me.CctDelayOut13.Location = New System.Drawing.Point(128, 293)
         Me.CctDelayOut13.MaxDropDownItems = 15
@@ -388,7 +388,7 @@ Partial Class CIO
         Me.CctDelayOut12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut12.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut12.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut12.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut12.ItemHeight = 13
         Me.CctDelayOut12.Location = New System.Drawing.Point(128, 268)
         Me.CctDelayOut12.MaxDropDownItems = 15
@@ -410,7 +410,7 @@ Partial Class CIO
         Me.CctDelayOut11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut11.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut11.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut11.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut11.ItemHeight = 13
         Me.CctDelayOut11.Location = New System.Drawing.Point(128, 247)
         Me.CctDelayOut11.MaxDropDownItems = 15
@@ -432,7 +432,7 @@ Partial Class CIO
         Me.CctDelayOut10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut10.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut10.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut10.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut10.ItemHeight = 13
         Me.CctDelayOut10.Location = New System.Drawing.Point(128, 226)
         Me.CctDelayOut10.MaxDropDownItems = 15
@@ -454,7 +454,7 @@ Partial Class CIO
         Me.CctDelayOut9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut9.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut9.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut9.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut9.ItemHeight = 13
         Me.CctDelayOut9.Location = New System.Drawing.Point(128, 205)
         Me.CctDelayOut9.MaxDropDownItems = 15
@@ -476,7 +476,7 @@ Partial Class CIO
         Me.CctDelayOut8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut8.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut8.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut8.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut8.ItemHeight = 13
         Me.CctDelayOut8.Location = New System.Drawing.Point(128, 180)
         Me.CctDelayOut8.MaxDropDownItems = 15
@@ -498,7 +498,7 @@ Partial Class CIO
         Me.CctDelayOut7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut7.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut7.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut7.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut7.ItemHeight = 13
         Me.CctDelayOut7.Location = New System.Drawing.Point(128, 159)
         Me.CctDelayOut7.MaxDropDownItems = 15
@@ -520,7 +520,7 @@ Partial Class CIO
         Me.CctDelayOut6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut6.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut6.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut6.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut6.ItemHeight = 13
         Me.CctDelayOut6.Location = New System.Drawing.Point(128, 138)
         Me.CctDelayOut6.MaxDropDownItems = 15
@@ -542,7 +542,7 @@ Partial Class CIO
         Me.CctDelayOut5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut5.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut5.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut5.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut5.ItemHeight = 13
         Me.CctDelayOut5.Location = New System.Drawing.Point(128, 117)
         Me.CctDelayOut5.MaxDropDownItems = 15
@@ -564,7 +564,7 @@ Partial Class CIO
         Me.CctDelayOut4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut4.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut4.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut4.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut4.ItemHeight = 13
         Me.CctDelayOut4.Location = New System.Drawing.Point(128, 92)
         Me.CctDelayOut4.MaxDropDownItems = 15
@@ -586,7 +586,7 @@ Partial Class CIO
         Me.CctDelayOut3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut3.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut3.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut3.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut3.ItemHeight = 13
         Me.CctDelayOut3.Location = New System.Drawing.Point(128, 71)
         Me.CctDelayOut3.MaxDropDownItems = 15
@@ -608,7 +608,7 @@ Partial Class CIO
         Me.CctDelayOut2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut2.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut2.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut2.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut2.ItemHeight = 13
         Me.CctDelayOut2.Location = New System.Drawing.Point(128, 50)
         Me.CctDelayOut2.MaxDropDownItems = 15
@@ -630,7 +630,7 @@ Partial Class CIO
         Me.CctDelayOut1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctDelayOut1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctDelayOut1.ForeColor = System.Drawing.Color.Black
-        Me.CctDelayOut1.FormatToType = valrevexComboBox.FormatType.n_App
+        Me.CctDelayOut1.FormatToType = valrevexComboBox.FormatType.None
         Me.CctDelayOut1.ItemHeight = 13
         Me.CctDelayOut1.Location = New System.Drawing.Point(128, 29)
         Me.CctDelayOut1.MaxDropDownItems = 15
@@ -663,7 +663,7 @@ Partial Class CIO
         Me.RcvStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus3.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus3.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus3.Location = New System.Drawing.Point(56, 71)
         Me.RcvStatus3.Name = "RcvStatus3"
         Me.RcvStatus3.Size = New System.Drawing.Size(54, 21)
@@ -682,7 +682,7 @@ Partial Class CIO
         Me.RcvStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus4.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus4.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus4.Location = New System.Drawing.Point(56, 92)
         Me.RcvStatus4.Name = "RcvStatus4"
         Me.RcvStatus4.Size = New System.Drawing.Size(54, 21)
@@ -701,7 +701,7 @@ Partial Class CIO
         Me.RcvStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus5.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus5.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus5.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus5.Location = New System.Drawing.Point(56, 117)
         Me.RcvStatus5.Name = "RcvStatus5"
         Me.RcvStatus5.Size = New System.Drawing.Size(54, 21)
@@ -720,7 +720,7 @@ Partial Class CIO
         Me.RcvStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus6.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus6.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus6.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus6.Location = New System.Drawing.Point(56, 138)
         Me.RcvStatus6.Name = "RcvStatus6"
         Me.RcvStatus6.Size = New System.Drawing.Size(54, 21)
@@ -739,7 +739,7 @@ Partial Class CIO
         Me.RcvStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus7.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus7.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus7.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus7.Location = New System.Drawing.Point(56, 159)
         Me.RcvStatus7.Name = "RcvStatus7"
         Me.RcvStatus7.Size = New System.Drawing.Size(54, 21)
@@ -758,7 +758,7 @@ Partial Class CIO
         Me.RcvStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus8.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus8.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus8.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus8.Location = New System.Drawing.Point(56, 180)
         Me.RcvStatus8.Name = "RcvStatus8"
         Me.RcvStatus8.Size = New System.Drawing.Size(54, 21)
@@ -777,7 +777,7 @@ Partial Class CIO
         Me.RcvStatus9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus9.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus9.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus9.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus9.Location = New System.Drawing.Point(56, 205)
         Me.RcvStatus9.Name = "RcvStatus9"
         Me.RcvStatus9.Size = New System.Drawing.Size(54, 21)
@@ -796,7 +796,7 @@ Partial Class CIO
         Me.RcvStatus10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus10.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus10.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus10.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus10.Location = New System.Drawing.Point(56, 226)
         Me.RcvStatus10.Name = "RcvStatus10"
         Me.RcvStatus10.Size = New System.Drawing.Size(54, 21)
@@ -815,7 +815,7 @@ Partial Class CIO
         Me.RcvStatus11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus11.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus11.FormatToType = valrevexLabel.FormatType.n_App
+        Me.RcvStatus11.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus11.Location = New System.Drawing.Point(56, 247)
         Me.RcvStatus11.Name = "RcvStatus11"
         Me.RcvStatus11.Size = New System.Drawing.Size(54, 21)

@@ -10,7 +10,7 @@ Partial Public Class CIO
         '
         Me.RcvStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus12.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus12.Location = New System.Drawing.Point(56, 268)
         Me.RcvStatus12.Name = "RcvStatus12"
         Me.RcvStatus12.Size = New System.Drawing.Size(54, 21)
@@ -29,7 +29,7 @@ Partial Public Class CIO
         Me.RcvStatus13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus13.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus13.Location = New System.Drawing.Point(56, 293)
         Me.RcvStatus13.Name = "RcvStatus13"
         Me.RcvStatus13.Size = New System.Drawing.Size(54, 21)
@@ -48,7 +48,7 @@ Partial Public Class CIO
         Me.RcvStatus14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus14.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus14.Location = New System.Drawing.Point(56, 314)
         Me.RcvStatus14.Name = "RcvStatus14"
         Me.RcvStatus14.Size = New System.Drawing.Size(54, 21)
@@ -67,7 +67,7 @@ Partial Public Class CIO
         Me.RcvStatus15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus15.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus15.Location = New System.Drawing.Point(56, 335)
         Me.RcvStatus15.Name = "RcvStatus15"
         Me.RcvStatus15.Size = New System.Drawing.Size(54, 21)
@@ -86,7 +86,7 @@ Partial Public Class CIO
         Me.RcvStatus16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus16.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus16.Location = New System.Drawing.Point(56, 356)
         Me.RcvStatus16.Name = "RcvStatus16"
         Me.RcvStatus16.Size = New System.Drawing.Size(54, 21)
@@ -105,7 +105,7 @@ Partial Public Class CIO
         Me.RcvStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus2.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus2.Location = New System.Drawing.Point(56, 50)
         Me.RcvStatus2.Name = "RcvStatus2"
         Me.RcvStatus2.Size = New System.Drawing.Size(54, 21)
@@ -124,7 +124,7 @@ Partial Public Class CIO
         Me.RcvStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus1.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.RcvStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvStatus1.Location = New System.Drawing.Point(56, 29)
         Me.RcvStatus1.Name = "RcvStatus1"
         Me.RcvStatus1.Size = New System.Drawing.Size(54, 21)
@@ -142,7 +142,7 @@ Partial Public Class CIO
         Me.CctForceOut16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut16.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut16.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut16.ItemHeight = 13
         Me.CctForceOut16.Location = New System.Drawing.Point(256, 356)
         Me.CctForceOut16.MaxDropDownItems = 15
@@ -163,7 +163,7 @@ Partial Public Class CIO
         Me.CctForceOut15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut15.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut15.ItemHeight = 13
         Me.CctForceOut15.Location = New System.Drawing.Point(256, 335)
         Me.CctForceOut15.MaxDropDownItems = 15
@@ -184,7 +184,7 @@ Partial Public Class CIO
         Me.CctForceOut14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut14.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut14.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut14.ItemHeight = 13
         Me.CctForceOut14.Location = New System.Drawing.Point(256, 314)
         Me.CctForceOut14.MaxDropDownItems = 15
@@ -205,7 +205,7 @@ Partial Public Class CIO
         Me.CctForceOut13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut13.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut13.ItemHeight = 13
         Me.CctForceOut13.Location = New System.Drawing.Point(256, 293)
         Me.CctForceOut13.MaxDropDownItems = 15
@@ -226,7 +226,7 @@ Partial Public Class CIO
         Me.CctForceOut12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut12.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut12.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut12.ItemHeight = 13
         Me.CctForceOut12.Location = New System.Drawing.Point(256, 268)
         Me.CctForceOut12.MaxDropDownItems = 15
@@ -247,7 +247,7 @@ Partial Public Class CIO
         Me.CctForceOut11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut11.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut11.ItemHeight = 13
         Me.CctForceOut11.Location = New System.Drawing.Point(256, 247)
         Me.CctForceOut11.MaxDropDownItems = 15
@@ -268,7 +268,7 @@ Partial Public Class CIO
         Me.CctForceOut10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut10.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut10.ItemHeight = 13
         Me.CctForceOut10.Location = New System.Drawing.Point(256, 226)
         Me.CctForceOut10.MaxDropDownItems = 15
@@ -289,7 +289,7 @@ Partial Public Class CIO
         Me.CctForceOut9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut9.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut9.ItemHeight = 13
         Me.CctForceOut9.Location = New System.Drawing.Point(256, 205)
         Me.CctForceOut9.MaxDropDownItems = 15
@@ -310,7 +310,7 @@ Partial Public Class CIO
         Me.CctForceOut8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut8.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut8.ItemHeight = 13
         Me.CctForceOut8.Location = New System.Drawing.Point(256, 180)
         Me.CctForceOut8.MaxDropDownItems = 15
@@ -331,7 +331,7 @@ Partial Public Class CIO
         Me.CctForceOut7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut7.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut7.ItemHeight = 13
         Me.CctForceOut7.Location = New System.Drawing.Point(256, 159)
         Me.CctForceOut7.MaxDropDownItems = 15
@@ -352,7 +352,7 @@ Partial Public Class CIO
         Me.CctForceOut6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut6.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut6.ItemHeight = 13
         Me.CctForceOut6.Location = New System.Drawing.Point(256, 138)
         Me.CctForceOut6.MaxDropDownItems = 15
@@ -373,7 +373,7 @@ Partial Public Class CIO
         Me.CctForceOut5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut5.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut5.ItemHeight = 13
         Me.CctForceOut5.Location = New System.Drawing.Point(256, 117)
         Me.CctForceOut5.MaxDropDownItems = 15
@@ -394,7 +394,7 @@ Partial Public Class CIO
         Me.CctForceOut4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut4.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut4.ItemHeight = 13
         Me.CctForceOut4.Location = New System.Drawing.Point(256, 92)
         Me.CctForceOut4.MaxDropDownItems = 15
@@ -415,7 +415,7 @@ Partial Public Class CIO
         Me.CctForceOut3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut3.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut3.ItemHeight = 13
         Me.CctForceOut3.Location = New System.Drawing.Point(256, 71)
         Me.CctForceOut3.MaxDropDownItems = 15
@@ -436,7 +436,7 @@ Partial Public Class CIO
         Me.CctForceOut2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut2.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut2.ItemHeight = 13
         Me.CctForceOut2.Location = New System.Drawing.Point(256, 50)
         Me.CctForceOut2.MaxDropDownItems = 15
@@ -457,7 +457,7 @@ Partial Public Class CIO
         Me.CctForceOut1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CctForceOut1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CctForceOut1.ForeColor = System.Drawing.Color.Black
-        Me.CctForceOut1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.CctForceOut1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CctForceOut1.ItemHeight = 13
         Me.CctForceOut1.Location = New System.Drawing.Point(256, 29)
         Me.CctForceOut1.MaxDropDownItems = 15
@@ -489,7 +489,7 @@ Partial Public Class CIO
         Me.OutputStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus3.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus3.Location = New System.Drawing.Point(416, 71)
         Me.OutputStatus3.Name = "OutputStatus3"
         Me.OutputStatus3.Size = New System.Drawing.Size(54, 21)
@@ -508,7 +508,7 @@ Partial Public Class CIO
         Me.OutputStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus4.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus4.Location = New System.Drawing.Point(416, 92)
         Me.OutputStatus4.Name = "OutputStatus4"
         Me.OutputStatus4.Size = New System.Drawing.Size(54, 21)
@@ -527,7 +527,7 @@ Partial Public Class CIO
         Me.OutputStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus5.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus5.Location = New System.Drawing.Point(416, 117)
         Me.OutputStatus5.Name = "OutputStatus5"
         Me.OutputStatus5.Size = New System.Drawing.Size(54, 21)
@@ -545,7 +545,7 @@ Partial Public Class CIO
         Me.OutputStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus6.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus6.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputStatus6.FormatToType = valrevexLabel.FormatType.None
         Me.OutputStatus6.Location = New System.Drawing.Point(416, 138)
         Me.OutputStatus6.Name = "OutputStatus6"
         Me.OutputStatus6.Size = New System.Drawing.Size(54, 21)
@@ -564,7 +564,7 @@ Partial Public Class CIO
         Me.OutputStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus7.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus7.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputStatus7.FormatToType = valrevexLabel.FormatType.None
         Me.OutputStatus7.Location = New System.Drawing.Point(416, 159)
         Me.OutputStatus7.Name = "OutputStatus7"
         Me.OutputStatus7.Size = New System.Drawing.Size(54, 21)
@@ -583,7 +583,7 @@ Partial Public Class CIO
         Me.OutputStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus8.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus8.Location = New System.Drawing.Point(416, 180)
         Me.OutputStatus8.Name = "OutputStatus8"
         Me.OutputStatus8.Size = New System.Drawing.Size(54, 21)
@@ -602,7 +602,7 @@ Partial Public Class CIO
         Me.OutputStatus9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus9.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus9.Location = New System.Drawing.Point(416, 205)
         Me.OutputStatus9.Name = "OutputStatus9"
         Me.OutputStatus9.Size = New System.Drawing.Size(54, 21)
@@ -620,7 +620,7 @@ Partial Public Class CIO
         Me.OutputStatus10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus10.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus10.Location = New System.Drawing.Point(416, 226)
         Me.OutputStatus10.Name = "OutputStatus10"
         Me.OutputStatus10.Size = New System.Drawing.Size(54, 21)
@@ -639,7 +639,7 @@ Partial Public Class CIO
         Me.OutputStatus11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus11.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus11.Location = New System.Drawing.Point(416, 247)
         Me.OutputStatus11.Name = "OutputStatus11"
         Me.OutputStatus11.Size = New System.Drawing.Size(54, 21)
@@ -658,7 +658,7 @@ Partial Public Class CIO
         Me.OutputStatus12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus12.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus12.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputStatus12.FormatToType = valrevexLabel.FormatType.None
         Me.OutputStatus12.Location = New System.Drawing.Point(416, 268)
         Me.OutputStatus12.Name = "OutputStatus12"
         Me.OutputStatus12.Size = New System.Drawing.Size(54, 21)
@@ -677,7 +677,7 @@ Partial Public Class CIO
         Me.OutputStatus13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus13.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus13.Location = New System.Drawing.Point(416, 293)
         Me.OutputStatus13.Name = "OutputStatus13"
         Me.OutputStatus13.Size = New System.Drawing.Size(54, 21)
@@ -695,7 +695,7 @@ Partial Public Class CIO
         Me.OutputStatus14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus14.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus14.Location = New System.Drawing.Point(416, 314)
         Me.OutputStatus14.Name = "OutputStatus14"
         Me.OutputStatus14.Size = New System.Drawing.Size(54, 21)
@@ -714,7 +714,7 @@ Partial Public Class CIO
         Me.OutputStatus15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus15.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus15.Location = New System.Drawing.Point(416, 335)
         Me.OutputStatus15.Name = "OutputStatus15"
         Me.OutputStatus15.Size = New System.Drawing.Size(54, 21)
@@ -733,7 +733,7 @@ Partial Public Class CIO
         Me.OutputStatus16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus16.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus16.Location = New System.Drawing.Point(416, 356)
         Me.OutputStatus16.Name = "OutputStatus16"
         Me.OutputStatus16.Size = New System.Drawing.Size(54, 21)
@@ -752,7 +752,7 @@ Partial Public Class CIO
         Me.OutputStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus2.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.OutputStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OutputStatus2.Location = New System.Drawing.Point(416, 50)
         Me.OutputStatus2.Name = "OutputStatus2"
         Me.OutputStatus2.Size = New System.Drawing.Size(54, 21)
@@ -771,7 +771,7 @@ Partial Public Class CIO
         Me.OutputStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OutputStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutputStatus1.ForeColor = System.Drawing.Color.Black
-        Me.OutputStatus1.FormatToType = valrevexLabel.FormatType.String
+        Me.OutputStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.OutputStatus1.Location = New System.Drawing.Point(416, 29)
         Me.OutputStatus1.Name = "OutputStatus1"
         Me.OutputStatus1.Size = New System.Drawing.Size(54, 21)

@@ -1,8 +1,6 @@
 Partial Public Class DS1Q
     Inherits UnitBaseControl
 
-    Private components As System.ComponentModel.IContainer
-
     Friend WithEvents XmtP As valrevexComboBox
     Friend WithEvents XmtQ As valrevexComboBox
     Friend WithEvents XmtR As valrevexComboBox

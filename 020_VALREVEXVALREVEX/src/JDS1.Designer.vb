@@ -1,8 +1,6 @@
 Partial Class JDS1
    Inherits UnitBaseControl
 
-   Private components As System.ComponentModel.IContainer
-
    'UserControl1 overrides dispose to clean up the component list.
    <System.Diagnostics.DebuggerNonUserCode()> _
    Protected Overrides Sub Dispose(ByVal disposing As Boolean)

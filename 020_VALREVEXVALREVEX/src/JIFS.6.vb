@@ -631,7 +631,7 @@ Partial Public Class JIFS
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.Wide
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIFSHARE
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

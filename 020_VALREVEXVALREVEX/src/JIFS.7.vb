@@ -59,7 +59,7 @@ Partial Public Class JIFS
                 ' This test uses the full DisplayOption, not the lowest digit. For example, a
                 ' DisplayOption of 10 gives a lower option of 0 but still selects the Thirty
                 ' mode.
-                If Me.Unit.DisplayOption > 1 Then Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.Thirty Else Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.Two
+                If Me.Unit.DisplayOption > 1 Then Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIFSHARE Else Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIFSHARE
                 ' Called directly with Nothing to refresh the current tab for the new unit,
                 ' because no tab change event fires here.
                 Me.MainTabControl_SelectedIndexChanged(Nothing, Nothing)

@@ -319,4 +319,20 @@ Public Class JIFS
     Private m_ErrorFieldsLabels(15) As valrevexLabel
     Private m_ErrorFieldsBerCvs(15) As Global.VALREVEX.valrevexBerCvJifShare
 
+    ''' <summary>
+    ''' Lowest decimal digit of the unit's DisplayOption and its firmware version (set in Unit).
+    ''' </summary>
+    Private m_UnitLowerOption As Byte
+    Private m_UnitVersion As UInteger
+
+    ' Layout of the Unit tab: the mode group grows by the evolution-mode row (EvolutionMode at
+    ' y 37, 21 high), and the location and unit groups below it move down with it.
+    Private Const c_grbMode_Height_with_Evol_Mode As Integer = 64
+    Private Const c_grbMode_Height_without_Evol_Mode As Integer = 40
+    Private Const c_grbLocation_Location_Y_with_Evol_Mode As Integer = 402
+    Private Const c_grbLocation_Location_Y__without_Evol_Mode As Integer = 378
+    Private Const c_grbUnit_Location_X As Integer = 269
+    Private Const c_grbUnit_Location_Y_with_Evol_Mode As Integer = 368
+    Private Const c_grbUnit_Location_Y__without_Evol_Mode As Integer = 344
+
 End Class

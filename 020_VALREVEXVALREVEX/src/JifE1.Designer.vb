@@ -2,7 +2,6 @@
 Partial Class JifE1
     Inherits UnitBaseControl
 
-    Private components As System.ComponentModel.IContainer
     Private first As Integer
 
     'Control overrides dispose to clean up the component list.

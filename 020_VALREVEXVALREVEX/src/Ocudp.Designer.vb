@@ -269,7 +269,7 @@ Partial Class Ocudp
         Me.Rate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Rate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Rate.ForeColor = System.Drawing.Color.Black
-        Me.Rate.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.Rate.FormatToType = valrevexComboBox.FormatType.None
         Me.Rate.ItemHeight = 13
         Me.Rate.Location = New System.Drawing.Point(128, 16)
         Me.Rate.MaxDropDownItems = 15
@@ -323,7 +323,7 @@ Partial Class Ocudp
         Me.SignalStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus1.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus1.FormatToType = valrevexLabel.FormatType.IntText
+        Me.SignalStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.SignalStatus1.Location = New System.Drawing.Point(52, 86)
         Me.SignalStatus1.Name = "SignalStatus1"
         Me.SignalStatus1.Size = New System.Drawing.Size(21, 21)
@@ -342,7 +342,7 @@ Partial Class Ocudp
         Me.Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Version.ForeColor = System.Drawing.Color.Black
-        Me.Version.FormatToType = valrevexLabel.FormatType.IntText
+        Me.Version.FormatToType = valrevexLabel.FormatType.None
         Me.Version.Location = New System.Drawing.Point(8, 86)
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(21, 21)
@@ -361,7 +361,7 @@ Partial Class Ocudp
         Me.AlmEnable.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlmEnable.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlmEnable.ForeColor = System.Drawing.Color.Black
-        Me.AlmEnable.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.AlmEnable.FormatToType = valrevexComboBox.FormatType.None
         Me.AlmEnable.ItemHeight = 13
         Me.AlmEnable.Location = New System.Drawing.Point(127, 16)
         Me.AlmEnable.MaxDropDownItems = 15
@@ -407,7 +407,7 @@ Partial Class Ocudp
         Me.SignalStrength.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStrength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStrength.ForeColor = System.Drawing.Color.Black
-        Me.SignalStrength.FormatToType = valrevexLabel.FormatType.IntText
+        Me.SignalStrength.FormatToType = valrevexLabel.FormatType.None
         Me.SignalStrength.Location = New System.Drawing.Point(127, 61)
         Me.SignalStrength.Name = "SignalStrength"
         Me.SignalStrength.Size = New System.Drawing.Size(104, 21)
@@ -437,7 +437,7 @@ Partial Class Ocudp
         Me.SignalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus.FormatToType = valrevexLabel.FormatType.IntText
+        Me.SignalStatus.FormatToType = valrevexLabel.FormatType.None
         Me.SignalStatus.Location = New System.Drawing.Point(30, 86)
         Me.SignalStatus.Name = "SignalStatus"
         Me.SignalStatus.Size = New System.Drawing.Size(21, 21)
@@ -500,7 +500,7 @@ Partial Class Ocudp
         Me.Channel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.ItemHeight = 13
         Me.Channel.Location = New System.Drawing.Point(135, 16)
         Me.Channel.MaxDropDownItems = 26
@@ -554,7 +554,7 @@ Partial Class Ocudp
         Me.PrbsResult.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsResult.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsResult.ForeColor = System.Drawing.Color.Black
-        Me.PrbsResult.FormatToType = valrevexLabel.FormatType.IntText
+        Me.PrbsResult.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsResult.Location = New System.Drawing.Point(134, 82)
         Me.PrbsResult.Name = "PrbsResult"
         Me.PrbsResult.Size = New System.Drawing.Size(106, 21)
@@ -584,7 +584,7 @@ Partial Class Ocudp
         Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.AnalyzerMode.ItemHeight = 13
         Me.AnalyzerMode.Location = New System.Drawing.Point(134, 60)
         Me.AnalyzerMode.MaxDropDownItems = 15
@@ -618,7 +618,7 @@ Partial Class Ocudp
         Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.GenStatusEnabled.ItemHeight = 13
         Me.GenStatusEnabled.Location = New System.Drawing.Point(134, 38)
         Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -673,7 +673,7 @@ Partial Class Ocudp
         Me.PortMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortMode.ForeColor = System.Drawing.Color.Black
-        Me.PortMode.FormatToType = valrevexComboBox.FormatType.IntOption
+        Me.PortMode.FormatToType = valrevexComboBox.FormatType.None
         Me.PortMode.ItemHeight = 13
         Me.PortMode.Location = New System.Drawing.Point(134, 16)
         Me.PortMode.MaxDropDownItems = 15
@@ -775,7 +775,7 @@ Partial Class Ocudp
         Me.RcvdAddress.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvdAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvdAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.IntText
+        Me.RcvdAddress.FormatToType = valrevexLabel.FormatType.None
         Me.RcvdAddress.Location = New System.Drawing.Point(154, 82)
         Me.RcvdAddress.Name = "RcvdAddress"
         Me.RcvdAddress.Size = New System.Drawing.Size(85, 21)
@@ -825,7 +825,7 @@ Partial Class Ocudp
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.IntText
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(154, 82)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(85, 21)
@@ -871,7 +871,7 @@ Partial Class Ocudp
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.IntText
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(123, 40)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(108, 21)
@@ -889,7 +889,7 @@ Partial Class Ocudp
         Me.ShelfClock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClock.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.IntText
+        Me.ShelfClock.FormatToType = valrevexLabel.FormatType.None
         Me.ShelfClock.Location = New System.Drawing.Point(123, 16)
         Me.ShelfClock.Name = "ShelfClock"
         Me.ShelfClock.Size = New System.Drawing.Size(108, 21)
@@ -931,7 +931,7 @@ Partial Class Ocudp
         Me.RcvStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.IntText
+        Me.RcvStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RcvStatus.Location = New System.Drawing.Point(123, 40)
         Me.RcvStatus.Name = "RcvStatus"
         Me.RcvStatus.Size = New System.Drawing.Size(108, 21)
@@ -949,7 +949,7 @@ Partial Class Ocudp
         Me.XmtStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtStatus.ForeColor = System.Drawing.Color.Black
-        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.IntText
+        Me.XmtStatus.FormatToType = valrevexLabel.FormatType.None
         Me.XmtStatus.Location = New System.Drawing.Point(123, 16)
         Me.XmtStatus.Name = "XmtStatus"
         Me.XmtStatus.Size = New System.Drawing.Size(108, 21)

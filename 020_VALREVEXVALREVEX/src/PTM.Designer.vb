@@ -462,7 +462,7 @@ Partial Class PTM
         Me.RlsdStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RlsdStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RlsdStatus.ForeColor = System.Drawing.Color.Black
-        Me.RlsdStatus.FormatToType = valrevexLabel.FormatType.DiscreteBoolean_OnOff
+        Me.RlsdStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
         Me.RlsdStatus.Location = New System.Drawing.Point(124, 89)
         Me.RlsdStatus.Name = "RlsdStatus"
         Me.RlsdStatus.Size = New System.Drawing.Size(90, 21)
@@ -492,7 +492,7 @@ Partial Class PTM
         Me.RtsStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RtsStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RtsStatus.ForeColor = System.Drawing.Color.Black
-        Me.RtsStatus.FormatToType = valrevexLabel.FormatType.DiscreteBoolean_OnOff
+        Me.RtsStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
         Me.RtsStatus.Location = New System.Drawing.Point(124, 65)
         Me.RtsStatus.Name = "RtsStatus"
         Me.RtsStatus.Size = New System.Drawing.Size(90, 21)

@@ -101,7 +101,7 @@ Partial Class UnitBaseControl
         Me.ResumeLayout(False)
 
     End Sub
-    Private components As System.ComponentModel.IContainer
+    Protected components As System.ComponentModel.IContainer
     Protected WithEvents lblUnitName As System.Windows.Forms.Label
     Protected WithEvents lblHelp As System.Windows.Forms.Label
 End Class

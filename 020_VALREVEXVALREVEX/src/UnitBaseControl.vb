@@ -399,9 +399,10 @@ Public Partial Class UnitBaseControl
                                                         Try
                                                             ' A value the control rejects is skipped, and the
                                                             ' paste continues with the next match.
-                                                            ' SetValue is not part of the datapoint-control contract (about half the
-                                                            ' controls have it): called late-bound, a control without it throws here.
-                                                            CObj(dp).SetValue(CShort(dpInd), CShort(ArrInd), dpVal)
+                                                            ' SetValue is not part of the datapoint-control contract: about half the
+                                                            ' controls have it, some as a private member (once the contract's
+                                                            ' implementation). A control without it throws here.
+                                                            dp.GetType().GetMethod("SetValue", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(dp, New Object() {CShort(dpInd), CShort(ArrInd), dpVal})
                                                         Catch
                                                         End Try
                                                         Exit For

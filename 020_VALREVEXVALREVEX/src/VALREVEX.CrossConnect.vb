@@ -6,7 +6,6 @@ Imports ValrevexControls
 
 #Region "CDAX Unit Class"
 
-<System.CLSCompliant(False)>
 Partial Public Class CDAXold
     Inherits UnitBaseControl
 

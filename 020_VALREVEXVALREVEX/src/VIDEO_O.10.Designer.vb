@@ -2,7 +2,7 @@ Imports VALREVEX.ValrevexControls
 Imports VALREVEX.Defs
 
 Partial Public Class VIDEO_O
- Inherits VALREVEX.VALREVEX.UnitBaseControl
+ Inherits UnitBaseControl
 
 #Region " Component Designer generated code "
 
@@ -243,7 +243,7 @@ Partial Public Class VIDEO_O
        Me.FarVportVnaSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.FarVportVnaSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.FarVportVnaSB1.ForeColor = System.Drawing.Color.Black
-       Me.FarVportVnaSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.FarVportVnaSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.FarVportVnaSB1.ItemHeight = 13
        Me.FarVportVnaSB1.Location = New System.Drawing.Point(144, 24)
        Me.FarVportVnaSB1.MaxDropDownItems = 15
@@ -286,7 +286,7 @@ Partial Public Class VIDEO_O
        Me.FarVportBrdcSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.FarVportBrdcSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.FarVportBrdcSB1.ForeColor = System.Drawing.Color.Black
-       Me.FarVportBrdcSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.FarVportBrdcSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.FarVportBrdcSB1.ItemHeight = 13
        Me.FarVportBrdcSB1.Location = New System.Drawing.Point(144, 68)
        Me.FarVportBrdcSB1.MaxDropDownItems = 15
@@ -360,7 +360,7 @@ Partial Public Class VIDEO_O
        Me.InterfaceTypeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.InterfaceTypeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.InterfaceTypeSB1.ForeColor = System.Drawing.Color.Black
-       Me.InterfaceTypeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.InterfaceTypeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.InterfaceTypeSB1.ItemHeight = 13
        Me.InterfaceTypeSB1.Location = New System.Drawing.Point(109, 16)
        Me.InterfaceTypeSB1.MaxDropDownItems = 15
@@ -380,7 +380,7 @@ Partial Public Class VIDEO_O
        Me.AddressModeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.AddressModeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.AddressModeSB1.ForeColor = System.Drawing.Color.Black
-       Me.AddressModeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.AddressModeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.AddressModeSB1.ItemHeight = 13
        Me.AddressModeSB1.Location = New System.Drawing.Point(109, 44)
        Me.AddressModeSB1.MaxDropDownItems = 15
@@ -402,7 +402,7 @@ Partial Public Class VIDEO_O
        Me.AddressModeCinSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.AddressModeCinSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.AddressModeCinSB1.ForeColor = System.Drawing.Color.Black
-       Me.AddressModeCinSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.AddressModeCinSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.AddressModeCinSB1.ItemHeight = 13
        Me.AddressModeCinSB1.Location = New System.Drawing.Point(109, 44)
        Me.AddressModeCinSB1.MaxDropDownItems = 15
@@ -424,7 +424,7 @@ Partial Public Class VIDEO_O
        Me.AddressModeCoutSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.AddressModeCoutSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.AddressModeCoutSB1.ForeColor = System.Drawing.Color.Black
-       Me.AddressModeCoutSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.AddressModeCoutSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.AddressModeCoutSB1.ItemHeight = 13
        Me.AddressModeCoutSB1.Location = New System.Drawing.Point(109, 44)
        Me.AddressModeCoutSB1.MaxDropDownItems = 15
@@ -720,7 +720,7 @@ Partial Public Class VIDEO_O
        Me.FarVportVnaSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
        Me.FarVportVnaSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.FarVportVnaSB2.ForeColor = System.Drawing.Color.Black
-       Me.FarVportVnaSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormating
+       Me.FarVportVnaSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
        Me.FarVportVnaSB2.ItemHeight = 13
        Me.FarVportVnaSB2.Location = New System.Drawing.Point(144, 23)
        Me.FarVportVnaSB2.MaxDropDownItems = 15

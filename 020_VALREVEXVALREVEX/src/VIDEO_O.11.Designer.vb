@@ -196,7 +196,7 @@ Partial Class VIDEO_O
         Me.FarVportVnaSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaSB4.ItemHeight = 13
         Me.FarVportVnaSB4.Location = New System.Drawing.Point(144, 23)
         Me.FarVportVnaSB4.MaxDropDownItems = 15
@@ -239,7 +239,7 @@ Partial Class VIDEO_O
         Me.FarVportBrdcSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB4.ItemHeight = 13
         Me.FarVportBrdcSB4.Location = New System.Drawing.Point(144, 67)
         Me.FarVportBrdcSB4.MaxDropDownItems = 15
@@ -313,7 +313,7 @@ Partial Class VIDEO_O
         Me.InterfaceTypeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB4.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB4.ItemHeight = 13
         Me.InterfaceTypeSB4.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB4.MaxDropDownItems = 15
@@ -334,7 +334,7 @@ Partial Class VIDEO_O
         Me.AddressModeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB4.ItemHeight = 13
         Me.AddressModeSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB4.MaxDropDownItems = 15
@@ -356,7 +356,7 @@ Partial Class VIDEO_O
         Me.AddressModeCinSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB4.ItemHeight = 13
         Me.AddressModeCinSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB4.MaxDropDownItems = 15
@@ -378,7 +378,7 @@ Partial Class VIDEO_O
         Me.AddressModeCoutSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.ValueOnly
+        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB4.ItemHeight = 13
         Me.AddressModeCoutSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB4.MaxDropDownItems = 15
@@ -695,7 +695,7 @@ Partial Class VIDEO_O
         Me.InterfaceTypeDataSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB1.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB1.FormatToType = valrevexLabel.FormatType.ValueOnly
+        Me.InterfaceTypeDataSB1.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB1.Location = New System.Drawing.Point(80, 30)
         Me.InterfaceTypeDataSB1.Name = "InterfaceTypeDataSB1"
         Me.InterfaceTypeDataSB1.Size = New System.Drawing.Size(96, 21)
@@ -712,7 +712,7 @@ Partial Class VIDEO_O
         Me.InterfaceTypeDataSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB2.FormatToType = valrevexLabel.FormatType.ValueOnly
+        Me.InterfaceTypeDataSB2.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB2.Location = New System.Drawing.Point(180, 30)
         Me.InterfaceTypeDataSB2.Name = "InterfaceTypeDataSB2"
         Me.InterfaceTypeDataSB2.Size = New System.Drawing.Size(96, 21)
@@ -730,7 +730,7 @@ Partial Class VIDEO_O
         Me.InterfaceTypeDataSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB3.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB3.FormatToType = valrevexLabel.FormatType.ValueOnly
+        Me.InterfaceTypeDataSB3.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB3.Location = New System.Drawing.Point(280, 30)
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class VIDEO_O
     '
     Me.PeriodSBCio4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.PeriodSBCio4.ForeColor = System.Drawing.Color.Black
-    Me.PeriodSBCio4.FormatToType = valrevexLabel.FormatType.DarkBoolean
+    Me.PeriodSBCio4.FormatToType = valrevexLabel.FormatType.None
     Me.PeriodSBCio4.Location = New System.Drawing.Point(96, 62)
     Me.PeriodSBCio4.Name = "PeriodSBCio4"
     Me.PeriodSBCio4.Size = New System.Drawing.Size(100, 21)
@@ -40,7 +40,7 @@ Partial Public Class VIDEO_O
     Me.LosDelaySB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.LosDelaySB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.LosDelaySB4.ForeColor = System.Drawing.Color.Black
-    Me.LosDelaySB4.FormatToType = valrevexComboBox.FormatType.DarkBoolean
+    Me.LosDelaySB4.FormatToType = valrevexComboBox.FormatType.None
     Me.LosDelaySB4.ItemHeight = 13
     Me.LosDelaySB4.Location = New System.Drawing.Point(328, 40)
     Me.LosDelaySB4.MaxDropDownItems = 15
@@ -74,7 +74,7 @@ Partial Public Class VIDEO_O
     Me.LOSAlertSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.LOSAlertSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.LOSAlertSB4.ForeColor = System.Drawing.Color.Black
-    Me.LOSAlertSB4.FormatToType = valrevexLabel.FormatType.DarkBoolean
+    Me.LOSAlertSB4.FormatToType = valrevexLabel.FormatType.None
     Me.LOSAlertSB4.Location = New System.Drawing.Point(328, 16)
     Me.LOSAlertSB4.Name = "LOSAlertSB4"
     Me.LOSAlertSB4.Size = New System.Drawing.Size(100, 21)

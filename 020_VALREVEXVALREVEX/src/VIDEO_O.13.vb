@@ -96,12 +96,11 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "MB Event Handlers for AssignedModeType"
-    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) Handles AssignedModeTypeMB1.VisibleChanged, AssignedModeTypeMB2.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
-            ' The MB boxes are cast to valrevexRadioGroupBox here, while the SB handler casts to
-            ' GroupBox. A sender of another type throws and is swallowed by the Catch.
-            Dim ValrevexSender As valrevexRadioGroupBox = sender
+            ' The MB boxes are group boxes, as the SB ones are.
+            Dim ValrevexSender As GroupBox = sender
             Select Case ValrevexSender.Name
                 Case "AssignedModeTypeMB1"
                     ' Fields are disabled whenever the group box is hidden. In Windows Forms
@@ -320,7 +319,7 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "SB Event Handlers for AssignedModeType"
-    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) Handles AssignedModeTypeSB1.VisibleChanged, AssignedModeTypeSB2.VisibleChanged, AssignedModeTypeSB3.VisibleChanged, AssignedModeTypeSB4.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim ValrevexSender As GroupBox = sender

@@ -517,7 +517,7 @@ Partial Public Class VIDEO_O
         End Try
     End Sub
 
-    Private Sub grbUpdatePeriod_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grbUpdatePeriod_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grbUpdatePeriodSB1.VisibleChanged, grbUpdatePeriodSB2.VisibleChanged, grbUpdatePeriodSB3.VisibleChanged, grbUpdatePeriodSB4.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub
 

@@ -215,7 +215,7 @@ Partial Public Class VIDEO_O
     Me.VideoBootEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.VideoBootEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.VideoBootEnabled.ForeColor = System.Drawing.Color.Black
-    Me.VideoBootEnabled.FormatToType = valrevexComboBox.FormatType.Text
+    Me.VideoBootEnabled.FormatToType = valrevexComboBox.FormatType.None
     Me.VideoBootEnabled.ItemHeight = 13
     Me.VideoBootEnabled.Location = New System.Drawing.Point(96, 24)
     Me.VideoBootEnabled.MaxDropDownItems = 15
@@ -235,7 +235,7 @@ Partial Public Class VIDEO_O
     Me.VideoWantedEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.VideoWantedEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.VideoWantedEnabled.ForeColor = System.Drawing.Color.Black
-    Me.VideoWantedEnabled.FormatToType = valrevexComboBox.FormatType.Text
+    Me.VideoWantedEnabled.FormatToType = valrevexComboBox.FormatType.None
     Me.VideoWantedEnabled.ItemHeight = 13
     Me.VideoWantedEnabled.Location = New System.Drawing.Point(183, 24)
     Me.VideoWantedEnabled.MaxDropDownItems = 15
@@ -255,7 +255,7 @@ Partial Public Class VIDEO_O
     Me.VideoRemoteEnabled.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.VideoRemoteEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.VideoRemoteEnabled.ForeColor = System.Drawing.Color.Black
-    Me.VideoRemoteEnabled.FormatToType = valrevexLabel.FormatType.VideoMode
+    Me.VideoRemoteEnabled.FormatToType = valrevexLabel.FormatType.None
     Me.VideoRemoteEnabled.Location = New System.Drawing.Point(271, 24)
     Me.VideoRemoteEnabled.Name = "VideoRemoteEnabled"
     Me.VideoRemoteEnabled.Size = New System.Drawing.Size(85, 21)
@@ -285,7 +285,7 @@ Partial Public Class VIDEO_O
     Me.BitRateBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.BitRateBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.BitRateBoot.ForeColor = System.Drawing.Color.Black
-    Me.BitRateBoot.FormatToType = valrevexComboBox.FormatType.Text
+    Me.BitRateBoot.FormatToType = valrevexComboBox.FormatType.None
     Me.BitRateBoot.ItemHeight = 13
     Me.BitRateBoot.Location = New System.Drawing.Point(96, 48)
     Me.BitRateBoot.MaxDropDownItems = 20
@@ -305,7 +305,7 @@ Partial Public Class VIDEO_O
     Me.BitRateWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.BitRateWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.BitRateWanted.ForeColor = System.Drawing.Color.Black
-    Me.BitRateWanted.FormatToType = valrevexComboBox.FormatType.Text
+    Me.BitRateWanted.FormatToType = valrevexComboBox.FormatType.None
     Me.BitRateWanted.ItemHeight = 13
     Me.BitRateWanted.Location = New System.Drawing.Point(183, 48)
     Me.BitRateWanted.MaxDropDownItems = 20
@@ -325,7 +325,7 @@ Partial Public Class VIDEO_O
     Me.BitRateRemote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.BitRateRemote.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.BitRateRemote.ForeColor = System.Drawing.Color.Black
-    Me.BitRateRemote.FormatToType = valrevexLabel.FormatType.Text
+    Me.BitRateRemote.FormatToType = valrevexLabel.FormatType.None
     Me.BitRateRemote.Location = New System.Drawing.Point(271, 48)
     Me.BitRateRemote.Name = "BitRateRemote"
     Me.BitRateRemote.Size = New System.Drawing.Size(85, 21)
@@ -342,7 +342,7 @@ Partial Public Class VIDEO_O
     Me.FrameRateBootNTSC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.FrameRateBootNTSC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FrameRateBootNTSC.ForeColor = System.Drawing.Color.Black
-    Me.FrameRateBootNTSC.FormatToType = valrevexComboBox.FormatType.Text
+    Me.FrameRateBootNTSC.FormatToType = valrevexComboBox.FormatType.None
     Me.FrameRateBootNTSC.ItemHeight = 13
     Me.FrameRateBootNTSC.Location = New System.Drawing.Point(96, 71)
     Me.FrameRateBootNTSC.MaxDropDownItems = 15
@@ -363,7 +363,7 @@ Partial Public Class VIDEO_O
     Me.FrameRateBootPAL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.FrameRateBootPAL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FrameRateBootPAL.ForeColor = System.Drawing.Color.Black
-    Me.FrameRateBootPAL.FormatToType = valrevexComboBox.FormatType.Text
+    Me.FrameRateBootPAL.FormatToType = valrevexComboBox.FormatType.None
     Me.FrameRateBootPAL.ItemHeight = 13
     Me.FrameRateBootPAL.Location = New System.Drawing.Point(96, 71)
     Me.FrameRateBootPAL.MaxDropDownItems = 15
@@ -384,7 +384,7 @@ Partial Public Class VIDEO_O
     Me.FrameRateWantedNTSC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.FrameRateWantedNTSC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FrameRateWantedNTSC.ForeColor = System.Drawing.Color.Black
-    Me.FrameRateWantedNTSC.FormatToType = valrevexComboBox.FormatType.Text
+    Me.FrameRateWantedNTSC.FormatToType = valrevexComboBox.FormatType.None
     Me.FrameRateWantedNTSC.ItemHeight = 13
     Me.FrameRateWantedNTSC.Location = New System.Drawing.Point(183, 71)
     Me.FrameRateWantedNTSC.MaxDropDownItems = 15
@@ -405,7 +405,7 @@ Partial Public Class VIDEO_O
     Me.FrameRateWantedPAL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.FrameRateWantedPAL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FrameRateWantedPAL.ForeColor = System.Drawing.Color.Black
-    Me.FrameRateWantedPAL.FormatToType = valrevexComboBox.FormatType.Text
+    Me.FrameRateWantedPAL.FormatToType = valrevexComboBox.FormatType.None
     Me.FrameRateWantedPAL.ItemHeight = 13
     Me.FrameRateWantedPAL.Location = New System.Drawing.Point(183, 71)
     Me.FrameRateWantedPAL.MaxDropDownItems = 15
@@ -426,7 +426,7 @@ Partial Public Class VIDEO_O
     Me.FrameRateRemote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.FrameRateRemote.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FrameRateRemote.ForeColor = System.Drawing.Color.Black
-    Me.FrameRateRemote.FormatToType = valrevexLabel.FormatType.Text
+    Me.FrameRateRemote.FormatToType = valrevexLabel.FormatType.None
     Me.FrameRateRemote.Location = New System.Drawing.Point(271, 71)
     Me.FrameRateRemote.Name = "FrameRateRemote"
     Me.FrameRateRemote.Size = New System.Drawing.Size(85, 21)
@@ -443,7 +443,7 @@ Partial Public Class VIDEO_O
     Me.InterlacedBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.InterlacedBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.InterlacedBoot.ForeColor = System.Drawing.Color.Black
-    Me.InterlacedBoot.FormatToType = valrevexComboBox.FormatType.Text
+    Me.InterlacedBoot.FormatToType = valrevexComboBox.FormatType.None
     Me.InterlacedBoot.ItemHeight = 13
     Me.InterlacedBoot.Location = New System.Drawing.Point(96, 94)
     Me.InterlacedBoot.MaxDropDownItems = 15
@@ -463,7 +463,7 @@ Partial Public Class VIDEO_O
     Me.InterlacedWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.InterlacedWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.InterlacedWanted.ForeColor = System.Drawing.Color.Black
-    Me.InterlacedWanted.FormatToType = valrevexComboBox.FormatType.Text
+    Me.InterlacedWanted.FormatToType = valrevexComboBox.FormatType.None
     Me.InterlacedWanted.ItemHeight = 13
     Me.InterlacedWanted.Location = New System.Drawing.Point(183, 94)
     Me.InterlacedWanted.MaxDropDownItems = 15
@@ -483,7 +483,7 @@ Partial Public Class VIDEO_O
     Me.InterlacedRemote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.InterlacedRemote.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.InterlacedRemote.ForeColor = System.Drawing.Color.Black
-    Me.InterlacedRemote.FormatToType = valrevexLabel.FormatType.Yes_No
+    Me.InterlacedRemote.FormatToType = valrevexLabel.FormatType.BoolYesNo
     Me.InterlacedRemote.Location = New System.Drawing.Point(271, 94)
     Me.InterlacedRemote.Name = "InterlacedRemote"
     Me.InterlacedRemote.Size = New System.Drawing.Size(85, 21)
@@ -765,7 +765,7 @@ Partial Public Class VIDEO_O
     Me.CC1Left.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.CC1Left.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.CC1Left.ForeColor = System.Drawing.Color.Black
-    Me.CC1Left.FormatToType = valrevexLabel.FormatType.Text
+    Me.CC1Left.FormatToType = valrevexLabel.FormatType.None
     Me.CC1Left.Location = New System.Drawing.Point(256, 17)
     Me.CC1Left.Name = "CC1Left"
     Me.CC1Left.Size = New System.Drawing.Size(48, 20)

@@ -8,7 +8,7 @@ Partial Public Class VIDEO_O
         '
         Me.CC1Line.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC1Line.ForeColor = System.Drawing.Color.Black
-        Me.CC1Line.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.CC1Line.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.CC1Line.Location = New System.Drawing.Point(128, 17)
         Me.CC1Line.Name = "CC1Line"
         Me.CC1Line.Size = New System.Drawing.Size(70, 20)
@@ -25,7 +25,7 @@ Partial Public Class VIDEO_O
         Me.CC2Left.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CC2Left.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC2Left.ForeColor = System.Drawing.Color.Black
-        Me.CC2Left.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.CC2Left.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.CC2Left.Location = New System.Drawing.Point(256, 63)
         Me.CC2Left.Name = "CC2Left"
         Me.CC2Left.Size = New System.Drawing.Size(48, 20)
@@ -42,7 +42,7 @@ Partial Public Class VIDEO_O
         Me.CC2Line.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CC2Line.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC2Line.ForeColor = System.Drawing.Color.Black
-        Me.CC2Line.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.CC2Line.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.CC2Line.Location = New System.Drawing.Point(128, 63)
         Me.CC2Line.Name = "CC2Line"
         Me.CC2Line.Size = New System.Drawing.Size(70, 20)
@@ -59,7 +59,7 @@ Partial Public Class VIDEO_O
         Me.CC2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CC2.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC2.ForeColor = System.Drawing.Color.Black
-        Me.CC2.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.CC2.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.CC2.Location = New System.Drawing.Point(8, 84)
         Me.CC2.Name = "CC2"
         Me.CC2.Size = New System.Drawing.Size(296, 21)
@@ -76,7 +76,7 @@ Partial Public Class VIDEO_O
         Me.CC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CC1.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC1.ForeColor = System.Drawing.Color.Black
-        Me.CC1.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.CC1.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.CC1.Location = New System.Drawing.Point(8, 38)
         Me.CC1.Name = "CC1"
         Me.CC1.Size = New System.Drawing.Size(296, 21)
@@ -200,7 +200,7 @@ Partial Public Class VIDEO_O
         Me.PaddleBoard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PaddleBoard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PaddleBoard.ForeColor = System.Drawing.Color.Black
-        Me.PaddleBoard.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.PaddleBoard.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.PaddleBoard.Location = New System.Drawing.Point(114, 17)
         Me.PaddleBoard.Name = "PaddleBoard"
         Me.PaddleBoard.Size = New System.Drawing.Size(166, 21)
@@ -217,7 +217,7 @@ Partial Public Class VIDEO_O
         Me.VmVna.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVna.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVna.ForeColor = System.Drawing.Color.Black
-        Me.VmVna.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VmVna.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VmVna.Location = New System.Drawing.Point(114, 40)
         Me.VmVna.Name = "VmVna"
         Me.VmVna.Size = New System.Drawing.Size(65, 21)
@@ -234,7 +234,7 @@ Partial Public Class VIDEO_O
         Me.VmVport.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVport.ForeColor = System.Drawing.Color.Black
-        Me.VmVport.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VmVport.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VmVport.Location = New System.Drawing.Point(232, 40)
         Me.VmVport.Name = "VmVport"
         Me.VmVport.Size = New System.Drawing.Size(48, 21)
@@ -251,7 +251,7 @@ Partial Public Class VIDEO_O
         Me.SignalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.SignalStatus.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.SignalStatus.Location = New System.Drawing.Point(114, 63)
         Me.SignalStatus.Name = "SignalStatus"
         Me.SignalStatus.Size = New System.Drawing.Size(166, 21)
@@ -268,7 +268,7 @@ Partial Public Class VIDEO_O
         Me.VportCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportCount.ForeColor = System.Drawing.Color.Black
-        Me.VportCount.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VportCount.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VportCount.Location = New System.Drawing.Point(198, 86)
         Me.VportCount.Name = "VportCount"
         Me.VportCount.Size = New System.Drawing.Size(82, 21)
@@ -285,7 +285,7 @@ Partial Public Class VIDEO_O
         Me.VportBer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportBer.ForeColor = System.Drawing.Color.Black
-        Me.VportBer.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VportBer.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VportBer.Location = New System.Drawing.Point(114, 86)
         Me.VportBer.Name = "VportBer"
         Me.VportBer.Size = New System.Drawing.Size(82, 21)
@@ -302,7 +302,7 @@ Partial Public Class VIDEO_O
         Me.VideoMargin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoMargin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoMargin.ForeColor = System.Drawing.Color.Black
-        Me.VideoMargin.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VideoMargin.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VideoMargin.Location = New System.Drawing.Point(181, 109)
         Me.VideoMargin.Name = "VideoMargin"
         Me.VideoMargin.Size = New System.Drawing.Size(100, 21)
@@ -426,7 +426,7 @@ Partial Public Class VIDEO_O
         Me.VideoInputStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoInputStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoInputStatus.ForeColor = System.Drawing.Color.Black
-        Me.VideoInputStatus.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VideoInputStatus.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VideoInputStatus.Location = New System.Drawing.Point(72, 16)
         Me.VideoInputStatus.Name = "VideoInputStatus"
         Me.VideoInputStatus.Size = New System.Drawing.Size(80, 21)
@@ -504,7 +504,7 @@ Partial Public Class VIDEO_O
         Me.VideoBitRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoBitRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoBitRate.ForeColor = System.Drawing.Color.Black
-        Me.VideoBitRate.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.[Double]
+        Me.VideoBitRate.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.[Double]
         Me.VideoBitRate.Location = New System.Drawing.Point(72, 20)
         Me.VideoBitRate.Name = "VideoBitRate"
         Me.VideoBitRate.Size = New System.Drawing.Size(88, 21)
@@ -537,7 +537,7 @@ Partial Public Class VIDEO_O
         Me.VideoBitRateStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoBitRateStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoBitRateStatus.ForeColor = System.Drawing.Color.Black
-        Me.VideoBitRateStatus.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.VideoBitRateStatus.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VideoBitRateStatus.Location = New System.Drawing.Point(168, 20)
         Me.VideoBitRateStatus.Name = "VideoBitRateStatus"
         Me.VideoBitRateStatus.Size = New System.Drawing.Size(80, 21)
@@ -554,7 +554,7 @@ Partial Public Class VIDEO_O
         Me.FailMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FailMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FailMode.ForeColor = System.Drawing.Color.Black
-        Me.FailMode.FormatToType = Global.ValrevexControls.valrevexComboBox.FormatType.Integer
+        Me.FailMode.FormatToType = Global.VALREVEX.VALREVEX.valrevexComboBox.FormatType.None
         Me.FailMode.ItemHeight = 13
         Me.FailMode.Location = New System.Drawing.Point(72, 48)
         Me.FailMode.MaxDropDownItems = 15
@@ -613,7 +613,7 @@ Partial Public Class VIDEO_O
         Me.Vcxo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vcxo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vcxo.ForeColor = System.Drawing.Color.Black
-        Me.Vcxo.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.Vcxo.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.Vcxo.Location = New System.Drawing.Point(85, 27)
         Me.Vcxo.Name = "Vcxo"
         Me.Vcxo.Size = New System.Drawing.Size(75, 21)
@@ -630,7 +630,7 @@ Partial Public Class VIDEO_O
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.UnitTemperature.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(85, 51)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(75, 21)
@@ -715,7 +715,7 @@ Partial Public Class VIDEO_O
         Me.AudioMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioMode.ForeColor = System.Drawing.Color.Black
-        Me.AudioMode.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.AudioMode.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.AudioMode.Location = New System.Drawing.Point(88, 12)
         Me.AudioMode.Name = "AudioMode"
         Me.AudioMode.Size = New System.Drawing.Size(80, 21)
@@ -732,7 +732,7 @@ Partial Public Class VIDEO_O
         Me.AudioBoardStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioBoardStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioBoardStatus.ForeColor = System.Drawing.Color.Black
-        Me.AudioBoardStatus.FormatToType = Global.ValrevexControls.valrevexLabel.FormatType.Integer
+        Me.AudioBoardStatus.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.AudioBoardStatus.Location = New System.Drawing.Point(320, 12)
         Me.AudioBoardStatus.Name = "AudioBoardStatus"
         Me.AudioBoardStatus.Size = New System.Drawing.Size(100, 21)

@@ -14,7 +14,7 @@ Inherits UnitBaseControl
     EchoVportSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVportSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVportSB1.ForeColor = System.Drawing.Color.Black
-    EchoVportSB1.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVportSB1.FormatToType = valrevexLabel.FormatType.None
     EchoVportSB1.Location = New System.Drawing.Point(128, 263)
     EchoVportSB1.Name = "EchoVportSB1"
     EchoVportSB1.Size = New System.Drawing.Size(47, 21)
@@ -29,7 +29,7 @@ Inherits UnitBaseControl
     AgeSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     AgeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     AgeSB1.ForeColor = System.Drawing.Color.Black
-    AgeSB1.FormatToType = valrevexLabel.FormatType.Normal
+    AgeSB1.FormatToType = valrevexLabel.FormatType.None
     AgeSB1.Location = New System.Drawing.Point(80, 285)
     AgeSB1.Name = "AgeSB1"
     AgeSB1.Size = New System.Drawing.Size(96, 21)
@@ -44,7 +44,7 @@ Inherits UnitBaseControl
     PeriodSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     PeriodSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     PeriodSB1.ForeColor = System.Drawing.Color.Black
-    PeriodSB1.FormatToType = valrevexLabel.FormatType.Normal
+    PeriodSB1.FormatToType = valrevexLabel.FormatType.None
     PeriodSB1.Location = New System.Drawing.Point(80, 307)
     PeriodSB1.Name = "PeriodSB1"
     PeriodSB1.Size = New System.Drawing.Size(96, 21)
@@ -59,7 +59,7 @@ Inherits UnitBaseControl
     EchoVnaSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVnaSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVnaSB2.ForeColor = System.Drawing.Color.Black
-    EchoVnaSB2.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVnaSB2.FormatToType = valrevexLabel.FormatType.None
     EchoVnaSB2.Location = New System.Drawing.Point(180, 263)
     EchoVnaSB2.Name = "EchoVnaSB2"
     EchoVnaSB2.Size = New System.Drawing.Size(47, 21)
@@ -74,7 +74,7 @@ Inherits UnitBaseControl
     EchoVportSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVportSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVportSB2.ForeColor = System.Drawing.Color.Black
-    EchoVportSB2.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVportSB2.FormatToType = valrevexLabel.FormatType.None
     EchoVportSB2.Location = New System.Drawing.Point(229, 263)
     EchoVportSB2.Name = "EchoVportSB2"
     EchoVportSB2.Size = New System.Drawing.Size(47, 21)
@@ -89,7 +89,7 @@ Inherits UnitBaseControl
     AgeSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     AgeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     AgeSB2.ForeColor = System.Drawing.Color.Black
-    AgeSB2.FormatToType = valrevexLabel.FormatType.Normal
+    AgeSB2.FormatToType = valrevexLabel.FormatType.None
     AgeSB2.Location = New System.Drawing.Point(180, 285)
     AgeSB2.Name = "AgeSB2"
     AgeSB2.Size = New System.Drawing.Size(96, 21)
@@ -104,7 +104,7 @@ Inherits UnitBaseControl
     PeriodSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     PeriodSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     PeriodSB2.ForeColor = System.Drawing.Color.Black
-    PeriodSB2.FormatToType = valrevexLabel.FormatType.Normal
+    PeriodSB2.FormatToType = valrevexLabel.FormatType.None
     PeriodSB2.Location = New System.Drawing.Point(180, 307)
     PeriodSB2.Name = "PeriodSB2"
     PeriodSB2.Size = New System.Drawing.Size(96, 21)
@@ -119,7 +119,7 @@ Inherits UnitBaseControl
     EchoVnaSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVnaSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVnaSB3.ForeColor = System.Drawing.Color.Black
-    EchoVnaSB3.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVnaSB3.FormatToType = valrevexLabel.FormatType.None
     EchoVnaSB3.Location = New System.Drawing.Point(280, 263)
     EchoVnaSB3.Name = "EchoVnaSB3"
     EchoVnaSB3.Size = New System.Drawing.Size(47, 21)
@@ -134,7 +134,7 @@ Inherits UnitBaseControl
     EchoVportSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVportSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVportSB3.ForeColor = System.Drawing.Color.Black
-    EchoVportSB3.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVportSB3.FormatToType = valrevexLabel.FormatType.None
     EchoVportSB3.Location = New System.Drawing.Point(329, 263)
     EchoVportSB3.Name = "EchoVportSB3"
     EchoVportSB3.Size = New System.Drawing.Size(47, 21)
@@ -149,7 +149,7 @@ Inherits UnitBaseControl
     AgeSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     AgeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     AgeSB3.ForeColor = System.Drawing.Color.Black
-    AgeSB3.FormatToType = valrevexLabel.FormatType.Normal
+    AgeSB3.FormatToType = valrevexLabel.FormatType.None
     AgeSB3.Location = New System.Drawing.Point(280, 285)
     AgeSB3.Name = "AgeSB3"
     AgeSB3.Size = New System.Drawing.Size(96, 21)
@@ -164,7 +164,7 @@ Inherits UnitBaseControl
     PeriodSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     PeriodSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     PeriodSB3.ForeColor = System.Drawing.Color.Black
-    PeriodSB3.FormatToType = valrevexLabel.FormatType.Normal
+    PeriodSB3.FormatToType = valrevexLabel.FormatType.None
     PeriodSB3.Location = New System.Drawing.Point(280, 307)
     PeriodSB3.Name = "PeriodSB3"
     PeriodSB3.Size = New System.Drawing.Size(96, 21)
@@ -179,7 +179,7 @@ Inherits UnitBaseControl
     EchoVnaSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVnaSB4.ForeColor = System.Drawing.Color.Black
-    EchoVnaSB4.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVnaSB4.FormatToType = valrevexLabel.FormatType.None
     EchoVnaSB4.Location = New System.Drawing.Point(380, 263)
     EchoVnaSB4.Name = "EchoVnaSB4"
     EchoVnaSB4.Size = New System.Drawing.Size(47, 21)
@@ -194,7 +194,7 @@ Inherits UnitBaseControl
     EchoVportSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     EchoVportSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     EchoVportSB4.ForeColor = System.Drawing.Color.Black
-    EchoVportSB4.FormatToType = valrevexLabel.FormatType.Normal
+    EchoVportSB4.FormatToType = valrevexLabel.FormatType.None
     EchoVportSB4.Location = New System.Drawing.Point(429, 263)
     EchoVportSB4.Name = "EchoVportSB4"
     EchoVportSB4.Size = New System.Drawing.Size(47, 21)
@@ -209,7 +209,7 @@ Inherits UnitBaseControl
     AgeSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     AgeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     AgeSB4.ForeColor = System.Drawing.Color.Black
-    AgeSB4.FormatToType = valrevexLabel.FormatType.Normal
+    AgeSB4.FormatToType = valrevexLabel.FormatType.None
     AgeSB4.Location = New System.Drawing.Point(380, 285)
     AgeSB4.Name = "AgeSB4"
     AgeSB4.Size = New System.Drawing.Size(96, 21)
@@ -224,7 +224,7 @@ Inherits UnitBaseControl
     PeriodSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     PeriodSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     PeriodSB4.ForeColor = System.Drawing.Color.Black
-    PeriodSB4.FormatToType = valrevexLabel.FormatType.Normal
+    PeriodSB4.FormatToType = valrevexLabel.FormatType.None
     PeriodSB4.Location = New System.Drawing.Point(380, 307)
     PeriodSB4.Name = "PeriodSB4"
     PeriodSB4.Size = New System.Drawing.Size(96, 21)
@@ -473,7 +473,7 @@ Inherits UnitBaseControl
     Me.XTimeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
     Me.XTimeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.XTimeSB1.ForeColor = System.Drawing.Color.Black
-    Me.XTimeSB1.FormatToType = valrevexComboBox.FormatType.Normal
+    Me.XTimeSB1.FormatToType = valrevexComboBox.FormatType.None
     Me.XTimeSB1.ItemHeight = 13
     Me.XTimeSB1.Location = New System.Drawing.Point(112, 19)
     Me.XTimeSB1.MaxDropDownItems = 15
@@ -618,7 +618,7 @@ Inherits UnitBaseControl
     Me.InterfaceTypeCIOSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.InterfaceTypeCIOSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.InterfaceTypeCIOSB1.ForeColor = System.Drawing.Color.Black
-    Me.InterfaceTypeCIOSB1.FormatToType = valrevexLabel.FormatType.Normal
+    Me.InterfaceTypeCIOSB1.FormatToType = valrevexLabel.FormatType.None
     Me.InterfaceTypeCIOSB1.Location = New System.Drawing.Point(224, 11)
     Me.InterfaceTypeCIOSB1.Name = "InterfaceTypeCIOSB1"
     Me.InterfaceTypeCIOSB1.Size = New System.Drawing.Size(100, 21)

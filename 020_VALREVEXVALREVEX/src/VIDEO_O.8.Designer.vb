@@ -30,7 +30,7 @@ Partial Public Class VIDEO_O
         Me.AudioWantedEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioWantedEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioWantedEnabled.ForeColor = System.Drawing.Color.Black
-        Me.AudioWantedEnabled.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.AudioWantedEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioWantedEnabled.ItemHeight = 13
         Me.AudioWantedEnabled.Location = New System.Drawing.Point(216, 28)
         Me.AudioWantedEnabled.MaxDropDownItems = 15
@@ -50,7 +50,7 @@ Partial Public Class VIDEO_O
         Me.AudioBootEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioBootEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioBootEnabled.ForeColor = System.Drawing.Color.Black
-        Me.AudioBootEnabled.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.AudioBootEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioBootEnabled.ItemHeight = 13
         Me.AudioBootEnabled.Location = New System.Drawing.Point(112, 28)
         Me.AudioBootEnabled.MaxDropDownItems = 15
@@ -70,7 +70,7 @@ Partial Public Class VIDEO_O
         Me.AudioTestWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioTestWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioTestWanted.ForeColor = System.Drawing.Color.Black
-        Me.AudioTestWanted.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.AudioTestWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioTestWanted.ItemHeight = 13
         Me.AudioTestWanted.Location = New System.Drawing.Point(216, 160)
         Me.AudioTestWanted.MaxDropDownItems = 15
@@ -90,7 +90,7 @@ Partial Public Class VIDEO_O
         Me.GainWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GainWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainWanted.ForeColor = System.Drawing.Color.Black
-        Me.GainWanted.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.GainWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.GainWanted.ItemHeight = 13
         Me.GainWanted.Location = New System.Drawing.Point(216, 138)
         Me.GainWanted.MaxDropDownItems = 15
@@ -110,7 +110,7 @@ Partial Public Class VIDEO_O
         Me.StereoWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StereoWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StereoWanted.ForeColor = System.Drawing.Color.Black
-        Me.StereoWanted.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.StereoWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.StereoWanted.ItemHeight = 13
         Me.StereoWanted.Location = New System.Drawing.Point(216, 116)
         Me.StereoWanted.MaxDropDownItems = 15
@@ -130,7 +130,7 @@ Partial Public Class VIDEO_O
         Me.QuantizationWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.QuantizationWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantizationWanted.ForeColor = System.Drawing.Color.Black
-        Me.QuantizationWanted.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.QuantizationWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.QuantizationWanted.ItemHeight = 13
         Me.QuantizationWanted.Location = New System.Drawing.Point(216, 94)
         Me.QuantizationWanted.MaxDropDownItems = 15
@@ -150,7 +150,7 @@ Partial Public Class VIDEO_O
         Me.FrequencyResponseWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrequencyResponseWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrequencyResponseWanted.ForeColor = System.Drawing.Color.Black
-        Me.FrequencyResponseWanted.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.FrequencyResponseWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.FrequencyResponseWanted.ItemHeight = 13
         Me.FrequencyResponseWanted.Location = New System.Drawing.Point(216, 72)
         Me.FrequencyResponseWanted.MaxDropDownItems = 15
@@ -187,7 +187,7 @@ Partial Public Class VIDEO_O
         Me.AudioTestBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioTestBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioTestBoot.ForeColor = System.Drawing.Color.Black
-        Me.AudioTestBoot.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.AudioTestBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioTestBoot.ItemHeight = 13
         Me.AudioTestBoot.Location = New System.Drawing.Point(112, 160)
         Me.AudioTestBoot.MaxDropDownItems = 15
@@ -207,7 +207,7 @@ Partial Public Class VIDEO_O
         Me.GainBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GainBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainBoot.ForeColor = System.Drawing.Color.Black
-        Me.GainBoot.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.GainBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.GainBoot.ItemHeight = 13
         Me.GainBoot.Location = New System.Drawing.Point(112, 138)
         Me.GainBoot.MaxDropDownItems = 15
@@ -227,7 +227,7 @@ Partial Public Class VIDEO_O
         Me.StereoBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StereoBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StereoBoot.ForeColor = System.Drawing.Color.Black
-        Me.StereoBoot.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.StereoBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.StereoBoot.ItemHeight = 13
         Me.StereoBoot.Location = New System.Drawing.Point(112, 116)
         Me.StereoBoot.MaxDropDownItems = 15
@@ -247,7 +247,7 @@ Partial Public Class VIDEO_O
         Me.QuantizationBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.QuantizationBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantizationBoot.ForeColor = System.Drawing.Color.Black
-        Me.QuantizationBoot.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.QuantizationBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.QuantizationBoot.ItemHeight = 13
         Me.QuantizationBoot.Location = New System.Drawing.Point(112, 94)
         Me.QuantizationBoot.MaxDropDownItems = 15
@@ -267,7 +267,7 @@ Partial Public Class VIDEO_O
         Me.FrequencyResponseBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrequencyResponseBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrequencyResponseBoot.ForeColor = System.Drawing.Color.Black
-        Me.FrequencyResponseBoot.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.FrequencyResponseBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.FrequencyResponseBoot.ItemHeight = 13
         Me.FrequencyResponseBoot.Location = New System.Drawing.Point(112, 72)
         Me.FrequencyResponseBoot.MaxDropDownItems = 15
@@ -338,7 +338,7 @@ Partial Public Class VIDEO_O
         Me.AudioFarEnd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioFarEnd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioFarEnd.ForeColor = System.Drawing.Color.Black
-        Me.AudioFarEnd.FormatToType = valrevexLabel.FormatType.Boolean
+        Me.AudioFarEnd.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.AudioFarEnd.Location = New System.Drawing.Point(320, 28)
         Me.AudioFarEnd.Name = "AudioFarEnd"
         Me.AudioFarEnd.Size = New System.Drawing.Size(100, 21)
@@ -424,7 +424,7 @@ Partial Public Class VIDEO_O
         Me.LocalTest.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LocalTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalTest.ForeColor = System.Drawing.Color.Black
-        Me.LocalTest.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.LocalTest.FormatToType = valrevexComboBox.FormatType.None
         Me.LocalTest.ItemHeight = 13
         Me.LocalTest.Location = New System.Drawing.Point(112, 189)
         Me.LocalTest.MaxDropDownItems = 15

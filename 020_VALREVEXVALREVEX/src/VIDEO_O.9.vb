@@ -18,7 +18,7 @@ Partial Public Class VIDEO_O
         CurrentOutput12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentOutput12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentOutput12.ForeColor = System.Drawing.Color.Black
-        CurrentOutput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentOutput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentOutput12.Location = New System.Drawing.Point(360, 54)
         CurrentOutput12.Name = "CurrentOutput12"
         CurrentOutput12.Size = New System.Drawing.Size(85, 21)
@@ -36,7 +36,7 @@ Partial Public Class VIDEO_O
         CurrentOutput11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentOutput11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentOutput11.ForeColor = System.Drawing.Color.Black
-        CurrentOutput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentOutput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentOutput11.Location = New System.Drawing.Point(272, 54)
         CurrentOutput11.Name = "CurrentOutput11"
         CurrentOutput11.Size = New System.Drawing.Size(85, 21)
@@ -54,7 +54,7 @@ Partial Public Class VIDEO_O
         CurrentOutput10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentOutput10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentOutput10.ForeColor = System.Drawing.Color.Black
-        CurrentOutput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentOutput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentOutput10.Location = New System.Drawing.Point(184, 54)
         CurrentOutput10.Name = "CurrentOutput10"
         CurrentOutput10.Size = New System.Drawing.Size(85, 21)
@@ -72,7 +72,7 @@ Partial Public Class VIDEO_O
         CurrentOutput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentOutput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentOutput9.ForeColor = System.Drawing.Color.Black
-        CurrentOutput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentOutput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentOutput9.Location = New System.Drawing.Point(96, 54)
         CurrentOutput9.Name = "CurrentOutput9"
         CurrentOutput9.Size = New System.Drawing.Size(85, 21)
@@ -97,7 +97,7 @@ Partial Public Class VIDEO_O
         CurrentInput12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput12.ForeColor = System.Drawing.Color.Black
-        CurrentInput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentInput12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentInput12.Location = New System.Drawing.Point(360, 32)
         CurrentInput12.Name = "CurrentInput12"
         CurrentInput12.Size = New System.Drawing.Size(85, 21)
@@ -122,7 +122,7 @@ Partial Public Class VIDEO_O
         CurrentInput11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput11.ForeColor = System.Drawing.Color.Black
-        CurrentInput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentInput11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentInput11.Location = New System.Drawing.Point(272, 32)
         CurrentInput11.Name = "CurrentInput11"
         CurrentInput11.Size = New System.Drawing.Size(85, 21)
@@ -147,7 +147,7 @@ Partial Public Class VIDEO_O
         CurrentInput10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput10.ForeColor = System.Drawing.Color.Black
-        CurrentInput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentInput10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentInput10.Location = New System.Drawing.Point(184, 32)
         CurrentInput10.Name = "CurrentInput10"
         CurrentInput10.Size = New System.Drawing.Size(85, 21)
@@ -179,7 +179,7 @@ Partial Public Class VIDEO_O
         CurrentInput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput9.ForeColor = System.Drawing.Color.Black
-        CurrentInput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        CurrentInput9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         CurrentInput9.Location = New System.Drawing.Point(96, 32)
         CurrentInput9.Name = "CurrentInput9"
         CurrentInput9.Size = New System.Drawing.Size(85, 21)
@@ -234,7 +234,7 @@ Partial Public Class VIDEO_O
         ForceOutCct4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct4SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct4SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        ForceOutCct4SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         ForceOutCct4SB3.ItemHeight = 13
         ForceOutCct4SB3.Location = New System.Drawing.Point(360, 98)
         ForceOutCct4SB3.MaxDropDownItems = 15
@@ -255,7 +255,7 @@ Partial Public Class VIDEO_O
         ForceOutCct2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct2SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct2SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        ForceOutCct2SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         ForceOutCct2SB3.ItemHeight = 13
         ForceOutCct2SB3.Location = New System.Drawing.Point(184, 98)
         ForceOutCct2SB3.MaxDropDownItems = 15
@@ -276,7 +276,7 @@ Partial Public Class VIDEO_O
         ForceOutCct1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct1SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct1SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        ForceOutCct1SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         ForceOutCct1SB3.ItemHeight = 13
         ForceOutCct1SB3.Location = New System.Drawing.Point(96, 98)
         ForceOutCct1SB3.MaxDropDownItems = 15
@@ -309,7 +309,7 @@ Partial Public Class VIDEO_O
         ForceInCct3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceInCct3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceInCct3SB3.ForeColor = System.Drawing.Color.Black
-        ForceInCct3SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        ForceInCct3SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         ForceInCct3SB3.ItemHeight = 13
         ForceInCct3SB3.Location = New System.Drawing.Point(272, 98)
         ForceInCct3SB3.MaxDropDownItems = 15
@@ -330,7 +330,7 @@ Partial Public Class VIDEO_O
         ForceOutCct3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct3SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct3SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        ForceOutCct3SB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         ForceOutCct3SB3.ItemHeight = 13
         ForceOutCct3SB3.Location = New System.Drawing.Point(272, 98)
         ForceOutCct3SB3.MaxDropDownItems = 15
@@ -362,7 +362,7 @@ Partial Public Class VIDEO_O
         InterfaceTypeCIOSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         InterfaceTypeCIOSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         InterfaceTypeCIOSB3.ForeColor = System.Drawing.Color.Black
-        InterfaceTypeCIOSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        InterfaceTypeCIOSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         InterfaceTypeCIOSB3.Location = New System.Drawing.Point(224, 11)
         InterfaceTypeCIOSB3.Name = "InterfaceTypeCIOSB3"
         InterfaceTypeCIOSB3.Size = New System.Drawing.Size(100, 21)
@@ -415,7 +415,7 @@ Partial Public Class VIDEO_O
         EchoVnaSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVnaSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVnaSBCio3.ForeColor = System.Drawing.Color.Black
-        EchoVnaSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        EchoVnaSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         EchoVnaSBCio3.Location = New System.Drawing.Point(96, 16)
         EchoVnaSBCio3.Name = "EchoVnaSBCio3"
         EchoVnaSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -446,7 +446,7 @@ Partial Public Class VIDEO_O
         EchoVportSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVportSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVportSBCio3.ForeColor = System.Drawing.Color.Black
-        EchoVportSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        EchoVportSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         EchoVportSBCio3.Location = New System.Drawing.Point(148, 16)
         EchoVportSBCio3.Name = "EchoVportSBCio3"
         EchoVportSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -477,7 +477,7 @@ Partial Public Class VIDEO_O
         AgeSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         AgeSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         AgeSBCio3.ForeColor = System.Drawing.Color.Black
-        AgeSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        AgeSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         AgeSBCio3.Location = New System.Drawing.Point(96, 39)
         AgeSBCio3.Name = "AgeSBCio3"
         AgeSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -495,7 +495,7 @@ Partial Public Class VIDEO_O
         PeriodSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         PeriodSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         PeriodSBCio3.ForeColor = System.Drawing.Color.Black
-        PeriodSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        PeriodSBCio3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         PeriodSBCio3.Location = New System.Drawing.Point(96, 62)
         PeriodSBCio3.Name = "PeriodSBCio3"
         PeriodSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -526,7 +526,7 @@ Partial Public Class VIDEO_O
         LosDelaySB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         LosDelaySB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LosDelaySB3.ForeColor = System.Drawing.Color.Black
-        LosDelaySB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        LosDelaySB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         LosDelaySB3.ItemHeight = 13
         LosDelaySB3.Location = New System.Drawing.Point(328, 40)
         LosDelaySB3.MaxDropDownItems = 15
@@ -560,7 +560,7 @@ Partial Public Class VIDEO_O
         LOSAlertSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LOSAlertSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LOSAlertSB3.ForeColor = System.Drawing.Color.Black
-        LOSAlertSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.BitEnumeration
+        LOSAlertSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         LOSAlertSB3.Location = New System.Drawing.Point(328, 16)
         LOSAlertSB3.Name = "LOSAlertSB3"
         LOSAlertSB3.Size = New System.Drawing.Size(100, 21)
@@ -622,7 +622,7 @@ Partial Public Class VIDEO_O
         XTimeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         XTimeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         XTimeSB4.ForeColor = System.Drawing.Color.Black
-        XTimeSB4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.BitEnumeration
+        XTimeSB4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         XTimeSB4.ItemHeight = 13
         XTimeSB4.Location = New System.Drawing.Point(112, 19)
         XTimeSB4.MaxDropDownItems = 15

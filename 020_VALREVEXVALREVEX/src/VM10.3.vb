@@ -14,7 +14,7 @@ Partial Public Class VM10
         JifRcvTestR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifRcvTestR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         JifRcvTestR.ForeColor = System.Drawing.Color.Black
-        JifRcvTestR.FormatToType = valrevexLabel.FormatType.Integer
+        JifRcvTestR.FormatToType = valrevexLabel.FormatType.None
         JifRcvTestR.Location = New System.Drawing.Point(324, 57)
         JifRcvTestR.Name = "JifRcvTestR"
         JifRcvTestR.Size = New System.Drawing.Size(30, 21)
@@ -31,7 +31,7 @@ Partial Public Class VM10
         JifXmtTestR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         JifXmtTestR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifXmtTestR.ForeColor = System.Drawing.Color.Black
-        JifXmtTestR.FormatToType = valrevexComboBox.FormatType.Integer
+        JifXmtTestR.FormatToType = valrevexComboBox.FormatType.None
         JifXmtTestR.ItemHeight = 13
         JifXmtTestR.Location = New System.Drawing.Point(354, 57)
         JifXmtTestR.MaxDropDownItems = 17
@@ -52,7 +52,7 @@ Partial Public Class VM10
         JifUsageInR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifUsageInR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifUsageInR.ForeColor = System.Drawing.Color.Black
-        JifUsageInR.FormatToType = valrevexLabel.FormatType.Integer
+        JifUsageInR.FormatToType = valrevexLabel.FormatType.None
         JifUsageInR.Location = New System.Drawing.Point(256, 57)
         JifUsageInR.Name = "JifUsageInR"
         JifUsageInR.Size = New System.Drawing.Size(34, 21)
@@ -70,7 +70,7 @@ Partial Public Class VM10
         JifUsageOutR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifUsageOutR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifUsageOutR.ForeColor = System.Drawing.Color.Black
-        JifUsageOutR.FormatToType = valrevexLabel.FormatType.Integer
+        JifUsageOutR.FormatToType = valrevexLabel.FormatType.None
         JifUsageOutR.Location = New System.Drawing.Point(290, 57)
         JifUsageOutR.Name = "JifUsageOutR"
         JifUsageOutR.Size = New System.Drawing.Size(34, 21)
@@ -88,7 +88,7 @@ Partial Public Class VM10
         JifCntR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifCntR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifCntR.ForeColor = System.Drawing.Color.Black
-        JifCntR.FormatToType = valrevexLabel.FormatType.Integer
+        JifCntR.FormatToType = valrevexLabel.FormatType.None
         JifCntR.Location = New System.Drawing.Point(212, 57)
         JifCntR.Name = "JifCntR"
         JifCntR.Size = New System.Drawing.Size(44, 21)
@@ -106,7 +106,7 @@ Partial Public Class VM10
         JifBerR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifBerR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifBerR.ForeColor = System.Drawing.Color.Black
-        JifBerR.FormatToType = valrevexLabel.FormatType.Integer
+        JifBerR.FormatToType = valrevexLabel.FormatType.None
         JifBerR.Location = New System.Drawing.Point(158, 57)
         JifBerR.Name = "JifBerR"
         JifBerR.Size = New System.Drawing.Size(54, 21)
@@ -124,7 +124,7 @@ Partial Public Class VM10
         JifStatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifStatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifStatusR.ForeColor = System.Drawing.Color.Black
-        JifStatusR.FormatToType = valrevexLabel.FormatType.Integer
+        JifStatusR.FormatToType = valrevexLabel.FormatType.None
         JifStatusR.Location = New System.Drawing.Point(86, 57)
         JifStatusR.Name = "JifStatusR"
         JifStatusR.Size = New System.Drawing.Size(72, 21)
@@ -141,7 +141,7 @@ Partial Public Class VM10
         JifVnaR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifVnaR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifVnaR.ForeColor = System.Drawing.Color.Black
-        JifVnaR.FormatToType = valrevexLabel.FormatType.Integer
+        JifVnaR.FormatToType = valrevexLabel.FormatType.None
         JifVnaR.Location = New System.Drawing.Point(48, 57)
         JifVnaR.Name = "JifVnaR"
         JifVnaR.Size = New System.Drawing.Size(38, 21)
@@ -179,7 +179,7 @@ Partial Public Class VM10
         JifXmtTestL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         JifXmtTestL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifXmtTestL.ForeColor = System.Drawing.Color.Black
-        JifXmtTestL.FormatToType = valrevexComboBox.FormatType.Integer
+        JifXmtTestL.FormatToType = valrevexComboBox.FormatType.None
         JifXmtTestL.ItemHeight = 13
         JifXmtTestL.Location = New System.Drawing.Point(354, 36)
         JifXmtTestL.MaxDropDownItems = 17
@@ -233,7 +233,7 @@ Partial Public Class VM10
         JifUsageInL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifUsageInL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifUsageInL.ForeColor = System.Drawing.Color.Black
-        JifUsageInL.FormatToType = valrevexLabel.FormatType.Integer
+        JifUsageInL.FormatToType = valrevexLabel.FormatType.None
         JifUsageInL.Location = New System.Drawing.Point(256, 36)
         JifUsageInL.Name = "JifUsageInL"
         JifUsageInL.Size = New System.Drawing.Size(34, 21)
@@ -274,7 +274,7 @@ Partial Public Class VM10
         JifCntL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifCntL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifCntL.ForeColor = System.Drawing.Color.Black
-        JifCntL.FormatToType = valrevexLabel.FormatType.Integer
+        JifCntL.FormatToType = valrevexLabel.FormatType.None
         JifCntL.Location = New System.Drawing.Point(212, 36)
         JifCntL.Name = "JifCntL"
         JifCntL.Size = New System.Drawing.Size(44, 21)
@@ -291,7 +291,7 @@ Partial Public Class VM10
         JifBerL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifBerL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifBerL.ForeColor = System.Drawing.Color.Black
-        JifBerL.FormatToType = valrevexLabel.FormatType.Integer
+        JifBerL.FormatToType = valrevexLabel.FormatType.None
         JifBerL.Location = New System.Drawing.Point(158, 36)
         JifBerL.Name = "JifBerL"
         JifBerL.Size = New System.Drawing.Size(54, 21)
@@ -332,7 +332,7 @@ Partial Public Class VM10
         JifStatusL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifStatusL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifStatusL.ForeColor = System.Drawing.Color.Black
-        JifStatusL.FormatToType = valrevexLabel.FormatType.Integer
+        JifStatusL.FormatToType = valrevexLabel.FormatType.None
         JifStatusL.Location = New System.Drawing.Point(86, 36)
         JifStatusL.Name = "JifStatusL"
         JifStatusL.Size = New System.Drawing.Size(72, 21)
@@ -373,7 +373,7 @@ Partial Public Class VM10
         JifVnaL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifVnaL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifVnaL.ForeColor = System.Drawing.Color.Black
-        JifVnaL.FormatToType = valrevexLabel.FormatType.Integer
+        JifVnaL.FormatToType = valrevexLabel.FormatType.None
         JifVnaL.Location = New System.Drawing.Point(48, 36)
         JifVnaL.Name = "JifVnaL"
         JifVnaL.Size = New System.Drawing.Size(38, 21)
@@ -390,7 +390,7 @@ Partial Public Class VM10
         LJifUsageIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LJifUsageIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LJifUsageIn.ForeColor = System.Drawing.Color.Black
-        LJifUsageIn.FormatToType = valrevexLabel.FormatType.Integer
+        LJifUsageIn.FormatToType = valrevexLabel.FormatType.None
         LJifUsageIn.Location = New System.Drawing.Point(256, 36)
         LJifUsageIn.Name = "LJifUsageIn"
         LJifUsageIn.Size = New System.Drawing.Size(34, 21)
@@ -408,7 +408,7 @@ Partial Public Class VM10
         RJifUsageIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RJifUsageIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RJifUsageIn.ForeColor = System.Drawing.Color.Black
-        RJifUsageIn.FormatToType = valrevexLabel.FormatType.Integer
+        RJifUsageIn.FormatToType = valrevexLabel.FormatType.None
         RJifUsageIn.Location = New System.Drawing.Point(256, 57)
         RJifUsageIn.Name = "RJifUsageIn"
         RJifUsageIn.Size = New System.Drawing.Size(34, 21)
@@ -427,7 +427,7 @@ Partial Public Class VM10
         JifUsageOutL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JifUsageOutL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JifUsageOutL.ForeColor = System.Drawing.Color.Black
-        JifUsageOutL.FormatToType = valrevexLabel.FormatType.Integer
+        JifUsageOutL.FormatToType = valrevexLabel.FormatType.None
         JifUsageOutL.Location = New System.Drawing.Point(290, 36)
         JifUsageOutL.Name = "JifUsageOutL"
         JifUsageOutL.Size = New System.Drawing.Size(34, 21)
@@ -444,7 +444,7 @@ Partial Public Class VM10
         LJifUsageOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LJifUsageOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LJifUsageOut.ForeColor = System.Drawing.Color.Black
-        LJifUsageOut.FormatToType = valrevexLabel.FormatType.Integer
+        LJifUsageOut.FormatToType = valrevexLabel.FormatType.None
         LJifUsageOut.Location = New System.Drawing.Point(290, 36)
         LJifUsageOut.Name = "LJifUsageOut"
         LJifUsageOut.Size = New System.Drawing.Size(34, 21)
@@ -462,7 +462,7 @@ Partial Public Class VM10
         RJifUsageOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RJifUsageOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RJifUsageOut.ForeColor = System.Drawing.Color.Black
-        RJifUsageOut.FormatToType = valrevexLabel.FormatType.Integer
+        RJifUsageOut.FormatToType = valrevexLabel.FormatType.None
         RJifUsageOut.Location = New System.Drawing.Point(290, 57)
         RJifUsageOut.Name = "RJifUsageOut"
         RJifUsageOut.Size = New System.Drawing.Size(34, 21)
@@ -618,7 +618,7 @@ Partial Public Class VM10
         vp4Pdlbrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp4Pdlbrd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp4Pdlbrd.ForeColor = System.Drawing.Color.Black
-        vp4Pdlbrd.FormatToType = valrevexLabel.FormatType.Integer
+        vp4Pdlbrd.FormatToType = valrevexLabel.FormatType.None
         vp4Pdlbrd.Location = New System.Drawing.Point(393, 85)
         vp4Pdlbrd.Name = "vp4Pdlbrd"
         vp4Pdlbrd.Size = New System.Drawing.Size(88, 21)
@@ -635,7 +635,7 @@ Partial Public Class VM10
         vp4Type.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp4Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp4Type.ForeColor = System.Drawing.Color.Black
-        vp4Type.FormatToType = valrevexLabel.FormatType.Integer
+        vp4Type.FormatToType = valrevexLabel.FormatType.None
         vp4Type.Location = New System.Drawing.Point(309, 85)
         vp4Type.Name = "vp4Type"
         vp4Type.Size = New System.Drawing.Size(84, 21)
@@ -653,7 +653,7 @@ Partial Public Class VM10
         vp3Pdlbrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp3Pdlbrd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp3Pdlbrd.ForeColor = System.Drawing.Color.Black
-        vp3Pdlbrd.FormatToType = valrevexLabel.FormatType.Integer
+        vp3Pdlbrd.FormatToType = valrevexLabel.FormatType.None
         vp3Pdlbrd.Location = New System.Drawing.Point(393, 64)
         vp3Pdlbrd.Name = "vp3Pdlbrd"
         vp3Pdlbrd.Size = New System.Drawing.Size(88, 21)
@@ -670,7 +670,7 @@ Partial Public Class VM10
         vp3Type.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp3Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp3Type.ForeColor = System.Drawing.Color.Black
-        vp3Type.FormatToType = valrevexLabel.FormatType.Integer
+        vp3Type.FormatToType = valrevexLabel.FormatType.None
         vp3Type.Location = New System.Drawing.Point(309, 64)
         vp3Type.Name = "vp3Type"
         vp3Type.Size = New System.Drawing.Size(84, 21)
@@ -688,7 +688,7 @@ Partial Public Class VM10
         vp2Pdlbrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp2Pdlbrd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp2Pdlbrd.ForeColor = System.Drawing.Color.Black
-        vp2Pdlbrd.FormatToType = valrevexLabel.FormatType.Integer
+        vp2Pdlbrd.FormatToType = valrevexLabel.FormatType.None
         vp2Pdlbrd.Location = New System.Drawing.Point(393, 43)
         vp2Pdlbrd.Name = "vp2Pdlbrd"
         vp2Pdlbrd.Size = New System.Drawing.Size(88, 21)
@@ -705,7 +705,7 @@ Partial Public Class VM10
         vp2Type.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp2Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp2Type.ForeColor = System.Drawing.Color.Black
-        vp2Type.FormatToType = valrevexLabel.FormatType.Integer
+        vp2Type.FormatToType = valrevexLabel.FormatType.None
         vp2Type.Location = New System.Drawing.Point(309, 43)
         vp2Type.Name = "vp2Type"
         vp2Type.Size = New System.Drawing.Size(84, 21)
@@ -723,7 +723,7 @@ Partial Public Class VM10
         vp1Pdlbrd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp1Pdlbrd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp1Pdlbrd.ForeColor = System.Drawing.Color.Black
-        vp1Pdlbrd.FormatToType = valrevexLabel.FormatType.Integer
+        vp1Pdlbrd.FormatToType = valrevexLabel.FormatType.None
         vp1Pdlbrd.Location = New System.Drawing.Point(393, 22)
         vp1Pdlbrd.Name = "vp1Pdlbrd"
         vp1Pdlbrd.Size = New System.Drawing.Size(88, 21)
@@ -740,7 +740,7 @@ Partial Public Class VM10
         vp1Type.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp1Type.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp1Type.ForeColor = System.Drawing.Color.Black
-        vp1Type.FormatToType = valrevexLabel.FormatType.Integer
+        vp1Type.FormatToType = valrevexLabel.FormatType.None
         vp1Type.Location = New System.Drawing.Point(309, 22)
         vp1Type.Name = "vp1Type"
         vp1Type.Size = New System.Drawing.Size(84, 21)
@@ -781,7 +781,7 @@ Partial Public Class VM10
         vp4UsageOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp4UsageOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp4UsageOut.ForeColor = System.Drawing.Color.Black
-        vp4UsageOut.FormatToType = valrevexLabel.FormatType.Integer
+        vp4UsageOut.FormatToType = valrevexLabel.FormatType.None
         vp4UsageOut.Location = New System.Drawing.Point(275, 85)
         vp4UsageOut.Name = "vp4UsageOut"
         vp4UsageOut.Size = New System.Drawing.Size(34, 21)
@@ -799,7 +799,7 @@ Partial Public Class VM10
         vp4Cnt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         vp4Cnt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         vp4Cnt.ForeColor = System.Drawing.Color.Black
-        vp4Cnt.FormatToType = valrevexLabel.FormatType.Integer
+        vp4Cnt.FormatToType = valrevexLabel.FormatType.None
         vp4Cnt.Location = New System.Drawing.Point(197, 85)
         vp4Cnt.Name = "vp4Cnt"
         vp4Cnt.Size = New System.Drawing.Size(44, 21)

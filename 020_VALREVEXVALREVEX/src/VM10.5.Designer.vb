@@ -311,7 +311,7 @@ Partial Public Class VM10
         JvtXmtByte7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte7L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte7L.Location = New System.Drawing.Point(186, 325)
         JvtXmtByte7L.Name = "JvtXmtByte7L"
         JvtXmtByte7L.Size = New System.Drawing.Size(32, 19)
@@ -327,7 +327,7 @@ Partial Public Class VM10
         JvtXmtByte6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte6L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte6L.Location = New System.Drawing.Point(186, 278)
         JvtXmtByte6L.Name = "JvtXmtByte6L"
         JvtXmtByte6L.Size = New System.Drawing.Size(32, 19)
@@ -343,7 +343,7 @@ Partial Public Class VM10
         JvtXmtByte5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte5L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte5L.Location = New System.Drawing.Point(186, 231)
         JvtXmtByte5L.Name = "JvtXmtByte5L"
         JvtXmtByte5L.Size = New System.Drawing.Size(32, 19)
@@ -359,7 +359,7 @@ Partial Public Class VM10
         JvtXmtByte4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte4L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte4L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte4L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte4L.Location = New System.Drawing.Point(186, 184)
         JvtXmtByte4L.Name = "JvtXmtByte4L"
         JvtXmtByte4L.Size = New System.Drawing.Size(32, 19)
@@ -375,7 +375,7 @@ Partial Public Class VM10
         JvtXmtByte3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte3L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte3L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte3L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte3L.Location = New System.Drawing.Point(186, 137)
         JvtXmtByte3L.Name = "JvtXmtByte3L"
         JvtXmtByte3L.Size = New System.Drawing.Size(32, 19)
@@ -391,7 +391,7 @@ Partial Public Class VM10
         JvtXmtByte2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte2L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte2L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte2L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte2L.Location = New System.Drawing.Point(186, 90)
         JvtXmtByte2L.Name = "JvtXmtByte2L"
         JvtXmtByte2L.Size = New System.Drawing.Size(32, 19)
@@ -407,7 +407,7 @@ Partial Public Class VM10
         JvtXmtByte1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtXmtByte1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtXmtByte1L.ForeColor = System.Drawing.Color.Black
-        JvtXmtByte1L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtXmtByte1L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtXmtByte1L.Location = New System.Drawing.Point(186, 43)
         JvtXmtByte1L.Name = "JvtXmtByte1L"
         JvtXmtByte1L.Size = New System.Drawing.Size(32, 19)
@@ -423,7 +423,7 @@ Partial Public Class VM10
         JvtFCnt7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFCnt7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFCnt7L.ForeColor = System.Drawing.Color.Black
-        JvtFCnt7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFCnt7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFCnt7L.Location = New System.Drawing.Point(419, 325)
         JvtFCnt7L.Name = "JvtFCnt7L"
         JvtFCnt7L.Size = New System.Drawing.Size(44, 19)
@@ -440,7 +440,7 @@ Partial Public Class VM10
         JvtLCnt7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLCnt7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLCnt7L.ForeColor = System.Drawing.Color.Black
-        JvtLCnt7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLCnt7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLCnt7L.Location = New System.Drawing.Point(313, 325)
         JvtLCnt7L.Name = "JvtLCnt7L"
         JvtLCnt7L.Size = New System.Drawing.Size(44, 19)
@@ -457,7 +457,7 @@ Partial Public Class VM10
         JvtFBer7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFBer7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFBer7L.ForeColor = System.Drawing.Color.Black
-        JvtFBer7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFBer7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFBer7L.Location = New System.Drawing.Point(358, 325)
         JvtFBer7L.Name = "JvtFBer7L"
         JvtFBer7L.Size = New System.Drawing.Size(60, 19)
@@ -474,7 +474,7 @@ Partial Public Class VM10
         JvtLBer7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLBer7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLBer7L.ForeColor = System.Drawing.Color.Black
-        JvtLBer7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLBer7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLBer7L.Location = New System.Drawing.Point(252, 325)
         JvtLBer7L.Name = "JvtLBer7L"
         JvtLBer7L.Size = New System.Drawing.Size(60, 19)
@@ -491,7 +491,7 @@ Partial Public Class VM10
         JvtRcvByte7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtRcvByte7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtRcvByte7L.ForeColor = System.Drawing.Color.Black
-        JvtRcvByte7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtRcvByte7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtRcvByte7L.Location = New System.Drawing.Point(219, 325)
         JvtRcvByte7L.Name = "JvtRcvByte7L"
         JvtRcvByte7L.Size = New System.Drawing.Size(32, 19)
@@ -507,7 +507,7 @@ Partial Public Class VM10
         JvtStatus7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus7L.ForeColor = System.Drawing.Color.Black
-        JvtStatus7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtStatus7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtStatus7L.Location = New System.Drawing.Point(111, 325)
         JvtStatus7L.Name = "JvtStatus7L"
         JvtStatus7L.Size = New System.Drawing.Size(74, 19)
@@ -524,7 +524,7 @@ Partial Public Class VM10
         JvtVt7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtVt7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtVt7L.ForeColor = System.Drawing.Color.Black
-        JvtVt7L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtVt7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtVt7L.Location = New System.Drawing.Point(72, 325)
         JvtVt7L.Name = "JvtVt7L"
         JvtVt7L.Size = New System.Drawing.Size(38, 19)
@@ -541,7 +541,7 @@ Partial Public Class VM10
         JvtFCnt6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFCnt6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFCnt6L.ForeColor = System.Drawing.Color.Black
-        JvtFCnt6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFCnt6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFCnt6L.Location = New System.Drawing.Point(419, 278)
         JvtFCnt6L.Name = "JvtFCnt6L"
         JvtFCnt6L.Size = New System.Drawing.Size(44, 19)
@@ -558,7 +558,7 @@ Partial Public Class VM10
         JvtLCnt6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLCnt6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLCnt6L.ForeColor = System.Drawing.Color.Black
-        JvtLCnt6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLCnt6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLCnt6L.Location = New System.Drawing.Point(313, 278)
         JvtLCnt6L.Name = "JvtLCnt6L"
         JvtLCnt6L.Size = New System.Drawing.Size(44, 19)
@@ -575,7 +575,7 @@ Partial Public Class VM10
         JvtFBer6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFBer6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFBer6L.ForeColor = System.Drawing.Color.Black
-        JvtFBer6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFBer6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFBer6L.Location = New System.Drawing.Point(358, 278)
         JvtFBer6L.Name = "JvtFBer6L"
         JvtFBer6L.Size = New System.Drawing.Size(60, 19)
@@ -592,7 +592,7 @@ Partial Public Class VM10
         JvtLBer6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLBer6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLBer6L.ForeColor = System.Drawing.Color.Black
-        JvtLBer6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLBer6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLBer6L.Location = New System.Drawing.Point(252, 278)
         JvtLBer6L.Name = "JvtLBer6L"
         JvtLBer6L.Size = New System.Drawing.Size(60, 19)
@@ -609,7 +609,7 @@ Partial Public Class VM10
         JvtRcvByte6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtRcvByte6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtRcvByte6L.ForeColor = System.Drawing.Color.Black
-        JvtRcvByte6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtRcvByte6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtRcvByte6L.Location = New System.Drawing.Point(219, 278)
         JvtRcvByte6L.Name = "JvtRcvByte6L"
         JvtRcvByte6L.Size = New System.Drawing.Size(32, 19)
@@ -625,7 +625,7 @@ Partial Public Class VM10
         JvtStatus6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus6L.ForeColor = System.Drawing.Color.Black
-        JvtStatus6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtStatus6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtStatus6L.Location = New System.Drawing.Point(111, 278)
         JvtStatus6L.Name = "JvtStatus6L"
         JvtStatus6L.Size = New System.Drawing.Size(74, 19)
@@ -642,7 +642,7 @@ Partial Public Class VM10
         JvtVt6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtVt6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtVt6L.ForeColor = System.Drawing.Color.Black
-        JvtVt6L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtVt6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtVt6L.Location = New System.Drawing.Point(72, 278)
         JvtVt6L.Name = "JvtVt6L"
         JvtVt6L.Size = New System.Drawing.Size(38, 19)
@@ -659,7 +659,7 @@ Partial Public Class VM10
         JvtFCnt5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFCnt5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFCnt5L.ForeColor = System.Drawing.Color.Black
-        JvtFCnt5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFCnt5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFCnt5L.Location = New System.Drawing.Point(419, 231)
         JvtFCnt5L.Name = "JvtFCnt5L"
         JvtFCnt5L.Size = New System.Drawing.Size(44, 19)
@@ -676,7 +676,7 @@ Partial Public Class VM10
         JvtLCnt5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLCnt5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLCnt5L.ForeColor = System.Drawing.Color.Black
-        JvtLCnt5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLCnt5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLCnt5L.Location = New System.Drawing.Point(313, 231)
         JvtLCnt5L.Name = "JvtLCnt5L"
         JvtLCnt5L.Size = New System.Drawing.Size(44, 19)
@@ -693,7 +693,7 @@ Partial Public Class VM10
         JvtFBer5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtFBer5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtFBer5L.ForeColor = System.Drawing.Color.Black
-        JvtFBer5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtFBer5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtFBer5L.Location = New System.Drawing.Point(358, 231)
         JvtFBer5L.Name = "JvtFBer5L"
         JvtFBer5L.Size = New System.Drawing.Size(60, 19)
@@ -710,7 +710,7 @@ Partial Public Class VM10
         JvtLBer5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtLBer5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtLBer5L.ForeColor = System.Drawing.Color.Black
-        JvtLBer5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtLBer5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtLBer5L.Location = New System.Drawing.Point(252, 231)
         JvtLBer5L.Name = "JvtLBer5L"
         JvtLBer5L.Size = New System.Drawing.Size(60, 19)
@@ -727,7 +727,7 @@ Partial Public Class VM10
         JvtRcvByte5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtRcvByte5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtRcvByte5L.ForeColor = System.Drawing.Color.Black
-        JvtRcvByte5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtRcvByte5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtRcvByte5L.Location = New System.Drawing.Point(219, 231)
         JvtRcvByte5L.Name = "JvtRcvByte5L"
         JvtRcvByte5L.Size = New System.Drawing.Size(32, 19)
@@ -743,7 +743,7 @@ Partial Public Class VM10
         JvtStatus5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus5L.ForeColor = System.Drawing.Color.Black
-        JvtStatus5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtStatus5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtStatus5L.Location = New System.Drawing.Point(111, 231)
         JvtStatus5L.Name = "JvtStatus5L"
         JvtStatus5L.Size = New System.Drawing.Size(74, 19)
@@ -760,7 +760,7 @@ Partial Public Class VM10
         JvtVt5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtVt5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtVt5L.ForeColor = System.Drawing.Color.Black
-        JvtVt5L.FormatToType = Misanix.Valrevex.Control.valrevexLabel.FormatType.fHex
+        JvtVt5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
         JvtVt5L.Location = New System.Drawing.Point(72, 231)
         JvtVt5L.Name = "JvtVt5L"
         JvtVt5L.Size = New System.Drawing.Size(38, 19)

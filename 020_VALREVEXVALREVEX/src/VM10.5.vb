@@ -7,7 +7,7 @@ Partial Public Class VM10
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         Me.JvtFCnt4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt4L.Location = New System.Drawing.Point(419, 184)
         Me.JvtFCnt4L.Name = "JvtFCnt4L"
         Me.JvtFCnt4L.Size = New System.Drawing.Size(44, 19)
@@ -22,7 +22,7 @@ Partial Public Class VM10
         Me.JvtLCnt4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt4L.Location = New System.Drawing.Point(313, 184)
         Me.JvtLCnt4L.Name = "JvtLCnt4L"
         Me.JvtLCnt4L.Size = New System.Drawing.Size(44, 19)
@@ -37,7 +37,7 @@ Partial Public Class VM10
         Me.JvtFBer4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFBer4L.Location = New System.Drawing.Point(358, 184)
         Me.JvtFBer4L.Name = "JvtFBer4L"
         Me.JvtFBer4L.Size = New System.Drawing.Size(60, 19)
@@ -52,7 +52,7 @@ Partial Public Class VM10
         Me.JvtLBer4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLBer4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLBer4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLBer4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLBer4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLBer4L.Location = New System.Drawing.Point(252, 184)
         Me.JvtLBer4L.Name = "JvtLBer4L"
         Me.JvtLBer4L.Size = New System.Drawing.Size(60, 19)
@@ -67,7 +67,7 @@ Partial Public Class VM10
         Me.JvtRcvByte4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtRcvByte4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtRcvByte4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtRcvByte4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtRcvByte4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtRcvByte4L.Location = New System.Drawing.Point(219, 184)
         Me.JvtRcvByte4L.Name = "JvtRcvByte4L"
         Me.JvtRcvByte4L.Size = New System.Drawing.Size(32, 19)
@@ -81,7 +81,7 @@ Partial Public Class VM10
         Me.JvtStatus4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtStatus4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtStatus4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtStatus4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtStatus4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtStatus4L.Location = New System.Drawing.Point(111, 184)
         Me.JvtStatus4L.Name = "JvtStatus4L"
         Me.JvtStatus4L.Size = New System.Drawing.Size(74, 19)
@@ -96,7 +96,7 @@ Partial Public Class VM10
         Me.JvtVt4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtVt4L.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt4L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtVt4L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt4L.Location = New System.Drawing.Point(72, 184)
         Me.JvtVt4L.Name = "JvtVt4L"
         Me.JvtVt4L.Size = New System.Drawing.Size(38, 19)
@@ -111,7 +111,7 @@ Partial Public Class VM10
         Me.JvtFCnt3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFCnt3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFCnt3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt3L.Location = New System.Drawing.Point(419, 137)
         Me.JvtFCnt3L.Name = "JvtFCnt3L"
         Me.JvtFCnt3L.Size = New System.Drawing.Size(44, 19)
@@ -126,7 +126,7 @@ Partial Public Class VM10
         Me.JvtLCnt3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt3L.Location = New System.Drawing.Point(313, 137)
         Me.JvtLCnt3L.Name = "JvtLCnt3L"
         Me.JvtLCnt3L.Size = New System.Drawing.Size(44, 19)
@@ -141,7 +141,7 @@ Partial Public Class VM10
         Me.JvtFBer3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFBer3L.Location = New System.Drawing.Point(358, 137)
         Me.JvtFBer3L.Name = "JvtFBer3L"
         Me.JvtFBer3L.Size = New System.Drawing.Size(60, 19)
@@ -156,7 +156,7 @@ Partial Public Class VM10
         Me.JvtLBer3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLBer3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLBer3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLBer3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLBer3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLBer3L.Location = New System.Drawing.Point(252, 137)
         Me.JvtLBer3L.Name = "JvtLBer3L"
         Me.JvtLBer3L.Size = New System.Drawing.Size(60, 19)
@@ -171,7 +171,7 @@ Partial Public Class VM10
         Me.JvtRcvByte3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtRcvByte3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtRcvByte3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtRcvByte3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtRcvByte3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtRcvByte3L.Location = New System.Drawing.Point(219, 137)
         Me.JvtRcvByte3L.Name = "JvtRcvByte3L"
         Me.JvtRcvByte3L.Size = New System.Drawing.Size(32, 19)
@@ -185,7 +185,7 @@ Partial Public Class VM10
         Me.JvtStatus3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtStatus3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtStatus3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtStatus3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtStatus3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtStatus3L.Location = New System.Drawing.Point(111, 137)
         Me.JvtStatus3L.Name = "JvtStatus3L"
         Me.JvtStatus3L.Size = New System.Drawing.Size(74, 19)
@@ -200,7 +200,7 @@ Partial Public Class VM10
         Me.JvtVt3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt3L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtVt3L.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt3L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtVt3L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt3L.Location = New System.Drawing.Point(72, 137)
         Me.JvtVt3L.Name = "JvtVt3L"
         Me.JvtVt3L.Size = New System.Drawing.Size(38, 19)
@@ -215,7 +215,7 @@ Partial Public Class VM10
         Me.JvtFCnt2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFCnt2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFCnt2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt2L.Location = New System.Drawing.Point(419, 90)
         Me.JvtFCnt2L.Name = "JvtFCnt2L"
         Me.JvtFCnt2L.Size = New System.Drawing.Size(44, 19)
@@ -230,7 +230,7 @@ Partial Public Class VM10
         Me.JvtLCnt2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt2L.Location = New System.Drawing.Point(313, 90)
         Me.JvtLCnt2L.Name = "JvtLCnt2L"
         Me.JvtLCnt2L.Size = New System.Drawing.Size(44, 19)
@@ -245,7 +245,7 @@ Partial Public Class VM10
         Me.JvtFBer2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFBer2L.Location = New System.Drawing.Point(358, 90)
         Me.JvtFBer2L.Name = "JvtFBer2L"
         Me.JvtFBer2L.Size = New System.Drawing.Size(60, 19)
@@ -260,7 +260,7 @@ Partial Public Class VM10
         Me.JvtLBer2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLBer2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLBer2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLBer2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLBer2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLBer2L.Location = New System.Drawing.Point(252, 90)
         Me.JvtLBer2L.Name = "JvtLBer2L"
         Me.JvtLBer2L.Size = New System.Drawing.Size(60, 19)
@@ -275,7 +275,7 @@ Partial Public Class VM10
         Me.JvtRcvByte2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtRcvByte2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtRcvByte2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtRcvByte2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtRcvByte2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtRcvByte2L.Location = New System.Drawing.Point(219, 90)
         Me.JvtRcvByte2L.Name = "JvtRcvByte2L"
         Me.JvtRcvByte2L.Size = New System.Drawing.Size(32, 19)
@@ -289,7 +289,7 @@ Partial Public Class VM10
         Me.JvtStatus2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtStatus2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtStatus2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtStatus2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtStatus2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtStatus2L.Location = New System.Drawing.Point(111, 90)
         Me.JvtStatus2L.Name = "JvtStatus2L"
         Me.JvtStatus2L.Size = New System.Drawing.Size(74, 19)
@@ -304,7 +304,7 @@ Partial Public Class VM10
         Me.JvtVt2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt2L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtVt2L.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt2L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtVt2L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt2L.Location = New System.Drawing.Point(72, 90)
         Me.JvtVt2L.Name = "JvtVt2L"
         Me.JvtVt2L.Size = New System.Drawing.Size(38, 19)
@@ -319,7 +319,7 @@ Partial Public Class VM10
         Me.JvtFCnt1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFCnt1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFCnt1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt1L.Location = New System.Drawing.Point(419, 43)
         Me.JvtFCnt1L.Name = "JvtFCnt1L"
         Me.JvtFCnt1L.Size = New System.Drawing.Size(44, 19)
@@ -333,7 +333,7 @@ Partial Public Class VM10
         Me.JvtLCnt1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt1L.Location = New System.Drawing.Point(313, 43)
         Me.JvtLCnt1L.Name = "JvtLCnt1L"
         Me.JvtLCnt1L.Size = New System.Drawing.Size(44, 19)
@@ -347,7 +347,7 @@ Partial Public Class VM10
         Me.JvtFBer1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFBer1L.Location = New System.Drawing.Point(358, 43)
         Me.JvtFBer1L.Name = "JvtFBer1L"
         Me.JvtFBer1L.Size = New System.Drawing.Size(60, 19)
@@ -361,7 +361,7 @@ Partial Public Class VM10
         Me.JvtLBer1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLBer1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLBer1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtLBer1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLBer1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLBer1L.Location = New System.Drawing.Point(252, 43)
         Me.JvtLBer1L.Name = "JvtLBer1L"
         Me.JvtLBer1L.Size = New System.Drawing.Size(60, 19)
@@ -375,7 +375,7 @@ Partial Public Class VM10
         Me.JvtRcvByte1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtRcvByte1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtRcvByte1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtRcvByte1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtRcvByte1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtRcvByte1L.Location = New System.Drawing.Point(219, 43)
         Me.JvtRcvByte1L.Name = "JvtRcvByte1L"
         Me.JvtRcvByte1L.Size = New System.Drawing.Size(32, 19)
@@ -389,7 +389,7 @@ Partial Public Class VM10
         Me.JvtStatus1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtStatus1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtStatus1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtStatus1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtStatus1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtStatus1L.Location = New System.Drawing.Point(111, 43)
         Me.JvtStatus1L.Name = "JvtStatus1L"
         Me.JvtStatus1L.Size = New System.Drawing.Size(74, 19)
@@ -403,7 +403,7 @@ Partial Public Class VM10
         Me.JvtVt1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt1L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtVt1L.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt1L.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtVt1L.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt1L.Location = New System.Drawing.Point(72, 43)
         Me.JvtVt1L.Name = "JvtVt1L"
         Me.JvtVt1L.Size = New System.Drawing.Size(38, 19)
@@ -510,7 +510,7 @@ Partial Public Class VM10
         Me.JvtFCnt1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFCnt1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFCnt1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt1R.Location = New System.Drawing.Point(419, 62)
         Me.JvtFCnt1R.Name = "JvtFCnt1R"
         Me.JvtFCnt1R.Size = New System.Drawing.Size(44, 19)
@@ -524,7 +524,7 @@ Partial Public Class VM10
         Me.JvtLCnt1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt1R.Location = New System.Drawing.Point(313, 62)
         Me.JvtLCnt1R.Name = "JvtLCnt1R"
         Me.JvtLCnt1R.Size = New System.Drawing.Size(44, 19)
@@ -538,7 +538,7 @@ Partial Public Class VM10
         Me.JvtFBer1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFBer1R.Location = New System.Drawing.Point(358, 62)
         Me.JvtFBer1R.Name = "JvtFBer1R"
         Me.JvtFBer1R.Size = New System.Drawing.Size(60, 19)
@@ -552,7 +552,7 @@ Partial Public Class VM10
         Me.JvtLBer1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLBer1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLBer1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtLBer1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLBer1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLBer1R.Location = New System.Drawing.Point(252, 62)
         Me.JvtLBer1R.Name = "JvtLBer1R"
         Me.JvtLBer1R.Size = New System.Drawing.Size(60, 19)
@@ -566,7 +566,7 @@ Partial Public Class VM10
         Me.JvtRcvByte1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtRcvByte1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtRcvByte1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtRcvByte1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtRcvByte1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtRcvByte1R.Location = New System.Drawing.Point(219, 62)
         Me.JvtRcvByte1R.Name = "JvtRcvByte1R"
         Me.JvtRcvByte1R.Size = New System.Drawing.Size(32, 19)
@@ -580,7 +580,7 @@ Partial Public Class VM10
         Me.JvtStatus1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtStatus1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtStatus1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtStatus1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtStatus1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtStatus1R.Location = New System.Drawing.Point(111, 62)
         Me.JvtStatus1R.Name = "JvtStatus1R"
         Me.JvtStatus1R.Size = New System.Drawing.Size(74, 19)
@@ -594,7 +594,7 @@ Partial Public Class VM10
         Me.JvtVt1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtVt1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtVt1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt1R.Location = New System.Drawing.Point(72, 62)
         Me.JvtVt1R.Name = "JvtVt1R"
         Me.JvtVt1R.Size = New System.Drawing.Size(38, 19)
@@ -608,7 +608,7 @@ Partial Public Class VM10
         Me.JvtXmtByte1R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtXmtByte1R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtXmtByte1R.ForeColor = System.Drawing.Color.Black
-        Me.JvtXmtByte1R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtXmtByte1R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtXmtByte1R.Location = New System.Drawing.Point(186, 62)
         Me.JvtXmtByte1R.Name = "JvtXmtByte1R"
         Me.JvtXmtByte1R.Size = New System.Drawing.Size(32, 19)
@@ -623,7 +623,7 @@ Partial Public Class VM10
         Me.JvtFCnt2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFCnt2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFCnt2R.ForeColor = System.Drawing.Color.Black
-        Me.JvtFCnt2R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFCnt2R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtFCnt2R.Location = New System.Drawing.Point(419, 109)
         Me.JvtFCnt2R.Name = "JvtFCnt2R"
         Me.JvtFCnt2R.Size = New System.Drawing.Size(44, 19)
@@ -638,7 +638,7 @@ Partial Public Class VM10
         Me.JvtLCnt2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtLCnt2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtLCnt2R.ForeColor = System.Drawing.Color.Black
-        Me.JvtLCnt2R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtLCnt2R.FormatToType = valrevexLabel.FormatType.None
         Me.JvtLCnt2R.Location = New System.Drawing.Point(313, 109)
         Me.JvtLCnt2R.Name = "JvtLCnt2R"
         Me.JvtLCnt2R.Size = New System.Drawing.Size(44, 19)
@@ -653,7 +653,7 @@ Partial Public Class VM10
         Me.JvtFBer2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtFBer2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.JvtFBer2R.ForeColor = System.Drawing.Color.Black
-        Me.JvtFBer2R.FormatToType = valrevexLabel.FormatType.CText
+        Me.JvtFBer2R.FormatToType = valrevexLabel.FormatType.None
 
     End Sub
 

@@ -31,7 +31,7 @@ Partial Public Class VM10
     JvtLBer2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer2R.ForeColor = System.Drawing.Color.Black
-    JvtLBer2R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer2R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer2R.Location = New System.Drawing.Point(252, 109)
     JvtLBer2R.Name = "JvtLBer2R"
     JvtLBer2R.Size = New System.Drawing.Size(60, 19)
@@ -46,7 +46,7 @@ Partial Public Class VM10
     JvtRcvByte2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte2R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte2R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte2R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte2R.Location = New System.Drawing.Point(219, 109)
     JvtRcvByte2R.Name = "JvtRcvByte2R"
     JvtRcvByte2R.Size = New System.Drawing.Size(32, 19)
@@ -60,7 +60,7 @@ Partial Public Class VM10
     JvtStatus2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus2R.ForeColor = System.Drawing.Color.Black
-    JvtStatus2R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus2R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus2R.Location = New System.Drawing.Point(111, 109)
     JvtStatus2R.Name = "JvtStatus2R"
     JvtStatus2R.Size = New System.Drawing.Size(74, 19)
@@ -75,7 +75,7 @@ Partial Public Class VM10
     JvtVt2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtVt2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtVt2R.ForeColor = System.Drawing.Color.Black
-    JvtVt2R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtVt2R.FormatToType = valrevexLabel.FormatType.None
     JvtVt2R.Location = New System.Drawing.Point(72, 109)
     JvtVt2R.Name = "JvtVt2R"
     JvtVt2R.Size = New System.Drawing.Size(38, 19)
@@ -90,7 +90,7 @@ Partial Public Class VM10
     JvtXmtByte2R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte2R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte2R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte2R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte2R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte2R.Location = New System.Drawing.Point(186, 109)
     JvtXmtByte2R.Name = "JvtXmtByte2R"
     JvtXmtByte2R.Size = New System.Drawing.Size(32, 19)
@@ -105,7 +105,7 @@ Partial Public Class VM10
     JvtFCnt3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFCnt3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFCnt3R.ForeColor = System.Drawing.Color.Black
-    JvtFCnt3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFCnt3R.FormatToType = valrevexLabel.FormatType.None
     JvtFCnt3R.Location = New System.Drawing.Point(419, 156)
     JvtFCnt3R.Name = "JvtFCnt3R"
     JvtFCnt3R.Size = New System.Drawing.Size(44, 19)
@@ -120,7 +120,7 @@ Partial Public Class VM10
     JvtLCnt3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLCnt3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLCnt3R.ForeColor = System.Drawing.Color.Black
-    JvtLCnt3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLCnt3R.FormatToType = valrevexLabel.FormatType.None
     JvtLCnt3R.Location = New System.Drawing.Point(313, 156)
     JvtLCnt3R.Name = "JvtLCnt3R"
     JvtLCnt3R.Size = New System.Drawing.Size(44, 19)
@@ -135,7 +135,7 @@ Partial Public Class VM10
     JvtFBer3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFBer3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFBer3R.ForeColor = System.Drawing.Color.Black
-    JvtFBer3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFBer3R.FormatToType = valrevexLabel.FormatType.None
     JvtFBer3R.Location = New System.Drawing.Point(358, 156)
     JvtFBer3R.Name = "JvtFBer3R"
     JvtFBer3R.Size = New System.Drawing.Size(60, 19)
@@ -150,7 +150,7 @@ Partial Public Class VM10
     JvtLBer3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer3R.ForeColor = System.Drawing.Color.Black
-    JvtLBer3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer3R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer3R.Location = New System.Drawing.Point(252, 156)
     JvtLBer3R.Name = "JvtLBer3R"
     JvtLBer3R.Size = New System.Drawing.Size(60, 19)
@@ -165,7 +165,7 @@ Partial Public Class VM10
     JvtRcvByte3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte3R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte3R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte3R.Location = New System.Drawing.Point(219, 156)
     JvtRcvByte3R.Name = "JvtRcvByte3R"
     JvtRcvByte3R.Size = New System.Drawing.Size(32, 19)
@@ -179,7 +179,7 @@ Partial Public Class VM10
     JvtStatus3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus3R.ForeColor = System.Drawing.Color.Black
-    JvtStatus3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus3R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus3R.Location = New System.Drawing.Point(111, 156)
     JvtStatus3R.Name = "JvtStatus3R"
     JvtStatus3R.Size = New System.Drawing.Size(74, 19)
@@ -194,7 +194,7 @@ Partial Public Class VM10
     JvtVt3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtVt3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtVt3R.ForeColor = System.Drawing.Color.Black
-    JvtVt3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtVt3R.FormatToType = valrevexLabel.FormatType.None
     JvtVt3R.Location = New System.Drawing.Point(72, 156)
     JvtVt3R.Name = "JvtVt3R"
     JvtVt3R.Size = New System.Drawing.Size(38, 19)
@@ -209,7 +209,7 @@ Partial Public Class VM10
     JvtXmtByte3R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte3R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte3R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte3R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte3R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte3R.Location = New System.Drawing.Point(186, 156)
     JvtXmtByte3R.Name = "JvtXmtByte3R"
     JvtXmtByte3R.Size = New System.Drawing.Size(32, 19)
@@ -224,7 +224,7 @@ Partial Public Class VM10
     JvtFBer4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFBer4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFBer4R.ForeColor = System.Drawing.Color.Black
-    JvtFBer4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFBer4R.FormatToType = valrevexLabel.FormatType.None
     JvtFBer4R.Location = New System.Drawing.Point(358, 203)
     JvtFBer4R.Name = "JvtFBer4R"
     JvtFBer4R.Size = New System.Drawing.Size(60, 19)
@@ -239,7 +239,7 @@ Partial Public Class VM10
     JvtLBer4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer4R.ForeColor = System.Drawing.Color.Black
-    JvtLBer4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer4R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer4R.Location = New System.Drawing.Point(252, 203)
     JvtLBer4R.Name = "JvtLBer4R"
     JvtLBer4R.Size = New System.Drawing.Size(60, 19)
@@ -254,7 +254,7 @@ Partial Public Class VM10
     JvtRcvByte4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte4R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte4R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte4R.Location = New System.Drawing.Point(219, 203)
     JvtRcvByte4R.Name = "JvtRcvByte4R"
     JvtRcvByte4R.Size = New System.Drawing.Size(32, 19)
@@ -268,7 +268,7 @@ Partial Public Class VM10
     JvtStatus4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus4R.ForeColor = System.Drawing.Color.Black
-    JvtStatus4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus4R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus4R.Location = New System.Drawing.Point(111, 203)
     JvtStatus4R.Name = "JvtStatus4R"
     JvtStatus4R.Size = New System.Drawing.Size(74, 19)
@@ -283,7 +283,7 @@ Partial Public Class VM10
     JvtVt4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtVt4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtVt4R.ForeColor = System.Drawing.Color.Black
-    JvtVt4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtVt4R.FormatToType = valrevexLabel.FormatType.None
     JvtVt4R.Location = New System.Drawing.Point(72, 203)
     JvtVt4R.Name = "JvtVt4R"
     JvtVt4R.Size = New System.Drawing.Size(38, 19)
@@ -298,7 +298,7 @@ Partial Public Class VM10
     JvtXmtByte4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte4R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte4R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte4R.Location = New System.Drawing.Point(186, 203)
     JvtXmtByte4R.Name = "JvtXmtByte4R"
     JvtXmtByte4R.Size = New System.Drawing.Size(32, 19)
@@ -313,7 +313,7 @@ Partial Public Class VM10
     JvtFCnt4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFCnt4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFCnt4R.ForeColor = System.Drawing.Color.Black
-    JvtFCnt4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFCnt4R.FormatToType = valrevexLabel.FormatType.None
     JvtFCnt4R.Location = New System.Drawing.Point(419, 203)
     JvtFCnt4R.Name = "JvtFCnt4R"
     JvtFCnt4R.Size = New System.Drawing.Size(44, 19)
@@ -328,7 +328,7 @@ Partial Public Class VM10
     JvtLCnt4R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLCnt4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLCnt4R.ForeColor = System.Drawing.Color.Black
-    JvtLCnt4R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLCnt4R.FormatToType = valrevexLabel.FormatType.None
     JvtLCnt4R.Location = New System.Drawing.Point(313, 203)
     JvtLCnt4R.Name = "JvtLCnt4R"
     JvtLCnt4R.Size = New System.Drawing.Size(44, 19)
@@ -343,7 +343,7 @@ Partial Public Class VM10
     JvtXmtByte5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte5R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte5R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte5R.Location = New System.Drawing.Point(186, 250)
     JvtXmtByte5R.Name = "JvtXmtByte5R"
     JvtXmtByte5R.Size = New System.Drawing.Size(32, 19)
@@ -358,7 +358,7 @@ Partial Public Class VM10
     JvtFCnt5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFCnt5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFCnt5R.ForeColor = System.Drawing.Color.Black
-    JvtFCnt5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFCnt5R.FormatToType = valrevexLabel.FormatType.None
     JvtFCnt5R.Location = New System.Drawing.Point(419, 250)
     JvtFCnt5R.Name = "JvtFCnt5R"
     JvtFCnt5R.Size = New System.Drawing.Size(44, 19)
@@ -373,7 +373,7 @@ Partial Public Class VM10
     JvtLCnt5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLCnt5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLCnt5R.ForeColor = System.Drawing.Color.Black
-    JvtLCnt5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLCnt5R.FormatToType = valrevexLabel.FormatType.None
     JvtLCnt5R.Location = New System.Drawing.Point(313, 250)
     JvtLCnt5R.Name = "JvtLCnt5R"
     JvtLCnt5R.Size = New System.Drawing.Size(44, 19)
@@ -388,7 +388,7 @@ Partial Public Class VM10
     JvtFBer5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFBer5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFBer5R.ForeColor = System.Drawing.Color.Black
-    JvtFBer5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFBer5R.FormatToType = valrevexLabel.FormatType.None
     JvtFBer5R.Location = New System.Drawing.Point(358, 250)
     JvtFBer5R.Name = "JvtFBer5R"
     JvtFBer5R.Size = New System.Drawing.Size(60, 19)
@@ -403,7 +403,7 @@ Partial Public Class VM10
     JvtLBer5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer5R.ForeColor = System.Drawing.Color.Black
-    JvtLBer5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer5R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer5R.Location = New System.Drawing.Point(252, 250)
     JvtLBer5R.Name = "JvtLBer5R"
     JvtLBer5R.Size = New System.Drawing.Size(60, 19)
@@ -418,7 +418,7 @@ Partial Public Class VM10
     JvtRcvByte5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte5R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte5R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte5R.Location = New System.Drawing.Point(219, 250)
     JvtRcvByte5R.Name = "JvtRcvByte5R"
     JvtRcvByte5R.Size = New System.Drawing.Size(32, 19)
@@ -432,7 +432,7 @@ Partial Public Class VM10
     JvtStatus5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus5R.ForeColor = System.Drawing.Color.Black
-    JvtStatus5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus5R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus5R.Location = New System.Drawing.Point(111, 250)
     JvtStatus5R.Name = "JvtStatus5R"
     JvtStatus5R.Size = New System.Drawing.Size(74, 19)
@@ -447,7 +447,7 @@ Partial Public Class VM10
     JvtVt5R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtVt5R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtVt5R.ForeColor = System.Drawing.Color.Black
-    JvtVt5R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtVt5R.FormatToType = valrevexLabel.FormatType.None
     JvtVt5R.Location = New System.Drawing.Point(72, 250)
     JvtVt5R.Name = "JvtVt5R"
     JvtVt5R.Size = New System.Drawing.Size(38, 19)
@@ -462,7 +462,7 @@ Partial Public Class VM10
     JvtXmtByte6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte6R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte6R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte6R.Location = New System.Drawing.Point(186, 297)
     JvtXmtByte6R.Name = "JvtXmtByte6R"
     JvtXmtByte6R.Size = New System.Drawing.Size(32, 19)
@@ -477,7 +477,7 @@ Partial Public Class VM10
     JvtFCnt6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFCnt6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFCnt6R.ForeColor = System.Drawing.Color.Black
-    JvtFCnt6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFCnt6R.FormatToType = valrevexLabel.FormatType.None
     JvtFCnt6R.Location = New System.Drawing.Point(419, 297)
     JvtFCnt6R.Name = "JvtFCnt6R"
     JvtFCnt6R.Size = New System.Drawing.Size(44, 19)
@@ -492,7 +492,7 @@ Partial Public Class VM10
     JvtLCnt6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLCnt6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLCnt6R.ForeColor = System.Drawing.Color.Black
-    JvtLCnt6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLCnt6R.FormatToType = valrevexLabel.FormatType.None
     JvtLCnt6R.Location = New System.Drawing.Point(313, 297)
     JvtLCnt6R.Name = "JvtLCnt6R"
     JvtLCnt6R.Size = New System.Drawing.Size(44, 19)
@@ -507,7 +507,7 @@ Partial Public Class VM10
     JvtFBer6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFBer6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFBer6R.ForeColor = System.Drawing.Color.Black
-    JvtFBer6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFBer6R.FormatToType = valrevexLabel.FormatType.None
     JvtFBer6R.Location = New System.Drawing.Point(358, 297)
     JvtFBer6R.Name = "JvtFBer6R"
     JvtFBer6R.Size = New System.Drawing.Size(60, 19)
@@ -522,7 +522,7 @@ Partial Public Class VM10
     JvtLBer6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer6R.ForeColor = System.Drawing.Color.Black
-    JvtLBer6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer6R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer6R.Location = New System.Drawing.Point(252, 297)
     JvtLBer6R.Name = "JvtLBer6R"
     JvtLBer6R.Size = New System.Drawing.Size(60, 19)
@@ -537,7 +537,7 @@ Partial Public Class VM10
     JvtRcvByte6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte6R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte6R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte6R.Location = New System.Drawing.Point(219, 297)
     JvtRcvByte6R.Name = "JvtRcvByte6R"
     JvtRcvByte6R.Size = New System.Drawing.Size(32, 19)
@@ -551,7 +551,7 @@ Partial Public Class VM10
     JvtStatus6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus6R.ForeColor = System.Drawing.Color.Black
-    JvtStatus6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus6R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus6R.Location = New System.Drawing.Point(111, 297)
     JvtStatus6R.Name = "JvtStatus6R"
     JvtStatus6R.Size = New System.Drawing.Size(74, 19)
@@ -566,7 +566,7 @@ Partial Public Class VM10
     JvtVt6R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtVt6R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtVt6R.ForeColor = System.Drawing.Color.Black
-    JvtVt6R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtVt6R.FormatToType = valrevexLabel.FormatType.None
     JvtVt6R.Location = New System.Drawing.Point(72, 297)
     JvtVt6R.Name = "JvtVt6R"
     JvtVt6R.Size = New System.Drawing.Size(38, 19)
@@ -581,7 +581,7 @@ Partial Public Class VM10
     JvtXmtByte7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtXmtByte7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtXmtByte7R.ForeColor = System.Drawing.Color.Black
-    JvtXmtByte7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtXmtByte7R.FormatToType = valrevexLabel.FormatType.None
     JvtXmtByte7R.Location = New System.Drawing.Point(186, 344)
     JvtXmtByte7R.Name = "JvtXmtByte7R"
     JvtXmtByte7R.Size = New System.Drawing.Size(32, 19)
@@ -596,7 +596,7 @@ Partial Public Class VM10
     JvtFCnt7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFCnt7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFCnt7R.ForeColor = System.Drawing.Color.Black
-    JvtFCnt7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFCnt7R.FormatToType = valrevexLabel.FormatType.None
     JvtFCnt7R.Location = New System.Drawing.Point(419, 344)
     JvtFCnt7R.Name = "JvtFCnt7R"
     JvtFCnt7R.Size = New System.Drawing.Size(44, 19)
@@ -611,7 +611,7 @@ Partial Public Class VM10
     JvtLCnt7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLCnt7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLCnt7R.ForeColor = System.Drawing.Color.Black
-    JvtLCnt7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLCnt7R.FormatToType = valrevexLabel.FormatType.None
     JvtLCnt7R.Location = New System.Drawing.Point(313, 344)
     JvtLCnt7R.Name = "JvtLCnt7R"
     JvtLCnt7R.Size = New System.Drawing.Size(44, 19)
@@ -626,7 +626,7 @@ Partial Public Class VM10
     JvtFBer7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtFBer7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtFBer7R.ForeColor = System.Drawing.Color.Black
-    JvtFBer7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtFBer7R.FormatToType = valrevexLabel.FormatType.None
     JvtFBer7R.Location = New System.Drawing.Point(358, 344)
     JvtFBer7R.Name = "JvtFBer7R"
     JvtFBer7R.Size = New System.Drawing.Size(60, 19)
@@ -641,7 +641,7 @@ Partial Public Class VM10
     JvtLBer7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtLBer7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtLBer7R.ForeColor = System.Drawing.Color.Black
-    JvtLBer7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtLBer7R.FormatToType = valrevexLabel.FormatType.None
     JvtLBer7R.Location = New System.Drawing.Point(252, 344)
     JvtLBer7R.Name = "JvtLBer7R"
     JvtLBer7R.Size = New System.Drawing.Size(60, 19)
@@ -656,7 +656,7 @@ Partial Public Class VM10
     JvtRcvByte7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtRcvByte7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtRcvByte7R.ForeColor = System.Drawing.Color.Black
-    JvtRcvByte7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtRcvByte7R.FormatToType = valrevexLabel.FormatType.None
     JvtRcvByte7R.Location = New System.Drawing.Point(219, 344)
     JvtRcvByte7R.Name = "JvtRcvByte7R"
     JvtRcvByte7R.Size = New System.Drawing.Size(32, 19)
@@ -670,7 +670,7 @@ Partial Public Class VM10
     JvtStatus7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     JvtStatus7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     JvtStatus7R.ForeColor = System.Drawing.Color.Black
-    JvtStatus7R.FormatToType = valrevexLabel.FormatType.FloatType
+    JvtStatus7R.FormatToType = valrevexLabel.FormatType.None
     JvtStatus7R.Location = New System.Drawing.Point(111, 344)
     JvtStatus7R.Name = "JvtStatus7R"
     JvtStatus7R.Size = New System.Drawing.Size(74, 19)

@@ -24,7 +24,7 @@ Partial Public Class VM10
         Me.JvtVt7R.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt7R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt7R.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt7R.FormatToType = ValrevexControls.valrevexLabel.FormatType.Binary
+        Me.JvtVt7R.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt7R.Location = New System.Drawing.Point(72, 344)
         Me.JvtVt7R.Name = "JvtVt7R"
         Me.JvtVt7R.Size = New System.Drawing.Size(38, 19)
@@ -423,7 +423,7 @@ Partial Public Class VM10
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = ValrevexControls.valrevexJvtData.JifModes.VT_NORMAL
+        Me.jvtDataTable.valrevexJifMode = ValrevexControls.valrevexJvtData.JifModes.VM10
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

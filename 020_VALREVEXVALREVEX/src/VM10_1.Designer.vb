@@ -432,7 +432,7 @@ Partial Class VM10
         Me.RingHealth.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RingHealth.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingHealth.ForeColor = System.Drawing.Color.Black
-        Me.RingHealth.FormatToType = valrevexLabel.FormatType.Text
+        Me.RingHealth.FormatToType = valrevexLabel.FormatType.None
         Me.RingHealth.Location = New System.Drawing.Point(150, 48)
         Me.RingHealth.Name = "RingHealth"
         Me.RingHealth.Size = New System.Drawing.Size(88, 17)
@@ -461,7 +461,7 @@ Partial Class VM10
         Me.vioTotal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vioTotal.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vioTotal.ForeColor = System.Drawing.Color.Black
-        Me.vioTotal.FormatToType = valrevexLabel.FormatType.Text
+        Me.vioTotal.FormatToType = valrevexLabel.FormatType.None
         Me.vioTotal.Location = New System.Drawing.Point(150, 31)
         Me.vioTotal.Name = "vioTotal"
         Me.vioTotal.Size = New System.Drawing.Size(88, 17)
@@ -490,7 +490,7 @@ Partial Class VM10
         Me.vmTotal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vmTotal.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vmTotal.ForeColor = System.Drawing.Color.Black
-        Me.vmTotal.FormatToType = valrevexLabel.FormatType.Text
+        Me.vmTotal.FormatToType = valrevexLabel.FormatType.None
         Me.vmTotal.Location = New System.Drawing.Point(150, 14)
         Me.vmTotal.Name = "vmTotal"
         Me.vmTotal.Size = New System.Drawing.Size(88, 17)
@@ -539,7 +539,7 @@ Partial Class VM10
         Me.Remote1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Remote1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Remote1.ForeColor = System.Drawing.Color.Black
-        Me.Remote1.FormatToType = valrevexLabel.FormatType.Text
+        Me.Remote1.FormatToType = valrevexLabel.FormatType.None
         Me.Remote1.Location = New System.Drawing.Point(150, 31)
         Me.Remote1.Name = "Remote1"
         Me.Remote1.Size = New System.Drawing.Size(88, 17)
@@ -556,7 +556,7 @@ Partial Class VM10
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(150, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(88, 17)
@@ -597,7 +597,7 @@ Partial Class VM10
         Me.Remote2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Remote2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Remote2.ForeColor = System.Drawing.Color.Black
-        Me.Remote2.FormatToType = valrevexLabel.FormatType.Text
+        Me.Remote2.FormatToType = valrevexLabel.FormatType.None
         Me.Remote2.Location = New System.Drawing.Point(150, 48)
         Me.Remote2.Name = "Remote2"
         Me.Remote2.Size = New System.Drawing.Size(88, 17)
@@ -626,7 +626,7 @@ Partial Class VM10
         Me.pllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.pllVoltage.FormatToType = valrevexLabel.FormatType.Text
+        Me.pllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.pllVoltage.Location = New System.Drawing.Point(150, 65)
         Me.pllVoltage.Name = "pllVoltage"
         Me.pllVoltage.Size = New System.Drawing.Size(88, 17)
@@ -667,7 +667,7 @@ Partial Class VM10
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(150, 82)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(88, 17)
@@ -941,7 +941,7 @@ Partial Class VM10
         Me.JifRcvTestL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JifRcvTestL.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.JifRcvTestL.ForeColor = System.Drawing.Color.Black
-        Me.JifRcvTestL.FormatToType = valrevexLabel.FormatType.Text
+        Me.JifRcvTestL.FormatToType = valrevexLabel.FormatType.None
         Me.JifRcvTestL.Location = New System.Drawing.Point(324, 36)
         Me.JifRcvTestL.Name = "JifRcvTestL"
         Me.JifRcvTestL.Size = New System.Drawing.Size(30, 21)

@@ -2,7 +2,6 @@ Imports System.Collections.Generic
 Imports System.Windows.Forms
 Imports VALREVEX.valrevexDefs
 Imports VALREVEX.VALREVEXObjects.CONTROLNAMES
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VM40
     Inherits UnitBaseControl
 

@@ -1,4 +1,4 @@
 Partial Class VM40
-    Inherits VALREVEX.VALREVEX.UnitBaseControl
+    Inherits UnitBaseControl
 
 End Class

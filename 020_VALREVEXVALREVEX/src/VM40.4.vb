@@ -3,7 +3,7 @@ Imports VALREVEX.Convert
 ''' <summary>
 ''' No members here; the designer part sets the base class and labels.
 ''' </summary>
-Public Class VM40
+Partial Public Class VM40
 
 
 End Class

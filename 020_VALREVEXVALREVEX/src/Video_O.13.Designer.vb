@@ -63,7 +63,7 @@ Partial Public Class VIDEO_O
         Me.XTimeSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XTimeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XTimeSB2.ForeColor = System.Drawing.Color.Black
-        Me.XTimeSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.XTimeSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XTimeSB2.ItemHeight = 13
         Me.XTimeSB2.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB2.MaxDropDownItems = 15
@@ -285,7 +285,7 @@ Partial Public Class VIDEO_O
         Me.LOSState4SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState4SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState4SB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSState4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LOSState4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LOSState4SB2.ItemHeight = 13
         Me.LOSState4SB2.Location = New System.Drawing.Point(360, 120)
         Me.LOSState4SB2.MaxDropDownItems = 15
@@ -307,7 +307,7 @@ Partial Public Class VIDEO_O
         Me.LOSState3SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState3SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState3SB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSState3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LOSState3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LOSState3SB2.ItemHeight = 13
         Me.LOSState3SB2.Location = New System.Drawing.Point(272, 120)
         Me.LOSState3SB2.MaxDropDownItems = 15
@@ -329,7 +329,7 @@ Partial Public Class VIDEO_O
         Me.LOSState2SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState2SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState2SB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSState2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LOSState2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LOSState2SB2.ItemHeight = 13
         Me.LOSState2SB2.Location = New System.Drawing.Point(184, 120)
         Me.LOSState2SB2.MaxDropDownItems = 15
@@ -351,7 +351,7 @@ Partial Public Class VIDEO_O
         Me.LOSState1SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState1SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState1SB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSState1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LOSState1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LOSState1SB2.ItemHeight = 13
         Me.LOSState1SB2.Location = New System.Drawing.Point(96, 120)
         Me.LOSState1SB2.MaxDropDownItems = 15
@@ -386,7 +386,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct8.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.AlarmCct8.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlarmCct8.ItemHeight = 13
         Me.AlarmCct8.Location = New System.Drawing.Point(360, 76)
         Me.AlarmCct8.MaxDropDownItems = 15
@@ -407,7 +407,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct7.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.AlarmCct7.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlarmCct7.ItemHeight = 13
         Me.AlarmCct7.Location = New System.Drawing.Point(272, 76)
         Me.AlarmCct7.MaxDropDownItems = 15
@@ -428,7 +428,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct6.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.AlarmCct6.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlarmCct6.ItemHeight = 13
         Me.AlarmCct6.Location = New System.Drawing.Point(184, 76)
         Me.AlarmCct6.MaxDropDownItems = 15
@@ -449,7 +449,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct5.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.AlarmCct5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.AlarmCct5.ItemHeight = 13
         Me.AlarmCct5.Location = New System.Drawing.Point(96, 76)
         Me.AlarmCct5.MaxDropDownItems = 15
@@ -470,7 +470,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct4SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct4SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct4SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceInCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceInCct4SB2.ItemHeight = 13
         Me.ForceInCct4SB2.Location = New System.Drawing.Point(360, 98)
         Me.ForceInCct4SB2.MaxDropDownItems = 15
@@ -491,7 +491,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct2SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct2SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct2SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceInCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceInCct2SB2.ItemHeight = 13
         Me.ForceInCct2SB2.Location = New System.Drawing.Point(184, 98)
         Me.ForceInCct2SB2.MaxDropDownItems = 15
@@ -512,7 +512,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct1SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceInCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceInCct1SB2.ItemHeight = 13
         Me.ForceInCct1SB2.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB2.MaxDropDownItems = 15
@@ -533,7 +533,7 @@ Partial Public Class VIDEO_O
         Me.CurrentOutput8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput8.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentOutput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput8.Location = New System.Drawing.Point(360, 54)
         Me.CurrentOutput8.Name = "CurrentOutput8"
         Me.CurrentOutput8.Size = New System.Drawing.Size(85, 21)
@@ -551,7 +551,7 @@ Partial Public Class VIDEO_O
         Me.CurrentOutput7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput7.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentOutput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput7.Location = New System.Drawing.Point(272, 54)
         Me.CurrentOutput7.Name = "CurrentOutput7"
         Me.CurrentOutput7.Size = New System.Drawing.Size(85, 21)
@@ -569,7 +569,7 @@ Partial Public Class VIDEO_O
         Me.CurrentOutput6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput6.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentOutput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput6.Location = New System.Drawing.Point(184, 54)
         Me.CurrentOutput6.Name = "CurrentOutput6"
         Me.CurrentOutput6.Size = New System.Drawing.Size(85, 21)
@@ -587,7 +587,7 @@ Partial Public Class VIDEO_O
         Me.CurrentOutput5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput5.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentOutput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput5.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput5.Name = "CurrentOutput5"
         Me.CurrentOutput5.Size = New System.Drawing.Size(85, 21)
@@ -615,7 +615,7 @@ Partial Public Class VIDEO_O
         Me.CurrentInput8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput8.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput8.Location = New System.Drawing.Point(360, 32)
         Me.CurrentInput8.Name = "CurrentInput8"
         Me.CurrentInput8.Size = New System.Drawing.Size(85, 21)
@@ -643,7 +643,7 @@ Partial Public Class VIDEO_O
         Me.CurrentInput7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput7.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput7.Location = New System.Drawing.Point(272, 32)
         Me.CurrentInput7.Name = "CurrentInput7"
         Me.CurrentInput7.Size = New System.Drawing.Size(85, 21)
@@ -671,7 +671,7 @@ Partial Public Class VIDEO_O
         Me.CurrentInput6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput6.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput6.Location = New System.Drawing.Point(184, 32)
         Me.CurrentInput6.Name = "CurrentInput6"
         Me.CurrentInput6.Size = New System.Drawing.Size(85, 21)
@@ -709,7 +709,7 @@ Partial Public Class VIDEO_O
         Me.CurrentInput5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput5.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CurrentInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput5.Location = New System.Drawing.Point(96, 32)
         Me.CurrentInput5.Name = "CurrentInput5"
         Me.CurrentInput5.Size = New System.Drawing.Size(85, 21)
@@ -764,7 +764,7 @@ Partial Public Class VIDEO_O
         Me.ForceOutCct1SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct1SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct1SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceOutCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct1SB2.ItemHeight = 13
         Me.ForceOutCct1SB2.Location = New System.Drawing.Point(96, 98)
         Me.ForceOutCct1SB2.MaxDropDownItems = 15
@@ -785,7 +785,7 @@ Partial Public Class VIDEO_O
         Me.ForceOutCct4SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct4SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct4SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceOutCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct4SB2.ItemHeight = 13
         Me.ForceOutCct4SB2.Location = New System.Drawing.Point(360, 98)
         Me.ForceOutCct4SB2.MaxDropDownItems = 15
@@ -806,7 +806,7 @@ Partial Public Class VIDEO_O
         Me.ForceOutCct2SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct2SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct2SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceOutCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct2SB2.ItemHeight = 13
         Me.ForceOutCct2SB2.Location = New System.Drawing.Point(184, 98)
         Me.ForceOutCct2SB2.MaxDropDownItems = 15

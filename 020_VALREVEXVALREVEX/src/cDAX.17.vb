@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAX
     Inherits UnitBaseControl
 End Class

@@ -1,8 +1,6 @@
 Partial Class pTie
     Inherits UnitBaseControl
 
-    Private components As System.ComponentModel.IContainer
-
     'Control overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then

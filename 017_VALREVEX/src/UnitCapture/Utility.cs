@@ -137,13 +137,20 @@ namespace VALREVEX.UnitCapture
 
         /// <summary>
         /// Moves a file of Current (path relative to Current) to the same place under Archive, named with
-        /// its last write time; overwrite replaces an archived file of that name.
+        /// the capture time stamp its first line holds ("... [timestamp=...]", as the capture writes it
+        /// into the archive too) or else its last write time; overwrite replaces an archived file of that
+        /// name (the capture's own archive copy of it).
         /// </summary>
         public static void MoveToArchive(string baseFolder, string currentRelativePath, bool overwrite)
         {
             var relative = currentRelativePath.TrimStart('\\', '/');
             var source = baseFolder + @"\Current\" + relative;
-            var timestamp = SanitizeTimestamp(File.GetLastWriteTime(source).ToString("yyyy-MM-dd HH:mm:ss"));
+            string first;
+            using (var reader = new StreamReader(source))
+                first = reader.ReadLine() ?? "";
+            int at = first.IndexOf("[timestamp=");
+            var timestamp = SanitizeTimestamp(at >= 0 && first.EndsWith("]") ? first.Substring(at + 11, first.Length - at - 12)
+                : File.GetLastWriteTime(source).ToString("yyyy-MM-dd HH:mm:ss"));
             int cut = relative.LastIndexOf('\\');
             var folder = cut < 0 ? "" : relative.Substring(0, cut + 1);
             var target = baseFolder + @"\Archive\" + folder + ArchiveName(true, relative.Substring(cut + 1), timestamp);

@@ -6,9 +6,12 @@ using System.Collections.Generic;
 using System.IO;
 using System.Linq;
 using System.Reflection;
+using System.Runtime.Remoting.Messaging;
+using System.Runtime.Remoting.Proxies;
 using System.Threading;
 using System.Windows.Forms;
 using VALREVEX.Service.Data;
+using VALREVEX.Service.Extensions;
 using VALREVEX.Tests.Client;
 using VALREVEX.UnitCapture;
 using Xunit;
@@ -17,14 +20,44 @@ namespace VALREVEX.Tests.Capture
 {
 	static class CaptureUi
 	{
-		/// <summary>The stand-in passport's Traffic Analyzer licence count (the stand-in grants none itself).</summary>
-		public static void SetTrafficLicences(int count)
+		/// <summary>
+		/// The test's own stand-in call for the licence count: the server as the client sees it, whose
+		/// passport reports that many Traffic Analyzer licences (the service stand-in itself grants none);
+		/// every other call goes to the server.
+		/// </summary>
+		public static IServer Licenced(IServer server, int trafficLicences)
 		{
-			var type = typeof(VistaNetService.CHC16Comm).Assembly.GetType("VistaNetService.ServiceState");
-			var state = type.GetProperty("Instance").GetValue(null);
-			var settings = (IDictionary<string, string>)type.GetField("Settings").GetValue(state);
-			lock (type.GetField("Sync").GetValue(state))
-				settings["TrafficLicenses"] = count.ToString();
+			var passport = (IPassport)new Forward(typeof(IPassport), server.Passport,
+				m => m.Name == "get_TrafficLicenses" ? (object)trafficLicences : null).GetTransparentProxy();
+			return (IServer)new Forward(typeof(IServer), server, m => m.Name == "get_Passport" ? passport : null).GetTransparentProxy();
+		}
+
+		class Forward : RealProxy
+		{
+			readonly object m_Target;
+			readonly Func<MethodBase, object> m_Answer;
+
+			public Forward(Type type, object target, Func<MethodBase, object> answer)
+				: base(type)
+			{
+				m_Target = target;
+				m_Answer = answer;
+			}
+
+			public override IMessage Invoke(IMessage msg)
+			{
+				var call = (IMethodCallMessage)msg;
+				try
+				{
+					var answer = m_Answer(call.MethodBase);
+					var result = answer ?? call.MethodBase.Invoke(m_Target, call.InArgs);
+					return new ReturnMessage(result, null, 0, call.LogicalCallContext, call);
+				}
+				catch (TargetInvocationException e)
+				{
+					return new ReturnMessage(e.InnerException, call);
+				}
+			}
 		}
 
 		/// <summary>
@@ -38,6 +71,11 @@ namespace VALREVEX.Tests.Capture
 			var files = new[] { SaveFile.FileName, Queue.FileName };
 			var kept = files.ToDictionary(f => f, f => File.Exists(f) ? File.ReadAllBytes(f) : null);
 			var output = Path.Combine(Path.GetTempPath(), "capture-tests-" + Guid.NewGuid().ToString("N"));
+			// The capture's worker reports to this thread through this context (Mono's WinForms context
+			// posts to the first UI thread of the process, which another test may have ended).
+			var autoInstall = WindowsFormsSynchronizationContext.AutoInstall;
+			WindowsFormsSynchronizationContext.AutoInstall = false;
+			SynchronizationContext.SetSynchronizationContext(s_Context);
 			try
 			{
 				foreach (var f in files)
@@ -47,6 +85,7 @@ namespace VALREVEX.Tests.Capture
 			}
 			finally
 			{
+				WindowsFormsSynchronizationContext.AutoInstall = autoInstall;
 				foreach (var kv in kept)
 				{
 					File.Delete(kv.Key);
@@ -66,8 +105,16 @@ namespace VALREVEX.Tests.Capture
 			return new Definition { Name = name, DataToSave = data, EntityList = all };
 		}
 
+		/// <summary>The unit configuration file names of a node's units in the inventory, sorted.</summary>
+		public static string[] UnitFiles(IServer server, string node)
+		{
+			return server.Root.Descendants().OfType<INode>().Single(n => n.Name == node).GetUnits()
+				.Select(u => u.Name + ".vux").OrderBy(f => f).ToArray();
+		}
+
 		public static object Call(object o, string method, params object[] args)
 		{
+			SynchronizationContext.SetSynchronizationContext(s_Context);
 			return o.GetType().GetMethod(method, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public, null,
 				args.Select(a => a.GetType()).ToArray(), null).Invoke(o, args);
 		}
@@ -82,6 +129,42 @@ namespace VALREVEX.Tests.Capture
 			return OptionsUi.Get<Queue>(form, "m_Queue");
 		}
 
+		[ThreadStatic]
+		static PumpContext s_ContextOfThread;
+
+		static PumpContext s_Context
+		{
+			get { return s_ContextOfThread ?? (s_ContextOfThread = new PumpContext()); }
+		}
+
+		/// <summary>Runs what is posted to it when the test's thread pumps.</summary>
+		class PumpContext : SynchronizationContext
+		{
+			readonly System.Collections.Concurrent.ConcurrentQueue<Tuple<SendOrPostCallback, object>> m_Posted = new System.Collections.Concurrent.ConcurrentQueue<Tuple<SendOrPostCallback, object>>();
+
+			public override void Post(SendOrPostCallback d, object state)
+			{
+				m_Posted.Enqueue(Tuple.Create(d, state));
+			}
+
+			public void Run()
+			{
+				Tuple<SendOrPostCallback, object> p;
+				while (m_Posted.TryDequeue(out p))
+					p.Item1(p.Item2);
+			}
+		}
+
+		/// <summary>
+		/// Runs what the workers posted to this thread (for steps inside a modal dialog's loop) and
+		/// makes the test's context current again.
+		/// </summary>
+		public static void RunPosted()
+		{
+			s_Context.Run();
+			SynchronizationContext.SetSynchronizationContext(s_Context);
+		}
+
 		/// <summary>Pumps the UI thread's messages until the condition holds (fails after the time).</summary>
 		public static void Pump(Func<bool> until, int seconds = 60)
 		{
@@ -89,7 +172,9 @@ namespace VALREVEX.Tests.Capture
 			while (!until())
 			{
 				Assert.True(DateTime.Now < end, "timed out");
+				s_Context.Run();
 				Application.DoEvents();
+				SynchronizationContext.SetSynchronizationContext(s_Context);
 				Thread.Sleep(20);
 			}
 		}

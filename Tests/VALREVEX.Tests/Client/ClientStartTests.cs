@@ -167,15 +167,50 @@ namespace VALREVEX.Tests.Client
   [Collection("ServiceRegistration")]
   public class ClientProcessTests
   {
-    static bool LicenceWindowShown()
+    [DllImport("libX11.so.6")] static extern IntPtr XOpenDisplay(string name);
+    [DllImport("libX11.so.6")] static extern int XCloseDisplay(IntPtr display);
+    [DllImport("libX11.so.6")] static extern IntPtr XDefaultRootWindow(IntPtr display);
+    [DllImport("libX11.so.6")] static extern int XQueryTree(IntPtr display, IntPtr window, out IntPtr root, out IntPtr parent, out IntPtr children, out uint count);
+    [DllImport("libX11.so.6")] static extern int XFetchName(IntPtr display, IntPtr window, out IntPtr name);
+    [DllImport("libX11.so.6")] static extern int XFree(IntPtr data);
+
+    /// <summary>Whether a window with that title is on the display (the other process's windows).</summary>
+    static bool WindowShown(string title)
     {
-      var info = new ProcessStartInfo("xwininfo", "-root -tree") { UseShellExecute = false, RedirectStandardOutput = true };
-      using (var p = Process.Start(info))
+      IntPtr display = XOpenDisplay(null);
+      if (display == IntPtr.Zero) return false;
+      try
       {
-        string output = p.StandardOutput.ReadToEnd();
-        p.WaitForExit();
-        return output.Contains("\"VistaNET Licence\"");
+        return Find(display, XDefaultRootWindow(display), title);
       }
+      finally
+      {
+        XCloseDisplay(display);
+      }
+    }
+
+    static bool Find(IntPtr display, IntPtr window, string title)
+    {
+      IntPtr name;
+      if (XFetchName(display, window, out name) != 0 && name != IntPtr.Zero)
+      {
+        string text = Marshal.PtrToStringAnsi(name);
+        XFree(name);
+        if (text == title) return true;
+      }
+      IntPtr root, parent, children;
+      uint count;
+      if (XQueryTree(display, window, out root, out parent, out children, out count) == 0) return false;
+      try
+      {
+        for (int i = 0; i < count; i++)
+          if (Find(display, Marshal.ReadIntPtr(children, i * IntPtr.Size), title)) return true;
+      }
+      finally
+      {
+        if (children != IntPtr.Zero) XFree(children);
+      }
+      return false;
     }
 
     [Theory]
@@ -195,7 +230,7 @@ namespace VALREVEX.Tests.Client
           for (int i = 0; i < 600 && !shown && !process.HasExited; i++)
           {
             Thread.Sleep(100);
-            shown = LicenceWindowShown();
+            shown = WindowShown("VistaNET Licence");
           }
           Assert.True(shown, "the licence prompt did not show");
           Assert.True(new global::VALREVEX.Extensions.ServiceCheck.ServiceRegInfo(Path.Combine(ProgramRunner.OutDir, "VistaNetService.exe")).IsReggedProperly);

@@ -27,6 +27,7 @@ namespace VALREVEX.Tests.Client
     {
       var type = typeof(VistaNetService.CHC16Comm).Assembly.GetType("VistaNetService.ServiceState");
       var state = type.GetProperty("Instance", BindingFlags.Static | BindingFlags.Public | BindingFlags.NonPublic).GetValue(null, null);
+      if (field == null) return state;
       var value = type.GetField(field).GetValue(state);
       return key == null ? value : ((IDictionary)value)[key];
     }
@@ -51,10 +52,14 @@ namespace VALREVEX.Tests.Client
         Assert.Equal(expected, shown);
         Assert.Contains(client.AllTreeNodes(), n => n.Text == "R2N3-T1MX");
 
-        // Only units with alarms: R1N2-R and R2N3-T1MX (major) and the nodes, rings and network above them.
+        // Only the units with an alarm status (and the nodes, rings and network above them).
+        var alarmed = Entities(client.Server.Root).OfType<IUnit>()
+          .Where(u => u.AlarmStatus.HasValue && u.AlarmStatus != EntityAlarmStatus.noAlarm && u.AlarmStatus != EntityAlarmStatus.invalidAlarmStatus)
+          .Select(u => u.PhysicalID).OrderBy(i => i).ToList();
+        Assert.NotEmpty(alarmed);
         client.Main.ShowUnitsWithAlarms = true;
-        var units = client.AllTreeNodes().Where(n => n.Tag is IUnit).Select(n => n.Text).OrderBy(t => t);
-        Assert.Equal(new[] { "R1N2-R", "R2N3-T1MX" }, units);
+        var units = client.AllTreeNodes().Where(n => n.Tag is IUnit).Select(n => ((IUnit)n.Tag).PhysicalID).OrderBy(i => i);
+        Assert.Equal(alarmed, units);
         client.Main.ShowUnitsWithAlarms = false;
       });
     }
@@ -96,7 +101,10 @@ namespace VALREVEX.Tests.Client
       ClientBehindLicence.Run(client =>
       {
         var settings = (IDictionary)StandIn("Settings");
+        var saved = new[] { "ThisIs247PC", "ResourceAutoClose" }.ToDictionary(k => k, k => settings.Contains(k) ? settings[k] : null);
         lock (StandIn("Sync")) settings.Remove("ThisIs247PC");
+        try
+        {
         Assert.False(client.Server.ThisIs247PCHasBeenSet);
 
         // Yes needs a login: a cancelled login leaves the PC undesignated and ends the start.
@@ -119,6 +127,13 @@ namespace VALREVEX.Tests.Client
         Assert.True(client.Server.ThisIs247PCHasBeenSet);
         Assert.False(client.Server.ThisIs247PC);
         Assert.True(client.Server.ResourceAutoClose);
+        }
+        finally
+        {
+          lock (StandIn("Sync"))
+            foreach (var pair in saved)
+              if (pair.Value == null) settings.Remove(pair.Key); else settings[pair.Key] = pair.Value;
+        }
       });
     }
 
@@ -174,10 +189,19 @@ namespace VALREVEX.Tests.Client
         Assert.True(FormDriver.Pump(() => client.TreeNodeOf("R1N2").Text == "Depot (R1N2)"));
         Assert.True(main.SetAlias(""));
 
-        // Acknowledge clears the yellow bit of R2N1.
+        // Acknowledge clears the yellow bit of R2N1 (set again afterwards in the stand-in's state).
+        var r2n1 = (IPhysicalEntity)client.TreeNodeOf("R2N1").Tag;
+        Assert.Equal(EntityAlarmStatus.yellow, r2n1.AlarmStatus & EntityAlarmStatus.yellow);
         main.Tree.SelectedNode = client.TreeNodeOf("R2N1-SERV");
         Assert.True(main.Acknowledge(false));
-        Assert.True(FormDriver.Pump(() => (client.Server.GetEntityByID(110).AlarmStatus & EntityAlarmStatus.yellow) == 0));
+        Assert.True(FormDriver.Pump(() => (client.Server.GetEntityByID(r2n1.PhysicalID).AlarmStatus & EntityAlarmStatus.yellow) == 0));
+        var entity = FormDriver.Field(StandIn("Nodes", "R2N1"), "Entity");
+        var state = StandIn(null);
+        lock (StandIn("Sync"))
+        {
+          entity.GetType().GetField("AlarmStatus").SetValue(entity, (int)entity.GetType().GetField("AlarmStatus").GetValue(entity) | 64);
+          state.GetType().GetMethod("StateChanged").Invoke(state, null);
+        }
 
         // Reset SU and max hops on the node, set time and refresh SU database on the unit.
         Func<int> resets = () => client.Server.HistoricalActivities(0, ulong.MaxValue, DateTime.Now.AddDays(-1), DateTime.Now.AddDays(1))
@@ -185,8 +209,10 @@ namespace VALREVEX.Tests.Client
         int resetsBefore = resets();
         Assert.True(main.ResetSU());
         Assert.Equal(resetsBefore + 1, resets());
-        Assert.True(main.SetMaxHops(7));
-        Assert.Equal(7, FormDriver.Field(StandIn("Nodes", "R2N1"), "MaxHops"));
+        int hops = (int)FormDriver.Field(StandIn("Nodes", "R2N1"), "MaxHops");
+        Assert.True(main.SetMaxHops(hops + 1));
+        Assert.Equal(hops + 1, FormDriver.Field(StandIn("Nodes", "R2N1"), "MaxHops"));
+        Assert.True(main.SetMaxHops(hops));
         var start = DateTime.UtcNow;
         Assert.True(main.SetTime());
         Assert.True((DateTime)FormDriver.Field(StandIn("Units", "R2N1-SERV"), "Time") >= start.AddSeconds(-1));

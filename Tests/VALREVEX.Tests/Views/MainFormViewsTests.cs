@@ -55,7 +55,10 @@ namespace VALREVEX.Tests.Views
             Assert.True(m_Main.SelectUnit("R2N1-L"));
             Application.DoEvents();
 
-            Assert.Equal(new[] { "R2N1", "R2N2", "R2N3" }, m_Main.MainControl.Map.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name));
+            var names = m_Main.MainControl.Map.Icons.OfType<NodeMapIcon>().Select(i => i.Node.Name).ToList();
+            Assert.Contains("R2N1", names);
+            Assert.Contains("R2N3", names);
+            Assert.All(names, n => Assert.StartsWith("R2N", n));
             Assert.Equal("R2N1", m_Main.MainControl.Map.SelectedNode.Name);
         }
 

@@ -1,7 +1,3 @@
-Imports System.Threading
-Imports VALREVEX.Service.Data
-Imports VALREVEX.Service.Extensions
-
 Namespace UnitScreens
 
     ''' <summary>
@@ -13,7 +9,7 @@ Namespace UnitScreens
     Public Class UnitWindowOnStandIn
         Implements IDisposable
 
-        Public ReadOnly Server As IServer
+        Public ReadOnly Server As Global.VALREVEX.Service.Data.IServer
         Public ReadOnly Main As Global.VALREVEX.MainForm
         Private m_Session As Integer
 
@@ -21,7 +17,7 @@ Namespace UnitScreens
             Server = New Global.VALREVEX.Service.Data.COM.Server(New Global.VALREVEX.TextLogProvider(Nothing))
             For i As Integer = 1 To 200
                 If Server.Root IsNot Nothing Then Exit For
-                Thread.Sleep(50)
+                System.Threading.Thread.Sleep(50)
             Next
             Main = New Global.VALREVEX.MainForm(Server, Nothing, Nothing)
             Main.Show()
@@ -36,7 +32,7 @@ Namespace UnitScreens
             Return CType(Main.UnitView.Screen, Control)
         End Function
 
-        Public ReadOnly Property Unit As IUnit
+        Public ReadOnly Property Unit As Global.VALREVEX.Service.Data.IUnit
             Get
                 Return Main.UnitView.Unit
             End Get
@@ -57,10 +53,10 @@ Namespace UnitScreens
             Using other As New Global.VALREVEX.Service.Data.COM.Server(New Global.VALREVEX.TextLogProvider(Nothing))
                 For i As Integer = 1 To 200
                     If other.Root IsNot Nothing Then Exit For
-                    Thread.Sleep(50)
+                    System.Threading.Thread.Sleep(50)
                 Next
-                Dim u As IUnit = CType(other.GetEntityByID(Unit.PhysicalID), IUnit)
-                Dim g As IGroup = u.Groups()(group)
+                Dim u As Global.VALREVEX.Service.Data.IUnit = CType(other.GetEntityByID(Unit.PhysicalID), Global.VALREVEX.Service.Data.IUnit)
+                Dim g As Global.VALREVEX.Service.Data.IGroup = u.Groups()(group)
                 u.RefreshSubscription(group)
                 Return g.Datapoints.Single(Function(d) d.Name = datapoint).Value(item)
             End Using

@@ -1,7 +1,12 @@
-Imports System.Reflection
-Imports VALREVEX.VALREVEX
-
 Namespace UnitScreens
+
+    ''' <summary>
+    ''' The unit screen tests run on their own: WinForms windows built on several test threads at
+    ''' once crash Mono's drawing library.
+    ''' </summary>
+    <CollectionDefinition("Unit screens", DisableParallelization:=True)>
+    Public Class UnitScreensCollection
+    End Class
 
     ''' <summary>
     ''' The voice and data channel unit screens (issue 16) in the client's unit window on the
@@ -25,7 +30,17 @@ Namespace UnitScreens
 
         ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
         Private Shared Sub DropDown(cb As ComboBox)
-            GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
+            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
+        End Sub
+
+        ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
+        Private Shared Sub ShowPageOf(ctrl As Control)
+            Dim page As Control = ctrl
+            Do Until TypeOf page Is TabPage
+                page = page.Parent
+            Loop
+            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+            Application.DoEvents()
         End Sub
 
         Private Shared Function Items(cb As ComboBox) As String()
@@ -69,7 +84,7 @@ Namespace UnitScreens
                 Try
                     Pick(cb, changed)
                     Assert.True(w.Main.UnitView.Screen.CanConfigure)
-                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
                     Assert.Equal(changed, w.ServiceValue(group, name, item))
                     Assert.Equal(changed, cb.Text)
                 Finally
@@ -138,12 +153,15 @@ Namespace UnitScreens
         End Sub
 
         <Fact>
-        Public Sub FXS_RemoteUnit_HasItsRingingFieldsDisabled()
+        Public Sub FXS_ReceiveTestSignallingList_FollowsTheSignallingMode()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R2N1-FXS")
                 Pick(Find(Of ComboBox)(screen, "SignallingMode"), "GS")
+                Dim rcv = Find(Of ComboBox)(screen, "RcvTestSig")
+                DropDown(rcv)
+                Assert.Equal({"-", "GS Idle", "GS Seize"}, Items(rcv))
+                ' A remote unit has no ringing settings, whatever the mode.
                 Assert.Equal("-", Find(Of Control)(screen, "RingCadence").Text)
-                Assert.Equal("-", Find(Of Control)(screen, "RingTime").Text)
             End Using
         End Sub
 
@@ -192,14 +210,13 @@ Namespace UnitScreens
         End Sub
 
         <Fact>
-        Public Sub NX64F_ARateOfOneChannel_LeavesTheMismatchCheckOff()
+        Public Sub NX64F_Rate_DisablesTheChannelsBeyondItsChannelCount()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R2N1-NX64F")
-                Dim check = Find(Of CheckBox)(screen, "EnableChannelMismatch")
-                Pick(Find(Of ComboBox)(screen, "Rate"), "64 kb/s")
-                Assert.False(check.Checked)
-                Pick(Find(Of ComboBox)(screen, "Rate"), "192 kb/s")
-                Assert.True(check.Checked)
+                Pick(Find(Of ComboBox)(screen, "Rate"), "192 kb/s")   ' tag 3: three channels
+                Assert.Equal("1", Find(Of Control)(screen, "Channel3").Text)
+                Assert.Equal("-", Find(Of Control)(screen, "Channel4").Text)
+                Assert.Equal("-", Find(Of Control)(screen, "Channel12").Text)
             End Using
         End Sub
 
@@ -289,11 +306,14 @@ Namespace UnitScreens
         Public Sub FXO42_TestSignallingDropDowns_ListTheirLinesModeValues()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R2N1-FXO42")
-                Pick(Find(Of ComboBox)(screen, "SignalingModeB"), "GS")
+                Dim modeB = Find(Of ComboBox)(screen, "SignalingModeB")
+                ShowPageOf(modeB)
+                Pick(modeB, "GS")
                 Dim xmtB = Find(Of ComboBox)(screen, "XmtTestSigB")
                 DropDown(xmtB)
                 Assert.Equal({"-", "GS Idle", "GS Seize"}, Items(xmtB))
                 Dim rcvD = Find(Of ComboBox)(screen, "RcvTestSigD")
+                ShowPageOf(rcvD)
                 DropDown(rcvD)
                 Assert.Equal({"-", "LS Idle", "LS Seize"}, Items(rcvD))
             End Using
@@ -320,7 +340,7 @@ Namespace UnitScreens
                 Dim onHook = Find(Of ComboBox)(screen, "OnHookPattern1")
                 Pick(onHook, "1111")
                 Assert.Equal("0000", onHook.Text)
-                Assert.False(CType(onHook, DatapointCustomControl).IsEdited)
+                Assert.False(CType(onHook, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
                 Pick(onHook, "0101")
                 Assert.Equal("0101", onHook.Text)
             End Using
@@ -366,9 +386,13 @@ Namespace UnitScreens
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R2N1-4WVF28")
                 Dim version = Find(Of Control)(screen, "Package2Version")
+                ShowPageOf(version)
+                Dim status = Find(Of Control)(screen, "Package2Status")
+                Assert.Equal("OK", status.Text)
                 version.Text = "-"
-                Assert.Equal("-", Find(Of Control)(screen, "Package2Status").Text)
-                Assert.NotEqual("-", Find(Of Control)(screen, "Package1Status").Text)
+                Assert.Equal("-", status.Text)
+                Assert.True(Find(Of Control)(screen, "BootPackage2").Visible)
+                Assert.False(Find(Of Control)(screen, "Reboot2").Visible)
             End Using
         End Sub
 

@@ -1,0 +1,167 @@
+Imports System.Reflection
+Imports VALREVEX.VALREVEX
+
+Namespace UnitScreens
+
+    ''' <summary>
+    ''' The cross-connect unit screens (issue 10) in the client's unit window on the service
+    ''' stand-in (units R1N1-*): each opens for its unit, shows the unit's values, and a change made
+    ''' in it is configured to the stand-in; then the rules its handlers carry.
+    ''' </summary>
+    <Xunit.Collection("Unit screens")>
+    Public Class CrossConnectScreensTests
+
+        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
+        End Function
+
+        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
+        Private Shared Sub Pick(cb As ComboBox, item As String)
+            Dim index As Integer = cb.Items.IndexOf(item)
+            Assert.True(index >= 0, cb.Name & " has no item " & item)
+            cb.SelectedIndex = index
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
+        Private Shared Sub ShowPageOf(ctrl As Control)
+            Dim page As Control = ctrl
+            Do Until TypeOf page Is TabPage
+                page = page.Parent
+            Loop
+            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+            Application.DoEvents()
+        End Sub
+
+        <Theory>
+        <InlineData("R1N1-PTM", "PTM", "Mode", "Normal", "Loopback")>
+        <InlineData("R1N1-CDR", "CDR", "KeyingTimerMode", "Off", "Pulse")>
+        <InlineData("R1N1-CIO", "CIO", "CctDelay1", "10 ms", "100 ms")>
+        Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen As Control = w.Open(unitName)
+                Assert.Equal(screenName, screen.GetType().Name)
+                Assert.Equal(unitName, w.Main.UnitView.Screen.Unit.Name)
+
+                Dim cb As ComboBox = Find(Of ComboBox)(screen, control)
+                ShowPageOf(cb)
+                Assert.Equal(shown, cb.Text)
+                Dim dp As Object = cb
+                Dim group As Integer = CInt(dp.valrevexGrpIndex) - 1
+                Dim name As String = CStr(dp.valrevexDpName)
+                Dim item As Integer = CInt(dp.valrevexDpArrayIndex)
+
+                w.OpenSession()
+                Try
+                    Pick(cb, changed)
+                    Assert.True(w.Main.UnitView.Screen.CanConfigure)
+                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(changed, w.ServiceValue(group, name, item))
+                    Assert.Equal(changed, cb.Text)
+                Finally
+                    w.Restore(group, name, shown, item)
+                End Try
+            End Using
+        End Sub
+
+        ' ---- The rules of the screens' code and handlers ----
+
+        <Fact>
+        Public Sub PTM_AlarmOption_IsNotEditableOnAVersionZeroUnit()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-PTM")
+                Assert.False(Find(Of Control)(screen, "AlarmEnabled").Enabled)
+                Assert.True(Find(Of Control)(screen, "Mode").Enabled)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub CDR_RelayTypeTaggedOne_GreysOutTheFailureOptionsAndPilotWireCurrents()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CDR")
+                Dim relay = Find(Of ComboBox)(screen, "RelayType")
+                ShowPageOf(relay)
+                Dim protMode As Object = Find(Of Control)(screen, "ProtMode")
+                Dim pwCurrent As Object = Find(Of Control)(screen, "PwCurrent")
+                Assert.False(CBool(protMode.valrevexDisableText))
+                Assert.True(Find(Of Control)(screen, "lblProtDelay").Enabled)
+
+                Pick(relay, "Unprotected")
+                Assert.True(CBool(protMode.valrevexDisableText))
+                Assert.True(CBool(pwCurrent.valrevexDisableText))
+                Assert.False(Find(Of Control)(screen, "lblProtDelay").Enabled)
+                Assert.False(Find(Of Control)(screen, "lblCircuitFailAction").Enabled)
+
+                Pick(relay, "Standard")
+                Assert.False(CBool(protMode.valrevexDisableText))
+                Assert.True(Find(Of Control)(screen, "lblProtDelay").Enabled)
+            End Using
+        End Sub
+
+        ''' <summary>Disabled as the datapoint controls show it (valrevexDisableText).</summary>
+        Private Shared Function Disabled(ctrl As Control) As Boolean
+            Dim dp As Object = ctrl
+            Return CBool(dp.valrevexDisableText)
+        End Function
+
+        <Fact>
+        Public Sub CIO_BoardTypes_ShowTheInputCircuitsAndHideTheOutputCircuitsOfInputBoards()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CIO")
+                Dim extInput16 = Find(Of Control)(screen, "ExtInput16")
+                ShowPageOf(extInput16)
+                Assert.True(extInput16.Visible)
+                Assert.False(Disabled(Find(Of Control)(screen, "CctForce16")))
+
+                Dim forceOut1 = Find(Of Control)(screen, "CctForceOut1")
+                ShowPageOf(forceOut1)
+                Assert.False(forceOut1.Visible)
+                Assert.True(Disabled(forceOut1))
+                Assert.False(Find(Of Control)(screen, "RcvStatus16").Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub CIO_ForcedCircuit_GreysThatCircuitsInputSettingsOnly()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CIO")
+                Dim force2 = Find(Of ComboBox)(screen, "CctForce2")
+                ShowPageOf(force2)
+                Pick(force2, "Forced")
+                For Each name In {"ExtInput2", "CctMode2", "InputStatus2", "CctDelay2", "XmtStatus2", "AlertEnable2"}
+                    Assert.True(Disabled(Find(Of Control)(screen, name)), name)
+                Next
+                Assert.False(Disabled(Find(Of Control)(screen, "ExtInput1")))
+                Assert.False(Disabled(Find(Of Control)(screen, "ExtInput3")))
+
+                Pick(force2, "Off")
+                Assert.False(Disabled(Find(Of Control)(screen, "ExtInput2")))
+                Assert.False(Disabled(Find(Of Control)(screen, "CctDelay2")))
+            End Using
+        End Sub
+
+        <Theory>
+        <InlineData("R1N1-CIO")>
+        <InlineData("R1N1-CDR")>
+        Public Sub ReceivedBC96AddressAboveTheMaximum_ShowsAISInItsPlace(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim actual = Find(Of Control)(screen, "ActualBC96")
+                Dim ais = Find(Of Control)(screen, "AIS")
+                ShowPageOf(actual)
+                Assert.True(actual.Visible)
+                Assert.False(ais.Visible)
+
+                actual.Text = "4096"
+                Assert.False(actual.Visible)
+                Assert.True(ais.Visible)
+
+                actual.Text = "42"
+                Assert.True(actual.Visible)
+                Assert.False(ais.Visible)
+            End Using
+        End Sub
+
+    End Class
+
+End Namespace
