@@ -87,7 +87,9 @@ namespace VALREVEX
         E1_Proxy = OpticPdhMixE1,
         E1_WithAcs = PdhPdhOrOpticOpticE1,
         E1_Payload = JvtOpticMixE1,
-        E1_WithAcsLine = JvtJvtE1
+        E1_WithAcsLine = JvtJvtE1,
+        // A pair of port modes that cannot be hairpinned (CDAXold tests for it; nothing gives it yet).
+        NotAllowed = -1
     }
     public class C_Vt
     {
@@ -477,7 +479,11 @@ namespace VALREVEX
         T1,
         E1,
         // Neither T1 nor E1: the unit runs in its SONET (optic) mode.
-        Sonet = None
+        Sonet = None,
+        // The SDH cross-connect (CDAXv3) tests for two more modes: VC3/VC4 mixed PDH and PXP. Nothing
+        // sets them yet.
+        VcMixedPdh = 3,
+        PxpMode = 4
     }
 
     public enum UnitE1Protection
@@ -488,7 +494,10 @@ namespace VALREVEX
         E1_RingNormal,
         // The dual-terminal E1 protections the CDAX cross-connect tests for.
         E1_dt1,
-        E1_dt2
+        E1_dt2,
+        // Hardware and desynchronous E1 protection, which CDAXv3 also tests for. Nothing sets them yet.
+        Hardware = 6,
+        Desynchronous = 7
     }
 
     public delegate void IsEditedHandler(bool IsEdited);

@@ -438,7 +438,7 @@ Partial Public Class CDAX
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox)
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox) Handles SlotAssigned1.OnCbValueChanged, SlotAssigned2.OnCbValueChanged, SlotAssigned3.OnCbValueChanged, SlotAssigned4.OnCbValueChanged, SlotAssigned5.OnCbValueChanged, SlotAssigned6.OnCbValueChanged, SlotAssigned7.OnCbValueChanged
         Try
             Dim dpCB As DatapointCustomControl = CType(cb, DatapointCustomControl)
 

@@ -343,7 +343,7 @@ Partial Public Class CDAX
         Return True
     End Function
     Private Sub ConnectCh_Popup(ByVal sender As Object, _
-      ByVal e As System.EventArgs)
+      ByVal e As System.EventArgs) Handles ConnectCh.Popup
         Try
             Dim i As Integer
             Dim MenuItem As MenuItem

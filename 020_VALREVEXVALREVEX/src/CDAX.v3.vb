@@ -90,7 +90,7 @@ Partial Public Class CDAXv3
         Me.comboPDH.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.comboPDH.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.comboPDH.ForeColor = System.Drawing.Color.Black
-        Me.comboPDH.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.comboPDH.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.comboPDH.ItemHeight = AlertsGroupIndex
         Me.comboPDH.Location = New System.Drawing.Point(44, 40)
         Me.comboPDH.MaxDropDownItems = 20
@@ -112,7 +112,7 @@ Partial Public Class CDAXv3
         Me.OpModeAwake.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeAwake.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeAwake.ForeColor = System.Drawing.Color.Black
-        Me.OpModeAwake.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.OpModeAwake.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeAwake.ItemHeight = AlertsGroupIndex
         Me.OpModeAwake.Location = New System.Drawing.Point(75, 18)
         Me.OpModeAwake.MaxDropDownItems = 20
@@ -146,7 +146,7 @@ Partial Public Class CDAXv3
         Me.OpModeSleep.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeSleep.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeSleep.ForeColor = System.Drawing.Color.Black
-        Me.OpModeSleep.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.OpModeSleep.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeSleep.ItemHeight = AlertsGroupIndex
         Me.OpModeSleep.Location = New System.Drawing.Point(75, 18)
         Me.OpModeSleep.MaxDropDownItems = 20
@@ -266,7 +266,7 @@ Partial Public Class CDAXv3
         Me.PortPColumn.CDAX_E1_v2_Firmware = False
         Me.PortPColumn.ContextMenu = Me.cmSlot
         Me.PortPColumn.ContextMenuChan = Me.cmPort
-        Me.PortPColumn.E1Protection = Global.VALREVEX.UnitE1Protection.NotApplicable
+        Me.PortPColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortPColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortPColumn.GetDropPorts = Nothing
         Me.PortPColumn.Location = New System.Drawing.Point(453, NumOfRowsT1)
@@ -274,7 +274,7 @@ Partial Public Class CDAXv3
         Me.PortPColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortPColumn.SlotsAssigned = False
         Me.PortPColumn.TabIndex = 4
-        Me.PortPColumn.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.PortPColumn.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.PortPColumn.valrevexDpArrayIndex = 3
         Me.PortPColumn.valrevexDpName = "PortP"
         Me.PortPColumn.valrevexGrpIndex = 3
@@ -853,7 +853,7 @@ Partial Public Class CDAXv3
         Me.PortQColumn.CDAX_E1_v2_Firmware = False
         Me.PortQColumn.ContextMenu = Me.cmSlot
         Me.PortQColumn.ContextMenuChan = Me.cmPort
-        Me.PortQColumn.E1Protection = Global.VALREVEX.UnitE1Protection.NotApplicable
+        Me.PortQColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortQColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortQColumn.GetDropPorts = Nothing
         Me.PortQColumn.Location = New System.Drawing.Point(317, NumOfRowsT1)
@@ -861,7 +861,7 @@ Partial Public Class CDAXv3
         Me.PortQColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortQColumn.SlotsAssigned = False
         Me.PortQColumn.TabIndex = 3
-        Me.PortQColumn.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.PortQColumn.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.PortQColumn.valrevexDpArrayIndex = 2
         Me.PortQColumn.valrevexDpName = "PortQ"
         Me.PortQColumn.valrevexGrpIndex = 3
@@ -873,7 +873,7 @@ Partial Public Class CDAXv3
         Me.PortRColumn.CDAX_E1_v2_Firmware = False
         Me.PortRColumn.ContextMenu = Me.cmSlot
         Me.PortRColumn.ContextMenuChan = Me.cmPort
-        Me.PortRColumn.E1Protection = Global.VALREVEX.UnitE1Protection.NotApplicable
+        Me.PortRColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortRColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortRColumn.GetDropPorts = Nothing
         Me.PortRColumn.Location = New System.Drawing.Point(181, NumOfRowsT1)
@@ -881,7 +881,7 @@ Partial Public Class CDAXv3
         Me.PortRColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortRColumn.SlotsAssigned = False
         Me.PortRColumn.TabIndex = 2
-        Me.PortRColumn.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.PortRColumn.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.PortRColumn.valrevexDpArrayIndex = 1
         Me.PortRColumn.valrevexDpName = "PortR"
         Me.PortRColumn.valrevexGrpIndex = 3
@@ -893,7 +893,7 @@ Partial Public Class CDAXv3
         Me.PortSColumn.CDAX_E1_v2_Firmware = False
         Me.PortSColumn.ContextMenu = Me.cmSlot
         Me.PortSColumn.ContextMenuChan = Me.cmPort
-        Me.PortSColumn.E1Protection = Global.VALREVEX.UnitE1Protection.NotApplicable
+        Me.PortSColumn.E1Protection = Global.VALREVEX.UnitE1Protection.None
         Me.PortSColumn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSColumn.GetDropPorts = Nothing
         Me.PortSColumn.Location = New System.Drawing.Point(45, NumOfRowsT1)
@@ -901,7 +901,7 @@ Partial Public Class CDAXv3
         Me.PortSColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortSColumn.SlotsAssigned = False
         Me.PortSColumn.TabIndex = 1
-        Me.PortSColumn.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.PortSColumn.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.PortSColumn.valrevexDpArrayIndex = 0
         Me.PortSColumn.valrevexDpName = "PortS"
         Me.PortSColumn.valrevexGrpIndex = 3
@@ -951,7 +951,7 @@ Partial Public Class CDAXv3
         Me.DS0ChannelsS.Name = "DS0ChannelsS"
         Me.DS0ChannelsS.Size = New System.Drawing.Size(400, 419)
         Me.DS0ChannelsS.TabIndex = 2
-        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsS.valrevexGrpIndex = 4
         Me.DS0ChannelsS.Visible = False
         '
@@ -964,7 +964,7 @@ Partial Public Class CDAXv3
         Me.DS0ChannelsP.PortIndex = 3
         Me.DS0ChannelsP.Size = New System.Drawing.Size(400, 419)
         Me.DS0ChannelsP.TabIndex = 5
-        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsP.valrevexGrpIndex = 4
         Me.DS0ChannelsP.Visible = False
         '
@@ -977,7 +977,7 @@ Partial Public Class CDAXv3
         Me.DS0ChannelsQ.PortIndex = 2
         Me.DS0ChannelsQ.Size = New System.Drawing.Size(400, 419)
         Me.DS0ChannelsQ.TabIndex = 4
-        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsQ.valrevexGrpIndex = 4
         Me.DS0ChannelsQ.Visible = False
         '
@@ -990,7 +990,7 @@ Partial Public Class CDAXv3
         Me.DS0ChannelsR.PortIndex = 1
         Me.DS0ChannelsR.Size = New System.Drawing.Size(400, 419)
         Me.DS0ChannelsR.TabIndex = 3
-        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.NotApplicable
+        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsR.valrevexGrpIndex = 4
         Me.DS0ChannelsR.Visible = False
         '
@@ -1117,7 +1117,7 @@ Partial Public Class CDAXv3
         Me.FramingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingS.ForeColor = System.Drawing.Color.Black
-        Me.FramingS.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.FramingS.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.FramingS.ItemHeight = AlertsGroupIndex
         Me.FramingS.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingS.Location = New System.Drawing.Point(96, NumOfRowsT1)
@@ -1180,7 +1180,7 @@ Partial Public Class CDAXv3
         Me.PdhTimingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingS.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingS.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.PdhTimingS.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingS.ItemHeight = AlertsGroupIndex
         Me.PdhTimingS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingS.Location = New System.Drawing.Point(96, 88)
@@ -1204,7 +1204,7 @@ Partial Public Class CDAXv3
         Me.PdhTimingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingQ.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingQ.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.PdhTimingQ.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingQ.ItemHeight = AlertsGroupIndex
         Me.PdhTimingQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingQ.Location = New System.Drawing.Point(330, 88)
@@ -1229,7 +1229,7 @@ Partial Public Class CDAXv3
         Me.PdhTimingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingR.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingR.FormatToType = valrevexControls.valrevexComboBox.FormatType.AsNumberValue
+        Me.PdhTimingR.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.PdhTimingR.ItemHeight = AlertsGroupIndex
         Me.PdhTimingR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingR.Location = New System.Drawing.Point(213, 88)

@@ -3,7 +3,7 @@ Imports VALREVEX.VALREVEXDefs
 Partial Public Class CDAXold
 	Inherits UnitBaseControl
 
-	Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmPort.Popup
 		Try
 			Dim xconn As valrevexCrossConnectOld
                xconn = CType(cmPort.SourceControl.Parent, valrevexCrossConnectOld)
@@ -18,7 +18,7 @@ Partial Public Class CDAXold
 			Dim NotAssignable As Boolean
 			' Only an Ethernet port allows port-wide connect or hairpin; every other state
 			' disables those two items.
-			NotAssignable = Not (xconn.Port.State = DropPortState.Ethernet)
+			NotAssignable = Not (xconn.Port.State = DropPortState.None)
 
 			ClearCh.Text = "Clear " & PortLabel & ", " & chLabel
 			ClearCh.Enabled = True
@@ -46,9 +46,9 @@ Partial Public Class CDAXold
                ' A channel can be set to cleared only when it is assigned, is hairpinned or has
                ' no mode, and has no PRBS running. A channel in Connected mode is therefore
                ' excluded.
-               SetToCleared.Enabled = xconn.PdhMode And pChan.Assigned And (pChan.Mode = PortChannelMode.Hairpin Or pChan.Mode = PortChannelMode.None) And pChan.PrbsMode = ChannelPrbsMode.None
+               SetToCleared.Enabled = xconn.PdhMode And pChan.Assigned And (pChan.Mode = PortChannelMode.Hairpin Or pChan.Mode = PortChannelMode.JifPort) And pChan.PrbsMode = ChannelPrbsMode.NonPrbs
 			' The check mark shows the current data mode even when the item is disabled.
-			SetToCleared.Checked = pChan.DMode = ChannelDataMode.Cleared
+			SetToCleared.Checked = pChan.DMode = ChannelDataMode.Clear
 
 			SetAllToCleared.Text = "Set " & PortLabel & " Channels as " & Chr(&HAB) & "Clear" & Chr(&HBB)
                ' This stays enabled until every channel on the port is already cleared.
@@ -58,7 +58,7 @@ Partial Public Class CDAXold
                ResetAllCleared.Enabled = xconn.PdhMode And xconn.Port.ClearedChanCount > 0
 
 			SetToPRBS.Text = "Set " & PortLabel & ", " & chLabel & " as PRBS Channel"
-               SetToPRBS.Enabled = xconn.PdhMode And Not pChan.Mode = PortChannelMode.Connected
+               SetToPRBS.Enabled = xconn.PdhMode And Not pChan.Mode = PortChannelMode.HairPin
 			SetToPRBS.Checked = pChan.PrbsMode = ChannelPrbsMode.Prbs
 
 			SetAllToPRBS.Text = "Set " & PortLabel & " Channels as PRBS Channels"
@@ -76,8 +76,8 @@ Partial Public Class CDAXold
 
                    ' Each end-point item needs its column (2 = Q, 3 = P) in PtmUpi mode with the
                    ' port in Ethernet or Sync state.
-                   EndPtmPortQChA.Enabled = xConnectCols(2).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.PtmUpi And (xConnectCols(2).Port.State = DropPortState.Ethernet Or xConnectCols(2).Port.State = DropPortState.Sync)
-                   EndPtmPortPChA.Enabled = xConnectCols(3).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.PtmUpi And (xConnectCols(3).Port.State = DropPortState.Ethernet Or xConnectCols(3).Port.State = DropPortState.Sync)
+                   EndPtmPortQChA.Enabled = xConnectCols(2).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.T1 And (xConnectCols(2).Port.State = DropPortState.None Or xConnectCols(2).Port.State = DropPortState.Some)
+                   EndPtmPortPChA.Enabled = xConnectCols(3).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.T1 And (xConnectCols(3).Port.State = DropPortState.None Or xConnectCols(3).Port.State = DropPortState.Some)
 
                    PtmSiteChA.Enabled = EndPtmPortQChA.Enabled And EndPtmPortPChA.Enabled
                    ' The B items follow the A items exactly, so any change to the A conditions
@@ -88,7 +88,7 @@ Partial Public Class CDAXold
 
                    ' Hairpinning into PTM also needs this column in PdhPtmNw mode and at least
                    ' one usable end point or site.
-                   HpPtmChA.Enabled = xconn.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.PdhPtmNw And (EndPtmPortQChA.Enabled Or EndPtmPortPChA.Enabled Or PtmSiteChA.Enabled)
+                   HpPtmChA.Enabled = xconn.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.T1 And (EndPtmPortQChA.Enabled Or EndPtmPortPChA.Enabled Or PtmSiteChA.Enabled)
                    HpPtmChB.Enabled = HpPtmChA.Enabled
                Else
                    HpPtmChA.Visible = False
@@ -109,7 +109,7 @@ Partial Public Class CDAXold
                Dim pChan As PortChannel
                For chan = 0 To port.NumberOfChannels - 1
                    pChan = port.Channel(chan)
-                   If pChan.DMode = ChannelDataMode.Normal OrElse pChan.Assigned = False Then
+                   If pChan.DMode = ChannelDataMode.Signaling OrElse pChan.Assigned = False Then
                        Return False
                    End If
                Next
@@ -120,7 +120,7 @@ Partial Public Class CDAXold
 		End Try
 	End Function
 
-	Private Sub ConnectCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ConnectCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectCh.Popup
 		Try
 			' The submenu is built on the first popup only. Later popups see more than one
 			' item and skip straight to refreshing the state.
@@ -161,7 +161,7 @@ Partial Public Class CDAXold
 		End Try
 	End Sub
 
-	Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectPort.Popup
 		Try
 			SetAvailableSlots(ConnectPort)
 		Catch ex As Exception
@@ -169,7 +169,7 @@ Partial Public Class CDAXold
 		End Try
 	End Sub
 
-	Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpCh.Popup
 		Try
 			If Me.HpCh.MenuItems.Count <= 1 Then
 				Dim mi As MenuItem
@@ -194,7 +194,7 @@ Partial Public Class CDAXold
 			TransferError(ex, Name & ".HpCh_Popup")
 		End Try
 	End Sub
-	Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpPort.Popup
 		Try
 			SetAvailablePorts(HpPort, False)
 		Catch ex As Exception
@@ -218,14 +218,14 @@ Partial Public Class CDAXold
                        menu.MenuItems(col).Enabled = False
                    ElseIf xConnectCols(col).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.None Then
                        menu.MenuItems(col).Enabled = False
-                   ElseIf xConnectCols(col).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Test Then
+                   ElseIf xConnectCols(col).SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.BITS Then
                        menu.MenuItems(col).Enabled = False
                    ElseIf GetHairPinMode(xcon, xConnectCols(col)) = HairPinMode.NotAllowed Then
                        menu.MenuItems(col).Enabled = False
                    ElseIf Not CheckChannels Then
-                       menu.MenuItems(col).Enabled = xConnectCols(col).Port.State = DropPortState.Ethernet
+                       menu.MenuItems(col).Enabled = xConnectCols(col).Port.State = DropPortState.None
                    Else
-                       menu.MenuItems(col).Enabled = Not (xConnectCols(col).Port.State = DropPortState.Unwired)
+                       menu.MenuItems(col).Enabled = Not (xConnectCols(col).Port.State = DropPortState.Disabled)
                        If menu.MenuItems(col).Enabled Then
                            Dim chan As Int32
                            For chan = 0 To menu.MenuItems(col).MenuItems.Count - 1
@@ -287,7 +287,7 @@ Partial Public Class CDAXold
                                ' If any port reports the slot as already assigned, every channel
                                ' under it is disabled. isParent is then cleared, so the
                                ' per-channel pass below is skipped.
-                               If res = SetResult.SlotAlreadyAssigned Then
+                               If res = SetResult.All Then
                                    Dim mmi As MenuItem
                                    For Each mmi In mi.MenuItems
                                        mmi.Enabled = False
@@ -313,7 +313,7 @@ Partial Public Class CDAXold
            End Try
        End Sub
 
-	Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChA.Popup
 		Try
 			If Me.PtmSiteChA.MenuItems.Count <= 1 Then
 				Dim i As Int32
@@ -336,7 +336,7 @@ Partial Public Class CDAXold
 		End Try
 	End Sub
 
-	Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChB.Popup
 		Try
 			If Me.PtmSiteChB.MenuItems.Count <= 1 Then
 				Dim i As Int32
@@ -383,7 +383,7 @@ Partial Public Class CDAXold
 			TransferError(ex, Name & ".SetAvailableChans")
 		End Try
        End Sub
-       Private Sub EndPtmPortQChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+       Private Sub EndPtmPortQChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortQChA.Popup
            Try
                If Me.EndPtmPortQChA.MenuItems.Count <= 1 Then
                    Dim i As Int32
@@ -401,7 +401,7 @@ Partial Public Class CDAXold
                TransferError(ex, Name & ".EndPtmPortQChA_Popup")
            End Try
        End Sub
-       Private Sub EndPtmPortQChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+       Private Sub EndPtmPortQChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortQChB.Popup
            Try
                If Me.EndPtmPortQChB.MenuItems.Count <= 1 Then
                    Dim i As Int32
@@ -419,7 +419,7 @@ Partial Public Class CDAXold
                TransferError(ex, Name & ".EndPtmPortQChB_Popup")
            End Try
        End Sub
-       Private Sub EndPtmPortPChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+       Private Sub EndPtmPortPChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortPChA.Popup
            Try
                If Me.EndPtmPortPChA.MenuItems.Count <= 1 Then
                    Dim i As Int32
@@ -437,7 +437,7 @@ Partial Public Class CDAXold
                TransferError(ex, Name & ".EndPtmPortPChA_Popup")
            End Try
        End Sub
-       Private Sub EndPtmPortPChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+       Private Sub EndPtmPortPChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortPChB.Popup
            Try
                If Me.EndPtmPortPChB.MenuItems.Count <= 1 Then
                    Dim i As Int32
@@ -456,7 +456,7 @@ Partial Public Class CDAXold
            End Try
        End Sub
 
-       Private Sub BulkClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Private Sub BulkClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bulkslotClear.Click
            Try
                Dim xcon As valrevexCrossConnectOld
                xcon = CType(bulkslotClear.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -467,7 +467,7 @@ Partial Public Class CDAXold
        End Sub
 
 
-       Private Sub ClearCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Private Sub ClearCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearCh.Click
            Try
                Dim xcon As valrevexCrossConnectOld
                xcon = CType(ClearCh.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -482,7 +482,7 @@ Partial Public Class CDAXold
                TransferError(ex, Name & ".ClearCh_Click")
            End Try
        End Sub
-       Private Sub ClearPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Private Sub ClearPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearPort.Click
            Try
                Dim xcon As valrevexCrossConnectOld
                xcon = CType(ClearCh.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -492,7 +492,7 @@ Partial Public Class CDAXold
                TransferError(ex, Name & ".ClearPort_Click")
            End Try
        End Sub
-       Private Sub ClearTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Private Sub ClearTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTable.Click
            Try
                Dim col As valrevexCrossConnectOld
                For Each col In xConnectCols
@@ -516,7 +516,7 @@ Partial Public Class CDAXold
                        If toP >= 0 AndAlso toCh >= 0 Then
                            xConnectCols(toP).UnassignChannel(toCh)
                        End If
-                   ElseIf PortChan.Mode = PortChannelMode.PtmNetwork Then
+                   ElseIf PortChan.Mode = PortChannelMode.PTM Then
                        If toP >= 0 AndAlso toCh >= 0 Then
                            ' A terminated PTM link clears only the far channel. An unterminated
                            ' one follows the far channel's own link one step further and clears
@@ -543,7 +543,7 @@ Partial Public Class CDAXold
 
        End Sub
 
-       Private Sub BulkSlot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+       Private Sub BulkSlot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bulkslot1.Click, bulkslot2.Click, bulkslot3.Click, bulkslot4.Click, bulkslot5.Click, bulkslot6.Click, bulkslot7.Click
            Try
                Dim xcon As valrevexCrossConnectOld
                Dim menu As MenuItem

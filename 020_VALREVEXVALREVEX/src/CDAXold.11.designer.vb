@@ -24,7 +24,7 @@ Partial Class CDAXold
     Me.TieCableR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieCableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieCableR.ForeColor = System.Drawing.Color.Black
-    Me.TieCableR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieCableR.FormatToType = valrevexLabel.FormatType.None
     Me.TieCableR.Location = New System.Drawing.Point(192, Me.NumOfRowsE1)
     Me.TieCableR.Name = "TieCableR"
     Me.TieCableR.Size = New System.Drawing.Size(94, 20)
@@ -43,7 +43,7 @@ Partial Class CDAXold
     Me.TieCableS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieCableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieCableS.ForeColor = System.Drawing.Color.Black
-    Me.TieCableS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieCableS.FormatToType = valrevexLabel.FormatType.None
     Me.TieCableS.Location = New System.Drawing.Point(95, Me.NumOfRowsE1)
     Me.TieCableS.Name = "TieCableS"
     Me.TieCableS.Size = New System.Drawing.Size(94, 20)
@@ -73,7 +73,7 @@ Partial Class CDAXold
     Me.FarJvtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.FarJvtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FarJvtP.ForeColor = System.Drawing.Color.Black
-    Me.FarJvtP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtP.FormatToType = valrevexLabel.FormatType.None
     Me.FarJvtP.Location = New System.Drawing.Point(386, 135)
     Me.FarJvtP.Name = "FarJvtP"
     Me.FarJvtP.Size = New System.Drawing.Size(94, 20)
@@ -92,7 +92,7 @@ Partial Class CDAXold
     Me.FarJvtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.FarJvtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FarJvtQ.ForeColor = System.Drawing.Color.Black
-    Me.FarJvtQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtQ.FormatToType = valrevexLabel.FormatType.None
     Me.FarJvtQ.Location = New System.Drawing.Point(289, 135)
     Me.FarJvtQ.Name = "FarJvtQ"
     Me.FarJvtQ.Size = New System.Drawing.Size(94, 20)
@@ -111,7 +111,7 @@ Partial Class CDAXold
     Me.FarJvtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.FarJvtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FarJvtR.ForeColor = System.Drawing.Color.Black
-    Me.FarJvtR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtR.FormatToType = valrevexLabel.FormatType.None
     Me.FarJvtR.Location = New System.Drawing.Point(192, 135)
     Me.FarJvtR.Name = "FarJvtR"
     Me.FarJvtR.Size = New System.Drawing.Size(94, 20)
@@ -142,7 +142,7 @@ Partial Class CDAXold
     Me.FarJvtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.FarJvtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FarJvtS.ForeColor = System.Drawing.Color.Black
-    Me.FarJvtS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.FarJvtS.FormatToType = valrevexLabel.FormatType.None
     Me.FarJvtS.Location = New System.Drawing.Point(95, 135)
     Me.FarJvtS.Name = "FarJvtS"
     Me.FarJvtS.Size = New System.Drawing.Size(94, 20)
@@ -160,7 +160,7 @@ Partial Class CDAXold
     Me.TieNodeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieNodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieNodeP.ForeColor = System.Drawing.Color.Black
-    Me.TieNodeP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeP.FormatToType = valrevexLabel.FormatType.None
     Me.TieNodeP.Location = New System.Drawing.Point(386, 72)
     Me.TieNodeP.Name = "TieNodeP"
     Me.TieNodeP.Size = New System.Drawing.Size(94, 20)
@@ -179,7 +179,7 @@ Partial Class CDAXold
     Me.TieNodeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieNodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieNodeQ.ForeColor = System.Drawing.Color.Black
-    Me.TieNodeQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeQ.FormatToType = valrevexLabel.FormatType.None
     Me.TieNodeQ.Location = New System.Drawing.Point(289, 72)
     Me.TieNodeQ.Name = "TieNodeQ"
     Me.TieNodeQ.Size = New System.Drawing.Size(94, 20)
@@ -198,7 +198,7 @@ Partial Class CDAXold
     Me.TieNodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieNodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieNodeR.ForeColor = System.Drawing.Color.Black
-    Me.TieNodeR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeR.FormatToType = valrevexLabel.FormatType.None
     Me.TieNodeR.Location = New System.Drawing.Point(192, 72)
     Me.TieNodeR.Name = "TieNodeR"
     Me.TieNodeR.Size = New System.Drawing.Size(94, 20)
@@ -229,7 +229,7 @@ Partial Class CDAXold
     Me.TieNodeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieNodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieNodeS.ForeColor = System.Drawing.Color.Black
-    Me.TieNodeS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieNodeS.FormatToType = valrevexLabel.FormatType.None
     Me.TieNodeS.Location = New System.Drawing.Point(95, 72)
     Me.TieNodeS.Name = "TieNodeS"
     Me.TieNodeS.Size = New System.Drawing.Size(94, 20)
@@ -247,7 +247,7 @@ Partial Class CDAXold
     Me.TieRingP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieRingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieRingP.ForeColor = System.Drawing.Color.Black
-    Me.TieRingP.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingP.FormatToType = valrevexLabel.FormatType.None
     Me.TieRingP.Location = New System.Drawing.Point(386, 51)
     Me.TieRingP.Name = "TieRingP"
     Me.TieRingP.Size = New System.Drawing.Size(94, 20)
@@ -266,7 +266,7 @@ Partial Class CDAXold
     Me.TieRingQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieRingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieRingQ.ForeColor = System.Drawing.Color.Black
-    Me.TieRingQ.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingQ.FormatToType = valrevexLabel.FormatType.None
     Me.TieRingQ.Location = New System.Drawing.Point(289, 51)
     Me.TieRingQ.Name = "TieRingQ"
     Me.TieRingQ.Size = New System.Drawing.Size(94, 20)
@@ -285,7 +285,7 @@ Partial Class CDAXold
     Me.TieRingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieRingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieRingR.ForeColor = System.Drawing.Color.Black
-    Me.TieRingR.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingR.FormatToType = valrevexLabel.FormatType.None
     Me.TieRingR.Location = New System.Drawing.Point(192, 51)
     Me.TieRingR.Name = "TieRingR"
     Me.TieRingR.Size = New System.Drawing.Size(94, 20)
@@ -316,7 +316,7 @@ Partial Class CDAXold
     Me.TieRingS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.TieRingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TieRingS.ForeColor = System.Drawing.Color.Black
-    Me.TieRingS.FormatToType = valrevexLabel.FormatType.NoFormatting
+    Me.TieRingS.FormatToType = valrevexLabel.FormatType.None
     Me.TieRingS.Location = New System.Drawing.Point(95, 51)
     Me.TieRingS.Name = "TieRingS"
     Me.TieRingS.Size = New System.Drawing.Size(94, 20)
@@ -402,7 +402,7 @@ Partial Class CDAXold
     Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
     Me.jvtDataTable.valrevexDpName = "JvtDataTable"
     Me.jvtDataTable.valrevexDpV5Location = ""
-    Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.Framed
+    Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIF
     Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
     Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
     Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

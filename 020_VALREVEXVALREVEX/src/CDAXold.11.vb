@@ -30,7 +30,7 @@ Partial Public Class CDAXold
             'Reassign this channel to the appropriate channel.  
             'NOTE:  No hairpinning has been done on this connection
 
-            xConnectCol.AssignChannel(chanNum, parentItem.Index, mi.Index, HairPinMode.Normal)
+            xConnectCol.AssignChannel(chanNum, parentItem.Index, mi.Index, HairPinMode.None)
 
         Catch ex As Exception
             TransferError(ex, Name & ".ConnectCh_Click")
@@ -80,43 +80,43 @@ Partial Public Class CDAXold
         Try
             'Set the hairpin mode based on the two connector selected modes.
             Select Case xCCNear.SelectedUnitMode
-                Case valrevexCrossConnectOld.UnitJvtModes.Cascade
+                Case valrevexCrossConnectOld.UnitJvtModes.Bulk
                     'Regardless of the selected modes we cannot have a channel hairpin 
-                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Cascade Then
+                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Bulk Then
                         'If we have 2 cascades we need to port to port hairpin them.
-                        Return HairPinMode.PortToPort
-                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.UniXC Or xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.BiXC Then
-                        Return HairPinMode.OneWay
+                        Return HairPinMode.PdhToPdh
+                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.ShareDrop Or xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.ShareTie Then
+                        Return HairPinMode.JvtPdhMix
                     Else 'If we have an Alarm Monitor (7 chan only) no hairpin.
-                        Return HairPinMode.Normal
+                        Return HairPinMode.None
                     End If
 
-                Case valrevexCrossConnectOld.UnitJvtModes.UniXC ' One Way
-                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Cascade Then
-                        Return HairPinMode.OneWay
-                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.BiXC Then
-                        Return HairPinMode.TwoWay
+                Case valrevexCrossConnectOld.UnitJvtModes.ShareDrop ' One Way
+                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Bulk Then
+                        Return HairPinMode.JvtPdhMix
+                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.ShareTie Then
+                        Return HairPinMode.JvtTieMix
                     Else 'If we have alarm monitors (7 chan only) no hairpin.
-                        Return HairPinMode.Normal
+                        Return HairPinMode.None
                     End If
-                Case valrevexCrossConnectOld.UnitJvtModes.BiXC ' Two Way
-                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Cascade Then
-                        Return HairPinMode.OneWay
-                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.UniXC Then
-                        Return HairPinMode.TwoWay
+                Case valrevexCrossConnectOld.UnitJvtModes.ShareTie ' Two Way
+                    If xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.Bulk Then
+                        Return HairPinMode.JvtPdhMix
+                    ElseIf xCCFar.SelectedUnitMode = valrevexCrossConnectOld.UnitJvtModes.ShareDrop Then
+                        Return HairPinMode.JvtTieMix
                     Else
-                        Return HairPinMode.Normal
+                        Return HairPinMode.None
                     End If
 
                 Case Else
-                    Return HairPinMode.Normal
+                    Return HairPinMode.None
             End Select
         Catch ex As Exception
             TransferError(ex, Name & ".GetHairPinMode")
         End Try
 
         ' Reached only when an exception was raised and reported above.
-        Return HairPinMode.Normal
+        Return HairPinMode.None
 
     End Function
 
@@ -130,7 +130,7 @@ Partial Public Class CDAXold
             '    we need to free all of the channels if the connection is a hairpin (is it?)
             '     1. Is port assigned or non assigned based on the link type (if assigned go to all links and clear channels)
             '     2. Go to all the links and clear all of the channel that have links.
-            If xColumn.Port.State = DropPortState.Nonequipped Or xColumn.Port.State = DropPortState.Equipped Then
+            If xColumn.Port.State = DropPortState.Disabled Or xColumn.Port.State = DropPortState.None Then
                 'Do Nothing
             ElseIf xColumn.Port.State = DropPortState.Assigned Then
                 'First get the first channel.
@@ -174,7 +174,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub ConnectSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot1.Click, Slot2.Click, Slot3.Click, Slot4.Click, Slot5.Click, Slot6.Click, Slot7.Click
         Try
             Dim mi As MenuItem = CType(sender, MenuItem)
             Dim xColumn As valrevexCrossConnectOld = CType(mi.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -190,7 +190,7 @@ Partial Public Class CDAXold
     ''' A port-to-port hairpin assigns whole ports to each other. The menu item's index is the
     ''' far column.
     ''' </summary>
-    Private Sub HpPort_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpS.Click, HpR.Click, HpQ.Click, HpP.Click
         Try
             Dim mi As MenuItem = CType(sender, MenuItem)
             Dim xConnCol As valrevexCrossConnectOld = CType(mi.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -230,7 +230,7 @@ Partial Public Class CDAXold
     ''' Routes one channel to network management after undoing any hairpin on it. No far column
     ''' is touched.
     ''' </summary>
-    Private Sub SetToNMS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToNMS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToNMS.Click
         Try
             Dim mi As MenuItem = CType(sender, MenuItem)
             Dim xConnectCol As valrevexCrossConnectOld = CType(mi.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -250,7 +250,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub SetToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToCleared.Click
         Try
 
             ' Checked is flipped first, and the new state is what gets applied. The menu item
@@ -260,11 +260,11 @@ Partial Public Class CDAXold
             Dim xConnectCol As valrevexCrossConnectOld = CType(SetToCleared.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
             Dim chanNum As Integer = xConnectCol.ClickedRow - 1
             Dim portChan As PortChannel = xConnectCol.Port.Channel(chanNum)
-            If portChan.Mode = PortChannelMode.Assigned Then
+            If portChan.Mode = PortChannelMode.JifPort Then
                 ' The clear-channel setting is copied to the far end only for an assigned
                 ' channel in a PortToPort hairpin. Other hairpin modes change only this
                 ' channel.
-                If portChan.HMode = HairPinMode.PortToPort Then
+                If portChan.HMode = HairPinMode.PdhToPdh Then
                     Dim otherportnum As Integer = portChan.ToPort - 1
                     Dim otherchanNum As Integer = portChan.ToChan - 1
                     ' ToPort and ToChan are 1-based, and 0 means no far end, so both must give
@@ -281,7 +281,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub SetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllToCleared.Click
         Try
             Dim xConnCol As valrevexCrossConnectOld
             xConnCol = CType(SetAllToCleared.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -291,7 +291,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub ResetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetAllCleared.Click
         Try
             Dim xConnCol As valrevexCrossConnectOld
             xConnCol = CType(ResetAllCleared.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -312,20 +312,20 @@ Partial Public Class CDAXold
             For i = 0 To xConnCol.Port.NumberOfChannels - 1
                 portChan = xConnCol.Port.Channel(i)
                 If portChan.Assigned Then
-                    If portChan.Mode = PortChannelMode.Assigned Then
+                    If portChan.Mode = PortChannelMode.JifPort Then
                         ' The far end of a PortToPort hairpin is updated too, using the same
                         ' tests as the near channel below.
-                        If portChan.HMode = HairPinMode.PortToPort Then
+                        If portChan.HMode = HairPinMode.PdhToPdh Then
                             Dim otherportnum As Integer = portChan.ToPort - 1
                             Dim otherchanNum As Integer = portChan.ToChan - 1
                             Dim otherportChan As PortChannel
                             If (otherportnum >= 0 AndAlso otherchanNum >= 0) Then
                                 otherportChan = xConnectCols(otherportnum).Port.Channel(otherchanNum)
-                                If otherportChan.PrbsMode = ChannelPrbsMode.Normal Then
-                                    If otherportChan.Mode <> PortChannelMode.Monitored Then
+                                If otherportChan.PrbsMode = ChannelPrbsMode.NonPrbs Then
+                                    If otherportChan.Mode <> PortChannelMode.NMS Then
                                         If clear = True Then
                                             xConnectCols(otherportnum).UpdateChanDataMode(otherchanNum, clear)
-                                        ElseIf xConnectCols(otherportnum).Port.Channel(otherchanNum).Mode <> PortChannelMode.PrbsActive Then 'Only clear up non-PRBS channels
+                                        ElseIf xConnectCols(otherportnum).Port.Channel(otherchanNum).PrbsMode <> ChannelPrbsMode.Prbs Then 'Only clear up non-PRBS channels
                                             xConnectCols(otherportnum).UpdateChanDataMode(otherchanNum, clear)
                                         End If
                                     End If
@@ -335,11 +335,11 @@ Partial Public Class CDAXold
                     End If
                     ' Channels whose PrbsMode is not Normal, or that are Monitored, are never
                     ' changed. When resetting, PrbsActive channels are also left as they are.
-                    If portChan.PrbsMode = ChannelPrbsMode.Normal Then
-                        If portChan.Mode <> PortChannelMode.Monitored Then
+                    If portChan.PrbsMode = ChannelPrbsMode.NonPrbs Then
+                        If portChan.Mode <> PortChannelMode.NMS Then
                             If clear = True Then
                                 xConnCol.UpdateChanDataMode(i, clear)
-                            ElseIf portChan.Mode <> PortChannelMode.PrbsActive Then 'Only clear up non-PRBS channels
+                            ElseIf portChan.PrbsMode <> ChannelPrbsMode.Prbs Then 'Only clear up non-PRBS channels
                                 xConnCol.UpdateChanDataMode(i, clear)
                             End If
                         End If
@@ -355,7 +355,7 @@ Partial Public Class CDAXold
     ''' Toggles PRBS on the clicked channel only. Checked is flipped before use, as with
     ''' SetToCleared. No far end is updated.
     ''' </summary>
-    Private Sub SetToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToPRBS.Click
         Try
             SetToPRBS.Checked = Not SetToPRBS.Checked
             Dim xConnectCol As valrevexCrossConnectOld = CType(SetToPRBS.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -366,7 +366,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub SetAllToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetAllToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllToPRBS.Click
         Try
             Dim xConnCol As valrevexCrossConnectOld
             xConnCol = CType(SetAllToPRBS.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -376,7 +376,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub ResetAllPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetAllPRBS.Click
         Try
             Dim xConnCol As valrevexCrossConnectOld
             xConnCol = CType(ResetAllPRBS.GetContextMenu.SourceControl.Parent, valrevexCrossConnectOld)
@@ -396,7 +396,7 @@ Partial Public Class CDAXold
             Dim portChan As PortChannel
             For i = 0 To xConnCol.Port.NumberOfChannels - 1
                 portChan = xConnCol.Port.Channel(i)
-                If portChan.Mode <> PortChannelMode.Monitored Then
+                If portChan.Mode <> PortChannelMode.NMS Then
                     xConnCol.UpdateChanPrbsMode(i, setPrbs)
                 End If
             Next i

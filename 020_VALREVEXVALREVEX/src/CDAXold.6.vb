@@ -22,7 +22,7 @@ Partial Public Class CDAXold
         Me.JvtVt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt2.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.JvtVt2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt2.Location = New System.Drawing.Point(33, 54)
         Me.JvtVt2.Name = "JvtVt2"
         Me.JvtVt2.Size = New System.Drawing.Size(22, 21)
@@ -41,7 +41,7 @@ Partial Public Class CDAXold
         Me.JvtVt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt1.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.JvtVt1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JvtVt1.Location = New System.Drawing.Point(33, 33)
         Me.JvtVt1.Name = "JvtVt1"
         Me.JvtVt1.Size = New System.Drawing.Size(22, 21)
@@ -510,7 +510,7 @@ Partial Public Class CDAXold
         Me.VCXOVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VCXOVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VCXOVoltage.ForeColor = System.Drawing.Color.Black
-        Me.VCXOVoltage.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.VCXOVoltage.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VCXOVoltage.Location = New System.Drawing.Point(91, 54)
         Me.VCXOVoltage.Name = "VCXOVoltage"
         Me.VCXOVoltage.Size = New System.Drawing.Size(114, 19)
@@ -540,7 +540,7 @@ Partial Public Class CDAXold
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.Temperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(91, 74)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(114, 19)
@@ -558,7 +558,7 @@ Partial Public Class CDAXold
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(91, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(114, 19)
@@ -576,7 +576,7 @@ Partial Public Class CDAXold
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(91, 34)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(114, 19)
@@ -645,7 +645,7 @@ Partial Public Class CDAXold
         Me.OpModeAwake.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeAwake.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeAwake.ForeColor = System.Drawing.Color.Black
-        Me.OpModeAwake.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.OpModeAwake.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeAwake.ItemHeight = 13
         Me.OpModeAwake.Location = New System.Drawing.Point(67, 13)
         Me.OpModeAwake.MaxDropDownItems = 20
@@ -666,7 +666,7 @@ Partial Public Class CDAXold
         Me.UnitMode.BackColor = System.Drawing.SystemColors.Control
         Me.UnitMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitMode.ForeColor = System.Drawing.Color.Black
-        Me.UnitMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitMode.Location = New System.Drawing.Point(67, 34)
         Me.UnitMode.Name = "UnitMode"
         Me.UnitMode.Size = New System.Drawing.Size(85, 21)
@@ -695,7 +695,7 @@ Partial Public Class CDAXold
         Me.OpModeSleep.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpModeSleep.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpModeSleep.ForeColor = System.Drawing.Color.Black
-        Me.OpModeSleep.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.OpModeSleep.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpModeSleep.ItemHeight = 13
         Me.OpModeSleep.Location = New System.Drawing.Point(67, 13)
         Me.OpModeSleep.MaxDropDownItems = 20
@@ -820,7 +820,7 @@ Partial Public Class CDAXold
         Me.PortPColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortPColumn.SlotsAssigned = False
         Me.PortPColumn.TabIndex = 4
-        Me.PortPColumn.UnitMode = valrevexCrossConnectOld.UnitModes.CDAX_PDH
+        Me.PortPColumn.UnitMode = valrevexCrossConnectOld.UnitModes.T1
         Me.PortPColumn.valrevexDpArrayIndex = 3
         Me.PortPColumn.valrevexDpName = "PortP"
         Me.PortPColumn.valrevexGrpIndex = CType(3, Short)

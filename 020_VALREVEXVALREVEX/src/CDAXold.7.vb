@@ -18,7 +18,7 @@ Partial Public Class CDAXold
         Me.CrcS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcS.ForeColor = System.Drawing.Color.Black
-        Me.CrcS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.CrcS.FormatToType = valrevexLabel.FormatType.None
         Me.CrcS.Location = New System.Drawing.Point(96, 116)
         Me.CrcS.Name = "CrcS"
         Me.CrcS.Size = New System.Drawing.Size(116, 20)
@@ -36,7 +36,7 @@ Partial Public Class CDAXold
         Me.FasP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasP.ForeColor = System.Drawing.Color.Black
-        Me.FasP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FasP.FormatToType = valrevexLabel.FormatType.None
         Me.FasP.Location = New System.Drawing.Point(447, 96)
         Me.FasP.Name = "FasP"
         Me.FasP.Size = New System.Drawing.Size(116, 20)
@@ -55,7 +55,7 @@ Partial Public Class CDAXold
         Me.FasQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasQ.ForeColor = System.Drawing.Color.Black
-        Me.FasQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FasQ.FormatToType = valrevexLabel.FormatType.None
         Me.FasQ.Location = New System.Drawing.Point(330, 96)
         Me.FasQ.Name = "FasQ"
         Me.FasQ.Size = New System.Drawing.Size(116, 20)
@@ -74,7 +74,7 @@ Partial Public Class CDAXold
         Me.FasR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasR.ForeColor = System.Drawing.Color.Black
-        Me.FasR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FasR.FormatToType = valrevexLabel.FormatType.None
         Me.FasR.Location = New System.Drawing.Point(213, 96)
         Me.FasR.Name = "FasR"
         Me.FasR.Size = New System.Drawing.Size(116, 20)
@@ -93,7 +93,7 @@ Partial Public Class CDAXold
         Me.FasS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasS.ForeColor = System.Drawing.Color.Black
-        Me.FasS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FasS.FormatToType = valrevexLabel.FormatType.None
         Me.FasS.Location = New System.Drawing.Point(96, 96)
         Me.FasS.Name = "FasS"
         Me.FasS.Size = New System.Drawing.Size(116, 20)
@@ -111,7 +111,7 @@ Partial Public Class CDAXold
         Me.ExzP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzP.ForeColor = System.Drawing.Color.Black
-        Me.ExzP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ExzP.FormatToType = valrevexLabel.FormatType.None
         Me.ExzP.Location = New System.Drawing.Point(447, 76)
         Me.ExzP.Name = "ExzP"
         Me.ExzP.Size = New System.Drawing.Size(116, 20)
@@ -130,7 +130,7 @@ Partial Public Class CDAXold
         Me.ExzQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzQ.ForeColor = System.Drawing.Color.Black
-        Me.ExzQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ExzQ.FormatToType = valrevexLabel.FormatType.None
         Me.ExzQ.Location = New System.Drawing.Point(330, 76)
         Me.ExzQ.Name = "ExzQ"
         Me.ExzQ.Size = New System.Drawing.Size(116, 20)
@@ -149,7 +149,7 @@ Partial Public Class CDAXold
         Me.ExzR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzR.ForeColor = System.Drawing.Color.Black
-        Me.ExzR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ExzR.FormatToType = valrevexLabel.FormatType.None
         Me.ExzR.Location = New System.Drawing.Point(213, 76)
         Me.ExzR.Name = "ExzR"
         Me.ExzR.Size = New System.Drawing.Size(116, 20)
@@ -168,7 +168,7 @@ Partial Public Class CDAXold
         Me.ExzS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzS.ForeColor = System.Drawing.Color.Black
-        Me.ExzS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.ExzS.FormatToType = valrevexLabel.FormatType.None
         Me.ExzS.Location = New System.Drawing.Point(96, 76)
         Me.ExzS.Name = "ExzS"
         Me.ExzS.Size = New System.Drawing.Size(116, 20)
@@ -207,7 +207,7 @@ Partial Public Class CDAXold
         Me.BpvP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvP.ForeColor = System.Drawing.Color.Black
-        Me.BpvP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.BpvP.FormatToType = valrevexLabel.FormatType.None
         Me.BpvP.Location = New System.Drawing.Point(447, 56)
         Me.BpvP.Name = "BpvP"
         Me.BpvP.Size = New System.Drawing.Size(116, 20)
@@ -226,7 +226,7 @@ Partial Public Class CDAXold
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.BpvQ.FormatToType = valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(330, 56)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(116, 20)
@@ -245,7 +245,7 @@ Partial Public Class CDAXold
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.BpvR.FormatToType = valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(213, 56)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(116, 20)
@@ -264,7 +264,7 @@ Partial Public Class CDAXold
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.BpvS.FormatToType = valrevexLabel.FormatType.None
         Me.BpvS.Location = New System.Drawing.Point(96, 56)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(116, 20)
@@ -282,7 +282,7 @@ Partial Public Class CDAXold
         Me.T1StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusP.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.T1StatusP.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusP.Location = New System.Drawing.Point(447, 36)
         Me.T1StatusP.Name = "T1StatusP"
         Me.T1StatusP.Size = New System.Drawing.Size(116, 20)
@@ -301,7 +301,7 @@ Partial Public Class CDAXold
         Me.T1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.T1StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusQ.Location = New System.Drawing.Point(330, 36)
         Me.T1StatusQ.Name = "T1StatusQ"
         Me.T1StatusQ.Size = New System.Drawing.Size(116, 20)
@@ -320,7 +320,7 @@ Partial Public Class CDAXold
         Me.T1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.T1StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusR.Location = New System.Drawing.Point(213, 36)
         Me.T1StatusR.Name = "T1StatusR"
         Me.T1StatusR.Size = New System.Drawing.Size(116, 20)
@@ -339,7 +339,7 @@ Partial Public Class CDAXold
         Me.T1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.T1StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusS.Location = New System.Drawing.Point(96, 36)
         Me.T1StatusS.Name = "T1StatusS"
         Me.T1StatusS.Size = New System.Drawing.Size(116, 20)
@@ -357,7 +357,7 @@ Partial Public Class CDAXold
         Me.AlertEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableS.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableS.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.AlertEnableS.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableS.ItemHeight = AlertsGroupIndex
         Me.AlertEnableS.Location = New System.Drawing.Point(96, 15)
         Me.AlertEnableS.MaxDropDownItems = 15
@@ -380,7 +380,7 @@ Partial Public Class CDAXold
         Me.AlertEnableP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableP.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableP.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.AlertEnableP.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableP.ItemHeight = AlertsGroupIndex
         Me.AlertEnableP.Location = New System.Drawing.Point(447, 15)
         Me.AlertEnableP.MaxDropDownItems = 15
@@ -404,7 +404,7 @@ Partial Public Class CDAXold
         Me.AlertEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableQ.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.AlertEnableQ.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableQ.ItemHeight = AlertsGroupIndex
         Me.AlertEnableQ.Location = New System.Drawing.Point(330, 15)
         Me.AlertEnableQ.MaxDropDownItems = 15
@@ -428,7 +428,7 @@ Partial Public Class CDAXold
         Me.AlertEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableR.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableR.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.AlertEnableR.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableR.ItemHeight = AlertsGroupIndex
         Me.AlertEnableR.Location = New System.Drawing.Point(213, 15)
         Me.AlertEnableR.MaxDropDownItems = 15
@@ -594,7 +594,7 @@ Partial Public Class CDAXold
         Me.FarJifPortP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJifPortP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJifPortP.ForeColor = System.Drawing.Color.Black
-        Me.FarJifPortP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarJifPortP.FormatToType = valrevexLabel.FormatType.None
         Me.FarJifPortP.Location = New System.Drawing.Point(386, 114)
         Me.FarJifPortP.Name = "FarJifPortP"
         Me.FarJifPortP.Size = New System.Drawing.Size(94, 20)
@@ -613,7 +613,7 @@ Partial Public Class CDAXold
         Me.FarJifPortQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJifPortQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJifPortQ.ForeColor = System.Drawing.Color.Black
-        Me.FarJifPortQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarJifPortQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarJifPortQ.Location = New System.Drawing.Point(289, 114)
         Me.FarJifPortQ.Name = "FarJifPortQ"
         Me.FarJifPortQ.Size = New System.Drawing.Size(94, 20)
@@ -632,7 +632,7 @@ Partial Public Class CDAXold
         Me.FarJifPortR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJifPortR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJifPortR.ForeColor = System.Drawing.Color.Black
-        Me.FarJifPortR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarJifPortR.FormatToType = valrevexLabel.FormatType.None
         Me.FarJifPortR.Location = New System.Drawing.Point(192, 114)
         Me.FarJifPortR.Name = "FarJifPortR"
         Me.FarJifPortR.Size = New System.Drawing.Size(94, 20)
@@ -663,7 +663,7 @@ Partial Public Class CDAXold
         Me.FarJifPortS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarJifPortS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarJifPortS.ForeColor = System.Drawing.Color.Black
-        Me.FarJifPortS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarJifPortS.FormatToType = valrevexLabel.FormatType.None
         Me.FarJifPortS.Location = New System.Drawing.Point(95, 114)
         Me.FarJifPortS.Name = "FarJifPortS"
         Me.FarJifPortS.Size = New System.Drawing.Size(94, 20)
@@ -681,7 +681,7 @@ Partial Public Class CDAXold
         Me.FarVtP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtP.ForeColor = System.Drawing.Color.Black
-        Me.FarVtP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarVtP.FormatToType = valrevexLabel.FormatType.None
         Me.FarVtP.Location = New System.Drawing.Point(386, 156)
         Me.FarVtP.Name = "FarVtP"
         Me.FarVtP.Size = New System.Drawing.Size(94, 20)
@@ -700,7 +700,7 @@ Partial Public Class CDAXold
         Me.FarVtQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtQ.ForeColor = System.Drawing.Color.Black
-        Me.FarVtQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarVtQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarVtQ.Location = New System.Drawing.Point(289, 156)
         Me.FarVtQ.Name = "FarVtQ"
         Me.FarVtQ.Size = New System.Drawing.Size(94, 20)
@@ -719,7 +719,7 @@ Partial Public Class CDAXold
         Me.FarVtR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtR.ForeColor = System.Drawing.Color.Black
-        Me.FarVtR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarVtR.FormatToType = valrevexLabel.FormatType.None
         Me.FarVtR.Location = New System.Drawing.Point(192, 156)
         Me.FarVtR.Name = "FarVtR"
         Me.FarVtR.Size = New System.Drawing.Size(94, 20)
@@ -750,7 +750,7 @@ Partial Public Class CDAXold
         Me.FarVtS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarVtS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVtS.ForeColor = System.Drawing.Color.Black
-        Me.FarVtS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarVtS.FormatToType = valrevexLabel.FormatType.None
         Me.FarVtS.Location = New System.Drawing.Point(95, 156)
         Me.FarVtS.Name = "FarVtS"
         Me.FarVtS.Size = New System.Drawing.Size(94, 20)
@@ -768,7 +768,7 @@ Partial Public Class CDAXold
         Me.FarSpeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeP.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarSpeP.FormatToType = valrevexLabel.FormatType.None
         Me.FarSpeP.Location = New System.Drawing.Point(386, 93)
         Me.FarSpeP.Name = "FarSpeP"
         Me.FarSpeP.Size = New System.Drawing.Size(94, 20)
@@ -787,7 +787,7 @@ Partial Public Class CDAXold
         Me.FarSpeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeQ.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarSpeQ.FormatToType = valrevexLabel.FormatType.None
         Me.FarSpeQ.Location = New System.Drawing.Point(289, 93)
         Me.FarSpeQ.Name = "FarSpeQ"
         Me.FarSpeQ.Size = New System.Drawing.Size(94, 20)
@@ -806,7 +806,7 @@ Partial Public Class CDAXold
         Me.FarSpeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeR.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeR.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarSpeR.FormatToType = valrevexLabel.FormatType.None
         Me.FarSpeR.Location = New System.Drawing.Point(192, 93)
         Me.FarSpeR.Name = "FarSpeR"
         Me.FarSpeR.Size = New System.Drawing.Size(94, 20)
@@ -837,7 +837,7 @@ Partial Public Class CDAXold
         Me.FarSpeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarSpeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarSpeS.ForeColor = System.Drawing.Color.Black
-        Me.FarSpeS.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.FarSpeS.FormatToType = valrevexLabel.FormatType.None
         Me.FarSpeS.Location = New System.Drawing.Point(95, 93)
         Me.FarSpeS.Name = "FarSpeS"
         Me.FarSpeS.Size = New System.Drawing.Size(94, 20)
@@ -855,7 +855,7 @@ Partial Public Class CDAXold
         Me.TieCableP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableP.ForeColor = System.Drawing.Color.Black
-        Me.TieCableP.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TieCableP.FormatToType = valrevexLabel.FormatType.None
         Me.TieCableP.Location = New System.Drawing.Point(386, NumOfRowsE1)
         Me.TieCableP.Name = "TieCableP"
         Me.TieCableP.Size = New System.Drawing.Size(94, 20)
@@ -874,7 +874,7 @@ Partial Public Class CDAXold
         Me.TieCableQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCableQ.ForeColor = System.Drawing.Color.Black
-        Me.TieCableQ.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TieCableQ.FormatToType = valrevexLabel.FormatType.None
     End Sub
 
 End Class

@@ -392,7 +392,7 @@ Partial Public Class CDAXold
 
 #Region "Slot Checkboxes"
 
-    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SlotAssigned1.CheckedChanged, SlotAssigned2.CheckedChanged, SlotAssigned3.CheckedChanged, SlotAssigned4.CheckedChanged, SlotAssigned5.CheckedChanged, SlotAssigned6.CheckedChanged, SlotAssigned7.CheckedChanged
         Try
             Dim slotBox As valrevexCheckBox = CType(sender, valrevexCheckBox)
             UpdateSlots(slotBox)
@@ -401,9 +401,9 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox)
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox) Handles SlotAssigned1.OnCbValueChanged, SlotAssigned2.OnCbValueChanged, SlotAssigned3.OnCbValueChanged, SlotAssigned4.OnCbValueChanged, SlotAssigned5.OnCbValueChanged, SlotAssigned6.OnCbValueChanged, SlotAssigned7.OnCbValueChanged
         Try
-            Dim dp As Global.VALREVEX.DatapointCustomControl = cb
+            Dim dp As DatapointCustomControl = cb
             If m_IsLocal Then
                 'check for clear all X-connects with any/all selected slots
                 If Not AnySlotChecked() AndAlso dp.IsEdited Then
@@ -624,11 +624,11 @@ Partial Public Class CDAXold
             TimingMode.Visible = Not timingModeType
             TimingMode3.Visible = timingModeType
 
-            Dim drop As Global.VALREVEX.DatapointCustomControl = TimingMode
-            Dim jif As Global.VALREVEX.DatapointCustomControl = TimingMode3
+            Dim drop As DatapointCustomControl = TimingMode
+            Dim jif As DatapointCustomControl = TimingMode3
             Dim dpEdited As Boolean = False
             For Each slotBox As valrevexCheckBox In SlotCheckboxesArray
-                Dim dp As Global.VALREVEX.DatapointCustomControl = slotBox
+                Dim dp As DatapointCustomControl = slotBox
                 If dp.IsEdited Then
                     dpEdited = True
                     Exit For

@@ -531,7 +531,7 @@ Partial Public Class CDAXold
         Me.PortQColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortQColumn.SlotsAssigned = False
         Me.PortQColumn.TabIndex = 3
-        Me.PortQColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortQColumn.UnitMode = valrevexCrossConnectOld.UnitModes.None
         Me.PortQColumn.valrevexDpArrayIndex = 2
         Me.PortQColumn.valrevexDpName = "PortQ"
         Me.PortQColumn.valrevexGrpIndex = 3
@@ -548,7 +548,7 @@ Partial Public Class CDAXold
         Me.PortRColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortRColumn.SlotsAssigned = False
         Me.PortRColumn.TabIndex = 2
-        Me.PortRColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortRColumn.UnitMode = valrevexCrossConnectOld.UnitModes.None
         Me.PortRColumn.valrevexDpArrayIndex = 1
         Me.PortRColumn.valrevexDpName = "PortR"
         Me.PortRColumn.valrevexGrpIndex = 3
@@ -565,7 +565,7 @@ Partial Public Class CDAXold
         Me.PortSColumn.Size = New System.Drawing.Size(136, 408)
         Me.PortSColumn.SlotsAssigned = False
         Me.PortSColumn.TabIndex = 1
-        Me.PortSColumn.UnitMode = valrevexCrossConnectOld.UnitModes.Plain
+        Me.PortSColumn.UnitMode = valrevexCrossConnectOld.UnitModes.None
         Me.PortSColumn.valrevexDpArrayIndex = 0
         Me.PortSColumn.valrevexDpName = "PortS"
         Me.PortSColumn.valrevexGrpIndex = 3
@@ -615,7 +615,7 @@ Partial Public Class CDAXold
         Me.DS0ChannelsS.Name = "DS0ChannelsS"
         Me.DS0ChannelsS.Size = New System.Drawing.Size(400, 412)
         Me.DS0ChannelsS.TabIndex = 2
-        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsS.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsS.valrevexGrpIndex = 4
         Me.DS0ChannelsS.Visible = False
         '
@@ -628,7 +628,7 @@ Partial Public Class CDAXold
         Me.DS0ChannelsP.PortIndex = 3
         Me.DS0ChannelsP.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsP.TabIndex = 5
-        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsP.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsP.valrevexGrpIndex = 4
         Me.DS0ChannelsP.Visible = False
         '
@@ -641,7 +641,7 @@ Partial Public Class CDAXold
         Me.DS0ChannelsQ.PortIndex = 2
         Me.DS0ChannelsQ.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsQ.TabIndex = 4
-        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsQ.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsQ.valrevexGrpIndex = 4
         Me.DS0ChannelsQ.Visible = False
         '
@@ -654,7 +654,7 @@ Partial Public Class CDAXold
         Me.DS0ChannelsR.PortIndex = 1
         Me.DS0ChannelsR.Size = New System.Drawing.Size(400, 336)
         Me.DS0ChannelsR.TabIndex = 3
-        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.Plain
+        Me.DS0ChannelsR.UnitMode = Global.VALREVEX.UnitPdhMode.None
         Me.DS0ChannelsR.valrevexGrpIndex = 4
         Me.DS0ChannelsR.Visible = False
         '
@@ -781,7 +781,7 @@ Partial Public Class CDAXold
         Me.FramingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingS.ForeColor = System.Drawing.Color.Black
-        Me.FramingS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.FramingS.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingS.ItemHeight = 13
         Me.FramingS.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingS.Location = New System.Drawing.Point(96, 24)
@@ -844,7 +844,7 @@ Partial Public Class CDAXold
         Me.PdhTimingS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingS.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingS.FormatToType = valrevexComboBox.FormatType.None
         Me.PdhTimingS.ItemHeight = 13
         Me.PdhTimingS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingS.Location = New System.Drawing.Point(96, 88)
@@ -868,7 +868,7 @@ Partial Public Class CDAXold
         Me.PdhTimingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingQ.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PdhTimingQ.ItemHeight = 13
         Me.PdhTimingQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingQ.Location = New System.Drawing.Point(330, 88)
@@ -893,7 +893,7 @@ Partial Public Class CDAXold
         Me.PdhTimingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingR.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingR.FormatToType = valrevexComboBox.FormatType.None
         Me.PdhTimingR.ItemHeight = 13
         Me.PdhTimingR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingR.Location = New System.Drawing.Point(213, 88)
@@ -918,7 +918,7 @@ Partial Public Class CDAXold
         Me.PdhTimingP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PdhTimingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PdhTimingP.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.PdhTimingP.FormatToType = valrevexComboBox.FormatType.None
         Me.PdhTimingP.ItemHeight = 13
         Me.PdhTimingP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingP.Location = New System.Drawing.Point(447, 88)
@@ -955,7 +955,7 @@ Partial Public Class CDAXold
         Me.LBOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOS.ForeColor = System.Drawing.Color.Black
-        Me.LBOS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOS.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOS.ItemHeight = 13
         Me.LBOS.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOS.Location = New System.Drawing.Point(96, 66)
@@ -979,7 +979,7 @@ Partial Public Class CDAXold
         Me.LBOQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOQ.ForeColor = System.Drawing.Color.Black
-        Me.LBOQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOQ.ItemHeight = 13
         Me.LBOQ.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOQ.Location = New System.Drawing.Point(330, 66)
@@ -1004,7 +1004,7 @@ Partial Public Class CDAXold
         Me.LBOR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOR.ForeColor = System.Drawing.Color.Black
-        Me.LBOR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOR.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOR.ItemHeight = 13
         Me.LBOR.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOR.Location = New System.Drawing.Point(213, 66)
@@ -1029,7 +1029,7 @@ Partial Public Class CDAXold
         Me.LBOP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOP.ForeColor = System.Drawing.Color.Black
-        Me.LBOP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LBOP.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOP.ItemHeight = 13
         Me.LBOP.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOP.Location = New System.Drawing.Point(447, 66)
@@ -1054,7 +1054,7 @@ Partial Public Class CDAXold
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 13
         Me.LineCodeS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeS.Location = New System.Drawing.Point(96, 45)
@@ -1078,7 +1078,7 @@ Partial Public Class CDAXold
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 13
         Me.LineCodeQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeQ.Location = New System.Drawing.Point(330, 45)
@@ -1103,7 +1103,7 @@ Partial Public Class CDAXold
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 13
         Me.LineCodeR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeR.Location = New System.Drawing.Point(213, 45)
@@ -1128,7 +1128,7 @@ Partial Public Class CDAXold
         Me.LineCodeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeP.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeP.ItemHeight = 13
         Me.LineCodeP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeP.Location = New System.Drawing.Point(447, 45)
@@ -1177,7 +1177,7 @@ Partial Public Class CDAXold
         Me.FramingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingQ.ForeColor = System.Drawing.Color.Black
-        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.Plain
+        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingQ.ItemHeight = 13
         Me.FramingQ.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingQ.Location = New System.Drawing.Point(330, 24)

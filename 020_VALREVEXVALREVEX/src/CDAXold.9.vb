@@ -57,7 +57,7 @@ Partial Public Class CDAXold
         Catch ex As Exception : TransferError(ex, Me.Name & ".TieGroupBoxShowHide")
         End Try
     End Sub
-    Private Sub TieCable_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TieCable_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TieCableP.TextChanged, TieCableQ.TextChanged, TieCableR.TextChanged, TieCableS.TextChanged
         Try
             Dim tieCable As valrevexLabel = CType(sender, valrevexLabel)
             ' An empty cable text leaves the related ring, node and far-end fields in their
@@ -156,8 +156,8 @@ Partial Public Class CDAXold
                 ' Tag 2 maps to a channel test and tags 3 and 4 to a transport test. Any other tag
                 ' clears the test on the column chosen by Index.
                 Select Case sender.ValueTag(s)
-                    Case 2 : Me.xConnectCols(Index).PrbsTest = valrevexCrossConnectOld.PrbsTestModes.Ch
-                    Case 3, 4 : Me.xConnectCols(Index).PrbsTest = valrevexCrossConnectOld.PrbsTestModes.Trans
+                    Case 2 : Me.xConnectCols(Index).PrbsTest = valrevexCrossConnectOld.PrbsTestModes.Channel
+                    Case 3, 4 : Me.xConnectCols(Index).PrbsTest = valrevexCrossConnectOld.PrbsTestModes.All
                     Case Else : Me.xConnectCols(Index).PrbsTest = valrevexCrossConnectOld.PrbsTestModes.None
                 End Select
             End If
@@ -214,7 +214,7 @@ Partial Public Class CDAXold
                 Dim portyChan As PortChannel = Me.xConnectCols(port).Port.Channel(ch - 1)
                 ' Only ports 0, 2 and 3 get a route description. Port 1, and channels that are
                 ' neither ChA nor ChB, show only the "Port x, Ch n" prefix.
-                If portyChan.PtmChannel = PtmChannels.ChA Then
+                If portyChan.PtmChannel = PtmChannels.A Then
                     Select Case port
                         Case 0 : msg &= " is receiving data from Port P, Ch " & portyChan.ToChan & " and sending data to Port Q, Ch " & portyChan.ToChan & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                         Case 2 : msg &= " is receiving data from Port S, Ch " & portyChan.ToChan & " and sending data to Port P, Ch " & ch & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
@@ -232,7 +232,7 @@ Partial Public Class CDAXold
                             End If
                             msg &= " is receiving data from Port Q, Ch " & portyChan.ToChan & " and sending data to Port S, Ch " & chanS & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                     End Select
-                ElseIf portyChan.PtmChannel = PtmChannels.ChB Then
+                ElseIf portyChan.PtmChannel = PtmChannels.B Then
                     Select Case port
                         Case 0 : msg &= " is receiving data from Port Q, Ch " & portyChan.ToChan & " and sending data to Port P, Ch " & portyChan.ToChan & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                         Case 2 ' Port Q
@@ -272,7 +272,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub Jvt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtPortS.CheckedChanged, JvtPortR.CheckedChanged, JvtPortQ.CheckedChanged, JvtPortP.CheckedChanged
         ' Jvt Port A
         Try
             ' Turnoff unused Channels
@@ -351,49 +351,49 @@ Partial Public Class CDAXold
         Catch ' Ignore Errors
         End Try
     End Sub
-    Private Sub JvtSlot1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot1.CheckedChanged
         ' Jvt V1
         Try
             Me.RefreshJvtDataTable(JvtSlot1, 6)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot1_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot2.CheckedChanged
         ' Jvt V2
         Try
             Me.RefreshJvtDataTable(JvtSlot2, 7)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot2_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot3.CheckedChanged
         ' Jvt V3
         Try
             Me.RefreshJvtDataTable(JvtSlot3, 8)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot3_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot4.CheckedChanged
         ' Jvt V4
         Try
             Me.RefreshJvtDataTable(JvtSlot4, 9)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot4_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot5.CheckedChanged
         ' Jvt V5
         Try
             Me.RefreshJvtDataTable(JvtSlot5, 10)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot5_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot6.CheckedChanged
         ' Jvt V6
         Try
             Me.RefreshJvtDataTable(JvtSlot6, 11)
         Catch ex As Exception : TransferError(ex, Me.Name & ".JvtSlot6_CheckedChanged")
         End Try
     End Sub
-    Private Sub JvtSlot7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot7.CheckedChanged
         ' Jvt V7
         Try
             Me.RefreshJvtDataTable(JvtSlot7, 12)
@@ -472,7 +472,7 @@ Partial Public Class CDAXold
         Catch ex As Exception : TransferError(ex, Me.Name & ".RefreshJvtDataSlots")
         End Try
     End Sub
-    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmSlot.Popup
         Try
             ' Available slots are recomputed each time the menu opens, so it reflects the current
             ' assignments.

@@ -1,6 +1,50 @@
 <CLSCompliant(False)> Partial Public Class CDAXold
     Inherits UnitBaseControl
 
+    ' The screen's state, declared as CDAX declares the same fields (CDAX.vb).
+    Private CurrentVtOrTuLabel As String = "VT#"
+    Private xConnectCols(3) As valrevexCrossConnectOld
+    Private SlotAlertsArray(6) As valrevexAlert
+    Private VtAlertsArray(6) As valrevexAlert
+    Private m_FlashVersion As Integer = 0
+    Private m_IsLocal As Boolean = True
+    Private ValidPrioritiesArray(4) As String
+    Private m_PdhTimingDisable As Boolean = False
+    Private m_PortT1BitsEnabled(3) As Boolean
+    ' Per port: its format is T1, its format is a tie.
+    Private m_PortFormatT1(3) As Boolean
+    Private m_PortFormatTie(3) As Boolean
+    Private VTSlotRadioButtons(6) As RadioButton
+    Private m_VTSlotCheckedIndex As Integer = -1
+    Private DS0PortRadioButtons(3) As RadioButton
+    Private m_DS0PortCheckedIndex As Integer = -1
+    Private DS0Channels(3) As valrevexChTblCdax
+    Private m_AssignedPorts(3) As Boolean
+    Private m_AssignedSlots(6) As Boolean
+    Private m_AssignedVts(6) As Short
+    Private SlotCheckboxesArray(6) As valrevexCheckBox
+    ' Values that stand in the designers and the code where literals belong: the T1 and E1 channel
+    ' counts of the cross-connect columns, and 13, the item height of the combo boxes and the group
+    ' of the slot alerts of the Jvt data tab (as in CDAX).
+    Private Const NumOfRowsT1 As Integer = 24
+    Private Const NumOfRowsE1 As Integer = 30
+    Private Const AlertsGroupIndex As Integer = 13
+    Private Const msgDoNotUse As String = "Do Not Use"
+    Private Const m_msgDropPorts As String = "Drop Ports"
+    Private Const m_msgJifPort As String = "JIF Port"
+    ' The tab pages in MainTabControl's order (VALREVEX.CrossConnect.vb), under the names the code uses.
+    Private Enum TabPageKey
+        ConfigUnit = 0
+        PortSelect = 1
+        CDAXchnls = 2
+        TabDS0Channels = 2
+        T1Ports = 3
+        Ties = 4
+        JvtData = 5
+        TabJvtData = 5
+    End Enum
+
+
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.

@@ -22,8 +22,9 @@ Partial Public Class CDAXold
             ' datapoint. Without doReset only the name changes.
             If doReset Then
                 With TimingMode
-                    .Reset()
-                    .Init(Unit, Nothing)
+                    ' Reset and Init are private implementations of the combo box: called the way the host calls them.
+                    .GetType().GetMethod("Reset", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(TimingMode, Nothing)
+                    DirectCast(TimingMode, valrevexCustomControl).Init(Unit, Nothing)
                 End With
             End If
         Catch ex As Exception
@@ -31,7 +32,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestByte1.TextChanged, RcvTestByte2.TextChanged, RcvTestByte3.TextChanged, RcvTestByte4.TextChanged, RcvTestByte5.TextChanged, RcvTestByte6.TextChanged, RcvTestByte7.TextChanged
         Try
             Dim lbl As valrevexLabel = CType(sender, valrevexLabel)
             If lbl.valrevexDisableText Then Return
@@ -48,7 +49,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeP.TextChanged, ModeQ.TextChanged, ModeR.TextChanged, ModeS.TextChanged
         Try
             Dim cb As valrevexLabel = CType(sender, valrevexLabel)
             If cb.Text = "" Then Return
@@ -367,7 +368,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub ForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub ForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles ForceAisP.OnCbValueChanged, ForceAisQ.OnCbValueChanged, ForceAisR.OnCbValueChanged, ForceAisS.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -403,7 +404,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub PRBSTest_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub PRBSTest_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles PRBSTestP.OnCbValueChanged, PRBSTestQ.OnCbValueChanged, PRBSTestR.OnCbValueChanged, PRBSTestS.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -420,7 +421,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub Loopback_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub Loopback_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles LoopbackP.OnCbValueChanged, LoopbackQ.OnCbValueChanged, LoopbackR.OnCbValueChanged, LoopbackS.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -442,7 +443,7 @@ Partial Public Class CDAXold
     ''' always offered and this port's own value is kept. Values held by R, Q or P are dropped, and
     ''' the rest are added in ValidPrioritiesArray order.
     ''' </summary>
-    Private Sub PdhTimingS_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PdhTimingS_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PdhTimingS.DropDown
         Try
             If PdhTimingS Is Nothing Then Return
             If PdhTimingS.Text = "" Then Return
@@ -483,7 +484,7 @@ Partial Public Class CDAXold
     ''' <summary>
     ''' Same rule as PdhTimingS, with R as the own port.
     ''' </summary>
-    Private Sub PdhTimingR_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PdhTimingR_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PdhTimingR.DropDown
         Try
             If PdhTimingR Is Nothing Then Return
             If PdhTimingR.Text = "" Then Return
@@ -517,7 +518,7 @@ Partial Public Class CDAXold
     ''' <summary>
     ''' Same rule as PdhTimingS, with Q as the own port.
     ''' </summary>
-    Private Sub PdhTimingQ_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PdhTimingQ_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PdhTimingQ.DropDown
         Try
             If PdhTimingQ Is Nothing Then Return
             If PdhTimingQ.Text = "" Then Return
@@ -551,7 +552,7 @@ Partial Public Class CDAXold
     ''' <summary>
     ''' Same rule as PdhTimingS, with P as the own port.
     ''' </summary>
-    Private Sub PdhTimingP_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PdhTimingP_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PdhTimingP.DropDown
         Try
             If PdhTimingP Is Nothing Then Return
             If PdhTimingP.Text = "" Then Return
@@ -582,7 +583,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub Framing_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Framing_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FramingP.TextChanged, FramingQ.TextChanged, FramingR.TextChanged, FramingS.TextChanged, FramingP.VisibleChanged, FramingQ.VisibleChanged, FramingR.VisibleChanged, FramingS.VisibleChanged
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
             ' Non-T1 ports return early, leaving Crc as UpdateT1Ports set it.
@@ -613,7 +614,7 @@ Partial Public Class CDAXold
         End Try
     End Sub
 
-    Private Sub LineCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LineCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LineCodeP.TextChanged, LineCodeQ.TextChanged, LineCodeR.TextChanged, LineCodeS.TextChanged
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
             If cb.Text = "" Then Return

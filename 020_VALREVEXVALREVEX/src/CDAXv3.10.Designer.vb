@@ -354,7 +354,7 @@ Partial Class CDAXv3
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = ""
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JVT
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIF
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

@@ -3,7 +3,7 @@ Imports VALREVEX.Service.Extensions
 Imports ValrevexControls
 Imports ValrevexDevControls
 
-<System.CLSCompliant(False)> Partial Public Class CDAXv3
+Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
 #Region "Properties"
@@ -504,25 +504,25 @@ Imports ValrevexDevControls
         Dim xConnect As valrevexCrossConnect
         Try
             partnum = sender.ValueTag(Value)
-            pdl = valrevexCrossConnect.PaddleBoardTypes.Unknown
+            pdl = valrevexCrossConnect.PaddleBoardTypes.None
 
             ' Part numbers other than 80, 91 and 95 map to Unknown.
             Select Case partnum
                 Case 80
-                    pdl = valrevexCrossConnect.PaddleBoardTypes.CdaxPdl
+                    pdl = valrevexCrossConnect.PaddleBoardTypes._80
                 Case 91
-                    pdl = valrevexCrossConnect.PaddleBoardTypes.EvolutionSdh
+                    pdl = valrevexCrossConnect.PaddleBoardTypes._91
                 Case 95
                     '1.5 Evolution E1 override
-                    pdl = valrevexCrossConnect.PaddleBoardTypes.EvolutionE1
+                    pdl = valrevexCrossConnect.PaddleBoardTypes._95
                 Case Else
-                    pdl = valrevexCrossConnect.PaddleBoardTypes.Unknown
+                    pdl = valrevexCrossConnect.PaddleBoardTypes.None
             End Select
 
             ' An Unknown type is re-applied on every alert, not only on a change. Only the visible
             ' tab is refreshed; the Cross-Connect tab takes m_PaddleboardType again when selected.
             If Not Me.m_PaddleboardType = pdl OrElse _
-                Me.m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.Unknown Then
+                Me.m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None Then
                 Me.m_PaddleboardType = pdl
                 Select Case Me.MainTabControl.SelectedIndex
                     Case 1  'Cross-Connect
@@ -608,7 +608,7 @@ Imports ValrevexDevControls
         End Try
     End Sub
 
-    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotAssigned_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotAssigned1.CheckedChanged, SlotAssigned2.CheckedChanged, SlotAssigned3.CheckedChanged, SlotAssigned4.CheckedChanged, SlotAssigned5.CheckedChanged, SlotAssigned6.CheckedChanged, SlotAssigned7.CheckedChanged
         Dim sloti As valrevexCheckBox
         Try
             sloti = CType(sender, valrevexCheckBox)
@@ -618,7 +618,7 @@ Imports ValrevexDevControls
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox)
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox) Handles SlotAssigned1.OnCbValueChanged, SlotAssigned2.OnCbValueChanged, SlotAssigned3.OnCbValueChanged, SlotAssigned4.OnCbValueChanged, SlotAssigned5.OnCbValueChanged, SlotAssigned6.OnCbValueChanged, SlotAssigned7.OnCbValueChanged
         'In the event that any slot is checked then Workstation user removes 
         ' this slot's comm path then NO OBJECT NULL will be sent to device
         '   - device [will not reprogram/ will not trigger datapoint or open a cc datapointupdate]

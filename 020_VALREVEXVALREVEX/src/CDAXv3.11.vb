@@ -4,14 +4,13 @@ Imports ValrevexControls.ChannelDisplay
 Imports ValrevexControls.DatapointControls
 
 
-<System.CLSCompliant(False)>
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
 
 #Region "Slot Checkbox events"
     ' When slot checkbox is checked "Display the window"
-    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SlotStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlotStatus1.TextChanged, SlotStatus2.TextChanged, SlotStatus3.TextChanged, SlotStatus4.TextChanged, SlotStatus5.TextChanged, SlotStatus6.TextChanged, SlotStatus7.TextChanged
         Try
 
 
@@ -277,7 +276,8 @@ Partial Public Class CDAXv3
             ' The PDH combo is reset and rebound only when its datapoint name changes.
             If pdhNewDpName <> pdhOldDpName Then
                 comboPDH.valrevexDpName = pdhNewDpName
-                pdhControl.Reset()
+                ' Reset and Init are private implementations of the datapoint controls: called the way the host calls them.
+                pdhControl.GetType().GetMethod("Reset", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(pdhControl, Nothing)
                 pdhControl.Init(Unit, Nothing)
             End If
 
@@ -465,8 +465,9 @@ Partial Public Class CDAXv3
             ' when the name changed.
             comboTimingMode.valrevexDpName = newDpName
             If doReset Or newDpName <> oldDpName Then
-                comboTimingMode.Reset()
-                comboTimingMode.Init(Unit, Nothing)
+                ' Reset and Init are private implementations of the datapoint controls: called the way the host calls them.
+                comboTimingMode.GetType().GetMethod("Reset", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(comboTimingMode, Nothing)
+                DirectCast(comboTimingMode, valrevexCustomControl).Init(Unit, Nothing)
             End If
 
         Catch ex As Exception
@@ -479,7 +480,7 @@ Partial Public Class CDAXv3
 #Region "Update Display Text"
 
     ' Text for receive test byte / test result
-    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcvTestByte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcvTestByte1.TextChanged, RcvTestByte2.TextChanged, RcvTestByte3.TextChanged, RcvTestByte4.TextChanged, RcvTestByte5.TextChanged, RcvTestByte6.TextChanged, RcvTestByte7.TextChanged
 
         Try
             ' Convert to a label
@@ -505,7 +506,7 @@ Partial Public Class CDAXv3
     End Sub
 
     ' Text for Mode, Status, PDH Timing ...
-    Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Mode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeP.TextChanged, ModeQ.TextChanged, ModeR.TextChanged, ModeS.TextChanged
         Try
             ' Convert to a label
             Dim thisControl As valrevexLabel = CType(sender, valrevexLabel)

@@ -5,7 +5,6 @@ Imports ValrevexObjects
 Imports ValrevexControls
 #End Region
 
-<CLSCompliant(False)> _
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
@@ -32,7 +31,7 @@ Partial Public Class CDAXv3
             ''   Additonally, when comm port is disabled, disable everything
 
             Dim PortMode As XpMode = m_PortFormat(index)
-            Dim T1Disabled As Boolean = (PortMode <> XpMode.T1E1) Or (m_PdhMode = UnitPdhMode.PdhOff)
+            Dim T1Disabled As Boolean = (PortMode <> XpMode.T1E1) Or (m_PdhMode = UnitPdhMode.None)
             '' Disabled when the port is doing bits.
             Dim PortDisabled As Boolean = m_PortT1BitsEnabled(index)
             ' TimingDisabled is false only for SFP ports, so timing can stay editable on an
@@ -44,7 +43,7 @@ Partial Public Class CDAXv3
             Select Case index
                 Case 0
                     '' Linecode behaves different if board is E1
-                    T1Disabled = T1Disabled Or (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.DualE1)
+                    T1Disabled = T1Disabled Or (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.Saas)
 
                     LineCodeS.valrevexDisableText = T1Disabled
                     LBOS.valrevexDisableText = T1Disabled
@@ -235,8 +234,9 @@ Partial Public Class CDAXv3
 
                 ' Reset comes before Init so that Init binds to the datapoint name chosen above.
                 With cbTiming
-                    .Reset()                        '' remove dependents
-                    .Init(Unit, Nothing)            '' reinitialize dependents
+                    ' Reset and Init are private implementations of the datapoint controls: called the way the host calls them.
+                    .GetType().GetMethod("Reset", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(cbTiming, Nothing)  '' remove dependents
+                    DirectCast(cbTiming, valrevexCustomControl).Init(Unit, Nothing)            '' reinitialize dependents
                 End With
             End If
         Catch ex As Exception
@@ -408,7 +408,7 @@ Partial Public Class CDAXv3
     '   [9] COMPOSITE
     '   [10] INTERNAL
     '' Addins are everything after RTS_PORT_TIMING_INT_8M until Composite.
-    Private Sub PdhTimingS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PdhTimingS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingS.DropDown
         ' Rebuilds this port's timing list from ValidPrioritiesArray, leaving out any source
         ' already chosen by another port, so a source is held by at most one port. The case order
         ' matters because Select Case takes the first match: msgDoNotUse is always kept, and this
@@ -452,7 +452,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub PdhTimingR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PdhTimingR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingR.DropDown
         ' Same rule as for port S, seen from port R: its own choice is kept, and any source chosen
         ' by S, Q or P is left out.
         Try
@@ -490,7 +490,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub PdhTimingQ_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PdhTimingQ_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingQ.DropDown
         ' Same rule for port Q.
         Try
             If (Object.ReferenceEquals(PdhTimingQ, Nothing)) Then
@@ -527,7 +527,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub PdhTimingP_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PdhTimingP_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PdhTimingP.DropDown
         ' Same rule for port P.
         Try
             If (Object.ReferenceEquals(PdhTimingP, Nothing)) Then
@@ -566,7 +566,7 @@ Partial Public Class CDAXv3
 #End Region
 
 #Region " Framing TextChanged "
-    Private Sub Framing_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Framing_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FramingP.TextChanged, FramingQ.TextChanged, FramingR.TextChanged, FramingS.TextChanged, FramingP.VisibleChanged, FramingQ.VisibleChanged, FramingR.VisibleChanged, FramingS.VisibleChanged
         Try
             '' Handle Framing events
             Dim cbFraming As valrevexComboBox = CType(sender, valrevexComboBox)
@@ -579,7 +579,7 @@ Partial Public Class CDAXv3
             End If
 
             '' If PDH mode is not on, then kick out now
-            If (m_PdhMode = UnitPdhMode.PdhOff) Then
+            If (m_PdhMode = UnitPdhMode.None) Then
                 Exit Sub
             End If
 
@@ -631,7 +631,7 @@ Partial Public Class CDAXv3
 #End Region
 
 #Region " LineCode TextChanged "
-    Private Sub LineCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LineCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LineCodeP.TextChanged, LineCodeQ.TextChanged, LineCodeR.TextChanged, LineCodeS.TextChanged
         Try
             '' Handle line code events
             Dim cbLineCode As valrevexComboBox = CType(sender, valrevexComboBox)
@@ -693,7 +693,7 @@ Partial Public Class CDAXv3
 
         Try
             ' With PDH off this returns False, so the shared labels follow the per-port fields.
-            If (m_PdhMode = UnitPdhMode.PdhOff) Then
+            If (m_PdhMode = UnitPdhMode.None) Then
                 Return (False)
             Else
                 Dim index = 0
@@ -795,16 +795,16 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub PRBSTestS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PRBSTestS_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles PRBSTestS.DropDown
         UpdatePRBSTest(PRBSTestS)
     End Sub
-    Private Sub PRBSTestR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PRBSTestR_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles PRBSTestR.DropDown
         UpdatePRBSTest(PRBSTestR)
     End Sub
-    Private Sub PRBSTestQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PRBSTestQ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles PRBSTestQ.DropDown
         UpdatePRBSTest(PRBSTestQ)
     End Sub
-    Private Sub PRBSTestP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PRBSTestP_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles PRBSTestP.DropDown
         UpdatePRBSTest(PRBSTestP)
     End Sub
 #End Region
@@ -814,7 +814,7 @@ Partial Public Class CDAXv3
         Try
             ' Relays are shown only for NA or FormC paddle boards; any other type shows both "not
             ' available" labels.
-            Dim paddleSupportsRelays As Boolean = (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.PaddleTypeNA) Or (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.PaddleTypeFormC)
+            Dim paddleSupportsRelays As Boolean = (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None) Or (m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.OC3Optic)
             lblFormCNotAvail.Visible = Not paddleSupportsRelays
             lblFormCNotEnabled.Visible = Not paddleSupportsRelays
             FormCRelay.Visible = paddleSupportsRelays

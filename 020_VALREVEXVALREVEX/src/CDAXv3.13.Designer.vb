@@ -1,4 +1,3 @@
-<Global.System.CLSCompliant(False)> _
 Partial Class CDAXv3
     Inherits UnitBaseControl
 

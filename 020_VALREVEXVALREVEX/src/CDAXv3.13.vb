@@ -1,5 +1,5 @@
 Imports VALREVEX.ValrevexComboBox
-<CLSCompliant(False)> Partial Public Class CDAXv3
+Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
 #Region "XP section"
@@ -8,6 +8,14 @@ Imports VALREVEX.ValrevexComboBox
 
 #Region "XP- SFP P Alert"
 
+    ''' <summary>The port formats GetPortFormat reads from a port's XpFormat code.</summary>
+    Public Enum XpMode
+        Off
+        T1E1
+        SFP
+        Tie
+        Other
+    End Enum
     Private m_PortFormat(3) As XpMode   'need this variable to allow tracking of new port formats without rescanning all
 
     'One alert for both
@@ -64,7 +72,7 @@ Imports VALREVEX.ValrevexComboBox
                 Case 0
                     ' Details are shown only when all three hold: the port is in SFP mode, the
                     ' paddleboard is optic, and the unit is neither a companion nor asleep.
-                    bValue = (m_PortFormat(2) = XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.ptOptic And Not (m_IsCompanion Or m_UnitIsAsleep))
+                    bValue = (m_PortFormat(2) = XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None And Not (m_IsCompanion Or m_UnitIsAsleep))
 
                     lblMessage1Q.Visible = Not bValue
                     lblMessage2Q.Visible = Not bValue
@@ -72,13 +80,13 @@ Imports VALREVEX.ValrevexComboBox
                     ' of a companion unit shows the "set Port Q mode" message, not the companion
                     ' message.
                     If lblMessage2Q.Visible Then
-                        If m_PortFormat(2) <> XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.ptOptic Then
+                        If m_PortFormat(2) <> XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None Then
                             lblMessage2Q.Text = sMsgQX
                             lblMessage1Q.Text = sMsg1
                         ElseIf m_IsCompanion Or m_UnitIsAsleep Then
                             lblMessage2Q.Text = sMsgX
                             lblMessage1Q.Text = sMsg2
-                        ElseIf m_PaddleboardType <> valrevexCrossConnect.PaddleBoardTypes.ptOptic Then
+                        ElseIf m_PaddleboardType <> valrevexCrossConnect.PaddleBoardTypes.None Then
                             lblMessage2Q.Text = sMsgX2
                             lblMessage1Q.Text = sMsg1
                         Else
@@ -149,7 +157,7 @@ Imports VALREVEX.ValrevexComboBox
                     lblSfpForceAISQ.Visible = bValue
 
                 Case 1
-                    bValue = (m_PortFormat(3) = XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.ptOptic And Not (m_IsCompanion Or m_UnitIsAsleep))
+                    bValue = (m_PortFormat(3) = XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None And Not (m_IsCompanion Or m_UnitIsAsleep))
 
                     ' This flag is set before the message labels here, while port Q sets it after
                     ' them. Neither order changes the result, because nothing in this routine
@@ -158,13 +166,13 @@ Imports VALREVEX.ValrevexComboBox
                     lblMessage1P.Visible = Not bValue
                     lblMessage2P.Visible = Not bValue
                     If lblMessage2P.Visible Then
-                        If m_PortFormat(3) <> XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.ptOptic Then
+                        If m_PortFormat(3) <> XpMode.SFP And m_PaddleboardType = valrevexCrossConnect.PaddleBoardTypes.None Then
                             lblMessage2P.Text = sMsgPX
                             lblMessage1P.Text = sMsg1
                         ElseIf m_IsCompanion Or m_UnitIsAsleep Then
                             lblMessage2P.Text = sMsgX
                             lblMessage1P.Text = sMsg2
-                        ElseIf m_PaddleboardType <> valrevexCrossConnect.PaddleBoardTypes.ptOptic Then
+                        ElseIf m_PaddleboardType <> valrevexCrossConnect.PaddleBoardTypes.None Then
                             lblMessage2P.Text = sMsgX2
                             lblMessage1P.Text = sMsg1
                         Else
@@ -380,7 +388,7 @@ Imports VALREVEX.ValrevexComboBox
 
 #Region "SFP Feedback"
     'use these subs instead of interceptors for SFP...changed for speed
-    Private Sub SignalStatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SfpOpticSigStatusQ.TextChanged
         Try
             ' A signal status change recolours the field whichever tab is shown, which picks up
             ' alarms cached while the tab was hidden.
@@ -388,14 +396,14 @@ Imports VALREVEX.ValrevexComboBox
         Catch
         End Try
     End Sub
-    Private Sub SignalStatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SfpOpticSigStatusP.TextChanged
         Try
             UpdateOpticLevelReceivedBackColor(1)
         Catch
         End Try
     End Sub
 
-    Private Sub SFPStatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SFPStatusQ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SFPStatusQ.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If SFPStatusQ Is Nothing Then Exit Sub
@@ -444,7 +452,7 @@ Imports VALREVEX.ValrevexComboBox
         Catch
         End Try
     End Sub
-    Private Sub SFPStatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SFPStatusP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SFPStatusP.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If SFPStatusP Is Nothing Then Exit Sub
@@ -489,7 +497,7 @@ Imports VALREVEX.ValrevexComboBox
     ''' <summary>
     ''' valrevexDpArrayIndex 0 is port Q and 1 is port P. Other indexes are ignored.
     ''' </summary>
-    Private Sub SfpLoopback_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub SfpLoopback_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles SfpLoopbackP.OnCbValueChanged, SfpLoopbackQ.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0
@@ -504,7 +512,7 @@ Imports VALREVEX.ValrevexComboBox
         End Try
     End Sub
 
-    Private Sub SfpForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub SfpForceAis_OnCbValueChanged(ByVal cb As valrevexComboBox) Handles SfpForceAISP.OnCbValueChanged, SfpForceAISQ.OnCbValueChanged
         Try
             Select Case cb.valrevexDpArrayIndex
                 Case 0

@@ -3,7 +3,6 @@ Imports VALREVEX.GridColumn
 Imports VALREVEX.valrevexControlBase
 Imports VALREVEX.BaseClasses
 
-<CLSCompliant(False)>
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
@@ -12,7 +11,8 @@ Partial Public Class CDAXv3
     TieRingS.TextChanged, TieNodeS.TextChanged, FarJvtS.TextChanged, FarSpeS.TextChanged, FarVtS.TextChanged, FarJifPortS.TextChanged, _
     TieRingR.TextChanged, TieNodeR.TextChanged, FarJvtR.TextChanged, FarSpeR.TextChanged, FarVtR.TextChanged, FarJifPortR.TextChanged, _
     TieRingQ.TextChanged, TieNodeQ.TextChanged, FarJvtQ.TextChanged, FarSpeQ.TextChanged, FarVtQ.TextChanged, FarJifPortQ.TextChanged, _
-    TieRingP.TextChanged, TieNodeP.TextChanged, FarJvtP.TextChanged, FarSpeP.TextChanged, FarVtP.TextChanged, FarJifPortP.TextChanged
+    TieRingP.TextChanged, TieNodeP.TextChanged, FarJvtP.TextChanged, FarSpeP.TextChanged, FarVtP.TextChanged, FarJifPortP.TextChanged, _
+    TieCableS.TextChanged, TieCableR.TextChanged, TieCableQ.TextChanged, TieCableP.TextChanged
 
         Try
             Dim tControl As valrevexLabel = CType(sender, valrevexLabel)
@@ -87,6 +87,14 @@ Partial Public Class CDAXv3
     ''' arise only for ports 2 and 3 in E1 with UnProtected or RingNormalLinearMaster protection.
     ''' NMS is never returned here.
     ''' </summary>
+    ''' <summary>Why a channel that no cross-connect uses cannot be picked (ChanReservedStatus).</summary>
+    Public Enum ChannelReservedType
+        None
+        Reserved
+        AIS
+        NMS
+    End Enum
+
     Public Function ChanReservedStatus(Port As Int32, Chan As Int32) As ChannelReservedType
 
         Dim PortChan As PortChannel
@@ -103,7 +111,7 @@ Partial Public Class CDAXv3
         ' <Field Name="E1_Unprotected"               Type="Bit" Length="1" Offset="1 " Default="False " />
         ' <Field Name="E1_RingNormalLinearMaster"    Type="Bit" Length="1" Offset="2" Default="False " />
 
-        If m_PdhMode = UnitPdhMode.E1 And (m_UnitE1Protection = UnitE1Protection.UnProtected Or m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster) Then
+        If m_PdhMode = UnitPdhMode.E1 And (m_UnitE1Protection = UnitE1Protection.E1_RingNormal Or m_UnitE1Protection = UnitE1Protection.E1_RingMaster) Then
             Dim OtherE1 As PortChannel = Nothing
 
             If Port = 2 AndAlso Not (xConnectCols(PortID.Q).Port Is Nothing) Then
@@ -118,7 +126,7 @@ Partial Public Class CDAXv3
             ' Normal mode to port 1 or 2. ToPort is 1-based, so that means column 0 or 1. The
             ' channel is then held back for it, shown as AIS or Reserved.
             If (Port = 2 Or Port = 3) AndAlso Not (OtherE1 Is Nothing) AndAlso _
-               OtherE1.Assigned AndAlso OtherE1.Mode = PortChannelMode.Normal AndAlso (OtherE1.ToPort = 1 Or OtherE1.ToPort = 2) Then
+               OtherE1.Assigned AndAlso OtherE1.Mode = PortChannelMode.JifPort AndAlso (OtherE1.ToPort = 1 Or OtherE1.ToPort = 2) Then
                 ' Port 2 reads the Q bitfield and port 3 reads the P bitfield, matching the
                 ' partner lookup above.
                 Dim BitField As UInt32 = CUInt(IIf(Port = 2, m_ChanAIS_Q, m_ChanAIS_P))
@@ -134,7 +142,7 @@ Partial Public Class CDAXv3
 
             ' In Ring Master only, a free non-PTM channel on port 3 is reserved when the same
             ' channel on the partner E1 is assigned as PTM.
-            If Port = 3 AndAlso m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster AndAlso _
+            If Port = 3 AndAlso m_UnitE1Protection = UnitE1Protection.E1_RingMaster AndAlso _
               (PortChan.Mode <> PortChannelMode.PTM) AndAlso (PortChan.Assigned = False) AndAlso _
               (OtherE1.Assigned AndAlso OtherE1.Mode = PortChannelMode.PTM) Then
                 Return ChannelReservedType.Reserved
@@ -171,7 +179,7 @@ Partial Public Class CDAXv3
         Dim bPortEEdited As Boolean? = Nothing
         Dim OtherE1 As PortChannel
 
-        If m_PdhMode = UnitPdhMode.E1 And (m_UnitE1Protection = UnitE1Protection.UnProtected Or m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster) AndAlso (Port = 2 Or Port = 3) Then
+        If m_PdhMode = UnitPdhMode.E1 And (m_UnitE1Protection = UnitE1Protection.E1_RingNormal Or m_UnitE1Protection = UnitE1Protection.E1_RingMaster) AndAlso (Port = 2 Or Port = 3) Then
             Dim other As Integer = CType(IIf(Port = 2, 3, 2), Integer)
 
             If xConnectCols(other).Port IsNot Nothing Then
@@ -184,19 +192,19 @@ Partial Public Class CDAXv3
             ' before Loss and Reserved, so it wins over them.
             If (Not (PortPColumn.Port Is Nothing) And Not (PortQColumn.Port Is Nothing)) AndAlso _
                 (Not (PortPColumn.Port.Channel(Chan).Assigned) And Not (PortQColumn.Port.Channel(Chan).Assigned)) Then
-                Return New GridColumn.CustomCell(Nothing, CustomColors.Red, bPortEEdited)
+                Return New GridColumn.CustomCell(Nothing, GridColumn.CustomColors.Red, bPortEEdited)
             End If
 
             ' From here on, every returned cell carries the edited state of the partner's PTM
             ' channel, so a port 3 cell also shows edits made on that partner.
-            If (m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster) AndAlso (Port = 3) AndAlso (OtherE1.Mode = PortChannelMode.PTM) Then
+            If (m_UnitE1Protection = UnitE1Protection.E1_RingMaster) AndAlso (Port = 3) AndAlso (OtherE1.Mode = PortChannelMode.PTM) Then
                 bPortEEdited = OtherE1.Edited
             End If
 
             ' Loss is shown only on PTM channels, and it takes priority over Reserved and AIS.
             ' Port 2 uses m_LOS_Q and port 3 uses m_LOS_P, the same crossing as the AIS bits.
             If (PortChan.Mode = PortChannelMode.PTM) And ((Port = 2 And m_LOS_Q) Or (Port = 3 And m_LOS_P)) Then
-                Return New GridColumn.CustomCell("Loss", CustomColors.Yellow, bPortEEdited)
+                Return New GridColumn.CustomCell("Loss", GridColumn.CustomColors.Yellow, bPortEEdited)
             End If
 
         End If
@@ -207,7 +215,7 @@ Partial Public Class CDAXv3
                 Return New GridColumn.CustomCell("Reserved", Nothing, bPortEEdited)
 
             Case ChannelReservedType.AIS
-                Return New GridColumn.CustomCell("AIS", CustomColors.Yellow, bPortEEdited)
+                Return New GridColumn.CustomCell("AIS", GridColumn.CustomColors.Yellow, bPortEEdited)
 
             Case ChannelReservedType.NMS
                 Return New GridColumn.CustomCell("NMS", Nothing, bPortEEdited)
@@ -266,7 +274,7 @@ Partial Public Class CDAXv3
             ' Redraws only when a bitfield changed, and only in the two protection modes where
             ' ChanReservedStatus reads these bits. Both columns are redrawn because each port
             ' reads the other's bitfield.
-            If bRefresh And (m_UnitE1Protection = UnitE1Protection.UnProtected Or m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster) Then
+            If bRefresh And (m_UnitE1Protection = UnitE1Protection.E1_RingNormal Or m_UnitE1Protection = UnitE1Protection.E1_RingMaster) Then
 
                 PortPColumn.UpdateColumn(True)
                 PortQColumn.UpdateColumn(True)
@@ -359,15 +367,15 @@ Partial Public Class CDAXv3
 
                 Case "E1 Unprotected"
                     m_PdhMode = UnitPdhMode.E1
-                    m_UnitE1Protection = UnitE1Protection.RingUnProtected
+                    m_UnitE1Protection = UnitE1Protection.E1_Unprotected
 
                 Case "E1 Ring Master"
                     m_PdhMode = UnitPdhMode.E1
-                    m_UnitE1Protection = UnitE1Protection.RingNormalLinearMaster
+                    m_UnitE1Protection = UnitE1Protection.E1_RingMaster
 
                 Case "E1 Ring Normal"
                     m_PdhMode = UnitPdhMode.E1
-                    m_UnitE1Protection = UnitE1Protection.UnProtected
+                    m_UnitE1Protection = UnitE1Protection.E1_RingNormal
 
                 Case Else
                     m_PdhMode = UnitPdhMode.None
@@ -477,10 +485,10 @@ Partial Public Class CDAXv3
             Select Case retVal
 
                 Case 2
-                    xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.AllTest
+                    xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.All
 
                 Case 3, 4
-                    xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.DS0_Test
+                    xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.Channel
 
                 Case Else
                     xConnectCols(Index).PrbsTest = valrevexCrossConnect.PrbsTestModes.None
@@ -519,7 +527,7 @@ Partial Public Class CDAXv3
             If clear Then
                 ' Only for a Tie channel whose PtmTerminate is False: the linked channel is freed
                 ' first, then this one.
-                If (PortChan.Mode = PortChannelMode.Tie) AndAlso (Not PortChan.PtmTerminate) Then 'if we want to disable a terminating PTM chan
+                If (PortChan.Mode = PortChannelMode.PTM) AndAlso (Not PortChan.PtmTerminate) Then 'if we want to disable a terminating PTM chan
                     'it might have been put on a normal CH, from a tie ch, so hero-link/free that normal channel.
                     'this is for the HEROLINK Scenario
                     Dim thisPort As Integer
@@ -543,7 +551,7 @@ Partial Public Class CDAXv3
                 ' the clear order.
                 xConnectCols(port).RestoreChannel(ch)
                 'If the channel being set as Terminating Tie chan, then make sure that the other end actually reconnects.
-                If (PortChan.Mode = PortChannelMode.Tie) AndAlso (Not PortChan.PtmTerminate) Then 'if we want to enable a terminating PTM chan
+                If (PortChan.Mode = PortChannelMode.PTM) AndAlso (Not PortChan.PtmTerminate) Then 'if we want to enable a terminating PTM chan
                     'it might have been put on a normal CH, from a tie ch, so hero-link/free that normal channel.
                     'this is for the HEROLINK Scenario
                     Dim thisPort As Integer
@@ -576,7 +584,7 @@ Partial Public Class CDAXv3
             XToChan = 0
             ' Port R, or a channel with neither PTM channel A nor B, leaves the help text as just
             ' "Port x, Ch n".
-            If X.PtmChannel = PtmChannels.ChanA Then
+            If X.PtmChannel = PtmChannels.A Then
                 Select Case port
                     Case PortID.S '0
                         p &= " is receiving data from Port P, Ch " & X.ToChan & " and sending data to Port Q, Ch " & X.ToChan & ". Used as a Channel " & X.PtmChannel.ToString & " for an intermediate Data-PTM unit."
@@ -599,7 +607,7 @@ Partial Public Class CDAXv3
                     Case PortID.R '1
                         'does nothing
                 End Select
-            ElseIf X.PtmChannel = PtmChannels.ChanB Then
+            ElseIf X.PtmChannel = PtmChannels.B Then
                 Select Case port
                     Case PortID.S '0
                         p &= " is receiving data from Port Q, Ch " & X.ToChan & " and sending data to Port P, Ch " & X.ToChan & ". Used as a Channel " & X.PtmChannel.ToString & " for an intermediate Data-PTM unit."
@@ -682,7 +690,7 @@ Partial Public Class CDAXv3
 
     End Sub
 
-    Private Sub Jvt_CheckedChanged(sender As Object, e As EventArgs) Handles RadioJvtDS0P.CheckedChanged, RadioJvtDS0Q.CheckedChanged, RadioJvtDS0R.CheckedChanged, RadioJvtDS0S.CheckedChanged
+    Private Sub Jvt_CheckedChanged(sender As Object, e As EventArgs) Handles JvtPortP.CheckedChanged, JvtPortQ.CheckedChanged, JvtPortR.CheckedChanged, JvtPortS.CheckedChanged
 
         Dim k As Integer
         Dim myRadio As RadioButton

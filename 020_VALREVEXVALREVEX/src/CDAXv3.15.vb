@@ -13,12 +13,12 @@ Imports VALREVEX.VALREVEX.Controls
 
 
 
-<CLSCompliant(False)> Public Partial Class CDAXv3
+Public Partial Class CDAXv3
     Inherits UnitBaseControl
 
 #Region "  Jvt Tab Code"
 
-    Private Sub JvtSlot6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot6.CheckedChanged
       Try
         RefreshJvtDataTable(JvtSlot6, 11)
 
@@ -27,7 +27,7 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub JvtSlot7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JvtSlot7.CheckedChanged
       Try
         RefreshJvtDataTable(JvtSlot7, 12)
 
@@ -71,7 +71,7 @@ Imports VALREVEX.VALREVEX.Controls
 
         For i As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
           Dim rb As RadioButton = VTSlotRadioButtons(i)
-          Dim vtValue As Byte = Me.JVTSlotDataRows(i)
+          Dim vtValue As Byte = CByte(m_AssignedVts(i))
 
           ' Set enable value to turn on or off radio button in JvtTab
           rb.Enabled = (m_AssignedSlots(i) AndAlso (vtValue = 255 OrElse (vtValue > 0 AndAlso vtValue < 29)))
@@ -125,7 +125,7 @@ Imports VALREVEX.VALREVEX.Controls
 #End Region
 
 #Region "  Connect Or Hairpin One Port from other ports for One and three ports  "
-    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmSlot_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmSlot.Popup
       Try
         SetAvailableSlots(Me.cmSlot)
       Catch ex As Exception
@@ -133,7 +133,7 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmPort.Popup
       Try
 
         'Find channel name
@@ -159,16 +159,16 @@ Imports VALREVEX.VALREVEX.Controls
           End If
         Next
 
-        Dim ds1PortNotReady As Boolean = (riacb.Port.State <> DropPortState.Ready)
+        Dim ds1PortNotReady As Boolean = (riacb.Port.State <> DropPortState.None)
         ' True only with new E1 firmware, PXP mode, and Single or Dual_REDCG protection.
-        Dim enableMenusConnectingDs1ToSameDs1 = (UsingNewE1Firmware) And (m_PdhMode = UnitPdhMode.PXPMode) And ((m_UnitE1Protection = UnitE1Protection.Single) Or (m_UnitE1Protection = UnitE1Protection.Dual_REDCG))
+        Dim enableMenusConnectingDs1ToSameDs1 = (UsingNewE1Firmware) And (m_PdhMode = UnitPdhMode.PXPMode) And ((m_UnitE1Protection = UnitE1Protection.E1_dt1) Or (m_UnitE1Protection = UnitE1Protection.E1_dt2))
         ' The timing source is compared case-insensitively.
         Dim isD63ClkE1Port As Boolean = m_TimingSource.ToLowerInvariant = "tifport" Or m_TimingSource.ToLowerInvariant = "jifport"
         Dim disableAddsToThisDs1 As Boolean = False
         ' And binds tighter than Or, so this reads as (remote unit, not TIF/JIF-timed, DS1
         ' channel) Or (same-DS1 mode with Single protection on port P in DS1 mode). Either half
         ' alone blocks adds to this DS1.
-        disableAddsToThisDs1 = (((Not m_IsLocal And Not (isD63ClkE1Port)) And (selectedChan.Mode = PortChannelMode.DS1))) Or enableMenusConnectingDs1ToSameDs1 And (m_UnitE1Protection = UnitE1Protection.Single) And (clickedPort = 3) And (selectedChan.Mode = PortChannelMode.DS1)
+        disableAddsToThisDs1 = (((Not m_IsLocal And Not (isD63ClkE1Port)) And (selectedChan.Mode = PortChannelMode.NMS))) Or enableMenusConnectingDs1ToSameDs1 And (m_UnitE1Protection = UnitE1Protection.E1_dt1) And (clickedPort = 3) And (selectedChan.Mode = PortChannelMode.NMS)
 
         ' Disable add operations which use this port's dsm-port or a dsm-nms channel
         ' Remote ports and TIF ports can use a dsm-nms channel but have to be added outside of this control. Disable add operations for these ports and channels here
@@ -206,7 +206,7 @@ Imports VALREVEX.VALREVEX.Controls
         Me.SetToNMS.Enabled = riacb.PdhModeAny And (m_IsLocal Or isD63ClkE1Port) And Not disableAddsToNms
         ' Chr(171) and Chr(187) give « and » in the usual Western code page.
         Me.SetToCleared.Text = "Set " & portLetter & ", " & chanLabel & " as " & Chr(171) & "Clear" & Chr(187) & " Channel"
-        Me.SetToCleared.Checked = selectedChan.DMode = ChannelDataMode.Cleared
+        Me.SetToCleared.Checked = selectedChan.DMode = ChannelDataMode.Clear
 
         Me.SetAllToCleared.Text = "Set " & portLetter & " Channels as " & Chr(171) & "Clear" & Chr(187)
         Me.ResetAllCleared.Text = "Reset " & portLetter & " Channels from " & Chr(171) & "Clear" & Chr(187)
@@ -229,13 +229,13 @@ Imports VALREVEX.VALREVEX.Controls
 
           Me.ResetAllCleared.Enabled = (riacb.PdhModeAny And riacb.Port.ClearedChanCount > 0)
           ' Only an assigned DS0 or undefined channel that is not PRBS can be marked cleared.
-          Me.SetToCleared.Enabled = riacb.PdhModeAny And selectedChan.Assigned And (selectedChan.Mode = PortChannelMode.DS0 Or selectedChan.Mode = PortChannelMode.Undefined) And (selectedChan.PrbsMode = ChannelPrbsMode.None)
+          Me.SetToCleared.Enabled = riacb.PdhModeAny And selectedChan.Assigned And (selectedChan.Mode = PortChannelMode.JifPort Or selectedChan.Mode = PortChannelMode.JifPort) And (selectedChan.PrbsMode = ChannelPrbsMode.NonPrbs)
           Me.SetAllToCleared.Enabled = riacb.PdhModeAny And riacb.Port.NumberOfChannels <> riacb.Port.ClearedChanCount
         End If
 
         Me.SetToPRBS.Text = "Set " & portLetter & ", " & chanLabel & " as PRBS Channel"
-        Me.SetToPRBS.Enabled = riacb.PdhModeAny And Not selectedChan.Mode = PortChannelMode.DS1
-        Me.SetToPRBS.Checked = selectedChan.PrbsMode = ChannelPrbsMode.Assigned
+        Me.SetToPRBS.Enabled = riacb.PdhModeAny And Not selectedChan.Mode = PortChannelMode.NMS
+        Me.SetToPRBS.Checked = selectedChan.PrbsMode = ChannelPrbsMode.Prbs
 
         Me.SetAllToPRBS.Text = "Set " & portLetter & " Channels as PRBS Channels"
         Me.SetAllToPRBS.Enabled = riacb.PdhModeAny
@@ -251,8 +251,8 @@ Imports VALREVEX.VALREVEX.Controls
           Me.HpPtmChB.Visible = True
           ' Columns 2 and 3 are ports Q and P. Each drop counts only when it is in Ethernet or PTM
           ' mode and its port is Connected or Ready.
-          Dim ptmdropAenabled = ((xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.Ethernet Or xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.PTM) And (xConnectCols(2).Port.State = DropPortState.Connected Or xConnectCols(2).Port.State = DropPortState.Ready))
-          Dim ptmdropBenabled = ((xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.Ethernet Or xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.PTM) And (xConnectCols(3).Port.State = DropPortState.Connected Or xConnectCols(3).Port.State = DropPortState.Ready))
+          Dim ptmdropAenabled = ((xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop Or xConnectCols(2).SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareTie) And (xConnectCols(2).Port.State = DropPortState.Connected Or xConnectCols(2).Port.State = DropPortState.None))
+          Dim ptmdropBenabled = ((xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop Or xConnectCols(3).SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareTie) And (xConnectCols(3).Port.State = DropPortState.Connected Or xConnectCols(3).Port.State = DropPortState.None))
           Me.EndPtmPortQChA.Enabled = ptmdropAenabled And Not disableAddsToThisDs1 And Not enableMenusConnectingDs1ToSameDs1
           Me.EndPtmPortPChA.Enabled = ptmdropBenabled And Not disableAddsToThisDs1 And Not enableMenusConnectingDs1ToSameDs1
 
@@ -271,7 +271,7 @@ Imports VALREVEX.VALREVEX.Controls
           Me.PtmSiteChA.Enabled = ptmdropBenabled And ptmdropAenabled And Not disableAddsToThisDs1
           Me.PtmSiteChB.Enabled = Me.PtmSiteChA.Enabled
 
-          Me.HpPtmChA.Enabled = (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1_DS1_1 Or (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.Ethernet And enableMenusConnectingDs1ToSameDs1)) And (Me.EndPtmPortQChA.Enabled Or Me.EndPtmPortPChA.Enabled Or Me.PtmSiteChA.Enabled) And Not disableAddsToThisDs1
+          Me.HpPtmChA.Enabled = (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1 Or (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop And enableMenusConnectingDs1ToSameDs1)) And (Me.EndPtmPortQChA.Enabled Or Me.EndPtmPortPChA.Enabled Or Me.PtmSiteChA.Enabled) And Not disableAddsToThisDs1
           Me.HpPtmChB.Enabled = Me.HpPtmChA.Enabled
         Else
           Me.HpPtmChA.Visible = False
@@ -287,7 +287,7 @@ Imports VALREVEX.VALREVEX.Controls
               singleMenu.Enabled = False
             Next
           End If
-          If (m_UnitE1Protection = UnitE1Protection.Single) And clickedPort = 3 Then
+          If (m_UnitE1Protection = UnitE1Protection.E1_dt1) And clickedPort = 3 Then
             Me.SetToNMS.Enabled = False
           End If
         End If
@@ -298,7 +298,7 @@ Imports VALREVEX.VALREVEX.Controls
 
     ' **** Adds **** 
 
-    Private Sub ConnectCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectCh.Popup
       Try
         Dim nextMenu As MenuItem
         ' Count <= 1 means only the first item exists. The handlers and six clones are added on
@@ -337,7 +337,7 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectPort.Popup
       Try
         SetAvailableSlots(Me.ConnectPort)
       Catch ex As Exception
@@ -345,7 +345,7 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpCh_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpCh.Popup
       Try
         If Me.HpCh.MenuItems.Count <= 1 Then
           ' Load once
@@ -365,7 +365,7 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpPort_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpPort.Popup
       Try
         SetAvailablePorts(Me.HpPort, False)
       Catch ex As Exception
@@ -385,18 +385,18 @@ Imports VALREVEX.VALREVEX.Controls
           If riacb.valrevexDpArrayIndex = iPort Then
             ' Disabled this port
             menu.MenuItems(iPort).Enabled = False
-          ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.DropOff Then
+          ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.None Then
             ' Disabled an unused port
             menu.MenuItems(iPort).Enabled = False
-          ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.UnitGroomingPort Then
+          ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.BITS Then
             ' Disabled an unused port
             menu.MenuItems(iPort).Enabled = False
           ElseIf GetHairPinMode(riacb, xConnectCols(iPort)) = HairPinMode.None Then
             menu.MenuItems(iPort).Enabled = False
           ElseIf Not CheckChannels Then
-            menu.MenuItems(iPort).Enabled = (xConnectCols(iPort).Port.State = DropPortState.Ready)
+            menu.MenuItems(iPort).Enabled = (xConnectCols(iPort).Port.State = DropPortState.None)
           Else
-            menu.MenuItems(iPort).Enabled = xConnectCols(iPort).Port.State <> DropPortState.SyncLoss
+            menu.MenuItems(iPort).Enabled = xConnectCols(iPort).Port.State <> DropPortState.Disabled
             If menu.MenuItems(iPort).Enabled Then
               ' This port have to be checked about available control or not
               SetAvailableChans(menu.MenuItems(iPort), iPort, riacb.valrevexDpArrayIndex)
@@ -469,7 +469,7 @@ Imports VALREVEX.VALREVEX.Controls
                 SlotResult = xConnectCols(iPort).Port.ChannelsUsedForSlot(slot + 1, resvd)
                 ' AlreadyExists on any port disables all channel items and skips the per-channel
                 ' pass. The slot item itself stays enabled.
-                If SlotResult = SetResult.AlreadyExists Then
+                If SlotResult = SetResult.All Then
                   ' Disable slot
                   For Each newItem In item.MenuItems
                     newItem.Enabled = False
@@ -501,7 +501,7 @@ Imports VALREVEX.VALREVEX.Controls
 
 #Region "  Routing from this to 1 or 3 ports "
 
-    Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PtmSiteChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChA.Popup
       Try
         Dim rowCount As Integer
         If Me.PtmSiteChA.MenuItems.Count <= 1 Then
@@ -531,7 +531,14 @@ Imports VALREVEX.VALREVEX.Controls
       End Try
     End Sub
 
-    Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' A channel item that cannot be picked; the PTM site menus are disabled when every item is.
+    ''' </summary>
+    Private Function IsMenuItenDisabled(ByVal item As MenuItem) As Boolean
+      Return Not item.Enabled
+    End Function
+
+    Private Sub PtmSiteChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtmSiteChB.Popup
       Try
         Dim rowCount As Integer
         If Me.PtmSiteChB.MenuItems.Count <= 1 Then
@@ -584,7 +591,7 @@ Imports VALREVEX.VALREVEX.Controls
             menu.MenuItems.Item(chan).Enabled = Not (xConnectCols(portNum).Port.Channel(chan).Assigned = True Or Not ChanReservedStatus(portNum, chan) = ChannelReservedType.None)
           Next
           ' The clicked row is used only with new firmware and Single or Dual_REDCG protection.
-          If UsingNewE1Firmware And ((m_UnitE1Protection = UnitE1Protection.Dual_REDCG) Or (m_UnitE1Protection = UnitE1Protection.Single)) Then
+          If UsingNewE1Firmware And ((m_UnitE1Protection = UnitE1Protection.E1_dt2) Or (m_UnitE1Protection = UnitE1Protection.E1_dt1)) Then
             assignedButNotReservedChannel = xConnectCols(clickedPort).ClickedRow - 1
 
             ' Between ports Q and P only the channel matching the clicked row can stay enabled.

@@ -3,14 +3,13 @@ Imports VALREVEX.valrevexControls
 ''' <summary>
 ''' This is the interface class for the CDAXv3 subunit.
 ''' </summary>
-<CLSCompliant(False)> _
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
     ''' <summary>
     ''' Dynamically populates the available channels for the far end PTM SAR menus.
     ''' </summary>
-    Private Sub EndPtmPortQChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EndPtmPortQChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortQChA.Popup
         Try
             Dim numOfRows As Integer
             Dim chan As Integer
@@ -40,7 +39,7 @@ Partial Public Class CDAXv3
     ''' <summary>
     ''' Same as EndPtmPortQChA_Popup for the Port Q channel B menu.
     ''' </summary>
-    Private Sub EndPtmPortQChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EndPtmPortQChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortQChB.Popup
         Try
             Dim numOfRows As Integer
             Dim chan As Integer
@@ -62,7 +61,7 @@ Partial Public Class CDAXv3
     ''' <summary>
     ''' Same as EndPtmPortQChA_Popup for the Port P channel A menu.
     ''' </summary>
-    Private Sub EndPtmPortPChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EndPtmPortPChA_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortPChA.Popup
         Try
             Dim numOfRows As Integer
             Dim chan As Integer
@@ -84,7 +83,7 @@ Partial Public Class CDAXv3
     ''' <summary>
     ''' Same as EndPtmPortQChA_Popup for the Port P channel B menu.
     ''' </summary>
-    Private Sub EndPtmPortPChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EndPtmPortPChB_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EndPtmPortPChB.Popup
         Try
             Dim numOfRows As Integer
             Dim chan As Integer
@@ -105,7 +104,7 @@ Partial Public Class CDAXv3
     End Sub
 
 
-    Private Sub BulkClear_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BulkClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bulkslotClear.Click
         Try
             Dim xCC As valrevexCrossConnect
             xCC = CType(bulkslotClear.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
@@ -115,7 +114,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub ClearCh_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearCh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearCh.Click
         Try
             Dim xCC As valrevexCrossConnect
             Dim chan As Integer
@@ -140,7 +139,7 @@ Partial Public Class CDAXv3
             TransferError(ex, Me.Name & ".ClearCh_Click")
         End Try
     End Sub
-    Private Sub ClearPort_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearPort.Click
         Try
             Dim xCC As valrevexCrossConnect
             xCC = CType(ClearCh.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
@@ -153,7 +152,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub ClearTable_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearTable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearTable.Click
         Try
 
             Dim xCC As valrevexCrossConnect
@@ -179,7 +178,7 @@ Partial Public Class CDAXv3
                 Dim farChanIndex As Integer = (PortChan.ToChan - 1)
                 Dim farPortIndex As Integer = (PortChan.ToPort - 1)
 
-                If PortChan.Mode = PortChannelMode.CDAX_HAIRPIN Then
+                If PortChan.Mode = PortChannelMode.HairPin Then
                     If farPortIndex >= 0 AndAlso farChanIndex >= 0 Then xConnectCols(farPortIndex).UnassignChannel(farChanIndex)
                 ElseIf PortChan.Mode = PortChannelMode.PTM Then
                     If farPortIndex >= 0 AndAlso farChanIndex >= 0 Then
@@ -202,7 +201,7 @@ Partial Public Class CDAXv3
                             xConnectCols(farPortIndex).UnassignChannel(farChanIndex)
                         End If
                     End If
-                ElseIf PortChan.Mode = PortChannelMode.ENDPTM Then
+                ElseIf PortChan.Mode = PortChannelMode.PTM Then
                     ' End-PTM channels have no far link to follow. With desynchronous protection
                     ' on new E1 firmware, columns 2 and 3 carry the same channel index, so the
                     ' partner column's copy is cleared.
@@ -220,7 +219,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
    
-    Private Sub BulkSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BulkSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bulkslot1.Click, bulkslot2.Click, bulkslot3.Click, bulkslot4.Click, bulkslot5.Click, bulkslot6.Click, bulkslot7.Click
         Try
             Dim xCC As valrevexCrossConnect
             Dim mI As MenuItem = CType(sender, MenuItem)
@@ -251,7 +250,7 @@ Partial Public Class CDAXv3
 
             ' The parent submenu's index is the target port, and the item's index is the target
             ' channel. Both are 0-based positions.
-            xCC.AssignChannel(chan, mIParent.Index, mI.Index, HairPinMode.NON_HAIRPIN)
+            xCC.AssignChannel(chan, mIParent.Index, mI.Index, HairPinMode.None)
         Catch ex As Exception
             TransferError(ex, Me.Name & ".ConnectCh_Click")
         End Try
@@ -308,71 +307,71 @@ Partial Public Class CDAXv3
             ' mixed PDH and VC3VC4 otherwise.
             If m_PdhMode = UnitPdhMode.vcMixedPdh Then 'New VC3/VC4 Mixed PDH mode
                 Select Case xCCNear.SelectedPortMode
-                    Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH
+                    Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4
-                                Return HairPinMode.VC3VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH
-                                Return HairPinMode.VC3VC3
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized
-                                Return HairPinMode.VC3VC3E1
+                            Case valrevexCrossConnect.UnitPortModes.Optic
+                                Return HairPinMode.OpticPdhMixE1
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk
+                                Return HairPinMode.PdhToPdh
+                            Case valrevexCrossConnect.UnitPortModes.T1E1
+                                Return HairPinMode.JvtPdhE1
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
-                    Case valrevexCrossConnect.UnitPortModes.PMVC4
+                    Case valrevexCrossConnect.UnitPortModes.Optic
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH
-                                Return HairPinMode.VC3VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized
-                                Return HairPinMode.VC3E1VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4
-                                Return HairPinMode.VC4VC4
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk
+                                Return HairPinMode.OpticPdhMixE1
+                            Case valrevexCrossConnect.UnitPortModes.T1E1
+                                Return HairPinMode.JvtOpticMixE1
+                            Case valrevexCrossConnect.UnitPortModes.Optic
+                                Return HairPinMode.PdhPdhOrOpticOpticE1
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
-                    Case valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized
+                    Case valrevexCrossConnect.UnitPortModes.T1E1
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4
-                                Return HairPinMode.VC3E1VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized
-                                Return HairPinMode.VC3E1VC3E1
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH
-                                Return HairPinMode.VC3VC3E1
+                            Case valrevexCrossConnect.UnitPortModes.Optic
+                                Return HairPinMode.JvtOpticMixE1
+                            Case valrevexCrossConnect.UnitPortModes.T1E1
+                                Return HairPinMode.JvtJvtE1
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk
+                                Return HairPinMode.JvtPdhE1
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
                     Case Else
-                        Return HairPinMode.NON_HAIRPIN
+                        Return HairPinMode.None
                 End Select
             Else
                 ' A near mode not listed here falls through to the NON_HAIRPIN return at the end.
                 Select Case xCCNear.SelectedPortMode
-                    Case valrevexCrossConnect.UnitPortModes.PMVC4 'C4
+                    Case valrevexCrossConnect.UnitPortModes.Optic 'C4
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4 'C4
-                                Return HairPinMode.VC4VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH, valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized 'E3 or E1
-                                Return HairPinMode.VC3VC4
+                            Case valrevexCrossConnect.UnitPortModes.Optic 'C4
+                                Return HairPinMode.PdhPdhOrOpticOpticE1
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.T1E1 'E3 or E1
+                                Return HairPinMode.OpticPdhMixE1
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
-                    Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH 'E3
+                    Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk 'E3
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4 'C4
-                                Return HairPinMode.VC3VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH, valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized 'E3 or E1
-                                Return HairPinMode.VC3VC3
+                            Case valrevexCrossConnect.UnitPortModes.Optic 'C4
+                                Return HairPinMode.OpticPdhMixE1
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.T1E1 'E3 or E1
+                                Return HairPinMode.PdhToPdh
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
-                    Case valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized 'E1
+                    Case valrevexCrossConnect.UnitPortModes.T1E1 'E1
                         Select Case xCCFar.SelectedPortMode
-                            Case valrevexCrossConnect.UnitPortModes.PMVC4 'C4
-                                Return HairPinMode.VC3VC4
-                            Case valrevexCrossConnect.UnitPortModes.PMVC3, valrevexCrossConnect.UnitPortModes.PMVC3DESYNCH, valrevexCrossConnect.UnitPortModes.PMVC3E1Channelized 'E3 or E1
-                                Return HairPinMode.VC3VC3
+                            Case valrevexCrossConnect.UnitPortModes.Optic 'C4
+                                Return HairPinMode.OpticPdhMixE1
+                            Case valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.Bulk, valrevexCrossConnect.UnitPortModes.T1E1 'E3 or E1
+                                Return HairPinMode.PdhToPdh
                             Case Else
-                                Return HairPinMode.NON_HAIRPIN
+                                Return HairPinMode.None
                         End Select
                 End Select
             End If
@@ -381,7 +380,7 @@ Partial Public Class CDAXv3
         End Try
         ' Reached for unlisted near modes outside mixed PDH, and after an exception has been
         ' reported.
-        Return HairPinMode.NON_HAIRPIN
+        Return HairPinMode.None
     End Function
 
     ''' <summary>
@@ -393,16 +392,16 @@ Partial Public Class CDAXv3
         Try
             ' Nothing is done for CLEARED or HAIRPIN ports. A PTM port finds its partner through
             ' channel 0's ToPort.
-            If xColumn.Port.State <> DropPortState.CLEARED Then
-                If xColumn.Port.State <> DropPortState.HAIRPIN Then
-                    If xColumn.Port.State = DropPortState.PTM Then
+            If xColumn.Port.State <> DropPortState.None Then
+                If xColumn.Port.State <> DropPortState.AllOrderedSlot Then
+                    If xColumn.Port.State = DropPortState.AllOrderedPort Then
                         Dim portFormer As PortChannel = xColumn.Port.Channel(0)
                         Dim idx As Integer = (portFormer.ToPort - 1)
                         ' A ToPort of 0 gives -1, and nothing is cleared.
                         If idx >= 0 Then
                             ' When the partner is also a PTM port, its whole port is unassigned.
                             ' Otherwise each channel's far links are cleared one by one.
-                            If xConnectCols(idx).Port.State = DropPortState.PTM Then
+                            If xConnectCols(idx).Port.State = DropPortState.AllOrderedPort Then
                                 'Clear both ends
                                 xConnectCols(idx).UnassignPort()
                             Else
@@ -430,7 +429,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub ConnectSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectSlot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slot1.Click, Slot2.Click, Slot3.Click, Slot4.Click, Slot5.Click, Slot6.Click, Slot7.Click
         Try
             Dim xCC As valrevexCrossConnect
             Dim mI As MenuItem = CType(sender, MenuItem)
@@ -446,7 +445,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub HpPort_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HpPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HpS.Click, HpR.Click, HpQ.Click, HpP.Click
         Try
             Dim hPort As valrevexCrossConnect 'Port that the HP port is connected to
             Dim hMode As HairPinMode
@@ -481,7 +480,7 @@ Partial Public Class CDAXv3
 
     End Sub
 
-    Private Sub SetToNMS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToNMS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToNMS.Click
         Try
             'The clickedCC is the port of the ContextMenu that you clicked on.
             Dim clickedCC As valrevexCrossConnect
@@ -529,7 +528,7 @@ Partial Public Class CDAXv3
                     ' ToPort and ToChan are 1-based, so they are compared with clickedCol + 1 and
                     ' chan + 1. This decides whether the partner channel's own links are cleared
                     ' before it is set to NMS.
-                    If tempPortChan.Assigned And (tempPortChan.Mode <> PortChannelMode.ENDPTM) And (tempPortChan.ToPort <> (clickedCol + 1)) And (tempPortChan.ToChan <> (chan + 1)) Then
+                    If tempPortChan.Assigned And (tempPortChan.Mode <> PortChannelMode.PTM) And (tempPortChan.ToPort <> (clickedCol + 1)) And (tempPortChan.ToChan <> (chan + 1)) Then
                         ClearHairpinnedChannel(xConnectCols(tempCol).Port.Channel(chan), tempCol)
                     End If
                     ' With desynchronous protection, the partner channel is always set to NMS,
@@ -543,7 +542,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub SetToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToCleared.Click
         Try
             'Can't change this value when the software is in SDH mode
             If m_PdhMode = UnitPdhMode.vcMixedPDH Then Exit Sub
@@ -559,10 +558,10 @@ Partial Public Class CDAXv3
             chan = xCC.ClickedRow - 1
             portChan = xCC.Port.Channel(chan)
             'Handle hairpined channel
-            If portChan.Mode = PortChannelMode.CDAX_HAIRPIN Then
+            If portChan.Mode = PortChannelMode.HairPin Then
                 ' Only VC3VC3 hairpins carry the data mode to the far channel. For other hairpin
                 ' modes only this end changes.
-                If portChan.HMode = HairPinMode.VC3VC3 Then
+                If portChan.HMode = HairPinMode.PdhToPdh Then
                     Dim farPortIndex As Integer = (portChan.ToPort - 1)
                     Dim farChanIndex As Integer = (portChan.ToChan - 1)
                     If farPortIndex >= 0 AndAlso farChanIndex >= 0 Then
@@ -580,7 +579,7 @@ Partial Public Class CDAXv3
 
     End Sub
 
-    Private Sub SetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllToCleared.Click
         Try
             'Can't change this value when the software is in SDH mode
             If m_PdhMode = UnitPdhMode.vcMixedPDH Then Exit Sub
@@ -595,7 +594,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub ResetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllToCleared_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetAllCleared.Click
         Try
             'Can't change this value when the software is in SDH mode
             If m_PdhMode = UnitPdhMode.vcMixedPDH Then Exit Sub
@@ -624,15 +623,15 @@ Partial Public Class CDAXv3
             For chan = 0 To xConnCol.Port.NumberOfChannels - 1
                 portChan = xConnCol.Port.Channel(chan)
                 If portChan.Assigned Then
-                    If portChan.Mode = PortChannelMode.CDAX_HAIRPIN Then
-                        If portChan.HMode = HairPinMode.VC3VC3 Then
+                    If portChan.Mode = PortChannelMode.HairPin Then
+                        If portChan.HMode = HairPinMode.PdhToPdh Then
                             Dim farPortIndex As Integer = (portChan.ToPort - 1)
                             Dim farChanIndex As Integer = (portChan.ToChan - 1)
                             If farPortIndex >= 0 AndAlso farChanIndex >= 0 Then
                                 ' The far end of a VC3VC3 hairpin follows the same rules, tested
                                 ' against the far channel's own modes.
                                 Dim farChan As PortChannel = xConnectCols(farPortIndex).Port.Channel(farChanIndex)
-                                If farChan.PrbsMode = ChannelPrbsMode.VC3_or_E3_or_E1_0_0_20 AndAlso farChan.Mode <> PortChannelMode.ENDPTM Then
+                                If farChan.PrbsMode = ChannelPrbsMode.NonPrbs AndAlso farChan.Mode <> PortChannelMode.PTM Then
                                     If clear Then
                                         xConnectCols(farPortIndex).UpdateChanDataMode(farChanIndex, clear)
                                     Else
@@ -645,7 +644,7 @@ Partial Public Class CDAXv3
                         End If
                     End If
 
-                    If portChan.PrbsMode = ChannelPrbsMode.VC3_or_E3_or_E1_0_0_20 AndAlso portChan.Mode <> PortChannelMode.ENDPTM Then
+                    If portChan.PrbsMode = ChannelPrbsMode.NonPrbs AndAlso portChan.Mode <> PortChannelMode.PTM Then
                         If clear Then
                             xConnCol.UpdateChanDataMode(chan, clear)
                         Else
@@ -662,7 +661,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub SetToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetToPRBS.Click
         Try
             ' The check mark is flipped first, and its new state is the value applied.
             SetToPRBS.Checked = Not (SetToPRBS.Checked)
@@ -676,7 +675,7 @@ Partial Public Class CDAXv3
             TransferError(ex, Me.Name & ".SetToPRBS_Click")
         End Try
     End Sub
-    Private Sub SetAllToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetAllToPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllToPRBS.Click
         Try
             Dim xConnCol As valrevexCrossConnect
             xConnCol = CType(SetAllToPRBS.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
@@ -686,7 +685,7 @@ Partial Public Class CDAXv3
             TransferError(ex, Me.Name & ".SetAllToPRBS_Click")
         End Try
     End Sub
-    Private Sub ResetAllPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllPRBS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetAllPRBS.Click
         Try
             Dim xConnCol As valrevexCrossConnect
             xConnCol = CType(ResetAllPRBS.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
@@ -706,7 +705,7 @@ Partial Public Class CDAXv3
             For chan = 0 To xConnCol.Port.NumberOfChannels - 1
                 portChan = xConnCol.Port.Channel(chan)
                 ' End-PTM channels are skipped. Unassigned channels are not skipped.
-                If portChan.Mode <> PortChannelMode.ENDPTM Then
+                If portChan.Mode <> PortChannelMode.PTM Then
                     xConnCol.UpdateChanPrbsMode(chan, setPrbs)
                 End If
             Next

@@ -7,12 +7,23 @@ Imports VALREVEX.valrevexMYCOM.valrevexMyCom
 Imports System.Windows.Forms
 
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
     'PTM channel assignments.  We know the ptm channel from the code, here we just assign
     'the correct ports and channels to the cross connect matrix
+    ''' <summary>The PTM channel of a PTM assignment, and where the PTM sits: the end of port Q,
+    ''' the end of port P, or in between.</summary>
+    Private Enum PtmChan
+        A
+        B
+    End Enum
+    Private Enum PtmType
+        TerminateQ
+        TerminateP
+        Intermediate
+    End Enum
+
     Private Sub DoPTMAssignment(ByVal SRport As Integer, ByVal SRchan As Integer, ByVal QPchan As Integer, ByVal ptm_chan As PtmChan, ByVal ptm_type As PtmType)
         Try
 
@@ -153,7 +164,7 @@ Partial Public Class CDAXv3
         End Try
     End Sub
 
-    Private Sub comboPDH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub comboPDH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles comboPDH.SelectedIndexChanged
 
         UpdateTimingModeDp(False)
     End Sub
@@ -178,6 +189,12 @@ Partial Public Class CDAXv3
         Public UnitID As ULong
         Public GroupIndex, DpIndex, ItemIndex As Integer
         Public Value As String
+        ' The row's indices in the columns of the configure arrays: unit, group, datapoint, item.
+        Public ReadOnly Property indices As Long()
+            Get
+                Return New Long() {CLng(UnitID), GroupIndex, DpIndex, ItemIndex}
+            End Get
+        End Property
 
         'Used to create objects from configFile
         Public Sub New(ByRef IndicesArray As Array, ByRef ValuesArray As Array, ByVal Index As Integer)

@@ -5,7 +5,6 @@ Imports defs
 
 #End Region
 
-<System.CLSCompliant(False)>
 Partial Public Class CDAXv3 : Inherits UnitBaseControl
 
 End Class

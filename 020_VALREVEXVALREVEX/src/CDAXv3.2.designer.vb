@@ -1,5 +1,5 @@
 Imports VALREVEX.valrevexControls
-<CLSCompliant(False)> Partial Class CDAXv3
+Partial Class CDAXv3
     Inherits UnitBaseControl
 
     Friend WithEvents StatusR As valrevexLabel

@@ -1,7 +1,6 @@
 Imports ValrevexControls
 Imports valrevexObjects
 
-<CLSCompliant(False)>
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 

@@ -1,4 +1,3 @@
-<CLSCompliant(False)>
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 

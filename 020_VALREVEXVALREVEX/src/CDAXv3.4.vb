@@ -8,7 +8,7 @@ Imports System.Drawing
 Imports VALREVEX.Helpers
 
 
-<System.CLSCompliant(False)> Partial Public Class CDAXv3
+Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
 #Region "Constructor"

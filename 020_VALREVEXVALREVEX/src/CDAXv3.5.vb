@@ -5,7 +5,6 @@ Imports ValrevexBaseControls.Controls.valrevexCrossConnect
 Imports ValrevexBaseControls.Controls.valrevexPM
 Imports ValrevexBaseControls.Unit
 
-<System.CLSCompliant(False)> _
 Partial Public Class CDAXv3
     Inherits UnitBaseControl
 
@@ -699,7 +698,7 @@ Partial Public Class CDAXv3
         Me.TimingSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
-        Me.TimingSource.FormatToType = valrevexLabel.FormatType.nothing
+        Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
         Me.TimingSource.Location = New System.Drawing.Point(51, 40)
         Me.TimingSource.Name = "TimingSource"
         Me.TimingSource.Size = New System.Drawing.Size(96, m_E1Option)
@@ -729,7 +728,7 @@ Partial Public Class CDAXv3
         Me.comboTimingMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.comboTimingMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.comboTimingMode.ForeColor = System.Drawing.Color.Black
-        Me.comboTimingMode.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.comboTimingMode.FormatToType = valrevexComboBox.FormatType.None
         Me.comboTimingMode.ItemHeight = AlertsGroupIndex
         Me.comboTimingMode.Location = New System.Drawing.Point(51, 18)
         Me.comboTimingMode.MaxDropDownItems = 20
@@ -823,7 +822,7 @@ Partial Public Class CDAXv3
         Me.PriorityP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityP.ForeColor = System.Drawing.Color.Black
-        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.PriorityP.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityP.ItemHeight = AlertsGroupIndex
         Me.PriorityP.Location = New System.Drawing.Point(430, 84)
         Me.PriorityP.MaxDropDownItems = 15
@@ -847,7 +846,7 @@ Partial Public Class CDAXv3
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.PriorityQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = AlertsGroupIndex
         Me.PriorityQ.Location = New System.Drawing.Point(320, 84)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -871,7 +870,7 @@ Partial Public Class CDAXv3
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.PriorityR.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = AlertsGroupIndex
         Me.PriorityR.Location = New System.Drawing.Point(210, 84)
         Me.PriorityR.MaxDropDownItems = 15
@@ -895,7 +894,7 @@ Partial Public Class CDAXv3
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.PriorityS.FormatToType = valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = AlertsGroupIndex
         Me.PriorityS.Location = New System.Drawing.Point(100, 84)
         Me.PriorityS.MaxDropDownItems = 15
@@ -918,7 +917,7 @@ Partial Public Class CDAXv3
         Me.SoyP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyP.ForeColor = System.Drawing.Color.Black
-        Me.SoyP.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.SoyP.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyP.Location = New System.Drawing.Point(430, 126)
         Me.SoyP.Name = "SoyP"
         Me.SoyP.Size = New System.Drawing.Size(104, m_E1Option)
@@ -940,7 +939,7 @@ Partial Public Class CDAXv3
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.SoyQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyQ.Location = New System.Drawing.Point(320, 126)
         Me.SoyQ.Name = "SoyQ"
         Me.SoyQ.Size = New System.Drawing.Size(104, m_E1Option)
@@ -962,7 +961,7 @@ Partial Public Class CDAXv3
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.SoyR.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyR.Location = New System.Drawing.Point(210, 126)
         Me.SoyR.Name = "SoyR"
         Me.SoyR.Size = New System.Drawing.Size(104, m_E1Option)
@@ -984,7 +983,7 @@ Partial Public Class CDAXv3
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.SoyS.FormatToType = valrevexComboBox.FormatType.None
         Me.SoyS.Location = New System.Drawing.Point(100, 126)
         Me.SoyS.Name = "SoyS"
         Me.SoyS.Size = New System.Drawing.Size(104, m_E1Option)
@@ -1005,7 +1004,7 @@ Partial Public Class CDAXv3
         Me.ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceP.ForeColor = System.Drawing.Color.Black
-        Me.ForceP.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.ForceP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceP.ItemHeight = AlertsGroupIndex
         Me.ForceP.Location = New System.Drawing.Point(430, 105)
         Me.ForceP.MaxDropDownItems = 15
@@ -1029,7 +1028,7 @@ Partial Public Class CDAXv3
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.nothing
+        Me.ForceQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = AlertsGroupIndex
         Me.ForceQ.Location = New System.Drawing.Point(320, 105)
         Me.ForceQ.MaxDropDownItems = 15

@@ -23,7 +23,7 @@ Partial Class CDAXv3
         Me.SlotStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus3.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus3.FormatToType = valrevexLabel.FormatType.Text
+        Me.SlotStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus3.Location = New System.Drawing.Point(57, 75)
         Me.SlotStatus3.Name = "SlotStatus3"
         Me.SlotStatus3.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -42,7 +42,7 @@ Partial Class CDAXv3
         Me.SlotStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus2.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus2.FormatToType = valrevexLabel.FormatType.Text
+        Me.SlotStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus2.Location = New System.Drawing.Point(57, 54)
         Me.SlotStatus2.Name = "SlotStatus2"
         Me.SlotStatus2.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -61,7 +61,7 @@ Partial Class CDAXv3
         Me.SlotStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus1.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus1.FormatToType = valrevexLabel.FormatType.Text
+        Me.SlotStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.SlotStatus1.Location = New System.Drawing.Point(57, 33)
         Me.SlotStatus1.Name = "SlotStatus1"
         Me.SlotStatus1.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -79,7 +79,7 @@ Partial Class CDAXv3
         Me.JvtVt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt7.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt7.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt7.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt7.Location = New System.Drawing.Point(33, 159)
         Me.JvtVt7.Name = "JvtVt7"
         Me.JvtVt7.Size = New System.Drawing.Size(22, m_E1Option)
@@ -98,7 +98,7 @@ Partial Class CDAXv3
         Me.JvtVt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt6.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt6.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt6.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt6.Location = New System.Drawing.Point(33, 138)
         Me.JvtVt6.Name = "JvtVt6"
         Me.JvtVt6.Size = New System.Drawing.Size(22, m_E1Option)
@@ -117,7 +117,7 @@ Partial Class CDAXv3
         Me.JvtVt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt5.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt5.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt5.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt5.Location = New System.Drawing.Point(33, 117)
         Me.JvtVt5.Name = "JvtVt5"
         Me.JvtVt5.Size = New System.Drawing.Size(22, m_E1Option)
@@ -136,7 +136,7 @@ Partial Class CDAXv3
         Me.JvtVt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt4.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt4.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt4.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt4.Location = New System.Drawing.Point(33, 96)
         Me.JvtVt4.Name = "JvtVt4"
         Me.JvtVt4.Size = New System.Drawing.Size(22, m_E1Option)
@@ -155,7 +155,7 @@ Partial Class CDAXv3
         Me.JvtVt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt3.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt3.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt3.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt3.Location = New System.Drawing.Point(33, 75)
         Me.JvtVt3.Name = "JvtVt3"
         Me.JvtVt3.Size = New System.Drawing.Size(22, m_E1Option)
@@ -174,7 +174,7 @@ Partial Class CDAXv3
         Me.JvtVt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt2.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt2.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt2.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt2.Location = New System.Drawing.Point(33, 54)
         Me.JvtVt2.Name = "JvtVt2"
         Me.JvtVt2.Size = New System.Drawing.Size(22, m_E1Option)
@@ -193,7 +193,7 @@ Partial Class CDAXv3
         Me.JvtVt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JvtVt1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JvtVt1.ForeColor = System.Drawing.Color.Black
-        Me.JvtVt1.FormatToType = valrevexLabel.FormatType.Text
+        Me.JvtVt1.FormatToType = valrevexLabel.FormatType.None
         Me.JvtVt1.Location = New System.Drawing.Point(33, 33)
         Me.JvtVt1.Name = "JvtVt1"
         Me.JvtVt1.Size = New System.Drawing.Size(22, m_E1Option)
@@ -722,7 +722,7 @@ Partial Class CDAXv3
         Me.VCXOVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VCXOVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VCXOVoltage.ForeColor = System.Drawing.Color.Black
-        Me.VCXOVoltage.FormatToType = valrevexLabel.FormatType.Text
+        Me.VCXOVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.VCXOVoltage.Location = New System.Drawing.Point(91, 72)
         Me.VCXOVoltage.Name = "VCXOVoltage"
         Me.VCXOVoltage.Size = New System.Drawing.Size(114, m_E1Option)
@@ -752,7 +752,7 @@ Partial Class CDAXv3
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.None
         Me.Temperature.Location = New System.Drawing.Point(91, 98)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(114, m_E1Option)
@@ -770,7 +770,7 @@ Partial Class CDAXv3
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(91, 20)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(114, m_E1Option)
@@ -788,7 +788,7 @@ Partial Class CDAXv3
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.Text
+        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(91, 46)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(114, m_E1Option)

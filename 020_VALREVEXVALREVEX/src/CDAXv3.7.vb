@@ -30,7 +30,7 @@ Partial Public Class CDAXv3
         Me.XmtTestByte2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte2.FormatToType = CType(valrevexComboBox.FormatType.valrevexFmtByte, valrevexComboBox.FormatType)
+        Me.XmtTestByte2.FormatToType = CType(valrevexComboBox.FormatType.None, valrevexComboBox.FormatType)
         Me.XmtTestByte2.ItemHeight = AlertsGroupIndex
         Me.XmtTestByte2.Location = New System.Drawing.Point(461, 54)
         Me.XmtTestByte2.MaxDropDownItems = 20
@@ -64,7 +64,7 @@ Partial Public Class CDAXv3
         Me.XmtTestByte1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestByte1.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestByte1.FormatToType = CType(valrevexComboBox.FormatType.valrevexFmtByte, valrevexComboBox.FormatType)
+        Me.XmtTestByte1.FormatToType = CType(valrevexComboBox.FormatType.None, valrevexComboBox.FormatType)
         Me.XmtTestByte1.ItemHeight = AlertsGroupIndex
         Me.XmtTestByte1.Location = New System.Drawing.Point(461, 33)
         Me.XmtTestByte1.MaxDropDownItems = 20
@@ -87,7 +87,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte7.Location = New System.Drawing.Point(508, 159)
         Me.RcvTestByte7.Name = "RcvTestByte7"
         Me.RcvTestByte7.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -106,7 +106,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte6.Location = New System.Drawing.Point(508, 138)
         Me.RcvTestByte6.Name = "RcvTestByte6"
         Me.RcvTestByte6.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -125,7 +125,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte5.Location = New System.Drawing.Point(508, 117)
         Me.RcvTestByte5.Name = "RcvTestByte5"
         Me.RcvTestByte5.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -144,7 +144,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte4.Location = New System.Drawing.Point(508, 96)
         Me.RcvTestByte4.Name = "RcvTestByte4"
         Me.RcvTestByte4.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -163,7 +163,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte3.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte3.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte3.Location = New System.Drawing.Point(508, 75)
         Me.RcvTestByte3.Name = "RcvTestByte3"
         Me.RcvTestByte3.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -182,7 +182,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte2.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte2.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte2.Location = New System.Drawing.Point(508, 54)
         Me.RcvTestByte2.Name = "RcvTestByte2"
         Me.RcvTestByte2.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -201,7 +201,7 @@ Partial Public Class CDAXv3
         Me.RcvTestByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvTestByte1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvTestByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvTestByte1.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.RcvTestByte1.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.RcvTestByte1.Location = New System.Drawing.Point(508, 33)
         Me.RcvTestByte1.Name = "RcvTestByte1"
         Me.RcvTestByte1.Size = New System.Drawing.Size(c_grbLocation_Location_X, m_E1Option)
@@ -219,7 +219,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount7.Location = New System.Drawing.Point(398, 159)
         Me.FarBerCount7.Name = "FarBerCount7"
         Me.FarBerCount7.Size = New System.Drawing.Size(61, m_E1Option)
@@ -238,7 +238,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount6.Location = New System.Drawing.Point(398, 138)
         Me.FarBerCount6.Name = "FarBerCount6"
         Me.FarBerCount6.Size = New System.Drawing.Size(61, m_E1Option)
@@ -257,7 +257,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount5.Location = New System.Drawing.Point(398, 117)
         Me.FarBerCount5.Name = "FarBerCount5"
         Me.FarBerCount5.Size = New System.Drawing.Size(61, m_E1Option)
@@ -276,7 +276,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount4.Location = New System.Drawing.Point(398, 96)
         Me.FarBerCount4.Name = "FarBerCount4"
         Me.FarBerCount4.Size = New System.Drawing.Size(61, m_E1Option)
@@ -295,7 +295,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount3.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount3.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount3.Location = New System.Drawing.Point(398, 75)
         Me.FarBerCount3.Name = "FarBerCount3"
         Me.FarBerCount3.Size = New System.Drawing.Size(61, m_E1Option)
@@ -314,7 +314,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount2.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount2.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount2.Location = New System.Drawing.Point(398, 54)
         Me.FarBerCount2.Name = "FarBerCount2"
         Me.FarBerCount2.Size = New System.Drawing.Size(61, m_E1Option)
@@ -333,7 +333,7 @@ Partial Public Class CDAXv3
         Me.FarBerCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarBerCount1.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarBerCount1.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarBerCount1.Location = New System.Drawing.Point(398, 33)
         Me.FarBerCount1.Name = "FarBerCount1"
         Me.FarBerCount1.Size = New System.Drawing.Size(61, m_E1Option)
@@ -351,7 +351,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount7.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount7.Location = New System.Drawing.Point(342, 159)
         Me.FarCvCount7.Name = "FarCvCount7"
         Me.FarCvCount7.Size = New System.Drawing.Size(54, m_E1Option)
@@ -370,7 +370,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount6.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount6.Location = New System.Drawing.Point(342, 138)
         Me.FarCvCount6.Name = "FarCvCount6"
         Me.FarCvCount6.Size = New System.Drawing.Size(54, m_E1Option)
@@ -389,7 +389,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount5.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount5.Location = New System.Drawing.Point(342, 117)
         Me.FarCvCount5.Name = "FarCvCount5"
         Me.FarCvCount5.Size = New System.Drawing.Size(54, m_E1Option)
@@ -408,7 +408,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount4.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount4.Location = New System.Drawing.Point(342, 96)
         Me.FarCvCount4.Name = "FarCvCount4"
         Me.FarCvCount4.Size = New System.Drawing.Size(54, m_E1Option)
@@ -427,7 +427,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount3.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount3.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount3.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount3.Location = New System.Drawing.Point(342, 75)
         Me.FarCvCount3.Name = "FarCvCount3"
         Me.FarCvCount3.Size = New System.Drawing.Size(54, m_E1Option)
@@ -446,7 +446,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount2.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount2.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount2.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount2.Location = New System.Drawing.Point(342, 54)
         Me.FarCvCount2.Name = "FarCvCount2"
         Me.FarCvCount2.Size = New System.Drawing.Size(54, m_E1Option)
@@ -465,7 +465,7 @@ Partial Public Class CDAXv3
         Me.FarCvCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvCount1.ForeColor = System.Drawing.Color.Black
-        Me.FarCvCount1.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.FarCvCount1.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.FarCvCount1.Location = New System.Drawing.Point(342, 33)
         Me.FarCvCount1.Name = "FarCvCount1"
         Me.FarCvCount1.Size = New System.Drawing.Size(54, m_E1Option)
@@ -483,7 +483,7 @@ Partial Public Class CDAXv3
         Me.BerCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount7.ForeColor = System.Drawing.Color.Black
-        Me.BerCount7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount7.Location = New System.Drawing.Point(205, 159)
         Me.BerCount7.Name = "BerCount7"
         Me.BerCount7.Size = New System.Drawing.Size(61, m_E1Option)
@@ -502,7 +502,7 @@ Partial Public Class CDAXv3
         Me.BerCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount6.ForeColor = System.Drawing.Color.Black
-        Me.BerCount6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount6.Location = New System.Drawing.Point(205, 138)
         Me.BerCount6.Name = "BerCount6"
         Me.BerCount6.Size = New System.Drawing.Size(61, m_E1Option)
@@ -521,7 +521,7 @@ Partial Public Class CDAXv3
         Me.BerCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount5.ForeColor = System.Drawing.Color.Black
-        Me.BerCount5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount5.Location = New System.Drawing.Point(205, 117)
         Me.BerCount5.Name = "BerCount5"
         Me.BerCount5.Size = New System.Drawing.Size(61, m_E1Option)
@@ -540,7 +540,7 @@ Partial Public Class CDAXv3
         Me.BerCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount4.ForeColor = System.Drawing.Color.Black
-        Me.BerCount4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount4.Location = New System.Drawing.Point(205, 96)
         Me.BerCount4.Name = "BerCount4"
         Me.BerCount4.Size = New System.Drawing.Size(61, m_E1Option)
@@ -559,7 +559,7 @@ Partial Public Class CDAXv3
         Me.BerCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount3.ForeColor = System.Drawing.Color.Black
-        Me.BerCount3.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount3.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount3.Location = New System.Drawing.Point(205, 75)
         Me.BerCount3.Name = "BerCount3"
         Me.BerCount3.Size = New System.Drawing.Size(61, m_E1Option)
@@ -578,7 +578,7 @@ Partial Public Class CDAXv3
         Me.BerCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount2.ForeColor = System.Drawing.Color.Black
-        Me.BerCount2.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount2.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount2.Location = New System.Drawing.Point(205, 54)
         Me.BerCount2.Name = "BerCount2"
         Me.BerCount2.Size = New System.Drawing.Size(61, m_E1Option)
@@ -597,7 +597,7 @@ Partial Public Class CDAXv3
         Me.BerCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BerCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerCount1.ForeColor = System.Drawing.Color.Black
-        Me.BerCount1.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.BerCount1.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.BerCount1.Location = New System.Drawing.Point(205, 33)
         Me.BerCount1.Name = "BerCount1"
         Me.BerCount1.Size = New System.Drawing.Size(61, m_E1Option)
@@ -615,7 +615,7 @@ Partial Public Class CDAXv3
         Me.CvCount7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount7.ForeColor = System.Drawing.Color.Black
-        Me.CvCount7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount7.Location = New System.Drawing.Point(149, 159)
         Me.CvCount7.Name = "CvCount7"
         Me.CvCount7.Size = New System.Drawing.Size(54, m_E1Option)
@@ -634,7 +634,7 @@ Partial Public Class CDAXv3
         Me.CvCount6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount6.ForeColor = System.Drawing.Color.Black
-        Me.CvCount6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount6.Location = New System.Drawing.Point(149, 138)
         Me.CvCount6.Name = "CvCount6"
         Me.CvCount6.Size = New System.Drawing.Size(54, m_E1Option)
@@ -653,7 +653,7 @@ Partial Public Class CDAXv3
         Me.CvCount5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount5.ForeColor = System.Drawing.Color.Black
-        Me.CvCount5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount5.Location = New System.Drawing.Point(149, 117)
         Me.CvCount5.Name = "CvCount5"
         Me.CvCount5.Size = New System.Drawing.Size(54, m_E1Option)
@@ -672,7 +672,7 @@ Partial Public Class CDAXv3
         Me.CvCount4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount4.ForeColor = System.Drawing.Color.Black
-        Me.CvCount4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount4.Location = New System.Drawing.Point(149, 96)
         Me.CvCount4.Name = "CvCount4"
         Me.CvCount4.Size = New System.Drawing.Size(54, m_E1Option)
@@ -691,7 +691,7 @@ Partial Public Class CDAXv3
         Me.CvCount3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount3.ForeColor = System.Drawing.Color.Black
-        Me.CvCount3.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount3.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount3.Location = New System.Drawing.Point(149, 75)
         Me.CvCount3.Name = "CvCount3"
         Me.CvCount3.Size = New System.Drawing.Size(54, m_E1Option)
@@ -710,7 +710,7 @@ Partial Public Class CDAXv3
         Me.CvCount2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount2.ForeColor = System.Drawing.Color.Black
-        Me.CvCount2.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount2.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount2.Location = New System.Drawing.Point(149, 54)
         Me.CvCount2.Name = "CvCount2"
         Me.CvCount2.Size = New System.Drawing.Size(54, m_E1Option)
@@ -729,7 +729,7 @@ Partial Public Class CDAXv3
         Me.CvCount1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CvCount1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvCount1.ForeColor = System.Drawing.Color.Black
-        Me.CvCount1.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.CvCount1.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.CvCount1.Location = New System.Drawing.Point(149, 33)
         Me.CvCount1.Name = "CvCount1"
         Me.CvCount1.Size = New System.Drawing.Size(54, m_E1Option)
@@ -747,7 +747,7 @@ Partial Public Class CDAXv3
         Me.SlotStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus7.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus7.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.SlotStatus7.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.SlotStatus7.Location = New System.Drawing.Point(57, 159)
         Me.SlotStatus7.Name = "SlotStatus7"
         Me.SlotStatus7.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -766,7 +766,7 @@ Partial Public Class CDAXv3
         Me.SlotStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus6.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus6.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.SlotStatus6.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.SlotStatus6.Location = New System.Drawing.Point(57, 138)
         Me.SlotStatus6.Name = "SlotStatus6"
         Me.SlotStatus6.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -785,7 +785,7 @@ Partial Public Class CDAXv3
         Me.SlotStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus5.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus5.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.SlotStatus5.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.SlotStatus5.Location = New System.Drawing.Point(57, 117)
         Me.SlotStatus5.Name = "SlotStatus5"
         Me.SlotStatus5.Size = New System.Drawing.Size(c_grbMode_Height_with_Evol_Mode, m_E1Option)
@@ -804,7 +804,7 @@ Partial Public Class CDAXv3
         Me.SlotStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatus4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatus4.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatus4.FormatToType = CType(valrevexLabel.FormatType.valrevexFmtByte, valrevexLabel.FormatType)
+        Me.SlotStatus4.FormatToType = CType(valrevexLabel.FormatType.None, valrevexLabel.FormatType)
         Me.SlotStatus4.Location = New System.Drawing.Point(57, 96)
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class CDAXv3
     Private Sub InitializeComponentPart9()
         Me.SfpOpticXmtLevelP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpOpticXmtLevelP.ForeColor = System.Drawing.Color.Black
-        Me.SfpOpticXmtLevelP.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpOpticXmtLevelP.FormatToType = valrevexLabel.FormatType.None
         Me.SfpOpticXmtLevelP.Location = New System.Drawing.Point(128, 148)
         Me.SfpOpticXmtLevelP.Name = "SfpOpticXmtLevelP"
         Me.SfpOpticXmtLevelP.Size = New System.Drawing.Size(144, 20)
@@ -35,7 +35,7 @@ Partial Public Class CDAXv3
         Me.SfpVendorRevisionP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpVendorRevisionP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpVendorRevisionP.ForeColor = System.Drawing.Color.Black
-        Me.SfpVendorRevisionP.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpVendorRevisionP.FormatToType = valrevexLabel.FormatType.None
         Me.SfpVendorRevisionP.Location = New System.Drawing.Point(232, 280)
         Me.SfpVendorRevisionP.Name = "SfpVendorRevisionP"
         Me.SfpVendorRevisionP.Size = New System.Drawing.Size(40, 20)
@@ -51,7 +51,7 @@ Partial Public Class CDAXv3
         Me.SfpVendorPartNumP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpVendorPartNumP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpVendorPartNumP.ForeColor = System.Drawing.Color.Black
-        Me.SfpVendorPartNumP.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpVendorPartNumP.FormatToType = valrevexLabel.FormatType.None
         Me.SfpVendorPartNumP.Location = New System.Drawing.Point(128, 280)
         Me.SfpVendorPartNumP.Name = "SfpVendorPartNumP"
         Me.SfpVendorPartNumP.Size = New System.Drawing.Size(104, 20)
@@ -67,7 +67,7 @@ Partial Public Class CDAXv3
         Me.SfpVendorNameP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpVendorNameP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpVendorNameP.ForeColor = System.Drawing.Color.Black
-        Me.SfpVendorNameP.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpVendorNameP.FormatToType = valrevexLabel.FormatType.None
         Me.SfpVendorNameP.Location = New System.Drawing.Point(128, 258)
         Me.SfpVendorNameP.Name = "SfpVendorNameP"
         Me.SfpVendorNameP.Size = New System.Drawing.Size(144, 20)
@@ -237,7 +237,7 @@ Partial Public Class CDAXv3
         Me.SfpBERFarQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpBERFarQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpBERFarQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpBERFarQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpBERFarQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpBERFarQ.Location = New System.Drawing.Point(130, 384)
         Me.SfpBERFarQ.Name = "SfpBERFarQ"
         Me.SfpBERFarQ.Size = New System.Drawing.Size(72, 20)
@@ -253,7 +253,7 @@ Partial Public Class CDAXv3
         Me.SfpBERNearQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpBERNearQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpBERNearQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpBERNearQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpBERNearQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpBERNearQ.Location = New System.Drawing.Point(130, c_grbUnit_Location_Y__without_Evol_Mode)
         Me.SfpBERNearQ.Name = "SfpBERNearQ"
         Me.SfpBERNearQ.Size = New System.Drawing.Size(72, 20)
@@ -269,7 +269,7 @@ Partial Public Class CDAXv3
         Me.SfpCvFarQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpCvFarQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpCvFarQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpCvFarQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpCvFarQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpCvFarQ.Location = New System.Drawing.Point(202, 384)
         Me.SfpCvFarQ.Name = "SfpCvFarQ"
         Me.SfpCvFarQ.Size = New System.Drawing.Size(72, 20)
@@ -285,7 +285,7 @@ Partial Public Class CDAXv3
         Me.SfpCvNearQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpCvNearQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpCvNearQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpCvNearQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpCvNearQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpCvNearQ.Location = New System.Drawing.Point(202, c_grbUnit_Location_Y__without_Evol_Mode)
         Me.SfpCvNearQ.Name = "SfpCvNearQ"
         Me.SfpCvNearQ.Size = New System.Drawing.Size(72, 20)
@@ -301,7 +301,7 @@ Partial Public Class CDAXv3
         Me.SfpForceAISQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SfpForceAISQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpForceAISQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpForceAISQ.FormatToType = valrevexComboBox.FormatType.FormatNormal
+        Me.SfpForceAISQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SfpForceAISQ.ItemHeight = AlertsGroupIndex
         Me.SfpForceAISQ.Location = New System.Drawing.Point(130, 336)
         Me.SfpForceAISQ.MaxDropDownItems = 15
@@ -321,7 +321,7 @@ Partial Public Class CDAXv3
         Me.SfpLoopbackQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SfpLoopbackQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpLoopbackQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpLoopbackQ.FormatToType = valrevexComboBox.FormatType.FormatNormal
+        Me.SfpLoopbackQ.FormatToType = valrevexComboBox.FormatType.None
         Me.SfpLoopbackQ.ItemHeight = AlertsGroupIndex
         Me.SfpLoopbackQ.Location = New System.Drawing.Point(130, 312)
         Me.SfpLoopbackQ.MaxDropDownItems = 15
@@ -443,7 +443,7 @@ Partial Public Class CDAXv3
         Me.SfpCodeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpCodeQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpCodeQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpCodeQ.Location = New System.Drawing.Point(128, 236)
         Me.SfpCodeQ.Name = "SfpCodeQ"
         Me.SfpCodeQ.Size = New System.Drawing.Size(40, 20)
@@ -459,7 +459,7 @@ Partial Public Class CDAXv3
         Me.sfpWavelengthQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.sfpWavelengthQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.sfpWavelengthQ.ForeColor = System.Drawing.Color.Black
-        Me.sfpWavelengthQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.sfpWavelengthQ.FormatToType = valrevexLabel.FormatType.None
         Me.sfpWavelengthQ.Location = New System.Drawing.Point(200, 214)
         Me.sfpWavelengthQ.Name = "sfpWavelengthQ"
         Me.sfpWavelengthQ.Size = New System.Drawing.Size(72, 20)
@@ -475,7 +475,7 @@ Partial Public Class CDAXv3
         Me.SfpSerialNumQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpSerialNumQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpSerialNumQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpSerialNumQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpSerialNumQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpSerialNumQ.Location = New System.Drawing.Point(168, 236)
         Me.SfpSerialNumQ.Name = "SfpSerialNumQ"
         Me.SfpSerialNumQ.Size = New System.Drawing.Size(104, 20)
@@ -491,7 +491,7 @@ Partial Public Class CDAXv3
         Me.SfpTemperatureQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpTemperatureQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpTemperatureQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpTemperatureQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpTemperatureQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpTemperatureQ.Location = New System.Drawing.Point(128, 170)
         Me.SfpTemperatureQ.Name = "SfpTemperatureQ"
         Me.SfpTemperatureQ.Size = New System.Drawing.Size(144, 20)
@@ -517,7 +517,7 @@ Partial Public Class CDAXv3
         Me.SfpOpticXmtLevelQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpOpticXmtLevelQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpOpticXmtLevelQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpOpticXmtLevelQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpOpticXmtLevelQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpOpticXmtLevelQ.Location = New System.Drawing.Point(128, 148)
         Me.SfpOpticXmtLevelQ.Name = "SfpOpticXmtLevelQ"
         Me.SfpOpticXmtLevelQ.Size = New System.Drawing.Size(144, 20)
@@ -543,7 +543,7 @@ Partial Public Class CDAXv3
         Me.SfpLaserCurrentQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpLaserCurrentQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpLaserCurrentQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpLaserCurrentQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpLaserCurrentQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpLaserCurrentQ.Location = New System.Drawing.Point(128, 126)
         Me.SfpLaserCurrentQ.Name = "SfpLaserCurrentQ"
         Me.SfpLaserCurrentQ.Size = New System.Drawing.Size(144, 20)
@@ -597,7 +597,7 @@ Partial Public Class CDAXv3
         Me.SfpOpticRcvLevelQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpOpticRcvLevelQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpOpticRcvLevelQ.ForeColor = System.Drawing.Color.Black
-        Me.SfpOpticRcvLevelQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SfpOpticRcvLevelQ.FormatToType = valrevexLabel.FormatType.None
         Me.SfpOpticRcvLevelQ.Location = New System.Drawing.Point(128, 60)
         Me.SfpOpticRcvLevelQ.Name = "SfpOpticRcvLevelQ"
         Me.SfpOpticRcvLevelQ.Size = New System.Drawing.Size(144, 20)
@@ -623,7 +623,7 @@ Partial Public Class CDAXv3
         Me.SFPStatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SFPStatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SFPStatusQ.ForeColor = System.Drawing.Color.Black
-        Me.SFPStatusQ.FormatToType = valrevexLabel.FormatType.FormatNormal
+        Me.SFPStatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.SFPStatusQ.Location = New System.Drawing.Point(128, 38)
         Me.SFPStatusQ.Name = "SFPStatusQ"
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class CDAXv3
     <DebuggerStepThrough()>
     Private Sub InitializeComponentPart6()
         Me.PdhTimingP.ForeColor = System.Drawing.Color.Black
-        Me.PdhTimingP.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.PdhTimingP.FormatToType = valrevexComboBox.FormatType.None
         Me.PdhTimingP.ItemHeight = 14
         Me.PdhTimingP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.PdhTimingP.Location = New System.Drawing.Point(447, 88)
@@ -44,7 +44,7 @@ Partial Public Class CDAXv3
         Me.LBOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOS.ForeColor = System.Drawing.Color.Black
-        Me.LBOS.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LBOS.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOS.ItemHeight = 14
         Me.LBOS.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOS.Location = New System.Drawing.Point(96, 66)
@@ -68,7 +68,7 @@ Partial Public Class CDAXv3
         Me.LBOQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOQ.ForeColor = System.Drawing.Color.Black
-        Me.LBOQ.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LBOQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOQ.ItemHeight = 14
         Me.LBOQ.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOQ.Location = New System.Drawing.Point(330, 66)
@@ -93,7 +93,7 @@ Partial Public Class CDAXv3
         Me.LBOR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOR.ForeColor = System.Drawing.Color.Black
-        Me.LBOR.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LBOR.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOR.ItemHeight = 14
         Me.LBOR.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOR.Location = New System.Drawing.Point(213, 66)
@@ -118,7 +118,7 @@ Partial Public Class CDAXv3
         Me.LBOP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LBOP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBOP.ForeColor = System.Drawing.Color.Black
-        Me.LBOP.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LBOP.FormatToType = valrevexComboBox.FormatType.None
         Me.LBOP.ItemHeight = 14
         Me.LBOP.Items.AddRange(New Object() {"0-40", "40-80", "80-122", "122-162", "162-200"})
         Me.LBOP.Location = New System.Drawing.Point(447, 66)
@@ -143,7 +143,7 @@ Partial Public Class CDAXv3
         Me.LineCodeS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeS.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LineCodeS.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeS.ItemHeight = 14
         Me.LineCodeS.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeS.Location = New System.Drawing.Point(96, 45)
@@ -167,7 +167,7 @@ Partial Public Class CDAXv3
         Me.LineCodeQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeQ.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LineCodeQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeQ.ItemHeight = 14
         Me.LineCodeQ.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeQ.Location = New System.Drawing.Point(330, 45)
@@ -192,7 +192,7 @@ Partial Public Class CDAXv3
         Me.LineCodeR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeR.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LineCodeR.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeR.ItemHeight = 14
         Me.LineCodeR.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeR.Location = New System.Drawing.Point(213, 45)
@@ -217,7 +217,7 @@ Partial Public Class CDAXv3
         Me.LineCodeP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodeP.ForeColor = System.Drawing.Color.Black
-        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LineCodeP.FormatToType = valrevexComboBox.FormatType.None
         Me.LineCodeP.ItemHeight = 14
         Me.LineCodeP.Items.AddRange(New Object() {"AMI", "B8ZS"})
         Me.LineCodeP.Location = New System.Drawing.Point(447, 45)
@@ -266,7 +266,7 @@ Partial Public Class CDAXv3
         Me.FramingQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingQ.ForeColor = System.Drawing.Color.Black
-        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.FramingQ.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingQ.ItemHeight = 14
         Me.FramingQ.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingQ.Location = New System.Drawing.Point(330, 24)
@@ -291,7 +291,7 @@ Partial Public Class CDAXv3
         Me.FramingR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingR.ForeColor = System.Drawing.Color.Black
-        Me.FramingR.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.FramingR.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingR.ItemHeight = 14
         Me.FramingR.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingR.Location = New System.Drawing.Point(213, 24)
@@ -316,7 +316,7 @@ Partial Public Class CDAXv3
         Me.FramingP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FramingP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FramingP.ForeColor = System.Drawing.Color.Black
-        Me.FramingP.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.FramingP.FormatToType = valrevexComboBox.FormatType.None
         Me.FramingP.ItemHeight = 14
         Me.FramingP.Items.AddRange(New Object() {"ESF", "SF"})
         Me.FramingP.Location = New System.Drawing.Point(447, 24)
@@ -438,7 +438,7 @@ Partial Public Class CDAXv3
         Me.PRBSStatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSStatusR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSStatusR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSStatusR.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSStatusR.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSStatusR.Location = New System.Drawing.Point(213, 99)
         Me.PRBSStatusR.Name = "PRBSStatusR"
         Me.PRBSStatusR.Size = New System.Drawing.Size(33, 17)
@@ -457,7 +457,7 @@ Partial Public Class CDAXv3
         Me.PRBSStatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSStatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSStatusQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSStatusQ.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSStatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSStatusQ.Location = New System.Drawing.Point(330, 99)
         Me.PRBSStatusQ.Name = "PRBSStatusQ"
         Me.PRBSStatusQ.Size = New System.Drawing.Size(33, 17)
@@ -476,7 +476,7 @@ Partial Public Class CDAXv3
         Me.PRBSStatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSStatusP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSStatusP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSStatusP.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSStatusP.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSStatusP.Location = New System.Drawing.Point(447, 99)
         Me.PRBSStatusP.Name = "PRBSStatusP"
         Me.PRBSStatusP.Size = New System.Drawing.Size(33, 17)
@@ -495,7 +495,7 @@ Partial Public Class CDAXv3
         Me.PRBSStatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSStatusS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSStatusS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSStatusS.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSStatusS.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSStatusS.Location = New System.Drawing.Point(96, 99)
         Me.PRBSStatusS.Name = "PRBSStatusS"
         Me.PRBSStatusS.Size = New System.Drawing.Size(33, 17)
@@ -600,7 +600,7 @@ Partial Public Class CDAXv3
         Me.PRBSTestS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestS.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.PRBSTestS.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestS.ItemHeight = 14
         Me.PRBSTestS.Location = New System.Drawing.Point(96, 57)
         Me.PRBSTestS.MaxDropDownItems = 15
@@ -623,7 +623,7 @@ Partial Public Class CDAXv3
         Me.ForceAisS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisS.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisS.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.ForceAisS.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisS.ItemHeight = 14
         Me.ForceAisS.Location = New System.Drawing.Point(96, 36)
         Me.ForceAisS.MaxDropDownItems = 15
@@ -646,7 +646,7 @@ Partial Public Class CDAXv3
         Me.LoopbackS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackS.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackS.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.LoopbackS.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackS.ItemHeight = 14
         Me.LoopbackS.Location = New System.Drawing.Point(96, 15)
         Me.LoopbackS.MaxDropDownItems = 15
@@ -669,7 +669,7 @@ Partial Public Class CDAXv3
         Me.PRBSCountP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountP.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSCountP.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountP.Location = New System.Drawing.Point(480, 99)
         Me.PRBSCountP.Name = "PRBSCountP"
         Me.PRBSCountP.Size = New System.Drawing.Size(83, 17)
@@ -688,7 +688,7 @@ Partial Public Class CDAXv3
         Me.PRBSCountQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountQ.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSCountQ.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountQ.Location = New System.Drawing.Point(363, 99)
         Me.PRBSCountQ.Name = "PRBSCountQ"
         Me.PRBSCountQ.Size = New System.Drawing.Size(83, 17)
@@ -707,7 +707,7 @@ Partial Public Class CDAXv3
         Me.PRBSCountR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountR.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSCountR.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountR.Location = New System.Drawing.Point(246, 99)
         Me.PRBSCountR.Name = "PRBSCountR"
         Me.PRBSCountR.Size = New System.Drawing.Size(83, 17)
@@ -726,7 +726,7 @@ Partial Public Class CDAXv3
         Me.PRBSCountS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSCountS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSCountS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSCountS.FormatToType = valrevexLabel.FormatType.Binary
+        Me.PRBSCountS.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSCountS.Location = New System.Drawing.Point(129, 99)
         Me.PRBSCountS.Name = "PRBSCountS"
         Me.PRBSCountS.Size = New System.Drawing.Size(83, 17)
@@ -756,7 +756,7 @@ Partial Public Class CDAXv3
         Me.PRBSTestP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestP.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.PRBSTestP.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestP.ItemHeight = 14
         Me.PRBSTestP.Location = New System.Drawing.Point(447, 57)
         Me.PRBSTestP.MaxDropDownItems = 15
@@ -780,7 +780,7 @@ Partial Public Class CDAXv3
         Me.PRBSTestQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestQ.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.PRBSTestQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestQ.ItemHeight = 14
         Me.PRBSTestQ.Location = New System.Drawing.Point(330, 57)
         Me.PRBSTestQ.MaxDropDownItems = 15
@@ -804,7 +804,7 @@ Partial Public Class CDAXv3
         Me.PRBSTestR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSTestR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSTestR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSTestR.FormatToType = valrevexComboBox.FormatType.Binary
+        Me.PRBSTestR.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSTestR.ItemHeight = 14
         Me.PRBSTestR.Location = New System.Drawing.Point(213, 57)
         Me.PRBSTestR.MaxDropDownItems = 15

@@ -39,7 +39,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternS.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PRBSPatternS.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternS.ItemHeight = AlertsGroupIndex
         Me.PRBSPatternS.Location = New System.Drawing.Point(96, 78)
         Me.PRBSPatternS.MaxDropDownItems = 15
@@ -62,7 +62,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternP.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternP.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PRBSPatternP.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternP.ItemHeight = AlertsGroupIndex
         Me.PRBSPatternP.Location = New System.Drawing.Point(447, 78)
         Me.PRBSPatternP.MaxDropDownItems = 15
@@ -86,7 +86,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternQ.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PRBSPatternQ.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternQ.ItemHeight = AlertsGroupIndex
         Me.PRBSPatternQ.Location = New System.Drawing.Point(330, 78)
         Me.PRBSPatternQ.MaxDropDownItems = 15
@@ -110,7 +110,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PRBSPatternR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PRBSPatternR.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PRBSPatternR.FormatToType = valrevexComboBox.FormatType.None
         Me.PRBSPatternR.ItemHeight = AlertsGroupIndex
         Me.PRBSPatternR.Location = New System.Drawing.Point(213, 78)
         Me.PRBSPatternR.MaxDropDownItems = 15
@@ -146,7 +146,7 @@ Partial Public Class CDAXv3
         Me.ForceAisP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisP.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisP.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ForceAisP.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisP.ItemHeight = AlertsGroupIndex
         Me.ForceAisP.Location = New System.Drawing.Point(447, 36)
         Me.ForceAisP.MaxDropDownItems = 15
@@ -170,7 +170,7 @@ Partial Public Class CDAXv3
         Me.ForceAisQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ForceAisQ.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisQ.ItemHeight = AlertsGroupIndex
         Me.ForceAisQ.Location = New System.Drawing.Point(330, 36)
         Me.ForceAisQ.MaxDropDownItems = 15
@@ -194,7 +194,7 @@ Partial Public Class CDAXv3
         Me.ForceAisR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAisR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAisR.ForeColor = System.Drawing.Color.Black
-        Me.ForceAisR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.ForceAisR.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAisR.ItemHeight = AlertsGroupIndex
         Me.ForceAisR.Location = New System.Drawing.Point(213, 36)
         Me.ForceAisR.MaxDropDownItems = 15
@@ -218,7 +218,7 @@ Partial Public Class CDAXv3
         Me.LoopbackP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackP.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackP.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LoopbackP.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackP.ItemHeight = AlertsGroupIndex
         Me.LoopbackP.Location = New System.Drawing.Point(447, 15)
         Me.LoopbackP.MaxDropDownItems = 15
@@ -242,7 +242,7 @@ Partial Public Class CDAXv3
         Me.LoopbackQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackQ.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LoopbackQ.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackQ.ItemHeight = AlertsGroupIndex
         Me.LoopbackQ.Location = New System.Drawing.Point(330, 15)
         Me.LoopbackQ.MaxDropDownItems = 15
@@ -266,7 +266,7 @@ Partial Public Class CDAXv3
         Me.LoopbackR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackR.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LoopbackR.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackR.ItemHeight = AlertsGroupIndex
         Me.LoopbackR.Location = New System.Drawing.Point(213, 15)
         Me.LoopbackR.MaxDropDownItems = 15
@@ -314,7 +314,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternQ_Lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSPatternQ_Lbl.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSPatternQ_Lbl.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternQ_Lbl.FormatToType = valrevexLabel.FormatType.Text
+        Me.PRBSPatternQ_Lbl.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSPatternQ_Lbl.Location = New System.Drawing.Point(330, 78)
         Me.PRBSPatternQ_Lbl.Name = "PRBSPatternQ_Lbl"
         Me.PRBSPatternQ_Lbl.Size = New System.Drawing.Size(116, m_E1Option)
@@ -334,7 +334,7 @@ Partial Public Class CDAXv3
         Me.PRBSPatternP_Lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PRBSPatternP_Lbl.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.PRBSPatternP_Lbl.ForeColor = System.Drawing.Color.Black
-        Me.PRBSPatternP_Lbl.FormatToType = valrevexLabel.FormatType.Text
+        Me.PRBSPatternP_Lbl.FormatToType = valrevexLabel.FormatType.None
         Me.PRBSPatternP_Lbl.Location = New System.Drawing.Point(447, 78)
         Me.PRBSPatternP_Lbl.Name = "PRBSPatternP_Lbl"
         Me.PRBSPatternP_Lbl.Size = New System.Drawing.Size(116, m_E1Option)
@@ -395,7 +395,7 @@ Partial Public Class CDAXv3
         Me.CrcP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcP.ForeColor = System.Drawing.Color.Black
-        Me.CrcP.FormatToType = valrevexLabel.FormatType.Text
+        Me.CrcP.FormatToType = valrevexLabel.FormatType.None
         Me.CrcP.Location = New System.Drawing.Point(447, 116)
         Me.CrcP.Name = "CrcP"
         Me.CrcP.Size = New System.Drawing.Size(116, 20)
@@ -414,7 +414,7 @@ Partial Public Class CDAXv3
         Me.CrcQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcQ.ForeColor = System.Drawing.Color.Black
-        Me.CrcQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.CrcQ.FormatToType = valrevexLabel.FormatType.None
         Me.CrcQ.Location = New System.Drawing.Point(330, 116)
         Me.CrcQ.Name = "CrcQ"
         Me.CrcQ.Size = New System.Drawing.Size(116, 20)
@@ -433,7 +433,7 @@ Partial Public Class CDAXv3
         Me.CrcR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcR.ForeColor = System.Drawing.Color.Black
-        Me.CrcR.FormatToType = valrevexLabel.FormatType.Text
+        Me.CrcR.FormatToType = valrevexLabel.FormatType.None
         Me.CrcR.Location = New System.Drawing.Point(213, 116)
         Me.CrcR.Name = "CrcR"
         Me.CrcR.Size = New System.Drawing.Size(116, 20)
@@ -452,7 +452,7 @@ Partial Public Class CDAXv3
         Me.CrcS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CrcS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.CrcS.ForeColor = System.Drawing.Color.Black
-        Me.CrcS.FormatToType = valrevexLabel.FormatType.Text
+        Me.CrcS.FormatToType = valrevexLabel.FormatType.None
         Me.CrcS.Location = New System.Drawing.Point(96, 116)
         Me.CrcS.Name = "CrcS"
         Me.CrcS.Size = New System.Drawing.Size(116, 20)
@@ -470,7 +470,7 @@ Partial Public Class CDAXv3
         Me.FasP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasP.ForeColor = System.Drawing.Color.Black
-        Me.FasP.FormatToType = valrevexLabel.FormatType.Text
+        Me.FasP.FormatToType = valrevexLabel.FormatType.None
         Me.FasP.Location = New System.Drawing.Point(447, 96)
         Me.FasP.Name = "FasP"
         Me.FasP.Size = New System.Drawing.Size(116, 20)
@@ -489,7 +489,7 @@ Partial Public Class CDAXv3
         Me.FasQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasQ.ForeColor = System.Drawing.Color.Black
-        Me.FasQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.FasQ.FormatToType = valrevexLabel.FormatType.None
         Me.FasQ.Location = New System.Drawing.Point(330, 96)
         Me.FasQ.Name = "FasQ"
         Me.FasQ.Size = New System.Drawing.Size(116, 20)
@@ -508,7 +508,7 @@ Partial Public Class CDAXv3
         Me.FasR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasR.ForeColor = System.Drawing.Color.Black
-        Me.FasR.FormatToType = valrevexLabel.FormatType.Text
+        Me.FasR.FormatToType = valrevexLabel.FormatType.None
         Me.FasR.Location = New System.Drawing.Point(213, 96)
         Me.FasR.Name = "FasR"
         Me.FasR.Size = New System.Drawing.Size(116, 20)
@@ -527,7 +527,7 @@ Partial Public Class CDAXv3
         Me.FasS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FasS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.FasS.ForeColor = System.Drawing.Color.Black
-        Me.FasS.FormatToType = valrevexLabel.FormatType.Text
+        Me.FasS.FormatToType = valrevexLabel.FormatType.None
         Me.FasS.Location = New System.Drawing.Point(96, 96)
         Me.FasS.Name = "FasS"
         Me.FasS.Size = New System.Drawing.Size(116, 20)
@@ -545,7 +545,7 @@ Partial Public Class CDAXv3
         Me.ExzP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzP.ForeColor = System.Drawing.Color.Black
-        Me.ExzP.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExzP.FormatToType = valrevexLabel.FormatType.None
         Me.ExzP.Location = New System.Drawing.Point(447, 76)
         Me.ExzP.Name = "ExzP"
         Me.ExzP.Size = New System.Drawing.Size(116, 20)
@@ -564,7 +564,7 @@ Partial Public Class CDAXv3
         Me.ExzQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzQ.ForeColor = System.Drawing.Color.Black
-        Me.ExzQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExzQ.FormatToType = valrevexLabel.FormatType.None
         Me.ExzQ.Location = New System.Drawing.Point(330, 76)
         Me.ExzQ.Name = "ExzQ"
         Me.ExzQ.Size = New System.Drawing.Size(116, 20)
@@ -583,7 +583,7 @@ Partial Public Class CDAXv3
         Me.ExzR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzR.ForeColor = System.Drawing.Color.Black
-        Me.ExzR.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExzR.FormatToType = valrevexLabel.FormatType.None
         Me.ExzR.Location = New System.Drawing.Point(213, 76)
         Me.ExzR.Name = "ExzR"
         Me.ExzR.Size = New System.Drawing.Size(116, 20)
@@ -602,7 +602,7 @@ Partial Public Class CDAXv3
         Me.ExzS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExzS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ExzS.ForeColor = System.Drawing.Color.Black
-        Me.ExzS.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExzS.FormatToType = valrevexLabel.FormatType.None
         Me.ExzS.Location = New System.Drawing.Point(96, 76)
         Me.ExzS.Name = "ExzS"
         Me.ExzS.Size = New System.Drawing.Size(116, 20)
@@ -641,7 +641,7 @@ Partial Public Class CDAXv3
         Me.BpvP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvP.ForeColor = System.Drawing.Color.Black
-        Me.BpvP.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvP.FormatToType = valrevexLabel.FormatType.None
         Me.BpvP.Location = New System.Drawing.Point(447, 56)
         Me.BpvP.Name = "BpvP"
         Me.BpvP.Size = New System.Drawing.Size(116, 20)
@@ -660,7 +660,7 @@ Partial Public Class CDAXv3
         Me.BpvQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvQ.ForeColor = System.Drawing.Color.Black
-        Me.BpvQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvQ.FormatToType = valrevexLabel.FormatType.None
         Me.BpvQ.Location = New System.Drawing.Point(330, 56)
         Me.BpvQ.Name = "BpvQ"
         Me.BpvQ.Size = New System.Drawing.Size(116, 20)
@@ -679,7 +679,7 @@ Partial Public Class CDAXv3
         Me.BpvR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvR.ForeColor = System.Drawing.Color.Black
-        Me.BpvR.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvR.FormatToType = valrevexLabel.FormatType.None
         Me.BpvR.Location = New System.Drawing.Point(213, 56)
         Me.BpvR.Name = "BpvR"
         Me.BpvR.Size = New System.Drawing.Size(116, 20)
@@ -698,7 +698,7 @@ Partial Public Class CDAXv3
         Me.BpvS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BpvS.ForeColor = System.Drawing.Color.Black
-        Me.BpvS.FormatToType = valrevexLabel.FormatType.Text
+        Me.BpvS.FormatToType = valrevexLabel.FormatType.None
         Me.BpvS.Location = New System.Drawing.Point(96, 56)
         Me.BpvS.Name = "BpvS"
         Me.BpvS.Size = New System.Drawing.Size(116, 20)
@@ -716,7 +716,7 @@ Partial Public Class CDAXv3
         Me.T1StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusP.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusP.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1StatusP.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusP.Location = New System.Drawing.Point(447, 36)
         Me.T1StatusP.Name = "T1StatusP"
         Me.T1StatusP.Size = New System.Drawing.Size(116, 20)
@@ -734,7 +734,7 @@ Partial Public Class CDAXv3
         Me.T1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusQ.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1StatusQ.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusQ.Location = New System.Drawing.Point(330, 36)
         Me.T1StatusQ.Name = "T1StatusQ"
         Me.T1StatusQ.Size = New System.Drawing.Size(116, 20)
@@ -752,7 +752,7 @@ Partial Public Class CDAXv3
         Me.T1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusR.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusR.Location = New System.Drawing.Point(213, 36)
         Me.T1StatusR.Name = "T1StatusR"
         Me.T1StatusR.Size = New System.Drawing.Size(116, 20)
@@ -770,7 +770,7 @@ Partial Public Class CDAXv3
         Me.T1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.T1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.T1StatusS.FormatToType = valrevexLabel.FormatType.Text
+        Me.T1StatusS.FormatToType = valrevexLabel.FormatType.None
         Me.T1StatusS.Location = New System.Drawing.Point(96, 36)
         Me.T1StatusS.Name = "T1StatusS"
         Me.T1StatusS.Size = New System.Drawing.Size(116, 20)
@@ -788,7 +788,7 @@ Partial Public Class CDAXv3
         Me.AlertEnableS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableS.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableS.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlertEnableS.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableS.ItemHeight = AlertsGroupIndex
         Me.AlertEnableS.Location = New System.Drawing.Point(96, 15)
         Me.AlertEnableS.MaxDropDownItems = 15
@@ -811,7 +811,7 @@ Partial Public Class CDAXv3
         Me.AlertEnableP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableP.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableP.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlertEnableP.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableP.ItemHeight = AlertsGroupIndex
         Me.AlertEnableP.Location = New System.Drawing.Point(447, 15)
         Me.AlertEnableP.MaxDropDownItems = 15
@@ -835,7 +835,7 @@ Partial Public Class CDAXv3
         Me.AlertEnableQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableQ.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableQ.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlertEnableQ.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableQ.ItemHeight = AlertsGroupIndex
         Me.AlertEnableQ.Location = New System.Drawing.Point(330, 15)
         Me.AlertEnableQ.MaxDropDownItems = 15
@@ -859,7 +859,7 @@ Partial Public Class CDAXv3
         Me.AlertEnableR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlertEnableR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlertEnableR.ForeColor = System.Drawing.Color.Black
-        Me.AlertEnableR.FormatToType = valrevexComboBox.FormatType.Text
+        Me.AlertEnableR.FormatToType = valrevexComboBox.FormatType.None
         Me.AlertEnableR.ItemHeight = AlertsGroupIndex
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class CDAXv3
   Public ValidPrioritiesArray(4) As String
   Private m_PdhTimingDisable As Boolean = False
   Private m_PortT1BitsEnabled(3) As Boolean
-  Private m_PortFormat(3) As CDAXv3.XpMode
+  ' m_PortFormat is declared in CDAXv3.13.vb.
   Private m_IsCompanion As Boolean = False
   Private m_UnitIsAsleep As Boolean = False
   Private m_PdhMode As Global.VALREVEX.UnitPdhMode = Nothing
@@ -37,7 +37,7 @@ Partial Public Class CDAXv3
   Private m_AssignedPorts(3) As Boolean
   Private m_AssignedSlots(6) As Boolean
   Private m_AssignedVts(6) As Short
-  Private m_PaddleboardType As valrevexCrossConnect.PaddleBoardTypes = valrevexCrossConnect.PaddleBoardTypes.Unknown
+  Private m_PaddleboardType As valrevexCrossConnect.PaddleBoardTypes = valrevexCrossConnect.PaddleBoardTypes.None
   Private m_TimingSource As String = ""
   Private SlotCheckboxesArray(6) As valrevexCheckBox
   Private m_OpticLevelAlarmQ As Boolean = False
@@ -45,6 +45,48 @@ Partial Public Class CDAXv3
   Private m_OpticLevelAlarmP As Boolean = False
   Private m_OpticLevelFailAlarmP As Boolean = False
   Private m_SfpPresent(1) As Boolean
+  ' The unit's setup bits (UnitSetup alert): bit 0 rebinds the timing datapoint on new E1 firmware.
+  Private m_UnitSetup As ULong = 0
+  ' Values that stand in the designers and the code where literals belong: the T1 and E1 channel
+  ' counts of the cross-connect columns, 13 (the item height of the combo boxes and the group of
+  ' the slot alerts of the Jvt data tab), 21 (the label height, and the option of an E1 unit), and
+  ' the Mode and Location group boxes' layout with and without the Evolution mode line.
+  Private Const NumOfRowsT1 As Integer = 24
+  Private Const NumOfRowsE1 As Integer = 30
+  Private Const AlertsGroupIndex As Integer = 13
+  Private Const m_E1Option As Integer = 21
+  Private Const c_grbLocation_Location_X As Integer = 26
+  Private Const c_grbMode_Height_with_Evol_Mode As Integer = 90
+  Private Const c_grbMode_Height_without_Evol_Mode As Integer = 69
+  Private Const c_grbLocation_Location_Y_with_Evol_Mode As Integer = 448
+  Private Const c_grbLocation_Location_Y__without_Evol_Mode As Integer = 427
+  Private Const c_grbUnit_Location_X As Integer = 352
+  Private Const c_grbUnit_Location_Y_with_Evol_Mode As Integer = 358
+  Private Const c_grbUnit_Location_Y__without_Evol_Mode As Integer = 360
+  Private Const msgDoNotUse As String = "Do Not Use"
+  Private Const m_msgDropPorts As String = "Drop Ports"
+  Private Const m_msgJifPort As String = "JIF Port"
+  ' The PRBS test datapoint's allowed values and tags (LoadPrbsTestArray).
+  Private PrbsTestValuesArray As String()
+  Private PrbsTestTagsArray As Byte()
+  ' Ports by their index in xConnectCols and by the cross-connect columns' valrevexDpArrayIndex, as
+  ' the code's comments number them; the two columns paired in mixed PDH mode (the E1 ports Q and P).
+  Private Enum PortID
+    S = 0
+    R = 1
+    P = 2
+    Q = 3
+  End Enum
+  Private Enum DpArrayIndex
+    PORTS = 0
+    PORTR = 1
+    PORTQ = 2
+    PORTP = 3
+  End Enum
+  Private Enum CrossConnectColumns
+    C4And1 = 2
+    C5And2 = 3
+  End Enum
 
   Public Sub New()
 
@@ -233,6 +275,9 @@ Partial Public Class CDAXv3
 
           For jvt As Integer = 0 To 3
             AddDpControl(xConnectCols(jvt), pageIndex)
+            ' A change of one column's value (a download, a paste) repaints every column. The event is the
+            ' datapoint-control contract's, which the column implements privately.
+            AddHandler CType(xConnectCols(jvt), DatapointCustomControl).OnValueChanged, AddressOf CrossConnect_OnValueChange
           Next
 
         Case 2     ' DS0 data

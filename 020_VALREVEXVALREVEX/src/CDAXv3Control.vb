@@ -1,7 +1,6 @@
 Imports System.Xml.Serialization
 Imports Common
 Imports Defs
-<System.CLSCompliant(False)> _
 Partial Public Class CDAXv3
 
     Inherits UnitBaseControl

@@ -130,7 +130,7 @@ Partial Class LSSync
 		Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-		Me.UnitTemperature.FormatToType = ValrevexLabel.FormatType.String
+		Me.UnitTemperature.FormatToType = ValrevexLabel.FormatType.None
 		Me.UnitTemperature.Location = New System.Drawing.Point(120, 42)
 		Me.UnitTemperature.Name = "UnitTemperature"
 		Me.UnitTemperature.Size = New System.Drawing.Size(120, 21)
@@ -160,7 +160,7 @@ Partial Class LSSync
 		Me.ShelfClock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ShelfClock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ShelfClock.ForeColor = System.Drawing.Color.Black
-		Me.ShelfClock.FormatToType = ValrevexLabel.FormatType.String
+		Me.ShelfClock.FormatToType = ValrevexLabel.FormatType.None
 		Me.ShelfClock.Location = New System.Drawing.Point(120, 18)
 		Me.ShelfClock.Name = "ShelfClock"
 		Me.ShelfClock.Size = New System.Drawing.Size(120, 21)
@@ -239,7 +239,7 @@ Partial Class LSSync
 		Me.RcvTiming4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.RcvTiming4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvTiming4.ForeColor = System.Drawing.Color.Black
-		Me.RcvTiming4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.RcvTiming4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.RcvTiming4.ItemHeight = 13
 		Me.RcvTiming4.Location = New System.Drawing.Point(404, 82)
 		Me.RcvTiming4.MaxDropDownItems = 15
@@ -260,7 +260,7 @@ Partial Class LSSync
 		Me.RcvTiming3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.RcvTiming3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvTiming3.ForeColor = System.Drawing.Color.Black
-		Me.RcvTiming3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.RcvTiming3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.RcvTiming3.ItemHeight = 13
 		Me.RcvTiming3.Location = New System.Drawing.Point(300, 82)
 		Me.RcvTiming3.MaxDropDownItems = 15
@@ -281,7 +281,7 @@ Partial Class LSSync
 		Me.RcvTiming2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.RcvTiming2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvTiming2.ForeColor = System.Drawing.Color.Black
-		Me.RcvTiming2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.RcvTiming2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.RcvTiming2.ItemHeight = 13
 		Me.RcvTiming2.Location = New System.Drawing.Point(196, 82)
 		Me.RcvTiming2.MaxDropDownItems = 15
@@ -302,7 +302,7 @@ Partial Class LSSync
 		Me.RcvTiming1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.RcvTiming1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvTiming1.ForeColor = System.Drawing.Color.Black
-		Me.RcvTiming1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.RcvTiming1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.RcvTiming1.ItemHeight = 13
 		Me.RcvTiming1.Location = New System.Drawing.Point(92, 82)
 		Me.RcvTiming1.MaxDropDownItems = 15
@@ -322,7 +322,7 @@ Partial Class LSSync
 		Me.XmtTiming4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.XmtTiming4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtTiming4.ForeColor = System.Drawing.Color.Black
-		Me.XmtTiming4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.XmtTiming4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.XmtTiming4.ItemHeight = 13
 		Me.XmtTiming4.Location = New System.Drawing.Point(404, 56)
 		Me.XmtTiming4.MaxDropDownItems = 15
@@ -343,7 +343,7 @@ Partial Class LSSync
 		Me.XmtTiming3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.XmtTiming3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtTiming3.ForeColor = System.Drawing.Color.Black
-		Me.XmtTiming3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.XmtTiming3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.XmtTiming3.ItemHeight = 13
 		Me.XmtTiming3.Location = New System.Drawing.Point(300, 56)
 		Me.XmtTiming3.MaxDropDownItems = 15
@@ -364,7 +364,7 @@ Partial Class LSSync
 		Me.XmtTiming2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.XmtTiming2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtTiming2.ForeColor = System.Drawing.Color.Black
-		Me.XmtTiming2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.XmtTiming2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.XmtTiming2.ItemHeight = 13
 		Me.XmtTiming2.Location = New System.Drawing.Point(196, 56)
 		Me.XmtTiming2.MaxDropDownItems = 15
@@ -385,7 +385,7 @@ Partial Class LSSync
 		Me.XmtTiming1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.XmtTiming1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtTiming1.ForeColor = System.Drawing.Color.Black
-		Me.XmtTiming1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.XmtTiming1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.XmtTiming1.ItemHeight = 13
 		Me.XmtTiming1.Location = New System.Drawing.Point(92, 56)
 		Me.XmtTiming1.MaxDropDownItems = 15
@@ -429,7 +429,7 @@ Partial Class LSSync
 		Me.BaudRate4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BaudRate4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BaudRate4.ForeColor = System.Drawing.Color.Black
-		Me.BaudRate4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.BaudRate4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.BaudRate4.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.BaudRate4.ItemHeight = 13
 		Me.BaudRate4.Location = New System.Drawing.Point(404, 173)
@@ -450,7 +450,7 @@ Partial Class LSSync
 		Me.BaudRate3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BaudRate3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BaudRate3.ForeColor = System.Drawing.Color.Black
-		Me.BaudRate3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.BaudRate3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.BaudRate3.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.BaudRate3.ItemHeight = 13
 		Me.BaudRate3.Location = New System.Drawing.Point(300, 173)
@@ -471,7 +471,7 @@ Partial Class LSSync
 		Me.BaudRate2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BaudRate2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BaudRate2.ForeColor = System.Drawing.Color.Black
-		Me.BaudRate2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.BaudRate2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.BaudRate2.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.BaudRate2.ItemHeight = 13
 		Me.BaudRate2.Location = New System.Drawing.Point(196, 173)
@@ -492,7 +492,7 @@ Partial Class LSSync
 		Me.BaudRate1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BaudRate1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BaudRate1.ForeColor = System.Drawing.Color.Black
-		Me.BaudRate1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.BaudRate1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.BaudRate1.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.BaudRate1.ItemHeight = 13
 		Me.BaudRate1.Location = New System.Drawing.Point(92, 173)
@@ -525,7 +525,7 @@ Partial Class LSSync
 		Me.Channel4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Channel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Channel4.ForeColor = System.Drawing.Color.Black
-		Me.Channel4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.Channel4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Channel4.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.Channel4.ItemHeight = 13
 		Me.Channel4.Location = New System.Drawing.Point(404, 29)
@@ -547,7 +547,7 @@ Partial Class LSSync
 		Me.Channel3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Channel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Channel3.ForeColor = System.Drawing.Color.Black
-		Me.Channel3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.Channel3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Channel3.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.Channel3.ItemHeight = 13
 		Me.Channel3.Location = New System.Drawing.Point(300, 29)
@@ -569,7 +569,7 @@ Partial Class LSSync
 		Me.Channel2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Channel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Channel2.ForeColor = System.Drawing.Color.Black
-		Me.Channel2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.Channel2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Channel2.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.Channel2.ItemHeight = 13
 		Me.Channel2.Location = New System.Drawing.Point(196, 29)
@@ -603,7 +603,7 @@ Partial Class LSSync
 		Me.Channel1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Channel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Channel1.ForeColor = System.Drawing.Color.Black
-		Me.Channel1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.Channel1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Channel1.ImeMode = System.Windows.Forms.ImeMode.NoControl
 		Me.Channel1.ItemHeight = 13
 		Me.Channel1.Location = New System.Drawing.Point(92, 29)
@@ -625,7 +625,7 @@ Partial Class LSSync
 		Me.PortMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.PortMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PortMode4.ForeColor = System.Drawing.Color.Black
-		Me.PortMode4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.PortMode4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.PortMode4.ItemHeight = 13
 		Me.PortMode4.Location = New System.Drawing.Point(404, 106)
 		Me.PortMode4.MaxDropDownItems = 15
@@ -646,7 +646,7 @@ Partial Class LSSync
 		Me.RcvStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvStatus4.ForeColor = System.Drawing.Color.Black
-		Me.RcvStatus4.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvStatus4.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvStatus4.Location = New System.Drawing.Point(404, 151)
 		Me.RcvStatus4.Name = "RcvStatus4"
 		Me.RcvStatus4.Size = New System.Drawing.Size(100, 21)
@@ -665,7 +665,7 @@ Partial Class LSSync
 		Me.XmtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtStatus4.ForeColor = System.Drawing.Color.Black
-		Me.XmtStatus4.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtStatus4.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtStatus4.Location = New System.Drawing.Point(404, 129)
 		Me.XmtStatus4.Name = "XmtStatus4"
 		Me.XmtStatus4.Size = New System.Drawing.Size(100, 21)
@@ -684,7 +684,7 @@ Partial Class LSSync
 		Me.PortMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.PortMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PortMode3.ForeColor = System.Drawing.Color.Black
-		Me.PortMode3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.PortMode3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.PortMode3.ItemHeight = 13
 		Me.PortMode3.Location = New System.Drawing.Point(300, 106)
 		Me.PortMode3.MaxDropDownItems = 15
@@ -705,7 +705,7 @@ Partial Class LSSync
 		Me.RcvStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvStatus3.ForeColor = System.Drawing.Color.Black
-		Me.RcvStatus3.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvStatus3.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvStatus3.Location = New System.Drawing.Point(300, 151)
 		Me.RcvStatus3.Name = "RcvStatus3"
 		Me.RcvStatus3.Size = New System.Drawing.Size(100, 21)
@@ -724,7 +724,7 @@ Partial Class LSSync
 		Me.XmtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtStatus3.ForeColor = System.Drawing.Color.Black
-		Me.XmtStatus3.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtStatus3.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtStatus3.Location = New System.Drawing.Point(300, 129)
 		Me.XmtStatus3.Name = "XmtStatus3"
 		Me.XmtStatus3.Size = New System.Drawing.Size(100, 21)
@@ -743,7 +743,7 @@ Partial Class LSSync
 		Me.PortMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.PortMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PortMode2.ForeColor = System.Drawing.Color.Black
-		Me.PortMode2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.PortMode2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.PortMode2.ItemHeight = 13
 		Me.PortMode2.Location = New System.Drawing.Point(196, 106)
 		Me.PortMode2.MaxDropDownItems = 15
@@ -764,7 +764,7 @@ Partial Class LSSync
 		Me.RcvStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvStatus2.ForeColor = System.Drawing.Color.Black
-		Me.RcvStatus2.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvStatus2.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvStatus2.Location = New System.Drawing.Point(196, 151)
 		Me.RcvStatus2.Name = "RcvStatus2"
 		Me.RcvStatus2.Size = New System.Drawing.Size(100, 21)
@@ -783,7 +783,7 @@ Partial Class LSSync
 		Me.XmtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtStatus2.ForeColor = System.Drawing.Color.Black
-		Me.XmtStatus2.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtStatus2.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtStatus2.Location = New System.Drawing.Point(196, 129)
 		Me.XmtStatus2.Name = "XmtStatus2"
 		Me.XmtStatus2.Size = New System.Drawing.Size(100, 21)
@@ -802,7 +802,7 @@ Partial Class LSSync
 		Me.PortMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.PortMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PortMode1.ForeColor = System.Drawing.Color.Black
-		Me.PortMode1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.PortMode1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.PortMode1.ItemHeight = 13
 		Me.PortMode1.Location = New System.Drawing.Point(92, 106)
 		Me.PortMode1.MaxDropDownItems = 15
@@ -822,7 +822,7 @@ Partial Class LSSync
 		Me.RcvStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvStatus1.ForeColor = System.Drawing.Color.Black
-		Me.RcvStatus1.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvStatus1.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvStatus1.Location = New System.Drawing.Point(92, 151)
 		Me.RcvStatus1.Name = "RcvStatus1"
 		Me.RcvStatus1.Size = New System.Drawing.Size(100, 21)
@@ -840,7 +840,7 @@ Partial Class LSSync
 		Me.XmtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtStatus1.ForeColor = System.Drawing.Color.Black
-		Me.XmtStatus1.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtStatus1.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtStatus1.Location = New System.Drawing.Point(92, 129)
 		Me.XmtStatus1.Name = "XmtStatus1"
 		Me.XmtStatus1.Size = New System.Drawing.Size(100, 21)
@@ -1076,7 +1076,7 @@ Partial Class LSSync
 		Me.CtrlMode4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.CtrlMode4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CtrlMode4.ForeColor = System.Drawing.Color.Black
-		Me.CtrlMode4.FormatToType = ValrevexComboBox.FormatType.String
+		Me.CtrlMode4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.CtrlMode4.ItemHeight = 13
 		Me.CtrlMode4.Location = New System.Drawing.Point(404, 29)
 		Me.CtrlMode4.MaxDropDownItems = 15
@@ -1096,7 +1096,7 @@ Partial Class LSSync
 		Me.RcvCtrlStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvCtrlStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvCtrlStatus4.ForeColor = System.Drawing.Color.Black
-		Me.RcvCtrlStatus4.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvCtrlStatus4.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvCtrlStatus4.Location = New System.Drawing.Point(404, 73)
 		Me.RcvCtrlStatus4.Name = "RcvCtrlStatus4"
 		Me.RcvCtrlStatus4.Size = New System.Drawing.Size(100, 21)
@@ -1115,7 +1115,7 @@ Partial Class LSSync
 		Me.XmtCtrlStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtCtrlStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtCtrlStatus4.ForeColor = System.Drawing.Color.Black
-		Me.XmtCtrlStatus4.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtCtrlStatus4.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtCtrlStatus4.Location = New System.Drawing.Point(404, 51)
 		Me.XmtCtrlStatus4.Name = "XmtCtrlStatus4"
 		Me.XmtCtrlStatus4.Size = New System.Drawing.Size(100, 21)
@@ -1144,7 +1144,7 @@ Partial Class LSSync
 		Me.CtrlMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.CtrlMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CtrlMode3.ForeColor = System.Drawing.Color.Black
-		Me.CtrlMode3.FormatToType = ValrevexComboBox.FormatType.String
+		Me.CtrlMode3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.CtrlMode3.ItemHeight = 13
 		Me.CtrlMode3.Location = New System.Drawing.Point(300, 29)
 		Me.CtrlMode3.MaxDropDownItems = 15
@@ -1164,7 +1164,7 @@ Partial Class LSSync
 		Me.RcvCtrlStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvCtrlStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvCtrlStatus3.ForeColor = System.Drawing.Color.Black
-		Me.RcvCtrlStatus3.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvCtrlStatus3.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvCtrlStatus3.Location = New System.Drawing.Point(300, 73)
 		Me.RcvCtrlStatus3.Name = "RcvCtrlStatus3"
 		Me.RcvCtrlStatus3.Size = New System.Drawing.Size(100, 21)
@@ -1183,7 +1183,7 @@ Partial Class LSSync
 		Me.XmtCtrlStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtCtrlStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtCtrlStatus3.ForeColor = System.Drawing.Color.Black
-		Me.XmtCtrlStatus3.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtCtrlStatus3.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtCtrlStatus3.Location = New System.Drawing.Point(300, 51)
 		Me.XmtCtrlStatus3.Name = "XmtCtrlStatus3"
 		Me.XmtCtrlStatus3.Size = New System.Drawing.Size(100, 21)
@@ -1212,7 +1212,7 @@ Partial Class LSSync
 		Me.CtrlMode2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.CtrlMode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CtrlMode2.ForeColor = System.Drawing.Color.Black
-		Me.CtrlMode2.FormatToType = ValrevexComboBox.FormatType.String
+		Me.CtrlMode2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.CtrlMode2.ItemHeight = 13
 		Me.CtrlMode2.Location = New System.Drawing.Point(196, 29)
 		Me.CtrlMode2.MaxDropDownItems = 15
@@ -1232,7 +1232,7 @@ Partial Class LSSync
 		Me.RcvCtrlStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvCtrlStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvCtrlStatus2.ForeColor = System.Drawing.Color.Black
-		Me.RcvCtrlStatus2.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvCtrlStatus2.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvCtrlStatus2.Location = New System.Drawing.Point(196, 73)
 		Me.RcvCtrlStatus2.Name = "RcvCtrlStatus2"
 		Me.RcvCtrlStatus2.Size = New System.Drawing.Size(100, 21)
@@ -1251,7 +1251,7 @@ Partial Class LSSync
 		Me.XmtCtrlStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtCtrlStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtCtrlStatus2.ForeColor = System.Drawing.Color.Black
-		Me.XmtCtrlStatus2.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtCtrlStatus2.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtCtrlStatus2.Location = New System.Drawing.Point(196, 51)
 		Me.XmtCtrlStatus2.Name = "XmtCtrlStatus2"
 		Me.XmtCtrlStatus2.Size = New System.Drawing.Size(100, 21)
@@ -1270,7 +1270,7 @@ Partial Class LSSync
 		Me.CtrlMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.CtrlMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CtrlMode1.ForeColor = System.Drawing.Color.Black
-		Me.CtrlMode1.FormatToType = ValrevexComboBox.FormatType.String
+		Me.CtrlMode1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.CtrlMode1.ItemHeight = 13
 		Me.CtrlMode1.Location = New System.Drawing.Point(92, 29)
 		Me.CtrlMode1.MaxDropDownItems = 15
@@ -1290,7 +1290,7 @@ Partial Class LSSync
 		Me.RcvCtrlStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.RcvCtrlStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RcvCtrlStatus1.ForeColor = System.Drawing.Color.Black
-		Me.RcvCtrlStatus1.FormatToType = ValrevexLabel.FormatType.String
+		Me.RcvCtrlStatus1.FormatToType = ValrevexLabel.FormatType.None
 		Me.RcvCtrlStatus1.Location = New System.Drawing.Point(92, 73)
 		Me.RcvCtrlStatus1.Name = "RcvCtrlStatus1"
 		Me.RcvCtrlStatus1.Size = New System.Drawing.Size(100, 21)
@@ -1308,7 +1308,7 @@ Partial Class LSSync
 		Me.XmtCtrlStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.XmtCtrlStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.XmtCtrlStatus1.ForeColor = System.Drawing.Color.Black
-		Me.XmtCtrlStatus1.FormatToType = ValrevexLabel.FormatType.String
+		Me.XmtCtrlStatus1.FormatToType = ValrevexLabel.FormatType.None
 		Me.XmtCtrlStatus1.Location = New System.Drawing.Point(92, 51)
 		Me.XmtCtrlStatus1.Name = "XmtCtrlStatus1"
 		Me.XmtCtrlStatus1.Size = New System.Drawing.Size(100, 21)
@@ -1389,7 +1389,7 @@ Partial Class LSSync
 		Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-		Me.GenStatusEnabled.FormatToType = ValrevexComboBox.FormatType.String
+		Me.GenStatusEnabled.FormatToType = ValrevexComboBox.FormatType.None
 		Me.GenStatusEnabled.ItemHeight = 13
 		Me.GenStatusEnabled.Location = New System.Drawing.Point(109, 18)
 		Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -1441,7 +1441,7 @@ Partial Class LSSync
 		Me.PrbsCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PrbsCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PrbsCount.ForeColor = System.Drawing.Color.Black
-		Me.PrbsCount.FormatToType = ValrevexLabel.FormatType.String
+		Me.PrbsCount.FormatToType = ValrevexLabel.FormatType.None
 		Me.PrbsCount.Location = New System.Drawing.Point(109, 66)
 		Me.PrbsCount.Name = "PrbsCount"
 		Me.PrbsCount.Size = New System.Drawing.Size(120, 21)
@@ -1471,7 +1471,7 @@ Partial Class LSSync
 		Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-		Me.AnalyzerMode.FormatToType = ValrevexComboBox.FormatType.String
+		Me.AnalyzerMode.FormatToType = ValrevexComboBox.FormatType.None
 		Me.AnalyzerMode.ItemHeight = 13
 		Me.AnalyzerMode.Location = New System.Drawing.Point(109, 42)
 		Me.AnalyzerMode.MaxDropDownItems = 15

@@ -122,7 +122,7 @@ Partial Class ORDW
         Me.Channel.BackColor = System.Drawing.SystemColors.Window
         Me.Channel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel.ForeColor = System.Drawing.Color.Black
-        Me.Channel.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Channel.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel.Location = New System.Drawing.Point(140, 22)
         Me.Channel.MaxDropDownItems = 10
         Me.Channel.Name = "Channel"
@@ -171,7 +171,7 @@ Partial Class ORDW
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Int
         Me.ValrevexLabel1.Location = New System.Drawing.Point(190, 72)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(58, 21)
@@ -188,7 +188,7 @@ Partial Class ORDW
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.Int
         Me.ValrevexLabel2.Location = New System.Drawing.Point(128, 72)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(58, 21)
@@ -217,7 +217,7 @@ Partial Class ORDW
         Me.M_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.M_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.M_Status.ForeColor = System.Drawing.Color.Black
-        Me.M_Status.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.M_Status.FormatToType = valrevexLabel.FormatType.Int
         Me.M_Status.Location = New System.Drawing.Point(128, 48)
         Me.M_Status.Name = "M_Status"
         Me.M_Status.Size = New System.Drawing.Size(120, 21)
@@ -234,7 +234,7 @@ Partial Class ORDW
         Me.E_Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E_Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E_Status.ForeColor = System.Drawing.Color.Black
-        Me.E_Status.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.E_Status.FormatToType = valrevexLabel.FormatType.Int
         Me.E_Status.Location = New System.Drawing.Point(128, 24)
         Me.E_Status.Name = "E_Status"
         Me.E_Status.Size = New System.Drawing.Size(120, 21)
@@ -299,7 +299,7 @@ Partial Class ORDW
         Me.Loopback.BackColor = System.Drawing.SystemColors.Window
         Me.Loopback.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback.ForeColor = System.Drawing.Color.Black
-        Me.Loopback.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Loopback.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback.Location = New System.Drawing.Point(168, 24)
         Me.Loopback.MaxDropDownItems = 10
         Me.Loopback.Name = "Loopback"
@@ -359,7 +359,7 @@ Partial Class ORDW
         Me.Access.BackColor = System.Drawing.SystemColors.Window
         Me.Access.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Access.ForeColor = System.Drawing.Color.Black
-        Me.Access.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Access.FormatToType = valrevexComboBox.FormatType.None
         Me.Access.Location = New System.Drawing.Point(140, 24)
         Me.Access.MaxDropDownItems = 10
         Me.Access.Name = "Access"
@@ -409,7 +409,7 @@ Partial Class ORDW
         Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.Int
         Me.ValrevexLabel3.Location = New System.Drawing.Point(168, 29)
         Me.ValrevexLabel3.Name = "ValrevexLabel3"
         Me.ValrevexLabel3.Size = New System.Drawing.Size(80, 21)
@@ -426,7 +426,7 @@ Partial Class ORDW
         Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.Dezimal
+        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.Int
         Me.ValrevexLabel4.Location = New System.Drawing.Point(168, 53)
         Me.ValrevexLabel4.Name = "ValrevexLabel4"
         Me.ValrevexLabel4.Size = New System.Drawing.Size(80, 21)
@@ -544,7 +544,7 @@ Partial Class ORDW
         Me.RcvAddress.BackColor = System.Drawing.SystemColors.Window
         Me.RcvAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvAddress.ForeColor = System.Drawing.Color.Black
-        Me.RcvAddress.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RcvAddress.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvAddress.Location = New System.Drawing.Point(140, 48)
         Me.RcvAddress.MaxDropDownItems = 15
         Me.RcvAddress.Name = "RcvAddress"
@@ -563,7 +563,7 @@ Partial Class ORDW
         Me.XmtAddress.BackColor = System.Drawing.SystemColors.Window
         Me.XmtAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtAddress.ForeColor = System.Drawing.Color.Black
-        Me.XmtAddress.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XmtAddress.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtAddress.Location = New System.Drawing.Point(140, 24)
         Me.XmtAddress.MaxDropDownItems = 15
         Me.XmtAddress.Name = "XmtAddress"
@@ -621,7 +621,7 @@ Partial Class ORDW
         Me.Battery.BackColor = System.Drawing.SystemColors.Window
         Me.Battery.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Battery.ForeColor = System.Drawing.Color.Black
-        Me.Battery.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Battery.FormatToType = valrevexComboBox.FormatType.None
         Me.Battery.Location = New System.Drawing.Point(140, 24)
         Me.Battery.MaxDropDownItems = 10
         Me.Battery.Name = "Battery"

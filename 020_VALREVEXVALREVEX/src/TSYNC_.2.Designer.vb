@@ -4,6 +4,9 @@ Imports valrevexObjects
 Partial Public Class TSYNC_
     Inherits UnitBaseControl
 
+    ' The allowed tags and values of ShelfForceSource's datapoint, read by Unit and used by ShelfForceSource_DropDown.
+    Private m_ForceSourceTags As Byte()
+    Private m_ForceSourceValues As String()
     Friend WithEvents lblSSMtoR As valrevexObjects.valrevexHeader
     Friend WithEvents SSMtoL As ValrevexControls.valrevexLabel
     Friend WithEvents lblSSMtoL As valrevexObjects.valrevexHeader

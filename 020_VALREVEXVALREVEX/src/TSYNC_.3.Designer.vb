@@ -333,7 +333,7 @@ Partial Class TSYNC_
         Me.ForceSSMB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceSSMB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceSSMB.ForeColor = System.Drawing.Color.Black
-        Me.ForceSSMB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceSSMB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceSSMB.ItemHeight = 13
         Me.ForceSSMB.Location = New System.Drawing.Point(288, 52)
         Me.ForceSSMB.MaxDropDownItems = 15
@@ -353,7 +353,7 @@ Partial Class TSYNC_
         Me.ForceSSMA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceSSMA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceSSMA.ForeColor = System.Drawing.Color.Black
-        Me.ForceSSMA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ForceSSMA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceSSMA.ItemHeight = 13
         Me.ForceSSMA.Location = New System.Drawing.Point(288, 30)
         Me.ForceSSMA.MaxDropDownItems = 15
@@ -373,7 +373,7 @@ Partial Class TSYNC_
         Me.PriorityB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityB.ForeColor = System.Drawing.Color.Black
-        Me.PriorityB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.PriorityB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityB.ItemHeight = 13
         Me.PriorityB.Location = New System.Drawing.Point(160, 52)
         Me.PriorityB.MaxDropDownItems = 15
@@ -393,7 +393,7 @@ Partial Class TSYNC_
         Me.PriorityA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityA.ForeColor = System.Drawing.Color.Black
-        Me.PriorityA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.PriorityA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityA.ItemHeight = 13
         Me.PriorityA.Location = New System.Drawing.Point(160, 30)
         Me.PriorityA.MaxDropDownItems = 15
@@ -413,7 +413,7 @@ Partial Class TSYNC_
         Me.TypeLineRight.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeLineRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeLineRight.ForeColor = System.Drawing.Color.Black
-        Me.TypeLineRight.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.TypeLineRight.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TypeLineRight.ItemHeight = 13
         Me.TypeLineRight.Location = New System.Drawing.Point(48, 96)
         Me.TypeLineRight.MaxDropDownItems = 15
@@ -433,7 +433,7 @@ Partial Class TSYNC_
         Me.TypeLineLeft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeLineLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeLineLeft.ForeColor = System.Drawing.Color.Black
-        Me.TypeLineLeft.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.TypeLineLeft.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TypeLineLeft.ItemHeight = 13
         Me.TypeLineLeft.Location = New System.Drawing.Point(48, 74)
         Me.TypeLineLeft.MaxDropDownItems = 15
@@ -453,7 +453,7 @@ Partial Class TSYNC_
         Me.TypeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeB.ForeColor = System.Drawing.Color.Black
-        Me.TypeB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.TypeB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TypeB.ItemHeight = 13
         Me.TypeB.Location = New System.Drawing.Point(48, 52)
         Me.TypeB.MaxDropDownItems = 15
@@ -473,7 +473,7 @@ Partial Class TSYNC_
         Me.TypeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeA.ForeColor = System.Drawing.Color.Black
-        Me.TypeA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.TypeA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TypeA.ItemHeight = 13
         Me.TypeA.Location = New System.Drawing.Point(48, 30)
         Me.TypeA.MaxDropDownItems = 15
@@ -493,7 +493,7 @@ Partial Class TSYNC_
         Me.StatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusA.ForeColor = System.Drawing.Color.Black
-        Me.StatusA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusA.Location = New System.Drawing.Point(376, 30)
         Me.StatusA.Name = "StatusA"
         Me.StatusA.Size = New System.Drawing.Size(96, 21)
@@ -511,7 +511,7 @@ Partial Class TSYNC_
         Me.StatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusB.ForeColor = System.Drawing.Color.Black
-        Me.StatusB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusB.Location = New System.Drawing.Point(376, 52)
         Me.StatusB.Name = "StatusB"
         Me.StatusB.Size = New System.Drawing.Size(96, 21)
@@ -529,7 +529,7 @@ Partial Class TSYNC_
         Me.StatusLineR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusLineR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusLineR.ForeColor = System.Drawing.Color.Black
-        Me.StatusLineR.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusLineR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusLineR.Location = New System.Drawing.Point(376, 96)
         Me.StatusLineR.Name = "StatusLineR"
         Me.StatusLineR.Size = New System.Drawing.Size(96, 21)
@@ -547,7 +547,7 @@ Partial Class TSYNC_
         Me.StatusLineL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusLineL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusLineL.ForeColor = System.Drawing.Color.Black
-        Me.StatusLineL.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusLineL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusLineL.Location = New System.Drawing.Point(376, 74)
         Me.StatusLineL.Name = "StatusLineL"
         Me.StatusLineL.Size = New System.Drawing.Size(96, 21)
@@ -625,7 +625,7 @@ Partial Class TSYNC_
         Me.SSMA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMA.ForeColor = System.Drawing.Color.Black
-        Me.SSMA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMA.Location = New System.Drawing.Point(206, 30)
         Me.SSMA.Name = "SSMA"
         Me.SSMA.Size = New System.Drawing.Size(80, 21)
@@ -655,7 +655,7 @@ Partial Class TSYNC_
         Me.SSMB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMB.ForeColor = System.Drawing.Color.Black
-        Me.SSMB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMB.Location = New System.Drawing.Point(206, 52)
         Me.SSMB.Name = "SSMB"
         Me.SSMB.Size = New System.Drawing.Size(80, 21)
@@ -685,7 +685,7 @@ Partial Class TSYNC_
         Me.SSMLineR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMLineR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMLineR.ForeColor = System.Drawing.Color.Black
-        Me.SSMLineR.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMLineR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMLineR.Location = New System.Drawing.Point(206, 96)
         Me.SSMLineR.Name = "SSMLineR"
         Me.SSMLineR.Size = New System.Drawing.Size(80, 21)
@@ -703,7 +703,7 @@ Partial Class TSYNC_
         Me.SSMLineL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMLineL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMLineL.ForeColor = System.Drawing.Color.Black
-        Me.SSMLineL.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMLineL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMLineL.Location = New System.Drawing.Point(206, 74)
         Me.SSMLineL.Name = "SSMLineL"
         Me.SSMLineL.Size = New System.Drawing.Size(80, 21)
@@ -783,7 +783,7 @@ Partial Class TSYNC_
         Me.ShelfClockStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClockStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClockStatus.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClockStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ShelfClockStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ShelfClockStatus.Location = New System.Drawing.Point(112, 24)
         Me.ShelfClockStatus.Name = "ShelfClockStatus"
         Me.ShelfClockStatus.Size = New System.Drawing.Size(176, 21)
@@ -830,7 +830,7 @@ Partial Class TSYNC_
         Me.ShelfForceSource.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ShelfForceSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfForceSource.ForeColor = System.Drawing.Color.Black
-        Me.ShelfForceSource.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.ShelfForceSource.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ShelfForceSource.ItemHeight = 13
         Me.ShelfForceSource.Location = New System.Drawing.Point(16, 72)
         Me.ShelfForceSource.MaxDropDownItems = 15
@@ -850,7 +850,7 @@ Partial Class TSYNC_
         Me.SSMtoR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMtoR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMtoR.ForeColor = System.Drawing.Color.Black
-        Me.SSMtoR.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMtoR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMtoR.Location = New System.Drawing.Point(388, 80)
         Me.SSMtoR.Name = "SSMtoR"
         Me.SSMtoR.Size = New System.Drawing.Size(84, 21)
@@ -880,7 +880,7 @@ Partial Class TSYNC_
         Me.SSMtoL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMtoL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMtoL.ForeColor = System.Drawing.Color.Black
-        Me.SSMtoL.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMtoL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMtoL.Location = New System.Drawing.Point(388, 56)
         Me.SSMtoL.Name = "SSMtoL"
         Me.SSMtoL.Size = New System.Drawing.Size(84, 21)
@@ -918,7 +918,7 @@ Partial Class TSYNC_
         Me.ShelfFreqOffset.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfFreqOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfFreqOffset.ForeColor = System.Drawing.Color.Black
-        Me.ShelfFreqOffset.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ShelfFreqOffset.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ShelfFreqOffset.Location = New System.Drawing.Point(205, 72)
         Me.ShelfFreqOffset.Name = "ShelfFreqOffset"
         Me.ShelfFreqOffset.Size = New System.Drawing.Size(84, 21)
@@ -936,7 +936,7 @@ Partial Class TSYNC_
         Me.ShelfClockSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClockSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClockSource.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClockSource.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ShelfClockSource.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ShelfClockSource.Location = New System.Drawing.Point(113, 72)
         Me.ShelfClockSource.Name = "ShelfClockSource"
         Me.ShelfClockSource.Size = New System.Drawing.Size(90, 21)
@@ -1025,7 +1025,7 @@ Partial Class TSYNC_
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(98, 65)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(120, 21)
@@ -1043,7 +1043,7 @@ Partial Class TSYNC_
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.Paddleboard.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(98, 42)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(120, 21)
@@ -1061,7 +1061,7 @@ Partial Class TSYNC_
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(98, 19)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(120, 21)
@@ -1127,7 +1127,7 @@ Partial Class TSYNC_
         Me.OperationMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OperationMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OperationMode.ForeColor = System.Drawing.Color.Black
-        Me.OperationMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.OperationMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OperationMode.ItemHeight = 13
         Me.OperationMode.Location = New System.Drawing.Point(144, 20)
         Me.OperationMode.MaxDropDownItems = 15
@@ -1201,7 +1201,7 @@ Partial Class TSYNC_
         Me.TypeBIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeBIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeBIn.ForeColor = System.Drawing.Color.Black
-        Me.TypeBIn.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.TypeBIn.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TypeBIn.Location = New System.Drawing.Point(230, 23)
         Me.TypeBIn.Name = "TypeBIn"
         Me.TypeBIn.Size = New System.Drawing.Size(12, 12)
@@ -1220,7 +1220,7 @@ Partial Class TSYNC_
         Me.FormatB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FormatB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormatB.ForeColor = System.Drawing.Color.Black
-        Me.FormatB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.FormatB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FormatB.Location = New System.Drawing.Point(208, 23)
         Me.FormatB.Name = "FormatB"
         Me.FormatB.Size = New System.Drawing.Size(12, 12)
@@ -1239,7 +1239,7 @@ Partial Class TSYNC_
         Me.FormatA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FormatA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormatA.ForeColor = System.Drawing.Color.Black
-        Me.FormatA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.FormatA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FormatA.Location = New System.Drawing.Point(196, 23)
         Me.FormatA.Name = "FormatA"
         Me.FormatA.Size = New System.Drawing.Size(12, 12)
@@ -1258,7 +1258,7 @@ Partial Class TSYNC_
         Me.T4SSMPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4SSMPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4SSMPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4SSMPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.T4SSMPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T4SSMPortB.Location = New System.Drawing.Point(382, 108)
         Me.T4SSMPortB.Name = "T4SSMPortB"
         Me.T4SSMPortB.Size = New System.Drawing.Size(80, 21)
@@ -1276,7 +1276,7 @@ Partial Class TSYNC_
         Me.T4SSMPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4SSMPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4SSMPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4SSMPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.T4SSMPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T4SSMPortA.Location = New System.Drawing.Point(382, 84)
         Me.T4SSMPortA.Name = "T4SSMPortA"
         Me.T4SSMPortA.Size = New System.Drawing.Size(80, 21)
@@ -1294,7 +1294,7 @@ Partial Class TSYNC_
         Me.T4ForceSSMPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4ForceSSMPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4ForceSSMPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4ForceSSMPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4ForceSSMPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4ForceSSMPortA.ItemHeight = 13
         Me.T4ForceSSMPortA.Location = New System.Drawing.Point(292, 84)
         Me.T4ForceSSMPortA.MaxDropDownItems = 15
@@ -1314,7 +1314,7 @@ Partial Class TSYNC_
         Me.T4ForceSSMPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4ForceSSMPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4ForceSSMPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4ForceSSMPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4ForceSSMPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4ForceSSMPortB.ItemHeight = 13
         Me.T4ForceSSMPortB.Location = New System.Drawing.Point(292, 108)
         Me.T4ForceSSMPortB.MaxDropDownItems = 15
@@ -1334,7 +1334,7 @@ Partial Class TSYNC_
         Me.T4PayloadPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4PayloadPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4PayloadPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4PayloadPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4PayloadPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4PayloadPortA.ItemHeight = 13
         Me.T4PayloadPortA.Location = New System.Drawing.Point(188, 84)
         Me.T4PayloadPortA.MaxDropDownItems = 15
@@ -1354,7 +1354,7 @@ Partial Class TSYNC_
         Me.T4PayloadPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4PayloadPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4PayloadPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4PayloadPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4PayloadPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4PayloadPortB.ItemHeight = 13
         Me.T4PayloadPortB.Location = New System.Drawing.Point(188, 108)
         Me.T4PayloadPortB.MaxDropDownItems = 15
@@ -1413,7 +1413,7 @@ Partial Class TSYNC_
         Me.T4Source.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4Source.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4Source.ForeColor = System.Drawing.Color.Black
-        Me.T4Source.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4Source.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4Source.ItemHeight = 13
         Me.T4Source.Location = New System.Drawing.Point(64, 26)
         Me.T4Source.MaxDropDownItems = 15
@@ -1433,7 +1433,7 @@ Partial Class TSYNC_
         Me.T4TypePortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4TypePortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortA.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4TypePortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4TypePortA.ItemHeight = 13
         Me.T4TypePortA.Location = New System.Drawing.Point(40, 84)
         Me.T4TypePortA.MaxDropDownItems = 15
@@ -1453,7 +1453,7 @@ Partial Class TSYNC_
         Me.T4TypePortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4TypePortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortB.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.T4TypePortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.T4TypePortB.ItemHeight = 13
         Me.T4TypePortB.Location = New System.Drawing.Point(40, 108)
         Me.T4TypePortB.MaxDropDownItems = 15
@@ -1537,7 +1537,7 @@ Partial Class TSYNC_
         Me.CoutEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CoutEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CoutEnabled.ForeColor = System.Drawing.Color.Black
-        Me.CoutEnabled.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.CoutEnabled.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.CoutEnabled.ItemHeight = 13
         Me.CoutEnabled.Location = New System.Drawing.Point(40, 64)
         Me.CoutEnabled.MaxDropDownItems = 15
@@ -1567,7 +1567,7 @@ Partial Class TSYNC_
         Me.TieSSM.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieSSM.ForeColor = System.Drawing.Color.Black
-        Me.TieSSM.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.TieSSM.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TieSSM.Location = New System.Drawing.Point(292, 64)
         Me.TieSSM.Name = "TieSSM"
         Me.TieSSM.Size = New System.Drawing.Size(86, 21)
@@ -1585,7 +1585,7 @@ Partial Class TSYNC_
         Me.TieForceSSM.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TieForceSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieForceSSM.ForeColor = System.Drawing.Color.Black
-        Me.TieForceSSM.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.TieForceSSM.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TieForceSSM.ItemHeight = 13
         Me.TieForceSSM.Location = New System.Drawing.Point(188, 64)
         Me.TieForceSSM.MaxDropDownItems = 15
@@ -1707,7 +1707,7 @@ Partial Class TSYNC_
         Me.PortAOutType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortAOutType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortAOutType.ForeColor = System.Drawing.Color.Black
-        Me.PortAOutType.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.PortAOutType.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PortAOutType.Location = New System.Drawing.Point(176, 136)
         Me.PortAOutType.Name = "PortAOutType"
         Me.PortAOutType.Size = New System.Drawing.Size(12, 12)
@@ -1726,7 +1726,7 @@ Partial Class TSYNC_
         Me.PortBOutType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortBOutType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortBOutType.ForeColor = System.Drawing.Color.Black
-        Me.PortBOutType.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.PortBOutType.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PortBOutType.Location = New System.Drawing.Point(440, 136)
         Me.PortBOutType.Name = "PortBOutType"
         Me.PortBOutType.Size = New System.Drawing.Size(12, 12)
@@ -1745,7 +1745,7 @@ Partial Class TSYNC_
         Me.PortAType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortAType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortAType.ForeColor = System.Drawing.Color.Black
-        Me.PortAType.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.PortAType.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PortAType.Location = New System.Drawing.Point(160, 136)
         Me.PortAType.Name = "PortAType"
         Me.PortAType.Size = New System.Drawing.Size(12, 12)
@@ -1764,7 +1764,7 @@ Partial Class TSYNC_
         Me.PortBType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortBType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortBType.ForeColor = System.Drawing.Color.Black
-        Me.PortBType.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.PortBType.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PortBType.Location = New System.Drawing.Point(424, 136)
         Me.PortBType.Name = "PortBType"
         Me.PortBType.Size = New System.Drawing.Size(12, 12)
@@ -1783,7 +1783,7 @@ Partial Class TSYNC_
         Me.T4TypePortAhidden.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4TypePortAhidden.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortAhidden.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortAhidden.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.T4TypePortAhidden.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T4TypePortAhidden.Location = New System.Drawing.Point(335, 360)
         Me.T4TypePortAhidden.Name = "T4TypePortAhidden"
         Me.T4TypePortAhidden.Size = New System.Drawing.Size(96, 21)
@@ -1802,7 +1802,7 @@ Partial Class TSYNC_
         Me.T4TypePortBhidden.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4TypePortBhidden.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortBhidden.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortBhidden.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.T4TypePortBhidden.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.T4TypePortBhidden.Location = New System.Drawing.Point(226, 360)
         Me.T4TypePortBhidden.Name = "T4TypePortBhidden"
         Me.T4TypePortBhidden.Size = New System.Drawing.Size(96, 21)
@@ -1839,7 +1839,7 @@ Partial Class TSYNC_
         Me.StatusPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusPortA.ForeColor = System.Drawing.Color.Black
-        Me.StatusPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusPortA.Location = New System.Drawing.Point(160, 251)
         Me.StatusPortA.Name = "StatusPortA"
         Me.StatusPortA.Size = New System.Drawing.Size(128, 21)
@@ -1857,7 +1857,7 @@ Partial Class TSYNC_
         Me.StatusPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusPortB.ForeColor = System.Drawing.Color.Black
-        Me.StatusPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.StatusPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusPortB.Location = New System.Drawing.Point(320, 251)
         Me.StatusPortB.Name = "StatusPortB"
         Me.StatusPortB.Size = New System.Drawing.Size(128, 21)
@@ -1875,7 +1875,7 @@ Partial Class TSYNC_
         Me.CViolationsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CViolationsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CViolationsPortB.ForeColor = System.Drawing.Color.Black
-        Me.CViolationsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CViolationsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CViolationsPortB.Location = New System.Drawing.Point(320, 155)
         Me.CViolationsPortB.Name = "CViolationsPortB"
         Me.CViolationsPortB.Size = New System.Drawing.Size(128, 21)
@@ -1893,7 +1893,7 @@ Partial Class TSYNC_
         Me.CViolationsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CViolationsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CViolationsPortA.ForeColor = System.Drawing.Color.Black
-        Me.CViolationsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.CViolationsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CViolationsPortA.Location = New System.Drawing.Point(160, 155)
         Me.CViolationsPortA.Name = "CViolationsPortA"
         Me.CViolationsPortA.Size = New System.Drawing.Size(128, 21)
@@ -1911,7 +1911,7 @@ Partial Class TSYNC_
         Me.SaBitPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SaBitPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SaBitPortB.ForeColor = System.Drawing.Color.Black
-        Me.SaBitPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.SaBitPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SaBitPortB.ItemHeight = 13
         Me.SaBitPortB.Location = New System.Drawing.Point(320, 87)
         Me.SaBitPortB.MaxDropDownItems = 15
@@ -1931,7 +1931,7 @@ Partial Class TSYNC_
         Me.FrameFormatPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameFormatPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameFormatPortB.ForeColor = System.Drawing.Color.Black
-        Me.FrameFormatPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.FrameFormatPortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.FrameFormatPortB.ItemHeight = 13
         Me.FrameFormatPortB.Location = New System.Drawing.Point(320, 39)
         Me.FrameFormatPortB.MaxDropDownItems = 15
@@ -1951,7 +1951,7 @@ Partial Class TSYNC_
         Me.LineCodePortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodePortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodePortB.ForeColor = System.Drawing.Color.Black
-        Me.LineCodePortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LineCodePortB.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCodePortB.ItemHeight = 13
         Me.LineCodePortB.Location = New System.Drawing.Point(320, 63)
         Me.LineCodePortB.MaxDropDownItems = 15
@@ -1971,7 +1971,7 @@ Partial Class TSYNC_
         Me.SaBitPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SaBitPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SaBitPortA.ForeColor = System.Drawing.Color.Black
-        Me.SaBitPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.SaBitPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SaBitPortA.ItemHeight = 13
         Me.SaBitPortA.Location = New System.Drawing.Point(160, 87)
         Me.SaBitPortA.MaxDropDownItems = 15
@@ -1991,7 +1991,7 @@ Partial Class TSYNC_
         Me.FrameFormatPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameFormatPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameFormatPortA.ForeColor = System.Drawing.Color.Black
-        Me.FrameFormatPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.FrameFormatPortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.FrameFormatPortA.ItemHeight = 13
         Me.FrameFormatPortA.Location = New System.Drawing.Point(160, 39)
         Me.FrameFormatPortA.MaxDropDownItems = 15
@@ -2011,7 +2011,7 @@ Partial Class TSYNC_
         Me.LineCodePortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodePortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodePortA.ForeColor = System.Drawing.Color.Black
-        Me.LineCodePortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.AsText
+        Me.LineCodePortA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LineCodePortA.ItemHeight = 13
         Me.LineCodePortA.Location = New System.Drawing.Point(160, 63)
         Me.LineCodePortA.MaxDropDownItems = 15
@@ -2031,7 +2031,7 @@ Partial Class TSYNC_
         Me.FASErrorsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FASErrorsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FASErrorsPortB.ForeColor = System.Drawing.Color.Black
-        Me.FASErrorsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.FASErrorsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FASErrorsPortB.Location = New System.Drawing.Point(320, 203)
         Me.FASErrorsPortB.Name = "FASErrorsPortB"
         Me.FASErrorsPortB.Size = New System.Drawing.Size(128, 21)
@@ -2049,7 +2049,7 @@ Partial Class TSYNC_
         Me.BPViolationsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BPViolationsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BPViolationsPortB.ForeColor = System.Drawing.Color.Black
-        Me.BPViolationsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.BPViolationsPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BPViolationsPortB.Location = New System.Drawing.Point(320, 179)
         Me.BPViolationsPortB.Name = "BPViolationsPortB"
         Me.BPViolationsPortB.Size = New System.Drawing.Size(128, 21)
@@ -2067,7 +2067,7 @@ Partial Class TSYNC_
         Me.SSMinPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMinPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMinPortB.ForeColor = System.Drawing.Color.Black
-        Me.SSMinPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMinPortB.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMinPortB.Location = New System.Drawing.Point(320, 111)
         Me.SSMinPortB.Name = "SSMinPortB"
         Me.SSMinPortB.Size = New System.Drawing.Size(128, 21)
@@ -2105,7 +2105,7 @@ Partial Class TSYNC_
         Me.FASErrorsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FASErrorsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FASErrorsPortA.ForeColor = System.Drawing.Color.Black
-        Me.FASErrorsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.FASErrorsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FASErrorsPortA.Location = New System.Drawing.Point(160, 203)
         Me.FASErrorsPortA.Name = "FASErrorsPortA"
         Me.FASErrorsPortA.Size = New System.Drawing.Size(128, 21)
@@ -2123,7 +2123,7 @@ Partial Class TSYNC_
         Me.BPViolationsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BPViolationsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BPViolationsPortA.ForeColor = System.Drawing.Color.Black
-        Me.BPViolationsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.BPViolationsPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.BPViolationsPortA.Location = New System.Drawing.Point(160, 179)
         Me.BPViolationsPortA.Name = "BPViolationsPortA"
         Me.BPViolationsPortA.Size = New System.Drawing.Size(128, 21)
@@ -2141,7 +2141,7 @@ Partial Class TSYNC_
         Me.SSMinPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMinPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMinPortA.ForeColor = System.Drawing.Color.Black
-        Me.SSMinPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SSMinPortA.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SSMinPortA.Location = New System.Drawing.Point(160, 111)
         Me.SSMinPortA.Name = "SSMinPortA"
         Me.SSMinPortA.Size = New System.Drawing.Size(128, 21)

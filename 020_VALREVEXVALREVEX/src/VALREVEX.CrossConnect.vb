@@ -565,7 +565,7 @@ Partial Public Class CDAXold
         Me.TimingSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
-        Me.TimingSource.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.TimingSource.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TimingSource.Location = New System.Drawing.Point(51, 35)
         Me.TimingSource.Name = "TimingSource"
         Me.TimingSource.Size = New System.Drawing.Size(96, 21)
@@ -610,7 +610,7 @@ Partial Public Class CDAXold
         Me.TimingMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimingMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingMode.ForeColor = System.Drawing.Color.Black
-        Me.TimingMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.TimingMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TimingMode.ItemHeight = 13
         Me.TimingMode.Location = New System.Drawing.Point(51, 15)
         Me.TimingMode.MaxDropDownItems = 20
@@ -688,7 +688,7 @@ Partial Public Class CDAXold
         Me.ModeP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModeP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeP.ForeColor = System.Drawing.Color.Black
-        Me.ModeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.ModeP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ModeP.Location = New System.Drawing.Point(430, 22)
         Me.ModeP.Name = "ModeP"
         Me.ModeP.Size = New System.Drawing.Size(104, 18)
@@ -707,7 +707,7 @@ Partial Public Class CDAXold
         Me.ModeQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModeQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeQ.ForeColor = System.Drawing.Color.Black
-        Me.ModeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.ModeQ.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ModeQ.Location = New System.Drawing.Point(320, 22)
         Me.ModeQ.Name = "ModeQ"
         Me.ModeQ.Size = New System.Drawing.Size(104, 18)
@@ -726,7 +726,7 @@ Partial Public Class CDAXold
         Me.ModeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeR.ForeColor = System.Drawing.Color.Black
-        Me.ModeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.ModeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ModeR.Location = New System.Drawing.Point(210, 22)
         Me.ModeR.Name = "ModeR"
         Me.ModeR.Size = New System.Drawing.Size(104, 18)
@@ -745,7 +745,7 @@ Partial Public Class CDAXold
         Me.ModeS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModeS.ForeColor = System.Drawing.Color.Black
-        Me.ModeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.ModeS.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ModeS.Location = New System.Drawing.Point(100, 22)
         Me.ModeS.Name = "ModeS"
         Me.ModeS.Size = New System.Drawing.Size(104, 18)
@@ -775,7 +775,7 @@ Partial Public Class CDAXold
         Me.PriorityP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityP.ForeColor = System.Drawing.Color.Black
-        Me.PriorityP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.PriorityP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityP.ItemHeight = 13
         Me.PriorityP.Location = New System.Drawing.Point(430, 76)
         Me.PriorityP.MaxDropDownItems = 15
@@ -799,7 +799,7 @@ Partial Public Class CDAXold
         Me.PriorityQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityQ.ForeColor = System.Drawing.Color.Black
-        Me.PriorityQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.PriorityQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityQ.ItemHeight = 13
         Me.PriorityQ.Location = New System.Drawing.Point(320, 76)
         Me.PriorityQ.MaxDropDownItems = 15
@@ -823,7 +823,7 @@ Partial Public Class CDAXold
         Me.PriorityR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityR.ForeColor = System.Drawing.Color.Black
-        Me.PriorityR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.PriorityR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityR.ItemHeight = 13
         Me.PriorityR.Location = New System.Drawing.Point(210, 76)
         Me.PriorityR.MaxDropDownItems = 15
@@ -847,7 +847,7 @@ Partial Public Class CDAXold
         Me.PriorityS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityS.ForeColor = System.Drawing.Color.Black
-        Me.PriorityS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.PriorityS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.PriorityS.ItemHeight = 13
         Me.PriorityS.Location = New System.Drawing.Point(100, 76)
         Me.PriorityS.MaxDropDownItems = 15
@@ -870,7 +870,7 @@ Partial Public Class CDAXold
         Me.SoyP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyP.ForeColor = System.Drawing.Color.Black
-        Me.SoyP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.SoyP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyP.Location = New System.Drawing.Point(430, 118)
         Me.SoyP.Name = "SoyP"
         Me.SoyP.Size = New System.Drawing.Size(104, 21)
@@ -892,7 +892,7 @@ Partial Public Class CDAXold
         Me.SoyQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyQ.ForeColor = System.Drawing.Color.Black
-        Me.SoyQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.SoyQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyQ.Location = New System.Drawing.Point(320, 118)
         Me.SoyQ.Name = "SoyQ"
         Me.SoyQ.Size = New System.Drawing.Size(104, 21)
@@ -914,7 +914,7 @@ Partial Public Class CDAXold
         Me.SoyR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyR.ForeColor = System.Drawing.Color.Black
-        Me.SoyR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.SoyR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyR.Location = New System.Drawing.Point(210, 118)
         Me.SoyR.Name = "SoyR"
         Me.SoyR.Size = New System.Drawing.Size(104, 21)
@@ -936,7 +936,7 @@ Partial Public Class CDAXold
         Me.SoyS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SoyS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SoyS.ForeColor = System.Drawing.Color.Black
-        Me.SoyS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.SoyS.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SoyS.Location = New System.Drawing.Point(100, 118)
         Me.SoyS.Name = "SoyS"
         Me.SoyS.Size = New System.Drawing.Size(104, 21)
@@ -957,7 +957,7 @@ Partial Public Class CDAXold
         Me.ForceP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceP.ForeColor = System.Drawing.Color.Black
-        Me.ForceP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.ForceP.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceP.ItemHeight = 13
         Me.ForceP.Location = New System.Drawing.Point(430, 97)
         Me.ForceP.MaxDropDownItems = 15
@@ -981,7 +981,7 @@ Partial Public Class CDAXold
         Me.ForceQ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceQ.ForeColor = System.Drawing.Color.Black
-        Me.ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.ForceQ.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceQ.ItemHeight = 13
         Me.ForceQ.Location = New System.Drawing.Point(320, 97)
         Me.ForceQ.MaxDropDownItems = 15
@@ -1005,7 +1005,7 @@ Partial Public Class CDAXold
         Me.ForceR.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceR.ForeColor = System.Drawing.Color.Black
-        Me.ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.ForceR.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceR.ItemHeight = 13
         Me.ForceR.Location = New System.Drawing.Point(210, 97)
         Me.ForceR.MaxDropDownItems = 15

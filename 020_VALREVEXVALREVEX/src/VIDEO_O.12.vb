@@ -198,7 +198,8 @@ Partial Public Class VIDEO_O
   End Sub
 
 
-  Private Sub VideoModeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub VideoModeChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles Ntsc.CheckedChanged, Pal.CheckedChanged
     Try
       ' Mode changes before a unit is set are ignored.
       If Unit Is Nothing Then Exit Sub
@@ -225,7 +226,8 @@ Partial Public Class VIDEO_O
   ''' A hidden combo always has its text disabled. A shown one follows the enable combo, where tag 1
   ''' means on and an empty selection counts as off.
   ''' </summary>
-  Private Sub FrameRateBoot_VisibleChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+  Private Sub FrameRateBoot_VisibleChanged(ByVal sender As System.Object, ByVal e As EventArgs) _
+        Handles FrameRateBootNTSC.VisibleChanged, FrameRateBootPAL.VisibleChanged
     Try
       Dim cb As valrevexComboBox = DirectCast(sender, valrevexComboBox)
       'Is the control visible?
@@ -242,7 +244,8 @@ Partial Public Class VIDEO_O
     Catch
     End Try
   End Sub
-  Private Sub FrameRateWanted_VisibleChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+  Private Sub FrameRateWanted_VisibleChanged(ByVal sender As System.Object, ByVal e As EventArgs) _
+        Handles FrameRateWantedNTSC.VisibleChanged, FrameRateWantedPAL.VisibleChanged
     Try
       If Unit Is Nothing Then Exit Sub
       Dim cb As valrevexComboBox = DirectCast(sender, valrevexComboBox)
@@ -265,7 +268,8 @@ Partial Public Class VIDEO_O
   ''' whatever their visibility, and the VisibleChanged handlers re-evaluate them when they are
   ''' shown.
   ''' </summary>
-  Private Sub VideoBootEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub VideoBootEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles VideoBootEnabled.TextChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If VideoBootEnabled.Text = "" Then
@@ -279,7 +283,8 @@ Partial Public Class VIDEO_O
     Catch
     End Try
   End Sub
-  Private Sub VideoWantedEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub VideoWantedEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles VideoWantedEnabled.TextChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If VideoWantedEnabled.Text = "" Then
@@ -293,7 +298,8 @@ Partial Public Class VIDEO_O
     Catch
     End Try
   End Sub
-  Private Sub VideoRemoteEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub VideoRemoteEnabled_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles VideoRemoteEnabled.TextChanged
     Try
       If Unit Is Nothing Then Exit Sub
       ' This one compares the displayed text with "On" instead of reading a value tag.
@@ -305,7 +311,8 @@ Partial Public Class VIDEO_O
     End Try
   End Sub
 
-  Private Sub CC1Left_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub CC1Left_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles CC1Left.TextChanged
     Try
       If Unit Is Nothing Then Exit Sub
       UpdateUnitIDLineLength(CC1, CC1Left.Text)
@@ -313,7 +320,8 @@ Partial Public Class VIDEO_O
     End Try
   End Sub
 
-  Private Sub CC2Left_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub CC2Left_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles CC2Left.TextChanged
     Try
       If Unit Is Nothing Then Exit Sub
       UpdateUnitIDLineLength(CC2, CC2Left.Text)
@@ -500,7 +508,8 @@ Partial Public Class VIDEO_O
   End Function
 
   '-=< Boot >=------------------------------------------------------------------
-  Private Sub BitRateBoot_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub BitRateBoot_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles BitRateBoot.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If BitRateBoot.Text = "" Then Exit Sub
@@ -532,7 +541,8 @@ Partial Public Class VIDEO_O
   ''' Works on the sender cb rather than a fixed combo, so the same handler can serve the NTSC and
   ''' PAL frame-rate combos.
   ''' </summary>
-  Private Sub FrameRateBootNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub FrameRateBootNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles FrameRateBootNTSC.OnCbValueChanged, FrameRateBootPAL.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If BitRateBoot.Text = "" Then Exit Sub
@@ -555,7 +565,8 @@ Partial Public Class VIDEO_O
   ''' The mode changes the allowed ranges, so the frame rate is rechecked through the bit-rate
   ''' handler. The bit rate itself is not clamped here.
   ''' </summary>
-  Private Sub InterlacedBoot_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub InterlacedBoot_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles InterlacedBoot.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       BitRateBoot_OnCbValueChanged(BitRateBoot)
@@ -565,7 +576,8 @@ Partial Public Class VIDEO_O
   End Sub
 
   '-=< Wanted >=----------------------------------------------------------------
-  Private Sub BitRateWanted_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub BitRateWanted_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles BitRateWanted.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If BitRateWanted.Text = "" Then Exit Sub
@@ -591,7 +603,8 @@ Partial Public Class VIDEO_O
     End Try
   End Sub
 
-  Private Sub FrameRateWantedNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub FrameRateWantedNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles FrameRateWantedNTSC.OnCbValueChanged, FrameRateWantedPAL.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       If BitRateWanted.Text = "" Then Exit Sub
@@ -614,7 +627,8 @@ Partial Public Class VIDEO_O
   ''' Same as the boot side: the frame rate is rechecked through the bit-rate handler, and the bit
   ''' rate is not clamped.
   ''' </summary>
-  Private Sub InterlacedWanted_OnCbValueChanged(ByVal cb As valrevexComboBox)
+  Private Sub InterlacedWanted_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles InterlacedWanted.OnCbValueChanged
     Try
       If Unit Is Nothing Then Exit Sub
       BitRateWanted_OnCbValueChanged(BitRateWanted)

@@ -10,7 +10,8 @@ Partial Public Class VIDEO_O
     Inherits UnitBaseControl
 
 #Region "Event Handlers for Audio Tab"
-    Private Sub AudioBoot_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AudioBoot_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AudioBootEnabled.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
 
@@ -30,7 +31,8 @@ Partial Public Class VIDEO_O
         Catch
         End Try
     End Sub
-    Private Sub AudioWanted_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AudioWanted_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AudioWantedEnabled.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
 
@@ -52,7 +54,8 @@ Partial Public Class VIDEO_O
 
 
 #Region "MB Event Handlers for AddressModeChanged"
-    Private Sub AddressModeChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeMB1.TextChanged, AddressModeMB2.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
 
@@ -76,7 +79,8 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "MB Event Handlers for AssignedModeTypeChanged"
-    Private Sub AssignedModeTypeChangedMB1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedMB1(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaMB1.CheckedChanged, rbBroadcastMB1.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             ' 5 is the index of MB1 in AssignedModeChanged.
@@ -84,7 +88,8 @@ Partial Public Class VIDEO_O
         Catch
         End Try
     End Sub
-    Private Sub AssignedModeTypeChangedMB2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedMB2(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaMB2.CheckedChanged, rbBroadcastMB2.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             ' 6 is the index of MB2 in AssignedModeChanged.
@@ -120,7 +125,8 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "MB Event Handlers for Audio Settings - EchoGroup and DynamicGroup"
-    Private Sub grbEcho_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbEchoMB1.VisibleChanged, grbEchoMB2.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim grbEcho As GroupBox = sender
@@ -136,7 +142,8 @@ Partial Public Class VIDEO_O
         Catch
         End Try
     End Sub
-    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicMB1.VisibleChanged, grbDynamicMB2.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim grbDynamic As GroupBox = sender
@@ -156,7 +163,8 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "SB Event Handlers for InterfaceType for SendType Functionality"
-    Private Sub InterfaceTypeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InterfaceTypeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles InterfaceTypeSB1.TextChanged, InterfaceTypeSB2.TextChanged, InterfaceTypeSB3.TextChanged, InterfaceTypeSB4.TextChanged
         ' This guard sits outside any Try, unlike the other handlers, so an exception from the
         ' cast or the name switch below is not swallowed.
         If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
@@ -232,7 +240,8 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "SB Event Handlers for AddressMode Changes."
-    Private Sub AddressModeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.TextChanged, AddressModeCinSB1.TextChanged, AddressModeCoutSB1.TextChanged, AddressModeSB2.TextChanged, AddressModeCinSB2.TextChanged, AddressModeCoutSB2.TextChanged, AddressModeSB3.TextChanged, AddressModeCinSB3.TextChanged, AddressModeCoutSB3.TextChanged, AddressModeSB4.TextChanged, AddressModeCinSB4.TextChanged, AddressModeCoutSB4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim cbAddressMode As valrevexComboBox = sender
@@ -257,7 +266,8 @@ Partial Public Class VIDEO_O
         End Try
 
     End Sub
-    Private Sub AddressModeVisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeVisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.VisibleChanged, AddressModeCinSB1.VisibleChanged, AddressModeCoutSB1.VisibleChanged, AddressModeSB2.VisibleChanged, AddressModeCinSB2.VisibleChanged, AddressModeCoutSB2.VisibleChanged, AddressModeSB3.VisibleChanged, AddressModeCinSB3.VisibleChanged, AddressModeCoutSB3.VisibleChanged, AddressModeSB4.VisibleChanged, AddressModeCinSB4.VisibleChanged, AddressModeCoutSB4.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim cbAddressMode As valrevexComboBox = sender
@@ -286,28 +296,32 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "SB Event Handlers for AssignedModeTypeChanged"
-    Private Sub AssignedModeTypeChangedSB1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB1(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB1.CheckedChanged, rbBroadcastSB1.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             AssignedModeChanged(1)
         Catch
         End Try
     End Sub
-    Private Sub AssignedModeTypeChangedSB2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB2(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB2.CheckedChanged, rbBroadcastSB2.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             AssignedModeChanged(2)
         Catch
         End Try
     End Sub
-    Private Sub AssignedModeTypeChangedSB3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB3(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB3.CheckedChanged, rbBroadcastSB3.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             AssignedModeChanged(3)
         Catch
         End Try
     End Sub
-    Private Sub AssignedModeTypeChangedSB4(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB4(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB4.CheckedChanged, rbBroadcastSB4.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             AssignedModeChanged(4)
@@ -346,7 +360,8 @@ Partial Public Class VIDEO_O
 #End Region
 
 #Region "SB Event Handlers for Audio Settings - EchoGroup and DynamicGroup"
-    Private Sub grbEcho_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbEchoSB1.VisibleChanged, grbEchoSB2.VisibleChanged, grbEchoSB3.VisibleChanged, grbEchoSB4.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim grbEcho As GroupBox = sender
@@ -364,7 +379,8 @@ Partial Public Class VIDEO_O
         Catch
         End Try
     End Sub
-    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicSB1.VisibleChanged, grbDynamicSB2.VisibleChanged, grbDynamicSB3.VisibleChanged, grbDynamicSB4.VisibleChanged
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.
             Dim grbDynamic As GroupBox = sender
@@ -470,7 +486,8 @@ Partial Public Class VIDEO_O
     ''' This looks only at the multiplier, not at the broadcast radio button. Any positive value
     ''' disables the broadcast port of the same board, and 0 enables it.
     ''' </summary>
-    Private Sub FarVnaBrdcPortEnable(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FarVnaBrdcPortEnable(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles FarVnaMultMB1.ValueChanged, FarVnaMultMB2.ValueChanged, FarVnaMultSB1.ValueChanged, FarVnaMultSB2.ValueChanged, FarVnaMultSB3.ValueChanged, FarVnaMultSB4.ValueChanged
 
         Try
             If Unit Is Nothing Then Exit Sub 'Don't do anything if no unit has been selected.

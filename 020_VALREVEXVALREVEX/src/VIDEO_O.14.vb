@@ -18,7 +18,8 @@ Partial Public Class VIDEO_O
     ''' <summary>
     ''' GroupEnabledCheckedChanged: enables or disables the echo group that belongs to the checked group-enabled box
     ''' </summary>
-    Private Sub GroupEnabledCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupEnabledCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles GroupEnabledMB1.CheckedChanged, GroupEnabledMB2.CheckedChanged, GroupEnabledSB1.CheckedChanged, GroupEnabledSB2.CheckedChanged, GroupEnabledSB3.CheckedChanged, GroupEnabledSB4.CheckedChanged
         Try
             ' The handler does nothing until Unit is set, so the controls keep their designer
             ' state.
@@ -121,7 +122,8 @@ Partial Public Class VIDEO_O
     ''' <summary>
     ''' InterfaceTypeChangedDP: changes what is in the Type's Data area.
     ''' </summary>
-    Private Sub InterfaceTypeChangedDP(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InterfaceTypeChangedDP(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles InterfaceTypeDataSB1.TextChanged, InterfaceTypeDataSB2.TextChanged, InterfaceTypeDataSB3.TextChanged, InterfaceTypeDataSB4.TextChanged
         Try
             If Unit Is Nothing Then Return
             Dim myLabel As valrevexLabel = CType(Sender, valrevexLabel)
@@ -212,7 +214,8 @@ Partial Public Class VIDEO_O
     ''' <summary>
     ''' Error Count should only be enabled on a non-even/non-odd
     ''' </summary>
-    Private Sub ParityChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ParityChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles ParitySB1.TextChanged, ParitySB2.TextChanged, ParitySB3.TextChanged, ParitySB4.TextChanged, ParityMB1.TextChanged, ParityMB2.TextChanged
         Try
             If Unit Is Nothing Then Return
             Dim myCombo As valrevexComboBox = CType(sender, valrevexComboBox)
@@ -247,7 +250,8 @@ Partial Public Class VIDEO_O
     ''' <summary>
     ''' Hold Time should only be enabled on  a Strobe/Zeroed/None
     ''' </summary>
-    Private Sub DataOutChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataOutChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles DataOutSB1.TextChanged, DataOutSB2.TextChanged, DataOutSB3.TextChanged, DataOutSB4.TextChanged
         Try
             If Unit Is Nothing Then Return
             Dim myCombo As valrevexComboBox = CType(sender, valrevexComboBox)
@@ -286,7 +290,8 @@ Partial Public Class VIDEO_O
     ''' <summary>
     ''' Changes the visibility of the appropriate controls for Input , output or input/output pins
     ''' </summary>
-    Private Sub InterfaceTypeChangedCIO(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InterfaceTypeChangedCIO(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles InterfaceTypeCIOSB1.TextChanged, InterfaceTypeCIOSB2.TextChanged, InterfaceTypeCIOSB3.TextChanged, InterfaceTypeCIOSB4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -453,7 +458,8 @@ Partial Public Class VIDEO_O
 
 #Region "Periodic Packet Updates"
 
-    Private Sub UpdatePeriodicCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdatePeriodicCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles UpdatePeriodicSB1.CheckedChanged, UpdatePeriodicSB2.CheckedChanged, UpdatePeriodicSB3.CheckedChanged, UpdatePeriodicSB4.CheckedChanged
         Try
             'Handle Area Change
             If Unit Is Nothing Then Exit Sub

@@ -922,7 +922,7 @@ Partial Public Class VIDEO_O
         Me.VideoSourceBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoSourceBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceBoot.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceBoot.FormatToType = valrevexComboBox.FormatType.[Long]
+        Me.VideoSourceBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoSourceBoot.ItemHeight = 13
         Me.VideoSourceBoot.Location = New System.Drawing.Point(58, 25)
         Me.VideoSourceBoot.MaxDropDownItems = 15
@@ -942,7 +942,7 @@ Partial Public Class VIDEO_O
         Me.VideoSourceWanted.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoSourceWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceWanted.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceWanted.FormatToType = valrevexComboBox.FormatType.[Long]
+        Me.VideoSourceWanted.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoSourceWanted.ItemHeight = 13
         Me.VideoSourceWanted.Location = New System.Drawing.Point(58, 48)
         Me.VideoSourceWanted.MaxDropDownItems = 15
@@ -962,7 +962,7 @@ Partial Public Class VIDEO_O
         Me.VideoSourceRemote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoSourceRemote.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceRemote.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceRemote.FormatToType = valrevexLabel.FormatType.[Long]
+        Me.VideoSourceRemote.FormatToType = valrevexLabel.FormatType.None
         Me.VideoSourceRemote.Location = New System.Drawing.Point(58, 72)
         Me.VideoSourceRemote.Name = "VideoSourceRemote"
         Me.VideoSourceRemote.Size = New System.Drawing.Size(128, 21)

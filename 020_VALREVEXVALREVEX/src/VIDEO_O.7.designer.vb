@@ -504,7 +504,7 @@ Partial Public Class VIDEO_O
         Me.VideoBitRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoBitRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoBitRate.ForeColor = System.Drawing.Color.Black
-        Me.VideoBitRate.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.[Double]
+        Me.VideoBitRate.FormatToType = Global.VALREVEX.VALREVEX.valrevexLabel.FormatType.None
         Me.VideoBitRate.Location = New System.Drawing.Point(72, 20)
         Me.VideoBitRate.Name = "VideoBitRate"
         Me.VideoBitRate.Size = New System.Drawing.Size(88, 21)

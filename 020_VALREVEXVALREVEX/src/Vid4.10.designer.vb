@@ -14,7 +14,7 @@ Partial Public Class Vid4
         '
         Me.FarVportVnaSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB2.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.FarVportVnaSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.FarVportVnaSB2.ItemHeight = 13
         Me.FarVportVnaSB2.Location = New System.Drawing.Point(144, 20)
         Me.FarVportVnaSB2.MaxDropDownItems = 15
@@ -59,7 +59,7 @@ Partial Public Class Vid4
         Me.FarVportBrdcSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB2.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.FarVportBrdcSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB2.ItemHeight = 13
         Me.FarVportBrdcSB2.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcSB2.MaxDropDownItems = 15
@@ -135,7 +135,7 @@ Partial Public Class Vid4
         Me.InterfaceTypeSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.InterfaceTypeSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB2.ItemHeight = 13
         Me.InterfaceTypeSB2.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB2.MaxDropDownItems = 15
@@ -158,7 +158,7 @@ Partial Public Class Vid4
         Me.AddressModeSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeSB2.ItemHeight = 13
         Me.AddressModeSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB2.MaxDropDownItems = 15
@@ -182,7 +182,7 @@ Partial Public Class Vid4
         Me.AddressModeCinSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeCinSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeCinSB2.ItemHeight = 13
         Me.AddressModeCinSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB2.MaxDropDownItems = 15
@@ -206,7 +206,7 @@ Partial Public Class Vid4
         Me.AddressModeCoutSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeCoutSB2.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB2.ItemHeight = 13
         Me.AddressModeCoutSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB2.MaxDropDownItems = 15
@@ -505,7 +505,7 @@ Partial Public Class Vid4
         Me.FarVportVnaSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB3.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.FarVportVnaSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.FarVportVnaSB3.ItemHeight = 13
         Me.FarVportVnaSB3.Location = New System.Drawing.Point(144, 21)
         Me.FarVportVnaSB3.MaxDropDownItems = 15
@@ -550,7 +550,7 @@ Partial Public Class Vid4
         Me.FarVportBrdcSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB3.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.FarVportBrdcSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB3.ItemHeight = 13
         Me.FarVportBrdcSB3.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcSB3.MaxDropDownItems = 15
@@ -626,7 +626,7 @@ Partial Public Class Vid4
         Me.InterfaceTypeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB3.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.InterfaceTypeSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB3.ItemHeight = 13
         Me.InterfaceTypeSB3.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB3.MaxDropDownItems = 15
@@ -649,7 +649,7 @@ Partial Public Class Vid4
         Me.AddressModeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeSB3.ItemHeight = 13
         Me.AddressModeSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB3.MaxDropDownItems = 15
@@ -673,7 +673,7 @@ Partial Public Class Vid4
         Me.AddressModeCinSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeCinSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeCinSB3.ItemHeight = 13
         Me.AddressModeCinSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB3.MaxDropDownItems = 15
@@ -697,7 +697,7 @@ Partial Public Class Vid4
         Me.AddressModeCoutSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.EnDisDefOffAuto
+        Me.AddressModeCoutSB3.FormatToType = valrevexControls.valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB3.ItemHeight = 13
         Me.AddressModeCoutSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB3.MaxDropDownItems = 15

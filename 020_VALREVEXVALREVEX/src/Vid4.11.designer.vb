@@ -257,7 +257,7 @@ Partial Class Vid4
         Me.FarVportVnaSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaSB4.ItemHeight = 13
         Me.FarVportVnaSB4.Location = New System.Drawing.Point(144, 20)
         Me.FarVportVnaSB4.MaxDropDownItems = 15
@@ -302,7 +302,7 @@ Partial Class Vid4
         Me.FarVportBrdcSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB4.ItemHeight = 13
         Me.FarVportBrdcSB4.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcSB4.MaxDropDownItems = 15
@@ -378,7 +378,7 @@ Partial Class Vid4
         Me.InterfaceTypeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB4.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB4.ItemHeight = 13
         Me.InterfaceTypeSB4.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB4.MaxDropDownItems = 15
@@ -401,7 +401,7 @@ Partial Class Vid4
         Me.AddressModeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB4.ItemHeight = 13
         Me.AddressModeSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB4.MaxDropDownItems = 15
@@ -425,7 +425,7 @@ Partial Class Vid4
         Me.AddressModeCinSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB4.ItemHeight = 13
         Me.AddressModeCinSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB4.MaxDropDownItems = 15
@@ -449,7 +449,7 @@ Partial Class Vid4
         Me.AddressModeCoutSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.byteValue
+        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB4.ItemHeight = 13
         Me.AddressModeCoutSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB4.MaxDropDownItems = 15

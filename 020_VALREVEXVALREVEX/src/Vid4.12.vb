@@ -138,7 +138,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AddressModeChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeMB2.TextChanged
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
             ' If ValueTag throws for this text, the catch below swallows it and no group box
@@ -168,7 +169,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeTypeChangedMB2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedMB2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaMB2.CheckedChanged, rbBroadcastMB2.CheckedChanged
         'show assigned mode grp box
         Try
             AssignedModeChanged(6)
@@ -176,7 +178,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AssignedModeTypeMB1.VisibleChanged, AssignedModeTypeMB2.VisibleChanged
         Dim p As System.Windows.Forms.GroupBox
         Try
             p = CType(sender, System.Windows.Forms.GroupBox)
@@ -194,7 +197,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub grbEcho_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbEchoMB2.VisibleChanged
         Dim grb As System.Windows.Forms.GroupBox
         Try
             grb = CType(sender, System.Windows.Forms.GroupBox)
@@ -210,7 +214,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicMB1.VisibleChanged, grbDynamicMB2.VisibleChanged
         Dim grb As System.Windows.Forms.GroupBox
         Try
             grb = CType(sender, System.Windows.Forms.GroupBox)
@@ -227,7 +232,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub InterfaceTypeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InterfaceTypeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles InterfaceTypeSB1.TextChanged, InterfaceTypeSB2.TextChanged, InterfaceTypeSB3.TextChanged, InterfaceTypeSB4.TextChanged
         'for OID_Dcp_IF_Vt04_InterfaceType_Cin/Cout/DP 
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
@@ -298,7 +304,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AddressModeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.TextChanged, AddressModeCinSB1.TextChanged, AddressModeCoutSB1.TextChanged, AddressModeSB2.TextChanged, AddressModeCinSB2.TextChanged, AddressModeCoutSB2.TextChanged, AddressModeSB3.TextChanged, AddressModeCinSB3.TextChanged, AddressModeCoutSB3.TextChanged, AddressModeSB4.TextChanged, AddressModeCinSB4.TextChanged, AddressModeCoutSB4.TextChanged
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
             Dim myValueTag As Integer
@@ -329,7 +336,8 @@ Partial Public Class Vid4
     ''' combos, the group boxes then follow the value of the newly shown combo without waiting for a
     ''' text change.
     ''' </summary>
-    Private Sub AddressModeVisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeVisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.VisibleChanged, AddressModeCinSB1.VisibleChanged, AddressModeCoutSB1.VisibleChanged, AddressModeSB2.VisibleChanged, AddressModeCinSB2.VisibleChanged, AddressModeCoutSB2.VisibleChanged, AddressModeSB3.VisibleChanged, AddressModeCinSB3.VisibleChanged, AddressModeCoutSB3.VisibleChanged, AddressModeSB4.VisibleChanged, AddressModeCinSB4.VisibleChanged, AddressModeCoutSB4.VisibleChanged
         Try
             Dim cb As valrevexComboBox = CType(sender, valrevexComboBox)
             Dim myValueTag As Integer
@@ -351,7 +359,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB1(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB1.CheckedChanged, rbBroadcastSB1.CheckedChanged
         'show assigned mode grp box
         Try
             AssignedModeChanged(1)
@@ -359,7 +368,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB2.CheckedChanged, rbBroadcastSB2.CheckedChanged
         'show assigned mode grp box
         Try
             AssignedModeChanged(2)
@@ -367,7 +377,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB3(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB3.CheckedChanged, rbBroadcastSB3.CheckedChanged
         'show assigned mode grp box
         Try
             AssignedModeChanged(3)
@@ -375,7 +386,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB4(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB4.CheckedChanged, rbBroadcastSB4.CheckedChanged
         'show assigned mode grp box
         Try
             AssignedModeChanged(4)
@@ -383,7 +395,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AssignedModeTypeSB1.VisibleChanged, AssignedModeTypeSB2.VisibleChanged, AssignedModeTypeSB3.VisibleChanged, AssignedModeTypeSB4.VisibleChanged
         Dim p As System.Windows.Forms.GroupBox
         Try
             p = CType(sender, System.Windows.Forms.GroupBox)
@@ -405,7 +418,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub grbEcho_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbEchoSB1.VisibleChanged, grbEchoSB2.VisibleChanged, grbEchoSB3.VisibleChanged, grbEchoSB4.VisibleChanged
         Dim grb As System.Windows.Forms.GroupBox
         Try
             grb = CType(sender, System.Windows.Forms.GroupBox)
@@ -423,7 +437,8 @@ Partial Public Class Vid4
         End Try
     End Sub
 
-    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicSB1.VisibleChanged, grbDynamicSB2.VisibleChanged, grbDynamicSB3.VisibleChanged, grbDynamicSB4.VisibleChanged
         Dim grb As System.Windows.Forms.GroupBox
         Try
             grb = CType(sender, System.Windows.Forms.GroupBox)

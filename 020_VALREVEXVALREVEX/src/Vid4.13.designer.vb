@@ -21,7 +21,7 @@ Partial Public Class Vid4
         Me.XmtTestSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSB2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.XmtTestSB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XmtTestSB2.ItemHeight = 13
         Me.XmtTestSB2.Location = New System.Drawing.Point(180, 220)
         Me.XmtTestSB2.MaxDropDownItems = 15
@@ -44,7 +44,7 @@ Partial Public Class Vid4
         Me.XmtTestSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSB3.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.XmtTestSB3.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XmtTestSB3.ItemHeight = 13
         Me.XmtTestSB3.Location = New System.Drawing.Point(280, 220)
         Me.XmtTestSB3.MaxDropDownItems = 15
@@ -67,7 +67,7 @@ Partial Public Class Vid4
         Me.XmtTestSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestSB4.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestSB4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.String
+        Me.XmtTestSB4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XmtTestSB4.ItemHeight = 13
         Me.XmtTestSB4.Location = New System.Drawing.Point(380, 220)
         Me.XmtTestSB4.MaxDropDownItems = 15
@@ -162,7 +162,7 @@ Partial Public Class Vid4
         Me.EchoVnaSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVnaSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaSB1.Location = New System.Drawing.Point(80, 264)
         Me.EchoVnaSB1.Name = "EchoVnaSB1"
         Me.EchoVnaSB1.Size = New System.Drawing.Size(47, 21)
@@ -181,7 +181,7 @@ Partial Public Class Vid4
         Me.EchoVportSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVportSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportSB1.Location = New System.Drawing.Point(129, 264)
         Me.EchoVportSB1.Name = "EchoVportSB1"
         Me.EchoVportSB1.Size = New System.Drawing.Size(47, 21)
@@ -200,7 +200,7 @@ Partial Public Class Vid4
         Me.AgeSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB1.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.AgeSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeSB1.Location = New System.Drawing.Point(80, 286)
         Me.AgeSB1.Name = "AgeSB1"
         Me.AgeSB1.Size = New System.Drawing.Size(96, 21)
@@ -219,7 +219,7 @@ Partial Public Class Vid4
         Me.PeriodSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB1.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.PeriodSB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodSB1.Location = New System.Drawing.Point(80, 308)
         Me.PeriodSB1.Name = "PeriodSB1"
         Me.PeriodSB1.Size = New System.Drawing.Size(96, 21)
@@ -238,7 +238,7 @@ Partial Public Class Vid4
         Me.EchoVnaSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVnaSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaSB2.Location = New System.Drawing.Point(180, 264)
         Me.EchoVnaSB2.Name = "EchoVnaSB2"
         Me.EchoVnaSB2.Size = New System.Drawing.Size(47, 21)
@@ -257,7 +257,7 @@ Partial Public Class Vid4
         Me.EchoVportSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVportSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportSB2.Location = New System.Drawing.Point(229, 264)
         Me.EchoVportSB2.Name = "EchoVportSB2"
         Me.EchoVportSB2.Size = New System.Drawing.Size(47, 21)
@@ -276,7 +276,7 @@ Partial Public Class Vid4
         Me.AgeSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB2.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.AgeSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeSB2.Location = New System.Drawing.Point(180, 286)
         Me.AgeSB2.Name = "AgeSB2"
         Me.AgeSB2.Size = New System.Drawing.Size(96, 21)
@@ -295,7 +295,7 @@ Partial Public Class Vid4
         Me.PeriodSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB2.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.PeriodSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodSB2.Location = New System.Drawing.Point(180, 308)
         Me.PeriodSB2.Name = "PeriodSB2"
         Me.PeriodSB2.Size = New System.Drawing.Size(96, 21)
@@ -314,7 +314,7 @@ Partial Public Class Vid4
         Me.EchoVnaSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVnaSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaSB3.Location = New System.Drawing.Point(280, 264)
         Me.EchoVnaSB3.Name = "EchoVnaSB3"
         Me.EchoVnaSB3.Size = New System.Drawing.Size(47, 21)
@@ -333,7 +333,7 @@ Partial Public Class Vid4
         Me.EchoVportSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVportSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportSB3.Location = New System.Drawing.Point(329, 264)
         Me.EchoVportSB3.Name = "EchoVportSB3"
         Me.EchoVportSB3.Size = New System.Drawing.Size(47, 21)
@@ -352,7 +352,7 @@ Partial Public Class Vid4
         Me.AgeSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB3.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.AgeSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeSB3.Location = New System.Drawing.Point(280, 286)
         Me.AgeSB3.Name = "AgeSB3"
         Me.AgeSB3.Size = New System.Drawing.Size(96, 21)
@@ -371,7 +371,7 @@ Partial Public Class Vid4
         Me.PeriodSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB3.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.PeriodSB3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodSB3.Location = New System.Drawing.Point(280, 308)
         Me.PeriodSB3.Name = "PeriodSB3"
         Me.PeriodSB3.Size = New System.Drawing.Size(96, 21)
@@ -390,7 +390,7 @@ Partial Public Class Vid4
         Me.EchoVnaSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVnaSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaSB4.Location = New System.Drawing.Point(380, 264)
         Me.EchoVnaSB4.Name = "EchoVnaSB4"
         Me.EchoVnaSB4.Size = New System.Drawing.Size(47, 21)
@@ -409,7 +409,7 @@ Partial Public Class Vid4
         Me.EchoVportSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.EchoVportSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportSB4.Location = New System.Drawing.Point(429, 264)
         Me.EchoVportSB4.Name = "EchoVportSB4"
         Me.EchoVportSB4.Size = New System.Drawing.Size(47, 21)
@@ -428,7 +428,7 @@ Partial Public Class Vid4
         Me.AgeSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB4.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.AgeSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeSB4.Location = New System.Drawing.Point(380, 286)
         Me.AgeSB4.Name = "AgeSB4"
         Me.AgeSB4.Size = New System.Drawing.Size(96, 21)
@@ -447,7 +447,7 @@ Partial Public Class Vid4
         Me.PeriodSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB4.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.String
+        Me.PeriodSB4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodSB4.Location = New System.Drawing.Point(380, 308)
         Me.PeriodSB4.Name = "PeriodSB4"
         Me.PeriodSB4.Size = New System.Drawing.Size(96, 21)

@@ -119,7 +119,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub FarVnaBrdcPortEnable(sender As System.Object, e As System.EventArgs)
+    Private Sub FarVnaBrdcPortEnable(sender As System.Object, e As System.EventArgs) _
+        Handles FarVnaMultMB2.ValueChanged, FarVnaMultSB1.ValueChanged, FarVnaMultSB2.ValueChanged, FarVnaMultSB3.ValueChanged, FarVnaMultSB4.ValueChanged
         Try
             ' DirectCast throws if this handler is wired to anything other than a
             ' valrevexSpinBoxInt. The empty Catch then leaves the port state unchanged.
@@ -157,7 +158,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub GroupEnabledCheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub GroupEnabledCheckedChanged(sender As System.Object, e As System.EventArgs) _
+        Handles GroupEnabledMB2.CheckedChanged, GroupEnabledSB1.CheckedChanged, GroupEnabledSB2.CheckedChanged, GroupEnabledSB3.CheckedChanged, GroupEnabledSB4.CheckedChanged
         Try
             ' DirectCast requires a valrevexCheckBox sender. Any other type leaves every echo group
             ' as it was.
@@ -259,7 +261,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub InterfaceTypeChangedDP(sender As System.Object, e As System.EventArgs)
+    Private Sub InterfaceTypeChangedDP(sender As System.Object, e As System.EventArgs) _
+        Handles InterfaceTypeDataSB1.TextChanged, InterfaceTypeDataSB2.TextChanged, InterfaceTypeDataSB3.TextChanged, InterfaceTypeDataSB4.TextChanged
         Try
             Dim sndrVALREVEX As valrevexLabel = DirectCast(sender, valrevexLabel)
 
@@ -294,58 +297,58 @@ Partial Public Class Vid4
                     CType(BitRateSB1, Control).Visible = h
                     CType(ParitySB1, ValrevexControls.valrevexComboBox).Visible = h
                     CType(ParityStopBitsSB1, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(ParityErrorCountSB1, ValrevexControls.valrevexSpinBoxInt).Visible = h
-                    CType(TimeoutSB1, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(ParityErrorCountSB1, Control).Visible = h
+                    CType(TimeoutSB1, Control).Visible = h
                     CType(DataOutSB1, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(HoldTimeSB1, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(HoldTimeSB1, Control).Visible = h
                     CType(XmtTestSB1, valrevexComboBox).Visible = h
                     CType(HeadersEnabledSB1, ValrevexControls.valrevexCheckBox).Visible = h
-                    CType(EchoVnaSB1, valrevexSpinBoxInt).Visible = h
-                    CType(EchoVportSB1, valrevexComboBox).Visible = h
-                    CType(AgeSB1, valrevexSpinBoxInt).Visible = h
-                    CType(PeriodSB1, valrevexSpinBoxInt).Visible = h
+                    CType(EchoVnaSB1, Control).Visible = h
+                    CType(EchoVportSB1, Control).Visible = h
+                    CType(AgeSB1, Control).Visible = h
+                    CType(PeriodSB1, Control).Visible = h
                 Case "InterfaceTypeDataSB2"
                     CType(BitRateSB2, Control).Visible = h
                     CType(ParitySB2, ValrevexControls.valrevexComboBox).Visible = h
                     CType(ParityStopBitsSB2, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(ParityErrorCountSB2, ValrevexControls.valrevexSpinBoxInt).Visible = h
-                    CType(TimeoutSB2, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(ParityErrorCountSB2, Control).Visible = h
+                    CType(TimeoutSB2, Control).Visible = h
                     CType(DataOutSB2, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(HoldTimeSB2, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(HoldTimeSB2, Control).Visible = h
                     CType(XmtTestSB2, valrevexComboBox).Visible = h
                     CType(HeadersEnabledSB2, ValrevexControls.valrevexCheckBox).Visible = h
-                    CType(EchoVnaSB2, valrevexSpinBoxInt).Visible = h
-                    CType(EchoVportSB2, valrevexComboBox).Visible = h
-                    CType(AgeSB2, valrevexSpinBoxInt).Visible = h
-                    CType(PeriodSB2, valrevexSpinBoxInt).Visible = h
+                    CType(EchoVnaSB2, Control).Visible = h
+                    CType(EchoVportSB2, Control).Visible = h
+                    CType(AgeSB2, Control).Visible = h
+                    CType(PeriodSB2, Control).Visible = h
                 Case "InterfaceTypeDataSB3"
                     CType(BitRateSB3, Control).Visible = h
                     CType(ParitySB3, ValrevexControls.valrevexComboBox).Visible = h
                     CType(ParityStopBitsSB3, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(ParityErrorCountSB3, ValrevexControls.valrevexSpinBoxInt).Visible = h
-                    CType(TimeoutSB3, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(ParityErrorCountSB3, Control).Visible = h
+                    CType(TimeoutSB3, Control).Visible = h
                     CType(DataOutSB3, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(HoldTimeSB3, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(HoldTimeSB3, Control).Visible = h
                     CType(XmtTestSB3, valrevexComboBox).Visible = h
                     CType(HeadersEnabledSB3, ValrevexControls.valrevexCheckBox).Visible = h
-                    CType(EchoVnaSB3, valrevexSpinBoxInt).Visible = h
-                    CType(EchoVportSB3, valrevexComboBox).Visible = h
-                    CType(AgeSB3, valrevexSpinBoxInt).Visible = h
-                    CType(PeriodSB3, valrevexSpinBoxInt).Visible = h
+                    CType(EchoVnaSB3, Control).Visible = h
+                    CType(EchoVportSB3, Control).Visible = h
+                    CType(AgeSB3, Control).Visible = h
+                    CType(PeriodSB3, Control).Visible = h
                 Case "InterfaceTypeDataSB4"
                     CType(BitRateSB4, Control).Visible = h
                     CType(ParitySB4, ValrevexControls.valrevexComboBox).Visible = h
                     CType(ParityStopBitsSB4, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(ParityErrorCountSB4, ValrevexControls.valrevexSpinBoxInt).Visible = h
-                    CType(TimeoutSB4, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(ParityErrorCountSB4, Control).Visible = h
+                    CType(TimeoutSB4, Control).Visible = h
                     CType(DataOutSB4, ValrevexControls.valrevexComboBox).Visible = h
-                    CType(HoldTimeSB4, ValrevexControls.valrevexSpinBoxInt).Visible = h
+                    CType(HoldTimeSB4, Control).Visible = h
                     CType(XmtTestSB4, valrevexComboBox).Visible = h
                     CType(HeadersEnabledSB4, ValrevexControls.valrevexCheckBox).Visible = h
-                    CType(EchoVnaSB4, valrevexSpinBoxInt).Visible = h
-                    CType(EchoVportSB4, valrevexComboBox).Visible = h
-                    CType(AgeSB4, valrevexSpinBoxInt).Visible = h
-                    CType(PeriodSB4, valrevexSpinBoxInt).Visible = h
+                    CType(EchoVnaSB4, Control).Visible = h
+                    CType(EchoVportSB4, Control).Visible = h
+                    CType(AgeSB4, Control).Visible = h
+                    CType(PeriodSB4, Control).Visible = h
             End Select
         Catch
         End Try
@@ -359,7 +362,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub ParityChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ParityChanged(sender As System.Object, e As System.EventArgs) _
+        Handles ParitySB1.TextChanged, ParitySB2.TextChanged, ParitySB3.TextChanged, ParitySB4.TextChanged, ParityMB1.TextChanged, ParityMB2.TextChanged
         Try
             ' DirectCast requires a valrevexComboBox sender. Any other type ends the handler in the
             ' empty Catch with nothing changed.
@@ -407,7 +411,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub DataOutChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DataOutChanged(sender As System.Object, e As System.EventArgs) _
+        Handles DataOutSB1.TextChanged, DataOutSB2.TextChanged, DataOutSB3.TextChanged, DataOutSB4.TextChanged
         Try
             Dim sndrVALREVEX As valrevexComboBox = DirectCast(sender, valrevexComboBox)
 
@@ -451,7 +456,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub InterfaceTypeChangedCIO(sender As System.Object, e As System.EventArgs)
+    Private Sub InterfaceTypeChangedCIO(sender As System.Object, e As System.EventArgs) _
+        Handles InterfaceTypeCIOSB1.TextChanged, InterfaceTypeCIOSB2.TextChanged, InterfaceTypeCIOSB3.TextChanged, InterfaceTypeCIOSB4.TextChanged
         Try
             Dim deglitchSetupVisible As Boolean = False
             Dim sbPacketStatusVisible As Boolean = False
@@ -496,19 +502,19 @@ Partial Public Class Vid4
                         ' The circuit setup box is shown for both modes. The ForceIn boxes follow
                         ' tag 2, and the ForceOut boxes and LOS labels follow tag 4.
                         grbCctSetup1.Visible = True
-                        CType(ForceInCct1SB1, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct2SB1, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct3SB1, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct4SB1, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceOutCct1SB1, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct2SB1, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct3SB1, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct4SB1, CheckBox).Visible = sbPacketStatusVisible
-                        CType(LOSState1SB1, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState2SB1, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState3SB1, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState4SB1, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(lblLOSStateSB1, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
+                        CType(ForceInCct1SB1, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct2SB1, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct3SB1, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct4SB1, Control).Visible = deglitchSetupVisible
+                        CType(ForceOutCct1SB1, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct2SB1, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct3SB1, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct4SB1, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState1SB1, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState2SB1, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState3SB1, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState4SB1, Control).Visible = sbPacketStatusVisible
+                        CType(lblLOSStateSB1, Control).Visible = sbPacketStatusVisible
                     End If
                 Case "InterfaceTypeCIOSB2"
                     If Not deglitchSetupVisible And Not sbPacketStatusVisible Then
@@ -519,19 +525,19 @@ Partial Public Class Vid4
                         grbDeglitchSetup2.Visible = deglitchSetupVisible
                         grbSBPacketStatus2.Visible = sbPacketStatusVisible
                         grbCctSetup2.Visible = True
-                        CType(ForceInCct1SB2, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct2SB2, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct3SB2, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct4SB2, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceOutCct1SB2, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct2SB2, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct3SB2, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct4SB2, CheckBox).Visible = sbPacketStatusVisible
-                        CType(LOSState1SB2, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState2SB2, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState3SB2, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState4SB2, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(lblLOSStateSB2, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
+                        CType(ForceInCct1SB2, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct2SB2, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct3SB2, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct4SB2, Control).Visible = deglitchSetupVisible
+                        CType(ForceOutCct1SB2, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct2SB2, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct3SB2, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct4SB2, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState1SB2, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState2SB2, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState3SB2, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState4SB2, Control).Visible = sbPacketStatusVisible
+                        CType(lblLOSStateSB2, Control).Visible = sbPacketStatusVisible
                     End If
 
 
@@ -544,19 +550,19 @@ Partial Public Class Vid4
                         grbDeglitchSetup3.Visible = deglitchSetupVisible
                         grbSBPacketStatus3.Visible = sbPacketStatusVisible
                         grbCctSetup3.Visible = True
-                        CType(ForceInCct1SB3, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct2SB3, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct3SB3, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct4SB3, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceOutCct1SB3, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct2SB3, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct3SB3, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct4SB3, CheckBox).Visible = sbPacketStatusVisible
-                        CType(LOSState1SB3, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState2SB3, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState3SB3, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState4SB3, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(lblLOSStateSB3, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
+                        CType(ForceInCct1SB3, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct2SB3, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct3SB3, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct4SB3, Control).Visible = deglitchSetupVisible
+                        CType(ForceOutCct1SB3, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct2SB3, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct3SB3, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct4SB3, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState1SB3, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState2SB3, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState3SB3, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState4SB3, Control).Visible = sbPacketStatusVisible
+                        CType(lblLOSStateSB3, Control).Visible = sbPacketStatusVisible
 
                     End If
 
@@ -569,19 +575,19 @@ Partial Public Class Vid4
                         grbDeglitchSetup4.Visible = deglitchSetupVisible
                         grbSBPacketStatus4.Visible = sbPacketStatusVisible
                         grbCctSetup4.Visible = True
-                        CType(ForceInCct1SB4, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct2SB4, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct3SB4, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceInCct4SB4, CheckBox).Visible = deglitchSetupVisible
-                        CType(ForceOutCct1SB4, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct2SB4, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct3SB4, CheckBox).Visible = sbPacketStatusVisible
-                        CType(ForceOutCct4SB4, CheckBox).Visible = sbPacketStatusVisible
-                        CType(LOSState1SB4, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState2SB4, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState3SB4, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(LOSState4SB4, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
-                        CType(lblLOSStateSB4, ValrevexControls.valrevexLabel).Visible = sbPacketStatusVisible
+                        CType(ForceInCct1SB4, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct2SB4, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct3SB4, Control).Visible = deglitchSetupVisible
+                        CType(ForceInCct4SB4, Control).Visible = deglitchSetupVisible
+                        CType(ForceOutCct1SB4, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct2SB4, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct3SB4, Control).Visible = sbPacketStatusVisible
+                        CType(ForceOutCct4SB4, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState1SB4, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState2SB4, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState3SB4, Control).Visible = sbPacketStatusVisible
+                        CType(LOSState4SB4, Control).Visible = sbPacketStatusVisible
+                        CType(lblLOSStateSB4, Control).Visible = sbPacketStatusVisible
                     End If
             End Select
         Catch
@@ -596,7 +602,8 @@ Partial Public Class Vid4
     ''' <remarks>
     ''' This function is called from the configuration panel properties.
     ''' </remarks>
-    Private Sub UpdatePeriodicCheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdatePeriodicCheckedChanged(sender As System.Object, e As System.EventArgs) _
+        Handles UpdatePeriodicSB1.CheckedChanged, UpdatePeriodicSB2.CheckedChanged, UpdatePeriodicSB3.CheckedChanged, UpdatePeriodicSB4.CheckedChanged
         Try
             Dim sndrVALREVEX As valrevexCheckBox = DirectCast(sender, valrevexCheckBox)
 

@@ -1,4 +1,4 @@
 Partial Class Vid4
-    Inherits Global.VALREVEX.DotNet.UnitBaseControl
+    Inherits UnitBaseControl
 
 End Class

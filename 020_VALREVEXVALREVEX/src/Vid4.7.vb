@@ -257,7 +257,7 @@ Partial Public Class Vid4
         Me.FarVportVnaSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB1.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.FarVportVnaSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaSB1.ItemHeight = 13
         Me.FarVportVnaSB1.Location = New System.Drawing.Point(144, 22)
         Me.FarVportVnaSB1.MaxDropDownItems = 15
@@ -302,7 +302,7 @@ Partial Public Class Vid4
         Me.FarVportBrdcSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB1.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.FarVportBrdcSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB1.ItemHeight = 13
         Me.FarVportBrdcSB1.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcSB1.MaxDropDownItems = 15
@@ -378,7 +378,7 @@ Partial Public Class Vid4
         Me.InterfaceTypeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB1.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InterfaceTypeSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB1.ItemHeight = 13
         Me.InterfaceTypeSB1.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB1.MaxDropDownItems = 15
@@ -400,7 +400,7 @@ Partial Public Class Vid4
         Me.AddressModeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB1.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.AddressModeSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB1.ItemHeight = 13
         Me.AddressModeSB1.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB1.MaxDropDownItems = 15
@@ -424,7 +424,7 @@ Partial Public Class Vid4
         Me.AddressModeCinSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB1.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.AddressModeCinSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB1.ItemHeight = 13
         Me.AddressModeCinSB1.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB1.MaxDropDownItems = 15
@@ -448,7 +448,7 @@ Partial Public Class Vid4
         Me.AddressModeCoutSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB1.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.AddressModeCoutSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB1.ItemHeight = 13
         Me.AddressModeCoutSB1.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB1.MaxDropDownItems = 15

@@ -14,7 +14,7 @@ Inherits UnitBaseControl
         Me.MpegRateRcv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MpegRateRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MpegRateRcv.ForeColor = System.Drawing.Color.Black
-        Me.MpegRateRcv.FormatToType = valrevexLabel.FormatType.VALREVEX_FREQ
+        Me.MpegRateRcv.FormatToType = valrevexLabel.FormatType.None
         Me.MpegRateRcv.Location = New System.Drawing.Point(114, 113)
         Me.MpegRateRcv.Name = "MpegRateRcv"
         Me.MpegRateRcv.Size = New System.Drawing.Size(117, 21)
@@ -32,7 +32,7 @@ Inherits UnitBaseControl
         Me.MpegRateXmt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MpegRateXmt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MpegRateXmt.ForeColor = System.Drawing.Color.Black
-        Me.MpegRateXmt.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.MpegRateXmt.FormatToType = valrevexLabel.FormatType.None
         Me.MpegRateXmt.Location = New System.Drawing.Point(114, 89)
         Me.MpegRateXmt.Name = "MpegRateXmt"
         Me.MpegRateXmt.Size = New System.Drawing.Size(117, 21)
@@ -50,7 +50,7 @@ Inherits UnitBaseControl
         Me.VportCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportCount.ForeColor = System.Drawing.Color.Black
-        Me.VportCount.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VportCount.FormatToType = valrevexLabel.FormatType.None
         Me.VportCount.Location = New System.Drawing.Point(411, 41)
         Me.VportCount.Name = "VportCount"
         Me.VportCount.Size = New System.Drawing.Size(63, 21)
@@ -68,7 +68,7 @@ Inherits UnitBaseControl
         Me.VportBer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportBer.ForeColor = System.Drawing.Color.Black
-        Me.VportBer.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VportBer.FormatToType = valrevexLabel.FormatType.None
         Me.VportBer.Location = New System.Drawing.Point(344, 41)
         Me.VportBer.Name = "VportBer"
         Me.VportBer.Size = New System.Drawing.Size(66, 21)
@@ -86,7 +86,7 @@ Inherits UnitBaseControl
         Me.VportStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportStatus.ForeColor = System.Drawing.Color.Black
-        Me.VportStatus.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VportStatus.FormatToType = valrevexLabel.FormatType.None
         Me.VportStatus.Location = New System.Drawing.Point(344, 17)
         Me.VportStatus.Name = "VportStatus"
         Me.VportStatus.Size = New System.Drawing.Size(130, 21)
@@ -104,7 +104,7 @@ Inherits UnitBaseControl
         Me.VmVport.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVport.ForeColor = System.Drawing.Color.Black
-        Me.VmVport.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VmVport.FormatToType = valrevexLabel.FormatType.None
         Me.VmVport.Location = New System.Drawing.Point(114, 65)
         Me.VmVport.Name = "VmVport"
         Me.VmVport.Size = New System.Drawing.Size(117, 21)
@@ -122,7 +122,7 @@ Inherits UnitBaseControl
         Me.VmVna.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVna.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVna.ForeColor = System.Drawing.Color.Black
-        Me.VmVna.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VmVna.FormatToType = valrevexLabel.FormatType.None
         Me.VmVna.Location = New System.Drawing.Point(114, 41)
         Me.VmVna.Name = "VmVna"
         Me.VmVna.Size = New System.Drawing.Size(117, 21)
@@ -140,7 +140,7 @@ Inherits UnitBaseControl
         Me.PaddleBoard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PaddleBoard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PaddleBoard.ForeColor = System.Drawing.Color.Black
-        Me.PaddleBoard.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.PaddleBoard.FormatToType = valrevexLabel.FormatType.None
         Me.PaddleBoard.Location = New System.Drawing.Point(114, 17)
         Me.PaddleBoard.Name = "PaddleBoard"
         Me.PaddleBoard.Size = New System.Drawing.Size(117, 21)
@@ -222,7 +222,7 @@ Inherits UnitBaseControl
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(90, 17)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(130, 21)
@@ -252,7 +252,7 @@ Inherits UnitBaseControl
         Me.Vcxo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vcxo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vcxo.ForeColor = System.Drawing.Color.Black
-        Me.Vcxo.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.Vcxo.FormatToType = valrevexLabel.FormatType.None
         Me.Vcxo.Location = New System.Drawing.Point(90, 41)
         Me.Vcxo.Name = "Vcxo"
         Me.Vcxo.Size = New System.Drawing.Size(130, 21)
@@ -270,7 +270,7 @@ Inherits UnitBaseControl
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(90, 65)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(130, 21)
@@ -453,7 +453,7 @@ Inherits UnitBaseControl
         Me.VstreamPkt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VstreamPkt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VstreamPkt.ForeColor = System.Drawing.Color.Black
-        Me.VstreamPkt.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VstreamPkt.FormatToType = valrevexLabel.FormatType.None
         Me.VstreamPkt.Location = New System.Drawing.Point(120, 42)
         Me.VstreamPkt.Name = "VstreamPkt"
         Me.VstreamPkt.Size = New System.Drawing.Size(99, 21)
@@ -471,7 +471,7 @@ Inherits UnitBaseControl
         Me.VstreamCv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VstreamCv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VstreamCv.ForeColor = System.Drawing.Color.Black
-        Me.VstreamCv.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.VstreamCv.FormatToType = valrevexLabel.FormatType.None
         Me.VstreamCv.Location = New System.Drawing.Point(120, 20)
         Me.VstreamCv.Name = "VstreamCv"
         Me.VstreamCv.Size = New System.Drawing.Size(99, 21)
@@ -548,7 +548,7 @@ Inherits UnitBaseControl
         Me.FarEndVideoStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarEndVideoStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarEndVideoStatus.ForeColor = System.Drawing.Color.Black
-        Me.FarEndVideoStatus.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.FarEndVideoStatus.FormatToType = valrevexLabel.FormatType.None
         Me.FarEndVideoStatus.Location = New System.Drawing.Point(90, 106)
         Me.FarEndVideoStatus.Name = "FarEndVideoStatus"
         Me.FarEndVideoStatus.Size = New System.Drawing.Size(114, 21)
@@ -578,7 +578,7 @@ Inherits UnitBaseControl
         Me.ValrevexComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.VALREVEX_AS_IS
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(90, 129)
         Me.ValrevexComboBox1.MaxDropDownItems = 15
@@ -658,7 +658,7 @@ Inherits UnitBaseControl
         Me.StreamRateWant.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StreamRateWant.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StreamRateWant.ForeColor = System.Drawing.Color.Black
-        Me.StreamRateWant.FormatToType = valrevexComboBox.FormatType.VALREVEX_AS_IS
+        Me.StreamRateWant.FormatToType = valrevexComboBox.FormatType.None
         Me.StreamRateWant.ItemHeight = 13
         Me.StreamRateWant.Location = New System.Drawing.Point(204, 50)
         Me.StreamRateWant.MaxDropDownItems = 18
@@ -680,7 +680,7 @@ Inherits UnitBaseControl
         Me.VideoSourceWant.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoSourceWant.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceWant.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceWant.FormatToType = valrevexComboBox.FormatType.VALREVEX_AS_IS
+        Me.VideoSourceWant.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoSourceWant.ItemHeight = 13
         Me.VideoSourceWant.Location = New System.Drawing.Point(204, 27)
         Me.VideoSourceWant.MaxDropDownItems = 18
@@ -702,7 +702,7 @@ Inherits UnitBaseControl
         Me.StreamRateBootWant.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StreamRateBootWant.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StreamRateBootWant.ForeColor = System.Drawing.Color.Black
-        Me.StreamRateBootWant.FormatToType = valrevexComboBox.FormatType.VALREVEX_AS_IS
+        Me.StreamRateBootWant.FormatToType = valrevexComboBox.FormatType.None
         Me.StreamRateBootWant.ItemHeight = 13
         Me.StreamRateBootWant.Location = New System.Drawing.Point(90, 50)
         Me.StreamRateBootWant.MaxDropDownItems = 15
@@ -724,7 +724,7 @@ Inherits UnitBaseControl
         Me.StreamRateFarEnd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StreamRateFarEnd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StreamRateFarEnd.ForeColor = System.Drawing.Color.Black
-        Me.StreamRateFarEnd.FormatToType = valrevexLabel.FormatType.VALREVEX_AS_IS
+        Me.StreamRateFarEnd.FormatToType = valrevexLabel.FormatType.None
         Me.StreamRateFarEnd.Location = New System.Drawing.Point(319, 50)
         Me.StreamRateFarEnd.Name = "StreamRateFarEnd"
         Me.StreamRateFarEnd.Size = New System.Drawing.Size(114, 21)

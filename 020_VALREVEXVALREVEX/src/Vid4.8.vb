@@ -68,7 +68,7 @@ Partial Public Class Vid4
         Me.XTimeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XTimeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XTimeSB3.ForeColor = System.Drawing.Color.Black
-        Me.XTimeSB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.XTimeSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.XTimeSB3.ItemHeight = 13
         Me.XTimeSB3.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB3.MaxDropDownItems = 20
@@ -185,7 +185,7 @@ Partial Public Class Vid4
         Me.InterfaceTypeCIOSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeCIOSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeCIOSB3.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeCIOSB3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.InterfaceTypeCIOSB3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.InterfaceTypeCIOSB3.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB3.Name = "InterfaceTypeCIOSB3"
         Me.InterfaceTypeCIOSB3.Size = New System.Drawing.Size(100, 21)
@@ -239,7 +239,7 @@ Partial Public Class Vid4
         Me.EchoVnaSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSBCio3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSBCio3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.EchoVnaSBCio3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.EchoVnaSBCio3.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio3.Name = "EchoVnaSBCio3"
         Me.EchoVnaSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -271,7 +271,7 @@ Partial Public Class Vid4
         Me.EchoVportSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSBCio3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSBCio3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.EchoVportSBCio3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.EchoVportSBCio3.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio3.Name = "EchoVportSBCio3"
         Me.EchoVportSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -303,7 +303,7 @@ Partial Public Class Vid4
         Me.AgeSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSBCio3.ForeColor = System.Drawing.Color.Black
-        Me.AgeSBCio3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.AgeSBCio3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.AgeSBCio3.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio3.Name = "AgeSBCio3"
         Me.AgeSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -322,7 +322,7 @@ Partial Public Class Vid4
         Me.PeriodSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSBCio3.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSBCio3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.PeriodSBCio3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.PeriodSBCio3.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio3.Name = "PeriodSBCio3"
         Me.PeriodSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -354,7 +354,7 @@ Partial Public Class Vid4
         Me.LosDelaySB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LosDelaySB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LosDelaySB3.ForeColor = System.Drawing.Color.Black
-        Me.LosDelaySB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.LosDelaySB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LosDelaySB3.ItemHeight = 13
         Me.LosDelaySB3.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB3.MaxDropDownItems = 30
@@ -390,7 +390,7 @@ Partial Public Class Vid4
         Me.LOSAlertSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LOSAlertSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSAlertSB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSAlertSB3.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.LOSAlertSB3.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.LOSAlertSB3.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB3.Name = "LOSAlertSB3"
         Me.LOSAlertSB3.Size = New System.Drawing.Size(100, 21)
@@ -467,7 +467,7 @@ Partial Public Class Vid4
         Me.LOSState4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState4SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState4SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.LOSState4SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState4SB3.ItemHeight = 13
         Me.LOSState4SB3.Location = New System.Drawing.Point(360, 120)
         Me.LOSState4SB3.MaxDropDownItems = 15
@@ -491,7 +491,7 @@ Partial Public Class Vid4
         Me.LOSState3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState3SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState3SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.LOSState3SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState3SB3.ItemHeight = 13
         Me.LOSState3SB3.Location = New System.Drawing.Point(272, 120)
         Me.LOSState3SB3.MaxDropDownItems = 15
@@ -515,7 +515,7 @@ Partial Public Class Vid4
         Me.LOSState2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState2SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState2SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.LOSState2SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState2SB3.ItemHeight = 13
         Me.LOSState2SB3.Location = New System.Drawing.Point(184, 120)
         Me.LOSState2SB3.MaxDropDownItems = 15
@@ -539,7 +539,7 @@ Partial Public Class Vid4
         Me.LOSState1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState1SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState1SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.LOSState1SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState1SB3.ItemHeight = 13
         Me.LOSState1SB3.Location = New System.Drawing.Point(96, 120)
         Me.LOSState1SB3.MaxDropDownItems = 15
@@ -576,7 +576,7 @@ Partial Public Class Vid4
         Me.AlarmCct12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct12.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct12.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.AlarmCct12.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct12.ItemHeight = 13
         Me.AlarmCct12.Location = New System.Drawing.Point(360, 76)
         Me.AlarmCct12.MaxDropDownItems = 15
@@ -599,7 +599,7 @@ Partial Public Class Vid4
         Me.AlarmCct11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct11.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct11.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.AlarmCct11.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct11.ItemHeight = 13
         Me.AlarmCct11.Location = New System.Drawing.Point(272, 76)
         Me.AlarmCct11.MaxDropDownItems = 15
@@ -622,7 +622,7 @@ Partial Public Class Vid4
         Me.AlarmCct10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct10.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct10.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.AlarmCct10.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct10.ItemHeight = 13
         Me.AlarmCct10.Location = New System.Drawing.Point(184, 76)
         Me.AlarmCct10.MaxDropDownItems = 15
@@ -645,7 +645,7 @@ Partial Public Class Vid4
         Me.AlarmCct9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct9.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct9.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.AlarmCct9.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct9.ItemHeight = 13
         Me.AlarmCct9.Location = New System.Drawing.Point(96, 76)
         Me.AlarmCct9.MaxDropDownItems = 15
@@ -668,7 +668,7 @@ Partial Public Class Vid4
         Me.ForceInCct4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct4SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct4SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.ForceInCct4SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct4SB3.ItemHeight = 13
         Me.ForceInCct4SB3.Location = New System.Drawing.Point(360, 98)
         Me.ForceInCct4SB3.MaxDropDownItems = 15
@@ -691,7 +691,7 @@ Partial Public Class Vid4
         Me.ForceInCct2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct2SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct2SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.ForceInCct2SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct2SB3.ItemHeight = 13
         Me.ForceInCct2SB3.Location = New System.Drawing.Point(184, 98)
         Me.ForceInCct2SB3.MaxDropDownItems = 15
@@ -714,7 +714,7 @@ Partial Public Class Vid4
         Me.ForceInCct1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB3.FormatToType = valrevexComboBox.FormatType.MaxTwoDigitsPrecision
+        Me.ForceInCct1SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct1SB3.ItemHeight = 13
         Me.ForceInCct1SB3.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB3.MaxDropDownItems = 15
@@ -737,7 +737,7 @@ Partial Public Class Vid4
         Me.CurrentOutput12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput12.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput12.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.CurrentOutput12.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.CurrentOutput12.Location = New System.Drawing.Point(360, 54)
         Me.CurrentOutput12.Name = "CurrentOutput12"
         Me.CurrentOutput12.Size = New System.Drawing.Size(85, 21)
@@ -756,7 +756,7 @@ Partial Public Class Vid4
         Me.CurrentOutput11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput11.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput11.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.CurrentOutput11.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.CurrentOutput11.Location = New System.Drawing.Point(272, 54)
         Me.CurrentOutput11.Name = "CurrentOutput11"
         Me.CurrentOutput11.Size = New System.Drawing.Size(85, 21)
@@ -775,7 +775,7 @@ Partial Public Class Vid4
         Me.CurrentOutput10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput10.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput10.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.CurrentOutput10.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.CurrentOutput10.Location = New System.Drawing.Point(184, 54)
         Me.CurrentOutput10.Name = "CurrentOutput10"
         Me.CurrentOutput10.Size = New System.Drawing.Size(85, 21)
@@ -794,7 +794,7 @@ Partial Public Class Vid4
         Me.CurrentOutput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput9.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput9.FormatToType = valrevexLabel.FormatType.MaxTwoDigitsPrecision
+        Me.CurrentOutput9.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.CurrentOutput9.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput9.Name = "CurrentOutput9"
         Me.CurrentOutput9.Size = New System.Drawing.Size(85, 21)

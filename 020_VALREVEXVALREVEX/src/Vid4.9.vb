@@ -30,7 +30,7 @@ Partial Public Class Vid4
         Me.ForceInCct1SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceInCct1SB2.ItemHeight = 13
         Me.ForceInCct1SB2.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB2.MaxDropDownItems = 15
@@ -53,7 +53,7 @@ Partial Public Class Vid4
         Me.CurrentOutput8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput8.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentOutput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput8.Location = New System.Drawing.Point(360, 54)
         Me.CurrentOutput8.Name = "CurrentOutput8"
         Me.CurrentOutput8.Size = New System.Drawing.Size(85, 21)
@@ -72,7 +72,7 @@ Partial Public Class Vid4
         Me.CurrentOutput7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput7.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentOutput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput7.Location = New System.Drawing.Point(272, 54)
         Me.CurrentOutput7.Name = "CurrentOutput7"
         Me.CurrentOutput7.Size = New System.Drawing.Size(85, 21)
@@ -91,7 +91,7 @@ Partial Public Class Vid4
         Me.CurrentOutput6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput6.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentOutput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput6.Location = New System.Drawing.Point(184, 54)
         Me.CurrentOutput6.Name = "CurrentOutput6"
         Me.CurrentOutput6.Size = New System.Drawing.Size(85, 21)
@@ -110,7 +110,7 @@ Partial Public Class Vid4
         Me.CurrentOutput5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput5.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentOutput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentOutput5.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput5.Name = "CurrentOutput5"
         Me.CurrentOutput5.Size = New System.Drawing.Size(85, 21)
@@ -139,7 +139,7 @@ Partial Public Class Vid4
         Me.CurrentInput8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput8.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentInput8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput8.Location = New System.Drawing.Point(360, 32)
         Me.CurrentInput8.Name = "CurrentInput8"
         Me.CurrentInput8.Size = New System.Drawing.Size(85, 21)
@@ -168,7 +168,7 @@ Partial Public Class Vid4
         Me.CurrentInput7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput7.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentInput7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput7.Location = New System.Drawing.Point(272, 32)
         Me.CurrentInput7.Name = "CurrentInput7"
         Me.CurrentInput7.Size = New System.Drawing.Size(85, 21)
@@ -197,7 +197,7 @@ Partial Public Class Vid4
         Me.CurrentInput6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput6.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentInput6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput6.Location = New System.Drawing.Point(184, 32)
         Me.CurrentInput6.Name = "CurrentInput6"
         Me.CurrentInput6.Size = New System.Drawing.Size(85, 21)
@@ -236,7 +236,7 @@ Partial Public Class Vid4
         Me.CurrentInput5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput5.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.CurrentInput5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CurrentInput5.Location = New System.Drawing.Point(96, 32)
         Me.CurrentInput5.Name = "CurrentInput5"
         Me.CurrentInput5.Size = New System.Drawing.Size(85, 21)
@@ -292,7 +292,7 @@ Partial Public Class Vid4
         Me.ForceOutCct1SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct1SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct1SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceOutCct1SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct1SB2.ItemHeight = 13
         Me.ForceOutCct1SB2.Location = New System.Drawing.Point(96, 98)
         Me.ForceOutCct1SB2.MaxDropDownItems = 15
@@ -315,7 +315,7 @@ Partial Public Class Vid4
         Me.ForceOutCct4SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct4SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct4SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceOutCct4SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct4SB2.ItemHeight = 13
         Me.ForceOutCct4SB2.Location = New System.Drawing.Point(360, 98)
         Me.ForceOutCct4SB2.MaxDropDownItems = 15
@@ -338,7 +338,7 @@ Partial Public Class Vid4
         Me.ForceOutCct2SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct2SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct2SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceOutCct2SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct2SB2.ItemHeight = 13
         Me.ForceOutCct2SB2.Location = New System.Drawing.Point(184, 98)
         Me.ForceOutCct2SB2.MaxDropDownItems = 15
@@ -373,7 +373,7 @@ Partial Public Class Vid4
         Me.ForceInCct3SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct3SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct3SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceInCct3SB2.ItemHeight = 13
         Me.ForceInCct3SB2.Location = New System.Drawing.Point(272, 98)
         Me.ForceInCct3SB2.MaxDropDownItems = 15
@@ -396,7 +396,7 @@ Partial Public Class Vid4
         Me.ForceOutCct3SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct3SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct3SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.ForceOutCct3SB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceOutCct3SB2.ItemHeight = 13
         Me.ForceOutCct3SB2.Location = New System.Drawing.Point(272, 98)
         Me.ForceOutCct3SB2.MaxDropDownItems = 15
@@ -430,7 +430,7 @@ Partial Public Class Vid4
         Me.InterfaceTypeCIOSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeCIOSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeCIOSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeCIOSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.InterfaceTypeCIOSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.InterfaceTypeCIOSB2.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB2.Name = "InterfaceTypeCIOSB2"
         Me.InterfaceTypeCIOSB2.Size = New System.Drawing.Size(100, 21)
@@ -484,7 +484,7 @@ Partial Public Class Vid4
         Me.EchoVportSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.EchoVportSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportSBCio2.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio2.Name = "EchoVportSBCio2"
         Me.EchoVportSBCio2.Size = New System.Drawing.Size(48, 21)
@@ -503,7 +503,7 @@ Partial Public Class Vid4
         Me.EchoVnaSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.EchoVnaSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaSBCio2.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio2.Name = "EchoVnaSBCio2"
         Me.EchoVnaSBCio2.Size = New System.Drawing.Size(48, 21)
@@ -535,7 +535,7 @@ Partial Public Class Vid4
         Me.AgeSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.AgeSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.AgeSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeSBCio2.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio2.Name = "AgeSBCio2"
         Me.AgeSBCio2.Size = New System.Drawing.Size(100, 21)
@@ -567,7 +567,7 @@ Partial Public Class Vid4
         Me.PeriodSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.PeriodSBCio2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodSBCio2.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio2.Name = "PeriodSBCio2"
         Me.PeriodSBCio2.Size = New System.Drawing.Size(100, 21)
@@ -599,7 +599,7 @@ Partial Public Class Vid4
         Me.LosDelaySB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LosDelaySB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LosDelaySB2.ForeColor = System.Drawing.Color.Black
-        Me.LosDelaySB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.LosDelaySB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LosDelaySB2.ItemHeight = 13
         Me.LosDelaySB2.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB2.MaxDropDownItems = 30
@@ -635,7 +635,7 @@ Partial Public Class Vid4
         Me.LOSAlertSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LOSAlertSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSAlertSB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSAlertSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.[Default]
+        Me.LOSAlertSB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.LOSAlertSB2.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB2.Name = "LOSAlertSB2"
         Me.LOSAlertSB2.Size = New System.Drawing.Size(100, 21)
@@ -786,7 +786,7 @@ Partial Public Class Vid4
         Me.XTimeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XTimeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XTimeSB1.ForeColor = System.Drawing.Color.Black
-        Me.XTimeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.[Default]
+        Me.XTimeSB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XTimeSB1.ItemHeight = 13
         Me.XTimeSB1.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB1.MaxDropDownItems = 20

@@ -275,7 +275,7 @@ Partial Class Vid4
         BitRateMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         BitRateMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         BitRateMB1.ForeColor = System.Drawing.Color.Black
-        BitRateMB1.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        BitRateMB1.FormatToType = valrevexComboBox.FormatType.None
         BitRateMB1.ItemHeight = 13
         BitRateMB1.Location = New System.Drawing.Point(128, 62)
         BitRateMB1.MaxDropDownItems = 15
@@ -297,7 +297,7 @@ Partial Class Vid4
         BitRateMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         BitRateMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         BitRateMB2.ForeColor = System.Drawing.Color.Black
-        BitRateMB2.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        BitRateMB2.FormatToType = valrevexComboBox.FormatType.None
         BitRateMB2.ItemHeight = 13
         BitRateMB2.Location = New System.Drawing.Point(256, 62)
         BitRateMB2.MaxDropDownItems = 15
@@ -320,7 +320,7 @@ Partial Class Vid4
         ParityMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ParityMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityMB1.ForeColor = System.Drawing.Color.Black
-        ParityMB1.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        ParityMB1.FormatToType = valrevexComboBox.FormatType.None
         ParityMB1.ItemHeight = 13
         ParityMB1.Location = New System.Drawing.Point(128, 84)
         ParityMB1.MaxDropDownItems = 15
@@ -342,7 +342,7 @@ Partial Class Vid4
         ParityMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ParityMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityMB2.ForeColor = System.Drawing.Color.Black
-        ParityMB2.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        ParityMB2.FormatToType = valrevexComboBox.FormatType.None
         ParityMB2.ItemHeight = 13
         ParityMB2.Location = New System.Drawing.Point(256, 84)
         ParityMB2.MaxDropDownItems = 15
@@ -365,7 +365,7 @@ Partial Class Vid4
         ParityStopBitsMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ParityStopBitsMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityStopBitsMB1.ForeColor = System.Drawing.Color.Black
-        ParityStopBitsMB1.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        ParityStopBitsMB1.FormatToType = valrevexComboBox.FormatType.None
         ParityStopBitsMB1.ItemHeight = 13
         ParityStopBitsMB1.Location = New System.Drawing.Point(198, 84)
         ParityStopBitsMB1.MaxDropDownItems = 15
@@ -387,7 +387,7 @@ Partial Class Vid4
         ParityStopBitsMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ParityStopBitsMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityStopBitsMB2.ForeColor = System.Drawing.Color.Black
-        ParityStopBitsMB2.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        ParityStopBitsMB2.FormatToType = valrevexComboBox.FormatType.None
         ParityStopBitsMB2.ItemHeight = 13
         ParityStopBitsMB2.Location = New System.Drawing.Point(326, 84)
         ParityStopBitsMB2.MaxDropDownItems = 15
@@ -410,7 +410,7 @@ Partial Class Vid4
         ParityErrorCountMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         ParityErrorCountMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityErrorCountMB1.ForeColor = System.Drawing.Color.Black
-        ParityErrorCountMB1.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        ParityErrorCountMB1.FormatToType = valrevexLabel.FormatType.None
         ParityErrorCountMB1.Location = New System.Drawing.Point(128, 106)
         ParityErrorCountMB1.Name = "ParityErrorCountMB1"
         ParityErrorCountMB1.Size = New System.Drawing.Size(120, 21)
@@ -428,7 +428,7 @@ Partial Class Vid4
         ParityErrorCountMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         ParityErrorCountMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ParityErrorCountMB2.ForeColor = System.Drawing.Color.Black
-        ParityErrorCountMB2.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        ParityErrorCountMB2.FormatToType = valrevexLabel.FormatType.None
         ParityErrorCountMB2.Location = New System.Drawing.Point(256, 106)
         ParityErrorCountMB2.Name = "ParityErrorCountMB2"
         ParityErrorCountMB2.Size = New System.Drawing.Size(120, 21)
@@ -447,7 +447,7 @@ Partial Class Vid4
         TimeoutMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         TimeoutMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         TimeoutMB1.ForeColor = System.Drawing.Color.Black
-        TimeoutMB1.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        TimeoutMB1.FormatToType = valrevexComboBox.FormatType.None
         TimeoutMB1.ItemHeight = 13
         TimeoutMB1.Location = New System.Drawing.Point(128, 143)
         TimeoutMB1.MaxDropDownItems = 15
@@ -469,7 +469,7 @@ Partial Class Vid4
         TimeoutMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         TimeoutMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         TimeoutMB2.ForeColor = System.Drawing.Color.Black
-        TimeoutMB2.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        TimeoutMB2.FormatToType = valrevexComboBox.FormatType.None
         TimeoutMB2.ItemHeight = 13
         TimeoutMB2.Location = New System.Drawing.Point(256, 143)
         TimeoutMB2.MaxDropDownItems = 15
@@ -492,7 +492,7 @@ Partial Class Vid4
         XmtTestMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         XmtTestMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         XmtTestMB1.ForeColor = System.Drawing.Color.Black
-        XmtTestMB1.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        XmtTestMB1.FormatToType = valrevexComboBox.FormatType.None
         XmtTestMB1.ItemHeight = 13
         XmtTestMB1.Location = New System.Drawing.Point(128, 177)
         XmtTestMB1.MaxDropDownItems = 15
@@ -514,7 +514,7 @@ Partial Class Vid4
         XmtTestMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         XmtTestMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         XmtTestMB2.ForeColor = System.Drawing.Color.Black
-        XmtTestMB2.FormatToType = Valrevex.Controls.valrevexComboBox.FormatType.None
+        XmtTestMB2.FormatToType = valrevexComboBox.FormatType.None
         XmtTestMB2.ItemHeight = 13
         XmtTestMB2.Location = New System.Drawing.Point(256, 177)
         XmtTestMB2.MaxDropDownItems = 15
@@ -572,7 +572,7 @@ Partial Class Vid4
         EchoVnaMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVnaMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVnaMB1.ForeColor = System.Drawing.Color.Black
-        EchoVnaMB1.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        EchoVnaMB1.FormatToType = valrevexLabel.FormatType.None
         EchoVnaMB1.Location = New System.Drawing.Point(128, 221)
         EchoVnaMB1.Name = "EchoVnaMB1"
         EchoVnaMB1.Size = New System.Drawing.Size(60, 21)
@@ -590,7 +590,7 @@ Partial Class Vid4
         EchoVportMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVportMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVportMB1.ForeColor = System.Drawing.Color.Black
-        EchoVportMB1.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        EchoVportMB1.FormatToType = valrevexLabel.FormatType.None
         EchoVportMB1.Location = New System.Drawing.Point(188, 221)
         EchoVportMB1.Name = "EchoVportMB1"
         EchoVportMB1.Size = New System.Drawing.Size(60, 21)
@@ -608,7 +608,7 @@ Partial Class Vid4
         EchoVnaMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVnaMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVnaMB2.ForeColor = System.Drawing.Color.Black
-        EchoVnaMB2.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        EchoVnaMB2.FormatToType = valrevexLabel.FormatType.None
         EchoVnaMB2.Location = New System.Drawing.Point(256, 221)
         EchoVnaMB2.Name = "EchoVnaMB2"
         EchoVnaMB2.Size = New System.Drawing.Size(60, 21)
@@ -627,7 +627,7 @@ Partial Class Vid4
         EchoVportMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVportMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVportMB2.ForeColor = System.Drawing.Color.Black
-        EchoVportMB2.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        EchoVportMB2.FormatToType = valrevexLabel.FormatType.None
         EchoVportMB2.Location = New System.Drawing.Point(316, 221)
         EchoVportMB2.Name = "EchoVportMB2"
         EchoVportMB2.Size = New System.Drawing.Size(60, 21)
@@ -646,7 +646,7 @@ Partial Class Vid4
         AgeMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         AgeMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         AgeMB1.ForeColor = System.Drawing.Color.Black
-        AgeMB1.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        AgeMB1.FormatToType = valrevexLabel.FormatType.None
         AgeMB1.Location = New System.Drawing.Point(128, 243)
         AgeMB1.Name = "AgeMB1"
         AgeMB1.Size = New System.Drawing.Size(120, 21)
@@ -664,7 +664,7 @@ Partial Class Vid4
         PeriodMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         PeriodMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         PeriodMB1.ForeColor = System.Drawing.Color.Black
-        PeriodMB1.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        PeriodMB1.FormatToType = valrevexLabel.FormatType.None
         PeriodMB1.Location = New System.Drawing.Point(128, 265)
         PeriodMB1.Name = "PeriodMB1"
         PeriodMB1.Size = New System.Drawing.Size(120, 21)
@@ -682,7 +682,7 @@ Partial Class Vid4
         AgeMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         AgeMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         AgeMB2.ForeColor = System.Drawing.Color.Black
-        AgeMB2.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        AgeMB2.FormatToType = valrevexLabel.FormatType.None
         AgeMB2.Location = New System.Drawing.Point(256, 243)
         AgeMB2.Name = "AgeMB2"
         AgeMB2.Size = New System.Drawing.Size(120, 21)
@@ -701,7 +701,7 @@ Partial Class Vid4
         PeriodMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         PeriodMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         PeriodMB2.ForeColor = System.Drawing.Color.Black
-        PeriodMB2.FormatToType = Valrevex.Controls.valrevexLabel.FormatType.None
+        PeriodMB2.FormatToType = valrevexLabel.FormatType.None
         PeriodMB2.Location = New System.Drawing.Point(256, 265)
         PeriodMB2.Name = "PeriodMB2"
         PeriodMB2.Size = New System.Drawing.Size(120, 21)

@@ -39,6 +39,7 @@ Public Class Vid4
         Catch
         End Try
         AddHandler CC1Line.TextChanged, AddressOf LinePosition1_SelectedIndexChanged
+        AddHandler CC2Line.TextChanged, AddressOf LinePosition2_SelectedIndexChanged
         AddHandler AddressModeMB1.TextChanged, AddressOf AddressModeChangedMB
         AddHandler rbVnaMB1.CheckedChanged, AddressOf AssignedModeTypeChangedMB1
         AddHandler rbBroadcastMB1.CheckedChanged, AddressOf AssignedModeTypeChangedMB1

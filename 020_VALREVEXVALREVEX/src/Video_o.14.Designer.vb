@@ -30,7 +30,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct3SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct3SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct3SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct3SB2.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct3SB2.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct3SB2.ItemHeight = 13
         Me.ForceInCct3SB2.Location = New System.Drawing.Point(272, 98)
         Me.ForceInCct3SB2.MaxDropDownItems = 15
@@ -51,7 +51,7 @@ Partial Public Class VIDEO_O
         Me.ForceOutCct3SB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct3SB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct3SB2.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct3SB2.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.ForceOutCct3SB2.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct3SB2.ItemHeight = 13
         Me.ForceOutCct3SB2.Location = New System.Drawing.Point(272, 98)
         Me.ForceOutCct3SB2.MaxDropDownItems = 15
@@ -83,7 +83,7 @@ Partial Public Class VIDEO_O
         Me.InterfaceTypeCIOSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeCIOSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeCIOSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeCIOSB2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.InterfaceTypeCIOSB2.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeCIOSB2.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB2.Name = "InterfaceTypeCIOSB2"
         Me.InterfaceTypeCIOSB2.Size = New System.Drawing.Size(100, 21)
@@ -136,7 +136,7 @@ Partial Public Class VIDEO_O
         Me.EchoVportSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSBCio2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.EchoVportSBCio2.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSBCio2.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio2.Name = "EchoVportSBCio2"
         Me.EchoVportSBCio2.Size = New System.Drawing.Size(48, 21)
@@ -154,7 +154,7 @@ Partial Public Class VIDEO_O
         Me.EchoVnaSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSBCio2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.EchoVnaSBCio2.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVnaSBCio2.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio2.Name = "EchoVnaSBCio2"
         Me.EchoVnaSBCio2.Size = New System.Drawing.Size(48, 21)
@@ -185,7 +185,7 @@ Partial Public Class VIDEO_O
         Me.AgeSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.AgeSBCio2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.AgeSBCio2.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSBCio2.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio2.Name = "AgeSBCio2"
         Me.AgeSBCio2.Size = New System.Drawing.Size(100, 21)
@@ -216,7 +216,7 @@ Partial Public Class VIDEO_O
         Me.PeriodSBCio2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSBCio2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSBCio2.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSBCio2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.PeriodSBCio2.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSBCio2.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio2.Name = "PeriodSBCio2"
         Me.PeriodSBCio2.Size = New System.Drawing.Size(100, 21)
@@ -247,7 +247,7 @@ Partial Public Class VIDEO_O
         Me.LosDelaySB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LosDelaySB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LosDelaySB2.ForeColor = System.Drawing.Color.Black
-        Me.LosDelaySB2.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.LosDelaySB2.FormatToType = valrevexComboBox.FormatType.None
         Me.LosDelaySB2.ItemHeight = 13
         Me.LosDelaySB2.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB2.MaxDropDownItems = 15
@@ -281,7 +281,7 @@ Partial Public Class VIDEO_O
         Me.LOSAlertSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LOSAlertSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSAlertSB2.ForeColor = System.Drawing.Color.Black
-        Me.LOSAlertSB2.FormatToType = valrevexLabel.FormatType.[Default]
+        Me.LOSAlertSB2.FormatToType = valrevexLabel.FormatType.None
         Me.LOSAlertSB2.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB2.Name = "LOSAlertSB2"
         Me.LOSAlertSB2.Size = New System.Drawing.Size(100, 21)
@@ -343,7 +343,7 @@ Partial Public Class VIDEO_O
         Me.XTimeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XTimeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XTimeSB3.ForeColor = System.Drawing.Color.Black
-        Me.XTimeSB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.XTimeSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.XTimeSB3.ItemHeight = 13
         Me.XTimeSB3.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB3.MaxDropDownItems = 15
@@ -565,7 +565,7 @@ Partial Public Class VIDEO_O
         Me.LOSState4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState4SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState4SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.LOSState4SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState4SB3.ItemHeight = 13
         Me.LOSState4SB3.Location = New System.Drawing.Point(360, 120)
         Me.LOSState4SB3.MaxDropDownItems = 15
@@ -587,7 +587,7 @@ Partial Public Class VIDEO_O
         Me.LOSState3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState3SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState3SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.LOSState3SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState3SB3.ItemHeight = 13
         Me.LOSState3SB3.Location = New System.Drawing.Point(272, 120)
         Me.LOSState3SB3.MaxDropDownItems = 15
@@ -609,7 +609,7 @@ Partial Public Class VIDEO_O
         Me.LOSState2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState2SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState2SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.LOSState2SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState2SB3.ItemHeight = 13
         Me.LOSState2SB3.Location = New System.Drawing.Point(184, 120)
         Me.LOSState2SB3.MaxDropDownItems = 15
@@ -631,7 +631,7 @@ Partial Public Class VIDEO_O
         Me.LOSState1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState1SB3.ForeColor = System.Drawing.Color.Black
-        Me.LOSState1SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.LOSState1SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState1SB3.ItemHeight = 13
         Me.LOSState1SB3.Location = New System.Drawing.Point(96, 120)
         Me.LOSState1SB3.MaxDropDownItems = 15
@@ -666,7 +666,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct12.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct12.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.AlarmCct12.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct12.ItemHeight = 13
         Me.AlarmCct12.Location = New System.Drawing.Point(360, 76)
         Me.AlarmCct12.MaxDropDownItems = 15
@@ -687,7 +687,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct11.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct11.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.AlarmCct11.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct11.ItemHeight = 13
         Me.AlarmCct11.Location = New System.Drawing.Point(272, 76)
         Me.AlarmCct11.MaxDropDownItems = 15
@@ -708,7 +708,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct10.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct10.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.AlarmCct10.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct10.ItemHeight = 13
         Me.AlarmCct10.Location = New System.Drawing.Point(184, 76)
         Me.AlarmCct10.MaxDropDownItems = 15
@@ -729,7 +729,7 @@ Partial Public Class VIDEO_O
         Me.AlarmCct9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct9.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct9.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.AlarmCct9.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct9.ItemHeight = 13
         Me.AlarmCct9.Location = New System.Drawing.Point(96, 76)
         Me.AlarmCct9.MaxDropDownItems = 15
@@ -750,7 +750,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct4SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct4SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct4SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct4SB3.ItemHeight = 13
         Me.ForceInCct4SB3.Location = New System.Drawing.Point(360, 98)
         Me.ForceInCct4SB3.MaxDropDownItems = 15
@@ -771,7 +771,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct2SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct2SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct2SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct2SB3.ItemHeight = 13
         Me.ForceInCct2SB3.Location = New System.Drawing.Point(184, 98)
         Me.ForceInCct2SB3.MaxDropDownItems = 15
@@ -792,7 +792,7 @@ Partial Public Class VIDEO_O
         Me.ForceInCct1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB3.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB3.FormatToType = valrevexComboBox.FormatType.[Default]
+        Me.ForceInCct1SB3.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct1SB3.ItemHeight = 13
         Me.ForceInCct1SB3.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB3.MaxDropDownItems = 15

@@ -208,7 +208,7 @@ Partial Class ds3
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(122, 75)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(111, 21)
@@ -249,7 +249,7 @@ Partial Class ds3
         Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel3.Location = New System.Drawing.Point(122, 54)
         Me.ValrevexLabel3.Name = "ValrevexLabel3"
         Me.ValrevexLabel3.Size = New System.Drawing.Size(111, 21)
@@ -278,7 +278,7 @@ Partial Class ds3
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(122, 33)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(111, 21)
@@ -307,7 +307,7 @@ Partial Class ds3
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
         Me.OpticRcvLevel.Location = New System.Drawing.Point(122, 12)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(111, 21)
@@ -359,7 +359,7 @@ Partial Class ds3
         Me.PrbsLock.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsLock.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsLock.ForeColor = System.Drawing.Color.Black
-        Me.PrbsLock.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.PrbsLock.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsLock.Location = New System.Drawing.Point(108, 138)
         Me.PrbsLock.Name = "PrbsLock"
         Me.PrbsLock.Size = New System.Drawing.Size(117, 21)
@@ -377,7 +377,7 @@ Partial Class ds3
         Me.ValrevexComboBox10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox10.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox10.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox10.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox10.ItemHeight = 13
         Me.ValrevexComboBox10.Location = New System.Drawing.Point(108, 180)
         Me.ValrevexComboBox10.MaxDropDownItems = 15
@@ -397,7 +397,7 @@ Partial Class ds3
         Me.ValrevexComboBox7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox7.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox7.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox7.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox7.ItemHeight = 13
         Me.ValrevexComboBox7.Location = New System.Drawing.Point(108, 96)
         Me.ValrevexComboBox7.MaxDropDownItems = 15
@@ -417,7 +417,7 @@ Partial Class ds3
         Me.ValrevexComboBox9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox9.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox9.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox9.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox9.ItemHeight = 13
         Me.ValrevexComboBox9.Location = New System.Drawing.Point(108, 75)
         Me.ValrevexComboBox9.MaxDropDownItems = 15
@@ -437,7 +437,7 @@ Partial Class ds3
         Me.ValrevexComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox8.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox8.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox8.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox8.ItemHeight = 13
         Me.ValrevexComboBox8.Location = New System.Drawing.Point(108, 33)
         Me.ValrevexComboBox8.MaxDropDownItems = 15
@@ -457,7 +457,7 @@ Partial Class ds3
         Me.ValrevexLabel13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel13.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel13.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel13.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel13.Location = New System.Drawing.Point(108, 159)
         Me.ValrevexLabel13.Name = "ValrevexLabel13"
         Me.ValrevexLabel13.Size = New System.Drawing.Size(117, 21)
@@ -474,7 +474,7 @@ Partial Class ds3
         Me.ValrevexLabel10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel10.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel10.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel10.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel10.Location = New System.Drawing.Point(108, 54)
         Me.ValrevexLabel10.Name = "ValrevexLabel10"
         Me.ValrevexLabel10.Size = New System.Drawing.Size(117, 21)
@@ -491,7 +491,7 @@ Partial Class ds3
         Me.ValrevexLabel9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel9.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel9.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel9.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel9.Location = New System.Drawing.Point(108, 12)
         Me.ValrevexLabel9.Name = "ValrevexLabel9"
         Me.ValrevexLabel9.Size = New System.Drawing.Size(117, 21)
@@ -592,7 +592,7 @@ Partial Class ds3
         Me.PrbsBer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsBer.ForeColor = System.Drawing.Color.Black
-        Me.PrbsBer.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.PrbsBer.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsBer.Location = New System.Drawing.Point(108, 117)
         Me.PrbsBer.Name = "PrbsBer"
         Me.PrbsBer.Size = New System.Drawing.Size(64, 21)
@@ -610,7 +610,7 @@ Partial Class ds3
         Me.BpvBer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvBer.ForeColor = System.Drawing.Color.Black
-        Me.BpvBer.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.BpvBer.FormatToType = valrevexLabel.FormatType.None
         Me.BpvBer.Location = New System.Drawing.Point(108, 117)
         Me.BpvBer.Name = "BpvBer"
         Me.BpvBer.Size = New System.Drawing.Size(64, 21)
@@ -640,7 +640,7 @@ Partial Class ds3
         Me.PrbsCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsCount.ForeColor = System.Drawing.Color.Black
-        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.PrbsCount.FormatToType = valrevexLabel.FormatType.None
         Me.PrbsCount.Location = New System.Drawing.Point(172, 117)
         Me.PrbsCount.Name = "PrbsCount"
         Me.PrbsCount.Size = New System.Drawing.Size(53, 21)
@@ -658,7 +658,7 @@ Partial Class ds3
         Me.BpvCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BpvCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvCount.ForeColor = System.Drawing.Color.Black
-        Me.BpvCount.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.BpvCount.FormatToType = valrevexLabel.FormatType.None
         Me.BpvCount.Location = New System.Drawing.Point(172, 117)
         Me.BpvCount.Name = "BpvCount"
         Me.BpvCount.Size = New System.Drawing.Size(53, 21)
@@ -675,7 +675,7 @@ Partial Class ds3
         Me.BpvThreshold.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BpvThreshold.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BpvThreshold.ForeColor = System.Drawing.Color.Black
-        Me.BpvThreshold.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.BpvThreshold.FormatToType = valrevexComboBox.FormatType.None
         Me.BpvThreshold.ItemHeight = 13
         Me.BpvThreshold.Location = New System.Drawing.Point(108, 138)
         Me.BpvThreshold.MaxDropDownItems = 15
@@ -767,7 +767,7 @@ Partial Class ds3
         Me.ValrevexLabel8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel8.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel8.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel8.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel8.Location = New System.Drawing.Point(122, 118)
         Me.ValrevexLabel8.Name = "ValrevexLabel8"
         Me.ValrevexLabel8.Size = New System.Drawing.Size(111, 21)
@@ -784,7 +784,7 @@ Partial Class ds3
         Me.ValrevexComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox6.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox6.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox6.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox6.ItemHeight = 13
         Me.ValrevexComboBox6.Location = New System.Drawing.Point(122, 96)
         Me.ValrevexComboBox6.MaxDropDownItems = 15
@@ -816,7 +816,7 @@ Partial Class ds3
         Me.ValrevexComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox5.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox5.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox5.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox5.ItemHeight = 13
         Me.ValrevexComboBox5.Location = New System.Drawing.Point(122, 75)
         Me.ValrevexComboBox5.MaxDropDownItems = 15
@@ -848,7 +848,7 @@ Partial Class ds3
         Me.ValrevexComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox4.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox4.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox4.ItemHeight = 13
         Me.ValrevexComboBox4.Location = New System.Drawing.Point(122, 54)
         Me.ValrevexComboBox4.MaxDropDownItems = 15
@@ -880,7 +880,7 @@ Partial Class ds3
         Me.GenStatusEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GenStatusEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GenStatusEnabled.ForeColor = System.Drawing.Color.Black
-        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.GenStatusEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.GenStatusEnabled.ItemHeight = 13
         Me.GenStatusEnabled.Location = New System.Drawing.Point(122, 12)
         Me.GenStatusEnabled.MaxDropDownItems = 15
@@ -912,7 +912,7 @@ Partial Class ds3
         Me.AnalyzerMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AnalyzerMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AnalyzerMode.ForeColor = System.Drawing.Color.Black
-        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.AnalyzerMode.FormatToType = valrevexComboBox.FormatType.None
         Me.AnalyzerMode.ItemHeight = 13
         Me.AnalyzerMode.Location = New System.Drawing.Point(122, 33)
         Me.AnalyzerMode.MaxDropDownItems = 15
@@ -968,7 +968,7 @@ Partial Class ds3
         Me.ValrevexLabel6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel6.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel6.Location = New System.Drawing.Point(172, 118)
         Me.ValrevexLabel6.Name = "ValrevexLabel6"
         Me.ValrevexLabel6.Size = New System.Drawing.Size(53, 21)
@@ -985,7 +985,7 @@ Partial Class ds3
         Me.ValrevexLabel7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel7.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel7.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel7.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel7.Location = New System.Drawing.Point(108, 118)
         Me.ValrevexLabel7.Name = "ValrevexLabel7"
         Me.ValrevexLabel7.Size = New System.Drawing.Size(64, 21)
@@ -1002,7 +1002,7 @@ Partial Class ds3
         Me.ValrevexComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox3.ItemHeight = 13
         Me.ValrevexComboBox3.Location = New System.Drawing.Point(108, 96)
         Me.ValrevexComboBox3.MaxDropDownItems = 15
@@ -1022,7 +1022,7 @@ Partial Class ds3
         Me.ValrevexLabel5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel5.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel5.Location = New System.Drawing.Point(172, 75)
         Me.ValrevexLabel5.Name = "ValrevexLabel5"
         Me.ValrevexLabel5.Size = New System.Drawing.Size(53, 21)
@@ -1039,7 +1039,7 @@ Partial Class ds3
         Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel4.Location = New System.Drawing.Point(108, 75)
         Me.ValrevexLabel4.Name = "ValrevexLabel4"
         Me.ValrevexLabel4.Size = New System.Drawing.Size(64, 21)
@@ -1056,7 +1056,7 @@ Partial Class ds3
         Me.ValrevexComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
         Me.ValrevexComboBox2.Location = New System.Drawing.Point(108, 54)
         Me.ValrevexComboBox2.MaxDropDownItems = 15
@@ -1076,7 +1076,7 @@ Partial Class ds3
         Me.ValrevexComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.Nothing
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(108, 33)
         Me.ValrevexComboBox1.MaxDropDownItems = 15
@@ -1096,7 +1096,7 @@ Partial Class ds3
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Nothing
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(108, 12)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(117, 21)

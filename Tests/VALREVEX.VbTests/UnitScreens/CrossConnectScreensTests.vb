@@ -37,6 +37,8 @@ Namespace UnitScreens
         <InlineData("R1N1-PTM", "PTM", "Mode", "Normal", "Loopback")>
         <InlineData("R1N1-CDR", "CDR", "KeyingTimerMode", "Off", "Pulse")>
         <InlineData("R1N1-CIO", "CIO", "CctDelay1", "10 ms", "100 ms")>
+        <InlineData("R1N1-CDAX", "CDAX", "ForceS", "Normal", "Force Active")>
+        <InlineData("R1N1-CDAXold", "CDAXold", "ForceS", "Normal", "Force Standby")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -159,6 +161,52 @@ Namespace UnitScreens
                 actual.Text = "42"
                 Assert.True(actual.Visible)
                 Assert.False(ais.Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub CDAX_XpUnitMode_EnablesSoyPriorityAndForceOnlyInItsActiveMode()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CDAX")
+                Dim modeS = Find(Of Control)(screen, "ModeS")
+                ShowPageOf(modeS)
+                Assert.Equal("Active", modeS.Text)
+                Assert.False(Disabled(Find(Of Control)(screen, "ForceS")))
+
+                modeS.Text = "Standby"
+                Assert.True(Disabled(Find(Of Control)(screen, "ForceS")))
+                Assert.True(Disabled(Find(Of Control)(screen, "SoyS")))
+                Assert.True(Disabled(Find(Of Control)(screen, "PriorityS")))
+                Assert.False(Disabled(Find(Of Control)(screen, "StatusS")))
+                Assert.False(Disabled(Find(Of Control)(screen, "ForceR")))
+
+                modeS.Text = "Unknown"
+                Assert.False(Disabled(Find(Of Control)(screen, "StatusS")))
+
+                modeS.Text = "Not Installed"
+                Assert.True(Disabled(Find(Of Control)(screen, "StatusS")))
+                Assert.True(Disabled(Find(Of Control)(screen, "OutputS")))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub CDAXold_XpUnitMode_EnablesStatusAndOutputOnlyUpToItsAlarmMode()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CDAXold")
+                Dim modeS = Find(Of Control)(screen, "ModeS")
+                ShowPageOf(modeS)
+                Assert.Equal("Active", modeS.Text)
+                Assert.False(Disabled(Find(Of Control)(screen, "ForceS")))
+
+                modeS.Text = "Alarm"
+                Assert.False(Disabled(Find(Of Control)(screen, "StatusS")))
+                Assert.True(Disabled(Find(Of Control)(screen, "ForceS")))
+
+                ' One mode above the alarm mode: CDAXold disables the status, CDAX still shows it.
+                modeS.Text = "Unknown"
+                Assert.True(Disabled(Find(Of Control)(screen, "StatusS")))
+                Assert.True(Disabled(Find(Of Control)(screen, "OutputS")))
+                Assert.False(Disabled(Find(Of Control)(screen, "StatusR")))
             End Using
         End Sub
 

@@ -1,6 +1,14 @@
 Namespace UnitScreens
 
     ''' <summary>
+    ''' The unit screen tests run on their own: WinForms windows built on several test threads at
+    ''' once crash Mono's drawing library.
+    ''' </summary>
+    <CollectionDefinition("Unit screens", DisableParallelization:=True)>
+    Public Class UnitScreensCollection
+    End Class
+
+    ''' <summary>
     ''' The client's unit window on the service stand-in, opened as the unit-host tests open it:
     ''' MainForm created with the stand-in server (as CH7Engine does after the licence check), the
     ''' unit selected, the unit window opened; configuration sessions are opened directly, behind

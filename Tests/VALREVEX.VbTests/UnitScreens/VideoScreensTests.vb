@@ -30,6 +30,8 @@ Namespace UnitScreens
         <InlineData("R2N3-OCUDP", "Ocudp", "Rate", "9.6 kb/s", "19.2 kb/s")>
         <InlineData("R2N3-VM40", "VM40", "SyncMode", "Internal", "Line Left")>
         <InlineData("R2N3-VM10", "VM10", "Sync", "Internal", "Line Right")>
+        <InlineData("R2N3-VIDEO_O", "VIDEO_O", "VideoSourceBoot", "BNC", "Y/C")>
+        <InlineData("R2N3-VID4", "Vid4", "SyncMode", "Internal", "External")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -143,6 +145,57 @@ Namespace UnitScreens
                 mode.ContextMenu.MenuItems(1).PerformClick()   ' Show Usage as %
                 Assert.True(pct.Visible)
                 Assert.False(mbs.Visible)
+            End Using
+        End Sub
+
+        ' ---- VIDEO_O ----
+
+        <Fact>
+        Public Sub VIDEO_O_PalSignal_ShowsThePalFrameRates()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N3-VIDEO_O")
+                Dim bootNtsc = Find(Of Control)(screen, "FrameRateBootNTSC")
+                Dim bootPal = Find(Of Control)(screen, "FrameRateBootPAL")
+                Assert.True(bootNtsc.Visible)
+                Assert.False(bootPal.Visible)
+                Find(Of RadioButton)(screen, "Pal").Checked = True
+                Assert.False(bootNtsc.Visible)
+                Assert.True(bootPal.Visible)
+                Assert.True(Find(Of Control)(screen, "FrameRateWantedPAL").Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub VIDEO_O_BootVideoOff_GreysTheBootVideoSettings()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N3-VIDEO_O")
+                Dim bitRate = Find(Of Control)(screen, "BitRateBoot")
+                Assert.False(Disabled(bitRate))
+                Pick(Find(Of ComboBox)(screen, "VideoBootEnabled"), "Off")
+                Assert.True(Disabled(bitRate))
+                Assert.True(Disabled(Find(Of Control)(screen, "InterlacedBoot")))
+                Assert.False(Disabled(Find(Of Control)(screen, "BitRateWanted")))
+            End Using
+        End Sub
+
+        ' ---- Vid4 ----
+
+        <Fact>
+        Public Sub Vid4_BroadcastChosen_EnablesTheMultiplierInsteadOfTheFarVna()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N3-VID4")
+                Find(Of TabControl)(screen, "tabVIO4").SelectedIndex = 4
+                For i As Integer = 1 To 50
+                    Application.DoEvents()
+                    If Find(Of RadioButton)(screen, "rbVnaSB1").Checked Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.True(Find(Of RadioButton)(screen, "rbVnaSB1").Checked)
+                Find(Of RadioButton)(screen, "rbBroadcastSB1").Checked = True
+                Assert.True(Disabled(Find(Of Control)(screen, "FarVnaNumSB1")))
+                Assert.False(Disabled(Find(Of Control)(screen, "FarVnaMultSB1")))
+                Assert.False(Disabled(Find(Of Control)(screen, "FarVportBrdcSB1")))
+                Assert.False(Disabled(Find(Of Control)(screen, "FarVnaNumSB2")))
             End Using
         End Sub
 

@@ -1,14 +1,6 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The unit screen tests run on their own: WinForms windows built on several test threads at
-    ''' once crash Mono's drawing library.
-    ''' </summary>
-    <CollectionDefinition("Unit screens", DisableParallelization:=True)>
-    Public Class UnitScreensCollection
-    End Class
-
-    ''' <summary>
     ''' The voice and data channel unit screens (issue 16) in the client's unit window on the
     ''' service stand-in (units R2N1-*): each opens for its unit, shows the unit's values, and a
     ''' change made in it is configured to the stand-in; then the rules its handlers carry.
@@ -128,6 +120,20 @@ Namespace UnitScreens
                 Pick(Find(Of ComboBox)(screen, "SignallingMode"), "GS")
                 DropDown(xmt)
                 Assert.Equal({"-", "GS Idle", "GS Seize"}, Items(xmt))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub FXO_TransmitLevelOutsideTheScreensRange_IsRefused()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N1-FXO")
+                Dim level = Find(Of NumericUpDown)(screen, "XmtLevel")   ' -14.0 to 6.0 dB
+                w.OpenSession()
+                level.Value = 10D
+                Application.DoEvents()
+                Assert.Equal(-14D, level.Value)
+                Assert.Equal(Global.VALREVEX.ConfigureResult.NoChange, w.Main.UnitView.Configure(False))
+                Assert.Equal("-14.0", w.ServiceValue(0, "XmtLevel"))
             End Using
         End Sub
 
