@@ -47,7 +47,34 @@ namespace VALREVEX
         UnAssigned,
         OneSts1,
         STS3c,
-        UnChannelized
+        UnChannelized,
+        // How an optic unit screen's status column (valrevexGridColumn) lays its rows over the
+        // datapoint: plain rows of its port, rows mapped through the CBW map, rows of a port module.
+        Normal,
+        UseMap,
+        PortModule,
+        // The OC-48 CBW port (CbwPortOC48) names the same CbwMode tags by its column layouts, the
+        // OC-48 TSI (TsiOC48) by the port's rate: 1 none, 2/3 VT ports (OC-3, OC-12 split into
+        // 4 x OC-3), 4/5 concatenated ports (OC-3c, OC-12c), 6-10 CBW ports of 12 to 48 STS-1s.
+        CbwPortA = None,
+        CbwPortB = Bitwise,
+        CbwPortC = Character,
+        CbwPortD = Spe_Send,
+        CbwPortE48 = Spe_Receive,
+        CbwPortF48 = Cbw_Dig,
+        CbwPortE = Cbw_Ana,
+        CbwPortF = NoCbw_Dig,
+        CbwPage = NoCbw_Ana,
+        CbwPortTtl = 10,
+        OC3 = Bitwise,
+        SplitOC12_4xOC3 = Character,
+        OC3c = Spe_Send,
+        OC12c = Spe_Receive,
+        OC12 = Cbw_Dig,
+        OC18 = Cbw_Ana,
+        OC24 = NoCbw_Dig,
+        OC36 = NoCbw_Ana,
+        OC48 = CbwPortTtl
     }
     public enum CbwModesSdh
     {
@@ -59,7 +86,28 @@ namespace VALREVEX
         CBW_4,
         CBW_6,
         CBW_12,
-        CBW_24
+        CBW_24,
+        // The STM-16 CBW port (CBWPortStm16) names the CbwMode tags 1-10 (6 is not used) by its
+        // column layouts, the STM-16 TSI (TsiSTM16) by the port's AUG structure: 1 undefined,
+        // 2/3 TU ports, 4/5 VC-4-4c ports, 7-10 CBW ports of VC-4s.
+        CbwMode_None = 1,
+        CbwMode_Tu1 = 2,
+        CbwMode_Tu5 = 3,
+        CbwMode_Se1 = 4,
+        CbwMode_Se5 = 5,
+        CbwMode_Sv1 = 7,
+        CbwMode_Sv5 = 8,
+        CbwMode_SAps1 = 9,
+        CbwMode_SAps5 = 10,
+        Undefined = CbwMode_None,
+        Aug4_1 = CbwMode_Tu1,
+        SlotNAvailable = CbwMode_Tu5,
+        Aug4_4c = CbwMode_Se1,
+        AugN_4c = CbwMode_Se5,
+        AugN1x1to4 = CbwMode_Sv1,
+        AugN1x4to1 = CbwMode_Sv5,
+        AugN1And1And4 = CbwMode_SAps1,
+        SlotN1x1to12 = CbwMode_SAps5
     }
     public enum HairPinMode
     {
@@ -430,7 +478,10 @@ namespace VALREVEX
         None,
         Some,
         All,
-        Completed = All
+        Completed = All,
+        // The OC-48 and STM-16 TSIs' names of "every VT/TU of the STS-1/TUG-3 is taken".
+        Fail_OnBus = All,
+        TUGAlreadySet = All
     }
 
     public enum SlotTypes
@@ -438,7 +489,13 @@ namespace VALREVEX
         VT,
         STS12c,
         STS3c,
-        None
+        None,
+        // The OC-48 TSI's names: an STS-1 left VT structured (no type, shown as "VT"), an STS-1
+        // carrying a bulk SPE (C_SlotType code 1), part of an STS-3c or an STS-12c.
+        UnassignedSts1 = None,
+        bulkSPE = VT,
+        OC3C = STS3c,
+        OC12C = STS12c
     }
 
     public enum SlotTypesSdh
@@ -446,7 +503,13 @@ namespace VALREVEX
         TU,
         C4,
         VC4_4c,
-        None
+        None,
+        // The STM-16 TSI's names: a TUG-3 structured for TUs (shown as "TU"), a TUG-3 carried
+        // as bulk (no type), part of a VC-4 or of a VC-4-4c.
+        Tug3AsTU = TU,
+        Tug3AsBulk = None,
+        Part_Of_Vc4 = C4,
+        Part_Of_Vc4_4c = VC4_4c
     }
 
     public enum DropPortState
@@ -470,7 +533,12 @@ namespace VALREVEX
         Transitional = AllOrderedPort,
         Assigned = AllOrderedPort,
         // Only the NMS channel is left on the port; the drop port has no such state of its own.
-        NmsAssigned = 8
+        NmsAssigned = 8,
+        // The OC-48 / STM-16 TSIs' names of the VT/TU column states.
+        OnBusVtUnassignedCell = Connected,
+        VtUnasignedCell = Available,
+        NotUsedDropState = Connected,
+        TU12DropState = Available
     }
 
     public enum UnitPdhMode

@@ -23,7 +23,7 @@ Partial Public Class ET10
         Me.XmtTest7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest7.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest7.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest7.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest7.ItemHeight = 13
         Me.XmtTest7.Location = New System.Drawing.Point(180, 168)
         Me.XmtTest7.MaxDropDownItems = 15
@@ -43,7 +43,7 @@ Partial Public Class ET10
         Me.XmtTest6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest6.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest6.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest6.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest6.ItemHeight = 13
         Me.XmtTest6.Location = New System.Drawing.Point(180, 147)
         Me.XmtTest6.MaxDropDownItems = 15
@@ -63,7 +63,7 @@ Partial Public Class ET10
         Me.XmtTest5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest5.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest5.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest5.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest5.ItemHeight = 13
         Me.XmtTest5.Location = New System.Drawing.Point(180, 126)
         Me.XmtTest5.MaxDropDownItems = 15
@@ -83,7 +83,7 @@ Partial Public Class ET10
         Me.XmtTest4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest4.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest4.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest4.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest4.ItemHeight = 13
         Me.XmtTest4.Location = New System.Drawing.Point(180, 105)
         Me.XmtTest4.MaxDropDownItems = 15
@@ -103,7 +103,7 @@ Partial Public Class ET10
         Me.XmtTest3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest3.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest3.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest3.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest3.ItemHeight = 13
         Me.XmtTest3.Location = New System.Drawing.Point(180, 84)
         Me.XmtTest3.MaxDropDownItems = 15
@@ -123,7 +123,7 @@ Partial Public Class ET10
         Me.XmtTest2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest2.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest2.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest2.ItemHeight = 13
         Me.XmtTest2.Location = New System.Drawing.Point(180, 63)
         Me.XmtTest2.MaxDropDownItems = 15
@@ -143,7 +143,7 @@ Partial Public Class ET10
         Me.XmtTest1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest1.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.XmtTest1.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest1.ItemHeight = 13
         Me.XmtTest1.Location = New System.Drawing.Point(180, 42)
         Me.XmtTest1.MaxDropDownItems = 15
@@ -163,7 +163,7 @@ Partial Public Class ET10
         Me.Thresh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh.ForeColor = System.Drawing.Color.Black
-        Me.Thresh.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.Thresh.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh.ItemHeight = 13
         Me.Thresh.Location = New System.Drawing.Point(257, 193)
         Me.Thresh.MaxDropDownItems = 15
@@ -183,7 +183,7 @@ Partial Public Class ET10
         Me.FCnt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt7.ForeColor = System.Drawing.Color.Black
-        Me.FCnt7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt7.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt7.Location = New System.Drawing.Point(409, 168)
         Me.FCnt7.Name = "FCnt7"
         Me.FCnt7.Size = New System.Drawing.Size(44, 21)
@@ -201,7 +201,7 @@ Partial Public Class ET10
         Me.LCnt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt7.ForeColor = System.Drawing.Color.Black
-        Me.LCnt7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt7.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt7.Location = New System.Drawing.Point(311, 168)
         Me.LCnt7.Name = "LCnt7"
         Me.LCnt7.Size = New System.Drawing.Size(44, 21)
@@ -219,7 +219,7 @@ Partial Public Class ET10
         Me.FBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer7.ForeColor = System.Drawing.Color.Black
-        Me.FBer7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer7.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer7.Location = New System.Drawing.Point(355, 168)
         Me.FBer7.Name = "FBer7"
         Me.FBer7.Size = New System.Drawing.Size(54, 21)
@@ -237,7 +237,7 @@ Partial Public Class ET10
         Me.LBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer7.ForeColor = System.Drawing.Color.Black
-        Me.LBer7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LBer7.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer7.Location = New System.Drawing.Point(257, 168)
         Me.LBer7.Name = "LBer7"
         Me.LBer7.Size = New System.Drawing.Size(54, 21)
@@ -255,7 +255,7 @@ Partial Public Class ET10
         Me.RcvByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte7.Location = New System.Drawing.Point(227, 168)
         Me.RcvByte7.Name = "RcvByte7"
         Me.RcvByte7.Size = New System.Drawing.Size(30, 21)
@@ -272,7 +272,7 @@ Partial Public Class ET10
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7.Location = New System.Drawing.Point(106, 168)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(74, 21)
@@ -290,7 +290,7 @@ Partial Public Class ET10
         Me.Vt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt7.ForeColor = System.Drawing.Color.Black
-        Me.Vt7.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Vt7.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt7.Location = New System.Drawing.Point(70, 168)
         Me.Vt7.Name = "Vt7"
         Me.Vt7.Size = New System.Drawing.Size(36, 21)
@@ -308,7 +308,7 @@ Partial Public Class ET10
         Me.FCnt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt6.ForeColor = System.Drawing.Color.Black
-        Me.FCnt6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt6.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt6.Location = New System.Drawing.Point(409, 147)
         Me.FCnt6.Name = "FCnt6"
         Me.FCnt6.Size = New System.Drawing.Size(44, 21)
@@ -326,7 +326,7 @@ Partial Public Class ET10
         Me.LCnt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt6.ForeColor = System.Drawing.Color.Black
-        Me.LCnt6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt6.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt6.Location = New System.Drawing.Point(311, 147)
         Me.LCnt6.Name = "LCnt6"
         Me.LCnt6.Size = New System.Drawing.Size(44, 21)
@@ -344,7 +344,7 @@ Partial Public Class ET10
         Me.FBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer6.ForeColor = System.Drawing.Color.Black
-        Me.FBer6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer6.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer6.Location = New System.Drawing.Point(355, 147)
         Me.FBer6.Name = "FBer6"
         Me.FBer6.Size = New System.Drawing.Size(54, 21)
@@ -362,7 +362,7 @@ Partial Public Class ET10
         Me.LBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer6.ForeColor = System.Drawing.Color.Black
-        Me.LBer6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LBer6.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer6.Location = New System.Drawing.Point(257, 147)
         Me.LBer6.Name = "LBer6"
         Me.LBer6.Size = New System.Drawing.Size(54, 21)
@@ -380,7 +380,7 @@ Partial Public Class ET10
         Me.RcvByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte6.Location = New System.Drawing.Point(227, 147)
         Me.RcvByte6.Name = "RcvByte6"
         Me.RcvByte6.Size = New System.Drawing.Size(30, 21)
@@ -397,7 +397,7 @@ Partial Public Class ET10
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6.Location = New System.Drawing.Point(106, 147)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(74, 21)
@@ -415,7 +415,7 @@ Partial Public Class ET10
         Me.Vt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt6.ForeColor = System.Drawing.Color.Black
-        Me.Vt6.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Vt6.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt6.Location = New System.Drawing.Point(70, 147)
         Me.Vt6.Name = "Vt6"
         Me.Vt6.Size = New System.Drawing.Size(36, 21)
@@ -433,7 +433,7 @@ Partial Public Class ET10
         Me.FCnt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt5.ForeColor = System.Drawing.Color.Black
-        Me.FCnt5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt5.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt5.Location = New System.Drawing.Point(409, 126)
         Me.FCnt5.Name = "FCnt5"
         Me.FCnt5.Size = New System.Drawing.Size(44, 21)
@@ -451,7 +451,7 @@ Partial Public Class ET10
         Me.LCnt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt5.ForeColor = System.Drawing.Color.Black
-        Me.LCnt5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt5.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt5.Location = New System.Drawing.Point(311, 126)
         Me.LCnt5.Name = "LCnt5"
         Me.LCnt5.Size = New System.Drawing.Size(44, 21)
@@ -469,7 +469,7 @@ Partial Public Class ET10
         Me.FBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer5.ForeColor = System.Drawing.Color.Black
-        Me.FBer5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer5.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer5.Location = New System.Drawing.Point(355, 126)
         Me.FBer5.Name = "FBer5"
         Me.FBer5.Size = New System.Drawing.Size(54, 21)
@@ -487,7 +487,7 @@ Partial Public Class ET10
         Me.LBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer5.ForeColor = System.Drawing.Color.Black
-        Me.LBer5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LBer5.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer5.Location = New System.Drawing.Point(257, 126)
         Me.LBer5.Name = "LBer5"
         Me.LBer5.Size = New System.Drawing.Size(54, 21)
@@ -505,7 +505,7 @@ Partial Public Class ET10
         Me.RcvByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte5.Location = New System.Drawing.Point(227, 126)
         Me.RcvByte5.Name = "RcvByte5"
         Me.RcvByte5.Size = New System.Drawing.Size(30, 21)
@@ -522,7 +522,7 @@ Partial Public Class ET10
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5.Location = New System.Drawing.Point(106, 126)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(74, 21)
@@ -540,7 +540,7 @@ Partial Public Class ET10
         Me.Vt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt5.ForeColor = System.Drawing.Color.Black
-        Me.Vt5.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Vt5.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt5.Location = New System.Drawing.Point(70, 126)
         Me.Vt5.Name = "Vt5"
         Me.Vt5.Size = New System.Drawing.Size(36, 21)
@@ -558,7 +558,7 @@ Partial Public Class ET10
         Me.FCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt4.ForeColor = System.Drawing.Color.Black
-        Me.FCnt4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt4.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt4.Location = New System.Drawing.Point(409, 105)
         Me.FCnt4.Name = "FCnt4"
         Me.FCnt4.Size = New System.Drawing.Size(44, 21)
@@ -576,7 +576,7 @@ Partial Public Class ET10
         Me.LCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt4.ForeColor = System.Drawing.Color.Black
-        Me.LCnt4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt4.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt4.Location = New System.Drawing.Point(311, 105)
         Me.LCnt4.Name = "LCnt4"
         Me.LCnt4.Size = New System.Drawing.Size(44, 21)
@@ -594,7 +594,7 @@ Partial Public Class ET10
         Me.FBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer4.ForeColor = System.Drawing.Color.Black
-        Me.FBer4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer4.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer4.Location = New System.Drawing.Point(355, 105)
         Me.FBer4.Name = "FBer4"
         Me.FBer4.Size = New System.Drawing.Size(54, 21)
@@ -612,7 +612,7 @@ Partial Public Class ET10
         Me.LBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer4.ForeColor = System.Drawing.Color.Black
-        Me.LBer4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LBer4.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer4.Location = New System.Drawing.Point(257, 105)
         Me.LBer4.Name = "LBer4"
         Me.LBer4.Size = New System.Drawing.Size(54, 21)
@@ -630,7 +630,7 @@ Partial Public Class ET10
         Me.RcvByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte4.Location = New System.Drawing.Point(227, 105)
         Me.RcvByte4.Name = "RcvByte4"
         Me.RcvByte4.Size = New System.Drawing.Size(30, 21)
@@ -647,7 +647,7 @@ Partial Public Class ET10
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4.Location = New System.Drawing.Point(106, 105)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(74, 21)
@@ -665,7 +665,7 @@ Partial Public Class ET10
         Me.Vt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt4.ForeColor = System.Drawing.Color.Black
-        Me.Vt4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Vt4.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt4.Location = New System.Drawing.Point(70, 105)
         Me.Vt4.Name = "Vt4"
         Me.Vt4.Size = New System.Drawing.Size(36, 21)
@@ -683,7 +683,7 @@ Partial Public Class ET10
         Me.FCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt3.ForeColor = System.Drawing.Color.Black
-        Me.FCnt3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt3.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt3.Location = New System.Drawing.Point(409, 84)
         Me.FCnt3.Name = "FCnt3"
         Me.FCnt3.Size = New System.Drawing.Size(44, 21)
@@ -701,7 +701,7 @@ Partial Public Class ET10
         Me.LCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt3.ForeColor = System.Drawing.Color.Black
-        Me.LCnt3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt3.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt3.Location = New System.Drawing.Point(311, 84)
         Me.LCnt3.Name = "LCnt3"
         Me.LCnt3.Size = New System.Drawing.Size(44, 21)
@@ -719,7 +719,7 @@ Partial Public Class ET10
         Me.FBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer3.ForeColor = System.Drawing.Color.Black
-        Me.FBer3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer3.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer3.Location = New System.Drawing.Point(355, 84)
         Me.FBer3.Name = "FBer3"
         Me.FBer3.Size = New System.Drawing.Size(54, 21)
@@ -737,7 +737,7 @@ Partial Public Class ET10
         Me.LBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer3.ForeColor = System.Drawing.Color.Black
-        Me.LBer3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LBer3.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer3.Location = New System.Drawing.Point(257, 84)
         Me.LBer3.Name = "LBer3"
         Me.LBer3.Size = New System.Drawing.Size(54, 21)
@@ -755,7 +755,7 @@ Partial Public Class ET10
         Me.RcvByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte3.Location = New System.Drawing.Point(227, 84)
         Me.RcvByte3.Name = "RcvByte3"
         Me.RcvByte3.Size = New System.Drawing.Size(30, 21)
@@ -772,7 +772,7 @@ Partial Public Class ET10
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3.Location = New System.Drawing.Point(106, 84)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(74, 21)
@@ -790,7 +790,7 @@ Partial Public Class ET10
         Me.Vt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt3.ForeColor = System.Drawing.Color.Black
-        Me.Vt3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Vt3.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt3.Location = New System.Drawing.Point(70, 84)
         Me.Vt3.Name = "Vt3"
         Me.Vt3.Size = New System.Drawing.Size(36, 21)
@@ -808,7 +808,7 @@ Partial Public Class ET10
         Me.FCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt2.ForeColor = System.Drawing.Color.Black
-        Me.FCnt2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FCnt2.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt2.Location = New System.Drawing.Point(409, 63)
         Me.FCnt2.Name = "FCnt2"
         Me.FCnt2.Size = New System.Drawing.Size(44, 21)
@@ -826,7 +826,7 @@ Partial Public Class ET10
         Me.LCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt2.ForeColor = System.Drawing.Color.Black
-        Me.LCnt2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.LCnt2.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt2.Location = New System.Drawing.Point(311, 63)
         Me.LCnt2.Name = "LCnt2"
         Me.LCnt2.Size = New System.Drawing.Size(44, 21)
@@ -844,7 +844,7 @@ Partial Public Class ET10
         Me.FBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer2.ForeColor = System.Drawing.Color.Black
-        Me.FBer2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.FBer2.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer2.Location = New System.Drawing.Point(355, 63)
         Me.FBer2.Name = "FBer2"
         Me.FBer2.Size = New System.Drawing.Size(54, 21)

@@ -313,7 +313,7 @@ Partial Class ET10
         Me.Entries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Entries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Entries.ForeColor = System.Drawing.Color.Black
-        Me.Entries.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Entries.FormatToType = valrevexLabel.FormatType.Int
         Me.Entries.Location = New System.Drawing.Point(86, 33)
         Me.Entries.Name = "Entries"
         Me.Entries.Size = New System.Drawing.Size(50, 21)
@@ -342,7 +342,7 @@ Partial Class ET10
         Me.AgingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AgingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgingTime.ForeColor = System.Drawing.Color.Black
-        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.AgingTime.ItemHeight = 13
         Me.AgingTime.Location = New System.Drawing.Point(8, 33)
         Me.AgingTime.MaxDropDownItems = 15
@@ -402,7 +402,7 @@ Partial Class ET10
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Integer
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.UnitStatus.Location = New System.Drawing.Point(88, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(120, 21)
@@ -431,7 +431,7 @@ Partial Class ET10
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.Int
         Me.Paddleboard.Location = New System.Drawing.Point(88, 35)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(120, 21)
@@ -448,7 +448,7 @@ Partial Class ET10
         Me.Temperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Temperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Temperature.ForeColor = System.Drawing.Color.Black
-        Me.Temperature.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Temperature.FormatToType = valrevexLabel.FormatType.Int
         Me.Temperature.Location = New System.Drawing.Point(88, 56)
         Me.Temperature.Name = "Temperature"
         Me.Temperature.Size = New System.Drawing.Size(120, 21)
@@ -491,7 +491,7 @@ Partial Class ET10
         Me.SiteId.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SiteId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SiteId.ForeColor = System.Drawing.Color.Black
-        Me.SiteId.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.SiteId.FormatToType = valrevexComboBox.FormatType.None
         Me.SiteId.ItemHeight = 13
         Me.SiteId.Location = New System.Drawing.Point(52, 14)
         Me.SiteId.MaxDropDownItems = 15
@@ -512,7 +512,7 @@ Partial Class ET10
         Me.LanID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanID.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanID.ForeColor = System.Drawing.Color.Black
-        Me.LanID.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.LanID.FormatToType = valrevexComboBox.FormatType.None
         Me.LanID.ItemHeight = 13
         Me.LanID.Location = New System.Drawing.Point(180, 14)
         Me.LanID.MaxDropDownItems = 15

@@ -9,7 +9,7 @@ Partial Public Class ET10
         '
         'LBer2
         '
-        Me.LBer2.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.LBer2.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer2.Location = New System.Drawing.Point(257, 63)
         Me.LBer2.Name = "LBer2"
         Me.LBer2.Size = New System.Drawing.Size(54, 21)
@@ -27,7 +27,7 @@ Partial Public Class ET10
         Me.RcvByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte2.Location = New System.Drawing.Point(227, 63)
         Me.RcvByte2.Name = "RcvByte2"
         Me.RcvByte2.Size = New System.Drawing.Size(30, 21)
@@ -44,7 +44,7 @@ Partial Public Class ET10
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Int
         Me.Status2.Location = New System.Drawing.Point(106, 63)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(74, 21)
@@ -62,7 +62,7 @@ Partial Public Class ET10
         Me.Vt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt2.ForeColor = System.Drawing.Color.Black
-        Me.Vt2.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Vt2.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt2.Location = New System.Drawing.Point(70, 63)
         Me.Vt2.Name = "Vt2"
         Me.Vt2.Size = New System.Drawing.Size(36, 21)
@@ -80,7 +80,7 @@ Partial Public Class ET10
         Me.FCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt1.ForeColor = System.Drawing.Color.Black
-        Me.FCnt1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.FCnt1.FormatToType = valrevexLabel.FormatType.Int
         Me.FCnt1.Location = New System.Drawing.Point(409, 42)
         Me.FCnt1.Name = "FCnt1"
         Me.FCnt1.Size = New System.Drawing.Size(44, 21)
@@ -97,7 +97,7 @@ Partial Public Class ET10
         Me.LCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt1.ForeColor = System.Drawing.Color.Black
-        Me.LCnt1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.LCnt1.FormatToType = valrevexLabel.FormatType.Int
         Me.LCnt1.Location = New System.Drawing.Point(311, 42)
         Me.LCnt1.Name = "LCnt1"
         Me.LCnt1.Size = New System.Drawing.Size(44, 21)
@@ -114,7 +114,7 @@ Partial Public Class ET10
         Me.FBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer1.ForeColor = System.Drawing.Color.Black
-        Me.FBer1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.FBer1.FormatToType = valrevexLabel.FormatType.Int
         Me.FBer1.Location = New System.Drawing.Point(355, 42)
         Me.FBer1.Name = "FBer1"
         Me.FBer1.Size = New System.Drawing.Size(54, 21)
@@ -131,7 +131,7 @@ Partial Public Class ET10
         Me.LBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer1.ForeColor = System.Drawing.Color.Black
-        Me.LBer1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.LBer1.FormatToType = valrevexLabel.FormatType.Int
         Me.LBer1.Location = New System.Drawing.Point(257, 42)
         Me.LBer1.Name = "LBer1"
         Me.LBer1.Size = New System.Drawing.Size(54, 21)
@@ -148,7 +148,7 @@ Partial Public Class ET10
         Me.RcvByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.Int
         Me.RcvByte1.Location = New System.Drawing.Point(227, 42)
         Me.RcvByte1.Name = "RcvByte1"
         Me.RcvByte1.Size = New System.Drawing.Size(30, 21)
@@ -165,7 +165,7 @@ Partial Public Class ET10
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Int
         Me.Status1.Location = New System.Drawing.Point(106, 42)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(74, 21)
@@ -182,7 +182,7 @@ Partial Public Class ET10
         Me.Vt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt1.ForeColor = System.Drawing.Color.Black
-        Me.Vt1.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Vt1.FormatToType = valrevexLabel.FormatType.Int
         Me.Vt1.Location = New System.Drawing.Point(70, 42)
         Me.Vt1.Name = "Vt1"
         Me.Vt1.Size = New System.Drawing.Size(36, 21)
@@ -456,7 +456,7 @@ Partial Public Class ET10
         Me.Lan2Jif.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lan2Jif.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Lan2Jif.ForeColor = System.Drawing.Color.Black
-        Me.Lan2Jif.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Lan2Jif.FormatToType = valrevexLabel.FormatType.Int
         Me.Lan2Jif.Location = New System.Drawing.Point(138, 232)
         Me.Lan2Jif.Name = "Lan2Jif"
         Me.Lan2Jif.Size = New System.Drawing.Size(74, 18)
@@ -485,7 +485,7 @@ Partial Public Class ET10
         Me.Jif2Lan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Jif2Lan.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Jif2Lan.ForeColor = System.Drawing.Color.Black
-        Me.Jif2Lan.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Jif2Lan.FormatToType = valrevexLabel.FormatType.Int
         Me.Jif2Lan.Location = New System.Drawing.Point(138, 214)
         Me.Jif2Lan.Name = "Jif2Lan"
         Me.Jif2Lan.Size = New System.Drawing.Size(74, 18)
@@ -502,7 +502,7 @@ Partial Public Class ET10
         Me.MacOv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MacOv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MacOv.ForeColor = System.Drawing.Color.Black
-        Me.MacOv.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.MacOv.FormatToType = valrevexLabel.FormatType.Int
         Me.MacOv.Location = New System.Drawing.Point(138, 196)
         Me.MacOv.Name = "MacOv"
         Me.MacOv.Size = New System.Drawing.Size(74, 18)
@@ -519,7 +519,7 @@ Partial Public Class ET10
         Me.BypassOv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BypassOv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BypassOv.ForeColor = System.Drawing.Color.Black
-        Me.BypassOv.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.BypassOv.FormatToType = valrevexLabel.FormatType.Int
         Me.BypassOv.Location = New System.Drawing.Point(138, 178)
         Me.BypassOv.Name = "BypassOv"
         Me.BypassOv.Size = New System.Drawing.Size(74, 18)
@@ -548,7 +548,7 @@ Partial Public Class ET10
         Me.Bypass.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Bypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bypass.ForeColor = System.Drawing.Color.Black
-        Me.Bypass.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Bypass.FormatToType = valrevexLabel.FormatType.Int
         Me.Bypass.Location = New System.Drawing.Point(138, 160)
         Me.Bypass.Name = "Bypass"
         Me.Bypass.Size = New System.Drawing.Size(74, 18)
@@ -577,7 +577,7 @@ Partial Public Class ET10
         Me.InputBad.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputBad.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputBad.ForeColor = System.Drawing.Color.Black
-        Me.InputBad.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.InputBad.FormatToType = valrevexLabel.FormatType.Int
         Me.InputBad.Location = New System.Drawing.Point(138, 88)
         Me.InputBad.Name = "InputBad"
         Me.InputBad.Size = New System.Drawing.Size(74, 18)
@@ -606,7 +606,7 @@ Partial Public Class ET10
         Me.InFromLanOv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InFromLanOv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InFromLanOv.ForeColor = System.Drawing.Color.Black
-        Me.InFromLanOv.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.InFromLanOv.FormatToType = valrevexLabel.FormatType.Int
         Me.InFromLanOv.Location = New System.Drawing.Point(138, 70)
         Me.InFromLanOv.Name = "InFromLanOv"
         Me.InFromLanOv.Size = New System.Drawing.Size(74, 18)
@@ -623,7 +623,7 @@ Partial Public Class ET10
         Me.InFromLan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InFromLan.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InFromLan.ForeColor = System.Drawing.Color.Black
-        Me.InFromLan.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.InFromLan.FormatToType = valrevexLabel.FormatType.Int
         Me.InFromLan.Location = New System.Drawing.Point(138, 52)
         Me.InFromLan.Name = "InFromLan"
         Me.InFromLan.Size = New System.Drawing.Size(74, 18)
@@ -640,7 +640,7 @@ Partial Public Class ET10
         Me.Out2LanOv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Out2LanOv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Out2LanOv.ForeColor = System.Drawing.Color.Black
-        Me.Out2LanOv.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Out2LanOv.FormatToType = valrevexLabel.FormatType.Int
         Me.Out2LanOv.Location = New System.Drawing.Point(138, 34)
         Me.Out2LanOv.Name = "Out2LanOv"
         Me.Out2LanOv.Size = New System.Drawing.Size(74, 18)
@@ -693,7 +693,7 @@ Partial Public Class ET10
         Me.Out2Lan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Out2Lan.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Out2Lan.ForeColor = System.Drawing.Color.Black
-        Me.Out2Lan.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Out2Lan.FormatToType = valrevexLabel.FormatType.Int
         Me.Out2Lan.Location = New System.Drawing.Point(138, 16)
         Me.Out2Lan.Name = "Out2Lan"
         Me.Out2Lan.Size = New System.Drawing.Size(74, 18)
@@ -722,7 +722,7 @@ Partial Public Class ET10
         Me.Crc8Es.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Crc8Es.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Crc8Es.ForeColor = System.Drawing.Color.Black
-        Me.Crc8Es.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.Crc8Es.FormatToType = valrevexLabel.FormatType.Int
         Me.Crc8Es.Location = New System.Drawing.Point(138, 250)
         Me.Crc8Es.Name = "Crc8Es"
         Me.Crc8Es.Size = New System.Drawing.Size(74, 18)
@@ -739,7 +739,7 @@ Partial Public Class ET10
         Me.JifRxOv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JifRxOv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JifRxOv.ForeColor = System.Drawing.Color.Black
-        Me.JifRxOv.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.JifRxOv.FormatToType = valrevexLabel.FormatType.Int
         Me.JifRxOv.Location = New System.Drawing.Point(138, 142)
         Me.JifRxOv.Name = "JifRxOv"
         Me.JifRxOv.Size = New System.Drawing.Size(74, 18)
@@ -756,7 +756,7 @@ Partial Public Class ET10
         Me.JifRx.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JifRx.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JifRx.ForeColor = System.Drawing.Color.Black
-        Me.JifRx.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.JifRx.FormatToType = valrevexLabel.FormatType.Int
         Me.JifRx.Location = New System.Drawing.Point(138, 124)
         Me.JifRx.Name = "JifRx"
         Me.JifRx.Size = New System.Drawing.Size(74, 18)
@@ -785,7 +785,7 @@ Partial Public Class ET10
         Me.JifTx.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JifTx.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JifTx.ForeColor = System.Drawing.Color.Black
-        Me.JifTx.FormatToType = valrevexLabel.FormatType.DecimalNumber
+        Me.JifTx.FormatToType = valrevexLabel.FormatType.Int
         Me.JifTx.Location = New System.Drawing.Point(138, 106)
         Me.JifTx.Name = "JifTx"
         Me.JifTx.Size = New System.Drawing.Size(74, 18)

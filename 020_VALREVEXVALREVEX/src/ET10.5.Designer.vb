@@ -6,7 +6,7 @@ Partial Class ET10
         '
         'LanUtilOut
         '
-        Me.LanUtilOut.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LanUtilOut.FormatToType = valrevexLabel.FormatType.Int
         Me.LanUtilOut.Location = New System.Drawing.Point(134, 140)
         Me.LanUtilOut.Name = "LanUtilOut"
         Me.LanUtilOut.Size = New System.Drawing.Size(108, 21)
@@ -23,7 +23,7 @@ Partial Class ET10
         Me.LanAlarm.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanAlarm.ForeColor = System.Drawing.Color.Black
-        Me.LanAlarm.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.LanAlarm.FormatToType = valrevexComboBox.FormatType.None
         Me.LanAlarm.ItemHeight = 13
         Me.LanAlarm.Location = New System.Drawing.Point(134, 14)
         Me.LanAlarm.MaxDropDownItems = 15
@@ -55,7 +55,7 @@ Partial Class ET10
         Me.FarId.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarId.ForeColor = System.Drawing.Color.Black
-        Me.FarId.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FarId.FormatToType = valrevexLabel.FormatType.Int
         Me.FarId.Location = New System.Drawing.Point(134, 77)
         Me.FarId.Name = "FarId"
         Me.FarId.Size = New System.Drawing.Size(108, 21)
@@ -72,7 +72,7 @@ Partial Class ET10
         Me.MaxHops.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MaxHops.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MaxHops.ForeColor = System.Drawing.Color.Black
-        Me.MaxHops.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.MaxHops.FormatToType = valrevexLabel.FormatType.Int
         Me.MaxHops.Location = New System.Drawing.Point(134, 98)
         Me.MaxHops.Name = "MaxHops"
         Me.MaxHops.Size = New System.Drawing.Size(108, 21)
@@ -174,7 +174,7 @@ Partial Class ET10
         Me.LanUtilIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanUtilIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanUtilIn.ForeColor = System.Drawing.Color.Black
-        Me.LanUtilIn.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LanUtilIn.FormatToType = valrevexLabel.FormatType.Int
         Me.LanUtilIn.Location = New System.Drawing.Point(134, 119)
         Me.LanUtilIn.Name = "LanUtilIn"
         Me.LanUtilIn.Size = New System.Drawing.Size(108, 21)
@@ -191,7 +191,7 @@ Partial Class ET10
         Me.LanUtil.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanUtil.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanUtil.ForeColor = System.Drawing.Color.Black
-        Me.LanUtil.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LanUtil.FormatToType = valrevexLabel.FormatType.Int
         Me.LanUtil.Location = New System.Drawing.Point(134, 119)
         Me.LanUtil.Name = "LanUtil"
         Me.LanUtil.Size = New System.Drawing.Size(108, 21)
@@ -209,7 +209,7 @@ Partial Class ET10
         Me.LocStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocStatus.ForeColor = System.Drawing.Color.Black
-        Me.LocStatus.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.LocStatus.Location = New System.Drawing.Point(134, 35)
         Me.LocStatus.Name = "LocStatus"
         Me.LocStatus.Size = New System.Drawing.Size(108, 21)
@@ -226,7 +226,7 @@ Partial Class ET10
         Me.LocStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocStatus1.ForeColor = System.Drawing.Color.Black
-        Me.LocStatus1.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.LocStatus1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocStatus1.Location = New System.Drawing.Point(134, 35)
         Me.LocStatus1.Name = "LocStatus1"
         Me.LocStatus1.Size = New System.Drawing.Size(108, 21)
@@ -243,7 +243,7 @@ Partial Class ET10
         Me.CompStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CompStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompStatus.ForeColor = System.Drawing.Color.Black
-        Me.CompStatus.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.CompStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.CompStatus.Location = New System.Drawing.Point(134, 56)
         Me.CompStatus.Name = "CompStatus"
         Me.CompStatus.Size = New System.Drawing.Size(108, 21)
@@ -280,7 +280,7 @@ Partial Class ET10
         Me.StStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StStatus.ForeColor = System.Drawing.Color.Black
-        Me.StStatus.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.StStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.StStatus.Location = New System.Drawing.Point(128, 98)
         Me.StStatus.Name = "StStatus"
         Me.StStatus.Size = New System.Drawing.Size(114, 21)
@@ -309,7 +309,7 @@ Partial Class ET10
         Me.SpTree.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SpTree.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SpTree.ForeColor = System.Drawing.Color.Black
-        Me.SpTree.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.SpTree.FormatToType = valrevexComboBox.FormatType.None
         Me.SpTree.ItemHeight = 13
         Me.SpTree.Location = New System.Drawing.Point(128, 77)
         Me.SpTree.MaxDropDownItems = 15
@@ -341,7 +341,7 @@ Partial Class ET10
         Me.PortSel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSel.ForeColor = System.Drawing.Color.Black
-        Me.PortSel.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.PortSel.FormatToType = valrevexComboBox.FormatType.None
         Me.PortSel.ItemHeight = 13
         Me.PortSel.Location = New System.Drawing.Point(128, 35)
         Me.PortSel.MaxDropDownItems = 15
@@ -361,7 +361,7 @@ Partial Class ET10
         Me.grpType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.grpType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpType.ForeColor = System.Drawing.Color.Black
-        Me.grpType.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.grpType.FormatToType = valrevexComboBox.FormatType.None
         Me.grpType.ItemHeight = 13
         Me.grpType.Location = New System.Drawing.Point(128, 14)
         Me.grpType.MaxDropDownItems = 15
@@ -381,7 +381,7 @@ Partial Class ET10
         Me.PortInUse.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortInUse.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortInUse.ForeColor = System.Drawing.Color.Black
-        Me.PortInUse.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.PortInUse.FormatToType = valrevexLabel.FormatType.Int
         Me.PortInUse.Location = New System.Drawing.Point(128, 56)
         Me.PortInUse.Name = "PortInUse"
         Me.PortInUse.Size = New System.Drawing.Size(114, 21)
@@ -579,7 +579,7 @@ Partial Class ET10
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = ""
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JifDrop
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.ETH10
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

@@ -393,7 +393,7 @@ Partial Public Class ET10
 #End Region
 
 #Region "       FORM JVTPORT CHECKEDCHANGED EVENTS"
-    Private Sub JvtSlot_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JvtSlot_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JvtSlot1.CheckedChanged, JvtSlot2.CheckedChanged, JvtSlot3.CheckedChanged, JvtSlot4.CheckedChanged, JvtSlot5.CheckedChanged, JvtSlot6.CheckedChanged, JvtSlot7.CheckedChanged
         Try
             Dim cb As valrevexCheckBox = CType(sender, valrevexCheckBox)
             ' val is True when the slot is unchecked, meaning its row is disabled.
@@ -506,7 +506,7 @@ Partial Public Class ET10
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox)
+    Private Sub ReassignCommPathElement(ByVal cb As valrevexCheckBox) Handles JvtSlot1.OnCbValueChanged, JvtSlot2.OnCbValueChanged, JvtSlot3.OnCbValueChanged, JvtSlot4.OnCbValueChanged, JvtSlot5.OnCbValueChanged, JvtSlot6.OnCbValueChanged, JvtSlot7.OnCbValueChanged
         Try
             ' Array.IndexOf returns -1 for a zero-based array when cb is not in
             ' SlotCheckboxesArray, and that -1 is passed on.

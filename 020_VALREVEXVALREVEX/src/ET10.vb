@@ -24,10 +24,10 @@ Partial Public Class ET10
         ' each call is the tab index.
         SetCollectionsNumber(MainTabControl.TabPages.Count)
         For Line As Integer = 0 To 6
-            ' Each slot alert is registered twice with the same handler: Severe for tab 0 and
-            ' Important for tab 2.
-            AddDpControl(New valrevexAlert(AlertPriority.Severe, "JvtSlotAssigned", Line, New valrevexObjects.ValueAlert(AddressOf Me.OnSlotAssignedAlert)), 0)
-            AddDpControl(New valrevexAlert(AlertPriority.Important, "JvtSlotAssigned", Line, New valrevexObjects.ValueAlert(AddressOf Me.OnSlotAssignedAlert)), 2)
+            ' Each slot alert is registered twice with the same handler: group 1 for tab 0 and
+            ' 10 for tab 2, as ETHR registers them.
+            AddDpControl(New valrevexAlert(1, "JvtSlotAssigned", Line, New valrevexObjects.ValueAlert(AddressOf Me.OnSlotAssignedAlert)), 0)
+            AddDpControl(New valrevexAlert(10, "JvtSlotAssigned", Line, New valrevexObjects.ValueAlert(AddressOf Me.OnSlotAssignedAlert)), 2)
         Next
         Dim C As Integer = 0
         For Each P As TabPage In MainTabControl.TabPages

@@ -331,7 +331,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
     ''' to 7, and any other index changes nothing. This is also called directly with e Nothing when
     ''' the config tab is shown.
     ''' </summary>
-    Private Sub JvtSlot_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub JvtSlot_CheckedChanged(sender As Object, e As System.EventArgs) Handles JvtSlot1.CheckedChanged, JvtSlot2.CheckedChanged, JvtSlot3.CheckedChanged, JvtSlot4.CheckedChanged, JvtSlot5.CheckedChanged, JvtSlot6.CheckedChanged, JvtSlot7.CheckedChanged
         Try
             Dim JvtSlot As valrevexCheckBox = CType(sender, valrevexCheckBox)
             Dim disable As Boolean = Not JvtSlot.Checked
@@ -447,7 +447,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         End Try
     End Sub
 
-    Private Sub ReassignCommPathElement(cb As valrevexCheckBox)
+    Private Sub ReassignCommPathElement(cb As valrevexCheckBox) Handles JvtSlot1.OnCbValueChanged, JvtSlot2.OnCbValueChanged, JvtSlot3.OnCbValueChanged, JvtSlot4.OnCbValueChanged, JvtSlot5.OnCbValueChanged, JvtSlot6.OnCbValueChanged, JvtSlot7.OnCbValueChanged
         Try
             ' Array.IndexOf returns -1 when cb is not in SlotCheckboxesArray, and that -1 is
             ' passed on as it is.
@@ -584,7 +584,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
     ''' of 1520, lbljtx shows 20. With the zero reference off, the baseline is 0 and the raw count
     ''' shows.
     ''' </summary>
-    Private Sub JifTx_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub JifTx_TextChanged(sender As Object, e As System.EventArgs) Handles JifTx.TextChanged
         Try
             Dim cnt As Integer = 0
             ' Empty or non-numeric text fails TryParse and leaves the label unchanged.

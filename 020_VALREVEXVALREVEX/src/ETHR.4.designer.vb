@@ -275,7 +275,7 @@ Partial Class ETHR
         Me.SiteId.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SiteId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SiteId.ForeColor = System.Drawing.Color.Black
-        Me.SiteId.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.SiteId.FormatToType = valrevexComboBox.FormatType.None
         Me.SiteId.ItemHeight = 13
         Me.SiteId.Location = New System.Drawing.Point(52, 16)
         Me.SiteId.MaxDropDownItems = 18
@@ -296,7 +296,7 @@ Partial Class ETHR
         Me.LanID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanID.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanID.ForeColor = System.Drawing.Color.Black
-        Me.LanID.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.LanID.FormatToType = valrevexComboBox.FormatType.None
         Me.LanID.ItemHeight = 13
         Me.LanID.Location = New System.Drawing.Point(188, 16)
         Me.LanID.MaxDropDownItems = 18
@@ -740,7 +740,7 @@ Partial Class ETHR
         Me.XmtTest7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest7.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest7.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest7.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest7.ItemHeight = 13
         Me.XmtTest7.Location = New System.Drawing.Point(180, 168)
         Me.XmtTest7.MaxDropDownItems = 15
@@ -760,7 +760,7 @@ Partial Class ETHR
         Me.XmtTest6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest6.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest6.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest6.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest6.ItemHeight = 13
         Me.XmtTest6.Location = New System.Drawing.Point(180, 147)
         Me.XmtTest6.MaxDropDownItems = 15
@@ -780,7 +780,7 @@ Partial Class ETHR
         Me.XmtTest5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest5.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest5.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest5.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest5.ItemHeight = 13
         Me.XmtTest5.Location = New System.Drawing.Point(180, 126)
         Me.XmtTest5.MaxDropDownItems = 15
@@ -800,7 +800,7 @@ Partial Class ETHR
         Me.XmtTest4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest4.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest4.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest4.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest4.ItemHeight = 13
         Me.XmtTest4.Location = New System.Drawing.Point(180, 105)
         Me.XmtTest4.MaxDropDownItems = 15
@@ -820,7 +820,7 @@ Partial Class ETHR
         Me.XmtTest3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest3.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest3.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest3.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest3.ItemHeight = 13
         Me.XmtTest3.Location = New System.Drawing.Point(180, 84)
         Me.XmtTest3.MaxDropDownItems = 15
@@ -840,7 +840,7 @@ Partial Class ETHR
         Me.XmtTest2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest2.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest2.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest2.ItemHeight = 13
         Me.XmtTest2.Location = New System.Drawing.Point(180, 63)
         Me.XmtTest2.MaxDropDownItems = 15
@@ -860,7 +860,7 @@ Partial Class ETHR
         Me.XmtTest1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTest1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTest1.ForeColor = System.Drawing.Color.Black
-        Me.XmtTest1.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.XmtTest1.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtTest1.ItemHeight = 13
         Me.XmtTest1.Location = New System.Drawing.Point(180, 42)
         Me.XmtTest1.MaxDropDownItems = 15
@@ -892,7 +892,7 @@ Partial Class ETHR
         Me.Thresh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Thresh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Thresh.ForeColor = System.Drawing.Color.Black
-        Me.Thresh.FormatToType = valrevexComboBox.FormatType.BinaryType
+        Me.Thresh.FormatToType = valrevexComboBox.FormatType.None
         Me.Thresh.ItemHeight = 13
         Me.Thresh.Location = New System.Drawing.Point(257, 193)
         Me.Thresh.MaxDropDownItems = 15
@@ -912,7 +912,7 @@ Partial Class ETHR
         Me.FCnt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt7.ForeColor = System.Drawing.Color.Black
-        Me.FCnt7.FormatToType = valrevexLabel.FormatType.BinaryType
+        Me.FCnt7.FormatToType = valrevexLabel.FormatType.None
         Me.FCnt7.Location = New System.Drawing.Point(409, 168)
         Me.FCnt7.Name = "FCnt7"
         Me.FCnt7.Size = New System.Drawing.Size(44, 21)
@@ -930,7 +930,7 @@ Partial Class ETHR
         Me.LCnt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt7.ForeColor = System.Drawing.Color.Black
-        Me.LCnt7.FormatToType = valrevexLabel.FormatType.BinaryType
+        Me.LCnt7.FormatToType = valrevexLabel.FormatType.None
         Me.LCnt7.Location = New System.Drawing.Point(311, 168)
         Me.LCnt7.Name = "LCnt7"
         Me.LCnt7.Size = New System.Drawing.Size(44, 21)
@@ -948,7 +948,7 @@ Partial Class ETHR
         Me.FBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer7.ForeColor = System.Drawing.Color.Black
-        Me.FBer7.FormatToType = valrevexLabel.FormatType.BinaryType
+        Me.FBer7.FormatToType = valrevexLabel.FormatType.None
         Me.FBer7.Location = New System.Drawing.Point(355, 168)
         Me.FBer7.Name = "FBer7"
         InitializeComponentPart2()

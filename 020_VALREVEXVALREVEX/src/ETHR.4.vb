@@ -10,7 +10,7 @@ Partial Public Class ETHR
 
 #Region "Methods"
 
-    Private Sub JifRx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JifRx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JifRx.TextChanged
 
         ' Any exception during the update is discarded, and the label keeps its previous
         ' value.
@@ -30,7 +30,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub JifRxOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JifRxOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JifRxOv.TextChanged
 
         Try
             Dim b As Boolean
@@ -48,7 +48,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub Crc8Es_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Crc8Es_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Crc8Es.TextChanged
         Try
             Dim b As Boolean
             Dim i As Int32 = 0
@@ -61,7 +61,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Out2Lan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Out2Lan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Out2Lan.TextChanged
 
         Try
             Dim b As Boolean
@@ -76,7 +76,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Out2LanOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Out2LanOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Out2LanOv.TextChanged
 
         Try
             Dim b As Boolean
@@ -91,7 +91,7 @@ Partial Public Class ETHR
     End Sub
 
 
-    Private Sub InFromLan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InFromLan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InFromLan.TextChanged
 
         Try
             Dim b As Boolean
@@ -105,7 +105,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub InFromLanOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InFromLanOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InFromLanOv.TextChanged
 
         Try
             Dim b As Boolean
@@ -121,7 +121,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub InputBad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InputBad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBad.TextChanged
 
         Try
             Dim b As Boolean
@@ -136,7 +136,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub Bypass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bypass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bypass.TextChanged
 
         Try
             Dim b As Boolean
@@ -151,7 +151,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub BypassOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BypassOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BypassOv.TextChanged
 
         Try
             Dim b As Boolean
@@ -166,7 +166,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub MacOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MacOv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MacOv.TextChanged
 
         Try
             Dim b As Boolean
@@ -182,7 +182,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub Jif2Lan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jif2Lan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jif2Lan.TextChanged
 
         Try
             Dim b As Boolean
@@ -197,7 +197,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub Lan2Jif_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Lan2Jif_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lan2Jif.TextChanged
 
         Try
             Dim b As Boolean
@@ -212,7 +212,7 @@ Partial Public Class ETHR
 
     End Sub
 
-    Private Sub Jvt1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt1.CheckedChanged
         Try
             ' Each Jvt button passes a fixed group index, from 3 for Jvt1 up to 9 for Jvt7.
             ' RefreshJvtDataTable turns it into a zero-based slot index.
@@ -225,7 +225,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt2.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt2, 4)
         Catch ex As Exception
@@ -233,7 +233,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt3.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt3, 5)
         Catch ex As Exception
@@ -241,7 +241,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt4.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt4, 6)
         Catch ex As Exception
@@ -249,7 +249,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt5.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt5, 7)
         Catch ex As Exception
@@ -257,7 +257,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt6.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt6, 8)
         Catch ex As Exception
@@ -265,7 +265,7 @@ Partial Public Class ETHR
         End Try
     End Sub
 
-    Private Sub Jvt7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Jvt7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Jvt7.CheckedChanged
         Try
             RefreshJvtDataTable(Me.Jvt7, 9)
         Catch ex As Exception

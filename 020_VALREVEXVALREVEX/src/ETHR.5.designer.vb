@@ -18,7 +18,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer7.ForeColor = System.Drawing.Color.Black
-        Me.LBer7.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer7.Location = New System.Drawing.Point(257, 168)
         Me.LBer7.Name = "LBer7"
         Me.LBer7.Size = New System.Drawing.Size(54, 21)
@@ -36,7 +36,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte7.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte7.Location = New System.Drawing.Point(227, 168)
         Me.RcvByte7.Name = "RcvByte7"
         Me.RcvByte7.Size = New System.Drawing.Size(30, 21)
@@ -53,7 +53,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status7.Location = New System.Drawing.Point(106, 168)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(74, 21)
@@ -71,7 +71,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt7.ForeColor = System.Drawing.Color.Black
-        Me.Vt7.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt7.Location = New System.Drawing.Point(70, 168)
         Me.Vt7.Name = "Vt7"
         Me.Vt7.Size = New System.Drawing.Size(36, 21)
@@ -89,7 +89,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt6.ForeColor = System.Drawing.Color.Black
-        Me.FCnt6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt6.Location = New System.Drawing.Point(409, 147)
         Me.FCnt6.Name = "FCnt6"
         Me.FCnt6.Size = New System.Drawing.Size(44, 21)
@@ -107,7 +107,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt6.ForeColor = System.Drawing.Color.Black
-        Me.LCnt6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt6.Location = New System.Drawing.Point(311, 147)
         Me.LCnt6.Name = "LCnt6"
         Me.LCnt6.Size = New System.Drawing.Size(44, 21)
@@ -125,7 +125,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer6.ForeColor = System.Drawing.Color.Black
-        Me.FBer6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer6.Location = New System.Drawing.Point(355, 147)
         Me.FBer6.Name = "FBer6"
         Me.FBer6.Size = New System.Drawing.Size(54, 21)
@@ -143,7 +143,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer6.ForeColor = System.Drawing.Color.Black
-        Me.LBer6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer6.Location = New System.Drawing.Point(257, 147)
         Me.LBer6.Name = "LBer6"
         Me.LBer6.Size = New System.Drawing.Size(54, 21)
@@ -161,7 +161,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte6.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte6.Location = New System.Drawing.Point(227, 147)
         Me.RcvByte6.Name = "RcvByte6"
         Me.RcvByte6.Size = New System.Drawing.Size(30, 21)
@@ -178,7 +178,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status6.Location = New System.Drawing.Point(106, 147)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(74, 21)
@@ -196,7 +196,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt6.ForeColor = System.Drawing.Color.Black
-        Me.Vt6.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt6.Location = New System.Drawing.Point(70, 147)
         Me.Vt6.Name = "Vt6"
         Me.Vt6.Size = New System.Drawing.Size(36, 21)
@@ -214,7 +214,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt5.ForeColor = System.Drawing.Color.Black
-        Me.FCnt5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt5.Location = New System.Drawing.Point(409, 126)
         Me.FCnt5.Name = "FCnt5"
         Me.FCnt5.Size = New System.Drawing.Size(44, 21)
@@ -232,7 +232,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt5.ForeColor = System.Drawing.Color.Black
-        Me.LCnt5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt5.Location = New System.Drawing.Point(311, 126)
         Me.LCnt5.Name = "LCnt5"
         Me.LCnt5.Size = New System.Drawing.Size(44, 21)
@@ -250,7 +250,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer5.ForeColor = System.Drawing.Color.Black
-        Me.FBer5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer5.Location = New System.Drawing.Point(355, 126)
         Me.FBer5.Name = "FBer5"
         Me.FBer5.Size = New System.Drawing.Size(54, 21)
@@ -268,7 +268,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer5.ForeColor = System.Drawing.Color.Black
-        Me.LBer5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer5.Location = New System.Drawing.Point(257, 126)
         Me.LBer5.Name = "LBer5"
         Me.LBer5.Size = New System.Drawing.Size(54, 21)
@@ -286,7 +286,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte5.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte5.Location = New System.Drawing.Point(227, 126)
         Me.RcvByte5.Name = "RcvByte5"
         Me.RcvByte5.Size = New System.Drawing.Size(30, 21)
@@ -303,7 +303,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status5.Location = New System.Drawing.Point(106, 126)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(74, 21)
@@ -321,7 +321,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt5.ForeColor = System.Drawing.Color.Black
-        Me.Vt5.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt5.Location = New System.Drawing.Point(70, 126)
         Me.Vt5.Name = "Vt5"
         Me.Vt5.Size = New System.Drawing.Size(36, 21)
@@ -339,7 +339,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt4.ForeColor = System.Drawing.Color.Black
-        Me.FCnt4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt4.Location = New System.Drawing.Point(409, 105)
         Me.FCnt4.Name = "FCnt4"
         Me.FCnt4.Size = New System.Drawing.Size(44, 21)
@@ -357,7 +357,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt4.ForeColor = System.Drawing.Color.Black
-        Me.LCnt4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt4.Location = New System.Drawing.Point(311, 105)
         Me.LCnt4.Name = "LCnt4"
         Me.LCnt4.Size = New System.Drawing.Size(44, 21)
@@ -375,7 +375,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer4.ForeColor = System.Drawing.Color.Black
-        Me.FBer4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer4.Location = New System.Drawing.Point(355, 105)
         Me.FBer4.Name = "FBer4"
         Me.FBer4.Size = New System.Drawing.Size(54, 21)
@@ -393,7 +393,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer4.ForeColor = System.Drawing.Color.Black
-        Me.LBer4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer4.Location = New System.Drawing.Point(257, 105)
         Me.LBer4.Name = "LBer4"
         Me.LBer4.Size = New System.Drawing.Size(54, 21)
@@ -411,7 +411,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte4.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte4.Location = New System.Drawing.Point(227, 105)
         Me.RcvByte4.Name = "RcvByte4"
         Me.RcvByte4.Size = New System.Drawing.Size(30, 21)
@@ -428,7 +428,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status4.Location = New System.Drawing.Point(106, 105)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(74, 21)
@@ -446,7 +446,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt4.ForeColor = System.Drawing.Color.Black
-        Me.Vt4.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt4.Location = New System.Drawing.Point(70, 105)
         Me.Vt4.Name = "Vt4"
         Me.Vt4.Size = New System.Drawing.Size(36, 21)
@@ -464,7 +464,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt3.ForeColor = System.Drawing.Color.Black
-        Me.FCnt3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt3.Location = New System.Drawing.Point(409, 84)
         Me.FCnt3.Name = "FCnt3"
         Me.FCnt3.Size = New System.Drawing.Size(44, 21)
@@ -482,7 +482,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt3.ForeColor = System.Drawing.Color.Black
-        Me.LCnt3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt3.Location = New System.Drawing.Point(311, 84)
         Me.LCnt3.Name = "LCnt3"
         Me.LCnt3.Size = New System.Drawing.Size(44, 21)
@@ -500,7 +500,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer3.ForeColor = System.Drawing.Color.Black
-        Me.FBer3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer3.Location = New System.Drawing.Point(355, 84)
         Me.FBer3.Name = "FBer3"
         Me.FBer3.Size = New System.Drawing.Size(54, 21)
@@ -518,7 +518,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer3.ForeColor = System.Drawing.Color.Black
-        Me.LBer3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer3.Location = New System.Drawing.Point(257, 84)
         Me.LBer3.Name = "LBer3"
         Me.LBer3.Size = New System.Drawing.Size(54, 21)
@@ -536,7 +536,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte3.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte3.Location = New System.Drawing.Point(227, 84)
         Me.RcvByte3.Name = "RcvByte3"
         Me.RcvByte3.Size = New System.Drawing.Size(30, 21)
@@ -553,7 +553,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status3.Location = New System.Drawing.Point(106, 84)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(74, 21)
@@ -571,7 +571,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt3.ForeColor = System.Drawing.Color.Black
-        Me.Vt3.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt3.Location = New System.Drawing.Point(70, 84)
         Me.Vt3.Name = "Vt3"
         Me.Vt3.Size = New System.Drawing.Size(36, 21)
@@ -589,7 +589,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt2.ForeColor = System.Drawing.Color.Black
-        Me.FCnt2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt2.Location = New System.Drawing.Point(409, 63)
         Me.FCnt2.Name = "FCnt2"
         Me.FCnt2.Size = New System.Drawing.Size(44, 21)
@@ -607,7 +607,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt2.ForeColor = System.Drawing.Color.Black
-        Me.LCnt2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt2.Location = New System.Drawing.Point(311, 63)
         Me.LCnt2.Name = "LCnt2"
         Me.LCnt2.Size = New System.Drawing.Size(44, 21)
@@ -625,7 +625,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer2.ForeColor = System.Drawing.Color.Black
-        Me.FBer2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer2.Location = New System.Drawing.Point(355, 63)
         Me.FBer2.Name = "FBer2"
         Me.FBer2.Size = New System.Drawing.Size(54, 21)
@@ -643,7 +643,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer2.ForeColor = System.Drawing.Color.Black
-        Me.LBer2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer2.Location = New System.Drawing.Point(257, 63)
         Me.LBer2.Name = "LBer2"
         Me.LBer2.Size = New System.Drawing.Size(54, 21)
@@ -661,7 +661,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte2.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte2.Location = New System.Drawing.Point(227, 63)
         Me.RcvByte2.Name = "RcvByte2"
         Me.RcvByte2.Size = New System.Drawing.Size(30, 21)
@@ -678,7 +678,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status2.Location = New System.Drawing.Point(106, 63)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(74, 21)
@@ -696,7 +696,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt2.ForeColor = System.Drawing.Color.Black
-        Me.Vt2.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt2.Location = New System.Drawing.Point(70, 63)
         Me.Vt2.Name = "Vt2"
         Me.Vt2.Size = New System.Drawing.Size(36, 21)
@@ -714,7 +714,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FCnt1.ForeColor = System.Drawing.Color.Black
-        Me.FCnt1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FCnt1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FCnt1.Location = New System.Drawing.Point(409, 42)
         Me.FCnt1.Name = "FCnt1"
         Me.FCnt1.Size = New System.Drawing.Size(44, 21)
@@ -731,7 +731,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LCnt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LCnt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LCnt1.ForeColor = System.Drawing.Color.Black
-        Me.LCnt1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LCnt1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LCnt1.Location = New System.Drawing.Point(311, 42)
         Me.LCnt1.Name = "LCnt1"
         Me.LCnt1.Size = New System.Drawing.Size(44, 21)
@@ -748,7 +748,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.FBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FBer1.ForeColor = System.Drawing.Color.Black
-        Me.FBer1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.FBer1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FBer1.Location = New System.Drawing.Point(355, 42)
         Me.FBer1.Name = "FBer1"
         Me.FBer1.Size = New System.Drawing.Size(54, 21)
@@ -765,7 +765,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.LBer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LBer1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBer1.ForeColor = System.Drawing.Color.Black
-        Me.LBer1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.LBer1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LBer1.Location = New System.Drawing.Point(257, 42)
         Me.LBer1.Name = "LBer1"
         Me.LBer1.Size = New System.Drawing.Size(54, 21)
@@ -782,7 +782,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.RcvByte1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvByte1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvByte1.ForeColor = System.Drawing.Color.Black
-        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.RcvByte1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.RcvByte1.Location = New System.Drawing.Point(227, 42)
         Me.RcvByte1.Name = "RcvByte1"
         Me.RcvByte1.Size = New System.Drawing.Size(30, 21)
@@ -799,7 +799,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status1.Location = New System.Drawing.Point(106, 42)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(74, 21)
@@ -816,7 +816,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Vt1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vt1.ForeColor = System.Drawing.Color.Black
-        Me.Vt1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Vt1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Vt1.Location = New System.Drawing.Point(70, 42)
         Me.Vt1.Name = "Vt1"
         Me.Vt1.Size = New System.Drawing.Size(36, 21)

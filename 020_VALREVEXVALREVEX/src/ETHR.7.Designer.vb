@@ -6,12 +6,7 @@ Partial Public Class ETHR
         '
         'LanUtil
         '
-        Me.LanUtil.DimOnComError = True
-        Me.LanUtil.DimOnDisconnect = True
-        Me.LanUtil.FilteringEnabled = False
-        Me.LanUtil.FormatToType = valrevexLabel.FormatType.NUMERIC_DEC
-        Me.LanUtil.ImmediateRefresh = True
-        Me.LanUtil.IsCurrentDatapoint = False
+        Me.LanUtil.FormatToType = valrevexLabel.FormatType.Int
         CType(Me.LanUtil, System.Windows.Forms.Label).TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LanUtil.valrevexDisableBackColor = False
         Me.LanUtil.valrevexDisableText = False
@@ -20,13 +15,6 @@ Partial Public Class ETHR
         '
         'lblLanUtil
         '
-        Me.lblLanUtil.BIG_Label = False
-        Me.lblLanUtil.DimOnComError = True
-        Me.lblLanUtil.DimOnDisconnect = True
-        Me.lblLanUtil.FilteringEnabled = False
-        Me.lblLanUtil.FormatToType = valrevexLabel.FormatType.None
-        Me.lblLanUtil.ImmediateRefresh = False
-        Me.lblLanUtil.IsCurrentDatapoint = False
         Me.lblLanUtil.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLanUtil.Location = New System.Drawing.Point(8, 118)
         Me.lblLanUtil.Name = "lblLanUtil"
@@ -41,14 +29,9 @@ Partial Public Class ETHR
         '
         Me.MaxHops.BackColor = System.Drawing.SystemColors.Control
         CType(Me.MaxHops, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.MaxHops.DimOnComError = True
-        Me.MaxHops.DimOnDisconnect = True
-        Me.MaxHops.FilteringEnabled = False
         Me.MaxHops.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MaxHops.ForeColor = System.Drawing.Color.Black
         Me.MaxHops.FormatToType = valrevexLabel.FormatType.None
-        Me.MaxHops.ImmediateRefresh = False
-        Me.MaxHops.IsCurrentDatapoint = False
         Me.MaxHops.Location = New System.Drawing.Point(120, 97)
         Me.MaxHops.Name = "MaxHops"
         Me.MaxHops.Size = New System.Drawing.Size(104, 21)
@@ -61,13 +44,6 @@ Partial Public Class ETHR
         '
         'lblMaxHops
         '
-        Me.lblMaxHops.BIG_Label = False
-        Me.lblMaxHops.DimOnComError = True
-        Me.lblMaxHops.DimOnDisconnect = True
-        Me.lblMaxHops.FilteringEnabled = False
-        Me.lblMaxHops.FormatToType = valrevexLabel.FormatType.None
-        Me.lblMaxHops.ImmediateRefresh = False
-        Me.lblMaxHops.IsCurrentDatapoint = False
         Me.lblMaxHops.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblMaxHops.Location = New System.Drawing.Point(8, 97)
         Me.lblMaxHops.Name = "lblMaxHops"
@@ -82,14 +58,9 @@ Partial Public Class ETHR
         '
         Me.FarId.BackColor = System.Drawing.SystemColors.Control
         CType(Me.FarId, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.FarId.DimOnComError = True
-        Me.FarId.DimOnDisconnect = True
-        Me.FarId.FilteringEnabled = False
         Me.FarId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarId.ForeColor = System.Drawing.Color.Black
         Me.FarId.FormatToType = valrevexLabel.FormatType.None
-        Me.FarId.ImmediateRefresh = False
-        Me.FarId.IsCurrentDatapoint = False
         Me.FarId.Location = New System.Drawing.Point(120, 76)
         Me.FarId.Name = "FarId"
         Me.FarId.Size = New System.Drawing.Size(104, 21)
@@ -102,13 +73,6 @@ Partial Public Class ETHR
         '
         'lblFarId
         '
-        Me.lblFarId.BIG_Label = False
-        Me.lblFarId.DimOnComError = True
-        Me.lblFarId.DimOnDisconnect = True
-        Me.lblFarId.FilteringEnabled = False
-        Me.lblFarId.FormatToType = valrevexLabel.FormatType.None
-        Me.lblFarId.ImmediateRefresh = False
-        Me.lblFarId.IsCurrentDatapoint = False
         Me.lblFarId.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblFarId.Location = New System.Drawing.Point(8, 76)
         Me.lblFarId.Name = "lblFarId"
@@ -123,14 +87,9 @@ Partial Public Class ETHR
         '
         Me.BrdgStatus.BackColor = System.Drawing.SystemColors.Control
         CType(Me.BrdgStatus, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.BrdgStatus.DimOnComError = True
-        Me.BrdgStatus.DimOnDisconnect = True
-        Me.BrdgStatus.FilteringEnabled = False
         Me.BrdgStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BrdgStatus.ForeColor = System.Drawing.Color.Black
         Me.BrdgStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.BrdgStatus.ImmediateRefresh = False
-        Me.BrdgStatus.IsCurrentDatapoint = False
         Me.BrdgStatus.Location = New System.Drawing.Point(120, 34)
         Me.BrdgStatus.Name = "BrdgStatus"
         Me.BrdgStatus.Size = New System.Drawing.Size(104, 21)
@@ -143,13 +102,6 @@ Partial Public Class ETHR
         '
         'lblBrdgStatus
         '
-        Me.lblBrdgStatus.BIG_Label = False
-        Me.lblBrdgStatus.DimOnComError = True
-        Me.lblBrdgStatus.DimOnDisconnect = True
-        Me.lblBrdgStatus.FilteringEnabled = False
-        Me.lblBrdgStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.lblBrdgStatus.ImmediateRefresh = False
-        Me.lblBrdgStatus.IsCurrentDatapoint = False
         Me.lblBrdgStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBrdgStatus.Location = New System.Drawing.Point(8, 34)
         Me.lblBrdgStatus.Name = "lblBrdgStatus"
@@ -162,11 +114,8 @@ Partial Public Class ETHR
         '
         'IdleProbe
         '
-        Me.IdleProbe.ArrayIndex = 0
+        Me.IdleProbe.valrevexDpArrayIndex = 0
         Me.IdleProbe.BackColor = System.Drawing.SystemColors.Window
-        Me.IdleProbe.BuddyControl = Nothing
-        Me.IdleProbe.DimOnComError = True
-        Me.IdleProbe.DimOnDisconnect = True
         CType(Me.IdleProbe, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.IdleProbe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IdleProbe.ForeColor = System.Drawing.Color.Black
@@ -187,13 +136,6 @@ Partial Public Class ETHR
         '
         'lblIdleProbe
         '
-        Me.lblIdleProbe.BIG_Label = False
-        Me.lblIdleProbe.DimOnComError = True
-        Me.lblIdleProbe.DimOnDisconnect = True
-        Me.lblIdleProbe.FilteringEnabled = False
-        Me.lblIdleProbe.FormatToType = valrevexLabel.FormatType.None
-        Me.lblIdleProbe.ImmediateRefresh = False
-        Me.lblIdleProbe.IsCurrentDatapoint = False
         Me.lblIdleProbe.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblIdleProbe.Location = New System.Drawing.Point(8, 16)
         Me.lblIdleProbe.Name = "lblIdleProbe"
@@ -208,14 +150,9 @@ Partial Public Class ETHR
         '
         Me.CompLinkALm.BackColor = System.Drawing.SystemColors.Control
         CType(Me.CompLinkALm, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.CompLinkALm.DimOnComError = True
-        Me.CompLinkALm.DimOnDisconnect = True
-        Me.CompLinkALm.FilteringEnabled = False
         Me.CompLinkALm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompLinkALm.ForeColor = System.Drawing.Color.Black
         Me.CompLinkALm.FormatToType = valrevexLabel.FormatType.None
-        Me.CompLinkALm.ImmediateRefresh = False
-        Me.CompLinkALm.IsCurrentDatapoint = False
         Me.CompLinkALm.Location = New System.Drawing.Point(120, 55)
         Me.CompLinkALm.Name = "CompLinkALm"
         Me.CompLinkALm.Size = New System.Drawing.Size(104, 21)
@@ -228,13 +165,6 @@ Partial Public Class ETHR
         '
         'lblCompLinkAlm
         '
-        Me.lblCompLinkAlm.BIG_Label = False
-        Me.lblCompLinkAlm.DimOnComError = True
-        Me.lblCompLinkAlm.DimOnDisconnect = True
-        Me.lblCompLinkAlm.FilteringEnabled = False
-        Me.lblCompLinkAlm.FormatToType = valrevexLabel.FormatType.None
-        Me.lblCompLinkAlm.ImmediateRefresh = False
-        Me.lblCompLinkAlm.IsCurrentDatapoint = False
         Me.lblCompLinkAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCompLinkAlm.Location = New System.Drawing.Point(8, 55)
         Me.lblCompLinkAlm.Name = "lblCompLinkAlm"
@@ -269,14 +199,9 @@ Partial Public Class ETHR
         '
         Me.StStatus.BackColor = System.Drawing.SystemColors.Control
         CType(Me.StStatus, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.StStatus.DimOnComError = True
-        Me.StStatus.DimOnDisconnect = True
-        Me.StStatus.FilteringEnabled = False
         Me.StStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StStatus.ForeColor = System.Drawing.Color.Black
         Me.StStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.StStatus.ImmediateRefresh = False
-        Me.StStatus.IsCurrentDatapoint = False
         Me.StStatus.Location = New System.Drawing.Point(120, 97)
         Me.StStatus.Name = "StStatus"
         Me.StStatus.Size = New System.Drawing.Size(104, 21)
@@ -289,13 +214,6 @@ Partial Public Class ETHR
         '
         'lblStStatus
         '
-        Me.lblStStatus.BIG_Label = False
-        Me.lblStStatus.DimOnComError = True
-        Me.lblStStatus.DimOnDisconnect = True
-        Me.lblStStatus.FilteringEnabled = False
-        Me.lblStStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.lblStStatus.ImmediateRefresh = False
-        Me.lblStStatus.IsCurrentDatapoint = False
         Me.lblStStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStStatus.Location = New System.Drawing.Point(54, 97)
         Me.lblStStatus.Name = "lblStStatus"
@@ -308,11 +226,8 @@ Partial Public Class ETHR
         '
         'SpTree
         '
-        Me.SpTree.ArrayIndex = 0
+        Me.SpTree.valrevexDpArrayIndex = 0
         Me.SpTree.BackColor = System.Drawing.SystemColors.Window
-        Me.SpTree.BuddyControl = Nothing
-        Me.SpTree.DimOnComError = True
-        Me.SpTree.DimOnDisconnect = True
         CType(Me.SpTree, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SpTree.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SpTree.ForeColor = System.Drawing.Color.Black
@@ -333,13 +248,6 @@ Partial Public Class ETHR
         '
         'lblSpTree
         '
-        Me.lblSpTree.BIG_Label = False
-        Me.lblSpTree.DimOnComError = True
-        Me.lblSpTree.DimOnDisconnect = True
-        Me.lblSpTree.FilteringEnabled = False
-        Me.lblSpTree.FormatToType = valrevexLabel.FormatType.None
-        Me.lblSpTree.ImmediateRefresh = False
-        Me.lblSpTree.IsCurrentDatapoint = False
         Me.lblSpTree.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSpTree.Location = New System.Drawing.Point(8, 79)
         Me.lblSpTree.Name = "lblSpTree"
@@ -352,11 +260,8 @@ Partial Public Class ETHR
         '
         'PortSel
         '
-        Me.PortSel.ArrayIndex = 0
+        Me.PortSel.valrevexDpArrayIndex = 0
         Me.PortSel.BackColor = System.Drawing.SystemColors.Window
-        Me.PortSel.BuddyControl = Nothing
-        Me.PortSel.DimOnComError = True
-        Me.PortSel.DimOnDisconnect = True
         CType(Me.PortSel, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PortSel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortSel.ForeColor = System.Drawing.Color.Black
@@ -377,11 +282,8 @@ Partial Public Class ETHR
         '
         'grpType
         '
-        Me.grpType.ArrayIndex = 0
+        Me.grpType.valrevexDpArrayIndex = 0
         Me.grpType.BackColor = System.Drawing.SystemColors.Window
-        Me.grpType.BuddyControl = Nothing
-        Me.grpType.DimOnComError = True
-        Me.grpType.DimOnDisconnect = True
         CType(Me.grpType, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.grpType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpType.ForeColor = System.Drawing.Color.Black
@@ -404,14 +306,9 @@ Partial Public Class ETHR
         '
         Me.PortInUse.BackColor = System.Drawing.SystemColors.Control
         CType(Me.PortInUse, System.Windows.Forms.Label).BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PortInUse.DimOnComError = True
-        Me.PortInUse.DimOnDisconnect = True
-        Me.PortInUse.FilteringEnabled = False
         Me.PortInUse.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortInUse.ForeColor = System.Drawing.Color.Black
         Me.PortInUse.FormatToType = valrevexLabel.FormatType.None
-        Me.PortInUse.ImmediateRefresh = False
-        Me.PortInUse.IsCurrentDatapoint = False
         Me.PortInUse.Location = New System.Drawing.Point(120, 55)
         Me.PortInUse.Name = "PortInUse"
         Me.PortInUse.Size = New System.Drawing.Size(104, 21)
@@ -424,13 +321,6 @@ Partial Public Class ETHR
         '
         'lblPortInUse
         '
-        Me.lblPortInUse.BIG_Label = False
-        Me.lblPortInUse.DimOnComError = True
-        Me.lblPortInUse.DimOnDisconnect = True
-        Me.lblPortInUse.FilteringEnabled = False
-        Me.lblPortInUse.FormatToType = valrevexLabel.FormatType.None
-        Me.lblPortInUse.ImmediateRefresh = False
-        Me.lblPortInUse.IsCurrentDatapoint = False
         Me.lblPortInUse.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPortInUse.Location = New System.Drawing.Point(8, 55)
         Me.lblPortInUse.Name = "lblPortInUse"
@@ -443,13 +333,6 @@ Partial Public Class ETHR
         '
         'lblPortSel
         '
-        Me.lblPortSel.BIG_Label = False
-        Me.lblPortSel.DimOnComError = True
-        Me.lblPortSel.DimOnDisconnect = True
-        Me.lblPortSel.FilteringEnabled = False
-        Me.lblPortSel.FormatToType = valrevexLabel.FormatType.None
-        Me.lblPortSel.ImmediateRefresh = False
-        Me.lblPortSel.IsCurrentDatapoint = False
         Me.lblPortSel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPortSel.Location = New System.Drawing.Point(8, 37)
         Me.lblPortSel.Name = "lblPortSel"
@@ -462,13 +345,6 @@ Partial Public Class ETHR
         '
         'lblGrpType
         '
-        Me.lblGrpType.BIG_Label = False
-        Me.lblGrpType.DimOnComError = True
-        Me.lblGrpType.DimOnDisconnect = True
-        Me.lblGrpType.FilteringEnabled = False
-        Me.lblGrpType.FormatToType = valrevexLabel.FormatType.None
-        Me.lblGrpType.ImmediateRefresh = False
-        Me.lblGrpType.IsCurrentDatapoint = False
         Me.lblGrpType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblGrpType.Location = New System.Drawing.Point(8, 16)
         Me.lblGrpType.Name = "lblGrpType"
@@ -637,7 +513,7 @@ Partial Public Class ETHR
         Me.jvtDataTable.valrevexCh1Color = System.Drawing.Color.SaddleBrown
         Me.jvtDataTable.valrevexDpName = "JvtDataTable"
         Me.jvtDataTable.valrevexDpV5Location = "JvtV5Loc"
-        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.VT1_5
+        Me.jvtDataTable.valrevexJifMode = valrevexJvtData.JifModes.JIFETHER
         Me.jvtDataTable.valrevexPsfrColor = System.Drawing.Color.Magenta
         Me.jvtDataTable.valrevexV1Color = System.Drawing.Color.Red
         Me.jvtDataTable.valrevexV2Color = System.Drawing.Color.OliveDrab

@@ -1,5 +1,6 @@
 Imports System.Net
 Imports VALREVEX.Service.Enums
+Imports VALREVEX.Service.Extensions
 Imports System.Drawing
 Imports System.Windows.Forms
 
@@ -145,9 +146,9 @@ Partial Public Class IPSU
                 ' any other tag clears the rate.
                 Select Case OpticRate.ValueTag(OpticRate.Text)
                     Case 1, 2, 3    'data from OpticRate domain list: xx.5 
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Full_Rate
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     Case 4, 5
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Half_Rate
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.STM
                     Case Else
                         OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
                 End Select
@@ -209,7 +210,7 @@ Partial Public Class IPSU
         End Try
     End Sub
 
-    Private Sub WebButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WebButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebButton.Click
         Try
             Me.Cursor = Cursors.WaitCursor
             ' LocalIP.Text is used as the host as it stands. A failure to start the browser is

@@ -544,7 +544,7 @@ Partial Public Class IPSU2
         Me.TbosNodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosNodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosNodeR.ForeColor = System.Drawing.Color.Black
-        Me.TbosNodeR.FormatToType = Defs.valrevexLabel.FormatType.eUnsignedInteger
+        Me.TbosNodeR.FormatToType = Defs.valrevexLabel.FormatType.Int
         Me.TbosNodeR.Location = New System.Drawing.Point(358, 60)
         Me.TbosNodeR.Name = "TbosNodeR"
         Me.TbosNodeR.Size = New System.Drawing.Size(50, 21)
@@ -560,7 +560,7 @@ Partial Public Class IPSU2
         Me.TbosRingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosRingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRingR.ForeColor = System.Drawing.Color.Black
-        Me.TbosRingR.FormatToType = Defs.valrevexLabel.FormatType.eUnsignedInteger
+        Me.TbosRingR.FormatToType = Defs.valrevexLabel.FormatType.Int
         Me.TbosRingR.Location = New System.Drawing.Point(232, 60)
         Me.TbosRingR.Name = "TbosRingR"
         Me.TbosRingR.Size = New System.Drawing.Size(50, 21)
@@ -626,7 +626,7 @@ Partial Public Class IPSU2
         Me.TbosRateR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosRateR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRateR.ForeColor = System.Drawing.Color.Black
-        Me.TbosRateR.FormatToType = Defs.valrevexLabel.FormatType.eUnsignedInteger
+        Me.TbosRateR.FormatToType = Defs.valrevexLabel.FormatType.Int
         Me.TbosRateR.Location = New System.Drawing.Point(296, 20)
         Me.TbosRateR.Name = "TbosRateR"
         Me.TbosRateR.Size = New System.Drawing.Size(88, 21)
@@ -642,7 +642,7 @@ Partial Public Class IPSU2
         Me.TbosStatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosStatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosStatusR.ForeColor = System.Drawing.Color.Black
-        Me.TbosStatusR.FormatToType = Defs.valrevexLabel.FormatType.eUnsignedInteger
+        Me.TbosStatusR.FormatToType = Defs.valrevexLabel.FormatType.Int
         Me.TbosStatusR.Location = New System.Drawing.Point(72, 20)
         Me.TbosStatusR.Name = "TbosStatusR"
         Me.TbosStatusR.Size = New System.Drawing.Size(88, 21)
@@ -713,7 +713,7 @@ Partial Public Class IPSU2
         Me.TbosRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TbosRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRate.ForeColor = System.Drawing.Color.Black
-        Me.TbosRate.FormatToType = Defs.valrevexComboBox.FormatType.eUnsignedInteger
+        Me.TbosRate.FormatToType = Defs.valrevexComboBox.FormatType.None
         Me.TbosRate.Location = New System.Drawing.Point(275, 19)
         Me.TbosRate.MaxDropDownItems = 15
         Me.TbosRate.Name = "TbosRate"

@@ -15,7 +15,7 @@ Partial Public Class IPSU2
     Private m_IpsuType As String
     Private m_IpsuPackage As String
 
-    Public Event CheckedChanged(ByVal sender As Object, ByVal e As Forms.CheckedChangedEventArgs)
+    Public Event CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
 #End Region
 #Region "Constructors"
@@ -284,7 +284,7 @@ Partial Public Class IPSU2
                 Dim versionToConfigure As String = Me.VistaNETVersion.Text.Trim("*"c)
                 Dim fileName As String = Path.Combine(firmwarePath, versionToConfigure & ".bin")
                 unit.UpgradeFirmware(fileName)
-                Me.VistaNETVersion.Cancel()
+                DirectCast(Me.VistaNETVersion, DatapointCustomControl).Cancel()
 
             End If
         Catch ex As Exception
@@ -312,11 +312,11 @@ Partial Public Class IPSU2
 
         ' The fields are cancelled even when SetTime threw.
         If UTCDate.IsEdited Then
-            Me.UTCDate.Cancel()
+            DirectCast(Me.UTCDate, DatapointCustomControl).Cancel()
         End If
 
         If UTCTime2.IsEdited Then
-            Me.UTCTime2.Cancel()
+            DirectCast(Me.UTCTime2, DatapointCustomControl).Cancel()
         End If
         Me.Cursor = cr
     End Sub
@@ -375,14 +375,14 @@ Partial Public Class IPSU2
         End Try
     End Sub
 
-    Private Sub LocalStatusChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LocalStatusChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SUAlarm.BackColorChanged
         Try
             ' The acknowledge button is shown only while the alarm colour is yellow.
             AckButton.Visible = SUAlarm.BackColor.Equals(Color.Yellow)
         Catch
         End Try
     End Sub
-    Private Sub OpticRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpticRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpticRate.TextChanged
         If Unit Is Nothing Then
             Exit Sub
         End If
@@ -415,20 +415,20 @@ Partial Public Class IPSU2
             ' labels follow Unit.Sdh; 0 (empty rate text) and any other code give NotCalculated.
             Select Case opticRate
                 Case 1, 2, 3, 7
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     ShowSonet()
                 Case 4, 5, 6
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.SDH
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.STM
                     ShowSdh()
                 Case 8
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     If Unit IsNot Nothing AndAlso Unit.Sdh Then
                         ShowSdh()
                     Else
                         ShowSonet()
                     End If
                 Case Else
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.NotCalculated
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
                     If Unit IsNot Nothing AndAlso Unit.Sdh Then
                         ShowSdh()
                     Else
@@ -487,7 +487,7 @@ Partial Public Class IPSU2
         End Try
     End Sub
 
-    Private Sub IPAddressCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPAddressCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DHCPEnabled.CheckedChanged
         Try
             ' With DHCP on, the manually set address fields are disabled.
             Me.LocalIPtoset.valrevexDisableText = Me.DHCPEnabled.Checked

@@ -7,7 +7,7 @@ Imports VALREVEX.Service.Extensions
 Partial Public Class IPSU2
   Inherits UnitBaseControl
 
-  Private Sub btnCopyCompanyName_Click(sender As Object, e As EventArgs)
+  Private Sub btnCopyCompanyName_Click(sender As Object, e As EventArgs) Handles btnCopyCompanyName.Click
     Try
       ' Non-administrators get a message and the company name field is left unchanged.
       If Not HasAdminSession Then
@@ -22,7 +22,7 @@ Partial Public Class IPSU2
     End Try
   End Sub
 
-  Private Sub VistaNETVersion_TextChanged(sender As Object, e As EventArgs)
+  Private Sub VistaNETVersion_TextChanged(sender As Object, e As EventArgs) Handles VistaNETVersion.TextChanged
     Try
       ' The upgrade needs a unit, a package and a version starting with "I" or "L". OrElse stops
       ' before Substring when the text is empty, so Substring(0, 1) never sees an empty string.
@@ -39,14 +39,14 @@ Partial Public Class IPSU2
   End Sub
 #Region "TBOS Control Events"
 
-  Private Sub TbosStatusR_TextChanged(sender As Object, e As EventArgs)
+  Private Sub TbosStatusR_TextChanged(sender As Object, e As EventArgs) Handles TbosStatusR.TextChanged
     Try
       EnableTbosDisplayTabControls()
     Catch
     End Try
   End Sub
 
-  Private Sub TbosStatus_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub TbosStatus_CheckedChanged(sender As Object, e As EventArgs) Handles TbosStatus.CheckedChanged
     Try
       EnableTbosSetupTabControls()
     Catch
@@ -269,7 +269,7 @@ Partial Public Class IPSU2
 
   End Function
 
-  Private Sub TbosNode_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub TbosNode_ValueChanged(sender As Object, e As EventArgs) Handles TbosNode1.ValueChanged, TbosNode2.ValueChanged, TbosNode3.ValueChanged, TbosNode4.ValueChanged, TbosNode5.ValueChanged, TbosNode6.ValueChanged, TbosNode7.ValueChanged, TbosNode8.ValueChanged, TbosNode9.ValueChanged, TbosNode10.ValueChanged, TbosNode11.ValueChanged, TbosNode12.ValueChanged, TbosNode13.ValueChanged, TbosNode14.ValueChanged, TbosNode15.ValueChanged, TbosNode16.ValueChanged
     Try
       ' A node edit only marks the list stale while both tabs are enabled.
       If isEnabledTbosSetup And isEnabledTbosDisplay Then
@@ -375,7 +375,7 @@ Partial Public Class IPSU2
   ''' Every key except Up and Down is marked handled, so the company name cannot be typed over and
   ''' is filled only by the copy button.
   ''' </summary>
-  Private Sub txtCompanyName_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+  Private Sub txtCompanyName_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtCompanyName.KeyDown
     Try
       If (Not e.KeyCode = Keys.Up) _
         And (Not e.KeyCode = Keys.Down) Then
@@ -396,7 +396,7 @@ Partial Public Class IPSU2
   ''' <summary>
   ''' Every character except Escape is swallowed, so no typed text reaches the box.
   ''' </summary>
-  Private Sub txtCompanyName_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+  Private Sub txtCompanyName_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtCompanyName.KeyPress
     Try
       If e.KeyChar <> ChrW(Keys.Escape) Then
         e.Handled = True

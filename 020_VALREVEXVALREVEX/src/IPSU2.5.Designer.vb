@@ -1,5 +1,4 @@
 Imports ValrevexControls
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class IPSU2
     Inherits UnitBaseControl
 

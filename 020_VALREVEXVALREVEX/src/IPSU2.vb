@@ -48,7 +48,7 @@ Partial Public Class IPSU2
         Me.PacketRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PacketRate.ForeColor = System.Drawing.Color.Black
-        Me.PacketRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.Short
+        Me.PacketRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PacketRate.Location = New System.Drawing.Point(128, 95)
         Me.PacketRate.Name = "PacketRate"
         Me.PacketRate.Size = New System.Drawing.Size(88, 21)
@@ -66,7 +66,7 @@ Partial Public Class IPSU2
         Me.PBOC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PBOC.ForeColor = System.Drawing.Color.Black
-        Me.PBOC.FormatToType = ValrevexControls.valrevexLabel.FormatType.Short
+        Me.PBOC.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.PBOC.Location = New System.Drawing.Point(128, 119)
         Me.PBOC.Name = "PBOC"
         Me.PBOC.Size = New System.Drawing.Size(88, 21)
@@ -84,7 +84,7 @@ Partial Public Class IPSU2
         Me.RcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvErrors.ForeColor = System.Drawing.Color.Black
-        Me.RcvErrors.FormatToType = ValrevexControls.valrevexLabel.FormatType.Short
+        Me.RcvErrors.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvErrors.Location = New System.Drawing.Point(128, 71)
         Me.RcvErrors.Name = "RcvErrors"
         Me.RcvErrors.Size = New System.Drawing.Size(88, 21)
@@ -102,7 +102,7 @@ Partial Public Class IPSU2
         Me.RcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.RcvPackets.FormatToType = ValrevexControls.valrevexLabel.FormatType.Short
+        Me.RcvPackets.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvPackets.Location = New System.Drawing.Point(128, 47)
         Me.RcvPackets.Name = "RcvPackets"
         Me.RcvPackets.Size = New System.Drawing.Size(88, 21)
@@ -120,7 +120,7 @@ Partial Public Class IPSU2
         Me.XmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtPackets.ForeColor = System.Drawing.Color.Black
-        Me.XmtPackets.FormatToType = ValrevexControls.valrevexLabel.FormatType.Short
+        Me.XmtPackets.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.XmtPackets.Location = New System.Drawing.Point(128, 23)
         Me.XmtPackets.Name = "XmtPackets"
         Me.XmtPackets.Size = New System.Drawing.Size(88, 21)
@@ -325,7 +325,7 @@ Partial Public Class IPSU2
         Me.UTCTime2.BackColor = System.Drawing.SystemColors.Window
         Me.UTCTime2.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UTCTime2.ForeColor = System.Drawing.Color.Black
-        Me.UTCTime2.FormatToType = ValrevexControls.valrevexTextBox.FormatType.Time
+        Me.UTCTime2.FormatToType = ValrevexControls.valrevexTextBox.FormatType.UTCToTime
         Me.UTCTime2.Location = New System.Drawing.Point(47, 47)
         Me.UTCTime2.MaxLength = 15
         Me.UTCTime2.Name = "UTCTime2"
@@ -340,7 +340,7 @@ Partial Public Class IPSU2
         Me.UTCDate.BackColor = System.Drawing.SystemColors.Window
         Me.UTCDate.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UTCDate.ForeColor = System.Drawing.Color.Black
-        Me.UTCDate.FormatToType = ValrevexControls.valrevexTextBox.FormatType.Date
+        Me.UTCDate.FormatToType = ValrevexControls.valrevexTextBox.FormatType.UTCToDate
         Me.UTCDate.Location = New System.Drawing.Point(47, 21)
         Me.UTCDate.MaxLength = 15
         Me.UTCDate.Name = "UTCDate"
@@ -678,7 +678,7 @@ Partial Public Class IPSU2
         Me.OpticRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpticRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRate.ForeColor = System.Drawing.Color.Black
-        Me.OpticRate.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Short
+        Me.OpticRate.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OpticRate.ItemHeight = 13
         Me.OpticRate.Location = New System.Drawing.Point(184, 83)
         Me.OpticRate.MaxDropDownItems = 15
@@ -698,7 +698,7 @@ Partial Public Class IPSU2
         Me.SentinelMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SentinelMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelMode.ForeColor = System.Drawing.Color.Black
-        Me.SentinelMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Short
+        Me.SentinelMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.SentinelMode.ItemHeight = 13
         Me.SentinelMode.Location = New System.Drawing.Point(184, 105)
         Me.SentinelMode.MaxDropDownItems = 15
@@ -838,7 +838,7 @@ Partial Public Class IPSU2
         '
         Me.OverheadAlloc.Location = New System.Drawing.Point(6, 16)
         Me.OverheadAlloc.Name = "OverheadAlloc"
-        Me.OverheadAlloc.OpticRate = VALREVEX.VALREVEX.valrevexOverheadAlloc.OpticRates.Rate0
+        Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
         Me.OverheadAlloc.Size = New System.Drawing.Size(207, 220)
         Me.OverheadAlloc.TabIndex = 0
         Me.OverheadAlloc.valrevexDpArrayIndex = 0

@@ -1,6 +1,9 @@
 Imports Valrevex.Controls
 Partial Public Class JSync
     Inherits UnitBaseControl
+    ' The allowed tags and values of ShelfForceSource's datapoint, read by Unit and used by ShelfForceSource_DropDown.
+    Private m_ForceSourceTags As Byte()
+    Private m_ForceSourceValues As String()
     Friend WithEvents ForceBocA As valrevexComboBox
     Friend WithEvents T4BocPortB As valrevexLabel
     Friend WithEvents T4BocPortA As valrevexLabel

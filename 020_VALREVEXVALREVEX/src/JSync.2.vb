@@ -136,7 +136,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
             TransferError(ex, Name & ".TypeLine_TextChanged")
         End Try
     End Sub
-    Private Sub SSMtoX_Changed(sender As Object, e As System.EventArgs)
+    Private Sub SSMtoX_Changed(sender As Object, e As System.EventArgs) Handles ShelfClockStatus.TextChanged
         Try
             If ShelfClockStatus.Text = "" Or OperationMode.Text = "" Then Exit Sub
             ' Forcing a source and sending SSM or CLKOK downstream need both the shelf clock
@@ -155,7 +155,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub ForceBoc_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub ForceBoc_DropDown(sender As Object, e As System.EventArgs) Handles ForceBocA.DropDown, T4ForceBocPortA.DropDown, T4ForceBocPortB.DropDown
         Try
             Dim obj As valrevexComboBox = CType(sender, valrevexComboBox)
             ' A group index of 0 or less means the combo has no datapoint binding.
@@ -183,7 +183,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub cmdReboot_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdReboot_Click(sender As System.Object, e As System.EventArgs) Handles cmdReboot.Click
         Try
             ' This needs an item whose text is exactly "Reboot".
             Reboot.SelectedItem = "Reboot"
@@ -197,7 +197,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub ClkokMode_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ClkokMode_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ClkokMode.CheckedChanged
         Try
             ' b is True in SSM mode and False in CLKOK mode.
             Dim b As Boolean = Not ClkokMode.Checked
@@ -246,7 +246,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
                     ' reverted and the list rebuilt.
                     With TypeB
                         If .IsEdited Then
-                            .Cancel()
+                            CType(TypeB, DatapointCustomControl).Cancel()
                             TypeB_DropDown(TypeB, Nothing)
                         End If
                     End With
@@ -260,7 +260,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
             TransferError(ex, Name & ".ClkokMode_CheckedChanged")
         End Try
     End Sub
-    Private Sub ClkokMode_OnCbValueChanged(cb As valrevexCheckBox)
+    Private Sub ClkokMode_OnCbValueChanged(cb As valrevexCheckBox) Handles ClkokMode.OnCbValueChanged
         Try
             If Not TypeB Is Nothing Then
                 If TypeB.Text <> "" Then
@@ -371,7 +371,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub Format_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Format_TextChanged(sender As System.Object, e As System.EventArgs) Handles FormatA.TextChanged, FormatB.TextChanged
         Try
             If FormatA.Text = "" Or FormatB.Text = "" Then Exit Sub
             If sender Is FormatA Then
@@ -414,7 +414,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub TypeBin_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub TypeBin_TextChanged(sender As Object, e As System.EventArgs) Handles TypeBin.TextChanged
         Try
             If TypeBin.Text = "" Then Exit Sub
             Dim Val As Integer = TypeBin.ValueTag(TypeBin.Text)
@@ -430,7 +430,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
 
         End Try
     End Sub
-    Private Sub ClkokMd_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub ClkokMd_CheckedChanged(sender As Object, e As System.EventArgs) Handles clkokmd.CheckedChanged
         Try
             ' The IST setup group is only managed for local units.
             If Not Unit.IsLocal Then Exit Sub
@@ -438,7 +438,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
         Catch
         End Try
     End Sub
-    Private Sub PortA_Changed(sender As System.Object, e As System.EventArgs)
+    Private Sub PortA_Changed(sender As System.Object, e As System.EventArgs) Handles PortAType.TextChanged, PortAOutType.TextChanged
         Try
             If PortAType.Text = "" Or PortAOutType.Text = "" Then Exit Sub
             ' 1 selects port A, 2 selects port B.
@@ -449,7 +449,7 @@ Partial Public Class JSync : Inherits UnitBaseControl
             TransferError(ex, Name & ".TypeA")
         End Try
     End Sub
-    Private Sub PortB_Changed(sender As System.Object, e As System.EventArgs)
+    Private Sub PortB_Changed(sender As System.Object, e As System.EventArgs) Handles PortBType.TextChanged, PortBOutType.TextChanged
         Try
             If PortBType.Text = "" Or PortAOutType.Text = "" Then Exit Sub
             UpdateT1InterfaceFrameAndLineCode(2)

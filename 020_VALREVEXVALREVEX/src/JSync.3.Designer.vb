@@ -366,7 +366,7 @@ Partial Public Class JSync
         Me.FmtB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FmtB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FmtB.ForeColor = System.Drawing.Color.Black
-        Me.FmtB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FmtB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FmtB.Location = New System.Drawing.Point(176, 96)
         Me.FmtB.Name = "FmtB"
         Me.FmtB.Size = New System.Drawing.Size(12, 12)
@@ -385,7 +385,7 @@ Partial Public Class JSync
         Me.FmtA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FmtA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FmtA.ForeColor = System.Drawing.Color.Black
-        Me.FmtA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FmtA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FmtA.Location = New System.Drawing.Point(160, 96)
         Me.FmtA.Name = "FmtA"
         Me.FmtA.Size = New System.Drawing.Size(12, 12)
@@ -414,7 +414,7 @@ Partial Public Class JSync
         Me.Reboot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Reboot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Reboot.ForeColor = System.Drawing.Color.Black
-        Me.Reboot.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.Reboot.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.Reboot.ItemHeight = 13
         Me.Reboot.Location = New System.Drawing.Point(176, 80)
         Me.Reboot.MaxDropDownItems = 15
@@ -435,7 +435,7 @@ Partial Public Class JSync
         Me.ForceBocB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceBocB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceBocB.ForeColor = System.Drawing.Color.Black
-        Me.ForceBocB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.ForceBocB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.ForceBocB.ItemHeight = 13
         Me.ForceBocB.Location = New System.Drawing.Point(294, 52)
         Me.ForceBocB.MaxDropDownItems = 15
@@ -455,7 +455,7 @@ Partial Public Class JSync
         Me.PriorityB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityB.ForeColor = System.Drawing.Color.Black
-        Me.PriorityB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.PriorityB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.PriorityB.ItemHeight = 13
         Me.PriorityB.Location = New System.Drawing.Point(156, 52)
         Me.PriorityB.MaxDropDownItems = 15
@@ -475,7 +475,7 @@ Partial Public Class JSync
         Me.PriorityA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PriorityA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriorityA.ForeColor = System.Drawing.Color.Black
-        Me.PriorityA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.PriorityA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.PriorityA.ItemHeight = 13
         Me.PriorityA.Location = New System.Drawing.Point(156, 30)
         Me.PriorityA.MaxDropDownItems = 15
@@ -495,7 +495,7 @@ Partial Public Class JSync
         Me.TypeLineRight.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeLineRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeLineRight.ForeColor = System.Drawing.Color.Black
-        Me.TypeLineRight.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.TypeLineRight.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.TypeLineRight.ItemHeight = 13
         Me.TypeLineRight.Location = New System.Drawing.Point(48, 96)
         Me.TypeLineRight.MaxDropDownItems = 15
@@ -515,7 +515,7 @@ Partial Public Class JSync
         Me.TypeLineLeft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeLineLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeLineLeft.ForeColor = System.Drawing.Color.Black
-        Me.TypeLineLeft.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.TypeLineLeft.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.TypeLineLeft.ItemHeight = 13
         Me.TypeLineLeft.Location = New System.Drawing.Point(48, 74)
         Me.TypeLineLeft.MaxDropDownItems = 15
@@ -535,7 +535,7 @@ Partial Public Class JSync
         Me.TypeB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeB.ForeColor = System.Drawing.Color.Black
-        Me.TypeB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.TypeB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.TypeB.ItemHeight = 13
         Me.TypeB.Location = New System.Drawing.Point(48, 52)
         Me.TypeB.MaxDropDownItems = 15
@@ -555,7 +555,7 @@ Partial Public Class JSync
         Me.TypeA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TypeA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeA.ForeColor = System.Drawing.Color.Black
-        Me.TypeA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.TypeA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.TypeA.ItemHeight = 13
         Me.TypeA.Location = New System.Drawing.Point(48, 30)
         Me.TypeA.MaxDropDownItems = 15
@@ -575,7 +575,7 @@ Partial Public Class JSync
         Me.StatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusB.ForeColor = System.Drawing.Color.Black
-        Me.StatusB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusB.Location = New System.Drawing.Point(399, 52)
         Me.StatusB.Name = "StatusB"
         Me.StatusB.Size = New System.Drawing.Size(84, 21)
@@ -593,7 +593,7 @@ Partial Public Class JSync
         Me.StatusLineR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusLineR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusLineR.ForeColor = System.Drawing.Color.Black
-        Me.StatusLineR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusLineR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusLineR.Location = New System.Drawing.Point(399, 96)
         Me.StatusLineR.Name = "StatusLineR"
         Me.StatusLineR.Size = New System.Drawing.Size(84, 21)
@@ -611,7 +611,7 @@ Partial Public Class JSync
         Me.StatusLineL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusLineL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusLineL.ForeColor = System.Drawing.Color.Black
-        Me.StatusLineL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusLineL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusLineL.Location = New System.Drawing.Point(399, 74)
         Me.StatusLineL.Name = "StatusLineL"
         Me.StatusLineL.Size = New System.Drawing.Size(84, 21)
@@ -737,7 +737,7 @@ Partial Public Class JSync
         Me.ForceBocA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceBocA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceBocA.ForeColor = System.Drawing.Color.Black
-        Me.ForceBocA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.ForceBocA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.ForceBocA.ItemHeight = 13
         Me.ForceBocA.Location = New System.Drawing.Point(294, 30)
         Me.ForceBocA.MaxDropDownItems = 15
@@ -757,7 +757,7 @@ Partial Public Class JSync
         Me.SsmA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmA.ForeColor = System.Drawing.Color.Black
-        Me.SsmA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SsmA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SsmA.Location = New System.Drawing.Point(200, 30)
         Me.SsmA.Name = "SsmA"
         Me.SsmA.Size = New System.Drawing.Size(94, 21)
@@ -775,7 +775,7 @@ Partial Public Class JSync
         Me.SsmBC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmBC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmBC.ForeColor = System.Drawing.Color.Black
-        Me.SsmBC.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SsmBC.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SsmBC.Location = New System.Drawing.Point(200, 52)
         Me.SsmBC.Name = "SsmBC"
         Me.SsmBC.Size = New System.Drawing.Size(94, 21)
@@ -793,7 +793,7 @@ Partial Public Class JSync
         Me.SSMLineR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMLineR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMLineR.ForeColor = System.Drawing.Color.Black
-        Me.SSMLineR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SSMLineR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SSMLineR.Location = New System.Drawing.Point(200, 96)
         Me.SSMLineR.Name = "SSMLineR"
         Me.SSMLineR.Size = New System.Drawing.Size(94, 21)
@@ -811,7 +811,7 @@ Partial Public Class JSync
         Me.ClkokR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkokR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkokR.ForeColor = System.Drawing.Color.Black
-        Me.ClkokR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkokR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkokR.Location = New System.Drawing.Point(200, 96)
         Me.ClkokR.Name = "ClkokR"
         Me.ClkokR.Size = New System.Drawing.Size(91, 21)
@@ -830,7 +830,7 @@ Partial Public Class JSync
         Me.SSMLineL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMLineL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMLineL.ForeColor = System.Drawing.Color.Black
-        Me.SSMLineL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SSMLineL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SSMLineL.Location = New System.Drawing.Point(200, 74)
         Me.SSMLineL.Name = "SSMLineL"
         Me.SSMLineL.Size = New System.Drawing.Size(94, 21)
@@ -848,7 +848,7 @@ Partial Public Class JSync
         Me.ClkokL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkokL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkokL.ForeColor = System.Drawing.Color.Black
-        Me.ClkokL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkokL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkokL.Location = New System.Drawing.Point(200, 74)
         Me.ClkokL.Name = "ClkokL"
         Me.ClkokL.Size = New System.Drawing.Size(91, 21)
@@ -867,7 +867,7 @@ Partial Public Class JSync
         Me.ClkokBitsA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkokBitsA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkokBitsA.ForeColor = System.Drawing.Color.Black
-        Me.ClkokBitsA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkokBitsA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkokBitsA.Location = New System.Drawing.Point(200, 30)
         Me.ClkokBitsA.Name = "ClkokBitsA"
         Me.ClkokBitsA.Size = New System.Drawing.Size(91, 21)
@@ -886,7 +886,7 @@ Partial Public Class JSync
         Me.ClkokBitsB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkokBitsB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkokBitsB.ForeColor = System.Drawing.Color.Black
-        Me.ClkokBitsB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkokBitsB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkokBitsB.Location = New System.Drawing.Point(200, 52)
         Me.ClkokBitsB.Name = "ClkokBitsB"
         Me.ClkokBitsB.Size = New System.Drawing.Size(91, 21)
@@ -905,7 +905,7 @@ Partial Public Class JSync
         Me.StatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusA.ForeColor = System.Drawing.Color.Black
-        Me.StatusA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusA.Location = New System.Drawing.Point(399, 30)
         Me.StatusA.Name = "StatusA"
         Me.StatusA.Size = New System.Drawing.Size(84, 21)
@@ -955,7 +955,7 @@ Partial Public Class JSync
         Me.ShelfClockStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClockStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClockStatus.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClockStatus.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ShelfClockStatus.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ShelfClockStatus.Location = New System.Drawing.Point(113, 21)
         Me.ShelfClockStatus.Name = "ShelfClockStatus"
         Me.ShelfClockStatus.Size = New System.Drawing.Size(176, 20)
@@ -1045,7 +1045,7 @@ Partial Public Class JSync
         Me.ShelfForceSource.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ShelfForceSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfForceSource.ForeColor = System.Drawing.Color.Black
-        Me.ShelfForceSource.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.ShelfForceSource.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.ShelfForceSource.ItemHeight = 13
         Me.ShelfForceSource.Location = New System.Drawing.Point(12, 67)
         Me.ShelfForceSource.MaxDropDownItems = 15
@@ -1065,7 +1065,7 @@ Partial Public Class JSync
         Me.SSMtoR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMtoR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMtoR.ForeColor = System.Drawing.Color.Black
-        Me.SSMtoR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SSMtoR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SSMtoR.Location = New System.Drawing.Point(368, 80)
         Me.SSMtoR.Name = "SSMtoR"
         Me.SSMtoR.Size = New System.Drawing.Size(108, 21)
@@ -1091,7 +1091,7 @@ Partial Public Class JSync
         Me.ShelfFreqOffset.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfFreqOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfFreqOffset.ForeColor = System.Drawing.Color.Black
-        Me.ShelfFreqOffset.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ShelfFreqOffset.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ShelfFreqOffset.Location = New System.Drawing.Point(205, 67)
         Me.ShelfFreqOffset.Name = "ShelfFreqOffset"
         Me.ShelfFreqOffset.Size = New System.Drawing.Size(84, 21)
@@ -1109,7 +1109,7 @@ Partial Public Class JSync
         Me.ShelfClockSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfClockSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfClockSource.ForeColor = System.Drawing.Color.Black
-        Me.ShelfClockSource.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ShelfClockSource.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ShelfClockSource.Location = New System.Drawing.Point(113, 67)
         Me.ShelfClockSource.Name = "ShelfClockSource"
         Me.ShelfClockSource.Size = New System.Drawing.Size(90, 21)
@@ -1182,7 +1182,7 @@ Partial Public Class JSync
         Me.ClkokToR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkokToR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkokToR.ForeColor = System.Drawing.Color.Black
-        Me.ClkokToR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkokToR.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkokToR.Location = New System.Drawing.Point(368, 80)
         Me.ClkokToR.Name = "ClkokToR"
         Me.ClkokToR.Size = New System.Drawing.Size(108, 21)
@@ -1251,7 +1251,7 @@ Partial Public Class JSync
         Me.SSMtoL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SSMtoL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSMtoL.ForeColor = System.Drawing.Color.Black
-        Me.SSMtoL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.SSMtoL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.SSMtoL.Location = New System.Drawing.Point(368, 56)
         Me.SSMtoL.Name = "SSMtoL"
         Me.SSMtoL.Size = New System.Drawing.Size(108, 21)
@@ -1269,7 +1269,7 @@ Partial Public Class JSync
         Me.ClkoktoL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClkoktoL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClkoktoL.ForeColor = System.Drawing.Color.Black
-        Me.ClkoktoL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.ClkoktoL.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.ClkoktoL.Location = New System.Drawing.Point(368, 56)
         Me.ClkoktoL.Name = "ClkoktoL"
         Me.ClkoktoL.Size = New System.Drawing.Size(108, 21)
@@ -1304,7 +1304,7 @@ Partial Public Class JSync
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.UnitTemperature.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(100, 65)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(122, 21)
@@ -1322,7 +1322,7 @@ Partial Public Class JSync
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.Paddleboard.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(100, 42)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(122, 21)
@@ -1340,7 +1340,7 @@ Partial Public Class JSync
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.UnitStatus.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(100, 19)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(122, 21)
@@ -1406,7 +1406,7 @@ Partial Public Class JSync
         Me.OperationMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OperationMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OperationMode.ForeColor = System.Drawing.Color.Black
-        Me.OperationMode.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.OperationMode.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.OperationMode.ItemHeight = 13
         Me.OperationMode.Location = New System.Drawing.Point(144, 20)
         Me.OperationMode.MaxDropDownItems = 15
@@ -1502,7 +1502,7 @@ Partial Public Class JSync
         Me.TypeBin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeBin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeBin.ForeColor = System.Drawing.Color.Black
-        Me.TypeBin.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.TypeBin.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.TypeBin.Location = New System.Drawing.Point(360, 24)
         Me.TypeBin.Name = "TypeBin"
         Me.TypeBin.Size = New System.Drawing.Size(12, 12)
@@ -1521,7 +1521,7 @@ Partial Public Class JSync
         Me.FormatB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FormatB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormatB.ForeColor = System.Drawing.Color.Black
-        Me.FormatB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FormatB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FormatB.Location = New System.Drawing.Point(288, 24)
         Me.FormatB.Name = "FormatB"
         Me.FormatB.Size = New System.Drawing.Size(12, 12)
@@ -1540,7 +1540,7 @@ Partial Public Class JSync
         Me.FormatA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FormatA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormatA.ForeColor = System.Drawing.Color.Black
-        Me.FormatA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FormatA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FormatA.Location = New System.Drawing.Point(272, 24)
         Me.FormatA.Name = "FormatA"
         Me.FormatA.Size = New System.Drawing.Size(12, 12)
@@ -1559,7 +1559,7 @@ Partial Public Class JSync
         Me.IqlVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IqlVer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IqlVer.ForeColor = System.Drawing.Color.Black
-        Me.IqlVer.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.IqlVer.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.IqlVer.Location = New System.Drawing.Point(216, 24)
         Me.IqlVer.Name = "IqlVer"
         Me.IqlVer.Size = New System.Drawing.Size(12, 12)
@@ -1578,7 +1578,7 @@ Partial Public Class JSync
         Me.T4BocPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4BocPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4BocPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4BocPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.T4BocPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.T4BocPortB.Location = New System.Drawing.Point(386, 108)
         Me.T4BocPortB.Name = "T4BocPortB"
         Me.T4BocPortB.Size = New System.Drawing.Size(90, 21)
@@ -1596,7 +1596,7 @@ Partial Public Class JSync
         Me.T4BocPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4BocPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4BocPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4BocPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.T4BocPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.T4BocPortA.Location = New System.Drawing.Point(386, 84)
         Me.T4BocPortA.Name = "T4BocPortA"
         Me.T4BocPortA.Size = New System.Drawing.Size(90, 21)
@@ -1614,7 +1614,7 @@ Partial Public Class JSync
         Me.T4ForceBocPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4ForceBocPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4ForceBocPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4ForceBocPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4ForceBocPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4ForceBocPortA.ItemHeight = 13
         Me.T4ForceBocPortA.Location = New System.Drawing.Point(276, 84)
         Me.T4ForceBocPortA.MaxDropDownItems = 15
@@ -1634,7 +1634,7 @@ Partial Public Class JSync
         Me.T4ForceBocPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4ForceBocPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4ForceBocPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4ForceBocPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4ForceBocPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4ForceBocPortB.ItemHeight = 13
         Me.T4ForceBocPortB.Location = New System.Drawing.Point(276, 108)
         Me.T4ForceBocPortB.MaxDropDownItems = 15
@@ -1693,7 +1693,7 @@ Partial Public Class JSync
         Me.T4Source.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4Source.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4Source.ForeColor = System.Drawing.Color.Black
-        Me.T4Source.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4Source.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4Source.ItemHeight = 13
         Me.T4Source.Location = New System.Drawing.Point(64, 26)
         Me.T4Source.MaxDropDownItems = 15
@@ -1713,7 +1713,7 @@ Partial Public Class JSync
         Me.T4TypePortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4TypePortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortA.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4TypePortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4TypePortA.ItemHeight = 13
         Me.T4TypePortA.Location = New System.Drawing.Point(26, 84)
         Me.T4TypePortA.MaxDropDownItems = 15
@@ -1733,7 +1733,7 @@ Partial Public Class JSync
         Me.T4TypePortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4TypePortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortB.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4TypePortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4TypePortB.ItemHeight = 13
         Me.T4TypePortB.Location = New System.Drawing.Point(26, 108)
         Me.T4TypePortB.MaxDropDownItems = 15
@@ -1799,7 +1799,7 @@ Partial Public Class JSync
         Me.T4PayloadPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4PayloadPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4PayloadPortB.ForeColor = System.Drawing.Color.Black
-        Me.T4PayloadPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4PayloadPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4PayloadPortB.ItemHeight = 13
         Me.T4PayloadPortB.Location = New System.Drawing.Point(176, 108)
         Me.T4PayloadPortB.MaxDropDownItems = 15
@@ -1831,7 +1831,7 @@ Partial Public Class JSync
         Me.T4PayloadPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.T4PayloadPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4PayloadPortA.ForeColor = System.Drawing.Color.Black
-        Me.T4PayloadPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.T4PayloadPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.T4PayloadPortA.ItemHeight = 13
         Me.T4PayloadPortA.Location = New System.Drawing.Point(176, 84)
         Me.T4PayloadPortA.MaxDropDownItems = 15
@@ -1881,7 +1881,7 @@ Partial Public Class JSync
         Me.CoutEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CoutEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CoutEnabled.ForeColor = System.Drawing.Color.Black
-        Me.CoutEnabled.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.CoutEnabled.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.CoutEnabled.ItemHeight = 13
         Me.CoutEnabled.Location = New System.Drawing.Point(40, 64)
         Me.CoutEnabled.MaxDropDownItems = 15
@@ -1911,7 +1911,7 @@ Partial Public Class JSync
         Me.TieSSM.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieSSM.ForeColor = System.Drawing.Color.Black
-        Me.TieSSM.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.TieSSM.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.TieSSM.Location = New System.Drawing.Point(286, 64)
         Me.TieSSM.Name = "TieSSM"
         Me.TieSSM.Size = New System.Drawing.Size(140, 21)
@@ -1929,7 +1929,7 @@ Partial Public Class JSync
         Me.TieForceSSM.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TieForceSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieForceSSM.ForeColor = System.Drawing.Color.Black
-        Me.TieForceSSM.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.TieForceSSM.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.TieForceSSM.ItemHeight = 13
         Me.TieForceSSM.Location = New System.Drawing.Point(133, 64)
         Me.TieForceSSM.MaxDropDownItems = 15
@@ -2051,7 +2051,7 @@ Partial Public Class JSync
         Me.PortAOutType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortAOutType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortAOutType.ForeColor = System.Drawing.Color.Black
-        Me.PortAOutType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.PortAOutType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.PortAOutType.Location = New System.Drawing.Point(176, 232)
         Me.PortAOutType.Name = "PortAOutType"
         Me.PortAOutType.Size = New System.Drawing.Size(12, 12)
@@ -2070,7 +2070,7 @@ Partial Public Class JSync
         Me.PortBOutType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortBOutType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortBOutType.ForeColor = System.Drawing.Color.Black
-        Me.PortBOutType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.PortBOutType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.PortBOutType.Location = New System.Drawing.Point(436, 232)
         Me.PortBOutType.Name = "PortBOutType"
         Me.PortBOutType.Size = New System.Drawing.Size(12, 12)
@@ -2089,7 +2089,7 @@ Partial Public Class JSync
         Me.PortAType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortAType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortAType.ForeColor = System.Drawing.Color.Black
-        Me.PortAType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.PortAType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.PortAType.Location = New System.Drawing.Point(160, 232)
         Me.PortAType.Name = "PortAType"
         Me.PortAType.Size = New System.Drawing.Size(12, 12)
@@ -2108,7 +2108,7 @@ Partial Public Class JSync
         Me.PortBType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortBType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortBType.ForeColor = System.Drawing.Color.Black
-        Me.PortBType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.PortBType.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.PortBType.Location = New System.Drawing.Point(420, 232)
         Me.PortBType.Name = "PortBType"
         Me.PortBType.Size = New System.Drawing.Size(12, 12)
@@ -2127,7 +2127,7 @@ Partial Public Class JSync
         Me.T4TypePortAhidden.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4TypePortAhidden.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortAhidden.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortAhidden.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.T4TypePortAhidden.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.T4TypePortAhidden.Location = New System.Drawing.Point(335, 360)
         Me.T4TypePortAhidden.Name = "T4TypePortAhidden"
         Me.T4TypePortAhidden.Size = New System.Drawing.Size(96, 21)
@@ -2146,7 +2146,7 @@ Partial Public Class JSync
         Me.T4TypePortBhidden.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.T4TypePortBhidden.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4TypePortBhidden.ForeColor = System.Drawing.Color.Black
-        Me.T4TypePortBhidden.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.T4TypePortBhidden.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.T4TypePortBhidden.Location = New System.Drawing.Point(226, 360)
         Me.T4TypePortBhidden.Name = "T4TypePortBhidden"
         Me.T4TypePortBhidden.Size = New System.Drawing.Size(96, 21)
@@ -2183,7 +2183,7 @@ Partial Public Class JSync
         Me.StatusPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusPortA.ForeColor = System.Drawing.Color.Black
-        Me.StatusPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusPortA.Location = New System.Drawing.Point(160, 207)
         Me.StatusPortA.Name = "StatusPortA"
         Me.StatusPortA.Size = New System.Drawing.Size(128, 21)
@@ -2201,7 +2201,7 @@ Partial Public Class JSync
         Me.StatusPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusPortB.ForeColor = System.Drawing.Color.Black
-        Me.StatusPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.StatusPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.StatusPortB.Location = New System.Drawing.Point(320, 207)
         Me.StatusPortB.Name = "StatusPortB"
         Me.StatusPortB.Size = New System.Drawing.Size(128, 21)
@@ -2219,7 +2219,7 @@ Partial Public Class JSync
         Me.CViolationsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CViolationsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CViolationsPortB.ForeColor = System.Drawing.Color.Black
-        Me.CViolationsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.CViolationsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.CViolationsPortB.Location = New System.Drawing.Point(320, 135)
         Me.CViolationsPortB.Name = "CViolationsPortB"
         Me.CViolationsPortB.Size = New System.Drawing.Size(128, 21)
@@ -2237,7 +2237,7 @@ Partial Public Class JSync
         Me.CViolationsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CViolationsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CViolationsPortA.ForeColor = System.Drawing.Color.Black
-        Me.CViolationsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.CViolationsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.CViolationsPortA.Location = New System.Drawing.Point(160, 135)
         Me.CViolationsPortA.Name = "CViolationsPortA"
         Me.CViolationsPortA.Size = New System.Drawing.Size(128, 21)
@@ -2255,7 +2255,7 @@ Partial Public Class JSync
         Me.LboPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboPortB.ForeColor = System.Drawing.Color.Black
-        Me.LboPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.LboPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.LboPortB.ItemHeight = 13
         Me.LboPortB.Location = New System.Drawing.Point(320, 87)
         Me.LboPortB.MaxDropDownItems = 15
@@ -2275,7 +2275,7 @@ Partial Public Class JSync
         Me.FrameFormatPortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameFormatPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameFormatPortB.ForeColor = System.Drawing.Color.Black
-        Me.FrameFormatPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.FrameFormatPortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.FrameFormatPortB.ItemHeight = 13
         Me.FrameFormatPortB.Location = New System.Drawing.Point(320, 39)
         Me.FrameFormatPortB.MaxDropDownItems = 15
@@ -2295,7 +2295,7 @@ Partial Public Class JSync
         Me.LineCodePortB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodePortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodePortB.ForeColor = System.Drawing.Color.Black
-        Me.LineCodePortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.LineCodePortB.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.LineCodePortB.ItemHeight = 13
         Me.LineCodePortB.Location = New System.Drawing.Point(320, 63)
         Me.LineCodePortB.MaxDropDownItems = 15
@@ -2315,7 +2315,7 @@ Partial Public Class JSync
         Me.LboPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LboPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LboPortA.ForeColor = System.Drawing.Color.Black
-        Me.LboPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.LboPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.LboPortA.ItemHeight = 13
         Me.LboPortA.Location = New System.Drawing.Point(160, 87)
         Me.LboPortA.MaxDropDownItems = 15
@@ -2335,7 +2335,7 @@ Partial Public Class JSync
         Me.FrameFormatPortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameFormatPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameFormatPortA.ForeColor = System.Drawing.Color.Black
-        Me.FrameFormatPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.FrameFormatPortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.FrameFormatPortA.ItemHeight = 13
         Me.FrameFormatPortA.Location = New System.Drawing.Point(160, 39)
         Me.FrameFormatPortA.MaxDropDownItems = 15
@@ -2355,7 +2355,7 @@ Partial Public Class JSync
         Me.LineCodePortA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LineCodePortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineCodePortA.ForeColor = System.Drawing.Color.Black
-        Me.LineCodePortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.Raw
+        Me.LineCodePortA.FormatToType = VALREVEXControls.valrevexComboBox.FormatType.None
         Me.LineCodePortA.ItemHeight = 13
         Me.LineCodePortA.Location = New System.Drawing.Point(160, 63)
         Me.LineCodePortA.MaxDropDownItems = 15
@@ -2375,7 +2375,7 @@ Partial Public Class JSync
         Me.FOSErrorsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FOSErrorsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FOSErrorsPortB.ForeColor = System.Drawing.Color.Black
-        Me.FOSErrorsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FOSErrorsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FOSErrorsPortB.Location = New System.Drawing.Point(320, 183)
         Me.FOSErrorsPortB.Name = "FOSErrorsPortB"
         Me.FOSErrorsPortB.Size = New System.Drawing.Size(128, 21)
@@ -2393,7 +2393,7 @@ Partial Public Class JSync
         Me.BPViolationsPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BPViolationsPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BPViolationsPortB.ForeColor = System.Drawing.Color.Black
-        Me.BPViolationsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.BPViolationsPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.BPViolationsPortB.Location = New System.Drawing.Point(320, 159)
         Me.BPViolationsPortB.Name = "BPViolationsPortB"
         Me.BPViolationsPortB.Size = New System.Drawing.Size(128, 21)
@@ -2411,7 +2411,7 @@ Partial Public Class JSync
         Me.BocinPortB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BocinPortB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BocinPortB.ForeColor = System.Drawing.Color.Black
-        Me.BocinPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.BocinPortB.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.BocinPortB.Location = New System.Drawing.Point(320, 111)
         Me.BocinPortB.Name = "BocinPortB"
         Me.BocinPortB.Size = New System.Drawing.Size(128, 21)
@@ -2449,7 +2449,7 @@ Partial Public Class JSync
         Me.FOSErrorsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FOSErrorsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FOSErrorsPortA.ForeColor = System.Drawing.Color.Black
-        Me.FOSErrorsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.FOSErrorsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.FOSErrorsPortA.Location = New System.Drawing.Point(160, 183)
         Me.FOSErrorsPortA.Name = "FOSErrorsPortA"
         Me.FOSErrorsPortA.Size = New System.Drawing.Size(128, 21)
@@ -2467,7 +2467,7 @@ Partial Public Class JSync
         Me.BPViolationsPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BPViolationsPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BPViolationsPortA.ForeColor = System.Drawing.Color.Black
-        Me.BPViolationsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.BPViolationsPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.BPViolationsPortA.Location = New System.Drawing.Point(160, 159)
         Me.BPViolationsPortA.Name = "BPViolationsPortA"
         Me.BPViolationsPortA.Size = New System.Drawing.Size(128, 21)
@@ -2485,7 +2485,7 @@ Partial Public Class JSync
         Me.BocinPortA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BocinPortA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BocinPortA.ForeColor = System.Drawing.Color.Black
-        Me.BocinPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.Raw
+        Me.BocinPortA.FormatToType = VALREVEXControls.valrevexLabel.FormatType.None
         Me.BocinPortA.Location = New System.Drawing.Point(160, 111)
         Me.BocinPortA.Name = "BocinPortA"
         Me.BocinPortA.Size = New System.Drawing.Size(128, 21)

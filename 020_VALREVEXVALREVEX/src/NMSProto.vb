@@ -5,6 +5,9 @@ Public Class NMSProto
 
     Private m_UnitOption As Integer = 0
 
+    ' The Loopback datapoint's name, also the Loopback combo's name and its tab's text.
+    Private Const strLoopback As String = "Loopback"
+
     ''' <summary>Default constructor</summary>
     Public Sub New()
         'initialise the component

@@ -196,7 +196,7 @@ Partial Class OC1
         Me.FotTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FotTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotTemperature.ForeColor = System.Drawing.Color.Black
-        Me.FotTemperature.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.FotTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.FotTemperature.Location = New System.Drawing.Point(120, 44)
         Me.FotTemperature.Name = "FotTemperature"
         Me.FotTemperature.Size = New System.Drawing.Size(120, 21)
@@ -226,7 +226,7 @@ Partial Class OC1
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 67)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(120, 21)
@@ -244,7 +244,7 @@ Partial Class OC1
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(120, 21)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(120, 21)
@@ -318,7 +318,7 @@ Partial Class OC1
         Me.STSStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.STSStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.STSStatus.ForeColor = System.Drawing.Color.Black
-        Me.STSStatus.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.STSStatus.FormatToType = valrevexLabel.FormatType.None
         Me.STSStatus.Location = New System.Drawing.Point(110, 62)
         Me.STSStatus.Name = "STSStatus"
         Me.STSStatus.Size = New System.Drawing.Size(66, 18)
@@ -336,7 +336,7 @@ Partial Class OC1
         Me.SectionStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SectionStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SectionStatus.ForeColor = System.Drawing.Color.Black
-        Me.SectionStatus.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.SectionStatus.FormatToType = valrevexLabel.FormatType.None
         Me.SectionStatus.Location = New System.Drawing.Point(110, 45)
         Me.SectionStatus.Name = "SectionStatus"
         Me.SectionStatus.Size = New System.Drawing.Size(66, 18)
@@ -398,7 +398,7 @@ Partial Class OC1
         Me.B3Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Count.ForeColor = System.Drawing.Color.Black
-        Me.B3Count.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B3Count.FormatToType = valrevexLabel.FormatType.None
         Me.B3Count.Location = New System.Drawing.Point(240, 62)
         Me.B3Count.Name = "B3Count"
         Me.B3Count.Size = New System.Drawing.Size(48, 18)
@@ -416,7 +416,7 @@ Partial Class OC1
         Me.B3Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Ber.ForeColor = System.Drawing.Color.Black
-        Me.B3Ber.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B3Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B3Ber.Location = New System.Drawing.Point(175, 62)
         Me.B3Ber.Name = "B3Ber"
         Me.B3Ber.Size = New System.Drawing.Size(66, 18)
@@ -447,7 +447,7 @@ Partial Class OC1
         Me.ValrevexComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(176, 96)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
@@ -485,7 +485,7 @@ Partial Class OC1
         Me.B1CountFe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1CountFe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1CountFe.ForeColor = System.Drawing.Color.Black
-        Me.B1CountFe.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B1CountFe.FormatToType = valrevexLabel.FormatType.None
         Me.B1CountFe.Location = New System.Drawing.Point(401, 62)
         Me.B1CountFe.Name = "B1CountFe"
         Me.B1CountFe.Size = New System.Drawing.Size(48, 18)
@@ -503,7 +503,7 @@ Partial Class OC1
         Me.B1BerFe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1BerFe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1BerFe.ForeColor = System.Drawing.Color.Black
-        Me.B1BerFe.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B1BerFe.FormatToType = valrevexLabel.FormatType.None
         Me.B1BerFe.Location = New System.Drawing.Point(336, 62)
         Me.B1BerFe.Name = "B1BerFe"
         Me.B1BerFe.Size = New System.Drawing.Size(66, 18)
@@ -561,7 +561,7 @@ Partial Class OC1
         Me.B1Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1Count.ForeColor = System.Drawing.Color.Black
-        Me.B1Count.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B1Count.FormatToType = valrevexLabel.FormatType.None
         Me.B1Count.Location = New System.Drawing.Point(240, 45)
         Me.B1Count.Name = "B1Count"
         Me.B1Count.Size = New System.Drawing.Size(48, 18)
@@ -579,7 +579,7 @@ Partial Class OC1
         Me.B1Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1Ber.ForeColor = System.Drawing.Color.Black
-        Me.B1Ber.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.B1Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B1Ber.Location = New System.Drawing.Point(175, 45)
         Me.B1Ber.Name = "B1Ber"
         Me.B1Ber.Size = New System.Drawing.Size(66, 18)
@@ -649,7 +649,7 @@ Partial Class OC1
         Me.SyncStatusByte.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncStatusByte.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncStatusByte.ForeColor = System.Drawing.Color.Black
-        Me.SyncStatusByte.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.SyncStatusByte.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncStatusByte.ItemHeight = 13
         Me.SyncStatusByte.Location = New System.Drawing.Point(136, 41)
         Me.SyncStatusByte.Name = "SyncStatusByte"
@@ -680,7 +680,7 @@ Partial Class OC1
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(189, 110)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(51, 21)
@@ -698,7 +698,7 @@ Partial Class OC1
         Me.PllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.PllVoltage.Location = New System.Drawing.Point(136, 110)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(51, 21)
@@ -716,7 +716,7 @@ Partial Class OC1
         Me.ReceivedCLKOK.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReceivedCLKOK.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReceivedCLKOK.ForeColor = System.Drawing.Color.Black
-        Me.ReceivedCLKOK.FormatToType = valrevexLabel.FormatType.LookupFormat
+        Me.ReceivedCLKOK.FormatToType = valrevexLabel.FormatType.None
         Me.ReceivedCLKOK.Location = New System.Drawing.Point(136, 87)
         Me.ReceivedCLKOK.Name = "ReceivedCLKOK"
         Me.ReceivedCLKOK.Size = New System.Drawing.Size(104, 21)
@@ -734,7 +734,7 @@ Partial Class OC1
         Me.SyncMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncMode.ForeColor = System.Drawing.Color.Black
-        Me.SyncMode.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.SyncMode.FormatToType = valrevexLabel.FormatType.None
         Me.SyncMode.Location = New System.Drawing.Point(136, 64)
         Me.SyncMode.Name = "SyncMode"
         Me.SyncMode.Size = New System.Drawing.Size(104, 21)
@@ -765,7 +765,7 @@ Partial Class OC1
         Me.SyncType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncType.ForeColor = System.Drawing.Color.Black
-        Me.SyncType.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
         Me.SyncType.Location = New System.Drawing.Point(136, 19)
         Me.SyncType.Name = "SyncType"
@@ -836,7 +836,7 @@ Partial Class OC1
         Me.ForceAis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.ForceAis.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
         Me.ForceAis.Location = New System.Drawing.Point(128, 43)
         Me.ForceAis.Name = "ForceAis"
@@ -856,7 +856,7 @@ Partial Class OC1
         Me.LoopbackLeft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackLeft.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackLeft.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.LoopbackLeft.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackLeft.ItemHeight = 13
         Me.LoopbackLeft.Location = New System.Drawing.Point(128, 20)
         Me.LoopbackLeft.Name = "LoopbackLeft"
@@ -888,7 +888,7 @@ Partial Class OC1
         Me.LoopbackRight.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackRight.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackRight.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.LoopbackRight.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackRight.ItemHeight = 13
         Me.LoopbackRight.Location = New System.Drawing.Point(128, 20)
         Me.LoopbackRight.Name = "LoopbackRight"
@@ -939,7 +939,7 @@ Partial Class OC1
         Me.FotId.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FotId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotId.ForeColor = System.Drawing.Color.Black
-        Me.FotId.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.FotId.FormatToType = valrevexLabel.FormatType.None
         Me.FotId.Location = New System.Drawing.Point(55, 111)
         Me.FotId.Name = "FotId"
         Me.FotId.Size = New System.Drawing.Size(174, 21)
@@ -992,7 +992,7 @@ Partial Class OC1
         Me.LaserCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
-        Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.None
         Me.LaserCurrent.Location = New System.Drawing.Point(129, 89)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(100, 21)
@@ -1022,7 +1022,7 @@ Partial Class OC1
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
         Me.OpticRcvLevel.Location = New System.Drawing.Point(129, 23)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(100, 21)
@@ -1088,7 +1088,7 @@ Partial Class OC1
         Me.ValrevexComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox3.ItemHeight = 13
         Me.ValrevexComboBox3.Location = New System.Drawing.Point(137, 26)
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
@@ -1133,7 +1133,7 @@ Partial Class OC1
         Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel3.Location = New System.Drawing.Point(136, 44)
         Me.ValrevexLabel3.Name = "ValrevexLabel3"
         Me.ValrevexLabel3.Size = New System.Drawing.Size(104, 21)
@@ -1151,7 +1151,7 @@ Partial Class OC1
         Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel4.Location = New System.Drawing.Point(136, 20)
         Me.ValrevexLabel4.Name = "ValrevexLabel4"
         Me.ValrevexLabel4.Size = New System.Drawing.Size(104, 21)
@@ -1542,7 +1542,7 @@ Partial Class OC1
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.TextFormat
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(143, 264)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(193, 21)
@@ -1609,7 +1609,7 @@ Partial Class OC1
         Me.B3CellPeriod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.B3CellPeriod.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3CellPeriod.ForeColor = System.Drawing.Color.Black
-        Me.B3CellPeriod.FormatToType = valrevexComboBox.FormatType.ConfigFormat4b
+        Me.B3CellPeriod.FormatToType = valrevexComboBox.FormatType.None
         Me.B3CellPeriod.ItemHeight = 13
         Me.B3CellPeriod.Location = New System.Drawing.Point(87, 294)
         Me.B3CellPeriod.MaxDropDownItems = 15

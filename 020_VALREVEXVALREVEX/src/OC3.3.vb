@@ -134,11 +134,11 @@ Partial Public Class OC3
         End Try
     End Sub
 
-    Private Sub OpticRcvLevel_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpticRcvLevel_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpticRcvLevel.TextChanged
         UpdateOpticLevelReceivedBackColor()
     End Sub
 
-    Private Sub SectionStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SectionStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SectionStatus.TextChanged
         Try
             If Unit Is Nothing Then Return
 
@@ -152,7 +152,7 @@ Partial Public Class OC3
         End Try
     End Sub
 
-    Private Sub StsStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LineStatus.TextChanged, B2Ber.TextChanged
         Try
             If Unit Is Nothing Then Return
 
@@ -167,7 +167,7 @@ Partial Public Class OC3
         End Try
     End Sub
 
-    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1Status.TextChanged, Sts2Status.TextChanged, Sts3Status.TextChanged, B3Sts1Ber.TextChanged, B3Sts2Ber.TextChanged, B3Sts3Ber.TextChanged
         Try
             If Unit Is Nothing Then Return
 

@@ -8,6 +8,9 @@ Partial Public Class OC3
 
     Private m_OpticLevelAlarm As Boolean = False
     Private m_OpticLevelFailAlarm As Boolean = False
+    ' The allowed tags and values of LoopbackLeft's datapoint, read once by LoadLoopbackValues.
+    Private m_LoopbackTagArray As Byte()
+    Private m_LoopbackArray As String()
 
     Public Sub New()
 

@@ -280,7 +280,7 @@ Partial Class OC3
         Me.ValrevexLabel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel39.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel39.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel39.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel39.Location = New System.Drawing.Point(267, 52)
         Me.ValrevexLabel39.Name = "ValrevexLabel39"
         Me.ValrevexLabel39.Size = New System.Drawing.Size(48, 18)
@@ -298,7 +298,7 @@ Partial Class OC3
         Me.ValrevexLabel40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel40.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel40.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel40.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel40.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel40.Location = New System.Drawing.Point(222, 52)
         Me.ValrevexLabel40.Name = "ValrevexLabel40"
         Me.ValrevexLabel40.Size = New System.Drawing.Size(48, 18)
@@ -316,7 +316,7 @@ Partial Class OC3
         Me.B2Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B2Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B2Count.ForeColor = System.Drawing.Color.Black
-        Me.B2Count.FormatToType = valrevexLabel.FormatType.String
+        Me.B2Count.FormatToType = valrevexLabel.FormatType.None
         Me.B2Count.Location = New System.Drawing.Point(177, 52)
         Me.B2Count.Name = "B2Count"
         Me.B2Count.Size = New System.Drawing.Size(48, 18)
@@ -334,7 +334,7 @@ Partial Class OC3
         Me.LineStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LineStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineStatus.ForeColor = System.Drawing.Color.Black
-        Me.LineStatus.FormatToType = valrevexLabel.FormatType.String
+        Me.LineStatus.FormatToType = valrevexLabel.FormatType.None
         Me.LineStatus.Location = New System.Drawing.Point(58, 52)
         Me.LineStatus.Name = "LineStatus"
         Me.LineStatus.Size = New System.Drawing.Size(58, 18)
@@ -352,7 +352,7 @@ Partial Class OC3
         Me.B2Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B2Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B2Ber.ForeColor = System.Drawing.Color.Black
-        Me.B2Ber.FormatToType = valrevexLabel.FormatType.String
+        Me.B2Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B2Ber.Location = New System.Drawing.Point(114, 52)
         Me.B2Ber.Name = "B2Ber"
         Me.B2Ber.Size = New System.Drawing.Size(66, 18)
@@ -390,7 +390,7 @@ Partial Class OC3
         Me.Sts3Status.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Sts3Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Sts3Status.ForeColor = System.Drawing.Color.Black
-        Me.Sts3Status.FormatToType = valrevexLabel.FormatType.String
+        Me.Sts3Status.FormatToType = valrevexLabel.FormatType.None
         Me.Sts3Status.Location = New System.Drawing.Point(58, 103)
         Me.Sts3Status.Name = "Sts3Status"
         Me.Sts3Status.Size = New System.Drawing.Size(58, 18)
@@ -409,7 +409,7 @@ Partial Class OC3
         Me.Sts2Status.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Sts2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Sts2Status.ForeColor = System.Drawing.Color.Black
-        Me.Sts2Status.FormatToType = valrevexLabel.FormatType.String
+        Me.Sts2Status.FormatToType = valrevexLabel.FormatType.None
         Me.Sts2Status.Location = New System.Drawing.Point(58, 86)
         Me.Sts2Status.Name = "Sts2Status"
         Me.Sts2Status.Size = New System.Drawing.Size(58, 18)
@@ -428,7 +428,7 @@ Partial Class OC3
         Me.Sts1Status.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Sts1Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Sts1Status.ForeColor = System.Drawing.Color.Black
-        Me.Sts1Status.FormatToType = valrevexLabel.FormatType.String
+        Me.Sts1Status.FormatToType = valrevexLabel.FormatType.None
         Me.Sts1Status.Location = New System.Drawing.Point(58, 69)
         Me.Sts1Status.Name = "Sts1Status"
         Me.Sts1Status.Size = New System.Drawing.Size(58, 18)
@@ -447,7 +447,7 @@ Partial Class OC3
         Me.ValrevexComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(160, 147)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
@@ -478,7 +478,7 @@ Partial Class OC3
         Me.ValrevexLabel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel14.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel14.Location = New System.Drawing.Point(313, 103)
         Me.ValrevexLabel14.Name = "ValrevexLabel14"
         Me.ValrevexLabel14.Size = New System.Drawing.Size(48, 18)
@@ -497,7 +497,7 @@ Partial Class OC3
         Me.ValrevexLabel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel15.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel15.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel15.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel15.Location = New System.Drawing.Point(267, 103)
         Me.ValrevexLabel15.Name = "ValrevexLabel15"
         Me.ValrevexLabel15.Size = New System.Drawing.Size(48, 18)
@@ -516,7 +516,7 @@ Partial Class OC3
         Me.ValrevexLabel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel17.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel17.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel17.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel17.Location = New System.Drawing.Point(222, 103)
         Me.ValrevexLabel17.Name = "ValrevexLabel17"
         Me.ValrevexLabel17.Size = New System.Drawing.Size(48, 18)
@@ -535,7 +535,7 @@ Partial Class OC3
         Me.B3Sts3FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts3FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts3FebeCount.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts3FebeCount.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts3FebeCount.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts3FebeCount.Location = New System.Drawing.Point(433, 103)
         Me.B3Sts3FebeCount.Name = "B3Sts3FebeCount"
         Me.B3Sts3FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -554,7 +554,7 @@ Partial Class OC3
         Me.B3Sts3FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts3FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts3FebeBer.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts3FebeBer.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts3FebeBer.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts3FebeBer.Location = New System.Drawing.Point(369, 103)
         Me.B3Sts3FebeBer.Name = "B3Sts3FebeBer"
         Me.B3Sts3FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -573,7 +573,7 @@ Partial Class OC3
         Me.B3Sts3Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts3Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts3Count.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts3Count.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts3Count.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts3Count.Location = New System.Drawing.Point(177, 103)
         Me.B3Sts3Count.Name = "B3Sts3Count"
         Me.B3Sts3Count.Size = New System.Drawing.Size(48, 18)
@@ -592,7 +592,7 @@ Partial Class OC3
         Me.B3Sts3Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts3Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts3Ber.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts3Ber.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts3Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts3Ber.Location = New System.Drawing.Point(114, 103)
         Me.B3Sts3Ber.Name = "B3Sts3Ber"
         Me.B3Sts3Ber.Size = New System.Drawing.Size(66, 18)
@@ -621,7 +621,7 @@ Partial Class OC3
         Me.ValrevexLabel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel22.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel22.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel22.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel22.Location = New System.Drawing.Point(313, 86)
         Me.ValrevexLabel22.Name = "ValrevexLabel22"
         Me.ValrevexLabel22.Size = New System.Drawing.Size(48, 18)
@@ -640,7 +640,7 @@ Partial Class OC3
         Me.ValrevexLabel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel24.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel24.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel24.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel24.Location = New System.Drawing.Point(267, 86)
         Me.ValrevexLabel24.Name = "ValrevexLabel24"
         Me.ValrevexLabel24.Size = New System.Drawing.Size(48, 18)
@@ -659,7 +659,7 @@ Partial Class OC3
         Me.ValrevexLabel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel25.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel25.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel25.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel25.Location = New System.Drawing.Point(222, 86)
         Me.ValrevexLabel25.Name = "ValrevexLabel25"
         Me.ValrevexLabel25.Size = New System.Drawing.Size(48, 18)
@@ -678,7 +678,7 @@ Partial Class OC3
         Me.B3Sts2FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts2FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts2FebeCount.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts2FebeCount.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts2FebeCount.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts2FebeCount.Location = New System.Drawing.Point(433, 86)
         Me.B3Sts2FebeCount.Name = "B3Sts2FebeCount"
         Me.B3Sts2FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -697,7 +697,7 @@ Partial Class OC3
         Me.B3Sts2FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts2FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts2FebeBer.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts2FebeBer.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts2FebeBer.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts2FebeBer.Location = New System.Drawing.Point(369, 86)
         Me.B3Sts2FebeBer.Name = "B3Sts2FebeBer"
         Me.B3Sts2FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -716,7 +716,7 @@ Partial Class OC3
         Me.B3Sts2Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts2Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts2Count.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts2Count.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts2Count.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts2Count.Location = New System.Drawing.Point(177, 86)
         Me.B3Sts2Count.Name = "B3Sts2Count"
         Me.B3Sts2Count.Size = New System.Drawing.Size(48, 18)
@@ -735,7 +735,7 @@ Partial Class OC3
         Me.B3Sts2Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts2Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts2Ber.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts2Ber.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts2Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts2Ber.Location = New System.Drawing.Point(114, 86)
         Me.B3Sts2Ber.Name = "B3Sts2Ber"
         Me.B3Sts2Ber.Size = New System.Drawing.Size(66, 18)
@@ -764,7 +764,7 @@ Partial Class OC3
         Me.ValrevexLabel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel31.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel31.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel31.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel31.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel31.Location = New System.Drawing.Point(313, 69)
         Me.ValrevexLabel31.Name = "ValrevexLabel31"
         Me.ValrevexLabel31.Size = New System.Drawing.Size(48, 18)
@@ -811,7 +811,7 @@ Partial Class OC3
         Me.ValrevexLabel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel32.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel32.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel32.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel32.Location = New System.Drawing.Point(267, 69)
         Me.ValrevexLabel32.Name = "ValrevexLabel32"
         Me.ValrevexLabel32.Size = New System.Drawing.Size(48, 18)
@@ -829,7 +829,7 @@ Partial Class OC3
         Me.ValrevexLabel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel33.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel33.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel33.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel33.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel33.Location = New System.Drawing.Point(222, 69)
         Me.ValrevexLabel33.Name = "ValrevexLabel33"
         Me.ValrevexLabel33.Size = New System.Drawing.Size(48, 18)
@@ -847,7 +847,7 @@ Partial Class OC3
         Me.B3Sts1FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts1FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts1FebeCount.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts1FebeCount.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts1FebeCount.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts1FebeCount.Location = New System.Drawing.Point(433, 69)
         Me.B3Sts1FebeCount.Name = "B3Sts1FebeCount"
         Me.B3Sts1FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -865,7 +865,7 @@ Partial Class OC3
         Me.B3Sts1FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts1FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts1FebeBer.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts1FebeBer.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts1FebeBer.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts1FebeBer.Location = New System.Drawing.Point(369, 69)
         Me.B3Sts1FebeBer.Name = "B3Sts1FebeBer"
         Me.B3Sts1FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -883,7 +883,7 @@ Partial Class OC3
         Me.B3Sts1Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts1Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts1Count.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts1Count.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts1Count.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts1Count.Location = New System.Drawing.Point(177, 69)
         Me.B3Sts1Count.Name = "B3Sts1Count"
         Me.B3Sts1Count.Size = New System.Drawing.Size(48, 18)
@@ -901,7 +901,7 @@ Partial Class OC3
         Me.B3Sts1Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B3Sts1Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B3Sts1Ber.ForeColor = System.Drawing.Color.Black
-        Me.B3Sts1Ber.FormatToType = valrevexLabel.FormatType.String
+        Me.B3Sts1Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B3Sts1Ber.Location = New System.Drawing.Point(114, 69)
         Me.B3Sts1Ber.Name = "B3Sts1Ber"
         Me.B3Sts1Ber.Size = New System.Drawing.Size(66, 18)
@@ -929,7 +929,7 @@ Partial Class OC3
         Me.B2FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B2FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B2FebeCount.ForeColor = System.Drawing.Color.Black
-        Me.B2FebeCount.FormatToType = valrevexLabel.FormatType.String
+        Me.B2FebeCount.FormatToType = valrevexLabel.FormatType.None
         Me.B2FebeCount.Location = New System.Drawing.Point(433, 52)
         Me.B2FebeCount.Name = "B2FebeCount"
         Me.B2FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -947,7 +947,7 @@ Partial Class OC3
         Me.B2FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B2FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B2FebeBer.ForeColor = System.Drawing.Color.Black
-        Me.B2FebeBer.FormatToType = valrevexLabel.FormatType.String
+        Me.B2FebeBer.FormatToType = valrevexLabel.FormatType.None
         Me.B2FebeBer.Location = New System.Drawing.Point(369, 52)
         Me.B2FebeBer.Name = "B2FebeBer"
         Me.B2FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -965,7 +965,7 @@ Partial Class OC3
         Me.ValrevexLabel43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel43.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel43.Location = New System.Drawing.Point(267, 36)
         Me.ValrevexLabel43.Name = "ValrevexLabel43"
         Me.ValrevexLabel43.Size = New System.Drawing.Size(48, 18)
@@ -983,7 +983,7 @@ Partial Class OC3
         Me.ValrevexLabel45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel45.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel45.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel45.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel45.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel45.Location = New System.Drawing.Point(222, 36)
         Me.ValrevexLabel45.Name = "ValrevexLabel45"
         Me.ValrevexLabel45.Size = New System.Drawing.Size(48, 18)
@@ -1026,7 +1026,7 @@ Partial Class OC3
         Me.ValrevexComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.String
+        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
         Me.ValrevexComboBox2.Location = New System.Drawing.Point(160, 126)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
@@ -1105,7 +1105,7 @@ Partial Class OC3
         Me.B1Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1Count.ForeColor = System.Drawing.Color.Black
-        Me.B1Count.FormatToType = valrevexLabel.FormatType.String
+        Me.B1Count.FormatToType = valrevexLabel.FormatType.None
         Me.B1Count.Location = New System.Drawing.Point(177, 36)
         Me.B1Count.Name = "B1Count"
         Me.B1Count.Size = New System.Drawing.Size(48, 18)
@@ -1147,7 +1147,7 @@ Partial Class OC3
         Me.SectionStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SectionStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SectionStatus.ForeColor = System.Drawing.Color.Black
-        Me.SectionStatus.FormatToType = valrevexLabel.FormatType.String
+        Me.SectionStatus.FormatToType = valrevexLabel.FormatType.None
         Me.SectionStatus.Location = New System.Drawing.Point(58, 36)
         Me.SectionStatus.Name = "SectionStatus"
         Me.SectionStatus.Size = New System.Drawing.Size(58, 18)
@@ -1175,7 +1175,7 @@ Partial Class OC3
         Me.B1Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.B1Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1Ber.ForeColor = System.Drawing.Color.Black
-        Me.B1Ber.FormatToType = valrevexLabel.FormatType.String
+        Me.B1Ber.FormatToType = valrevexLabel.FormatType.None
         Me.B1Ber.Location = New System.Drawing.Point(114, 36)
         Me.B1Ber.Name = "B1Ber"
         Me.B1Ber.Size = New System.Drawing.Size(66, 18)
@@ -1219,7 +1219,7 @@ Partial Class OC3
         Me.LoopbackRight.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackRight.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackRight.FormatToType = valrevexComboBox.FormatType.String
+        Me.LoopbackRight.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackRight.ItemHeight = 13
         Me.LoopbackRight.Location = New System.Drawing.Point(132, 17)
         Me.LoopbackRight.Name = "LoopbackRight"
@@ -1239,7 +1239,7 @@ Partial Class OC3
         Me.LoopbackLeft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackLeft.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackLeft.FormatToType = valrevexComboBox.FormatType.String
+        Me.LoopbackLeft.FormatToType = valrevexComboBox.FormatType.None
         Me.LoopbackLeft.ItemHeight = 13
         Me.LoopbackLeft.Location = New System.Drawing.Point(132, 17)
         Me.LoopbackLeft.Name = "LoopbackLeft"
@@ -1259,7 +1259,7 @@ Partial Class OC3
         Me.ForceAis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceAis.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
         Me.ForceAis.Location = New System.Drawing.Point(132, 39)
         Me.ForceAis.Name = "ForceAis"
@@ -1320,7 +1320,7 @@ Partial Class OC3
         Me.PllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.String
+        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.PllVoltage.Location = New System.Drawing.Point(132, 83)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(86, 21)
@@ -1338,7 +1338,7 @@ Partial Class OC3
         Me.Z1state.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Z1state.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Z1state.ForeColor = System.Drawing.Color.Black
-        Me.Z1state.FormatToType = valrevexLabel.FormatType.BooleanToYesOrNo
+        Me.Z1state.FormatToType = valrevexLabel.FormatType.BoolYesNo
         Me.Z1state.Location = New System.Drawing.Point(132, 61)
         Me.Z1state.Name = "Z1state"
         Me.Z1state.Size = New System.Drawing.Size(86, 21)
@@ -1356,7 +1356,7 @@ Partial Class OC3
         Me.SyncMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncMode.ForeColor = System.Drawing.Color.Black
-        Me.SyncMode.FormatToType = valrevexLabel.FormatType.String
+        Me.SyncMode.FormatToType = valrevexLabel.FormatType.None
         Me.SyncMode.Location = New System.Drawing.Point(132, 39)
         Me.SyncMode.Name = "SyncMode"
         Me.SyncMode.Size = New System.Drawing.Size(86, 21)
@@ -1387,7 +1387,7 @@ Partial Class OC3
         Me.SyncType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncType.ForeColor = System.Drawing.Color.Black
-        Me.SyncType.FormatToType = valrevexComboBox.FormatType.String
+        Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
         Me.SyncType.Location = New System.Drawing.Point(132, 17)
         Me.SyncType.Name = "SyncType"
@@ -1462,7 +1462,7 @@ Partial Class OC3
         Me.FotId.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FotId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotId.ForeColor = System.Drawing.Color.Black
-        Me.FotId.FormatToType = valrevexLabel.FormatType.String
+        Me.FotId.FormatToType = valrevexLabel.FormatType.None
         Me.FotId.Location = New System.Drawing.Point(54, 105)
         Me.FotId.Name = "FotId"
         Me.FotId.Size = New System.Drawing.Size(198, 21)
@@ -1503,7 +1503,7 @@ Partial Class OC3
         Me.LaserCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
-        Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.String
+        Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.None
         Me.LaserCurrent.Location = New System.Drawing.Point(152, 83)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(100, 21)
@@ -1521,7 +1521,7 @@ Partial Class OC3
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.String
+        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
         Me.OpticRcvLevel.Location = New System.Drawing.Point(152, 17)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(100, 21)
@@ -1614,7 +1614,7 @@ Partial Class OC3
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.String
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(82, 17)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(136, 21)
@@ -1644,7 +1644,7 @@ Partial Class OC3
         Me.FotTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FotTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotTemperature.ForeColor = System.Drawing.Color.Black
-        Me.FotTemperature.FormatToType = valrevexLabel.FormatType.String
+        Me.FotTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.FotTemperature.Location = New System.Drawing.Point(118, 39)
         Me.FotTemperature.Name = "FotTemperature"
         Me.FotTemperature.Size = New System.Drawing.Size(100, 21)
@@ -1674,7 +1674,7 @@ Partial Class OC3
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.String
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(118, 61)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(100, 21)
@@ -2018,7 +2018,7 @@ Partial Class OC3
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(143, 259)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(193, 21)
@@ -2086,7 +2086,7 @@ Partial Class OC3
         Me.B1CellPeriod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.B1CellPeriod.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.B1CellPeriod.ForeColor = System.Drawing.Color.Black
-        Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.String
+        Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.None
         Me.B1CellPeriod.ItemHeight = 13
         Me.B1CellPeriod.Location = New System.Drawing.Point(87, 294)
         Me.B1CellPeriod.MaxDropDownItems = 15
@@ -2152,7 +2152,7 @@ Partial Class OC3
         Me.ValrevexLabel97.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel97.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel97.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel97.Location = New System.Drawing.Point(352, 15)
         Me.ValrevexLabel97.Name = "ValrevexLabel97"
         Me.ValrevexLabel97.Size = New System.Drawing.Size(88, 18)
@@ -2171,7 +2171,7 @@ Partial Class OC3
         Me.ValrevexLabel98.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel98.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel98.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.String
+        Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel98.Location = New System.Drawing.Point(210, 15)
         Me.ValrevexLabel98.Name = "ValrevexLabel98"
         Me.ValrevexLabel98.Size = New System.Drawing.Size(88, 18)
@@ -2190,7 +2190,7 @@ Partial Class OC3
         Me.valrevexModeZ.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.valrevexModeZ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.valrevexModeZ.ForeColor = System.Drawing.Color.Black
-        Me.valrevexModeZ.FormatToType = valrevexComboBox.FormatType.String
+        Me.valrevexModeZ.FormatToType = valrevexComboBox.FormatType.None
         Me.valrevexModeZ.ItemHeight = 13
         Me.valrevexModeZ.Location = New System.Drawing.Point(352, 34)
         Me.valrevexModeZ.Name = "valrevexModeZ"
@@ -2211,7 +2211,7 @@ Partial Class OC3
         Me.valrevexModeY.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.valrevexModeY.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.valrevexModeY.ForeColor = System.Drawing.Color.Black
-        Me.valrevexModeY.FormatToType = valrevexComboBox.FormatType.String
+        Me.valrevexModeY.FormatToType = valrevexComboBox.FormatType.None
         Me.valrevexModeY.ItemHeight = 13
         Me.valrevexModeY.Location = New System.Drawing.Point(210, 34)
         Me.valrevexModeY.Name = "valrevexModeY"
@@ -2295,7 +2295,7 @@ Partial Class OC3
         Me.ctlJifPort.valrevexConfigTab = Global.VALREVEX.valrevexVtPort.ConfigTabs.VCVT
         Me.ctlJifPort.valrevexDpName = "VtAssign"
         Me.ctlJifPort.valrevexGrpIndex = 1
-        Me.ctlJifPort.valrevexUnitType = valrevexJIFport.UnitType.OptTypeI
+        Me.ctlJifPort.valrevexUnitType = valrevexJIFport.UnitType.OC3
         Me.ctlJifPort.vciuseInitDp = True
         '
         'OC3

@@ -1,57 +1,57 @@
 Partial Class SERV
   Inherits UnitBaseControl
 
-  Friend WithEvents TbosRing4 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing3 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing2 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing1 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents lblTbosNode1 As Global.VALREVEXControls.valrevexHeader
-  Friend WithEvents lblTbosRing1 As Global.VALREVEXControls.valrevexHeader
+  Friend WithEvents TbosRing4 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing3 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents lblTbosNode1 As Global.VALREVEX.VALREVEX.valrevexHeader
+  Friend WithEvents lblTbosRing1 As Global.VALREVEX.VALREVEX.valrevexHeader
   Friend WithEvents lblElement2 As System.Windows.Forms.Label
-  Friend WithEvents TbosNode16 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing16 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode15 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing15 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode14 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing14 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode13 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing13 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode12 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing12 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode11 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing11 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode10 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing10 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode9 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing9 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode8 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosRing8 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode7 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode6 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode5 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode4 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode3 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode2 As Global.VALREVEXControls.valrevexSpinBoxInt
-  Friend WithEvents TbosNode1 As Global.VALREVEXControls.valrevexSpinBoxInt
+  Friend WithEvents TbosNode16 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing16 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode15 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing15 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode14 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing14 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode13 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing13 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode12 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing12 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode11 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing11 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode10 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing10 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode9 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing9 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode8 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosRing8 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode7 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode6 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode5 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode4 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode3 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
+  Friend WithEvents TbosNode1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
   Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-  Friend WithEvents lblTbosRateR As Global.VALREVEXControls.valrevexHeader
-  Friend WithEvents lblTbosStatusR As Global.VALREVEXControls.valrevexHeader
-  Friend WithEvents TbosStatusR As Global.VALREVEXControls.valrevexLabel
-  Friend WithEvents TbosRateR As Global.VALREVEXControls.valrevexLabel
+  Friend WithEvents lblTbosRateR As Global.VALREVEX.VALREVEX.valrevexHeader
+  Friend WithEvents lblTbosStatusR As Global.VALREVEX.VALREVEX.valrevexHeader
+  Friend WithEvents TbosStatusR As Global.VALREVEX.VALREVEX.valrevexLabel
+  Friend WithEvents TbosRateR As Global.VALREVEX.VALREVEX.valrevexLabel
   Friend WithEvents lblElemNumber As System.Windows.Forms.Label
   Friend WithEvents ElementNumber As System.Windows.Forms.Label
   Friend WithEvents tpNetworkElements As System.Windows.Forms.TabPage
-  Friend WithEvents TbosNodeR As Global.VALREVEXControls.valrevexLabel
-  Friend WithEvents TbosRingR As Global.VALREVEXControls.valrevexLabel
-  Friend WithEvents AisLeftTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents SpeLeftTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents JmuxLeftTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents ChannelLeftTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents PowerTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents MajorTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents SyncLeftTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents MinorTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents LinkTbos As Global.VALREVEXControls.valrevexColourLabel
+  Friend WithEvents TbosNodeR As Global.VALREVEX.VALREVEX.valrevexLabel
+  Friend WithEvents TbosRingR As Global.VALREVEX.VALREVEX.valrevexLabel
+  Friend WithEvents AisLeftTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents SpeLeftTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents JmuxLeftTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents ChannelLeftTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents PowerTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents MajorTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents SyncLeftTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents MinorTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents LinkTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
   Friend WithEvents TbosLbl18 As System.Windows.Forms.Label
   Friend WithEvents TbosLbl17 As System.Windows.Forms.Label
   Friend WithEvents TbosLbl16 As System.Windows.Forms.Label
@@ -67,21 +67,21 @@ Partial Class SERV
   Friend WithEvents TbosLbl6 As System.Windows.Forms.Label
   Friend WithEvents TbosLbl5 As System.Windows.Forms.Label
   Friend WithEvents TbosLbl4 As System.Windows.Forms.Label
-  Friend WithEvents AisRightTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents SpeRightTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents JmuxRightTbos As Global.VALREVEXControls.valrevexColourLabel
-  Friend WithEvents ChannelRightTbos As Global.VALREVEXControls.valrevexColourLabel
+  Friend WithEvents AisRightTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents SpeRightTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents JmuxRightTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
+  Friend WithEvents ChannelRightTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
   Friend WithEvents TbosLbl3 As System.Windows.Forms.Label
   Friend WithEvents TbosLbl2 As System.Windows.Forms.Label
-  Friend WithEvents SyncRightTbos As Global.VALREVEXControls.valrevexColourLabel
+  Friend WithEvents SyncRightTbos As Global.VALREVEX.VALREVEX.valrevexColourLabel
   Friend WithEvents TbosLbl1 As System.Windows.Forms.Label
   Friend WithEvents ElementComboBox As System.Windows.Forms.ComboBox
   Friend WithEvents lblElementComboBox As System.Windows.Forms.Label
-  Friend WithEvents AckButton As Global.VALREVEXControls.valrevexCheckBox
+  Friend WithEvents AckButton As Global.VALREVEX.VALREVEX.valrevexCheckBox
   Friend WithEvents Label1 As System.Windows.Forms.Label
   Friend WithEvents grbNetworkElement As System.Windows.Forms.GroupBox
-  Friend WithEvents TbosStatus As Global.VALREVEXControls.valrevexCheckBox
-  Friend WithEvents lblTbosRingR As Global.VALREVEXControls.valrevexHeader
-  Friend WithEvents lblTbosNodeR As Global.VALREVEXControls.valrevexHeader
+  Friend WithEvents TbosStatus As Global.VALREVEX.VALREVEX.valrevexCheckBox
+  Friend WithEvents lblTbosRingR As Global.VALREVEX.VALREVEX.valrevexHeader
+  Friend WithEvents lblTbosNodeR As Global.VALREVEX.VALREVEX.valrevexHeader
 
 End Class

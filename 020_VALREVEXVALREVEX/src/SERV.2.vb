@@ -314,7 +314,7 @@ Partial Public Class SERV
         Me.SentinelAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SentinelAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.Text
+        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.None
         Me.SentinelAlarm.Location = New System.Drawing.Point(120, 47)
         Me.SentinelAlarm.Name = "SentinelAlarm"
         Me.SentinelAlarm.Size = New System.Drawing.Size(96, 21)
@@ -343,7 +343,7 @@ Partial Public Class SERV
         Me.ModemLockout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModemLockout.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModemLockout.ForeColor = System.Drawing.Color.Black
-        Me.ModemLockout.FormatToType = valrevexLabel.FormatType.valrevexDoorStatus
+        Me.ModemLockout.FormatToType = valrevexLabel.FormatType.None
         Me.ModemLockout.Location = New System.Drawing.Point(120, 71)
         Me.ModemLockout.Name = "ModemLockout"
         Me.ModemLockout.Size = New System.Drawing.Size(96, 21)
@@ -373,7 +373,7 @@ Partial Public Class SERV
         Me.VoltRef.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VoltRef.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VoltRef.ForeColor = System.Drawing.Color.Black
-        Me.VoltRef.FormatToType = valrevexLabel.FormatType.Text
+        Me.VoltRef.FormatToType = valrevexLabel.FormatType.None
         Me.VoltRef.Location = New System.Drawing.Point(120, 119)
         Me.VoltRef.Name = "VoltRef"
         Me.VoltRef.Size = New System.Drawing.Size(96, 21)
@@ -390,7 +390,7 @@ Partial Public Class SERV
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 95)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(96, 21)
@@ -407,7 +407,7 @@ Partial Public Class SERV
         Me.SUAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SUAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SUAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.Text
+        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.None
         Me.SUAlarm.Location = New System.Drawing.Point(120, 23)
         Me.SUAlarm.Name = "SUAlarm"
         Me.SUAlarm.Size = New System.Drawing.Size(96, 21)
@@ -495,7 +495,7 @@ Partial Public Class SERV
         Me.ShelfPower.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfPower.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfPower.ForeColor = System.Drawing.Color.Black
-        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.Text
+        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.None
         Me.ShelfPower.Location = New System.Drawing.Point(120, 144)
         Me.ShelfPower.Name = "ShelfPower"
         Me.ShelfPower.Size = New System.Drawing.Size(96, 21)
@@ -524,7 +524,7 @@ Partial Public Class SERV
         Me.ChanAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.ChanAlarmStatusRight.Location = New System.Drawing.Point(304, 104)
         Me.ChanAlarmStatusRight.Name = "ChanAlarmStatusRight"
         Me.ChanAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -541,7 +541,7 @@ Partial Public Class SERV
         Me.JIFAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.JIFAlarmStatusRight.Location = New System.Drawing.Point(304, 80)
         Me.JIFAlarmStatusRight.Name = "JIFAlarmStatusRight"
         Me.JIFAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -558,7 +558,7 @@ Partial Public Class SERV
         Me.JmuxAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.JmuxAlarmStatusRight.Location = New System.Drawing.Point(304, 56)
         Me.JmuxAlarmStatusRight.Name = "JmuxAlarmStatusRight"
         Me.JmuxAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -575,7 +575,7 @@ Partial Public Class SERV
         Me.SyncAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.SyncAlarmStatusRight.Location = New System.Drawing.Point(304, 32)
         Me.SyncAlarmStatusRight.Name = "SyncAlarmStatusRight"
         Me.SyncAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -592,7 +592,7 @@ Partial Public Class SERV
         Me.ChanAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Text
+        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         Me.ChanAlarmStatusLeft.Location = New System.Drawing.Point(120, 104)
         Me.ChanAlarmStatusLeft.Name = "ChanAlarmStatusLeft"
         Me.ChanAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -609,7 +609,7 @@ Partial Public Class SERV
         Me.JIFAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Text
+        Me.JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         Me.JIFAlarmStatusLeft.Location = New System.Drawing.Point(120, 80)
         Me.JIFAlarmStatusLeft.Name = "JIFAlarmStatusLeft"
         Me.JIFAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -626,7 +626,7 @@ Partial Public Class SERV
         Me.JmuxAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Text
+        Me.JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         Me.JmuxAlarmStatusLeft.Location = New System.Drawing.Point(120, 56)
         Me.JmuxAlarmStatusLeft.Name = "JmuxAlarmStatusLeft"
         Me.JmuxAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -643,7 +643,7 @@ Partial Public Class SERV
         Me.SyncAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Text
+        Me.SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         Me.SyncAlarmStatusLeft.Location = New System.Drawing.Point(120, 32)
         Me.SyncAlarmStatusLeft.Name = "SyncAlarmStatusLeft"
         Me.SyncAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -748,7 +748,7 @@ Partial Public Class SERV
         Me.PacketRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PacketRate.ForeColor = System.Drawing.Color.Black
-        Me.PacketRate.FormatToType = valrevexLabel.FormatType.Text
+        Me.PacketRate.FormatToType = valrevexLabel.FormatType.None
         Me.PacketRate.Location = New System.Drawing.Point(128, 95)
         Me.PacketRate.Name = "PacketRate"
         Me.PacketRate.Size = New System.Drawing.Size(88, 21)
@@ -765,7 +765,7 @@ Partial Public Class SERV
         Me.PBOC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PBOC.ForeColor = System.Drawing.Color.Black
-        Me.PBOC.FormatToType = valrevexLabel.FormatType.Text
+        Me.PBOC.FormatToType = valrevexLabel.FormatType.None
         Me.PBOC.Location = New System.Drawing.Point(128, 119)
         Me.PBOC.Name = "PBOC"
         Me.PBOC.Size = New System.Drawing.Size(88, 21)
@@ -782,7 +782,7 @@ Partial Public Class SERV
         Me.RcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvErrors.ForeColor = System.Drawing.Color.Black
-        Me.RcvErrors.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvErrors.FormatToType = valrevexLabel.FormatType.None
         Me.RcvErrors.Location = New System.Drawing.Point(128, 71)
         Me.RcvErrors.Name = "RcvErrors"
         Me.RcvErrors.Size = New System.Drawing.Size(88, 21)
@@ -799,7 +799,7 @@ Partial Public Class SERV
         Me.RcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.RcvPackets.FormatToType = valrevexLabel.FormatType.Text
+        Me.RcvPackets.FormatToType = valrevexLabel.FormatType.None
         Me.RcvPackets.Location = New System.Drawing.Point(128, 47)
         Me.RcvPackets.Name = "RcvPackets"
         Me.RcvPackets.Size = New System.Drawing.Size(88, 21)
@@ -816,7 +816,7 @@ Partial Public Class SERV
         Me.XmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtPackets.ForeColor = System.Drawing.Color.Black
-        Me.XmtPackets.FormatToType = valrevexLabel.FormatType.Text
+        Me.XmtPackets.FormatToType = valrevexLabel.FormatType.None
         Me.XmtPackets.Location = New System.Drawing.Point(128, 23)
         Me.XmtPackets.Name = "XmtPackets"
         Me.XmtPackets.Size = New System.Drawing.Size(88, 21)

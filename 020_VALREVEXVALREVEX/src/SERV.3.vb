@@ -187,7 +187,7 @@ Partial Public Class SERV
         Me.TbosNodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosNodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosNodeR.ForeColor = System.Drawing.Color.Black
-        Me.TbosNodeR.FormatToType = ValrevexControls.Labels.valrevexLabel.FormatType.NotSpecified
+        Me.TbosNodeR.FormatToType = valrevexLabel.FormatType.None
         Me.TbosNodeR.Location = New System.Drawing.Point(358, 60)
         Me.TbosNodeR.Name = "TbosNodeR"
         Me.TbosNodeR.Size = New System.Drawing.Size(50, 21)
@@ -204,7 +204,7 @@ Partial Public Class SERV
         Me.TbosRingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosRingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRingR.ForeColor = System.Drawing.Color.Black
-        Me.TbosRingR.FormatToType = ValrevexControls.Labels.valrevexLabel.FormatType.NotSpecified
+        Me.TbosRingR.FormatToType = valrevexLabel.FormatType.None
         Me.TbosRingR.Location = New System.Drawing.Point(232, 60)
         Me.TbosRingR.Name = "TbosRingR"
         Me.TbosRingR.Size = New System.Drawing.Size(50, 21)
@@ -307,7 +307,7 @@ Partial Public Class SERV
         Me.TbosRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TbosRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRate.ForeColor = System.Drawing.Color.Black
-        Me.TbosRate.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NotSpecified
+        Me.TbosRate.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TbosRate.Location = New System.Drawing.Point(275, 19)
         Me.TbosRate.MaxDropDownItems = 15
         Me.TbosRate.Name = "TbosRate"

@@ -129,7 +129,7 @@ Partial Public Class SERV
     End Sub
 
     ' Show the ACK button only when a local and unacknowledged status exists
-    Private Sub LocalStatusChanged(sender As Object, e As EventArgs)
+    Private Sub LocalStatusChanged(sender As Object, e As EventArgs) Handles SUAlarm.BackColorChanged
         Try
             ' Yellow on SUAlarm is the only condition that shows the ACK button.
             Me.AckButton.Visible = SUAlarm.BackColor.Equals(Color.Yellow)
@@ -138,7 +138,7 @@ Partial Public Class SERV
     End Sub
 
     ' OptRate value changed
-    Private Sub OpticRate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub OpticRate_TextChanged(sender As Object, e As EventArgs) Handles OpticRate.TextChanged
         If Unit Is Nothing Then
             Exit Sub
         End If
@@ -178,19 +178,19 @@ Partial Public Class SERV
                 ' back to Unit.Sdh().
                 Case OpticRates.SONET_OC3_FLR, OpticRates.SONET_OC12_FLR, OpticRates.SONET_OC48_FLR, OpticRates.SONET_OC192
                     ' SONET optic rate selected
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.SONET_RATE
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     ShowSonet()
 
                 Case OpticRates.SDH_STM4_FLR, OpticRates.SDH_STM16_FLR, OpticRates.SDH_STM64_FLR
                     ' SDH optic rate selected
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.SDH_RATE
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.STM
                     ShowSdh()
 
                 ' The overhead allocation is set to SONET here, while the labels follow
                 ' Unit.Sdh(). The two can differ until a status value is available.
                 Case OpticRates.SERV_FLR
                     ' Dont know SONET or SDH yet, keep the current setting and wait until a statusvalue is available
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.SONET_RATE
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     If Unit IsNot Nothing AndAlso Unit.Sdh() Then
                         ShowSdh()
                     Else
@@ -198,7 +198,7 @@ Partial Public Class SERV
                     End If
 
                 Case Else
-                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.UNASSIGNED
+                    OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
 
                     ' Angle mode: this control supports always SONET or SDH for fibre related fields, but not both at the same time
                     ' As the user configures a new link and before all database values are available in the control (angle mode),
@@ -265,7 +265,7 @@ Partial Public Class SERV
 
     End Sub
 
-    Private Sub TbosStatusR_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TbosStatusR_TextChanged(sender As Object, e As EventArgs) Handles TbosStatusR.TextChanged
         Try
             If Unit Is Nothing Then
                 Exit Sub
@@ -305,7 +305,7 @@ Partial Public Class SERV
         End Try
     End Sub
 
-    Private Sub TbosStatus_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub TbosStatus_CheckedChanged(sender As Object, e As EventArgs) Handles TbosStatus.CheckedChanged
         Try
             If Unit Is Nothing Then
                 Exit Sub
@@ -493,7 +493,7 @@ Partial Public Class SERV
         End Try
     End Function
 
-    Private Sub SelectedElementChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectedElementChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElementComboBox.SelectedIndexChanged
         Try
             If Unit Is Nothing Then
                 Exit Sub
@@ -528,7 +528,7 @@ Partial Public Class SERV
         End Try
     End Sub
 
-    Private Sub TbosNode_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TbosNode_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbosNode1.ValueChanged, TbosNode2.ValueChanged, TbosNode3.ValueChanged, TbosNode4.ValueChanged, TbosNode5.ValueChanged, TbosNode6.ValueChanged, TbosNode7.ValueChanged, TbosNode8.ValueChanged, TbosNode9.ValueChanged, TbosNode10.ValueChanged, TbosNode11.ValueChanged, TbosNode12.ValueChanged, TbosNode13.ValueChanged, TbosNode14.ValueChanged, TbosNode15.ValueChanged, TbosNode16.ValueChanged
         Try
             If Unit Is Nothing Then
                 Exit Sub

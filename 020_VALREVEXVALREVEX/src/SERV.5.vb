@@ -5,7 +5,7 @@ Imports ValrevexControls.Forms
 Partial Public Class SERV
     Inherits UnitBaseControl
 
-    Private Sub TbosRingR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TbosRingR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbosRingR.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If TbosRingR.Text <> "" AndAlso TbosRingR.Text <> "-" Then

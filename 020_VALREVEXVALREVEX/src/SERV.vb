@@ -6,6 +6,24 @@ Imports System.Windows.Forms
 
 Partial Public Class SERV
 
+    ' Tags of the OpticRate datapoint (its allowed values, in this order). 0 is an unassigned rate.
+    Private Enum OpticRates
+        SERV_FLR = 1
+        SONET_OC3_FLR = 2
+        SONET_OC12_FLR = 3
+        SONET_OC48_FLR = 4
+        SONET_OC192 = 5
+        SDH_STM4_FLR = 6
+        SDH_STM16_FLR = 7
+        SDH_STM64_FLR = 8
+    End Enum
+
+    ' TBOS setup (TbosStatus) and display (TbosStatusR) enable states, and whether a ring or
+    ' node value changed since the element list was last filled.
+    Private isEnabledTbosSetup As Boolean
+    Private isEnabledTbosDisplay As Boolean
+    Private isChangedTbosValue As Boolean
+
     Public Sub New()
         isEnabledTbosSetup = False
         isEnabledTbosDisplay = False

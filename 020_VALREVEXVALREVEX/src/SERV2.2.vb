@@ -329,7 +329,7 @@ Partial Public Class SERV2
         Me.RearEtherPortIP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortIP.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortIP.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.RearEtherPortIP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RearEtherPortIP.Location = New System.Drawing.Point(120, 182)
         Me.RearEtherPortIP.Name = "RearEtherPortIP"
         Me.RearEtherPortIP.Size = New System.Drawing.Size(96, 21)
@@ -347,7 +347,7 @@ Partial Public Class SERV2
         Me.FrontEtherPortIP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortIP.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortIP.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.FrontEtherPortIP.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FrontEtherPortIP.Location = New System.Drawing.Point(120, 159)
         Me.FrontEtherPortIP.Name = "FrontEtherPortIP"
         Me.FrontEtherPortIP.Size = New System.Drawing.Size(96, 21)
@@ -408,7 +408,7 @@ Partial Public Class SERV2
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ValrevexLabel2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(120, 90)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(96, 21)
@@ -426,7 +426,7 @@ Partial Public Class SERV2
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ValrevexLabel1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(120, 21)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(96, 21)
@@ -444,7 +444,7 @@ Partial Public Class SERV2
         Me.SentinelAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SentinelAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SentinelAlarm.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SentinelAlarm.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SentinelAlarm.Location = New System.Drawing.Point(120, 67)
         Me.SentinelAlarm.Name = "SentinelAlarm"
         Me.SentinelAlarm.Size = New System.Drawing.Size(96, 21)
@@ -498,7 +498,7 @@ Partial Public Class SERV2
         Me.VoltRef.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VoltRef.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VoltRef.ForeColor = System.Drawing.Color.Black
-        Me.VoltRef.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.VoltRef.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VoltRef.Location = New System.Drawing.Point(120, 136)
         Me.VoltRef.Name = "VoltRef"
         Me.VoltRef.Size = New System.Drawing.Size(96, 21)
@@ -516,7 +516,7 @@ Partial Public Class SERV2
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 113)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(96, 21)
@@ -534,7 +534,7 @@ Partial Public Class SERV2
         Me.LocalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalStatus.ForeColor = System.Drawing.Color.Black
-        Me.LocalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.LocalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.LocalStatus.Location = New System.Drawing.Point(120, 44)
         Me.LocalStatus.Name = "LocalStatus"
         Me.LocalStatus.Size = New System.Drawing.Size(96, 21)
@@ -623,7 +623,7 @@ Partial Public Class SERV2
         Me.ShelfPower.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfPower.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfPower.ForeColor = System.Drawing.Color.Black
-        Me.ShelfPower.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ShelfPower.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ShelfPower.Location = New System.Drawing.Point(120, 144)
         Me.ShelfPower.Name = "ShelfPower"
         Me.ShelfPower.Size = New System.Drawing.Size(96, 21)
@@ -653,7 +653,7 @@ Partial Public Class SERV2
         Me.ChanAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ChanAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ChanAlarmStatusRight.Location = New System.Drawing.Point(314, 104)
         Me.ChanAlarmStatusRight.Name = "ChanAlarmStatusRight"
         Me.ChanAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -671,7 +671,7 @@ Partial Public Class SERV2
         Me.JIFAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.JIFAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JIFAlarmStatusRight.Location = New System.Drawing.Point(314, 80)
         Me.JIFAlarmStatusRight.Name = "JIFAlarmStatusRight"
         Me.JIFAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -689,7 +689,7 @@ Partial Public Class SERV2
         Me.JmuxAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.JmuxAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JmuxAlarmStatusRight.Location = New System.Drawing.Point(314, 56)
         Me.JmuxAlarmStatusRight.Name = "JmuxAlarmStatusRight"
         Me.JmuxAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -707,7 +707,7 @@ Partial Public Class SERV2
         Me.SyncAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SyncAlarmStatusRight.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SyncAlarmStatusRight.Location = New System.Drawing.Point(314, 32)
         Me.SyncAlarmStatusRight.Name = "SyncAlarmStatusRight"
         Me.SyncAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -725,7 +725,7 @@ Partial Public Class SERV2
         Me.ChanAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.ChanAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ChanAlarmStatusLeft.Location = New System.Drawing.Point(120, 104)
         Me.ChanAlarmStatusLeft.Name = "ChanAlarmStatusLeft"
         Me.ChanAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -743,7 +743,7 @@ Partial Public Class SERV2
         Me.JIFAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.JIFAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JIFAlarmStatusLeft.Location = New System.Drawing.Point(120, 80)
         Me.JIFAlarmStatusLeft.Name = "JIFAlarmStatusLeft"
         Me.JIFAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -761,7 +761,7 @@ Partial Public Class SERV2
         Me.JmuxAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.JmuxAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.JmuxAlarmStatusLeft.Location = New System.Drawing.Point(120, 56)
         Me.JmuxAlarmStatusLeft.Name = "JmuxAlarmStatusLeft"
         Me.JmuxAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -779,7 +779,7 @@ Partial Public Class SERV2
         Me.SyncAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.SyncAlarmStatusLeft.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SyncAlarmStatusLeft.Location = New System.Drawing.Point(120, 32)
         Me.SyncAlarmStatusLeft.Name = "SyncAlarmStatusLeft"
         Me.SyncAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -885,7 +885,7 @@ Partial Public Class SERV2
         Me.PacketRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PacketRate.ForeColor = System.Drawing.Color.Black
-        Me.PacketRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.AsText
+        Me.PacketRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PacketRate.Location = New System.Drawing.Point(128, 95)
         Me.PacketRate.Name = "PacketRate"
         Me.PacketRate.Size = New System.Drawing.Size(88, 21)

@@ -78,7 +78,7 @@ Partial Public Class SERV2
         Me.DeclaredState1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState1.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState1.FormatToType = valrevexLabel.FormatType.Text
+        Me.DeclaredState1.FormatToType = valrevexLabel.FormatType.None
         Me.DeclaredState1.Location = New System.Drawing.Point(234, 45)
         Me.DeclaredState1.Name = "DeclaredState1"
         Me.DeclaredState1.Size = New System.Drawing.Size(60, 20)
@@ -96,7 +96,7 @@ Partial Public Class SERV2
         Me.ExtInput1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput1.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput1.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExtInput1.FormatToType = valrevexLabel.FormatType.None
         Me.ExtInput1.Location = New System.Drawing.Point(130, 45)
         Me.ExtInput1.Name = "ExtInput1"
         Me.ExtInput1.Size = New System.Drawing.Size(58, 20)
@@ -123,7 +123,7 @@ Partial Public Class SERV2
         Me.Alias1.BackColor = System.Drawing.SystemColors.Window
         Me.Alias1.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Alias1.ForeColor = System.Drawing.Color.Black
-        Me.Alias1.FormatToType = valrevexTextBox.FormatType.Text
+        Me.Alias1.FormatToType = valrevexTextBox.FormatType.None
         Me.Alias1.Location = New System.Drawing.Point(31, 45)
         Me.Alias1.MaxLength = 20
         Me.Alias1.Name = "Alias1"
@@ -160,7 +160,7 @@ Partial Public Class SERV2
         '
         Me.OverheadAlloc.Location = New System.Drawing.Point(20, 19)
         Me.OverheadAlloc.Name = "OverheadAlloc"
-        Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.RATE10G
+        Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
         Me.OverheadAlloc.Size = New System.Drawing.Size(217, 232)
         Me.OverheadAlloc.TabIndex = 45
         Me.OverheadAlloc.valrevexDpArrayIndex = 0
@@ -275,7 +275,7 @@ Partial Public Class SERV2
         Me.NodeNameSNMP.BackColor = System.Drawing.SystemColors.Window
         Me.NodeNameSNMP.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NodeNameSNMP.ForeColor = System.Drawing.Color.Black
-        Me.NodeNameSNMP.FormatToType = valrevexTextBox.FormatType.Text
+        Me.NodeNameSNMP.FormatToType = valrevexTextBox.FormatType.None
         Me.NodeNameSNMP.Location = New System.Drawing.Point(158, 17)
         Me.NodeNameSNMP.MaxLength = 20
         Me.NodeNameSNMP.Name = "NodeNameSNMP"
@@ -291,7 +291,7 @@ Partial Public Class SERV2
         Me.OpticRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpticRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRate.ForeColor = System.Drawing.Color.Black
-        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.Text
+        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.None
         Me.OpticRate.ItemHeight = 13
         Me.OpticRate.Location = New System.Drawing.Point(158, 116)
         Me.OpticRate.MaxDropDownItems = 15
@@ -311,7 +311,7 @@ Partial Public Class SERV2
         Me.SentinelMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SentinelMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelMode.ForeColor = System.Drawing.Color.Black
-        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SentinelMode.ItemHeight = 13
         Me.SentinelMode.Location = New System.Drawing.Point(158, 140)
         Me.SentinelMode.MaxDropDownItems = 15
@@ -478,7 +478,7 @@ Partial Public Class SERV2
         Me.RemoteDataTCPPort.BackColor = System.Drawing.SystemColors.Window
         Me.RemoteDataTCPPort.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RemoteDataTCPPort.ForeColor = System.Drawing.Color.Black
-        Me.RemoteDataTCPPort.FormatToType = valrevexTextBox.FormatType.Text
+        Me.RemoteDataTCPPort.FormatToType = valrevexTextBox.FormatType.None
         Me.RemoteDataTCPPort.Location = New System.Drawing.Point(137, 24)
         Me.RemoteDataTCPPort.MaxLength = 5
         Me.RemoteDataTCPPort.Name = "RemoteDataTCPPort"
@@ -534,7 +534,7 @@ Partial Public Class SERV2
         Me.RearEtherPortStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortStatus.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortStatus.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortStatus.Location = New System.Drawing.Point(155, 21)
         Me.RearEtherPortStatus.Name = "RearEtherPortStatus"
         Me.RearEtherPortStatus.Size = New System.Drawing.Size(90, 21)
@@ -552,7 +552,7 @@ Partial Public Class SERV2
         Me.RearEtherPortDNSServerIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortDNSServerIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortDNSServerIPR.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortDNSServerIPR.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortDNSServerIPR.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortDNSServerIPR.Location = New System.Drawing.Point(135, 142)
         Me.RearEtherPortDNSServerIPR.Name = "RearEtherPortDNSServerIPR"
         Me.RearEtherPortDNSServerIPR.Size = New System.Drawing.Size(110, 21)
@@ -570,7 +570,7 @@ Partial Public Class SERV2
         Me.RearEtherPortGatewayIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortGatewayIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortGatewayIPR.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortGatewayIPR.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortGatewayIPR.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortGatewayIPR.Location = New System.Drawing.Point(135, 118)
         Me.RearEtherPortGatewayIPR.Name = "RearEtherPortGatewayIPR"
         Me.RearEtherPortGatewayIPR.Size = New System.Drawing.Size(110, 21)
@@ -588,7 +588,7 @@ Partial Public Class SERV2
         Me.RearEtherPortMacAddress.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortMacAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortMacAddress.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortMacAddress.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortMacAddress.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortMacAddress.Location = New System.Drawing.Point(135, 167)
         Me.RearEtherPortMacAddress.Name = "RearEtherPortMacAddress"
         Me.RearEtherPortMacAddress.Size = New System.Drawing.Size(110, 20)
@@ -606,7 +606,7 @@ Partial Public Class SERV2
         Me.RearEtherPortSubnetMaskR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortSubnetMaskR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortSubnetMaskR.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortSubnetMaskR.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortSubnetMaskR.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortSubnetMaskR.Location = New System.Drawing.Point(135, 94)
         Me.RearEtherPortSubnetMaskR.Name = "RearEtherPortSubnetMaskR"
         Me.RearEtherPortSubnetMaskR.Size = New System.Drawing.Size(110, 21)
@@ -624,7 +624,7 @@ Partial Public Class SERV2
         Me.RearEtherPortDHCP.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RearEtherPortDHCP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortDHCP.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortDHCP.FormatToType = valrevexComboBox.FormatType.Text
+        Me.RearEtherPortDHCP.FormatToType = valrevexComboBox.FormatType.None
         Me.RearEtherPortDHCP.ItemHeight = 13
         Me.RearEtherPortDHCP.Location = New System.Drawing.Point(135, 46)
         Me.RearEtherPortDHCP.MaxDropDownItems = 15
@@ -644,7 +644,7 @@ Partial Public Class SERV2
         Me.RearEtherPortLocalIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RearEtherPortLocalIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RearEtherPortLocalIPR.ForeColor = System.Drawing.Color.Black
-        Me.RearEtherPortLocalIPR.FormatToType = valrevexLabel.FormatType.Text
+        Me.RearEtherPortLocalIPR.FormatToType = valrevexLabel.FormatType.None
         Me.RearEtherPortLocalIPR.Location = New System.Drawing.Point(135, 70)
         Me.RearEtherPortLocalIPR.Name = "RearEtherPortLocalIPR"
         Me.RearEtherPortLocalIPR.Size = New System.Drawing.Size(110, 21)

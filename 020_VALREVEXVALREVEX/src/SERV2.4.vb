@@ -189,7 +189,7 @@ Partial Public Class SERV2
     End Sub
 #End Region
 #Region " Color Coding "
-    Private Sub LocalStatusChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LocalStatusChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LocalStatus.BackColorChanged
         ' COLOR CODING
         Try
             ' Color.Equals also compares whether the color is named, so a yellow built from ARGB
@@ -204,7 +204,7 @@ Partial Public Class SERV2
     End Sub
 #End Region
 #Region " Optic related fields "
-    Private Sub OpticRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpticRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpticRate.TextChanged
         If Me.Unit Is Nothing Then Exit Sub
 
         Try
@@ -240,18 +240,18 @@ Partial Public Class SERV2
             Select Case opticRate
                 'OC3, OC12, OC48, OC192
                 Case 1, 2, 3, 7
-                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     ShowSonet()
                     'STM1, STM4, STM16
                 Case 4, 5, 6
-                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.SDH
+                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.STM
                     ShowSdh()
 
                     ' 8 = "GE - Gigabit Ethernet", we look at the unit's SDH mode to display correct mapping
                 Case 8
                     ' Rate 8 keeps the Sonet overhead allocation, and only the labels follow the
                     ' unit's SDH flag.
-                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     If Me.Unit IsNot Nothing AndAlso Me.Unit.Sdh Then
                         ShowSdh()
                     Else
@@ -259,7 +259,7 @@ Partial Public Class SERV2
                     End If
                 Case Else
                     ' Any rate not listed, including 0, marks the allocation Unknown.
-                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Unknown
+                    Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
                     ' Default to physical node's sonet/sdh mode value
                     If Me.Unit IsNot Nothing AndAlso Me.Unit.Sdh Then
                         ShowSdh()
@@ -297,7 +297,7 @@ Partial Public Class SERV2
 #End Region
 #Region " TOOLTIP "
     ' Added to show full name in the textboxes if the string length is longer than the length of the text box
-    Private Sub TextBox_MouseHover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles Alias1.MouseHover, Alias2.MouseHover, Alias3.MouseHover, Alias4.MouseHover, Latitude.MouseHover, Longitude.MouseHover, NodeNameSNMP.MouseHover, PackageName1.MouseHover, PackageName2.MouseHover
         Try
             ' Get sender textbox
             Dim DpCc As valrevexTextBox = CType(sender, valrevexTextBox)
@@ -318,7 +318,7 @@ Partial Public Class SERV2
 
 #End Region
 #Region "Latitude Addition"
-    Private Sub Latitude_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Latitude_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Latitude.KeyDown
         Try
             ' The flag makes Leave validate only after a key press, so focus passing through
             ' without typing leaves the value alone.
@@ -328,7 +328,7 @@ Partial Public Class SERV2
         Catch
         End Try
     End Sub
-    Private Sub Latitude_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Latitude_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Latitude.Leave
         Try
             If m_IsTypingLatitude Then
                 Try
@@ -358,7 +358,7 @@ Partial Public Class SERV2
     End Function
 #End Region
 #Region "Longitude Addition"
-    Private Sub Longitude_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Longitude_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Longitude.KeyDown
 
         Try
             If Not m_IsTypingLongitude Then
@@ -367,7 +367,7 @@ Partial Public Class SERV2
         Catch
         End Try
     End Sub
-    Private Sub Longitude_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Longitude_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Longitude.Leave
         Try
             ' Same rule as latitude, with the range -180 to 180 inclusive.
             If m_IsTypingLongitude Then
@@ -393,7 +393,7 @@ Partial Public Class SERV2
 #End Region
 #Region "VNC.VALREVEX_CLIENT_UNIT_INITIATED_METHOD Handlers"
 
-    Private Sub CraftInterfaceMode_OnRbValueChanged(ByVal rb As RadioButtonColored)
+    Private Sub CraftInterfaceMode_OnRbValueChanged(ByVal rb As RadioButtonColored) Handles CraftInterfaceMode.OnRbValueChanged
 
         Try
             Dim Cancel As Boolean = False
@@ -421,7 +421,7 @@ Partial Public Class SERV2
 
     End Sub
 
-    Private Sub ChangePassword_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ChangePassword_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangePassword.Click
 
         Try
             ' Non-administrators return before the dialog opens.
@@ -441,7 +441,7 @@ Partial Public Class SERV2
 
 #End Region
 #Region "Alert Color Coding Column-Wise "
-    Private Sub DeclaredState_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeclaredState_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeclaredState1.BackColorChanged, DeclaredState2.BackColorChanged, DeclaredState3.BackColorChanged, DeclaredState4.BackColorChanged
 
         Try
             ' DirectCast throws for any sender that is not a valrevexLabel, and the error goes to
@@ -466,7 +466,7 @@ Partial Public Class SERV2
             TransferError(ex, Me.Name & ".DeclaredState_BackColorChanged")
         End Try
     End Sub
-    Private Sub NMSAlert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NMSAlert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NMSAlert1.CheckedChanged, NMSAlert2.CheckedChanged, NMSAlert3.CheckedChanged, NMSAlert4.CheckedChanged
         Try
             Dim CurrValue As valrevexCheckBox = DirectCast(sender, valrevexCheckBox)
             ' Same index mapping: each ACO button is visible only while its NMS alert box is
@@ -488,7 +488,7 @@ Partial Public Class SERV2
         End Try
     End Sub
 #End Region
-    Private Sub DhcpFrontPort_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DhcpFrontPort_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DhcpFrontPort.TextChanged
         Try
             ' Empty text exits before ValueTag, so clearing the combo leaves the fields as they
             ' were.
@@ -555,7 +555,7 @@ Partial Public Class SERV2
             TransferError(ex, Me.Name & ".DhcpFrontPort_TextChanged")
         End Try
     End Sub
-    Private Sub RearEtherPortDHCP_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RearEtherPortDHCP_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RearEtherPortDHCP.TextChanged
         Try
             ' Same empty-text exit as the front port.
             If Me.RearEtherPortDHCP.Text = "" Then Exit Sub
@@ -620,7 +620,7 @@ Partial Public Class SERV2
             TransferError(ex, Me.Name & ".RearEtherPortDHCP_TextChanged")
         End Try
     End Sub
-    Private Sub FrontPortEnabled_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FrontPortEnabled_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FrontPortEnabled.CheckedChanged
         Try
             ' VB reads the second "=" as a comparison, so the status text is disabled exactly when
             ' the front port checkbox is unchecked.
@@ -629,7 +629,7 @@ Partial Public Class SERV2
             TransferError(ex, Me.Name & ".FrontPortEnabled_CheckedChanged")
         End Try
     End Sub
-    Private Sub RearPortEnabled_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RearPortEnabled_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RearPortEnabled.CheckedChanged
         Try
             ' Same parse as the front port: the second "=" compares, so the status text is
             ' disabled when the rear port is unchecked.

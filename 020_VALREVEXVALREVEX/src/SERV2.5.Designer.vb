@@ -65,7 +65,7 @@ Partial Class SERV2
         Me.FrontEtherPortStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortStatus.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortStatus.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortStatus.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortStatus.Location = New System.Drawing.Point(155, 21)
         Me.FrontEtherPortStatus.Name = "FrontEtherPortStatus"
         Me.FrontEtherPortStatus.Size = New System.Drawing.Size(90, 21)
@@ -83,7 +83,7 @@ Partial Class SERV2
         Me.FrontEtherPortDNSServerIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortDNSServerIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortDNSServerIPR.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortDNSServerIPR.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortDNSServerIPR.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortDNSServerIPR.Location = New System.Drawing.Point(135, 142)
         Me.FrontEtherPortDNSServerIPR.Name = "FrontEtherPortDNSServerIPR"
         Me.FrontEtherPortDNSServerIPR.Size = New System.Drawing.Size(110, 21)
@@ -101,7 +101,7 @@ Partial Class SERV2
         Me.FrontEtherPortGatewayIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortGatewayIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortGatewayIPR.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortGatewayIPR.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortGatewayIPR.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortGatewayIPR.Location = New System.Drawing.Point(135, 118)
         Me.FrontEtherPortGatewayIPR.Name = "FrontEtherPortGatewayIPR"
         Me.FrontEtherPortGatewayIPR.Size = New System.Drawing.Size(110, 21)
@@ -119,7 +119,7 @@ Partial Class SERV2
         Me.FrontEtherPortSubnetMaskR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortSubnetMaskR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortSubnetMaskR.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortSubnetMaskR.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortSubnetMaskR.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortSubnetMaskR.Location = New System.Drawing.Point(135, 94)
         Me.FrontEtherPortSubnetMaskR.Name = "FrontEtherPortSubnetMaskR"
         Me.FrontEtherPortSubnetMaskR.Size = New System.Drawing.Size(110, 21)
@@ -137,7 +137,7 @@ Partial Class SERV2
         Me.FrontEtherPortLocalIPR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortLocalIPR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortLocalIPR.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortLocalIPR.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortLocalIPR.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortLocalIPR.Location = New System.Drawing.Point(135, 70)
         Me.FrontEtherPortLocalIPR.Name = "FrontEtherPortLocalIPR"
         Me.FrontEtherPortLocalIPR.Size = New System.Drawing.Size(110, 21)
@@ -155,7 +155,7 @@ Partial Class SERV2
         Me.FrontEtherPortMacAddress.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrontEtherPortMacAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrontEtherPortMacAddress.ForeColor = System.Drawing.Color.Black
-        Me.FrontEtherPortMacAddress.FormatToType = valrevexLabel.FormatType.General
+        Me.FrontEtherPortMacAddress.FormatToType = valrevexLabel.FormatType.None
         Me.FrontEtherPortMacAddress.Location = New System.Drawing.Point(135, 167)
         Me.FrontEtherPortMacAddress.Name = "FrontEtherPortMacAddress"
         Me.FrontEtherPortMacAddress.Size = New System.Drawing.Size(110, 20)
@@ -173,7 +173,7 @@ Partial Class SERV2
         Me.DhcpFrontPort.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.DhcpFrontPort.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DhcpFrontPort.ForeColor = System.Drawing.Color.Black
-        Me.DhcpFrontPort.FormatToType = valrevexComboBox.FormatType.General
+        Me.DhcpFrontPort.FormatToType = valrevexComboBox.FormatType.None
         Me.DhcpFrontPort.ItemHeight = 13
         Me.DhcpFrontPort.Location = New System.Drawing.Point(135, 46)
         Me.DhcpFrontPort.MaxDropDownItems = 15
@@ -355,7 +355,7 @@ Partial Class SERV2
         Me.ValrevexTextBox6.BackColor = System.Drawing.SystemColors.Window
         Me.ValrevexTextBox6.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexTextBox6.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexTextBox6.FormatToType = valrevexTextBox.FormatType.General
+        Me.ValrevexTextBox6.FormatToType = valrevexTextBox.FormatType.None
         Me.ValrevexTextBox6.Location = New System.Drawing.Point(23, 25)
         Me.ValrevexTextBox6.MaxLength = 15
         Me.ValrevexTextBox6.Name = "ValrevexTextBox6"
@@ -413,7 +413,7 @@ Partial Class SERV2
         Me.PackageName2.BackColor = System.Drawing.SystemColors.Window
         Me.PackageName2.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackageName2.ForeColor = System.Drawing.Color.Black
-        Me.PackageName2.FormatToType = valrevexTextBox.FormatType.General
+        Me.PackageName2.FormatToType = valrevexTextBox.FormatType.None
         Me.PackageName2.Location = New System.Drawing.Point(8, 204)
         Me.PackageName2.MaxLength = 16
         Me.PackageName2.Name = "PackageName2"
@@ -441,7 +441,7 @@ Partial Class SERV2
         Me.Package2UnitMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Package2UnitMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2UnitMode.ForeColor = System.Drawing.Color.Black
-        Me.Package2UnitMode.FormatToType = valrevexComboBox.FormatType.General
+        Me.Package2UnitMode.FormatToType = valrevexComboBox.FormatType.None
         Me.Package2UnitMode.ItemHeight = 13
         Me.Package2UnitMode.Location = New System.Drawing.Point(99, 88)
         Me.Package2UnitMode.MaxDropDownItems = 15
@@ -494,7 +494,7 @@ Partial Class SERV2
         Me.Package2Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Status.ForeColor = System.Drawing.Color.Black
-        Me.Package2Status.FormatToType = valrevexLabel.FormatType.General
+        Me.Package2Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Status.Location = New System.Drawing.Point(99, 65)
         Me.Package2Status.Name = "Package2Status"
         Me.Package2Status.Size = New System.Drawing.Size(132, 21)
@@ -524,7 +524,7 @@ Partial Class SERV2
         Me.Package2CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hex4
+        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package2CRC1.Location = New System.Drawing.Point(99, 43)
         Me.Package2CRC1.Name = "Package2CRC1"
         Me.Package2CRC1.Size = New System.Drawing.Size(132, 21)
@@ -555,7 +555,7 @@ Partial Class SERV2
         Me.Package2Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Version.ForeColor = System.Drawing.Color.Black
-        Me.Package2Version.FormatToType = valrevexLabel.FormatType.General
+        Me.Package2Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Version.Location = New System.Drawing.Point(99, 20)
         Me.Package2Version.Name = "Package2Version"
         Me.Package2Version.Size = New System.Drawing.Size(132, 21)
@@ -616,7 +616,7 @@ Partial Class SERV2
         Me.PackageName1.BackColor = System.Drawing.SystemColors.Window
         Me.PackageName1.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackageName1.ForeColor = System.Drawing.Color.Black
-        Me.PackageName1.FormatToType = valrevexTextBox.FormatType.General
+        Me.PackageName1.FormatToType = valrevexTextBox.FormatType.None
         Me.PackageName1.Location = New System.Drawing.Point(8, 204)
         Me.PackageName1.MaxLength = 16
         Me.PackageName1.Name = "PackageName1"

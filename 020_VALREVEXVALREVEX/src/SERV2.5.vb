@@ -5,7 +5,7 @@ Imports VALREVEX.DeviceDefs
 Partial Public Class SERV2
     Inherits UnitBaseControl
 
-    Private Sub Package1Status_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Package1Status_TextChanged(sender As Object, e As EventArgs) Handles Package1Status.TextChanged
         Try
             ' Status changes that arrive before a unit is attached are ignored.
             If Unit Is Nothing Then Exit Sub
@@ -47,7 +47,7 @@ Partial Public Class SERV2
         End Try
     End Sub
 
-    Private Sub Package2Status_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Package2Status_TextChanged(sender As Object, e As EventArgs) Handles Package2Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Package2Status Is Nothing OrElse Package2Status.Text = "" Then Exit Sub
@@ -107,11 +107,11 @@ Partial Public Class SERV2
             TransferError(ex, Me.Name & ".ReplaceFile")
         End Try
     End Sub
-    Private Sub btnUpgrade1_Click(sender As Object, e As EventArgs)
+    Private Sub btnUpgrade1_Click(sender As Object, e As EventArgs) Handles btnUpgrade1.Click
         ReplaceFile(1)
     End Sub
 
-    Private Sub btnUpgrade2_Click(sender As Object, e As EventArgs)
+    Private Sub btnUpgrade2_Click(sender As Object, e As EventArgs) Handles btnUpgrade2.Click
         ReplaceFile(2)
     End Sub
 

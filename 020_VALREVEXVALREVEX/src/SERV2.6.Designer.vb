@@ -99,7 +99,7 @@ Partial Class SERV2
         Me.Package1CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hex
+        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package1CRC1.Location = New System.Drawing.Point(99, 43)
         Me.Package1CRC1.Name = "Package1CRC1"
         Me.Package1CRC1.Size = New System.Drawing.Size(132, 21)

@@ -89,7 +89,7 @@ Partial Public Class SERV2S
         Me.DeclaredState3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState3.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState3.FormatToType = valrevexLabel.FormatType.Text
+        Me.DeclaredState3.FormatToType = valrevexLabel.FormatType.None
         Me.DeclaredState3.Location = New System.Drawing.Point(241, 92)
         Me.DeclaredState3.Name = "DeclaredState3"
         Me.DeclaredState3.Size = New System.Drawing.Size(58, 20)
@@ -108,7 +108,7 @@ Partial Public Class SERV2S
         Me.ExtInput3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput3.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput3.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExtInput3.FormatToType = valrevexLabel.FormatType.None
         Me.ExtInput3.Location = New System.Drawing.Point(131, 92)
         Me.ExtInput3.Name = "ExtInput3"
         Me.ExtInput3.Size = New System.Drawing.Size(58, 20)
@@ -190,7 +190,7 @@ Partial Public Class SERV2S
         Me.DeclaredState2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState2.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState2.FormatToType = valrevexLabel.FormatType.Text
+        Me.DeclaredState2.FormatToType = valrevexLabel.FormatType.None
         Me.DeclaredState2.Location = New System.Drawing.Point(241, 68)
         Me.DeclaredState2.Name = "DeclaredState2"
         Me.DeclaredState2.Size = New System.Drawing.Size(58, 20)
@@ -209,7 +209,7 @@ Partial Public Class SERV2S
         Me.ExtInput2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput2.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput2.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExtInput2.FormatToType = valrevexLabel.FormatType.None
         Me.ExtInput2.Location = New System.Drawing.Point(131, 68)
         Me.ExtInput2.Name = "ExtInput2"
         Me.ExtInput2.Size = New System.Drawing.Size(58, 20)
@@ -337,7 +337,7 @@ Partial Public Class SERV2S
         Me.DeclaredState1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState1.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState1.FormatToType = valrevexLabel.FormatType.Text
+        Me.DeclaredState1.FormatToType = valrevexLabel.FormatType.None
         Me.DeclaredState1.Location = New System.Drawing.Point(241, 45)
         Me.DeclaredState1.Name = "DeclaredState1"
         Me.DeclaredState1.Size = New System.Drawing.Size(58, 20)
@@ -355,7 +355,7 @@ Partial Public Class SERV2S
         Me.ExtInput1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput1.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput1.FormatToType = valrevexLabel.FormatType.Text
+        Me.ExtInput1.FormatToType = valrevexLabel.FormatType.None
         Me.ExtInput1.Location = New System.Drawing.Point(131, 45)
         Me.ExtInput1.Name = "ExtInput1"
         Me.ExtInput1.Size = New System.Drawing.Size(58, 20)
@@ -430,7 +430,7 @@ Partial Public Class SERV2S
         '
         Me.OverheadAlloc.Location = New System.Drawing.Point(40, 20)
         Me.OverheadAlloc.Name = "OverheadAlloc"
-        Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC1
+        Me.OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
         Me.OverheadAlloc.Size = New System.Drawing.Size(200, 224)
         Me.OverheadAlloc.TabIndex = 0
         Me.OverheadAlloc.valrevexDpArrayIndex = 0
@@ -442,7 +442,7 @@ Partial Public Class SERV2S
         Me.OverheadAllocS.IsSonet = False
         Me.OverheadAllocS.Location = New System.Drawing.Point(7, 19)
         Me.OverheadAllocS.Name = "OverheadAllocS"
-        Me.OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.OC1
+        Me.OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.OC
         Me.OverheadAllocS.Size = New System.Drawing.Size(350, 249)
         Me.OverheadAllocS.TabIndex = 45
         '
@@ -574,7 +574,7 @@ Partial Public Class SERV2S
         Me.OpticRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpticRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRate.ForeColor = System.Drawing.Color.Black
-        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.Text
+        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.None
         Me.OpticRate.ItemHeight = 13
         Me.OpticRate.Location = New System.Drawing.Point(106, 116)
         Me.OpticRate.MaxDropDownItems = 15
@@ -596,7 +596,7 @@ Partial Public Class SERV2S
         Me.SentinelMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SentinelMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelMode.ForeColor = System.Drawing.Color.Black
-        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SentinelMode.ItemHeight = 13
         Me.SentinelMode.Location = New System.Drawing.Point(106, 140)
         Me.SentinelMode.MaxDropDownItems = 15
@@ -773,7 +773,7 @@ Partial Public Class SERV2S
         Me.SecondaryMasterNode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecondaryMasterNode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte), True)
         Me.SecondaryMasterNode.ForeColor = System.Drawing.Color.Black
-        Me.SecondaryMasterNode.FormatToType = valrevexLabel.FormatType.Text
+        Me.SecondaryMasterNode.FormatToType = valrevexLabel.FormatType.None
         Me.SecondaryMasterNode.Location = New System.Drawing.Point(191, 65)
         Me.SecondaryMasterNode.Name = "SecondaryMasterNode"
         Me.SecondaryMasterNode.Size = New System.Drawing.Size(54, 21)
@@ -791,7 +791,7 @@ Partial Public Class SERV2S
         Me.SecondaryMasterRing.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecondaryMasterRing.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte), True)
         Me.SecondaryMasterRing.ForeColor = System.Drawing.Color.Black
-        Me.SecondaryMasterRing.FormatToType = valrevexLabel.FormatType.Text
+        Me.SecondaryMasterRing.FormatToType = valrevexLabel.FormatType.None
         Me.SecondaryMasterRing.Location = New System.Drawing.Point(128, 65)
         Me.SecondaryMasterRing.Name = "SecondaryMasterRing"
         Me.SecondaryMasterRing.Size = New System.Drawing.Size(54, 21)
@@ -809,7 +809,7 @@ Partial Public Class SERV2S
         Me.PrimaryMasterNode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrimaryMasterNode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(1, Byte), True)
         Me.PrimaryMasterNode.ForeColor = System.Drawing.Color.Black
-        Me.PrimaryMasterNode.FormatToType = valrevexLabel.FormatType.Text
+        Me.PrimaryMasterNode.FormatToType = valrevexLabel.FormatType.None
         Me.PrimaryMasterNode.Location = New System.Drawing.Point(191, 39)
         Me.PrimaryMasterNode.Name = "PrimaryMasterNode"
         Me.PrimaryMasterNode.Size = New System.Drawing.Size(54, 21)

@@ -195,8 +195,8 @@ Partial Public Class SERV2S
         End Try
         ' Both package fields are cancelled and the cursor restored even when the upgrade
         ' throws, because the Catch above does not rethrow.
-        PackageName1.Cancel()
-        PackageName2.Cancel()
+        DirectCast(PackageName1, DatapointCustomControl).Cancel()
+        DirectCast(PackageName2, DatapointCustomControl).Cancel()
         Cursor = MyCursor
     End Sub
 
@@ -237,7 +237,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub LocalStatusChanged(sender As Object, e As EventArgs)
+    Private Sub LocalStatusChanged(sender As Object, e As EventArgs) Handles LocalStatus.BackColorChanged
         Try
             ' The acknowledge button is shown only while the status is yellow.
             AckButton.Visible = LocalStatus.BackColor.Equals(Color.Yellow)
@@ -247,7 +247,7 @@ Partial Public Class SERV2S
 
 #Region " Fibre Dependent "
 
-    Private Sub OpticRate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub OpticRate_TextChanged(sender As Object, e As EventArgs) Handles OpticRate.TextChanged
         If Unit Is Nothing Then Return
 
         Try
@@ -255,7 +255,7 @@ Partial Public Class SERV2S
             ' whatever the unit mode.
             If OpticRate.Text = "" Then
                 UpdateFibreDependentFields(OpticRates.NOT_Provisioned)
-                OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.Not_Provisioned
+                OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.None
                 Exit Sub
             End If
 
@@ -317,9 +317,9 @@ Partial Public Class SERV2S
                     ' Update Overhead allocation panel for SONET
 
                     If m_SecureUnit Then
-                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.Sonet
+                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.OC
                     Else
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     End If
 
                     ShowSonet()
@@ -327,9 +327,9 @@ Partial Public Class SERV2S
                     ' Update Overhead allocation panel for SDH
 
                     If m_SecureUnit Then
-                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.Sdh
+                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.STM
                     Else
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sdh
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.STM
                     End If
 
                     ShowSdh()
@@ -338,9 +338,9 @@ Partial Public Class SERV2S
                 Case OpticRates.Auto
 
                     If m_SecureUnit Then
-                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.Sonet
+                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.OC
                     Else
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Sonet
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.OC
                     End If
 
                     If Not Unit Is Nothing AndAlso Unit.Sdh Then
@@ -353,9 +353,9 @@ Partial Public Class SERV2S
                 Case Else
 
                     If m_SecureUnit Then
-                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.Not_Provisioned
+                        OverheadAllocS.OpticRate = valrevexOverheadAllocS.OpticRates.None
                     Else
-                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.Not_Provisioned
+                        OverheadAlloc.OpticRate = valrevexOverheadAlloc.OpticRates.None
                     End If
 
                     If Not Unit Is Nothing AndAlso Unit.Sdh Then
@@ -596,7 +596,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub TextBox_MouseHover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles Alias1.MouseHover, Alias2.MouseHover, Alias3.MouseHover, Alias4.MouseHover, Latitude.MouseHover, Longitude.MouseHover, NodeNameSNMP.MouseHover, PackageName1.MouseHover, PackageName2.MouseHover
         Try
             Dim rcCntrl As valrevexTextBox
 
@@ -613,7 +613,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub TabPage_MouseHover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TabPage_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles MntTab.MouseHover, NmsTab.MouseHover
         Try
             Dim rcCntrl As TabPage
 
@@ -628,7 +628,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub Latitude_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Latitude_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Latitude.KeyDown
         Try
             ' The flag limits range checking on Leave to edits made from the keyboard.
             If m_IsTypingLatitude = False Then m_IsTypingLatitude = True
@@ -636,13 +636,13 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub Latitude_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Latitude_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Latitude.Leave
         Try
             If m_IsTypingLatitude = True Then
                 Try
                     If Not IsNumeric(Latitude.Text) OrElse
                             (CheckRange(Convert.ToDouble(Latitude.Text), CType(-90, Double), CType(90, Double)) = False) Then
-                        Latitude.Cancel()
+                        DirectCast(Latitude, DatapointCustomControl).Cancel()
                     End If
                 Catch ex As Exception
                     TransferError(ex, Me.Name & ".Latitude_Leave")
@@ -665,14 +665,14 @@ Partial Public Class SERV2S
         End Try
     End Function
 
-    Private Sub Longitude_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Longitude_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Longitude.KeyDown
         Try
             If m_IsTypingLongitude = False Then m_IsTypingLongitude = True
         Catch
         End Try
     End Sub
 
-    Private Sub Longitude_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Longitude_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Longitude.Leave
         Try
             If m_IsTypingLongitude = True Then
                 Try
@@ -680,7 +680,7 @@ Partial Public Class SERV2S
                     ' range or non-numeric text is reverted.
                     If Not IsNumeric(Longitude.Text) OrElse
                             (CheckRange(Convert.ToDouble(Longitude.Text), CType(-180, Double), CType(180, Double)) = False) Then
-                        Longitude.Cancel()
+                        DirectCast(Longitude, DatapointCustomControl).Cancel()
                     End If
                 Catch ex As Exception
                     TransferError(ex, Me.Name & ".Longitude_Leave")
@@ -716,7 +716,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub DeclaredState_BackColorChanged(sender As Object, e As System.EventArgs)
+    Private Sub DeclaredState_BackColorChanged(sender As Object, e As System.EventArgs) Handles DeclaredState1.BackColorChanged, DeclaredState2.BackColorChanged, DeclaredState3.BackColorChanged, DeclaredState4.BackColorChanged
         Dim obj As valrevexLabel
         Try
             obj = CType(sender, valrevexLabel)
@@ -739,7 +739,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub NMSAlert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NMSAlert_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NMSAlert1.CheckedChanged, NMSAlert2.CheckedChanged, NMSAlert3.CheckedChanged, NMSAlert4.CheckedChanged
         Dim obj As valrevexCheckBox
         Try
             obj = sender

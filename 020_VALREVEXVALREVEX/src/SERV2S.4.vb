@@ -7,7 +7,7 @@ Partial Public Class SERV2S
     ''' Switches the front address fields to match the addressing-mode tag of the selected item. The
     ''' manual fields and their "R" counterparts are never shown together.
     ''' </summary>
-    Private Sub DhcpFrontPort_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DhcpFrontPort_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DhcpFrontPort.TextChanged
         Try
             ' An empty selection is not looked up, so the fields keep whatever state they already
             ' have.
@@ -94,7 +94,7 @@ Partial Public Class SERV2S
     ''' <summary>
     ''' Does the same job for the rear port, keyed on the same tag values as the front handler.
     ''' </summary>
-    Private Sub RearEtherPortDHCP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RearEtherPortDHCP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RearEtherPortDHCP.TextChanged
         Try
             If RearEtherPortDHCP.Text = "" Then Return
 
@@ -166,7 +166,7 @@ Partial Public Class SERV2S
 
     End Sub
 
-    Private Sub FrontPortEnabled_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub FrontPortEnabled_CheckedChanged(sender As Object, e As EventArgs) Handles FrontPortEnabled.CheckedChanged
         Try
             ' The front status field is editable only while the front port is enabled.
             FrontEtherPortStatus.valrevexDisableText = Not FrontPortEnabled.Checked
@@ -180,7 +180,7 @@ Partial Public Class SERV2S
     ''' set back on. Setting Checked here raises this handler again, but by then the front box is
     ''' checked, so the test fails and there is no loop.
     ''' </summary>
-    Private Sub FrontPortEnabled_OnCbValueChanged(PB As valrevexCheckBox)
+    Private Sub FrontPortEnabled_OnCbValueChanged(PB As valrevexCheckBox) Handles FrontPortEnabled.OnCbValueChanged
         Try
             If Not FrontPortEnabled.Checked And Not RearPortEnabled.Checked Then
                 MsgBox("At least one Ethernet port must remain enabled.", MsgBoxStyle.OkOnly, "Operation not allowed")
@@ -194,7 +194,7 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub RearPortEnabled_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RearPortEnabled_CheckedChanged(sender As Object, e As EventArgs) Handles RearPortEnabled.CheckedChanged
         Try
             ' The rear status field is editable only while the rear port is enabled.
             RearEtherPortStatus.valrevexDisableText = Not RearPortEnabled.Checked
@@ -207,7 +207,7 @@ Partial Public Class SERV2S
     ''' This is the same rule as for the front port: the rear box is turned back on if it was the
     ''' last enabled port.
     ''' </summary>
-    Private Sub RearPortEnabled_OnCbValueChanged(PB As valrevexCheckBox)
+    Private Sub RearPortEnabled_OnCbValueChanged(PB As valrevexCheckBox) Handles RearPortEnabled.OnCbValueChanged
         Try
             If Not RearPortEnabled.Checked And Not FrontPortEnabled.Checked Then
                 MsgBox("At least one Ethernet port must remain enabled.", MsgBoxStyle.OkOnly, "Operation not allowed")
@@ -223,7 +223,7 @@ Partial Public Class SERV2S
     ''' <summary>
     ''' Sets package slot 1's controls from its status tag.
     ''' </summary>
-    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             ' Nothing is changed until a unit is bound to the panel.
             If Unit Is Nothing Then Return
@@ -269,7 +269,7 @@ Partial Public Class SERV2S
     ''' <summary>
     ''' Does the same for package slot 2, with the same tag rules as slot 1.
     ''' </summary>
-    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             If Unit Is Nothing Then Return
             If Package2Status Is Nothing OrElse Package2Status.Text = "" Then Return
@@ -336,15 +336,15 @@ Partial Public Class SERV2S
         End Try
     End Sub
 
-    Private Sub btnUpgrade1_Click(sender As Object, e As EventArgs)
+    Private Sub btnUpgrade1_Click(sender As Object, e As EventArgs) Handles btnUpgrade1.Click
         ReplaceFile(1)
     End Sub
 
-    Private Sub btnUpgrade2_Click(sender As Object, e As EventArgs)
+    Private Sub btnUpgrade2_Click(sender As Object, e As EventArgs) Handles btnUpgrade2.Click
         ReplaceFile(2)
     End Sub
 
-    Private Sub Package1UnitMode_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package1UnitMode_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package1UnitMode.MouseHover
         Try
             ' CType throws if the sender is not a valrevexComboBox. That exception is caught below, so
             ' this Nothing test covers only a null sender.
@@ -389,7 +389,7 @@ Partial Public Class SERV2S
         End If
     End Sub
 
-    Private Sub UnitModeRO_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UnitModeRO_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitModeRO.MouseHover
         Try
             ' This help text goes to the shared help label rather than to a tooltip.
             lblHelp.Text = "The unit's mode of operation. Only VistaNET administrator can change the mode from Legacy to Secured mode. Enabling Secured mode may require prior entry of a unit-specific upgrade key (obtained from Fabrikam) using the CSSU-S Web UI interface."
@@ -403,35 +403,35 @@ Partial Public Class SERV2S
 
     End Sub
 
-    Private Sub NmsTiePort_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub NmsTiePort_CheckedChanged(sender As Object, e As EventArgs) Handles NmsTiePort.CheckedChanged
 
     End Sub
 
-    Private Sub EgressReadRequest_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub EgressReadRequest_CheckedChanged(sender As Object, e As EventArgs) Handles EgressReadRequest.CheckedChanged
 
     End Sub
 
-    Private Sub EgressAlarmNotifications_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub EgressAlarmNotifications_CheckedChanged(sender As Object, e As EventArgs) Handles EgressAlarmNotifications.CheckedChanged
 
     End Sub
 
-    Private Sub EgressConfigChangeCmd_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub EgressConfigChangeCmd_CheckedChanged(sender As Object, e As EventArgs) Handles EgressConfigChangeCmd.CheckedChanged
 
     End Sub
 
-    Private Sub IngressReadRequest_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub IngressReadRequest_CheckedChanged(sender As Object, e As EventArgs) Handles IngressReadRequest.CheckedChanged
 
     End Sub
 
-    Private Sub IngressAlarmNotifications_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub IngressAlarmNotifications_CheckedChanged(sender As Object, e As EventArgs) Handles IngressAlarmNotifications.CheckedChanged
 
     End Sub
 
-    Private Sub IngressConfigChangeCmd_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub IngressConfigChangeCmd_CheckedChanged(sender As Object, e As EventArgs) Handles IngressConfigChangeCmd.CheckedChanged
 
     End Sub
 
-    Private Sub BlockMntTraffic_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub BlockMntTraffic_CheckedChanged(sender As Object, e As EventArgs) Handles BlockMntTraffic.CheckedChanged
 
     End Sub
 End Class

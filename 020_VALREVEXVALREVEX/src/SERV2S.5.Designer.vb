@@ -384,7 +384,7 @@ Partial Class SERV2S
         Me.NTPSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NTPSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NTPSource.ForeColor = System.Drawing.Color.Black
-        Me.NTPSource.FormatToType = valrevexLabel.FormatType.Text
+        Me.NTPSource.FormatToType = valrevexLabel.FormatType.None
         Me.NTPSource.Location = New System.Drawing.Point(67, 107)
         Me.NTPSource.Name = "NTPSource"
         Me.NTPSource.Size = New System.Drawing.Size(95, 21)
@@ -410,7 +410,7 @@ Partial Class SERV2S
         Me.LocalTime.BackColor = System.Drawing.SystemColors.Window
         Me.LocalTime.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.LocalTime.ForeColor = System.Drawing.Color.Black
-        Me.LocalTime.FormatToType = valrevexTextBox.FormatType.Time
+        Me.LocalTime.FormatToType = valrevexTextBox.FormatType.UTCToTime
         Me.LocalTime.Location = New System.Drawing.Point(67, 74)
         Me.LocalTime.Name = "LocalTime"
         Me.LocalTime.Size = New System.Drawing.Size(95, 21)
@@ -425,7 +425,7 @@ Partial Class SERV2S
         Me.LocalDate.BackColor = System.Drawing.SystemColors.Window
         Me.LocalDate.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.LocalDate.ForeColor = System.Drawing.Color.Black
-        Me.LocalDate.FormatToType = valrevexTextBox.FormatType.Date
+        Me.LocalDate.FormatToType = valrevexTextBox.FormatType.UTCToDate
         Me.LocalDate.Location = New System.Drawing.Point(67, 39)
         Me.LocalDate.Name = "LocalDate"
         Me.LocalDate.Size = New System.Drawing.Size(95, 21)
@@ -487,7 +487,7 @@ Partial Class SERV2S
         Me.SecondaryRadius.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecondaryRadius.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecondaryRadius.ForeColor = System.Drawing.Color.Black
-        Me.SecondaryRadius.FormatToType = valrevexLabel.FormatType.Text
+        Me.SecondaryRadius.FormatToType = valrevexLabel.FormatType.None
         Me.SecondaryRadius.Location = New System.Drawing.Point(498, 88)
         Me.SecondaryRadius.Name = "SecondaryRadius"
         Me.SecondaryRadius.Size = New System.Drawing.Size(59, 21)
@@ -505,7 +505,7 @@ Partial Class SERV2S
         Me.PrimaryRadius.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrimaryRadius.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrimaryRadius.ForeColor = System.Drawing.Color.Black
-        Me.PrimaryRadius.FormatToType = valrevexLabel.FormatType.Text
+        Me.PrimaryRadius.FormatToType = valrevexLabel.FormatType.None
         Me.PrimaryRadius.Location = New System.Drawing.Point(437, 88)
         Me.PrimaryRadius.Name = "PrimaryRadius"
         Me.PrimaryRadius.Size = New System.Drawing.Size(59, 21)
@@ -535,7 +535,7 @@ Partial Class SERV2S
         Me.SyncStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncStatus.ForeColor = System.Drawing.Color.Black
-        Me.SyncStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.SyncStatus.FormatToType = valrevexLabel.FormatType.None
         Me.SyncStatus.Location = New System.Drawing.Point(437, 65)
         Me.SyncStatus.Name = "SyncStatus"
         Me.SyncStatus.Size = New System.Drawing.Size(120, 21)
@@ -585,7 +585,7 @@ Partial Class SERV2S
         Me.ModemLockout.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ModemLockout.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModemLockout.ForeColor = System.Drawing.Color.Black
-        Me.ModemLockout.FormatToType = valrevexLabel.FormatType.Text
+        Me.ModemLockout.FormatToType = valrevexLabel.FormatType.None
         Me.ModemLockout.Location = New System.Drawing.Point(139, 88)
         Me.ModemLockout.Name = "ModemLockout"
         Me.ModemLockout.Size = New System.Drawing.Size(120, 21)
@@ -603,7 +603,7 @@ Partial Class SERV2S
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Text
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(139, 19)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(120, 21)
@@ -621,7 +621,7 @@ Partial Class SERV2S
         Me.SentinelAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SentinelAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.Text
+        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.None
         Me.SentinelAlarm.Location = New System.Drawing.Point(139, 65)
         Me.SentinelAlarm.Name = "SentinelAlarm"
         Me.SentinelAlarm.Size = New System.Drawing.Size(120, 21)
@@ -675,7 +675,7 @@ Partial Class SERV2S
         Me.VoltRef.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VoltRef.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VoltRef.ForeColor = System.Drawing.Color.Black
-        Me.VoltRef.FormatToType = valrevexLabel.FormatType.Text
+        Me.VoltRef.FormatToType = valrevexLabel.FormatType.None
         Me.VoltRef.Location = New System.Drawing.Point(437, 42)
         Me.VoltRef.Name = "VoltRef"
         Me.VoltRef.Size = New System.Drawing.Size(120, 21)
@@ -693,7 +693,7 @@ Partial Class SERV2S
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(437, 19)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(120, 21)
@@ -711,7 +711,7 @@ Partial Class SERV2S
         Me.LocalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalStatus.ForeColor = System.Drawing.Color.Black
-        Me.LocalStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.LocalStatus.FormatToType = valrevexLabel.FormatType.None
         Me.LocalStatus.Location = New System.Drawing.Point(139, 42)
         Me.LocalStatus.Name = "LocalStatus"
         Me.LocalStatus.Size = New System.Drawing.Size(120, 21)
@@ -800,7 +800,7 @@ Partial Class SERV2S
         Me.ShelfPower.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfPower.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfPower.ForeColor = System.Drawing.Color.Black
-        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.Text
+        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.None
         Me.ShelfPower.Location = New System.Drawing.Point(127, 132)
         Me.ShelfPower.Name = "ShelfPower"
         Me.ShelfPower.Size = New System.Drawing.Size(96, 21)
@@ -830,7 +830,7 @@ Partial Class SERV2S
         Me.ChanAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.ChanAlarmStatusRight.Location = New System.Drawing.Point(260, 96)
         Me.ChanAlarmStatusRight.Name = "ChanAlarmStatusRight"
         Me.ChanAlarmStatusRight.Size = New System.Drawing.Size(110, 20)
@@ -848,7 +848,7 @@ Partial Class SERV2S
         Me.JIFAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.JIFAlarmStatusRight.Location = New System.Drawing.Point(260, 74)
         Me.JIFAlarmStatusRight.Name = "JIFAlarmStatusRight"
         Me.JIFAlarmStatusRight.Size = New System.Drawing.Size(110, 20)
@@ -866,7 +866,7 @@ Partial Class SERV2S
         Me.JmuxAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.JmuxAlarmStatusRight.Location = New System.Drawing.Point(260, 52)
         Me.JmuxAlarmStatusRight.Name = "JmuxAlarmStatusRight"
         Me.JmuxAlarmStatusRight.Size = New System.Drawing.Size(110, 20)
@@ -884,7 +884,7 @@ Partial Class SERV2S
         Me.SyncAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Text
+        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
         Me.SyncAlarmStatusRight.Location = New System.Drawing.Point(260, 30)
         Me.SyncAlarmStatusRight.Name = "SyncAlarmStatusRight"
         Me.SyncAlarmStatusRight.Size = New System.Drawing.Size(110, 20)
@@ -902,7 +902,7 @@ Partial Class SERV2S
         Me.ChanAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Text
+        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         Me.ChanAlarmStatusLeft.Location = New System.Drawing.Point(127, 96)
         Me.ChanAlarmStatusLeft.Name = "ChanAlarmStatusLeft"
         Me.ChanAlarmStatusLeft.Size = New System.Drawing.Size(110, 20)

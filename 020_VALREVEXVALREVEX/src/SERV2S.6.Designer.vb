@@ -16,7 +16,7 @@ Partial Public Class SERV2S
         Me.MntTieSRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieSRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieSRcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntTieSRcvPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieSRcvPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieSRcvPackets.Location = New System.Drawing.Point(332, 44)
         Me.MntTieSRcvPackets.Name = "MntTieSRcvPackets"
         Me.MntTieSRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -44,7 +44,7 @@ Partial Public Class SERV2S
         Me.MntTieMPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieMPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieMPacketRate.ForeColor = System.Drawing.Color.Black
-        Me.MntTieMPacketRate.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieMPacketRate.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieMPacketRate.Location = New System.Drawing.Point(257, 84)
         Me.MntTieMPacketRate.Name = "MntTieMPacketRate"
         Me.MntTieMPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -62,7 +62,7 @@ Partial Public Class SERV2S
         Me.MntTieMXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieMXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieMXmtPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntTieMXmtPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieMXmtPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieMXmtPackets.Location = New System.Drawing.Point(257, 24)
         Me.MntTieMXmtPackets.Name = "MntTieMXmtPackets"
         Me.MntTieMXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -80,7 +80,7 @@ Partial Public Class SERV2S
         Me.MntTieMPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieMPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieMPBOC.ForeColor = System.Drawing.Color.Black
-        Me.MntTieMPBOC.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieMPBOC.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieMPBOC.Location = New System.Drawing.Point(257, 104)
         Me.MntTieMPBOC.Name = "MntTieMPBOC"
         Me.MntTieMPBOC.Size = New System.Drawing.Size(76, 21)
@@ -98,7 +98,7 @@ Partial Public Class SERV2S
         Me.MntTieMRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieMRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieMRcvErrors.ForeColor = System.Drawing.Color.Black
-        Me.MntTieMRcvErrors.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieMRcvErrors.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieMRcvErrors.Location = New System.Drawing.Point(257, 64)
         Me.MntTieMRcvErrors.Name = "MntTieMRcvErrors"
         Me.MntTieMRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -116,7 +116,7 @@ Partial Public Class SERV2S
         Me.MntTieMRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntTieMRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntTieMRcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntTieMRcvPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntTieMRcvPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntTieMRcvPackets.Location = New System.Drawing.Point(257, 44)
         Me.MntTieMRcvPackets.Name = "MntTieMRcvPackets"
         Me.MntTieMRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -155,7 +155,7 @@ Partial Public Class SERV2S
         Me.MntRightPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntRightPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntRightPacketRate.ForeColor = System.Drawing.Color.Black
-        Me.MntRightPacketRate.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntRightPacketRate.FormatToType = valrevexLabel.FormatType.Int
         Me.MntRightPacketRate.Location = New System.Drawing.Point(182, 84)
         Me.MntRightPacketRate.Name = "MntRightPacketRate"
         Me.MntRightPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -173,7 +173,7 @@ Partial Public Class SERV2S
         Me.MntRightXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntRightXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntRightXmtPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntRightXmtPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntRightXmtPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntRightXmtPackets.Location = New System.Drawing.Point(182, 24)
         Me.MntRightXmtPackets.Name = "MntRightXmtPackets"
         Me.MntRightXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -191,7 +191,7 @@ Partial Public Class SERV2S
         Me.MntRightPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntRightPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntRightPBOC.ForeColor = System.Drawing.Color.Black
-        Me.MntRightPBOC.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntRightPBOC.FormatToType = valrevexLabel.FormatType.Int
         Me.MntRightPBOC.Location = New System.Drawing.Point(182, 104)
         Me.MntRightPBOC.Name = "MntRightPBOC"
         Me.MntRightPBOC.Size = New System.Drawing.Size(76, 21)
@@ -209,7 +209,7 @@ Partial Public Class SERV2S
         Me.MntRightRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntRightRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntRightRcvErrors.ForeColor = System.Drawing.Color.Black
-        Me.MntRightRcvErrors.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntRightRcvErrors.FormatToType = valrevexLabel.FormatType.Int
         Me.MntRightRcvErrors.Location = New System.Drawing.Point(182, 64)
         Me.MntRightRcvErrors.Name = "MntRightRcvErrors"
         Me.MntRightRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -227,7 +227,7 @@ Partial Public Class SERV2S
         Me.MntRightRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntRightRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntRightRcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntRightRcvPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntRightRcvPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntRightRcvPackets.Location = New System.Drawing.Point(182, 44)
         Me.MntRightRcvPackets.Name = "MntRightRcvPackets"
         Me.MntRightRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -245,7 +245,7 @@ Partial Public Class SERV2S
         Me.MntLeftPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntLeftPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntLeftPacketRate.ForeColor = System.Drawing.Color.Black
-        Me.MntLeftPacketRate.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntLeftPacketRate.FormatToType = valrevexLabel.FormatType.Int
         Me.MntLeftPacketRate.Location = New System.Drawing.Point(107, 84)
         Me.MntLeftPacketRate.Name = "MntLeftPacketRate"
         Me.MntLeftPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -263,7 +263,7 @@ Partial Public Class SERV2S
         Me.MntLeftXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntLeftXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntLeftXmtPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntLeftXmtPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntLeftXmtPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntLeftXmtPackets.Location = New System.Drawing.Point(107, 24)
         Me.MntLeftXmtPackets.Name = "MntLeftXmtPackets"
         Me.MntLeftXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -281,7 +281,7 @@ Partial Public Class SERV2S
         Me.MntLeftPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntLeftPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntLeftPBOC.ForeColor = System.Drawing.Color.Black
-        Me.MntLeftPBOC.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntLeftPBOC.FormatToType = valrevexLabel.FormatType.Int
         Me.MntLeftPBOC.Location = New System.Drawing.Point(107, 104)
         Me.MntLeftPBOC.Name = "MntLeftPBOC"
         Me.MntLeftPBOC.Size = New System.Drawing.Size(76, 21)
@@ -323,7 +323,7 @@ Partial Public Class SERV2S
         Me.MntLeftRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntLeftRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntLeftRcvErrors.ForeColor = System.Drawing.Color.Black
-        Me.MntLeftRcvErrors.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntLeftRcvErrors.FormatToType = valrevexLabel.FormatType.Int
         Me.MntLeftRcvErrors.Location = New System.Drawing.Point(107, 64)
         Me.MntLeftRcvErrors.Name = "MntLeftRcvErrors"
         Me.MntLeftRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -365,7 +365,7 @@ Partial Public Class SERV2S
         Me.MntLeftRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MntLeftRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MntLeftRcvPackets.ForeColor = System.Drawing.Color.Black
-        Me.MntLeftRcvPackets.FormatToType = valrevexLabel.FormatType.Integer
+        Me.MntLeftRcvPackets.FormatToType = valrevexLabel.FormatType.Int
         Me.MntLeftRcvPackets.Location = New System.Drawing.Point(107, 44)
         Me.MntLeftRcvPackets.Name = "MntLeftRcvPackets"
         Me.MntLeftRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -762,7 +762,7 @@ Partial Public Class SERV2S
         Me.DeclaredState4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState4.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.DeclaredState4.FormatToType = valrevexLabel.FormatType.Int
         Me.DeclaredState4.Location = New System.Drawing.Point(241, 116)
         Me.DeclaredState4.Name = "DeclaredState4"
         Me.DeclaredState4.Size = New System.Drawing.Size(58, 20)
@@ -781,7 +781,7 @@ Partial Public Class SERV2S
         Me.ExtInput4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput4.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ExtInput4.FormatToType = valrevexLabel.FormatType.Int
         Me.ExtInput4.Location = New System.Drawing.Point(131, 116)
         Me.ExtInput4.Name = "ExtInput4"
         Me.ExtInput4.Size = New System.Drawing.Size(58, 20)

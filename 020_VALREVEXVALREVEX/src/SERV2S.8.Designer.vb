@@ -160,7 +160,7 @@ Partial Public Class SERV2S
         Me.InactiveOSImage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InactiveOSImage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InactiveOSImage.ForeColor = System.Drawing.Color.Black
-        Me.InactiveOSImage.FormatToType = valrevexLabel.FormatType.Text
+        Me.InactiveOSImage.FormatToType = valrevexLabel.FormatType.None
         Me.InactiveOSImage.Location = New System.Drawing.Point(395, 27)
         Me.InactiveOSImage.Name = "InactiveOSImage"
         Me.InactiveOSImage.Size = New System.Drawing.Size(122, 21)
@@ -178,7 +178,7 @@ Partial Public Class SERV2S
         Me.ActiveOSImage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ActiveOSImage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveOSImage.ForeColor = System.Drawing.Color.Black
-        Me.ActiveOSImage.FormatToType = valrevexLabel.FormatType.Text
+        Me.ActiveOSImage.FormatToType = valrevexLabel.FormatType.None
         Me.ActiveOSImage.Location = New System.Drawing.Point(124, 27)
         Me.ActiveOSImage.Name = "ActiveOSImage"
         Me.ActiveOSImage.Size = New System.Drawing.Size(122, 21)
@@ -272,7 +272,7 @@ Partial Public Class SERV2S
         Me.Package1UnitMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Package1UnitMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1UnitMode.ForeColor = System.Drawing.Color.Black
-        Me.Package1UnitMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Package1UnitMode.FormatToType = valrevexComboBox.FormatType.None
         Me.Package1UnitMode.ItemHeight = 13
         Me.Package1UnitMode.Location = New System.Drawing.Point(114, 199)
         Me.Package1UnitMode.MaxDropDownItems = 15
@@ -317,7 +317,7 @@ Partial Public Class SERV2S
         Me.Package2VersInt.Enabled = False
         Me.Package2VersInt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2VersInt.ForeColor = System.Drawing.Color.Black
-        Me.Package2VersInt.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package2VersInt.FormatToType = valrevexLabel.FormatType.None
         Me.Package2VersInt.Location = New System.Drawing.Point(228, 20)
         Me.Package2VersInt.Name = "Package2VersInt"
         Me.Package2VersInt.Size = New System.Drawing.Size(10, 21)
@@ -393,7 +393,7 @@ Partial Public Class SERV2S
         Me.Package2Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Status.ForeColor = System.Drawing.Color.Black
-        Me.Package2Status.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package2Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Status.Location = New System.Drawing.Point(99, 65)
         Me.Package2Status.Name = "Package2Status"
         Me.Package2Status.Size = New System.Drawing.Size(132, 21)
@@ -423,7 +423,7 @@ Partial Public Class SERV2S
         Me.Package2CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.AscHex
+        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package2CRC1.Location = New System.Drawing.Point(99, 43)
         Me.Package2CRC1.Name = "Package2CRC1"
         Me.Package2CRC1.Size = New System.Drawing.Size(132, 21)
@@ -454,7 +454,7 @@ Partial Public Class SERV2S
         Me.Package2Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Version.ForeColor = System.Drawing.Color.Black
-        Me.Package2Version.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package2Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package2Version.Location = New System.Drawing.Point(99, 20)
         Me.Package2Version.Name = "Package2Version"
         Me.Package2Version.Size = New System.Drawing.Size(132, 21)
@@ -508,7 +508,7 @@ Partial Public Class SERV2S
         Me.Package1VersInt.Enabled = False
         Me.Package1VersInt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1VersInt.ForeColor = System.Drawing.Color.Black
-        Me.Package1VersInt.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package1VersInt.FormatToType = valrevexLabel.FormatType.None
         Me.Package1VersInt.Location = New System.Drawing.Point(228, 20)
         Me.Package1VersInt.Name = "Package1VersInt"
         Me.Package1VersInt.Size = New System.Drawing.Size(10, 21)
@@ -583,7 +583,7 @@ Partial Public Class SERV2S
         Me.Package1Status.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Status.ForeColor = System.Drawing.Color.Black
-        Me.Package1Status.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package1Status.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Status.Location = New System.Drawing.Point(99, 66)
         Me.Package1Status.Name = "Package1Status"
         Me.Package1Status.Size = New System.Drawing.Size(132, 21)
@@ -613,7 +613,7 @@ Partial Public Class SERV2S
         Me.Package1CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.AscHex
+        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package1CRC1.Location = New System.Drawing.Point(99, 43)
         Me.Package1CRC1.Name = "Package1CRC1"
         Me.Package1CRC1.Size = New System.Drawing.Size(132, 21)
@@ -644,7 +644,7 @@ Partial Public Class SERV2S
         Me.Package1Version.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Version.ForeColor = System.Drawing.Color.Black
-        Me.Package1Version.FormatToType = valrevexLabel.FormatType.Text
+        Me.Package1Version.FormatToType = valrevexLabel.FormatType.None
         Me.Package1Version.Location = New System.Drawing.Point(99, 20)
         Me.Package1Version.Name = "Package1Version"
         Me.Package1Version.Size = New System.Drawing.Size(132, 21)

@@ -9,6 +9,19 @@ Imports Defs
 Partial Public Class SERV2S
     Inherits UnitBaseControl
 
+    ' Tags of the OpticRate datapoint (its allowed values, in this order).
+    Private Enum OpticRates
+        NOT_Provisioned = 0
+        Auto = 1
+        SONET_OC1 = 2
+        SONET_OC3 = 3
+        SONET_OC12 = 4
+        SONET_OC48 = 5
+        SDH_STM1 = 6
+        SDH_STM4 = 7
+        SDH_STM16 = 8
+    End Enum
+
 #Region " Public Methods "
     ''' <summary>
     ''' Captures control and tab indexes before any registration, so they reflect the designer

@@ -4,7 +4,7 @@ Partial Public Class SERV2S
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
         JIFAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Raw
+        JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         JIFAlarmStatusLeft.Location = New System.Drawing.Point(127, 74)
         JIFAlarmStatusLeft.Name = "JIFAlarmStatusLeft"
         JIFAlarmStatusLeft.Size = New System.Drawing.Size(110, 20)
@@ -19,7 +19,7 @@ Partial Public Class SERV2S
         JmuxAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JmuxAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JmuxAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Raw
+        JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         JmuxAlarmStatusLeft.Location = New System.Drawing.Point(127, 52)
         JmuxAlarmStatusLeft.Name = "JmuxAlarmStatusLeft"
         JmuxAlarmStatusLeft.Size = New System.Drawing.Size(110, 20)
@@ -34,7 +34,7 @@ Partial Public Class SERV2S
         SyncAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         SyncAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         SyncAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Raw
+        SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
         SyncAlarmStatusLeft.Location = New System.Drawing.Point(127, 30)
         SyncAlarmStatusLeft.Name = "SyncAlarmStatusLeft"
         SyncAlarmStatusLeft.Size = New System.Drawing.Size(110, 20)
@@ -182,7 +182,7 @@ Partial Public Class SERV2S
         NmsTieSPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieSPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieSPacketRate.ForeColor = System.Drawing.Color.Black
-        NmsTieSPacketRate.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieSPacketRate.FormatToType = valrevexLabel.FormatType.None
         NmsTieSPacketRate.Location = New System.Drawing.Point(332, 84)
         NmsTieSPacketRate.Name = "NmsTieSPacketRate"
         NmsTieSPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -198,7 +198,7 @@ Partial Public Class SERV2S
         NmsTieSXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieSXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieSXmtPackets.ForeColor = System.Drawing.Color.Black
-        NmsTieSXmtPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieSXmtPackets.FormatToType = valrevexLabel.FormatType.None
         NmsTieSXmtPackets.Location = New System.Drawing.Point(332, 24)
         NmsTieSXmtPackets.Name = "NmsTieSXmtPackets"
         NmsTieSXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -214,7 +214,7 @@ Partial Public Class SERV2S
         NmsTieSPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieSPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieSPBOC.ForeColor = System.Drawing.Color.Black
-        NmsTieSPBOC.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieSPBOC.FormatToType = valrevexLabel.FormatType.None
         NmsTieSPBOC.Location = New System.Drawing.Point(332, 104)
         NmsTieSPBOC.Name = "NmsTieSPBOC"
         NmsTieSPBOC.Size = New System.Drawing.Size(76, 21)
@@ -230,7 +230,7 @@ Partial Public Class SERV2S
         NmsTieSRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieSRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieSRcvErrors.ForeColor = System.Drawing.Color.Black
-        NmsTieSRcvErrors.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieSRcvErrors.FormatToType = valrevexLabel.FormatType.None
         NmsTieSRcvErrors.Location = New System.Drawing.Point(332, 64)
         NmsTieSRcvErrors.Name = "NmsTieSRcvErrors"
         NmsTieSRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -246,7 +246,7 @@ Partial Public Class SERV2S
         NmsTieSRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieSRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieSRcvPackets.ForeColor = System.Drawing.Color.Black
-        NmsTieSRcvPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieSRcvPackets.FormatToType = valrevexLabel.FormatType.None
         NmsTieSRcvPackets.Location = New System.Drawing.Point(332, 44)
         NmsTieSRcvPackets.Name = "NmsTieSRcvPackets"
         NmsTieSRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -287,7 +287,7 @@ Partial Public Class SERV2S
         NmsTieMPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieMPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieMPacketRate.ForeColor = System.Drawing.Color.Black
-        NmsTieMPacketRate.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieMPacketRate.FormatToType = valrevexLabel.FormatType.None
         NmsTieMPacketRate.Location = New System.Drawing.Point(257, 84)
         NmsTieMPacketRate.Name = "NmsTieMPacketRate"
         NmsTieMPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -303,7 +303,7 @@ Partial Public Class SERV2S
         NmsTieMXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieMXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieMXmtPackets.ForeColor = System.Drawing.Color.Black
-        NmsTieMXmtPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieMXmtPackets.FormatToType = valrevexLabel.FormatType.None
         NmsTieMXmtPackets.Location = New System.Drawing.Point(257, 24)
         NmsTieMXmtPackets.Name = "NmsTieMXmtPackets"
         NmsTieMXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -319,7 +319,7 @@ Partial Public Class SERV2S
         NmsTieMPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieMPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieMPBOC.ForeColor = System.Drawing.Color.Black
-        NmsTieMPBOC.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieMPBOC.FormatToType = valrevexLabel.FormatType.None
         NmsTieMPBOC.Location = New System.Drawing.Point(257, 104)
         NmsTieMPBOC.Name = "NmsTieMPBOC"
         NmsTieMPBOC.Size = New System.Drawing.Size(76, 21)
@@ -335,7 +335,7 @@ Partial Public Class SERV2S
         NmsTieMRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieMRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieMRcvErrors.ForeColor = System.Drawing.Color.Black
-        NmsTieMRcvErrors.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieMRcvErrors.FormatToType = valrevexLabel.FormatType.None
         NmsTieMRcvErrors.Location = New System.Drawing.Point(257, 64)
         NmsTieMRcvErrors.Name = "NmsTieMRcvErrors"
         NmsTieMRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -351,7 +351,7 @@ Partial Public Class SERV2S
         NmsTieMRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsTieMRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsTieMRcvPackets.ForeColor = System.Drawing.Color.Black
-        NmsTieMRcvPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsTieMRcvPackets.FormatToType = valrevexLabel.FormatType.None
         NmsTieMRcvPackets.Location = New System.Drawing.Point(257, 44)
         NmsTieMRcvPackets.Name = "NmsTieMRcvPackets"
         NmsTieMRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -367,7 +367,7 @@ Partial Public Class SERV2S
         NmsRightPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsRightPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsRightPacketRate.ForeColor = System.Drawing.Color.Black
-        NmsRightPacketRate.FormatToType = valrevexLabel.FormatType.Raw
+        NmsRightPacketRate.FormatToType = valrevexLabel.FormatType.None
         NmsRightPacketRate.Location = New System.Drawing.Point(182, 84)
         NmsRightPacketRate.Name = "NmsRightPacketRate"
         NmsRightPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -383,7 +383,7 @@ Partial Public Class SERV2S
         NmsRightXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsRightXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsRightXmtPackets.ForeColor = System.Drawing.Color.Black
-        NmsRightXmtPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsRightXmtPackets.FormatToType = valrevexLabel.FormatType.None
         NmsRightXmtPackets.Location = New System.Drawing.Point(182, 24)
         NmsRightXmtPackets.Name = "NmsRightXmtPackets"
         NmsRightXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -399,7 +399,7 @@ Partial Public Class SERV2S
         NmsRightPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsRightPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsRightPBOC.ForeColor = System.Drawing.Color.Black
-        NmsRightPBOC.FormatToType = valrevexLabel.FormatType.Raw
+        NmsRightPBOC.FormatToType = valrevexLabel.FormatType.None
         NmsRightPBOC.Location = New System.Drawing.Point(182, 104)
         NmsRightPBOC.Name = "NmsRightPBOC"
         NmsRightPBOC.Size = New System.Drawing.Size(76, 21)
@@ -415,7 +415,7 @@ Partial Public Class SERV2S
         NmsRightRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsRightRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsRightRcvErrors.ForeColor = System.Drawing.Color.Black
-        NmsRightRcvErrors.FormatToType = valrevexLabel.FormatType.Raw
+        NmsRightRcvErrors.FormatToType = valrevexLabel.FormatType.None
         NmsRightRcvErrors.Location = New System.Drawing.Point(182, 64)
         NmsRightRcvErrors.Name = "NmsRightRcvErrors"
         NmsRightRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -431,7 +431,7 @@ Partial Public Class SERV2S
         NmsRightRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsRightRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsRightRcvPackets.ForeColor = System.Drawing.Color.Black
-        NmsRightRcvPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsRightRcvPackets.FormatToType = valrevexLabel.FormatType.None
         NmsRightRcvPackets.Location = New System.Drawing.Point(182, 44)
         NmsRightRcvPackets.Name = "NmsRightRcvPackets"
         NmsRightRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -447,7 +447,7 @@ Partial Public Class SERV2S
         NmsLeftPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsLeftPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsLeftPacketRate.ForeColor = System.Drawing.Color.Black
-        NmsLeftPacketRate.FormatToType = valrevexLabel.FormatType.Raw
+        NmsLeftPacketRate.FormatToType = valrevexLabel.FormatType.None
         NmsLeftPacketRate.Location = New System.Drawing.Point(107, 84)
         NmsLeftPacketRate.Name = "NmsLeftPacketRate"
         NmsLeftPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -463,7 +463,7 @@ Partial Public Class SERV2S
         NmsLeftXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsLeftXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsLeftXmtPackets.ForeColor = System.Drawing.Color.Black
-        NmsLeftXmtPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsLeftXmtPackets.FormatToType = valrevexLabel.FormatType.None
         NmsLeftXmtPackets.Location = New System.Drawing.Point(107, 24)
         NmsLeftXmtPackets.Name = "NmsLeftXmtPackets"
         NmsLeftXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -479,7 +479,7 @@ Partial Public Class SERV2S
         NmsLeftPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsLeftPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsLeftPBOC.ForeColor = System.Drawing.Color.Black
-        NmsLeftPBOC.FormatToType = valrevexLabel.FormatType.Raw
+        NmsLeftPBOC.FormatToType = valrevexLabel.FormatType.None
         NmsLeftPBOC.Location = New System.Drawing.Point(107, 104)
         NmsLeftPBOC.Name = "NmsLeftPBOC"
         NmsLeftPBOC.Size = New System.Drawing.Size(76, 21)
@@ -515,7 +515,7 @@ Partial Public Class SERV2S
         NmsLeftRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsLeftRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsLeftRcvErrors.ForeColor = System.Drawing.Color.Black
-        NmsLeftRcvErrors.FormatToType = valrevexLabel.FormatType.Raw
+        NmsLeftRcvErrors.FormatToType = valrevexLabel.FormatType.None
         NmsLeftRcvErrors.Location = New System.Drawing.Point(107, 64)
         NmsLeftRcvErrors.Name = "NmsLeftRcvErrors"
         NmsLeftRcvErrors.Size = New System.Drawing.Size(76, 21)
@@ -551,7 +551,7 @@ Partial Public Class SERV2S
         NmsLeftRcvPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         NmsLeftRcvPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         NmsLeftRcvPackets.ForeColor = System.Drawing.Color.Black
-        NmsLeftRcvPackets.FormatToType = valrevexLabel.FormatType.Raw
+        NmsLeftRcvPackets.FormatToType = valrevexLabel.FormatType.None
         NmsLeftRcvPackets.Location = New System.Drawing.Point(107, 44)
         NmsLeftRcvPackets.Name = "NmsLeftRcvPackets"
         NmsLeftRcvPackets.Size = New System.Drawing.Size(76, 21)
@@ -623,7 +623,7 @@ Partial Public Class SERV2S
         MntTieSPacketRate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         MntTieSPacketRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MntTieSPacketRate.ForeColor = System.Drawing.Color.Black
-        MntTieSPacketRate.FormatToType = valrevexLabel.FormatType.Raw
+        MntTieSPacketRate.FormatToType = valrevexLabel.FormatType.None
         MntTieSPacketRate.Location = New System.Drawing.Point(332, 84)
         MntTieSPacketRate.Name = "MntTieSPacketRate"
         MntTieSPacketRate.Size = New System.Drawing.Size(76, 21)
@@ -639,7 +639,7 @@ Partial Public Class SERV2S
         MntTieSXmtPackets.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         MntTieSXmtPackets.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MntTieSXmtPackets.ForeColor = System.Drawing.Color.Black
-        MntTieSXmtPackets.FormatToType = valrevexLabel.FormatType.Raw
+        MntTieSXmtPackets.FormatToType = valrevexLabel.FormatType.None
         MntTieSXmtPackets.Location = New System.Drawing.Point(332, 24)
         MntTieSXmtPackets.Name = "MntTieSXmtPackets"
         MntTieSXmtPackets.Size = New System.Drawing.Size(76, 21)
@@ -655,7 +655,7 @@ Partial Public Class SERV2S
         MntTieSPBOC.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         MntTieSPBOC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MntTieSPBOC.ForeColor = System.Drawing.Color.Black
-        MntTieSPBOC.FormatToType = valrevexLabel.FormatType.Raw
+        MntTieSPBOC.FormatToType = valrevexLabel.FormatType.None
         MntTieSPBOC.Location = New System.Drawing.Point(332, 104)
         MntTieSPBOC.Name = "MntTieSPBOC"
         MntTieSPBOC.Size = New System.Drawing.Size(76, 21)
@@ -671,7 +671,7 @@ Partial Public Class SERV2S
         MntTieSRcvErrors.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         MntTieSRcvErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MntTieSRcvErrors.ForeColor = System.Drawing.Color.Black
-        MntTieSRcvErrors.FormatToType = valrevexLabel.FormatType.Raw
+        MntTieSRcvErrors.FormatToType = valrevexLabel.FormatType.None
         MntTieSRcvErrors.Location = New System.Drawing.Point(332, 64)
         MntTieSRcvErrors.Name = "MntTieSRcvErrors"
         MntTieSRcvErrors.Size = New System.Drawing.Size(76, 21)

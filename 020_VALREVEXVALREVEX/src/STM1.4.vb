@@ -162,14 +162,14 @@ Partial Public Class STM1
 
   End Sub
 
-  Private Sub OpticRcvLevel_TextChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub OpticRcvLevel_TextChanged(sender As System.Object, e As System.EventArgs) Handles OpticRcvLevel.TextChanged
     UpdateOpticLevelReceivedBackColor()
   End Sub
 
 #End Region
 
 #Region "dpArray Processing"
-  Private Sub RegSectionStatus_TextChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub RegSectionStatus_TextChanged(sender As System.Object, e As System.EventArgs) Handles RegSectionStatus.TextChanged
     '
     Try
 
@@ -184,7 +184,7 @@ Partial Public Class STM1
     '
   End Sub
 
-  Private Sub MplexSectionStatus_TextChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub MplexSectionStatus_TextChanged(sender As System.Object, e As System.EventArgs) Handles MplexSectionStatus.TextChanged, B2Ber.TextChanged
     '
     Try
       If Not MplexSectionStatus.Text = "" Then
@@ -197,7 +197,7 @@ Partial Public Class STM1
     End Try
   End Sub
 
-  Private Sub PathStatus_TextChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub PathStatus_TextChanged(sender As System.Object, e As System.EventArgs) Handles PathStatus.TextChanged, B3Ber.TextChanged
     '
     Try
       If Not PathStatus.Text = "" Then
@@ -218,7 +218,7 @@ Partial Public Class STM1
 #End Region
 
 #Region "TIF mode Processing"
-  Private Sub TIFPortMode_SelectedValueChanged(sender As System.Object, e As System.EventArgs)
+  Private Sub TIFPortMode_SelectedValueChanged(sender As System.Object, e As System.EventArgs) Handles TIFPortMode1.SelectedValueChanged, TIFPortMode2.SelectedValueChanged, TIFPortMode3.SelectedValueChanged
     Try
       Dim ctl As valrevexComboBox = DirectCast(sender, valrevexComboBox)
       '
@@ -258,7 +258,7 @@ Partial Public Class STM1
 
 #Region "Legacy Units Open Loopback Processing"
 
-  Private Sub LoopbackMode_DropDown(sender As System.Object, e As System.EventArgs)
+  Private Sub LoopbackMode_DropDown(sender As System.Object, e As System.EventArgs) Handles LoopbackMode.DropDown
     '
     Try
       Dim ctl As valrevexComboBox = DirectCast(sender, valrevexComboBox)
@@ -286,3 +286,15 @@ Partial Public Class STM1
 #End Region
 
 End Class
+
+Namespace Global.VALREVEX.Service.Enums
+
+  ' The section and path status tags the STM-1 screen compares against (STM1.3.vb, the other copy of
+  ' these handlers, tests the same tags as 3, 4 and 7: loss of signal, misconnection, unequipped).
+  Public Enum eSectionStatus As Short
+    Loss = 3
+    Misconnection = 4
+    UnequippedSignalLabel = 7
+  End Enum
+
+End Namespace

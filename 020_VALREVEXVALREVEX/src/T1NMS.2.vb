@@ -49,11 +49,11 @@ Partial Public Class T1NMS
     ''' <summary>
     ''' Event Handler for the AlarmPercent Usage
     ''' </summary>
-    Private Sub AlarmPercent_PercentChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AlarmPercent_PercentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles AlarmPercent.PercentChanged
         Call UpdateAlarmPecentage()
     End Sub
 
-    Private Sub InputCont1Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InputCont1Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputCont1Force.SelectedIndexChanged
         Try
             Dim idx As Integer
             ' The forced state is looked up from the displayed text through ValueTag rather than
@@ -65,7 +65,7 @@ Partial Public Class T1NMS
         End Try
     End Sub
 
-    Private Sub InputCont2Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InputCont2Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputCont2Force.SelectedIndexChanged
         Try
             Dim idx As Integer
             idx = InputCont2Force.ValueTag(InputCont2Force.Text)
@@ -74,7 +74,7 @@ Partial Public Class T1NMS
         End Try
     End Sub
 
-    Private Sub InputCont3Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InputCont3Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputCont3Force.SelectedIndexChanged
         Try
             Dim idx As Integer
             idx = InputCont3Force.ValueTag(InputCont3Force.Text)
@@ -83,7 +83,7 @@ Partial Public Class T1NMS
         End Try
     End Sub
 
-    Private Sub InputCont4Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InputCont4Force_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputCont4Force.SelectedIndexChanged
         Try
             Dim idx As Integer
             idx = InputCont4Force.ValueTag(InputCont4Force.Text)

@@ -63,7 +63,7 @@ Partial Public Class T1NMS
                 InInvert4.Enabled = Not CntDisabled
         End Select
     End Sub
-    Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
         Try
             Dim index As Integer = MainTabControl.SelectedIndex
             'makes the current tab invisible
@@ -89,8 +89,9 @@ Partial Public Class T1NMS
             System.Console.WriteLine("the isdownload status is" & isdownloadEnabled)
             ' The download runs only when the checkbox was captured in Configure and the
             ' configure succeeded. The flag is then cleared, so each download needs a fresh
-            ' Configure.
-            If isdownloadEnabled AndAlso result = ConfigureResult.Success Then
+            ' Configure. The client's unit window reports a write that went through as NoChange
+            ' ("the values only need to be read again"), so that counts as success too.
+            If isdownloadEnabled AndAlso (result = ConfigureResult.Success OrElse result = ConfigureResult.NoChange) Then
                 showCancelForm()
             End If
 
@@ -140,7 +141,7 @@ Partial Public Class T1NMS
         End Try
     End Sub
 
-    Private Sub CheckBoxDownloadAlarm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxDownloadAlarm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxDownloadAlarm.CheckedChanged
         Try
             Console.WriteLine("the checkdownloadAlarm status is" & CheckBoxDownloadAlarm.Checked)
         Catch ex As Exception
@@ -148,7 +149,7 @@ Partial Public Class T1NMS
         End Try
     End Sub
 
-    Private Sub CheckBoxClearAlrm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxClearAlrm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxClearAlrm.CheckedChanged
         UpdateClearAlarmStatus()
     End Sub
     Private Sub UpdateClearAlarmStatus()
@@ -185,7 +186,7 @@ Partial Public Class T1NMS
 
     End Sub
 
-    Private Sub AlrmDownload_BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub AlrmDownload_BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles AlrmDownload_BackgroundWorker1.DoWork
 
         Dim CancelForm As CancelDlg
         Console.WriteLine(" the check box is clicked")
@@ -292,7 +293,7 @@ Partial Public Class T1NMS
 
     End Sub
 
-    Private Sub AlrmDownload_BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub AlrmDownload_BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles AlrmDownload_BackgroundWorker1.RunWorkerCompleted
         Try
             Dim appDataFolder As String
             appDataFolder = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
@@ -325,39 +326,39 @@ Partial Public Class T1NMS
         End Try
 
     End Sub
-    Private Sub CDAXEquipEn2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CDAXEquipEn2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CDAXEquipEn2.TextChanged
         updateCDAXGroupNode2()
 
     End Sub
 
-    Private Sub CDAXEquipEn1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CDAXEquipEn1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CDAXEquipEn1.TextChanged
         updateCDAXGroupNode1()
     End Sub
 
-    Private Sub ClockSourceinTiming_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClockSourceinTiming_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockSourceinTiming.TextChanged
         Dim val As Integer = ClockSourceinTiming.ValueTag(ClockSourceinTiming.Text)
         ' With the NMS clock source, the editable date/time fields and the copy option are
         ' shown and the read-only fields hidden. Every other source shows only the read-only
         ' fields.
-        RTCClkYear.Visible = If(val = ClockSource.NMS, True, False)
-        RTCClkDay.Visible = If(val = ClockSource.NMS, True, False)
-        RTCClkHour.Visible = If(val = ClockSource.NMS, True, False)
-        RTCClkMinute.Visible = If(val = ClockSource.NMS, True, False)
-        RTCClkSecond.Visible = If(val = ClockSource.NMS, True, False)
-        RTCMonth.Visible = If(val = ClockSource.NMS, True, False)
-        CopyTodayDateTime.Visible = If(val = ClockSource.NMS, True, False)
+        RTCClkYear.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        RTCClkDay.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        RTCClkHour.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        RTCClkMinute.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        RTCClkSecond.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        RTCMonth.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
+        CopyTodayDateTime.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, True, False)
 
-        ReadonlyYear.Visible = If(val = ClockSource.NMS, False, True)
-        ReadonlyDay.Visible = If(val = ClockSource.NMS, False, True)
-        ReadonlyMonth.Visible = If(val = ClockSource.NMS, False, True)
-        ReadonlyHour.Visible = If(val = ClockSource.NMS, False, True)
-        ReadonlyMin.Visible = If(val = ClockSource.NMS, False, True)
-        ReadonlySec.Visible = If(val = ClockSource.NMS, False, True)
+        ReadonlyYear.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
+        ReadonlyDay.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
+        ReadonlyMonth.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
+        ReadonlyHour.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
+        ReadonlyMin.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
+        ReadonlySec.Visible = If(val = Global.VALREVEX.VALREVEX.ClockSource.NMS, False, True)
     End Sub
-    Private Sub CopyTodayDateTime_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CopyTodayDateTime_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyTodayDateTime.CheckedChanged
         ' Runs on both check and uncheck, so either click copies the current local time.
         RTCClkYear.Value = Year(Now)
-        RTCClkDay.Value = Day(Now)
+        RTCClkDay.Value = DateAndTime.Day(Now)
         RTCClkHour.Value = Hour(Now)
         RTCClkMinute.Value = Minute(Now)
         RTCClkSecond.Value = Second(Now)
@@ -422,3 +423,11 @@ Partial Public Class T1NMS
     End Sub
 
 End Class
+
+''' <summary>The clock sources (the tags of ClkSourceInTiming's values) T1NMS tells apart.</summary>
+Public Enum ClockSource
+    Internal = 0
+    NMS = 1
+    SNTP = 2
+    IRIG = 3
+End Enum

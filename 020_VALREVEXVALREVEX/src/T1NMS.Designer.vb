@@ -290,7 +290,7 @@ Partial Class T1NMS
         Me.CDAXEquipEn2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CDAXEquipEn2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CDAXEquipEn2.ForeColor = System.Drawing.Color.Black
-        Me.CDAXEquipEn2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CDAXEquipEn2.FormatToType = valrevexLabel.FormatType.None
         Me.CDAXEquipEn2.Location = New System.Drawing.Point(215, 36)
         Me.CDAXEquipEn2.Name = "CDAXEquipEn2"
         Me.CDAXEquipEn2.Size = New System.Drawing.Size(90, 20)
@@ -320,7 +320,7 @@ Partial Class T1NMS
         Me.CDAXEquipEn1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CDAXEquipEn1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CDAXEquipEn1.ForeColor = System.Drawing.Color.Black
-        Me.CDAXEquipEn1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CDAXEquipEn1.FormatToType = valrevexLabel.FormatType.None
         Me.CDAXEquipEn1.Location = New System.Drawing.Point(90, 36)
         Me.CDAXEquipEn1.Name = "CDAXEquipEn1"
         Me.CDAXEquipEn1.Size = New System.Drawing.Size(90, 20)
@@ -338,7 +338,7 @@ Partial Class T1NMS
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(90, 64)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(90, 21)
@@ -367,7 +367,7 @@ Partial Class T1NMS
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(215, 64)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(90, 21)
@@ -396,7 +396,7 @@ Partial Class T1NMS
         Me.Node2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Node2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Node2.ForeColor = System.Drawing.Color.Black
-        Me.Node2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Node2.FormatToType = valrevexLabel.FormatType.None
         Me.Node2.Location = New System.Drawing.Point(215, 122)
         Me.Node2.Name = "Node2"
         Me.Node2.Size = New System.Drawing.Size(90, 21)
@@ -415,7 +415,7 @@ Partial Class T1NMS
         Me.Node1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Node1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Node1.ForeColor = System.Drawing.Color.Black
-        Me.Node1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Node1.FormatToType = valrevexLabel.FormatType.None
         Me.Node1.Location = New System.Drawing.Point(90, 122)
         Me.Node1.Name = "Node1"
         Me.Node1.Size = New System.Drawing.Size(90, 21)
@@ -445,7 +445,7 @@ Partial Class T1NMS
         Me.Group1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Group1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Group1.ForeColor = System.Drawing.Color.Black
-        Me.Group1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Group1.FormatToType = valrevexLabel.FormatType.None
         Me.Group1.Location = New System.Drawing.Point(90, 93)
         Me.Group1.Name = "Group1"
         Me.Group1.Size = New System.Drawing.Size(90, 21)
@@ -463,7 +463,7 @@ Partial Class T1NMS
         Me.Group2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Group2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Group2.ForeColor = System.Drawing.Color.Black
-        Me.Group2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Group2.FormatToType = valrevexLabel.FormatType.None
         Me.Group2.Location = New System.Drawing.Point(215, 93)
         Me.Group2.Name = "Group2"
         Me.Group2.Size = New System.Drawing.Size(90, 21)
@@ -520,7 +520,7 @@ Partial Class T1NMS
         Me.TimingStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TimingStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingStatus.ForeColor = System.Drawing.Color.Black
-        Me.TimingStatus.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TimingStatus.FormatToType = valrevexLabel.FormatType.None
         Me.TimingStatus.Location = New System.Drawing.Point(97, 60)
         Me.TimingStatus.Name = "TimingStatus"
         Me.TimingStatus.Size = New System.Drawing.Size(146, 21)
@@ -550,7 +550,7 @@ Partial Class T1NMS
         Me.ClockSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClockSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClockSource.ForeColor = System.Drawing.Color.Black
-        Me.ClockSource.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ClockSource.FormatToType = valrevexLabel.FormatType.None
         Me.ClockSource.Location = New System.Drawing.Point(97, 23)
         Me.ClockSource.Name = "ClockSource"
         Me.ClockSource.Size = New System.Drawing.Size(146, 21)
@@ -607,7 +607,7 @@ Partial Class T1NMS
         Me.ValrevexLabel14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel14.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel14.Location = New System.Drawing.Point(142, 57)
         Me.ValrevexLabel14.Name = "ValrevexLabel14"
         Me.ValrevexLabel14.Size = New System.Drawing.Size(163, 21)
@@ -625,7 +625,7 @@ Partial Class T1NMS
         Me.Unitstat.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Unitstat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Unitstat.ForeColor = System.Drawing.Color.Black
-        Me.Unitstat.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Unitstat.FormatToType = valrevexLabel.FormatType.None
         Me.Unitstat.Location = New System.Drawing.Point(142, 22)
         Me.Unitstat.Name = "Unitstat"
         Me.Unitstat.Size = New System.Drawing.Size(163, 21)
@@ -852,7 +852,7 @@ Partial Class T1NMS
         Me.NonDownloadedAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NonDownloadedAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NonDownloadedAlarm.ForeColor = System.Drawing.Color.Black
-        Me.NonDownloadedAlarm.FormatToType = valrevexLabel.FormatType.Integer
+        Me.NonDownloadedAlarm.FormatToType = valrevexLabel.FormatType.None
         Me.NonDownloadedAlarm.Location = New System.Drawing.Point(140, 106)
         Me.NonDownloadedAlarm.Name = "NonDownloadedAlarm"
         Me.NonDownloadedAlarm.Size = New System.Drawing.Size(90, 21)
@@ -870,7 +870,7 @@ Partial Class T1NMS
         Me.TotalAlarms.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TotalAlarms.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TotalAlarms.ForeColor = System.Drawing.Color.Black
-        Me.TotalAlarms.FormatToType = valrevexLabel.FormatType.Integer
+        Me.TotalAlarms.FormatToType = valrevexLabel.FormatType.None
         Me.TotalAlarms.Location = New System.Drawing.Point(140, 66)
         Me.TotalAlarms.Name = "TotalAlarms"
         Me.TotalAlarms.Size = New System.Drawing.Size(90, 21)
@@ -949,7 +949,7 @@ Partial Class T1NMS
         Me.EtherStatus.BackColor = System.Drawing.SystemColors.Control
         Me.EtherStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EtherStatus.ForeColor = System.Drawing.Color.Black
-        Me.EtherStatus.FormatToType = valrevexLabel.FormatType.Integer
+        Me.EtherStatus.FormatToType = valrevexLabel.FormatType.None
         Me.EtherStatus.Location = New System.Drawing.Point(117, 45)
         Me.EtherStatus.Name = "EtherStatus"
         Me.EtherStatus.Size = New System.Drawing.Size(110, 21)
@@ -1083,7 +1083,7 @@ Partial Class T1NMS
         Me.DNSname.BackColor = System.Drawing.SystemColors.Window
         Me.DNSname.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DNSname.ForeColor = System.Drawing.Color.Black
-        Me.DNSname.FormatToType = valrevexTextBox.FormatType.Text
+        Me.DNSname.FormatToType = valrevexTextBox.FormatType.None
         Me.DNSname.Location = New System.Drawing.Point(122, 10)
         Me.DNSname.MaxLength = 20
         Me.DNSname.Name = "DNSname"
@@ -1148,7 +1148,7 @@ Partial Class T1NMS
         Me.ClockSourceinTiming.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ClockSourceinTiming.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClockSourceinTiming.ForeColor = System.Drawing.Color.Black
-        Me.ClockSourceinTiming.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ClockSourceinTiming.FormatToType = valrevexLabel.FormatType.None
         Me.ClockSourceinTiming.Location = New System.Drawing.Point(141, 30)
         Me.ClockSourceinTiming.Name = "ClockSourceinTiming"
         Me.ClockSourceinTiming.Size = New System.Drawing.Size(144, 20)
@@ -1207,7 +1207,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox3.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox3.FormattingEnabled = True
-        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox3.Location = New System.Drawing.Point(141, 108)
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
         Me.ValrevexComboBox3.Size = New System.Drawing.Size(235, 20)
@@ -1389,7 +1389,7 @@ Partial Class T1NMS
         Me.ReadonlySec.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlySec.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlySec.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlySec.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlySec.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlySec.Location = New System.Drawing.Point(310, 77)
         Me.ReadonlySec.Name = "ReadonlySec"
         Me.ReadonlySec.Size = New System.Drawing.Size(44, 20)
@@ -1407,7 +1407,7 @@ Partial Class T1NMS
         Me.ReadonlyMin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlyMin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlyMin.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlyMin.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlyMin.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlyMin.Location = New System.Drawing.Point(213, 77)
         Me.ReadonlyMin.Name = "ReadonlyMin"
         Me.ReadonlyMin.Size = New System.Drawing.Size(65, 20)
@@ -1425,7 +1425,7 @@ Partial Class T1NMS
         Me.ReadonlyHour.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlyHour.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlyHour.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlyHour.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlyHour.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlyHour.Location = New System.Drawing.Point(141, 77)
         Me.ReadonlyHour.Name = "ReadonlyHour"
         Me.ReadonlyHour.Size = New System.Drawing.Size(52, 20)
@@ -1443,7 +1443,7 @@ Partial Class T1NMS
         Me.ReadonlyDay.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlyDay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlyDay.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlyDay.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlyDay.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlyDay.Location = New System.Drawing.Point(310, 40)
         Me.ReadonlyDay.Name = "ReadonlyDay"
         Me.ReadonlyDay.Size = New System.Drawing.Size(44, 20)
@@ -1461,7 +1461,7 @@ Partial Class T1NMS
         Me.ReadonlyMonth.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlyMonth.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlyMonth.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlyMonth.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlyMonth.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlyMonth.Location = New System.Drawing.Point(213, 40)
         Me.ReadonlyMonth.Name = "ReadonlyMonth"
         Me.ReadonlyMonth.Size = New System.Drawing.Size(66, 20)
@@ -1479,7 +1479,7 @@ Partial Class T1NMS
         Me.ReadonlyYear.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ReadonlyYear.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadonlyYear.ForeColor = System.Drawing.Color.Black
-        Me.ReadonlyYear.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ReadonlyYear.FormatToType = valrevexLabel.FormatType.None
         Me.ReadonlyYear.Location = New System.Drawing.Point(141, 40)
         Me.ReadonlyYear.Name = "ReadonlyYear"
         Me.ReadonlyYear.Size = New System.Drawing.Size(51, 20)
@@ -1709,7 +1709,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox2.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormattingEnabled = True
-        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.Location = New System.Drawing.Point(397, 87)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
         Me.ValrevexComboBox2.Size = New System.Drawing.Size(104, 21)
@@ -1729,7 +1729,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox1.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormattingEnabled = True
-        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.Location = New System.Drawing.Point(397, 48)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
         Me.ValrevexComboBox1.Size = New System.Drawing.Size(104, 21)
@@ -1748,7 +1748,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox10.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox10.FormattingEnabled = True
-        Me.ValrevexComboBox10.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox10.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox10.Location = New System.Drawing.Point(177, 48)
         Me.ValrevexComboBox10.Name = "ValrevexComboBox10"
         Me.ValrevexComboBox10.Size = New System.Drawing.Size(100, 21)
@@ -1767,7 +1767,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox12.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox12.FormattingEnabled = True
-        Me.ValrevexComboBox12.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox12.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox12.Location = New System.Drawing.Point(177, 87)
         Me.ValrevexComboBox12.Name = "ValrevexComboBox12"
         Me.ValrevexComboBox12.Size = New System.Drawing.Size(100, 21)
@@ -1892,7 +1892,7 @@ Partial Class T1NMS
         Me.ValrevexComboBox11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox11.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox11.FormattingEnabled = True
-        Me.ValrevexComboBox11.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.ValrevexComboBox11.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox11.Location = New System.Drawing.Point(202, 213)
         Me.ValrevexComboBox11.Name = "ValrevexComboBox11"
         Me.ValrevexComboBox11.Size = New System.Drawing.Size(121, 10)
@@ -1937,7 +1937,7 @@ Partial Class T1NMS
         Me.ValrevexLabel21.AutoSize = True
         Me.ValrevexLabel21.BackColor = System.Drawing.SystemColors.Control
         Me.ValrevexLabel21.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel21.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel21.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel21.Location = New System.Drawing.Point(228, 58)
         Me.ValrevexLabel21.Name = "ValrevexLabel21"
         Me.ValrevexLabel21.Size = New System.Drawing.Size(12, 13)
@@ -1952,7 +1952,7 @@ Partial Class T1NMS
         Me.ValrevexTextBox10.BackColor = System.Drawing.SystemColors.Window
         Me.ValrevexTextBox10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexTextBox10.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexTextBox10.FormatToType = valrevexTextBox.FormatType.Text
+        Me.ValrevexTextBox10.FormatToType = valrevexTextBox.FormatType.None
         Me.ValrevexTextBox10.Location = New System.Drawing.Point(35, 87)
         Me.ValrevexTextBox10.MaxLength = 10
         Me.ValrevexTextBox10.Name = "ValrevexTextBox10"
@@ -1967,7 +1967,7 @@ Partial Class T1NMS
         Me.ValrevexTextBox9.BackColor = System.Drawing.SystemColors.Window
         Me.ValrevexTextBox9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexTextBox9.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexTextBox9.FormatToType = valrevexTextBox.FormatType.Text
+        Me.ValrevexTextBox9.FormatToType = valrevexTextBox.FormatType.None
         Me.ValrevexTextBox9.Location = New System.Drawing.Point(35, 48)
         Me.ValrevexTextBox9.MaxLength = 10
         Me.ValrevexTextBox9.Name = "ValrevexTextBox9"
@@ -1998,7 +1998,7 @@ Partial Class T1NMS
         Me.InputCont1Force.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont1Force.ForeColor = System.Drawing.Color.Black
         Me.InputCont1Force.FormattingEnabled = True
-        Me.InputCont1Force.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont1Force.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont1Force.Location = New System.Drawing.Point(517, 18)
         Me.InputCont1Force.Name = "InputCont1Force"
         Me.InputCont1Force.Size = New System.Drawing.Size(116, 21)
@@ -2104,7 +2104,7 @@ Partial Class T1NMS
         Me.InputCont4Force.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont4Force.ForeColor = System.Drawing.Color.Black
         Me.InputCont4Force.FormattingEnabled = True
-        Me.InputCont4Force.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont4Force.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont4Force.Location = New System.Drawing.Point(496, 20)
         Me.InputCont4Force.Name = "InputCont4Force"
         Me.InputCont4Force.Size = New System.Drawing.Size(116, 21)
@@ -2169,7 +2169,7 @@ Partial Class T1NMS
         Me.Cont4declarState.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Cont4declarState.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Cont4declarState.ForeColor = System.Drawing.Color.Black
-        Me.Cont4declarState.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Cont4declarState.FormatToType = valrevexLabel.FormatType.None
         Me.Cont4declarState.Location = New System.Drawing.Point(397, 181)
         Me.Cont4declarState.Name = "Cont4declarState"
         Me.Cont4declarState.Size = New System.Drawing.Size(104, 21)
@@ -2188,7 +2188,7 @@ Partial Class T1NMS
         Me.Cont3declarState.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Cont3declarState.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Cont3declarState.ForeColor = System.Drawing.Color.Black
-        Me.Cont3declarState.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Cont3declarState.FormatToType = valrevexLabel.FormatType.None
         Me.Cont3declarState.Location = New System.Drawing.Point(397, 140)
         Me.Cont3declarState.Name = "Cont3declarState"
         Me.Cont3declarState.Size = New System.Drawing.Size(104, 22)
@@ -2207,7 +2207,7 @@ Partial Class T1NMS
         Me.Cont2declarState.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Cont2declarState.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Cont2declarState.ForeColor = System.Drawing.Color.Black
-        Me.Cont2declarState.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Cont2declarState.FormatToType = valrevexLabel.FormatType.None
         Me.Cont2declarState.Location = New System.Drawing.Point(397, 99)
         Me.Cont2declarState.Name = "Cont2declarState"
         Me.Cont2declarState.Size = New System.Drawing.Size(104, 21)
@@ -2226,7 +2226,7 @@ Partial Class T1NMS
         Me.Cont1declarState.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Cont1declarState.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Cont1declarState.ForeColor = System.Drawing.Color.Black
-        Me.Cont1declarState.FormatToType = valrevexLabel.FormatType.Integer
+        Me.Cont1declarState.FormatToType = valrevexLabel.FormatType.None
         Me.Cont1declarState.Location = New System.Drawing.Point(397, 59)
         Me.Cont1declarState.Name = "Cont1declarState"
         Me.Cont1declarState.Size = New System.Drawing.Size(104, 22)
@@ -2303,7 +2303,7 @@ Partial Class T1NMS
         Me.InputCont4ExtIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont4ExtIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont4ExtIn.ForeColor = System.Drawing.Color.Black
-        Me.InputCont4ExtIn.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont4ExtIn.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont4ExtIn.Location = New System.Drawing.Point(177, 181)
         Me.InputCont4ExtIn.Name = "InputCont4ExtIn"
         Me.InputCont4ExtIn.Size = New System.Drawing.Size(100, 22)
@@ -2322,7 +2322,7 @@ Partial Class T1NMS
         Me.InputCont3ExtIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont3ExtIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont3ExtIn.ForeColor = System.Drawing.Color.Black
-        Me.InputCont3ExtIn.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont3ExtIn.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont3ExtIn.Location = New System.Drawing.Point(177, 140)
         Me.InputCont3ExtIn.Name = "InputCont3ExtIn"
         Me.InputCont3ExtIn.Size = New System.Drawing.Size(100, 21)
@@ -2341,7 +2341,7 @@ Partial Class T1NMS
         Me.InputCont2ExtIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont2ExtIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont2ExtIn.ForeColor = System.Drawing.Color.Black
-        Me.InputCont2ExtIn.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont2ExtIn.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont2ExtIn.Location = New System.Drawing.Point(177, 99)
         Me.InputCont2ExtIn.Name = "InputCont2ExtIn"
         Me.InputCont2ExtIn.Size = New System.Drawing.Size(100, 21)
@@ -2360,7 +2360,7 @@ Partial Class T1NMS
         Me.InputCont1ExtIn.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont1ExtIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont1ExtIn.ForeColor = System.Drawing.Color.Black
-        Me.InputCont1ExtIn.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont1ExtIn.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont1ExtIn.Location = New System.Drawing.Point(177, 59)
         Me.InputCont1ExtIn.Name = "InputCont1ExtIn"
         Me.InputCont1ExtIn.Size = New System.Drawing.Size(100, 22)
@@ -2377,7 +2377,7 @@ Partial Class T1NMS
         Me.InputCont4Alias.BackColor = System.Drawing.SystemColors.Window
         Me.InputCont4Alias.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont4Alias.ForeColor = System.Drawing.Color.Black
-        Me.InputCont4Alias.FormatToType = valrevexTextBox.FormatType.Text
+        Me.InputCont4Alias.FormatToType = valrevexTextBox.FormatType.None
         Me.InputCont4Alias.Location = New System.Drawing.Point(35, 181)
         Me.InputCont4Alias.MaxLength = 10
         Me.InputCont4Alias.Name = "InputCont4Alias"
@@ -2392,7 +2392,7 @@ Partial Class T1NMS
         Me.InputCont3Alias.BackColor = System.Drawing.SystemColors.Window
         Me.InputCont3Alias.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont3Alias.ForeColor = System.Drawing.Color.Black
-        Me.InputCont3Alias.FormatToType = valrevexTextBox.FormatType.Text
+        Me.InputCont3Alias.FormatToType = valrevexTextBox.FormatType.None
         Me.InputCont3Alias.Location = New System.Drawing.Point(35, 140)
         Me.InputCont3Alias.MaxLength = 10
         Me.InputCont3Alias.Name = "InputCont3Alias"
@@ -2407,7 +2407,7 @@ Partial Class T1NMS
         Me.InputCont2Alias.BackColor = System.Drawing.SystemColors.Window
         Me.InputCont2Alias.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont2Alias.ForeColor = System.Drawing.Color.Black
-        Me.InputCont2Alias.FormatToType = valrevexTextBox.FormatType.Text
+        Me.InputCont2Alias.FormatToType = valrevexTextBox.FormatType.None
         Me.InputCont2Alias.Location = New System.Drawing.Point(35, 99)
         Me.InputCont2Alias.MaxLength = 10
         Me.InputCont2Alias.Name = "InputCont2Alias"
@@ -2422,7 +2422,7 @@ Partial Class T1NMS
         Me.InputCont1Alias.BackColor = System.Drawing.SystemColors.Window
         Me.InputCont1Alias.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont1Alias.ForeColor = System.Drawing.Color.Black
-        Me.InputCont1Alias.FormatToType = valrevexTextBox.FormatType.Text
+        Me.InputCont1Alias.FormatToType = valrevexTextBox.FormatType.None
         Me.InputCont1Alias.Location = New System.Drawing.Point(35, 59)
         Me.InputCont1Alias.MaxLength = 10
         Me.InputCont1Alias.Name = "InputCont1Alias"
@@ -2440,7 +2440,7 @@ Partial Class T1NMS
         Me.InputCont3Force.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont3Force.ForeColor = System.Drawing.Color.Black
         Me.InputCont3Force.FormattingEnabled = True
-        Me.InputCont3Force.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont3Force.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont3Force.Location = New System.Drawing.Point(517, 91)
         Me.InputCont3Force.Name = "InputCont3Force"
         Me.InputCont3Force.Size = New System.Drawing.Size(116, 21)
@@ -2478,7 +2478,7 @@ Partial Class T1NMS
         Me.InputCont2Force.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont2Force.ForeColor = System.Drawing.Color.Black
         Me.InputCont2Force.FormattingEnabled = True
-        Me.InputCont2Force.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont2Force.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont2Force.Location = New System.Drawing.Point(517, 54)
         Me.InputCont2Force.Name = "InputCont2Force"
         Me.InputCont2Force.Size = New System.Drawing.Size(116, 21)
@@ -2562,7 +2562,7 @@ Partial Class T1NMS
         Me.InputCont4state.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont4state.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont4state.ForeColor = System.Drawing.Color.Black
-        Me.InputCont4state.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont4state.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont4state.Location = New System.Drawing.Point(526, 401)
         Me.InputCont4state.Name = "InputCont4state"
         Me.InputCont4state.Size = New System.Drawing.Size(94, 22)
@@ -2597,7 +2597,7 @@ Partial Class T1NMS
         Me.InputCont3state.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont3state.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont3state.ForeColor = System.Drawing.Color.Black
-        Me.InputCont3state.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont3state.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont3state.Location = New System.Drawing.Point(526, 365)
         Me.InputCont3state.Name = "InputCont3state"
         Me.InputCont3state.Size = New System.Drawing.Size(94, 21)
@@ -2633,7 +2633,7 @@ Partial Class T1NMS
         Me.InputCont2state.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont2state.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont2state.ForeColor = System.Drawing.Color.Black
-        Me.InputCont2state.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont2state.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont2state.Location = New System.Drawing.Point(526, 326)
         Me.InputCont2state.Name = "InputCont2state"
         Me.InputCont2state.Size = New System.Drawing.Size(94, 22)
@@ -2669,7 +2669,7 @@ Partial Class T1NMS
         Me.InputCont1state.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputCont1state.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont1state.ForeColor = System.Drawing.Color.Black
-        Me.InputCont1state.FormatToType = valrevexLabel.FormatType.Integer
+        Me.InputCont1state.FormatToType = valrevexLabel.FormatType.None
         Me.InputCont1state.Location = New System.Drawing.Point(526, 290)
         Me.InputCont1state.Name = "InputCont1state"
         Me.InputCont1state.Size = New System.Drawing.Size(94, 22)
@@ -2768,7 +2768,7 @@ Partial Class T1NMS
         Me.InputCont1Delay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont1Delay.ForeColor = System.Drawing.Color.Black
         Me.InputCont1Delay.FormattingEnabled = True
-        Me.InputCont1Delay.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont1Delay.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont1Delay.Location = New System.Drawing.Point(519, 98)
         Me.InputCont1Delay.Name = "InputCont1Delay"
         Me.InputCont1Delay.Size = New System.Drawing.Size(60, 21)
@@ -2788,7 +2788,7 @@ Partial Class T1NMS
         Me.InputCont2Delay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont2Delay.ForeColor = System.Drawing.Color.Black
         Me.InputCont2Delay.FormattingEnabled = True
-        Me.InputCont2Delay.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont2Delay.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont2Delay.Location = New System.Drawing.Point(519, 132)
         Me.InputCont2Delay.Name = "InputCont2Delay"
         Me.InputCont2Delay.Size = New System.Drawing.Size(60, 21)
@@ -2809,7 +2809,7 @@ Partial Class T1NMS
         Me.InputCont3Delay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont3Delay.ForeColor = System.Drawing.Color.Black
         Me.InputCont3Delay.FormattingEnabled = True
-        Me.InputCont3Delay.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont3Delay.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont3Delay.Location = New System.Drawing.Point(519, 172)
         Me.InputCont3Delay.Name = "InputCont3Delay"
         Me.InputCont3Delay.Size = New System.Drawing.Size(60, 21)
@@ -2830,7 +2830,7 @@ Partial Class T1NMS
         Me.InputCont4Delay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InputCont4Delay.ForeColor = System.Drawing.Color.Black
         Me.InputCont4Delay.FormattingEnabled = True
-        Me.InputCont4Delay.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.InputCont4Delay.FormatToType = valrevexComboBox.FormatType.None
         Me.InputCont4Delay.Location = New System.Drawing.Point(519, 214)
         Me.InputCont4Delay.Name = "InputCont4Delay"
         Me.InputCont4Delay.Size = New System.Drawing.Size(60, 21)

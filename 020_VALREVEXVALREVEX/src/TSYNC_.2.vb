@@ -87,7 +87,7 @@ Partial Public Class TSYNC_
     ''' This handler switches on the control Name, so a renamed combo silently stops updating
     ''' its fields. Tags 0 and 1 disable priority, force SSM and status.
     ''' </summary>
-    Private Sub InputType_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub InputType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TypeA.TextChanged, TypeB.TextChanged, TypeLineLeft.TextChanged, TypeLineRight.TextChanged
         Try
             ' The sender must be a valrevexComboBox; otherwise the cast fails and the empty
             ' Catch leaves every field unchanged.
@@ -121,7 +121,7 @@ Partial Public Class TSYNC_
         Catch
         End Try
     End Sub
-    Private Sub SSMtoX_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SSMtoX_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShelfClockStatus.TextChanged, OperationMode.TextChanged, SSMEnabled.CheckedChanged
         Try
             ' The method returns early while either combo is still empty, for example during
             ' loading.
@@ -144,7 +144,7 @@ Partial Public Class TSYNC_
     ''' <summary>
     ''' The list is rebuilt on every open, so it follows the current input types.
     ''' </summary>
-    Private Sub ShelfForceSource_DropDown(sender As Object, e As EventArgs)
+    Private Sub ShelfForceSource_DropDown(sender As Object, e As EventArgs) Handles ShelfForceSource.DropDown
         Try
             If Not m_ForceSourceTags Is Nothing AndAlso Not m_ForceSourceValues Is Nothing Then
                 ShelfForceSource.Items.Clear()
@@ -172,7 +172,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub T4TypePort_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub T4TypePort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles T4TypePortA.TextChanged, T4TypePortB.TextChanged
         Try
             ' Nothing changes until both FormatA and FormatB show text, which skips events
             ' fired while the panel fills.
@@ -200,7 +200,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub Format_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Format_TextChanged(sender As Object, e As EventArgs) Handles FormatA.TextChanged, FormatB.TextChanged
         Try
             If FormatA.Text = "" Or FormatB.Text = "" Then Exit Sub
             If sender Is FormatA Then
@@ -214,7 +214,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub CoutEnabled_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub CoutEnabled_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CoutEnabled.TextChanged
         Try
             If CoutEnabled.Text = "" Then Exit Sub
             ' The TIE force SSM field is enabled only when the Cout tag is 2.
@@ -223,7 +223,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub TypeBIn_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TypeBIn_TextChanged(sender As Object, e As EventArgs) Handles TypeBIn.TextChanged
         Try
             If TypeBIn.Text = "" Then Exit Sub
             Dim PortBInputValue As Integer = TypeBIn.ValueTag(TypeBIn.Text)
@@ -236,7 +236,7 @@ Partial Public Class TSYNC_
     ''' The order matters: UpdateE1InterfaceViolationErrors reads
     ''' LineCodePortA.valrevexDisableText, which UpdateE1InterfaceFrameAndLineCode sets first.
     ''' </summary>
-    Private Sub PortA_Changed(sender As Object, e As EventArgs)
+    Private Sub PortA_Changed(sender As Object, e As EventArgs) Handles PortAType.TextChanged, PortAOutType.TextChanged
         Try
             If PortAType.Text = "" Or PortAOutType.Text = "" Then Exit Sub
             ' set frame format and line code disabled
@@ -254,7 +254,7 @@ Partial Public Class TSYNC_
     ''' Same order as port A. UpdateE1InterfaceViolationErrors depends on the line code state
     ''' set just before it.
     ''' </summary>
-    Private Sub PortB_Changed(sender As Object, e As EventArgs)
+    Private Sub PortB_Changed(sender As Object, e As EventArgs) Handles PortBType.TextChanged, PortBOutType.TextChanged
         Try
             If PortBType.Text = "" Or PortBOutType.Text = "" Then Exit Sub
             ' set frame format and line code disabled
@@ -268,7 +268,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub PortAFormat_Changed(sender As Object, e As EventArgs)
+    Private Sub PortAFormat_Changed(sender As Object, e As EventArgs) Handles FrameFormatPortA.TextChanged
         Try
             If PortAType.Text = "" Or FrameFormatPortA.Text = "" Then Exit Sub
             UpdateE1InterfaceOtherControls(1)
@@ -277,7 +277,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub PortBFormat_Changed(sender As Object, e As EventArgs)
+    Private Sub PortBFormat_Changed(sender As Object, e As EventArgs) Handles FrameFormatPortB.TextChanged
         Try
             If PortBType.Text = "" Or FrameFormatPortB.Text = "" Then Exit Sub
             UpdateE1InterfaceOtherControls(2)
@@ -286,7 +286,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub PortALineCode_Changed(sender As Object, e As EventArgs)
+    Private Sub PortALineCode_Changed(sender As Object, e As EventArgs) Handles LineCodePortA.TextChanged
         Try
             If PortAType.Text = "" Or LineCodePortA.Text = "" Then Exit Sub
             UpdateE1InterfaceViolationErrors(1)
@@ -295,7 +295,7 @@ Partial Public Class TSYNC_
         End Try
     End Sub
 
-    Private Sub PortBLineCode_Changed(sender As Object, e As EventArgs)
+    Private Sub PortBLineCode_Changed(sender As Object, e As EventArgs) Handles LineCodePortB.TextChanged
         Try
             If PortBType.Text = "" Or LineCodePortB.Text = "" Then Exit Sub
             UpdateE1InterfaceViolationErrors(2)

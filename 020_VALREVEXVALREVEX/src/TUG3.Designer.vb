@@ -112,7 +112,7 @@ Partial Class TUG3
         Me.ValrevexComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox5.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox5.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.ValrevexComboBox5.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox5.ItemHeight = 13
         Me.ValrevexComboBox5.Location = New System.Drawing.Point(140, 174)
         Me.ValrevexComboBox5.Name = "ValrevexComboBox5"
@@ -133,7 +133,7 @@ Partial Class TUG3
         Me.ValrevexComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox4.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.ValrevexComboBox4.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox4.ItemHeight = 13
         Me.ValrevexComboBox4.Location = New System.Drawing.Point(140, 149)
         Me.ValrevexComboBox4.Name = "ValrevexComboBox4"
@@ -154,7 +154,7 @@ Partial Class TUG3
         Me.ValrevexComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.ValrevexComboBox3.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox3.ItemHeight = 13
         Me.ValrevexComboBox3.Location = New System.Drawing.Point(140, 124)
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
@@ -179,7 +179,7 @@ Partial Class TUG3
         Me.ValrevexTIFport1.valrevexShowNmsTu = False
         Me.ValrevexTIFport1.valrevexTifHeader = "Unassigned TU-1s"
         Me.ValrevexTIFport1.valrevexTifPortMode = 7
-        Me.ValrevexTIFport1.valrevexUnitType = valrevexTIFport.UnitType.SonetSDH
+        Me.ValrevexTIFport1.valrevexUnitType = valrevexTIFport.UnitType.STSX1
         Me.ValrevexTIFport1.vciuseInitDp = True
         '
         'grbSonet
@@ -216,7 +216,7 @@ Partial Class TUG3
         Me.PllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.PllVoltage.Location = New System.Drawing.Point(130, 38)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(104, 21)
@@ -233,7 +233,7 @@ Partial Class TUG3
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(130, 16)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(104, 21)
@@ -250,7 +250,7 @@ Partial Class TUG3
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(130, 60)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(104, 21)
@@ -308,7 +308,7 @@ Partial Class TUG3
         Me.OperationMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OperationMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OperationMode.ForeColor = System.Drawing.Color.Black
-        Me.OperationMode.FormatToType = valrevexComboBox.FormatType.Decimal
+        Me.OperationMode.FormatToType = valrevexComboBox.FormatType.None
         Me.OperationMode.ItemHeight = 13
         Me.OperationMode.Location = New System.Drawing.Point(130, 60)
         Me.OperationMode.Name = "OperationMode"
@@ -351,7 +351,7 @@ Partial Class TUG3
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
         Me.OpticRcvLevel.Location = New System.Drawing.Point(130, 38)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(104, 21)
@@ -380,7 +380,7 @@ Partial Class TUG3
         Me.SignalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.SignalStatus.FormatToType = valrevexLabel.FormatType.None
         Me.SignalStatus.Location = New System.Drawing.Point(130, 16)
         Me.SignalStatus.Name = "SignalStatus"
         Me.SignalStatus.Size = New System.Drawing.Size(104, 21)

@@ -482,6 +482,13 @@ Public Partial Class UnitBaseControl
         Dim ticktimerenb As Boolean = Me.m_TickTimer.Enabled
         Try
             Me.m_TickTimer.Enabled = False
+            ' The screen may refuse the request (e.g. a Rack/Shelf/Slot change not confirmed):
+            ' then nothing is sent, as when nothing is edited.
+            Dim cancelConfigure As Boolean = False, updatePhysLocation As Boolean = False
+            ConfigureValidate(cancelConfigure, updatePhysLocation)
+            If cancelConfigure Then
+                Exit Sub
+            End If
             ' The first pass only counts, so both arrays can be sized before the second pass fills
             ' them.
             Dim Edited As Integer = 0, cfgNum As Integer = 0

@@ -109,7 +109,7 @@ Partial Class VIDEO_I
         Me.VideoWantedEnabled.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoWantedEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoWantedEnabled.ForeColor = System.Drawing.Color.Black
-        Me.VideoWantedEnabled.FormatToType = valrevexLabel.FormatType.TrueFalseUpper
+        Me.VideoWantedEnabled.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.VideoWantedEnabled.Location = New System.Drawing.Point(96, 24)
         Me.VideoWantedEnabled.Name = "VideoWantedEnabled"
         Me.VideoWantedEnabled.Size = New System.Drawing.Size(85, 21)
@@ -127,7 +127,7 @@ Partial Class VIDEO_I
         Me.VideoForceEnabled.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoForceEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoForceEnabled.ForeColor = System.Drawing.Color.Black
-        Me.VideoForceEnabled.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.VideoForceEnabled.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoForceEnabled.ItemHeight = 13
         Me.VideoForceEnabled.Location = New System.Drawing.Point(184, 24)
         Me.VideoForceEnabled.MaxDropDownItems = 15
@@ -147,7 +147,7 @@ Partial Class VIDEO_I
         Me.VideoNowEnabled.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoNowEnabled.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoNowEnabled.ForeColor = System.Drawing.Color.Black
-        Me.VideoNowEnabled.FormatToType = valrevexLabel.FormatType.TrueFalseUpper
+        Me.VideoNowEnabled.FormatToType = valrevexLabel.FormatType.BoolTrueFalse
         Me.VideoNowEnabled.Location = New System.Drawing.Point(272, 24)
         Me.VideoNowEnabled.Name = "VideoNowEnabled"
         Me.VideoNowEnabled.Size = New System.Drawing.Size(85, 21)
@@ -165,7 +165,7 @@ Partial Class VIDEO_I
         Me.BitRateWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BitRateWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateWanted.ForeColor = System.Drawing.Color.Black
-        Me.BitRateWanted.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.BitRateWanted.FormatToType = valrevexLabel.FormatType.None
         Me.BitRateWanted.Location = New System.Drawing.Point(96, 46)
         Me.BitRateWanted.Name = "BitRateWanted"
         Me.BitRateWanted.Size = New System.Drawing.Size(85, 21)
@@ -182,7 +182,7 @@ Partial Class VIDEO_I
         Me.BitRateForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BitRateForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateForce.ForeColor = System.Drawing.Color.Black
-        Me.BitRateForce.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.BitRateForce.FormatToType = valrevexComboBox.FormatType.None
         Me.BitRateForce.ItemHeight = 13
         Me.BitRateForce.Location = New System.Drawing.Point(184, 46)
         Me.BitRateForce.MaxDropDownItems = 15
@@ -203,7 +203,7 @@ Partial Class VIDEO_I
         Me.BitRateNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BitRateNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateNow.ForeColor = System.Drawing.Color.Black
-        Me.BitRateNow.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.BitRateNow.FormatToType = valrevexLabel.FormatType.None
         Me.BitRateNow.Location = New System.Drawing.Point(272, 46)
         Me.BitRateNow.Name = "BitRateNow"
         Me.BitRateNow.Size = New System.Drawing.Size(85, 21)
@@ -220,7 +220,7 @@ Partial Class VIDEO_I
         Me.FrameRateWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrameRateWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameRateWanted.ForeColor = System.Drawing.Color.Black
-        Me.FrameRateWanted.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FrameRateWanted.FormatToType = valrevexLabel.FormatType.None
         Me.FrameRateWanted.Location = New System.Drawing.Point(96, 68)
         Me.FrameRateWanted.Name = "FrameRateWanted"
         Me.FrameRateWanted.Size = New System.Drawing.Size(85, 21)
@@ -237,7 +237,7 @@ Partial Class VIDEO_I
         Me.FrameRateForceNTSC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameRateForceNTSC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameRateForceNTSC.ForeColor = System.Drawing.Color.Black
-        Me.FrameRateForceNTSC.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.FrameRateForceNTSC.FormatToType = valrevexComboBox.FormatType.None
         Me.FrameRateForceNTSC.ItemHeight = 13
         Me.FrameRateForceNTSC.Location = New System.Drawing.Point(184, 68)
         Me.FrameRateForceNTSC.MaxDropDownItems = 15
@@ -259,7 +259,7 @@ Partial Class VIDEO_I
         Me.FrameRateForcePAL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameRateForcePAL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameRateForcePAL.ForeColor = System.Drawing.Color.Black
-        Me.FrameRateForcePAL.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.FrameRateForcePAL.FormatToType = valrevexComboBox.FormatType.None
         Me.FrameRateForcePAL.ItemHeight = 13
         Me.FrameRateForcePAL.Location = New System.Drawing.Point(184, 68)
         Me.FrameRateForcePAL.MaxDropDownItems = 15
@@ -281,7 +281,7 @@ Partial Class VIDEO_I
         Me.FrameRateNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrameRateNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameRateNow.ForeColor = System.Drawing.Color.Black
-        Me.FrameRateNow.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.FrameRateNow.FormatToType = valrevexLabel.FormatType.None
         Me.FrameRateNow.Location = New System.Drawing.Point(272, 68)
         Me.FrameRateNow.Name = "FrameRateNow"
         Me.FrameRateNow.Size = New System.Drawing.Size(85, 21)
@@ -298,7 +298,7 @@ Partial Class VIDEO_I
         Me.InterlacedWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterlacedWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterlacedWanted.ForeColor = System.Drawing.Color.Black
-        Me.InterlacedWanted.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.InterlacedWanted.FormatToType = valrevexLabel.FormatType.None
         Me.InterlacedWanted.Location = New System.Drawing.Point(96, 90)
         Me.InterlacedWanted.Name = "InterlacedWanted"
         Me.InterlacedWanted.Size = New System.Drawing.Size(85, 21)
@@ -315,7 +315,7 @@ Partial Class VIDEO_I
         Me.InterlacedForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterlacedForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterlacedForce.ForeColor = System.Drawing.Color.Black
-        Me.InterlacedForce.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.InterlacedForce.FormatToType = valrevexComboBox.FormatType.None
         Me.InterlacedForce.ItemHeight = 13
         Me.InterlacedForce.Location = New System.Drawing.Point(184, 90)
         Me.InterlacedForce.MaxDropDownItems = 15
@@ -336,7 +336,7 @@ Partial Class VIDEO_I
         Me.InterlacedNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterlacedNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterlacedNow.ForeColor = System.Drawing.Color.Black
-        Me.InterlacedNow.FormatToType = valrevexLabel.FormatType.Decimal
+        Me.InterlacedNow.FormatToType = valrevexLabel.FormatType.None
         Me.InterlacedNow.Location = New System.Drawing.Point(272, 90)
         Me.InterlacedNow.Name = "InterlacedNow"
         Me.InterlacedNow.Size = New System.Drawing.Size(85, 21)
@@ -634,7 +634,7 @@ Partial Class VIDEO_I
         Me.CC1Line.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CC1Line.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC1Line.ForeColor = System.Drawing.Color.Black
-        Me.CC1Line.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.CC1Line.FormatToType = valrevexComboBox.FormatType.None
         Me.CC1Line.ItemHeight = 13
         Me.CC1Line.Location = New System.Drawing.Point(59, 15)
         Me.CC1Line.MaxDropDownItems = 15
@@ -654,7 +654,7 @@ Partial Class VIDEO_I
         Me.CC1Left.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CC1Left.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC1Left.ForeColor = System.Drawing.Color.Black
-        Me.CC1Left.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.CC1Left.FormatToType = valrevexComboBox.FormatType.None
         Me.CC1Left.ItemHeight = 13
         Me.CC1Left.Location = New System.Drawing.Point(218, 15)
         Me.CC1Left.MaxDropDownItems = 15
@@ -744,7 +744,7 @@ Partial Class VIDEO_I
         Me.CC2Line.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CC2Line.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC2Line.ForeColor = System.Drawing.Color.Black
-        Me.CC2Line.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.CC2Line.FormatToType = valrevexComboBox.FormatType.None
         Me.CC2Line.ItemHeight = 13
         Me.CC2Line.Location = New System.Drawing.Point(59, 15)
         Me.CC2Line.MaxDropDownItems = 15
@@ -764,7 +764,7 @@ Partial Class VIDEO_I
         Me.CC2Left.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.CC2Left.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CC2Left.ForeColor = System.Drawing.Color.Black
-        Me.CC2Left.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.CC2Left.FormatToType = valrevexComboBox.FormatType.None
         Me.CC2Left.ItemHeight = 13
         Me.CC2Left.Location = New System.Drawing.Point(218, 15)
         Me.CC2Left.MaxDropDownItems = 15

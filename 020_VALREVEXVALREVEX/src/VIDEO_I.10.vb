@@ -21,7 +21,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB2.FormatToType = valrevexLabel.FormatType.Text
+        Me.EchoVportSB2.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSB2.Location = New System.Drawing.Point(229, 264)
         Me.EchoVportSB2.Name = "EchoVportSB2"
         Me.EchoVportSB2.Size = New System.Drawing.Size(47, 21)
@@ -39,7 +39,7 @@ Partial Public Class VIDEO_I
         Me.AgeSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB2.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB2.FormatToType = valrevexLabel.FormatType.Text
+        Me.AgeSB2.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSB2.Location = New System.Drawing.Point(180, 286)
         Me.AgeSB2.Name = "AgeSB2"
         Me.AgeSB2.Size = New System.Drawing.Size(96, 21)
@@ -57,7 +57,7 @@ Partial Public Class VIDEO_I
         Me.PeriodSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB2.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB2.FormatToType = valrevexLabel.FormatType.Text
+        Me.PeriodSB2.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSB2.Location = New System.Drawing.Point(180, 308)
         Me.PeriodSB2.Name = "PeriodSB2"
         Me.PeriodSB2.Size = New System.Drawing.Size(96, 21)
@@ -75,7 +75,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB3.FormatToType = valrevexLabel.FormatType.Text
+        Me.EchoVnaSB3.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVnaSB3.Location = New System.Drawing.Point(280, 264)
         Me.EchoVnaSB3.Name = "EchoVnaSB3"
         Me.EchoVnaSB3.Size = New System.Drawing.Size(47, 21)
@@ -93,7 +93,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB3.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB3.FormatToType = valrevexLabel.FormatType.Text
+        Me.EchoVportSB3.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSB3.Location = New System.Drawing.Point(329, 264)
         Me.EchoVportSB3.Name = "EchoVportSB3"
         Me.EchoVportSB3.Size = New System.Drawing.Size(47, 21)
@@ -111,7 +111,7 @@ Partial Public Class VIDEO_I
         Me.AgeSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB3.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB3.FormatToType = valrevexLabel.FormatType.Text
+        Me.AgeSB3.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSB3.Location = New System.Drawing.Point(280, 286)
         Me.AgeSB3.Name = "AgeSB3"
         Me.AgeSB3.Size = New System.Drawing.Size(96, 21)
@@ -129,7 +129,7 @@ Partial Public Class VIDEO_I
         Me.PeriodSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB3.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB3.FormatToType = valrevexLabel.FormatType.Text
+        Me.PeriodSB3.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSB3.Location = New System.Drawing.Point(280, 308)
         Me.PeriodSB3.Name = "PeriodSB3"
         Me.PeriodSB3.Size = New System.Drawing.Size(96, 21)
@@ -147,7 +147,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSB4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSB4.FormatToType = valrevexLabel.FormatType.Text
+        Me.EchoVnaSB4.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVnaSB4.Location = New System.Drawing.Point(380, 264)
         Me.EchoVnaSB4.Name = "EchoVnaSB4"
         Me.EchoVnaSB4.Size = New System.Drawing.Size(47, 21)
@@ -165,7 +165,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSB4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSB4.FormatToType = valrevexLabel.FormatType.Text
+        Me.EchoVportSB4.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSB4.Location = New System.Drawing.Point(429, 264)
         Me.EchoVportSB4.Name = "EchoVportSB4"
         Me.EchoVportSB4.Size = New System.Drawing.Size(47, 21)
@@ -183,7 +183,7 @@ Partial Public Class VIDEO_I
         Me.AgeSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSB4.ForeColor = System.Drawing.Color.Black
-        Me.AgeSB4.FormatToType = valrevexLabel.FormatType.Text
+        Me.AgeSB4.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSB4.Location = New System.Drawing.Point(380, 286)
         Me.AgeSB4.Name = "AgeSB4"
         Me.AgeSB4.Size = New System.Drawing.Size(96, 21)
@@ -201,7 +201,7 @@ Partial Public Class VIDEO_I
         Me.PeriodSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSB4.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSB4.FormatToType = valrevexLabel.FormatType.Text
+        Me.PeriodSB4.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSB4.Location = New System.Drawing.Point(380, 308)
         Me.PeriodSB4.Name = "PeriodSB4"
         Me.PeriodSB4.Size = New System.Drawing.Size(96, 21)
@@ -630,7 +630,7 @@ Partial Public Class VIDEO_I
         Me.XTimeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XTimeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XTimeSB1.ForeColor = System.Drawing.Color.Black
-        Me.XTimeSB1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.XTimeSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.XTimeSB1.ItemHeight = 13
         Me.XTimeSB1.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB1.MaxDropDownItems = 15
@@ -733,7 +733,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeCIOSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeCIOSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeCIOSB1.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeCIOSB1.FormatToType = valrevexLabel.FormatType.Text
+        Me.InterfaceTypeCIOSB1.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeCIOSB1.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB1.Name = "InterfaceTypeCIOSB1"
         Me.InterfaceTypeCIOSB1.Size = New System.Drawing.Size(100, 21)
@@ -807,7 +807,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput1.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput1.FormatToType = valrevexLabel.FormatType.Text
+        Me.CurrentInput1.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput1.Location = New System.Drawing.Point(96, 32)
         Me.CurrentInput1.Name = "CurrentInput1"
         Me.CurrentInput1.Size = New System.Drawing.Size(85, 21)
@@ -824,6 +824,6 @@ Partial Public Class VIDEO_I
         Me.CurrentInput2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput2.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput2.FormatToType = valrevexLabel.FormatType.Text
+        Me.CurrentInput2.FormatToType = valrevexLabel.FormatType.None
     End Sub
 End Class

@@ -152,7 +152,7 @@ Partial Public Class VIDEO_I
 		FarVportVnaSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		FarVportVnaSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		FarVportVnaSB1.ForeColor = System.Drawing.Color.Black
-		FarVportVnaSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		FarVportVnaSB1.FormatToType = valrevexComboBox.FormatType.None
 		FarVportVnaSB1.ItemHeight = 13
 		FarVportVnaSB1.Location = New System.Drawing.Point(144, 23)
 		FarVportVnaSB1.MaxDropDownItems = 15
@@ -189,7 +189,7 @@ Partial Public Class VIDEO_I
 		FarVportBrdcSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		FarVportBrdcSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		FarVportBrdcSB1.ForeColor = System.Drawing.Color.Black
-		FarVportBrdcSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		FarVportBrdcSB1.FormatToType = valrevexComboBox.FormatType.None
 		FarVportBrdcSB1.ItemHeight = 13
 		FarVportBrdcSB1.Location = New System.Drawing.Point(144, 67)
 		FarVportBrdcSB1.MaxDropDownItems = 15
@@ -248,7 +248,7 @@ Partial Public Class VIDEO_I
 		InterfaceTypeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		InterfaceTypeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		InterfaceTypeSB1.ForeColor = System.Drawing.Color.Black
-		InterfaceTypeSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		InterfaceTypeSB1.FormatToType = valrevexComboBox.FormatType.None
 		InterfaceTypeSB1.ItemHeight = 13
 		InterfaceTypeSB1.Location = New System.Drawing.Point(109, 16)
 		InterfaceTypeSB1.MaxDropDownItems = 15
@@ -265,7 +265,7 @@ Partial Public Class VIDEO_I
 		AddressModeSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		AddressModeSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		AddressModeSB1.ForeColor = System.Drawing.Color.Black
-		AddressModeSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		AddressModeSB1.FormatToType = valrevexComboBox.FormatType.None
 		AddressModeSB1.ItemHeight = 13
 		AddressModeSB1.Location = New System.Drawing.Point(109, 44)
 		AddressModeSB1.MaxDropDownItems = 15
@@ -284,7 +284,7 @@ Partial Public Class VIDEO_I
 		AddressModeCinSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		AddressModeCinSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		AddressModeCinSB1.ForeColor = System.Drawing.Color.Black
-		AddressModeCinSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		AddressModeCinSB1.FormatToType = valrevexComboBox.FormatType.None
 		AddressModeCinSB1.ItemHeight = 13
 		AddressModeCinSB1.Location = New System.Drawing.Point(109, 44)
 		AddressModeCinSB1.MaxDropDownItems = 15
@@ -303,7 +303,7 @@ Partial Public Class VIDEO_I
 		AddressModeCoutSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		AddressModeCoutSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		AddressModeCoutSB1.ForeColor = System.Drawing.Color.Black
-		AddressModeCoutSB1.FormatToType = valrevexComboBox.FormatType.Decimal_
+		AddressModeCoutSB1.FormatToType = valrevexComboBox.FormatType.None
 		AddressModeCoutSB1.ItemHeight = 13
 		AddressModeCoutSB1.Location = New System.Drawing.Point(109, 44)
 		AddressModeCoutSB1.MaxDropDownItems = 15
@@ -543,7 +543,7 @@ Partial Public Class VIDEO_I
 		FarVportVnaSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		FarVportVnaSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		FarVportVnaSB2.ForeColor = System.Drawing.Color.Black
-		FarVportVnaSB2.FormatToType = valrevexComboBox.FormatType.Decimal_
+		FarVportVnaSB2.FormatToType = valrevexComboBox.FormatType.None
 		FarVportVnaSB2.ItemHeight = 13
 		FarVportVnaSB2.Location = New System.Drawing.Point(144, 23)
 		FarVportVnaSB2.MaxDropDownItems = 15
@@ -580,7 +580,7 @@ Partial Public Class VIDEO_I
 		FarVportBrdcSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		FarVportBrdcSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		FarVportBrdcSB2.ForeColor = System.Drawing.Color.Black
-		FarVportBrdcSB2.FormatToType = valrevexComboBox.FormatType.Decimal_
+		FarVportBrdcSB2.FormatToType = valrevexComboBox.FormatType.None
 		FarVportBrdcSB2.ItemHeight = 13
 		FarVportBrdcSB2.Location = New System.Drawing.Point(144, 67)
 		FarVportBrdcSB2.MaxDropDownItems = 15

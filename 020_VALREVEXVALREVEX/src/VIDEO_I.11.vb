@@ -24,7 +24,7 @@ Partial Public Class VIDEO_I
         CurrentOutput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentOutput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentOutput9.ForeColor = System.Drawing.Color.Black
-        CurrentOutput9.FormatToType = valrevexLabel.FormatType.Hex
+        CurrentOutput9.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.CurrentOutput9.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput9.Name = "CurrentOutput9"
         Me.CurrentOutput9.Size = New System.Drawing.Size(85, 21)
@@ -52,7 +52,7 @@ Partial Public Class VIDEO_I
         CurrentInput12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput12.ForeColor = System.Drawing.Color.Black
-        CurrentInput12.FormatToType = valrevexLabel.FormatType.Hex
+        CurrentInput12.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.CurrentInput12.Location = New System.Drawing.Point(360, 32)
         Me.CurrentInput12.Name = "CurrentInput12"
         Me.CurrentInput12.Size = New System.Drawing.Size(85, 21)
@@ -80,7 +80,7 @@ Partial Public Class VIDEO_I
         CurrentInput11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput11.ForeColor = System.Drawing.Color.Black
-        CurrentInput11.FormatToType = valrevexLabel.FormatType.Hex
+        CurrentInput11.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.CurrentInput11.Location = New System.Drawing.Point(272, 32)
         Me.CurrentInput11.Name = "CurrentInput11"
         Me.CurrentInput11.Size = New System.Drawing.Size(85, 21)
@@ -108,7 +108,7 @@ Partial Public Class VIDEO_I
         CurrentInput10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput10.ForeColor = System.Drawing.Color.Black
-        CurrentInput10.FormatToType = valrevexLabel.FormatType.Hex
+        CurrentInput10.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.CurrentInput10.Location = New System.Drawing.Point(184, 32)
         Me.CurrentInput10.Name = "CurrentInput10"
         Me.CurrentInput10.Size = New System.Drawing.Size(85, 21)
@@ -146,7 +146,7 @@ Partial Public Class VIDEO_I
         CurrentInput9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         CurrentInput9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         CurrentInput9.ForeColor = System.Drawing.Color.Black
-        CurrentInput9.FormatToType = valrevexLabel.FormatType.Hex
+        CurrentInput9.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.CurrentInput9.Location = New System.Drawing.Point(96, 32)
         Me.CurrentInput9.Name = "CurrentInput9"
         Me.CurrentInput9.Size = New System.Drawing.Size(85, 21)
@@ -201,7 +201,7 @@ Partial Public Class VIDEO_I
         ForceOutCct4SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct4SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct4SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct4SB3.FormatToType = valrevexComboBox.FormatType.Hex
+        ForceOutCct4SB3.FormatToType = valrevexComboBox.FormatType.None
         ForceOutCct4SB3.ItemHeight = 13
         Me.ForceOutCct4SB3.Location = New System.Drawing.Point(360, 98)
         Me.ForceOutCct4SB3.MaxDropDownItems = 15
@@ -222,7 +222,7 @@ Partial Public Class VIDEO_I
         ForceOutCct2SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct2SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct2SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct2SB3.FormatToType = valrevexComboBox.FormatType.Hex
+        ForceOutCct2SB3.FormatToType = valrevexComboBox.FormatType.None
         ForceOutCct2SB3.ItemHeight = 13
         Me.ForceOutCct2SB3.Location = New System.Drawing.Point(184, 98)
         Me.ForceOutCct2SB3.MaxDropDownItems = 15
@@ -243,7 +243,7 @@ Partial Public Class VIDEO_I
         ForceOutCct1SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct1SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct1SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct1SB3.FormatToType = valrevexComboBox.FormatType.Hex
+        ForceOutCct1SB3.FormatToType = valrevexComboBox.FormatType.None
         ForceOutCct1SB3.ItemHeight = 13
         Me.ForceOutCct1SB3.Location = New System.Drawing.Point(96, 98)
         Me.ForceOutCct1SB3.MaxDropDownItems = 15
@@ -276,7 +276,7 @@ Partial Public Class VIDEO_I
         ForceInCct3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceInCct3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceInCct3SB3.ForeColor = System.Drawing.Color.Black
-        ForceInCct3SB3.FormatToType = valrevexComboBox.FormatType.Hex
+        ForceInCct3SB3.FormatToType = valrevexComboBox.FormatType.None
         ForceInCct3SB3.ItemHeight = 13
         Me.ForceInCct3SB3.Location = New System.Drawing.Point(272, 98)
         Me.ForceInCct3SB3.MaxDropDownItems = 15
@@ -297,7 +297,7 @@ Partial Public Class VIDEO_I
         ForceOutCct3SB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         ForceOutCct3SB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ForceOutCct3SB3.ForeColor = System.Drawing.Color.Black
-        ForceOutCct3SB3.FormatToType = valrevexComboBox.FormatType.Hex
+        ForceOutCct3SB3.FormatToType = valrevexComboBox.FormatType.None
         ForceOutCct3SB3.ItemHeight = 13
         Me.ForceOutCct3SB3.Location = New System.Drawing.Point(272, 98)
         Me.ForceOutCct3SB3.MaxDropDownItems = 15
@@ -329,7 +329,7 @@ Partial Public Class VIDEO_I
         InterfaceTypeCIOSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         InterfaceTypeCIOSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         InterfaceTypeCIOSB3.ForeColor = System.Drawing.Color.Black
-        InterfaceTypeCIOSB3.FormatToType = valrevexLabel.FormatType.Hex
+        InterfaceTypeCIOSB3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.InterfaceTypeCIOSB3.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB3.Name = "InterfaceTypeCIOSB3"
         Me.InterfaceTypeCIOSB3.Size = New System.Drawing.Size(100, 21)
@@ -382,7 +382,7 @@ Partial Public Class VIDEO_I
         EchoVnaSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVnaSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVnaSBCio3.ForeColor = System.Drawing.Color.Black
-        EchoVnaSBCio3.FormatToType = valrevexLabel.FormatType.Hex
+        EchoVnaSBCio3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.EchoVnaSBCio3.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio3.Name = "EchoVnaSBCio3"
         Me.EchoVnaSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -413,7 +413,7 @@ Partial Public Class VIDEO_I
         EchoVportSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         EchoVportSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         EchoVportSBCio3.ForeColor = System.Drawing.Color.Black
-        EchoVportSBCio3.FormatToType = valrevexLabel.FormatType.Hex
+        EchoVportSBCio3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.EchoVportSBCio3.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio3.Name = "EchoVportSBCio3"
         Me.EchoVportSBCio3.Size = New System.Drawing.Size(48, 21)
@@ -444,7 +444,7 @@ Partial Public Class VIDEO_I
         AgeSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         AgeSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         AgeSBCio3.ForeColor = System.Drawing.Color.Black
-        AgeSBCio3.FormatToType = valrevexLabel.FormatType.Hex
+        AgeSBCio3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.AgeSBCio3.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio3.Name = "AgeSBCio3"
         Me.AgeSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -462,7 +462,7 @@ Partial Public Class VIDEO_I
         PeriodSBCio3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         PeriodSBCio3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         PeriodSBCio3.ForeColor = System.Drawing.Color.Black
-        PeriodSBCio3.FormatToType = valrevexLabel.FormatType.Hex
+        PeriodSBCio3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.PeriodSBCio3.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio3.Name = "PeriodSBCio3"
         Me.PeriodSBCio3.Size = New System.Drawing.Size(100, 21)
@@ -493,7 +493,7 @@ Partial Public Class VIDEO_I
         LosDelaySB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         LosDelaySB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LosDelaySB3.ForeColor = System.Drawing.Color.Black
-        LosDelaySB3.FormatToType = valrevexComboBox.FormatType.Hex
+        LosDelaySB3.FormatToType = valrevexComboBox.FormatType.None
         LosDelaySB3.ItemHeight = 13
         Me.LosDelaySB3.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB3.MaxDropDownItems = 15
@@ -527,7 +527,7 @@ Partial Public Class VIDEO_I
         LOSAlertSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LOSAlertSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LOSAlertSB3.ForeColor = System.Drawing.Color.Black
-        LOSAlertSB3.FormatToType = valrevexLabel.FormatType.Hex
+        LOSAlertSB3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.LOSAlertSB3.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB3.Name = "LOSAlertSB3"
         Me.LOSAlertSB3.Size = New System.Drawing.Size(100, 21)
@@ -679,7 +679,7 @@ Partial Public Class VIDEO_I
         XTimeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         XTimeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         XTimeSB4.ForeColor = System.Drawing.Color.Black
-        XTimeSB4.FormatToType = valrevexComboBox.FormatType.Hex
+        XTimeSB4.FormatToType = valrevexComboBox.FormatType.None
         XTimeSB4.ItemHeight = 13
         Me.XTimeSB4.Location = New System.Drawing.Point(112, 19)
         Me.XTimeSB4.MaxDropDownItems = 15
@@ -822,7 +822,7 @@ Partial Public Class VIDEO_I
         LOSState4SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         LOSState4SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LOSState4SB4.ForeColor = System.Drawing.Color.Black
-        LOSState4SB4.FormatToType = valrevexComboBox.FormatType.Hex
+        LOSState4SB4.FormatToType = valrevexComboBox.FormatType.None
         LOSState4SB4.ItemHeight = 13
         Me.LOSState4SB4.Location = New System.Drawing.Point(88, 19)
         Me.LOSState4SB4.MaxDropDownItems = 15

@@ -47,7 +47,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB2.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.InterfaceTypeSB2.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB2.ItemHeight = 13
         Me.InterfaceTypeSB2.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB2.MaxDropDownItems = 15
@@ -68,7 +68,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB2.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeSB2.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB2.ItemHeight = 13
         Me.AddressModeSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB2.MaxDropDownItems = 15
@@ -90,7 +90,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCinSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB2.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeCinSB2.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB2.ItemHeight = 13
         Me.AddressModeCinSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB2.MaxDropDownItems = 15
@@ -112,7 +112,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCoutSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB2.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeCoutSB2.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB2.ItemHeight = 13
         Me.AddressModeCoutSB2.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB2.MaxDropDownItems = 15
@@ -407,7 +407,7 @@ Partial Public Class VIDEO_I
         Me.FarVportVnaSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB3.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.FarVportVnaSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaSB3.ItemHeight = 13
         Me.FarVportVnaSB3.Location = New System.Drawing.Point(144, 23)
         Me.FarVportVnaSB3.MaxDropDownItems = 15
@@ -450,7 +450,7 @@ Partial Public Class VIDEO_I
         Me.FarVportBrdcSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB3.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.FarVportBrdcSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB3.ItemHeight = 13
         Me.FarVportBrdcSB3.Location = New System.Drawing.Point(144, 67)
         Me.FarVportBrdcSB3.MaxDropDownItems = 15
@@ -524,7 +524,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB3.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.InterfaceTypeSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB3.ItemHeight = 13
         Me.InterfaceTypeSB3.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB3.MaxDropDownItems = 15
@@ -545,7 +545,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB3.ItemHeight = 13
         Me.AddressModeSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB3.MaxDropDownItems = 15
@@ -567,7 +567,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCinSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeCinSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB3.ItemHeight = 13
         Me.AddressModeCinSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB3.MaxDropDownItems = 15
@@ -589,7 +589,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCoutSB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB3.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB3.FormatToType = ValrevexControls.ValrevexControl.valrevexComboBox.FormatType.ConvertToHex
+        Me.AddressModeCoutSB3.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB3.ItemHeight = 13
         Me.AddressModeCoutSB3.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB3.MaxDropDownItems = 15

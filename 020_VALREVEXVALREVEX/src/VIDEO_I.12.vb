@@ -9,7 +9,7 @@ Partial Public Class VIDEO_I
         '
         Me.LOSState4SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState4SB4.ForeColor = System.Drawing.Color.Black
-        Me.LOSState4SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LOSState4SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState4SB4.ItemHeight = 13
         Me.LOSState4SB4.Location = New System.Drawing.Point(360, 120)
         Me.LOSState4SB4.MaxDropDownItems = 15
@@ -31,7 +31,7 @@ Partial Public Class VIDEO_I
         Me.LOSState3SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState3SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState3SB4.ForeColor = System.Drawing.Color.Black
-        Me.LOSState3SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LOSState3SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState3SB4.ItemHeight = 13
         Me.LOSState3SB4.Location = New System.Drawing.Point(272, 120)
         Me.LOSState3SB4.MaxDropDownItems = 15
@@ -53,7 +53,7 @@ Partial Public Class VIDEO_I
         Me.LOSState2SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState2SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState2SB4.ForeColor = System.Drawing.Color.Black
-        Me.LOSState2SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LOSState2SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState2SB4.ItemHeight = 13
         Me.LOSState2SB4.Location = New System.Drawing.Point(184, 120)
         Me.LOSState2SB4.MaxDropDownItems = 15
@@ -75,7 +75,7 @@ Partial Public Class VIDEO_I
         Me.LOSState1SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState1SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState1SB4.ForeColor = System.Drawing.Color.Black
-        Me.LOSState1SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.LOSState1SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState1SB4.ItemHeight = 13
         Me.LOSState1SB4.Location = New System.Drawing.Point(96, 120)
         Me.LOSState1SB4.MaxDropDownItems = 15
@@ -110,7 +110,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct16.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct16.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AlarmCct16.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct16.ItemHeight = 13
         Me.AlarmCct16.Location = New System.Drawing.Point(360, 76)
         Me.AlarmCct16.MaxDropDownItems = 15
@@ -131,7 +131,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct15.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct15.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AlarmCct15.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct15.ItemHeight = 13
         Me.AlarmCct15.Location = New System.Drawing.Point(272, 76)
         Me.AlarmCct15.MaxDropDownItems = 15
@@ -152,7 +152,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct14.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct14.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AlarmCct14.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct14.ItemHeight = 13
         Me.AlarmCct14.Location = New System.Drawing.Point(184, 76)
         Me.AlarmCct14.MaxDropDownItems = 15
@@ -173,7 +173,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct13.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct13.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AlarmCct13.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct13.ItemHeight = 13
         Me.AlarmCct13.Location = New System.Drawing.Point(96, 76)
         Me.AlarmCct13.MaxDropDownItems = 15
@@ -194,7 +194,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct2SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct2SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct2SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct2SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceInCct2SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct2SB4.ItemHeight = 13
         Me.ForceInCct2SB4.Location = New System.Drawing.Point(184, 98)
         Me.ForceInCct2SB4.MaxDropDownItems = 15
@@ -215,7 +215,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct1SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceInCct1SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct1SB4.ItemHeight = 13
         Me.ForceInCct1SB4.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB4.MaxDropDownItems = 15
@@ -236,7 +236,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput16.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput16.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput16.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput16.Location = New System.Drawing.Point(360, 54)
         Me.CurrentOutput16.Name = "CurrentOutput16"
         Me.CurrentOutput16.Size = New System.Drawing.Size(85, 21)
@@ -254,7 +254,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput15.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput15.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput15.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput15.Location = New System.Drawing.Point(272, 54)
         Me.CurrentOutput15.Name = "CurrentOutput15"
         Me.CurrentOutput15.Size = New System.Drawing.Size(85, 21)
@@ -272,7 +272,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput14.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput14.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput14.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput14.Location = New System.Drawing.Point(184, 54)
         Me.CurrentOutput14.Name = "CurrentOutput14"
         Me.CurrentOutput14.Size = New System.Drawing.Size(85, 21)
@@ -290,7 +290,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput13.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput13.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput13.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput13.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput13.Name = "CurrentOutput13"
         Me.CurrentOutput13.Size = New System.Drawing.Size(85, 21)
@@ -318,7 +318,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput16.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput16.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput16.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput16.Location = New System.Drawing.Point(360, 32)
         Me.CurrentInput16.Name = "CurrentInput16"
         Me.CurrentInput16.Size = New System.Drawing.Size(85, 21)
@@ -346,7 +346,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput15.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput15.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput15.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput15.Location = New System.Drawing.Point(272, 32)
         Me.CurrentInput15.Name = "CurrentInput15"
         Me.CurrentInput15.Size = New System.Drawing.Size(85, 21)
@@ -374,7 +374,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput14.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput14.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput14.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput14.Location = New System.Drawing.Point(184, 32)
         Me.CurrentInput14.Name = "CurrentInput14"
         Me.CurrentInput14.Size = New System.Drawing.Size(85, 21)
@@ -412,7 +412,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput13.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput13.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput13.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput13.Location = New System.Drawing.Point(96, 32)
         Me.CurrentInput13.Name = "CurrentInput13"
         Me.CurrentInput13.Size = New System.Drawing.Size(85, 21)
@@ -467,7 +467,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct2SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct2SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct2SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct2SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceOutCct2SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct2SB4.ItemHeight = 13
         Me.ForceOutCct2SB4.Location = New System.Drawing.Point(184, 98)
         Me.ForceOutCct2SB4.MaxDropDownItems = 15
@@ -488,7 +488,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct1SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct1SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct1SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct1SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceOutCct1SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct1SB4.ItemHeight = 13
         Me.ForceOutCct1SB4.Location = New System.Drawing.Point(96, 98)
         Me.ForceOutCct1SB4.MaxDropDownItems = 15
@@ -521,7 +521,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct3SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct3SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct3SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct3SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceInCct3SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct3SB4.ItemHeight = 13
         Me.ForceInCct3SB4.Location = New System.Drawing.Point(272, 98)
         Me.ForceInCct3SB4.MaxDropDownItems = 15
@@ -542,7 +542,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct4SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct4SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct4SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct4SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceInCct4SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct4SB4.ItemHeight = 13
         Me.ForceInCct4SB4.Location = New System.Drawing.Point(360, 98)
         Me.ForceInCct4SB4.MaxDropDownItems = 15
@@ -563,7 +563,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct4SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct4SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct4SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct4SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceOutCct4SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct4SB4.ItemHeight = 13
         Me.ForceOutCct4SB4.Location = New System.Drawing.Point(360, 98)
         Me.ForceOutCct4SB4.MaxDropDownItems = 15
@@ -584,7 +584,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct3SB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct3SB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct3SB4.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct3SB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.ForceOutCct3SB4.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct3SB4.ItemHeight = 13
         Me.ForceOutCct3SB4.Location = New System.Drawing.Point(272, 98)
         Me.ForceOutCct3SB4.MaxDropDownItems = 15
@@ -616,7 +616,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeCIOSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeCIOSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeCIOSB4.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeCIOSB4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.InterfaceTypeCIOSB4.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeCIOSB4.Location = New System.Drawing.Point(224, 11)
         Me.InterfaceTypeCIOSB4.Name = "InterfaceTypeCIOSB4"
         Me.InterfaceTypeCIOSB4.Size = New System.Drawing.Size(100, 21)
@@ -669,7 +669,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportSBCio4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSBCio4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSBCio4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSBCio4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.EchoVportSBCio4.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSBCio4.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio4.Name = "EchoVportSBCio4"
         Me.EchoVportSBCio4.Size = New System.Drawing.Size(48, 21)
@@ -687,7 +687,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaSBCio4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSBCio4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSBCio4.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSBCio4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.EchoVnaSBCio4.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVnaSBCio4.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio4.Name = "EchoVnaSBCio4"
         Me.EchoVnaSBCio4.Size = New System.Drawing.Size(48, 21)
@@ -731,7 +731,7 @@ Partial Public Class VIDEO_I
         Me.AgeSBCio4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSBCio4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSBCio4.ForeColor = System.Drawing.Color.Black
-        Me.AgeSBCio4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.AgeSBCio4.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSBCio4.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio4.Name = "AgeSBCio4"
         Me.AgeSBCio4.Size = New System.Drawing.Size(100, 21)
@@ -749,7 +749,7 @@ Partial Public Class VIDEO_I
         Me.PeriodSBCio4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSBCio4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSBCio4.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSBCio4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.PeriodSBCio4.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSBCio4.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio4.Name = "PeriodSBCio4"
         Me.PeriodSBCio4.Size = New System.Drawing.Size(100, 21)

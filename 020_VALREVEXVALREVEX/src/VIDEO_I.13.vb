@@ -164,7 +164,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub SignalFormatChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalFormatChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles Ntsc.CheckedChanged, Pal.CheckedChanged
         Try
             If (Unit Is Nothing) Then Exit Sub
             Call UpdateFrameRateCombos()   'Changes the combos from NTSC and PAL display options
@@ -182,7 +183,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub MotionMessagesEnabled_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MotionMessagesEnabled_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MotionMessagesEnabled.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             lblMotionMessageCount.Visible = MotionMessagesEnabled.Checked
@@ -192,7 +194,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub DestinationCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DestinationCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles rbVNA.CheckedChanged, rbBroadcast.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             MotionMessageVnaNum.valrevexDisableText = Not rbVNA.Checked
@@ -206,7 +209,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub VideoWantedEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VideoWantedEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles VideoWantedEnabled.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim disabled As Boolean = VideoWantedEnabled.Text <> "On"
@@ -218,7 +222,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub VideoForceEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VideoForceEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles VideoForceEnabled.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             ' Force modes compare the value tag, where 1 means forced. The Wanted and Now modes
@@ -237,7 +242,8 @@ Partial Public Class VIDEO_I
     ''' Visible is also False while any parent is hidden, so hiding the tab disables this combo too.
     ''' It is re-enabled from VideoForceEnabled when it shows again.
     ''' </summary>
-    Private Sub FrameRateForce_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FrameRateForce_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) _
+        Handles FrameRateForceNTSC.VisibleChanged, FrameRateForcePAL.VisibleChanged
         'This handles the change from one FrameRateForce to another when changing display format.
         Try
             If Unit Is Nothing Then Exit Sub
@@ -256,7 +262,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub VideoNowEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VideoNowEnabled_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles VideoNowEnabled.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim disabled As Boolean = VideoNowEnabled.Text <> "On"
@@ -272,7 +279,8 @@ Partial Public Class VIDEO_I
     ''' Set the backcolor tot red if the motion now is gretaer than or equal to the motion theshold
     '''  in other words motion alarm is triggered
     ''' </summary>
-    Private Sub MotionNow_ValueChanged(sender As Object, e As System.EventArgs)
+    Private Sub MotionNow_ValueChanged(sender As Object, e As System.EventArgs) _
+        Handles MotionNow.TextChanged
         Try
             If MyBase.Unit Is Nothing Then Exit Sub
 
@@ -299,7 +307,8 @@ Partial Public Class VIDEO_I
     End Sub
 
 
-    Private Sub MotionMessageVnaBrdc_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MotionMessageVnaBrdc_ValueChanged(sender As System.Object, e As System.EventArgs) _
+        Handles MotionMessageVnaBrdc.ValueChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -314,7 +323,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub LinePosition1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LinePosition1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles CC1Line.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -328,7 +338,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub LinePosition2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LinePosition2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles CC2Line.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -341,7 +352,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub CC1Left_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CC1Left_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles CC1Left.SelectedIndexChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -352,7 +364,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub CC2Left_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CC2Left_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles CC2Left.SelectedIndexChanged
         Try
             If Unit Is Nothing Then Exit Sub
 
@@ -597,7 +610,8 @@ Partial Public Class VIDEO_I
         End Select
     End Function
 
-    Private Sub BitRateForce_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub BitRateForce_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles BitRateForce.OnCbValueChanged
         'This code is similar to the Video_I version with the new combo box input 
         'and the output that of the VIDEO_U version
         'this function was created instead of using Select...Case statements to update comboboxes in successive routines.
@@ -646,7 +660,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub FrameRateForceNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub FrameRateForceNTSC_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles FrameRateForceNTSC.OnCbValueChanged, FrameRateForcePAL.OnCbValueChanged
         'Handles the NTSC and PAL versions of the frame rate combos
         'This code is similar to the Video_I version with the new combo box input and the output that of the VIDEO_U version
 
@@ -676,7 +691,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub InterlacedForce_OnCbValueChanged(ByVal cb As valrevexComboBox)
+    Private Sub InterlacedForce_OnCbValueChanged(ByVal cb As valrevexComboBox) _
+        Handles InterlacedForce.OnCbValueChanged
         'this version assumes the Video-U version and its 8575 PAL frame rates do not need to be taken into account
 
         Try
@@ -690,7 +706,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub AudioForce_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AudioForce_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles AudioForce.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             ' Tag 1 enables the forced audio settings. Any other tag disables all four.
@@ -704,7 +721,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub AddressModeChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles AddressModeMB1.TextChanged, AddressModeMB2.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
 

@@ -26,7 +26,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput3.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput3.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput3.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput3.Location = New System.Drawing.Point(272, 32)
         Me.CurrentInput3.Name = "CurrentInput3"
         Me.CurrentInput3.Size = New System.Drawing.Size(85, 21)
@@ -44,7 +44,7 @@ Partial Public Class VIDEO_I
         Me.CurrentInput4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentInput4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentInput4.ForeColor = System.Drawing.Color.Black
-        Me.CurrentInput4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentInput4.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentInput4.Location = New System.Drawing.Point(360, 32)
         Me.CurrentInput4.Name = "CurrentInput4"
         Me.CurrentInput4.Size = New System.Drawing.Size(85, 21)
@@ -62,7 +62,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput1.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput1.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput1.Location = New System.Drawing.Point(96, 54)
         Me.CurrentOutput1.Name = "CurrentOutput1"
         Me.CurrentOutput1.Size = New System.Drawing.Size(85, 21)
@@ -79,7 +79,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput2.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput2.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput2.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput2.Location = New System.Drawing.Point(184, 54)
         Me.CurrentOutput2.Name = "CurrentOutput2"
         Me.CurrentOutput2.Size = New System.Drawing.Size(85, 21)
@@ -96,7 +96,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput3.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput3.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput3.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput3.Location = New System.Drawing.Point(272, 54)
         Me.CurrentOutput3.Name = "CurrentOutput3"
         Me.CurrentOutput3.Size = New System.Drawing.Size(85, 21)
@@ -113,7 +113,7 @@ Partial Public Class VIDEO_I
         Me.CurrentOutput4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentOutput4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentOutput4.ForeColor = System.Drawing.Color.Black
-        Me.CurrentOutput4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.CurrentOutput4.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentOutput4.Location = New System.Drawing.Point(360, 54)
         Me.CurrentOutput4.Name = "CurrentOutput4"
         Me.CurrentOutput4.Size = New System.Drawing.Size(85, 21)
@@ -130,7 +130,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct1.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct1.FormatToType = valrevexComboBox.FormatType.String
+        Me.AlarmCct1.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct1.ItemHeight = 13
         Me.AlarmCct1.Location = New System.Drawing.Point(96, 76)
         Me.AlarmCct1.MaxDropDownItems = 15
@@ -150,7 +150,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct2.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct2.FormatToType = valrevexComboBox.FormatType.String
+        Me.AlarmCct2.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct2.ItemHeight = 13
         Me.AlarmCct2.Location = New System.Drawing.Point(184, 76)
         Me.AlarmCct2.MaxDropDownItems = 15
@@ -170,7 +170,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct3.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct3.FormatToType = valrevexComboBox.FormatType.String
+        Me.AlarmCct3.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct3.ItemHeight = 13
         Me.AlarmCct3.Location = New System.Drawing.Point(272, 76)
         Me.AlarmCct3.MaxDropDownItems = 15
@@ -190,7 +190,7 @@ Partial Public Class VIDEO_I
         Me.AlarmCct4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AlarmCct4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AlarmCct4.ForeColor = System.Drawing.Color.Black
-        Me.AlarmCct4.FormatToType = valrevexComboBox.FormatType.String
+        Me.AlarmCct4.FormatToType = valrevexComboBox.FormatType.None
         Me.AlarmCct4.ItemHeight = 13
         Me.AlarmCct4.Location = New System.Drawing.Point(360, 76)
         Me.AlarmCct4.MaxDropDownItems = 15
@@ -210,7 +210,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct1SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct1SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct1SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct1SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceInCct1SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct1SB1.ItemHeight = 13
         Me.ForceInCct1SB1.Location = New System.Drawing.Point(96, 98)
         Me.ForceInCct1SB1.MaxDropDownItems = 15
@@ -230,7 +230,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct2SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct2SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct2SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct2SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceInCct2SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct2SB1.ItemHeight = 13
         Me.ForceInCct2SB1.Location = New System.Drawing.Point(184, 98)
         Me.ForceInCct2SB1.MaxDropDownItems = 15
@@ -250,7 +250,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct4SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct4SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct4SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct4SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceInCct4SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct4SB1.ItemHeight = 13
         Me.ForceInCct4SB1.Location = New System.Drawing.Point(360, 98)
         Me.ForceInCct4SB1.MaxDropDownItems = 15
@@ -270,7 +270,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct1SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct1SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct1SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct1SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceOutCct1SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct1SB1.ItemHeight = 13
         Me.ForceOutCct1SB1.Location = New System.Drawing.Point(96, 98)
         Me.ForceOutCct1SB1.MaxDropDownItems = 15
@@ -290,7 +290,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct2SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct2SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct2SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct2SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceOutCct2SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct2SB1.ItemHeight = 13
         Me.ForceOutCct2SB1.Location = New System.Drawing.Point(184, 98)
         Me.ForceOutCct2SB1.MaxDropDownItems = 15
@@ -310,7 +310,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct4SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct4SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct4SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct4SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceOutCct4SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct4SB1.ItemHeight = 13
         Me.ForceOutCct4SB1.Location = New System.Drawing.Point(360, 98)
         Me.ForceOutCct4SB1.MaxDropDownItems = 15
@@ -330,7 +330,7 @@ Partial Public Class VIDEO_I
         Me.LOSState1SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState1SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState1SB1.ForeColor = System.Drawing.Color.Black
-        Me.LOSState1SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.LOSState1SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState1SB1.ItemHeight = 13
         Me.LOSState1SB1.Location = New System.Drawing.Point(96, 120)
         Me.LOSState1SB1.MaxDropDownItems = 15
@@ -351,7 +351,7 @@ Partial Public Class VIDEO_I
         Me.LOSState2SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState2SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState2SB1.ForeColor = System.Drawing.Color.Black
-        Me.LOSState2SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.LOSState2SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState2SB1.ItemHeight = 13
         Me.LOSState2SB1.Location = New System.Drawing.Point(184, 120)
         Me.LOSState2SB1.MaxDropDownItems = 15
@@ -372,7 +372,7 @@ Partial Public Class VIDEO_I
         Me.LOSState3SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState3SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState3SB1.ForeColor = System.Drawing.Color.Black
-        Me.LOSState3SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.LOSState3SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState3SB1.ItemHeight = 13
         Me.LOSState3SB1.Location = New System.Drawing.Point(272, 120)
         Me.LOSState3SB1.MaxDropDownItems = 15
@@ -393,7 +393,7 @@ Partial Public Class VIDEO_I
         Me.LOSState4SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LOSState4SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSState4SB1.ForeColor = System.Drawing.Color.Black
-        Me.LOSState4SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.LOSState4SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.LOSState4SB1.ItemHeight = 13
         Me.LOSState4SB1.Location = New System.Drawing.Point(360, 120)
         Me.LOSState4SB1.MaxDropDownItems = 15
@@ -525,7 +525,7 @@ Partial Public Class VIDEO_I
         Me.ForceInCct3SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceInCct3SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceInCct3SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceInCct3SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceInCct3SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceInCct3SB1.ItemHeight = 13
         Me.ForceInCct3SB1.Location = New System.Drawing.Point(272, 98)
         Me.ForceInCct3SB1.MaxDropDownItems = 15
@@ -545,7 +545,7 @@ Partial Public Class VIDEO_I
         Me.ForceOutCct3SB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceOutCct3SB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceOutCct3SB1.ForeColor = System.Drawing.Color.Black
-        Me.ForceOutCct3SB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.ForceOutCct3SB1.FormatToType = valrevexComboBox.FormatType.None
         Me.ForceOutCct3SB1.ItemHeight = 13
         Me.ForceOutCct3SB1.Location = New System.Drawing.Point(272, 98)
         Me.ForceOutCct3SB1.MaxDropDownItems = 15
@@ -587,7 +587,7 @@ Partial Public Class VIDEO_I
         Me.LosDelaySB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LosDelaySB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LosDelaySB1.ForeColor = System.Drawing.Color.Black
-        Me.LosDelaySB1.FormatToType = valrevexComboBox.FormatType.String
+        Me.LosDelaySB1.FormatToType = valrevexComboBox.FormatType.None
         Me.LosDelaySB1.ItemHeight = 13
         Me.LosDelaySB1.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB1.MaxDropDownItems = 15
@@ -607,7 +607,7 @@ Partial Public Class VIDEO_I
         Me.LOSAlertSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LOSAlertSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSAlertSB1.ForeColor = System.Drawing.Color.Black
-        Me.LOSAlertSB1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.LOSAlertSB1.FormatToType = valrevexLabel.FormatType.None
         Me.LOSAlertSB1.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB1.Name = "LOSAlertSB1"
         Me.LOSAlertSB1.Size = New System.Drawing.Size(100, 21)
@@ -636,7 +636,7 @@ Partial Public Class VIDEO_I
         Me.AgeSBCio1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeSBCio1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeSBCio1.ForeColor = System.Drawing.Color.Black
-        Me.AgeSBCio1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.AgeSBCio1.FormatToType = valrevexLabel.FormatType.None
         Me.AgeSBCio1.Location = New System.Drawing.Point(96, 39)
         Me.AgeSBCio1.Name = "AgeSBCio1"
         Me.AgeSBCio1.Size = New System.Drawing.Size(100, 21)
@@ -654,7 +654,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportSBCio1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportSBCio1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportSBCio1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportSBCio1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.EchoVportSBCio1.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVportSBCio1.Location = New System.Drawing.Point(148, 16)
         Me.EchoVportSBCio1.Name = "EchoVportSBCio1"
         Me.EchoVportSBCio1.Size = New System.Drawing.Size(48, 21)
@@ -672,7 +672,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaSBCio1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaSBCio1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaSBCio1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaSBCio1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.EchoVnaSBCio1.FormatToType = valrevexLabel.FormatType.None
         Me.EchoVnaSBCio1.Location = New System.Drawing.Point(96, 16)
         Me.EchoVnaSBCio1.Name = "EchoVnaSBCio1"
         Me.EchoVnaSBCio1.Size = New System.Drawing.Size(48, 21)
@@ -690,7 +690,7 @@ Partial Public Class VIDEO_I
         Me.PeriodSBCio1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodSBCio1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodSBCio1.ForeColor = System.Drawing.Color.Black
-        Me.PeriodSBCio1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.PeriodSBCio1.FormatToType = valrevexLabel.FormatType.None
         Me.PeriodSBCio1.Location = New System.Drawing.Point(96, 62)
         Me.PeriodSBCio1.Name = "PeriodSBCio1"
         Me.PeriodSBCio1.Size = New System.Drawing.Size(100, 21)

@@ -11,7 +11,8 @@ Partial Public Class VIDEO_I
     ''' Shared by the MB1 radio buttons. Index 5 selects the MB1 fields in AssignedModeChanged.
     ''' DesignMode is checked there rather than here.
     ''' </summary>
-    Private Sub AssignedModeTypeChangedMB1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedMB1(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaMB1.CheckedChanged, rbBroadcastMB1.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -27,7 +28,8 @@ Partial Public Class VIDEO_I
     ''' <summary>
     ''' Index 6 selects the MB2 fields.
     ''' </summary>
-    Private Sub AssignedModeTypeChangedMB2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedMB2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaMB2.CheckedChanged, rbBroadcastMB2.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -40,7 +42,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles AssignedModeTypeMB1.VisibleChanged, AssignedModeTypeMB2.VisibleChanged
         If (Me.DesignMode) Then Return
         'Update the Engines visible
 
@@ -77,7 +80,8 @@ Partial Public Class VIDEO_I
 
 #Region "Echo Format Visible Changed"
 
-    Private Sub grbEcho_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles grbEchoMB1.VisibleChanged, grbEchoMB2.VisibleChanged
         'Update the Engines visible
         If (Me.DesignMode) Then Return
         ' Any exception, including a sender that is not a GroupBox, ends the update silently.
@@ -106,7 +110,8 @@ Partial Public Class VIDEO_I
 
 #End Region
 
-    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedMB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicMB1.VisibleChanged, grbDynamicMB2.VisibleChanged
         'Update the Engines visible
         If (Me.DesignMode) Then Return
         Try
@@ -152,7 +157,8 @@ Partial Public Class VIDEO_I
     ''' Handles all four sub-board interface combos and routes them by name to that board's three
     ''' address-mode combos.
     ''' </summary>
-    Private Sub InterfaceTypeChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InterfaceTypeChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles InterfaceTypeSB1.TextChanged, InterfaceTypeSB2.TextChanged, InterfaceTypeSB3.TextChanged, InterfaceTypeSB4.TextChanged
 
         If (Me.DesignMode) Then Return
 
@@ -255,7 +261,8 @@ Partial Public Class VIDEO_I
     ''' The same body as AddressModeVisibleChanged. One runs when the text changes, the other when
     ''' visibility changes, so the group boxes follow whichever combo is current.
     ''' </summary>
-    Private Sub AddressModeChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.TextChanged, AddressModeCinSB1.TextChanged, AddressModeCoutSB1.TextChanged, AddressModeSB2.TextChanged, AddressModeCinSB2.TextChanged, AddressModeCoutSB2.TextChanged, AddressModeSB3.TextChanged, AddressModeCinSB3.TextChanged, AddressModeCoutSB3.TextChanged, AddressModeSB4.TextChanged, AddressModeCinSB4.TextChanged, AddressModeCoutSB4.TextChanged
         'The user can select 1 of 3 Modes:
         'Echo Format
         'Dynamic Format
@@ -295,7 +302,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub AddressModeVisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddressModeVisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles AddressModeSB1.VisibleChanged, AddressModeCinSB1.VisibleChanged, AddressModeCoutSB1.VisibleChanged, AddressModeSB2.VisibleChanged, AddressModeCinSB2.VisibleChanged, AddressModeCoutSB2.VisibleChanged, AddressModeSB3.VisibleChanged, AddressModeCinSB3.VisibleChanged, AddressModeCoutSB3.VisibleChanged, AddressModeSB4.VisibleChanged, AddressModeCinSB4.VisibleChanged, AddressModeCoutSB4.VisibleChanged
         'The user can select 1 of 3 Modes:
         'Echo Format
         'Dynamic Format
@@ -342,7 +350,8 @@ Partial Public Class VIDEO_I
     ''' <summary>
     ''' Indexes 1 to 4 here match the sub-board number in the handler name.
     ''' </summary>
-    Private Sub AssignedModeTypeChangedSB1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB1(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB1.CheckedChanged, rbBroadcastSB1.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -355,7 +364,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB2(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB2.CheckedChanged, rbBroadcastSB2.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -368,7 +378,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB3(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB3.CheckedChanged, rbBroadcastSB3.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -381,7 +392,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub AssignedModeTypeChangedSB4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeTypeChangedSB4(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles rbVnaSB4.CheckedChanged, rbBroadcastSB4.CheckedChanged
         'This Call needs to be put in each subframe
 
         Try
@@ -399,7 +411,8 @@ Partial Public Class VIDEO_I
     ''' The sub-board version of the main-board handler above. The index passed matches the board
     ''' number 1 to 4.
     ''' </summary>
-    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AssignedModeType_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles AssignedModeTypeSB1.VisibleChanged, AssignedModeTypeSB2.VisibleChanged, AssignedModeTypeSB3.VisibleChanged, AssignedModeTypeSB4.VisibleChanged
         If (Me.DesignMode) Then Return
         'Update the Engines visible
 
@@ -435,7 +448,8 @@ Partial Public Class VIDEO_I
     ''' <summary>
     ''' Sub-board echo groups, handled the same way as the main board ones.
     ''' </summary>
-    Private Sub grbEcho_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grbEcho_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles grbEchoSB1.VisibleChanged, grbEchoSB2.VisibleChanged, grbEchoSB3.VisibleChanged, grbEchoSB4.VisibleChanged
         If (Me.DesignMode) Then Return
         'Update the Engines visible
         Try
@@ -470,7 +484,8 @@ Partial Public Class VIDEO_I
     ''' <summary>
     ''' Sub-board dynamic groups. ESC1 and ESC2 are disabled while the group is hidden.
     ''' </summary>
-    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grbDynamic_VisibleChangedSB(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles grbDynamicSB1.VisibleChanged, grbDynamicSB2.VisibleChanged, grbDynamicSB3.VisibleChanged, grbDynamicSB4.VisibleChanged
         If (Me.DesignMode) Then Return
         'Update the Engines visible
         Try
@@ -579,7 +594,8 @@ Partial Public Class VIDEO_I
 
     End Sub
 
-    Private Sub FarVnaBrdcPortEnable(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FarVnaBrdcPortEnable(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles FarVnaMultMB1.ValueChanged, FarVnaMultMB2.ValueChanged, FarVnaMultSB1.ValueChanged, FarVnaMultSB2.ValueChanged, FarVnaMultSB3.ValueChanged, FarVnaMultSB4.ValueChanged
 
 
         Try
@@ -616,7 +632,8 @@ Partial Public Class VIDEO_I
     ''' Shared by all six echo enable checkboxes. The checkbox name picks the matching echo group
     ''' field.
     ''' </summary>
-    Private Sub GroupEnabledCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupEnabledCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles GroupEnabledMB1.CheckedChanged, GroupEnabledMB2.CheckedChanged, GroupEnabledSB1.CheckedChanged, GroupEnabledSB2.CheckedChanged, GroupEnabledSB3.CheckedChanged, GroupEnabledSB4.CheckedChanged
 
 
         Try

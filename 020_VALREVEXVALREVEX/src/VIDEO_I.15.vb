@@ -54,7 +54,8 @@ Partial Public Class VIDEO_I
     ''' Shows or hides the serial settings of the sub-board named by the sender. Any exception is
     ''' swallowed, so controls already set before a failure keep their new Visible value.
     ''' </summary>
-    Private Sub InterfaceTypeChangedDP(sender As Object, e As EventArgs)
+    Private Sub InterfaceTypeChangedDP(sender As Object, e As EventArgs) _
+        Handles InterfaceTypeDataSB1.TextChanged, InterfaceTypeDataSB2.TextChanged, InterfaceTypeDataSB3.TextChanged, InterfaceTypeDataSB4.TextChanged
         Try
             ' Nothing is changed until Unit is set.
             If Unit Is Nothing Then Exit Sub
@@ -139,7 +140,8 @@ Partial Public Class VIDEO_I
         Catch
         End Try
     End Sub
-    Private Sub ParityChanged(sender As Object, e As EventArgs)
+    Private Sub ParityChanged(sender As Object, e As EventArgs) _
+        Handles ParitySB1.TextChanged, ParitySB2.TextChanged, ParitySB3.TextChanged, ParitySB4.TextChanged, ParityMB1.TextChanged, ParityMB2.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim thisControl As valrevexComboBox = DirectCast(sender, valrevexComboBox)
@@ -169,7 +171,8 @@ Partial Public Class VIDEO_I
         Catch
         End Try
     End Sub
-    Private Sub DataOutChanged(sender As Object, e As EventArgs)
+    Private Sub DataOutChanged(sender As Object, e As EventArgs) _
+        Handles DataOutSB1.TextChanged, DataOutSB2.TextChanged, DataOutSB3.TextChanged, DataOutSB4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim thisControl As valrevexComboBox = DirectCast(sender, valrevexComboBox)
@@ -195,7 +198,8 @@ Partial Public Class VIDEO_I
     ''' Chooses which circuit, deglitch and packet-status groups a sub-board shows, based on its
     ''' interface type tag.
     ''' </summary>
-    Private Sub InterfaceTypeChangedCIO(sender As Object, e As EventArgs)
+    Private Sub InterfaceTypeChangedCIO(sender As Object, e As EventArgs) _
+        Handles InterfaceTypeCIOSB1.TextChanged, InterfaceTypeCIOSB2.TextChanged, InterfaceTypeCIOSB3.TextChanged, InterfaceTypeCIOSB4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim isEnabledGH As Boolean = False
@@ -327,7 +331,8 @@ Partial Public Class VIDEO_I
         End Try
     End Sub
 
-    Private Sub UpdatePeriodicCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub UpdatePeriodicCheckedChanged(sender As Object, e As EventArgs) _
+        Handles UpdatePeriodicSB1.CheckedChanged, UpdatePeriodicSB2.CheckedChanged, UpdatePeriodicSB3.CheckedChanged, UpdatePeriodicSB4.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim thisControl As valrevexCheckBox = DirectCast(sender, valrevexCheckBox)
@@ -391,7 +396,8 @@ Partial Public Class VIDEO_I
     ''' Relabels the radio buttons whenever a period group becomes visible. This covers XTime
     ''' changes that XTime_TextChanged skipped while the group was hidden.
     ''' </summary>
-    Private Sub grbUpdatePeriod_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub grbUpdatePeriod_VisibleChanged(sender As Object, e As EventArgs) _
+        Handles grbUpdatePeriodSB1.VisibleChanged, grbUpdatePeriodSB2.VisibleChanged, grbUpdatePeriodSB3.VisibleChanged, grbUpdatePeriodSB4.VisibleChanged
 
         Try
             If Unit Is Nothing Then Exit Sub

@@ -7,15 +7,16 @@ Partial Public Class VIDEO_I
         '
         'PeriodSBCio4
         '
-        Me.PeriodSBCio4.formatToType = valrevexNumericBox.FormatType.Integer
+        Me.PeriodSBCio4.formatToType = valrevexLabel.FormatType.None
         Me.PeriodSBCio4.Location = New System.Drawing.Point(144, 56)
-        Me.PeriodSBCio4.Maximum = CType(2000, Long)
-        Me.PeriodSBCio4.Minimum = CType(1, Long)
+        ' a valrevexLabel, as PeriodSBCio1-3, has no Maximum/Minimum/Value:
+        'Me.PeriodSBCio4.Maximum = CType(2000, Long)
+        'Me.PeriodSBCio4.Minimum = CType(1, Long)
         Me.PeriodSBCio4.Name = "PeriodSBCio4"
         Me.PeriodSBCio4.Size = New System.Drawing.Size(76, 21)
         Me.PeriodSBCio4.TabIndex = 69
         Me.PeriodSBCio4.Text = "50"
-        Me.PeriodSBCio4.Value = CType(1, Long)
+        'Me.PeriodSBCio4.Value = CType(1, Long)
         Me.PeriodSBCio4.valrevexDisableBackColor = False
         Me.PeriodSBCio4.valrevexDisableText = False
         Me.PeriodSBCio4.valrevexDpArrayIndex = 5
@@ -41,7 +42,7 @@ Partial Public Class VIDEO_I
         Me.LosDelaySB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LosDelaySB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LosDelaySB4.ForeColor = System.Drawing.Color.Black
-        Me.LosDelaySB4.FormatToType = valrevexComboBox.FormatType.[Integer]
+        Me.LosDelaySB4.FormatToType = valrevexComboBox.FormatType.None
         Me.LosDelaySB4.ItemHeight = 13
         Me.LosDelaySB4.Location = New System.Drawing.Point(328, 40)
         Me.LosDelaySB4.MaxDropDownItems = 15
@@ -75,7 +76,7 @@ Partial Public Class VIDEO_I
         Me.LOSAlertSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LOSAlertSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LOSAlertSB4.ForeColor = System.Drawing.Color.Black
-        Me.LOSAlertSB4.FormatToType = valrevexLabel.FormatType.General
+        Me.LOSAlertSB4.FormatToType = valrevexLabel.FormatType.None
         Me.LOSAlertSB4.Location = New System.Drawing.Point(328, 16)
         Me.LOSAlertSB4.Name = "LOSAlertSB4"
         Me.LOSAlertSB4.Size = New System.Drawing.Size(100, 21)
@@ -114,10 +115,11 @@ Partial Public Class VIDEO_I
         Me.grbBasicSetup.ResumeLayout(False)
         CType(Me.LocalVNA, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grbVideoMode.ResumeLayout(False)
-        CType(Me.pVideoMode, System.ComponentModel.ISupportInitialize).EndInit()
+        ' valrevexRadioGroupBox is a Panel, not ISupportInitialize (no BeginInit is called for it either):
+        'CType(Me.pVideoMode, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pVideoMode.ResumeLayout(False)
         Me.grbVideoSignal.ResumeLayout(False)
-        CType(Me.pVideoSignal, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pVideoSignal, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pVideoSignal.ResumeLayout(False)
         Me.grbVideoQuality.ResumeLayout(False)
         Me.grbVideoOutputs.ResumeLayout(False)
@@ -134,7 +136,7 @@ Partial Public Class VIDEO_I
         Me.grbMotion.ResumeLayout(False)
         CType(Me.MotionThreshold, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MotionMessageDestType.ResumeLayout(False)
-        CType(Me.pMotionMessageDestType, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pMotionMessageDestType, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pMotionMessageDestType.ResumeLayout(False)
         CType(Me.MotionMessageVnaNum, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MotionMessageVnaBrdc, System.ComponentModel.ISupportInitialize).EndInit()
@@ -150,7 +152,7 @@ Partial Public Class VIDEO_I
         Me.tpBasicSetupMB.ResumeLayout(False)
         Me.grbBasicSetupMB1.ResumeLayout(False)
         Me.AssignedModeTypeMB1.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeMB1, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeMB1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeMB1.ResumeLayout(False)
         CType(Me.FarVnaNumMB1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultMB1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -161,7 +163,7 @@ Partial Public Class VIDEO_I
         CType(Me.ESC2MB1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grbBasicSetupMB2.ResumeLayout(False)
         Me.AssignedModeTypeMB2.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeMB2, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeMB2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeMB2.ResumeLayout(False)
         CType(Me.FarVnaNumMB2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultMB2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -177,7 +179,7 @@ Partial Public Class VIDEO_I
         Me.tpBasicSetupSB.ResumeLayout(False)
         Me.grbBasicSetupSB1.ResumeLayout(False)
         Me.AssignedModeTypeSB1.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeSB1, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeSB1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeSB1.ResumeLayout(False)
         CType(Me.FarVnaNumSB1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultSB1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -188,7 +190,7 @@ Partial Public Class VIDEO_I
         CType(Me.ESC2SB1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grbBasicSetupSB2.ResumeLayout(False)
         Me.AssignedModeTypeSB2.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeSB2, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeSB2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeSB2.ResumeLayout(False)
         CType(Me.FarVnaNumSB2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultSB2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -199,7 +201,7 @@ Partial Public Class VIDEO_I
         CType(Me.ESC2SB2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grbBasicSetupSB3.ResumeLayout(False)
         Me.AssignedModeTypeSB3.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeSB3, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeSB3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeSB3.ResumeLayout(False)
         CType(Me.FarVnaNumSB3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultSB3, System.ComponentModel.ISupportInitialize).EndInit()
@@ -210,7 +212,7 @@ Partial Public Class VIDEO_I
         CType(Me.ESC2SB3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grbBasicSetupSB4.ResumeLayout(False)
         Me.AssignedModeTypeSB4.ResumeLayout(False)
-        CType(Me.pAssignedModeTypeSB4, System.ComponentModel.ISupportInitialize).EndInit()
+        'CType(Me.pAssignedModeTypeSB4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pAssignedModeTypeSB4.ResumeLayout(False)
         CType(Me.FarVnaNumSB4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FarVnaMultSB4, System.ComponentModel.ISupportInitialize).EndInit()

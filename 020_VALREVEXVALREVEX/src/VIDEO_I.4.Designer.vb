@@ -8,7 +8,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblMotionMessageGroup As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblMotionMessageGroup As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblMotionMessageVportVna control.
@@ -17,7 +17,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblMotionMessageVportVna As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblMotionMessageVportVna As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''MotionThreshold control.
@@ -26,7 +26,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents MotionThreshold As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents MotionThreshold As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''VideoForceEnabled control.
@@ -35,7 +35,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents VideoForceEnabled As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents VideoForceEnabled As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''VideoNowEnabled control.
@@ -44,7 +44,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents VideoNowEnabled As Global.VALREVEXControls.valrevexLabel
+    Friend WithEvents VideoNowEnabled As Global.VALREVEX.VALREVEX.valrevexLabel
 
     '''<summary>
     '''VideoWantedEnabled control.
@@ -53,7 +53,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents VideoWantedEnabled As Global.VALREVEXControls.valrevexLabel
+    Friend WithEvents VideoWantedEnabled As Global.VALREVEX.VALREVEX.valrevexLabel
 
     '''<summary>
     '''lblVideoWantedEnabled control.
@@ -62,7 +62,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblVideoWantedEnabled As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblVideoWantedEnabled As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbBasicSetupMB1 control.
@@ -80,7 +80,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbVnaMB1 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbVnaMB1 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''rbBroadcastMB1 control.
@@ -89,7 +89,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbBroadcastMB1 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbBroadcastMB1 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''FarVnaNumMB1 control.
@@ -98,7 +98,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaNumMB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaNumMB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportVnaMB1 control.
@@ -107,7 +107,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportVnaMB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportVnaMB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''FarVnaMultMB1 control.
@@ -116,7 +116,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaMultMB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaMultMB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportBrdcMB1 control.
@@ -125,7 +125,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportBrdcMB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportBrdcMB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''lblFarVnaNumMB1 control.
@@ -134,7 +134,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaNumMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaNumMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVnaMultMB1 control.
@@ -143,7 +143,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaMultMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaMultMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportBrdcMB1 control.
@@ -152,7 +152,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportBrdcMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportBrdcMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportVnaMB1 control.
@@ -161,7 +161,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportVnaMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportVnaMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''InterfaceTypeMB1 control.
@@ -170,7 +170,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents InterfaceTypeMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents InterfaceTypeMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''AddressModeMB1 control.
@@ -179,7 +179,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents AddressModeMB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents AddressModeMB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''lblInterfaceTypeMB1 control.
@@ -188,7 +188,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblInterfaceTypeMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblInterfaceTypeMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblAddressModeMB1 control.
@@ -197,7 +197,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblAddressModeMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblAddressModeMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbDynamicMB1 control.
@@ -215,7 +215,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents ESC1MB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents ESC1MB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''ESC2MB1 control.
@@ -224,7 +224,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents ESC2MB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents ESC2MB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''lblESC2MB1 control.
@@ -233,7 +233,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblESC2MB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblESC2MB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblESC1MB1 control.
@@ -242,7 +242,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblESC1MB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblESC1MB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbEchoMB1 control.
@@ -260,7 +260,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents GroupEnabledMB1 As Global.VALREVEXControls.valrevexCheckBox
+    Friend WithEvents GroupEnabledMB1 As Global.VALREVEX.VALREVEX.valrevexCheckBox
 
     '''<summary>
     '''EchoGroupMB1 control.
@@ -269,7 +269,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents EchoGroupMB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents EchoGroupMB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''lblEchoGroupMB1 control.
@@ -278,7 +278,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblEchoGroupMB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblEchoGroupMB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbBasicSetupMB2 control.
@@ -296,7 +296,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbVnaMB2 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbVnaMB2 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''rbBroadcastMB2 control.
@@ -305,7 +305,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbBroadcastMB2 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbBroadcastMB2 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''FarVnaNumMB2 control.
@@ -314,7 +314,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaNumMB2 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaNumMB2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportVnaMB2 control.
@@ -323,7 +323,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportVnaMB2 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportVnaMB2 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''FarVnaMultMB2 control.
@@ -332,7 +332,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaMultMB2 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaMultMB2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportBrdcMB2 control.
@@ -341,7 +341,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportBrdcMB2 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportBrdcMB2 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''lblFarVnaNumMB2 control.
@@ -350,7 +350,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaNumMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaNumMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVnaMultMB2 control.
@@ -359,7 +359,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaMultMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaMultMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportBrdcMB2 control.
@@ -368,7 +368,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportBrdcMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportBrdcMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportVnaMB2 control.
@@ -377,7 +377,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportVnaMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportVnaMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''InterfaceTypeMB2 control.
@@ -386,7 +386,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents InterfaceTypeMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents InterfaceTypeMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''AddressModeMB2 control.
@@ -395,7 +395,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents AddressModeMB2 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents AddressModeMB2 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''lblInterfaceTypeMB2 control.
@@ -404,7 +404,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblInterfaceTypeMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblInterfaceTypeMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblAddressModeMB2 control.
@@ -413,7 +413,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblAddressModeMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblAddressModeMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbDynamicMB2 control.
@@ -431,7 +431,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents ESC1MB2 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents ESC1MB2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''ESC2MB2 control.
@@ -440,7 +440,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents ESC2MB2 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents ESC2MB2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''lblESC2MB2 control.
@@ -449,7 +449,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblESC2MB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblESC2MB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblESC1MB2 control.
@@ -458,7 +458,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblESC1MB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblESC1MB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbEchoMB2 control.
@@ -476,7 +476,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents GroupEnabledMB2 As Global.VALREVEXControls.valrevexCheckBox
+    Friend WithEvents GroupEnabledMB2 As Global.VALREVEX.VALREVEX.valrevexCheckBox
 
     '''<summary>
     '''EchoGroupMB2 control.
@@ -485,7 +485,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents EchoGroupMB2 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents EchoGroupMB2 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''lblEchoGroupMB2 control.
@@ -494,7 +494,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblEchoGroupMB2 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblEchoGroupMB2 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''grbBasicSetupSB1 control.
@@ -512,7 +512,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents InterfaceTypeSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents InterfaceTypeSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''AddressModeSB1 control.
@@ -521,7 +521,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents AddressModeSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents AddressModeSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''AddressModeCinSB1 control.
@@ -530,7 +530,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents AddressModeCinSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents AddressModeCinSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''AddressModeCoutSB1 control.
@@ -539,7 +539,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents AddressModeCoutSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents AddressModeCoutSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''rbVnaSB1 control.
@@ -548,7 +548,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbVnaSB1 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbVnaSB1 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''rbBroadcastSB1 control.
@@ -557,7 +557,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents rbBroadcastSB1 As Global.VALREVEXControls.RadioButtonColored
+    Friend WithEvents rbBroadcastSB1 As Global.VALREVEX.VALREVEX.RadioButtonColored
 
     '''<summary>
     '''FarVnaNumSB1 control.
@@ -566,7 +566,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaNumSB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaNumSB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportVnaSB1 control.
@@ -575,7 +575,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportVnaSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportVnaSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''FarVnaMultSB1 control.
@@ -584,7 +584,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVnaMultSB1 As Global.VALREVEXControls.valrevexSpinBoxInt
+    Friend WithEvents FarVnaMultSB1 As Global.VALREVEX.VALREVEX.valrevexSpinBoxInt
 
     '''<summary>
     '''FarVportBrdcSB1 control.
@@ -593,7 +593,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents FarVportBrdcSB1 As Global.VALREVEXControls.valrevexComboBox
+    Friend WithEvents FarVportBrdcSB1 As Global.VALREVEX.VALREVEX.valrevexComboBox
 
     '''<summary>
     '''lblFarVnaNumSB1 control.
@@ -602,7 +602,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaNumSB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaNumSB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportVnaSB1 control.
@@ -611,7 +611,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportVnaSB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportVnaSB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVnaMultSB1 control.
@@ -620,7 +620,7 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVnaMultSB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVnaMultSB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 
     '''<summary>
     '''lblFarVportBrdcSB1 control.
@@ -629,5 +629,5 @@ Partial Class VIDEO_I
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Friend WithEvents lblFarVportBrdcSB1 As Global.VALREVEXControls.valrevexHeader
+    Friend WithEvents lblFarVportBrdcSB1 As Global.VALREVEX.VALREVEX.valrevexHeader
 End Class

@@ -55,7 +55,7 @@ Partial Public Class VIDEO_I
         Me.VideoInputStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoInputStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoInputStatus.ForeColor = System.Drawing.Color.Black
-        Me.VideoInputStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VideoInputStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VideoInputStatus.Location = New System.Drawing.Point(104, 16)
         Me.VideoInputStatus.Name = "VideoInputStatus"
         Me.VideoInputStatus.Size = New System.Drawing.Size(75, 21)
@@ -122,7 +122,7 @@ Partial Public Class VIDEO_I
         Me.MotionNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MotionNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotionNow.ForeColor = System.Drawing.Color.Black
-        Me.MotionNow.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.MotionNow.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.MotionNow.Location = New System.Drawing.Point(104, 16)
         Me.MotionNow.Name = "MotionNow"
         Me.MotionNow.Size = New System.Drawing.Size(75, 21)
@@ -173,7 +173,7 @@ Partial Public Class VIDEO_I
         Me.MotionAlarmMessage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MotionAlarmMessage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotionAlarmMessage.ForeColor = System.Drawing.Color.Black
-        Me.MotionAlarmMessage.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.MotionAlarmMessage.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.MotionAlarmMessage.Location = New System.Drawing.Point(352, 39)
         Me.MotionAlarmMessage.Name = "MotionAlarmMessage"
         Me.MotionAlarmMessage.Size = New System.Drawing.Size(75, 21)
@@ -209,7 +209,7 @@ Partial Public Class VIDEO_I
         Me.MotionMessageCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MotionMessageCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotionMessageCount.ForeColor = System.Drawing.Color.Black
-        Me.MotionMessageCount.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.MotionMessageCount.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.MotionMessageCount.Location = New System.Drawing.Point(352, 69)
         Me.MotionMessageCount.Name = "MotionMessageCount"
         Me.MotionMessageCount.Size = New System.Drawing.Size(75, 21)
@@ -349,7 +349,7 @@ Partial Public Class VIDEO_I
         Me.MotionMessageVportVNA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.MotionMessageVportVNA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotionMessageVportVNA.ForeColor = System.Drawing.Color.Black
-        Me.MotionMessageVportVNA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormat
+        Me.MotionMessageVportVNA.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.MotionMessageVportVNA.ItemHeight = 13
         Me.MotionMessageVportVNA.Location = New System.Drawing.Point(331, 5)
         Me.MotionMessageVportVNA.MaxDropDownItems = 15
@@ -410,7 +410,7 @@ Partial Public Class VIDEO_I
         Me.MotionMessageVportBrdc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.MotionMessageVportBrdc.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotionMessageVportBrdc.ForeColor = System.Drawing.Color.Black
-        Me.MotionMessageVportBrdc.FormatToType = ValrevexControls.valrevexComboBox.FormatType.NoFormat
+        Me.MotionMessageVportBrdc.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.MotionMessageVportBrdc.ItemHeight = 13
         Me.MotionMessageVportBrdc.Location = New System.Drawing.Point(331, 31)
         Me.MotionMessageVportBrdc.MaxDropDownItems = 15
@@ -503,7 +503,7 @@ Partial Public Class VIDEO_I
         Me.VideoMargin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VideoMargin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoMargin.ForeColor = System.Drawing.Color.Black
-        Me.VideoMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VideoMargin.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VideoMargin.Location = New System.Drawing.Point(176, 109)
         Me.VideoMargin.Name = "VideoMargin"
         Me.VideoMargin.Size = New System.Drawing.Size(104, 21)
@@ -520,7 +520,7 @@ Partial Public Class VIDEO_I
         Me.VportCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportCount.ForeColor = System.Drawing.Color.Black
-        Me.VportCount.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VportCount.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VportCount.Location = New System.Drawing.Point(198, 86)
         Me.VportCount.Name = "VportCount"
         Me.VportCount.Size = New System.Drawing.Size(82, 21)
@@ -537,7 +537,7 @@ Partial Public Class VIDEO_I
         Me.VportBer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VportBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VportBer.ForeColor = System.Drawing.Color.Black
-        Me.VportBer.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VportBer.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VportBer.Location = New System.Drawing.Point(114, 86)
         Me.VportBer.Name = "VportBer"
         Me.VportBer.Size = New System.Drawing.Size(82, 21)
@@ -554,7 +554,7 @@ Partial Public Class VIDEO_I
         Me.SignalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SignalStatus.Location = New System.Drawing.Point(114, 63)
         Me.SignalStatus.Name = "SignalStatus"
         Me.SignalStatus.Size = New System.Drawing.Size(166, 21)
@@ -571,7 +571,7 @@ Partial Public Class VIDEO_I
         Me.VmVport.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVport.ForeColor = System.Drawing.Color.Black
-        Me.VmVport.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VmVport.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VmVport.Location = New System.Drawing.Point(232, 40)
         Me.VmVport.Name = "VmVport"
         Me.VmVport.Size = New System.Drawing.Size(48, 21)
@@ -588,7 +588,7 @@ Partial Public Class VIDEO_I
         Me.VmVna.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VmVna.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VmVna.ForeColor = System.Drawing.Color.Black
-        Me.VmVna.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.VmVna.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VmVna.Location = New System.Drawing.Point(114, 40)
         Me.VmVna.Name = "VmVna"
         Me.VmVna.Size = New System.Drawing.Size(65, 21)
@@ -605,7 +605,7 @@ Partial Public Class VIDEO_I
         Me.PaddleBoard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PaddleBoard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PaddleBoard.ForeColor = System.Drawing.Color.Black
-        Me.PaddleBoard.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.PaddleBoard.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PaddleBoard.Location = New System.Drawing.Point(114, 17)
         Me.PaddleBoard.Name = "PaddleBoard"
         Me.PaddleBoard.Size = New System.Drawing.Size(166, 21)
@@ -719,7 +719,7 @@ Partial Public Class VIDEO_I
         Me.Vcxo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Vcxo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Vcxo.ForeColor = System.Drawing.Color.Black
-        Me.Vcxo.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.Vcxo.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Vcxo.Location = New System.Drawing.Point(85, 28)
         Me.Vcxo.Name = "Vcxo"
         Me.Vcxo.Size = New System.Drawing.Size(75, 21)
@@ -736,7 +736,7 @@ Partial Public Class VIDEO_I
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.NoFormat
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(85, 52)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(75, 21)

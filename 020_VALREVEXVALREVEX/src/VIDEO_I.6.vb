@@ -68,7 +68,7 @@ Partial Public Class VIDEO_I
         Me.AudioMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioMode.ForeColor = System.Drawing.Color.Black
-        Me.AudioMode.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.AudioMode.FormatToType = valrevexLabel.FormatType.None
         Me.AudioMode.Location = New System.Drawing.Point(88, 12)
         Me.AudioMode.Name = "AudioMode"
         Me.AudioMode.Size = New System.Drawing.Size(72, 21)
@@ -85,7 +85,7 @@ Partial Public Class VIDEO_I
         Me.AudioBoardStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioBoardStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioBoardStatus.ForeColor = System.Drawing.Color.Black
-        Me.AudioBoardStatus.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.AudioBoardStatus.FormatToType = valrevexLabel.FormatType.None
         Me.AudioBoardStatus.Location = New System.Drawing.Point(320, 12)
         Me.AudioBoardStatus.Name = "AudioBoardStatus"
         Me.AudioBoardStatus.Size = New System.Drawing.Size(100, 21)
@@ -167,7 +167,7 @@ Partial Public Class VIDEO_I
         Me.AudioForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioForce.ForeColor = System.Drawing.Color.Black
-        Me.AudioForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.AudioForce.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioForce.ItemHeight = 13
         Me.AudioForce.Location = New System.Drawing.Point(216, 32)
         Me.AudioForce.MaxDropDownItems = 15
@@ -187,7 +187,7 @@ Partial Public Class VIDEO_I
         Me.SamplingRateForce.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SamplingRateForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SamplingRateForce.ForeColor = System.Drawing.Color.Black
-        Me.SamplingRateForce.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.SamplingRateForce.FormatToType = valrevexLabel.FormatType.None
         Me.SamplingRateForce.Location = New System.Drawing.Point(216, 55)
         Me.SamplingRateForce.Name = "SamplingRateForce"
         Me.SamplingRateForce.Size = New System.Drawing.Size(100, 21)
@@ -204,7 +204,7 @@ Partial Public Class VIDEO_I
         Me.AudioTestForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AudioTestForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioTestForce.ForeColor = System.Drawing.Color.Black
-        Me.AudioTestForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.AudioTestForce.FormatToType = valrevexComboBox.FormatType.None
         Me.AudioTestForce.ItemHeight = 13
         Me.AudioTestForce.Location = New System.Drawing.Point(216, 170)
         Me.AudioTestForce.MaxDropDownItems = 15
@@ -224,7 +224,7 @@ Partial Public Class VIDEO_I
         Me.GainForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.GainForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainForce.ForeColor = System.Drawing.Color.Black
-        Me.GainForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.GainForce.FormatToType = valrevexComboBox.FormatType.None
         Me.GainForce.ItemHeight = 13
         Me.GainForce.Location = New System.Drawing.Point(216, 147)
         Me.GainForce.MaxDropDownItems = 15
@@ -244,7 +244,7 @@ Partial Public Class VIDEO_I
         Me.StereoForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StereoForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StereoForce.ForeColor = System.Drawing.Color.Black
-        Me.StereoForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.StereoForce.FormatToType = valrevexComboBox.FormatType.None
         Me.StereoForce.ItemHeight = 13
         Me.StereoForce.Location = New System.Drawing.Point(216, 124)
         Me.StereoForce.MaxDropDownItems = 15
@@ -264,7 +264,7 @@ Partial Public Class VIDEO_I
         Me.QuantizationForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.QuantizationForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantizationForce.ForeColor = System.Drawing.Color.Black
-        Me.QuantizationForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.QuantizationForce.FormatToType = valrevexComboBox.FormatType.None
         Me.QuantizationForce.ItemHeight = 13
         Me.QuantizationForce.Location = New System.Drawing.Point(216, 101)
         Me.QuantizationForce.MaxDropDownItems = 15
@@ -284,7 +284,7 @@ Partial Public Class VIDEO_I
         Me.FrequencyResponseForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrequencyResponseForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrequencyResponseForce.ForeColor = System.Drawing.Color.Black
-        Me.FrequencyResponseForce.FormatToType = valrevexComboBox.FormatType.UseEnumeration
+        Me.FrequencyResponseForce.FormatToType = valrevexComboBox.FormatType.None
         Me.FrequencyResponseForce.ItemHeight = 13
         Me.FrequencyResponseForce.Location = New System.Drawing.Point(216, 78)
         Me.FrequencyResponseForce.MaxDropDownItems = 15
@@ -304,7 +304,7 @@ Partial Public Class VIDEO_I
         Me.AudioTestNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioTestNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioTestNow.ForeColor = System.Drawing.Color.Black
-        Me.AudioTestNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.AudioTestNow.FormatToType = valrevexLabel.FormatType.None
         Me.AudioTestNow.Location = New System.Drawing.Point(320, 170)
         Me.AudioTestNow.Name = "AudioTestNow"
         Me.AudioTestNow.Size = New System.Drawing.Size(100, 21)
@@ -321,7 +321,7 @@ Partial Public Class VIDEO_I
         Me.AudioTestWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioTestWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioTestWanted.ForeColor = System.Drawing.Color.Black
-        Me.AudioTestWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.AudioTestWanted.FormatToType = valrevexLabel.FormatType.None
         Me.AudioTestWanted.Location = New System.Drawing.Point(112, 170)
         Me.AudioTestWanted.Name = "AudioTestWanted"
         Me.AudioTestWanted.Size = New System.Drawing.Size(100, 21)
@@ -338,7 +338,7 @@ Partial Public Class VIDEO_I
         Me.GainNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.GainNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainNow.ForeColor = System.Drawing.Color.Black
-        Me.GainNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.GainNow.FormatToType = valrevexLabel.FormatType.None
         Me.GainNow.Location = New System.Drawing.Point(320, 147)
         Me.GainNow.Name = "GainNow"
         Me.GainNow.Size = New System.Drawing.Size(100, 21)
@@ -355,7 +355,7 @@ Partial Public Class VIDEO_I
         Me.GainWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.GainWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainWanted.ForeColor = System.Drawing.Color.Black
-        Me.GainWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.GainWanted.FormatToType = valrevexLabel.FormatType.None
         Me.GainWanted.Location = New System.Drawing.Point(112, 147)
         Me.GainWanted.Name = "GainWanted"
         Me.GainWanted.Size = New System.Drawing.Size(100, 21)
@@ -384,7 +384,7 @@ Partial Public Class VIDEO_I
         Me.StereoNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StereoNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StereoNow.ForeColor = System.Drawing.Color.Black
-        Me.StereoNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.StereoNow.FormatToType = valrevexLabel.FormatType.None
         Me.StereoNow.Location = New System.Drawing.Point(320, 124)
         Me.StereoNow.Name = "StereoNow"
         Me.StereoNow.Size = New System.Drawing.Size(100, 21)
@@ -401,7 +401,7 @@ Partial Public Class VIDEO_I
         Me.StereoWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StereoWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StereoWanted.ForeColor = System.Drawing.Color.Black
-        Me.StereoWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.StereoWanted.FormatToType = valrevexLabel.FormatType.None
         Me.StereoWanted.Location = New System.Drawing.Point(112, 124)
         Me.StereoWanted.Name = "StereoWanted"
         Me.StereoWanted.Size = New System.Drawing.Size(100, 21)
@@ -418,7 +418,7 @@ Partial Public Class VIDEO_I
         Me.AudioInUse.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioInUse.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioInUse.ForeColor = System.Drawing.Color.Black
-        Me.AudioInUse.FormatToType = valrevexLabel.FormatType.SelectList
+        Me.AudioInUse.FormatToType = valrevexLabel.FormatType.None
         Me.AudioInUse.Location = New System.Drawing.Point(320, 32)
         Me.AudioInUse.Name = "AudioInUse"
         Me.AudioInUse.Size = New System.Drawing.Size(100, 21)
@@ -436,7 +436,7 @@ Partial Public Class VIDEO_I
         Me.AudioWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioWanted.ForeColor = System.Drawing.Color.Black
-        Me.AudioWanted.FormatToType = valrevexLabel.FormatType.SelectList
+        Me.AudioWanted.FormatToType = valrevexLabel.FormatType.None
         Me.AudioWanted.Location = New System.Drawing.Point(112, 32)
         Me.AudioWanted.Name = "AudioWanted"
         Me.AudioWanted.Size = New System.Drawing.Size(100, 21)
@@ -464,7 +464,7 @@ Partial Public Class VIDEO_I
         Me.QuantizationNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.QuantizationNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantizationNow.ForeColor = System.Drawing.Color.Black
-        Me.QuantizationNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.QuantizationNow.FormatToType = valrevexLabel.FormatType.None
         Me.QuantizationNow.Location = New System.Drawing.Point(320, 101)
         Me.QuantizationNow.Name = "QuantizationNow"
         Me.QuantizationNow.Size = New System.Drawing.Size(100, 21)
@@ -481,7 +481,7 @@ Partial Public Class VIDEO_I
         Me.FrequencyResponseNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrequencyResponseNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrequencyResponseNow.ForeColor = System.Drawing.Color.Black
-        Me.FrequencyResponseNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.FrequencyResponseNow.FormatToType = valrevexLabel.FormatType.None
         Me.FrequencyResponseNow.Location = New System.Drawing.Point(320, 78)
         Me.FrequencyResponseNow.Name = "FrequencyResponseNow"
         Me.FrequencyResponseNow.Size = New System.Drawing.Size(100, 21)
@@ -498,7 +498,7 @@ Partial Public Class VIDEO_I
         Me.SamplingRateNow.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SamplingRateNow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SamplingRateNow.ForeColor = System.Drawing.Color.Black
-        Me.SamplingRateNow.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.SamplingRateNow.FormatToType = valrevexLabel.FormatType.None
         Me.SamplingRateNow.Location = New System.Drawing.Point(320, 55)
         Me.SamplingRateNow.Name = "SamplingRateNow"
         Me.SamplingRateNow.Size = New System.Drawing.Size(100, 21)
@@ -525,7 +525,7 @@ Partial Public Class VIDEO_I
         Me.QuantizationWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.QuantizationWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantizationWanted.ForeColor = System.Drawing.Color.Black
-        Me.QuantizationWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.QuantizationWanted.FormatToType = valrevexLabel.FormatType.None
         Me.QuantizationWanted.Location = New System.Drawing.Point(112, 101)
         Me.QuantizationWanted.Name = "QuantizationWanted"
         Me.QuantizationWanted.Size = New System.Drawing.Size(100, 21)
@@ -542,7 +542,7 @@ Partial Public Class VIDEO_I
         Me.FrequencyResponseWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FrequencyResponseWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrequencyResponseWanted.ForeColor = System.Drawing.Color.Black
-        Me.FrequencyResponseWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.FrequencyResponseWanted.FormatToType = valrevexLabel.FormatType.None
         Me.FrequencyResponseWanted.Location = New System.Drawing.Point(112, 78)
         Me.FrequencyResponseWanted.Name = "FrequencyResponseWanted"
         Me.FrequencyResponseWanted.Size = New System.Drawing.Size(100, 21)
@@ -559,7 +559,7 @@ Partial Public Class VIDEO_I
         Me.SamplingRateWanted.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SamplingRateWanted.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SamplingRateWanted.ForeColor = System.Drawing.Color.Black
-        Me.SamplingRateWanted.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.SamplingRateWanted.FormatToType = valrevexLabel.FormatType.None
         Me.SamplingRateWanted.Location = New System.Drawing.Point(112, 55)
         Me.SamplingRateWanted.Name = "SamplingRateWanted"
         Me.SamplingRateWanted.Size = New System.Drawing.Size(100, 21)
@@ -672,7 +672,7 @@ Partial Public Class VIDEO_I
         Me.GainCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.GainCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GainCurrent.ForeColor = System.Drawing.Color.Black
-        Me.GainCurrent.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.GainCurrent.FormatToType = valrevexLabel.FormatType.None
         Me.GainCurrent.Location = New System.Drawing.Point(112, 16)
         Me.GainCurrent.Name = "GainCurrent"
         Me.GainCurrent.Size = New System.Drawing.Size(100, 21)
@@ -689,7 +689,7 @@ Partial Public Class VIDEO_I
         Me.OverloadMargin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OverloadMargin.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OverloadMargin.ForeColor = System.Drawing.Color.Black
-        Me.OverloadMargin.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.OverloadMargin.FormatToType = valrevexLabel.FormatType.None
         Me.OverloadMargin.Location = New System.Drawing.Point(112, 40)
         Me.OverloadMargin.Name = "OverloadMargin"
         Me.OverloadMargin.Size = New System.Drawing.Size(100, 21)
@@ -742,7 +742,7 @@ Partial Public Class VIDEO_I
         Me.AudioBitRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AudioBitRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AudioBitRate.ForeColor = System.Drawing.Color.Black
-        Me.AudioBitRate.FormatToType = valrevexLabel.FormatType.UseEnumeration
+        Me.AudioBitRate.FormatToType = valrevexLabel.FormatType.None
         Me.AudioBitRate.Location = New System.Drawing.Point(80, 24)
         Me.AudioBitRate.Name = "AudioBitRate"
         Me.AudioBitRate.Size = New System.Drawing.Size(100, 21)

@@ -244,7 +244,7 @@ Partial Public Class VIDEO_I
         Me.BitRateMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BitRateMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateMB1.ForeColor = System.Drawing.Color.Black
-        Me.BitRateMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.BitRateMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BitRateMB1.ItemHeight = 13
         Me.BitRateMB1.Location = New System.Drawing.Point(128, 62)
         Me.BitRateMB1.MaxDropDownItems = 15
@@ -264,7 +264,7 @@ Partial Public Class VIDEO_I
         Me.BitRateMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BitRateMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateMB2.ForeColor = System.Drawing.Color.Black
-        Me.BitRateMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.BitRateMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BitRateMB2.ItemHeight = 13
         Me.BitRateMB2.Location = New System.Drawing.Point(256, 62)
         Me.BitRateMB2.MaxDropDownItems = 15
@@ -285,7 +285,7 @@ Partial Public Class VIDEO_I
         Me.ParityMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ParityMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityMB1.ForeColor = System.Drawing.Color.Black
-        Me.ParityMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.ParityMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ParityMB1.ItemHeight = 13
         Me.ParityMB1.Location = New System.Drawing.Point(128, 84)
         Me.ParityMB1.MaxDropDownItems = 15
@@ -305,7 +305,7 @@ Partial Public Class VIDEO_I
         Me.ParityMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ParityMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityMB2.ForeColor = System.Drawing.Color.Black
-        Me.ParityMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.ParityMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ParityMB2.ItemHeight = 13
         Me.ParityMB2.Location = New System.Drawing.Point(256, 84)
         Me.ParityMB2.MaxDropDownItems = 15
@@ -326,7 +326,7 @@ Partial Public Class VIDEO_I
         Me.ParityStopBitsMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ParityStopBitsMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityStopBitsMB1.ForeColor = System.Drawing.Color.Black
-        Me.ParityStopBitsMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.ParityStopBitsMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ParityStopBitsMB1.ItemHeight = 13
         Me.ParityStopBitsMB1.Location = New System.Drawing.Point(198, 84)
         Me.ParityStopBitsMB1.MaxDropDownItems = 15
@@ -346,7 +346,7 @@ Partial Public Class VIDEO_I
         Me.ParityStopBitsMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ParityStopBitsMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityStopBitsMB2.ForeColor = System.Drawing.Color.Black
-        Me.ParityStopBitsMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.ParityStopBitsMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ParityStopBitsMB2.ItemHeight = 13
         Me.ParityStopBitsMB2.Location = New System.Drawing.Point(326, 84)
         Me.ParityStopBitsMB2.MaxDropDownItems = 15
@@ -367,7 +367,7 @@ Partial Public Class VIDEO_I
         Me.ParityErrorCountMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ParityErrorCountMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityErrorCountMB1.ForeColor = System.Drawing.Color.Black
-        Me.ParityErrorCountMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.ParityErrorCountMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ParityErrorCountMB1.Location = New System.Drawing.Point(128, 106)
         Me.ParityErrorCountMB1.Name = "ParityErrorCountMB1"
         Me.ParityErrorCountMB1.Size = New System.Drawing.Size(120, 21)
@@ -384,7 +384,7 @@ Partial Public Class VIDEO_I
         Me.ParityErrorCountMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ParityErrorCountMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParityErrorCountMB2.ForeColor = System.Drawing.Color.Black
-        Me.ParityErrorCountMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.ParityErrorCountMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ParityErrorCountMB2.Location = New System.Drawing.Point(256, 106)
         Me.ParityErrorCountMB2.Name = "ParityErrorCountMB2"
         Me.ParityErrorCountMB2.Size = New System.Drawing.Size(120, 21)
@@ -402,7 +402,7 @@ Partial Public Class VIDEO_I
         Me.TimeoutMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimeoutMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimeoutMB1.ForeColor = System.Drawing.Color.Black
-        Me.TimeoutMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.TimeoutMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TimeoutMB1.ItemHeight = 13
         Me.TimeoutMB1.Location = New System.Drawing.Point(128, 143)
         Me.TimeoutMB1.MaxDropDownItems = 15
@@ -422,7 +422,7 @@ Partial Public Class VIDEO_I
         Me.TimeoutMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TimeoutMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimeoutMB2.ForeColor = System.Drawing.Color.Black
-        Me.TimeoutMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.TimeoutMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TimeoutMB2.ItemHeight = 13
         Me.TimeoutMB2.Location = New System.Drawing.Point(256, 143)
         Me.TimeoutMB2.MaxDropDownItems = 15
@@ -443,7 +443,7 @@ Partial Public Class VIDEO_I
         Me.XmtTestMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestMB1.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.XmtTestMB1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XmtTestMB1.ItemHeight = 13
         Me.XmtTestMB1.Location = New System.Drawing.Point(128, 177)
         Me.XmtTestMB1.MaxDropDownItems = 15
@@ -463,7 +463,7 @@ Partial Public Class VIDEO_I
         Me.XmtTestMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtTestMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtTestMB2.ForeColor = System.Drawing.Color.Black
-        Me.XmtTestMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.FormatAsString
+        Me.XmtTestMB2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.XmtTestMB2.ItemHeight = 13
         Me.XmtTestMB2.Location = New System.Drawing.Point(256, 177)
         Me.XmtTestMB2.MaxDropDownItems = 15
@@ -515,7 +515,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaMB1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.EchoVnaMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaMB1.Location = New System.Drawing.Point(128, 221)
         Me.EchoVnaMB1.Name = "EchoVnaMB1"
         Me.EchoVnaMB1.Size = New System.Drawing.Size(60, 21)
@@ -532,7 +532,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportMB1.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.EchoVportMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportMB1.Location = New System.Drawing.Point(188, 221)
         Me.EchoVportMB1.Name = "EchoVportMB1"
         Me.EchoVportMB1.Size = New System.Drawing.Size(60, 21)
@@ -549,7 +549,7 @@ Partial Public Class VIDEO_I
         Me.EchoVnaMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVnaMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVnaMB2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVnaMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.EchoVnaMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVnaMB2.Location = New System.Drawing.Point(256, 221)
         Me.EchoVnaMB2.Name = "EchoVnaMB2"
         Me.EchoVnaMB2.Size = New System.Drawing.Size(60, 21)
@@ -567,7 +567,7 @@ Partial Public Class VIDEO_I
         Me.EchoVportMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EchoVportMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EchoVportMB2.ForeColor = System.Drawing.Color.Black
-        Me.EchoVportMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.EchoVportMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.EchoVportMB2.Location = New System.Drawing.Point(316, 221)
         Me.EchoVportMB2.Name = "EchoVportMB2"
         Me.EchoVportMB2.Size = New System.Drawing.Size(60, 21)
@@ -585,7 +585,7 @@ Partial Public Class VIDEO_I
         Me.AgeMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeMB1.ForeColor = System.Drawing.Color.Black
-        Me.AgeMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.AgeMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeMB1.Location = New System.Drawing.Point(128, 243)
         Me.AgeMB1.Name = "AgeMB1"
         Me.AgeMB1.Size = New System.Drawing.Size(120, 21)
@@ -602,7 +602,7 @@ Partial Public Class VIDEO_I
         Me.PeriodMB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodMB1.ForeColor = System.Drawing.Color.Black
-        Me.PeriodMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.PeriodMB1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodMB1.Location = New System.Drawing.Point(128, 265)
         Me.PeriodMB1.Name = "PeriodMB1"
         Me.PeriodMB1.Size = New System.Drawing.Size(120, 21)
@@ -619,7 +619,7 @@ Partial Public Class VIDEO_I
         Me.AgeMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AgeMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgeMB2.ForeColor = System.Drawing.Color.Black
-        Me.AgeMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.AgeMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.AgeMB2.Location = New System.Drawing.Point(256, 243)
         Me.AgeMB2.Name = "AgeMB2"
         Me.AgeMB2.Size = New System.Drawing.Size(120, 21)
@@ -637,7 +637,7 @@ Partial Public Class VIDEO_I
         Me.PeriodMB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeriodMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeriodMB2.ForeColor = System.Drawing.Color.Black
-        Me.PeriodMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.FormatAsString
+        Me.PeriodMB2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PeriodMB2.Location = New System.Drawing.Point(256, 265)
         Me.PeriodMB2.Name = "PeriodMB2"
         Me.PeriodMB2.Size = New System.Drawing.Size(120, 21)

@@ -586,7 +586,7 @@ Partial Class VIDEO_I
         Me.VideoSourceBoot.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoSourceBoot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceBoot.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceBoot.FormatToType = valrevexComboBox.FormatType.HexaToExa
+        Me.VideoSourceBoot.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoSourceBoot.ItemHeight = 13
         Me.VideoSourceBoot.Location = New System.Drawing.Point(56, 15)
         Me.VideoSourceBoot.MaxDropDownItems = 15
@@ -623,7 +623,7 @@ Partial Class VIDEO_I
         Me.VideoSourceForce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VideoSourceForce.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VideoSourceForce.ForeColor = System.Drawing.Color.Black
-        Me.VideoSourceForce.FormatToType = valrevexComboBox.FormatType.HexaToExa
+        Me.VideoSourceForce.FormatToType = valrevexComboBox.FormatType.None
         Me.VideoSourceForce.ItemHeight = 13
         Me.VideoSourceForce.Location = New System.Drawing.Point(56, 59)
         Me.VideoSourceForce.MaxDropDownItems = 15
@@ -741,7 +741,7 @@ Partial Class VIDEO_I
         Me.SyncMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncMode.ForeColor = System.Drawing.Color.Black
-        Me.SyncMode.FormatToType = valrevexComboBox.FormatType.HexaToExa
+        Me.SyncMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncMode.ItemHeight = 13
         Me.SyncMode.Location = New System.Drawing.Point(214, 78)
         Me.SyncMode.MaxDropDownItems = 15

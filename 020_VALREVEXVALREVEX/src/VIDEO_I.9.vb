@@ -132,7 +132,7 @@ Partial Public Class VIDEO_I
         Me.FarVportVnaSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.FarVportVnaSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaSB4.ItemHeight = 13
         Me.FarVportVnaSB4.Location = New System.Drawing.Point(144, 23)
         Me.FarVportVnaSB4.MaxDropDownItems = 15
@@ -169,7 +169,7 @@ Partial Public Class VIDEO_I
         Me.FarVportBrdcSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcSB4.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.FarVportBrdcSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcSB4.ItemHeight = 13
         Me.FarVportBrdcSB4.Location = New System.Drawing.Point(144, 67)
         Me.FarVportBrdcSB4.MaxDropDownItems = 15
@@ -228,7 +228,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.InterfaceTypeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeSB4.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.InterfaceTypeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.InterfaceTypeSB4.ItemHeight = 13
         Me.InterfaceTypeSB4.Location = New System.Drawing.Point(109, 16)
         Me.InterfaceTypeSB4.MaxDropDownItems = 15
@@ -246,7 +246,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AddressModeSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeSB4.ItemHeight = 13
         Me.AddressModeSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeSB4.MaxDropDownItems = 15
@@ -265,7 +265,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCinSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCinSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCinSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AddressModeCinSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCinSB4.ItemHeight = 13
         Me.AddressModeCinSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCinSB4.MaxDropDownItems = 15
@@ -284,7 +284,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeCoutSB4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeCoutSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeCoutSB4.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.AddressModeCoutSB4.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeCoutSB4.ItemHeight = 13
         Me.AddressModeCoutSB4.Location = New System.Drawing.Point(109, 44)
         Me.AddressModeCoutSB4.MaxDropDownItems = 15
@@ -553,7 +553,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeDataSB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB1.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB1.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.InterfaceTypeDataSB1.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB1.Location = New System.Drawing.Point(80, 29)
         Me.InterfaceTypeDataSB1.Name = "InterfaceTypeDataSB1"
         Me.InterfaceTypeDataSB1.Size = New System.Drawing.Size(96, 21)
@@ -567,7 +567,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeDataSB2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB2.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB2.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.InterfaceTypeDataSB2.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB2.Location = New System.Drawing.Point(180, 29)
         Me.InterfaceTypeDataSB2.Name = "InterfaceTypeDataSB2"
         Me.InterfaceTypeDataSB2.Size = New System.Drawing.Size(96, 21)
@@ -582,7 +582,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeDataSB3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB3.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB3.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.InterfaceTypeDataSB3.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB3.Location = New System.Drawing.Point(280, 29)
         Me.InterfaceTypeDataSB3.Name = "InterfaceTypeDataSB3"
         Me.InterfaceTypeDataSB3.Size = New System.Drawing.Size(96, 21)
@@ -597,7 +597,7 @@ Partial Public Class VIDEO_I
         Me.InterfaceTypeDataSB4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InterfaceTypeDataSB4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InterfaceTypeDataSB4.ForeColor = System.Drawing.Color.Black
-        Me.InterfaceTypeDataSB4.FormatToType = valrevexLabel.FormatType.Numeric
+        Me.InterfaceTypeDataSB4.FormatToType = valrevexLabel.FormatType.None
         Me.InterfaceTypeDataSB4.Location = New System.Drawing.Point(380, 29)
         Me.InterfaceTypeDataSB4.Name = "InterfaceTypeDataSB4"
         Me.InterfaceTypeDataSB4.Size = New System.Drawing.Size(96, 21)
@@ -612,7 +612,7 @@ Partial Public Class VIDEO_I
         Me.BitRateSB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BitRateSB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateSB1.ForeColor = System.Drawing.Color.Black
-        Me.BitRateSB1.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.BitRateSB1.FormatToType = valrevexComboBox.FormatType.None
         Me.BitRateSB1.ItemHeight = 13
         Me.BitRateSB1.Location = New System.Drawing.Point(80, 62)
         Me.BitRateSB1.MaxDropDownItems = 15
@@ -630,7 +630,7 @@ Partial Public Class VIDEO_I
         Me.BitRateSB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BitRateSB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BitRateSB2.ForeColor = System.Drawing.Color.Black
-        Me.BitRateSB2.FormatToType = valrevexComboBox.FormatType.Numeric
+        Me.BitRateSB2.FormatToType = valrevexComboBox.FormatType.None
         Me.BitRateSB2.ItemHeight = 13
         Me.BitRateSB2.Location = New System.Drawing.Point(180, 62)
         Me.BitRateSB2.MaxDropDownItems = 15

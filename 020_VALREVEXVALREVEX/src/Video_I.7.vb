@@ -129,7 +129,7 @@ Partial Public Class VIDEO_I
         Me.FarVportVnaMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaMB1.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaMB1.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.FarVportVnaMB1.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaMB1.ItemHeight = 13
         Me.FarVportVnaMB1.Location = New System.Drawing.Point(144, 22)
         Me.FarVportVnaMB1.MaxDropDownItems = 15
@@ -170,7 +170,7 @@ Partial Public Class VIDEO_I
         Me.FarVportBrdcMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcMB1.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcMB1.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.FarVportBrdcMB1.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcMB1.ItemHeight = 13
         Me.FarVportBrdcMB1.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcMB1.MaxDropDownItems = 15
@@ -252,7 +252,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeMB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeMB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeMB1.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeMB1.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.AddressModeMB1.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeMB1.ItemHeight = 13
         Me.AddressModeMB1.Location = New System.Drawing.Point(136, 48)
         Me.AddressModeMB1.MaxDropDownItems = 15
@@ -534,7 +534,7 @@ Partial Public Class VIDEO_I
         Me.FarVportVnaMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportVnaMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportVnaMB2.ForeColor = System.Drawing.Color.Black
-        Me.FarVportVnaMB2.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.FarVportVnaMB2.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportVnaMB2.ItemHeight = 13
         Me.FarVportVnaMB2.Location = New System.Drawing.Point(144, 22)
         Me.FarVportVnaMB2.MaxDropDownItems = 15
@@ -577,7 +577,7 @@ Partial Public Class VIDEO_I
         Me.FarVportBrdcMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FarVportBrdcMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarVportBrdcMB2.ForeColor = System.Drawing.Color.Black
-        Me.FarVportBrdcMB2.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.FarVportBrdcMB2.FormatToType = valrevexComboBox.FormatType.None
         Me.FarVportBrdcMB2.ItemHeight = 13
         Me.FarVportBrdcMB2.Location = New System.Drawing.Point(144, 66)
         Me.FarVportBrdcMB2.MaxDropDownItems = 15
@@ -664,7 +664,7 @@ Partial Public Class VIDEO_I
         Me.AddressModeMB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AddressModeMB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AddressModeMB2.ForeColor = System.Drawing.Color.Black
-        Me.AddressModeMB2.FormatToType = valrevexComboBox.FormatType.StringValue
+        Me.AddressModeMB2.FormatToType = valrevexComboBox.FormatType.None
         Me.AddressModeMB2.ItemHeight = 13
         Me.AddressModeMB2.Location = New System.Drawing.Point(136, 48)
         Me.AddressModeMB2.MaxDropDownItems = 15

@@ -150,7 +150,7 @@ Partial Class spejif
         Me.ValrevexJIFport1.valrevexConfigTab = Global.VALREVEX.valrevexVtPort.ConfigTabs.None
         Me.ValrevexJIFport1.valrevexDpName = "VtAssign"
         Me.ValrevexJIFport1.valrevexGrpIndex = 1
-        Me.ValrevexJIFport1.valrevexUnitType = valrevexJIFport.UnitType.SpeJif
+        Me.ValrevexJIFport1.valrevexUnitType = valrevexJIFport.UnitType.STSX1
         Me.ValrevexJIFport1.vciuseInitDp = True
         '
         'grbSonet

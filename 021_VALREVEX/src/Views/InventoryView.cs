@@ -52,7 +52,17 @@ namespace VALREVEX
 			{
 				foreach (IUnit unit in ViewScope.Units(m_H7System, Entity))
 				{
-					m_List.Items.Add(new ListViewItem(new[] { unit.Name, unit.Alias, unit.ModelName, unit.Address, unit.SerialNumber,
+					string address;
+					try
+					{
+						address = unit.Address;
+					}
+					catch (Exception)
+					{
+						// The unit left the inventory (erased) since the inventory was read.
+						continue;
+					}
+					m_List.Items.Add(new ListViewItem(new[] { unit.Name, unit.Alias, unit.ModelName, address, unit.SerialNumber,
 						unit.HardwareVersion, unit.FirmwareVersion, unit.SoftwareVersion, unit.Description }) { Tag = unit });
 				}
 			}

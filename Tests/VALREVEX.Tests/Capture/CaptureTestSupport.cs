@@ -61,16 +61,18 @@ namespace VALREVEX.Tests.Capture
 		}
 
 		/// <summary>
-		/// Runs body with an empty capture save file whose output folder is a new temporary folder, and
-		/// an empty queue; the user's files are put back afterwards. The analyser's exe is made the entry
-		/// assembly (the capture stamps the inventory with the entry assembly's version).
+		/// Runs body with the capture's files (save file, queue) in a new application data folder (under
+		/// Mono, ApplicationData follows XDG_CONFIG_HOME), an empty save file whose output folder is a new
+		/// temporary folder, and an empty queue. The analyser's exe is made the entry assembly (the capture
+		/// stamps the inventory with the entry assembly's version).
 		/// </summary>
 		public static void WithCaptureFiles(Action<string> body)
 		{
 			global::VALREVEX.Tests.Analyser.TestInventory.EnsureEntryAssembly();
-			var files = new[] { SaveFile.FileName, Queue.FileName };
-			var kept = files.ToDictionary(f => f, f => File.Exists(f) ? File.ReadAllBytes(f) : null);
-			var output = Path.Combine(Path.GetTempPath(), "capture-tests-" + Guid.NewGuid().ToString("N"));
+			var folder = Path.Combine(Path.GetTempPath(), "capture-tests-" + Guid.NewGuid().ToString("N"));
+			var output = Path.Combine(folder, "output");
+			var config = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME");
+			Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(folder, "config"));
 			// The capture's worker reports to this thread through this context (Mono's WinForms context
 			// posts to the first UI thread of the process, which another test may have ended).
 			var autoInstall = WindowsFormsSynchronizationContext.AutoInstall;
@@ -78,19 +80,20 @@ namespace VALREVEX.Tests.Capture
 			SynchronizationContext.SetSynchronizationContext(s_Context);
 			try
 			{
-				foreach (var f in files)
-					File.Delete(f);
+				Assert.StartsWith(folder, SaveFile.FileName);
 				SaveFile.Save(new SaveFile { CaptureOutputFolder = output });
 				body(output);
 			}
 			finally
 			{
 				WindowsFormsSynchronizationContext.AutoInstall = autoInstall;
-				foreach (var kv in kept)
+				Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", config);
+				try
 				{
-					File.Delete(kv.Key);
-					if (kv.Value != null)
-						File.WriteAllBytes(kv.Key, kv.Value);
+					Directory.Delete(folder, true);
+				}
+				catch (Exception)
+				{
 				}
 			}
 		}

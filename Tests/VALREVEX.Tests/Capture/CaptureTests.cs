@@ -359,7 +359,7 @@ namespace VALREVEX.Tests.Capture
 		}
 
 		[Fact]
-		public void ScheduledCapture_IsQueuedAndRunByTheMainWindowWhenDue()
+		public void ScheduledCapture_IsQueuedAndRunByTheMainWindowWhenDue_InItsCaptureWindow()
 		{
 			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
 			{
@@ -376,8 +376,11 @@ namespace VALREVEX.Tests.Capture
 					SaveFile.Save(file);
 
 					var main = new MainForm(server, null, () => new global::VALREVEX.Service.Data.COM.Monitor());
+					OptionsUi.Get<ToolStripMenuItem>(main, "NetworkMenu").DropDownItems.Cast<ToolStripItem>()
+						.Single(i => i.Text == "Save Unit Data to File...").PerformClick();
+					var form = Application.OpenForms.OfType<UnitDataCaptureForm>().Last();
 					main.QueueDueCaptures(DateTime.Now);
-					var form = main.ShowUnitDataCapture();
+					Assert.Same(form, main.ShowUnitDataCapture());
 					PumpUntilQueueDone(form);
 
 					Assert.Equal(UnitFiles(server, "R1N1").Length, Files(Path.Combine(output, "Current", "SONET network", "Ring 1", "R1N1")).Length);

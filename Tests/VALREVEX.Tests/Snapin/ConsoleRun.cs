@@ -49,7 +49,8 @@ namespace VALREVEX.Tests.Snapin
             {
                 timer.Tick += (s, e) =>
                 {
-                    TForm form = Application.OpenForms.OfType<TForm>().FirstOrDefault(f => f.Visible);
+                    // Only this thread's dialogs: other test classes run on other threads.
+                    TForm form = Application.OpenForms.OfType<TForm>().FirstOrDefault(f => f.Visible && !f.InvokeRequired);
                     if (form == null || answered)
                         return;
                     answered = true;
@@ -74,7 +75,7 @@ namespace VALREVEX.Tests.Snapin
             {
                 timer.Tick += (s, e) =>
                 {
-                    Form box = Application.OpenForms.OfType<Form>().FirstOrDefault(f => f.Visible && f.Modal);
+                    Form box = Application.OpenForms.OfType<Form>().FirstOrDefault(f => f.Visible && f.Modal && !f.InvokeRequired);
                     if (box == null || answered)
                         return;
                     answered = true;

@@ -39,6 +39,7 @@ Namespace UnitScreens
         <InlineData("R1N1-CIO", "CIO", "CctDelay1", "10 ms", "100 ms")>
         <InlineData("R1N1-CDAX", "CDAX", "ForceS", "Normal", "Force Active")>
         <InlineData("R1N1-CDAXold", "CDAXold", "ForceS", "Normal", "Force Standby")>
+        <InlineData("R1N1-CDAXv3", "CDAXv3", "ForceS", "Normal", "Force Active")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -207,6 +208,50 @@ Namespace UnitScreens
                 Assert.True(Disabled(Find(Of Control)(screen, "StatusS")))
                 Assert.True(Disabled(Find(Of Control)(screen, "OutputS")))
                 Assert.False(Disabled(Find(Of Control)(screen, "StatusR")))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub CDAXv3_XpUnitMode_EnablesSoyPriorityAndForceOnlyInItsActiveMode()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N1-CDAXv3")
+                Dim modeR = Find(Of Control)(screen, "ModeR")
+                ShowPageOf(modeR)
+                Assert.Equal("Active", modeR.Text)
+                Assert.False(Disabled(Find(Of Control)(screen, "ForceR")))
+
+                modeR.Text = "Unknown"
+                Assert.True(Disabled(Find(Of Control)(screen, "ForceR")))
+                Assert.True(Disabled(Find(Of Control)(screen, "SoyR")))
+                Assert.False(Disabled(Find(Of Control)(screen, "StatusR")))
+                Assert.False(Disabled(Find(Of Control)(screen, "ForceS")))
+
+                modeR.Text = "Removed"
+                Assert.True(Disabled(Find(Of Control)(screen, "StatusR")))
+                Assert.True(Disabled(Find(Of Control)(screen, "OutputR")))
+            End Using
+        End Sub
+
+        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
+        Private Shared Sub DropDown(cb As ComboBox)
+            GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
+        End Sub
+
+        <Theory>
+        <InlineData("R1N1-CDAX")>
+        <InlineData("R1N1-CDAXold")>
+        <InlineData("R1N1-CDAXv3")>
+        Public Sub PdhTimingList_OffersNoPriorityAnotherPortHolds(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim s = Find(Of ComboBox)(screen, "PdhTimingS")
+                ShowPageOf(s)
+                Pick(Find(Of ComboBox)(screen, "PdhTimingR"), "Priority 2")
+                Pick(Find(Of ComboBox)(screen, "PdhTimingQ"), "Priority 3")
+
+                DropDown(s)
+
+                Assert.Equal(New String() {"Priority 1", "Priority 4", "Do Not Use"}, s.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
             End Using
         End Sub
 

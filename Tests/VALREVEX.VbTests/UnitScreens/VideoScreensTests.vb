@@ -31,7 +31,7 @@ Namespace UnitScreens
         <InlineData("R2N3-VM40", "VM40", "SyncMode", "Internal", "Line Left")>
         <InlineData("R2N3-VM10", "VM10", "Sync", "Internal", "Line Right")>
         <InlineData("R2N3-VIDEO_O", "VIDEO_O", "VideoSourceBoot", "BNC", "Y/C")>
-        <InlineData("R2N3-VID4", "Vid4", "SyncMode", "Internal", "External")>
+        <InlineData("R2N3-VIDEO_I", "VIDEO_I", "VideoSourceForce", "BNC", "Y/C")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -178,7 +178,52 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ' ---- VIDEO_I ----
+
+        <Fact>
+        Public Sub VIDEO_I_PalSignal_ShowsThePalFrameRate()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N3-VIDEO_I")
+                Dim ntsc = Find(Of Control)(screen, "FrameRateForceNTSC")
+                Dim pal = Find(Of Control)(screen, "FrameRateForcePAL")
+                Find(Of RadioButton)(screen, "Ntsc").Checked = True
+                Assert.True(ntsc.Visible)
+                Assert.False(pal.Visible)
+                Find(Of RadioButton)(screen, "Pal").Checked = True
+                Assert.False(ntsc.Visible)
+                Assert.True(pal.Visible)
+            End Using
+        End Sub
+
         ' ---- Vid4 ----
+
+        <Fact>
+        Public Sub Vid4_UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen As Control = w.Open("R2N3-VID4")
+                Assert.Null(w.Main.UnitView.LastError)
+                Assert.Equal("Vid4", screen.GetType().Name)
+                Assert.Equal("39 C", Find(Of Control)(screen, "UnitTemperature").Text)
+
+                Find(Of TabControl)(screen, "tabVIO4").SelectedIndex = 1
+                Dim loopback = Find(Of ComboBox)(screen, "Loopback")
+                For i As Integer = 1 To 50
+                    Application.DoEvents()
+                    If loopback.Text = "Off" Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.Equal("Off", loopback.Text)
+                w.OpenSession()
+                Try
+                    Pick(loopback, "On")
+                    Assert.True(w.Main.UnitView.Screen.CanConfigure)
+                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("On", w.ServiceValue(0, "Loopback"))
+                Finally
+                    w.Restore(0, "Loopback", "Off")
+                End Try
+            End Using
+        End Sub
 
         <Fact>
         Public Sub Vid4_BroadcastChosen_EnablesTheMultiplierInsteadOfTheFarVna()

@@ -402,6 +402,45 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' A Slot change asks first (ConfigureValidate); Cancel refuses the configure: nothing reaches the
+        ''' service and the edit stays on the screen.
+        ''' </summary>
+        <Fact>
+        Public Sub DTT_SlotChangeNotConfirmed_IsNotConfigured()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N1-DTT")
+                Dim slot = Find(Of NumericUpDown)(screen, "Slot")
+                Dim before As String = w.ServiceValue(0, "Slot")
+                w.OpenSession()
+                slot.Value = slot.Value + 1
+                Application.DoEvents()
+                Dim asked As String = Nothing
+                Dim answer As New System.Threading.Thread(
+                    Sub()
+                        For i As Integer = 1 To 300
+                            System.Threading.Thread.Sleep(100)
+                            Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Configure Rack, Shelf, Slot")
+                            Dim cancel As Button = If(box Is Nothing, Nothing, box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Cancel"))
+                            If cancel IsNot Nothing Then
+                                box.Invoke(Sub()
+                                               asked = box.Text
+                                               cancel.PerformClick()
+                                           End Sub)
+                                Exit Sub
+                            End If
+                        Next
+                    End Sub)
+                answer.IsBackground = True
+                answer.Start()
+
+                Assert.Equal(Global.VALREVEX.ConfigureResult.NoChange, w.Main.UnitView.Configure(False))
+                Assert.Equal("Configure Rack, Shelf, Slot", asked)
+                Assert.Equal(before, w.ServiceValue(0, "Slot"))
+                Assert.True(w.Main.UnitView.Screen.CanConfigure)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace

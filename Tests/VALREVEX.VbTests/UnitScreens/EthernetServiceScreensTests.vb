@@ -1,0 +1,195 @@
+Namespace UnitScreens
+
+    ''' <summary>
+    ''' The Ethernet and service unit screens (issue 11) in the client's unit window on the service
+    ''' stand-in (units R2N2-*): each opens for its unit, shows the unit's values, and a change made
+    ''' in it is configured to the stand-in; then the rules its handlers carry.
+    ''' </summary>
+    <Xunit.Collection("Unit screens")>
+    Public Class EthernetServiceScreensTests
+
+        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
+        End Function
+
+        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
+        Private Shared Sub Pick(cb As ComboBox, item As String)
+            Dim index As Integer = cb.Items.IndexOf(item)
+            Assert.True(index >= 0, cb.Name & " has no item " & item)
+            cb.SelectedIndex = index
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Raises a protected On... event method of a control (KeyDown, Leave), as the user's typing does.</summary>
+        Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
+            GetType(Control).GetMethod(method, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(ctrl, New Object() {e})
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
+        Private Shared Sub ShowPageOf(ctrl As Control)
+            Dim page As Control = ctrl
+            Do Until TypeOf page Is TabPage
+                page = page.Parent
+            Loop
+            Dim tabs As TabControl = CType(page.Parent, TabControl)
+            If tabs.SelectedTab Is page Then Exit Sub
+            tabs.SelectedTab = CType(page, TabPage)
+            ' The screen reads the new page's datapoints on its next refresh tick (1 s).
+            Dim until As Date = Date.Now.AddMilliseconds(2500)
+            Do While Date.Now < until
+                Application.DoEvents()
+                System.Threading.Thread.Sleep(50)
+            Loop
+        End Sub
+
+        Private Shared Function DisableText(ctrl As Control) As Boolean
+            Dim dp As Object = ctrl
+            Return CBool(dp.valrevexDisableText)
+        End Function
+
+        <Theory>
+        <InlineData("R2N2-SERV1", "SERV", "SentinelMode", "Off", "Alarm")>
+        <InlineData("R2N2-SERV2", "SERV2", "SentinelMode", "Off", "Monitor")>
+        <InlineData("R2N2-SERV2S", "SERV2S", "SentinelMode", "Off", "Alarm")>
+        <InlineData("R2N2-ET10", "ET10", "SpTree", "Off", "On")>
+        <InlineData("R2N2-ETHR", "ETHR", "SpTree", "Off", "On")>
+        <InlineData("R2N2-IPSU", "IPSU", "OpticRate", "OC-3", "OC-12")>
+        <InlineData("R2N2-IPSU2", "IPSU2", "SentinelMode", "Off", "Monitor")>
+        Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen As Control = w.Open(unitName)
+                Assert.Equal(screenName, screen.GetType().Name)
+                Assert.Equal(unitName, w.Main.UnitView.Screen.Unit.Name)
+
+                Dim cb As ComboBox = Find(Of ComboBox)(screen, control)
+                ShowPageOf(cb)
+                Assert.Equal(shown, cb.Text)
+                Dim dp As Object = cb
+                Dim group As Integer = CInt(dp.valrevexGrpIndex) - 1
+                Dim name As String = CStr(dp.valrevexDpName)
+                Dim item As Integer = CInt(dp.valrevexDpArrayIndex)
+
+                w.OpenSession()
+                Try
+                    Pick(cb, changed)
+                    Assert.True(w.Main.UnitView.Screen.CanConfigure)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(changed, w.ServiceValue(group, name, item))
+                    Assert.Equal(changed, cb.Text)
+                Finally
+                    w.Restore(group, name, shown, item)
+                End Try
+            End Using
+        End Sub
+
+        ' ---- The rules of the screens' handlers ----
+
+        <Fact>
+        Public Sub SERV_OpticRate_SwitchesTheLabelsBetweenSonetAndSdh()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-SERV1")
+                Dim rate = Find(Of ComboBox)(screen, "OpticRate")
+                ShowPageOf(rate)
+                Pick(rate, "STM-16")
+                Assert.Equal("Aggregate", Find(Of Control)(screen, "lblJmuxAlarmStatus").Text)
+                Assert.Equal("Agg Left", Find(Of Control)(screen, "JmuxLeft").Text)
+                Pick(rate, "OC-48")
+                Assert.Equal("JMUX Left", Find(Of Control)(screen, "JmuxLeft").Text)
+            End Using
+        End Sub
+
+        <Theory>
+        <InlineData("R2N2-SERV2", True)>
+        <InlineData("R2N2-SERV2S", False)>
+        Public Sub SERV2_FrontPortDhcp_ShowsTheReadOnlyAddressesInsteadOfTheEditableOnes(unitName As String, gatewayEditableOnAddressOnly As Boolean)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim dhcp = Find(Of ComboBox)(screen, "DhcpFrontPort")
+                ShowPageOf(dhcp)
+                Dim ip = Find(Of Control)(screen, "FrontEtherPortLocalIP")
+                Dim ipR = Find(Of Control)(screen, "FrontEtherPortLocalIPR")
+                Assert.True(ip.Visible)
+                Assert.False(DisableText(ip))
+                Pick(dhcp, "DHCP")
+                Assert.False(ip.Visible)
+                Assert.True(ipR.Visible)
+                ' Address only: SERV2 lets the gateway be set by hand, SERV2S shows it read-only.
+                Pick(dhcp, "DHCP Address Only")
+                Assert.True(ipR.Visible)
+                Assert.Equal(gatewayEditableOnAddressOnly, Find(Of Control)(screen, "FrontEtherPortGatewayIP").Visible)
+            End Using
+        End Sub
+
+        <Theory>
+        <InlineData("R2N2-SERV2", "95")>
+        <InlineData("R2N2-SERV2", "north")>
+        <InlineData("R2N2-SERV2S", "-90.5")>
+        Public Sub SERV2_LatitudeOutsideItsRange_IsRefused(unitName As String, typed As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim latitude = Find(Of TextBox)(screen, "Latitude")
+                ShowPageOf(latitude)
+                Assert.Equal("45.5", latitude.Text)
+                Raise(latitude, "OnKeyDown", New KeyEventArgs(Keys.D9))
+                latitude.Text = typed
+                Assert.True(CType(latitude, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+                Raise(latitude, "OnLeave", EventArgs.Empty)
+                Assert.Equal("45.5", latitude.Text)
+                Assert.False(CType(latitude, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+            End Using
+        End Sub
+
+        <Theory>
+        <InlineData("R2N2-ET10")>
+        <InlineData("R2N2-ETHR")>
+        Public Sub ET10_AssigningASlot_EnablesItsRowOnly(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim slot1 = Find(Of CheckBox)(screen, "JvtSlot1")
+                ShowPageOf(slot1)
+                slot1.Checked = True
+                Application.DoEvents()
+                Assert.False(DisableText(Find(Of Control)(screen, "Vt1")))
+                Assert.True(DisableText(Find(Of Control)(screen, "Vt2")))
+                slot1.Checked = False
+                Application.DoEvents()
+                Assert.True(DisableText(Find(Of Control)(screen, "Vt1")))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub IPSU_OpticRate_SetsTheOverheadAllocationsRate()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-IPSU")
+                Dim rate = Find(Of ComboBox)(screen, "OpticRate")
+                ShowPageOf(rate)
+                Dim overhead As Object = Find(Of Control)(screen, "OverheadAlloc")
+                Pick(rate, "STM-4")
+                Assert.Equal(Global.VALREVEX.VALREVEX.valrevexOverheadAlloc.OpticRates.STM, overhead.OpticRate)
+                Pick(rate, "OC-12")
+                Assert.Equal(Global.VALREVEX.VALREVEX.valrevexOverheadAlloc.OpticRates.OC, overhead.OpticRate)
+                Pick(rate, "Not Provisioned")
+                Assert.Equal(Global.VALREVEX.VALREVEX.valrevexOverheadAlloc.OpticRates.None, overhead.OpticRate)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub IPSU2_Dhcp_DisablesTheAddressesToSet()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-IPSU2")
+                Dim dhcp = Find(Of CheckBox)(screen, "DHCPEnabled")
+                ShowPageOf(dhcp)
+                dhcp.Checked = True
+                Application.DoEvents()
+                Assert.True(DisableText(Find(Of Control)(screen, "SubnetMask")))
+                Assert.True(DisableText(Find(Of Control)(screen, "GatewayIP")))
+                dhcp.Checked = False
+                Application.DoEvents()
+                Assert.False(DisableText(Find(Of Control)(screen, "SubnetMask")))
+            End Using
+        End Sub
+
+    End Class
+
+End Namespace

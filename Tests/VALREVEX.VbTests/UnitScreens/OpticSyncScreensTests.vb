@@ -1,0 +1,220 @@
+Namespace UnitScreens
+
+    ''' <summary>
+    ''' The optic and sync unit screens (issue 13) in the client's unit window on the service
+    ''' stand-in (units R1N2-*): each opens for its unit, shows the unit's values, and a change made
+    ''' in it is configured to the stand-in; then the rules its handlers carry.
+    ''' </summary>
+    <Xunit.Collection("Unit screens")>
+    Public Class OpticSyncScreensTests
+
+        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
+        End Function
+
+        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
+        Private Shared Sub Pick(cb As ComboBox, item As String)
+            Dim index As Integer = cb.Items.IndexOf(item)
+            Assert.True(index >= 0, cb.Name & " has no item " & item)
+            cb.SelectedIndex = index
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
+        Private Shared Sub DropDown(cb As ComboBox)
+            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
+        End Sub
+
+        Private Shared Function Items(cb As ComboBox) As String()
+            Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
+        End Function
+
+        ''' <summary>Whether a datapoint control of the screen shows its value greyed out ("-").</summary>
+        Private Shared Function Greyed(screen As Control, name As String) As Boolean
+            Dim c As Object = Find(Of Control)(screen, name)
+            Return CBool(c.valrevexDisableText)
+        End Function
+
+        <Theory>
+        <InlineData("R1N2-DS3", "ds3", "ValrevexComboBox5", "None", "Local")>
+        <InlineData("R1N2-ORDW", "ORDW", "Loopback", "None", "Remote")>
+        <InlineData("R1N2-LSSYNC", "LSSync", "BaudRate1", "1200", "9600")>
+        <InlineData("R1N2-TSYNC", "TSYNC_", "TypeLineLeft", "Enabled", "Disabled")>
+        <InlineData("R1N2-JSYNC", "JSync", "OperationMode", "Automatic", "Forced")>
+        <InlineData("R1N2-OC1", "OC1", "SyncType", "Internal", "Line")>
+        <InlineData("R1N2-TUG3", "TUG3", "OperationMode", "Normal", "Bypass")>
+        <InlineData("R1N2-SPEJIF", "spejif", "OperationMode", "Normal", "Test")>
+        <InlineData("R1N2-OC3", "OC3", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-STM1", "STM1", "SyncType", "Internal", "Line")>
+        Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen As Control = w.Open(unitName)
+                Assert.Equal(screenName, screen.GetType().Name)
+                Assert.Equal(unitName, w.Main.UnitView.Screen.Unit.Name)
+
+                Dim cb As ComboBox = Find(Of ComboBox)(screen, control)
+                Assert.Equal(shown, cb.Text)
+                Dim dp As Object = cb
+                Dim group As Integer = CInt(dp.valrevexGrpIndex) - 1
+                Dim name As String = CStr(dp.valrevexDpName)
+                Dim item As Integer = CInt(dp.valrevexDpArrayIndex)
+
+                w.OpenSession()
+                Try
+                    Pick(cb, changed)
+                    Assert.True(w.Main.UnitView.Screen.CanConfigure)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(changed, w.ServiceValue(group, name, item))
+                    Assert.Equal(changed, cb.Text)
+                Finally
+                    w.Restore(group, name, shown, item)
+                End Try
+            End Using
+        End Sub
+
+        ' ---- The rules of the screens' handlers ----
+
+        <Fact>
+        Public Sub DS3_PrbsAnalyzerEnabled_ShowsThePrbsCountersInPlaceOfTheBpvCounters()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-DS3")
+                Assert.True(Find(Of Control)(screen, "BpvCount").Visible)
+                Assert.False(Find(Of Control)(screen, "PrbsCount").Visible)
+                Pick(Find(Of ComboBox)(screen, "AnalyzerMode"), "Enabled")
+                Assert.False(Find(Of Control)(screen, "BpvCount").Visible)
+                Assert.True(Find(Of Control)(screen, "PrbsCount").Visible)
+                Assert.True(Find(Of Control)(screen, "PrbsLock").Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub LSSync_PrbsReset_IsOfferedOnlyWhileTheAnalyzerWatchesAPort()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-LSSYNC")
+                Dim analyzer = Find(Of ComboBox)(screen, "AnalyzerMode")
+                Assert.True(Greyed(screen, "PrbsReset"))
+                Pick(analyzer, "Port 2")
+                Assert.False(Greyed(screen, "PrbsReset"))
+                Pick(analyzer, "Disabled")
+                Assert.True(Greyed(screen, "PrbsReset"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub TSYNC_InputType_EnablesPriorityAboveDisabled_AndSsmOnlyForE1()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-TSYNC")
+                Dim typeA = Find(Of ComboBox)(screen, "TypeA")
+                Pick(typeA, "Disabled")
+                Assert.True(Greyed(screen, "PriorityA"))
+                Assert.True(Greyed(screen, "SSMA"))
+                Pick(typeA, "T1")
+                Assert.False(Greyed(screen, "PriorityA"))
+                Assert.True(Greyed(screen, "SSMA"))
+                Pick(typeA, "E1")
+                Assert.False(Greyed(screen, "PriorityA"))
+                Assert.False(Greyed(screen, "SSMA"))
+                ' The line timing inputs take their SSM only when enabled (tag 2).
+                Pick(Find(Of ComboBox)(screen, "TypeLineRight"), "Disabled")
+                Assert.True(Greyed(screen, "SSMLineR"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub TSYNC_ForceSource_IsOfferedInForcedMode_AndListsOnlyInputsInUse()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-TSYNC")
+                Dim force = Find(Of ComboBox)(screen, "ShelfForceSource")
+                Assert.False(Greyed(screen, "ShelfForceSource"))
+                Pick(Find(Of ComboBox)(screen, "TypeA"), "-")
+                DropDown(force)
+                Assert.Equal({"Internal", "Line", "Input B", "Line Left", "Line Right"}, Items(force))
+                Pick(Find(Of ComboBox)(screen, "OperationMode"), "Automatic")
+                Assert.True(Greyed(screen, "ShelfForceSource"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub JSync_ForceSource_FollowsTheShelfClockStatusAndTheOperationMode()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-JSYNC")
+                Assert.True(Greyed(screen, "ShelfForceSource"))
+                Pick(Find(Of ComboBox)(screen, "OperationMode"), "Forced")
+                Assert.False(Greyed(screen, "ShelfForceSource"))
+                ' The shelf clock status leaving "Locked" takes the forced source away again.
+                Find(Of Control)(screen, "ShelfClockStatus").Text = "Holdover"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "ShelfForceSource"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC1_OpticalUnitOption_ShowsTheOpticsGroups_AndGreysTheSyncStatusByte()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC1")
+                Assert.True(Find(Of Control)(screen, "grbOptics").Visible)
+                Assert.False(Find(Of Control)(screen, "grbSTS").Visible)
+                Assert.True(Greyed(screen, "SyncStatusByte"))
+                ' A left-side unit offers the left loopback only.
+                Assert.True(Find(Of Control)(screen, "LoopbackLeft").Visible)
+                Assert.False(Find(Of Control)(screen, "LoopbackRight").Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC3_SectionLoss_GreysTheB1Counters_AndStsPathStatusItsB3Counters()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC3")
+                Assert.False(Greyed(screen, "B1Ber"))
+                Find(Of Control)(screen, "SectionStatus").Text = "LOS"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "B1Ber"))
+                Assert.True(Greyed(screen, "B1Count"))
+                ' STS 2 loses its pointer (tag below 3): its B3 counters only are greyed.
+                Find(Of Control)(screen, "Sts2Status").Text = "LOP"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "B3Sts2Ber"))
+                Assert.False(Greyed(screen, "B3Sts1Ber"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC3_RemoteUnit_OffersOnlyTheLoopbacksARemoteUnitMaySet()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC3")
+                Assert.Equal({"Line", "Facility"}, Items(Find(Of ComboBox)(screen, "LoopbackLeft")))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub STM1_SectionAndPathStatus_GreyTheCountersTheyMakeInvalid()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM1")
+                Find(Of Control)(screen, "RegSectionStatus").Text = "LOS"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "B1Ber"))
+                Find(Of Control)(screen, "PathStatus").Text = "LOP"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "B3Ber"))
+                Assert.True(Greyed(screen, "B3FebeBer"))
+                ' Between misconnection and unequipped only the far-end counters are invalid.
+                Find(Of Control)(screen, "PathStatus").Text = "RDI-P"
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "B3Ber"))
+                Assert.True(Greyed(screen, "B3FebeBer"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub STM1_RemoteUnit_LoopbackListHoldsOnlyTheRemoteLoopbacks()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM1")
+                Dim loopback = Find(Of ComboBox)(screen, "LoopbackMode")
+                DropDown(loopback)
+                Assert.Equal({"None", "Line"}, Items(loopback))
+            End Using
+        End Sub
+
+    End Class
+
+End Namespace
