@@ -11,7 +11,7 @@ Partial Public Class Eth100
         Rber.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Rber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Rber.ForeColor = System.Drawing.Color.Black
-        Rber.FormatToType = valrevexLabel.FormatType.General
+        Rber.FormatToType = valrevexLabel.FormatType.None
         Rber.Location = New System.Drawing.Point(77, 62)
         Rber.Name = "Rber"
         Rber.Size = New System.Drawing.Size(55, 18)
@@ -31,7 +31,7 @@ Partial Public Class Eth100
         Rcnt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Rcnt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Rcnt.ForeColor = System.Drawing.Color.Black
-        Rcnt.FormatToType = valrevexLabel.FormatType.General
+        Rcnt.FormatToType = valrevexLabel.FormatType.None
         Rcnt.Location = New System.Drawing.Point(132, 62)
         Rcnt.Name = "Rcnt"
         Rcnt.Size = New System.Drawing.Size(39, 18)
@@ -49,7 +49,7 @@ Partial Public Class Eth100
         StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         StatusR.ForeColor = System.Drawing.Color.Black
-        StatusR.FormatToType = valrevexLabel.FormatType.General
+        StatusR.FormatToType = valrevexLabel.FormatType.None
         StatusR.Location = New System.Drawing.Point(20, 62)
         StatusR.Name = "StatusR"
         StatusR.Size = New System.Drawing.Size(57, 18)
@@ -78,7 +78,7 @@ Partial Public Class Eth100
         Lnode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Lnode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Lnode.ForeColor = System.Drawing.Color.Black
-        Lnode.FormatToType = valrevexLabel.FormatType.General
+        Lnode.FormatToType = valrevexLabel.FormatType.None
         Lnode.Location = New System.Drawing.Point(412, 44)
         Lnode.Name = "Lnode"
         Lnode.Size = New System.Drawing.Size(26, 18)
@@ -96,7 +96,7 @@ Partial Public Class Eth100
         Lring.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Lring.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Lring.ForeColor = System.Drawing.Color.Black
-        Lring.FormatToType = valrevexLabel.FormatType.General
+        Lring.FormatToType = valrevexLabel.FormatType.None
         Lring.Location = New System.Drawing.Point(387, 44)
         Lring.Name = "Lring"
         Lring.Size = New System.Drawing.Size(25, 18)
@@ -114,7 +114,7 @@ Partial Public Class Eth100
         Lcnt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Lcnt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Lcnt.ForeColor = System.Drawing.Color.Black
-        Lcnt.FormatToType = valrevexLabel.FormatType.General
+        Lcnt.FormatToType = valrevexLabel.FormatType.None
         Lcnt.Location = New System.Drawing.Point(132, 44)
         Lcnt.Name = "Lcnt"
         Lcnt.Size = New System.Drawing.Size(39, 18)
@@ -132,7 +132,7 @@ Partial Public Class Eth100
         StatusL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         StatusL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         StatusL.ForeColor = System.Drawing.Color.Black
-        StatusL.FormatToType = valrevexLabel.FormatType.General
+        StatusL.FormatToType = valrevexLabel.FormatType.None
         StatusL.Location = New System.Drawing.Point(20, 44)
         StatusL.Name = "StatusL"
         StatusL.Size = New System.Drawing.Size(57, 18)
@@ -150,7 +150,7 @@ Partial Public Class Eth100
         Rtype.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Rtype.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Rtype.ForeColor = System.Drawing.Color.Black
-        Rtype.FormatToType = valrevexLabel.FormatType.General
+        Rtype.FormatToType = valrevexLabel.FormatType.None
         Rtype.Location = New System.Drawing.Point(438, 62)
         Rtype.Name = "Rtype"
         Rtype.Size = New System.Drawing.Size(45, 18)
@@ -168,7 +168,7 @@ Partial Public Class Eth100
         Ltype.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Ltype.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Ltype.ForeColor = System.Drawing.Color.Black
-        Ltype.FormatToType = valrevexLabel.FormatType.General
+        Ltype.FormatToType = valrevexLabel.FormatType.None
         Ltype.Location = New System.Drawing.Point(438, 44)
         Ltype.Name = "Ltype"
         Ltype.Size = New System.Drawing.Size(45, 18)
@@ -186,7 +186,7 @@ Partial Public Class Eth100
         DropUseInPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         DropUseInPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DropUseInPk.ForeColor = System.Drawing.Color.Black
-        DropUseInPk.FormatToType = valrevexLabel.FormatType.General
+        DropUseInPk.FormatToType = valrevexLabel.FormatType.None
         DropUseInPk.Location = New System.Drawing.Point(225, 80)
         DropUseInPk.Name = "DropUseInPk"
         DropUseInPk.Size = New System.Drawing.Size(54, 18)
@@ -204,7 +204,7 @@ Partial Public Class Eth100
         DropUseOutAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         DropUseOutAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DropUseOutAv.ForeColor = System.Drawing.Color.Black
-        DropUseOutAv.FormatToType = valrevexLabel.FormatType.General
+        DropUseOutAv.FormatToType = valrevexLabel.FormatType.None
         DropUseOutAv.Location = New System.Drawing.Point(279, 80)
         DropUseOutAv.Name = "DropUseOutAv"
         DropUseOutAv.Size = New System.Drawing.Size(54, 18)
@@ -222,7 +222,7 @@ Partial Public Class Eth100
         DropUseOutPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         DropUseOutPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DropUseOutPk.ForeColor = System.Drawing.Color.Black
-        DropUseOutPk.FormatToType = valrevexLabel.FormatType.General
+        DropUseOutPk.FormatToType = valrevexLabel.FormatType.None
         DropUseOutPk.Location = New System.Drawing.Point(333, 80)
         DropUseOutPk.Name = "DropUseOutPk"
         DropUseOutPk.Size = New System.Drawing.Size(54, 18)
@@ -284,7 +284,7 @@ Partial Public Class Eth100
         LUseInPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LUseInPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LUseInPk.ForeColor = System.Drawing.Color.Black
-        LUseInPk.FormatToType = valrevexLabel.FormatType.General
+        LUseInPk.FormatToType = valrevexLabel.FormatType.None
         LUseInPk.Location = New System.Drawing.Point(225, 44)
         LUseInPk.Name = "LUseInPk"
         LUseInPk.Size = New System.Drawing.Size(54, 18)
@@ -301,7 +301,7 @@ Partial Public Class Eth100
         LUseOutAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LUseOutAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LUseOutAv.ForeColor = System.Drawing.Color.Black
-        LUseOutAv.FormatToType = valrevexLabel.FormatType.General
+        LUseOutAv.FormatToType = valrevexLabel.FormatType.None
         LUseOutAv.Location = New System.Drawing.Point(279, 44)
         LUseOutAv.Name = "LUseOutAv"
         LUseOutAv.Size = New System.Drawing.Size(54, 18)
@@ -318,7 +318,7 @@ Partial Public Class Eth100
         LUseOutPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LUseOutPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LUseOutPk.ForeColor = System.Drawing.Color.Black
-        LUseOutPk.FormatToType = valrevexLabel.FormatType.General
+        LUseOutPk.FormatToType = valrevexLabel.FormatType.None
         LUseOutPk.Location = New System.Drawing.Point(333, 44)
         LUseOutPk.Name = "LUseOutPk"
         LUseOutPk.Size = New System.Drawing.Size(54, 18)
@@ -368,7 +368,7 @@ Partial Public Class Eth100
         RUseInPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RUseInPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RUseInPk.ForeColor = System.Drawing.Color.Black
-        RUseInPk.FormatToType = valrevexLabel.FormatType.General
+        RUseInPk.FormatToType = valrevexLabel.FormatType.None
         RUseInPk.Location = New System.Drawing.Point(225, 62)
         RUseInPk.Name = "RUseInPk"
         RUseInPk.Size = New System.Drawing.Size(54, 18)
@@ -385,7 +385,7 @@ Partial Public Class Eth100
         RUseInAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RUseInAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RUseInAv.ForeColor = System.Drawing.Color.Black
-        RUseInAv.FormatToType = valrevexLabel.FormatType.General
+        RUseInAv.FormatToType = valrevexLabel.FormatType.None
         RUseInAv.Location = New System.Drawing.Point(171, 62)
         RUseInAv.Name = "RUseInAv"
         RUseInAv.Size = New System.Drawing.Size(54, 18)
@@ -402,7 +402,7 @@ Partial Public Class Eth100
         RUseOutAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RUseOutAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RUseOutAv.ForeColor = System.Drawing.Color.Black
-        RUseOutAv.FormatToType = valrevexLabel.FormatType.General
+        RUseOutAv.FormatToType = valrevexLabel.FormatType.None
         RUseOutAv.Location = New System.Drawing.Point(279, 62)
         RUseOutAv.Name = "RUseOutAv"
         RUseOutAv.Size = New System.Drawing.Size(54, 18)
@@ -419,7 +419,7 @@ Partial Public Class Eth100
         RUseOutPk.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         RUseOutPk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         RUseOutPk.ForeColor = System.Drawing.Color.Black
-        RUseOutPk.FormatToType = valrevexLabel.FormatType.General
+        RUseOutPk.FormatToType = valrevexLabel.FormatType.None
         RUseOutPk.Location = New System.Drawing.Point(333, 62)
         RUseOutPk.Name = "RUseOutPk"
         RUseOutPk.Size = New System.Drawing.Size(54, 18)
@@ -490,7 +490,7 @@ Partial Public Class Eth100
         DropPortType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         DropPortType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DropPortType.ForeColor = System.Drawing.Color.Black
-        DropPortType.FormatToType = valrevexLabel.FormatType.General
+        DropPortType.FormatToType = valrevexLabel.FormatType.None
         DropPortType.Location = New System.Drawing.Point(141, 86)
         DropPortType.Name = "DropPortType"
         DropPortType.Size = New System.Drawing.Size(12, 12)
@@ -508,7 +508,7 @@ Partial Public Class Eth100
         LUseInAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         LUseInAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         LUseInAv.ForeColor = System.Drawing.Color.Black
-        LUseInAv.FormatToType = valrevexLabel.FormatType.General
+        LUseInAv.FormatToType = valrevexLabel.FormatType.None
         LUseInAv.Location = New System.Drawing.Point(171, 44)
         LUseInAv.Name = "LUseInAv"
         LUseInAv.Size = New System.Drawing.Size(54, 18)
@@ -547,7 +547,7 @@ Partial Public Class Eth100
         Lber.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Lber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Lber.ForeColor = System.Drawing.Color.Black
-        Lber.FormatToType = valrevexLabel.FormatType.General
+        Lber.FormatToType = valrevexLabel.FormatType.None
         Lber.Location = New System.Drawing.Point(77, 44)
         Lber.Name = "Lber"
         Lber.Size = New System.Drawing.Size(55, 18)
@@ -667,7 +667,7 @@ Partial Public Class Eth100
         SlotStatusR1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         SlotStatusR1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         SlotStatusR1.ForeColor = System.Drawing.Color.Black
-        SlotStatusR1.FormatToType = valrevexLabel.FormatType.General
+        SlotStatusR1.FormatToType = valrevexLabel.FormatType.None
         SlotStatusR1.Location = New System.Drawing.Point(36, 49)
         SlotStatusR1.Name = "SlotStatusR1"
         SlotStatusR1.Size = New System.Drawing.Size(86, 20)
@@ -704,7 +704,7 @@ Partial Public Class Eth100
         MacStatR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         MacStatR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MacStatR.ForeColor = System.Drawing.Color.Black
-        MacStatR.FormatToType = valrevexLabel.FormatType.General
+        MacStatR.FormatToType = valrevexLabel.FormatType.None
         MacStatR.Location = New System.Drawing.Point(32, 16)
         MacStatR.Name = "MacStatR"
         MacStatR.Size = New System.Drawing.Size(12, 12)
@@ -723,7 +723,7 @@ Partial Public Class Eth100
         MacStatL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         MacStatL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MacStatL.ForeColor = System.Drawing.Color.Black
-        MacStatL.FormatToType = valrevexLabel.FormatType.General
+        MacStatL.FormatToType = valrevexLabel.FormatType.None
         MacStatL.Location = New System.Drawing.Point(16, 16)
         MacStatL.Name = "MacStatL"
         MacStatL.Size = New System.Drawing.Size(12, 12)
@@ -752,7 +752,7 @@ Partial Public Class Eth100
         MacRight.BackColor = System.Drawing.SystemColors.Control
         MacRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MacRight.ForeColor = System.Drawing.Color.Black
-        MacRight.FormatToType = valrevexLabel.FormatType.General
+        MacRight.FormatToType = valrevexLabel.FormatType.None
         MacRight.Location = New System.Drawing.Point(280, 168)
         MacRight.Name = "MacRight"
         MacRight.Size = New System.Drawing.Size(70, 18)
@@ -769,7 +769,7 @@ Partial Public Class Eth100
         MacMe.BackColor = System.Drawing.SystemColors.Control
         MacMe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MacMe.ForeColor = System.Drawing.Color.Black
-        MacMe.FormatToType = valrevexLabel.FormatType.General
+        MacMe.FormatToType = valrevexLabel.FormatType.None
         MacMe.Location = New System.Drawing.Point(210, 168)
         MacMe.Name = "MacMe"
         MacMe.Size = New System.Drawing.Size(70, 18)
@@ -785,7 +785,7 @@ Partial Public Class Eth100
         MacLeft.BackColor = System.Drawing.SystemColors.Control
         MacLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         MacLeft.ForeColor = System.Drawing.Color.Black
-        MacLeft.FormatToType = valrevexLabel.FormatType.General
+        MacLeft.FormatToType = valrevexLabel.FormatType.None
         MacLeft.Location = New System.Drawing.Point(140, 168)
         MacLeft.Name = "MacLeft"
         MacLeft.Size = New System.Drawing.Size(70, 18)

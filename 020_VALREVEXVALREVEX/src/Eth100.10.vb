@@ -14,7 +14,7 @@ Partial Public Class Eth100
 		'
 		Me.MirrorTo7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo7.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo7.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo7.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo7.ItemHeight = 13
 		Me.MirrorTo7.Location = New System.Drawing.Point(406, 185)
 		Me.MirrorTo7.MaxDropDownItems = 15
@@ -36,7 +36,7 @@ Partial Public Class Eth100
 		Me.MirrorTo6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo6.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo6.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo6.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo6.ItemHeight = 13
 		Me.MirrorTo6.Location = New System.Drawing.Point(406, 164)
 		Me.MirrorTo6.MaxDropDownItems = 15
@@ -58,7 +58,7 @@ Partial Public Class Eth100
 		Me.MirrorTo5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo5.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo5.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo5.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo5.ItemHeight = 13
 		Me.MirrorTo5.Location = New System.Drawing.Point(406, 143)
 		Me.MirrorTo5.MaxDropDownItems = 15
@@ -80,7 +80,7 @@ Partial Public Class Eth100
 		Me.MirrorTo4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo4.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo4.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo4.ItemHeight = 13
 		Me.MirrorTo4.Location = New System.Drawing.Point(406, 122)
 		Me.MirrorTo4.MaxDropDownItems = 15
@@ -102,7 +102,7 @@ Partial Public Class Eth100
 		Me.VLanId6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId6.ForeColor = System.Drawing.Color.Black
-		Me.VLanId6.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId6.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId6.ItemHeight = 13
 		Me.VLanId6.Location = New System.Drawing.Point(160, 164)
 		Me.VLanId6.MaxDropDownItems = 15
@@ -124,7 +124,7 @@ Partial Public Class Eth100
 		Me.VLanId5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId5.ForeColor = System.Drawing.Color.Black
-		Me.VLanId5.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId5.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId5.ItemHeight = 13
 		Me.VLanId5.Location = New System.Drawing.Point(160, 143)
 		Me.VLanId5.MaxDropDownItems = 15
@@ -146,7 +146,7 @@ Partial Public Class Eth100
 		Me.VLanId4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId4.ForeColor = System.Drawing.Color.Black
-		Me.VLanId4.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId4.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId4.ItemHeight = 13
 		Me.VLanId4.Location = New System.Drawing.Point(160, 122)
 		Me.VLanId4.MaxDropDownItems = 15
@@ -168,7 +168,7 @@ Partial Public Class Eth100
 		Me.VLanId3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId3.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId3.ForeColor = System.Drawing.Color.Black
-		Me.VLanId3.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId3.ItemHeight = 13
 		Me.VLanId3.Location = New System.Drawing.Point(160, 101)
 		Me.VLanId3.MaxDropDownItems = 15
@@ -190,7 +190,7 @@ Partial Public Class Eth100
 		Me.VLanId2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId2.ForeColor = System.Drawing.Color.Black
-		Me.VLanId2.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId2.ItemHeight = 13
 		Me.VLanId2.Location = New System.Drawing.Point(160, 80)
 		Me.VLanId2.MaxDropDownItems = 15
@@ -212,7 +212,7 @@ Partial Public Class Eth100
 		Me.PortStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus6.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus6.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus6.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus6.Location = New System.Drawing.Point(88, 164)
 		Me.PortStatus6.Name = "PortStatus6"
 		Me.PortStatus6.Size = New System.Drawing.Size(66, 21)
@@ -231,7 +231,7 @@ Partial Public Class Eth100
 		Me.PortStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus5.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus5.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus5.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus5.Location = New System.Drawing.Point(88, 143)
 		Me.PortStatus5.Name = "PortStatus5"
 		Me.PortStatus5.Size = New System.Drawing.Size(66, 21)
@@ -250,7 +250,7 @@ Partial Public Class Eth100
 		Me.PortStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus4.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus4.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus4.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus4.Location = New System.Drawing.Point(88, 122)
 		Me.PortStatus4.Name = "PortStatus4"
 		Me.PortStatus4.Size = New System.Drawing.Size(66, 21)
@@ -269,7 +269,7 @@ Partial Public Class Eth100
 		Me.PortStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus3.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus3.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus3.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus3.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus3.Location = New System.Drawing.Point(88, 101)
 		Me.PortStatus3.Name = "PortStatus3"
 		Me.PortStatus3.Size = New System.Drawing.Size(66, 21)
@@ -322,7 +322,7 @@ Partial Public Class Eth100
 		Me.VLanId1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId1.ForeColor = System.Drawing.Color.Black
-		Me.VLanId1.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId1.ItemHeight = 13
 		Me.VLanId1.Location = New System.Drawing.Point(160, 59)
 		Me.VLanId1.MaxDropDownItems = 15
@@ -344,7 +344,7 @@ Partial Public Class Eth100
 		Me.PortStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus7.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus7.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus7.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus7.Location = New System.Drawing.Point(88, 185)
 		Me.PortStatus7.Name = "PortStatus7"
 		Me.PortStatus7.Size = New System.Drawing.Size(66, 21)
@@ -363,7 +363,7 @@ Partial Public Class Eth100
 		Me.VLanId8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId8.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId8.ForeColor = System.Drawing.Color.Black
-		Me.VLanId8.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId8.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId8.ItemHeight = 13
 		Me.VLanId8.Location = New System.Drawing.Point(160, 206)
 		Me.VLanId8.MaxDropDownItems = 15
@@ -385,7 +385,7 @@ Partial Public Class Eth100
 		Me.VLanId7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.VLanId7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.VLanId7.ForeColor = System.Drawing.Color.Black
-		Me.VLanId7.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.VLanId7.FormatToType = ValrevexComboBox.FormatType.None
 		Me.VLanId7.ItemHeight = 13
 		Me.VLanId7.Location = New System.Drawing.Point(160, 185)
 		Me.VLanId7.MaxDropDownItems = 15
@@ -407,7 +407,7 @@ Partial Public Class Eth100
 		Me.MirrorTo3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo3.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo3.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo3.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo3.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo3.ItemHeight = 13
 		Me.MirrorTo3.Location = New System.Drawing.Point(406, 101)
 		Me.MirrorTo3.MaxDropDownItems = 15
@@ -429,7 +429,7 @@ Partial Public Class Eth100
 		Me.MirrorTo2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo2.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo2.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo2.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo2.ItemHeight = 13
 		Me.MirrorTo2.Location = New System.Drawing.Point(406, 80)
 		Me.MirrorTo2.MaxDropDownItems = 15
@@ -461,7 +461,7 @@ Partial Public Class Eth100
 		Me.MirrorTo1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.MirrorTo1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.MirrorTo1.ForeColor = System.Drawing.Color.Black
-		Me.MirrorTo1.FormatToType = ValrevexComboBox.FormatType.Binary4
+		Me.MirrorTo1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.MirrorTo1.ItemHeight = 13
 		Me.MirrorTo1.Location = New System.Drawing.Point(406, 59)
 		Me.MirrorTo1.MaxDropDownItems = 15
@@ -483,7 +483,7 @@ Partial Public Class Eth100
 		Me.LanType1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanType1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanType1.ForeColor = System.Drawing.Color.Black
-		Me.LanType1.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanType1.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanType1.Location = New System.Drawing.Point(206, 59)
 		Me.LanType1.Name = "LanType1"
 		Me.LanType1.Size = New System.Drawing.Size(34, 21)
@@ -501,7 +501,7 @@ Partial Public Class Eth100
 		Me.LanType2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanType2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanType2.ForeColor = System.Drawing.Color.Black
-		Me.LanType2.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanType2.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanType2.Location = New System.Drawing.Point(206, 80)
 		Me.LanType2.Name = "LanType2"
 		Me.LanType2.Size = New System.Drawing.Size(34, 21)
@@ -519,7 +519,7 @@ Partial Public Class Eth100
 		Me.LanSfp2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp2.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp2.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp2.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp2.Location = New System.Drawing.Point(206, 80)
 		Me.LanSfp2.Name = "LanSfp2"
 		Me.LanSfp2.Size = New System.Drawing.Size(34, 21)
@@ -537,7 +537,7 @@ Partial Public Class Eth100
 		Me.LanSfp3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp3.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp3.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp3.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp3.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp3.Location = New System.Drawing.Point(206, 101)
 		Me.LanSfp3.Name = "LanSfp3"
 		Me.LanSfp3.Size = New System.Drawing.Size(34, 21)
@@ -555,7 +555,7 @@ Partial Public Class Eth100
 		Me.LanSfp4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp4.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp4.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp4.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp4.Location = New System.Drawing.Point(206, 122)
 		Me.LanSfp4.Name = "LanSfp4"
 		Me.LanSfp4.Size = New System.Drawing.Size(34, 21)
@@ -573,7 +573,7 @@ Partial Public Class Eth100
 		Me.LanSfp5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp5.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp5.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp5.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp5.Location = New System.Drawing.Point(206, 143)
 		Me.LanSfp5.Name = "LanSfp5"
 		Me.LanSfp5.Size = New System.Drawing.Size(34, 21)
@@ -591,7 +591,7 @@ Partial Public Class Eth100
 		Me.LanSfp6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp6.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp6.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp6.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp6.Location = New System.Drawing.Point(206, 164)
 		Me.LanSfp6.Name = "LanSfp6"
 		Me.LanSfp6.Size = New System.Drawing.Size(34, 21)
@@ -609,7 +609,7 @@ Partial Public Class Eth100
 		Me.LanSfp7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp7.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp7.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp7.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp7.Location = New System.Drawing.Point(206, 185)
 		Me.LanSfp7.Name = "LanSfp7"
 		Me.LanSfp7.Size = New System.Drawing.Size(34, 21)
@@ -627,7 +627,7 @@ Partial Public Class Eth100
 		Me.LanSfp1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp1.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp1.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp1.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp1.Location = New System.Drawing.Point(206, 59)
 		Me.LanSfp1.Name = "LanSfp1"
 		Me.LanSfp1.Size = New System.Drawing.Size(34, 21)
@@ -645,7 +645,7 @@ Partial Public Class Eth100
 		Me.PortStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PortStatus2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.PortStatus2.ForeColor = System.Drawing.Color.Black
-		Me.PortStatus2.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.PortStatus2.FormatToType = ValrevexLabel.FormatType.None
 		Me.PortStatus2.Location = New System.Drawing.Point(88, 80)
 		Me.PortStatus2.Name = "PortStatus2"
 		Me.PortStatus2.Size = New System.Drawing.Size(66, 21)
@@ -664,7 +664,7 @@ Partial Public Class Eth100
 		Me.LanType8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanType8.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanType8.ForeColor = System.Drawing.Color.Black
-		Me.LanType8.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanType8.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanType8.Location = New System.Drawing.Point(206, 206)
 		Me.LanType8.Name = "LanType8"
 		Me.LanType8.Size = New System.Drawing.Size(34, 21)
@@ -682,7 +682,7 @@ Partial Public Class Eth100
 		Me.LanSfp8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanSfp8.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanSfp8.ForeColor = System.Drawing.Color.Black
-		Me.LanSfp8.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanSfp8.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanSfp8.Location = New System.Drawing.Point(206, 206)
 		Me.LanSfp8.Name = "LanSfp8"
 		Me.LanSfp8.Size = New System.Drawing.Size(34, 21)
@@ -710,7 +710,7 @@ Partial Public Class Eth100
 		Me.LanDist1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist1.ForeColor = System.Drawing.Color.Black
-		Me.LanDist1.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist1.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist1.Location = New System.Drawing.Point(244, 59)
 		Me.LanDist1.Name = "LanDist1"
 		Me.LanDist1.Size = New System.Drawing.Size(48, 21)
@@ -798,7 +798,7 @@ Partial Public Class Eth100
 		Me.LanDist8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist8.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist8.ForeColor = System.Drawing.Color.Black
-		Me.LanDist8.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist8.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist8.Location = New System.Drawing.Point(244, 206)
 		Me.LanDist8.Name = "LanDist8"
 		Me.LanDist8.Size = New System.Drawing.Size(48, 21)
@@ -816,7 +816,7 @@ Partial Public Class Eth100
 		Me.LanDist7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist7.ForeColor = System.Drawing.Color.Black
-		Me.LanDist7.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist7.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist7.Location = New System.Drawing.Point(244, 185)
 		Me.LanDist7.Name = "LanDist7"
 		Me.LanDist7.Size = New System.Drawing.Size(48, 21)
@@ -834,7 +834,7 @@ Partial Public Class Eth100
 		Me.LanDist6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist6.ForeColor = System.Drawing.Color.Black
-		Me.LanDist6.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist6.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist6.Location = New System.Drawing.Point(244, 164)
 		Me.LanDist6.Name = "LanDist6"
 		Me.LanDist6.Size = New System.Drawing.Size(48, 21)
@@ -852,7 +852,7 @@ Partial Public Class Eth100
 		Me.LanDist5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist5.ForeColor = System.Drawing.Color.Black
-		Me.LanDist5.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist5.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist5.Location = New System.Drawing.Point(244, 143)
 		Me.LanDist5.Name = "LanDist5"
 		Me.LanDist5.Size = New System.Drawing.Size(48, 21)
@@ -870,7 +870,7 @@ Partial Public Class Eth100
 		Me.LanDist4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanDist4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
 		Me.LanDist4.ForeColor = System.Drawing.Color.Black
-		Me.LanDist4.FormatToType = ValrevexLabel.FormatType.Binary4
+		Me.LanDist4.FormatToType = ValrevexLabel.FormatType.None
 		Me.LanDist4.Location = New System.Drawing.Point(244, 122)
 		Me.LanDist4.Name = "LanDist4"
 		Me.LanDist4.Size = New System.Drawing.Size(48, 21)

@@ -17,7 +17,7 @@ Partial Class Eth100
         Me.LocCvR5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvR5.ForeColor = System.Drawing.Color.Black
-        Me.LocCvR5.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocCvR5.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocCvR5.Location = New System.Drawing.Point(303, 126)
         Me.LocCvR5.Name = "LocCvR5"
         Me.LocCvR5.Size = New System.Drawing.Size(55, 19)
@@ -35,7 +35,7 @@ Partial Class Eth100
         Me.FarBerR6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR6.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR6.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerR6.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerR6.Location = New System.Drawing.Point(358, 145)
         Me.FarBerR6.Name = "FarBerR6"
         Me.FarBerR6.Size = New System.Drawing.Size(55, 19)
@@ -53,7 +53,7 @@ Partial Class Eth100
         Me.FarBerR5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerR5.ForeColor = System.Drawing.Color.Black
-        Me.FarBerR5.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerR5.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerR5.Location = New System.Drawing.Point(358, 126)
         Me.FarBerR5.Name = "FarBerR5"
         Me.FarBerR5.Size = New System.Drawing.Size(55, 19)
@@ -71,7 +71,7 @@ Partial Class Eth100
         Me.LocCvR6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvR6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvR6.ForeColor = System.Drawing.Color.Black
-        Me.LocCvR6.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocCvR6.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocCvR6.Location = New System.Drawing.Point(303, 145)
         Me.LocCvR6.Name = "LocCvR6"
         Me.LocCvR6.Size = New System.Drawing.Size(55, 19)
@@ -89,7 +89,7 @@ Partial Class Eth100
         Me.XmtH4R.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtH4R.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtH4R.ForeColor = System.Drawing.Color.Black
-        Me.XmtH4R.FormatToType = ValrevexComboBox.FormatType.Int16
+        Me.XmtH4R.FormatToType = ValrevexComboBox.FormatType.None
         Me.XmtH4R.ItemHeight = 13
         Me.XmtH4R.Items.AddRange(New Object() {"xx", "yy"})
         Me.XmtH4R.Location = New System.Drawing.Point(304, 136)
@@ -191,7 +191,7 @@ Partial Class Eth100
         Me.Lineportmode2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lineportmode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Lineportmode2.ForeColor = System.Drawing.Color.Black
-        Me.Lineportmode2.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.Lineportmode2.FormatToType = ValrevexLabel.FormatType.Int
         Me.Lineportmode2.Location = New System.Drawing.Point(48, 16)
         Me.Lineportmode2.Name = "Lineportmode2"
         Me.Lineportmode2.Size = New System.Drawing.Size(12, 12)
@@ -209,7 +209,7 @@ Partial Class Eth100
         Me.Topology2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology2.ForeColor = System.Drawing.Color.Black
-        Me.Topology2.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.Topology2.FormatToType = ValrevexLabel.FormatType.Int
         Me.Topology2.Location = New System.Drawing.Point(32, 16)
         Me.Topology2.Name = "Topology2"
         Me.Topology2.Size = New System.Drawing.Size(12, 12)
@@ -227,7 +227,7 @@ Partial Class Eth100
         Me.NumSlots1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NumSlots1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumSlots1.ForeColor = System.Drawing.Color.Black
-        Me.NumSlots1.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.NumSlots1.FormatToType = ValrevexLabel.FormatType.Int
         Me.NumSlots1.Location = New System.Drawing.Point(16, 16)
         Me.NumSlots1.Name = "NumSlots1"
         Me.NumSlots1.Size = New System.Drawing.Size(12, 12)
@@ -406,7 +406,7 @@ Partial Class Eth100
         Me.FarCvL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL6.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL6.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL6.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL6.Location = New System.Drawing.Point(413, 144)
         Me.FarCvL6.Name = "FarCvL6"
         Me.FarCvL6.Size = New System.Drawing.Size(55, 20)
@@ -424,7 +424,7 @@ Partial Class Eth100
         Me.FarCvL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL5.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL5.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL5.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL5.Location = New System.Drawing.Point(413, 124)
         Me.FarCvL5.Name = "FarCvL5"
         Me.FarCvL5.Size = New System.Drawing.Size(55, 20)
@@ -442,7 +442,7 @@ Partial Class Eth100
         Me.FarCvL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL4.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL4.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL4.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL4.Location = New System.Drawing.Point(413, 104)
         Me.FarCvL4.Name = "FarCvL4"
         Me.FarCvL4.Size = New System.Drawing.Size(55, 20)
@@ -460,7 +460,7 @@ Partial Class Eth100
         Me.FarCvL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL3.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL3.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL3.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL3.Location = New System.Drawing.Point(413, 84)
         Me.FarCvL3.Name = "FarCvL3"
         Me.FarCvL3.Size = New System.Drawing.Size(55, 20)
@@ -478,7 +478,7 @@ Partial Class Eth100
         Me.FarBerL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL4.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL4.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerL4.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerL4.Location = New System.Drawing.Point(358, 104)
         Me.FarBerL4.Name = "FarBerL4"
         Me.FarBerL4.Size = New System.Drawing.Size(55, 20)
@@ -496,7 +496,7 @@ Partial Class Eth100
         Me.FarBerL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL3.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL3.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerL3.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerL3.Location = New System.Drawing.Point(358, 84)
         Me.FarBerL3.Name = "FarBerL3"
         Me.FarBerL3.Size = New System.Drawing.Size(55, 20)
@@ -514,7 +514,7 @@ Partial Class Eth100
         Me.FarBerL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL2.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL2.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerL2.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerL2.Location = New System.Drawing.Point(358, 64)
         Me.FarBerL2.Name = "FarBerL2"
         Me.FarBerL2.Size = New System.Drawing.Size(55, 20)
@@ -532,7 +532,7 @@ Partial Class Eth100
         Me.FarCvL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL2.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL2.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL2.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL2.Location = New System.Drawing.Point(413, 64)
         Me.FarCvL2.Name = "FarCvL2"
         Me.FarCvL2.Size = New System.Drawing.Size(55, 20)
@@ -560,7 +560,7 @@ Partial Class Eth100
         Me.FarBerL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL1.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL1.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarBerL1.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarBerL1.Location = New System.Drawing.Point(358, 44)
         Me.FarBerL1.Name = "FarBerL1"
         Me.FarBerL1.Size = New System.Drawing.Size(55, 20)
@@ -577,7 +577,7 @@ Partial Class Eth100
         Me.FarCvL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarCvL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarCvL1.ForeColor = System.Drawing.Color.Black
-        Me.FarCvL1.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.FarCvL1.FormatToType = ValrevexLabel.FormatType.Int
         Me.FarCvL1.Location = New System.Drawing.Point(413, 44)
         Me.FarCvL1.Name = "FarCvL1"
         Me.FarCvL1.Size = New System.Drawing.Size(55, 20)
@@ -594,7 +594,7 @@ Partial Class Eth100
         Me.LocCvL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL4.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL4.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocCvL4.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocCvL4.Location = New System.Drawing.Point(303, 104)
         Me.LocCvL4.Name = "LocCvL4"
         Me.LocCvL4.Size = New System.Drawing.Size(55, 20)
@@ -612,7 +612,7 @@ Partial Class Eth100
         Me.LocCvL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL3.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL3.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocCvL3.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocCvL3.Location = New System.Drawing.Point(303, 84)
         Me.LocCvL3.Name = "LocCvL3"
         Me.LocCvL3.Size = New System.Drawing.Size(55, 20)
@@ -630,7 +630,7 @@ Partial Class Eth100
         Me.LocBerL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL6.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL6.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocBerL6.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocBerL6.Location = New System.Drawing.Point(248, 144)
         Me.LocBerL6.Name = "LocBerL6"
         Me.LocBerL6.Size = New System.Drawing.Size(55, 20)
@@ -648,7 +648,7 @@ Partial Class Eth100
         Me.LocBerL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL5.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL5.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocBerL5.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocBerL5.Location = New System.Drawing.Point(248, 124)
         Me.LocBerL5.Name = "LocBerL5"
         Me.LocBerL5.Size = New System.Drawing.Size(55, 20)
@@ -666,7 +666,7 @@ Partial Class Eth100
         Me.LocBerL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL4.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL4.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocBerL4.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocBerL4.Location = New System.Drawing.Point(248, 104)
         Me.LocBerL4.Name = "LocBerL4"
         Me.LocBerL4.Size = New System.Drawing.Size(55, 20)
@@ -684,7 +684,7 @@ Partial Class Eth100
         Me.LocBerL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL3.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL3.FormatToType = ValrevexLabel.FormatType.Int32
+        Me.LocBerL3.FormatToType = ValrevexLabel.FormatType.Int
         Me.LocBerL3.Location = New System.Drawing.Point(248, 84)
         Me.LocBerL3.Name = "LocBerL3"
         Me.LocBerL3.Size = New System.Drawing.Size(55, 20)
@@ -702,7 +702,7 @@ Partial Class Eth100
         Me.RcvH4L6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L6.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L6.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L6.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L6.Location = New System.Drawing.Point(164, 144)
         Me.RcvH4L6.Name = "RcvH4L6"
         Me.RcvH4L6.Size = New System.Drawing.Size(42, 20)
@@ -720,7 +720,7 @@ Partial Class Eth100
         Me.RcvH4L5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L5.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L5.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L5.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L5.Location = New System.Drawing.Point(164, 124)
         Me.RcvH4L5.Name = "RcvH4L5"
         Me.RcvH4L5.Size = New System.Drawing.Size(42, 20)
@@ -738,7 +738,7 @@ Partial Class Eth100
         Me.RcvH4L4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L4.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L4.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L4.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L4.Location = New System.Drawing.Point(164, 104)
         Me.RcvH4L4.Name = "RcvH4L4"
         Me.RcvH4L4.Size = New System.Drawing.Size(42, 20)
@@ -756,7 +756,7 @@ Partial Class Eth100
         Me.RcvH4L3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L3.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L3.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L3.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L3.Location = New System.Drawing.Point(164, 84)
         Me.RcvH4L3.Name = "RcvH4L3"
         Me.RcvH4L3.Size = New System.Drawing.Size(42, 20)
@@ -774,7 +774,7 @@ Partial Class Eth100
         Me.RcvH4L2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L2.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L2.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L2.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L2.Location = New System.Drawing.Point(164, 64)
         Me.RcvH4L2.Name = "RcvH4L2"
         Me.RcvH4L2.Size = New System.Drawing.Size(42, 20)
@@ -792,7 +792,7 @@ Partial Class Eth100
         Me.RcvH4L1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4L1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4L1.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4L1.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvH4L1.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvH4L1.Location = New System.Drawing.Point(164, 44)
         Me.RcvH4L1.Name = "RcvH4L1"
         Me.RcvH4L1.Size = New System.Drawing.Size(42, 20)
@@ -809,7 +809,7 @@ Partial Class Eth100
         Me.RcvF2L6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2L6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2L6.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2L6.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvF2L6.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvF2L6.Location = New System.Drawing.Point(122, 144)
         Me.RcvF2L6.Name = "RcvF2L6"
         Me.RcvF2L6.Size = New System.Drawing.Size(42, 20)
@@ -827,7 +827,7 @@ Partial Class Eth100
         Me.RcvF2L5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2L5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2L5.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2L5.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvF2L5.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvF2L5.Location = New System.Drawing.Point(122, 124)
         Me.RcvF2L5.Name = "RcvF2L5"
         Me.RcvF2L5.Size = New System.Drawing.Size(42, 20)
@@ -845,7 +845,7 @@ Partial Class Eth100
         Me.RcvF2L4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2L4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2L4.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2L4.FormatToType = ValrevexLabel.FormatType.Int8To16
+        Me.RcvF2L4.FormatToType = ValrevexLabel.FormatType.Int
         Me.RcvF2L4.Location = New System.Drawing.Point(122, 104)
         Me.RcvF2L4.Name = "RcvF2L4"
     End Sub

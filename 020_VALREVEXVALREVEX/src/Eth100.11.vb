@@ -6,7 +6,7 @@ Partial Public Class Eth100
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Eth100))
         Me.BroadcastIn0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BroadcastIn0.ForeColor = System.Drawing.Color.Black
-        Me.BroadcastIn0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.BroadcastIn0.FormatToType = valrevexLabel.FormatType.None
         Me.BroadcastIn0.Location = New System.Drawing.Point(119, 29)
         Me.BroadcastIn0.Name = "BroadcastIn0"
         Me.BroadcastIn0.Size = New System.Drawing.Size(80, 15)
@@ -20,7 +20,7 @@ Partial Public Class Eth100
         Me.DiscardsIn0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DiscardsIn0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DiscardsIn0.ForeColor = System.Drawing.Color.Black
-        Me.DiscardsIn0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.DiscardsIn0.FormatToType = valrevexLabel.FormatType.None
         Me.DiscardsIn0.Location = New System.Drawing.Point(119, 59)
         Me.DiscardsIn0.Name = "DiscardsIn0"
         Me.DiscardsIn0.Size = New System.Drawing.Size(80, 15)
@@ -34,7 +34,7 @@ Partial Public Class Eth100
         Me.PktsIn0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PktsIn0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PktsIn0.ForeColor = System.Drawing.Color.Black
-        Me.PktsIn0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.PktsIn0.FormatToType = valrevexLabel.FormatType.None
         Me.PktsIn0.Location = New System.Drawing.Point(119, 14)
         Me.PktsIn0.Name = "PktsIn0"
         Me.PktsIn0.Size = New System.Drawing.Size(80, 15)
@@ -48,7 +48,7 @@ Partial Public Class Eth100
         Me.OctetsIn0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OctetsIn0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OctetsIn0.ForeColor = System.Drawing.Color.Black
-        Me.OctetsIn0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.OctetsIn0.FormatToType = valrevexLabel.FormatType.None
         Me.OctetsIn0.Location = New System.Drawing.Point(119, 164)
         Me.OctetsIn0.Name = "OctetsIn0"
         Me.OctetsIn0.Size = New System.Drawing.Size(80, 15)
@@ -91,7 +91,7 @@ Partial Public Class Eth100
         Me.Octet511Out0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Octet511Out0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Octet511Out0.ForeColor = System.Drawing.Color.Black
-        Me.Octet511Out0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.Octet511Out0.FormatToType = valrevexLabel.FormatType.None
         Me.Octet511Out0.Location = New System.Drawing.Point(119, 119)
         Me.Octet511Out0.Name = "Octet511Out0"
         Me.Octet511Out0.Size = New System.Drawing.Size(80, 15)
@@ -114,7 +114,7 @@ Partial Public Class Eth100
         Me.Octet1023Out0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Octet1023Out0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Octet1023Out0.ForeColor = System.Drawing.Color.Black
-        Me.Octet1023Out0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.Octet1023Out0.FormatToType = valrevexLabel.FormatType.None
         Me.Octet1023Out0.Location = New System.Drawing.Point(119, 134)
         Me.Octet1023Out0.Name = "Octet1023Out0"
         Me.Octet1023Out0.Size = New System.Drawing.Size(80, 15)
@@ -128,7 +128,7 @@ Partial Public Class Eth100
         Me.Octet64Out0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Octet64Out0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Octet64Out0.ForeColor = System.Drawing.Color.Black
-        Me.Octet64Out0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.Octet64Out0.FormatToType = valrevexLabel.FormatType.None
         Me.Octet64Out0.Location = New System.Drawing.Point(119, 74)
         Me.Octet64Out0.Name = "Octet64Out0"
         Me.Octet64Out0.Size = New System.Drawing.Size(80, 15)
@@ -142,7 +142,7 @@ Partial Public Class Eth100
         Me.Octet255Out0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Octet255Out0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Octet255Out0.ForeColor = System.Drawing.Color.Black
-        Me.Octet255Out0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.Octet255Out0.FormatToType = valrevexLabel.FormatType.None
         Me.Octet255Out0.Location = New System.Drawing.Point(119, 104)
         Me.Octet255Out0.Name = "Octet255Out0"
         Me.Octet255Out0.Size = New System.Drawing.Size(80, 15)
@@ -156,7 +156,7 @@ Partial Public Class Eth100
         Me.Octet127Out0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Octet127Out0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Octet127Out0.ForeColor = System.Drawing.Color.Black
-        Me.Octet127Out0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.Octet127Out0.FormatToType = valrevexLabel.FormatType.None
         Me.Octet127Out0.Location = New System.Drawing.Point(119, 89)
         Me.Octet127Out0.Name = "Octet127Out0"
         Me.Octet127Out0.Size = New System.Drawing.Size(80, 15)
@@ -170,7 +170,7 @@ Partial Public Class Eth100
         Me.OctetMaxOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OctetMaxOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OctetMaxOut0.ForeColor = System.Drawing.Color.Black
-        Me.OctetMaxOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.OctetMaxOut0.FormatToType = valrevexLabel.FormatType.None
         Me.OctetMaxOut0.Location = New System.Drawing.Point(119, 149)
         Me.OctetMaxOut0.Name = "OctetMaxOut0"
         Me.OctetMaxOut0.Size = New System.Drawing.Size(80, 15)
@@ -220,7 +220,7 @@ Partial Public Class Eth100
         Me.BroadcastOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BroadcastOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BroadcastOut0.ForeColor = System.Drawing.Color.Black
-        Me.BroadcastOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.BroadcastOut0.FormatToType = valrevexLabel.FormatType.None
         Me.BroadcastOut0.Location = New System.Drawing.Point(119, 29)
         Me.BroadcastOut0.Name = "BroadcastOut0"
         Me.BroadcastOut0.Size = New System.Drawing.Size(80, 15)
@@ -234,7 +234,7 @@ Partial Public Class Eth100
         Me.DiscardsOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DiscardsOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DiscardsOut0.ForeColor = System.Drawing.Color.Black
-        Me.DiscardsOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.DiscardsOut0.FormatToType = valrevexLabel.FormatType.None
         Me.DiscardsOut0.Location = New System.Drawing.Point(119, 59)
         Me.DiscardsOut0.Name = "DiscardsOut0"
         Me.DiscardsOut0.Size = New System.Drawing.Size(80, 15)
@@ -248,7 +248,7 @@ Partial Public Class Eth100
         Me.PktsOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PktsOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PktsOut0.ForeColor = System.Drawing.Color.Black
-        Me.PktsOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.PktsOut0.FormatToType = valrevexLabel.FormatType.None
         Me.PktsOut0.Location = New System.Drawing.Point(119, 14)
         Me.PktsOut0.Name = "PktsOut0"
         Me.PktsOut0.Size = New System.Drawing.Size(80, 15)
@@ -262,7 +262,7 @@ Partial Public Class Eth100
         Me.OctetsOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OctetsOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OctetsOut0.ForeColor = System.Drawing.Color.Black
-        Me.OctetsOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.OctetsOut0.FormatToType = valrevexLabel.FormatType.None
         Me.OctetsOut0.Location = New System.Drawing.Point(119, 164)
         Me.OctetsOut0.Name = "OctetsOut0"
         Me.OctetsOut0.Size = New System.Drawing.Size(80, 15)
@@ -285,7 +285,7 @@ Partial Public Class Eth100
         Me.MulticastOut0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MulticastOut0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MulticastOut0.ForeColor = System.Drawing.Color.Black
-        Me.MulticastOut0.FormatToType = valrevexLabel.FormatType.Formatting_String
+        Me.MulticastOut0.FormatToType = valrevexLabel.FormatType.None
         Me.MulticastOut0.Location = New System.Drawing.Point(119, 44)
         Me.MulticastOut0.Name = "MulticastOut0"
         Me.MulticastOut0.Size = New System.Drawing.Size(80, 15)

@@ -270,7 +270,7 @@ Partial Public Class Eth100
         Me.LanType3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanType3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanType3.ForeColor = System.Drawing.Color.Black
-        Me.LanType3.FormatToType = valrevexLabel.FormatType.GeneralNumberFormat
+        Me.LanType3.FormatToType = valrevexLabel.FormatType.None
         Me.LanType3.Location = New System.Drawing.Point(206, 101)
         Me.LanType3.Name = "LanType3"
         Me.LanType3.Size = New System.Drawing.Size(34, 21)
@@ -285,7 +285,7 @@ Partial Public Class Eth100
         Me.LanType7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanType7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanType7.ForeColor = System.Drawing.Color.Black
-        Me.LanType7.FormatToType = valrevexLabel.FormatType.GeneralNumberFormat
+        Me.LanType7.FormatToType = valrevexLabel.FormatType.None
         Me.LanType7.Location = New System.Drawing.Point(206, 185)
         Me.LanType7.Name = "LanType7"
         Me.LanType7.Size = New System.Drawing.Size(34, 21)
@@ -300,7 +300,7 @@ Partial Public Class Eth100
         Me.LanType6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanType6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanType6.ForeColor = System.Drawing.Color.Black
-        Me.LanType6.FormatToType = valrevexLabel.FormatType.GeneralNumberFormat
+        Me.LanType6.FormatToType = valrevexLabel.FormatType.None
         Me.LanType6.Location = New System.Drawing.Point(206, 164)
         Me.LanType6.Name = "LanType6"
         Me.LanType6.Size = New System.Drawing.Size(34, 21)
@@ -315,7 +315,7 @@ Partial Public Class Eth100
         Me.LanType5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanType5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanType5.ForeColor = System.Drawing.Color.Black
-        Me.LanType5.FormatToType = valrevexLabel.FormatType.GeneralNumberFormat
+        Me.LanType5.FormatToType = valrevexLabel.FormatType.None
         Me.LanType5.Location = New System.Drawing.Point(206, 143)
         Me.LanType5.Name = "LanType5"
         Me.LanType5.Size = New System.Drawing.Size(34, 21)
@@ -330,7 +330,7 @@ Partial Public Class Eth100
         Me.LanType4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanType4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanType4.ForeColor = System.Drawing.Color.Black
-        Me.LanType4.FormatToType = valrevexLabel.FormatType.GeneralNumberFormat
+        Me.LanType4.FormatToType = valrevexLabel.FormatType.None
         Me.LanType4.Location = New System.Drawing.Point(206, 122)
         Me.LanType4.Name = "LanType4"
         Me.LanType4.Size = New System.Drawing.Size(34, 21)
@@ -663,7 +663,7 @@ Partial Public Class Eth100
         Me.MirrorTo8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.MirrorTo8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MirrorTo8.ForeColor = System.Drawing.Color.Black
-        Me.MirrorTo8.FormatToType = valrevexComboBox.FormatType.GeneralNumberFormat
+        Me.MirrorTo8.FormatToType = valrevexComboBox.FormatType.None
         Me.MirrorTo8.ItemHeight = 13
         Me.MirrorTo8.Location = New System.Drawing.Point(406, 206)
         Me.MirrorTo8.MaxDropDownItems = 15

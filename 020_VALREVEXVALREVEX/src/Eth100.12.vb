@@ -11,7 +11,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Leaving the button clears the help text.
     ''' </summary>
-    Private Sub btnUsageOutMode_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnUsageOutMode_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUsageOutMode.MouseLeave
         Try
             ' Any failure while clearing the help text is swallowed so that a mouse event cannot
             ' raise an error.
@@ -24,7 +24,7 @@ Partial Public Class Eth100
 
 #Region " Usage Mode Buttons - To show 'Linear' or 'Percent' Usage Values "
 
-    Private Sub btnUsageInMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnUsageInMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUsageInMode.CheckedChanged
         Try
             ' force an update of the percent values
             DropUseInAv_TextChanged(Nothing, Nothing)
@@ -64,7 +64,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub btnUsageOutMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnUsageOutMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUsageOutMode.CheckedChanged
         Try
             ' force an update of the percent values
             DropUseOutAv_TextChanged(Nothing, Nothing)
@@ -207,7 +207,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub DropUseInAv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropUseInAv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropUseInAv.TextChanged
         Try
             ' A missing drop reading shows "--" before the payload factor is looked up.
             If DropUseInAv.Text = "" Or DropUseInAv.Text = "-" Then
@@ -230,7 +230,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub DropUseInPk_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropUseInPk_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropUseInPk.TextChanged
         Try
             If DropUseInPk.Text = "" Or DropUseInPk.Text = "-" Then
                 DropUseInPkPct.Text = "--"
@@ -341,7 +341,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub DropUseOutAv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropUseOutAv_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropUseOutAv.TextChanged
         Try
             If DropUseOutAv.Text = "" Or DropUseOutAv.Text = "-" Then
                 DropUseOutAvPct.Text = "--"
@@ -359,7 +359,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub DropUseOutPk_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropUseOutPk_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropUseOutPk.TextChanged
         Try
             If DropUseOutPk.Text = "" Or DropUseOutPk.Text = "-" Then
                 DropUseOutPkPct.Text = "--"
@@ -380,7 +380,7 @@ Partial Public Class Eth100
 
 #End Region
 
-    Private Sub DropPortType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropPortType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropPortType.TextChanged
         Try
             ' The port type decides the 1 or 10 factor, so all four drop percents are recomputed.
             DropUseInAv_TextChanged(Nothing, Nothing)
@@ -393,7 +393,7 @@ Partial Public Class Eth100
     End Sub
 
     Private Sub LinePortMode_SelectedValueChanged _
-            (ByVal sender As Object, ByVal e As System.EventArgs)
+            (ByVal sender As Object, ByVal e As System.EventArgs) Handles LinePortMode.SelectedValueChanged
         Try
             ' While this selector is hidden, changes to it leave the slot list and the percents
             ' untouched.
@@ -424,7 +424,7 @@ Partial Public Class Eth100
     End Sub
 
     Private Sub LinePortMode1_SelectedValueChanged _
-            (ByVal sender As Object, ByVal e As System.EventArgs)
+            (ByVal sender As Object, ByVal e As System.EventArgs) Handles LinePortMode1.SelectedValueChanged
         Try
             ' The same rule applies to the second mode selector: while it is hidden, changes to it
             ' are ignored.
@@ -479,7 +479,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub NumSlots_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumSlots_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSlots.TextChanged
         Try
             ' The slot count changes the factor for all eight line labels. The drop labels do not
             ' use it, so they are not refreshed here.

@@ -10,7 +10,7 @@ Imports ValrevexControls
 Partial Public Class Eth100
     Inherits UnitBaseControl
 
-    Private Sub Topology1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Topology1_TextChanged(sender As Object, e As EventArgs) Handles Topology1.TextChanged
         Try
             ' "-L" in the topology text disables the right MAC and "-R" disables the left one.
             ' "Off" disables both.
@@ -21,7 +21,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub FrameMode_TextChanged(sender As Object, e As EventArgs)
+    Private Sub FrameMode_TextChanged(sender As Object, e As EventArgs) Handles FrameMode.TextChanged
         Try
             If (FrameMode.Text = "") Then Exit Sub
         Catch ex As Exception
@@ -112,7 +112,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub NumSlots_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub NumSlots_SelectedValueChanged(sender As Object, e As EventArgs) Handles NumSlots.SelectedValueChanged
         Try
             ' Both error-rate labels divide by the slot count, so a slot change recomputes them.
             Lber_TextChanged(Nothing, Nothing)
@@ -123,7 +123,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub FarLeft_TextChanged(sender As Object, e As EventArgs)
+    Private Sub FarLeft_TextChanged(sender As Object, e As EventArgs) Handles FarLeft.TextChanged
         Try
             Dim BackClr As Color = SystemColors.Control
 
@@ -149,7 +149,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub FarRight_TextChanged(sender As Object, e As EventArgs)
+    Private Sub FarRight_TextChanged(sender As Object, e As EventArgs) Handles FarRight.TextChanged
         Try
             Dim BackClr As Color = SystemColors.Control
 
@@ -171,7 +171,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub Topology_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub Topology_SelectedValueChanged(sender As Object, e As EventArgs) Handles Topology.SelectedValueChanged
         Try
             ' The left side is disabled when the topology is off or right-only. Every left field
             ' and the left traffic series follow this one flag.
@@ -223,7 +223,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub LinePortMode_DrawItem(sender As Object, e As DrawItemEventArgs)
+    Private Sub LinePortMode_DrawItem(sender As Object, e As DrawItemEventArgs) Handles LinePortMode.DrawItem
         Dim sbrush As Brush
         Try
             ' An item's port count comes from its trailing digits, and anything unrecognised
@@ -267,7 +267,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub LinePortMode1_DrawItem(sender As Object, e As DrawItemEventArgs)
+    Private Sub LinePortMode1_DrawItem(sender As Object, e As DrawItemEventArgs) Handles LinePortMode1.DrawItem
         Dim sbrush As Brush
         Try
             Dim LineSpeed As String = CStr(LinePortMode1.Items(e.Index))
@@ -305,7 +305,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub NumSlots_DrawItem(sender As Object, e As DrawItemEventArgs)
+    Private Sub NumSlots_DrawItem(sender As Object, e As DrawItemEventArgs) Handles NumSlots.DrawItem
         Dim sbrush As Brush
         Try
 
@@ -351,7 +351,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PeakRatePeriod_DrawItem(sender As Object, e As DrawItemEventArgs)
+    Private Sub PeakRatePeriod_DrawItem(sender As Object, e As DrawItemEventArgs) Handles PeakRatePeriod.DrawItem
         Dim sbrush As Brush
         Try
             Dim IntervalType As Integer 'sec min hr day mo
@@ -445,7 +445,7 @@ Partial Public Class Eth100
     End Sub
 
 
-    Private Sub cmdIncH4L_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4L_MouseEnter(sender As Object, e As EventArgs) Handles cmdIncH4L.MouseEnter
         Try
             lblHelp.Text = "Click to increment the most significant nibble of the Left H4 Xmt Test setting"
         Catch
@@ -453,7 +453,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub cmdIncH4R_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4R_MouseEnter(sender As Object, e As EventArgs) Handles cmdIncH4R.MouseEnter
         Try
             lblHelp.Text = "Click to increment the most significant nibble of the Right H4 Xmt Test setting"
         Catch
@@ -461,7 +461,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub cmdIncH4L_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4L_MouseLeave(sender As Object, e As EventArgs) Handles cmdIncH4L.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -469,7 +469,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub cmdIncH4R_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4R_MouseLeave(sender As Object, e As EventArgs) Handles cmdIncH4R.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -477,7 +477,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub cmdIncH4L_Click(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4L_Click(sender As Object, e As EventArgs) Handles cmdIncH4L.Click
         Try
             ' The Tag cycles 0 to 14 and then wraps to 0. An unset Tag converts to 0, so the first
             ' click selects index 1. An index past the end of XmtH4L throws and is swallowed.
@@ -493,7 +493,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub cmdIncH4R_Click(sender As Object, e As EventArgs)
+    Private Sub cmdIncH4R_Click(sender As Object, e As EventArgs) Handles cmdIncH4R.Click
         Try
             If (CInt(cmdIncH4R.Tag) < 14) Then
                 cmdIncH4R.Tag = CInt(cmdIncH4R.Tag) + 1
@@ -507,7 +507,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub XmtH4L_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub XmtH4L_SelectedValueChanged(sender As Object, e As EventArgs) Handles XmtH4L.SelectedValueChanged
         Try
             'ignore initialization
             If (XmtH4L.Text = "") Then Exit Sub

@@ -4,7 +4,7 @@ Partial Public Class Eth100
     Inherits UnitBaseControl
 
 #Region " XmtH4 changes"
-    Private Sub XmtH4R_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XmtH4R.SelectedValueChanged
         Try
             'Ether100 has disabled controls for h4..
             If XmtH4R.Text = "" Then Exit Sub
@@ -63,7 +63,7 @@ Partial Public Class Eth100
     ''' Slots whose receive H4 is enabled mirror the group colour, and disabled slots use the system
     ''' control colour. This uses the same flags that decide the "-" text.
     ''' </summary>
-    Private Sub XmtH4L_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L.BackColorChanged
         Try
             If RcvH4L1.valrevexDisableText = True Then
                 XmtH4L1.BackColor = System.Drawing.SystemColors.Control
@@ -102,7 +102,7 @@ Partial Public Class Eth100
     ''' Right-side counterpart of the left colour handler. It is driven by the RcvH4R flags, so
     ''' ShowCbw must have run first.
     ''' </summary>
-    Private Sub XmtH4R_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R.BackColorChanged
         Try
             If RcvH4R1.valrevexDisableText = True Then
                 XmtH4R1.BackColor = System.Drawing.SystemColors.Control
@@ -141,7 +141,7 @@ Partial Public Class Eth100
     ''' Empty text is ignored, and "-" is treated as one slot. The four calls after ShowCbw rebuild
     ''' text and colours from the disable flags it has just set, so they must stay after it.
     ''' </summary>
-    Private Sub NumSlots1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumSlots1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSlots1.TextChanged
         If NumSlots1.Text = "" Then Exit Sub
         'whenever this changes the controls for Cbws change
         'ether100 specifc..."
@@ -271,7 +271,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Any sender other than MacStatL is treated as the right side.
     ''' </summary>
-    Private Sub MacStat_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacStat_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MacStatL.BackColorChanged, MacStatR.BackColorChanged
         If sender Is MacStatL Then
             MacLft.BackColor = MacStatL.BackColor
         Else
@@ -281,7 +281,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Any sender other than MacLeft is treated as the right side.
     ''' </summary>
-    Private Sub MacAdr_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacAdr_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MacLeft.TextChanged, MacRight.TextChanged
         If sender Is MacLeft Then
             MacLft.Text = MacLeft.Text
         Else
@@ -293,10 +293,10 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Slot 1 never shows "Disabled", since ShowCbw treats "-" as one slot.
     ''' </summary>
-    Private Sub XmtH4L1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L1.MouseEnter
         lblHelp.Text = GetHelpDesc(XmtH4L)
     End Sub
-    Private Sub XmtH4L2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L2.MouseEnter
         ' Help for slot n depends only on the slot count, and "-" shows "Disabled". Topology and
         ' CBW mode are not consulted here, unlike in ShowCbw.
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 1 Then
@@ -305,79 +305,79 @@ Partial Public Class Eth100
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4L3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L3.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 2 Then
             lblHelp.Text = GetHelpDesc(XmtH4L)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4L4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L4.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 3 Then
             lblHelp.Text = GetHelpDesc(XmtH4L)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4L5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L5.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 4 Then
             lblHelp.Text = GetHelpDesc(XmtH4L)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4L6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L6.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 5 Then
             lblHelp.Text = GetHelpDesc(XmtH4L)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4R1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R1.MouseEnter
         lblHelp.Text = GetHelpDesc(XmtH4R)
     End Sub
-    Private Sub XmtH4R2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R2.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 1 Then
             lblHelp.Text = GetHelpDesc(XmtH4R)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4R3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R3.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 2 Then
             lblHelp.Text = GetHelpDesc(XmtH4R)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4R4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R4.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 3 Then
             lblHelp.Text = GetHelpDesc(XmtH4R)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4R5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R5.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 4 Then
             lblHelp.Text = GetHelpDesc(XmtH4R)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4R6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R6.MouseEnter
         If NumSlots1.Text <> "-" AndAlso NumSlots1.ValueTag(NumSlots1.Text) > 5 Then
             lblHelp.Text = GetHelpDesc(XmtH4R)
         Else
             lblHelp.Text = "Disabled"
         End If
     End Sub
-    Private Sub XmtH4L_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4L_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4L1.MouseLeave, XmtH4L2.MouseLeave, XmtH4L3.MouseLeave, XmtH4L4.MouseLeave, XmtH4L5.MouseLeave, XmtH4L6.MouseLeave
         lblHelp.Text = ""
     End Sub
-    Private Sub XmtH4R_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub XmtH4R_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles XmtH4R1.MouseLeave, XmtH4R2.MouseLeave, XmtH4R3.MouseLeave, XmtH4R4.MouseLeave, XmtH4R5.MouseLeave, XmtH4R6.MouseLeave
         lblHelp.Text = ""
     End Sub
-    Private Sub MacLft_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacLft_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MacLft.MouseEnter
         ' Any status other than exactly "Ok" appends the alert text.
         If MacStatL.Text = "Ok" Then
             lblHelp.Text = GetHelpDesc(MacLeft)
@@ -385,7 +385,7 @@ Partial Public Class Eth100
             lblHelp.Text = GetHelpDesc(MacLeft) + vbCrLf + "ALERT: This is NOT the address expected. eg. if the adjacent node's Ether-100 port has been disabled (on OC-12) causing this unit to get traffic from the unit beyond the adjacent node"
         End If
     End Sub
-    Private Sub MacRt_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MacRt_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MacRt.MouseEnter
         If MacStatR.Text = "Ok" Then
             lblHelp.Text = GetHelpDesc(MacRight)
         Else
@@ -566,7 +566,7 @@ Partial Public Class Eth100
         Return False
     End Function
 
-    Private Sub Assigned0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Assigned0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assigned0.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim chk As valrevexCheckBox = sender
@@ -590,7 +590,7 @@ Partial Public Class Eth100
             TransferError(ex, Me.Name + ".ShowPort0")
         End Try
     End Sub
-    Private Sub Assigned_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Assigned_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assigned1.CheckedChanged, Assigned2.CheckedChanged, Assigned3.CheckedChanged, Assigned4.CheckedChanged, Assigned5.CheckedChanged, Assigned6.CheckedChanged, Assigned7.CheckedChanged, Assigned8.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim chk As valrevexCheckBox = sender

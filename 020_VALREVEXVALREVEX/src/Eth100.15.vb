@@ -304,7 +304,7 @@ Partial Public Class Eth100
     ''' to valrevexLabel controls, or DirectCast throws. Unlike ShowPort, the alerts are not
     ''' tested for Nothing here, so a missing alert ends the handler without any update.
     ''' </summary>
-    Private Sub LanType_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LanType_TextChanged(sender As Object, e As EventArgs) Handles LanType0.TextChanged, LanType1.TextChanged, LanType2.TextChanged, LanType3.TextChanged, LanType4.TextChanged, LanType5.TextChanged, LanType6.TextChanged, LanType7.TextChanged, LanType8.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim Lab As valrevexLabel = DirectCast(sender, valrevexLabel)
@@ -342,7 +342,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus1_TextChanged(sender As Object, e As EventArgs) Handles PortStatus1.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             ' An SFP counts as present only when the port is both assigned and not disabled,
@@ -359,7 +359,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus2_TextChanged(sender As Object, e As EventArgs) Handles PortStatus2.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned2.Checked And Not Assigned2.valrevexDisableText
@@ -371,7 +371,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus3_TextChanged(sender As Object, e As EventArgs) Handles PortStatus3.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned3.Checked And Not Assigned3.valrevexDisableText
@@ -383,7 +383,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus4_TextChanged(sender As Object, e As EventArgs) Handles PortStatus4.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned4.Checked And Not Assigned4.valrevexDisableText
@@ -395,7 +395,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus5_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus5_TextChanged(sender As Object, e As EventArgs) Handles PortStatus5.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned5.Checked And Not Assigned5.valrevexDisableText
@@ -407,7 +407,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus6_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus6_TextChanged(sender As Object, e As EventArgs) Handles PortStatus6.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned6.Checked And Not Assigned6.valrevexDisableText
@@ -419,7 +419,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus7_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus7_TextChanged(sender As Object, e As EventArgs) Handles PortStatus7.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned7.Checked And Not Assigned7.valrevexDisableText
@@ -431,7 +431,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub PortStatus8_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PortStatus8_TextChanged(sender As Object, e As EventArgs) Handles PortStatus8.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             Dim SfpPresent As Boolean = Assigned8.Checked And Not Assigned8.valrevexDisableText
@@ -539,7 +539,7 @@ Partial Public Class Eth100
     ''' Each MouseEnter handler passes its own port's Assigned box and index. The two must
     ''' match, or the help describes another port.
     ''' </summary>
-    Private Sub LanMode0_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub LanMode0_MouseEnter(sender As Object, e As EventArgs) Handles LanMode0.MouseEnter
         Try
             ShowLanModeHelp(Assigned0, 0)
         Catch

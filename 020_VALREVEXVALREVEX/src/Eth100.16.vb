@@ -48,7 +48,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Clears the help text when the pointer leaves any LanMode control.
     ''' </summary>
-    Private Sub LanMode_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LanMode_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanMode8.MouseLeave, LanMode7.MouseLeave, LanMode6.MouseLeave, LanMode5.MouseLeave, LanMode4.MouseLeave, LanMode3.MouseLeave, LanMode2.MouseLeave, LanMode1.MouseLeave, LanMode0.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -249,7 +249,7 @@ Partial Public Class Eth100
 
     End Sub
 
-    Private Sub LanRate0_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LanRate0_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanRate0.MouseEnter
         'Shows help for LanRate0
         Try
             lblHelp.Text = ShowLanRateHelp(Assigned0, 0)
@@ -391,7 +391,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Clears the help text when the pointer leaves any rate label.
     ''' </summary>
-    Private Sub LanRate_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LanRate_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanRate8.MouseLeave, LanRate7.MouseLeave, LanRate6.MouseLeave, LanRate5.MouseLeave, LanRate4.MouseLeave, LanRate3.MouseLeave, LanRate2.MouseLeave, LanRate1.MouseLeave, LanRate0.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -402,7 +402,7 @@ Partial Public Class Eth100
     ''' Keeps each port's mirror controls consistent with its monitor checkbox. A monitoring port
     ''' cannot itself be mirrored to another port, so its MirrorTo is disabled.
     ''' </summary>
-    Private Sub MonitorMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MonitorMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonitorMode3.CheckedChanged, MonitorMode2.CheckedChanged, MonitorMode1.CheckedChanged, MonitorMode4.CheckedChanged, MonitorMode5.CheckedChanged, MonitorMode6.CheckedChanged, MonitorMode7.CheckedChanged, MonitorMode8.CheckedChanged
         Try
             ' A sender that is not a valrevexCheckBox throws here, and the empty Catch ignores the
             ' event.
@@ -521,7 +521,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Keeps IncludeIn consistent with the chosen mirror target.
     ''' </summary>
-    Private Sub MirrorToX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MirrorToX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MirrorTo1.TextChanged, MirrorTo2.TextChanged, MirrorTo3.TextChanged, MirrorTo4.TextChanged, MirrorTo5.TextChanged, MirrorTo6.TextChanged, MirrorTo7.TextChanged, MirrorTo8.TextChanged
         Try
             'Enable or disable include in checkbox based on whether
             'there's a mirror port selected

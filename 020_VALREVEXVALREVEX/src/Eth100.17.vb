@@ -14,7 +14,7 @@ Partial Public Class Eth100
     ''' whose VLAN id equals this port's. Example: port 2 on VLAN 10, with ports 3 and 5 monitoring
     ''' VLAN 10, gives "-", 3, 5.
     ''' </summary>
-    Private Sub MirrorToX_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MirrorToX_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles MirrorTo1.DropDown, MirrorTo2.DropDown, MirrorTo3.DropDown, MirrorTo4.DropDown, MirrorTo5.DropDown, MirrorTo6.DropDown, MirrorTo7.DropDown, MirrorTo8.DropDown
         Try
             Dim DisableThis As valrevexComboBox = CType(sender, valrevexComboBox)
             Dim ThisPort As Int32
@@ -176,7 +176,7 @@ Partial Public Class Eth100
         End Try
     End Function
 
-    Private Sub LanDist_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LanDist_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles LanDist2.MouseLeave, LanDist3.MouseLeave, LanDist4.MouseLeave, LanDist5.MouseLeave, LanDist6.MouseLeave, LanDist7.MouseLeave, LanDist8.MouseLeave, LanDist1.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -237,7 +237,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub AlmEnableX_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AlmEnableX_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlmEnable0.CheckedChanged, AlmEnable1.CheckedChanged, AlmEnable2.CheckedChanged, AlmEnable3.CheckedChanged, AlmEnable4.CheckedChanged, AlmEnable5.CheckedChanged, AlmEnable6.CheckedChanged, AlmEnable7.CheckedChanged, AlmEnable8.CheckedChanged
         Try
             Dim e0 As valrevexCheckBox = CType(sender, valrevexCheckBox)
             ' The port comes from the box's valrevexDpArrayIndex, so each AlmEnable box must carry
@@ -247,14 +247,14 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub CopyP1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CopyP1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles copyP1.MouseEnter
         Try
             lblHelp.Text = "Copy Ethernet Port #1 configuration into Ethernet Ports #2 - #8. Note: this action CANNOT be reversed with the undo button."
         Catch
         End Try
     End Sub
 
-    Private Sub CopyP1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CopyP1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles copyP1.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -354,7 +354,7 @@ Partial Public Class Eth100
 
 #Region " XTER Groupbox Help Text "
 
-    Private Sub grbQVLanStaticMembers_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub grbQVLanStaticMembers_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles grbQVLanStaticMembers.MouseMove
         Try
             lblHelp.Text = ""
         Catch
@@ -363,7 +363,7 @@ Partial Public Class Eth100
 
 #End Region
 
-    Private Sub PriorityMapping_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PriorityMapping_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PriorityMapping.TextChanged
         Try
             ' Matching "riority" accepts both "Priority" and "priority". The priority source
             ' follows the default source's disabled state.

@@ -148,7 +148,7 @@ Partial Public Class Eth100
 #End Region
 
 #Region "Port Properties Events and Methods"
-    Private Sub VtuEntries_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub VtuEntries_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles VtuEntries.TextChanged
         Try
             ' The empty and "-" checks come before CInt, which would throw on them. Values above
             ' 63 are flagged in red. Other non-numeric text throws, and the colours stay as they
@@ -165,55 +165,55 @@ Partial Public Class Eth100
     End Sub
 
 #Region "Port A button"
-    Private Sub Port0a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port0a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port0a.MouseEnter
         Try
             lblHelp.Text = "Display main Unit Ethernet port details"
         Catch
         End Try
     End Sub
-    Private Sub Port1a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port1a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port1a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #1 details"
         Catch
         End Try
     End Sub
-    Private Sub Port2a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port2a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port2a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #2 details"
         Catch
         End Try
     End Sub
-    Private Sub Port3a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port3a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port3a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #3 details"
         Catch
         End Try
     End Sub
-    Private Sub Port4a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port4a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port4a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #4 details"
         Catch
         End Try
     End Sub
-    Private Sub Port5a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port5a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port5a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #5 details"
         Catch
         End Try
     End Sub
-    Private Sub Port6a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port6a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port6a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #6 details"
         Catch
         End Try
     End Sub
-    Private Sub Port7a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port7a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port7a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #7 details"
         Catch
         End Try
     End Sub
-    Private Sub Port8a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port8a_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port8a.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #8 details"
         Catch
@@ -223,7 +223,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Shared by all port buttons, so leaving any of them clears the help text.
     ''' </summary>
-    Private Sub Porta_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Porta_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Port1a.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -335,70 +335,70 @@ Partial Public Class Eth100
     ''' Radio buttons raise CheckedChanged when they are cleared as well as when they are set.
     ''' Acting only on the checked one stops each switch from flipping twice.
     ''' </summary>
-    Private Sub Port0_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port0_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port0.CheckedChanged
         Try
             If Not Port0.Checked Then Return
             FlipPort(0)
         Catch
         End Try
     End Sub
-    Private Sub Port1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port1.CheckedChanged
         Try
             If Not Port1.Checked Then Return
             FlipPort(1)
         Catch
         End Try
     End Sub
-    Private Sub Port2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port2.CheckedChanged
         Try
             If Not Port2.Checked Then Return
             FlipPort(2)
         Catch
         End Try
     End Sub
-    Private Sub Port3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port3.CheckedChanged
         Try
             If Not Port3.Checked Then Return
             FlipPort(3)
         Catch
         End Try
     End Sub
-    Private Sub Port4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port4.CheckedChanged
         Try
             If Not Port4.Checked Then Return
             FlipPort(4)
         Catch
         End Try
     End Sub
-    Private Sub Port5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port5.CheckedChanged
         Try
             If Not Port5.Checked Then Return
             FlipPort(5)
         Catch
         End Try
     End Sub
-    Private Sub Port6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port6.CheckedChanged
         Try
             If Not Port6.Checked Then Return
             FlipPort(6)
         Catch
         End Try
     End Sub
-    Private Sub Port7_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port7_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port7.CheckedChanged
         Try
             If Not Port7.Checked Then Return
             FlipPort(7)
         Catch
         End Try
     End Sub
-    Private Sub Port8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port8.CheckedChanged
         Try
             If Not Port8.Checked Then Return
             FlipPort(8)
         Catch
         End Try
     End Sub
-    Private Sub Port10_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port10_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Port10.CheckedChanged
         Try
             If Not Port10.Checked Then Return
             FlipPort(10)
@@ -621,7 +621,7 @@ Partial Public Class Eth100
     ''' <summary>
     ''' Board tag 3 selects the switch wording, matching the switch test in UpdatePortStatsView.
     ''' </summary>
-    Private Sub Port0_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port0_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port0.MouseEnter
         Try
             If alertPdlbrd.ValueTag(alertPdlbrd.Value) = 3 Then
                 lblHelp.Text = "Display WAN switch drop port statistics. This is the port on the Fast Ethernet Controller (FEC)."

@@ -1,77 +1,86 @@
 Partial Public Class Eth100
     Inherits UnitBaseControl
 
-    Private Sub Port1_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port1_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port1.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #1 statistics. This is port #1 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port2_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port2_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port2.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #2 statistics. This is port #2 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port3_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port3_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port3.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #3 statistics. This is port #3 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port4_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port4_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port4.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #4 statistics. This is port #4 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port5_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port5_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port5.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #5 statistics. This is port #5 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port6_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port6_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port6.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #6 statistics. This is port #6 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port7_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port7_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port7.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #7 statistics. This is port #7 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port8_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port8_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port8.MouseEnter
         Try
             lblHelp.Text = "Display Ethernet Port #8 statistics. This is port #8 on the LAN switch."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port10_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port10_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Port10.MouseEnter
         Try
             lblHelp.Text = "Display LAN switch uplink port statistics. This is Marvell port #10, referred to as the CPU port."
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Port_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Port_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Port0.MouseLeave, Port0a.MouseLeave, Port1.MouseLeave, Port10.MouseLeave, Port2.MouseLeave, Port2a.MouseLeave, Port3.MouseLeave, Port3a.MouseLeave, Port4.MouseLeave, Port4a.MouseLeave, Port5.MouseLeave, Port5a.MouseLeave, Port6.MouseLeave, Port6a.MouseLeave, Port7.MouseLeave, Port7a.MouseLeave, Port8.MouseLeave, Port8a.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Multi_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    ' Leaving the usage percentages, the MAC labels or the VTU entries clears their help text too,
+    ' as leaving a port does.
+    Private Sub Help_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles DropUseInAvPct.MouseLeave, DropUseInPkPct.MouseLeave, DropUseOutAvPct.MouseLeave, DropUseOutPkPct.MouseLeave, LUseInAvPct.MouseLeave, LUseInPkPct.MouseLeave, LUseOutAvPct.MouseLeave, LUseOutPkPct.MouseLeave, RUseInAvPct.MouseLeave, RUseInPkPct.MouseLeave, RUseOutAvPct.MouseLeave, RUseOutPkPct.MouseLeave, MacLft.MouseLeave, MacRt.MouseLeave, VtuEntries.MouseLeave
+        Try
+            lblHelp.Text = ""
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Multi_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Multi.MouseEnter
         Try
             lblHelp.Text = "Click on an Ethernet port connector icon to select the statistics counters for that port. " & _
                 "This has the same affect as selecting the radio-button for that port."
@@ -79,14 +88,14 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub Multi_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Multi_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Multi.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub Multi_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Multi_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Multi.MouseDown
         Try
             ' Coordinates are pixels relative to the clicked control, and every bound is
             ' strict, so a click exactly on an edge value belongs to no rectangle. The first

@@ -1,6 +1,6 @@
 Imports System.Math
-Imports Valrevex.Controls.ValrevexComboBox
-Imports Valrevex.Controls.ValrevexLabel
+Imports ValrevexComboBox
+Imports ValrevexLabel
 Imports Defs.SdhDefs
 Imports valrevexObjects
 
@@ -89,7 +89,7 @@ Partial Public Class Eth100
 		Me.LatencyLR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LatencyLR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LatencyLR.ForeColor = System.Drawing.Color.Black
-		Me.LatencyLR.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.LatencyLR.FormatToType = ValrevexLabel.FormatType.None
 		Me.LatencyLR.Location = New System.Drawing.Point(180, 27)
 		Me.LatencyLR.Name = "LatencyLR"
 		Me.LatencyLR.Size = New System.Drawing.Size(80, 17)
@@ -106,7 +106,7 @@ Partial Public Class Eth100
 		Me.TotalHops.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.TotalHops.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.TotalHops.ForeColor = System.Drawing.Color.Black
-		Me.TotalHops.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.TotalHops.FormatToType = ValrevexLabel.FormatType.None
 		Me.TotalHops.Location = New System.Drawing.Point(100, 95)
 		Me.TotalHops.Name = "TotalHops"
 		Me.TotalHops.Size = New System.Drawing.Size(160, 17)
@@ -135,7 +135,7 @@ Partial Public Class Eth100
 		Me.HopsRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopsRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopsRight.ForeColor = System.Drawing.Color.Black
-		Me.HopsRight.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.HopsRight.FormatToType = ValrevexLabel.FormatType.None
 		Me.HopsRight.Location = New System.Drawing.Point(180, 61)
 		Me.HopsRight.Name = "HopsRight"
 		Me.HopsRight.Size = New System.Drawing.Size(80, 17)
@@ -152,7 +152,7 @@ Partial Public Class Eth100
 		Me.HopsLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopsLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopsLeft.ForeColor = System.Drawing.Color.Black
-		Me.HopsLeft.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.HopsLeft.FormatToType = ValrevexLabel.FormatType.None
 		Me.HopsLeft.Location = New System.Drawing.Point(100, 61)
 		Me.HopsLeft.Name = "HopsLeft"
 		Me.HopsLeft.Size = New System.Drawing.Size(80, 17)
@@ -181,7 +181,7 @@ Partial Public Class Eth100
 		Me.LatencyPkLR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LatencyPkLR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LatencyPkLR.ForeColor = System.Drawing.Color.Black
-		Me.LatencyPkLR.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.LatencyPkLR.FormatToType = ValrevexLabel.FormatType.None
 		Me.LatencyPkLR.Location = New System.Drawing.Point(180, 44)
 		Me.LatencyPkLR.Name = "LatencyPkLR"
 		Me.LatencyPkLR.Size = New System.Drawing.Size(80, 17)
@@ -198,7 +198,7 @@ Partial Public Class Eth100
 		Me.LatencyRL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LatencyRL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LatencyRL.ForeColor = System.Drawing.Color.Black
-		Me.LatencyRL.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.LatencyRL.FormatToType = ValrevexLabel.FormatType.None
 		Me.LatencyRL.Location = New System.Drawing.Point(100, 27)
 		Me.LatencyRL.Name = "LatencyRL"
 		Me.LatencyRL.Size = New System.Drawing.Size(80, 17)
@@ -215,7 +215,7 @@ Partial Public Class Eth100
 		Me.LatencyPkRL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LatencyPkRL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LatencyPkRL.ForeColor = System.Drawing.Color.Black
-		Me.LatencyPkRL.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.LatencyPkRL.FormatToType = ValrevexLabel.FormatType.None
 		Me.LatencyPkRL.Location = New System.Drawing.Point(100, 44)
 		Me.LatencyPkRL.Name = "LatencyPkRL"
 		Me.LatencyPkRL.Size = New System.Drawing.Size(80, 17)
@@ -242,7 +242,7 @@ Partial Public Class Eth100
 		Me.FarRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FarRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FarRight.ForeColor = System.Drawing.Color.Black
-		Me.FarRight.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.FarRight.FormatToType = ValrevexLabel.FormatType.None
 		Me.FarRight.Location = New System.Drawing.Point(180, 78)
 		Me.FarRight.Name = "FarRight"
 		Me.FarRight.Size = New System.Drawing.Size(80, 17)
@@ -270,7 +270,7 @@ Partial Public Class Eth100
 		Me.FarLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FarLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FarLeft.ForeColor = System.Drawing.Color.Black
-		Me.FarLeft.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.FarLeft.FormatToType = ValrevexLabel.FormatType.None
 		Me.FarLeft.Location = New System.Drawing.Point(100, 78)
 		Me.FarLeft.Name = "FarLeft"
 		Me.FarLeft.Size = New System.Drawing.Size(80, 17)
@@ -409,7 +409,7 @@ Partial Public Class Eth100
 		Me.FrameMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.FrameMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FrameMode.ForeColor = System.Drawing.Color.Black
-		Me.FrameMode.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.FrameMode.FormatToType = ValrevexComboBox.FormatType.None
 		Me.FrameMode.ItemHeight = 13
 		Me.FrameMode.Location = New System.Drawing.Point(134, 50)
 		Me.FrameMode.MaxDropDownItems = 15
@@ -429,7 +429,7 @@ Partial Public Class Eth100
 		Me.Topology.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Topology.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Topology.ForeColor = System.Drawing.Color.Black
-		Me.Topology.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.Topology.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Topology.ItemHeight = 13
 		Me.Topology.Location = New System.Drawing.Point(134, 29)
 		Me.Topology.MaxDropDownItems = 15
@@ -461,7 +461,7 @@ Partial Public Class Eth100
 		Me.NumSlots.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.NumSlots.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.NumSlots.ForeColor = System.Drawing.Color.Black
-		Me.NumSlots.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.NumSlots.FormatToType = ValrevexComboBox.FormatType.None
 		Me.NumSlots.ItemHeight = 13
 		Me.NumSlots.Location = New System.Drawing.Point(6, 50)
 		Me.NumSlots.MaxDropDownItems = 15
@@ -481,7 +481,7 @@ Partial Public Class Eth100
 		Me.LinePortMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.LinePortMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LinePortMode.ForeColor = System.Drawing.Color.Black
-		Me.LinePortMode.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.LinePortMode.FormatToType = ValrevexComboBox.FormatType.None
 		Me.LinePortMode.ItemHeight = 13
 		Me.LinePortMode.Location = New System.Drawing.Point(6, 29)
 		Me.LinePortMode.MaxDropDownItems = 15
@@ -501,7 +501,7 @@ Partial Public Class Eth100
 		Me.LinePortMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.LinePortMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LinePortMode1.ForeColor = System.Drawing.Color.Black
-		Me.LinePortMode1.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.LinePortMode1.FormatToType = ValrevexComboBox.FormatType.None
 		Me.LinePortMode1.ItemHeight = 13
 		Me.LinePortMode1.Location = New System.Drawing.Point(6, 29)
 		Me.LinePortMode1.MaxDropDownItems = 15
@@ -603,7 +603,7 @@ Partial Public Class Eth100
 		Me.Port0MII.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Port0MII.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Port0MII.ForeColor = System.Drawing.Color.Black
-		Me.Port0MII.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.Port0MII.FormatToType = ValrevexComboBox.FormatType.None
 		Me.Port0MII.ItemHeight = 13
 		Me.Port0MII.Location = New System.Drawing.Point(392, 88)
 		Me.Port0MII.MaxDropDownItems = 24
@@ -624,7 +624,7 @@ Partial Public Class Eth100
 		Me.DropUseInAv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.DropUseInAv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DropUseInAv.ForeColor = System.Drawing.Color.Black
-		Me.DropUseInAv.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.DropUseInAv.FormatToType = ValrevexLabel.FormatType.None
 		Me.DropUseInAv.Location = New System.Drawing.Point(171, 80)
 		Me.DropUseInAv.Name = "DropUseInAv"
 		Me.DropUseInAv.Size = New System.Drawing.Size(54, 18)
@@ -641,7 +641,7 @@ Partial Public Class Eth100
 		Me.BerThresh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BerThresh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BerThresh.ForeColor = System.Drawing.Color.Black
-		Me.BerThresh.FormatToType = Valrevex.Controls.ValrevexComboBox.FormatType.NoConversion
+		Me.BerThresh.FormatToType = ValrevexComboBox.FormatType.None
 		Me.BerThresh.ItemHeight = 13
 		Me.BerThresh.Location = New System.Drawing.Point(58, 90)
 		Me.BerThresh.MaxDropDownItems = 15
@@ -835,7 +835,7 @@ Partial Public Class Eth100
 		Me.Rnode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.Rnode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Rnode.ForeColor = System.Drawing.Color.Black
-		Me.Rnode.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.Rnode.FormatToType = ValrevexLabel.FormatType.None
 		Me.Rnode.Location = New System.Drawing.Point(412, 62)
 		Me.Rnode.Name = "Rnode"
 		Me.Rnode.Size = New System.Drawing.Size(26, 18)
@@ -852,7 +852,7 @@ Partial Public Class Eth100
 		Me.Rring.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.Rring.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Rring.ForeColor = System.Drawing.Color.Black
-		Me.Rring.FormatToType = Valrevex.Controls.ValrevexLabel.FormatType.String
+		Me.Rring.FormatToType = ValrevexLabel.FormatType.None
 		Me.Rring.Location = New System.Drawing.Point(387, 62)
 		Me.Rring.Name = "Rring"
 		Me.Rring.Size = New System.Drawing.Size(25, 18)

@@ -337,7 +337,7 @@ Partial Public Class Eth100
         Me.RcvH4R6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R6.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R6.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R6.Location = New System.Drawing.Point(164, 145)
         Me.RcvH4R6.Name = "RcvH4R6"
         Me.RcvH4R6.Size = New System.Drawing.Size(42, 19)
@@ -355,7 +355,7 @@ Partial Public Class Eth100
         Me.RcvH4R5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R5.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R5.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R5.Location = New System.Drawing.Point(164, 126)
         Me.RcvH4R5.Name = "RcvH4R5"
         Me.RcvH4R5.Size = New System.Drawing.Size(42, 19)
@@ -373,7 +373,7 @@ Partial Public Class Eth100
         Me.RcvH4R4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R4.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R4.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R4.Location = New System.Drawing.Point(164, 107)
         Me.RcvH4R4.Name = "RcvH4R4"
         Me.RcvH4R4.Size = New System.Drawing.Size(42, 19)
@@ -391,7 +391,7 @@ Partial Public Class Eth100
         Me.RcvH4R3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R3.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R3.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R3.Location = New System.Drawing.Point(164, 88)
         Me.RcvH4R3.Name = "RcvH4R3"
         Me.RcvH4R3.Size = New System.Drawing.Size(42, 19)
@@ -409,7 +409,7 @@ Partial Public Class Eth100
         Me.RcvH4R2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R2.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R2.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R2.Location = New System.Drawing.Point(164, 69)
         Me.RcvH4R2.Name = "RcvH4R2"
         Me.RcvH4R2.Size = New System.Drawing.Size(42, 19)
@@ -427,7 +427,7 @@ Partial Public Class Eth100
         Me.RcvH4R1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvH4R1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvH4R1.ForeColor = System.Drawing.Color.Black
-        Me.RcvH4R1.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvH4R1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvH4R1.Location = New System.Drawing.Point(164, 49)
         Me.RcvH4R1.Name = "RcvH4R1"
         Me.RcvH4R1.Size = New System.Drawing.Size(42, 20)
@@ -444,7 +444,7 @@ Partial Public Class Eth100
         Me.RcvF2R6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R6.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R6.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R6.Location = New System.Drawing.Point(122, 145)
         Me.RcvF2R6.Name = "RcvF2R6"
         Me.RcvF2R6.Size = New System.Drawing.Size(42, 19)
@@ -462,7 +462,7 @@ Partial Public Class Eth100
         Me.RcvF2R5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R5.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R5.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R5.Location = New System.Drawing.Point(122, 126)
         Me.RcvF2R5.Name = "RcvF2R5"
         Me.RcvF2R5.Size = New System.Drawing.Size(42, 19)
@@ -480,7 +480,7 @@ Partial Public Class Eth100
         Me.RcvF2R4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R4.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R4.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R4.Location = New System.Drawing.Point(122, 107)
         Me.RcvF2R4.Name = "RcvF2R4"
         Me.RcvF2R4.Size = New System.Drawing.Size(42, 19)
@@ -498,7 +498,7 @@ Partial Public Class Eth100
         Me.RcvF2R3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R3.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R3.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R3.Location = New System.Drawing.Point(122, 88)
         Me.RcvF2R3.Name = "RcvF2R3"
         Me.RcvF2R3.Size = New System.Drawing.Size(42, 19)
@@ -516,7 +516,7 @@ Partial Public Class Eth100
         Me.RcvF2R2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R2.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R2.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R2.Location = New System.Drawing.Point(122, 69)
         Me.RcvF2R2.Name = "RcvF2R2"
         Me.RcvF2R2.Size = New System.Drawing.Size(42, 19)
@@ -534,7 +534,7 @@ Partial Public Class Eth100
         Me.RcvF2R1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvF2R1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvF2R1.ForeColor = System.Drawing.Color.Black
-        Me.RcvF2R1.FormatToType = ValrevexControls.valrevexLabel.FormatType.ValueNameString
+        Me.RcvF2R1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvF2R1.Location = New System.Drawing.Point(122, 49)
         Me.RcvF2R1.Name = "RcvF2R1"
         Me.RcvF2R1.Size = New System.Drawing.Size(42, 20)

@@ -676,7 +676,7 @@ Partial Public Class Eth100
         Me.PeakValid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeakValid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeakValid.ForeColor = System.Drawing.Color.Black
-        Me.PeakValid.FormatToType = valrevexLabel.FormatType.Text
+        Me.PeakValid.FormatToType = valrevexLabel.FormatType.None
         Me.PeakValid.Location = New System.Drawing.Point(117, 33)
         Me.PeakValid.Name = "PeakValid"
         Me.PeakValid.Size = New System.Drawing.Size(96, 19)
@@ -706,7 +706,7 @@ Partial Public Class Eth100
         Me.PeakRatePeriod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PeakRatePeriod.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeakRatePeriod.ForeColor = System.Drawing.Color.Black
-        Me.PeakRatePeriod.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PeakRatePeriod.FormatToType = valrevexComboBox.FormatType.None
         Me.PeakRatePeriod.ItemHeight = 13
         Me.PeakRatePeriod.Location = New System.Drawing.Point(117, 14)
         Me.PeakRatePeriod.MaxDropDownItems = 24
@@ -821,7 +821,7 @@ Partial Public Class Eth100
         Me.pbStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pbStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pbStatus.ForeColor = System.Drawing.Color.Black
-        Me.pbStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.pbStatus.FormatToType = valrevexLabel.FormatType.None
         Me.pbStatus.Location = New System.Drawing.Point(156, 12)
         Me.pbStatus.Name = "pbStatus"
         Me.pbStatus.Size = New System.Drawing.Size(57, 18)
@@ -838,7 +838,7 @@ Partial Public Class Eth100
         Me.StatusB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusB1.ForeColor = System.Drawing.Color.Black
-        Me.StatusB1.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusB1.FormatToType = valrevexLabel.FormatType.None
         Me.StatusB1.Location = New System.Drawing.Point(156, 48)
         Me.StatusB1.Name = "StatusB1"
         Me.StatusB1.Size = New System.Drawing.Size(57, 18)
@@ -855,7 +855,7 @@ Partial Public Class Eth100
         Me.StatusA1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusA1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusA1.ForeColor = System.Drawing.Color.Black
-        Me.StatusA1.FormatToType = valrevexLabel.FormatType.Text
+        Me.StatusA1.FormatToType = valrevexLabel.FormatType.None
         Me.StatusA1.Location = New System.Drawing.Point(156, 30)
         Me.StatusA1.Name = "StatusA1"
         Me.StatusA1.Size = New System.Drawing.Size(57, 18)
@@ -872,7 +872,7 @@ Partial Public Class Eth100
         Me.TypeB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeB1.ForeColor = System.Drawing.Color.Black
-        Me.TypeB1.FormatToType = valrevexLabel.FormatType.Text
+        Me.TypeB1.FormatToType = valrevexLabel.FormatType.None
         Me.TypeB1.Location = New System.Drawing.Point(128, 48)
         Me.TypeB1.Name = "TypeB1"
         Me.TypeB1.Size = New System.Drawing.Size(28, 18)
@@ -889,7 +889,7 @@ Partial Public Class Eth100
         Me.TypeA1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeA1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeA1.ForeColor = System.Drawing.Color.Black
-        Me.TypeA1.FormatToType = valrevexLabel.FormatType.Text
+        Me.TypeA1.FormatToType = valrevexLabel.FormatType.None
         Me.TypeA1.Location = New System.Drawing.Point(128, 30)
         Me.TypeA1.Name = "TypeA1"
         Me.TypeA1.Size = New System.Drawing.Size(28, 18)
@@ -906,7 +906,7 @@ Partial Public Class Eth100
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.Text
+        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(128, 12)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(28, 18)
@@ -988,7 +988,7 @@ Partial Public Class Eth100
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(92, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(121, 18)
@@ -1017,7 +1017,7 @@ Partial Public Class Eth100
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(92, 32)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(121, 18)

@@ -80,7 +80,7 @@ Partial Public Class Eth100
         Me.SlotStatusL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL6.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL6.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL6.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL6.Location = New System.Drawing.Point(36, 144)
         Me.SlotStatusL6.Name = "SlotStatusL6"
         Me.SlotStatusL6.Size = New System.Drawing.Size(86, 20)
@@ -98,7 +98,7 @@ Partial Public Class Eth100
         Me.SlotStatusL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL5.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL5.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL5.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL5.Location = New System.Drawing.Point(36, 124)
         Me.SlotStatusL5.Name = "SlotStatusL5"
         Me.SlotStatusL5.Size = New System.Drawing.Size(86, 20)
@@ -116,7 +116,7 @@ Partial Public Class Eth100
         Me.SlotStatusL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL4.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL4.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL4.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL4.Location = New System.Drawing.Point(36, 104)
         Me.SlotStatusL4.Name = "SlotStatusL4"
         Me.SlotStatusL4.Size = New System.Drawing.Size(86, 20)
@@ -134,7 +134,7 @@ Partial Public Class Eth100
         Me.SlotStatusL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL3.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL3.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL3.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL3.Location = New System.Drawing.Point(36, 84)
         Me.SlotStatusL3.Name = "SlotStatusL3"
         Me.SlotStatusL3.Size = New System.Drawing.Size(86, 20)
@@ -212,7 +212,7 @@ Partial Public Class Eth100
         Me.LocBerL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL2.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL2.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocBerL2.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBerL2.Location = New System.Drawing.Point(248, 64)
         Me.LocBerL2.Name = "LocBerL2"
         Me.LocBerL2.Size = New System.Drawing.Size(55, 20)
@@ -230,7 +230,7 @@ Partial Public Class Eth100
         Me.LocCvL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL2.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL2.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocCvL2.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCvL2.Location = New System.Drawing.Point(303, 64)
         Me.LocCvL2.Name = "LocCvL2"
         Me.LocCvL2.Size = New System.Drawing.Size(55, 20)
@@ -248,7 +248,7 @@ Partial Public Class Eth100
         Me.SlotStatusL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL2.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL2.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL2.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL2.Location = New System.Drawing.Point(36, 64)
         Me.SlotStatusL2.Name = "SlotStatusL2"
         Me.SlotStatusL2.Size = New System.Drawing.Size(86, 20)
@@ -276,7 +276,7 @@ Partial Public Class Eth100
         Me.LocBerL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocBerL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocBerL1.ForeColor = System.Drawing.Color.Black
-        Me.LocBerL1.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocBerL1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocBerL1.Location = New System.Drawing.Point(248, 44)
         Me.LocBerL1.Name = "LocBerL1"
         Me.LocBerL1.Size = New System.Drawing.Size(55, 20)
@@ -293,7 +293,7 @@ Partial Public Class Eth100
         Me.LocCvL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL1.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL1.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocCvL1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCvL1.Location = New System.Drawing.Point(303, 44)
         Me.LocCvL1.Name = "LocCvL1"
         Me.LocCvL1.Size = New System.Drawing.Size(55, 20)
@@ -310,7 +310,7 @@ Partial Public Class Eth100
         Me.SlotStatusL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL1.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL1.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.SlotStatusL1.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL1.Location = New System.Drawing.Point(36, 44)
         Me.SlotStatusL1.Name = "SlotStatusL1"
         Me.SlotStatusL1.Size = New System.Drawing.Size(86, 20)
@@ -339,7 +339,7 @@ Partial Public Class Eth100
         Me.FarBerL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL6.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL6.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.FarBerL6.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBerL6.Location = New System.Drawing.Point(358, 144)
         Me.FarBerL6.Name = "FarBerL6"
         Me.FarBerL6.Size = New System.Drawing.Size(55, 20)
@@ -357,7 +357,7 @@ Partial Public Class Eth100
         Me.FarBerL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarBerL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarBerL5.ForeColor = System.Drawing.Color.Black
-        Me.FarBerL5.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.FarBerL5.FormatToType = valrevexLabel.FormatType.Int
         Me.FarBerL5.Location = New System.Drawing.Point(358, 124)
         Me.FarBerL5.Name = "FarBerL5"
         Me.FarBerL5.Size = New System.Drawing.Size(55, 20)
@@ -375,7 +375,7 @@ Partial Public Class Eth100
         Me.LocCvL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL6.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL6.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocCvL6.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCvL6.Location = New System.Drawing.Point(303, 144)
         Me.LocCvL6.Name = "LocCvL6"
         Me.LocCvL6.Size = New System.Drawing.Size(55, 20)
@@ -393,7 +393,7 @@ Partial Public Class Eth100
         Me.LocCvL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocCvL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocCvL5.ForeColor = System.Drawing.Color.Black
-        Me.LocCvL5.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LocCvL5.FormatToType = valrevexLabel.FormatType.Int
         Me.LocCvL5.Location = New System.Drawing.Point(303, 124)
         Me.LocCvL5.Name = "LocCvL5"
         Me.LocCvL5.Size = New System.Drawing.Size(55, 20)
@@ -411,7 +411,7 @@ Partial Public Class Eth100
         Me.XmtH4L.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtH4L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtH4L.ForeColor = System.Drawing.Color.Black
-        Me.XmtH4L.FormatToType = valrevexComboBox.FormatType.DecimalInteger
+        Me.XmtH4L.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtH4L.ItemHeight = 13
         Me.XmtH4L.Items.AddRange(New Object() {"xx", "yy"})
         Me.XmtH4L.Location = New System.Drawing.Point(304, 136)
@@ -444,7 +444,7 @@ Partial Public Class Eth100
         Me.Topology1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology1.ForeColor = System.Drawing.Color.Black
-        Me.Topology1.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.Topology1.FormatToType = valrevexLabel.FormatType.Int
         Me.Topology1.Location = New System.Drawing.Point(16, 12)
         Me.Topology1.Name = "Topology1"
         Me.Topology1.Size = New System.Drawing.Size(72, 18)
@@ -508,7 +508,7 @@ Partial Public Class Eth100
         Me.LanEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanEntries.ForeColor = System.Drawing.Color.Black
-        Me.LanEntries.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.LanEntries.FormatToType = valrevexLabel.FormatType.Int
         Me.LanEntries.Location = New System.Drawing.Point(208, 22)
         Me.LanEntries.Name = "LanEntries"
         Me.LanEntries.Size = New System.Drawing.Size(50, 21)
@@ -525,7 +525,7 @@ Partial Public Class Eth100
         Me.LanAgingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanAgingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanAgingTime.ForeColor = System.Drawing.Color.Black
-        Me.LanAgingTime.FormatToType = valrevexComboBox.FormatType.DecimalInteger
+        Me.LanAgingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.LanAgingTime.ItemHeight = 13
         Me.LanAgingTime.Location = New System.Drawing.Point(80, 22)
         Me.LanAgingTime.MaxDropDownItems = 17
@@ -606,7 +606,7 @@ Partial Public Class Eth100
         Me.Entries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Entries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Entries.ForeColor = System.Drawing.Color.Black
-        Me.Entries.FormatToType = valrevexLabel.FormatType.DecimalInteger
+        Me.Entries.FormatToType = valrevexLabel.FormatType.Int
         Me.Entries.Location = New System.Drawing.Point(208, 24)
         Me.Entries.Name = "Entries"
         Me.Entries.Size = New System.Drawing.Size(50, 21)
@@ -623,7 +623,7 @@ Partial Public Class Eth100
         Me.AgingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AgingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgingTime.ForeColor = System.Drawing.Color.Black
-        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.DecimalInteger
+        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.AgingTime.ItemHeight = 13
         Me.AgingTime.Location = New System.Drawing.Point(80, 24)
         Me.AgingTime.MaxDropDownItems = 17

@@ -20,6 +20,22 @@ Partial Public Class Eth100
   Dim PortDetailsRadioButtons(8) As RadioButton
   Dim PortStatRadioButtons(8) As RadioButton
   Dim m_PdlbrdForLanMac As Boolean = False
+  ' The unit-level alerts New creates (firmware version, paddleboard, module types).
+  Dim alertFlshVer As valrevexAlert
+  Dim alertPdlbrd As valrevexAlert
+  Dim alertModA As valrevexAlert
+  Dim alertModB As valrevexAlert
+
+  ''' <summary>
+  ''' MainTabControl page indexes of the port pages. Eth100 has no port properties or QvLan page:
+  ''' those two match no page.
+  ''' </summary>
+  Private Enum PortTabNumbers
+    PortDetails = 4
+    PortStats = 5
+    PortProperties = -1
+    PortQvLan = -2
+  End Enum
 
   Public Sub New()
     ' This call is required by the Windows Form Designer.
@@ -136,6 +152,33 @@ Partial Public Class Eth100
     AddHandler LUseInPk.TextChanged, AddressOf LUseInPk_TextChanged
     AddHandler RUseOutPk.TextChanged, AddressOf RUseOutPk_TextChanged
     AddHandler LUseOutPk.TextChanged, AddressOf LUseOutPk_TextChanged
+    ' Joined from the second Sub New (Eth100.5.vb).
+    ' MouseEnter handlers are attached here rather than by Handles clauses. If a Handles
+    ' clause were also added for one of these, that handler would run twice per event.
+    AddHandler LanMode8.MouseEnter, AddressOf LanMode8_MouseEnter
+    AddHandler LanMode7.MouseEnter, AddressOf LanMode7_MouseEnter
+    AddHandler LanMode6.MouseEnter, AddressOf LanMode6_MouseEnter
+    AddHandler LanMode5.MouseEnter, AddressOf LanMode5_MouseEnter
+    AddHandler LanMode4.MouseEnter, AddressOf LanMode4_MouseEnter
+    AddHandler LanMode3.MouseEnter, AddressOf LanMode3_MouseEnter
+    AddHandler LanMode2.MouseEnter, AddressOf LanMode2_MouseEnter
+    AddHandler LanMode1.MouseEnter, AddressOf LanMode1_MouseEnter
+    AddHandler LanDist2.MouseEnter, AddressOf LanDist2_MouseEnter
+    AddHandler LanDist3.MouseEnter, AddressOf LanDist3_MouseEnter
+    AddHandler LanDist4.MouseEnter, AddressOf LanDist4_MouseEnter
+    AddHandler LanDist5.MouseEnter, AddressOf LanDist5_MouseEnter
+    AddHandler LanDist6.MouseEnter, AddressOf LanDist6_MouseEnter
+    AddHandler LanDist7.MouseEnter, AddressOf LanDist7_MouseEnter
+    AddHandler LanDist8.MouseEnter, AddressOf LanDist8_MouseEnter
+    AddHandler LanDist1.MouseEnter, AddressOf LanDist1_MouseEnter
+    AddHandler LanRate8.MouseEnter, AddressOf LanRate8_MouseEnter
+    AddHandler LanRate7.MouseEnter, AddressOf LanRate7_MouseEnter
+    AddHandler LanRate6.MouseEnter, AddressOf LanRate6_MouseEnter
+    AddHandler LanRate5.MouseEnter, AddressOf LanRate5_MouseEnter
+    AddHandler LanRate4.MouseEnter, AddressOf LanRate4_MouseEnter
+    AddHandler LanRate3.MouseEnter, AddressOf LanRate3_MouseEnter
+    AddHandler LanRate2.MouseEnter, AddressOf LanRate2_MouseEnter
+    AddHandler LanRate1.MouseEnter, AddressOf LanRate1_MouseEnter
   End Sub
 
 End Class

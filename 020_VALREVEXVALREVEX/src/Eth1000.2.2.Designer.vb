@@ -551,7 +551,7 @@ Partial Class Eth1000
 		Me.HopLimit4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopLimit4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopLimit4.ForeColor = System.Drawing.Color.Black
-		Me.HopLimit4.FormatToType = valrevexLabel.FormatType.Hex
+		Me.HopLimit4.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.HopLimit4.Location = New System.Drawing.Point(484, 127)
 		Me.HopLimit4.Name = "HopLimit4"
 		Me.HopLimit4.Size = New System.Drawing.Size(126, 19)
@@ -570,7 +570,7 @@ Partial Class Eth1000
 		Me.HopLimit3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopLimit3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopLimit3.ForeColor = System.Drawing.Color.Black
-		Me.HopLimit3.FormatToType = valrevexLabel.FormatType.Hex
+		Me.HopLimit3.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.HopLimit3.Location = New System.Drawing.Point(354, 127)
 		Me.HopLimit3.Name = "HopLimit3"
 		Me.HopLimit3.Size = New System.Drawing.Size(126, 19)
@@ -589,7 +589,7 @@ Partial Class Eth1000
 		Me.HopLimit2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopLimit2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopLimit2.ForeColor = System.Drawing.Color.Black
-		Me.HopLimit2.FormatToType = valrevexLabel.FormatType.Hex
+		Me.HopLimit2.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.HopLimit2.Location = New System.Drawing.Point(224, 127)
 		Me.HopLimit2.Name = "HopLimit2"
 		Me.HopLimit2.Size = New System.Drawing.Size(126, 19)
@@ -608,7 +608,7 @@ Partial Class Eth1000
 		Me.HopLimit1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.HopLimit1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.HopLimit1.ForeColor = System.Drawing.Color.Black
-		Me.HopLimit1.FormatToType = valrevexLabel.FormatType.Hex
+		Me.HopLimit1.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.HopLimit1.Location = New System.Drawing.Point(94, 127)
 		Me.HopLimit1.Name = "HopLimit1"
 		Me.HopLimit1.Size = New System.Drawing.Size(126, 19)
@@ -748,7 +748,7 @@ Partial Class Eth1000
 		Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Hex
+		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.UnitStatus.Location = New System.Drawing.Point(120, 14)
 		Me.UnitStatus.Name = "UnitStatus"
 		Me.UnitStatus.Size = New System.Drawing.Size(176, 18)
@@ -778,7 +778,7 @@ Partial Class Eth1000
 		Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Hex
+		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.UnitTemperature.Location = New System.Drawing.Point(120, 32)
 		Me.UnitTemperature.Name = "UnitTemperature"
 		Me.UnitTemperature.Size = New System.Drawing.Size(176, 18)
@@ -912,7 +912,7 @@ Partial Class Eth1000
 		Me.FwVersion1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FwVersion1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FwVersion1.ForeColor = System.Drawing.Color.Black
-		Me.FwVersion1.FormatToType = valrevexLabel.FormatType.Hex
+		Me.FwVersion1.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.FwVersion1.Location = New System.Drawing.Point(239, 20)
 		Me.FwVersion1.Name = "FwVersion1"
 		Me.FwVersion1.Size = New System.Drawing.Size(48, 21)
@@ -944,7 +944,7 @@ Partial Class Eth1000
 		Me.BerThresh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.BerThresh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.BerThresh.ForeColor = System.Drawing.Color.Black
-		Me.BerThresh.FormatToType = valrevexComboBox.FormatType.Hex
+		Me.BerThresh.FormatToType = valrevexComboBox.FormatType.None
 		Me.BerThresh.ItemHeight = 13
 		Me.BerThresh.Location = New System.Drawing.Point(58, 212)
 		Me.BerThresh.MaxDropDownItems = 15

@@ -507,7 +507,7 @@ Partial Public Class Eth1000
         Me.HopLimit4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.HopLimit4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HopLimit4.ForeColor = System.Drawing.Color.Black
-        Me.HopLimit4.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.HopLimit4.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.HopLimit4.Location = New System.Drawing.Point(484, 127)
         Me.HopLimit4.Name = "HopLimit4"
         Me.HopLimit4.Size = New System.Drawing.Size(126, 19)
@@ -526,7 +526,7 @@ Partial Public Class Eth1000
         Me.HopLimit3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.HopLimit3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HopLimit3.ForeColor = System.Drawing.Color.Black
-        Me.HopLimit3.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.HopLimit3.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.HopLimit3.Location = New System.Drawing.Point(354, 127)
         Me.HopLimit3.Name = "HopLimit3"
         Me.HopLimit3.Size = New System.Drawing.Size(126, 19)
@@ -545,7 +545,7 @@ Partial Public Class Eth1000
         Me.HopLimit2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.HopLimit2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HopLimit2.ForeColor = System.Drawing.Color.Black
-        Me.HopLimit2.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.HopLimit2.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.HopLimit2.Location = New System.Drawing.Point(224, 127)
         Me.HopLimit2.Name = "HopLimit2"
         Me.HopLimit2.Size = New System.Drawing.Size(126, 19)
@@ -564,7 +564,7 @@ Partial Public Class Eth1000
         Me.HopLimit1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.HopLimit1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HopLimit1.ForeColor = System.Drawing.Color.Black
-        Me.HopLimit1.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.HopLimit1.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.HopLimit1.Location = New System.Drawing.Point(94, 127)
         Me.HopLimit1.Name = "HopLimit1"
         Me.HopLimit1.Size = New System.Drawing.Size(126, 19)
@@ -704,7 +704,7 @@ Partial Public Class Eth1000
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.UnitStatus.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(120, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(176, 18)
@@ -734,7 +734,7 @@ Partial Public Class Eth1000
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.String
+        Me.UnitTemperature.FormatToType = VALREVEXTypes.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(120, 32)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(176, 18)
@@ -880,7 +880,7 @@ Partial Public Class Eth1000
         Me.BerThresh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BerThresh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerThresh.ForeColor = System.Drawing.Color.Black
-        Me.BerThresh.FormatToType = VALREVEXTypes.valrevexComboBox.FormatType.String
+        Me.BerThresh.FormatToType = VALREVEXTypes.valrevexComboBox.FormatType.None
         Me.BerThresh.ItemHeight = 13
         Me.BerThresh.Location = New System.Drawing.Point(58, 212)
         Me.BerThresh.MaxDropDownItems = 15

@@ -10,7 +10,7 @@ Partial Public Class Eth1000
         Me.FwVersion5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FwVersion5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FwVersion5.ForeColor = System.Drawing.Color.Black
-        Me.FwVersion5.FormatToType = valrevexLabel.FormatType.Value
+        Me.FwVersion5.FormatToType = valrevexLabel.FormatType.None
         Me.FwVersion5.Location = New System.Drawing.Point(478, 16)
         Me.FwVersion5.Name = "FwVersion5"
         Me.FwVersion5.Size = New System.Drawing.Size(48, 21)
@@ -29,7 +29,7 @@ Partial Public Class Eth1000
         Me.OutRateLimit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OutRateLimit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutRateLimit.ForeColor = System.Drawing.Color.Black
-        Me.OutRateLimit.FormatToType = valrevexComboBox.FormatType.Value
+        Me.OutRateLimit.FormatToType = valrevexComboBox.FormatType.None
         Me.OutRateLimit.ItemHeight = 13
         Me.OutRateLimit.Location = New System.Drawing.Point(116, 14)
         Me.OutRateLimit.MaxDropDownItems = 16
@@ -182,7 +182,7 @@ Partial Public Class Eth1000
         Me.MdiSelected.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MdiSelected.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MdiSelected.ForeColor = System.Drawing.Color.Black
-        Me.MdiSelected.FormatToType = valrevexLabel.FormatType.Value
+        Me.MdiSelected.FormatToType = valrevexLabel.FormatType.None
         Me.MdiSelected.Location = New System.Drawing.Point(150, 49)
         Me.MdiSelected.Name = "MdiSelected"
         Me.MdiSelected.Size = New System.Drawing.Size(72, 20)
@@ -210,7 +210,7 @@ Partial Public Class Eth1000
         Me.RateSelected.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RateSelected.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RateSelected.ForeColor = System.Drawing.Color.Black
-        Me.RateSelected.FormatToType = valrevexLabel.FormatType.Value
+        Me.RateSelected.FormatToType = valrevexLabel.FormatType.None
         Me.RateSelected.Location = New System.Drawing.Point(150, 28)
         Me.RateSelected.Name = "RateSelected"
         Me.RateSelected.Size = New System.Drawing.Size(72, 20)
@@ -537,7 +537,7 @@ Partial Public Class Eth1000
         Me.PortType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortType.ForeColor = System.Drawing.Color.Black
-        Me.PortType.FormatToType = valrevexLabel.FormatType.Value
+        Me.PortType.FormatToType = valrevexLabel.FormatType.None
         Me.PortType.Location = New System.Drawing.Point(112, 18)
         Me.PortType.Name = "PortType"
         Me.PortType.Size = New System.Drawing.Size(65, 21)
@@ -688,7 +688,7 @@ Partial Public Class Eth1000
         Me.Pvid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Pvid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pvid.ForeColor = System.Drawing.Color.Black
-        Me.Pvid.FormatToType = valrevexLabel.FormatType.Value
+        Me.Pvid.FormatToType = valrevexLabel.FormatType.None
         Me.Pvid.Location = New System.Drawing.Point(112, 47)
         Me.Pvid.Name = "Pvid"
         Me.Pvid.Size = New System.Drawing.Size(65, 21)
@@ -807,7 +807,7 @@ Partial Public Class Eth1000
         Me.DefaultQvid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DefaultQvid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DefaultQvid.ForeColor = System.Drawing.Color.Black
-        Me.DefaultQvid.FormatToType = valrevexLabel.FormatType.Value
+        Me.DefaultQvid.FormatToType = valrevexLabel.FormatType.None
     End Sub
 
 End Class

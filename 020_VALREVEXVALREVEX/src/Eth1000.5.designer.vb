@@ -6,7 +6,7 @@ Partial Public Class Eth1000
         Me.TypeA1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeA1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeA1.ForeColor = System.Drawing.Color.Black
-        Me.TypeA1.FormatToType = valrevexLabel.FormatType.String
+        Me.TypeA1.FormatToType = valrevexLabel.FormatType.None
         Me.TypeA1.Location = New System.Drawing.Point(120, 32)
         Me.TypeA1.Name = "TypeA1"
         Me.TypeA1.Size = New System.Drawing.Size(56, 18)
@@ -24,7 +24,7 @@ Partial Public Class Eth1000
         Me.pbStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pbStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pbStatus.ForeColor = System.Drawing.Color.Black
-        Me.pbStatus.FormatToType = valrevexLabel.FormatType.String
+        Me.pbStatus.FormatToType = valrevexLabel.FormatType.None
         Me.pbStatus.Location = New System.Drawing.Point(176, 14)
         Me.pbStatus.Name = "pbStatus"
         Me.pbStatus.Size = New System.Drawing.Size(120, 18)
@@ -42,7 +42,7 @@ Partial Public Class Eth1000
         Me.StatusB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusB1.ForeColor = System.Drawing.Color.Black
-        Me.StatusB1.FormatToType = valrevexLabel.FormatType.String
+        Me.StatusB1.FormatToType = valrevexLabel.FormatType.None
         Me.StatusB1.Location = New System.Drawing.Point(176, 50)
         Me.StatusB1.Name = "StatusB1"
         Me.StatusB1.Size = New System.Drawing.Size(108, 18)
@@ -60,7 +60,7 @@ Partial Public Class Eth1000
         Me.TypeB1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TypeB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TypeB1.ForeColor = System.Drawing.Color.Black
-        Me.TypeB1.FormatToType = valrevexLabel.FormatType.String
+        Me.TypeB1.FormatToType = valrevexLabel.FormatType.None
         Me.TypeB1.Location = New System.Drawing.Point(120, 50)
         Me.TypeB1.Name = "TypeB1"
         Me.TypeB1.Size = New System.Drawing.Size(56, 18)
@@ -78,7 +78,7 @@ Partial Public Class Eth1000
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.String
+        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.None
         Me.Paddleboard.Location = New System.Drawing.Point(120, 14)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(56, 18)
@@ -146,7 +146,7 @@ Partial Public Class Eth1000
         Me.StatusA1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusA1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusA1.ForeColor = System.Drawing.Color.Black
-        Me.StatusA1.FormatToType = valrevexLabel.FormatType.String
+        Me.StatusA1.FormatToType = valrevexLabel.FormatType.None
         Me.StatusA1.Location = New System.Drawing.Point(176, 32)
         Me.StatusA1.Name = "StatusA1"
         Me.StatusA1.Size = New System.Drawing.Size(108, 18)
@@ -182,7 +182,7 @@ Partial Public Class Eth1000
         Me.PeakValid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PeakValid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeakValid.ForeColor = System.Drawing.Color.Black
-        Me.PeakValid.FormatToType = valrevexLabel.FormatType.String
+        Me.PeakValid.FormatToType = valrevexLabel.FormatType.None
         Me.PeakValid.Location = New System.Drawing.Point(156, 33)
         Me.PeakValid.Name = "PeakValid"
         Me.PeakValid.Size = New System.Drawing.Size(136, 19)
@@ -213,7 +213,7 @@ Partial Public Class Eth1000
         Me.PeakRatePeriod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PeakRatePeriod.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PeakRatePeriod.ForeColor = System.Drawing.Color.Black
-        Me.PeakRatePeriod.FormatToType = valrevexComboBox.FormatType.Text
+        Me.PeakRatePeriod.FormatToType = valrevexComboBox.FormatType.None
         Me.PeakRatePeriod.ItemHeight = 13
         Me.PeakRatePeriod.Location = New System.Drawing.Point(156, 14)
         Me.PeakRatePeriod.MaxDropDownItems = 24
@@ -327,7 +327,7 @@ Partial Public Class Eth1000
         Me.NumSlots4m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NumSlots4m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumSlots4m.ForeColor = System.Drawing.Color.Black
-        Me.NumSlots4m.FormatToType = valrevexLabel.FormatType.String
+        Me.NumSlots4m.FormatToType = valrevexLabel.FormatType.None
         Me.NumSlots4m.Location = New System.Drawing.Point(52, 29)
         Me.NumSlots4m.Name = "NumSlots4m"
         Me.NumSlots4m.Size = New System.Drawing.Size(16, 18)
@@ -346,7 +346,7 @@ Partial Public Class Eth1000
         Me.Topology4m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology4m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology4m.ForeColor = System.Drawing.Color.Black
-        Me.Topology4m.FormatToType = valrevexLabel.FormatType.String
+        Me.Topology4m.FormatToType = valrevexLabel.FormatType.None
         Me.Topology4m.Location = New System.Drawing.Point(52, 10)
         Me.Topology4m.Name = "Topology4m"
         Me.Topology4m.Size = New System.Drawing.Size(16, 18)
@@ -365,7 +365,7 @@ Partial Public Class Eth1000
         Me.NumSlots3m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NumSlots3m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumSlots3m.ForeColor = System.Drawing.Color.Black
-        Me.NumSlots3m.FormatToType = valrevexLabel.FormatType.String
+        Me.NumSlots3m.FormatToType = valrevexLabel.FormatType.None
         Me.NumSlots3m.Location = New System.Drawing.Point(36, 28)
         Me.NumSlots3m.Name = "NumSlots3m"
         Me.NumSlots3m.Size = New System.Drawing.Size(16, 18)
@@ -384,7 +384,7 @@ Partial Public Class Eth1000
         Me.Topology3m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology3m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology3m.ForeColor = System.Drawing.Color.Black
-        Me.Topology3m.FormatToType = valrevexLabel.FormatType.String
+        Me.Topology3m.FormatToType = valrevexLabel.FormatType.None
         Me.Topology3m.Location = New System.Drawing.Point(36, 10)
         Me.Topology3m.Name = "Topology3m"
         Me.Topology3m.Size = New System.Drawing.Size(16, 18)
@@ -403,7 +403,7 @@ Partial Public Class Eth1000
         Me.NumSlots2m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NumSlots2m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumSlots2m.ForeColor = System.Drawing.Color.Black
-        Me.NumSlots2m.FormatToType = valrevexLabel.FormatType.String
+        Me.NumSlots2m.FormatToType = valrevexLabel.FormatType.None
         Me.NumSlots2m.Location = New System.Drawing.Point(20, 28)
         Me.NumSlots2m.Name = "NumSlots2m"
         Me.NumSlots2m.Size = New System.Drawing.Size(16, 18)
@@ -422,7 +422,7 @@ Partial Public Class Eth1000
         Me.Topology2m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology2m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology2m.ForeColor = System.Drawing.Color.Black
-        Me.Topology2m.FormatToType = valrevexLabel.FormatType.String
+        Me.Topology2m.FormatToType = valrevexLabel.FormatType.None
         Me.Topology2m.Location = New System.Drawing.Point(20, 10)
         Me.Topology2m.Name = "Topology2m"
         Me.Topology2m.Size = New System.Drawing.Size(16, 18)
@@ -441,7 +441,7 @@ Partial Public Class Eth1000
         Me.NumSlots1m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NumSlots1m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumSlots1m.ForeColor = System.Drawing.Color.Black
-        Me.NumSlots1m.FormatToType = valrevexLabel.FormatType.String
+        Me.NumSlots1m.FormatToType = valrevexLabel.FormatType.None
         Me.NumSlots1m.Location = New System.Drawing.Point(4, 28)
         Me.NumSlots1m.Name = "NumSlots1m"
         Me.NumSlots1m.Size = New System.Drawing.Size(16, 18)
@@ -459,7 +459,7 @@ Partial Public Class Eth1000
         Me.Topology1m.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology1m.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology1m.ForeColor = System.Drawing.Color.Black
-        Me.Topology1m.FormatToType = valrevexLabel.FormatType.String
+        Me.Topology1m.FormatToType = valrevexLabel.FormatType.None
         Me.Topology1m.Location = New System.Drawing.Point(4, 10)
         Me.Topology1m.Name = "Topology1m"
         Me.Topology1m.Size = New System.Drawing.Size(16, 18)
@@ -533,7 +533,7 @@ Partial Public Class Eth1000
         Me.SecurityMode1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SecurityMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityMode1.ForeColor = System.Drawing.Color.Black
-        Me.SecurityMode1.FormatToType = valrevexComboBox.FormatType.Text
+        Me.SecurityMode1.FormatToType = valrevexComboBox.FormatType.None
         Me.SecurityMode1.ItemHeight = 13
         Me.SecurityMode1.Location = New System.Drawing.Point(90, 22)
         Me.SecurityMode1.MaxDropDownItems = 15
@@ -568,7 +568,7 @@ Partial Public Class Eth1000
         Me.FrameMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.FrameMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FrameMode.ForeColor = System.Drawing.Color.Black
-        Me.FrameMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.FrameMode.FormatToType = valrevexComboBox.FormatType.None
         Me.FrameMode.ItemHeight = 13
         Me.FrameMode.Location = New System.Drawing.Point(420, 14)
         Me.FrameMode.MaxDropDownItems = 15
@@ -612,7 +612,7 @@ Partial Public Class Eth1000
         Me.LinePortMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LinePortMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinePortMode.ForeColor = System.Drawing.Color.Black
-        Me.LinePortMode.FormatToType = valrevexComboBox.FormatType.Text
+        Me.LinePortMode.FormatToType = valrevexComboBox.FormatType.None
         Me.LinePortMode.ItemHeight = 13
         Me.LinePortMode.Location = New System.Drawing.Point(142, 14)
         Me.LinePortMode.MaxDropDownItems = 15
@@ -791,7 +791,7 @@ Partial Public Class Eth1000
         Me.Topology4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Topology4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology4.ForeColor = System.Drawing.Color.Black
-        Me.Topology4.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Topology4.FormatToType = valrevexComboBox.FormatType.None
         Me.Topology4.ItemHeight = 13
         Me.Topology4.Location = New System.Drawing.Point(472, 37)
         Me.Topology4.MaxDropDownItems = 15
@@ -812,7 +812,7 @@ Partial Public Class Eth1000
         Me.Topology3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Topology3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology3.ForeColor = System.Drawing.Color.Black
-        Me.Topology3.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Topology3.FormatToType = valrevexComboBox.FormatType.None
         Me.Topology3.ItemHeight = 13
         Me.Topology3.Location = New System.Drawing.Point(340, 37)
         Me.Topology3.MaxDropDownItems = 15
@@ -833,7 +833,7 @@ Partial Public Class Eth1000
         Me.Topology2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Topology2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology2.ForeColor = System.Drawing.Color.Black
-        Me.Topology2.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Topology2.FormatToType = valrevexComboBox.FormatType.None
         Me.Topology2.ItemHeight = 13
         Me.Topology2.Location = New System.Drawing.Point(208, 37)
         Me.Topology2.MaxDropDownItems = 15

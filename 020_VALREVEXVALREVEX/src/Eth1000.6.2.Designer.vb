@@ -39,7 +39,7 @@ Partial Public Class Eth1000
         Me.FwVersion6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FwVersion6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FwVersion6.ForeColor = System.Drawing.Color.Black
-        Me.FwVersion6.FormatToType = valrevexLabel.FormatType.HexType
+        Me.FwVersion6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FwVersion6.Location = New System.Drawing.Point(327, 12)
         Me.FwVersion6.Name = "FwVersion6"
         Me.FwVersion6.Size = New System.Drawing.Size(36, 21)
@@ -537,7 +537,7 @@ Partial Public Class Eth1000
         Me.FwVersion7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FwVersion7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FwVersion7.ForeColor = System.Drawing.Color.Black
-        Me.FwVersion7.FormatToType = valrevexLabel.FormatType.HexType
+        Me.FwVersion7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FwVersion7.Location = New System.Drawing.Point(12, 17)
         Me.FwVersion7.Name = "FwVersion7"
         Me.FwVersion7.Size = New System.Drawing.Size(48, 21)
@@ -568,7 +568,7 @@ Partial Public Class Eth1000
         Me.StatsMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StatsMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatsMode.ForeColor = System.Drawing.Color.Black
-        Me.StatsMode.FormatToType = valrevexComboBox.FormatType.HexType
+        Me.StatsMode.FormatToType = valrevexComboBox.FormatType.None
         Me.StatsMode.ItemHeight = 13
         Me.StatsMode.Location = New System.Drawing.Point(348, 18)
         Me.StatsMode.MaxDropDownItems = 15
@@ -698,7 +698,7 @@ Partial Public Class Eth1000
         Me.AtuEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtuEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtuEntries.ForeColor = System.Drawing.Color.Black
-        Me.AtuEntries.FormatToType = valrevexLabel.FormatType.HexType
+        Me.AtuEntries.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.AtuEntries.Location = New System.Drawing.Point(428, 19)
         Me.AtuEntries.Name = "AtuEntries"
         Me.AtuEntries.Size = New System.Drawing.Size(64, 21)
@@ -740,7 +740,7 @@ Partial Public Class Eth1000
         Me.MacEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MacEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MacEntries.ForeColor = System.Drawing.Color.Black
-        Me.MacEntries.FormatToType = valrevexLabel.FormatType.HexType
+        Me.MacEntries.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.MacEntries.Location = New System.Drawing.Point(272, 19)
         Me.MacEntries.Name = "MacEntries"
         Me.MacEntries.Size = New System.Drawing.Size(64, 21)
@@ -758,7 +758,7 @@ Partial Public Class Eth1000
         Me.AgingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AgingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgingTime.ForeColor = System.Drawing.Color.Black
-        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.HexType
+        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.AgingTime.ItemHeight = 13
         Me.AgingTime.Location = New System.Drawing.Point(108, 19)
         Me.AgingTime.MaxDropDownItems = 17
@@ -810,7 +810,7 @@ Partial Public Class Eth1000
         Me.FwVersion8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FwVersion8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FwVersion8.ForeColor = System.Drawing.Color.Black
-        Me.FwVersion8.FormatToType = valrevexLabel.FormatType.HexType
+        Me.FwVersion8.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.FwVersion8.Location = New System.Drawing.Point(504, 17)
         Me.FwVersion8.Name = "FwVersion8"
         Me.FwVersion8.Size = New System.Drawing.Size(48, 21)

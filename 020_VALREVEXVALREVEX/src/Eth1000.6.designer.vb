@@ -87,7 +87,7 @@ Partial Class Eth1000
         Me.AtuEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AtuEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtuEntries.ForeColor = System.Drawing.Color.Black
-        Me.AtuEntries.FormatToType = valrevexLabel.FormatType.valrevexFormatText
+        Me.AtuEntries.FormatToType = valrevexLabel.FormatType.None
         Me.AtuEntries.Location = New System.Drawing.Point(428, 19)
         Me.AtuEntries.Name = "AtuEntries"
         Me.AtuEntries.Size = New System.Drawing.Size(64, 21)
@@ -129,7 +129,7 @@ Partial Class Eth1000
         Me.MacEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MacEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MacEntries.ForeColor = System.Drawing.Color.Black
-        Me.MacEntries.FormatToType = valrevexLabel.FormatType.valrevexFormatText
+        Me.MacEntries.FormatToType = valrevexLabel.FormatType.None
         Me.MacEntries.Location = New System.Drawing.Point(272, 19)
         Me.MacEntries.Name = "MacEntries"
         Me.MacEntries.Size = New System.Drawing.Size(64, 21)
@@ -147,7 +147,7 @@ Partial Class Eth1000
         Me.AgingTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.AgingTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AgingTime.ForeColor = System.Drawing.Color.Black
-        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.valrevexFormatText
+        Me.AgingTime.FormatToType = valrevexComboBox.FormatType.None
         Me.AgingTime.ItemHeight = 13
         Me.AgingTime.Location = New System.Drawing.Point(108, 19)
         Me.AgingTime.MaxDropDownItems = 17
@@ -428,7 +428,7 @@ Partial Class Eth1000
         Me.PortTypeM.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortTypeM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortTypeM.ForeColor = System.Drawing.Color.Black
-        Me.PortTypeM.FormatToType = valrevexLabel.FormatType.valrevexFormatText
+        Me.PortTypeM.FormatToType = valrevexLabel.FormatType.None
         Me.PortTypeM.Location = New System.Drawing.Point(65, 180)
         Me.PortTypeM.Name = "PortTypeM"
         Me.PortTypeM.Size = New System.Drawing.Size(68, 21)
@@ -568,7 +568,7 @@ Partial Class Eth1000
         Me.CurrentPvid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CurrentPvid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CurrentPvid.ForeColor = System.Drawing.Color.Black
-        Me.CurrentPvid.FormatToType = valrevexLabel.FormatType.valrevexFormatText
+        Me.CurrentPvid.FormatToType = valrevexLabel.FormatType.None
         Me.CurrentPvid.Location = New System.Drawing.Point(8, 21)
         Me.CurrentPvid.Name = "CurrentPvid"
         Me.CurrentPvid.Size = New System.Drawing.Size(21, 21)
@@ -686,7 +686,7 @@ Partial Class Eth1000
         Me.PvlanInDot1QMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PvlanInDot1QMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PvlanInDot1QMode.ForeColor = System.Drawing.Color.Black
-        Me.PvlanInDot1QMode.FormatToType = valrevexLabel.FormatType.valrevexFormatText
+        Me.PvlanInDot1QMode.FormatToType = valrevexLabel.FormatType.None
         Me.PvlanInDot1QMode.Location = New System.Drawing.Point(11, 311)
         Me.PvlanInDot1QMode.Name = "PvlanInDot1QMode"
         Me.PvlanInDot1QMode.Size = New System.Drawing.Size(64, 21)

@@ -21,7 +21,7 @@ Partial Public Class Eth1000
         Me.Topology1x.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Topology1x.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology1x.ForeColor = System.Drawing.Color.Black
-        Me.Topology1x.FormatToType = valrevexComboBox.FormatType.Text
+        Me.Topology1x.FormatToType = valrevexComboBox.FormatType.None
         Me.Topology1x.ItemHeight = 13
         Me.Topology1x.Location = New System.Drawing.Point(76, 37)
         Me.Topology1x.MaxDropDownItems = 15
@@ -200,7 +200,7 @@ Partial Public Class Eth1000
         Me.lblPortMode1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblPortMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPortMode1.ForeColor = System.Drawing.Color.Black
-        Me.lblPortMode1.FormatToType = valrevexLabel.FormatType.Text
+        Me.lblPortMode1.FormatToType = valrevexLabel.FormatType.None
         Me.lblPortMode1.Location = New System.Drawing.Point(380, 444)
         Me.lblPortMode1.Name = "lblPortMode1"
         Me.lblPortMode1.Size = New System.Drawing.Size(16, 18)
@@ -360,7 +360,7 @@ Partial Public Class Eth1000
         Me.LanEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanEntries.ForeColor = System.Drawing.Color.Black
-        Me.LanEntries.FormatToType = valrevexLabel.FormatType.Text
+        Me.LanEntries.FormatToType = valrevexLabel.FormatType.None
         Me.LanEntries.Location = New System.Drawing.Point(518, 218)
         Me.LanEntries.Name = "LanEntries"
         Me.LanEntries.Size = New System.Drawing.Size(76, 21)
@@ -390,7 +390,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus8.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus8.Location = New System.Drawing.Point(116, 195)
         Me.SecurityStatus8.Name = "SecurityStatus8"
         Me.SecurityStatus8.Size = New System.Drawing.Size(76, 21)
@@ -408,7 +408,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus7.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus7.Location = New System.Drawing.Point(116, 174)
         Me.SecurityStatus7.Name = "SecurityStatus7"
         Me.SecurityStatus7.Size = New System.Drawing.Size(76, 21)
@@ -426,7 +426,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus6.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus6.Location = New System.Drawing.Point(116, 153)
         Me.SecurityStatus6.Name = "SecurityStatus6"
         Me.SecurityStatus6.Size = New System.Drawing.Size(76, 21)
@@ -444,7 +444,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus5.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus5.Location = New System.Drawing.Point(116, 132)
         Me.SecurityStatus5.Name = "SecurityStatus5"
         Me.SecurityStatus5.Size = New System.Drawing.Size(76, 21)
@@ -462,7 +462,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus4.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus4.Location = New System.Drawing.Point(116, 111)
         Me.SecurityStatus4.Name = "SecurityStatus4"
         Me.SecurityStatus4.Size = New System.Drawing.Size(76, 21)
@@ -480,7 +480,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus3.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus3.Location = New System.Drawing.Point(116, 90)
         Me.SecurityStatus3.Name = "SecurityStatus3"
         Me.SecurityStatus3.Size = New System.Drawing.Size(76, 21)
@@ -498,7 +498,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus2.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus2.Location = New System.Drawing.Point(116, 69)
         Me.SecurityStatus2.Name = "SecurityStatus2"
         Me.SecurityStatus2.Size = New System.Drawing.Size(76, 21)
@@ -516,7 +516,7 @@ Partial Public Class Eth1000
         Me.SecurityStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SecurityStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SecurityStatus1.ForeColor = System.Drawing.Color.Black
-        Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.EmbeddedString
+        Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.SecurityStatus1.Location = New System.Drawing.Point(116, 48)
         Me.SecurityStatus1.Name = "SecurityStatus1"
         Me.SecurityStatus1.Size = New System.Drawing.Size(76, 21)
@@ -575,7 +575,7 @@ Partial Public Class Eth1000
         Me.OutRateLimit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OutRateLimit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutRateLimit.ForeColor = System.Drawing.Color.Black
-        Me.OutRateLimit.FormatToType = valrevexComboBox.FormatType.Text
+        Me.OutRateLimit.FormatToType = valrevexComboBox.FormatType.None
         Me.OutRateLimit.ItemHeight = 13
         Me.OutRateLimit.Location = New System.Drawing.Point(116, 14)
         Me.OutRateLimit.MaxDropDownItems = 16
@@ -732,7 +732,7 @@ Partial Public Class Eth1000
         Me.MdiSelected.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.MdiSelected.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MdiSelected.ForeColor = System.Drawing.Color.Black
-        Me.MdiSelected.FormatToType = valrevexLabel.FormatType.Text
+        Me.MdiSelected.FormatToType = valrevexLabel.FormatType.None
         Me.MdiSelected.Location = New System.Drawing.Point(150, 49)
         Me.MdiSelected.Name = "MdiSelected"
         Me.MdiSelected.Size = New System.Drawing.Size(72, 20)
@@ -760,7 +760,7 @@ Partial Public Class Eth1000
         Me.RateSelected.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RateSelected.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RateSelected.ForeColor = System.Drawing.Color.Black
-        Me.RateSelected.FormatToType = valrevexLabel.FormatType.Text
+        Me.RateSelected.FormatToType = valrevexLabel.FormatType.None
         Me.RateSelected.Location = New System.Drawing.Point(150, 28)
         Me.RateSelected.Name = "RateSelected"
         Me.RateSelected.Size = New System.Drawing.Size(72, 20)

@@ -192,7 +192,7 @@ Partial Public Class Eth1000
         Me.PortType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PortType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortType.ForeColor = System.Drawing.Color.Black
-        Me.PortType.FormatToType = VALREVEX.valrevexLabel.FormatType.AllCaps
+        Me.PortType.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.PortType.Location = New System.Drawing.Point(112, 18)
         Me.PortType.Name = "PortType"
         Me.PortType.Size = New System.Drawing.Size(65, 21)
@@ -343,7 +343,7 @@ Partial Public Class Eth1000
         Me.Pvid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Pvid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pvid.ForeColor = System.Drawing.Color.Black
-        Me.Pvid.FormatToType = VALREVEX.valrevexLabel.FormatType.AllCaps
+        Me.Pvid.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.Pvid.Location = New System.Drawing.Point(112, 47)
         Me.Pvid.Name = "Pvid"
         Me.Pvid.Size = New System.Drawing.Size(65, 21)
@@ -705,7 +705,7 @@ Partial Public Class Eth1000
         Me.DefaultQvid.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DefaultQvid.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DefaultQvid.ForeColor = System.Drawing.Color.Black
-        Me.DefaultQvid.FormatToType = VALREVEX.valrevexLabel.FormatType.AllCaps
+        Me.DefaultQvid.FormatToType = VALREVEX.valrevexLabel.FormatType.None
         Me.DefaultQvid.Location = New System.Drawing.Point(38, 63)
         Me.DefaultQvid.Name = "DefaultQvid"
         Me.DefaultQvid.Size = New System.Drawing.Size(108, 21)
@@ -823,7 +823,7 @@ Partial Public Class Eth1000
         Me.StatsMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.StatsMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatsMode.ForeColor = System.Drawing.Color.Black
-        Me.StatsMode.FormatToType = VALREVEX.valrevexComboBox.FormatType.AllCaps
+        Me.StatsMode.FormatToType = VALREVEX.valrevexComboBox.FormatType.None
         Me.StatsMode.ItemHeight = 13
         Me.StatsMode.Location = New System.Drawing.Point(348, 18)
         Me.StatsMode.MaxDropDownItems = 15

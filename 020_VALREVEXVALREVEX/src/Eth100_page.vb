@@ -445,7 +445,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub LUseInAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub LUseInAvPct_MouseEnter(sender As Object, e As EventArgs) Handles LUseInAvPct.MouseEnter
         Try
             ' The percent field reuses the help of its Mb/s counterpart with the unit text
             ' swapped. For example, "Usage 40 Mb/s" becomes "Usage 40 %".
@@ -454,77 +454,77 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub LUseInPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub LUseInPkPct_MouseEnter(sender As Object, e As EventArgs) Handles LUseInPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(LUseInPk).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RUseInAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub RUseInAvPct_MouseEnter(sender As Object, e As EventArgs) Handles RUseInAvPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(RUseInAv).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RUseInPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub RUseInPkPct_MouseEnter(sender As Object, e As EventArgs) Handles RUseInPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(RUseInPk).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub DropUseInAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub DropUseInAvPct_MouseEnter(sender As Object, e As EventArgs) Handles DropUseInAvPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(DropUseInAv).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub DropUseInPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub DropUseInPkPct_MouseEnter(sender As Object, e As EventArgs) Handles DropUseInPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(DropUseInPk).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub LUseOutAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub LUseOutAvPct_MouseEnter(sender As Object, e As EventArgs) Handles LUseOutAvPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(LUseOutAv).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub LUseOutPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub LUseOutPkPct_MouseEnter(sender As Object, e As EventArgs) Handles LUseOutPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(LUseOutPk).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RUseOutAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub RUseOutAvPct_MouseEnter(sender As Object, e As EventArgs) Handles RUseOutAvPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(RUseOutAv).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RUseOutPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub RUseOutPkPct_MouseEnter(sender As Object, e As EventArgs) Handles RUseOutPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(RUseOutPk).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub DropUseOutAvPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub DropUseOutAvPct_MouseEnter(sender As Object, e As EventArgs) Handles DropUseOutAvPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(DropUseOutAv).Replace("Mb/s", "%")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub DropUseOutPkPct_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub DropUseOutPkPct_MouseEnter(sender As Object, e As EventArgs) Handles DropUseOutPkPct.MouseEnter
         Try
             lblHelp.Text = GetHelpDesc(DropUseOutPk).Replace("Mb/s", "%")
         Catch ex As Exception
@@ -538,26 +538,26 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub BerL_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub BerL_MouseEnter(sender As Object, e As EventArgs) Handles BerL.MouseEnter
         Try
             lblHelp.Text = "Total Local BER of Left SPE/CBW port (all enabled slots)"
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub BerR_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub BerR_MouseEnter(sender As Object, e As EventArgs) Handles BerR.MouseEnter
         Try
             lblHelp.Text = "Total Local BER of Right SPE/CBW port (all enabled slots)"
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Ber_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub Ber_MouseLeave(sender As Object, e As EventArgs) Handles BerL.MouseLeave, BerR.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub FarL_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub FarL_MouseEnter(sender As Object, e As EventArgs) Handles FarL.MouseEnter
         Try
             ' An empty far-end field clears the help rather than showing a stale description.
             If FarLeft.Text = "" Then
@@ -569,7 +569,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub FarR_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub FarR_MouseEnter(sender As Object, e As EventArgs) Handles FarR.MouseEnter
         Try
             If FarRight.Text = "" Then
                 lblHelp.Text = ""
@@ -580,7 +580,7 @@ Partial Public Class Eth100
         End Try
     End Sub
 
-    Private Sub Far_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub Far_MouseLeave(sender As Object, e As EventArgs) Handles FarL.MouseLeave, FarR.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception
@@ -629,7 +629,7 @@ Partial Public Class Eth100
         Return ""
     End Function
 
-    Private Sub btnUsageInMode_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub btnUsageInMode_MouseEnter(sender As Object, e As EventArgs) Handles btnUsageInMode.MouseEnter
         Try
             ' The text names the mode a click switches to, the opposite of the current Checked
             ' state.
@@ -641,7 +641,7 @@ Partial Public Class Eth100
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub btnUsageOutMode_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub btnUsageOutMode_MouseEnter(sender As Object, e As EventArgs) Handles btnUsageOutMode.MouseEnter
         Try
             If btnUsageOutMode.Checked Then
                 lblHelp.Text = "Click to change Usage-Out displays to Mb/s"
@@ -651,7 +651,7 @@ Partial Public Class Eth100
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub btnUsageInMode_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnUsageInMode_MouseLeave(sender As Object, e As EventArgs) Handles btnUsageInMode.MouseLeave
         Try
             lblHelp.Text = ""
         Catch ex As Exception

@@ -29,7 +29,7 @@ Partial Public Class Evolution
         OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        OpticRcvLevel.FormatToType = valrevexLabel.FormatType.General
+        OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
         OpticRcvLevel.Location = New System.Drawing.Point(169, 21)
         OpticRcvLevel.Name = "OpticRcvLevel"
         OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
@@ -287,7 +287,7 @@ Partial Public Class Evolution
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.General
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(98, 59)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(78, 21)
@@ -306,7 +306,7 @@ Partial Public Class Evolution
         Me.CbwPortR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwPortR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwPortR.ForeColor = System.Drawing.Color.Black
-        Me.CbwPortR.FormatToType = valrevexLabel.FormatType.General
+        Me.CbwPortR.FormatToType = valrevexLabel.FormatType.None
         Me.CbwPortR.Location = New System.Drawing.Point(272, 59)
         Me.CbwPortR.Name = "CbwPortR"
         Me.CbwPortR.Size = New System.Drawing.Size(65, 21)
@@ -325,7 +325,7 @@ Partial Public Class Evolution
         Me.NodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NodeR.ForeColor = System.Drawing.Color.Black
-        Me.NodeR.FormatToType = valrevexLabel.FormatType.General
+        Me.NodeR.FormatToType = valrevexLabel.FormatType.None
         Me.NodeR.Location = New System.Drawing.Point(224, 59)
         Me.NodeR.Name = "NodeR"
         Me.NodeR.Size = New System.Drawing.Size(47, 21)
@@ -344,7 +344,7 @@ Partial Public Class Evolution
         Me.CbwPortL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwPortL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwPortL.ForeColor = System.Drawing.Color.Black
-        Me.CbwPortL.FormatToType = valrevexLabel.FormatType.General
+        Me.CbwPortL.FormatToType = valrevexLabel.FormatType.None
         Me.CbwPortL.Location = New System.Drawing.Point(272, 37)
         Me.CbwPortL.Name = "CbwPortL"
         Me.CbwPortL.Size = New System.Drawing.Size(65, 21)
@@ -362,7 +362,7 @@ Partial Public Class Evolution
         Me.NodeL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NodeL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NodeL.ForeColor = System.Drawing.Color.Black
-        Me.NodeL.FormatToType = valrevexLabel.FormatType.General
+        Me.NodeL.FormatToType = valrevexLabel.FormatType.None
         Me.NodeL.Location = New System.Drawing.Point(224, 37)
         Me.NodeL.Name = "NodeL"
         Me.NodeL.Size = New System.Drawing.Size(47, 21)
@@ -380,7 +380,7 @@ Partial Public Class Evolution
         Me.RingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingR.ForeColor = System.Drawing.Color.Black
-        Me.RingR.FormatToType = valrevexLabel.FormatType.General
+        Me.RingR.FormatToType = valrevexLabel.FormatType.None
         Me.RingR.Location = New System.Drawing.Point(177, 59)
         Me.RingR.Name = "RingR"
         Me.RingR.Size = New System.Drawing.Size(47, 21)
@@ -399,7 +399,7 @@ Partial Public Class Evolution
         Me.RingL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RingL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingL.ForeColor = System.Drawing.Color.Black
-        Me.RingL.FormatToType = valrevexLabel.FormatType.General
+        Me.RingL.FormatToType = valrevexLabel.FormatType.None
         Me.RingL.Location = New System.Drawing.Point(177, 37)
         Me.RingL.Name = "RingL"
         Me.RingL.Size = New System.Drawing.Size(47, 21)
@@ -417,7 +417,7 @@ Partial Public Class Evolution
         Me.StatusL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusL.ForeColor = System.Drawing.Color.Black
-        Me.StatusL.FormatToType = valrevexLabel.FormatType.General
+        Me.StatusL.FormatToType = valrevexLabel.FormatType.None
         Me.StatusL.Location = New System.Drawing.Point(98, 37)
         Me.StatusL.Name = "StatusL"
         Me.StatusL.Size = New System.Drawing.Size(78, 21)
@@ -735,7 +735,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel88.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel88.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel88.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel88.FormatToType = valrevexLabel.FormatType.General
+        Me.ValrevexLabel88.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel88.Location = New System.Drawing.Point(80, 17)
         Me.ValrevexLabel88.Name = "ValrevexLabel88"
         Me.ValrevexLabel88.Size = New System.Drawing.Size(41, 21)

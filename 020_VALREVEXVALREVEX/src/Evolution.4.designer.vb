@@ -25,7 +25,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel68.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel68.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel68.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel68.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel68.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel68.Location = New System.Drawing.Point(80, 217)
         Me.ValrevexLabel68.Name = "ValrevexLabel68"
         Me.ValrevexLabel68.Size = New System.Drawing.Size(41, 21)
@@ -43,7 +43,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel103.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel103.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel103.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel103.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel103.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel103.Location = New System.Drawing.Point(232, 117)
         Me.ValrevexLabel103.Name = "ValrevexLabel103"
         Me.ValrevexLabel103.Size = New System.Drawing.Size(41, 21)
@@ -61,7 +61,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel67.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel67.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel67.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel67.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel67.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel67.Location = New System.Drawing.Point(80, 237)
         Me.ValrevexLabel67.Name = "ValrevexLabel67"
         Me.ValrevexLabel67.Size = New System.Drawing.Size(41, 21)
@@ -79,7 +79,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel104.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel104.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel104.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel104.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel104.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel104.Location = New System.Drawing.Point(232, 97)
         Me.ValrevexLabel104.Name = "ValrevexLabel104"
         Me.ValrevexLabel104.Size = New System.Drawing.Size(41, 21)
@@ -97,7 +97,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel66.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel66.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel66.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel66.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel66.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel66.Location = New System.Drawing.Point(40, 217)
         Me.ValrevexLabel66.Name = "ValrevexLabel66"
         Me.ValrevexLabel66.Size = New System.Drawing.Size(41, 21)
@@ -115,7 +115,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel105.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel105.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel105.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel105.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel105.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel105.Location = New System.Drawing.Point(192, 77)
         Me.ValrevexLabel105.Name = "ValrevexLabel105"
         Me.ValrevexLabel105.Size = New System.Drawing.Size(41, 21)
@@ -133,7 +133,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel65.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel65.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel65.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel65.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel65.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel65.Location = New System.Drawing.Point(40, 237)
         Me.ValrevexLabel65.Name = "ValrevexLabel65"
         Me.ValrevexLabel65.Size = New System.Drawing.Size(41, 21)
@@ -151,7 +151,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel106.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel106.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel106.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel106.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel106.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel106.Location = New System.Drawing.Point(192, 57)
         Me.ValrevexLabel106.Name = "ValrevexLabel106"
         Me.ValrevexLabel106.Size = New System.Drawing.Size(41, 21)
@@ -169,7 +169,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel12.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel12.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel12.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel12.Location = New System.Drawing.Point(80, 257)
         Me.ValrevexLabel12.Name = "ValrevexLabel12"
         Me.ValrevexLabel12.Size = New System.Drawing.Size(41, 21)
@@ -187,7 +187,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel107.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel107.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel107.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel107.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel107.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel107.Location = New System.Drawing.Point(232, 77)
         Me.ValrevexLabel107.Name = "ValrevexLabel107"
         Me.ValrevexLabel107.Size = New System.Drawing.Size(41, 21)
@@ -205,7 +205,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel11.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel11.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel11.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel11.Location = New System.Drawing.Point(80, 277)
         Me.ValrevexLabel11.Name = "ValrevexLabel11"
         Me.ValrevexLabel11.Size = New System.Drawing.Size(41, 21)
@@ -223,7 +223,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel108.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel108.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel108.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel108.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel108.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel108.Location = New System.Drawing.Point(232, 57)
         Me.ValrevexLabel108.Name = "ValrevexLabel108"
         Me.ValrevexLabel108.Size = New System.Drawing.Size(41, 21)
@@ -241,7 +241,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel10.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel10.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel10.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel10.Location = New System.Drawing.Point(40, 257)
         Me.ValrevexLabel10.Name = "ValrevexLabel10"
         Me.ValrevexLabel10.Size = New System.Drawing.Size(41, 21)
@@ -269,7 +269,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel9.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel9.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel9.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel9.Location = New System.Drawing.Point(40, 277)
         Me.ValrevexLabel9.Name = "ValrevexLabel9"
         Me.ValrevexLabel9.Size = New System.Drawing.Size(41, 21)
@@ -287,7 +287,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel109.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel109.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel109.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel109.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel109.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel109.Location = New System.Drawing.Point(192, 37)
         Me.ValrevexLabel109.Name = "ValrevexLabel109"
         Me.ValrevexLabel109.Size = New System.Drawing.Size(41, 21)
@@ -315,7 +315,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel110.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel110.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel110.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel110.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel110.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel110.Location = New System.Drawing.Point(192, 17)
         Me.ValrevexLabel110.Name = "ValrevexLabel110"
         Me.ValrevexLabel110.Size = New System.Drawing.Size(41, 21)
@@ -333,7 +333,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel112.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel112.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel112.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel112.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel112.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel112.Location = New System.Drawing.Point(232, 17)
         Me.ValrevexLabel112.Name = "ValrevexLabel112"
         Me.ValrevexLabel112.Size = New System.Drawing.Size(41, 21)
@@ -361,7 +361,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel111.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel111.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel111.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel111.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel111.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel111.Location = New System.Drawing.Point(232, 37)
         Me.ValrevexLabel111.Name = "ValrevexLabel111"
         Me.ValrevexLabel111.Size = New System.Drawing.Size(41, 21)
@@ -497,7 +497,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel4.Location = New System.Drawing.Point(80, 17)
         Me.ValrevexLabel4.Name = "ValrevexLabel4"
         Me.ValrevexLabel4.Size = New System.Drawing.Size(41, 21)
@@ -669,7 +669,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel3.Location = New System.Drawing.Point(80, 37)
         Me.ValrevexLabel3.Name = "ValrevexLabel3"
         Me.ValrevexLabel3.Size = New System.Drawing.Size(41, 21)
@@ -697,7 +697,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel2.Location = New System.Drawing.Point(40, 17)
         Me.ValrevexLabel2.Name = "ValrevexLabel2"
         Me.ValrevexLabel2.Size = New System.Drawing.Size(41, 21)
@@ -715,7 +715,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel1.Location = New System.Drawing.Point(40, 37)
         Me.ValrevexLabel1.Name = "ValrevexLabel1"
         Me.ValrevexLabel1.Size = New System.Drawing.Size(41, 21)
@@ -733,7 +733,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel20.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel20.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel20.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel20.Location = New System.Drawing.Point(80, 57)
         Me.ValrevexLabel20.Name = "ValrevexLabel20"
         Me.ValrevexLabel20.Size = New System.Drawing.Size(41, 21)
@@ -751,7 +751,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel19.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel19.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel19.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel19.Location = New System.Drawing.Point(80, 77)
         Me.ValrevexLabel19.Name = "ValrevexLabel19"
         Me.ValrevexLabel19.Size = New System.Drawing.Size(41, 21)
@@ -769,7 +769,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel18.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel18.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel18.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel18.Location = New System.Drawing.Point(40, 57)
         Me.ValrevexLabel18.Name = "ValrevexLabel18"
         Me.ValrevexLabel18.Size = New System.Drawing.Size(41, 21)
@@ -787,7 +787,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel17.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel17.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel17.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel17.Location = New System.Drawing.Point(40, 77)
         Me.ValrevexLabel17.Name = "ValrevexLabel17"
         Me.ValrevexLabel17.Size = New System.Drawing.Size(41, 21)
@@ -805,7 +805,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel24.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel24.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel24.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel24.Location = New System.Drawing.Point(80, 97)
         Me.ValrevexLabel24.Name = "ValrevexLabel24"
         Me.ValrevexLabel24.Size = New System.Drawing.Size(41, 21)
@@ -823,7 +823,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel23.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel23.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel23.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel23.Location = New System.Drawing.Point(80, 117)
         Me.ValrevexLabel23.Name = "ValrevexLabel23"
         Me.ValrevexLabel23.Size = New System.Drawing.Size(41, 21)
@@ -841,7 +841,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel22.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel22.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel22.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel22.Location = New System.Drawing.Point(40, 97)
         Me.ValrevexLabel22.Name = "ValrevexLabel22"
         Me.ValrevexLabel22.Size = New System.Drawing.Size(41, 21)
@@ -859,6 +859,6 @@ Partial Public Class Evolution
         Me.ValrevexLabel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel21.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel21.FormatToType = valrevexLabel.FormatType.Integer
+        Me.ValrevexLabel21.FormatToType = valrevexLabel.FormatType.None
     End Sub
 End Class

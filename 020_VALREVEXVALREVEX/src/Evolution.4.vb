@@ -11,7 +11,7 @@ Partial Public Class Evolution
         '
         Me.VtWanTestSetupL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL6.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL6.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL6.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL6.ItemHeight = 13
         Me.VtWanTestSetupL6.Location = New System.Drawing.Point(40, 117)
         Me.VtWanTestSetupL6.MaxDropDownItems = 15
@@ -88,7 +88,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox53.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox53.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox53.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox53.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox53.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox53.ItemHeight = 13
         Me.ValrevexComboBox53.Location = New System.Drawing.Point(233, 257)
         Me.ValrevexComboBox53.MaxDropDownItems = 15
@@ -121,7 +121,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL27.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL27.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL27.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL27.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL27.ItemHeight = 13
         Me.VtWanTestSetupL27.Location = New System.Drawing.Point(193, 257)
         Me.VtWanTestSetupL27.MaxDropDownItems = 15
@@ -154,7 +154,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox25.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox25.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox25.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox25.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox25.ItemHeight = 13
         Me.ValrevexComboBox25.Location = New System.Drawing.Point(80, 257)
         Me.ValrevexComboBox25.MaxDropDownItems = 15
@@ -187,7 +187,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL13.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL13.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL13.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL13.ItemHeight = 13
         Me.VtWanTestSetupL13.Location = New System.Drawing.Point(40, 257)
         Me.VtWanTestSetupL13.MaxDropDownItems = 15
@@ -229,7 +229,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL1.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL1.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL1.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL1.ItemHeight = 13
         Me.VtWanTestSetupL1.Location = New System.Drawing.Point(40, 17)
         Me.VtWanTestSetupL1.MaxDropDownItems = 15
@@ -251,7 +251,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL2.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL2.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL2.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL2.ItemHeight = 13
         Me.VtWanTestSetupL2.Location = New System.Drawing.Point(40, 37)
         Me.VtWanTestSetupL2.MaxDropDownItems = 15
@@ -273,7 +273,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox15.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox15.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox15.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox15.ItemHeight = 13
         Me.ValrevexComboBox15.Location = New System.Drawing.Point(80, 17)
         Me.ValrevexComboBox15.MaxDropDownItems = 15
@@ -295,7 +295,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox52.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox52.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox52.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox52.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox52.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox52.ItemHeight = 13
         Me.ValrevexComboBox52.Location = New System.Drawing.Point(233, 217)
         Me.ValrevexComboBox52.MaxDropDownItems = 15
@@ -317,7 +317,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL15.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL15.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL15.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL15.ItemHeight = 13
         Me.VtWanTestSetupL15.Location = New System.Drawing.Point(193, 17)
         Me.VtWanTestSetupL15.MaxDropDownItems = 15
@@ -339,7 +339,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL25.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL25.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL25.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL25.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL25.ItemHeight = 13
         Me.VtWanTestSetupL25.Location = New System.Drawing.Point(193, 217)
         Me.VtWanTestSetupL25.MaxDropDownItems = 15
@@ -361,7 +361,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox43.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox43.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox43.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox43.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox43.ItemHeight = 13
         Me.ValrevexComboBox43.Location = New System.Drawing.Point(233, 17)
         Me.ValrevexComboBox43.MaxDropDownItems = 15
@@ -383,7 +383,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox24.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox24.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox24.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox24.ItemHeight = 13
         Me.ValrevexComboBox24.Location = New System.Drawing.Point(80, 217)
         Me.ValrevexComboBox24.MaxDropDownItems = 15
@@ -405,7 +405,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL7.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL7.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL7.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL7.ItemHeight = 13
         Me.VtWanTestSetupL7.Location = New System.Drawing.Point(40, 137)
         Me.VtWanTestSetupL7.MaxDropDownItems = 15
@@ -427,7 +427,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL11.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL11.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL11.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL11.ItemHeight = 13
         Me.VtWanTestSetupL11.Location = New System.Drawing.Point(40, 217)
         Me.VtWanTestSetupL11.MaxDropDownItems = 15
@@ -449,7 +449,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox16.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox16.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox16.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox16.ItemHeight = 13
         Me.ValrevexComboBox16.Location = New System.Drawing.Point(80, 37)
         Me.ValrevexComboBox16.MaxDropDownItems = 15
@@ -471,7 +471,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL16.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL16.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL16.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL16.ItemHeight = 13
         Me.VtWanTestSetupL16.Location = New System.Drawing.Point(193, 37)
         Me.VtWanTestSetupL16.MaxDropDownItems = 15
@@ -493,7 +493,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox44.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox44.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox44.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox44.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox44.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox44.ItemHeight = 13
         Me.ValrevexComboBox44.Location = New System.Drawing.Point(233, 37)
         Me.ValrevexComboBox44.MaxDropDownItems = 15
@@ -515,7 +515,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox17.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox17.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox17.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox17.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox17.ItemHeight = 13
         Me.ValrevexComboBox17.Location = New System.Drawing.Point(80, 137)
         Me.ValrevexComboBox17.MaxDropDownItems = 15
@@ -537,7 +537,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL21.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL21.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL21.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL21.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL21.ItemHeight = 13
         Me.VtWanTestSetupL21.Location = New System.Drawing.Point(193, 137)
         Me.VtWanTestSetupL21.MaxDropDownItems = 15
@@ -559,7 +559,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox51.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox51.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox51.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox51.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox51.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox51.ItemHeight = 13
         Me.ValrevexComboBox51.Location = New System.Drawing.Point(233, 97)
         Me.ValrevexComboBox51.MaxDropDownItems = 15
@@ -581,7 +581,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox45.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox45.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox45.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox45.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox45.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox45.ItemHeight = 13
         Me.ValrevexComboBox45.Location = New System.Drawing.Point(233, 137)
         Me.ValrevexComboBox45.MaxDropDownItems = 15
@@ -603,7 +603,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL19.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL19.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL19.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL19.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL19.ItemHeight = 13
         Me.VtWanTestSetupL19.Location = New System.Drawing.Point(193, 97)
         Me.VtWanTestSetupL19.MaxDropDownItems = 15
@@ -625,7 +625,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL3.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL3.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL3.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL3.ItemHeight = 13
         Me.VtWanTestSetupL3.Location = New System.Drawing.Point(40, 57)
         Me.VtWanTestSetupL3.MaxDropDownItems = 15
@@ -647,7 +647,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox23.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox23.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox23.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox23.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox23.ItemHeight = 13
         Me.ValrevexComboBox23.Location = New System.Drawing.Point(80, 97)
         Me.ValrevexComboBox23.MaxDropDownItems = 15
@@ -669,7 +669,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox18.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox18.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox18.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox18.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox18.ItemHeight = 13
         Me.ValrevexComboBox18.Location = New System.Drawing.Point(80, 57)
         Me.ValrevexComboBox18.MaxDropDownItems = 15
@@ -691,7 +691,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL5.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL5.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL5.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL5.ItemHeight = 13
         Me.VtWanTestSetupL5.Location = New System.Drawing.Point(40, 97)
         Me.VtWanTestSetupL5.MaxDropDownItems = 15
@@ -713,7 +713,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL17.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL17.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL17.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL17.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL17.ItemHeight = 13
         Me.VtWanTestSetupL17.Location = New System.Drawing.Point(193, 57)
         Me.VtWanTestSetupL17.MaxDropDownItems = 15
@@ -735,7 +735,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox46.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox46.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox46.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox46.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox46.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox46.ItemHeight = 13
         Me.ValrevexComboBox46.Location = New System.Drawing.Point(233, 57)
         Me.ValrevexComboBox46.MaxDropDownItems = 15
@@ -757,7 +757,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL8.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL8.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL8.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL8.ItemHeight = 13
         Me.VtWanTestSetupL8.Location = New System.Drawing.Point(40, 157)
         Me.VtWanTestSetupL8.MaxDropDownItems = 15
@@ -779,7 +779,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox19.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox19.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox19.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox19.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox19.ItemHeight = 13
         Me.ValrevexComboBox19.Location = New System.Drawing.Point(80, 157)
         Me.ValrevexComboBox19.MaxDropDownItems = 15
@@ -801,7 +801,7 @@ Partial Public Class Evolution
         Me.VtWanTestSetupL22.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL22.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL22.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.VtWanTestSetupL22.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL22.ItemHeight = 13
         Me.VtWanTestSetupL22.Location = New System.Drawing.Point(193, 157)
         Me.VtWanTestSetupL22.MaxDropDownItems = 15
@@ -823,7 +823,7 @@ Partial Public Class Evolution
         Me.ValrevexComboBox50.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox50.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox50.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox50.FormatToType = valrevexComboBox.FormatType.Hexadecimal
+        Me.ValrevexComboBox50.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox50.ItemHeight = 13
         Me.ValrevexComboBox50.Location = New System.Drawing.Point(233, 197)
         Me.ValrevexComboBox50.MaxDropDownItems = 15

@@ -23,7 +23,7 @@ Partial Class Evolution
         Me.ValrevexLabel43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel43.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel43.Location = New System.Drawing.Point(233, 237)
         Me.ValrevexLabel43.Name = "ValrevexLabel43"
         Me.ValrevexLabel43.Size = New System.Drawing.Size(41, 21)
@@ -41,7 +41,7 @@ Partial Class Evolution
         Me.ValrevexLabel42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel42.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel42.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel42.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel42.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel42.Location = New System.Drawing.Point(193, 217)
         Me.ValrevexLabel42.Name = "ValrevexLabel42"
         Me.ValrevexLabel42.Size = New System.Drawing.Size(41, 21)
@@ -59,7 +59,7 @@ Partial Class Evolution
         Me.ValrevexLabel41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel41.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel41.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel41.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel41.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel41.Location = New System.Drawing.Point(193, 237)
         Me.ValrevexLabel41.Name = "ValrevexLabel41"
         Me.ValrevexLabel41.Size = New System.Drawing.Size(41, 21)
@@ -77,7 +77,7 @@ Partial Class Evolution
         Me.ValrevexLabel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel8.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel8.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel8.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel8.Location = New System.Drawing.Point(233, 257)
         Me.ValrevexLabel8.Name = "ValrevexLabel8"
         Me.ValrevexLabel8.Size = New System.Drawing.Size(41, 21)
@@ -95,7 +95,7 @@ Partial Class Evolution
         Me.ValrevexLabel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel7.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel7.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel7.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel7.Location = New System.Drawing.Point(233, 277)
         Me.ValrevexLabel7.Name = "ValrevexLabel7"
         Me.ValrevexLabel7.Size = New System.Drawing.Size(41, 21)
@@ -113,7 +113,7 @@ Partial Class Evolution
         Me.ValrevexLabel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel6.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel6.Location = New System.Drawing.Point(193, 257)
         Me.ValrevexLabel6.Name = "ValrevexLabel6"
         Me.ValrevexLabel6.Size = New System.Drawing.Size(41, 21)
@@ -131,7 +131,7 @@ Partial Class Evolution
         Me.ValrevexLabel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel5.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.DefaultFormat
+        Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.None
         Me.ValrevexLabel5.Location = New System.Drawing.Point(193, 277)
         Me.ValrevexLabel5.Name = "ValrevexLabel5"
         Me.ValrevexLabel5.Size = New System.Drawing.Size(41, 21)
@@ -401,7 +401,7 @@ Partial Class Evolution
         Me.ValrevexComboBox112.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox112.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox112.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox112.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox112.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox112.ItemHeight = 13
         Me.ValrevexComboBox112.Location = New System.Drawing.Point(232, 277)
         Me.ValrevexComboBox112.MaxDropDownItems = 15
@@ -433,7 +433,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR28.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR28.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR28.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR28.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR28.ItemHeight = 13
         Me.VtWanTestSetupR28.Location = New System.Drawing.Point(192, 277)
         Me.VtWanTestSetupR28.MaxDropDownItems = 15
@@ -466,7 +466,7 @@ Partial Class Evolution
         Me.ValrevexComboBox84.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox84.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox84.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox84.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox84.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox84.ItemHeight = 13
         Me.ValrevexComboBox84.Location = New System.Drawing.Point(80, 277)
         Me.ValrevexComboBox84.MaxDropDownItems = 15
@@ -499,7 +499,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR14.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR14.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR14.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR14.ItemHeight = 13
         Me.VtWanTestSetupR14.Location = New System.Drawing.Point(40, 277)
         Me.VtWanTestSetupR14.MaxDropDownItems = 15
@@ -532,7 +532,7 @@ Partial Class Evolution
         Me.ValrevexComboBox111.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox111.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox111.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox111.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox111.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox111.ItemHeight = 13
         Me.ValrevexComboBox111.Location = New System.Drawing.Point(232, 237)
         Me.ValrevexComboBox111.MaxDropDownItems = 15
@@ -565,7 +565,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR26.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR26.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR26.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR26.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR26.ItemHeight = 13
         Me.VtWanTestSetupR26.Location = New System.Drawing.Point(192, 237)
         Me.VtWanTestSetupR26.MaxDropDownItems = 15
@@ -598,7 +598,7 @@ Partial Class Evolution
         Me.ValrevexComboBox83.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox83.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox83.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox83.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox83.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox83.ItemHeight = 13
         Me.ValrevexComboBox83.Location = New System.Drawing.Point(80, 237)
         Me.ValrevexComboBox83.MaxDropDownItems = 15
@@ -631,7 +631,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR12.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR12.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR12.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR12.ItemHeight = 13
         Me.VtWanTestSetupR12.Location = New System.Drawing.Point(40, 237)
         Me.VtWanTestSetupR12.MaxDropDownItems = 15
@@ -664,7 +664,7 @@ Partial Class Evolution
         Me.ValrevexComboBox110.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox110.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox110.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox110.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox110.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox110.ItemHeight = 13
         Me.ValrevexComboBox110.Location = New System.Drawing.Point(232, 117)
         Me.ValrevexComboBox110.MaxDropDownItems = 15
@@ -697,7 +697,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR20.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR20.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR20.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR20.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR20.ItemHeight = 13
         Me.VtWanTestSetupR20.Location = New System.Drawing.Point(192, 117)
         Me.VtWanTestSetupR20.MaxDropDownItems = 15
@@ -730,7 +730,7 @@ Partial Class Evolution
         Me.ValrevexComboBox82.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox82.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox82.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox82.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox82.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox82.ItemHeight = 13
         Me.ValrevexComboBox82.Location = New System.Drawing.Point(80, 117)
         Me.ValrevexComboBox82.MaxDropDownItems = 15
@@ -763,7 +763,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR6.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR6.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR6.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR6.ItemHeight = 13
         Me.VtWanTestSetupR6.Location = New System.Drawing.Point(40, 117)
         Me.VtWanTestSetupR6.MaxDropDownItems = 15
@@ -796,7 +796,7 @@ Partial Class Evolution
         Me.ValrevexComboBox109.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox109.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox109.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox109.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox109.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox109.ItemHeight = 13
         Me.ValrevexComboBox109.Location = New System.Drawing.Point(232, 257)
         Me.ValrevexComboBox109.MaxDropDownItems = 15
@@ -829,7 +829,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR27.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR27.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR27.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.VtWanTestSetupR27.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR27.ItemHeight = 13
         Me.VtWanTestSetupR27.Location = New System.Drawing.Point(192, 257)
         Me.VtWanTestSetupR27.MaxDropDownItems = 15
@@ -862,7 +862,7 @@ Partial Class Evolution
         Me.ValrevexComboBox81.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox81.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox81.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox81.FormatToType = valrevexComboBox.FormatType.DefaultFormat
+        Me.ValrevexComboBox81.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox81.ItemHeight = 13
         Me.ValrevexComboBox81.Location = New System.Drawing.Point(80, 257)
         Me.ValrevexComboBox81.MaxDropDownItems = 15

@@ -39,7 +39,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR13.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR13.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR13.ItemHeight = 13
         Me.VtWanTestSetupR13.Location = New System.Drawing.Point(40, 257)
         Me.VtWanTestSetupR13.MaxDropDownItems = 15
@@ -71,7 +71,7 @@ Partial Class Evolution
         Me.ValrevexComboBox108.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox108.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox108.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox108.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox108.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox108.ItemHeight = 13
         Me.ValrevexComboBox108.Location = New System.Drawing.Point(232, 217)
         Me.ValrevexComboBox108.MaxDropDownItems = 15
@@ -103,7 +103,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR25.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR25.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR25.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR25.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR25.ItemHeight = 13
         Me.VtWanTestSetupR25.Location = New System.Drawing.Point(192, 217)
         Me.VtWanTestSetupR25.MaxDropDownItems = 15
@@ -135,7 +135,7 @@ Partial Class Evolution
         Me.ValrevexComboBox80.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox80.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox80.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox80.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox80.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox80.ItemHeight = 13
         Me.ValrevexComboBox80.Location = New System.Drawing.Point(80, 217)
         Me.ValrevexComboBox80.MaxDropDownItems = 15
@@ -167,7 +167,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR11.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR11.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR11.ItemHeight = 13
         Me.VtWanTestSetupR11.Location = New System.Drawing.Point(40, 217)
         Me.VtWanTestSetupR11.MaxDropDownItems = 15
@@ -200,7 +200,7 @@ Partial Class Evolution
         Me.ValrevexComboBox107.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox107.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox107.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox107.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox107.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox107.ItemHeight = 13
         Me.ValrevexComboBox107.Location = New System.Drawing.Point(232, 97)
         Me.ValrevexComboBox107.MaxDropDownItems = 15
@@ -233,7 +233,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR19.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR19.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR19.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR19.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR19.ItemHeight = 13
         Me.VtWanTestSetupR19.Location = New System.Drawing.Point(192, 97)
         Me.VtWanTestSetupR19.MaxDropDownItems = 15
@@ -266,7 +266,7 @@ Partial Class Evolution
         Me.ValrevexComboBox79.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox79.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox79.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox79.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox79.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox79.ItemHeight = 13
         Me.ValrevexComboBox79.Location = New System.Drawing.Point(80, 97)
         Me.ValrevexComboBox79.MaxDropDownItems = 15
@@ -299,7 +299,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR5.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR5.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR5.ItemHeight = 13
         Me.VtWanTestSetupR5.Location = New System.Drawing.Point(40, 97)
         Me.VtWanTestSetupR5.MaxDropDownItems = 15
@@ -332,7 +332,7 @@ Partial Class Evolution
         Me.ValrevexComboBox106.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox106.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox106.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox106.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox106.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox106.ItemHeight = 13
         Me.ValrevexComboBox106.Location = New System.Drawing.Point(232, 197)
         Me.ValrevexComboBox106.MaxDropDownItems = 15
@@ -365,7 +365,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR24.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR24.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR24.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR24.ItemHeight = 13
         Me.VtWanTestSetupR24.Location = New System.Drawing.Point(192, 197)
         Me.VtWanTestSetupR24.MaxDropDownItems = 15
@@ -398,7 +398,7 @@ Partial Class Evolution
         Me.ValrevexComboBox78.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox78.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox78.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox78.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox78.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox78.ItemHeight = 13
         Me.ValrevexComboBox78.Location = New System.Drawing.Point(80, 197)
         Me.ValrevexComboBox78.MaxDropDownItems = 15
@@ -431,7 +431,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR10.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR10.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR10.ItemHeight = 13
         Me.VtWanTestSetupR10.Location = New System.Drawing.Point(40, 197)
         Me.VtWanTestSetupR10.MaxDropDownItems = 15
@@ -464,7 +464,7 @@ Partial Class Evolution
         Me.ValrevexComboBox105.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox105.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox105.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox105.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox105.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox105.ItemHeight = 13
         Me.ValrevexComboBox105.Location = New System.Drawing.Point(232, 177)
         Me.ValrevexComboBox105.MaxDropDownItems = 15
@@ -497,7 +497,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR23.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR23.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR23.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR23.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR23.ItemHeight = 13
         Me.VtWanTestSetupR23.Location = New System.Drawing.Point(192, 177)
         Me.VtWanTestSetupR23.MaxDropDownItems = 15
@@ -530,7 +530,7 @@ Partial Class Evolution
         Me.ValrevexComboBox77.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox77.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox77.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox77.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox77.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox77.ItemHeight = 13
         Me.ValrevexComboBox77.Location = New System.Drawing.Point(80, 177)
         Me.ValrevexComboBox77.MaxDropDownItems = 15
@@ -563,7 +563,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR9.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR9.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR9.ItemHeight = 13
         Me.VtWanTestSetupR9.Location = New System.Drawing.Point(40, 177)
         Me.VtWanTestSetupR9.MaxDropDownItems = 15
@@ -596,7 +596,7 @@ Partial Class Evolution
         Me.ValrevexComboBox104.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox104.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox104.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox104.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox104.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox104.ItemHeight = 13
         Me.ValrevexComboBox104.Location = New System.Drawing.Point(232, 77)
         Me.ValrevexComboBox104.MaxDropDownItems = 15
@@ -629,7 +629,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR18.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR18.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR18.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR18.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR18.ItemHeight = 13
         Me.VtWanTestSetupR18.Location = New System.Drawing.Point(192, 77)
         Me.VtWanTestSetupR18.MaxDropDownItems = 15
@@ -651,7 +651,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR1.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR1.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR1.ItemHeight = 13
         Me.VtWanTestSetupR1.Location = New System.Drawing.Point(40, 17)
         Me.VtWanTestSetupR1.MaxDropDownItems = 15
@@ -673,7 +673,7 @@ Partial Class Evolution
         Me.ValrevexComboBox76.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox76.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox76.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox76.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox76.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox76.ItemHeight = 13
         Me.ValrevexComboBox76.Location = New System.Drawing.Point(80, 77)
         Me.ValrevexComboBox76.MaxDropDownItems = 15
@@ -695,7 +695,7 @@ Partial Class Evolution
         Me.ValrevexComboBox71.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox71.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox71.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox71.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox71.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox71.ItemHeight = 13
         Me.ValrevexComboBox71.Location = New System.Drawing.Point(80, 17)
         Me.ValrevexComboBox71.MaxDropDownItems = 15
@@ -717,7 +717,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR4.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR4.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR4.ItemHeight = 13
         Me.VtWanTestSetupR4.Location = New System.Drawing.Point(40, 77)
         Me.VtWanTestSetupR4.MaxDropDownItems = 15
@@ -739,7 +739,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR15.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR15.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR15.ItemHeight = 13
         Me.VtWanTestSetupR15.Location = New System.Drawing.Point(192, 17)
         Me.VtWanTestSetupR15.MaxDropDownItems = 15
@@ -761,7 +761,7 @@ Partial Class Evolution
         Me.ValrevexComboBox103.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox103.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox103.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox103.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox103.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox103.ItemHeight = 13
         Me.ValrevexComboBox103.Location = New System.Drawing.Point(232, 157)
         Me.ValrevexComboBox103.MaxDropDownItems = 15
@@ -783,7 +783,7 @@ Partial Class Evolution
         Me.ValrevexComboBox99.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox99.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox99.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox99.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox99.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox99.ItemHeight = 13
         Me.ValrevexComboBox99.Location = New System.Drawing.Point(232, 17)
         Me.ValrevexComboBox99.MaxDropDownItems = 15
@@ -805,7 +805,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR22.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR22.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR22.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR22.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR22.ItemHeight = 13
         Me.VtWanTestSetupR22.Location = New System.Drawing.Point(192, 157)
         Me.VtWanTestSetupR22.MaxDropDownItems = 15
@@ -827,7 +827,7 @@ Partial Class Evolution
         Me.VtWanTestSetupR2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR2.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.VtWanTestSetupR2.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR2.ItemHeight = 13
         Me.VtWanTestSetupR2.Location = New System.Drawing.Point(40, 37)
         Me.VtWanTestSetupR2.MaxDropDownItems = 15
@@ -849,7 +849,7 @@ Partial Class Evolution
         Me.ValrevexComboBox75.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox75.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox75.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox75.FormatToType = ValrevexControls.valrevexComboBox.FormatType.SignedValue
+        Me.ValrevexComboBox75.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ValrevexComboBox75.ItemHeight = 13
         Me.ValrevexComboBox75.Location = New System.Drawing.Point(80, 157)
         Me.ValrevexComboBox75.MaxDropDownItems = 15

@@ -19,7 +19,7 @@ Partial Public Class Evolution
         Me.LanGoodFramesOut1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanGoodFramesOut1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanGoodFramesOut1.ForeColor = System.Drawing.Color.Black
-        Me.LanGoodFramesOut1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanGoodFramesOut1.FormatToType = valrevexLabel.FormatType.None
         Me.LanGoodFramesOut1.Location = New System.Drawing.Point(169, 71)
         Me.LanGoodFramesOut1.Name = "LanGoodFramesOut1"
         Me.LanGoodFramesOut1.Size = New System.Drawing.Size(112, 21)
@@ -49,7 +49,7 @@ Partial Public Class Evolution
         Me.LanDiscardedFramesOut1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanDiscardedFramesOut1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanDiscardedFramesOut1.ForeColor = System.Drawing.Color.Black
-        Me.LanDiscardedFramesOut1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanDiscardedFramesOut1.FormatToType = valrevexLabel.FormatType.None
         Me.LanDiscardedFramesOut1.Location = New System.Drawing.Point(169, 94)
         Me.LanDiscardedFramesOut1.Name = "LanDiscardedFramesOut1"
         Me.LanDiscardedFramesOut1.Size = New System.Drawing.Size(112, 21)
@@ -67,7 +67,7 @@ Partial Public Class Evolution
         Me.LanGoodFramesIn1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanGoodFramesIn1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanGoodFramesIn1.ForeColor = System.Drawing.Color.Black
-        Me.LanGoodFramesIn1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanGoodFramesIn1.FormatToType = valrevexLabel.FormatType.None
         Me.LanGoodFramesIn1.Location = New System.Drawing.Point(169, 25)
         Me.LanGoodFramesIn1.Name = "LanGoodFramesIn1"
         Me.LanGoodFramesIn1.Size = New System.Drawing.Size(112, 21)
@@ -85,7 +85,7 @@ Partial Public Class Evolution
         Me.LanDiscardedFramesIn1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanDiscardedFramesIn1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanDiscardedFramesIn1.ForeColor = System.Drawing.Color.Black
-        Me.LanDiscardedFramesIn1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanDiscardedFramesIn1.FormatToType = valrevexLabel.FormatType.None
         Me.LanDiscardedFramesIn1.Location = New System.Drawing.Point(169, 48)
         Me.LanDiscardedFramesIn1.Name = "LanDiscardedFramesIn1"
         Me.LanDiscardedFramesIn1.Size = New System.Drawing.Size(112, 21)
@@ -121,7 +121,7 @@ Partial Public Class Evolution
         Me.LanInputTaggingLan1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanInputTaggingLan1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanInputTaggingLan1.ForeColor = System.Drawing.Color.Black
-        Me.LanInputTaggingLan1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanInputTaggingLan1.FormatToType = valrevexLabel.FormatType.None
         Me.LanInputTaggingLan1.Location = New System.Drawing.Point(151, 77)
         Me.LanInputTaggingLan1.Name = "LanInputTaggingLan1"
         Me.LanInputTaggingLan1.Size = New System.Drawing.Size(155, 21)
@@ -157,7 +157,7 @@ Partial Public Class Evolution
         Me.LanOutputTagging1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanOutputTagging1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanOutputTagging1.ForeColor = System.Drawing.Color.Black
-        Me.LanOutputTagging1.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanOutputTagging1.FormatToType = valrevexComboBox.FormatType.None
         Me.LanOutputTagging1.ItemHeight = 13
         Me.LanOutputTagging1.Location = New System.Drawing.Point(151, 102)
         Me.LanOutputTagging1.Name = "LanOutputTagging1"
@@ -249,7 +249,7 @@ Partial Public Class Evolution
         Me.LanForcePriority1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanForcePriority1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanForcePriority1.ForeColor = System.Drawing.Color.Black
-        Me.LanForcePriority1.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanForcePriority1.FormatToType = valrevexComboBox.FormatType.None
         Me.LanForcePriority1.ItemHeight = 13
         Me.LanForcePriority1.Location = New System.Drawing.Point(172, 47)
         Me.LanForcePriority1.Name = "LanForcePriority1"
@@ -271,7 +271,7 @@ Partial Public Class Evolution
         Me.LanDefaultPriority1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanDefaultPriority1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanDefaultPriority1.ForeColor = System.Drawing.Color.Black
-        Me.LanDefaultPriority1.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanDefaultPriority1.FormatToType = valrevexComboBox.FormatType.None
         Me.LanDefaultPriority1.ItemHeight = 13
         Me.LanDefaultPriority1.Location = New System.Drawing.Point(172, 23)
         Me.LanDefaultPriority1.Name = "LanDefaultPriority1"
@@ -337,7 +337,7 @@ Partial Public Class Evolution
         Me.LanRateSet1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanRateSet1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanRateSet1.ForeColor = System.Drawing.Color.Black
-        Me.LanRateSet1.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanRateSet1.FormatToType = valrevexComboBox.FormatType.None
         Me.LanRateSet1.ItemHeight = 13
         Me.LanRateSet1.Location = New System.Drawing.Point(102, 66)
         Me.LanRateSet1.Name = "LanRateSet1"
@@ -378,7 +378,7 @@ Partial Public Class Evolution
         Me.LanRateInUse1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanRateInUse1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanRateInUse1.ForeColor = System.Drawing.Color.Black
-        Me.LanRateInUse1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanRateInUse1.FormatToType = valrevexLabel.FormatType.None
         Me.LanRateInUse1.Location = New System.Drawing.Point(208, 66)
         Me.LanRateInUse1.Name = "LanRateInUse1"
         Me.LanRateInUse1.Size = New System.Drawing.Size(101, 21)
@@ -426,7 +426,7 @@ Partial Public Class Evolution
         Me.LanPortStatusLan1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanPortStatusLan1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanPortStatusLan1.ForeColor = System.Drawing.Color.Black
-        Me.LanPortStatusLan1.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanPortStatusLan1.FormatToType = valrevexLabel.FormatType.None
         Me.LanPortStatusLan1.Location = New System.Drawing.Point(179, 17)
         Me.LanPortStatusLan1.Name = "LanPortStatusLan1"
         Me.LanPortStatusLan1.Size = New System.Drawing.Size(130, 21)
@@ -530,7 +530,7 @@ Partial Public Class Evolution
         Me.LanOutputRateLimit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanOutputRateLimit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanOutputRateLimit.ForeColor = System.Drawing.Color.Black
-        Me.LanOutputRateLimit.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanOutputRateLimit.FormatToType = valrevexComboBox.FormatType.None
         Me.LanOutputRateLimit.ItemHeight = 13
         Me.LanOutputRateLimit.Location = New System.Drawing.Point(172, 47)
         Me.LanOutputRateLimit.Name = "LanOutputRateLimit"
@@ -553,7 +553,7 @@ Partial Public Class Evolution
         Me.LanInputRateLimit2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LanInputRateLimit2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanInputRateLimit2.ForeColor = System.Drawing.Color.Black
-        Me.LanInputRateLimit2.FormatToType = ValrevexControls.VALREVEXControls.valrevexComboBox.FormatType.Format_INTDEC_std
+        Me.LanInputRateLimit2.FormatToType = valrevexComboBox.FormatType.None
         Me.LanInputRateLimit2.ItemHeight = 13
         Me.LanInputRateLimit2.Location = New System.Drawing.Point(172, 23)
         Me.LanInputRateLimit2.Name = "LanInputRateLimit2"
@@ -681,7 +681,7 @@ Partial Public Class Evolution
         Me.LanGoodFramesOut2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanGoodFramesOut2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanGoodFramesOut2.ForeColor = System.Drawing.Color.Black
-        Me.LanGoodFramesOut2.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanGoodFramesOut2.FormatToType = valrevexLabel.FormatType.None
         Me.LanGoodFramesOut2.Location = New System.Drawing.Point(169, 71)
         Me.LanGoodFramesOut2.Name = "LanGoodFramesOut2"
         Me.LanGoodFramesOut2.Size = New System.Drawing.Size(112, 21)
@@ -713,7 +713,7 @@ Partial Public Class Evolution
         Me.LanDiscardedFramesOut2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanDiscardedFramesOut2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanDiscardedFramesOut2.ForeColor = System.Drawing.Color.Black
-        Me.LanDiscardedFramesOut2.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanDiscardedFramesOut2.FormatToType = valrevexLabel.FormatType.None
         Me.LanDiscardedFramesOut2.Location = New System.Drawing.Point(169, 94)
         Me.LanDiscardedFramesOut2.Name = "LanDiscardedFramesOut2"
         Me.LanDiscardedFramesOut2.Size = New System.Drawing.Size(112, 21)
@@ -732,7 +732,7 @@ Partial Public Class Evolution
         Me.LanGoodFramesIn2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanGoodFramesIn2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanGoodFramesIn2.ForeColor = System.Drawing.Color.Black
-        Me.LanGoodFramesIn2.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanGoodFramesIn2.FormatToType = valrevexLabel.FormatType.None
         Me.LanGoodFramesIn2.Location = New System.Drawing.Point(169, 25)
         Me.LanGoodFramesIn2.Name = "LanGoodFramesIn2"
         Me.LanGoodFramesIn2.Size = New System.Drawing.Size(112, 21)
@@ -751,7 +751,7 @@ Partial Public Class Evolution
         Me.LanDiscardedFramesIn2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LanDiscardedFramesIn2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LanDiscardedFramesIn2.ForeColor = System.Drawing.Color.Black
-        Me.LanDiscardedFramesIn2.FormatToType = ValrevexControls.VALREVEXControls.valrevexLabel.FormatType.Format_INTDEC_std
+        Me.LanDiscardedFramesIn2.FormatToType = valrevexLabel.FormatType.None
         Me.LanDiscardedFramesIn2.Location = New System.Drawing.Point(169, 48)
         Me.LanDiscardedFramesIn2.Name = "LanDiscardedFramesIn2"
         Me.LanDiscardedFramesIn2.Size = New System.Drawing.Size(112, 21)

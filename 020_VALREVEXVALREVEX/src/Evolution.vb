@@ -1,6 +1,10 @@
 Imports ValrevexControls
 
 Partial Public Class Evolution
+  Private m_OpticLevelAlarm As Boolean = False
+  Private m_OpticLevelFailAlarm As Boolean = False
+  Private m_CbwLeftEnabled As Boolean = False
+  Private m_CbwRightEnabled As Boolean = False
 
 
   Public Sub New()

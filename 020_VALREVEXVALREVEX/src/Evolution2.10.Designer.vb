@@ -21,7 +21,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR22.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR22.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR22.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR22.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR22.ItemHeight = 13
         Me.VtCbwTestSetupR22.Location = New System.Drawing.Point(232, 157)
         Me.VtCbwTestSetupR22.MaxDropDownItems = 15
@@ -43,7 +43,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR15.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR15.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR15.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR15.ItemHeight = 13
         Me.VtCbwTestSetupR15.Location = New System.Drawing.Point(232, 17)
         Me.VtCbwTestSetupR15.MaxDropDownItems = 15
@@ -65,7 +65,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR22.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR22.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR22.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR22.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR22.ItemHeight = 13
         Me.VtWanTestSetupR22.Location = New System.Drawing.Point(192, 157)
         Me.VtWanTestSetupR22.MaxDropDownItems = 15
@@ -87,7 +87,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR2.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR2.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR2.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR2.ItemHeight = 13
         Me.VtWanTestSetupR2.Location = New System.Drawing.Point(40, 37)
         Me.VtWanTestSetupR2.MaxDropDownItems = 15
@@ -109,7 +109,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR8.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR8.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR8.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR8.ItemHeight = 13
         Me.VtCbwTestSetupR8.Location = New System.Drawing.Point(80, 157)
         Me.VtCbwTestSetupR8.MaxDropDownItems = 15
@@ -131,7 +131,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR2.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR2.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR2.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR2.ItemHeight = 13
         Me.VtCbwTestSetupR2.Location = New System.Drawing.Point(80, 37)
         Me.VtCbwTestSetupR2.MaxDropDownItems = 15
@@ -153,7 +153,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR8.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR8.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR8.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR8.ItemHeight = 13
         Me.VtWanTestSetupR8.Location = New System.Drawing.Point(40, 157)
         Me.VtWanTestSetupR8.MaxDropDownItems = 15
@@ -175,7 +175,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR16.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR16.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR16.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR16.ItemHeight = 13
         Me.VtWanTestSetupR16.Location = New System.Drawing.Point(192, 37)
         Me.VtWanTestSetupR16.MaxDropDownItems = 15
@@ -197,7 +197,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR17.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR17.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR17.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR17.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR17.ItemHeight = 13
         Me.VtCbwTestSetupR17.Location = New System.Drawing.Point(232, 57)
         Me.VtCbwTestSetupR17.MaxDropDownItems = 15
@@ -219,7 +219,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR16.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR16.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR16.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR16.ItemHeight = 13
         Me.VtCbwTestSetupR16.Location = New System.Drawing.Point(232, 37)
         Me.VtCbwTestSetupR16.MaxDropDownItems = 15
@@ -241,7 +241,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR17.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR17.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR17.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR17.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR17.ItemHeight = 13
         Me.VtWanTestSetupR17.Location = New System.Drawing.Point(192, 57)
         Me.VtWanTestSetupR17.MaxDropDownItems = 15
@@ -263,7 +263,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR7.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR7.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR7.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR7.ItemHeight = 13
         Me.VtWanTestSetupR7.Location = New System.Drawing.Point(40, 137)
         Me.VtWanTestSetupR7.MaxDropDownItems = 15
@@ -285,7 +285,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR3.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR3.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR3.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR3.ItemHeight = 13
         Me.VtCbwTestSetupR3.Location = New System.Drawing.Point(80, 57)
         Me.VtCbwTestSetupR3.MaxDropDownItems = 15
@@ -307,7 +307,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR7.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR7.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR7.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR7.ItemHeight = 13
         Me.VtCbwTestSetupR7.Location = New System.Drawing.Point(80, 137)
         Me.VtCbwTestSetupR7.MaxDropDownItems = 15
@@ -329,7 +329,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR3.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR3.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR3.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR3.ItemHeight = 13
         Me.VtWanTestSetupR3.Location = New System.Drawing.Point(40, 57)
         Me.VtWanTestSetupR3.MaxDropDownItems = 15
@@ -351,7 +351,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR21.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR21.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR21.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupR21.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupR21.ItemHeight = 13
         Me.VtWanTestSetupR21.Location = New System.Drawing.Point(192, 137)
         Me.VtWanTestSetupR21.MaxDropDownItems = 15
@@ -373,7 +373,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR21.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR21.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR21.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupR21.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupR21.ItemHeight = 13
         Me.VtCbwTestSetupR21.Location = New System.Drawing.Point(232, 137)
         Me.VtCbwTestSetupR21.MaxDropDownItems = 15
@@ -546,7 +546,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupL28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupL28.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupL28.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupL28.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupL28.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupL28.ItemHeight = 13
         Me.VtCbwTestSetupL28.Location = New System.Drawing.Point(233, 277)
         Me.VtCbwTestSetupL28.MaxDropDownItems = 15
@@ -579,7 +579,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupL28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL28.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL28.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL28.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupL28.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL28.ItemHeight = 13
         Me.VtWanTestSetupL28.Location = New System.Drawing.Point(193, 277)
         Me.VtWanTestSetupL28.MaxDropDownItems = 15
@@ -612,7 +612,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupL14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupL14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupL14.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupL14.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupL14.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupL14.ItemHeight = 13
         Me.VtCbwTestSetupL14.Location = New System.Drawing.Point(80, 277)
         Me.VtCbwTestSetupL14.MaxDropDownItems = 15
@@ -645,7 +645,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupL14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL14.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL14.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupL14.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL14.ItemHeight = 13
         Me.VtWanTestSetupL14.Location = New System.Drawing.Point(40, 277)
         Me.VtWanTestSetupL14.MaxDropDownItems = 15
@@ -722,7 +722,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupL26.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupL26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupL26.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupL26.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupL26.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupL26.ItemHeight = 13
         Me.VtCbwTestSetupL26.Location = New System.Drawing.Point(233, 237)
         Me.VtCbwTestSetupL26.MaxDropDownItems = 15
@@ -755,7 +755,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupL26.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupL26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupL26.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupL26.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtWanTestSetupL26.FormatToType = valrevexComboBox.FormatType.None
         Me.VtWanTestSetupL26.ItemHeight = 13
         Me.VtWanTestSetupL26.Location = New System.Drawing.Point(193, 237)
         Me.VtWanTestSetupL26.MaxDropDownItems = 15
@@ -788,7 +788,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupL12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupL12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupL12.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupL12.FormatToType = valrevexComboBox.FormatType.[Single]
+        Me.VtCbwTestSetupL12.FormatToType = valrevexComboBox.FormatType.None
         Me.VtCbwTestSetupL12.ItemHeight = 13
         Me.VtCbwTestSetupL12.Location = New System.Drawing.Point(80, 237)
         Me.VtCbwTestSetupL12.MaxDropDownItems = 15

@@ -29,7 +29,7 @@ Partial Public Class Evolution2
         Me.EtherType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.EtherType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EtherType.ForeColor = System.Drawing.Color.Black
-        Me.EtherType.FormatToType = ValrevexLabel.FormatType.Protocol
+        Me.EtherType.FormatToType = ValrevexLabel.FormatType.None
         Me.EtherType.Location = New System.Drawing.Point(484, 86)
         Me.EtherType.Name = "EtherType"
         Me.EtherType.Size = New System.Drawing.Size(145, 21)

@@ -23,7 +23,7 @@ Partial Public Class Evolution2
         Me.SfpDistance.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
-        Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SfpDistance.Location = New System.Drawing.Point(569, 66)
         Me.SfpDistance.Name = "SfpDistance"
         Me.SfpDistance.Size = New System.Drawing.Size(64, 21)
@@ -41,7 +41,7 @@ Partial Public Class Evolution2
         Me.Wavelength.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
-        Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Wavelength.Location = New System.Drawing.Point(501, 66)
         Me.Wavelength.Name = "Wavelength"
         Me.Wavelength.Size = New System.Drawing.Size(68, 21)
@@ -59,7 +59,7 @@ Partial Public Class Evolution2
         Me.FiberType.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FiberType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberType.ForeColor = System.Drawing.Color.Black
-        Me.FiberType.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.FiberType.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FiberType.Location = New System.Drawing.Point(414, 66)
         Me.FiberType.Name = "FiberType"
         Me.FiberType.Size = New System.Drawing.Size(33, 21)
@@ -77,7 +77,7 @@ Partial Public Class Evolution2
         Me.XmtLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
-        Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtLevel.Location = New System.Drawing.Point(501, 21)
         Me.XmtLevel.Name = "XmtLevel"
         Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
@@ -129,7 +129,7 @@ Partial Public Class Evolution2
         Me.FiberRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
-        Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FiberRate.Location = New System.Drawing.Point(373, 66)
         Me.FiberRate.Name = "FiberRate"
         Me.FiberRate.Size = New System.Drawing.Size(41, 21)
@@ -159,7 +159,7 @@ Partial Public Class Evolution2
         Me.LaserCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
-        Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.LaserCurrent.Location = New System.Drawing.Point(501, 43)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
@@ -177,7 +177,7 @@ Partial Public Class Evolution2
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.OpticRcvLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.OpticRcvLevel.Location = New System.Drawing.Point(142, 21)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
@@ -271,7 +271,7 @@ Partial Public Class Evolution2
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.StatusR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusR.Location = New System.Drawing.Point(83, 59)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(113, 21)
@@ -290,7 +290,7 @@ Partial Public Class Evolution2
         Me.CbwPortR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwPortR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwPortR.ForeColor = System.Drawing.Color.Black
-        Me.CbwPortR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.CbwPortR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwPortR.Location = New System.Drawing.Point(292, 59)
         Me.CbwPortR.Name = "CbwPortR"
         Me.CbwPortR.Size = New System.Drawing.Size(65, 21)
@@ -309,7 +309,7 @@ Partial Public Class Evolution2
         Me.NodeR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NodeR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NodeR.ForeColor = System.Drawing.Color.Black
-        Me.NodeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.NodeR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.NodeR.Location = New System.Drawing.Point(244, 59)
         Me.NodeR.Name = "NodeR"
         Me.NodeR.Size = New System.Drawing.Size(47, 21)
@@ -328,7 +328,7 @@ Partial Public Class Evolution2
         Me.CbwPortL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwPortL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwPortL.ForeColor = System.Drawing.Color.Black
-        Me.CbwPortL.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.CbwPortL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwPortL.Location = New System.Drawing.Point(292, 37)
         Me.CbwPortL.Name = "CbwPortL"
         Me.CbwPortL.Size = New System.Drawing.Size(65, 21)
@@ -346,7 +346,7 @@ Partial Public Class Evolution2
         Me.NodeL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.NodeL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NodeL.ForeColor = System.Drawing.Color.Black
-        Me.NodeL.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.NodeL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.NodeL.Location = New System.Drawing.Point(244, 37)
         Me.NodeL.Name = "NodeL"
         Me.NodeL.Size = New System.Drawing.Size(47, 21)
@@ -364,7 +364,7 @@ Partial Public Class Evolution2
         Me.RingR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RingR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingR.ForeColor = System.Drawing.Color.Black
-        Me.RingR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.RingR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RingR.Location = New System.Drawing.Point(197, 59)
         Me.RingR.Name = "RingR"
         Me.RingR.Size = New System.Drawing.Size(47, 21)
@@ -383,7 +383,7 @@ Partial Public Class Evolution2
         Me.RingL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RingL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RingL.ForeColor = System.Drawing.Color.Black
-        Me.RingL.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.RingL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RingL.Location = New System.Drawing.Point(197, 37)
         Me.RingL.Name = "RingL"
         Me.RingL.Size = New System.Drawing.Size(47, 21)
@@ -401,7 +401,7 @@ Partial Public Class Evolution2
         Me.StatusL.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusL.ForeColor = System.Drawing.Color.Black
-        Me.StatusL.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.StatusL.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.StatusL.Location = New System.Drawing.Point(83, 37)
         Me.StatusL.Name = "StatusL"
         Me.StatusL.Size = New System.Drawing.Size(113, 21)
@@ -732,7 +732,7 @@ Partial Public Class Evolution2
         Me.CbwStatus29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus29.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus29.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus29.FormatToType = ValrevexControls.valrevexLabel.FormatType.Str
+        Me.CbwStatus29.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus29.Location = New System.Drawing.Point(80, 17)
         Me.CbwStatus29.Name = "CbwStatus29"
         Me.CbwStatus29.Size = New System.Drawing.Size(41, 21)

@@ -186,7 +186,7 @@ Partial Public Class Evolution2
         Me.CbwStatus30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus30.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus30.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus30.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus30.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus30.Location = New System.Drawing.Point(80, 37)
         Me.CbwStatus30.Name = "CbwStatus30"
         Me.CbwStatus30.Size = New System.Drawing.Size(41, 21)
@@ -236,7 +236,7 @@ Partial Public Class Evolution2
         Me.WanStatus29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus29.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus29.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus29.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus29.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus29.Location = New System.Drawing.Point(40, 17)
         Me.WanStatus29.Name = "WanStatus29"
         Me.WanStatus29.Size = New System.Drawing.Size(41, 21)
@@ -254,7 +254,7 @@ Partial Public Class Evolution2
         Me.WanStatus56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus56.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus56.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus56.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus56.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus56.Location = New System.Drawing.Point(192, 277)
         Me.WanStatus56.Name = "WanStatus56"
         Me.WanStatus56.Size = New System.Drawing.Size(41, 21)
@@ -272,7 +272,7 @@ Partial Public Class Evolution2
         Me.WanStatus30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus30.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus30.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus30.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus30.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus30.Location = New System.Drawing.Point(40, 37)
         Me.WanStatus30.Name = "WanStatus30"
         Me.WanStatus30.Size = New System.Drawing.Size(41, 21)
@@ -290,7 +290,7 @@ Partial Public Class Evolution2
         Me.WanStatus55.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus55.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus55.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus55.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus55.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus55.Location = New System.Drawing.Point(192, 257)
         Me.WanStatus55.Name = "WanStatus55"
         Me.WanStatus55.Size = New System.Drawing.Size(41, 21)
@@ -308,7 +308,7 @@ Partial Public Class Evolution2
         Me.CbwStatus31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus31.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus31.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus31.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus31.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus31.Location = New System.Drawing.Point(80, 57)
         Me.CbwStatus31.Name = "CbwStatus31"
         Me.CbwStatus31.Size = New System.Drawing.Size(41, 21)
@@ -326,7 +326,7 @@ Partial Public Class Evolution2
         Me.CbwStatus56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus56.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus56.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus56.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus56.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus56.Location = New System.Drawing.Point(232, 277)
         Me.CbwStatus56.Name = "CbwStatus56"
         Me.CbwStatus56.Size = New System.Drawing.Size(41, 21)
@@ -344,7 +344,7 @@ Partial Public Class Evolution2
         Me.CbwStatus32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus32.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus32.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus32.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus32.Location = New System.Drawing.Point(80, 77)
         Me.CbwStatus32.Name = "CbwStatus32"
         Me.CbwStatus32.Size = New System.Drawing.Size(41, 21)
@@ -362,7 +362,7 @@ Partial Public Class Evolution2
         Me.CbwStatus55.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus55.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus55.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus55.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus55.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus55.Location = New System.Drawing.Point(232, 257)
         Me.CbwStatus55.Name = "CbwStatus55"
         Me.CbwStatus55.Size = New System.Drawing.Size(41, 21)
@@ -380,7 +380,7 @@ Partial Public Class Evolution2
         Me.WanStatus31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus31.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus31.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus31.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus31.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus31.Location = New System.Drawing.Point(40, 57)
         Me.WanStatus31.Name = "WanStatus31"
         Me.WanStatus31.Size = New System.Drawing.Size(41, 21)
@@ -398,7 +398,7 @@ Partial Public Class Evolution2
         Me.WanStatus54.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus54.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus54.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus54.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus54.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus54.Location = New System.Drawing.Point(192, 237)
         Me.WanStatus54.Name = "WanStatus54"
         Me.WanStatus54.Size = New System.Drawing.Size(41, 21)
@@ -416,7 +416,7 @@ Partial Public Class Evolution2
         Me.WanStatus32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus32.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus32.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus32.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus32.Location = New System.Drawing.Point(40, 77)
         Me.WanStatus32.Name = "WanStatus32"
         Me.WanStatus32.Size = New System.Drawing.Size(41, 21)
@@ -434,7 +434,7 @@ Partial Public Class Evolution2
         Me.WanStatus53.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus53.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus53.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus53.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus53.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus53.Location = New System.Drawing.Point(192, 217)
         Me.WanStatus53.Name = "WanStatus53"
         Me.WanStatus53.Size = New System.Drawing.Size(41, 21)
@@ -452,7 +452,7 @@ Partial Public Class Evolution2
         Me.CbwStatus33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus33.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus33.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus33.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus33.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus33.Location = New System.Drawing.Point(80, 97)
         Me.CbwStatus33.Name = "CbwStatus33"
         Me.CbwStatus33.Size = New System.Drawing.Size(41, 21)
@@ -470,7 +470,7 @@ Partial Public Class Evolution2
         Me.CbwStatus54.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus54.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus54.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus54.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus54.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus54.Location = New System.Drawing.Point(232, 237)
         Me.CbwStatus54.Name = "CbwStatus54"
         Me.CbwStatus54.Size = New System.Drawing.Size(41, 21)
@@ -488,7 +488,7 @@ Partial Public Class Evolution2
         Me.CbwStatus34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus34.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus34.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus34.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus34.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus34.Location = New System.Drawing.Point(80, 117)
         Me.CbwStatus34.Name = "CbwStatus34"
         Me.CbwStatus34.Size = New System.Drawing.Size(41, 21)
@@ -506,7 +506,7 @@ Partial Public Class Evolution2
         Me.CbwStatus53.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus53.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus53.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus53.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus53.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus53.Location = New System.Drawing.Point(232, 217)
         Me.CbwStatus53.Name = "CbwStatus53"
         Me.CbwStatus53.Size = New System.Drawing.Size(41, 21)
@@ -524,7 +524,7 @@ Partial Public Class Evolution2
         Me.WanStatus33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus33.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus33.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus33.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus33.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus33.Location = New System.Drawing.Point(40, 97)
         Me.WanStatus33.Name = "WanStatus33"
         Me.WanStatus33.Size = New System.Drawing.Size(41, 21)
@@ -542,7 +542,7 @@ Partial Public Class Evolution2
         Me.WanStatus52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus52.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus52.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus52.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus52.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus52.Location = New System.Drawing.Point(192, 197)
         Me.WanStatus52.Name = "WanStatus52"
         Me.WanStatus52.Size = New System.Drawing.Size(41, 21)
@@ -560,7 +560,7 @@ Partial Public Class Evolution2
         Me.WanStatus34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus34.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus34.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus34.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus34.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus34.Location = New System.Drawing.Point(40, 117)
         Me.WanStatus34.Name = "WanStatus34"
         Me.WanStatus34.Size = New System.Drawing.Size(41, 21)
@@ -578,7 +578,7 @@ Partial Public Class Evolution2
         Me.WanStatus51.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus51.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus51.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus51.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus51.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus51.Location = New System.Drawing.Point(192, 177)
         Me.WanStatus51.Name = "WanStatus51"
         Me.WanStatus51.Size = New System.Drawing.Size(41, 21)
@@ -596,7 +596,7 @@ Partial Public Class Evolution2
         Me.CbwStatus35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus35.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus35.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus35.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus35.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus35.Location = New System.Drawing.Point(80, 137)
         Me.CbwStatus35.Name = "CbwStatus35"
         Me.CbwStatus35.Size = New System.Drawing.Size(41, 21)
@@ -614,7 +614,7 @@ Partial Public Class Evolution2
         Me.CbwStatus52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus52.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus52.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus52.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus52.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus52.Location = New System.Drawing.Point(232, 197)
         Me.CbwStatus52.Name = "CbwStatus52"
         Me.CbwStatus52.Size = New System.Drawing.Size(41, 21)
@@ -632,7 +632,7 @@ Partial Public Class Evolution2
         Me.CbwStatus36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus36.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus36.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus36.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus36.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus36.Location = New System.Drawing.Point(80, 157)
         Me.CbwStatus36.Name = "CbwStatus36"
         Me.CbwStatus36.Size = New System.Drawing.Size(41, 21)
@@ -650,7 +650,7 @@ Partial Public Class Evolution2
         Me.CbwStatus51.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus51.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus51.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus51.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus51.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus51.Location = New System.Drawing.Point(232, 177)
         Me.CbwStatus51.Name = "CbwStatus51"
         Me.CbwStatus51.Size = New System.Drawing.Size(41, 21)
@@ -668,7 +668,7 @@ Partial Public Class Evolution2
         Me.WanStatus35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus35.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus35.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus35.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus35.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus35.Location = New System.Drawing.Point(40, 137)
         Me.WanStatus35.Name = "WanStatus35"
         Me.WanStatus35.Size = New System.Drawing.Size(41, 21)
@@ -686,7 +686,7 @@ Partial Public Class Evolution2
         Me.WanStatus50.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus50.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus50.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus50.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus50.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus50.Location = New System.Drawing.Point(192, 157)
         Me.WanStatus50.Name = "WanStatus50"
         Me.WanStatus50.Size = New System.Drawing.Size(41, 21)
@@ -704,7 +704,7 @@ Partial Public Class Evolution2
         Me.WanStatus36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus36.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus36.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus36.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus36.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus36.Location = New System.Drawing.Point(40, 157)
         Me.WanStatus36.Name = "WanStatus36"
         Me.WanStatus36.Size = New System.Drawing.Size(41, 21)
@@ -722,7 +722,7 @@ Partial Public Class Evolution2
         Me.WanStatus49.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus49.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus49.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus49.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus49.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus49.Location = New System.Drawing.Point(192, 137)
         Me.WanStatus49.Name = "WanStatus49"
         Me.WanStatus49.Size = New System.Drawing.Size(41, 21)
@@ -740,7 +740,7 @@ Partial Public Class Evolution2
         Me.CbwStatus37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus37.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus37.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus37.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus37.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus37.Location = New System.Drawing.Point(80, 177)
         Me.CbwStatus37.Name = "CbwStatus37"
         Me.CbwStatus37.Size = New System.Drawing.Size(41, 21)
@@ -758,7 +758,7 @@ Partial Public Class Evolution2
         Me.CbwStatus50.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus50.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus50.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus50.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus50.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus50.Location = New System.Drawing.Point(232, 157)
         Me.CbwStatus50.Name = "CbwStatus50"
         Me.CbwStatus50.Size = New System.Drawing.Size(41, 21)
@@ -776,7 +776,7 @@ Partial Public Class Evolution2
         Me.CbwStatus38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus38.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus38.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus38.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus38.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus38.Location = New System.Drawing.Point(80, 197)
         Me.CbwStatus38.Name = "CbwStatus38"
         Me.CbwStatus38.Size = New System.Drawing.Size(41, 21)
@@ -794,7 +794,7 @@ Partial Public Class Evolution2
         Me.CbwStatus49.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus49.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus49.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus49.FormatToType = valrevexLabel.FormatType.Text
+        Me.CbwStatus49.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus49.Location = New System.Drawing.Point(232, 137)
         Me.CbwStatus49.Name = "CbwStatus49"
         Me.CbwStatus49.Size = New System.Drawing.Size(41, 21)
@@ -812,7 +812,7 @@ Partial Public Class Evolution2
         Me.WanStatus37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus37.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus37.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus37.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus37.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus37.Location = New System.Drawing.Point(40, 177)
         Me.WanStatus37.Name = "WanStatus37"
         Me.WanStatus37.Size = New System.Drawing.Size(41, 21)
@@ -830,7 +830,7 @@ Partial Public Class Evolution2
         Me.WanStatus48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus48.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus48.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus48.FormatToType = valrevexLabel.FormatType.Text
+        Me.WanStatus48.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus48.Location = New System.Drawing.Point(192, 117)
         Me.WanStatus48.Name = "WanStatus48"
         Me.WanStatus48.Size = New System.Drawing.Size(41, 21)

@@ -10,7 +10,7 @@ Partial Public Class Evolution2
         Me.WanStatus38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus38.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus38.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus38.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus38.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus38.Location = New System.Drawing.Point(40, 197)
         Me.WanStatus38.Name = "WanStatus38"
         Me.WanStatus38.Size = New System.Drawing.Size(41, 21)
@@ -28,7 +28,7 @@ Partial Public Class Evolution2
         Me.WanStatus47.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus47.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus47.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus47.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus47.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus47.Location = New System.Drawing.Point(192, 97)
         Me.WanStatus47.Name = "WanStatus47"
         Me.WanStatus47.Size = New System.Drawing.Size(41, 21)
@@ -46,7 +46,7 @@ Partial Public Class Evolution2
         Me.CbwStatus39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus39.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus39.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus39.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus39.Location = New System.Drawing.Point(80, 217)
         Me.CbwStatus39.Name = "CbwStatus39"
         Me.CbwStatus39.Size = New System.Drawing.Size(41, 21)
@@ -64,7 +64,7 @@ Partial Public Class Evolution2
         Me.CbwStatus48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus48.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus48.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus48.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus48.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus48.Location = New System.Drawing.Point(232, 117)
         Me.CbwStatus48.Name = "CbwStatus48"
         Me.CbwStatus48.Size = New System.Drawing.Size(41, 21)
@@ -82,7 +82,7 @@ Partial Public Class Evolution2
         Me.CbwStatus40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus40.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus40.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus40.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus40.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus40.Location = New System.Drawing.Point(80, 237)
         Me.CbwStatus40.Name = "CbwStatus40"
         Me.CbwStatus40.Size = New System.Drawing.Size(41, 21)
@@ -100,7 +100,7 @@ Partial Public Class Evolution2
         Me.CbwStatus47.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus47.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus47.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus47.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus47.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus47.Location = New System.Drawing.Point(232, 97)
         Me.CbwStatus47.Name = "CbwStatus47"
         Me.CbwStatus47.Size = New System.Drawing.Size(41, 21)
@@ -118,7 +118,7 @@ Partial Public Class Evolution2
         Me.WanStatus39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus39.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus39.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus39.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus39.Location = New System.Drawing.Point(40, 217)
         Me.WanStatus39.Name = "WanStatus39"
         Me.WanStatus39.Size = New System.Drawing.Size(41, 21)
@@ -136,7 +136,7 @@ Partial Public Class Evolution2
         Me.WanStatus46.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus46.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus46.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus46.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus46.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus46.Location = New System.Drawing.Point(192, 77)
         Me.WanStatus46.Name = "WanStatus46"
         Me.WanStatus46.Size = New System.Drawing.Size(41, 21)
@@ -154,7 +154,7 @@ Partial Public Class Evolution2
         Me.WanStatus40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus40.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus40.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus40.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus40.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus40.Location = New System.Drawing.Point(40, 237)
         Me.WanStatus40.Name = "WanStatus40"
         Me.WanStatus40.Size = New System.Drawing.Size(41, 21)
@@ -172,7 +172,7 @@ Partial Public Class Evolution2
         Me.WanStatus45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus45.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus45.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus45.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus45.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus45.Location = New System.Drawing.Point(192, 57)
         Me.WanStatus45.Name = "WanStatus45"
         Me.WanStatus45.Size = New System.Drawing.Size(41, 21)
@@ -190,7 +190,7 @@ Partial Public Class Evolution2
         Me.CbwStatus41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus41.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus41.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus41.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus41.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus41.Location = New System.Drawing.Point(80, 257)
         Me.CbwStatus41.Name = "CbwStatus41"
         Me.CbwStatus41.Size = New System.Drawing.Size(41, 21)
@@ -208,7 +208,7 @@ Partial Public Class Evolution2
         Me.CbwStatus46.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus46.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus46.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus46.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus46.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus46.Location = New System.Drawing.Point(232, 77)
         Me.CbwStatus46.Name = "CbwStatus46"
         Me.CbwStatus46.Size = New System.Drawing.Size(41, 21)
@@ -226,7 +226,7 @@ Partial Public Class Evolution2
         Me.CbwStatus42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus42.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus42.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus42.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus42.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus42.Location = New System.Drawing.Point(80, 277)
         Me.CbwStatus42.Name = "CbwStatus42"
         Me.CbwStatus42.Size = New System.Drawing.Size(41, 21)
@@ -244,7 +244,7 @@ Partial Public Class Evolution2
         Me.CbwStatus45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus45.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus45.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus45.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus45.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus45.Location = New System.Drawing.Point(232, 57)
         Me.CbwStatus45.Name = "CbwStatus45"
         Me.CbwStatus45.Size = New System.Drawing.Size(41, 21)
@@ -262,7 +262,7 @@ Partial Public Class Evolution2
         Me.WanStatus41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus41.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus41.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus41.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus41.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus41.Location = New System.Drawing.Point(40, 257)
         Me.WanStatus41.Name = "WanStatus41"
         Me.WanStatus41.Size = New System.Drawing.Size(41, 21)
@@ -290,7 +290,7 @@ Partial Public Class Evolution2
         Me.WanStatus42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus42.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus42.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus42.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus42.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus42.Location = New System.Drawing.Point(40, 277)
         Me.WanStatus42.Name = "WanStatus42"
         Me.WanStatus42.Size = New System.Drawing.Size(41, 21)
@@ -308,7 +308,7 @@ Partial Public Class Evolution2
         Me.WanStatus44.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus44.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus44.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus44.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus44.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus44.Location = New System.Drawing.Point(192, 37)
         Me.WanStatus44.Name = "WanStatus44"
         Me.WanStatus44.Size = New System.Drawing.Size(41, 21)
@@ -336,7 +336,7 @@ Partial Public Class Evolution2
         Me.WanStatus43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus43.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus43.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus43.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus43.Location = New System.Drawing.Point(192, 17)
         Me.WanStatus43.Name = "WanStatus43"
         Me.WanStatus43.Size = New System.Drawing.Size(41, 21)
@@ -354,7 +354,7 @@ Partial Public Class Evolution2
         Me.CbwStatus43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus43.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus43.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus43.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus43.Location = New System.Drawing.Point(232, 17)
         Me.CbwStatus43.Name = "CbwStatus43"
         Me.CbwStatus43.Size = New System.Drawing.Size(41, 21)
@@ -382,7 +382,7 @@ Partial Public Class Evolution2
         Me.CbwStatus44.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus44.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus44.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus44.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus44.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus44.Location = New System.Drawing.Point(232, 37)
         Me.CbwStatus44.Name = "CbwStatus44"
         Me.CbwStatus44.Size = New System.Drawing.Size(41, 21)
@@ -518,7 +518,7 @@ Partial Public Class Evolution2
         Me.CbwStatus1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus1.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus1.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus1.Location = New System.Drawing.Point(80, 17)
         Me.CbwStatus1.Name = "CbwStatus1"
         Me.CbwStatus1.Size = New System.Drawing.Size(41, 21)
@@ -690,7 +690,7 @@ Partial Public Class Evolution2
         Me.CbwStatus2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus2.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus2.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus2.Location = New System.Drawing.Point(80, 37)
         Me.CbwStatus2.Name = "CbwStatus2"
         Me.CbwStatus2.Size = New System.Drawing.Size(41, 21)
@@ -718,7 +718,7 @@ Partial Public Class Evolution2
         Me.WanStatus1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus1.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus1.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus1.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus1.Location = New System.Drawing.Point(40, 17)
         Me.WanStatus1.Name = "WanStatus1"
         Me.WanStatus1.Size = New System.Drawing.Size(41, 21)
@@ -736,7 +736,7 @@ Partial Public Class Evolution2
         Me.WanStatus2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus2.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus2.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus2.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus2.Location = New System.Drawing.Point(40, 37)
         Me.WanStatus2.Name = "WanStatus2"
         Me.WanStatus2.Size = New System.Drawing.Size(41, 21)
@@ -754,7 +754,7 @@ Partial Public Class Evolution2
         Me.CbwStatus3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus3.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus3.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus3.Location = New System.Drawing.Point(80, 57)
         Me.CbwStatus3.Name = "CbwStatus3"
         Me.CbwStatus3.Size = New System.Drawing.Size(41, 21)
@@ -772,7 +772,7 @@ Partial Public Class Evolution2
         Me.CbwStatus4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus4.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus4.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus4.Location = New System.Drawing.Point(80, 77)
         Me.CbwStatus4.Name = "CbwStatus4"
         Me.CbwStatus4.Size = New System.Drawing.Size(41, 21)
@@ -790,7 +790,7 @@ Partial Public Class Evolution2
         Me.WanStatus3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus3.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus3.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus3.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus3.Location = New System.Drawing.Point(40, 57)
         Me.WanStatus3.Name = "WanStatus3"
         Me.WanStatus3.Size = New System.Drawing.Size(41, 21)
@@ -808,7 +808,7 @@ Partial Public Class Evolution2
         Me.WanStatus4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus4.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus4.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.WanStatus4.FormatToType = valrevexLabel.FormatType.None
         Me.WanStatus4.Location = New System.Drawing.Point(40, 77)
         Me.WanStatus4.Name = "WanStatus4"
         Me.WanStatus4.Size = New System.Drawing.Size(41, 21)
@@ -826,7 +826,7 @@ Partial Public Class Evolution2
         Me.CbwStatus5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus5.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus5.FormatToType = valrevexLabel.FormatType.GeneralNumberType
+        Me.CbwStatus5.FormatToType = valrevexLabel.FormatType.None
         Me.CbwStatus5.Location = New System.Drawing.Point(80, 97)
         Me.CbwStatus5.Name = "CbwStatus5"
         Me.CbwStatus5.Size = New System.Drawing.Size(41, 21)

@@ -15,7 +15,7 @@ Partial Public Class Evolution2
         Me.CbwStatus6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus6.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus6.Location = New System.Drawing.Point(80, 117)
         Me.CbwStatus6.Name = "CbwStatus6"
         Me.CbwStatus6.Size = New System.Drawing.Size(41, 21)
@@ -33,7 +33,7 @@ Partial Public Class Evolution2
         Me.WanStatus5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus5.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus5.Location = New System.Drawing.Point(40, 97)
         Me.WanStatus5.Name = "WanStatus5"
         Me.WanStatus5.Size = New System.Drawing.Size(41, 21)
@@ -51,7 +51,7 @@ Partial Public Class Evolution2
         Me.WanStatus6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus6.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus6.Location = New System.Drawing.Point(40, 117)
         Me.WanStatus6.Name = "WanStatus6"
         Me.WanStatus6.Size = New System.Drawing.Size(41, 21)
@@ -69,7 +69,7 @@ Partial Public Class Evolution2
         Me.CbwStatus7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus7.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus7.Location = New System.Drawing.Point(80, 137)
         Me.CbwStatus7.Name = "CbwStatus7"
         Me.CbwStatus7.Size = New System.Drawing.Size(41, 21)
@@ -87,7 +87,7 @@ Partial Public Class Evolution2
         Me.CbwStatus8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus8.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus8.Location = New System.Drawing.Point(80, 157)
         Me.CbwStatus8.Name = "CbwStatus8"
         Me.CbwStatus8.Size = New System.Drawing.Size(41, 21)
@@ -105,7 +105,7 @@ Partial Public Class Evolution2
         Me.WanStatus7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus7.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus7.Location = New System.Drawing.Point(40, 137)
         Me.WanStatus7.Name = "WanStatus7"
         Me.WanStatus7.Size = New System.Drawing.Size(41, 21)
@@ -123,7 +123,7 @@ Partial Public Class Evolution2
         Me.WanStatus8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus8.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus8.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus8.Location = New System.Drawing.Point(40, 157)
         Me.WanStatus8.Name = "WanStatus8"
         Me.WanStatus8.Size = New System.Drawing.Size(41, 21)
@@ -141,7 +141,7 @@ Partial Public Class Evolution2
         Me.CbwStatus9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus9.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus9.Location = New System.Drawing.Point(80, 177)
         Me.CbwStatus9.Name = "CbwStatus9"
         Me.CbwStatus9.Size = New System.Drawing.Size(41, 21)
@@ -159,7 +159,7 @@ Partial Public Class Evolution2
         Me.CbwStatus10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus10.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus10.Location = New System.Drawing.Point(80, 197)
         Me.CbwStatus10.Name = "CbwStatus10"
         Me.CbwStatus10.Size = New System.Drawing.Size(41, 21)
@@ -177,7 +177,7 @@ Partial Public Class Evolution2
         Me.WanStatus9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus9.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus9.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus9.Location = New System.Drawing.Point(40, 177)
         Me.WanStatus9.Name = "WanStatus9"
         Me.WanStatus9.Size = New System.Drawing.Size(41, 21)
@@ -195,7 +195,7 @@ Partial Public Class Evolution2
         Me.WanStatus10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus10.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus10.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus10.Location = New System.Drawing.Point(40, 197)
         Me.WanStatus10.Name = "WanStatus10"
         Me.WanStatus10.Size = New System.Drawing.Size(41, 21)
@@ -213,7 +213,7 @@ Partial Public Class Evolution2
         Me.CbwStatus11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus11.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus11.Location = New System.Drawing.Point(80, 217)
         Me.CbwStatus11.Name = "CbwStatus11"
         Me.CbwStatus11.Size = New System.Drawing.Size(41, 21)
@@ -231,7 +231,7 @@ Partial Public Class Evolution2
         Me.CbwStatus12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus12.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus12.Location = New System.Drawing.Point(80, 237)
         Me.CbwStatus12.Name = "CbwStatus12"
         Me.CbwStatus12.Size = New System.Drawing.Size(41, 21)
@@ -249,7 +249,7 @@ Partial Public Class Evolution2
         Me.WanStatus11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus11.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus11.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus11.Location = New System.Drawing.Point(40, 217)
         Me.WanStatus11.Name = "WanStatus11"
         Me.WanStatus11.Size = New System.Drawing.Size(41, 21)
@@ -267,7 +267,7 @@ Partial Public Class Evolution2
         Me.WanStatus12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus12.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus12.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus12.Location = New System.Drawing.Point(40, 237)
         Me.WanStatus12.Name = "WanStatus12"
         Me.WanStatus12.Size = New System.Drawing.Size(41, 21)
@@ -285,7 +285,7 @@ Partial Public Class Evolution2
         Me.CbwStatus13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus13.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus13.Location = New System.Drawing.Point(80, 257)
         Me.CbwStatus13.Name = "CbwStatus13"
         Me.CbwStatus13.Size = New System.Drawing.Size(41, 21)
@@ -303,7 +303,7 @@ Partial Public Class Evolution2
         Me.CbwStatus14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus14.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus14.Location = New System.Drawing.Point(80, 277)
         Me.CbwStatus14.Name = "CbwStatus14"
         Me.CbwStatus14.Size = New System.Drawing.Size(41, 21)
@@ -321,7 +321,7 @@ Partial Public Class Evolution2
         Me.WanStatus13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus13.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus13.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus13.Location = New System.Drawing.Point(40, 257)
         Me.WanStatus13.Name = "WanStatus13"
         Me.WanStatus13.Size = New System.Drawing.Size(41, 21)
@@ -339,7 +339,7 @@ Partial Public Class Evolution2
         Me.WanStatus14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus14.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus14.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus14.Location = New System.Drawing.Point(40, 277)
         Me.WanStatus14.Name = "WanStatus14"
         Me.WanStatus14.Size = New System.Drawing.Size(41, 21)
@@ -367,7 +367,7 @@ Partial Public Class Evolution2
         Me.CbwStatus15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus15.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus15.Location = New System.Drawing.Point(233, 17)
         Me.CbwStatus15.Name = "CbwStatus15"
         Me.CbwStatus15.Size = New System.Drawing.Size(41, 21)
@@ -539,7 +539,7 @@ Partial Public Class Evolution2
         Me.CbwStatus16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus16.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus16.Location = New System.Drawing.Point(233, 37)
         Me.CbwStatus16.Name = "CbwStatus16"
         Me.CbwStatus16.Size = New System.Drawing.Size(41, 21)
@@ -567,7 +567,7 @@ Partial Public Class Evolution2
         Me.WanStatus15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus15.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus15.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus15.Location = New System.Drawing.Point(193, 17)
         Me.WanStatus15.Name = "WanStatus15"
         Me.WanStatus15.Size = New System.Drawing.Size(41, 21)
@@ -585,7 +585,7 @@ Partial Public Class Evolution2
         Me.WanStatus16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus16.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus16.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus16.Location = New System.Drawing.Point(193, 37)
         Me.WanStatus16.Name = "WanStatus16"
         Me.WanStatus16.Size = New System.Drawing.Size(41, 21)
@@ -613,7 +613,7 @@ Partial Public Class Evolution2
         Me.CbwStatus17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus17.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus17.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus17.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus17.Location = New System.Drawing.Point(233, 57)
         Me.CbwStatus17.Name = "CbwStatus17"
         Me.CbwStatus17.Size = New System.Drawing.Size(41, 21)
@@ -631,7 +631,7 @@ Partial Public Class Evolution2
         Me.CbwStatus18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus18.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus18.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus18.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus18.Location = New System.Drawing.Point(233, 77)
         Me.CbwStatus18.Name = "CbwStatus18"
         Me.CbwStatus18.Size = New System.Drawing.Size(41, 21)
@@ -649,7 +649,7 @@ Partial Public Class Evolution2
         Me.WanStatus17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus17.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus17.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus17.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus17.Location = New System.Drawing.Point(193, 57)
         Me.WanStatus17.Name = "WanStatus17"
         Me.WanStatus17.Size = New System.Drawing.Size(41, 21)
@@ -667,7 +667,7 @@ Partial Public Class Evolution2
         Me.WanStatus18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus18.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus18.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus18.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus18.Location = New System.Drawing.Point(193, 77)
         Me.WanStatus18.Name = "WanStatus18"
         Me.WanStatus18.Size = New System.Drawing.Size(41, 21)
@@ -685,7 +685,7 @@ Partial Public Class Evolution2
         Me.CbwStatus19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus19.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus19.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus19.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus19.Location = New System.Drawing.Point(233, 97)
         Me.CbwStatus19.Name = "CbwStatus19"
         Me.CbwStatus19.Size = New System.Drawing.Size(41, 21)
@@ -703,7 +703,7 @@ Partial Public Class Evolution2
         Me.CbwStatus20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus20.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus20.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus20.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus20.Location = New System.Drawing.Point(233, 117)
         Me.CbwStatus20.Name = "CbwStatus20"
         Me.CbwStatus20.Size = New System.Drawing.Size(41, 21)
@@ -721,7 +721,7 @@ Partial Public Class Evolution2
         Me.WanStatus19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus19.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus19.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus19.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus19.Location = New System.Drawing.Point(193, 97)
         Me.WanStatus19.Name = "WanStatus19"
         Me.WanStatus19.Size = New System.Drawing.Size(41, 21)
@@ -739,7 +739,7 @@ Partial Public Class Evolution2
         Me.WanStatus20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus20.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus20.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus20.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus20.Location = New System.Drawing.Point(193, 117)
         Me.WanStatus20.Name = "WanStatus20"
         Me.WanStatus20.Size = New System.Drawing.Size(41, 21)
@@ -757,7 +757,7 @@ Partial Public Class Evolution2
         Me.CbwStatus21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus21.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus21.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus21.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus21.Location = New System.Drawing.Point(233, 137)
         Me.CbwStatus21.Name = "CbwStatus21"
         Me.CbwStatus21.Size = New System.Drawing.Size(41, 21)
@@ -775,7 +775,7 @@ Partial Public Class Evolution2
         Me.CbwStatus22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus22.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus22.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus22.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus22.Location = New System.Drawing.Point(233, 157)
         Me.CbwStatus22.Name = "CbwStatus22"
         Me.CbwStatus22.Size = New System.Drawing.Size(41, 21)
@@ -793,7 +793,7 @@ Partial Public Class Evolution2
         Me.WanStatus21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus21.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus21.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus21.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus21.Location = New System.Drawing.Point(193, 137)
         Me.WanStatus21.Name = "WanStatus21"
         Me.WanStatus21.Size = New System.Drawing.Size(41, 21)
@@ -811,7 +811,7 @@ Partial Public Class Evolution2
         Me.WanStatus22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.WanStatus22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WanStatus22.ForeColor = System.Drawing.Color.Black
-        Me.WanStatus22.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.WanStatus22.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.WanStatus22.Location = New System.Drawing.Point(193, 157)
         Me.WanStatus22.Name = "WanStatus22"
         Me.WanStatus22.Size = New System.Drawing.Size(41, 21)
@@ -829,7 +829,7 @@ Partial Public Class Evolution2
         Me.CbwStatus23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CbwStatus23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatus23.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatus23.FormatToType = ValrevexControls.valrevexLabel.FormatType.AUTO
+        Me.CbwStatus23.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.CbwStatus23.Location = New System.Drawing.Point(233, 177)
         Me.CbwStatus23.Name = "CbwStatus23"
         Me.CbwStatus23.Size = New System.Drawing.Size(41, 21)

@@ -42,7 +42,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR27.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR27.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR27.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR27.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR27.ItemHeight = 13
         Me.VtCbwTestSetupR27.Location = New System.Drawing.Point(232, 257)
         Me.VtCbwTestSetupR27.MaxDropDownItems = 15
@@ -75,7 +75,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR27.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR27.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR27.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR27.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR27.ItemHeight = 13
         Me.VtWanTestSetupR27.Location = New System.Drawing.Point(192, 257)
         Me.VtWanTestSetupR27.MaxDropDownItems = 15
@@ -108,7 +108,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR13.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR13.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR13.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR13.ItemHeight = 13
         Me.VtCbwTestSetupR13.Location = New System.Drawing.Point(80, 257)
         Me.VtCbwTestSetupR13.MaxDropDownItems = 15
@@ -141,7 +141,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR13.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR13.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR13.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR13.ItemHeight = 13
         Me.VtWanTestSetupR13.Location = New System.Drawing.Point(40, 257)
         Me.VtWanTestSetupR13.MaxDropDownItems = 15
@@ -173,7 +173,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR25.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR25.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR25.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR25.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR25.ItemHeight = 13
         Me.VtCbwTestSetupR25.Location = New System.Drawing.Point(232, 217)
         Me.VtCbwTestSetupR25.MaxDropDownItems = 15
@@ -205,7 +205,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR25.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR25.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR25.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR25.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR25.ItemHeight = 13
         Me.VtWanTestSetupR25.Location = New System.Drawing.Point(192, 217)
         Me.VtWanTestSetupR25.MaxDropDownItems = 15
@@ -237,7 +237,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR11.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR11.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR11.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR11.ItemHeight = 13
         Me.VtCbwTestSetupR11.Location = New System.Drawing.Point(80, 217)
         Me.VtCbwTestSetupR11.MaxDropDownItems = 15
@@ -269,7 +269,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR11.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR11.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR11.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR11.ItemHeight = 13
         Me.VtWanTestSetupR11.Location = New System.Drawing.Point(40, 217)
         Me.VtWanTestSetupR11.MaxDropDownItems = 15
@@ -302,7 +302,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR19.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR19.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR19.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR19.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR19.ItemHeight = 13
         Me.VtCbwTestSetupR19.Location = New System.Drawing.Point(232, 97)
         Me.VtCbwTestSetupR19.MaxDropDownItems = 15
@@ -335,7 +335,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR19.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR19.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR19.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR19.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR19.ItemHeight = 13
         Me.VtWanTestSetupR19.Location = New System.Drawing.Point(192, 97)
         Me.VtWanTestSetupR19.MaxDropDownItems = 15
@@ -368,7 +368,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR5.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR5.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR5.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR5.ItemHeight = 13
         Me.VtCbwTestSetupR5.Location = New System.Drawing.Point(80, 97)
         Me.VtCbwTestSetupR5.MaxDropDownItems = 15
@@ -401,7 +401,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR5.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR5.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR5.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR5.ItemHeight = 13
         Me.VtWanTestSetupR5.Location = New System.Drawing.Point(40, 97)
         Me.VtWanTestSetupR5.MaxDropDownItems = 15
@@ -434,7 +434,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR24.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR24.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR24.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR24.ItemHeight = 13
         Me.VtCbwTestSetupR24.Location = New System.Drawing.Point(232, 197)
         Me.VtCbwTestSetupR24.MaxDropDownItems = 15
@@ -467,7 +467,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR24.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR24.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR24.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR24.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR24.ItemHeight = 13
         Me.VtWanTestSetupR24.Location = New System.Drawing.Point(192, 197)
         Me.VtWanTestSetupR24.MaxDropDownItems = 15
@@ -500,7 +500,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR10.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR10.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR10.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR10.ItemHeight = 13
         Me.VtCbwTestSetupR10.Location = New System.Drawing.Point(80, 197)
         Me.VtCbwTestSetupR10.MaxDropDownItems = 15
@@ -533,7 +533,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR10.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR10.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR10.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR10.ItemHeight = 13
         Me.VtWanTestSetupR10.Location = New System.Drawing.Point(40, 197)
         Me.VtWanTestSetupR10.MaxDropDownItems = 15
@@ -566,7 +566,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR23.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR23.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR23.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR23.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR23.ItemHeight = 13
         Me.VtCbwTestSetupR23.Location = New System.Drawing.Point(232, 177)
         Me.VtCbwTestSetupR23.MaxDropDownItems = 15
@@ -599,7 +599,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR23.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR23.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR23.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR23.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR23.ItemHeight = 13
         Me.VtWanTestSetupR23.Location = New System.Drawing.Point(192, 177)
         Me.VtWanTestSetupR23.MaxDropDownItems = 15
@@ -632,7 +632,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR9.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR9.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR9.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR9.ItemHeight = 13
         Me.VtCbwTestSetupR9.Location = New System.Drawing.Point(80, 177)
         Me.VtCbwTestSetupR9.MaxDropDownItems = 15
@@ -665,7 +665,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR9.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR9.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR9.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR9.ItemHeight = 13
         Me.VtWanTestSetupR9.Location = New System.Drawing.Point(40, 177)
         Me.VtWanTestSetupR9.MaxDropDownItems = 15
@@ -698,7 +698,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR18.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR18.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR18.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR18.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR18.ItemHeight = 13
         Me.VtCbwTestSetupR18.Location = New System.Drawing.Point(232, 77)
         Me.VtCbwTestSetupR18.MaxDropDownItems = 15
@@ -731,7 +731,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR18.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR18.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR18.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR18.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR18.ItemHeight = 13
         Me.VtWanTestSetupR18.Location = New System.Drawing.Point(192, 77)
         Me.VtWanTestSetupR18.MaxDropDownItems = 15
@@ -753,7 +753,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR1.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR1.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR1.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR1.ItemHeight = 13
         Me.VtWanTestSetupR1.Location = New System.Drawing.Point(40, 17)
         Me.VtWanTestSetupR1.MaxDropDownItems = 15
@@ -775,7 +775,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR4.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR4.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR4.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR4.ItemHeight = 13
         Me.VtCbwTestSetupR4.Location = New System.Drawing.Point(80, 77)
         Me.VtCbwTestSetupR4.MaxDropDownItems = 15
@@ -797,7 +797,7 @@ Partial Public Class Evolution2
         Me.VtCbwTestSetupR1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtCbwTestSetupR1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtCbwTestSetupR1.ForeColor = System.Drawing.Color.Black
-        Me.VtCbwTestSetupR1.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtCbwTestSetupR1.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtCbwTestSetupR1.ItemHeight = 13
         Me.VtCbwTestSetupR1.Location = New System.Drawing.Point(80, 17)
         Me.VtCbwTestSetupR1.MaxDropDownItems = 15
@@ -819,7 +819,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR4.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR4.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR4.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR4.ItemHeight = 13
         Me.VtWanTestSetupR4.Location = New System.Drawing.Point(40, 77)
         Me.VtWanTestSetupR4.MaxDropDownItems = 15
@@ -841,7 +841,7 @@ Partial Public Class Evolution2
         Me.VtWanTestSetupR15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.VtWanTestSetupR15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtWanTestSetupR15.ForeColor = System.Drawing.Color.Black
-        Me.VtWanTestSetupR15.FormatToType = Evolution.VALREVEX.Controls.valrevexComboBox.FormatType.NONE
+        Me.VtWanTestSetupR15.FormatToType = valrevexComboBox.FormatType.NONE
         Me.VtWanTestSetupR15.ItemHeight = 13
         Me.VtWanTestSetupR15.Location = New System.Drawing.Point(192, 17)
         Me.VtWanTestSetupR15.MaxDropDownItems = 15

@@ -185,7 +185,7 @@ Partial Public Class Evolution2
 
 #Region " CBW Enabled/Disabled Controls "
 
-    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WanSignalStatus.TextChanged
         Try
             ' Any error here is swallowed and not reported.
             Me.UpdateOpticLevelReceivedBackColor()
@@ -198,7 +198,7 @@ Partial Public Class Evolution2
     ''' right), and other values change nothing. An unchecked box disables the text of that
     ''' port's status, ring, node and port fields.
     ''' </summary>
-    Private Sub CbwEnable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CbwEnable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableL.CheckedChanged, EnableR.CheckedChanged
         Try
             Dim senderCheckbox As valrevexCheckBox = CType(sender, valrevexCheckBox)
             Dim isDisabled As Boolean = Not CType(sender, CheckBox).Checked
@@ -270,7 +270,7 @@ Partial Public Class Evolution2
 #End Region
 
 #Region " Display VT#n"
-    Private Sub lblVtStatus_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtStatus_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVt1.MouseEnter, lblVt2.MouseEnter, lblVt3.MouseEnter, lblVt5.MouseEnter, lblVt6.MouseEnter, lblVt7.MouseEnter, lblVt9.MouseEnter, lblVt11.MouseEnter, lblVt12.MouseEnter, lblVtStatus1.MouseEnter, lblVtStatus2.MouseEnter, lblVtStatus3.MouseEnter, lblVtStatus4.MouseEnter, lblVtStatus5.MouseEnter, lblVtStatus6.MouseEnter, lblVtStatus7.MouseEnter, lblVtStatus8.MouseEnter, lblVtStatus9.MouseEnter, lblVtStatus10.MouseEnter, lblVtStatus11.MouseEnter, lblVtStatus12.MouseEnter, lblVtStatus13.MouseEnter, lblVtStatus14.MouseEnter, lblVtStatus15.MouseEnter, lblVtStatus16.MouseEnter, lblVtStatus17.MouseEnter, lblVtStatus18.MouseEnter, lblVtStatus19.MouseEnter, lblVtStatus20.MouseEnter, lblVtStatus21.MouseEnter, lblVtStatus22.MouseEnter, lblVtStatus23.MouseEnter, lblVtStatus24.MouseEnter, lblVtStatus25.MouseEnter, lblVtStatus26.MouseEnter, lblVtStatus27.MouseEnter, lblVtStatus28.MouseEnter
         Try
             Dim label As Label = CType(sender, Label)
             ' Tag must hold an integer VT number. Tags below 29 belong to CBW-L and the rest
@@ -285,7 +285,7 @@ Partial Public Class Evolution2
         End Try
     End Sub
 
-    Private Sub lblVtStatus_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtStatus_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVt1.MouseLeave, lblVt2.MouseLeave, lblVt3.MouseLeave, lblVt5.MouseLeave, lblVt6.MouseLeave, lblVt7.MouseLeave, lblVt9.MouseLeave, lblVt11.MouseLeave, lblVt12.MouseLeave, lblVtStatus1.MouseLeave, lblVtStatus2.MouseLeave, lblVtStatus3.MouseLeave, lblVtStatus4.MouseLeave, lblVtStatus5.MouseLeave, lblVtStatus6.MouseLeave, lblVtStatus7.MouseLeave, lblVtStatus8.MouseLeave, lblVtStatus9.MouseLeave, lblVtStatus10.MouseLeave, lblVtStatus11.MouseLeave, lblVtStatus12.MouseLeave, lblVtStatus13.MouseLeave, lblVtStatus14.MouseLeave, lblVtStatus15.MouseLeave, lblVtStatus16.MouseLeave, lblVtStatus17.MouseLeave, lblVtStatus18.MouseLeave, lblVtStatus19.MouseLeave, lblVtStatus20.MouseLeave, lblVtStatus21.MouseLeave, lblVtStatus22.MouseLeave, lblVtStatus23.MouseLeave, lblVtStatus24.MouseLeave, lblVtStatus25.MouseLeave, lblVtStatus26.MouseLeave, lblVtStatus27.MouseLeave, lblVtStatus28.MouseLeave
         Try
             Me.lblHelp.Text = ""
         Catch ex As Exception
@@ -302,7 +302,7 @@ Partial Public Class Evolution2
 
 #Region " Controls "
 
-    Private Sub EthernetEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EthernetEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EthernetEnable.CheckedChanged
         Try
             Dim isChecked As Boolean = Me.EthernetEnable.Checked
 
@@ -321,7 +321,7 @@ Partial Public Class Evolution2
 
 #Region " Pseudo STP Controls "
 
-    Private Sub PseudoSTP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PseudoSTP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PseudoSTP.TextChanged
         Try
             Dim pseudoStpValue As Integer = PseudoSTP.ValueTag(Me.PseudoSTP.Text)
             ' ValueTag maps the selected text to its value. Values below 2 grey out the six
@@ -518,7 +518,7 @@ Partial Public Class Evolution2
 
 #Region " Public Methods "
 
-    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package1Version.TextChanged
         Try
             If Me.Unit Is Nothing Then Return
             ' Empty text is ignored, so the status flag keeps its last value.
@@ -534,7 +534,7 @@ Partial Public Class Evolution2
         End Try
     End Sub
 
-    Private Sub Package2Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package2Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package2Version.TextChanged
         Try
             If Me.Unit Is Nothing Then Return
             If Me.Package2Version Is Nothing OrElse Me.Package2Version.Text = "" Then Return
@@ -546,7 +546,7 @@ Partial Public Class Evolution2
         End Try
     End Sub
 
-    Private Sub Package1Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             If Me.Unit Is Nothing Then Return
             If Me.Package1Status Is Nothing OrElse Me.Package1Status.Text = "" Then Return
@@ -590,7 +590,7 @@ Partial Public Class Evolution2
         End Try
     End Sub
 
-    Private Sub Package2Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             If Me.Unit Is Nothing Then Return
             If Me.Package2Status Is Nothing OrElse Me.Package2Status.Text = "" Then Return

@@ -93,7 +93,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WanSignalStatus.TextChanged
         Try
             Me.UpdateOpticLevelReceivedBackColor()
         Catch
@@ -104,7 +104,7 @@ Partial Public Class Evolution
 #Region "STP"
 
 
-    Private Sub PseudoStpEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PseudoStpEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PseudoStpEnable.CheckedChanged
         Try
             'Pseudo STP Enable 
 
@@ -120,7 +120,7 @@ Partial Public Class Evolution
 
 #Region "WisVT Tests"
 
-    Private Sub CbwEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CbwEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableL.CheckedChanged, EnableR.CheckedChanged
         Try
             ' A sender that is not a valrevexCheckBox throws here and is reported through
             ' TransferError. Indexes other than 0 and 1 change nothing.
@@ -145,7 +145,7 @@ Partial Public Class Evolution
     End Sub
 
 
-    Private Sub TaggedEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TaggedEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaggedEnable.CheckedChanged
         Try
             'Tagged Enable 
             Me.VLanId.valrevexDisableText = Not CType(Me.TaggedEnable, valrevexCheckBox).Checked
@@ -204,7 +204,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub lblVtStatus_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtStatus_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVt1.MouseEnter, lblVt2.MouseEnter, lblVt3.MouseEnter, lblVt5.MouseEnter, lblVt6.MouseEnter, lblVt7.MouseEnter, lblVt9.MouseEnter, lblVt11.MouseEnter, lblVt12.MouseEnter, lblVt13.MouseEnter
         Try
             Dim Sen As Label = CType(sender, Label)
             Dim VtIndex As Integer = CType(Sen.Tag, Integer)
@@ -218,7 +218,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub lblVtStatus_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblVtStatus_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVt1.MouseLeave, lblVt2.MouseLeave, lblVt3.MouseLeave, lblVt5.MouseLeave, lblVt6.MouseLeave, lblVt7.MouseLeave, lblVt9.MouseLeave, lblVt11.MouseLeave, lblVt12.MouseLeave, lblVt13.MouseLeave
         Try
             ' Clears the help text set on mouse enter, so it never shows for a label no longer
             ' under the pointer.
@@ -228,7 +228,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub LanPortEnableLan_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LanPortEnableLan_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanPortEnableLan1.CheckedChanged, LanPortEnableLan2.CheckedChanged
         Try
             Dim Sen As valrevexCheckBox = CType(sender, valrevexCheckBox)
             ' This holds Not Checked, so True disables the status text when the box is cleared.
@@ -245,7 +245,7 @@ Partial Public Class Evolution
     End Sub
 
 #Region "Package versions"
-    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Package1Version_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Package1Version.TextChanged
         Try
             If Me.Unit Is Nothing Then Exit Sub
             ' An empty text is ignored, so the status keeps its last state. Only "-" disables it.
@@ -257,7 +257,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub Package2Version_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package2Version_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package2Version.TextChanged
         Try
             If Me.Unit Is Nothing Then Exit Sub
             If Me.Package2Version Is Nothing OrElse Me.Package2Version.Text = "" Then Exit Sub
@@ -267,7 +267,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             If Me.Unit Is Nothing Then Exit Sub
             ' Empty status text leaves both buttons as they were.
@@ -308,7 +308,7 @@ Partial Public Class Evolution
         End Try
     End Sub
 
-    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             If Me.Unit Is Nothing Then Exit Sub
             If Me.Package2Status Is Nothing OrElse Me.Package2Status.Text = "" Then Exit Sub

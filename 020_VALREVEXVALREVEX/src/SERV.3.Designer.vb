@@ -170,7 +170,7 @@ Partial Class SERV
         Me.OpticRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OpticRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRate.ForeColor = System.Drawing.Color.Black
-        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.OpticRate.FormatToType = valrevexComboBox.FormatType.None
         Me.OpticRate.ItemHeight = 13
         Me.OpticRate.Location = New System.Drawing.Point(136, 96)
         Me.OpticRate.MaxDropDownItems = 15
@@ -190,7 +190,7 @@ Partial Class SERV
         Me.SentinelMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SentinelMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelMode.ForeColor = System.Drawing.Color.Black
-        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.SentinelMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SentinelMode.ItemHeight = 13
         Me.SentinelMode.Location = New System.Drawing.Point(136, 120)
         Me.SentinelMode.MaxDropDownItems = 15
@@ -368,7 +368,7 @@ Partial Class SERV
         Me.TbosRateR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosRateR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosRateR.ForeColor = System.Drawing.Color.Black
-        Me.TbosRateR.FormatToType = valrevexLabel.FormatType.Int
+        Me.TbosRateR.FormatToType = valrevexLabel.FormatType.None
         Me.TbosRateR.Location = New System.Drawing.Point(296, 20)
         Me.TbosRateR.Name = "TbosRateR"
         Me.TbosRateR.Size = New System.Drawing.Size(88, 21)
@@ -385,7 +385,7 @@ Partial Class SERV
         Me.TbosStatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosStatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosStatusR.ForeColor = System.Drawing.Color.Black
-        Me.TbosStatusR.FormatToType = valrevexLabel.FormatType.Int
+        Me.TbosStatusR.FormatToType = valrevexLabel.FormatType.None
         Me.TbosStatusR.Location = New System.Drawing.Point(72, 20)
         Me.TbosStatusR.Name = "TbosStatusR"
         Me.TbosStatusR.Size = New System.Drawing.Size(88, 21)

@@ -1,6 +1,5 @@
 Imports ValrevexControls
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Stm16
   Inherits UnitBaseControl
 

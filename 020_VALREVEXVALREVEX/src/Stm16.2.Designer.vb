@@ -35,7 +35,7 @@ Partial Class Stm16
         Me.SsmCbwRcv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCbwRcv.ForeColor = System.Drawing.Color.Black
-        Me.SsmCbwRcv.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.SsmCbwRcv.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SsmCbwRcv.Location = New System.Drawing.Point(144, 138)
         Me.SsmCbwRcv.Name = "SsmCbwRcv"
         Me.SsmCbwRcv.Size = New System.Drawing.Size(168, 21)
@@ -99,7 +99,7 @@ Partial Class Stm16
         Me.TraceFormat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TraceFormat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
-        Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
         Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
         Me.TraceFormat.Name = "TraceFormat"
@@ -132,7 +132,7 @@ Partial Class Stm16
         Me.TraceXmt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
-        Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
         Me.TraceXmt.Name = "TraceXmt"
         Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
@@ -216,7 +216,7 @@ Partial Class Stm16
         Me.ValrevexLabel39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ValrevexLabel39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel39.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel39.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.ValrevexLabel39.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ValrevexLabel39.Location = New System.Drawing.Point(152, 91)
         Me.ValrevexLabel39.Name = "ValrevexLabel39"
         Me.ValrevexLabel39.Size = New System.Drawing.Size(160, 21)
@@ -246,7 +246,7 @@ Partial Class Stm16
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
@@ -264,7 +264,7 @@ Partial Class Stm16
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
@@ -306,7 +306,7 @@ Partial Class Stm16
         Me.SignalStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
-        Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
         Me.SignalStatus.Name = "SignalStatus"
         Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
@@ -359,7 +359,7 @@ Partial Class Stm16
         Me.ByPassAlarm.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ByPassAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ByPassAlarm.ForeColor = System.Drawing.Color.Black
-        Me.ByPassAlarm.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.ByPassAlarm.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ByPassAlarm.ItemHeight = 13
         Me.ByPassAlarm.Location = New System.Drawing.Point(136, 84)
         Me.ByPassAlarm.Name = "ByPassAlarm"
@@ -391,7 +391,7 @@ Partial Class Stm16
         Me.BackplaneMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.BackplaneMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BackplaneMode.ForeColor = System.Drawing.Color.Black
-        Me.BackplaneMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.BackplaneMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BackplaneMode.ItemHeight = 13
         Me.BackplaneMode.Location = New System.Drawing.Point(136, 62)
         Me.BackplaneMode.MaxDropDownItems = 13
@@ -424,7 +424,7 @@ Partial Class Stm16
         Me.RestoreTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RestoreTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
-        Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
         Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
         Me.RestoreTime.Name = "RestoreTime"
@@ -456,7 +456,7 @@ Partial Class Stm16
         Me.OperationMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OperationMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OperationMode.ForeColor = System.Drawing.Color.Black
-        Me.OperationMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.OperationMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OperationMode.ItemHeight = 13
         Me.OperationMode.Location = New System.Drawing.Point(136, 18)
         Me.OperationMode.Name = "OperationMode"
@@ -487,7 +487,7 @@ Partial Class Stm16
         Me.ActiveConfigR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
-        Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
         Me.ActiveConfigR.Name = "ActiveConfigR"
         Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
@@ -506,7 +506,7 @@ Partial Class Stm16
         Me.ActiveConfig.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ActiveConfig.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
-        Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
         Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
         Me.ActiveConfig.Name = "ActiveConfig"
@@ -569,7 +569,7 @@ Partial Class Stm16
         Me.ForceAis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ForceAis.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
-        Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
         Me.ForceAis.Location = New System.Drawing.Point(136, 40)
         Me.ForceAis.Name = "ForceAis"
@@ -589,7 +589,7 @@ Partial Class Stm16
         Me.LoopbackMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.LoopbackMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.Text
+        Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
         Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
         Me.LoopbackMode.Name = "LoopbackMode"
@@ -621,7 +621,7 @@ Partial Class Stm16
         Me.LoopbackModePoh.Cursor = System.Windows.Forms.Cursors.Arrow
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
-        Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
         Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
@@ -677,7 +677,7 @@ Partial Class Stm16
         Me.SfpDistance.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
-        Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SfpDistance.Location = New System.Drawing.Point(239, 127)
         Me.SfpDistance.Name = "SfpDistance"
         Me.SfpDistance.Size = New System.Drawing.Size(33, 21)
@@ -695,7 +695,7 @@ Partial Class Stm16
         Me.Wavelength.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
-        Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.Wavelength.Location = New System.Drawing.Point(167, 127)
         Me.Wavelength.Name = "Wavelength"
         Me.Wavelength.Size = New System.Drawing.Size(70, 21)
@@ -713,7 +713,7 @@ Partial Class Stm16
         Me.FiberMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FiberMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberMode.ForeColor = System.Drawing.Color.Black
-        Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FiberMode.Location = New System.Drawing.Point(109, 127)
         Me.FiberMode.Name = "FiberMode"
         Me.FiberMode.Size = New System.Drawing.Size(56, 21)
@@ -731,7 +731,7 @@ Partial Class Stm16
         Me.XmtLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
-        Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.XmtLevel.Location = New System.Drawing.Point(140, 104)
         Me.XmtLevel.Name = "XmtLevel"
         Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
@@ -783,7 +783,7 @@ Partial Class Stm16
         Me.FiberRate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
-        Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.FiberRate.Location = New System.Drawing.Point(47, 127)
         Me.FiberRate.Name = "FiberRate"
         Me.FiberRate.Size = New System.Drawing.Size(60, 21)
@@ -813,7 +813,7 @@ Partial Class Stm16
         Me.LaserCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
-        Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.Text
+        Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
     End Sub
 
 End Class

@@ -199,6 +199,7 @@ Partial Public Class Stm16
     Private m_AllowConfigTwo As Boolean = True
     Private m_BackupAllowed As Boolean = False
     Private m_ActiveConfigPasted As Boolean = False
+    Private m_Commit As valrevexCommit
 
     <CLSCompliant(False)> _
     Protected Overrides Property Unit() As IUnit

@@ -20,7 +20,7 @@ Partial Class Stm16
         Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Integer
+        Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
         Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
@@ -314,7 +314,7 @@ Partial Class Stm16
         Me.CbwStatusE.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwStatusE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusE.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatusE.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CbwStatusE.FormatToType = valrevexLabel.FormatType.Int
         Me.CbwStatusE.Location = New System.Drawing.Point(459, 21)
         Me.CbwStatusE.Name = "CbwStatusE"
         Me.CbwStatusE.Size = New System.Drawing.Size(94, 21)
@@ -332,7 +332,7 @@ Partial Class Stm16
         Me.CbwStatusD.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwStatusD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusD.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatusD.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CbwStatusD.FormatToType = valrevexLabel.FormatType.Int
         Me.CbwStatusD.Location = New System.Drawing.Point(364, 21)
         Me.CbwStatusD.Name = "CbwStatusD"
         Me.CbwStatusD.Size = New System.Drawing.Size(94, 21)
@@ -350,7 +350,7 @@ Partial Class Stm16
         Me.CbwStatusC.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwStatusC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusC.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatusC.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CbwStatusC.FormatToType = valrevexLabel.FormatType.Int
         Me.CbwStatusC.Location = New System.Drawing.Point(269, 21)
         Me.CbwStatusC.Name = "CbwStatusC"
         Me.CbwStatusC.Size = New System.Drawing.Size(94, 21)
@@ -368,7 +368,7 @@ Partial Class Stm16
         Me.CbwStatusB.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusB.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatusB.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CbwStatusB.FormatToType = valrevexLabel.FormatType.Int
         Me.CbwStatusB.Location = New System.Drawing.Point(174, 21)
         Me.CbwStatusB.Name = "CbwStatusB"
         Me.CbwStatusB.Size = New System.Drawing.Size(94, 21)
@@ -386,7 +386,7 @@ Partial Class Stm16
         Me.CbwStatusA.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CbwStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusA.ForeColor = System.Drawing.Color.Black
-        Me.CbwStatusA.FormatToType = valrevexLabel.FormatType.Integer
+        Me.CbwStatusA.FormatToType = valrevexLabel.FormatType.Int
         Me.CbwStatusA.Location = New System.Drawing.Point(79, 21)
         Me.CbwStatusA.Name = "CbwStatusA"
         Me.CbwStatusA.Size = New System.Drawing.Size(94, 21)
@@ -431,7 +431,7 @@ Partial Class Stm16
         Me.TifportRate2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TifportRate2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TifportRate2.ForeColor = System.Drawing.Color.Black
-        Me.TifportRate2.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.TifportRate2.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate2.ItemHeight = 13
         Me.TifportRate2.Location = New System.Drawing.Point(133, 177)
         Me.TifportRate2.Name = "TifportRate2"
@@ -452,7 +452,7 @@ Partial Class Stm16
         Me.TifportRate3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TifportRate3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TifportRate3.ForeColor = System.Drawing.Color.Black
-        Me.TifportRate3.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.TifportRate3.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate3.ItemHeight = 13
         Me.TifportRate3.Location = New System.Drawing.Point(133, 203)
         Me.TifportRate3.Name = "TifportRate3"
@@ -473,7 +473,7 @@ Partial Class Stm16
         Me.TifportRate1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TifportRate1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TifportRate1.ForeColor = System.Drawing.Color.Black
-        Me.TifportRate1.FormatToType = valrevexComboBox.FormatType.Integer
+        Me.TifportRate1.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate1.ItemHeight = 13
         Me.TifportRate1.Location = New System.Drawing.Point(133, 151)
         Me.TifportRate1.Name = "TifportRate1"
@@ -542,7 +542,7 @@ Partial Class Stm16
         'TuTifPortSlot
         '
         Me.TuTifPortSlot.BlockMode = False
-        Me.TuTifPortSlot.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuTifPortSlot.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuTifPortSlot.ColumnHeight = 0
         Me.TuTifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuTifPortSlot.ItemHeight = 15
@@ -562,7 +562,7 @@ Partial Class Stm16
         'TuTifPort
         '
         Me.TuTifPort.BlockMode = False
-        Me.TuTifPort.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuTifPort.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuTifPort.ColumnHeight = 0
         Me.TuTifPort.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuTifPort.ItemHeight = 15
@@ -582,7 +582,7 @@ Partial Class Stm16
         'TuType
         '
         Me.TuType.BlockMode = False
-        Me.TuType.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuType.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuType.ColumnHeight = 0
         Me.TuType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuType.ItemHeight = 15
@@ -602,7 +602,7 @@ Partial Class Stm16
         'TuTest
         '
         Me.TuTest.BlockMode = False
-        Me.TuTest.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuTest.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuTest.ColumnHeight = 0
         Me.TuTest.EnableCustomColors = True
         Me.TuTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -623,7 +623,7 @@ Partial Class Stm16
         'TuRdi
         '
         Me.TuRdi.BlockMode = False
-        Me.TuRdi.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuRdi.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuRdi.ColumnHeight = 0
         Me.TuRdi.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuRdi.ItemHeight = 15
@@ -643,7 +643,7 @@ Partial Class Stm16
         'TuOnline
         '
         Me.TuOnline.BlockMode = False
-        Me.TuOnline.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuOnline.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuOnline.ColumnHeight = 0
         Me.TuOnline.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuOnline.ItemHeight = 15
@@ -663,7 +663,7 @@ Partial Class Stm16
         'TuStatus
         '
         Me.TuStatus.BlockMode = False
-        Me.TuStatus.CbwMode = Global.VALREVEX.CbwModes.Cbw_A
+        Me.TuStatus.CbwMode = Global.VALREVEX.CbwModes.PortModule
         Me.TuStatus.ColumnHeight = 0
         Me.TuStatus.EnableCustomColors = True
         Me.TuStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

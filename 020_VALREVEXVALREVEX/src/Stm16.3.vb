@@ -85,14 +85,14 @@ Partial Public Class Stm16
         End Try
     End Sub
 
-    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TraceFormat.TextChanged
         Try
             UpdateTraceRcv()
         Catch
         End Try
     End Sub
 
-    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SignalStatus.TextChanged
         Try
             UpdateTraceRcv()
             UpdateOpticLevelReceivedBackColor()
@@ -120,7 +120,7 @@ Partial Public Class Stm16
         End Try
     End Sub
 
-    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SyncType.TextChanged
         Try
             UpdateSsmRcvLabels()
         Catch
@@ -191,7 +191,7 @@ Partial Public Class Stm16
     ''' Rebuilds the list on every drop-down so it matches the current sync type and the
     ''' TreatSsm0AsDus box.
     ''' </summary>
-    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmInternal.DropDown
         If Unit Is Nothing Then Exit Sub
         Try
             ' valrevexGrpIndex is 1-based here. It is shifted by one for DatapointByName, and 0 or
@@ -310,7 +310,7 @@ Partial Public Class Stm16
 
         End Try
     End Sub
-    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If StsSection.Text <> "" Then
                 Dim ss As Short = StsSection.ValueTag(StsSection.Text)
@@ -323,7 +323,7 @@ Partial Public Class Stm16
         End Try
     End Sub
 
-    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsLine.TextChanged
         Try
             If StsLine.Text <> "" Then
                 Dim sline As Short = StsLine.ValueTag(StsLine.Text)
@@ -342,7 +342,7 @@ Partial Public Class Stm16
     ''' is swallowed. The label's valrevexDpArrayIndex (0 to 15) picks which path's counters are
     ''' updated.
     ''' </summary>
-    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged, Sts4.TextChanged, Sts5.TextChanged, Sts6.TextChanged, Sts7.TextChanged, Sts8.TextChanged, Sts9.TextChanged, Sts10.TextChanged, Sts11.TextChanged, Sts12.TextChanged, Sts13.TextChanged, Sts14.TextChanged, Sts15.TextChanged, Sts16.TextChanged
         Try
             Dim enbl As Boolean
             Dim vcDisable As Boolean
@@ -583,14 +583,14 @@ Partial Public Class Stm16
             TransferError(ex, Me.Name & ".AllowConfigTwo_CheckedChanged")
         End Try
     End Sub
-    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox)
+    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox) Handles ActiveConfig.OnCbValuePasted
         Try
             m_ActiveConfigPasted = True
         Catch
         End Try
     End Sub
 
-    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Package1Status Is Nothing Then Exit Sub

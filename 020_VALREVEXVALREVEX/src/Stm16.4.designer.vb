@@ -114,7 +114,7 @@ Partial Class Stm16
         BerPt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerPt.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerPt.ForeColor = System.Drawing.Color.Black
-        BerPt.FormatToType = valrevexLabel.FormatType.Normal
+        BerPt.FormatToType = valrevexLabel.FormatType.None
         BerPt.Location = New System.Drawing.Point(177, 418)
         BerPt.Name = "BerPt"
         BerPt.Size = New System.Drawing.Size(70, 20)
@@ -133,7 +133,7 @@ Partial Class Stm16
         BypassThreshold.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         BypassThreshold.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BypassThreshold.ForeColor = System.Drawing.Color.Black
-        BypassThreshold.FormatToType = valrevexComboBox.FormatType.Normal
+        BypassThreshold.FormatToType = valrevexComboBox.FormatType.None
         BypassThreshold.ItemHeight = 13
         BypassThreshold.Location = New System.Drawing.Point(152, 471)
         BypassThreshold.Name = "BypassThreshold"
@@ -164,7 +164,7 @@ Partial Class Stm16
         StsBypass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         StsBypass.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         StsBypass.ForeColor = System.Drawing.Color.Black
-        StsBypass.FormatToType = valrevexLabel.FormatType.Normal
+        StsBypass.FormatToType = valrevexLabel.FormatType.None
         StsBypass.Location = New System.Drawing.Point(82, 418)
         StsBypass.Name = "StsBypass"
         StsBypass.Size = New System.Drawing.Size(96, 20)
@@ -182,7 +182,7 @@ Partial Class Stm16
         Sts12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts12.ForeColor = System.Drawing.Color.Black
-        Sts12.FormatToType = valrevexLabel.FormatType.Normal
+        Sts12.FormatToType = valrevexLabel.FormatType.None
         Sts12.Location = New System.Drawing.Point(82, 310)
         Sts12.Name = "Sts12"
         Sts12.Size = New System.Drawing.Size(96, 20)
@@ -201,7 +201,7 @@ Partial Class Stm16
         Sts11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts11.ForeColor = System.Drawing.Color.Black
-        Sts11.FormatToType = valrevexLabel.FormatType.Normal
+        Sts11.FormatToType = valrevexLabel.FormatType.None
         Sts11.Location = New System.Drawing.Point(82, 291)
         Sts11.Name = "Sts11"
         Sts11.Size = New System.Drawing.Size(96, 20)
@@ -220,7 +220,7 @@ Partial Class Stm16
         Sts10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts10.ForeColor = System.Drawing.Color.Black
-        Sts10.FormatToType = valrevexLabel.FormatType.Normal
+        Sts10.FormatToType = valrevexLabel.FormatType.None
         Sts10.Location = New System.Drawing.Point(82, 272)
         Sts10.Name = "Sts10"
         Sts10.Size = New System.Drawing.Size(96, 20)
@@ -239,7 +239,7 @@ Partial Class Stm16
         Sts9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts9.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts9.ForeColor = System.Drawing.Color.Black
-        Sts9.FormatToType = valrevexLabel.FormatType.Normal
+        Sts9.FormatToType = valrevexLabel.FormatType.None
         Sts9.Location = New System.Drawing.Point(82, 253)
         Sts9.Name = "Sts9"
         Sts9.Size = New System.Drawing.Size(96, 20)
@@ -258,7 +258,7 @@ Partial Class Stm16
         Sts8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts8.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts8.ForeColor = System.Drawing.Color.Black
-        Sts8.FormatToType = valrevexLabel.FormatType.Normal
+        Sts8.FormatToType = valrevexLabel.FormatType.None
         Sts8.Location = New System.Drawing.Point(82, 234)
         Sts8.Name = "Sts8"
         Sts8.Size = New System.Drawing.Size(96, 20)
@@ -277,7 +277,7 @@ Partial Class Stm16
         Sts7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts7.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts7.ForeColor = System.Drawing.Color.Black
-        Sts7.FormatToType = valrevexLabel.FormatType.Normal
+        Sts7.FormatToType = valrevexLabel.FormatType.None
         Sts7.Location = New System.Drawing.Point(82, 215)
         Sts7.Name = "Sts7"
         Sts7.Size = New System.Drawing.Size(96, 20)
@@ -296,7 +296,7 @@ Partial Class Stm16
         Sts6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts6.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts6.ForeColor = System.Drawing.Color.Black
-        Sts6.FormatToType = valrevexLabel.FormatType.Normal
+        Sts6.FormatToType = valrevexLabel.FormatType.None
         Sts6.Location = New System.Drawing.Point(82, 196)
         Sts6.Name = "Sts6"
         Sts6.Size = New System.Drawing.Size(96, 20)
@@ -315,7 +315,7 @@ Partial Class Stm16
         Sts5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts5.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts5.ForeColor = System.Drawing.Color.Black
-        Sts5.FormatToType = valrevexLabel.FormatType.Normal
+        Sts5.FormatToType = valrevexLabel.FormatType.None
         Sts5.Location = New System.Drawing.Point(82, 177)
         Sts5.Name = "Sts5"
         Sts5.Size = New System.Drawing.Size(96, 20)
@@ -334,7 +334,7 @@ Partial Class Stm16
         Sts4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts4.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts4.ForeColor = System.Drawing.Color.Black
-        Sts4.FormatToType = valrevexLabel.FormatType.Normal
+        Sts4.FormatToType = valrevexLabel.FormatType.None
         Sts4.Location = New System.Drawing.Point(82, 158)
         Sts4.Name = "Sts4"
         Sts4.Size = New System.Drawing.Size(96, 20)
@@ -353,7 +353,7 @@ Partial Class Stm16
         Sts3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts3.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts3.ForeColor = System.Drawing.Color.Black
-        Sts3.FormatToType = valrevexLabel.FormatType.Normal
+        Sts3.FormatToType = valrevexLabel.FormatType.None
         Sts3.Location = New System.Drawing.Point(82, 139)
         Sts3.Name = "Sts3"
         Sts3.Size = New System.Drawing.Size(96, 20)
@@ -372,7 +372,7 @@ Partial Class Stm16
         Sts2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts2.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts2.ForeColor = System.Drawing.Color.Black
-        Sts2.FormatToType = valrevexLabel.FormatType.Normal
+        Sts2.FormatToType = valrevexLabel.FormatType.None
         Sts2.Location = New System.Drawing.Point(82, 120)
         Sts2.Name = "Sts2"
         Sts2.Size = New System.Drawing.Size(96, 20)
@@ -391,7 +391,7 @@ Partial Class Stm16
         Sts1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Sts1.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Sts1.ForeColor = System.Drawing.Color.Black
-        Sts1.FormatToType = valrevexLabel.FormatType.Normal
+        Sts1.FormatToType = valrevexLabel.FormatType.None
         Sts1.Location = New System.Drawing.Point(82, 101)
         Sts1.Name = "Sts1"
         Sts1.Size = New System.Drawing.Size(96, 20)
@@ -409,7 +409,7 @@ Partial Class Stm16
         StsLine.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         StsLine.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         StsLine.ForeColor = System.Drawing.Color.Black
-        StsLine.FormatToType = valrevexLabel.FormatType.Normal
+        StsLine.FormatToType = valrevexLabel.FormatType.None
         StsLine.Location = New System.Drawing.Point(82, 69)
         StsLine.Name = "StsLine"
         StsLine.Size = New System.Drawing.Size(96, 20)
@@ -427,7 +427,7 @@ Partial Class Stm16
         StsSection.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         StsSection.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         StsSection.ForeColor = System.Drawing.Color.Black
-        StsSection.FormatToType = valrevexLabel.FormatType.Normal
+        StsSection.FormatToType = valrevexLabel.FormatType.None
         StsSection.Location = New System.Drawing.Point(82, 50)
         StsSection.Name = "StsSection"
         StsSection.Size = New System.Drawing.Size(96, 20)
@@ -465,7 +465,7 @@ Partial Class Stm16
         CvLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvLfe.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvLfe.ForeColor = System.Drawing.Color.Black
-        CvLfe.FormatToType = valrevexLabel.FormatType.Normal
+        CvLfe.FormatToType = valrevexLabel.FormatType.None
         CvLfe.Location = New System.Drawing.Point(521, 69)
         CvLfe.Name = "CvLfe"
         CvLfe.Size = New System.Drawing.Size(76, 20)
@@ -483,7 +483,7 @@ Partial Class Stm16
         BerLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerLfe.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerLfe.ForeColor = System.Drawing.Color.Black
-        BerLfe.FormatToType = valrevexLabel.FormatType.Normal
+        BerLfe.FormatToType = valrevexLabel.FormatType.None
         BerLfe.Location = New System.Drawing.Point(452, 69)
         BerLfe.Name = "BerLfe"
         BerLfe.Size = New System.Drawing.Size(70, 20)
@@ -522,7 +522,7 @@ Partial Class Stm16
         B3BerThreshold.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         B3BerThreshold.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         B3BerThreshold.ForeColor = System.Drawing.Color.Black
-        B3BerThreshold.FormatToType = valrevexComboBox.FormatType.Normal
+        B3BerThreshold.FormatToType = valrevexComboBox.FormatType.None
         B3BerThreshold.ItemHeight = 13
         B3BerThreshold.Location = New System.Drawing.Point(452, 447)
         B3BerThreshold.Name = "B3BerThreshold"
@@ -541,7 +541,7 @@ Partial Class Stm16
         SesP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         SesP12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         SesP12.ForeColor = System.Drawing.Color.Black
-        SesP12.FormatToType = valrevexLabel.FormatType.Normal
+        SesP12.FormatToType = valrevexLabel.FormatType.None
         SesP12.Location = New System.Drawing.Point(380, 310)
         SesP12.Name = "SesP12"
         SesP12.Size = New System.Drawing.Size(60, 20)
@@ -560,7 +560,7 @@ Partial Class Stm16
         EsP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         EsP12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         EsP12.ForeColor = System.Drawing.Color.Black
-        EsP12.FormatToType = valrevexLabel.FormatType.Normal
+        EsP12.FormatToType = valrevexLabel.FormatType.None
         EsP12.Location = New System.Drawing.Point(321, 310)
         EsP12.Name = "EsP12"
         EsP12.Size = New System.Drawing.Size(60, 20)
@@ -579,7 +579,7 @@ Partial Class Stm16
         CvPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvPfe12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvPfe12.ForeColor = System.Drawing.Color.Black
-        CvPfe12.FormatToType = valrevexLabel.FormatType.Normal
+        CvPfe12.FormatToType = valrevexLabel.FormatType.None
         CvPfe12.Location = New System.Drawing.Point(521, 310)
         CvPfe12.Name = "CvPfe12"
         CvPfe12.Size = New System.Drawing.Size(76, 20)
@@ -598,7 +598,7 @@ Partial Class Stm16
         BerPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerPfe12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerPfe12.ForeColor = System.Drawing.Color.Black
-        BerPfe12.FormatToType = valrevexLabel.FormatType.Normal
+        BerPfe12.FormatToType = valrevexLabel.FormatType.None
         BerPfe12.Location = New System.Drawing.Point(452, 310)
         BerPfe12.Name = "BerPfe12"
         BerPfe12.Size = New System.Drawing.Size(70, 20)
@@ -617,7 +617,7 @@ Partial Class Stm16
         CvP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvP12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvP12.ForeColor = System.Drawing.Color.Black
-        CvP12.FormatToType = valrevexLabel.FormatType.Normal
+        CvP12.FormatToType = valrevexLabel.FormatType.None
         CvP12.Location = New System.Drawing.Point(246, 310)
         CvP12.Name = "CvP12"
         CvP12.Size = New System.Drawing.Size(76, 20)
@@ -636,7 +636,7 @@ Partial Class Stm16
         BerP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerP12.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerP12.ForeColor = System.Drawing.Color.Black
-        BerP12.FormatToType = valrevexLabel.FormatType.Normal
+        BerP12.FormatToType = valrevexLabel.FormatType.None
         BerP12.Location = New System.Drawing.Point(177, 310)
         BerP12.Name = "BerP12"
         BerP12.Size = New System.Drawing.Size(70, 20)
@@ -655,7 +655,7 @@ Partial Class Stm16
         SesP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         SesP11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         SesP11.ForeColor = System.Drawing.Color.Black
-        SesP11.FormatToType = valrevexLabel.FormatType.Normal
+        SesP11.FormatToType = valrevexLabel.FormatType.None
         SesP11.Location = New System.Drawing.Point(380, 291)
         SesP11.Name = "SesP11"
         SesP11.Size = New System.Drawing.Size(60, 20)
@@ -674,7 +674,7 @@ Partial Class Stm16
         EsP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         EsP11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         EsP11.ForeColor = System.Drawing.Color.Black
-        EsP11.FormatToType = valrevexLabel.FormatType.Normal
+        EsP11.FormatToType = valrevexLabel.FormatType.None
         EsP11.Location = New System.Drawing.Point(321, 291)
         EsP11.Name = "EsP11"
         EsP11.Size = New System.Drawing.Size(60, 20)
@@ -693,7 +693,7 @@ Partial Class Stm16
         CvPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvPfe11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvPfe11.ForeColor = System.Drawing.Color.Black
-        CvPfe11.FormatToType = valrevexLabel.FormatType.Normal
+        CvPfe11.FormatToType = valrevexLabel.FormatType.None
         CvPfe11.Location = New System.Drawing.Point(521, 291)
         CvPfe11.Name = "CvPfe11"
         CvPfe11.Size = New System.Drawing.Size(76, 20)
@@ -712,7 +712,7 @@ Partial Class Stm16
         BerPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerPfe11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerPfe11.ForeColor = System.Drawing.Color.Black
-        BerPfe11.FormatToType = valrevexLabel.FormatType.Normal
+        BerPfe11.FormatToType = valrevexLabel.FormatType.None
         BerPfe11.Location = New System.Drawing.Point(452, 291)
         BerPfe11.Name = "BerPfe11"
         BerPfe11.Size = New System.Drawing.Size(70, 20)
@@ -731,7 +731,7 @@ Partial Class Stm16
         CvP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvP11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvP11.ForeColor = System.Drawing.Color.Black
-        CvP11.FormatToType = valrevexLabel.FormatType.Normal
+        CvP11.FormatToType = valrevexLabel.FormatType.None
         CvP11.Location = New System.Drawing.Point(246, 291)
         CvP11.Name = "CvP11"
         CvP11.Size = New System.Drawing.Size(76, 20)
@@ -750,7 +750,7 @@ Partial Class Stm16
         BerP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerP11.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerP11.ForeColor = System.Drawing.Color.Black
-        BerP11.FormatToType = valrevexLabel.FormatType.Normal
+        BerP11.FormatToType = valrevexLabel.FormatType.None
         BerP11.Location = New System.Drawing.Point(177, 291)
         BerP11.Name = "BerP11"
         BerP11.Size = New System.Drawing.Size(70, 20)
@@ -769,7 +769,7 @@ Partial Class Stm16
         SesP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         SesP10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         SesP10.ForeColor = System.Drawing.Color.Black
-        SesP10.FormatToType = valrevexLabel.FormatType.Normal
+        SesP10.FormatToType = valrevexLabel.FormatType.None
         SesP10.Location = New System.Drawing.Point(380, 272)
         SesP10.Name = "SesP10"
         SesP10.Size = New System.Drawing.Size(60, 20)
@@ -788,7 +788,7 @@ Partial Class Stm16
         EsP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         EsP10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         EsP10.ForeColor = System.Drawing.Color.Black
-        EsP10.FormatToType = valrevexLabel.FormatType.Normal
+        EsP10.FormatToType = valrevexLabel.FormatType.None
         EsP10.Location = New System.Drawing.Point(321, 272)
         EsP10.Name = "EsP10"
         EsP10.Size = New System.Drawing.Size(60, 20)
@@ -807,7 +807,7 @@ Partial Class Stm16
         CvPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvPfe10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvPfe10.ForeColor = System.Drawing.Color.Black
-        CvPfe10.FormatToType = valrevexLabel.FormatType.Normal
+        CvPfe10.FormatToType = valrevexLabel.FormatType.None
         CvPfe10.Location = New System.Drawing.Point(521, 272)
         CvPfe10.Name = "CvPfe10"
         CvPfe10.Size = New System.Drawing.Size(76, 20)
@@ -826,7 +826,7 @@ Partial Class Stm16
         BerPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         BerPfe10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         BerPfe10.ForeColor = System.Drawing.Color.Black
-        BerPfe10.FormatToType = valrevexLabel.FormatType.Normal
+        BerPfe10.FormatToType = valrevexLabel.FormatType.None
         BerPfe10.Location = New System.Drawing.Point(452, 272)
         BerPfe10.Name = "BerPfe10"
         BerPfe10.Size = New System.Drawing.Size(70, 20)
@@ -845,7 +845,7 @@ Partial Class Stm16
         CvP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         CvP10.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         CvP10.ForeColor = System.Drawing.Color.Black
-        CvP10.FormatToType = valrevexLabel.FormatType.Normal
+        CvP10.FormatToType = valrevexLabel.FormatType.None
         CvP10.Location = New System.Drawing.Point(246, 272)
         CvP10.Name = "CvP10"
         CvP10.Size = New System.Drawing.Size(76, 20)

@@ -4,7 +4,6 @@ Imports VALREVEX.ValrevexControls
 Imports VALREVEX.ValrevexDefinitions
 Imports VALREVEX.ValrevexObjects
 Imports VALREVEX.CommonUtils
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Stm16
     Inherits UnitBaseControl
 
@@ -12,7 +11,7 @@ Partial Public Class Stm16
     ''' Shows either Reboot2 or BootPackage2 based on the package 2 status tag and the stored
     ''' package 1 version. The version alerts also call it directly, with no sender.
     ''' </summary>
-    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             Dim Tag As Integer
             Dim Disabled As Boolean
@@ -58,7 +57,7 @@ Partial Public Class Stm16
         End Try
     End Sub
 
-    Private Sub EnableSecureAccess_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EnableSecureAccess_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableSecureAccess.CheckedChanged
         Try
             If Unit Is Nothing Then Exit Sub
             ' Both attempt controls are editable only while secure access is checked.

@@ -7,7 +7,7 @@ Partial Class Stm16
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
         Me.BerPfe2.ForeColor = System.Drawing.Color.Black
-        Me.BerPfe2.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerPfe2.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe2.Location = New System.Drawing.Point(452, 120)
         Me.BerPfe2.Name = "BerPfe2"
         Me.BerPfe2.Size = New System.Drawing.Size(70, 20)
@@ -26,7 +26,7 @@ Partial Class Stm16
         Me.CvP2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP2.ForeColor = System.Drawing.Color.Black
-        Me.CvP2.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvP2.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP2.Location = New System.Drawing.Point(246, 120)
         Me.CvP2.Name = "CvP2"
         Me.CvP2.Size = New System.Drawing.Size(76, 20)
@@ -45,7 +45,7 @@ Partial Class Stm16
         Me.BerP2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP2.ForeColor = System.Drawing.Color.Black
-        Me.BerP2.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerP2.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP2.Location = New System.Drawing.Point(177, 120)
         Me.BerP2.Name = "BerP2"
         Me.BerP2.Size = New System.Drawing.Size(70, 20)
@@ -64,7 +64,7 @@ Partial Class Stm16
         Me.SesP1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SesP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP1.ForeColor = System.Drawing.Color.Black
-        Me.SesP1.FormatToType = valrevexLabel.FormatType.Intero
+        Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
         Me.SesP1.Location = New System.Drawing.Point(380, 101)
         Me.SesP1.Name = "SesP1"
         Me.SesP1.Size = New System.Drawing.Size(60, 20)
@@ -83,7 +83,7 @@ Partial Class Stm16
         Me.EsP1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EsP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP1.ForeColor = System.Drawing.Color.Black
-        Me.EsP1.FormatToType = valrevexLabel.FormatType.Intero
+        Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
         Me.EsP1.Location = New System.Drawing.Point(321, 101)
         Me.EsP1.Name = "EsP1"
         Me.EsP1.Size = New System.Drawing.Size(60, 20)
@@ -102,7 +102,7 @@ Partial Class Stm16
         Me.CvPfe1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe1.ForeColor = System.Drawing.Color.Black
-        Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
         Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
         Me.CvPfe1.Name = "CvPfe1"
         Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
@@ -121,7 +121,7 @@ Partial Class Stm16
         Me.BerPfe1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe1.ForeColor = System.Drawing.Color.Black
-        Me.BerPfe1.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
         Me.BerPfe1.Name = "BerPfe1"
         Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
@@ -140,7 +140,7 @@ Partial Class Stm16
         Me.CvP1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP1.ForeColor = System.Drawing.Color.Black
-        Me.CvP1.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP1.Location = New System.Drawing.Point(246, 101)
         Me.CvP1.Name = "CvP1"
         Me.CvP1.Size = New System.Drawing.Size(76, 20)
@@ -159,7 +159,7 @@ Partial Class Stm16
         Me.BerP1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP1.ForeColor = System.Drawing.Color.Black
-        Me.BerP1.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP1.Location = New System.Drawing.Point(177, 101)
         Me.BerP1.Name = "BerP1"
         Me.BerP1.Size = New System.Drawing.Size(70, 20)
@@ -178,7 +178,7 @@ Partial Class Stm16
         Me.BerL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerL.ForeColor = System.Drawing.Color.Black
-        Me.BerL.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerL.Location = New System.Drawing.Point(177, 69)
         Me.BerL.Name = "BerL"
         Me.BerL.Size = New System.Drawing.Size(70, 20)
@@ -216,7 +216,7 @@ Partial Class Stm16
         Me.EsL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EsL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsL.ForeColor = System.Drawing.Color.Black
-        Me.EsL.FormatToType = valrevexLabel.FormatType.Intero
+        Me.EsL.FormatToType = valrevexLabel.FormatType.Int
         Me.EsL.Location = New System.Drawing.Point(321, 69)
         Me.EsL.Name = "EsL"
         Me.EsL.Size = New System.Drawing.Size(60, 20)
@@ -246,7 +246,7 @@ Partial Class Stm16
         Me.BerS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerS.ForeColor = System.Drawing.Color.Black
-        Me.BerS.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerS.Location = New System.Drawing.Point(177, 50)
         Me.BerS.Name = "BerS"
         Me.BerS.Size = New System.Drawing.Size(70, 20)
@@ -276,7 +276,7 @@ Partial Class Stm16
         Me.EsS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsS.ForeColor = System.Drawing.Color.Black
-        Me.EsS.FormatToType = valrevexLabel.FormatType.Intero
+        Me.EsS.FormatToType = valrevexLabel.FormatType.Int
         Me.EsS.Location = New System.Drawing.Point(321, 50)
         Me.EsS.Name = "EsS"
         Me.EsS.Size = New System.Drawing.Size(60, 20)
@@ -294,7 +294,7 @@ Partial Class Stm16
         Me.CvL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvL.ForeColor = System.Drawing.Color.Black
-        Me.CvL.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvL.FormatToType = valrevexLabel.FormatType.Int
         Me.CvL.Location = New System.Drawing.Point(246, 69)
         Me.CvL.Name = "CvL"
         Me.CvL.Size = New System.Drawing.Size(76, 20)
@@ -312,7 +312,7 @@ Partial Class Stm16
         Me.CvPt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvPt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPt.ForeColor = System.Drawing.Color.Black
-        Me.CvPt.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvPt.FormatToType = valrevexLabel.FormatType.Int
         Me.CvPt.Location = New System.Drawing.Point(246, 418)
         Me.CvPt.Name = "CvPt"
         Me.CvPt.Size = New System.Drawing.Size(76, 20)
@@ -341,7 +341,7 @@ Partial Class Stm16
         Me.RSBerThreshold.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RSBerThreshold.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RSBerThreshold.ForeColor = System.Drawing.Color.Black
-        Me.RSBerThreshold.FormatToType = valrevexComboBox.FormatType.Intero
+        Me.RSBerThreshold.FormatToType = valrevexComboBox.FormatType.None
         Me.RSBerThreshold.ItemHeight = 13
         Me.RSBerThreshold.Location = New System.Drawing.Point(152, 447)
         Me.RSBerThreshold.Name = "RSBerThreshold"
@@ -373,7 +373,7 @@ Partial Class Stm16
         Me.PmDataClear.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PmDataClear.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
-        Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.Intero
+        Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
         Me.PmDataClear.Location = New System.Drawing.Point(452, 418)
         Me.PmDataClear.Name = "PmDataClear"
@@ -432,7 +432,7 @@ Partial Class Stm16
         Me.CvS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvS.ForeColor = System.Drawing.Color.Black
-        Me.CvS.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvS.FormatToType = valrevexLabel.FormatType.Int
         Me.CvS.Location = New System.Drawing.Point(246, 50)
         Me.CvS.Name = "CvS"
         Me.CvS.Size = New System.Drawing.Size(76, 20)
@@ -594,7 +594,7 @@ Partial Class Stm16
         Me.SesL.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SesL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesL.ForeColor = System.Drawing.Color.Black
-        Me.SesL.FormatToType = valrevexLabel.FormatType.Intero
+        Me.SesL.FormatToType = valrevexLabel.FormatType.Int
         Me.SesL.Location = New System.Drawing.Point(380, 69)
         Me.SesL.Name = "SesL"
         Me.SesL.Size = New System.Drawing.Size(60, 20)
@@ -612,7 +612,7 @@ Partial Class Stm16
         Me.SesS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SesS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesS.ForeColor = System.Drawing.Color.Black
-        Me.SesS.FormatToType = valrevexLabel.FormatType.Intero
+        Me.SesS.FormatToType = valrevexLabel.FormatType.Int
         Me.SesS.Location = New System.Drawing.Point(380, 50)
         Me.SesS.Name = "SesS"
         Me.SesS.Size = New System.Drawing.Size(60, 20)
@@ -640,7 +640,7 @@ Partial Class Stm16
         Me.Sts13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Sts13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Sts13.ForeColor = System.Drawing.Color.Black
-        Me.Sts13.FormatToType = valrevexLabel.FormatType.Intero
+        Me.Sts13.FormatToType = valrevexLabel.FormatType.Int
         Me.Sts13.Location = New System.Drawing.Point(82, 329)
         Me.Sts13.Name = "Sts13"
         Me.Sts13.Size = New System.Drawing.Size(96, 20)
@@ -659,7 +659,7 @@ Partial Class Stm16
         Me.SesP13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SesP13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP13.ForeColor = System.Drawing.Color.Black
-        Me.SesP13.FormatToType = valrevexLabel.FormatType.Intero
+        Me.SesP13.FormatToType = valrevexLabel.FormatType.Int
         Me.SesP13.Location = New System.Drawing.Point(380, 329)
         Me.SesP13.Name = "SesP13"
         Me.SesP13.Size = New System.Drawing.Size(60, 20)
@@ -678,7 +678,7 @@ Partial Class Stm16
         Me.EsP13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EsP13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP13.ForeColor = System.Drawing.Color.Black
-        Me.EsP13.FormatToType = valrevexLabel.FormatType.Intero
+        Me.EsP13.FormatToType = valrevexLabel.FormatType.Int
         Me.EsP13.Location = New System.Drawing.Point(321, 329)
         Me.EsP13.Name = "EsP13"
         Me.EsP13.Size = New System.Drawing.Size(60, 20)
@@ -697,7 +697,7 @@ Partial Class Stm16
         Me.CvPfe13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvPfe13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe13.ForeColor = System.Drawing.Color.Black
-        Me.CvPfe13.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvPfe13.FormatToType = valrevexLabel.FormatType.Int
         Me.CvPfe13.Location = New System.Drawing.Point(521, 329)
         Me.CvPfe13.Name = "CvPfe13"
         Me.CvPfe13.Size = New System.Drawing.Size(76, 20)
@@ -716,7 +716,7 @@ Partial Class Stm16
         Me.BerPfe13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerPfe13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe13.ForeColor = System.Drawing.Color.Black
-        Me.BerPfe13.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerPfe13.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe13.Location = New System.Drawing.Point(452, 329)
         Me.BerPfe13.Name = "BerPfe13"
         Me.BerPfe13.Size = New System.Drawing.Size(70, 20)
@@ -735,7 +735,7 @@ Partial Class Stm16
         Me.CvP13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvP13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP13.ForeColor = System.Drawing.Color.Black
-        Me.CvP13.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvP13.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP13.Location = New System.Drawing.Point(246, 329)
         Me.CvP13.Name = "CvP13"
         Me.CvP13.Size = New System.Drawing.Size(76, 20)
@@ -754,7 +754,7 @@ Partial Class Stm16
         Me.BerP13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerP13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP13.ForeColor = System.Drawing.Color.Black
-        Me.BerP13.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerP13.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP13.Location = New System.Drawing.Point(177, 329)
         Me.BerP13.Name = "BerP13"
         Me.BerP13.Size = New System.Drawing.Size(70, 20)
@@ -783,7 +783,7 @@ Partial Class Stm16
         Me.Sts14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Sts14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Sts14.ForeColor = System.Drawing.Color.Black
-        Me.Sts14.FormatToType = valrevexLabel.FormatType.Intero
+        Me.Sts14.FormatToType = valrevexLabel.FormatType.Int
         Me.Sts14.Location = New System.Drawing.Point(82, 348)
         Me.Sts14.Name = "Sts14"
         Me.Sts14.Size = New System.Drawing.Size(96, 20)
@@ -802,7 +802,7 @@ Partial Class Stm16
         Me.SesP14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SesP14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP14.ForeColor = System.Drawing.Color.Black
-        Me.SesP14.FormatToType = valrevexLabel.FormatType.Intero
+        Me.SesP14.FormatToType = valrevexLabel.FormatType.Int
         Me.SesP14.Location = New System.Drawing.Point(380, 348)
         Me.SesP14.Name = "SesP14"
         Me.SesP14.Size = New System.Drawing.Size(60, 20)
@@ -821,7 +821,7 @@ Partial Class Stm16
         Me.EsP14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EsP14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP14.ForeColor = System.Drawing.Color.Black
-        Me.EsP14.FormatToType = valrevexLabel.FormatType.Intero
+        Me.EsP14.FormatToType = valrevexLabel.FormatType.Int
         Me.EsP14.Location = New System.Drawing.Point(321, 348)
         Me.EsP14.Name = "EsP14"
         Me.EsP14.Size = New System.Drawing.Size(60, 20)
@@ -840,7 +840,7 @@ Partial Class Stm16
         Me.CvPfe14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvPfe14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe14.ForeColor = System.Drawing.Color.Black
-        Me.CvPfe14.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvPfe14.FormatToType = valrevexLabel.FormatType.Int
         Me.CvPfe14.Location = New System.Drawing.Point(521, 348)
         Me.CvPfe14.Name = "CvPfe14"
         Me.CvPfe14.Size = New System.Drawing.Size(76, 20)
@@ -859,7 +859,7 @@ Partial Class Stm16
         Me.BerPfe14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerPfe14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe14.ForeColor = System.Drawing.Color.Black
-        Me.BerPfe14.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerPfe14.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe14.Location = New System.Drawing.Point(452, 348)
         Me.BerPfe14.Name = "BerPfe14"
         Me.BerPfe14.Size = New System.Drawing.Size(70, 20)
@@ -878,7 +878,7 @@ Partial Class Stm16
         Me.CvP14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CvP14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP14.ForeColor = System.Drawing.Color.Black
-        Me.CvP14.FormatToType = valrevexLabel.FormatType.Intero
+        Me.CvP14.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP14.Location = New System.Drawing.Point(246, 348)
         Me.CvP14.Name = "CvP14"
         Me.CvP14.Size = New System.Drawing.Size(76, 20)
@@ -897,7 +897,7 @@ Partial Class Stm16
         Me.BerP14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BerP14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP14.ForeColor = System.Drawing.Color.Black
-        Me.BerP14.FormatToType = valrevexLabel.FormatType.Decimali_2
+        Me.BerP14.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP14.Location = New System.Drawing.Point(177, 348)
         Me.BerP14.Name = "BerP14"
         Me.BerP14.Size = New System.Drawing.Size(70, 20)

@@ -561,7 +561,7 @@ Partial Public Class Stm16
         Me.Package2CRC3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2CRC3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC3.ForeColor = System.Drawing.Color.Black
-        Me.Package2CRC3.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package2CRC3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package2CRC3.Location = New System.Drawing.Point(136, 90)
         Me.Package2CRC3.Name = "Package2CRC3"
         Me.Package2CRC3.Size = New System.Drawing.Size(132, 21)
@@ -593,7 +593,7 @@ Partial Public Class Stm16
         Me.Package2CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package2CRC1.Location = New System.Drawing.Point(136, 43)
         Me.Package2CRC1.Name = "Package2CRC1"
         Me.Package2CRC1.Size = New System.Drawing.Size(132, 21)
@@ -623,7 +623,7 @@ Partial Public Class Stm16
         Me.Package2CRC2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package2CRC2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC2.ForeColor = System.Drawing.Color.Black
-        Me.Package2CRC2.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package2CRC2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package2CRC2.Location = New System.Drawing.Point(136, 66)
         Me.Package2CRC2.Name = "Package2CRC2"
         Me.Package2CRC2.Size = New System.Drawing.Size(132, 21)
@@ -739,7 +739,7 @@ Partial Public Class Stm16
         Me.Package1CRC3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1CRC3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC3.ForeColor = System.Drawing.Color.Black
-        Me.Package1CRC3.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package1CRC3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package1CRC3.Location = New System.Drawing.Point(136, 89)
         Me.Package1CRC3.Name = "Package1CRC3"
         Me.Package1CRC3.Size = New System.Drawing.Size(132, 21)
@@ -771,7 +771,7 @@ Partial Public Class Stm16
         Me.Package1CRC1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC1.ForeColor = System.Drawing.Color.Black
-        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package1CRC1.Location = New System.Drawing.Point(136, 43)
         Me.Package1CRC1.Name = "Package1CRC1"
         Me.Package1CRC1.Size = New System.Drawing.Size(132, 21)
@@ -801,7 +801,7 @@ Partial Public Class Stm16
         Me.Package1CRC2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Package1CRC2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC2.ForeColor = System.Drawing.Color.Black
-        Me.Package1CRC2.FormatToType = valrevexLabel.FormatType.Hexa
+        Me.Package1CRC2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Package1CRC2.Location = New System.Drawing.Point(136, 66)
         Me.Package1CRC2.Name = "Package1CRC2"
         Me.Package1CRC2.Size = New System.Drawing.Size(132, 21)

@@ -284,7 +284,7 @@ Partial Class Stm16
         Me.TuTifportRateB3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TuTifportRateB3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuTifportRateB3.ForeColor = System.Drawing.Color.Black
-        Me.TuTifportRateB3.FormatToType = valrevexComboBox.FormatType.NotDefined
+        Me.TuTifportRateB3.FormatToType = valrevexComboBox.FormatType.None
         Me.TuTifportRateB3.ItemHeight = 13
         Me.TuTifportRateB3.Location = New System.Drawing.Point(133, 203)
         Me.TuTifportRateB3.Name = "TuTifportRateB3"
@@ -305,7 +305,7 @@ Partial Class Stm16
         Me.TuTifportRateB2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TuTifportRateB2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuTifportRateB2.ForeColor = System.Drawing.Color.Black
-        Me.TuTifportRateB2.FormatToType = valrevexComboBox.FormatType.NotDefined
+        Me.TuTifportRateB2.FormatToType = valrevexComboBox.FormatType.None
         Me.TuTifportRateB2.ItemHeight = 13
         Me.TuTifportRateB2.Location = New System.Drawing.Point(133, 177)
         Me.TuTifportRateB2.Name = "TuTifportRateB2"
@@ -326,7 +326,7 @@ Partial Class Stm16
         Me.TuTifportRateB1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.TuTifportRateB1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TuTifportRateB1.ForeColor = System.Drawing.Color.Black
-        Me.TuTifportRateB1.FormatToType = valrevexComboBox.FormatType.NotDefined
+        Me.TuTifportRateB1.FormatToType = valrevexComboBox.FormatType.None
         Me.TuTifportRateB1.ItemHeight = 13
         Me.TuTifportRateB1.Location = New System.Drawing.Point(133, 151)
         Me.TuTifportRateB1.Name = "TuTifportRateB1"
@@ -351,7 +351,7 @@ Partial Class Stm16
         Me.TIFportBackup.valrevexShowNmsTu = False
         Me.TIFportBackup.valrevexTifHeader = " Unassigned Port-X TU-1s"
         Me.TIFportBackup.valrevexTifPortMode = 7
-        Me.TIFportBackup.valrevexUnitType = valrevexTIFport.UnitType.tkunit
+        Me.TIFportBackup.valrevexUnitType = valrevexTIFport.UnitType.STM16
         Me.TIFportBackup.vciuseInitDp = True
         '
         'BootPackage1

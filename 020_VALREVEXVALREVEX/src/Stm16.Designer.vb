@@ -519,7 +519,7 @@ Partial Class Stm16
         Me.BypassPllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.BypassPllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BypassPllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.BypassPllVoltage.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.BypassPllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.BypassPllVoltage.Location = New System.Drawing.Point(234, 133)
         Me.BypassPllVoltage.Name = "BypassPllVoltage"
         Me.BypassPllVoltage.Size = New System.Drawing.Size(78, 21)
@@ -537,7 +537,7 @@ Partial Class Stm16
         Me.SfpPllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SfpPllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpPllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.SfpPllVoltage.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.SfpPllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.SfpPllVoltage.Location = New System.Drawing.Point(160, 133)
         Me.SfpPllVoltage.Name = "SfpPllVoltage"
         Me.SfpPllVoltage.Size = New System.Drawing.Size(72, 21)
@@ -567,7 +567,7 @@ Partial Class Stm16
         Me.PllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
-        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
@@ -597,7 +597,7 @@ Partial Class Stm16
         Me.LineOffset.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
-        Me.LineOffset.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
         Me.LineOffset.Location = New System.Drawing.Point(160, 156)
         Me.LineOffset.Name = "LineOffset"
         Me.LineOffset.Size = New System.Drawing.Size(72, 21)
@@ -616,7 +616,7 @@ Partial Class Stm16
         Me.SyncPriority.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncPriority.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
-        Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
         Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
         Me.SyncPriority.MaxDropDownItems = 10
@@ -637,7 +637,7 @@ Partial Class Stm16
         Me.SyncType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncType.ForeColor = System.Drawing.Color.Black
-        Me.SyncType.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
         Me.SyncType.Location = New System.Drawing.Point(160, 20)
         Me.SyncType.MaxDropDownItems = 10
@@ -658,7 +658,7 @@ Partial Class Stm16
         Me.Clk2kAdvance.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Clk2kAdvance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
-        Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
         Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
         Me.Clk2kAdvance.MaxDropDownItems = 10
@@ -702,7 +702,7 @@ Partial Class Stm16
         Me.Clk2kExtStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
-        Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
         Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
         Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
@@ -720,7 +720,7 @@ Partial Class Stm16
         Me.PwmVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
-        Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
         Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
         Me.PwmVoltage.Name = "PwmVoltage"
         Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
@@ -738,7 +738,7 @@ Partial Class Stm16
         Me.TimingSource.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
-        Me.TimingSource.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
         Me.TimingSource.Location = New System.Drawing.Point(160, 87)
         Me.TimingSource.Name = "TimingSource"
         Me.TimingSource.Size = New System.Drawing.Size(152, 21)
@@ -792,7 +792,7 @@ Partial Class Stm16
         Me.CompOffset.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
-        Me.CompOffset.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
         Me.CompOffset.Location = New System.Drawing.Point(234, 156)
         Me.CompOffset.Name = "CompOffset"
         Me.CompOffset.Size = New System.Drawing.Size(78, 21)
@@ -883,7 +883,7 @@ Partial Class Stm16
         Me.SsmCompanion.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmCompanion.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCompanion.ForeColor = System.Drawing.Color.Black
-        Me.SsmCompanion.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.SsmCompanion.FormatToType = valrevexLabel.FormatType.None
         Me.SsmCompanion.Location = New System.Drawing.Point(144, 115)
         Me.SsmCompanion.Name = "SsmCompanion"
         Me.SsmCompanion.Size = New System.Drawing.Size(168, 21)
@@ -902,7 +902,7 @@ Partial Class Stm16
         Me.SsmInternal.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SsmInternal.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
-        Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.NoFormat
+        Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
         Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
         Me.SsmInternal.MaxDropDownItems = 10
@@ -922,7 +922,7 @@ Partial Class Stm16
         Me.SsmTransmit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
-        Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
         Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
         Me.SsmTransmit.Name = "SsmTransmit"
         Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
@@ -940,7 +940,7 @@ Partial Class Stm16
         Me.SsmReceive.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
-        Me.SsmReceive.FormatToType = valrevexLabel.FormatType.NoFormat
+        Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
         Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
         Me.SsmReceive.Name = "SsmReceive"
         Me.SsmReceive.Size = New System.Drawing.Size(168, 21)

@@ -43,7 +43,7 @@ Partial Public Class Eth1000
 		Me.Topology4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Topology4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.Topology4.ForeColor = System.Drawing.Color.Black
-		Me.Topology4.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.Topology4.FormatToType = valrevexComboBox.FormatType.None
 		Me.Topology4.ItemHeight = 13
 		Me.Topology4.Location = New System.Drawing.Point( 472, 37)
 		Me.Topology4.MaxDropDownItems = 15
@@ -61,7 +61,7 @@ Partial Public Class Eth1000
 		Me.Topology3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Topology3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.Topology3.ForeColor = System.Drawing.Color.Black
-		Me.Topology3.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.Topology3.FormatToType = valrevexComboBox.FormatType.None
 		Me.Topology3.ItemHeight = 13
 		Me.Topology3.Location = New System.Drawing.Point( 340, 37)
 		Me.Topology3.MaxDropDownItems = 15
@@ -79,7 +79,7 @@ Partial Public Class Eth1000
 		Me.Topology2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Topology2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.Topology2.ForeColor = System.Drawing.Color.Black
-		Me.Topology2.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.Topology2.FormatToType = valrevexComboBox.FormatType.None
 		Me.Topology2.ItemHeight = 13
 		Me.Topology2.Location = New System.Drawing.Point( 208, 37)
 		Me.Topology2.MaxDropDownItems = 15
@@ -106,7 +106,7 @@ Partial Public Class Eth1000
 		Me.Topology1x.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.Topology1x.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.Topology1x.ForeColor = System.Drawing.Color.Black
-		Me.Topology1x.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.Topology1x.FormatToType = valrevexComboBox.FormatType.None
 		Me.Topology1x.ItemHeight = 13
 		Me.Topology1x.Location = New System.Drawing.Point( 76, 37)
 		Me.Topology1x.MaxDropDownItems = 15
@@ -138,7 +138,7 @@ Partial Public Class Eth1000
 		Me.NumSlots4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.NumSlots4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.NumSlots4.ForeColor = System.Drawing.Color.Black
-		Me.NumSlots4.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.NumSlots4.FormatToType = valrevexComboBox.FormatType.None
 		Me.NumSlots4.ItemHeight = 13
 		Me.NumSlots4.Location = New System.Drawing.Point( 471, 294)
 		Me.NumSlots4.MaxDropDownItems = 15
@@ -158,7 +158,7 @@ Partial Public Class Eth1000
 		Me.NumSlots3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.NumSlots3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.NumSlots3.ForeColor = System.Drawing.Color.Black
-		Me.NumSlots3.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.NumSlots3.FormatToType = valrevexComboBox.FormatType.None
 		Me.NumSlots3.ItemHeight = 13
 		Me.NumSlots3.Location = New System.Drawing.Point( 340, 294)
 		Me.NumSlots3.MaxDropDownItems = 15
@@ -178,7 +178,7 @@ Partial Public Class Eth1000
 		Me.NumSlots2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.NumSlots2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.NumSlots2.ForeColor = System.Drawing.Color.Black
-		Me.NumSlots2.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.NumSlots2.FormatToType = valrevexComboBox.FormatType.None
 		Me.NumSlots2.ItemHeight = 13
 		Me.NumSlots2.Location = New System.Drawing.Point( 208, 294)
 		Me.NumSlots2.MaxDropDownItems = 15
@@ -208,7 +208,7 @@ Partial Public Class Eth1000
 		Me.NumSlots1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
 		Me.NumSlots1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.NumSlots1.ForeColor = System.Drawing.Color.Black
-		Me.NumSlots1.FormatToType = valrevexComboBox.FormatType.Decimal
+		Me.NumSlots1.FormatToType = valrevexComboBox.FormatType.None
 		Me.NumSlots1.ItemHeight = 13
 		Me.NumSlots1.Location = New System.Drawing.Point( 76, 294)
 		Me.NumSlots1.MaxDropDownItems = 15
@@ -317,7 +317,7 @@ Partial Public Class Eth1000
 		Me.FwVersion3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FwVersion3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.FwVersion3.ForeColor = System.Drawing.Color.Black
-		Me.FwVersion3.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.FwVersion3.FormatToType = valrevexLabel.FormatType.Int
 		Me.FwVersion3.Location = New System.Drawing.Point( 493, 443)
 		Me.FwVersion3.Name = "FwVersion3"
 		Me.FwVersion3.Size = New System.Drawing.Size( 16, 16)
@@ -351,7 +351,7 @@ Partial Public Class Eth1000
 		Me.lblNumSlots4.Enabled = false
 		Me.lblNumSlots4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.lblNumSlots4.ForeColor = System.Drawing.Color.Black
-		Me.lblNumSlots4.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.lblNumSlots4.FormatToType = valrevexLabel.FormatType.Int
 		Me.lblNumSlots4.Location = New System.Drawing.Point( 460, 444)
 		Me.lblNumSlots4.Name = "lblNumSlots4"
 		Me.lblNumSlots4.Size = New System.Drawing.Size( 16, 16)
@@ -370,7 +370,7 @@ Partial Public Class Eth1000
 		Me.lblNumSlots3.Enabled = false
 		Me.lblNumSlots3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.lblNumSlots3.ForeColor = System.Drawing.Color.Black
-		Me.lblNumSlots3.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.lblNumSlots3.FormatToType = valrevexLabel.FormatType.Int
 		Me.lblNumSlots3.Location = New System.Drawing.Point( 444, 444)
 		Me.lblNumSlots3.Name = "lblNumSlots3"
 		Me.lblNumSlots3.Size = New System.Drawing.Size( 16, 16)
@@ -388,7 +388,7 @@ Partial Public Class Eth1000
 		Me.lblPortMode1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.lblPortMode1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.lblPortMode1.ForeColor = System.Drawing.Color.Black
-		Me.lblPortMode1.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.lblPortMode1.FormatToType = valrevexLabel.FormatType.Int
 		Me.lblPortMode1.Location = New System.Drawing.Point( 380, 444)
 		Me.lblPortMode1.Name = "lblPortMode1"
 		Me.lblPortMode1.Size = New System.Drawing.Size( 16, 18)
@@ -501,7 +501,7 @@ Partial Public Class Eth1000
 		Me.FwVersion4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FwVersion4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.FwVersion4.ForeColor = System.Drawing.Color.Black
-		Me.FwVersion4.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.FwVersion4.FormatToType = valrevexLabel.FormatType.Int
 		Me.FwVersion4.Location = New System.Drawing.Point( 116, 224)
 		Me.FwVersion4.Name = "FwVersion4"
 		Me.FwVersion4.Size = New System.Drawing.Size( 21, 21)
@@ -527,7 +527,7 @@ Partial Public Class Eth1000
 		Me.LanEntries.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LanEntries.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.LanEntries.ForeColor = System.Drawing.Color.Black
-		Me.LanEntries.FormatToType = valrevexLabel.FormatType.Decimal
+		Me.LanEntries.FormatToType = valrevexLabel.FormatType.Int
 		Me.LanEntries.Location = New System.Drawing.Point( 518, 218)
 		Me.LanEntries.Name = "LanEntries"
 		Me.LanEntries.Size = New System.Drawing.Size( 76, 21)
@@ -551,7 +551,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus8.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus8.Location = New System.Drawing.Point( 116, 195)
 		Me.SecurityStatus8.Name = "SecurityStatus8"
 		Me.SecurityStatus8.Size = New System.Drawing.Size( 76, 21)
@@ -566,7 +566,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus7.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus7.Location = New System.Drawing.Point( 116, 174)
 		Me.SecurityStatus7.Name = "SecurityStatus7"
 		Me.SecurityStatus7.Size = New System.Drawing.Size( 76, 21)
@@ -581,7 +581,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus6.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus6.Location = New System.Drawing.Point( 116, 153)
 		Me.SecurityStatus6.Name = "SecurityStatus6"
 		Me.SecurityStatus6.Size = New System.Drawing.Size( 76, 21)
@@ -596,7 +596,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus5.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus5.Location = New System.Drawing.Point( 116, 132)
 		Me.SecurityStatus5.Name = "SecurityStatus5"
 		Me.SecurityStatus5.Size = New System.Drawing.Size( 76, 21)
@@ -611,7 +611,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus4.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus4.Location = New System.Drawing.Point( 116, 111)
 		Me.SecurityStatus4.Name = "SecurityStatus4"
 		Me.SecurityStatus4.Size = New System.Drawing.Size( 76, 21)
@@ -626,7 +626,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus3.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus3.Location = New System.Drawing.Point( 116, 90)
 		Me.SecurityStatus3.Name = "SecurityStatus3"
 		Me.SecurityStatus3.Size = New System.Drawing.Size( 76, 21)
@@ -641,7 +641,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus2.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus2.Location = New System.Drawing.Point( 116, 69)
 		Me.SecurityStatus2.Name = "SecurityStatus2"
 		Me.SecurityStatus2.Size = New System.Drawing.Size( 76, 21)
@@ -656,7 +656,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus1.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.Unsigned
+		Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus1.Location = New System.Drawing.Point( 116, 48)
 		Me.SecurityStatus1.Name = "SecurityStatus1"
 		Me.SecurityStatus1.Size = New System.Drawing.Size( 76, 21)

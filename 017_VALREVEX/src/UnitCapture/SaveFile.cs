@@ -25,9 +25,7 @@ namespace VALREVEX.UnitCapture
         {
             get
             {
-                var folder = Path.Combine(Static.GetAppDataFolder(), "Unit Data Capture");
-                Directory.CreateDirectory(folder);
-                return folder;
+                return Path.Combine(Static.GetAppDataFolder(), "Unit Data Capture");
             }
         }
 
@@ -85,6 +83,7 @@ namespace VALREVEX.UnitCapture
         internal static void Write<T>(string path, T value)
         {
             // Written beside and then moved over the old file, so a failed write keeps the old one.
+            Directory.CreateDirectory(Path.GetDirectoryName(path));
             var temp = path + ".tmp";
             using (var writer = new StreamWriter(temp))
                 new XmlSerializer(typeof(T)).Serialize(writer, value);

@@ -56,6 +56,7 @@ Namespace UnitScreens
         <InlineData("R2N2-ETHR", "ETHR", "SpTree", "Off", "On")>
         <InlineData("R2N2-IPSU", "IPSU", "OpticRate", "OC-3", "OC-12")>
         <InlineData("R2N2-IPSU2", "IPSU2", "SentinelMode", "Off", "Monitor")>
+        <InlineData("R2N2-ETH100", "Eth100", "AgingTime", "300", "600")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -187,6 +188,25 @@ Namespace UnitScreens
                 dhcp.Checked = False
                 Application.DoEvents()
                 Assert.False(DisableText(Find(Of Control)(screen, "SubnetMask")))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Eth100_Topology_DisablesTheMacOfTheSideItLeavesOut()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH100")
+                Dim topology = Find(Of Control)(screen, "Topology1")
+                Dim left = Find(Of Control)(screen, "MacLeft")
+                Dim right = Find(Of Control)(screen, "MacRight")
+                topology.Text = "Linear-L"
+                Assert.True(DisableText(right))
+                Assert.False(DisableText(left))
+                topology.Text = "Linear-R"
+                Assert.False(DisableText(right))
+                Assert.True(DisableText(left))
+                topology.Text = "Off"
+                Assert.True(DisableText(right))
+                Assert.True(DisableText(left))
             End Using
         End Sub
 

@@ -1,8 +1,8 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The NMS unit screens (issue 14: NMSProto, T1NMS) in the client's unit window on the service
-    ''' stand-in (units R1N2-NMSPROTO, R1N2-T1NMS): each opens for its unit, shows the unit's values,
+    ''' The unit screens of issue 14 (NMSProto, T1NMS, Evolution2, Evolution) in the client's unit window
+    ''' on the service stand-in (units R1N2-NMSPROTO, R1N2-T1NMS, R1N2-EVOLUTION2, R1N2-EVOLUTION): each opens for its unit, shows the unit's values,
     ''' and a change made in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>
     <Xunit.Collection("Unit screens")>
@@ -19,14 +19,18 @@ Namespace UnitScreens
             Application.DoEvents()
         End Sub
 
-        ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
+        ''' <summary>Selects the tab pages a control sits on, outermost first (the screen loads that page's controls).</summary>
         Private Shared Sub ShowPageOf(ctrl As Control)
-            Dim page As Control = ctrl
-            Do Until TypeOf page Is TabPage
-                page = page.Parent
+            Dim pages As New List(Of TabPage)
+            Dim c As Control = ctrl
+            Do Until c Is Nothing
+                If TypeOf c Is TabPage Then pages.Insert(0, CType(c, TabPage))
+                c = c.Parent
             Loop
-            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-            Application.DoEvents()
+            For Each page In pages
+                CType(page.Parent, TabControl).SelectedTab = page
+                Application.DoEvents()
+            Next
         End Sub
 
         ''' <summary>
@@ -56,6 +60,8 @@ Namespace UnitScreens
         <Theory>
         <InlineData("R1N2-NMSPROTO", "NMSProto", "LinkMode", "Normal", "Loopback")>
         <InlineData("R1N2-T1NMS", "T1NMS", "InputCont1Delay", "0 s", "5 s")>
+        <InlineData("R1N2-EVOLUTION2", "Evolution2", "SyncFrom", "Internal", "CBW-L")>
+        <InlineData("R1N2-EVOLUTION", "Evolution", "SyncFrom", "Internal", "CBW-R")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -149,6 +155,29 @@ Namespace UnitScreens
         End Sub
 
         <Fact>
+        Public Sub T1NMS_MonthChange_CapsTheDayToThatMonthsLength()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-T1NMS")
+                Dim month = Find(Of DomainUpDown)(screen, "RTCMonth")
+                ShowPageOf(month)
+                Find(Of Control)(screen, "ClockSourceinTiming").Text = "NMS"
+                Dim day = Find(Of NumericUpDown)(screen, "RTCClkDay")
+                Dim dayObj As Object = day
+                Assert.Equal("December", month.Text)
+                day.Value = 31D
+                Application.DoEvents()
+                month.Text = "February"
+                Application.DoEvents()
+                Assert.Equal(29D, day.Value)
+                Assert.Equal(29, CInt(dayObj.valrevexDpMax))
+                month.Text = "April"
+                Application.DoEvents()
+                Assert.Equal(30, CInt(dayObj.valrevexDpMax))
+                Assert.Equal(29D, day.Value)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub T1NMS_ClearHistoricalAlarms_CancelledWarning_LeavesTheBoxUnchecked()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R1N2-T1NMS")
@@ -193,6 +222,121 @@ Namespace UnitScreens
             Assert.Equal(3, System.Text.RegularExpressions.Regex.Matches(html, "<TD>AlarmSource</TD>").Count)
             Assert.Equal(30, System.Text.RegularExpressions.Regex.Matches(html, "<TD>Input contact 1</TD>").Count)
             Assert.EndsWith("</body></HTML>", html.TrimEnd())
+        End Sub
+
+        ' ---- Evolution2 ----
+
+        <Fact>
+        Public Sub Evolution2_CbwPortDisabled_BlanksThatPortsStatusRingNodeAndPort()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION2")
+                Dim enableL = Find(Of CheckBox)(screen, "EnableL")
+                Assert.True(enableL.Checked)
+                Assert.Equal("OK", Find(Of Control)(screen, "StatusL").Text)
+                enableL.Checked = False
+                Application.DoEvents()
+                For Each name In {"StatusL", "RingL", "NodeL", "CbwPortL"}
+                    Assert.Equal("-", Find(Of Control)(screen, name).Text)
+                Next
+                Assert.Equal("OK", Find(Of Control)(screen, "StatusR").Text)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Evolution2_EthernetDisabled_HidesTheMplsPseudoStpAndLanControls()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION2")
+                Dim enable = Find(Of CheckBox)(screen, "EthernetEnable")
+                ShowPageOf(enable)
+                Assert.True(enable.Checked)
+                Assert.True(Find(Of Control)(screen, "grbPseudoStp").Visible)
+                enable.Checked = False
+                Application.DoEvents()
+                Assert.False(Find(Of Control)(screen, "grbMPLS").Visible)
+                Assert.False(Find(Of Control)(screen, "grbPseudoStp").Visible)
+                Assert.False(Find(Of Control)(screen, "TabLans").Visible)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Evolution2_PseudoStpBelowEnabled_BlanksThePseudoStpFields()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION2")
+                Dim stp = Find(Of ComboBox)(screen, "PseudoSTP")
+                ShowPageOf(stp)
+                Assert.Equal("Enabled", stp.Text)
+                Assert.Equal("0", Find(Of Control)(screen, "EtherType").Text)
+                Pick(stp, "Blocking")
+                Assert.Equal("-", Find(Of Control)(screen, "EtherType").Text)
+                Assert.Equal("-", Find(Of Control)(screen, "LocalEuMacAddress").Text)
+                Assert.False(Find(Of Control)(screen, "lblVlanId").Enabled)
+                Pick(stp, "Enabled")
+                Assert.True(Find(Of Control)(screen, "lblVlanId").Enabled)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Evolution2_HoverOnAVtStatus_NamesTheCbwSideAndVt()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION2")
+                Dim raise = Sub(c As Control, ev As String) GetType(Control).GetMethod(ev, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+                Dim help = screen.Controls("lblHelp")
+                raise(Find(Of Control)(screen, "lblVtStatus2"), "OnMouseEnter")
+                Assert.Equal("CBW-L VT#2", help.Text)
+                raise(Find(Of Control)(screen, "lblVtStatus2"), "OnMouseLeave")
+                Assert.Equal("", help.Text)
+                raise(Find(Of Control)(screen, "lblVtStatus20"), "OnMouseEnter")
+                Assert.Equal("CBW-L VT#20", help.Text)
+            End Using
+        End Sub
+
+        ' ---- Evolution ----
+
+        <Fact>
+        Public Sub Evolution_UntaggedLan_LocksTheVlanId()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION")
+                Dim tagged = Find(Of CheckBox)(screen, "TaggedEnable")
+                ShowPageOf(tagged)
+                Assert.True(tagged.Checked)
+                Dim vlan = Find(Of NumericUpDown)(screen, "VLanId")
+                Assert.Equal(1D, vlan.Value)
+                Assert.False(vlan.ReadOnly)
+                tagged.Checked = False
+                Application.DoEvents()
+                Assert.True(vlan.ReadOnly)
+                Assert.False(Find(Of Control)(screen, "lblVlanId").Enabled)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Evolution_LanPortDisabled_BlanksThatPortsStatusOnly()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION")
+                Dim enable2 = Find(Of CheckBox)(screen, "LanPortEnableLan2")
+                ShowPageOf(enable2)
+                Assert.True(enable2.Checked)
+                Assert.Equal("OK", Find(Of Control)(screen, "LanPortStatusLan2").Text)
+                enable2.Checked = False
+                Application.DoEvents()
+                Assert.Equal("-", Find(Of Control)(screen, "LanPortStatusLan2").Text)
+                Assert.Equal("OK", Find(Of Control)(screen, "LanPortStatusLan1").Text)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Evolution_CbwPortDisabled_BlanksThatPortsStatusRingNodeAndPort()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION")
+                Dim enableR = Find(Of CheckBox)(screen, "EnableR")
+                Assert.True(enableR.Checked)
+                enableR.Checked = False
+                Application.DoEvents()
+                For Each name In {"StatusR", "RingR", "NodeR", "CbwPortR"}
+                    Assert.Equal("-", Find(Of Control)(screen, name).Text)
+                Next
+                Assert.Equal("OK", Find(Of Control)(screen, "StatusL").Text)
+            End Using
         End Sub
 
     End Class

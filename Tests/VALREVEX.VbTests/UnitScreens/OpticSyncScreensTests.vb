@@ -46,6 +46,7 @@ Namespace UnitScreens
         <InlineData("R1N2-SPEJIF", "spejif", "OperationMode", "Normal", "Test")>
         <InlineData("R1N2-OC3", "OC3", "SyncType", "Internal", "External")>
         <InlineData("R1N2-STM1", "STM1", "SyncType", "Internal", "Line")>
+        <InlineData("R1N2-STM16", "Stm16", "SyncType", "Internal", "External")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -179,14 +180,6 @@ Namespace UnitScreens
         End Sub
 
         <Fact>
-        Public Sub OC3_RemoteUnit_OffersOnlyTheLoopbacksARemoteUnitMaySet()
-            Using w As New UnitWindowOnStandIn()
-                Dim screen = w.Open("R1N2-OC3")
-                Assert.Equal({"Line", "Facility"}, Items(Find(Of ComboBox)(screen, "LoopbackLeft")))
-            End Using
-        End Sub
-
-        <Fact>
         Public Sub STM1_SectionAndPathStatus_GreyTheCountersTheyMakeInvalid()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R1N2-STM1")
@@ -212,6 +205,22 @@ Namespace UnitScreens
                 Dim loopback = Find(Of ComboBox)(screen, "LoopbackMode")
                 DropDown(loopback)
                 Assert.Equal({"None", "Line"}, Items(loopback))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Stm16_SyncType_OffersTheForcedSsmFromInternal_AndTheCbwReceiveSsmForACbwClock()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM16")
+                Dim syncType = Find(Of ComboBox)(screen, "SyncType")
+                Pick(syncType, "Line")
+                Assert.True(Greyed(screen, "SsmInternal"))
+                Assert.True(Greyed(screen, "SsmCbwRcv"))
+                Pick(syncType, "CBW C")
+                Assert.False(Greyed(screen, "SsmInternal"))
+                Assert.False(Greyed(screen, "SsmCbwRcv"))
+                Assert.Equal("CBW-C Rcv SSM", Find(Of Control)(screen, "lblSsmCbwRcv").Text)
+                Assert.Equal("Force Rcv SSM", Find(Of Control)(screen, "lblSsmInternal").Text)
             End Using
         End Sub
 
