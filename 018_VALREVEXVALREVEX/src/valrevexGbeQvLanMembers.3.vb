@@ -39,6 +39,12 @@ Partial Public Class valrevexGbeQvLanMembers
         End Set
     End Property
 
+    ''' <summary>Set by Eth1000 (on from firmware 32) and by its designer: whether the port's membership is tied to the default QVID editor.</summary>
+    Public Property TieMode As Boolean
+
+    ''' <summary>Set by Eth1000's designer, as on the sibling Gbe controls.</summary>
+    Public Property valrevexDisableText As Boolean
+
     Public Property FirmwareVersion() As Integer
         Get
             Return m_FirmwareVersion

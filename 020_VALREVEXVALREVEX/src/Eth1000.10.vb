@@ -1,7 +1,6 @@
 Option Strict On
 Option Explicit On
 
-<CLSCompliant(False)>
 Partial Public Class Eth1000
   Inherits UnitBaseControl
 

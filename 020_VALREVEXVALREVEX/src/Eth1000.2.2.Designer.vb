@@ -1,4 +1,3 @@
-<System.CLSCompliant(False)> _
 Partial Class Eth1000
 	Inherits UnitBaseControl
 

@@ -6,7 +6,6 @@ Imports VALREVEX.Service.Enums
 Imports VALREVEX.Service.Helpers
 Imports VALREVEX.Service.Extensions
 
-<CLSCompliant(False)> _
 Partial Public Class Eth1000
 	Inherits UnitBaseControl
 	Protected Overrides Property Unit() As Service.Data.IUnit
@@ -77,7 +76,7 @@ Partial Public Class Eth1000
 		' Only a non-administrator switching to High is warned, because afterwards only an
 		' administrator can switch back. Cancelling puts the edit back to Low before anything
 		' is sent.
-		If SecurityMode1.IsEdited And SecurityMode1.Text = "High" And Not Unit.HasAdminSession Then
+		If SecurityMode1.IsEdited And SecurityMode1.Text = "High" And Not HasAdminSession Then
 			s = "Changing Unit Security to HIGH will prevent non-administrators from changing most unit settings."
 			s &= vbCr & " Only a VistaNET administrator will be able to change Unit Security back to LOW. Proceed?"
 			If MsgBox(s, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation, "Unit Security Lock") <> MsgBoxResult.Ok Then
@@ -86,7 +85,7 @@ Partial Public Class Eth1000
 		End If
 		' m_SecurityMode is the mode the unit last reported, not the pending edit. A switch to
 		' High therefore still goes through the unrestricted path.
-		If Me.m_SecurityMode = "Low" Or Unit.HasAdminSession Then
+		If Me.m_SecurityMode = "Low" Or HasAdminSession Then
 			MyBase.Configure(BothSides, IndicesArray, ValuesArray)
 			Exit Sub
 		End If
@@ -145,8 +144,9 @@ Partial Public Class Eth1000
 					If ctl.IsEdited Then
 						Dim IndicesArray As System.Array = Nothing
 						Dim valuesArray As System.Array = Nothing
-						ctl.GetValueArray(valuesArray)
-						ctl.GetIndicesArray(IndicesArray)
+						' GetValueArray/GetIndicesArray are not members of DatapointCustomControl: late bound on the control.
+						CObj(ctl).GetValueArray(valuesArray)
+						CObj(ctl).GetIndicesArray(IndicesArray)
 						For nIndex As Integer = 0 To valuesArray.Length - 1
 							grpIndex = ctl.GroupIndex - 1
 							dpIndex = CInt(IndicesArray.GetValue(nIndex, 0))
@@ -615,5 +615,41 @@ Partial Public Class Eth1000
 		End Try
 	End Sub
 
+
+	' OnFirmwareVersionChanged and OnVidConflictExistsChanged, which New registers, stand only in the
+	' older copy of the class (Eth1000.5.vb, left out of the build); taken from there.
+    Private Sub OnFirmwareVersionChanged(ByVal sender As valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+        Try
+            Dim FirmVer As Integer = CInt(Value)
+            If FirmVer <> m_FirmwareVersion Then
+                ' The new version is stored before the message, so the message appears once per
+                ' change.
+                m_FirmwareVersion = FirmVer
+                If ShowVersionChange Then
+                    Dim Message As String = "Current unit version is different from unit version at the time of the last discovery; please re-discover unit"
+                    MsgBox(Message, MsgBoxStyle.OkOnly, "Unit rediscovery required")
+                End If
+            End If
+        Catch ex As Exception
+            TransferError(ex, Me.Name & ".OnFirmwareVersionChanged")
+        End Try
+    End Sub
+
+    Private Sub OnVidConflictExistsChanged(ByVal sender As valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
+        Try
+            ' Each of the eight member controls keeps its own conflict flags, and the same index
+            ' is set in all of them.
+            GbePvLanMembers1.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers2.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers3.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers4.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers5.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers6.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers7.VidConflictExists(Index) = CBool(Value)
+            GbePvLanMembers8.VidConflictExists(Index) = CBool(Value)
+        Catch ex As Exception
+            TransferError(ex, Me.Name & ".OnVidConflictExistsChanged")
+        End Try
+    End Sub
 
 End Class

@@ -14,7 +14,6 @@ Imports System.ComponentModel
 
 #End Region
 
-<CLSCompliant(False)> _
 Partial Public Class Eth1000
     Inherits UnitBaseControl
 
@@ -205,7 +204,7 @@ Partial Public Class Eth1000
 
 #Region " Paddleborad "
 
-    Private Sub Paddleboard_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Paddleboard_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Paddleboard.TextChanged
         If Paddleboard IsNot Nothing AndAlso Paddleboard.Text <> "" Then
             'update based on Paddleboard selected
             Dim BType As Integer = Paddleboard.ValueTag(Paddleboard.Text)
@@ -231,25 +230,25 @@ Partial Public Class Eth1000
     ''' <summary>
     ''' The second status field mirrors the first, with surrounding spaces removed.
     ''' </summary>
-    Private Sub StatusA1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusA1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusA1.TextChanged
         StatusA2.Text = StatusA1.Text.Trim
 
     End Sub
-    Private Sub StatusB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusB1.TextChanged
         StatusB2.Text = StatusB1.Text.Trim
     End Sub
 
-    Private Sub StatusA1_BackcolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusA1_BackcolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusA1.BackColorChanged
         StatusA2.BackColor = StatusA1.BackColor
     End Sub
-    Private Sub StatusB1_BackcolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusB1_BackcolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusB1.BackColorChanged
         StatusB2.BackColor = StatusB1.BackColor
     End Sub
 
-    Private Sub StatusA1_ForecolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusA1_ForecolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusA1.ForeColorChanged
         StatusA2.ForeColor = StatusA1.ForeColor
     End Sub
-    Private Sub StatusB1_ForecolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusB1_ForecolorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusB1.ForeColorChanged
         StatusB2.ForeColor = StatusB1.ForeColor
     End Sub
 
@@ -419,7 +418,7 @@ Partial Public Class Eth1000
     ''' is above the score of the current PeakValid text. Any unit or count not in these lists
     ''' counts as 0.
     ''' </summary>
-    Private Sub PeakRatePeriod_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub PeakRatePeriod_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles PeakRatePeriod.DrawItem
 
         Try
             Dim myFormat As Drawing.Brush
@@ -586,8 +585,8 @@ Partial Public Class Eth1000
     ''' The line monitors need the firmware version to pick their own layout.
     ''' </summary>
     Private Sub LineMonitorConfigure()
-        ValrevexGbeLineL.FwVersion = Unit.Version 'Pass in firmware version
-        ValrevexGbeLineR.FwVersion = Unit.Version
+        ValrevexGbeLineL.FirmwareVersion = Unit.Version 'Pass in firmware version
+        ValrevexGbeLineR.FirmwareVersion = Unit.Version
     End Sub
 
 
@@ -633,7 +632,7 @@ Partial Public Class Eth1000
     ''' Both line views take their rate from lblPortMode1. The rate is written only when it differs,
     ''' so an unchanged value is not set again.
     ''' </summary>
-    Private Sub PortMode_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PortMode_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblPortMode1.TextChanged
         'The label is on invisible sub control valrevexGbePortMode
 
         If Me.ValrevexGbeLineL.PortRate <> lblPortMode1.ValueTag(lblPortMode1.Text) Then
@@ -646,25 +645,25 @@ Partial Public Class Eth1000
     End Sub
 
     '''Radio buttons on the traffic monitor tab
-    Private Sub Tdm1Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tdm1Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm1Sel.CheckedChanged
         If Me.Tdm1Sel.Checked Then
             Me.ValrevexGbeLineL.SelectedTdm = 0
             Me.ValrevexGbeLineR.SelectedTdm = 0
         End If
     End Sub
-    Private Sub Tdm2Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tdm2Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm2Sel.CheckedChanged
         If Me.Tdm2Sel.Checked Then
             Me.ValrevexGbeLineL.SelectedTdm = 1
             Me.ValrevexGbeLineR.SelectedTdm = 1
         End If
     End Sub
-    Private Sub Tdm3Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tdm3Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm3Sel.CheckedChanged
         If Me.Tdm3Sel.Checked Then
             Me.ValrevexGbeLineL.SelectedTdm = 2
             Me.ValrevexGbeLineR.SelectedTdm = 2
         End If
     End Sub
-    Private Sub Tdm4Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tdm4Sel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm4Sel.CheckedChanged
         If Me.Tdm4Sel.Checked Then
             Me.ValrevexGbeLineL.SelectedTdm = 3
             Me.ValrevexGbeLineR.SelectedTdm = 3
@@ -675,14 +674,14 @@ Partial Public Class Eth1000
     ''' CheckedChanged also fires when the button is unchecked, so only the newly checked button
     ''' changes visibility. This keeps exactly one line view visible.
     ''' </summary>
-    Private Sub Left_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Left_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeftButton.CheckedChanged
         If Me.LeftButton.Checked = True Then
             ValrevexGbeLineL.Visible = True
             ValrevexGbeLineR.Visible = False
         End If
     End Sub
 
-    Private Sub Right_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Right_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightButton.CheckedChanged
         If Me.RightButton.Checked = True Then
             ValrevexGbeLineL.Visible = False
             ValrevexGbeLineR.Visible = True
@@ -696,7 +695,7 @@ Partial Public Class Eth1000
         End If
     End Sub
 
-    Private Sub TdmEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TdmEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm1Sel.MouseEnter, Tdm2Sel.MouseEnter, Tdm3Sel.MouseEnter, Tdm4Sel.MouseEnter
         If sender Is Tdm1Sel Then
             lblHelp.Text = "Display line information for TDM pipe #1"
         ElseIf sender Is Tdm2Sel Then
@@ -712,7 +711,7 @@ Partial Public Class Eth1000
         End If
     End Sub
 
-    Private Sub TdmLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TdmLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm1Sel.MouseLeave, Tdm2Sel.MouseLeave, Tdm3Sel.MouseLeave, Tdm4Sel.MouseLeave
         lblHelp.Text = ""
     End Sub
 

@@ -6,7 +6,7 @@ Partial Class Eth1000
     Friend WithEvents StatusA2 As System.Windows.Forms.Label
     Friend WithEvents StatusB2 As System.Windows.Forms.Label
     Friend WithEvents grbLoadDefaults As System.Windows.Forms.GroupBox
-    Friend WithEvents cmdLoadDefaults As valrevexCheckBox
+    Friend WithEvents cmdLoadDefaults As System.Windows.Forms.Button
     Friend WithEvents CopyPort As valrevexCheckBox
     Friend WithEvents ValrevexGbeSummaryEth1 As valrevexGbeSummaryEth
     Friend WithEvents ValrevexGbeSfpStatus1 As valrevexGbeSfpStatus

@@ -4,7 +4,6 @@ Imports Defs
 Imports ValrevexControls
 Imports ValrevexObjects
 
-<CLSCompliant(False)> _
 Partial Public Class Eth1000
     Inherits UnitBaseControl
 

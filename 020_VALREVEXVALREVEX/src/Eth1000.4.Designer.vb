@@ -2,7 +2,6 @@ Imports ValrevexControls.valrevexGroupBox
 Imports ValrevexControls.valrevexLabel
 Imports ValrevexControls.valrevexSpinBox
 
-<Global.System.CLSCompliant(False)>  _
 Partial Class Eth1000
     Inherits UnitBaseControl
 

@@ -113,7 +113,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeInRateLimit1.TabIndex = 840
         Me.ValrevexGbeInRateLimit1.valrevexDisableText = False
         Me.ValrevexGbeInRateLimit1.valrevexGrpIndex = 3
-        Me.ValrevexGbeInRateLimit1.Version = 0
+        Me.ValrevexGbeInRateLimit1.FirmwareVersion = 0
         '
         'grbPriorityAlg
         '
@@ -139,7 +139,7 @@ Partial Public Class Eth1000
         'ValrevexGbePriority1
         '
         Me.ValrevexGbePriority1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexGbePriority1.FwVersion = 0
+        Me.ValrevexGbePriority1.FirmwareVersion = 0
         Me.ValrevexGbePriority1.Location = New System.Drawing.Point(4, 16)
         Me.ValrevexGbePriority1.Name = "ValrevexGbePriority1"
         Me.ValrevexGbePriority1.Size = New System.Drawing.Size(450, 46)

@@ -1,7 +1,6 @@
 Imports VALREVEX.Data
 Imports VALREVEX.Service
 Imports VALREVEX.Service.Extensions
-<CLSCompliant(False)> _
 Partial Public Class Eth1000
     Inherits UnitBaseControl
 #Region "Private Methods"
@@ -62,7 +61,7 @@ Partial Public Class Eth1000
         End If
 
     End Sub
-    Private Sub GbeAddress1_DescriptionChange(ByVal HelpDesc As String)
+    Private Sub GbeAddress1_DescriptionChange(ByVal HelpDesc As String) Handles GbeAddressToAdd1.OnHelpDescriptionChange
         lblHelp.Text = HelpDesc
     End Sub
     Private Sub PortTypeM_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -116,13 +115,13 @@ Partial Public Class Eth1000
             End Select
         End If
     End Sub
-    Private Sub cmdAdd_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdAdd_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAdd.MouseEnter
         lblHelp.Text = "Add static MAC Address to available slot"
     End Sub
-    Private Sub cmdEdit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdEdit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdEdit.MouseEnter
         lblHelp.Text = "Edit static MAC Address in selected slot"
     End Sub
-    Private Sub cmdDelete_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdDelete_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.MouseEnter
         lblHelp.Text = "Delete static MAC Address from selected slot"
     End Sub
     Private Sub Port_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -142,7 +141,7 @@ Partial Public Class Eth1000
         End If
         lblHelp.Text = t
     End Sub
-    Private Sub xx_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub xx_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.MouseLeave, cmdEdit.MouseLeave
         lblHelp.Text = ""
 
     End Sub
@@ -151,8 +150,8 @@ Partial Public Class Eth1000
         If ShowVersionChange And FwVersion8.Text <> "" And FwVersion8.Text <> "-" Then FwVersion(FwVersion8.Text)
     End Sub
     Private Sub PortSetupTabConfigure()
-        ValrevexGbeSummary1.fwVersion = Unit.Version
-        ValrevexGbeLearn1.Version = Unit.Version
+        ValrevexGbeSummary1.FirmwareVersion = Unit.Version
+        ValrevexGbeLearn1.FirmwareVersion = Unit.Version
 
         ' Three layouts by firmware: below &H20 CopyPort is disabled and the status columns are
         ' narrower; from &H40 the summary is 640 wide and the Ethernet summary moves to 324.
@@ -379,7 +378,7 @@ Partial Public Class Eth1000
     Private Sub ShowStatus(ByVal index As Integer, Show As Boolean)
         ValrevexGbeStatus1.valrevexPortEnabled(index) = Show
     End Sub
-    Private Sub LanEntries_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LanEntries_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LanEntries.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Dim cm As New ContextMenu
             Dim mi As New MenuItem("go to MAC tab for MAC entry clearing")
@@ -392,10 +391,10 @@ Partial Public Class Eth1000
         If ShowVersionChange And FwVersion4.Text <> "" And FwVersion4.Text <> "-" Then FwVersion(FwVersion4.Text)
     End Sub
     Private Sub PortDetailsTabConfigure()
-        ValrevexGbePriority1.FwVersion = Unit.Version
-        ValrevexGbeInRateLimit1.Version = Unit.Version
+        ValrevexGbePriority1.FirmwareVersion = Unit.Version
+        ValrevexGbeInRateLimit1.FirmwareVersion = Unit.Version
     End Sub
-    Private Sub OutputRate_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OutputRate_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles OutRateLimit.Enter
         ' Ports 7 and 8 are offered every allowed value; other ports only values whose tag is
         ' below &HD.
         Dim top As Boolean = PortSelect2.SelectedPort = 7 Or PortSelect2.SelectedPort = 8

@@ -54,7 +54,7 @@ Partial Public Class Eth1000
         '
         'ValrevexGbeQvFilter1
         '
-        Me.ValrevexGbeQvFilter1.dpIndex = 0
+        Me.ValrevexGbeQvFilter1.dpArrayIndex = 0
         Me.ValrevexGbeQvFilter1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexGbeQvFilter1.Location = New System.Drawing.Point(2, 8)
         Me.ValrevexGbeQvFilter1.Name = "ValrevexGbeQvFilter1"
@@ -62,7 +62,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeQvFilter1.TabIndex = 977
         Me.ValrevexGbeQvFilter1.valrevexDpName = "QvFilterMode"
         Me.ValrevexGbeQvFilter1.valrevexGrpIndex = 3
-        Me.ValrevexGbeQvFilter1.Version = 0
+        Me.ValrevexGbeQvFilter1.FirmwareVersion = 0
         '
         'grbQVLanStaticMembers
         '
@@ -200,7 +200,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers1.TieMode = False
         Me.QvLanMembers1.valrevexDisableText = False
         Me.QvLanMembers1.valrevexGrpIndex = 16
-        Me.QvLanMembers1.Version = 0.0!
+        Me.QvLanMembers1.FirmwareVersion = 0.0!
         '
         'QvLanMembers8
         '
@@ -214,7 +214,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers8.TieMode = False
         Me.QvLanMembers8.valrevexDisableText = False
         Me.QvLanMembers8.valrevexGrpIndex = 23
-        Me.QvLanMembers8.Version = 0.0!
+        Me.QvLanMembers8.FirmwareVersion = 0.0!
         '
         'QvLanMembers7
         '
@@ -228,7 +228,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers7.TieMode = False
         Me.QvLanMembers7.valrevexDisableText = False
         Me.QvLanMembers7.valrevexGrpIndex = 22
-        Me.QvLanMembers7.Version = 0.0!
+        Me.QvLanMembers7.FirmwareVersion = 0.0!
         '
         'QvLanMembers6
         '
@@ -242,7 +242,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers6.TieMode = False
         Me.QvLanMembers6.valrevexDisableText = False
         Me.QvLanMembers6.valrevexGrpIndex = 21
-        Me.QvLanMembers6.Version = 0.0!
+        Me.QvLanMembers6.FirmwareVersion = 0.0!
         '
         'QvLanMembers5
         '
@@ -256,7 +256,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers5.TieMode = False
         Me.QvLanMembers5.valrevexDisableText = False
         Me.QvLanMembers5.valrevexGrpIndex = 20
-        Me.QvLanMembers5.Version = 0.0!
+        Me.QvLanMembers5.FirmwareVersion = 0.0!
         '
         'QvLanMembers4
         '
@@ -270,7 +270,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers4.TieMode = False
         Me.QvLanMembers4.valrevexDisableText = False
         Me.QvLanMembers4.valrevexGrpIndex = 19
-        Me.QvLanMembers4.Version = 0.0!
+        Me.QvLanMembers4.FirmwareVersion = 0.0!
         '
         'QvLanMembers3
         '
@@ -284,7 +284,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers3.TieMode = False
         Me.QvLanMembers3.valrevexDisableText = False
         Me.QvLanMembers3.valrevexGrpIndex = 18
-        Me.QvLanMembers3.Version = 0.0!
+        Me.QvLanMembers3.FirmwareVersion = 0.0!
         '
         'QvLanMembers2
         '
@@ -298,7 +298,7 @@ Partial Public Class Eth1000
         Me.QvLanMembers2.TieMode = False
         Me.QvLanMembers2.valrevexDisableText = False
         Me.QvLanMembers2.valrevexGrpIndex = 17
-        Me.QvLanMembers2.Version = 0.0!
+        Me.QvLanMembers2.FirmwareVersion = 0.0!
         '
         'TabControlQinQ
         '
@@ -904,7 +904,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed8.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed8.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed8.valrevexGrpIndex = 14
-        Me.ValrevexGbeMacAllowed8.Version = 0.0!
+        Me.ValrevexGbeMacAllowed8.FirmwareVersion = 0.0!
         Me.ValrevexGbeMacAllowed8.Visible = False
         '
         'ValrevexGbeMacAllowed7
@@ -918,7 +918,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed7.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed7.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed7.valrevexGrpIndex = 13
-        Me.ValrevexGbeMacAllowed7.Version = 0.0!
+        Me.ValrevexGbeMacAllowed7.FirmwareVersion = 0.0!
         Me.ValrevexGbeMacAllowed7.Visible = False
         '
         'ValrevexGbeMacAllowed6
@@ -932,7 +932,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed6.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed6.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed6.valrevexGrpIndex = 12
-        Me.ValrevexGbeMacAllowed6.Version = 0.0!
+        Me.ValrevexGbeMacAllowed6.FirmwareVersion = 0.0!
         Me.ValrevexGbeMacAllowed6.Visible = False
         '
         'ValrevexGbeMacAllowed5

@@ -2,7 +2,6 @@ Imports System.Linq
 Imports System.Windows.Forms
 Imports ValrevexControls
 Imports Defs
-<System.CLSCompliant(False)>
 Partial Public Class Eth1000
     Inherits UnitBaseControl
 
@@ -150,19 +149,19 @@ Partial Public Class Eth1000
     ''' every member control.
     ''' </summary>
     Private Sub QvlanTabConfigure()
-        QvLanMembers1.Version = CInt(Unit.Version)
-        QvLanMembers2.Version = CInt(Unit.Version)
-        QvLanMembers3.Version = CInt(Unit.Version)
-        QvLanMembers4.Version = CInt(Unit.Version)
-        QvLanMembers5.Version = CInt(Unit.Version)
-        QvLanMembers6.Version = CInt(Unit.Version)
-        QvLanMembers7.Version = CInt(Unit.Version)
-        QvLanMembers8.Version = CInt(Unit.Version)
+        QvLanMembers1.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers2.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers3.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers4.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers5.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers6.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers7.FirmwareVersion = CInt(Unit.Version)
+        QvLanMembers8.FirmwareVersion = CInt(Unit.Version)
         PvlanMembers1.Version = CInt(Unit.Version)
         PvlanMembers2.Version = CInt(Unit.Version)
         PvlanMembers3.Version = CInt(Unit.Version)
         PvlanMembers4.Version = CInt(Unit.Version)
-        ValrevexGbeQvFilter1.Version = CInt(Unit.Version)
+        ValrevexGbeQvFilter1.FirmwareVersion = CInt(Unit.Version)
         ' Below 32 there is one default QVID editor and tie mode is off. From 32 to 63 tie
         ' mode is on. From 64 on, the per-port type view is used.
         If Unit.Version < 32 Then
@@ -190,7 +189,7 @@ Partial Public Class Eth1000
 
             ' The editor shown follows the current filtering state. QvFilter_CheckedChanged
             ' keeps it in step afterwards.
-            DefaultQvid9.Visible = ValrevexGbeQvFilter1.rFilteringEnabled
+            DefaultQvid9.Visible = ValrevexGbeQvFilter1.rFilteringEnabledNow
             DefaultQvid.Visible = Not DefaultQvid9.Visible
             grbPortType.Visible = False
 
@@ -355,7 +354,7 @@ Partial Public Class Eth1000
             DefaultQvid9.valrevexGrpIndex = portnum + 15
             QvRange1.valrevexGrpIndex = portnum + 15  'There are '16' Groups
             QvRange2.valrevexGrpIndex = portnum + 15
-            ValrevexGbeQvFilter1.dpIndex = portnum - 1
+            ValrevexGbeQvFilter1.dpArrayIndex = portnum - 1
 
             QvLanMembers1.ShowDisabled()
             QvLanMembers2.ShowDisabled()
@@ -810,7 +809,7 @@ Partial Public Class Eth1000
     ''' <summary>
     ''' Warns when the new default QVID clashes with the selected port's existing membership.
     ''' </summary>
-    Private Sub Default_Changed(sender As Object, e As EventArgs)
+    Private Sub Default_Changed(sender As Object, e As EventArgs) Handles DfltQvid2.ValueChanged, DfltQvid3.ValueChanged, DfltQvid4.ValueChanged, DfltQvid5.ValueChanged
         Dim rMsg As String
         ' The sender must be a valrevexSpinBoxInt. There is no error handling here, so another
         ' type throws.

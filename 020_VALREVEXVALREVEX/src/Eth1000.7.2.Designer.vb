@@ -15,7 +15,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed5.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed5.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed5.valrevexGrpIndex = 11
-        Me.ValrevexGbeMacAllowed5.Version = 0
+        Me.ValrevexGbeMacAllowed5.FirmwareVersion = 0
         Me.ValrevexGbeMacAllowed5.Visible = False
         '
         'ValrevexGbeMacAllowed4
@@ -29,7 +29,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed4.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed4.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed4.valrevexGrpIndex = 10
-        Me.ValrevexGbeMacAllowed4.Version = 0
+        Me.ValrevexGbeMacAllowed4.FirmwareVersion = 0
         Me.ValrevexGbeMacAllowed4.Visible = False
         '
         'ValrevexGbeMacAllowed3
@@ -43,7 +43,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed3.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed3.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed3.valrevexGrpIndex = 9
-        Me.ValrevexGbeMacAllowed3.Version = 0
+        Me.ValrevexGbeMacAllowed3.FirmwareVersion = 0
         Me.ValrevexGbeMacAllowed3.Visible = False
         '
         'ValrevexGbeMacAllowed2
@@ -57,7 +57,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed2.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed2.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed2.valrevexGrpIndex = 8
-        Me.ValrevexGbeMacAllowed2.Version = 0
+        Me.ValrevexGbeMacAllowed2.FirmwareVersion = 0
         Me.ValrevexGbeMacAllowed2.Visible = False
         '
         'lblQvid
@@ -92,7 +92,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacAllowed1.valrevexDisableText = False
         Me.ValrevexGbeMacAllowed1.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacAllowed1.valrevexGrpIndex = 7
-        Me.ValrevexGbeMacAllowed1.Version = 0
+        Me.ValrevexGbeMacAllowed1.FirmwareVersion = 0
         '
         'cmdAdd
         '
@@ -210,7 +210,7 @@ Partial Public Class Eth1000
         Me.ValrevexGbeMacTable1.valrevexDisableText = False
         Me.ValrevexGbeMacTable1.valrevexDpName = "MacAddr"
         Me.ValrevexGbeMacTable1.valrevexGrpIndex = 57
-        Me.ValrevexGbeMacTable1.Version = 0
+        Me.ValrevexGbeMacTable1.FirmwareVersion = 0
         '
         'QvidSelect
         '

@@ -1,5 +1,5 @@
 Imports VCNLib
-<System.CLSCompliant(False)> Partial Public Class Eth1000
+Partial Public Class Eth1000
    Inherits UnitBaseControl
 
    Private Sub flipPort(ByVal portnum As Integer)
@@ -33,21 +33,21 @@ Imports VCNLib
       ValrevexGbeStats1.Reset()
    End Sub
 
-   Private Sub Multi_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub Multi_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Multi.MouseEnter
       Try
          lblHelp.Text = "Click on an Ethernet port connector icon to select the statistics counters for that port. This has the same affect as selecting the radio-button for that port."
       Catch
       End Try
    End Sub
 
-   Private Sub Multi_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub Multi_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Multi.MouseLeave
       Try
          lblHelp.Text = ""
       Catch
       End Try
    End Sub
 
-   Private Sub Multi_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+   Private Sub Multi_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Multi.MouseDown
       Try
          Dim xPos As Integer = e.X
          Dim yPos As Integer = e.Y
@@ -89,7 +89,7 @@ Imports VCNLib
       End Try
    End Sub
 
-   Private Sub StatsMode_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub StatsMode_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatsMode.TextChanged
       ' Only the exact text "Input" selects mode 1. Any other text, including empty, selects mode
       ' 2.
       If CType(StatsMode, ComboBox).Text = "Input" Then ValrevexGbeStats1.StatsMode = 1 Else ValrevexGbeStats1.StatsMode = 2
@@ -120,7 +120,7 @@ Imports VCNLib
       End If
    End Sub
 
-   Private Sub TdmSel1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TdmSel1.CheckedChanged
       If TdmSel1.Checked Then
          ' flipGrp1 runs before Tag changes, so during the switch Tag still names the previous
          ' pipe.
@@ -129,21 +129,21 @@ Imports VCNLib
       End If
    End Sub
 
-   Private Sub TdmSel2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TdmSel2.CheckedChanged
       If TdmSel2.Checked Then
          flipGrp1(37)
          grbTdmSel.Tag = 2
       End If
    End Sub
 
-   Private Sub TdmSel3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TdmSel3.CheckedChanged
       If TdmSel3.Checked Then
          flipGrp1(38)
          grbTdmSel.Tag = 3
       End If
    End Sub
 
-   Private Sub TdmSel4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TdmSel4.CheckedChanged
       If TdmSel4.Checked Then
          flipGrp1(39)
          grbTdmSel.Tag = 4
@@ -178,7 +178,7 @@ Imports VCNLib
       End Try
    End Sub
 
-   Private Sub TdmSel_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TdmSel1.MouseEnter, TdmSel2.MouseEnter, TdmSel3.MouseEnter, TdmSel4.MouseEnter
       Dim tmp As String
       If sender Is TdmSel1 Then
          tmp = "Click to show egress frame counts for TDM pipe #1"
@@ -192,7 +192,7 @@ Imports VCNLib
       lblHelp.Text = tmp
    End Sub
 
-   Private Sub TdmSel_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub TdmSel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TdmSel1.MouseLeave, TdmSel2.MouseLeave, TdmSel3.MouseLeave, TdmSel4.MouseLeave
       lblHelp.Text = ""
    End Sub
 
@@ -217,28 +217,28 @@ Imports VCNLib
       End If
    End Sub
 
-   Private Sub Tdm1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Tdm1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tdm1.CheckedChanged
       If Tdm1.Checked Then
          flipGrp(40)
          grbTdmSelect.Tag = 1
       End If
    End Sub
 
-   Private Sub Tdm2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Tdm2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tdm2.CheckedChanged
       If Tdm2.Checked Then
          flipGrp(41)
          grbTdmSelect.Tag = 2
       End If
    End Sub
 
-   Private Sub Tdm3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Tdm3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tdm3.CheckedChanged
       If Tdm3.Checked Then
          flipGrp(42)
          grbTdmSelect.Tag = 3
       End If
    End Sub
 
-   Private Sub Tdm4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Tdm4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tdm4.CheckedChanged
       If Tdm4.Checked Then
          flipGrp(43)
          grbTdmSelect.Tag = 4
@@ -270,7 +270,7 @@ Imports VCNLib
       End Try
    End Sub
 
-   Private Sub Tdm_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub Tdm_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdm1.MouseEnter, Tdm2.MouseEnter, Tdm3.MouseEnter, Tdm4.MouseEnter
       Dim tmp As String
       If sender Is Tdm1 Then
          tmp = "Click to show discarded frame counts for TDM pipe #1"

@@ -1,4 +1,3 @@
-<CLSCompliant(False)> _
 Partial Class Eth1000
     Inherits UnitBaseControl
 

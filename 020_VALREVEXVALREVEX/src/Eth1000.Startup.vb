@@ -9,14 +9,14 @@ Partial Public Class Eth1000
 
 #Region " Startup/Shutdown "
 
-    Private Sub lblTdm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblTdm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTdm1.MouseEnter, lblTdm2.MouseEnter, lblTdm3.MouseEnter, lblTdm4.MouseEnter
         Dim lbl As Label = CType(sender, Label)
         ' The pipe number comes from the label's TabIndex, so a TabIndex of 604 shows pipe #1.
         ' Changing the tab order renumbers the help text.
         lblHelp.Text = "STS-1 assignments and PVID assignments for TDM pipe #" & (lbl.TabIndex - 603)
     End Sub
 
-    Private Sub lblTdm_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblTdm_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTdm1.MouseLeave, lblTdm2.MouseLeave, lblTdm3.MouseLeave, lblTdm4.MouseLeave
         lblHelp.Text = ""
     End Sub
 
@@ -29,7 +29,7 @@ Partial Public Class Eth1000
         ValrevexGbeTdmIn1.TdmMode = CType(LinePortMode, ComboBox).Text
     End Sub
 
-    Private Sub FrameMode_Dropdown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FrameMode_Dropdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles FrameMode.DropDown
         ' Only units below version 32 rebuild the frame mode list from the datapoint's allowed
         ' values.
         If Unit.Version < 32 Then
@@ -78,7 +78,7 @@ Partial Public Class Eth1000
     End Sub
 
 
-    Private Sub Topology_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Topology_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Topology1x.TextChanged, Topology2.TextChanged, Topology3.TextChanged, Topology4.TextChanged
         Dim topol As valrevexComboBox = CType(sender, valrevexComboBox)
         If topol.Text.ToUpper = "NONE" Then
             Dim sectorNum As Integer
@@ -99,6 +99,13 @@ Partial Public Class Eth1000
                 ValrevexGbeTdmSlots1.TdmMode = topol.Text
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A topology chosen in its drop-down goes the way of a text change (Topology_Changed).
+    ''' </summary>
+    Private Sub Topology_CbValueChanged(ByVal cb As valrevexComboBox) Handles Topology1x.OnCbValueChanged, Topology2.OnCbValueChanged, Topology3.OnCbValueChanged, Topology4.OnCbValueChanged
+        Topology_Changed(cb, EventArgs.Empty)
     End Sub
 
     Private Sub FwVersion2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -162,7 +169,7 @@ Partial Public Class Eth1000
     ''' the older branch moves.
     ''' </summary>
     Private Sub MacEntriesConfigure()
-        ValrevexGbeMacTable1.Version = Unit.Version
+        ValrevexGbeMacTable1.FirmwareVersion = Unit.Version
         Select Case Unit.Version
             Case Is < 64
                 clrMacTbl.Top = 100 'move things up vertically
@@ -230,7 +237,7 @@ Partial Public Class Eth1000
     End Sub
 
     'Movement to higher numbered group
-    Private Sub cmdNext_Clicked(ByVal Sender As Object, ByVal e As EventArgs)
+    Private Sub cmdNext_Clicked(ByVal Sender As Object, ByVal e As EventArgs) Handles cmdNext.Click
         ' m_Mac_Grp stays within 0 to 7. Reaching either end disables the matching button.
         If m_Mac_Grp < 7 Then
             m_Mac_Grp = m_Mac_Grp + 1
@@ -251,7 +258,7 @@ Partial Public Class Eth1000
     End Sub
 
     'This movement to lower groups
-    Private Sub cmdPrev_Clicked(ByVal Sender As Object, ByVal e As EventArgs)
+    Private Sub cmdPrev_Clicked(ByVal Sender As Object, ByVal e As EventArgs) Handles cmdPrev.Click
         If m_Mac_Grp > 0 Then
             m_Mac_Grp = m_Mac_Grp - 1
             'reset collection for prev 8 entries
@@ -270,7 +277,7 @@ Partial Public Class Eth1000
         End If
     End Sub
 
-    Private Sub Pvid_TextChanged(ByVal Sender As Object, ByVal e As EventArgs)
+    Private Sub Pvid_TextChanged(ByVal Sender As Object, ByVal e As EventArgs) Handles CurrentPvid.TextChanged
         If Unit Is Nothing Then Return
         ' CInt throws if the text is not numeric.
         Dim slctPort As Integer = CInt(Sender.Text)
@@ -304,7 +311,7 @@ Partial Public Class Eth1000
         grbMacTable.Enabled = Not ValrevexGbeMacTable1.valrevexDisableText
     End Sub
 
-    Private Sub UpDown_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpDown_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNext.MouseEnter, cmdPrev.MouseEnter
         Dim helpmsg As String
         If sender Is cmdNext Then
             helpmsg = "Click to show next group of MAC addresses"
@@ -316,7 +323,7 @@ Partial Public Class Eth1000
         lblHelp.Text = helpmsg
     End Sub
 
-    Private Sub UpDown_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpDown_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNext.MouseLeave, cmdPrev.MouseLeave
         lblHelp.Text = ""                       'Erase help text on leave
     End Sub
 
@@ -337,7 +344,7 @@ Partial Public Class Eth1000
         End If
     End Sub
 
-    Private Sub Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ValrevexGbeMacTable1.ClrSelected()           'Clear slot selection in Mac table
         ValrevexGbeMacDelete1.Cancel()               'Cancel delete operation
         ValrevexGbeMacDelete1.ClearAll()             'Clear all MAC addresses from delete list
@@ -375,14 +382,14 @@ Partial Public Class Eth1000
         ValrevexGbeMacTable1.ConfigInProgress = False  'Enable Double Click
     End Sub
 
-    Private Sub Cancel_Delete(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Cancel_Delete(ByVal sender As Object, ByVal e As System.EventArgs) Handles grbMacTable.Click
         ' This applies only in inline mode; the popup has its own Cancel.
         If ShowDelete = False And DeleteInProcess Then
             Delete_Done()
         End If
     End Sub
 
-    Private Sub lblAtuEntries_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblAtuEntries_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblAtuEntries.MouseDown
         ' Shift with a right click toggles between popup and inline delete mode.
         If e.Button = MouseButtons.Right And (sender.ModifierKeys And Keys.Shift) = Keys.Shift Then
             ShowDelete = Not ShowDelete
@@ -394,20 +401,20 @@ Partial Public Class Eth1000
 #Region " Configure Allowed MAC Arrays "
 
     'If PVLan valuechanged event value is 0, set it to "-"
-    Private Sub PvlanSelect_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PvlanSelect_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PvLanSelect.ValueChanged
         ' A value of 0 is displayed as "-".
         If PvLanSelect.Value = 0 Then PvLanSelect.Text = "-"
     End Sub
 
     Private Sub StaticMacTabConfigure()
-        ValrevexGbeMacAllowed1.Version = Unit.Version        'Set versions for each port where different
-        ValrevexGbeMacAllowed2.Version = Unit.Version
-        ValrevexGbeMacAllowed3.Version = Unit.Version
-        ValrevexGbeMacAllowed4.Version = Unit.Version
-        ValrevexGbeMacAllowed5.Version = Unit.Version
-        ValrevexGbeMacAllowed6.Version = Unit.Version
-        ValrevexGbeMacAllowed7.Version = Unit.Version
-        ValrevexGbeMacAllowed8.Version = Unit.Version
+        ValrevexGbeMacAllowed1.FirmwareVersion = Unit.Version        'Set versions for each port where different
+        ValrevexGbeMacAllowed2.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed3.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed4.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed5.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed6.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed7.FirmwareVersion = Unit.Version
+        ValrevexGbeMacAllowed8.FirmwareVersion = Unit.Version
 
         Select Case Unit.Version                        'Make adjustments needed by firmware version 63 and earlier
             Case Is < 64
@@ -524,7 +531,7 @@ Partial Public Class Eth1000
     End Sub
 
     'Select EDIT of next free slot
-    Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Try
             Dim SlotView As valrevexGbeMacAllowed
             Select Case PortSelect4.SelectedPort
@@ -571,7 +578,7 @@ Partial Public Class Eth1000
     End Sub
 
     'Selected MAC Address is still available, edit only
-    Private Sub cmdEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Try
             Dim SlotView As valrevexGbeMacAllowed
             Select Case PortSelect4.SelectedPort
@@ -620,7 +627,7 @@ Partial Public Class Eth1000
     End Sub
 
     'Delete the selected MAC address only if present
-    Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
 
         'Find selected slot to delete mac address
         Dim SlotView As valrevexGbeMacAllowed
@@ -655,7 +662,7 @@ Partial Public Class Eth1000
         End If
     End Sub
 
-    Private Sub GbeAddressToAdd1_OnAddCancelled()
+    Private Sub GbeAddressToAdd1_OnAddCancelled() Handles GbeAddressToAdd1.OnAddCancelled
         'Clear all selections on exit from edit
         ValrevexGbeMacAllowed1.SelectedIndex = -1
         ValrevexGbeMacAllowed2.SelectedIndex = -1
@@ -667,7 +674,7 @@ Partial Public Class Eth1000
         ValrevexGbeMacAllowed8.SelectedIndex = -1
     End Sub
 
-    Private Sub MacToAdd(ByVal NewAddr As String, ByVal newVid As Integer)
+    Private Sub MacToAdd(ByVal NewAddr As String, ByVal newVid As Integer) Handles GbeAddressToAdd1.OnValueChange
         Dim SlotView As valrevexGbeMacAllowed
         Select Case PortSelect4.SelectedPort
             Case 1

@@ -67,4 +67,52 @@ Partial Class Eth1000
     Friend WithEvents grbAllowed As System.Windows.Forms.GroupBox
     Friend WithEvents cmdDelete As System.Windows.Forms.Button
     Friend WithEvents TabTdm As System.Windows.Forms.TabPage
+    ' The controls InitializeComponent creates that had no declaration.
+    Friend WithEvents FwVersion1 As valrevexLabel
+    Friend WithEvents ldflt1 As valrevexLabel
+    Friend WithEvents FwVersion2 As valrevexLabel
+    Friend WithEvents LoadDefaults9 As valrevexComboBox
+    Friend WithEvents ValrevexGbeTdmSlots1 As valrevexGbeTdmSlots
+    Friend WithEvents NumSlots4 As valrevexComboBox
+    Friend WithEvents NumSlots3 As valrevexComboBox
+    Friend WithEvents NumSlots2 As valrevexComboBox
+    Friend WithEvents lblNumSlots As valrevexHeader
+    Friend WithEvents NumSlots1 As valrevexComboBox
+    Friend WithEvents FwVersion3 As valrevexLabel
+    Friend WithEvents lblNumSlots4 As valrevexLabel
+    Friend WithEvents lblNumSlots3 As valrevexLabel
+    Friend WithEvents FwVersion4 As valrevexLabel
+    Friend WithEvents FwVersion5 As valrevexLabel
+    Friend WithEvents Pvpanel As System.Windows.Forms.Panel
+    Friend WithEvents PvlanMembers4 As valrevexGbePvlanMembers
+    Friend WithEvents PvlanMembers3 As valrevexGbePvlanMembers
+    Friend WithEvents PvlanMembers2 As valrevexGbePvlanMembers
+    Friend WithEvents PvlanMembers1 As valrevexGbePvlanMembers
+    Friend WithEvents PvlanInclude1 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude3 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude4 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude5 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude6 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude7 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude8 As valrevexGbePvlanInclude
+    Friend WithEvents PvlanInclude2 As valrevexGbePvlanInclude
+    Friend WithEvents FwVersion6 As valrevexLabel
+    Friend WithEvents TabControlQinQ As System.Windows.Forms.TabControl
+    Friend WithEvents tabPvlans As System.Windows.Forms.TabPage
+    Friend WithEvents tabQvlansQ As System.Windows.Forms.TabPage
+    Friend WithEvents QvRange2 As valrevexGbeQvRange
+    Friend WithEvents QvRange1 As valrevexGbeQvRange
+    Friend WithEvents QvInclude1 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude8 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude7 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude6 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude5 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude4 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude3 As valrevexGbeQvInclude
+    Friend WithEvents QvInclude2 As valrevexGbeQvInclude
+    Friend WithEvents FwVersion7 As valrevexLabel
+    Friend WithEvents FwVersion8 As valrevexLabel
+    Friend WithEvents FwVersion9 As valrevexLabel
+    Friend WithEvents FwVersion10 As valrevexLabel
+    Friend WithEvents FwVersion11 As valrevexLabel
 End Class

@@ -1,4 +1,3 @@
-<CLSCompliant(False)>
 Partial Public Class Eth1000
     Inherits UnitBaseControl
 

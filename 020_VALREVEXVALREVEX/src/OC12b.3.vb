@@ -32,7 +32,7 @@ Partial Public Class OC12b
                 Dim allowEnh As Boolean = False
                 If TypeOf value Is IUnit Then
                     ' Member Variables
-                    m_Local = ((CType(value, IPhysicalEntity)).IsLocal)
+                    m_Local = CType(value, IUnit).IsLocal()
                     m_BackupAllowed = H7System.BackupAllowed
                     ' Units at version 72 or later get the TreatSsm0AsDus control. On older units
                     ' TreatSsm0AsDus2 is brought in front of it.
@@ -415,7 +415,7 @@ Partial Public Class OC12b
 #End Region
 
 #Region "Receive Trace Behavior"
-    Private Sub TraceFormat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TraceFormat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TraceFormat.TextChanged
         Try
             '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ' Receive Trace Format Configs
@@ -443,7 +443,7 @@ Partial Public Class OC12b
             OpticRcvLevel.ForeColor = Color.Black
         End Try
     End Sub
-    Private Sub SignalStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SignalStatus.TextChanged
         Try
             '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ' Receive Trace Status Updated
@@ -473,7 +473,7 @@ Partial Public Class OC12b
 #End Region
 
 #Region "SDH / SONET SSM SYNC Behavior"
-    Private Sub SyncType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncType.TextChanged
         Try
             UpdateSsmRcvLabels()
         Catch
@@ -551,7 +551,7 @@ Partial Public Class OC12b
 #End Region
 
 #Region "SDH / SONET Loopback Mode Enum Limitations"
-    Private Sub LoopbackMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoopbackMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoopbackMode.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             ' valrevexGrpIndex is one-based, so 0 or less means no group is bound.

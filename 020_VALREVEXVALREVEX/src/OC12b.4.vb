@@ -85,7 +85,7 @@ Partial Public Class OC12b
     ''' Mouse enter for sdhssmlisten
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SsmCbwRcv_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmCbwRcv_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmCbwRcv.MouseEnter
         Try
             ' Array index 0 is used because this label shows a single value.
             lblHelp.Text = GetHelpDesc(lblSsmCbwRcv.valrevexDpName, lblSsmCbwRcv.valrevexGrpIndex, 0)
@@ -97,7 +97,7 @@ Partial Public Class OC12b
     ''' Mouse leave for sdhssmlisten
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SsmCbwRcv_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmCbwRcv_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmCbwRcv.MouseLeave
         Try
             ' Clearing the help text cannot fail in practice. Any error is dropped so that leaving
             ' the control never reports one.
@@ -111,7 +111,7 @@ Partial Public Class OC12b
     ''' populates the dropdown list of ssminternal based on the sdhssmlisten
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmInternal.DropDown
         If Unit Is Nothing Then Return
         Try
             ' The group index is one-based. The datapoint lookup below uses it minus one, so 0 or
@@ -186,7 +186,7 @@ Partial Public Class OC12b
     ''' </summary>
     ''' <param name="cb"></param>
     ''' <remarks></remarks>
-    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox)
+    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox) Handles ActiveConfig.OnCbValuePasted
         Try
             m_ActiveConfigPasted = True
         Catch
@@ -245,7 +245,7 @@ Partial Public Class OC12b
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub StsType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsType1.TextChanged, StsType2.TextChanged, StsType3.TextChanged, StsType4.TextChanged, StsType5.TextChanged, StsType6.TextChanged, StsType7.TextChanged, StsType8.TextChanged, StsType9.TextChanged, StsType10.TextChanged, StsType11.TextChanged, StsType12.TextChanged
         Try
             Dim lb As valrevexComboBox = sender
 
@@ -348,7 +348,7 @@ Partial Public Class OC12b
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub StsSection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsSection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If StsSection.Text <> "" Then
                 ' The tag is narrowed to Short. Tags 3 and 4 disable the section BER and CV
@@ -368,7 +368,7 @@ Partial Public Class OC12b
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub StsLine_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsLine_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsLine.TextChanged
         Try
             If StsLine.Text <> "" Then
                 Dim index As Short = StsLine.ValueTag(StsLine.Text)
@@ -389,7 +389,7 @@ Partial Public Class OC12b
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub StsPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged, Sts4.TextChanged, Sts5.TextChanged, Sts6.TextChanged, Sts7.TextChanged, Sts8.TextChanged, Sts9.TextChanged, Sts10.TextChanged, Sts11.TextChanged, Sts12.TextChanged
         Try
             Dim lpath As valrevexLabel = sender
 

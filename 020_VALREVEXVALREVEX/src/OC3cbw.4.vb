@@ -401,7 +401,7 @@ Partial Public Class OC3cbw
 
 #Region " Local UI Control Effects "
 
-    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TraceFormat.TextChanged
         Try
             If (TraceFormat.Text = "") = False Then
                 Dim iTraceFormat As Short = TraceFormat.ValueTag(TraceFormat.Text)
@@ -442,7 +442,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SignalStatus.TextChanged
         Try
             UpdateTraceRcv()
             UpdateOpticLevelReceivedBackColor()
@@ -462,7 +462,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SyncType.TextChanged
         Try
             If SyncType.Text = "" Then Exit Sub
             Dim iSyncType As Integer, iSsmModeOc3 As Integer
@@ -543,7 +543,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub NmsMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NmsMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles NmsMode.DropDown
         Try
             If Unit Is Nothing Then Exit Sub
             ' valrevexGrpIndex is one-based. A value of 0 or below means no group, and the list
@@ -571,7 +571,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub NmsMode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NmsMode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NmsMode.TextChanged
         Try
             If NmsMode.Text = "" Then Exit Sub
             Dim iNmsMode As Integer
@@ -595,7 +595,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub SsmMode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmMode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmMode.TextChanged
         Try
             If SsmMode.Text = "" Then Exit Sub
             Dim iSsmModeOc3 As Integer, iSyncType As Integer
@@ -624,7 +624,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub TraceWanted_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub TraceWanted_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TraceWanted.Validating
         Try
             Dim count As Integer = TraceWanted.Text.Length
 

@@ -32,7 +32,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles SsmInternal.DropDown
         If Unit Is Nothing Then Return
 
 
@@ -106,7 +106,7 @@ Partial Public Class OC3cbw
     '
     'Called By: RunTime
     '
-    Private Sub LoopbackMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoopbackMode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoopbackMode.DropDown
 
         Try
             If Unit Is Nothing Then Return
@@ -158,7 +158,7 @@ Partial Public Class OC3cbw
             If doReset Then
                 With Me.SfpDistance
                     .Reset()
-                    .Init(MyBase.Unit, Nothing)
+                    CType(Me.SfpDistance, valrevexCustomControl).Init(MyBase.Unit, Nothing)
                 End With
             End If
 
@@ -167,7 +167,7 @@ Partial Public Class OC3cbw
         End Try
 
     End Sub
-    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox)
+    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox) Handles ActiveConfig.OnCbValuePasted
         Try
             ' This handler only records that a value was pasted; errors are ignored.
             Me.m_ActiveConfigPasted = True
@@ -176,7 +176,7 @@ Partial Public Class OC3cbw
         End Try
 
     End Sub
-    Private Sub SfpDistance_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SfpDistance_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SfpDistance.TextChanged
 
         Try
             If Me.SfpDistance.Text = "" Then Exit Sub
@@ -217,7 +217,7 @@ Partial Public Class OC3cbw
 
         End Try
     End Sub
-    Private Sub StsType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ststype1.TextChanged, ststype2.TextChanged, ststype3.TextChanged
         Try
             Dim StsTypeCtl As valrevexComboBox = CType(sender, valrevexComboBox)
 
@@ -226,7 +226,7 @@ Partial Public Class OC3cbw
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub StsLoopback_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsLoopback_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1Loopback.DropDown, Sts2Loopback.DropDown, Sts3Loopback.DropDown
         Try
             Dim SsmControl As valrevexComboBox = CType(sender, valrevexComboBox)
             ' The sender must be a valrevexComboBox; any other type throws, and that is ignored.
@@ -291,7 +291,7 @@ Partial Public Class OC3cbw
 
         End Try
     End Sub
-    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged
         Try
             Dim StsCtl As valrevexLabel = CType(sender, valrevexLabel)
             Dim erroneousDisableProtectionReq As Boolean
@@ -354,7 +354,7 @@ Partial Public Class OC3cbw
     End Sub
 
 
-    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If Me.StsSection.Text <> "" Then
                 Dim section As Short = Me.StsSection.ValueTag(Me.StsSection.Text)
@@ -369,7 +369,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsLine.TextChanged
 
         Try
             If Me.StsLine.Text <> "" Then
@@ -514,7 +514,7 @@ Partial Public Class OC3cbw
         End Try
     End Sub
 
-    Private Sub AllowConfigTwo_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AllowConfigTwo_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllowConfigTwo.EnabledChanged
         Try
 
         Catch
@@ -522,7 +522,7 @@ Partial Public Class OC3cbw
 
     End Sub
 
-    Private Sub ActiveConfig_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActiveConfig_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActiveConfig.EnabledChanged
         Try
 
         Catch
@@ -530,7 +530,7 @@ Partial Public Class OC3cbw
 
     End Sub
 
-    Private Sub ActiveConfigR_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActiveConfigR_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActiveConfigR.EnabledChanged
         Try
 
         Catch

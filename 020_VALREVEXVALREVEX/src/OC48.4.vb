@@ -275,7 +275,7 @@ Partial Public Class OC48
             TransferError(ex, Me.Name & ".OnOpticLevelFailAlert")
         End Try
     End Sub
-    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TraceFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TraceFormat.TextChanged
         Try
             UpdateTraceRcv()
         Catch
@@ -302,7 +302,7 @@ Partial Public Class OC48
             OpticRcvLevel.ForeColor = Color.Black
         End Try
     End Sub
-    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SignalStatus.TextChanged
         Try
             UpdateTraceRcv()
             UpdateOpticLevelReceivedBackColor()
@@ -327,7 +327,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SyncType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SyncType.TextChanged
         Try
             UpdateSsmRcvLabels()
         Catch

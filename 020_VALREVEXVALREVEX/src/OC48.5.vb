@@ -7,7 +7,7 @@ Partial Public Class OC48
 
 #Region "general"
 
-    Private Sub SsmInternal_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub SsmInternal_DropDown(sender As Object, e As System.EventArgs) Handles SsmInternal.DropDown
         ' Exits before the Try, leaving the current entries in place.
         If Me.Unit Is Nothing Then Return
         Try
@@ -96,7 +96,7 @@ Partial Public Class OC48
 
 #Region "Configuration"
 
-    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox)
+    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox) Handles ActiveConfig.OnCbValuePasted
         Try
             ' This only records that a value was pasted.
             m_ActiveConfigPasted = True
@@ -118,7 +118,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub NmsMode_DropDown(sender As Object, e As System.EventArgs)
+    Private Sub NmsMode_DropDown(sender As Object, e As System.EventArgs) Handles NmsMode.DropDown
         Try
             If Me.Unit Is Nothing Then Exit Sub
             If NmsMode.valrevexGrpIndex <= 0 Then Exit Sub
@@ -140,7 +140,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub SsmMode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub SsmMode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SsmMode.SelectedIndexChanged
         Try
             If SsmMode Is Nothing OrElse SsmMode.Text = "" Then Exit Sub
             Dim vSsmMode As Integer = SsmMode.ValueTag(SsmMode.Text)
@@ -265,7 +265,7 @@ Partial Public Class OC48
 
 #Region "stspath properties"
 
-    Private Sub StsSection_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub StsSection_TextChanged(sender As System.Object, e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If StsSection.Text = "" Then Exit Sub
             Dim vSection As Short = StsSection.ValueTag(StsSection.Text)
@@ -276,7 +276,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub StsLine_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub StsLine_TextChanged(sender As System.Object, e As System.EventArgs) Handles StsLine.TextChanged
         Try
             If StsLine.Text = "" Then Exit Sub
             Dim vLine As Short = StsLine.ValueTag(StsLine.Text)
@@ -289,7 +289,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub StsPath_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub StsPath_TextChanged(sender As System.Object, e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged, Sts4.TextChanged, Sts5.TextChanged, Sts6.TextChanged, Sts7.TextChanged, Sts8.TextChanged, Sts9.TextChanged, Sts10.TextChanged, Sts11.TextChanged, Sts12.TextChanged
         Try
             Dim vLabel As valrevexLabel = CType(sender, valrevexLabel)
             Dim vPath As Integer
@@ -514,7 +514,7 @@ Partial Public Class OC48
 
 #Region "maintenance properties"
 
-    Private Sub Package1Status_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Package1Status_TextChanged(sender As System.Object, e As System.EventArgs) Handles Package1Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Package1Status Is Nothing OrElse Package1Status.Text = "" Then Exit Sub
@@ -550,7 +550,7 @@ Partial Public Class OC48
         End Try
     End Sub
 
-    Private Sub Package2Status_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Package2Status_TextChanged(sender As System.Object, e As System.EventArgs) Handles Package2Status.TextChanged
         Try
             If Unit Is Nothing Then Exit Sub
             If Package2Status Is Nothing OrElse Package2Status.Text = "" Then Exit Sub

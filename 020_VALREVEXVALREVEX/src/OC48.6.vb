@@ -9,7 +9,7 @@ Partial Public Class OC48
 
 
     ' We'll disable the Invalid attempts and Clear attempts fields until a password is entered
-    Private Sub EnableSecureAccess_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EnableSecureAccess_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableSecureAccess.CheckedChanged
         ' The Unit guard skips this while no unit is bound, for example while the form is
         ' still loading.
         Try
@@ -239,7 +239,7 @@ Partial Public Class OC48
 #End Region
 
 #Region "MouseOver"
-    Private Sub Wavelength_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Wavelength_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wavelength.MouseEnter
         ' Each test is a substring match and the first match wins, so the order of these
         ' branches matters. "issing" matches both "Missing" and "missing".
         If Wavelength.Text.Contains("issing") Then
@@ -303,7 +303,7 @@ Partial Public Class OC48
         End If
     End Sub
 
-    Private Sub Wavelength_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Wavelength_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wavelength.MouseLeave
         ' This clears the help text when the pointer leaves, so no stale wavelength
         ' description stays on screen.
         lblHelp.Text = ""

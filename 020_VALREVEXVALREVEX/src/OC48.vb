@@ -20,45 +20,45 @@ Partial Public Class OC48
         'Add any initialization after the InitializeComponent() call.
         SetCollectionsNumber(MainTabControl.TabPages.Count)
 
-        AddDpControl(New valrevexAlert(errSevS.alertState_Error, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
 
-        AddDpControl(New valrevexAlert(errSevS.alertState_Error, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
 
-        AddDpControl(New valrevexAlert(errSevS.alertState_Error, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
+        AddDpControl(New valrevexAlert(1, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
 
-        AddDpControl(New valrevexAlert(errSevS.alertState_Error, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
+        AddDpControl(New valrevexAlert(1, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
 
-        AddDpControl(New valrevexAlert(errSevS.alertState_Error, "Sts1IsVT", 0, AddressOf OnSts1TypeChange), 0)
+        AddDpControl(New valrevexAlert(1, "Sts1IsVT", 0, AddressOf OnSts1TypeChange), 0)
 
         ' The BackupConfig and AllowConfigTwo pair is registered once for each tab index from
         ' 0 to 8. A new tab needs its own pair.
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)  'BackupConfigChanged
 
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 8)   'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 8)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 8)   'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 8)  'BackupConfigChanged
 
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)  'BackupConfigChanged
-        AddDpControl(New valrevexAlert(EnumCollections.Configuration, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)  'BackupConfigChanged
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)  'BackupConfigChanged
 
         'Enum -1 + 2 is the position of the CBW tab on the unit tab control,
         'this is how we grab them.
@@ -66,18 +66,18 @@ Partial Public Class OC48
             ' There are 16 Sts3_Type entries, 0 to 15. Main alerts go to tab 2 (CBW) and
             ' backup alerts to tab 8 (backup TSI), which are the same indices the tab loop
             ' uses for those pages.
-            AddDpControl(New valrevexAlert(CollectionType.col_Ds1, "Sts3_Type", i, AddressOf OnSts3TypeMainAlert), 2)
+            AddDpControl(New valrevexAlert(2, "Sts3_Type", i, AddressOf OnSts3TypeMainAlert), 2)
             AddDpControl(New valrevexAlert(8, "Sts3_Type", i, AddressOf OnSts3TypeBackupAlert), 8)
         Next
 
         ' Only entries 0 to 3 of Sts3_Type are watched on tab 5.
         For i = 0 To 3
-            AddDpControl(New valrevexAlert(CollectionType.col_TS, "Sts3_Type", i, AddressOf OnSts3TypeErrorAlert), 5)
+            AddDpControl(New valrevexAlert(4, "Sts3_Type", i, AddressOf OnSts3TypeErrorAlert), 5)
         Next
 
         For i = 0 To 11
-            AddDpControl(New valrevexAlert(CollectionType.col_TS, "Sts1TypeIsBulk", i, AddressOf OnStsTypeChangedAlert), 5)
-            AddDpControl(New valrevexAlert(CollectionType.col_Ds1, "Sts1TypeIsBulk", i, AddressOf OnSts1TypeMainAlert), 2)
+            AddDpControl(New valrevexAlert(4, "Sts1TypeIsBulk", i, AddressOf OnStsTypeChangedAlert), 5)
+            AddDpControl(New valrevexAlert(2, "Sts1TypeIsBulk", i, AddressOf OnSts1TypeMainAlert), 2)
             AddDpControl(New valrevexAlert(8, "Sts1TypeIsBulk", i, AddressOf OnSts1TypeBackupAlert), 8)
         Next
 
@@ -124,7 +124,7 @@ Partial Public Class OC48
                     Next
                     ' m_Commit is created here and registered on the CBW tab, so it exists
                     ' only once the loop has reached page 2.
-                    m_Commit = New valrevexCommit(CollectionType.col_Ds1, 0)
+                    m_Commit = New valrevexCommit(2, 0)
                     AddDpControl(m_Commit, iCounter)
                 Case 8 'Backup TSI
                     ' backupTab is the position within BackupTabs. Page 0 holds the STSs, page
@@ -167,15 +167,15 @@ Partial Public Class OC48
                     For i = 0 To 2
                         ' Three entries, 0 to 2, are watched for each package's CRC failure.
                         ' Version and subversion are watched only at entry 0.
-                        AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package1CRCfailed", i, AddressOf OnPackage1CRCFailedAlert), 7)
-                        AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package2CRCfailed", i, AddressOf OnPackage2CRCFailedAlert), 7)
+                        AddDpControl(New valrevexAlert(12, "Package1CRCfailed", i, AddressOf OnPackage1CRCFailedAlert), 7)
+                        AddDpControl(New valrevexAlert(12, "Package2CRCfailed", i, AddressOf OnPackage2CRCFailedAlert), 7)
                     Next
 
-                    AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package1_Version", 0, AddressOf OnPackage1VersionAlert), 7)
-                    AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package2_Version", 0, AddressOf OnPackage2VersionAlert), 7)
+                    AddDpControl(New valrevexAlert(11, "Package1_Version", 0, AddressOf OnPackage1VersionAlert), 7)
+                    AddDpControl(New valrevexAlert(11, "Package2_Version", 0, AddressOf OnPackage2VersionAlert), 7)
 
-                    AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package1_Subversion", 0, AddressOf OnPackage1SubVersionAlert), 7)
-                    AddDpControl(New valrevexAlert(CollectionType.col_IpHeader, "Package2_Subversion", 0, AddressOf OnPackage2SubVersionAlert), 7)
+                    AddDpControl(New valrevexAlert(11, "Package1_Subversion", 0, AddressOf OnPackage1SubVersionAlert), 7)
+                    AddDpControl(New valrevexAlert(11, "Package2_Subversion", 0, AddressOf OnPackage2SubVersionAlert), 7)
 
                     For Each item As Control In tbpPage1.Controls
                         For Each item1 As Control In item.Controls

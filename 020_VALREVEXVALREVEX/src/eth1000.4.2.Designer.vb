@@ -401,7 +401,7 @@ Partial Public Class Eth1000
 		Me.lblPortMode1.valrevexGrpIndex = 1
 		Me.lblPortMode1.Visible = false
 		Me.ValrevexGbeLineL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
-		Me.ValrevexGbeLineL.FwVersion = 0
+		Me.ValrevexGbeLineL.FirmwareVersion = 0
 		Me.ValrevexGbeLineL.Location = New System.Drawing.Point( 4, 12)
 		Me.ValrevexGbeLineL.Name = "ValrevexGbeLineL"
 		Me.ValrevexGbeLineL.PortRate = 24
@@ -410,7 +410,7 @@ Partial Public Class Eth1000
 		Me.ValrevexGbeLineL.TabIndex = 864
 		Me.ValrevexGbeLineL.valrevexGrpIndex = 5
 		Me.ValrevexGbeLineR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
-		Me.ValrevexGbeLineR.FwVersion = 0
+		Me.ValrevexGbeLineR.FirmwareVersion = 0
 		Me.ValrevexGbeLineR.Location = New System.Drawing.Point( 4, 12)
 		Me.ValrevexGbeLineR.Name = "ValrevexGbeLineR"
 		Me.ValrevexGbeLineR.PortRate = 24
@@ -468,7 +468,7 @@ Partial Public Class Eth1000
 		Me.ValrevexGbeSummaryEth1.TabIndex = 866
 		Me.ValrevexGbeSummaryEth1.valrevexGrpIndex = 4
 		Me.ValrevexGbeSummary1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
-		Me.ValrevexGbeSummary1.fwVersion = 40
+		Me.ValrevexGbeSummary1.FirmwareVersion = 40
 		Me.ValrevexGbeSummary1.Location = New System.Drawing.Point( 2, 12)
 		Me.ValrevexGbeSummary1.Name = "ValrevexGbeSummary1"
 		Me.ValrevexGbeSummary1.Size = New System.Drawing.Size( 560, 220)
@@ -676,7 +676,7 @@ Partial Public Class Eth1000
 		Me.ValrevexGbeLearn1.Size = New System.Drawing.Size( 600, 204)
 		Me.ValrevexGbeLearn1.TabIndex = 1004
 		Me.ValrevexGbeLearn1.valrevexGrpIndex = 3
-		Me.ValrevexGbeLearn1.Version = 0
+		Me.ValrevexGbeLearn1.FirmwareVersion = 0
 		Me.TabDetails.Controls.Add(Me.grbOutputRateLimit)
 		Me.TabDetails.Controls.Add(Me.grbPortStatus)
 		Me.TabDetails.Controls.Add(Me.grbRateLimit)

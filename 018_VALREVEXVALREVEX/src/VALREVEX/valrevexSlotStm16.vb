@@ -13,30 +13,16 @@ Namespace Global.VALREVEX
     ''' block, the CBW modes as rows.
     ''' </summary>
     Public Class valrevexSlotStm16
-        Inherits Global.VALREVEX.VALREVEX.GridColumn
-        Implements Global.VALREVEX.VALREVEX.DatapointCustomControl
+        Inherits valrevexTsiGridColumn
 
         Public Const MaxSlotRows As Integer = 48
 
         Private m_Slots(MaxSlotRows - 1) As CSlotSdh
         Private m_Types(MaxSlotRows - 1) As CSlotSdhType
         Private m_NumberOfSlots As Integer
-        Private m_PortIndex As Integer
-        Private m_GrpIndex As Integer
         Private m_CbwMode As CbwModesSdh = CbwModesSdh.CbwMode_None
-        Private m_ParentInfo As CParentInfo
-        Private m_TuOnSlot1 As Boolean
-        Private m_TuOnSlot1Prev As Boolean
         Private m_RowsDifferInHeight As Boolean
         Private m_Vc4Type(15) As Integer
-        Private m_DpIndex As Integer = -1
-        Private m_Access As Byte
-        Private m_UndoCollection As New Collection
-
-        Public Event OnEdited As IsEditedHandler
-        Private Event OnValueChange As ValueChangeHandler Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.OnValueChanged
-        Public Event OnHelpDescriptionChange As HelpChangeHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnHelpDescriptionChange
-        Private Event PassError As PassErrorHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnError
 
         Public Sub New()
             MyBase.New()
@@ -49,26 +35,8 @@ Namespace Global.VALREVEX
         End Sub
 
 #Region "Properties"
-        Public Property valrevexPortIndex() As Integer
-            Get
-                Return m_PortIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_PortIndex = value
-            End Set
-        End Property
-
-        Public Property valrevexGrpIndex() As Integer
-            Get
-                Return m_GrpIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_GrpIndex = value
-            End Set
-        End Property
-
         ''' <summary>The datapoint of this port: "Slot" and the port letter.</summary>
-        Public ReadOnly Property valrevexDpName() As String
+        Public Overrides ReadOnly Property valrevexDpName() As String
             Get
                 Return "Slot" & PortSlotColumnSdh.GetCbwLetter(m_PortIndex, False)
             End Get
@@ -105,24 +73,6 @@ Namespace Global.VALREVEX
             End Set
         End Property
 
-        Public Property ParentInfo() As CParentInfo
-            Get
-                Return m_ParentInfo
-            End Get
-            Set(ByVal value As CParentInfo)
-                m_ParentInfo = value
-            End Set
-        End Property
-
-        Public Property ColumnHeight() As Integer
-            Get
-                Return Me.Height
-            End Get
-            Set(ByVal value As Integer)
-                Me.Height = value
-            End Set
-        End Property
-
         ''' <summary>Set by the designer: the rows of a VC-4/VC-4-4c slot are drawn taller.</summary>
         Public Property RowsDifferInHeight() As Boolean
             Get
@@ -135,26 +85,26 @@ Namespace Global.VALREVEX
 
         Public ReadOnly Property TuOnSlot1() As Boolean
             Get
-                Return m_TuOnSlot1
+                Return m_OnSlot1
             End Get
         End Property
 
         ''' <summary>The TuOnSlot1 setting to go back to when the user picks another CBW mode.</summary>
         Public Property TuOnSlot1Prev() As Boolean
             Get
-                Return m_TuOnSlot1Prev
+                Return m_OnSlot1Prev
             End Get
             Set(ByVal value As Boolean)
-                m_TuOnSlot1Prev = value
+                m_OnSlot1Prev = value
             End Set
         End Property
 
         ''' <summary>Slot 1 turns into the TU slot (a TUG-3 structured for TUs), or back into a TUG-3 slot.</summary>
         Public Sub SetTuOnSlot1(ByVal value As Boolean, ByVal isEdited As Boolean)
-            m_TuOnSlot1 = value
+            m_OnSlot1 = value
             If value AndAlso m_Slots(0).Assigned Then UnassignSlot(0, True)
             RefreshView()
-            If isEdited Then RaiseEvent OnEdited(Me.IsEdited)
+            If isEdited Then RaiseEdited()
         End Sub
 
         Public ReadOnly Property Slot(ByVal index As Integer) As CSlotSdh
@@ -170,12 +120,6 @@ Namespace Global.VALREVEX
         Public Function SlotTypeIsPasted(ByVal index As Integer) As Boolean
             Return m_Types(index).HasBeenPasted
         End Function
-
-        Public ReadOnly Property IsEdited() As Boolean Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.IsEdited
-            Get
-                Return m_Slots.Any(Function(s) s.Edited)
-            End Get
-        End Property
 #End Region
 
 #Region "Slot editing"
@@ -204,23 +148,9 @@ Namespace Global.VALREVEX
         End Sub
 
         Public Sub RestoreSlot(ByVal row As Integer)
-            m_Slots(row).Restore()
-            m_Types(row).Restore()
-            m_Slots(row).SlotType = m_Types(row).SlotType
+            RestoreCell(row)
             RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
-        End Sub
-
-        Public Sub Restore()
-            For i As Integer = 0 To MaxSlotRows - 1
-                m_Slots(i).Restore()
-                m_Types(i).Restore()
-                m_Slots(i).SlotType = m_Types(i).SlotType
-            Next
-            RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         Private Sub SetSlot(ByVal row As Integer, ByVal low As Integer, ByVal slotType As SlotTypesSdh)
@@ -230,8 +160,7 @@ Namespace Global.VALREVEX
             If m_Slots(row).Value = value Then Return
             m_Slots(row).Value = value
             RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         ''' <summary>Takes a device value: connection and type, as stored.</summary>
@@ -266,7 +195,7 @@ Namespace Global.VALREVEX
             Return s.ToString(m_CbwMode, bulk, vc4Type)
         End Function
 
-        Public Sub RefreshView()
+        Public Overrides Sub RefreshView()
             If Me.BlockMode Then
                 Me.Text = SlotText(0)
                 Me.RowEdited(0) = m_Slots(0).Edited
@@ -279,153 +208,44 @@ Namespace Global.VALREVEX
         End Sub
 #End Region
 
-#Region "DatapointCustomControl"
-        Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.ControlType
+#Region "Cells (valrevexTsiGridColumn)"
+        Protected Overrides ReadOnly Property CellCount() As Integer
             Get
-                Return DatapointCustomControlTypes.TsiTable
+                Return MaxSlotRows
             End Get
         End Property
 
-        Private ReadOnly Property GroupIndex() As Integer Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.GroupIndex
-            Get
-                Return m_GrpIndex
-            End Get
-        End Property
-
-        Private ReadOnly Property Access() As DatapointAccess Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Access
-            Get
-                Return CType(m_Access, DatapointAccess)
-            End Get
-        End Property
-
-        Private ReadOnly Property DatapointAndArrayIndices() As Array Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
-            Get
-                If m_DpIndex < 0 Then Return Nothing
-                Dim ind(MaxSlotRows - 1, 1) As Integer
-                For i As Integer = 0 To MaxSlotRows - 1
-                    ind(i, 0) = m_DpIndex
-                    ind(i, 1) = i
-                Next
-                Return ind
-            End Get
-        End Property
-
-        Private ReadOnly Property UndoCount() As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.UndoCount
-            Get
-                If m_UndoCollection.Count = 0 Then Return 0
-                Return CShort(CType(m_UndoCollection(m_UndoCollection.Count), Integer(,)).GetLength(0))
-            End Get
-        End Property
-
-        Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureCount
-            If m_DpIndex < 0 Then Return 0
-            Return CShort(m_Slots.Count(Function(s) s.Edited))
+        Protected Overrides Function CellEdited(ByVal row As Integer) As Boolean
+            Return m_Slots(row).Edited
         End Function
 
-        Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.Init
-            Try
-                Dim unit As IUnit = CType(Obj, IUnit)
-                m_UndoCollection.Clear()
-                m_DpIndex = unit.DatapointIndexByName(m_GrpIndex - 1, valrevexDpName)
-                If m_DpIndex < 0 Then
-                    Me.Enabled = False
-                    Return
-                End If
-                m_Access = unit.Datapoint(m_GrpIndex - 1, m_DpIndex).Access
-                For i As Integer = 0 To MaxSlotRows - 1
-                    m_Slots(i).Reset()
-                    m_Types(i).Reset()
-                    m_Slots(i).SlotType = m_Types(i).SlotType
-                Next
-                m_TuOnSlot1Prev = m_TuOnSlot1
-                If Data IsNot Nothing Then DatapointCustomControl_RefreshFromArray(Data)
-                RefreshView()
-            Catch ex As Exception
-                Me.Enabled = False
-                RaiseEvent PassError(ex, Me.Name & ".Init")
-            End Try
+        Protected Overrides Function CellValue(ByVal row As Integer) As Integer
+            Return CInt(m_Slots(row).Value)
+        End Function
+
+        Protected Overrides Function CellPrevValue(ByVal row As Integer) As Integer
+            Return m_Slots(row).PrevValue
+        End Function
+
+        Protected Overrides Sub StoreCell(ByVal row As Integer)
+            m_Slots(row).Store()
+            m_Types(row).Store()
         End Sub
 
-        ''' <summary>The device values are taken only while nothing is edited.</summary>
-        Private Sub DatapointCustomControl_RefreshFromArray(ByVal Va As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.RefreshFromArray
-            Try
-                If Va Is Nothing OrElse m_DpIndex < 0 OrElse IsEdited Then Return
-                Dim row As Array = CType(Va.GetValue(m_DpIndex), Array)
-                For i As Integer = 0 To Math.Min(row.Length, MaxSlotRows) - 1
-                    LoadSlot(i, CUShort(CInt(row.GetValue(i)) And &HFFFF))
-                Next
-                RefreshView()
-            Catch ex As Exception
-                RaiseEvent PassError(ex, Me.Name & ".RefreshFromArray")
-            End Try
+        Protected Overrides Sub LoadCell(ByVal row As Integer, ByVal value As UShort)
+            LoadSlot(row, value)
         End Sub
 
-        ''' <summary>
-        ''' Hands out every edited slot (value and datapoint/array index rows), keeps the previous
-        ''' values for Undo and makes the new ones the stored state.
-        ''' </summary>
-        Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Configure
-            Values = Nothing
-            ArrayIndices = Nothing
-            Dim n As Integer = ConfigureCount(BothSides)
-            If n = 0 Then Return
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            Dim undo(n - 1, 1) As Integer
-            Dim k As Integer = 0
-            For i As Integer = 0 To MaxSlotRows - 1
-                If m_Slots(i).Edited Then
-                    vals(k) = CInt(m_Slots(i).Value)
-                    ind(k, 0) = m_DpIndex : ind(k, 1) = i
-                    undo(k, 0) = i : undo(k, 1) = m_Slots(i).PrevValue
-                    m_Slots(i).Store()
-                    m_Types(i).Store()
-                    k += 1
-                End If
-            Next
-            m_TuOnSlot1Prev = m_TuOnSlot1
-            m_UndoCollection.Add(undo)
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
+        Protected Overrides Sub ResetCell(ByVal row As Integer)
+            m_Slots(row).Reset()
+            m_Types(row).Reset()
+            m_Slots(row).SlotType = m_Types(row).SlotType
         End Sub
 
-        ''' <summary>A completed write drops the undo entry Configure kept, as the other controls do.</summary>
-        Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
-            If Result = ConfigureResult.valrevexConfigureCompleted AndAlso m_UndoCollection.Count > 0 Then
-                m_UndoCollection.Remove(m_UndoCollection.Count)
-            End If
-        End Sub
-
-        ''' <summary>Puts the values of the last Configure back and hands them out to be written.</summary>
-        Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Undo
-            Values = Nothing
-            ArrayIndices = Nothing
-            If m_UndoCollection.Count = 0 Then Return
-            Dim undo(,) As Integer = CType(m_UndoCollection(m_UndoCollection.Count), Integer(,))
-            m_UndoCollection.Remove(m_UndoCollection.Count)
-            Dim n As Integer = undo.GetLength(0)
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            For k As Integer = 0 To n - 1
-                Dim i As Integer = undo(k, 0)
-                LoadSlot(i, CUShort(undo(k, 1)))
-                vals(k) = undo(k, 1)
-                ind(k, 0) = m_DpIndex : ind(k, 1) = i
-            Next
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
-        End Sub
-
-        Private Sub Cancel() Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Cancel
-            For i As Integer = 0 To MaxSlotRows - 1
-                m_Slots(i).Restore()
-                m_Types(i).Restore()
-                m_Slots(i).SlotType = m_Types(i).SlotType
-            Next
-            m_TuOnSlot1 = m_TuOnSlot1Prev
-            RefreshView()
+        Protected Overrides Sub RestoreCell(ByVal row As Integer)
+            m_Slots(row).Restore()
+            m_Types(row).Restore()
+            m_Slots(row).SlotType = m_Types(row).SlotType
         End Sub
 #End Region
 

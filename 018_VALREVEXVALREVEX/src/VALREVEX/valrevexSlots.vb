@@ -11,25 +11,13 @@ Namespace Global.VALREVEX
     ''' carries VTs instead of an STS-1 while the VT column allows VTs on slot 1.
     ''' </summary>
     Public Class valrevexSlots
-        Inherits Global.VALREVEX.VALREVEX.GridColumn
-        Implements Global.VALREVEX.VALREVEX.DatapointCustomControl
+        Inherits valrevexTsiGridColumn
 
         Public Const NumberOfSlotRows As Integer = 12
 
         Private m_Slots(NumberOfSlotRows - 1) As CSlot
-        Private m_PortIndex As Integer
-        Private m_GrpIndex As Integer
         Private m_CbwMode As CbwModes = CbwModes.None
-        Private m_ParentInfo As CParentInfo
         Private m_VtOnSlot1 As Boolean
-        Private m_DpIndex As Integer = -1
-        Private m_Access As Byte
-        Private m_UndoCollection As New Collection
-
-        Public Event OnEdited As IsEditedHandler
-        Private Event OnValueChange As ValueChangeHandler Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.OnValueChanged
-        Public Event OnHelpDescriptionChange As HelpChangeHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnHelpDescriptionChange
-        Private Event PassError As PassErrorHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnError
 
         Public Sub New()
             MyBase.New()
@@ -39,26 +27,8 @@ Namespace Global.VALREVEX
         End Sub
 
 #Region "Properties"
-        Public Property valrevexPortIndex() As Integer
-            Get
-                Return m_PortIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_PortIndex = value
-            End Set
-        End Property
-
-        Public Property valrevexGrpIndex() As Integer
-            Get
-                Return m_GrpIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_GrpIndex = value
-            End Set
-        End Property
-
         ''' <summary>The datapoint of this port: "Slot" and the port letter.</summary>
-        Public ReadOnly Property valrevexDpName() As String
+        Public Overrides ReadOnly Property valrevexDpName() As String
             Get
                 Return "Slot" & PortSlotColumn.GetCbwLetter(m_PortIndex, False)
             End Get
@@ -83,24 +53,6 @@ Namespace Global.VALREVEX
             End Set
         End Property
 
-        Public Property ParentInfo() As CParentInfo
-            Get
-                Return m_ParentInfo
-            End Get
-            Set(ByVal value As CParentInfo)
-                m_ParentInfo = value
-            End Set
-        End Property
-
-        Public Property ColumnHeight() As Integer
-            Get
-                Return Me.Height
-            End Get
-            Set(ByVal value As Integer)
-                Me.Height = value
-            End Set
-        End Property
-
         Public ReadOnly Property VtOnSlot1() As Boolean
             Get
                 Return m_VtOnSlot1
@@ -113,7 +65,7 @@ Namespace Global.VALREVEX
             m_Slots(0).SlotType = If(value, CSlot.SlotTypes.VT, CSlot.SlotTypes.Sts)
             If value AndAlso m_Slots(0).Assigned Then UnassignSlot(0)
             RefreshView()
-            If isEdited Then RaiseEvent OnEdited(Me.IsEdited)
+            If isEdited Then RaiseEdited()
         End Sub
 
         Public ReadOnly Property NumberOfSlots() As Integer
@@ -125,12 +77,6 @@ Namespace Global.VALREVEX
         Public ReadOnly Property Slot(ByVal index As Integer) As CSlot
             Get
                 Return m_Slots(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property IsEdited() As Boolean Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.IsEdited
-            Get
-                Return m_Slots.Any(Function(s) s.Edited)
             End Get
         End Property
 #End Region
@@ -153,25 +99,14 @@ Namespace Global.VALREVEX
         Public Sub RestoreSlot(ByVal row As Integer)
             m_Slots(row).Restore()
             RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
-        End Sub
-
-        Public Sub Restore()
-            For Each s As CSlot In m_Slots
-                s.Restore()
-            Next
-            RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         Private Sub SetSlot(ByVal row As Integer, ByVal value As UShort)
             If m_Slots(row).Value = value Then Return
             m_Slots(row).Value = value
             RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         ''' <summary>True when a slot of this port carries STS-1 sts.</summary>
@@ -179,7 +114,7 @@ Namespace Global.VALREVEX
             Return m_Slots.Any(Function(s) s.Sts = sts)
         End Function
 
-        Public Sub RefreshView()
+        Public Overrides Sub RefreshView()
             If Me.BlockMode Then
                 Me.Text = m_Slots(0).ToString()
                 Me.RowEdited(0) = m_Slots(0).Edited
@@ -192,147 +127,40 @@ Namespace Global.VALREVEX
         End Sub
 #End Region
 
-#Region "DatapointCustomControl"
-        Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.ControlType
+#Region "Cells (valrevexTsiGridColumn)"
+        Protected Overrides ReadOnly Property CellCount() As Integer
             Get
-                Return DatapointCustomControlTypes.TsiTable
+                Return NumberOfSlotRows
             End Get
         End Property
 
-        Private ReadOnly Property GroupIndex() As Integer Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.GroupIndex
-            Get
-                Return m_GrpIndex
-            End Get
-        End Property
-
-        Private ReadOnly Property Access() As DatapointAccess Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Access
-            Get
-                Return CType(m_Access, DatapointAccess)
-            End Get
-        End Property
-
-        Private ReadOnly Property DatapointAndArrayIndices() As Array Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
-            Get
-                If m_DpIndex < 0 Then Return Nothing
-                Dim ind(NumberOfSlotRows - 1, 1) As Integer
-                For i As Integer = 0 To NumberOfSlotRows - 1
-                    ind(i, 0) = m_DpIndex
-                    ind(i, 1) = i
-                Next
-                Return ind
-            End Get
-        End Property
-
-        Private ReadOnly Property UndoCount() As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.UndoCount
-            Get
-                If m_UndoCollection.Count = 0 Then Return 0
-                Return CShort(CType(m_UndoCollection(m_UndoCollection.Count), Integer(,)).GetLength(0))
-            End Get
-        End Property
-
-        Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureCount
-            If m_DpIndex < 0 Then Return 0
-            Return CShort(m_Slots.Count(Function(s) s.Edited))
+        Protected Overrides Function CellEdited(ByVal row As Integer) As Boolean
+            Return m_Slots(row).Edited
         End Function
 
-        Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.Init
-            Try
-                Dim unit As IUnit = CType(Obj, IUnit)
-                m_UndoCollection.Clear()
-                m_DpIndex = unit.DatapointIndexByName(m_GrpIndex - 1, valrevexDpName)
-                If m_DpIndex < 0 Then
-                    Me.Enabled = False
-                    Return
-                End If
-                m_Access = unit.Datapoint(m_GrpIndex - 1, m_DpIndex).Access
-                For Each s As CSlot In m_Slots
-                    s.Reset()
-                Next
-                If Data IsNot Nothing Then DatapointCustomControl_RefreshFromArray(Data)
-                RefreshView()
-            Catch ex As Exception
-                Me.Enabled = False
-                RaiseEvent PassError(ex, Me.Name & ".Init")
-            End Try
+        Protected Overrides Function CellValue(ByVal row As Integer) As Integer
+            Return CInt(m_Slots(row).Value)
+        End Function
+
+        Protected Overrides Function CellPrevValue(ByVal row As Integer) As Integer
+            Return m_Slots(row).PrevValue
+        End Function
+
+        Protected Overrides Sub StoreCell(ByVal row As Integer)
+            m_Slots(row).Store()
         End Sub
 
-        ''' <summary>The device values are taken only while nothing is edited.</summary>
-        Private Sub DatapointCustomControl_RefreshFromArray(ByVal Va As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.RefreshFromArray
-            Try
-                If Va Is Nothing OrElse m_DpIndex < 0 OrElse IsEdited Then Return
-                Dim row As Array = CType(Va.GetValue(m_DpIndex), Array)
-                For i As Integer = 0 To Math.Min(row.Length, NumberOfSlotRows) - 1
-                    m_Slots(i).Value = CUShort(CInt(row.GetValue(i)) And &HFFFF)
-                    m_Slots(i).Store()
-                Next
-                RefreshView()
-            Catch ex As Exception
-                RaiseEvent PassError(ex, Me.Name & ".RefreshFromArray")
-            End Try
+        Protected Overrides Sub LoadCell(ByVal row As Integer, ByVal value As UShort)
+            m_Slots(row).Value = value
+            m_Slots(row).Store()
         End Sub
 
-        ''' <summary>
-        ''' Hands out every edited slot (value and datapoint/array index rows), keeps the previous
-        ''' values for Undo and makes the new ones the stored state.
-        ''' </summary>
-        Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Configure
-            Values = Nothing
-            ArrayIndices = Nothing
-            Dim n As Integer = ConfigureCount(BothSides)
-            If n = 0 Then Return
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            Dim undo(n - 1, 1) As Integer
-            Dim k As Integer = 0
-            For i As Integer = 0 To NumberOfSlotRows - 1
-                If m_Slots(i).Edited Then
-                    vals(k) = CInt(m_Slots(i).Value)
-                    ind(k, 0) = m_DpIndex : ind(k, 1) = i
-                    undo(k, 0) = i : undo(k, 1) = m_Slots(i).PrevValue
-                    m_Slots(i).Store()
-                    k += 1
-                End If
-            Next
-            m_UndoCollection.Add(undo)
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
+        Protected Overrides Sub ResetCell(ByVal row As Integer)
+            m_Slots(row).Reset()
         End Sub
 
-        ''' <summary>A completed write drops the undo entry Configure kept, as the other controls do.</summary>
-        Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
-            If Result = ConfigureResult.valrevexConfigureCompleted AndAlso m_UndoCollection.Count > 0 Then
-                m_UndoCollection.Remove(m_UndoCollection.Count)
-            End If
-        End Sub
-
-        ''' <summary>Puts the values of the last Configure back and hands them out to be written.</summary>
-        Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Undo
-            Values = Nothing
-            ArrayIndices = Nothing
-            If m_UndoCollection.Count = 0 Then Return
-            Dim undo(,) As Integer = CType(m_UndoCollection(m_UndoCollection.Count), Integer(,))
-            m_UndoCollection.Remove(m_UndoCollection.Count)
-            Dim n As Integer = undo.GetLength(0)
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            For k As Integer = 0 To n - 1
-                Dim i As Integer = undo(k, 0)
-                m_Slots(i).Value = CUShort(undo(k, 1))
-                m_Slots(i).Store()
-                vals(k) = undo(k, 1)
-                ind(k, 0) = m_DpIndex : ind(k, 1) = i
-            Next
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
-        End Sub
-
-        Private Sub Cancel() Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Cancel
-            For Each s As CSlot In m_Slots
-                s.Restore()
-            Next
-            RefreshView()
+        Protected Overrides Sub RestoreCell(ByVal row As Integer)
+            m_Slots(row).Restore()
         End Sub
 #End Region
 

@@ -11,8 +11,7 @@ Namespace Global.VALREVEX
     ''' TU-12 n of TUG-3 m of VC-4 k (of the first four VC-4s) or hairpinned to a TU of another port.
     ''' </summary>
     Public Class valrevexTuPortStm16
-        Inherits Global.VALREVEX.VALREVEX.GridColumn
-        Implements Global.VALREVEX.VALREVEX.DatapointCustomControl
+        Inherits valrevexTsiGridColumn
 
         ''' <summary>
         ''' Which configuration image the column edits. The screens name the main image and the
@@ -41,24 +40,12 @@ Namespace Global.VALREVEX
         Public Const NumberOfTuRows As Integer = 21
 
         Private m_Tus(NumberOfTuRows - 1) As CTu
-        Private m_PortIndex As Integer
-        Private m_GrpIndex As Integer
         Private m_CbwMode As CbwModesSdh = CbwModesSdh.CbwMode_None
         Private m_ConfigTab As ConfigTabs = ConfigTabs.Main
         Private m_IgnoreCbwMode As Boolean
-        Private m_ParentInfo As CParentInfo
-        Private m_TuOnSlot1 As Boolean
         Private m_Vc4Type(15) As Integer
-        Private m_TuOnSlot1Prev As Boolean
-        Private m_DpIndex As Integer = -1
-        Private m_Access As Byte
-        Private m_UndoCollection As New Collection
 
         Public Event TuOnSlot1Changed As TuOnSlot1ChangedHandler
-        Public Event OnEdited As IsEditedHandler
-        Private Event OnValueChange As ValueChangeHandler Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.OnValueChanged
-        Public Event OnHelpDescriptionChange As HelpChangeHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnHelpDescriptionChange
-        Private Event PassError As PassErrorHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnError
 
         Public Sub New()
             MyBase.New()
@@ -70,26 +57,8 @@ Namespace Global.VALREVEX
         End Sub
 
 #Region "Properties"
-        Public Property valrevexPortIndex() As Integer
-            Get
-                Return m_PortIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_PortIndex = value
-            End Set
-        End Property
-
-        Public Property valrevexGrpIndex() As Integer
-            Get
-                Return m_GrpIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_GrpIndex = value
-            End Set
-        End Property
-
         ''' <summary>The datapoint of this port: "Port" and the port letter.</summary>
-        Public ReadOnly Property valrevexDpName() As String
+        Public Overrides ReadOnly Property valrevexDpName() As String
             Get
                 Return "Port" & PortSlotColumnSdh.GetCbwLetter(m_PortIndex, False)
             End Get
@@ -125,48 +94,30 @@ Namespace Global.VALREVEX
             End Set
         End Property
 
-        Public Property ParentInfo() As CParentInfo
-            Get
-                Return m_ParentInfo
-            End Get
-            Set(ByVal value As CParentInfo)
-                m_ParentInfo = value
-            End Set
-        End Property
-
-        Public Property ColumnHeight() As Integer
-            Get
-                Return Me.Height
-            End Get
-            Set(ByVal value As Integer)
-                Me.Height = value
-            End Set
-        End Property
-
         ''' <summary>
         ''' Whether slot 1 of the CBW port carries TUs. A change is reported through
         ''' TuOnSlot1Changed, with isEdited telling whether it differs from the stored setting.
         ''' </summary>
         Public Property TuOnSlot1Set() As Boolean
             Get
-                Return m_TuOnSlot1
+                Return m_OnSlot1
             End Get
             Set(ByVal value As Boolean)
-                If m_TuOnSlot1 <> value Then
-                    m_TuOnSlot1 = value
-                    RaiseEvent TuOnSlot1Changed(value, value <> m_TuOnSlot1Prev)
+                If m_OnSlot1 <> value Then
+                    m_OnSlot1 = value
+                    RaiseEvent TuOnSlot1Changed(value, value <> m_OnSlot1Prev)
                 End If
             End Set
         End Property
 
         Public ReadOnly Property TuOnSlot1SetPrev() As Boolean
             Get
-                Return m_TuOnSlot1Prev
+                Return m_OnSlot1Prev
             End Get
         End Property
 
         Public Sub TuOnSlot1SetRestore()
-            TuOnSlot1Set = m_TuOnSlot1Prev
+            TuOnSlot1Set = m_OnSlot1Prev
         End Sub
 
         Public ReadOnly Property NumberOfTus() As Integer
@@ -195,11 +146,11 @@ Namespace Global.VALREVEX
             End Get
         End Property
 
-        Public ReadOnly Property IsEdited() As Boolean Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.IsEdited
+        Public Overrides ReadOnly Property IsEdited() As Boolean
             Get
                 ' Unbound (not yet initialized, or no datapoint) it has nothing to write.
                 If m_DpIndex < 0 Then Return False
-                Return m_Tus.Any(Function(v) v.Edited) OrElse m_TuOnSlot1 <> m_TuOnSlot1Prev
+                Return MyBase.IsEdited OrElse m_OnSlot1 <> m_OnSlot1Prev
             End Get
         End Property
 #End Region
@@ -226,25 +177,14 @@ Namespace Global.VALREVEX
         Public Sub RestoreTu(ByVal row As Integer)
             m_Tus(row).Restore()
             ShowRow(row)
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
-        End Sub
-
-        Public Sub Restore()
-            For Each v As CTu In m_Tus
-                v.Restore()
-            Next
-            RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         Private Sub SetTu(ByVal row As Integer, ByVal value As UShort)
             If m_Tus(row).Value = value Then Return
             m_Tus(row).Value = value
             ShowRow(row)
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         ''' <summary>True when a TU of this port is connected (not hairpinned) to TUG-3 tug3 of VC-4 vc4.</summary>
@@ -274,7 +214,7 @@ Namespace Global.VALREVEX
             RefreshView()
         End Sub
 
-        Public Sub RefreshView()
+        Public Overrides Sub RefreshView()
             For row As Integer = 0 To NumberOfTuRows - 1
                 ShowRow(row)
             Next
@@ -293,150 +233,40 @@ Namespace Global.VALREVEX
         End Sub
 #End Region
 
-#Region "DatapointCustomControl"
-        Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.ControlType
+#Region "Cells (valrevexTsiGridColumn)"
+        Protected Overrides ReadOnly Property CellCount() As Integer
             Get
-                Return DatapointCustomControlTypes.TsiTable
+                Return NumberOfTuRows
             End Get
         End Property
 
-        Private ReadOnly Property GroupIndex() As Integer Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.GroupIndex
-            Get
-                Return m_GrpIndex
-            End Get
-        End Property
-
-        Private ReadOnly Property Access() As DatapointAccess Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Access
-            Get
-                Return CType(m_Access, DatapointAccess)
-            End Get
-        End Property
-
-        Private ReadOnly Property DatapointAndArrayIndices() As Array Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
-            Get
-                If m_DpIndex < 0 Then Return Nothing
-                Dim ind(NumberOfTuRows - 1, 1) As Integer
-                For i As Integer = 0 To NumberOfTuRows - 1
-                    ind(i, 0) = m_DpIndex
-                    ind(i, 1) = i
-                Next
-                Return ind
-            End Get
-        End Property
-
-        Private ReadOnly Property UndoCount() As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.UndoCount
-            Get
-                If m_UndoCollection.Count = 0 Then Return 0
-                Return CShort(CType(m_UndoCollection(m_UndoCollection.Count), Integer(,)).GetLength(0))
-            End Get
-        End Property
-
-        Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureCount
-            If m_DpIndex < 0 Then Return 0
-            Return CShort(m_Tus.Count(Function(v) v.Edited))
+        Protected Overrides Function CellEdited(ByVal row As Integer) As Boolean
+            Return m_Tus(row).Edited
         End Function
 
-        Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.Init
-            Try
-                Dim unit As IUnit = CType(Obj, IUnit)
-                m_UndoCollection.Clear()
-                m_DpIndex = unit.DatapointIndexByName(m_GrpIndex - 1, valrevexDpName)
-                If m_DpIndex < 0 Then
-                    Me.Enabled = False
-                    Return
-                End If
-                m_Access = unit.Datapoint(m_GrpIndex - 1, m_DpIndex).Access
-                For Each v As CTu In m_Tus
-                    v.Reset()
-                Next
-                m_TuOnSlot1Prev = m_TuOnSlot1
-                If Data IsNot Nothing Then DatapointCustomControl_RefreshFromArray(Data)
-                RefreshView()
-            Catch ex As Exception
-                Me.Enabled = False
-                RaiseEvent PassError(ex, Me.Name & ".Init")
-            End Try
+        Protected Overrides Function CellValue(ByVal row As Integer) As Integer
+            Return CInt(m_Tus(row).Value)
+        End Function
+
+        Protected Overrides Function CellPrevValue(ByVal row As Integer) As Integer
+            Return m_Tus(row).PrevValue
+        End Function
+
+        Protected Overrides Sub StoreCell(ByVal row As Integer)
+            m_Tus(row).Store()
         End Sub
 
-        ''' <summary>The device values are taken only while nothing is edited.</summary>
-        Private Sub DatapointCustomControl_RefreshFromArray(ByVal Va As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.RefreshFromArray
-            Try
-                If Va Is Nothing OrElse m_DpIndex < 0 OrElse IsEdited Then Return
-                Dim row As Array = CType(Va.GetValue(m_DpIndex), Array)
-                For i As Integer = 0 To Math.Min(row.Length, NumberOfTuRows) - 1
-                    m_Tus(i).Value = CUShort(CInt(row.GetValue(i)) And &HFFFF)
-                    m_Tus(i).Store()
-                Next
-                RefreshView()
-            Catch ex As Exception
-                RaiseEvent PassError(ex, Me.Name & ".RefreshFromArray")
-            End Try
+        Protected Overrides Sub LoadCell(ByVal row As Integer, ByVal value As UShort)
+            m_Tus(row).Value = value
+            m_Tus(row).Store()
         End Sub
 
-        ''' <summary>
-        ''' Hands out every edited TU (value and datapoint/array index rows), keeps the previous
-        ''' values for Undo and makes the new ones the stored state.
-        ''' </summary>
-        Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Configure
-            Values = Nothing
-            ArrayIndices = Nothing
-            Dim n As Integer = ConfigureCount(BothSides)
-            If n = 0 Then Return
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            Dim undo(n - 1, 1) As Integer
-            Dim k As Integer = 0
-            For i As Integer = 0 To NumberOfTuRows - 1
-                If m_Tus(i).Edited Then
-                    vals(k) = CInt(m_Tus(i).Value)
-                    ind(k, 0) = m_DpIndex : ind(k, 1) = i
-                    undo(k, 0) = i : undo(k, 1) = m_Tus(i).PrevValue
-                    m_Tus(i).Store()
-                    k += 1
-                End If
-            Next
-            m_TuOnSlot1Prev = m_TuOnSlot1
-            m_UndoCollection.Add(undo)
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
+        Protected Overrides Sub ResetCell(ByVal row As Integer)
+            m_Tus(row).Reset()
         End Sub
 
-        ''' <summary>A completed write drops the undo entry Configure kept, as the other controls do.</summary>
-        Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
-            If Result = ConfigureResult.valrevexConfigureCompleted AndAlso m_UndoCollection.Count > 0 Then
-                m_UndoCollection.Remove(m_UndoCollection.Count)
-            End If
-        End Sub
-
-        ''' <summary>Puts the values of the last Configure back and hands them out to be written.</summary>
-        Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Undo
-            Values = Nothing
-            ArrayIndices = Nothing
-            If m_UndoCollection.Count = 0 Then Return
-            Dim undo(,) As Integer = CType(m_UndoCollection(m_UndoCollection.Count), Integer(,))
-            m_UndoCollection.Remove(m_UndoCollection.Count)
-            Dim n As Integer = undo.GetLength(0)
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            For k As Integer = 0 To n - 1
-                Dim i As Integer = undo(k, 0)
-                m_Tus(i).Value = CUShort(undo(k, 1))
-                m_Tus(i).Store()
-                vals(k) = undo(k, 1)
-                ind(k, 0) = m_DpIndex : ind(k, 1) = i
-            Next
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
-        End Sub
-
-        Private Sub Cancel() Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Cancel
-            For Each v As CTu In m_Tus
-                v.Restore()
-            Next
-            m_TuOnSlot1 = m_TuOnSlot1Prev
-            RefreshView()
+        Protected Overrides Sub RestoreCell(ByVal row As Integer)
+            m_Tus(row).Restore()
         End Sub
 #End Region
 

@@ -11,8 +11,7 @@ Namespace Global.VALREVEX
     ''' (of the first four STS-3s) or hairpinned to a VT of another port.
     ''' </summary>
     Public Class valrevexVtPortOC48
-        Inherits Global.VALREVEX.VALREVEX.GridColumn
-        Implements Global.VALREVEX.VALREVEX.DatapointCustomControl
+        Inherits valrevexTsiGridColumn
 
         ''' <summary>
         ''' Which configuration image the column edits. The screens name the main image and the
@@ -41,24 +40,12 @@ Namespace Global.VALREVEX
         Public Const NumberOfVtRows As Integer = 28
 
         Private m_Vts(NumberOfVtRows - 1) As C_Vt
-        Private m_PortIndex As Integer
-        Private m_GrpIndex As Integer
         Private m_CbwMode As CbwModes = CbwModes.None
         Private m_ConfigTab As ConfigTabs = ConfigTabs.Main
         Private m_IgnoreCbwMode As Boolean
-        Private m_ParentInfo As CParentInfo
-        Private m_VtOnSlot1 As Boolean
         Private m_Sts3Type(15) As Integer
-        Private m_VtOnSlot1Prev As Boolean
-        Private m_DpIndex As Integer = -1
-        Private m_Access As Byte
-        Private m_UndoCollection As New Collection
 
         Public Event VtOnSlot1Changed As VtOnSlot1ChangedHandler
-        Public Event OnEdited As IsEditedHandler
-        Private Event OnValueChange As ValueChangeHandler Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.OnValueChanged
-        Public Event OnHelpDescriptionChange As HelpChangeHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnHelpDescriptionChange
-        Private Event PassError As PassErrorHandler Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.OnError
 
         Public Sub New()
             MyBase.New()
@@ -70,26 +57,8 @@ Namespace Global.VALREVEX
         End Sub
 
 #Region "Properties"
-        Public Property valrevexPortIndex() As Integer
-            Get
-                Return m_PortIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_PortIndex = value
-            End Set
-        End Property
-
-        Public Property valrevexGrpIndex() As Integer
-            Get
-                Return m_GrpIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_GrpIndex = value
-            End Set
-        End Property
-
         ''' <summary>The datapoint of this port: "Port" and the port letter.</summary>
-        Public ReadOnly Property valrevexDpName() As String
+        Public Overrides ReadOnly Property valrevexDpName() As String
             Get
                 Return "Port" & PortSlotColumn.GetCbwLetter(m_PortIndex, False)
             End Get
@@ -125,48 +94,30 @@ Namespace Global.VALREVEX
             End Set
         End Property
 
-        Public Property ParentInfo() As CParentInfo
-            Get
-                Return m_ParentInfo
-            End Get
-            Set(ByVal value As CParentInfo)
-                m_ParentInfo = value
-            End Set
-        End Property
-
-        Public Property ColumnHeight() As Integer
-            Get
-                Return Me.Height
-            End Get
-            Set(ByVal value As Integer)
-                Me.Height = value
-            End Set
-        End Property
-
         ''' <summary>
         ''' Whether slot 1 of the CBW port carries VTs. A change is reported through
         ''' VtOnSlot1Changed, with isEdited telling whether it differs from the stored setting.
         ''' </summary>
         Public Property VtOnSlot1Set() As Boolean
             Get
-                Return m_VtOnSlot1
+                Return m_OnSlot1
             End Get
             Set(ByVal value As Boolean)
-                If m_VtOnSlot1 <> value Then
-                    m_VtOnSlot1 = value
-                    RaiseEvent VtOnSlot1Changed(value, value <> m_VtOnSlot1Prev)
+                If m_OnSlot1 <> value Then
+                    m_OnSlot1 = value
+                    RaiseEvent VtOnSlot1Changed(value, value <> m_OnSlot1Prev)
                 End If
             End Set
         End Property
 
         Public ReadOnly Property VtOnSlot1SetPrev() As Boolean
             Get
-                Return m_VtOnSlot1Prev
+                Return m_OnSlot1Prev
             End Get
         End Property
 
         Public Sub VtOnSlot1SetRestore()
-            VtOnSlot1Set = m_VtOnSlot1Prev
+            VtOnSlot1Set = m_OnSlot1Prev
         End Sub
 
         Public ReadOnly Property NumberOfVts() As Integer
@@ -195,9 +146,11 @@ Namespace Global.VALREVEX
             End Get
         End Property
 
-        Public ReadOnly Property IsEdited() As Boolean Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.IsEdited
+        Public Overrides ReadOnly Property IsEdited() As Boolean
             Get
-                Return m_Vts.Any(Function(v) v.Edited) OrElse m_VtOnSlot1 <> m_VtOnSlot1Prev
+                ' Unbound (not yet initialized, or no datapoint) it has nothing to write.
+                If m_DpIndex < 0 Then Return False
+                Return MyBase.IsEdited OrElse m_OnSlot1 <> m_OnSlot1Prev
             End Get
         End Property
 #End Region
@@ -220,25 +173,14 @@ Namespace Global.VALREVEX
         Public Sub RestoreVt(ByVal row As Integer)
             m_Vts(row).Restore()
             ShowRow(row)
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
-        End Sub
-
-        Public Sub Restore()
-            For Each v As C_Vt In m_Vts
-                v.Restore()
-            Next
-            RefreshView()
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         Private Sub SetVt(ByVal row As Integer, ByVal value As UShort)
             If m_Vts(row).Value = value Then Return
             m_Vts(row).Value = value
             ShowRow(row)
-            RaiseEvent OnValueChange()
-            RaiseEvent OnEdited(IsEdited)
+            RaiseValueChanged()
         End Sub
 
         ''' <summary>True when a VT of this port is connected (not hairpinned) to STS-1 sts1 of STS-3 sts3.</summary>
@@ -268,7 +210,7 @@ Namespace Global.VALREVEX
             RefreshView()
         End Sub
 
-        Public Sub RefreshView()
+        Public Overrides Sub RefreshView()
             For row As Integer = 0 To NumberOfVtRows - 1
                 ShowRow(row)
             Next
@@ -287,150 +229,40 @@ Namespace Global.VALREVEX
         End Sub
 #End Region
 
-#Region "DatapointCustomControl"
-        Private ReadOnly Property ControlType() As DatapointCustomControlTypes Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.ControlType
+#Region "Cells (valrevexTsiGridColumn)"
+        Protected Overrides ReadOnly Property CellCount() As Integer
             Get
-                Return DatapointCustomControlTypes.TsiTable
+                Return NumberOfVtRows
             End Get
         End Property
 
-        Private ReadOnly Property GroupIndex() As Integer Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.GroupIndex
-            Get
-                Return m_GrpIndex
-            End Get
-        End Property
-
-        Private ReadOnly Property Access() As DatapointAccess Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Access
-            Get
-                Return CType(m_Access, DatapointAccess)
-            End Get
-        End Property
-
-        Private ReadOnly Property DatapointAndArrayIndices() As Array Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.DatapointAndArrayIndices
-            Get
-                If m_DpIndex < 0 Then Return Nothing
-                Dim ind(NumberOfVtRows - 1, 1) As Integer
-                For i As Integer = 0 To NumberOfVtRows - 1
-                    ind(i, 0) = m_DpIndex
-                    ind(i, 1) = i
-                Next
-                Return ind
-            End Get
-        End Property
-
-        Private ReadOnly Property UndoCount() As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.UndoCount
-            Get
-                If m_UndoCollection.Count = 0 Then Return 0
-                Return CShort(CType(m_UndoCollection(m_UndoCollection.Count), Integer(,)).GetLength(0))
-            End Get
-        End Property
-
-        Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureCount
-            If m_DpIndex < 0 Then Return 0
-            Return CShort(m_Vts.Count(Function(v) v.Edited))
+        Protected Overrides Function CellEdited(ByVal row As Integer) As Boolean
+            Return m_Vts(row).Edited
         End Function
 
-        Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements Global.VALREVEX.VALREVEX.valrevexCustomControl.Init
-            Try
-                Dim unit As IUnit = CType(Obj, IUnit)
-                m_UndoCollection.Clear()
-                m_DpIndex = unit.DatapointIndexByName(m_GrpIndex - 1, valrevexDpName)
-                If m_DpIndex < 0 Then
-                    Me.Enabled = False
-                    Return
-                End If
-                m_Access = unit.Datapoint(m_GrpIndex - 1, m_DpIndex).Access
-                For Each v As C_Vt In m_Vts
-                    v.Reset()
-                Next
-                m_VtOnSlot1Prev = m_VtOnSlot1
-                If Data IsNot Nothing Then DatapointCustomControl_RefreshFromArray(Data)
-                RefreshView()
-            Catch ex As Exception
-                Me.Enabled = False
-                RaiseEvent PassError(ex, Me.Name & ".Init")
-            End Try
+        Protected Overrides Function CellValue(ByVal row As Integer) As Integer
+            Return CInt(m_Vts(row).Value)
+        End Function
+
+        Protected Overrides Function CellPrevValue(ByVal row As Integer) As Integer
+            Return m_Vts(row).PrevValue
+        End Function
+
+        Protected Overrides Sub StoreCell(ByVal row As Integer)
+            m_Vts(row).Store()
         End Sub
 
-        ''' <summary>The device values are taken only while nothing is edited.</summary>
-        Private Sub DatapointCustomControl_RefreshFromArray(ByVal Va As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.RefreshFromArray
-            Try
-                If Va Is Nothing OrElse m_DpIndex < 0 OrElse IsEdited Then Return
-                Dim row As Array = CType(Va.GetValue(m_DpIndex), Array)
-                For i As Integer = 0 To Math.Min(row.Length, NumberOfVtRows) - 1
-                    m_Vts(i).Value = CUShort(CInt(row.GetValue(i)) And &HFFFF)
-                    m_Vts(i).Store()
-                Next
-                RefreshView()
-            Catch ex As Exception
-                RaiseEvent PassError(ex, Me.Name & ".RefreshFromArray")
-            End Try
+        Protected Overrides Sub LoadCell(ByVal row As Integer, ByVal value As UShort)
+            m_Vts(row).Value = value
+            m_Vts(row).Store()
         End Sub
 
-        ''' <summary>
-        ''' Hands out every edited VT (value and datapoint/array index rows), keeps the previous
-        ''' values for Undo and makes the new ones the stored state.
-        ''' </summary>
-        Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Configure
-            Values = Nothing
-            ArrayIndices = Nothing
-            Dim n As Integer = ConfigureCount(BothSides)
-            If n = 0 Then Return
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            Dim undo(n - 1, 1) As Integer
-            Dim k As Integer = 0
-            For i As Integer = 0 To NumberOfVtRows - 1
-                If m_Vts(i).Edited Then
-                    vals(k) = CInt(m_Vts(i).Value)
-                    ind(k, 0) = m_DpIndex : ind(k, 1) = i
-                    undo(k, 0) = i : undo(k, 1) = m_Vts(i).PrevValue
-                    m_Vts(i).Store()
-                    k += 1
-                End If
-            Next
-            m_VtOnSlot1Prev = m_VtOnSlot1
-            m_UndoCollection.Add(undo)
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
+        Protected Overrides Sub ResetCell(ByVal row As Integer)
+            m_Vts(row).Reset()
         End Sub
 
-        ''' <summary>A completed write drops the undo entry Configure kept, as the other controls do.</summary>
-        Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
-            If Result = ConfigureResult.valrevexConfigureCompleted AndAlso m_UndoCollection.Count > 0 Then
-                m_UndoCollection.Remove(m_UndoCollection.Count)
-            End If
-        End Sub
-
-        ''' <summary>Puts the values of the last Configure back and hands them out to be written.</summary>
-        Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Undo
-            Values = Nothing
-            ArrayIndices = Nothing
-            If m_UndoCollection.Count = 0 Then Return
-            Dim undo(,) As Integer = CType(m_UndoCollection(m_UndoCollection.Count), Integer(,))
-            m_UndoCollection.Remove(m_UndoCollection.Count)
-            Dim n As Integer = undo.GetLength(0)
-            Dim vals(n - 1) As Object
-            Dim ind(n - 1, 1) As Integer
-            For k As Integer = 0 To n - 1
-                Dim i As Integer = undo(k, 0)
-                m_Vts(i).Value = CUShort(undo(k, 1))
-                m_Vts(i).Store()
-                vals(k) = undo(k, 1)
-                ind(k, 0) = m_DpIndex : ind(k, 1) = i
-            Next
-            Values = vals
-            ArrayIndices = ind
-            RefreshView()
-        End Sub
-
-        Private Sub Cancel() Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.Cancel
-            For Each v As C_Vt In m_Vts
-                v.Restore()
-            Next
-            m_VtOnSlot1 = m_VtOnSlot1Prev
-            RefreshView()
+        Protected Overrides Sub RestoreCell(ByVal row As Integer)
+            m_Vts(row).Restore()
         End Sub
 #End Region
 

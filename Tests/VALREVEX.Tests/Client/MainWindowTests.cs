@@ -102,7 +102,8 @@ namespace VALREVEX.Tests.Client
       {
         var settings = (IDictionary)StandIn("Settings");
         var saved = new[] { "ThisIs247PC", "ResourceAutoClose" }.ToDictionary(k => k, k => settings.Contains(k) ? settings[k] : null);
-        lock (StandIn("Sync")) settings.Remove("ThisIs247PC");
+        // A first run: no designation yet, and the PC not used as non-24/7 (another test may have set that).
+        lock (StandIn("Sync")) foreach (var key in saved.Keys) settings.Remove(key);
         try
         {
         Assert.False(client.Server.ThisIs247PCHasBeenSet);

@@ -22,7 +22,7 @@ namespace VALREVEX.Tests.Client
 					var server = OptionsUi.Connect(log);
 					OptionsUi.LogInBehindLicenceCheck(server);
 					uint remote = server.RemoteDataPort, sync = server.SynchronizationPort;
-					bool vsa = server.VSAConnected, is247 = server.ThisIs247PC;
+					bool vsa = server.VSAConnected, is247 = server.ThisIs247PC, autoClose = server.ResourceAutoClose;
 					var peers = server.Synchro.RemotePeers.ToList();
 					using (var engine = OptionsUi.Engine(server))
 					{
@@ -83,7 +83,7 @@ namespace VALREVEX.Tests.Client
 						server.RemoteDataPort = remote;
 						server.SynchronizationPort = sync;
 						server.ThisIs247PC = is247;
-						server.ResourceAutoClose = !is247;
+						server.ResourceAutoClose = autoClose;
 						server.VSAConnected = vsa;
 						server.Synchro.RemotePeers = peers;
 						engine.PersistAlarmsSound = sound;

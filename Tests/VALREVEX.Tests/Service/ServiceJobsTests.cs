@@ -1,6 +1,7 @@
 // The jobs of the service data layer (issue "Service contracts, the 002 data layer and the service
 // stand-in"), each run through COM.Server as CEntry creates it, on the VistaNetService stand-in.
 using System;
+using System.IO;
 using System.Linq;
 using System.Threading;
 using VALREVEX.Service.Data;
@@ -49,6 +50,11 @@ namespace VALREVEX.Tests.Service
 				Assert.Equal("R1N2", node.Name);
 				Assert.Equal(NodeID.Pack(PathType.SonetSdh, 1, 2), node.ID());
 				Assert.Contains(node.GetUnits(), u => u.Name == "R1N2-T1MX");
+				// Every unit the stand-in's data file puts on the node ([units] rows end with the node's name).
+				var file = Path.Combine(Path.GetDirectoryName(typeof(global::VistaNetService.CHC16Comm).Assembly.Location), "VistaNetService.network.txt");
+				var units = File.ReadLines(file).SkipWhile(l => l.Trim() != "[units]").Skip(1).TakeWhile(l => !l.StartsWith("["))
+					.Select(l => l.TrimEnd('\r').Split('\t')).Where(r => r[r.Length - 1] == "R1N2").Select(r => r[0]);
+				Assert.Equal(units.OrderBy(n => n), node.GetUnits().Select(u => u.Name).OrderBy(n => n));
 				Assert.Equal("R1N2-SERV", node.ServiceUnit().Name);
 				Assert.Equal(EntityOperState.Up, node.OperationalState);
 				var right = node.RightOpticUnit();

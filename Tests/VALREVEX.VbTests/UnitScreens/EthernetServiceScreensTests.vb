@@ -57,6 +57,7 @@ Namespace UnitScreens
         <InlineData("R2N2-IPSU", "IPSU", "OpticRate", "OC-3", "OC-12")>
         <InlineData("R2N2-IPSU2", "IPSU2", "SentinelMode", "Off", "Monitor")>
         <InlineData("R2N2-ETH100", "Eth100", "AgingTime", "300", "600")>
+        <InlineData("R2N2-ETH1000", "Eth1000", "FrameMode", "Value A", "Value B")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -207,6 +208,24 @@ Namespace UnitScreens
                 topology.Text = "Off"
                 Assert.True(DisableText(right))
                 Assert.True(DisableText(left))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Eth1000_LeftRightButtons_ShowTheLineOfThatSideOnly()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                Dim leftButton = Find(Of RadioButton)(screen, "LeftButton")
+                Dim rightButton = Find(Of RadioButton)(screen, "RightButton")
+                Dim lineL = Find(Of Control)(screen, "ValrevexGbeLineL")
+                Dim lineR = Find(Of Control)(screen, "ValrevexGbeLineR")
+                ShowPageOf(leftButton)
+                rightButton.Checked = True
+                Assert.True(lineR.Visible)
+                Assert.False(lineL.Visible)
+                leftButton.Checked = True
+                Assert.True(lineL.Visible)
+                Assert.False(lineR.Visible)
             End Using
         End Sub
 

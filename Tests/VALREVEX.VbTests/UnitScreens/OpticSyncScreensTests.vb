@@ -47,6 +47,9 @@ Namespace UnitScreens
         <InlineData("R1N2-OC3", "OC3", "SyncType", "Internal", "External")>
         <InlineData("R1N2-STM1", "STM1", "SyncType", "Internal", "Line")>
         <InlineData("R1N2-STM16", "Stm16", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-OC3CBW", "OC3cbw", "SyncType", "Line", "Companion")>
+        <InlineData("R1N2-OC48", "OC48", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-OC12B", "OC12b", "SyncType", "Internal", "External")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -221,6 +224,49 @@ Namespace UnitScreens
                 Assert.False(Greyed(screen, "SsmCbwRcv"))
                 Assert.Equal("CBW-C Rcv SSM", Find(Of Control)(screen, "lblSsmCbwRcv").Text)
                 Assert.Equal("Force Rcv SSM", Find(Of Control)(screen, "lblSsmInternal").Text)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC3cbw_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC3CBW")
+                Dim tabs = Find(Of TabControl)(screen, "MainTabControl")
+                tabs.SelectedIndex = 1
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "Sts2Stat"))
+                Pick(Find(Of ComboBox)(screen, "ststype2"), "Bulk")
+                Assert.True(Greyed(screen, "Sts2Stat"))
+                Assert.False(Greyed(screen, "Sts1Stat"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC48_SyncType_OffersTheForcedSsmFromInternal_AndTheCbwReceiveSsmForACbwClock()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC48")
+                Dim syncType = Find(Of ComboBox)(screen, "SyncType")
+                Pick(syncType, "Line")
+                Assert.True(Greyed(screen, "SsmInternal"))
+                Assert.True(Greyed(screen, "SsmCbwRcv"))
+                Pick(syncType, "CBW E")
+                Assert.False(Greyed(screen, "SsmInternal"))
+                Assert.False(Greyed(screen, "SsmCbwRcv"))
+                Assert.Equal("External CBW Clk E", Find(Of Control)(screen, "lblClk2kExtStatus").Text)
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC12b_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC12B")
+                Dim tabs = Find(Of TabControl)(screen, "MainTabControl")
+                tabs.SelectedIndex = 1
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "StsStatus7"))
+                Pick(Find(Of ComboBox)(screen, "StsType7"), "Bulk")
+                Assert.True(Greyed(screen, "StsStatus7"))
+                Assert.False(Greyed(screen, "StsStatus6"))
             End Using
         End Sub
 
