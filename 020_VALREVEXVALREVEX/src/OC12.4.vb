@@ -293,7 +293,7 @@ Partial Public Class OC12
 #End Region
 
 #Region "SignalStatus & TraceFormat changed"
-    Private Sub TraceFormat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TraceFormat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TraceFormat.TextChanged
         Try
             UpdateTraceRcv()
         Catch
@@ -321,7 +321,7 @@ Partial Public Class OC12
         End Try
     End Sub
 
-    Private Sub SignalStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SignalStatus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SignalStatus.TextChanged
         Try
             UpdateTraceRcv()
             UpdateOpticLevelReceivedBackColor()
@@ -350,7 +350,7 @@ Partial Public Class OC12
 #End Region
 
 #Region "SyncType & SsmInternal changed"
-    Private Sub SyncType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncType.TextChanged
         Try
             If SyncType.Text <> "" Then
                 ' SsmInternal is disabled when the sync type tag is 1. Empty text leaves it
@@ -364,7 +364,7 @@ Partial Public Class OC12
 #End Region
 
 #Region "LoopbackMode DropDown"
-    Private Sub LoopbackMode_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoopbackMode_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoopbackMode.DropDown
         Try
             If Unit Is Nothing Then Return
             ' The group index minus one is passed to DatapointByName below, so 0 or less has
@@ -466,7 +466,7 @@ Partial Public Class OC12
         End Try
     End Sub
 
-    Private Sub StsType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsType1.TextChanged, StsType2.TextChanged, StsType3.TextChanged, StsType4.TextChanged, StsType5.TextChanged, StsType6.TextChanged, StsType7.TextChanged, StsType8.TextChanged, StsType9.TextChanged, StsType10.TextChanged, StsType11.TextChanged, StsType12.TextChanged
         Try
             ' All StsType combos share this handler, so each one's valrevexDpArrayIndex must be
             ' 0 to 11.
@@ -541,7 +541,7 @@ Partial Public Class OC12
 #End Region
 
 #Region "StsSection & StsLine changed"
-    Private Sub StsSection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsSection_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If StsSection.Text <> "" Then
                 Dim index1 As Short = StsSection.ValueTag(StsSection.Text)
@@ -553,7 +553,7 @@ Partial Public Class OC12
         End Try
     End Sub
 
-    Private Sub StsLine_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StsLine_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StsLine.TextChanged
         Try
             If StsLine.Text <> "" Then
                 Dim index1 As Short = StsLine.ValueTag(StsLine.Text)

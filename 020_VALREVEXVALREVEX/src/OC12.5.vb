@@ -5,7 +5,7 @@ Imports VALREVEX.Defs.JDS
 Partial Public Class OC12
     Inherits UnitBaseControl
 
-    Private Sub StsPath_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub StsPath_TextChanged(sender As Object, e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged, Sts4.TextChanged, Sts5.TextChanged, Sts6.TextChanged, Sts7.TextChanged, Sts8.TextChanged, Sts9.TextChanged, Sts10.TextChanged, Sts11.TextChanged, Sts12.TextChanged
         ' A failed cast or lookup ends the handler without a message, and the readings keep their
         ' previous state.
         Try

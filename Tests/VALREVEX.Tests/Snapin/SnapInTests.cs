@@ -210,9 +210,26 @@ namespace VALREVEX.Tests.Snapin
                 VNNode node = ConsoleRun.Node(snapIn, "R2N1");
                 var view = Select(window, node, "Node");
 
-                window.DoAction(ConsoleRun.Action(view, ClearYellow));
+                try
+                {
+                    window.DoAction(ConsoleRun.Action(view, ClearYellow));
 
-                Assert.True(WaitFor(() => (snapIn.m_Server.GetEntityByID(110).AlarmStatus & EntityAlarmStatus.yellow) == 0));
+                    Assert.True(WaitFor(() => (snapIn.m_Server.GetEntityByID(110).AlarmStatus & EntityAlarmStatus.yellow) == 0));
+                }
+                finally
+                {
+                    // The yellow bit set again in the stand-in's state, which the other tests share.
+                    var type = typeof(global::VistaNetService.CHC16Comm).Assembly.GetType("VistaNetService.ServiceState");
+                    object state = type.GetProperty("Instance").GetValue(null, null);
+                    object data = ((System.Collections.IDictionary)type.GetField("Nodes").GetValue(state))["R2N1"];
+                    object entity = data.GetType().GetField("Entity").GetValue(data);
+                    var alarm = entity.GetType().GetField("AlarmStatus");
+                    lock (type.GetField("Sync").GetValue(state))
+                    {
+                        alarm.SetValue(entity, (int)alarm.GetValue(entity) | 64);
+                        type.GetMethod("StateChanged").Invoke(state, null);
+                    }
+                }
             }
         }
 

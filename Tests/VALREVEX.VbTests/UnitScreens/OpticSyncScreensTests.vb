@@ -50,6 +50,7 @@ Namespace UnitScreens
         <InlineData("R1N2-OC3CBW", "OC3cbw", "SyncType", "Line", "Companion")>
         <InlineData("R1N2-OC48", "OC48", "SyncType", "Internal", "External")>
         <InlineData("R1N2-OC12B", "OC12b", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-OC12", "OC12", "SyncType", "Internal", "External")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -267,6 +268,20 @@ Namespace UnitScreens
                 Pick(Find(Of ComboBox)(screen, "StsType7"), "Bulk")
                 Assert.True(Greyed(screen, "StsStatus7"))
                 Assert.False(Greyed(screen, "StsStatus6"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC12_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC12")
+                Dim tabs = Find(Of TabControl)(screen, "MainTabControl")
+                tabs.SelectedIndex = 1
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "StsStatus12"))
+                Pick(Find(Of ComboBox)(screen, "StsType12"), "Bulk")
+                Assert.True(Greyed(screen, "StsStatus12"))
+                Assert.False(Greyed(screen, "StsStatus11"))
             End Using
         End Sub
 
