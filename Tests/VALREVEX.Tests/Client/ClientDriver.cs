@@ -24,10 +24,6 @@ namespace VALREVEX.Tests.Client
 
     public FormDriver()
     {
-      // Under Mono, Application.Exit on a thread without a message loop (a MainForm closed by another
-      // test) posts WM_QUIT to the first UI thread's queue, which would end this thread's next modal loop
-      // at once: drain what is pending here first.
-      Application.DoEvents();
       m_Timer.Tick += (s, e) =>
       {
         foreach (Form form in Application.OpenForms.Cast<Form>().ToArray())

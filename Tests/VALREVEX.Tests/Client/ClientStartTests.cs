@@ -50,6 +50,15 @@ namespace VALREVEX.Tests.Client
       return (int)main.Invoke(null, new object[] { args });
     }
 
+    /// <summary>
+    /// Runs the test on a new UI thread: under Mono, a MainForm that another test closes on a thread without
+    /// a message loop posts WM_QUIT to the runner's thread, which ends the modal loops of dialogs shown there.
+    /// </summary>
+    static void OnOwnThread(Action body)
+    {
+      OptionsUi.OnUiThread(body);
+    }
+
     static string Temp(string text)
     {
       string file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") + ".lic");
@@ -60,104 +69,120 @@ namespace VALREVEX.Tests.Client
     [Fact]
     public void LicenseOptionCopiesTheFileForAnAdministratorAndFailsWithExitOneForOthers()
     {
-      string file = Temp("<Licence />");
-      try
+      // On a thread of its own: see OnOwnThread.
+      OnOwnThread(() =>
       {
-        // The test runs as root, which Mono counts as administrator.
-        Assert.True(Static.IsAdministrator());
-        Assert.Equal(0, RunMain("--license", file));
-        Assert.Equal("<Licence />", File.ReadAllText(m_Licence));
-        File.Delete(m_Licence);
-
-        using (var driver = new FormDriver().OnMessageBox())
+        string file = Temp("<Licence />");
+        try
         {
-          using (var form = new Form()) { var handle = form.Handle; }  // the display is opened as root
-          int code;
-          Assert.Equal(0, seteuid(65534));  // nobody
-          try
+          // The test runs as root, which Mono counts as administrator.
+          Assert.True(Static.IsAdministrator());
+          Assert.Equal(0, RunMain("--license", file));
+          Assert.Equal("<Licence />", File.ReadAllText(m_Licence));
+          File.Delete(m_Licence);
+
+          using (var driver = new FormDriver().OnMessageBox())
           {
-            code = RunMain("--license", file);
+            using (var form = new Form()) { var handle = form.Handle; }  // the display is opened as root
+            int code;
+            Assert.Equal(0, seteuid(65534));  // nobody
+            try
+            {
+              code = RunMain("--license", file);
+            }
+            finally
+            {
+              seteuid(0);
+            }
+            Assert.Equal(1, code);
+            Assert.Equal(new[] { "Failed to get administrative acccess." }, driver.Seen);
           }
-          finally
-          {
-            seteuid(0);
-          }
-          Assert.Equal(1, code);
-          Assert.Equal(new[] { "Failed to get administrative acccess." }, driver.Seen);
+          Assert.False(File.Exists(m_Licence));
         }
-        Assert.False(File.Exists(m_Licence));
-      }
-      finally
-      {
-        File.Delete(file);
-      }
+        finally
+        {
+          File.Delete(file);
+        }
+      });
     }
 
     [Fact]
     public void AnUnknownOptionShowsTheOptionsAndEndsWithExitOne()
     {
-      using (var driver = new FormDriver().OnMessageBox())
+      // On a thread of its own: see OnOwnThread.
+      OnOwnThread(() =>
       {
-        Assert.Equal(1, RunMain("--bogus", "x"));
-        Assert.Single(driver.Seen);
-        Assert.StartsWith("Invalid or unknown command line option.", driver.Seen[0]);
-        Assert.EndsWith("--bogus x", driver.Seen[0]);
-      }
+        using (var driver = new FormDriver().OnMessageBox())
+        {
+          Assert.Equal(1, RunMain("--bogus", "x"));
+          Assert.Single(driver.Seen);
+          Assert.StartsWith("Invalid or unknown command line option.", driver.Seen[0]);
+          Assert.EndsWith("--bogus x", driver.Seen[0]);
+        }
+      });
     }
 
     [Fact]
     public void PlainStartAsksForTheLicenceAndCancelEndsWithExitZero()
     {
-      string prompt = null;
-      using (var driver = new FormDriver()
-        .On<LocalSync>(f => { prompt = FormDriver.Find<Label>(f, "PromptLabel").Text; f.DialogResult = DialogResult.Cancel; })
-        .OnMessageBox())
+      // On a thread of its own: see OnOwnThread.
+      OnOwnThread(() =>
       {
-        Assert.Equal(0, RunMain());
-        Assert.Equal("Licence file not found. Please select your valid licence file (*.lic)", prompt);
-        Assert.Equal(new[] { "VistaNET Licence", new System.Resources.ResourceManager("VALREVEX.H7EngStrings", typeof(CH7Engine).Assembly).GetString("MsgSyncWithMaster") }, driver.Seen);
-      }
-      Assert.False(File.Exists(m_Licence));
+        string prompt = null;
+        using (var driver = new FormDriver()
+          .On<LocalSync>(f => { prompt = FormDriver.Find<Label>(f, "PromptLabel").Text; f.DialogResult = DialogResult.Cancel; })
+          .OnMessageBox())
+        {
+          Assert.Equal(0, RunMain());
+          Assert.Equal("Licence file not found. Please select your valid licence file (*.lic)", prompt);
+          Assert.Equal(new[] { "VistaNET Licence", new System.Resources.ResourceManager("VALREVEX.H7EngStrings", typeof(CH7Engine).Assembly).GetString("MsgSyncWithMaster") }, driver.Seen);
+        }
+        Assert.False(File.Exists(m_Licence));
+      });
     }
 
     /// <summary>A licence signed with any key but the program's is refused and not installed.</summary>
     [Fact]
     public void ALicenceSignedWithAnotherKeyIsRefused()
     {
-      var doc = new XmlDocument { PreserveWhitespace = true };
-      doc.LoadXml("<Licence><Customer>Test</Customer><LicenseExpiryDate>" + DateTime.Now.AddYears(1).ToString() + "</LicenseExpiryDate></Licence>");
-      using (var key = new RSACryptoServiceProvider(2048))
+      // On a thread of its own: see OnOwnThread.
+      OnOwnThread(() =>
       {
-        var signed = new SignedXml(doc) { SigningKey = key };
-        var reference = new Reference("");
-        reference.AddTransform(new XmlDsigEnvelopedSignatureTransform());
-        signed.AddReference(reference);
-        signed.ComputeSignature();
-        doc.DocumentElement.AppendChild(doc.ImportNode(signed.GetXml(), true));
-      }
-      string file = Temp(doc.OuterXml);
-      var prompts = new System.Collections.Generic.List<string>();
-      try
-      {
-        using (var driver = new FormDriver()
-          .On<LocalSync>(f =>
-          {
-            prompts.Add(FormDriver.Find<Label>(f, "PromptLabel").Text);
-            if (prompts.Count == 1) { f.Filename = file; f.DialogResult = DialogResult.OK; }
-            else f.DialogResult = DialogResult.Cancel;
-          })
-          .OnMessageBox())
+        var doc = new XmlDocument { PreserveWhitespace = true };
+        doc.LoadXml("<Licence><Customer>Test</Customer><LicenseExpiryDate>" + DateTime.Now.AddYears(1).ToString() + "</LicenseExpiryDate></Licence>");
+        using (var key = new RSACryptoServiceProvider(2048))
         {
-          Assert.False(CH7Engine.CheckLicense());
+          var signed = new SignedXml(doc) { SigningKey = key };
+          var reference = new Reference("");
+          reference.AddTransform(new XmlDsigEnvelopedSignatureTransform());
+          signed.AddReference(reference);
+          signed.ComputeSignature();
+          doc.DocumentElement.AppendChild(doc.ImportNode(signed.GetXml(), true));
         }
-        Assert.Equal(2, prompts.Count);
-        Assert.Equal("That file is corrupt or not a valid licence. Please select another licence or close this window to exit.", prompts[1]);
-        Assert.False(File.Exists(m_Licence));
-      }
-      finally
-      {
-        File.Delete(file);
-      }
+        string file = Temp(doc.OuterXml);
+        var prompts = new System.Collections.Generic.List<string>();
+        try
+        {
+          using (var driver = new FormDriver()
+            .On<LocalSync>(f =>
+            {
+              prompts.Add(FormDriver.Find<Label>(f, "PromptLabel").Text);
+              if (prompts.Count == 1) { f.Filename = file; f.DialogResult = DialogResult.OK; }
+              else f.DialogResult = DialogResult.Cancel;
+            })
+            .OnMessageBox())
+          {
+            Assert.False(CH7Engine.CheckLicense());
+          }
+          Assert.Equal(2, prompts.Count);
+          Assert.Equal("That file is corrupt or not a valid licence. Please select another licence or close this window to exit.", prompts[1]);
+          Assert.False(File.Exists(m_Licence));
+        }
+        finally
+        {
+          File.Delete(file);
+        }
+      });
     }
   }
 

@@ -15,6 +15,9 @@ namespace VALREVEX.Tests.ServiceCheck
     [Fact]
     public void RegThenUnregChangesTheServiceRegistration()
     {
+      bool wasRegged = Registration().IsReggedProperly;
+      try
+      {
       Assert.Equal(0, ProgramRunner.Run("VistaNetServiceCheck.exe", "reg", 120));
       Assert.True(Registration().IsReggedProperly);
 
@@ -25,6 +28,13 @@ namespace VALREVEX.Tests.ServiceCheck
       var info = Registration();
       Assert.False(info.IsThisPathRegged);
       Assert.False(info.IsReggedProperly);
+      }
+      finally
+      {
+        // The registration is machine state the client's start (other tests) relies on: put it back.
+        if (wasRegged)
+          ProgramRunner.Run("VistaNetServiceCheck.exe", "reg", 120);
+      }
     }
 
     /// <summary>
