@@ -11,18 +11,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class CrossConnectScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
-        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
-
         ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
         Private Shared Sub ShowPageOf(ctrl As Control)
             Dim page As Control = ctrl
@@ -230,11 +218,6 @@ Namespace UnitScreens
                 Assert.True(Disabled(Find(Of Control)(screen, "StatusR")))
                 Assert.True(Disabled(Find(Of Control)(screen, "OutputR")))
             End Using
-        End Sub
-
-        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
-        Private Shared Sub DropDown(cb As ComboBox)
-            GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
         End Sub
 
         <Theory>

@@ -8,18 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class EthernetServiceScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
-        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
-
         ''' <summary>Raises a protected On... event method of a control (KeyDown, Leave), as the user's typing does.</summary>
         Private Shared Sub Raise(ctrl As Control, method As String, e As EventArgs)
             GetType(Control).GetMethod(method, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(ctrl, New Object() {e})

@@ -8,10 +8,6 @@ Namespace UnitScreens
     ''' </summary>
     Public Class JifScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
         Private Shared Function Disabled(ctl As Control) As Boolean
             Return CBool(CallByName(ctl, "valrevexDisableText", CallType.Get))
         End Function
@@ -42,10 +38,6 @@ Namespace UnitScreens
             Finally
                 w.Restore(0, datapoint, old, item)
             End Try
-        End Sub
-
-        Private Shared Sub DropDown(cb As ComboBox)
-            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
         End Sub
 
         <Fact>

@@ -8,17 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class NmsScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
-
         ''' <summary>Selects the tab pages a control sits on, outermost first (the screen loads that page's controls).</summary>
         Private Shared Sub ShowPageOf(ctrl As Control)
             Dim pages As New List(Of TabPage)

@@ -8,27 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class OpticSyncScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
-        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
-
-        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
-        Private Shared Sub DropDown(cb As ComboBox)
-            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
-        End Sub
-
-        Private Shared Function Items(cb As ComboBox) As String()
-            Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
-        End Function
-
         ''' <summary>Whether a datapoint control of the screen shows its value greyed out ("-").</summary>
         Private Shared Function Greyed(screen As Control, name As String) As Boolean
             Dim c As Object = Find(Of Control)(screen, name)

@@ -85,3 +85,36 @@ Namespace UnitScreens
     End Class
 
 End Namespace
+
+Namespace UnitScreens
+
+    ''' <summary>
+    ''' What a person does on a unit screen in the screen tests: find a control, pick a combo box item,
+    ''' open a combo box's list, read its items.
+    ''' </summary>
+    Public Module ScreenInput
+
+        Public Function Find(Of T As Control)(parent As Control, name As String) As T
+            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
+        End Function
+
+        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
+        Public Sub Pick(cb As ComboBox, item As String)
+            Dim index As Integer = cb.Items.IndexOf(item)
+            Assert.True(index >= 0, cb.Name & " has no item " & item)
+            cb.SelectedIndex = index
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
+        Public Sub DropDown(cb As ComboBox)
+            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
+        End Sub
+
+        Public Function Items(cb As ComboBox) As String()
+            Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
+        End Function
+
+    End Module
+
+End Namespace

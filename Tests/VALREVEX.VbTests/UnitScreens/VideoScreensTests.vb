@@ -10,21 +10,9 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class VideoScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
         Private Shared Function Disabled(ctl As Control) As Boolean
             Return CBool(CallByName(ctl, "valrevexDisableText", CallType.Get))
         End Function
-
-        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
 
         <Theory>
         <InlineData("R2N3-OCUDP", "Ocudp", "Rate", "9.6 kb/s", "19.2 kb/s")>

@@ -8,23 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class VoiceDataScreensTests
 
-        Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
-            Return UnitWindowOnStandIn.Find(Of T)(parent, name)
-        End Function
-
-        ''' <summary>Picks an item of a screen's combo box, as the user does.</summary>
-        Private Shared Sub Pick(cb As ComboBox, item As String)
-            Dim index As Integer = cb.Items.IndexOf(item)
-            Assert.True(index >= 0, cb.Name & " has no item " & item)
-            cb.SelectedIndex = index
-            Application.DoEvents()
-        End Sub
-
-        ''' <summary>Opens a combo box's list (raises its DropDown, as a click on the arrow does).</summary>
-        Private Shared Sub DropDown(cb As ComboBox)
-            GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
-        End Sub
-
         ''' <summary>Selects the tab page a control sits on (the screen loads that page's controls).</summary>
         Private Shared Sub ShowPageOf(ctrl As Control)
             Dim page As Control = ctrl
@@ -34,10 +17,6 @@ Namespace UnitScreens
             CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
             Application.DoEvents()
         End Sub
-
-        Private Shared Function Items(cb As ComboBox) As String()
-            Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
-        End Function
 
         <Theory>
         <InlineData("R2N1-PLVF", "PLVF", "Loopback", "None", "Local")>
