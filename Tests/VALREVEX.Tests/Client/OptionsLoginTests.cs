@@ -40,6 +40,34 @@ namespace VALREVEX.Tests.Client
 			});
 		}
 
+		/// <summary>
+		/// The PIN dialog as SessionDlg shows it in its PIN loop (reached only while a PIN can still be
+		/// bound, which the stand-in's licence never allows): OK waits for a PIN, and the PIN typed
+		/// comes back without its blanks.
+		/// </summary>
+		[Fact]
+		public void PinDialogGivesBackTheTypedPin()
+		{
+			OptionsUi.OnUiThread(() =>
+			{
+				using (var p = new PinDialog())
+				{
+					p.StartPosition = FormStartPosition.CenterParent;
+					var result = DialogResult.None;
+					OptionsUi.Run(() => result = p.ShowDialog(), OptionsUi.On<PinDialog>(d =>
+					{
+						var ok = OptionsUi.Find<Button>(d, "buttonOK");
+						Assert.False(ok.Enabled);
+						OptionsUi.Find<TextBox>(d, "textPIN").Text = " 1234-5678 ";
+						Assert.True(ok.Enabled);
+						OptionsUi.Click(ok);
+					}));
+					Assert.Equal(DialogResult.OK, result);
+					Assert.Equal("1234-5678", p.PIN);
+				}
+			});
+		}
+
 		[Fact]
 		public void LoginDialogOpensLocalAccountSessionAtItsGroupsLevel()
 		{

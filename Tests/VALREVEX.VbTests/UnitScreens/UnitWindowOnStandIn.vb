@@ -115,6 +115,37 @@ Namespace UnitScreens
             Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
         End Function
 
+        ''' <summary>
+        ''' Answers the next modal box titled title by clicking its button (from another thread: the
+        ''' box blocks the test's). The function returned waits for that and gives the box's message
+        ''' (Nothing when no box opened); call it once the screen's call has returned.
+        ''' </summary>
+        Public Function AnswerBox(title As String, button As String) As Func(Of String)
+            Dim message As String = Nothing
+            Dim answer As New System.Threading.Thread(
+                Sub()
+                    For i As Integer = 1 To 300
+                        System.Threading.Thread.Sleep(100)
+                        Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = title)
+                        Dim click As Button = If(box Is Nothing, Nothing, box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = button))
+                        If click IsNot Nothing Then
+                            box.Invoke(Sub()
+                                           Dim text = box.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+                                           message = If(text Is Nothing, box.Text, CStr(text.GetValue(box)))
+                                           click.PerformClick()
+                                       End Sub)
+                            Exit Sub
+                        End If
+                    Next
+                End Sub)
+            answer.IsBackground = True
+            answer.Start()
+            Return Function()
+                       answer.Join()
+                       Return message
+                   End Function
+        End Function
+
     End Module
 
 End Namespace

@@ -394,27 +394,9 @@ Namespace UnitScreens
                 w.OpenSession()
                 slot.Value = slot.Value + 1
                 Application.DoEvents()
-                Dim asked As String = Nothing
-                Dim answer As New System.Threading.Thread(
-                    Sub()
-                        For i As Integer = 1 To 300
-                            System.Threading.Thread.Sleep(100)
-                            Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Configure Rack, Shelf, Slot")
-                            Dim cancel As Button = If(box Is Nothing, Nothing, box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Cancel"))
-                            If cancel IsNot Nothing Then
-                                box.Invoke(Sub()
-                                               asked = box.Text
-                                               cancel.PerformClick()
-                                           End Sub)
-                                Exit Sub
-                            End If
-                        Next
-                    End Sub)
-                answer.IsBackground = True
-                answer.Start()
-
+                Dim asked = AnswerBox("Configure Rack, Shelf, Slot", "Cancel")
                 Assert.Equal(Global.VALREVEX.ConfigureResult.NoChange, w.Main.UnitView.Configure(False))
-                Assert.Equal("Configure Rack, Shelf, Slot", asked)
+                Assert.StartsWith("You are attempting to change Rack, Shelf, and/or Slot", asked())
                 Assert.Equal(before, w.ServiceValue(0, "Slot"))
                 Assert.True(w.Main.UnitView.Screen.CanConfigure)
             End Using
