@@ -3105,6 +3105,53 @@ Partial Class OC3cbw
         '
         'B3BerThreshold
         '
+        Me.B3BerThreshold.Location = New System.Drawing.Point(8, 16)
+        Me.B3BerThreshold.Size = New System.Drawing.Size(140, 20)
+        Me.B3BerThreshold.valrevexDpName = "B3BerThreshold"
+        Me.B3BerThreshold.valrevexGrpIndex = 1
+        Me.B3BerThreshold.Name = "B3BerThreshold"
+        '
+        'StsLine
+        '
+        Me.StsLine.Location = New System.Drawing.Point(8, 60)
+        Me.StsLine.Size = New System.Drawing.Size(140, 20)
+        Me.StsLine.valrevexDpName = "LineStatus"
+        Me.StsLine.valrevexGrpIndex = 1
+        Me.StsLine.Name = "StsLine"
+        '
+        'StsSection
+        '
+        Me.StsSection.Location = New System.Drawing.Point(8, 82)
+        Me.StsSection.Size = New System.Drawing.Size(140, 20)
+        Me.StsSection.valrevexDpName = "SectionStatus"
+        Me.StsSection.valrevexGrpIndex = 1
+        Me.StsSection.Name = "StsSection"
+        '
+        'Sts1
+        '
+        Me.Sts1.Location = New System.Drawing.Point(8, 101)
+        Me.Sts1.Size = New System.Drawing.Size(165, 20)
+        Me.Sts1.valrevexDpName = "StsStatus"
+        Me.Sts1.valrevexGrpIndex = 1
+        Me.Sts1.Name = "Sts1"
+        '
+        'Sts2
+        '
+        Me.Sts2.Location = New System.Drawing.Point(8, 120)
+        Me.Sts2.Size = New System.Drawing.Size(165, 20)
+        Me.Sts2.valrevexDpName = "StsStatus"
+        Me.Sts2.valrevexDpArrayIndex = 1
+        Me.Sts2.valrevexGrpIndex = 1
+        Me.Sts2.Name = "Sts2"
+        '
+        'Sts3
+        '
+        Me.Sts3.Location = New System.Drawing.Point(8, 139)
+        Me.Sts3.Size = New System.Drawing.Size(165, 20)
+        Me.Sts3.valrevexDpName = "StsStatus"
+        Me.Sts3.valrevexDpArrayIndex = 2
+        Me.Sts3.valrevexGrpIndex = 1
+        Me.Sts3.Name = "Sts3"
         '
         'grpPathErrors
         '
@@ -3132,6 +3179,10 @@ Partial Class OC3cbw
         Me.grpPathErrors.Controls.Add(Me.SesP1)
         Me.grpPathErrors.Controls.Add(Me.EsP1)
         Me.grpPathErrors.Controls.Add(Me.B3BerThreshold)
+        Me.grpPathErrors.Location = New System.Drawing.Point(8, 320)
+        Me.grpPathErrors.Size = New System.Drawing.Size(620, 165)
+        Me.grpPathErrors.Text = "PathErrors"
+        Me.grpPathErrors.Name = "grpPathErrors"
         '
         'ValrevexHistOc121
         '

@@ -20,36 +20,36 @@ Partial Public Class STM1cbw
         SetCollectionsNumber(MainTabControl.TabPages.Count)
         ' The second argument is the collection index, so SetCollectionsNumber must run before any
         ' AddDpControl call.
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByConfigure, "NmsModeSoh", 0, AddressOf OnNmsModeChanged), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
+        AddDpControl(New valrevexAlert(1, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
+        AddDpControl(New valrevexAlert(1, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
+        AddDpControl(New valrevexAlert(2, "NmsModeSoh", 0, AddressOf OnNmsModeChanged), 0)
 
         ' One alert for each SsmRcv index, 0 and 1, to match the two slots in m_SsmRcvArray.
         For i = 0 To 1
-            AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "SsmRcv", i, AddressOf OnSsmRcvAlert), 0)
+            AddDpControl(New valrevexAlert(1, "SsmRcv", i, AddressOf OnSsmRcvAlert), 0)
         Next
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "SfpOption", 0, AddressOf OnSfpOptionAlert), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByDevice, "FirmwareVersion", 0, AddressOf OnFirmwareVerAlert), 0)
+        AddDpControl(New valrevexAlert(1, "SfpOption", 0, AddressOf OnSfpOptionAlert), 0)
+        AddDpControl(New valrevexAlert(1, "FirmwareVersion", 0, AddressOf OnFirmwareVerAlert), 0)
         ' The same BackupConfig and AllowConfigTwo alerts are added to every collection from 0 to
         ' 7, one pair per tab page.
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)
-        AddDpControl(New valrevexAlert(ValueChangedSources.ChangedByUser, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)
+        AddDpControl(New valrevexAlert(9, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)
+        AddDpControl(New valrevexAlert(9, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)
 
         Dim index As Integer = 0
         Dim tabpage As TabPage

@@ -10,7 +10,7 @@ Partial Public Class STM4
     '******************************************************************
     'Build Version 16a13: Support for STM4 Single Link Mux/Demux
     '**********************************************************************
-    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SsmInternal_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles SsmInternal.DropDown
         Try
             If SyncType.Text <> "" Then
                 If SsmInternal.valrevexGrpIndex > 0 Then
@@ -169,7 +169,7 @@ Partial Public Class STM4
         End Try
     End Function
 
-    Private Sub SsmCbwRcv_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SsmCbwRcv_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles SsmCbwRcv.MouseEnter
         Try
             ' Always describes array element 0 of the datapoint.
             lblHelp.Text = GetHelpDesc(lblSsmCbwRcv.valrevexDpName, lblSsmCbwRcv.valrevexGrpIndex, 0)
@@ -178,7 +178,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub SsmCbwRcv_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SsmCbwRcv_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles SsmCbwRcv.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
@@ -201,7 +201,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox)
+    Private Sub ActiveConfig_OnCbValuePasted(ByVal cb As valrevexComboBox) Handles ActiveConfig.OnCbValuePasted
         Try
             ' Only records that a value was pasted.
             m_ActiveConfigPasted = True
@@ -209,7 +209,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub Vc4Bypass_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Vc4Bypass_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Vc4Bypass1.SelectedValueChanged, Vc4Bypass2.SelectedValueChanged, Vc4Bypass3.SelectedValueChanged, Vc4Bypass4.SelectedValueChanged
         Try
             Dim cb As valrevexComboBox = DirectCast(sender, valrevexComboBox)
             ' With nothing selected there is no tag to look up.
@@ -248,7 +248,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub lblSection_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lblSection_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles lblSection.MouseEnter, lblSection.MouseHover
         Try
             ' Fixed text, not looked up from a datapoint like the other help texts.
             lblHelp.Text = "Regenerator Section"
@@ -256,14 +256,14 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub lblSection_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lblSection_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles lblSection.MouseLeave, lblLine.MouseLeave
         Try
             lblHelp.Text = ""
         Catch
         End Try
     End Sub
 
-    Private Sub lblLine_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lblLine_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles lblLine.MouseEnter, lblLine.MouseHover
         Try
             lblHelp.Text = "Multiplexer Section"
         Catch
@@ -274,7 +274,7 @@ Partial Public Class STM4
 
 #Region "Multiplexer Section Tab"
 
-    Private Sub Vc4Loopback_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Vc4Loopback_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles Sts1Loopback.DropDown, Sts2Loopback.DropDown, Sts3Loopback.DropDown, Sts4Loopback.DropDown
         Try
             Dim cbo As valrevexComboBox = DirectCast(sender, valrevexComboBox)
             If cbo.valrevexGrpIndex <= 0 Then Return
@@ -290,7 +290,7 @@ Partial Public Class STM4
                     ' and 1 are always offered. Tags must be at least as long as Values. Or does
                     ' not short-circuit, so the cast to IPhysicalEntity runs for every entry. If
                     ' that cast fails, the list stays cleared because the exception is swallowed.
-                    If Tags(i) < 2 Or CType(Unit, IPhysicalEntity).IsLocal Then
+                    If Tags(i) < 2 Or CType(Unit, IUnit).IsLocal Then
                         cbo.Items.Add(CStr(Values(i)))
                     End If
                 Next
@@ -299,7 +299,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub TifportRate_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TifportRate_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TifportRate1.SelectedValueChanged, TifportRate2.SelectedValueChanged, TifportRate3.SelectedValueChanged
         Try
             Dim Cbo As valrevexComboBox = DirectCast(sender, valrevexComboBox)
             If Cbo.Text = "" Then Return
@@ -334,7 +334,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsSection_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsSection.TextChanged
         Try
             If StsSection.Text <> "" Then
                 Dim StsVal As Short = StsSection.ValueTag(StsSection.Text)
@@ -348,7 +348,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsLine_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StsLine.TextChanged
         Try
             If StsLine.Text <> "" Then
                 Dim NewState As Boolean
@@ -370,7 +370,7 @@ Partial Public Class STM4
 
 #Region "Path Layer Tab"
 
-    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged, Sts4.TextChanged
         Try
             Dim StsPath As valrevexLabel = DirectCast(sender, valrevexLabel)
             ' No counter changes while the path label itself is greyed out. The counters keep
@@ -455,7 +455,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub Vc4BypassB_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Vc4BypassB_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Vc4BypassB1.SelectedValueChanged, Vc4BypassB2.SelectedValueChanged, Vc4BypassB3.SelectedValueChanged, Vc4BypassB4.SelectedValueChanged
         Try
             Dim cb As valrevexComboBox = DirectCast(sender, valrevexComboBox)
             If cb.Text = "" Then Return
@@ -489,7 +489,7 @@ Partial Public Class STM4
         End Try
     End Sub
 
-    Private Sub TifportRateB_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TifportRateB_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TifportRateB1.SelectedValueChanged, TifportRateB2.SelectedValueChanged, TifportRateB3.SelectedValueChanged
         Try
             Dim Cbo As valrevexComboBox = DirectCast(sender, valrevexComboBox)
             If Cbo.Text = "" Then Return

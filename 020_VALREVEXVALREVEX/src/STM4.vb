@@ -37,52 +37,52 @@ Partial Public Class STM4
         ' One collection per main tab page; the second argument of every AddDpControl call below
         ' is an index into these collections, so this must run first.
         SetCollectionsNumber(Me.MainTabControl.TabPages.Count)
-        AddDpControl(New valrevexAlert(enumStateAlertCollection, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
-        AddDpControl(New valrevexAlert(enumStateAlertCollection, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
-        AddDpControl(New valrevexAlert(enumStateAlertCollection, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
-        AddDpControl(New valrevexAlert(enumStateAlertCollection, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
+        AddDpControl(New valrevexAlert(1, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
+        AddDpControl(New valrevexAlert(1, "LineFreqStatus", 0, AddressOf OnLineFreqChanged), 0)
+        AddDpControl(New valrevexAlert(1, "CompFreqStatus", 0, AddressOf OnCompFreqChanged), 0)
         ' Se cambia todas las Funcionalidades del modo NMS (Network Managament System) las cuales
         ' se verificarán en la función MainTabControl_SelectedIndexChanged del archivo 
         ' STM4.module.vb
-        m_NmsModeAlert = New valrevexAlert(enumStateAlertCollection, "NmsModeSoh", 0, AddressOf OnNmsModeChanged)
+        m_NmsModeAlert = New valrevexAlert(1, "NmsModeSoh", 0, AddressOf OnNmsModeChanged)
         AddDpControl(m_NmsModeAlert, 0)
 
         'STM4.PWall
         For j As Integer = 0 To 3
             ' Four VC4Bypass instances, 0 to 3, all go into collection 5.
-            AddDpControl(New valrevexAlert(enumVC4BypassAlertCollection, "VC4Bypass", j, AddressOf OnBypassStatusAlert), 5)
+            AddDpControl(New valrevexAlert(4, "VC4Bypass", j, AddressOf OnBypassStatusAlert), 5)
         Next
         For i As Integer = 0 To 4
-            AddDpControl(New valrevexAlert(enumStateAlertCollection, "SsmRcv", i, AddressOf OnSsmRcvAlert), 0)
+            AddDpControl(New valrevexAlert(1, "SsmRcv", i, AddressOf OnSsmRcvAlert), 0)
             'Apra main Tabcontrol
         Next
-        AddDpControl(New valrevexAlert(enumStateAlertCollection, "FirmwareVersion", 0, AddressOf OnFirmwareVerAlert), 0)
+        AddDpControl(New valrevexAlert(1, "FirmwareVersion", 0, AddressOf OnFirmwareVerAlert), 0)
 
         'Apra Backup config Tabcontrol
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 0)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 0)
         ' BackupConfig and AllowConfigTwo are added again for each collection from 1 to 7, so
         ' every page's collection holds its own pair.
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 1)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 1)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 2)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 2)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 3)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 3)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 4)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 4)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 5)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 5)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 6)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 6)
 
-        AddDpControl(New valrevexAlert(enumBoolCollection, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)
-        AddDpControl(New valrevexAlert(enumBoolCollection, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)
+        AddDpControl(New valrevexAlert(10, "BackupConfig", 0, AddressOf OnActiveConfigChanged), 7)
+        AddDpControl(New valrevexAlert(10, "AllowConfigTwo", 0, AddressOf OnAllowConfigTwoAlert), 7)
 
         ' The collection index follows tab order, so moving a tab page moves its controls into
         ' another collection.

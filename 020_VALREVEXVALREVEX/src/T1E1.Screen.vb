@@ -19,6 +19,11 @@ Partial Public Class T1E1
     ''' The full slot list of each port combo, kept at its first drop-down.
     ''' </summary>
     Private m_SlotLists As New Dictionary(Of valrevexComboBox, List(Of Object))
+    ''' <summary>
+    ''' The full line-code list of each LineCode combo (the datapoint's allowed values), kept at
+    ''' its first drop-down.
+    ''' </summary>
+    Private m_LineCodeLists As New Dictionary(Of valrevexComboBox, List(Of Object))
 
     Public Sub New()
         InitializeComponent()
@@ -63,6 +68,7 @@ Partial Public Class T1E1
                 lblUnitName.Text = "Unit loading..."
                 Array.Clear(m_AssignedSlots, 0, m_AssignedSlots.Length)
                 m_SlotLists.Clear()
+                m_LineCodeLists.Clear()
                 jvtDataTableT1.valrevexGrpIndex = 0
                 jvtDataTableE1.valrevexGrpIndex = 0
                 For Each rb As RadioButton In VTSlotRadioButtons
@@ -196,6 +202,32 @@ Partial Public Class T1E1
             Next
         Catch ex As Exception
             TransferError(ex, Me.Name & ".PortSlot_DropDown")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' As T1E1.2.vb's LineCode_DropDown (left out of the build: it asks the host's product
+    ''' description), the line-code choices are rebuilt on every drop-down from what the unit is:
+    ''' of the datapoint's allowed values, one that names a mode (T1 or E1, as UnitMode_TextChanged
+    ''' reads it) is offered only while the unit is in that mode; the others always are, and the
+    ''' port keeps its own value as the slot drop-downs do.
+    ''' </summary>
+    Private Sub LineCode_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles LineCode1.DropDown, LineCode2.DropDown, LineCode3.DropDown, LineCode4.DropDown, LineCode5.DropDown, LineCode6.DropDown, LineCode7.DropDown
+        Try
+            Dim cb As valrevexComboBox = TryCast(sender, valrevexComboBox)
+            If cb Is Nothing OrElse cb.Text = "" OrElse UnitMode.Text = "" Then Exit Sub
+            If Not m_LineCodeLists.ContainsKey(cb) Then
+                m_LineCodeLists(cb) = cb.Items.Cast(Of Object)().ToList()
+            End If
+            Dim otherMode As String = If(UnitMode.Text.ToUpper.Contains("E1"), "T1", "E1")
+            cb.Items.Clear()
+            For Each item As Object In m_LineCodeLists(cb)
+                Dim s As String = CStr(item)
+                If s = cb.Text OrElse Not s.ToUpper.Contains(otherMode) Then cb.Items.Add(item)
+            Next
+        Catch ex As Exception
+            TransferError(ex, Me.Name & ".LineCode_DropDown")
         End Try
     End Sub
 

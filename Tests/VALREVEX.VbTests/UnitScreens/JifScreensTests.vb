@@ -6,6 +6,7 @@ Namespace UnitScreens
     ''' values, a slot chosen in it is configured to the stand-in and reads back, and the rule its
     ''' handlers carry holds.
     ''' </summary>
+    <Xunit.Collection("Unit screens")>
     Public Class JifScreensTests
 
         Private Shared Function Disabled(ctl As Control) As Boolean
@@ -322,6 +323,54 @@ Namespace UnitScreens
                 Assert.False(Disabled(Find(Of Control)(s, "LocBer1")))
                 Assert.DoesNotContain("Slot #4", port2.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
                 Assert.Equal(7, port2.Items.Count)
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' The line-code list is rebuilt from the unit's mode at each drop-down: the line code
+        ''' named for the other mode is not offered.
+        ''' </summary>
+        <Fact>
+        Public Sub T1E1_LineCodeDropDownOffersTheCodesOfTheUnitsMode()
+            Using w As New UnitWindowOnStandIn()
+                Dim s As Global.VALREVEX.VALREVEX.T1E1 = OpenScreen(Of Global.VALREVEX.VALREVEX.T1E1)(w, "T1E1")
+                Dim tabs As TabControl = Find(Of TabControl)(s, "MainTabControl")
+                Dim mode As ComboBox = Find(Of ComboBox)(s, "UnitMode")
+                Assert.Equal("T1", mode.Text)
+                tabs.SelectedIndex = 1
+                Application.DoEvents()
+                Dim lineCode As ComboBox = Find(Of ComboBox)(s, "LineCode5")
+                Assert.Equal("AMI", lineCode.Text)
+
+                DropDown(lineCode)
+                Assert.Equal({"AMI", "B8ZS T1"}, Items(lineCode))
+
+                tabs.SelectedIndex = 0
+                Application.DoEvents()
+                Pick(mode, "E1")
+                tabs.SelectedIndex = 1
+                Application.DoEvents()
+                DropDown(lineCode)
+                Assert.Equal({"AMI", "HDB3 E1"}, Items(lineCode))
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' A receive test checked on a channel with a slot opens its receive byte; unchecked, the
+        ''' byte is closed again.
+        ''' </summary>
+        <Fact>
+        Public Sub E1_ReceiveTestOpensTheReceiveByteOfAnAssignedChannel()
+            Using w As New UnitWindowOnStandIn()
+                Dim s As Global.VALREVEX.VALREVEX.E1 = OpenScreen(Of Global.VALREVEX.VALREVEX.E1)(w, "E1")
+                Pick(Find(Of ComboBox)(s, "SlotR"), "Slot #3")
+                Dim test As CheckBox = Find(Of CheckBox)(s, "RcvTestR")
+
+                test.Checked = True
+                Assert.False(Disabled(Find(Of Control)(s, "RcvByteR")))
+
+                test.Checked = False
+                Assert.True(Disabled(Find(Of Control)(s, "RcvByteR")))
             End Using
         End Sub
 

@@ -30,6 +30,8 @@ Namespace UnitScreens
         <InlineData("R1N2-OC48", "OC48", "SyncType", "Internal", "External")>
         <InlineData("R1N2-OC12B", "OC12b", "SyncType", "Internal", "External")>
         <InlineData("R1N2-OC12", "OC12", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-STM4", "STM4", "SyncType", "Internal", "External")>
+        <InlineData("R1N2-STM1CBW", "STM1cbw", "SyncType", "Internal", "External")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -261,6 +263,27 @@ Namespace UnitScreens
                 Pick(Find(Of ComboBox)(screen, "StsType12"), "Bulk")
                 Assert.True(Greyed(screen, "StsStatus12"))
                 Assert.False(Greyed(screen, "StsStatus11"))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub OC3cbw_SectionAndStsPathStatus_GreyTheCountersTheyMakeInvalid()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC3CBW")
+                ' The Errors tab (5) reads the section, line and STS path status with their counters.
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 5
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "BerS"))
+                Find(Of Control)(screen, "StsSection").Text = "LOS"
+                Application.DoEvents()
+                Assert.True(Greyed(screen, "BerS"))
+                Assert.True(Greyed(screen, "CvS"))
+                ' STS 2 with a remote defect (tag 3): its near-end counters stay, its far-end ones are greyed.
+                Find(Of Control)(screen, "Sts2").Text = "RDI"
+                Application.DoEvents()
+                Assert.False(Greyed(screen, "BerP2"))
+                Assert.True(Greyed(screen, "BerPfe2"))
+                Assert.False(Greyed(screen, "BerPfe1"))
             End Using
         End Sub
 

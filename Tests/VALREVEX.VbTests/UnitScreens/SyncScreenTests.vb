@@ -145,6 +145,17 @@ Namespace UnitScreens
             Assert.DoesNotContain(data, Function(i) i.DatapointName = "FreqLock")
         End Sub
 
+        <Fact>
+        Public Sub Mode_Line_GreysTheBitsTieAndOffsetColumns()
+            Dim mode = Find(Of ComboBox)("Mode")
+            Assert.False(Find(Of valrevexLabel)("TieA").valrevexDisableText)
+            mode.SelectedIndex = mode.Items.IndexOf("Line")
+            Assert.True(Find(Of valrevexLabel)("TieA").valrevexDisableText)
+            Assert.True(Find(Of valrevexLabel)("FofsB").valrevexDisableText)
+            mode.SelectedIndex = mode.Items.IndexOf("Internal")
+            Assert.False(Find(Of valrevexLabel)("mTieA").valrevexDisableText)
+        End Sub
+
     End Class
 
 End Namespace

@@ -81,6 +81,10 @@ Namespace UnitScreens
             ' Not Close(): closing the main window ends the application (Application.Exit).
             Main.Dispose()
             Server.Dispose()
+            ' libgdiplus frees fonts through fontconfig, which is not thread-safe under Mono: the screen's
+            ' fonts are finalized now, while this thread waits, not while the next test draws.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End Sub
     End Class
 

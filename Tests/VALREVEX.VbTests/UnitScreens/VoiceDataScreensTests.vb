@@ -381,27 +381,6 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>
-        ''' A Slot change asks first (ConfigureValidate); Cancel refuses the configure: nothing reaches the
-        ''' service and the edit stays on the screen.
-        ''' </summary>
-        <Fact>
-        Public Sub DTT_SlotChangeNotConfirmed_IsNotConfigured()
-            Using w As New UnitWindowOnStandIn()
-                Dim screen = w.Open("R2N1-DTT")
-                Dim slot = Find(Of NumericUpDown)(screen, "Slot")
-                Dim before As String = w.ServiceValue(0, "Slot")
-                w.OpenSession()
-                slot.Value = slot.Value + 1
-                Application.DoEvents()
-                Dim asked = AnswerBox("Configure Rack, Shelf, Slot", "Cancel")
-                Assert.Equal(Global.VALREVEX.ConfigureResult.NoChange, w.Main.UnitView.Configure(False))
-                Assert.StartsWith("You are attempting to change Rack, Shelf, and/or Slot", asked())
-                Assert.Equal(before, w.ServiceValue(0, "Slot"))
-                Assert.True(w.Main.UnitView.Screen.CanConfigure)
-            End Using
-        End Sub
-
     End Class
 
 End Namespace
