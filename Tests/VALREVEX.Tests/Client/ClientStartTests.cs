@@ -26,9 +26,12 @@ namespace VALREVEX.Tests.Client
 
     readonly string m_Licence = Static.GetLicensePath();
     readonly string m_Saved;
+    readonly string m_Path = Environment.GetEnvironmentVariable("PATH");
 
     public ClientStartTests()
     {
+      // As the README starts the client: the service check it runs registers the service through stubs/cmd.
+      Environment.SetEnvironmentVariable("PATH", Path.Combine(ProgramRunner.RepoDir, "stubs", "cmd") + Path.PathSeparator + m_Path);
       // Any licence already installed is put aside for the test.
       if (File.Exists(m_Licence))
       {
@@ -40,6 +43,7 @@ namespace VALREVEX.Tests.Client
 
     public void Dispose()
     {
+      Environment.SetEnvironmentVariable("PATH", m_Path);
       if (File.Exists(m_Licence)) File.Delete(m_Licence);
       if (m_Saved != null) File.Move(m_Saved, m_Licence);
     }
