@@ -209,6 +209,32 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' STM4's and STM1cbw's own SSM handlers (as Stm16's above): Line greys the forced SSM and
+        ''' blanks the CBW receive SSM; a CBW clock offers both and shows the SSM the unit receives from
+        ''' that clock (the stand-in's SsmRcv alert). STM1cbw also names the clock in its status header.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-STM4", "CBW C", "PRC", Nothing)>
+        <InlineData("R1N2-STM1CBW", "CBW B", "SSU-A", "External CBW Clk B")>
+        Public Sub SyncType_OffersTheForcedSsmFromInternal_AndShowsTheSsmReceivedFromTheCbwClock(unitName As String, clock As String, received As String, clockStatus As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim syncType = Find(Of ComboBox)(screen, "SyncType")
+                Dim cbwRcv = Find(Of Control)(screen, "SsmCbwRcv")
+                Pick(syncType, "Line")
+                Assert.True(Greyed(screen, "SsmInternal"))
+                Assert.False(cbwRcv.Enabled)
+                Assert.Equal("-", cbwRcv.Text)
+                Pick(syncType, clock)
+                Assert.False(Greyed(screen, "SsmInternal"))
+                Assert.True(cbwRcv.Enabled)
+                Assert.Equal(received, cbwRcv.Text)
+                Assert.Equal("CBW-" & clock.Substring(4) & " Rcv SSM", Find(Of Control)(screen, "lblSsmCbwRcv").Text)
+                If clockStatus IsNot Nothing Then Assert.Equal(clockStatus, Find(Of Control)(screen, "lblClk2kExtStatus").Text)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub OC3cbw_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
             Using w As New UnitWindowOnStandIn()
