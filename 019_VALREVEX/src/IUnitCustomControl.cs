@@ -40,6 +40,9 @@ namespace VALREVEX
 
 		void Configure(bool BothSides, ref Array IndicesArray, ref Array ValuesArray);
 
+		/// <summary>The last Configure changes the unit's Rack/Shelf/Slot: the view reloads after it.</summary>
+		bool UpdatePhysLocation { get; }
+
 		void ConfigureDone(ConfigureResult result);
 
 		void Undo(ref Array IndicesArray, ref Array ValuesArray);

@@ -143,6 +143,13 @@ Public Partial Class UnitBaseControl
         End Get
     End Property
 
+    ''' <summary>The last Configure changes Rack/Shelf/Slot, confirmed in ConfigureValidate: the view reloads after it.</summary>
+    Protected ReadOnly Property UpdatePhysLocation() As Boolean Implements IUnitCustomControl.UpdatePhysLocation
+        Get
+            Return Me.m_UpdatePhysLocation
+        End Get
+    End Property
+
     Protected Overridable ReadOnly Property CanUndo() As Boolean Implements IUnitCustomControl.CanUndo
         Get
             Return Me.m_UndoIndicesCollection.Count > 0
@@ -484,8 +491,9 @@ Public Partial Class UnitBaseControl
             Me.m_TickTimer.Enabled = False
             ' The screen may refuse the request (e.g. a Rack/Shelf/Slot change not confirmed):
             ' then nothing is sent, as when nothing is edited.
-            Dim cancelConfigure As Boolean = False, updatePhysLocation As Boolean = False
-            ConfigureValidate(cancelConfigure, updatePhysLocation)
+            Dim cancelConfigure As Boolean = False
+            Me.m_UpdatePhysLocation = False
+            ConfigureValidate(cancelConfigure, Me.m_UpdatePhysLocation)
             If cancelConfigure Then
                 Exit Sub
             End If
@@ -780,8 +788,9 @@ Public Partial Class UnitBaseControl
                 Select Case result
                     Case ConfigureResult.Failed
                         Me.m_CanConfig = False
-                    Case ConfigureResult.Success
-                        ' A successful send removes the entry Configure pushed, from both stacks.
+                    Case ConfigureResult.Success, ConfigureResult.Cancelled
+                        ' A successful send removes the entry Configure pushed, from both stacks; so
+                        ' does a cancelled one, which wrote nothing (the controls took their values back).
                         Me.m_UndoIndicesCollection.Remove(Me.m_UndoIndicesCollection.Count)
                         Me.m_UndoBothSidesCollection.Remove(Me.m_UndoBothSidesCollection.Count)
                 End Select
@@ -1095,6 +1104,7 @@ Public Partial Class UnitBaseControl
     Private m_Active As Boolean = False
     Protected m_CanConfig As Boolean = False
     Protected m_Configuring As Boolean = False
+    Private m_UpdatePhysLocation As Boolean = False
     Private m_Refreshing As Boolean = False
     Protected m_UndoIndicesCollection As Collection
     Protected m_UndoBothSidesCollection As Collection

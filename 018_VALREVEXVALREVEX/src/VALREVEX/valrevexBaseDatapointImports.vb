@@ -601,11 +601,15 @@ Public Class valrevexDatapointBase
         ' an unsuccessful write transaction....
         Try
             ' A failed write only clears the edited flag. A completed write drops the undo entry
-            ' that Configure pushed.
+            ' that Configure pushed. A cancelled one (nothing written) puts back the baseline and
+            ' undo entry that Configure moved, and the edit stays pending.
             If m_IsEdited Then
                 Select Case Result
                     Case ConfigureResult.valrevexConfigureFailed
                         m_IsEdited = False
+                    Case ConfigureResult.Cancelled
+                        DoUndo()
+                        m_IsEdited = True
                     Case ConfigureResult.valrevexConfigureCompleted
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)

@@ -221,10 +221,13 @@ namespace VALREVEX
 			screen.Configure(BothSides, ref indices, ref values);
 			if (indices == null || values == null)
 				return ConfigureResult.NoChange;
-			ConfigureResult result = Write(indices, values);
+			ConfigureResult result = Write(indices, values, screen.UpdatePhysLocation);
 			// A write that went through leaves the screen's undo entry and reads the values again
 			// (NoChange: "only need to be read again"); Success would drop the undo entry.
 			screen.ConfigureDone(result == ConfigureResult.Success ? ConfigureResult.NoChange : result);
+			// A confirmed Rack/Shelf/Slot change reloads the view, as its prompt says (no Undo then).
+			if (result == ConfigureResult.Success && screen.UpdatePhysLocation)
+				RefreshView();
 			UpdateTools();
 			return result;
 		}
@@ -237,7 +240,7 @@ namespace VALREVEX
 				return ConfigureResult.NoChange;
 			Array indices = null, values = null;
 			screen.Undo(ref indices, ref values);
-			ConfigureResult result = indices == null || values == null ? ConfigureResult.NoChange : Write(indices, values);
+			ConfigureResult result = indices == null || values == null ? ConfigureResult.NoChange : Write(indices, values, false);
 			UpdateTools();
 			return result;
 		}
@@ -252,9 +255,10 @@ namespace VALREVEX
 
 		/// <summary>
 		/// Rows of a configure request (unit, zero-based group, datapoint, item) with their values,
-		/// written one by one in the current configuration session (or the login dialog's).
+		/// written one by one in the current configuration session (or the login dialog's);
+		/// updatePhysLoc: they change the unit's Rack/Shelf/Slot.
 		/// </summary>
-		private ConfigureResult Write(Array indices, Array values)
+		private ConfigureResult Write(Array indices, Array values, bool updatePhysLoc)
 		{
 			int sessionID = SessionDlg.GetSessionID(m_H7System, SessionType.H7);
 			if (sessionID == 0)
@@ -264,7 +268,7 @@ namespace VALREVEX
 				for (int i = 0; i < values.Length; i++)
 					m_H7System.SetDatapointValue(Convert.ToUInt64(indices.GetValue(i, 0)), Convert.ToUInt32(indices.GetValue(i, 1)),
 						Convert.ToUInt32(indices.GetValue(i, 2)), Convert.ToUInt32(indices.GetValue(i, 3)), sessionID, Convert.ToString(values.GetValue(i)));
-				m_H7System.ConfigureDone(false);
+				m_H7System.ConfigureDone(updatePhysLoc);
 				return ConfigureResult.Success;
 			}
 			catch (Exception ex)
@@ -382,11 +386,18 @@ namespace VALREVEX
 			return fileName;
 		}
 
-		/// <summary>The screen stops refreshing while the view is hidden (RefreshView wakes it).</summary>
+		/// <summary>The screen stops refreshing while the view is hidden (Activate wakes it).</summary>
 		public void Deactivate()
 		{
 			if (m_Screen != null)
 				m_Screen.Sleep();
+		}
+
+		/// <summary>The view is shown again: the screen refreshes again, its edits kept.</summary>
+		public void Activate()
+		{
+			if (m_Screen != null)
+				m_Screen.Awake();
 		}
 	}
 }

@@ -124,8 +124,8 @@ namespace VALREVEX
 				return;
 			foreach (TabPage page in m_Tabs.TabPages)
 			{
-				IViewControl view = page.Controls.Count > 0 ? page.Controls[0] as IViewControl : null;
-				if (view != null && view != SelectedView)
+				IViewControl view = ViewOf(page);
+				if (view != null && page != m_Tabs.SelectedTab)
 					view.Deactivate();
 			}
 			IViewControl selected = SelectedView;
@@ -134,6 +134,16 @@ namespace VALREVEX
 				selected.Entity = m_Entity;
 				selected.H7System = m_H7System;
 			}
+			// The unit window keeps the unit it shows: back on its tab, it only wakes.
+			else if (m_Tabs.SelectedTab == m_CustomTab && ViewOf(m_CustomTab) is UnitDataContainer unitView)
+				unitView.Activate();
+		}
+
+		/// <summary>A tab's view: its first control, on CustomTab the unit window's container.</summary>
+		private IViewControl ViewOf(TabPage page)
+		{
+			Control parent = page == m_CustomTab ? m_CustomViewContainer : (Control)page;
+			return parent.Controls.Count > 0 ? parent.Controls[0] as IViewControl : null;
 		}
 
 		/// <summary>Selects the tab of a view.</summary>
@@ -151,7 +161,7 @@ namespace VALREVEX
 		{
 			foreach (TabPage page in m_Tabs.TabPages)
 			{
-				IViewControl view = page.Controls.Count > 0 ? page.Controls[0] as IViewControl : null;
+				IViewControl view = ViewOf(page);
 				if (view != null)
 					view.Deactivate();
 			}

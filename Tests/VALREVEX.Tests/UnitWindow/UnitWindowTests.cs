@@ -4,10 +4,12 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
 using VALREVEX.Service.Data;
 using VALREVEX.Service.Extensions;
+using VALREVEX.Tests.Client;
 using Xunit;
 
 namespace VALREVEX.Tests.UnitWindow
@@ -58,12 +60,28 @@ namespace VALREVEX.Tests.UnitWindow
 			return condition();
 		}
 
-		Control OpenSyncScreen()
+		Control OpenSyncScreen(string unit = SyncUnit)
 		{
-			Assert.True(m_Main.SelectUnit(SyncUnit));
+			Assert.True(m_Main.SelectUnit(unit));
 			Assert.True(m_Main.OpenUnitWindow());
 			Application.DoEvents();
 			return (Control)m_Main.UnitView.Screen;
+		}
+
+		int OpenSession()
+		{
+			int session = m_Server.CreateConfigSessionOld("admin", Static.GetPsw("admin"), 600);
+			Assert.NotEqual(0, session);
+			return session;
+		}
+
+		/// <summary>Puts a value of the selected unit back and closes the configuration session.</summary>
+		void Restore(int session, string datapoint, string value)
+		{
+			IUnit unit = (IUnit)m_Main.SelectedEntity;
+			int dp = unit.Groups()[0].DatapointIndexByName(datapoint);
+			m_Server.SetDatapointValue((ulong)unit.PhysicalID, 0, (uint)dp, 0, session, value);
+			m_Server.KillConfigSession();
 		}
 
 		[Fact]
@@ -82,8 +100,7 @@ namespace VALREVEX.Tests.UnitWindow
 		public void ChangeConfigureAndUndo_WriteTheValueToTheServiceAndBack()
 		{
 			Control screen = OpenSyncScreen();
-			int session = m_Server.CreateConfigSessionOld("admin", Static.GetPsw("admin"), 600);
-			Assert.NotEqual(0, session);
+			int session = OpenSession();
 			try
 			{
 				ComboBox mode = Find<ComboBox>(screen, "Mode");
@@ -102,10 +119,81 @@ namespace VALREVEX.Tests.UnitWindow
 			}
 			finally
 			{
-				IUnit unit = (IUnit)m_Main.SelectedEntity;
-				int dp = unit.Groups()[0].DatapointIndexByName("Mode");
-				m_Server.SetDatapointValue((ulong)unit.PhysicalID, 0, (uint)dp, 0, session, "Bits");
-				m_Server.KillConfigSession();
+				Restore(session, "Mode", "Bits");
+			}
+		}
+
+		[Fact]
+		public void ConfigureRefusedAtLogin_KeepsTheEditAndTheNextUndoPutsBackTheUnitsValue()
+		{
+			Control screen = OpenSyncScreen();
+			ComboBox mode = Find<ComboBox>(screen, "Mode");
+			mode.SelectedIndex = mode.Items.IndexOf("Internal");
+			ConfigureResult refused = ConfigureResult.NoChange;
+			// No session: the login (its first box or dialog) is cancelled.
+			OptionsUi.Run(() => refused = m_Main.UnitView.Configure(false), () =>
+			{
+				Form login = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Visible && f.Modal);
+				if (login != null)
+					OptionsUi.Close(login, DialogResult.Cancel);
+				return login != null;
+			});
+			Assert.Equal(ConfigureResult.Cancelled, refused);
+			Assert.False(m_Main.UnitView.Screen.CanUndo);
+
+			int session = OpenSession();
+			try
+			{
+				Assert.Equal(ConfigureResult.Success, m_Main.UnitView.Configure(false));
+				Assert.Equal("Internal", ServiceValue("Mode"));
+				Assert.Equal(ConfigureResult.Success, m_Main.UnitView.Undo());
+				Assert.Equal("Bits", ServiceValue("Mode"));
+			}
+			finally
+			{
+				Restore(session, "Mode", "Bits");
+			}
+		}
+
+		[Fact]
+		public void UnitTab_TheScreenStopsReadingTheServiceWhileAnotherTabIsInFront()
+		{
+			Control screen = OpenSyncScreen();
+			TabControl tabs = m_Main.MainControl.Tabs;
+			TabPage unitTab = tabs.SelectedTab;
+			PropertyInfo timer = typeof(global::VALREVEX.VALREVEX.UnitBaseControl).GetProperty("m_TickTimer", BindingFlags.Instance | BindingFlags.NonPublic);
+			Func<bool> polling = () => ((System.Windows.Forms.Timer)timer.GetValue(screen)).Enabled;
+
+			tabs.SelectedIndex = 0;
+			Assert.False(polling());
+			tabs.SelectedTab = unitTab;
+			Assert.True(polling());
+		}
+
+		[Fact]
+		public void ConfirmedSlotChange_IsConfiguredAndTheViewReloadsWithoutUndo()
+		{
+			Control screen = OpenSyncScreen("R2N1-DTT");
+			NumericUpDown slot = Find<NumericUpDown>(screen, "Slot");
+			string before = ServiceValue("Slot");
+			int session = OpenSession();
+			try
+			{
+				slot.Value = slot.Value + 1;
+				Application.DoEvents();
+				var asked = new System.Collections.Generic.List<string>();
+				ConfigureResult result = ConfigureResult.NoChange;
+				OptionsUi.Run(() => result = m_Main.UnitView.Configure(false), () => OptionsUi.AnswerMessage(DialogResult.OK, asked));
+
+				Assert.Contains("unit view to reload", asked.Single());
+				Assert.Equal(ConfigureResult.Success, result);
+				Assert.Equal((int.Parse(before) + 1).ToString(), ServiceValue("Slot"));
+				Assert.False(m_Main.UnitView.Screen.CanUndo);
+				Assert.False(m_Main.UnitView.Screen.CanConfigure);
+			}
+			finally
+			{
+				Restore(session, "Slot", before);
 			}
 		}
 
