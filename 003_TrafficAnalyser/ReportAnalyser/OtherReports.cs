@@ -173,7 +173,7 @@ namespace ReportAnalyser
                     {
                         List<string> ports;
                         List<string> free;
-                        GetPorts(unit, out ports, out free);
+                        GetPorts(unit, portType, out ports, out free);
                         DataItems.Add(new List<object>
                         {
                             NodeName(node),
@@ -189,9 +189,9 @@ namespace ReportAnalyser
         }
 
         /// <summary>
-        /// The unit's ports of its own kind and the free ones among them.
+        /// The unit's ports of the port type (an optic has CBW and JIF ports) and the free ones among them.
         /// </summary>
-        private static void GetPorts(Unit unit, out List<string> ports, out List<string> free)
+        private static void GetPorts(Unit unit, PathElement.PortTypes portType, out List<string> ports, out List<string> free)
         {
             ports = new List<string>();
             free = new List<string>();
@@ -202,7 +202,14 @@ namespace ReportAnalyser
             var etherUnit = unit as EtherUnit;
             var vmapper = unit as VMapperUnit;
 
-            if (optic != null && optic.ActiveConfigImage != null)
+            if (optic != null && portType == PathElement.PortTypes.JifPort)
+            {
+                // JIF ports 1 to 4 (VT.JifPort decodes 0 to 3); free: no drop VT of the drop port is assigned to it.
+                var dropVts = optic.ActiveConfigImage == null || optic.ActiveConfigImage.CbwPorts.Count == 0 ? new List<VT>() : optic.ActiveConfigImage.CbwPorts[0].VTs;
+                ports.AddRange(Enumerable.Range(1, 4).Select(i => i.ToString()));
+                free.AddRange(Enumerable.Range(0, 4).Where(i => !dropVts.Any(vt => vt != null && vt.JifPort == i)).Select(i => (i + 1).ToString()));
+            }
+            else if (optic != null && optic.ActiveConfigImage != null)
             {
                 foreach (CbwPort port in optic.ActiveConfigImage.CbwPorts.Where(p => p != null && p.ID > 0))
                 {

@@ -110,7 +110,7 @@ namespace Microsoft.ManagementConsole.VistaNET
                     LogInOut(server, node);
                     break;
                 case ActiveServices:
-                    new BTView().Show();
+                    new BTView(server).Show();
                     break;
                 case Connections:
                     new PortConnectionsForm(server).Show();

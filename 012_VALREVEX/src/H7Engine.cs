@@ -373,7 +373,7 @@ namespace VALREVEX
             {
                 if (NetViewForm == null)
                 {
-                    NetViewForm = new BTView();
+                    NetViewForm = new BTView(H7System);
                 }
                 NetViewForm.Show();
 

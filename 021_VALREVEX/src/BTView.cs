@@ -7,7 +7,7 @@ using VALREVEX.Service.Data;
 namespace VALREVEX
 {
     /// <summary>
-    /// Active services: the VistaNET services this service synchronizes with (the synchro's
+    /// Active services: the VistaNET services the opener's server synchronizes with (its synchro's
     /// remote peers). A peer opens the chat window.
     /// </summary>
     public class BTView : Form
@@ -18,15 +18,13 @@ namespace VALREVEX
         private Button ChatButton;
         private Button CloseButton;
 
-        public BTView()
+        private IServer m_H7System;
+
+        public BTView(IServer H7)
         {
             InitializeComponent();
+            m_H7System = H7;
             RefreshPeers();
-        }
-
-        private static ISynchro Synchro
-        {
-            get { return CH7Engine.Engine != null ? CH7Engine.Engine.BTSynchro : null; }
         }
 
         /// <summary>
@@ -37,7 +35,7 @@ namespace VALREVEX
             PeersListView.Items.Clear();
             try
             {
-                ISynchro synchro = Synchro;
+                ISynchro synchro = m_H7System != null ? m_H7System.Synchro : null;
                 if (synchro == null) return;
                 foreach (string peer in synchro.RemotePeers)
                 {
@@ -46,8 +44,7 @@ namespace VALREVEX
             }
             catch (Exception e)
             {
-                if (CH7Engine.Engine != null && CH7Engine.Engine.H7System != null)
-                    CH7Engine.Engine.H7System.LogFile.LogError(e);
+                m_H7System.LogFile.LogError(e);
             }
             ChatButton.Enabled = PeersListView.SelectedItems.Count > 0;
         }

@@ -31,7 +31,7 @@ namespace VALREVEX
 	{
 		/// <summary>
 		/// The node IDs the entity covers, for the service's alarm and activity queries: the whole
-		/// network, the nodes of a ring, or one node (a unit's node).
+		/// network, the nodes of a network or of a ring, or one node (a unit's node).
 		/// </summary>
 		public static void NodeRange(IPhysicalEntity entity, out ulong start, out ulong end)
 		{
@@ -53,6 +53,12 @@ namespace VALREVEX
 				PathType type = network == null ? default(PathType) : network.Type();
 				start = NodeID.Pack(type, ring.RingNo(), 0);
 				end = NodeID.Pack(type, ring.RingNo(), 0xFFFFF);
+			}
+			INetwork net = entity as INetwork;
+			if (net != null)
+			{
+				start = NodeID.Pack(net.Type(), 0, 0);
+				end = NodeID.Pack(net.Type(), 0xFF, 0xFFFFF);
 			}
 		}
 

@@ -189,6 +189,17 @@ namespace VALREVEX.Tests.Capture
 			Pump(() => !worker.IsBusy && !QueueOf(form).IsAnyQueued(), seconds);
 		}
 
+		/// <summary>Runs a Traffic Analyzer capture of the named nodes at once; the ring XML files it wrote.</summary>
+		public static string[] CaptureTrafficXml(IServer server, string output, params string[] nodes)
+		{
+			var form = new UnitDataCaptureForm(server);
+			form.Show();
+			form.AddToQueue(NewCapture(server, "TA", Definition.DataToSaveType.TrafficAnalystOnly, nodes), true);
+			PumpUntilQueueDone(form);
+			form.Close();
+			return Files(Path.Combine(output, "Traffic Analyzer"), "*.xml");
+		}
+
 		public static string[] Files(string folder, string pattern = "*")
 		{
 			return Directory.Exists(folder) ? Directory.GetFiles(folder, pattern, SearchOption.AllDirectories) : new string[0];

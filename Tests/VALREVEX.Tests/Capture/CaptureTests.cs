@@ -2,6 +2,7 @@ using System;
 using System.IO;
 using System.Linq;
 using System.Windows.Forms;
+using System.Xml.Linq;
 using VALREVEX.Tests.Client;
 using VALREVEX.UnitCapture;
 using VALREVEX.Service.Extensions;
@@ -261,13 +262,7 @@ namespace VALREVEX.Tests.Capture
 				using (var service = OptionsUi.Connect(log))
 				{
 					var server = Licenced(service, 10);
-					var form = new UnitDataCaptureForm(server);
-					form.Show();
-					form.AddToQueue(NewCapture(server, "TA", Definition.DataToSaveType.TrafficAnalystOnly, "R1N1", "R1N2"), true);
-					PumpUntilQueueDone(form);
-					form.Close();
-
-					var path = Assert.Single(Files(Path.Combine(output, "Traffic Analyzer"), "*.xml"));
+					var path = Assert.Single(CaptureTrafficXml(server, output, "R1N1", "R1N2"));
 					var rings = global::TrafficAnalyser.LoadManager.LoadInventory(path);
 					var ring = Assert.Single(rings.Values);
 					Assert.Equal(1u, ring.RingNumber);
@@ -275,6 +270,27 @@ namespace VALREVEX.Tests.Capture
 					var node = ring.Nodes[server.Root.Descendants().OfType<global::VALREVEX.Service.Data.INode>().Single(n => n.Name == "R1N1").ID()];
 					var optic = server.Root.Descendants().OfType<global::VALREVEX.Service.Data.IUnit>().Single(u => u.Name == "R1N1-L");
 					Assert.Contains(optic.ID(), node.Units.Keys);
+				}
+			}));
+		}
+
+		[Fact]
+		public void CapturesXml_NamesEachNodesSyncUnits()
+		{
+			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
+			{
+				using (var log = new TextLogProvider(null))
+				using (var service = OptionsUi.Connect(log))
+				{
+					var server = Licenced(service, 10);
+					// R1N2 holds a SYNC unit on each side; R2N1 none (its left voice units are no sync units).
+					var nodes = CaptureTrafficXml(server, output, "R1N2", "R2N1").SelectMany(f => XDocument.Load(f).Descendants("Node"))
+						.ToDictionary(n => (string)n.Attribute("ID"), n => (string)n.Attribute("LeftSyncID") + " " + (string)n.Attribute("RightSyncID"));
+					var all = server.Root.Descendants().ToList();
+					Func<string, ulong> unit = name => all.OfType<global::VALREVEX.Service.Data.IUnit>().Single(u => u.Name == name).ID();
+					Func<string, string> node = name => all.OfType<global::VALREVEX.Service.Data.INode>().Single(n => n.Name == name).ID().ToString();
+					Assert.Equal(unit("R1N2-SYNC-L") + " " + unit("R1N2-SYNC-R"), nodes[node("R1N2")]);
+					Assert.Equal("0 0", nodes[node("R2N1")]);
 				}
 			}));
 		}

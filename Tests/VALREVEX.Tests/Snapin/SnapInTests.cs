@@ -20,7 +20,7 @@ namespace VALREVEX.Tests.Snapin
     [Collection("Client UI")]
     public class SnapInTests
     {
-        const int LogIn = 36, SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ResetSU = 46,
+        const int LogIn = 36, ActiveServices = 37, SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ResetSU = 46,
             SetMaxHops = 47, ClearYellow = 48, FindNode = 49;
 
         static Microsoft.ManagementConsole.View Select(ConsoleWindow window, VNNode node, string view)
@@ -279,6 +279,23 @@ namespace VALREVEX.Tests.Snapin
                 ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, SetMaxHops)), box => Answer(box, "5"));
 
                 Assert.Contains("<Node name=\"T1R1N1\" maxHops=\"5\"/>", snapIn.m_Server.DebugXML);
+            }
+        }
+
+        [Fact]
+        public void ActiveServices_Action_ListsThePeersOfTheSnapInsServer()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                var view = Select(window, ConsoleRun.Node(snapIn, "R1N2"), "Node");
+
+                window.DoAction(ConsoleRun.Action(view, ActiveServices));
+
+                BTView services = Application.OpenForms.OfType<BTView>().Single(f => !f.InvokeRequired);
+                Assert.NotEmpty(services.Peers);
+                Assert.Equal(snapIn.m_Server.Synchro.RemotePeers, services.Peers);
+                services.Close();
             }
         }
 

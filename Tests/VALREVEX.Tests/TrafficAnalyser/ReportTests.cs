@@ -153,6 +153,7 @@ namespace VALREVEX.Tests.Analyser
             var report = new AvailablePorts();
             var parameters = Select(TestInventory.Ring1, TestInventory.Node11);
             parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.Cbw });
+            parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.JifPort });
             parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.Chan });
 
             var rows = Calculate(report, parameters);
@@ -162,6 +163,9 @@ namespace VALREVEX.Tests.Analyser
             {
                 new object[] { Alpha, "oc3-101", "OC-3", "CBW", 2, "" },
                 new object[] { Alpha, "oc3-102", "OC-3", "CBW", 2, "B" },
+                // JIF ports: 101 drops VTs 1 and 3 to JIF port 1, 102 drops none.
+                new object[] { Alpha, "oc3-101", "OC-3", "JIF", 4, "2, 3, 4" },
+                new object[] { Alpha, "oc3-102", "OC-3", "JIF", 4, "1, 2, 3, 4" },
                 new object[] { Alpha, "104", "4W VF", "Channel", 2, "" }
             }, rows);
         }

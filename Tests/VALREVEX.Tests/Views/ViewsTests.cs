@@ -152,6 +152,17 @@ namespace VALREVEX.Tests.Views
         }
 
         [Fact]
+        public void Alarms_OfANetwork_AreThoseOfItsRings()
+        {
+            using (AlarmsView sonet = View<AlarmsView>(Sonet()))
+            using (AlarmsView tl1 = View<AlarmsView>(m_Server.NetworkByType(PathType.TL1)))
+            {
+                Assert.Contains("R2N3-T1MX", sonet.GetAlarms().Select(a => a.UnitPhysicalName));
+                Assert.Empty(tl1.GetAlarms());
+            }
+        }
+
+        [Fact]
         public void Inventory_ListsTheUnitsOfTheEntity()
         {
             using (InventoryView all = View<InventoryView>(Sonet()))

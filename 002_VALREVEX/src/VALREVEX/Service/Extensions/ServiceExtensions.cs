@@ -151,7 +151,7 @@ namespace VALREVEX.Service.Extensions
 
 		static IUnit SideUnit(INode node, UnitSideTypes side, bool optic)
 		{
-			return node.GetUnits().Where(u => u.Side == (byte)side && (optic ? u.Sdh() : !u.Sdh() && !u.UsedForTraffic)).OrderBy(u => u.ParentRelPosition).FirstOrDefault();
+			return node.GetUnits().Where(u => u.Side == (byte)side && (optic ? u.Sdh() : u.Type == "SYNC")).OrderBy(u => u.ParentRelPosition).FirstOrDefault();
 		}
 
 		/// <summary>The optic (SONET/SDH) unit on the left side of the node, or null.</summary>
@@ -163,8 +163,7 @@ namespace VALREVEX.Service.Extensions
 			return node.GetUnits().Where(u => u.Side != (byte)UnitSideTypes.LeftSide && u.Side != (byte)UnitSideTypes.RightSide).OrderBy(u => u.ParentRelPosition).FirstOrDefault();
 		}
 
-		/// <summary>The sync (timing) unit on the left side of the node: a unit that is neither optic nor
-		/// used for traffic; null without one.</summary>
+		/// <summary>The sync (timing) unit on the left side of the node: a unit of type SYNC; null without one.</summary>
 		public static IUnit LeftSyncUnit(this INode node) { return SideUnit(node, UnitSideTypes.LeftSide, false); }
 		public static IUnit RightSyncUnit(this INode node) { return SideUnit(node, UnitSideTypes.RightSide, false); }
 
