@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
 using ReportAnalyser;
 using TrafficAnalyser;
@@ -51,6 +52,17 @@ namespace VALREVEX.Tests.Analyser
             Assert.Contains("CircuitTrace: By Unit and Port", names);
             Assert.Contains("ATR: By Bandwidth (Line)", names);
             Assert.Equal(reports.Count, reports.Select(r => r.Name).Distinct().Count());
+        }
+
+        /// <summary>The ribbon's Help opens help.chm beside the exe: a compiled help file (ITSF) holding the help page.</summary>
+        [Fact]
+        public void RibbonHelp_HelpFileShipsBesideTheExe()
+        {
+            string chm = Path.Combine(Path.GetDirectoryName(typeof(LoadManager).Assembly.Location), "help.chm");
+            string content = System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(chm));
+
+            Assert.StartsWith("ITSF", content);
+            Assert.Contains("/help.html", content);
         }
 
         [Fact]
