@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
 using ReportAnalyser;
 using TrafficAnalyser;
@@ -51,6 +52,17 @@ namespace VALREVEX.Tests.Analyser
             Assert.Contains("CircuitTrace: By Unit and Port", names);
             Assert.Contains("ATR: By Bandwidth (Line)", names);
             Assert.Equal(reports.Count, reports.Select(r => r.Name).Distinct().Count());
+        }
+
+        /// <summary>The ribbon's Help opens help.chm beside the exe: a compiled help file (ITSF) holding the help page.</summary>
+        [Fact]
+        public void RibbonHelp_HelpFileShipsBesideTheExe()
+        {
+            string chm = Path.Combine(Path.GetDirectoryName(typeof(LoadManager).Assembly.Location), "help.chm");
+            string content = System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(chm));
+
+            Assert.StartsWith("ITSF", content);
+            Assert.Contains("/help.html", content);
         }
 
         [Fact]
@@ -153,6 +165,7 @@ namespace VALREVEX.Tests.Analyser
             var report = new AvailablePorts();
             var parameters = Select(TestInventory.Ring1, TestInventory.Node11);
             parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.Cbw });
+            parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.JifPort });
             parameters.Add(new Parameter { Type = Parameter.ParamType.PortType, Value = (ulong)PathElement.PortTypes.Chan });
 
             var rows = Calculate(report, parameters);
@@ -162,6 +175,9 @@ namespace VALREVEX.Tests.Analyser
             {
                 new object[] { Alpha, "oc3-101", "OC-3", "CBW", 2, "" },
                 new object[] { Alpha, "oc3-102", "OC-3", "CBW", 2, "B" },
+                // JIF ports: 101 drops VTs 1 and 3 to JIF port 1, 102 drops none.
+                new object[] { Alpha, "oc3-101", "OC-3", "JIF", 4, "2, 3, 4" },
+                new object[] { Alpha, "oc3-102", "OC-3", "JIF", 4, "1, 2, 3, 4" },
                 new object[] { Alpha, "104", "4W VF", "Channel", 2, "" }
             }, rows);
         }
