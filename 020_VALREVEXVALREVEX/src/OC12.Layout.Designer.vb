@@ -3847,9 +3847,9 @@ Partial Class OC12
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(152, 18)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
-        Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
+        Me.LoopbackModePoh.Size = New System.Drawing.Size(145, 21)
         Me.LoopbackModePoh.TabIndex = 35
         Me.LoopbackModePoh.Text = "-"
         Me.LoopbackModePoh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

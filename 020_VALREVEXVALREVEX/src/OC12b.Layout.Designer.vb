@@ -414,9 +414,9 @@ Partial Class OC12b
         Me.SesP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP6.ForeColor = System.Drawing.Color.Black
         Me.SesP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP6.Location = New System.Drawing.Point(380, 196)
+        Me.SesP6.Location = New System.Drawing.Point(330, 205)
         Me.SesP6.Name = "SesP6"
-        Me.SesP6.Size = New System.Drawing.Size(60, 20)
+        Me.SesP6.Size = New System.Drawing.Size(52, 20)
         Me.SesP6.TabIndex = 250
         Me.SesP6.Text = "-"
         Me.SesP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -433,9 +433,9 @@ Partial Class OC12b
         Me.EsP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP6.ForeColor = System.Drawing.Color.Black
         Me.EsP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP6.Location = New System.Drawing.Point(321, 196)
+        Me.EsP6.Location = New System.Drawing.Point(276, 205)
         Me.EsP6.Name = "EsP6"
-        Me.EsP6.Size = New System.Drawing.Size(60, 20)
+        Me.EsP6.Size = New System.Drawing.Size(52, 20)
         Me.EsP6.TabIndex = 249
         Me.EsP6.Text = "-"
         Me.EsP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -452,9 +452,9 @@ Partial Class OC12b
         Me.SesP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP5.ForeColor = System.Drawing.Color.Black
         Me.SesP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP5.Location = New System.Drawing.Point(380, 177)
+        Me.SesP5.Location = New System.Drawing.Point(330, 183)
         Me.SesP5.Name = "SesP5"
-        Me.SesP5.Size = New System.Drawing.Size(60, 20)
+        Me.SesP5.Size = New System.Drawing.Size(52, 20)
         Me.SesP5.TabIndex = 242
         Me.SesP5.Text = "-"
         Me.SesP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -471,9 +471,9 @@ Partial Class OC12b
         Me.EsP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP5.ForeColor = System.Drawing.Color.Black
         Me.EsP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP5.Location = New System.Drawing.Point(321, 177)
+        Me.EsP5.Location = New System.Drawing.Point(276, 183)
         Me.EsP5.Name = "EsP5"
-        Me.EsP5.Size = New System.Drawing.Size(60, 20)
+        Me.EsP5.Size = New System.Drawing.Size(52, 20)
         Me.EsP5.TabIndex = 241
         Me.EsP5.Text = "-"
         Me.EsP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -490,9 +490,9 @@ Partial Class OC12b
         Me.SesP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP4.ForeColor = System.Drawing.Color.Black
         Me.SesP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP4.Location = New System.Drawing.Point(380, 158)
+        Me.SesP4.Location = New System.Drawing.Point(330, 161)
         Me.SesP4.Name = "SesP4"
-        Me.SesP4.Size = New System.Drawing.Size(60, 20)
+        Me.SesP4.Size = New System.Drawing.Size(52, 20)
         Me.SesP4.TabIndex = 234
         Me.SesP4.Text = "-"
         Me.SesP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -509,9 +509,9 @@ Partial Class OC12b
         Me.EsP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP4.ForeColor = System.Drawing.Color.Black
         Me.EsP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP4.Location = New System.Drawing.Point(321, 158)
+        Me.EsP4.Location = New System.Drawing.Point(276, 161)
         Me.EsP4.Name = "EsP4"
-        Me.EsP4.Size = New System.Drawing.Size(60, 20)
+        Me.EsP4.Size = New System.Drawing.Size(52, 20)
         Me.EsP4.TabIndex = 233
         Me.EsP4.Text = "-"
         Me.EsP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -528,9 +528,9 @@ Partial Class OC12b
         Me.SesP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP3.ForeColor = System.Drawing.Color.Black
         Me.SesP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP3.Location = New System.Drawing.Point(380, 139)
+        Me.SesP3.Location = New System.Drawing.Point(330, 139)
         Me.SesP3.Name = "SesP3"
-        Me.SesP3.Size = New System.Drawing.Size(60, 20)
+        Me.SesP3.Size = New System.Drawing.Size(52, 20)
         Me.SesP3.TabIndex = 226
         Me.SesP3.Text = "-"
         Me.SesP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -547,9 +547,9 @@ Partial Class OC12b
         Me.EsP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP3.ForeColor = System.Drawing.Color.Black
         Me.EsP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP3.Location = New System.Drawing.Point(321, 139)
+        Me.EsP3.Location = New System.Drawing.Point(276, 139)
         Me.EsP3.Name = "EsP3"
-        Me.EsP3.Size = New System.Drawing.Size(60, 20)
+        Me.EsP3.Size = New System.Drawing.Size(52, 20)
         Me.EsP3.TabIndex = 225
         Me.EsP3.Text = "-"
         Me.EsP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -566,9 +566,9 @@ Partial Class OC12b
         Me.SesP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP2.ForeColor = System.Drawing.Color.Black
         Me.SesP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP2.Location = New System.Drawing.Point(380, 120)
+        Me.SesP2.Location = New System.Drawing.Point(330, 117)
         Me.SesP2.Name = "SesP2"
-        Me.SesP2.Size = New System.Drawing.Size(60, 20)
+        Me.SesP2.Size = New System.Drawing.Size(52, 20)
         Me.SesP2.TabIndex = 218
         Me.SesP2.Text = "-"
         Me.SesP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -585,9 +585,9 @@ Partial Class OC12b
         Me.EsP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP2.ForeColor = System.Drawing.Color.Black
         Me.EsP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP2.Location = New System.Drawing.Point(321, 120)
+        Me.EsP2.Location = New System.Drawing.Point(276, 117)
         Me.EsP2.Name = "EsP2"
-        Me.EsP2.Size = New System.Drawing.Size(60, 20)
+        Me.EsP2.Size = New System.Drawing.Size(52, 20)
         Me.EsP2.TabIndex = 217
         Me.EsP2.Text = "-"
         Me.EsP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -604,9 +604,9 @@ Partial Class OC12b
         Me.SesP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP1.ForeColor = System.Drawing.Color.Black
         Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesP1.Location = New System.Drawing.Point(380, 101)
+        Me.SesP1.Location = New System.Drawing.Point(330, 95)
         Me.SesP1.Name = "SesP1"
-        Me.SesP1.Size = New System.Drawing.Size(60, 20)
+        Me.SesP1.Size = New System.Drawing.Size(52, 20)
         Me.SesP1.TabIndex = 210
         Me.SesP1.Text = "-"
         Me.SesP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -623,9 +623,9 @@ Partial Class OC12b
         Me.EsP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP1.ForeColor = System.Drawing.Color.Black
         Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsP1.Location = New System.Drawing.Point(321, 101)
+        Me.EsP1.Location = New System.Drawing.Point(276, 95)
         Me.EsP1.Name = "EsP1"
-        Me.EsP1.Size = New System.Drawing.Size(60, 20)
+        Me.EsP1.Size = New System.Drawing.Size(52, 20)
         Me.EsP1.TabIndex = 209
         Me.EsP1.Text = "-"
         Me.EsP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -637,78 +637,83 @@ Partial Class OC12b
         '
         'lblPortX
         '
-        Me.lblPortX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPortX.Location = New System.Drawing.Point(18, 6)
+        Me.lblPortX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPortX.Location = New System.Drawing.Point(2, 21)
         Me.lblPortX.Name = "lblPortX"
-        Me.lblPortX.Size = New System.Drawing.Size(59, 11)
+        Me.lblPortX.Size = New System.Drawing.Size(58, 16)
         Me.lblPortX.TabIndex = 161
         Me.lblPortX.Text = "Port-X"
         Me.lblPortX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwF
         '
-        Me.lblCbwF.Location = New System.Drawing.Point(8, 16)
-        Me.lblCbwF.Size = New System.Drawing.Size(140, 20)
-        Me.lblCbwF.Text = "CbwF"
+        Me.lblCbwF.Location = New System.Drawing.Point(536, 4)
+        Me.lblCbwF.Size = New System.Drawing.Size(93, 14)
+        Me.lblCbwF.Text = "CBW-F"
         Me.lblCbwF.Name = "lblCbwF"
+        Me.lblCbwF.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwF.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwE
         '
-        Me.lblCbwE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwE.Location = New System.Drawing.Point(458, 6)
+        Me.lblCbwE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwE.Location = New System.Drawing.Point(441, 4)
         Me.lblCbwE.Name = "lblCbwE"
-        Me.lblCbwE.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwE.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwE.TabIndex = 166
         Me.lblCbwE.Text = "CBW-E"
         Me.lblCbwE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwD
         '
-        Me.lblCbwD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwD.Location = New System.Drawing.Point(362, 6)
+        Me.lblCbwD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwD.Location = New System.Drawing.Point(346, 4)
         Me.lblCbwD.Name = "lblCbwD"
-        Me.lblCbwD.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwD.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwD.TabIndex = 165
         Me.lblCbwD.Text = "CBW-D"
         Me.lblCbwD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwC
         '
-        Me.lblCbwC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwC.Location = New System.Drawing.Point(268, 6)
+        Me.lblCbwC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwC.Location = New System.Drawing.Point(251, 4)
         Me.lblCbwC.Name = "lblCbwC"
-        Me.lblCbwC.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwC.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwC.TabIndex = 164
         Me.lblCbwC.Text = "CBW-C"
         Me.lblCbwC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwB
         '
-        Me.lblCbwB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwB.Location = New System.Drawing.Point(173, 6)
+        Me.lblCbwB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwB.Location = New System.Drawing.Point(156, 4)
         Me.lblCbwB.Name = "lblCbwB"
-        Me.lblCbwB.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwB.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwB.TabIndex = 163
         Me.lblCbwB.Text = "CBW-B"
         Me.lblCbwB.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwA
         '
-        Me.lblCbwA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwA.Location = New System.Drawing.Point(78, 6)
+        Me.lblCbwA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwA.Location = New System.Drawing.Point(61, 4)
         Me.lblCbwA.Name = "lblCbwA"
-        Me.lblCbwA.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwA.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwA.TabIndex = 162
         Me.lblCbwA.Text = "CBW-A"
         Me.lblCbwA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CbwStatusF
         '
-        Me.CbwStatusF.Location = New System.Drawing.Point(8, 38)
-        Me.CbwStatusF.Size = New System.Drawing.Size(140, 20)
+        Me.CbwStatusF.Location = New System.Drawing.Point(536, 19)
+        Me.CbwStatusF.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusF.valrevexDpName = "CbwStatusF"
         Me.CbwStatusF.valrevexGrpIndex = 3
         Me.CbwStatusF.Name = "CbwStatusF"
+        Me.CbwStatusF.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CbwStatusF.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CbwStatusF.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CbwStatusE
         '
@@ -717,9 +722,9 @@ Partial Class OC12b
         Me.CbwStatusE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusE.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusE.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusE.Location = New System.Drawing.Point(459, 21)
+        Me.CbwStatusE.Location = New System.Drawing.Point(441, 19)
         Me.CbwStatusE.Name = "CbwStatusE"
-        Me.CbwStatusE.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusE.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusE.TabIndex = 172
         Me.CbwStatusE.Text = "-"
         Me.CbwStatusE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -735,9 +740,9 @@ Partial Class OC12b
         Me.CbwStatusD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusD.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusD.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusD.Location = New System.Drawing.Point(364, 21)
+        Me.CbwStatusD.Location = New System.Drawing.Point(346, 19)
         Me.CbwStatusD.Name = "CbwStatusD"
-        Me.CbwStatusD.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusD.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusD.TabIndex = 171
         Me.CbwStatusD.Text = "-"
         Me.CbwStatusD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -753,9 +758,9 @@ Partial Class OC12b
         Me.CbwStatusC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusC.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusC.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusC.Location = New System.Drawing.Point(269, 21)
+        Me.CbwStatusC.Location = New System.Drawing.Point(251, 19)
         Me.CbwStatusC.Name = "CbwStatusC"
-        Me.CbwStatusC.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusC.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusC.TabIndex = 170
         Me.CbwStatusC.Text = "-"
         Me.CbwStatusC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -771,9 +776,9 @@ Partial Class OC12b
         Me.CbwStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusB.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusB.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusB.Location = New System.Drawing.Point(174, 21)
+        Me.CbwStatusB.Location = New System.Drawing.Point(156, 19)
         Me.CbwStatusB.Name = "CbwStatusB"
-        Me.CbwStatusB.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusB.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusB.TabIndex = 169
         Me.CbwStatusB.Text = "-"
         Me.CbwStatusB.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -789,9 +794,9 @@ Partial Class OC12b
         Me.CbwStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusA.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusA.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusA.Location = New System.Drawing.Point(79, 21)
+        Me.CbwStatusA.Location = New System.Drawing.Point(61, 19)
         Me.CbwStatusA.Name = "CbwStatusA"
-        Me.CbwStatusA.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusA.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusA.TabIndex = 168
         Me.CbwStatusA.Text = "-"
         Me.CbwStatusA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -809,9 +814,9 @@ Partial Class OC12b
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
         Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
-        Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
+        Me.RestoreTime.Location = New System.Drawing.Point(152, 16)
         Me.RestoreTime.Name = "RestoreTime"
-        Me.RestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.RestoreTime.Size = New System.Drawing.Size(145, 21)
         Me.RestoreTime.TabIndex = 30
         Me.RestoreTime.valrevexDisableText = False
         Me.RestoreTime.valrevexDpAdditionalValue = Nothing
@@ -823,9 +828,9 @@ Partial Class OC12b
         'lblRestoreTime
         '
         Me.lblRestoreTime.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 40)
+        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 16)
         Me.lblRestoreTime.Name = "lblRestoreTime"
-        Me.lblRestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.lblRestoreTime.Size = New System.Drawing.Size(144, 21)
         Me.lblRestoreTime.TabIndex = 29
         Me.lblRestoreTime.Text = "Restore Time"
         Me.lblRestoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -858,6 +863,9 @@ Partial Class OC12b
         '
         'tabSTS1Backup
         '
+        Me.tabSTS1Backup.Name = "tabSTS1Backup"
+        Me.tabSTS1Backup.Text = "STS"
+        Me.tabSTS1Backup.BackColor = System.Drawing.SystemColors.Control
         '
         'TabTsiBackup
         '
@@ -878,12 +886,13 @@ Partial Class OC12b
         '
         'TabJifportBackup
         '
+        Me.TabJifportBackup.Name = "TabJifportBackup"
+        Me.TabJifportBackup.Text = "JIFports"
+        Me.TabJifportBackup.BackColor = System.Drawing.SystemColors.Control
         Me.TabJifportBackup.Controls.Add(Me.ValrevexJIFport1)
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.FotTemperature)
-        Me.GroupBox4.Controls.Add(Me.lblFotTemperature)
         Me.GroupBox4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox4.Location = New System.Drawing.Point(268, 112)
         Me.GroupBox4.Name = "GroupBox4"
@@ -891,11 +900,12 @@ Partial Class OC12b
         Me.GroupBox4.TabIndex = 6
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = " Unit Monitor"
+        Me.GroupBox4.Visible = False
         '
         'ValrevexJIFport1
         '
-        Me.ValrevexJIFport1.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexJIFport1.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexJIFport1.Location = New System.Drawing.Point(45, 44)
+        Me.ValrevexJIFport1.Size = New System.Drawing.Size(501, 255)
         Me.ValrevexJIFport1.Name = "ValrevexJIFport1"
         '
         'AllowConfigTwo
@@ -903,9 +913,9 @@ Partial Class OC12b
         Me.AllowConfigTwo.BackColor = System.Drawing.SystemColors.Window
         Me.AllowConfigTwo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AllowConfigTwo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 107)
+        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 60)
         Me.AllowConfigTwo.Name = "AllowConfigTwo"
-        Me.AllowConfigTwo.Size = New System.Drawing.Size(264, 21)
+        Me.AllowConfigTwo.Size = New System.Drawing.Size(289, 21)
         Me.AllowConfigTwo.TabIndex = 34
         Me.AllowConfigTwo.Text = "Use Two Config Images"
         Me.AllowConfigTwo.UseVisualStyleBackColor = False
@@ -923,9 +933,9 @@ Partial Class OC12b
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
-        Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfig.Location = New System.Drawing.Point(152, 82)
         Me.ActiveConfig.Name = "ActiveConfig"
-        Me.ActiveConfig.Size = New System.Drawing.Size(136, 21)
+        Me.ActiveConfig.Size = New System.Drawing.Size(145, 21)
         Me.ActiveConfig.TabIndex = 33
         Me.ActiveConfig.valrevexDisableText = False
         Me.ActiveConfig.valrevexDpAdditionalValue = Nothing
@@ -937,9 +947,9 @@ Partial Class OC12b
         'lblActiveConfig
         '
         Me.lblActiveConfig.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblActiveConfig.Location = New System.Drawing.Point(7, 131)
+        Me.lblActiveConfig.Location = New System.Drawing.Point(8, 82)
         Me.lblActiveConfig.Name = "lblActiveConfig"
-        Me.lblActiveConfig.Size = New System.Drawing.Size(137, 21)
+        Me.lblActiveConfig.Size = New System.Drawing.Size(144, 21)
         Me.lblActiveConfig.TabIndex = 32
         Me.lblActiveConfig.Text = "Active Config"
         Me.lblActiveConfig.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -953,16 +963,15 @@ Partial Class OC12b
         Me.GroupBox3.Controls.Add(Me.ValrevexComboBox1)
         Me.GroupBox3.Controls.Add(Me.ValrevexComboBox2)
         Me.GroupBox3.Controls.Add(Me.ValrevexHeader3)
-        Me.GroupBox3.Controls.Add(Me.Label18)
         Me.GroupBox3.Controls.Add(Me.Label11)
         Me.GroupBox3.Controls.Add(Me.Label10)
         Me.GroupBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox3.Location = New System.Drawing.Point(4, 200)
+        Me.GroupBox3.Location = New System.Drawing.Point(8, 446)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(488, 173)
+        Me.GroupBox3.Size = New System.Drawing.Size(305, 63)
         Me.GroupBox3.TabIndex = 4
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = " Signal Status"
+        Me.GroupBox3.Text = " Thresholds"
         '
         'Label1
         '
@@ -982,6 +991,7 @@ Partial Class OC12b
         Me.Label12.TabIndex = 306
         Me.Label12.Text = "BER"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label12.Visible = False
         '
         'Label16
         '
@@ -992,48 +1002,70 @@ Partial Class OC12b
         Me.Label16.TabIndex = 42
         Me.Label16.Text = "SPEport-Y"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label16.Visible = False
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(8, 16)
-        Me.Label21.Size = New System.Drawing.Size(140, 20)
-        Me.Label21.Text = "Label21"
+        Me.Label21.Location = New System.Drawing.Point(8, 249)
+        Me.Label21.Size = New System.Drawing.Size(64, 20)
+        Me.Label21.Text = "STS-8"
         Me.Label21.Name = "Label21"
+        Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label21.BackColor = System.Drawing.SystemColors.Control
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(8, 38)
-        Me.Label23.Size = New System.Drawing.Size(140, 20)
-        Me.Label23.Text = "Label23"
+        Me.Label23.Location = New System.Drawing.Point(8, 271)
+        Me.Label23.Size = New System.Drawing.Size(64, 20)
+        Me.Label23.Text = "STS-9"
         Me.Label23.Name = "Label23"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label23.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label23.BackColor = System.Drawing.SystemColors.Control
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(8, 60)
-        Me.Label24.Size = New System.Drawing.Size(140, 20)
-        Me.Label24.Text = "Label24"
+        Me.Label24.Location = New System.Drawing.Point(8, 293)
+        Me.Label24.Size = New System.Drawing.Size(64, 20)
+        Me.Label24.Text = "STS-10"
         Me.Label24.Name = "Label24"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label24.BackColor = System.Drawing.SystemColors.Control
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(8, 82)
-        Me.Label26.Size = New System.Drawing.Size(140, 20)
-        Me.Label26.Text = "Label26"
+        Me.Label26.Location = New System.Drawing.Point(8, 315)
+        Me.Label26.Size = New System.Drawing.Size(64, 20)
+        Me.Label26.Text = "STS-11"
         Me.Label26.Name = "Label26"
+        Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label26.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label26.BackColor = System.Drawing.SystemColors.Control
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(8, 104)
-        Me.Label27.Size = New System.Drawing.Size(140, 20)
-        Me.Label27.Text = "Label27"
+        Me.Label27.Location = New System.Drawing.Point(8, 337)
+        Me.Label27.Size = New System.Drawing.Size(64, 20)
+        Me.Label27.Text = "STS-12"
         Me.Label27.Name = "Label27"
+        Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label27.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label27.BackColor = System.Drawing.SystemColors.Control
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(8, 126)
-        Me.Label28.Size = New System.Drawing.Size(140, 20)
-        Me.Label28.Text = "Label28"
+        Me.Label28.Location = New System.Drawing.Point(74, 33)
+        Me.Label28.Size = New System.Drawing.Size(64, 16)
+        Me.Label28.Text = "Status"
         Me.Label28.Name = "Label28"
+        Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label29
         '
@@ -1041,6 +1073,7 @@ Partial Class OC12b
         Me.Label29.Size = New System.Drawing.Size(140, 20)
         Me.Label29.Text = "Label29"
         Me.Label29.Name = "Label29"
+        Me.Label29.Visible = False
         '
         'Label30
         '
@@ -1051,6 +1084,7 @@ Partial Class OC12b
         Me.Label30.TabIndex = 43
         Me.Label30.Text = "SPEport-Z"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label30.Visible = False
         '
         'Label31
         '
@@ -1058,13 +1092,14 @@ Partial Class OC12b
         Me.Label31.Size = New System.Drawing.Size(140, 20)
         Me.Label31.Text = "Label31"
         Me.Label31.Name = "Label31"
+        Me.Label31.Visible = False
         '
         'ValrevexHeader4
         '
         Me.ValrevexHeader4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader4.Location = New System.Drawing.Point(7, 126)
+        Me.ValrevexHeader4.Location = New System.Drawing.Point(8, 16)
         Me.ValrevexHeader4.Name = "ValrevexHeader4"
-        Me.ValrevexHeader4.Size = New System.Drawing.Size(153, 21)
+        Me.ValrevexHeader4.Size = New System.Drawing.Size(144, 21)
         Me.ValrevexHeader4.TabIndex = 314
         Me.ValrevexHeader4.Text = "Line BER Threshold"
         Me.ValrevexHeader4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1080,9 +1115,9 @@ Partial Class OC12b
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
-        Me.ValrevexComboBox1.Location = New System.Drawing.Point(160, 147)
+        Me.ValrevexComboBox1.Location = New System.Drawing.Point(152, 38)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
-        Me.ValrevexComboBox1.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox1.Size = New System.Drawing.Size(145, 21)
         Me.ValrevexComboBox1.TabIndex = 345
         Me.ValrevexComboBox1.valrevexDisableText = False
         Me.ValrevexComboBox1.valrevexDpAdditionalValue = Nothing
@@ -1100,9 +1135,9 @@ Partial Class OC12b
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
-        Me.ValrevexComboBox2.Location = New System.Drawing.Point(160, 126)
+        Me.ValrevexComboBox2.Location = New System.Drawing.Point(152, 16)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
-        Me.ValrevexComboBox2.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox2.Size = New System.Drawing.Size(145, 21)
         Me.ValrevexComboBox2.TabIndex = 312
         Me.ValrevexComboBox2.valrevexDisableText = False
         Me.ValrevexComboBox2.valrevexDpAdditionalValue = Nothing
@@ -1118,6 +1153,7 @@ Partial Class OC12b
         Me.ValrevexComboBox3.valrevexDpName = "ValrevexComboBox3"
         Me.ValrevexComboBox3.valrevexGrpIndex = 3
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
+        Me.ValrevexComboBox3.Visible = False
         '
         'ValrevexComboBox4
         '
@@ -1126,6 +1162,7 @@ Partial Class OC12b
         Me.ValrevexComboBox4.valrevexDpName = "ValrevexComboBox4"
         Me.ValrevexComboBox4.valrevexGrpIndex = 3
         Me.ValrevexComboBox4.Name = "ValrevexComboBox4"
+        Me.ValrevexComboBox4.Visible = False
         '
         'ValrevexComboBox5
         '
@@ -1134,6 +1171,7 @@ Partial Class OC12b
         Me.ValrevexComboBox5.valrevexDpName = "ValrevexComboBox5"
         Me.ValrevexComboBox5.valrevexGrpIndex = 3
         Me.ValrevexComboBox5.Name = "ValrevexComboBox5"
+        Me.ValrevexComboBox5.Visible = False
         '
         'ValrevexComboBox6
         '
@@ -1153,6 +1191,7 @@ Partial Class OC12b
         Me.ValrevexComboBox6.valrevexDpMin = 0
         Me.ValrevexComboBox6.valrevexDpName = "SyncPriority"
         Me.ValrevexComboBox6.valrevexGrpIndex = 1
+        Me.ValrevexComboBox6.Visible = False
         '
         'ValrevexComboBox7
         '
@@ -1172,6 +1211,7 @@ Partial Class OC12b
         Me.ValrevexComboBox7.valrevexDpMin = 0
         Me.ValrevexComboBox7.valrevexDpName = "SyncAdvance"
         Me.ValrevexComboBox7.valrevexGrpIndex = 1
+        Me.ValrevexComboBox7.Visible = False
         '
         'ValrevexComboBox8
         '
@@ -1180,6 +1220,7 @@ Partial Class OC12b
         Me.ValrevexComboBox8.valrevexDpName = "ValrevexComboBox8"
         Me.ValrevexComboBox8.valrevexGrpIndex = 3
         Me.ValrevexComboBox8.Name = "ValrevexComboBox8"
+        Me.ValrevexComboBox8.Visible = False
         '
         'ValrevexComboBox9
         '
@@ -1188,6 +1229,7 @@ Partial Class OC12b
         Me.ValrevexComboBox9.valrevexDpName = "ValrevexComboBox9"
         Me.ValrevexComboBox9.valrevexGrpIndex = 3
         Me.ValrevexComboBox9.Name = "ValrevexComboBox9"
+        Me.ValrevexComboBox9.Visible = False
         '
         'ValrevexComboBox10
         '
@@ -1196,6 +1238,7 @@ Partial Class OC12b
         Me.ValrevexComboBox10.valrevexDpName = "ValrevexComboBox10"
         Me.ValrevexComboBox10.valrevexGrpIndex = 3
         Me.ValrevexComboBox10.Name = "ValrevexComboBox10"
+        Me.ValrevexComboBox10.Visible = False
         '
         'ValrevexComboBox11
         '
@@ -1204,6 +1247,7 @@ Partial Class OC12b
         Me.ValrevexComboBox11.valrevexDpName = "ValrevexComboBox11"
         Me.ValrevexComboBox11.valrevexGrpIndex = 3
         Me.ValrevexComboBox11.Name = "ValrevexComboBox11"
+        Me.ValrevexComboBox11.Visible = False
         '
         'ValrevexComboBox12
         '
@@ -1212,15 +1256,16 @@ Partial Class OC12b
         Me.ValrevexComboBox12.valrevexDpName = "ValrevexComboBox12"
         Me.ValrevexComboBox12.valrevexGrpIndex = 3
         Me.ValrevexComboBox12.Name = "ValrevexComboBox12"
+        Me.ValrevexComboBox12.Visible = False
         '
         'lblLineOffset
         '
         Me.lblLineOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLineOffset.Location = New System.Drawing.Point(7, 156)
+        Me.lblLineOffset.Location = New System.Drawing.Point(8, 126)
         Me.lblLineOffset.Name = "lblLineOffset"
-        Me.lblLineOffset.Size = New System.Drawing.Size(41, 21)
+        Me.lblLineOffset.Size = New System.Drawing.Size(144, 21)
         Me.lblLineOffset.TabIndex = 436
-        Me.lblLineOffset.Text = "Line /"
+        Me.lblLineOffset.Text = "Line / Comp. Offset"
         Me.lblLineOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblLineOffset.valrevexDpName = "PPM offset"
         Me.lblLineOffset.valrevexGrpIndex = 1
@@ -1232,9 +1277,9 @@ Partial Class OC12b
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
         Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.LineOffset.Location = New System.Drawing.Point(160, 156)
+        Me.LineOffset.Location = New System.Drawing.Point(152, 126)
         Me.LineOffset.Name = "LineOffset"
-        Me.LineOffset.Size = New System.Drawing.Size(72, 21)
+        Me.LineOffset.Size = New System.Drawing.Size(71, 21)
         Me.LineOffset.TabIndex = 65
         Me.LineOffset.Text = "-"
         Me.LineOffset.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1250,9 +1295,9 @@ Partial Class OC12b
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
         Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.CompOffset.Location = New System.Drawing.Point(234, 156)
+        Me.CompOffset.Location = New System.Drawing.Point(225, 126)
         Me.CompOffset.Name = "CompOffset"
-        Me.CompOffset.Size = New System.Drawing.Size(78, 21)
+        Me.CompOffset.Size = New System.Drawing.Size(71, 21)
         Me.CompOffset.TabIndex = 66
         Me.CompOffset.Text = "-"
         Me.CompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1272,37 +1317,32 @@ Partial Class OC12b
         Me.lblCompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblCompOffset.valrevexDpName = "CompanionOffset"
         Me.lblCompOffset.valrevexGrpIndex = 1
+        Me.lblCompOffset.Visible = False
         '
         'TsiMain
         '
         Me.TsiMain.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiMain.Location = New System.Drawing.Point(19, 43)
+        Me.TsiMain.Location = New System.Drawing.Point(2, 43)
         Me.TsiMain.Name = "TsiMain"
         Me.TsiMain.valrevexVtPortGrpIndex = 7
         Me.TsiMain.valrevexSlotGrpIndex = 2
         Me.TsiMain.valrevexCbwModeGrpIndex = 7
-        Me.TsiMain.Size = New System.Drawing.Size(538, 368)
+        Me.TsiMain.Size = New System.Drawing.Size(630, 448)
         Me.TsiMain.TabIndex = 173
         '
         'TsiBackup
         '
         Me.TsiBackup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiBackup.Location = New System.Drawing.Point(19, 43)
+        Me.TsiBackup.Location = New System.Drawing.Point(2, 43)
         Me.TsiBackup.Name = "TsiBackup"
         Me.TsiBackup.valrevexVtPortGrpIndex = 9
         Me.TsiBackup.valrevexSlotGrpIndex = 8
         Me.TsiBackup.valrevexCbwModeGrpIndex = 9
-        Me.TsiBackup.Size = New System.Drawing.Size(538, 379)
+        Me.TsiBackup.Size = New System.Drawing.Size(630, 448)
         Me.TsiBackup.TabIndex = 173
         '
         'grpVTinfo
         '
-        Me.grpVTinfo.Controls.Add(Me.Label21)
-        Me.grpVTinfo.Controls.Add(Me.Label23)
-        Me.grpVTinfo.Controls.Add(Me.Label24)
-        Me.grpVTinfo.Controls.Add(Me.Label26)
-        Me.grpVTinfo.Controls.Add(Me.Label27)
-        Me.grpVTinfo.Controls.Add(Me.Label28)
         Me.grpVTinfo.Controls.Add(Me.Label29)
         Me.grpVTinfo.Controls.Add(Me.Label31)
         Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox3)
@@ -1337,12 +1377,12 @@ Partial Class OC12b
         Me.grpVTinfo.Controls.Add(Me.Label38)
         Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox23)
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
+        Me.grpVTinfo.Location = New System.Drawing.Point(66, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
         Me.grpVTinfo.Size = New System.Drawing.Size(501, 388)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
-        Me.grpVTinfo.Text = "TU Information for Port-X "
+        Me.grpVTinfo.Text = "VT Information for Port-X "
         '
         'ColumnChNums
         '
@@ -1365,6 +1405,7 @@ Partial Class OC12b
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblvt.Visible = False
         '
         'VtJifPort
         '
@@ -1393,7 +1434,7 @@ Partial Class OC12b
         Me.VtJifPortSlot.ColumnHeight = 0
         Me.VtJifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtJifPortSlot.ItemHeight = 12
-        Me.VtJifPortSlot.Location = New System.Drawing.Point(394, 30)
+        Me.VtJifPortSlot.Location = New System.Drawing.Point(403, 30)
         Me.VtJifPortSlot.Name = "VtJifPortSlot"
         Me.VtJifPortSlot.NumberOfRows = 28
         Me.VtJifPortSlot.ParentInfo = Nothing
@@ -1571,7 +1612,7 @@ Partial Class OC12b
         'lblVtJifPortSlot
         '
         Me.lblVtJifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVtJifPortSlot.Location = New System.Drawing.Point(394, 14)
+        Me.lblVtJifPortSlot.Location = New System.Drawing.Point(403, 14)
         Me.lblVtJifPortSlot.Name = "lblVtJifPortSlot"
         Me.lblVtJifPortSlot.Size = New System.Drawing.Size(42, 17)
         Me.lblVtJifPortSlot.TabIndex = 192
@@ -1599,9 +1640,9 @@ Partial Class OC12b
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfigR.Location = New System.Drawing.Point(152, 82)
         Me.ActiveConfigR.Name = "ActiveConfigR"
-        Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
+        Me.ActiveConfigR.Size = New System.Drawing.Size(145, 21)
         Me.ActiveConfigR.TabIndex = 60
         Me.ActiveConfigR.Text = "-"
         Me.ActiveConfigR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1616,9 +1657,9 @@ Partial Class OC12b
         Me.SsmCbwRcv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCbwRcv.ForeColor = System.Drawing.Color.Black
-        Me.SsmCbwRcv.Location = New System.Drawing.Point(144, 138)
+        Me.SsmCbwRcv.Location = New System.Drawing.Point(152, 148)
         Me.SsmCbwRcv.Name = "SsmCbwRcv"
-        Me.SsmCbwRcv.Size = New System.Drawing.Size(168, 21)
+        Me.SsmCbwRcv.Size = New System.Drawing.Size(145, 21)
         Me.SsmCbwRcv.TabIndex = 59
         Me.SsmCbwRcv.Text = "-"
         Me.SsmCbwRcv.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1627,9 +1668,9 @@ Partial Class OC12b
         '
         Me.lblSsmCbwRcv.Enabled = False
         Me.lblSsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(6, 138)
+        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(8, 148)
         Me.lblSsmCbwRcv.Name = "lblSsmCbwRcv"
-        Me.lblSsmCbwRcv.Size = New System.Drawing.Size(146, 21)
+        Me.lblSsmCbwRcv.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmCbwRcv.TabIndex = 85
         Me.lblSsmCbwRcv.Text = "CBW Receive SSM"
         Me.lblSsmCbwRcv.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1643,9 +1684,9 @@ Partial Class OC12b
         Me.SsmCompanion.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCompanion.ForeColor = System.Drawing.Color.Black
         Me.SsmCompanion.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmCompanion.Location = New System.Drawing.Point(144, 115)
+        Me.SsmCompanion.Location = New System.Drawing.Point(152, 126)
         Me.SsmCompanion.Name = "SsmCompanion"
-        Me.SsmCompanion.Size = New System.Drawing.Size(168, 21)
+        Me.SsmCompanion.Size = New System.Drawing.Size(145, 21)
         Me.SsmCompanion.TabIndex = 59
         Me.SsmCompanion.Text = "-"
         Me.SsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1657,9 +1698,9 @@ Partial Class OC12b
         'lblSsmCompanion
         '
         Me.lblSsmCompanion.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCompanion.Location = New System.Drawing.Point(6, 115)
+        Me.lblSsmCompanion.Location = New System.Drawing.Point(8, 126)
         Me.lblSsmCompanion.Name = "lblSsmCompanion"
-        Me.lblSsmCompanion.Size = New System.Drawing.Size(146, 21)
+        Me.lblSsmCompanion.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmCompanion.TabIndex = 58
         Me.lblSsmCompanion.Text = "Companion SSM"
         Me.lblSsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1672,6 +1713,7 @@ Partial Class OC12b
         Me.Label32.Size = New System.Drawing.Size(140, 20)
         Me.Label32.Text = "Label32"
         Me.Label32.Name = "Label32"
+        Me.Label32.Visible = False
         '
         'Label33
         '
@@ -1679,6 +1721,7 @@ Partial Class OC12b
         Me.Label33.Size = New System.Drawing.Size(140, 20)
         Me.Label33.Text = "Label33"
         Me.Label33.Name = "Label33"
+        Me.Label33.Visible = False
         '
         'Label34
         '
@@ -1686,6 +1729,7 @@ Partial Class OC12b
         Me.Label34.Size = New System.Drawing.Size(140, 20)
         Me.Label34.Text = "Label34"
         Me.Label34.Name = "Label34"
+        Me.Label34.Visible = False
         '
         'Label35
         '
@@ -1696,6 +1740,7 @@ Partial Class OC12b
         Me.Label35.TabIndex = 44
         Me.Label35.Text = "SPE-X"
         Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label35.Visible = False
         '
         'Label36
         '
@@ -1703,6 +1748,7 @@ Partial Class OC12b
         Me.Label36.Size = New System.Drawing.Size(140, 20)
         Me.Label36.Text = "Label36"
         Me.Label36.Name = "Label36"
+        Me.Label36.Visible = False
         '
         'Label37
         '
@@ -1710,6 +1756,7 @@ Partial Class OC12b
         Me.Label37.Size = New System.Drawing.Size(140, 20)
         Me.Label37.Text = "Label37"
         Me.Label37.Name = "Label37"
+        Me.Label37.Visible = False
         '
         'Label38
         '
@@ -1717,15 +1764,16 @@ Partial Class OC12b
         Me.Label38.Size = New System.Drawing.Size(140, 20)
         Me.Label38.Text = "Label38"
         Me.Label38.Name = "Label38"
+        Me.Label38.Visible = False
         '
         'TreatSsm0AsDus
         '
         Me.TreatSsm0AsDus.BackColor = System.Drawing.SystemColors.Window
         Me.TreatSsm0AsDus.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TreatSsm0AsDus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TreatSsm0AsDus.Location = New System.Drawing.Point(7, 22)
+        Me.TreatSsm0AsDus.Location = New System.Drawing.Point(8, 16)
         Me.TreatSsm0AsDus.Name = "TreatSsm0AsDus"
-        Me.TreatSsm0AsDus.Size = New System.Drawing.Size(305, 21)
+        Me.TreatSsm0AsDus.Size = New System.Drawing.Size(289, 21)
         Me.TreatSsm0AsDus.TabIndex = 87
         Me.TreatSsm0AsDus.Text = "Treat SSM=0 (QL unknown) as DUS"
         Me.TreatSsm0AsDus.UseVisualStyleBackColor = False
@@ -1737,8 +1785,8 @@ Partial Class OC12b
         'TreatSsm0AsDus2
         '
         Me.TreatSsm0AsDus2.Location = New System.Drawing.Point(8, 16)
-        Me.TreatSsm0AsDus2.Size = New System.Drawing.Size(140, 20)
-        Me.TreatSsm0AsDus2.Text = "TreatSsm0AsDus2"
+        Me.TreatSsm0AsDus2.Size = New System.Drawing.Size(289, 21)
+        Me.TreatSsm0AsDus2.Text = "Treat SSM=0 (QL unknown) as DUS"
         Me.TreatSsm0AsDus2.Name = "TreatSsm0AsDus2"
         '
         'LoopbackModePoh
@@ -1749,9 +1797,9 @@ Partial Class OC12b
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(152, 16)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
-        Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
+        Me.LoopbackModePoh.Size = New System.Drawing.Size(145, 21)
         Me.LoopbackModePoh.TabIndex = 35
         Me.LoopbackModePoh.Text = "-"
         Me.LoopbackModePoh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1802,9 +1850,9 @@ Partial Class OC12b
         Me.grbSync.Controls.Add(Me.Clk2kExtStatus)
         Me.grbSync.Controls.Add(Me.lblClk2kExtStatus)
         Me.grbSync.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSync.Location = New System.Drawing.Point(306, 3)
+        Me.grbSync.Location = New System.Drawing.Point(321, 6)
         Me.grbSync.Name = "grbSync"
-        Me.grbSync.Size = New System.Drawing.Size(320, 208)
+        Me.grbSync.Size = New System.Drawing.Size(305, 173)
         Me.grbSync.TabIndex = 34
         Me.grbSync.TabStop = False
         Me.grbSync.Text = " Synchronization"
@@ -1823,13 +1871,12 @@ Partial Class OC12b
         Me.grbSonet.Controls.Add(Me.B1BerThreshold)
         Me.grbSonet.Controls.Add(Me.lblPmDataClear)
         Me.grbSonet.Controls.Add(Me.PmDataClear)
-        Me.grbSonet.Controls.Add(Me.ValrevexHeader1)
         Me.grbSonet.Controls.Add(Me.NmsMode)
         Me.grbSonet.Controls.Add(Me.lblNmsMode)
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSonet.Location = New System.Drawing.Point(306, 391)
+        Me.grbSonet.Location = New System.Drawing.Point(321, 358)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(320, 119)
+        Me.grbSonet.Size = New System.Drawing.Size(305, 151)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -1846,10 +1893,12 @@ Partial Class OC12b
         Me.grbOptics.Controls.Add(Me.lblOpticLevelAlm)
         Me.grbOptics.Controls.Add(Me.OpticLevelFailAt)
         Me.grbOptics.Controls.Add(Me.OpticLevelAlarmAt)
+        Me.grbOptics.Controls.Add(Me.FotTemperature)
+        Me.grbOptics.Controls.Add(Me.lblFotTemperature)
         Me.grbOptics.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbOptics.Location = New System.Drawing.Point(14, 3)
+        Me.grbOptics.Location = New System.Drawing.Point(8, 6)
         Me.grbOptics.Name = "grbOptics"
-        Me.grbOptics.Size = New System.Drawing.Size(280, 154)
+        Me.grbOptics.Size = New System.Drawing.Size(305, 151)
         Me.grbOptics.TabIndex = 440
         Me.grbOptics.TabStop = False
         Me.grbOptics.Text = " Fibre-Optic Transceiver"
@@ -1885,9 +1934,9 @@ Partial Class OC12b
         Me.grbTrace.Controls.Add(Me.TraceWanted)
         Me.grbTrace.Controls.Add(Me.lblTraceWanted)
         Me.grbTrace.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbTrace.Location = New System.Drawing.Point(14, 160)
+        Me.grbTrace.Location = New System.Drawing.Point(8, 160)
         Me.grbTrace.Name = "grbTrace"
-        Me.grbTrace.Size = New System.Drawing.Size(280, 111)
+        Me.grbTrace.Size = New System.Drawing.Size(305, 107)
         Me.grbTrace.TabIndex = 13
         Me.grbTrace.TabStop = False
         Me.grbTrace.Text = " Section Trace "
@@ -1909,11 +1958,10 @@ Partial Class OC12b
         Me.grbSSM.Controls.Add(Me.ValrevexHeader2)
         Me.grbSSM.Controls.Add(Me.lblSsmMode)
         Me.grbSSM.Controls.Add(Me.SsmMode)
-        Me.grbSSM.Controls.Add(Me.ValrevexCheckBox2)
         Me.grbSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSSM.Location = New System.Drawing.Point(306, 214)
+        Me.grbSSM.Location = New System.Drawing.Point(321, 182)
         Me.grbSSM.Name = "grbSSM"
-        Me.grbSSM.Size = New System.Drawing.Size(320, 173)
+        Me.grbSSM.Size = New System.Drawing.Size(305, 173)
         Me.grbSSM.TabIndex = 49
         Me.grbSSM.TabStop = False
         Me.grbSSM.Text = " SSM"
@@ -1923,10 +1971,10 @@ Partial Class OC12b
         Me.TraceRcv.BackColor = System.Drawing.SystemColors.Window
         Me.TraceRcv.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceRcv.ForeColor = System.Drawing.Color.Black
-        Me.TraceRcv.Location = New System.Drawing.Point(104, 83)
+        Me.TraceRcv.Location = New System.Drawing.Point(152, 82)
         Me.TraceRcv.MaxLength = 15
         Me.TraceRcv.Name = "TraceRcv"
-        Me.TraceRcv.Size = New System.Drawing.Size(168, 20)
+        Me.TraceRcv.Size = New System.Drawing.Size(145, 20)
         Me.TraceRcv.TabIndex = 21
         Me.TraceRcv.valrevexDisableText = False
         Me.TraceRcv.valrevexDpName = "TraceRcv"
@@ -1941,10 +1989,10 @@ Partial Class OC12b
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
         Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
-        Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
+        Me.SsmInternal.Location = New System.Drawing.Point(152, 60)
         Me.SsmInternal.MaxDropDownItems = 10
         Me.SsmInternal.Name = "SsmInternal"
-        Me.SsmInternal.Size = New System.Drawing.Size(168, 21)
+        Me.SsmInternal.Size = New System.Drawing.Size(145, 21)
         Me.SsmInternal.TabIndex = 53
         Me.SsmInternal.valrevexDisableText = False
         Me.SsmInternal.valrevexDpAdditionalValue = Nothing
@@ -1962,10 +2010,10 @@ Partial Class OC12b
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
         Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
-        Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
+        Me.Clk2kAdvance.Location = New System.Drawing.Point(152, 60)
         Me.Clk2kAdvance.MaxDropDownItems = 10
         Me.Clk2kAdvance.Name = "Clk2kAdvance"
-        Me.Clk2kAdvance.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kAdvance.Size = New System.Drawing.Size(145, 21)
         Me.Clk2kAdvance.TabIndex = 40
         Me.Clk2kAdvance.valrevexDisableText = False
         Me.Clk2kAdvance.valrevexDpAdditionalValue = Nothing
@@ -1983,10 +2031,10 @@ Partial Class OC12b
         Me.SyncType.ForeColor = System.Drawing.Color.Black
         Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
-        Me.SyncType.Location = New System.Drawing.Point(160, 20)
+        Me.SyncType.Location = New System.Drawing.Point(152, 16)
         Me.SyncType.MaxDropDownItems = 10
         Me.SyncType.Name = "SyncType"
-        Me.SyncType.Size = New System.Drawing.Size(152, 21)
+        Me.SyncType.Size = New System.Drawing.Size(145, 21)
         Me.SyncType.TabIndex = 36
         Me.SyncType.valrevexDisableText = False
         Me.SyncType.valrevexDpAdditionalValue = Nothing
@@ -2004,10 +2052,10 @@ Partial Class OC12b
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
         Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
-        Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
+        Me.SyncPriority.Location = New System.Drawing.Point(152, 38)
         Me.SyncPriority.MaxDropDownItems = 10
         Me.SyncPriority.Name = "SyncPriority"
-        Me.SyncPriority.Size = New System.Drawing.Size(152, 21)
+        Me.SyncPriority.Size = New System.Drawing.Size(145, 21)
         Me.SyncPriority.TabIndex = 38
         Me.SyncPriority.valrevexDisableText = False
         Me.SyncPriority.valrevexDpAdditionalValue = Nothing
@@ -2019,9 +2067,9 @@ Partial Class OC12b
         'lblSignalStatus
         '
         Me.lblSignalStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 20)
+        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 38)
         Me.lblSignalStatus.Name = "lblSignalStatus"
-        Me.lblSignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblSignalStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblSignalStatus.TabIndex = 61
         Me.lblSignalStatus.Text = "Signal Status"
         Me.lblSignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2035,9 +2083,9 @@ Partial Class OC12b
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
         Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
+        Me.SignalStatus.Location = New System.Drawing.Point(152, 38)
         Me.SignalStatus.Name = "SignalStatus"
-        Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.SignalStatus.Size = New System.Drawing.Size(145, 21)
         Me.SignalStatus.TabIndex = 62
         Me.SignalStatus.Text = "-"
         Me.SignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2053,9 +2101,9 @@ Partial Class OC12b
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
         Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
-        Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
+        Me.OpticRcvLevel.Location = New System.Drawing.Point(152, 16)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
-        Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
+        Me.OpticRcvLevel.Size = New System.Drawing.Size(145, 21)
         Me.OpticRcvLevel.TabIndex = 4
         Me.OpticRcvLevel.Text = "-"
         Me.OpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2067,9 +2115,9 @@ Partial Class OC12b
         'lblOpticRcvLevel
         '
         Me.lblOpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(7, 16)
+        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(8, 16)
         Me.lblOpticRcvLevel.Name = "lblOpticRcvLevel"
-        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(135, 21)
+        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticRcvLevel.TabIndex = 3
         Me.lblOpticRcvLevel.Text = "Optic Receive Level"
         Me.lblOpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2083,9 +2131,9 @@ Partial Class OC12b
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
         Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LaserCurrent.Location = New System.Drawing.Point(140, 82)
+        Me.LaserCurrent.Location = New System.Drawing.Point(152, 104)
         Me.LaserCurrent.Name = "LaserCurrent"
-        Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
+        Me.LaserCurrent.Size = New System.Drawing.Size(145, 21)
         Me.LaserCurrent.TabIndex = 10
         Me.LaserCurrent.Text = "-"
         Me.LaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2101,9 +2149,9 @@ Partial Class OC12b
         Me.FotTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotTemperature.ForeColor = System.Drawing.Color.Black
         Me.FotTemperature.FormatToType = valrevexLabel.FormatType.None
-        Me.FotTemperature.Location = New System.Drawing.Point(118, 39)
+        Me.FotTemperature.Location = New System.Drawing.Point(152, 60)
         Me.FotTemperature.Name = "FotTemperature"
-        Me.FotTemperature.Size = New System.Drawing.Size(100, 21)
+        Me.FotTemperature.Size = New System.Drawing.Size(145, 21)
         Me.FotTemperature.TabIndex = 30
         Me.FotTemperature.Text = "-"
         Me.FotTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2115,9 +2163,9 @@ Partial Class OC12b
         'lblFotTemperature
         '
         Me.lblFotTemperature.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotTemperature.Location = New System.Drawing.Point(8, 39)
+        Me.lblFotTemperature.Location = New System.Drawing.Point(8, 60)
         Me.lblFotTemperature.Name = "lblFotTemperature"
-        Me.lblFotTemperature.Size = New System.Drawing.Size(117, 21)
+        Me.lblFotTemperature.Size = New System.Drawing.Size(144, 21)
         Me.lblFotTemperature.TabIndex = 31
         Me.lblFotTemperature.Text = "FOT Temperature"
         Me.lblFotTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2127,9 +2175,9 @@ Partial Class OC12b
         'lblLaserCurrent
         '
         Me.lblLaserCurrent.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLaserCurrent.Location = New System.Drawing.Point(7, 82)
+        Me.lblLaserCurrent.Location = New System.Drawing.Point(8, 104)
         Me.lblLaserCurrent.Name = "lblLaserCurrent"
-        Me.lblLaserCurrent.Size = New System.Drawing.Size(135, 21)
+        Me.lblLaserCurrent.Size = New System.Drawing.Size(144, 21)
         Me.lblLaserCurrent.TabIndex = 9
         Me.lblLaserCurrent.Text = "Laser Current"
         Me.lblLaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2139,9 +2187,9 @@ Partial Class OC12b
         'lblFotId
         '
         Me.lblFotId.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotId.Location = New System.Drawing.Point(7, 127)
+        Me.lblFotId.Location = New System.Drawing.Point(8, 126)
         Me.lblFotId.Name = "lblFotId"
-        Me.lblFotId.Size = New System.Drawing.Size(53, 21)
+        Me.lblFotId.Size = New System.Drawing.Size(144, 21)
         Me.lblFotId.TabIndex = 13
         Me.lblFotId.Text = "Type"
         Me.lblFotId.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2155,9 +2203,9 @@ Partial Class OC12b
         Me.FotId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FotId.ForeColor = System.Drawing.Color.Black
         Me.FotId.FormatToType = valrevexLabel.FormatType.None
-        Me.FotId.Location = New System.Drawing.Point(54, 105)
+        Me.FotId.Location = New System.Drawing.Point(152, 126)
         Me.FotId.Name = "FotId"
-        Me.FotId.Size = New System.Drawing.Size(198, 21)
+        Me.FotId.Size = New System.Drawing.Size(145, 21)
         Me.FotId.TabIndex = 35
         Me.FotId.Text = "-"
         Me.FotId.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2173,9 +2221,9 @@ Partial Class OC12b
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
         Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
+        Me.UnitStatus.Location = New System.Drawing.Point(152, 60)
         Me.UnitStatus.Name = "UnitStatus"
-        Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.UnitStatus.Size = New System.Drawing.Size(145, 21)
         Me.UnitStatus.TabIndex = 64
         Me.UnitStatus.Text = "-"
         Me.UnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2187,9 +2235,9 @@ Partial Class OC12b
         'lblClk2kAdvance
         '
         Me.lblClk2kAdvance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kAdvance.Location = New System.Drawing.Point(7, 64)
+        Me.lblClk2kAdvance.Location = New System.Drawing.Point(8, 60)
         Me.lblClk2kAdvance.Name = "lblClk2kAdvance"
-        Me.lblClk2kAdvance.Size = New System.Drawing.Size(169, 21)
+        Me.lblClk2kAdvance.Size = New System.Drawing.Size(144, 21)
         Me.lblClk2kAdvance.TabIndex = 39
         Me.lblClk2kAdvance.Text = "Sync Advance"
         Me.lblClk2kAdvance.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2203,9 +2251,9 @@ Partial Class OC12b
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
+        Me.UnitTemperature.Location = New System.Drawing.Point(152, 82)
         Me.UnitTemperature.Name = "UnitTemperature"
-        Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
+        Me.UnitTemperature.Size = New System.Drawing.Size(145, 21)
         Me.UnitTemperature.TabIndex = 68
         Me.UnitTemperature.Text = "-"
         Me.UnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2217,9 +2265,9 @@ Partial Class OC12b
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 67)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 82)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
-        Me.lblUnitTemperature.Size = New System.Drawing.Size(168, 21)
+        Me.lblUnitTemperature.Size = New System.Drawing.Size(144, 21)
         Me.lblUnitTemperature.TabIndex = 67
         Me.lblUnitTemperature.Text = "Top Board Temperature"
         Me.lblUnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2229,9 +2277,9 @@ Partial Class OC12b
         'lblUnitStatus
         '
         Me.lblUnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 44)
+        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 60)
         Me.lblUnitStatus.Name = "lblUnitStatus"
-        Me.lblUnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblUnitStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblUnitStatus.TabIndex = 63
         Me.lblUnitStatus.Text = "Unit Status "
         Me.lblUnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2241,9 +2289,9 @@ Partial Class OC12b
         'lblOpticLevelFail
         '
         Me.lblOpticLevelFail.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelFail.Location = New System.Drawing.Point(7, 60)
+        Me.lblOpticLevelFail.Location = New System.Drawing.Point(8, 82)
         Me.lblOpticLevelFail.Name = "lblOpticLevelFail"
-        Me.lblOpticLevelFail.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelFail.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticLevelFail.TabIndex = 7
         Me.lblOpticLevelFail.Text = "Optic Level Fail @"
         Me.lblOpticLevelFail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2253,9 +2301,9 @@ Partial Class OC12b
         'lblOpticLevelAlm
         '
         Me.lblOpticLevelAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(7, 38)
+        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(8, 38)
         Me.lblOpticLevelAlm.Name = "lblOpticLevelAlm"
-        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticLevelAlm.TabIndex = 5
         Me.lblOpticLevelAlm.Text = "Optic Level Alert @"
         Me.lblOpticLevelAlm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2265,9 +2313,9 @@ Partial Class OC12b
         'lblSyncType
         '
         Me.lblSyncType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncType.Location = New System.Drawing.Point(7, 20)
+        Me.lblSyncType.Location = New System.Drawing.Point(8, 16)
         Me.lblSyncType.Name = "lblSyncType"
-        Me.lblSyncType.Size = New System.Drawing.Size(169, 20)
+        Me.lblSyncType.Size = New System.Drawing.Size(144, 21)
         Me.lblSyncType.TabIndex = 35
         Me.lblSyncType.Text = "Node Type"
         Me.lblSyncType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2277,9 +2325,9 @@ Partial Class OC12b
         'lblSyncPriority
         '
         Me.lblSyncPriority.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncPriority.Location = New System.Drawing.Point(7, 42)
+        Me.lblSyncPriority.Location = New System.Drawing.Point(8, 38)
         Me.lblSyncPriority.Name = "lblSyncPriority"
-        Me.lblSyncPriority.Size = New System.Drawing.Size(169, 21)
+        Me.lblSyncPriority.Size = New System.Drawing.Size(144, 21)
         Me.lblSyncPriority.TabIndex = 37
         Me.lblSyncPriority.Text = "Sync Priority"
         Me.lblSyncPriority.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2289,14 +2337,14 @@ Partial Class OC12b
         'lblSsmReceive
         '
         Me.lblSsmReceive.Name = "lblSsmReceive"
-        Me.lblSsmReceive.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmReceive.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmReceive.TabIndex = 56
         Me.lblSsmReceive.Text = "Receive SSM"
         Me.lblSsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSsmReceive.valrevexDpName = "SsmReceive"
         Me.lblSsmReceive.valrevexGrpIndex = 1
         Me.lblSsmReceive.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmReceive.Location = New System.Drawing.Point(7, 92)
+        Me.lblSsmReceive.Location = New System.Drawing.Point(8, 104)
         Me.lblSsmReceive.Name = "lblSsmReceive"
         '
         'SsmTransmit
@@ -2306,9 +2354,9 @@ Partial Class OC12b
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
         Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
+        Me.SsmTransmit.Location = New System.Drawing.Point(152, 82)
         Me.SsmTransmit.Name = "SsmTransmit"
-        Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
+        Me.SsmTransmit.Size = New System.Drawing.Size(145, 21)
         Me.SsmTransmit.TabIndex = 55
         Me.SsmTransmit.Text = "-"
         Me.SsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2320,9 +2368,9 @@ Partial Class OC12b
         'lblSsmTransmit
         '
         Me.lblSsmTransmit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmTransmit.Location = New System.Drawing.Point(7, 69)
+        Me.lblSsmTransmit.Location = New System.Drawing.Point(8, 82)
         Me.lblSsmTransmit.Name = "lblSsmTransmit"
-        Me.lblSsmTransmit.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmTransmit.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmTransmit.TabIndex = 54
         Me.lblSsmTransmit.Text = "Transmit SSM"
         Me.lblSsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2336,9 +2384,9 @@ Partial Class OC12b
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
         Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
+        Me.SsmReceive.Location = New System.Drawing.Point(152, 104)
         Me.SsmReceive.Name = "SsmReceive"
-        Me.SsmReceive.Size = New System.Drawing.Size(168, 21)
+        Me.SsmReceive.Size = New System.Drawing.Size(145, 21)
         Me.SsmReceive.TabIndex = 57
         Me.SsmReceive.Text = "-"
         Me.SsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2350,9 +2398,9 @@ Partial Class OC12b
         'lblSsmInternal
         '
         Me.lblSsmInternal.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmInternal.Location = New System.Drawing.Point(7, 46)
+        Me.lblSsmInternal.Location = New System.Drawing.Point(8, 60)
         Me.lblSsmInternal.Name = "lblSsmInternal"
-        Me.lblSsmInternal.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmInternal.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmInternal.TabIndex = 52
         Me.lblSsmInternal.Text = "Force Transmit SSM"
         Me.lblSsmInternal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2366,9 +2414,9 @@ Partial Class OC12b
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
         Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
+        Me.TraceXmt.Location = New System.Drawing.Point(152, 38)
         Me.TraceXmt.Name = "TraceXmt"
-        Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
+        Me.TraceXmt.Size = New System.Drawing.Size(145, 21)
         Me.TraceXmt.TabIndex = 17
         Me.TraceXmt.Text = "-"
         Me.TraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2380,9 +2428,9 @@ Partial Class OC12b
         'lblTraceRcv
         '
         Me.lblTraceRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceRcv.Location = New System.Drawing.Point(7, 83)
+        Me.lblTraceRcv.Location = New System.Drawing.Point(8, 82)
         Me.lblTraceRcv.Name = "lblTraceRcv"
-        Me.lblTraceRcv.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceRcv.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceRcv.TabIndex = 20
         Me.lblTraceRcv.Text = "Received"
         Me.lblTraceRcv.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2392,9 +2440,9 @@ Partial Class OC12b
         'lblTraceXmt
         '
         Me.lblTraceXmt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceXmt.Location = New System.Drawing.Point(7, 38)
+        Me.lblTraceXmt.Location = New System.Drawing.Point(8, 38)
         Me.lblTraceXmt.Name = "lblTraceXmt"
-        Me.lblTraceXmt.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceXmt.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceXmt.TabIndex = 16
         Me.lblTraceXmt.Text = "Transmit"
         Me.lblTraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2431,6 +2479,7 @@ Partial Class OC12b
         Me.B1History.Location = New System.Drawing.Point(8, 16)
         Me.B1History.Size = New System.Drawing.Size(600, 300)
         Me.B1History.Name = "B1History"
+        Me.B1History.Visible = False
         '
         'grpB1Hist
         '
@@ -2438,10 +2487,11 @@ Partial Class OC12b
         Me.grpB1Hist.Controls.Add(Me.ValrevexHistOc121)
         Me.grpB1Hist.Controls.Add(Me.B1CellPeriod)
         Me.grpB1Hist.Controls.Add(Me.lblB1CellPeriod)
+        Me.grpB1Hist.Controls.Add(Me.ValrevexCheckBox2)
         Me.grpB1Hist.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpB1Hist.Location = New System.Drawing.Point(70, 60)
+        Me.grpB1Hist.Location = New System.Drawing.Point(120, 40)
         Me.grpB1Hist.Name = "grpB1Hist"
-        Me.grpB1Hist.Size = New System.Drawing.Size(368, 284)
+        Me.grpB1Hist.Size = New System.Drawing.Size(394, 330)
         Me.grpB1Hist.TabIndex = 1
         Me.grpB1Hist.TabStop = False
         Me.grpB1Hist.Text = "Regenerator Section Layer Code Violation History"
@@ -2453,15 +2503,16 @@ Partial Class OC12b
         Me.ValrevexComboBox23.valrevexDpName = "ValrevexComboBox23"
         Me.ValrevexComboBox23.valrevexGrpIndex = 3
         Me.ValrevexComboBox23.Name = "ValrevexComboBox23"
+        Me.ValrevexComboBox23.Visible = False
         '
         'ValrevexHeader3
         '
         Me.ValrevexHeader3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader3.Location = New System.Drawing.Point(8, 147)
+        Me.ValrevexHeader3.Location = New System.Drawing.Point(8, 38)
         Me.ValrevexHeader3.Name = "ValrevexHeader3"
-        Me.ValrevexHeader3.Size = New System.Drawing.Size(168, 21)
+        Me.ValrevexHeader3.Size = New System.Drawing.Size(144, 21)
         Me.ValrevexHeader3.TabIndex = 346
-        Me.ValrevexHeader3.Text = "STS-1 Path BER Threshold"
+        Me.ValrevexHeader3.Text = "Path BER Threshold"
         Me.ValrevexHeader3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ValrevexHeader3.valrevexDpName = "B3BerThreshold"
         Me.ValrevexHeader3.valrevexGrpIndex = 1
@@ -2534,39 +2585,42 @@ Partial Class OC12b
         Me.grpSTS.Controls.Add(Me.lblForceAisPath)
         Me.grpSTS.Controls.Add(Me.ForceAisPath1)
         Me.grpSTS.Controls.Add(Me.LoopbackPath1)
-        Me.grpSTS.Location = New System.Drawing.Point(8, 16)
-        Me.grpSTS.Size = New System.Drawing.Size(440, 300)
+        Me.grpSTS.Location = New System.Drawing.Point(8, 8)
+        Me.grpSTS.Size = New System.Drawing.Size(466, 320)
         Me.grpSTS.Text = "STS"
         Me.grpSTS.Name = "grpSTS"
         '
         'lblLoopbackPath
         '
-        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 16)
-        Me.lblLoopbackPath.Size = New System.Drawing.Size(140, 20)
-        Me.lblLoopbackPath.Text = "LoopbackPath"
+        Me.lblLoopbackPath.Location = New System.Drawing.Point(248, 20)
+        Me.lblLoopbackPath.Size = New System.Drawing.Size(104, 16)
+        Me.lblLoopbackPath.Text = "Loopback"
         Me.lblLoopbackPath.Name = "lblLoopbackPath"
+        Me.lblLoopbackPath.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblB1BerThreshold
         '
         Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 16)
-        Me.lblB1BerThreshold.Size = New System.Drawing.Size(140, 20)
-        Me.lblB1BerThreshold.Text = "B1BerThreshold"
+        Me.lblB1BerThreshold.Size = New System.Drawing.Size(144, 21)
+        Me.lblB1BerThreshold.Text = "B1 BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
+        Me.lblB1BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(8, 38)
-        Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(152, 16)
+        Me.B1BerThreshold.Size = New System.Drawing.Size(145, 21)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
         Me.B1BerThreshold.Name = "B1BerThreshold"
+        Me.B1BerThreshold.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(353, 418)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 126)
         Me.lblPmDataClear.Name = "lblPmDataClear"
-        Me.lblPmDataClear.Size = New System.Drawing.Size(128, 24)
+        Me.lblPmDataClear.Size = New System.Drawing.Size(144, 21)
         Me.lblPmDataClear.TabIndex = 305
         Me.lblPmDataClear.Text = "Clear Counters"
         Me.lblPmDataClear.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2582,9 +2636,9 @@ Partial Class OC12b
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(452, 418)
+        Me.PmDataClear.Location = New System.Drawing.Point(152, 126)
         Me.PmDataClear.Name = "PmDataClear"
-        Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
+        Me.PmDataClear.Size = New System.Drawing.Size(145, 21)
         Me.PmDataClear.TabIndex = 306
         Me.PmDataClear.valrevexDisableText = False
         Me.PmDataClear.valrevexDpAdditionalValue = Nothing
@@ -2600,9 +2654,9 @@ Partial Class OC12b
         Me.CvPt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPt.ForeColor = System.Drawing.Color.Black
         Me.CvPt.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPt.Location = New System.Drawing.Point(246, 418)
+        Me.CvPt.Location = New System.Drawing.Point(208, 359)
         Me.CvPt.Name = "CvPt"
-        Me.CvPt.Size = New System.Drawing.Size(76, 20)
+        Me.CvPt.Size = New System.Drawing.Size(66, 20)
         Me.CvPt.TabIndex = 304
         Me.CvPt.Text = "-"
         Me.CvPt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2613,43 +2667,57 @@ Partial Class OC12b
         '
         'Label20
         '
-        Me.Label20.BackColor = System.Drawing.Color.Gainsboro
-        Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label20.BackColor = System.Drawing.SystemColors.Control
+        Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.Location = New System.Drawing.Point(521, 50)
+        Me.Label20.Location = New System.Drawing.Point(8, 183)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(76, 20)
+        Me.Label20.Size = New System.Drawing.Size(64, 20)
         Me.Label20.TabIndex = 196
-        Me.Label20.Text = "-"
-        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label20.Text = "STS-5"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label19
         '
-        Me.Label19.BackColor = System.Drawing.Color.Gainsboro
-        Me.Label19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label19.BackColor = System.Drawing.SystemColors.Control
+        Me.Label19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label19.Location = New System.Drawing.Point(452, 50)
+        Me.Label19.Location = New System.Drawing.Point(8, 161)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(70, 20)
+        Me.Label19.Size = New System.Drawing.Size(64, 20)
         Me.Label19.TabIndex = 195
-        Me.Label19.Text = "-"
-        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label19.Text = "STS-4"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label18
         '
         Me.Label18.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label18.Location = New System.Drawing.Point(176, 10)
+        Me.Label18.Location = New System.Drawing.Point(140, 16)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(64, 13)
+        Me.Label18.Size = New System.Drawing.Size(242, 16)
         Me.Label18.TabIndex = 350
         Me.Label18.Text = "NEAR END"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CvLfe
         '
+        Me.CvLfe.Location = New System.Drawing.Point(452, 73)
+        Me.CvLfe.Size = New System.Drawing.Size(66, 20)
+        Me.CvLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvLfe.Text = "-"
+        Me.CvLfe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvLfe.ForeColor = System.Drawing.Color.Black
         '
         'BerLfe
         '
+        Me.BerLfe.Location = New System.Drawing.Point(384, 73)
+        Me.BerLfe.Size = New System.Drawing.Size(66, 20)
+        Me.BerLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerLfe.Text = "-"
+        Me.BerLfe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerLfe.ForeColor = System.Drawing.Color.Black
         '
         'SesL
         '
@@ -2658,9 +2726,9 @@ Partial Class OC12b
         Me.SesL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesL.ForeColor = System.Drawing.Color.Black
         Me.SesL.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesL.Location = New System.Drawing.Point(380, 69)
+        Me.SesL.Location = New System.Drawing.Point(330, 73)
         Me.SesL.Name = "SesL"
-        Me.SesL.Size = New System.Drawing.Size(60, 20)
+        Me.SesL.Size = New System.Drawing.Size(52, 20)
         Me.SesL.TabIndex = 202
         Me.SesL.Text = "-"
         Me.SesL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2676,9 +2744,9 @@ Partial Class OC12b
         Me.EsL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsL.ForeColor = System.Drawing.Color.Black
         Me.EsL.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsL.Location = New System.Drawing.Point(321, 69)
+        Me.EsL.Location = New System.Drawing.Point(276, 73)
         Me.EsL.Name = "EsL"
-        Me.EsL.Size = New System.Drawing.Size(60, 20)
+        Me.EsL.Size = New System.Drawing.Size(52, 20)
         Me.EsL.TabIndex = 201
         Me.EsL.Text = "-"
         Me.EsL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2694,9 +2762,9 @@ Partial Class OC12b
         Me.SesS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesS.ForeColor = System.Drawing.Color.Black
         Me.SesS.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesS.Location = New System.Drawing.Point(380, 50)
+        Me.SesS.Location = New System.Drawing.Point(330, 51)
         Me.SesS.Name = "SesS"
-        Me.SesS.Size = New System.Drawing.Size(60, 20)
+        Me.SesS.Size = New System.Drawing.Size(52, 20)
         Me.SesS.TabIndex = 194
         Me.SesS.Text = "-"
         Me.SesS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2712,9 +2780,9 @@ Partial Class OC12b
         Me.EsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsS.ForeColor = System.Drawing.Color.Black
         Me.EsS.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsS.Location = New System.Drawing.Point(321, 50)
+        Me.EsS.Location = New System.Drawing.Point(276, 51)
         Me.EsS.Name = "EsS"
-        Me.EsS.Size = New System.Drawing.Size(60, 20)
+        Me.EsS.Size = New System.Drawing.Size(52, 20)
         Me.EsS.TabIndex = 193
         Me.EsS.Text = "-"
         Me.EsS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2730,9 +2798,9 @@ Partial Class OC12b
         Me.CvL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvL.ForeColor = System.Drawing.Color.Black
         Me.CvL.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvL.Location = New System.Drawing.Point(246, 69)
+        Me.CvL.Location = New System.Drawing.Point(208, 73)
         Me.CvL.Name = "CvL"
-        Me.CvL.Size = New System.Drawing.Size(76, 20)
+        Me.CvL.Size = New System.Drawing.Size(66, 20)
         Me.CvL.TabIndex = 200
         Me.CvL.Text = "-"
         Me.CvL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2748,9 +2816,9 @@ Partial Class OC12b
         Me.CvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvS.ForeColor = System.Drawing.Color.Black
         Me.CvS.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvS.Location = New System.Drawing.Point(246, 50)
+        Me.CvS.Location = New System.Drawing.Point(208, 51)
         Me.CvS.Name = "CvS"
-        Me.CvS.Size = New System.Drawing.Size(76, 20)
+        Me.CvS.Size = New System.Drawing.Size(66, 20)
         Me.CvS.TabIndex = 192
         Me.CvS.Text = "-"
         Me.CvS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2766,9 +2834,9 @@ Partial Class OC12b
         Me.BerL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerL.ForeColor = System.Drawing.Color.Black
         Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerL.Location = New System.Drawing.Point(177, 69)
+        Me.BerL.Location = New System.Drawing.Point(140, 73)
         Me.BerL.Name = "BerL"
-        Me.BerL.Size = New System.Drawing.Size(70, 20)
+        Me.BerL.Size = New System.Drawing.Size(66, 20)
         Me.BerL.TabIndex = 199
         Me.BerL.Text = "-"
         Me.BerL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2784,9 +2852,9 @@ Partial Class OC12b
         Me.BerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerS.ForeColor = System.Drawing.Color.Black
         Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerS.Location = New System.Drawing.Point(177, 50)
+        Me.BerS.Location = New System.Drawing.Point(140, 51)
         Me.BerS.Name = "BerS"
-        Me.BerS.Size = New System.Drawing.Size(70, 20)
+        Me.BerS.Size = New System.Drawing.Size(66, 20)
         Me.BerS.TabIndex = 191
         Me.BerS.Text = "-"
         Me.BerS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2797,33 +2865,39 @@ Partial Class OC12b
         '
         'Label13
         '
-        Me.Label13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.Location = New System.Drawing.Point(10, 418)
+        Me.Label13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Location = New System.Drawing.Point(8, 359)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(80, 18)
+        Me.Label13.Size = New System.Drawing.Size(64, 20)
         Me.Label13.TabIndex = 301
         Me.Label13.Text = "Bypass"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label13.BackColor = System.Drawing.SystemColors.Control
         '
         'Label14
         '
-        Me.Label14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.Location = New System.Drawing.Point(10, 69)
+        Me.Label14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(8, 73)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(70, 20)
+        Me.Label14.Size = New System.Drawing.Size(64, 20)
         Me.Label14.TabIndex = 197
         Me.Label14.Text = "MS"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label14.BackColor = System.Drawing.SystemColors.Control
         '
         'Label15
         '
-        Me.Label15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.Location = New System.Drawing.Point(10, 50)
+        Me.Label15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(8, 51)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(78, 20)
+        Me.Label15.Size = New System.Drawing.Size(64, 20)
         Me.Label15.TabIndex = 189
         Me.Label15.Text = "RS"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label15.BackColor = System.Drawing.SystemColors.Control
         '
         'tabError
         '
@@ -2864,17 +2938,18 @@ Partial Class OC12b
         'ValrevexHeader1
         '
         Me.ValrevexHeader1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader1.Location = New System.Drawing.Point(7, 44)
+        Me.ValrevexHeader1.Location = New System.Drawing.Point(8, 38)
         Me.ValrevexHeader1.Name = "ValrevexHeader1"
-        Me.ValrevexHeader1.Size = New System.Drawing.Size(136, 21)
+        Me.ValrevexHeader1.Size = New System.Drawing.Size(144, 21)
         Me.ValrevexHeader1.TabIndex = 54
-        Me.ValrevexHeader1.Text = "Sync Priority"
+        Me.ValrevexHeader1.Text = "Force AIS"
         Me.ValrevexHeader1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ValrevexHeader1.valrevexDpName = "SyncPriority"
+        Me.ValrevexHeader1.valrevexDpName = "ForceAis"
         Me.ValrevexHeader1.valrevexGrpIndex = 1
         '
         'B3BerThreshold
         '
+        Me.B3BerThreshold.Visible = False
         '
         'Label11
         '
@@ -2885,6 +2960,7 @@ Partial Class OC12b
         Me.Label11.TabIndex = 307
         Me.Label11.Text = "CV"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label11.Visible = False
         '
         'Label10
         '
@@ -2895,6 +2971,7 @@ Partial Class OC12b
         Me.Label10.TabIndex = 308
         Me.Label10.Text = "ES"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label10.Visible = False
         '
         'Label9
         '
@@ -2948,40 +3025,46 @@ Partial Class OC12b
         '
         'Label4
         '
-        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(8, 387)
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(8, 139)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(82, 18)
+        Me.Label4.Size = New System.Drawing.Size(64, 20)
         Me.Label4.TabIndex = 338
-        Me.Label4.Text = "VC-4 # 16"
+        Me.Label4.Text = "STS-3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label4.BackColor = System.Drawing.SystemColors.Control
         '
         'Label3
         '
-        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(8, 367)
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(8, 117)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(82, 19)
+        Me.Label3.Size = New System.Drawing.Size(64, 20)
         Me.Label3.TabIndex = 330
-        Me.Label3.Text = "VC-4 # 15"
+        Me.Label3.Text = "STS-2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label3.BackColor = System.Drawing.SystemColors.Control
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 348)
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(8, 95)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(82, 18)
+        Me.Label2.Size = New System.Drawing.Size(64, 20)
         Me.Label2.TabIndex = 322
-        Me.Label2.Text = "VC-4 # 14"
+        Me.Label2.Text = "STS-1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label2.BackColor = System.Drawing.SystemColors.Control
         '
         'Label97
         '
         Me.Label97.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label97.Location = New System.Drawing.Point(380, 34)
+        Me.Label97.Location = New System.Drawing.Point(330, 33)
         Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(60, 14)
+        Me.Label97.Size = New System.Drawing.Size(52, 16)
         Me.Label97.TabIndex = 186
         Me.Label97.Text = "SES"
         Me.Label97.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2989,25 +3072,33 @@ Partial Class OC12b
         'Label104
         '
         Me.Label104.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label104.Location = New System.Drawing.Point(321, 34)
+        Me.Label104.Location = New System.Drawing.Point(276, 33)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(60, 14)
+        Me.Label104.Size = New System.Drawing.Size(52, 16)
         Me.Label104.TabIndex = 185
         Me.Label104.Text = "ES"
         Me.Label104.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label105
         '
+        Me.Label105.Text = "BER"
+        Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label105.Location = New System.Drawing.Point(384, 33)
+        Me.Label105.Size = New System.Drawing.Size(66, 16)
         '
         'Label106
         '
+        Me.Label106.Text = "CV"
+        Me.Label106.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label106.Location = New System.Drawing.Point(452, 33)
+        Me.Label106.Size = New System.Drawing.Size(66, 16)
         '
         'Label107
         '
         Me.Label107.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label107.Location = New System.Drawing.Point(246, 34)
+        Me.Label107.Location = New System.Drawing.Point(208, 33)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(76, 14)
+        Me.Label107.Size = New System.Drawing.Size(66, 16)
         Me.Label107.TabIndex = 184
         Me.Label107.Text = "CV"
         Me.Label107.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3015,15 +3106,20 @@ Partial Class OC12b
         'Label108
         '
         Me.Label108.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label108.Location = New System.Drawing.Point(177, 34)
+        Me.Label108.Location = New System.Drawing.Point(140, 33)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(70, 14)
+        Me.Label108.Size = New System.Drawing.Size(66, 16)
         Me.Label108.TabIndex = 183
         Me.Label108.Text = "BER"
         Me.Label108.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'grpPathErrors
         '
+        Me.grpPathErrors.Name = "grpPathErrors"
+        Me.grpPathErrors.Text = "SONET Errors"
+        Me.grpPathErrors.Location = New System.Drawing.Point(8, 8)
+        Me.grpPathErrors.Size = New System.Drawing.Size(526, 391)
+        Me.grpPathErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpPathErrors.Controls.Add(Me.SesP6)
         Me.grpPathErrors.Controls.Add(Me.EsP6)
         Me.grpPathErrors.Controls.Add(Me.SesP5)
@@ -3140,10 +3236,17 @@ Partial Class OC12b
         Me.grpPathErrors.Controls.Add(Me.EsP8)
         Me.grpPathErrors.Controls.Add(Me.SesP7)
         Me.grpPathErrors.Controls.Add(Me.EsP7)
+        Me.grpPathErrors.Controls.Add(Me.Label18)
+        Me.grpPathErrors.Controls.Add(Me.Label21)
+        Me.grpPathErrors.Controls.Add(Me.Label23)
+        Me.grpPathErrors.Controls.Add(Me.Label24)
+        Me.grpPathErrors.Controls.Add(Me.Label26)
+        Me.grpPathErrors.Controls.Add(Me.Label27)
+        Me.grpPathErrors.Controls.Add(Me.Label28)
         '
         'ValrevexHistOc121
         '
-        Me.ValrevexHistOc121.Location = New System.Drawing.Point(31, 28)
+        Me.ValrevexHistOc121.Location = New System.Drawing.Point(44, 28)
         Me.ValrevexHistOc121.Name = "ValrevexHistOc121"
         Me.ValrevexHistOc121.Size = New System.Drawing.Size(307, 218)
         Me.ValrevexHistOc121.TabIndex = 1
@@ -3163,9 +3266,9 @@ Partial Class OC12b
         Me.B1CellPeriod.ForeColor = System.Drawing.Color.Black
         Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.none
         Me.B1CellPeriod.ItemHeight = 13
-        Me.B1CellPeriod.Location = New System.Drawing.Point(104, 250)
+        Me.B1CellPeriod.Location = New System.Drawing.Point(150, 256)
         Me.B1CellPeriod.Name = "B1CellPeriod"
-        Me.B1CellPeriod.Size = New System.Drawing.Size(84, 21)
+        Me.B1CellPeriod.Size = New System.Drawing.Size(100, 21)
         Me.B1CellPeriod.TabIndex = 208
         Me.B1CellPeriod.valrevexDisableText = False
         Me.B1CellPeriod.valrevexDpAdditionalValue = Nothing
@@ -3177,9 +3280,9 @@ Partial Class OC12b
         'lblB1CellPeriod
         '
         Me.lblB1CellPeriod.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB1CellPeriod.Location = New System.Drawing.Point(32, 250)
+        Me.lblB1CellPeriod.Location = New System.Drawing.Point(44, 256)
         Me.lblB1CellPeriod.Name = "lblB1CellPeriod"
-        Me.lblB1CellPeriod.Size = New System.Drawing.Size(62, 21)
+        Me.lblB1CellPeriod.Size = New System.Drawing.Size(100, 21)
         Me.lblB1CellPeriod.TabIndex = 209
         Me.lblB1CellPeriod.Text = "Cell Period"
         Me.lblB1CellPeriod.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3215,33 +3318,50 @@ Partial Class OC12b
         '
         'tabSTS1
         '
+        Me.tabSTS1.Name = "tabSTS1"
+        Me.tabSTS1.Text = "STS"
+        Me.tabSTS1.ToolTipText = "STS Information"
+        Me.tabSTS1.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS1.Controls.Add(Me.grpSTS)
         '
         'NmsMode
         '
-        Me.NmsMode.Location = New System.Drawing.Point(8, 60)
-        Me.NmsMode.Size = New System.Drawing.Size(140, 20)
+        Me.NmsMode.Location = New System.Drawing.Point(152, 104)
+        Me.NmsMode.Size = New System.Drawing.Size(145, 21)
         Me.NmsMode.valrevexDpName = "NmsMode"
         Me.NmsMode.valrevexGrpIndex = 1
         Me.NmsMode.Name = "NmsMode"
+        Me.NmsMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblNmsMode
         '
-        Me.lblNmsMode.Location = New System.Drawing.Point(8, 82)
-        Me.lblNmsMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblNmsMode.Text = "NmsMode"
+        Me.lblNmsMode.Location = New System.Drawing.Point(8, 104)
+        Me.lblNmsMode.Size = New System.Drawing.Size(144, 21)
+        Me.lblNmsMode.Text = "NMS Mode"
         Me.lblNmsMode.Name = "lblNmsMode"
+        Me.lblNmsMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'TabJifport
         '
+        Me.TabJifport.Name = "TabJifport"
+        Me.TabJifport.Text = "JIFports"
+        Me.TabJifport.ToolTipText = "JIFport assignments for Port-X VTs"
+        Me.TabJifport.BackColor = System.Drawing.SystemColors.Control
         Me.TabJifport.Controls.Add(Me.grpJIFport)
         '
         'grpJIFport
         '
+        Me.grpJIFport.Name = "grpJIFport"
+        Me.grpJIFport.Text = "JIFport Assignments"
+        Me.grpJIFport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grpJIFport.Location = New System.Drawing.Point(57, 44)
+        Me.grpJIFport.Size = New System.Drawing.Size(519, 281)
         Me.grpJIFport.Controls.Add(Me.ValrevexJIFport)
         '
         'ValrevexJIFport
         '
+        Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
+        Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
         '
         'GroupBox2
         '
@@ -3249,10 +3369,11 @@ Partial Class OC12b
         Me.GroupBox2.Controls.Add(Me.LoopbackMode)
         Me.GroupBox2.Controls.Add(Me.lblLoopbackMode)
         Me.GroupBox2.Controls.Add(Me.ForceAis)
+        Me.GroupBox2.Controls.Add(Me.ValrevexHeader1)
         Me.GroupBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox2.Location = New System.Drawing.Point(14, 442)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 380)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(280, 68)
+        Me.GroupBox2.Size = New System.Drawing.Size(305, 63)
         Me.GroupBox2.TabIndex = 29
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = " Test"
@@ -3266,9 +3387,9 @@ Partial Class OC12b
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
         Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
-        Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackMode.Location = New System.Drawing.Point(152, 16)
         Me.LoopbackMode.Name = "LoopbackMode"
-        Me.LoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.LoopbackMode.Size = New System.Drawing.Size(145, 21)
         Me.LoopbackMode.TabIndex = 31
         Me.LoopbackMode.valrevexDisableText = False
         Me.LoopbackMode.valrevexDpAdditionalValue = Nothing
@@ -3280,9 +3401,9 @@ Partial Class OC12b
         'lblLoopbackMode
         '
         Me.lblLoopbackMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 17)
+        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 16)
         Me.lblLoopbackMode.Name = "lblLoopbackMode"
-        Me.lblLoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblLoopbackMode.Size = New System.Drawing.Size(144, 21)
         Me.lblLoopbackMode.TabIndex = 30
         Me.lblLoopbackMode.Text = "Loopback"
         Me.lblLoopbackMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3300,6 +3421,7 @@ Partial Class OC12b
         Me.ValrevexHeader2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ValrevexHeader2.valrevexDpName = "TimeLeft"
         Me.ValrevexHeader2.valrevexGrpIndex = 3
+        Me.ValrevexHeader2.Visible = False
         '
         'ForceAis
         '
@@ -3310,9 +3432,9 @@ Partial Class OC12b
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
         Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
-        Me.ForceAis.Location = New System.Drawing.Point(136, 40)
+        Me.ForceAis.Location = New System.Drawing.Point(152, 38)
         Me.ForceAis.Name = "ForceAis"
-        Me.ForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.ForceAis.Size = New System.Drawing.Size(145, 21)
         Me.ForceAis.TabIndex = 33
         Me.ForceAis.valrevexDisableText = False
         Me.ForceAis.valrevexDpAdditionalValue = Nothing
@@ -3332,9 +3454,9 @@ Partial Class OC12b
         Me.GroupBox1.Controls.Add(Me.ByPassAlarm)
         Me.GroupBox1.Controls.Add(Me.lblByPassAlarm)
         Me.GroupBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox1.Location = New System.Drawing.Point(14, 274)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 270)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(280, 164)
+        Me.GroupBox1.Size = New System.Drawing.Size(305, 107)
         Me.GroupBox1.TabIndex = 22
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = " Setup - Miscellaneous"
@@ -3342,9 +3464,9 @@ Partial Class OC12b
         'lblTimingSource
         '
         Me.lblTimingSource.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimingSource.Location = New System.Drawing.Point(7, 87)
+        Me.lblTimingSource.Location = New System.Drawing.Point(8, 82)
         Me.lblTimingSource.Name = "lblTimingSource"
-        Me.lblTimingSource.Size = New System.Drawing.Size(169, 21)
+        Me.lblTimingSource.Size = New System.Drawing.Size(144, 21)
         Me.lblTimingSource.TabIndex = 41
         Me.lblTimingSource.Text = "Timing Source"
         Me.lblTimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3358,9 +3480,9 @@ Partial Class OC12b
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
         Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
-        Me.TimingSource.Location = New System.Drawing.Point(160, 87)
+        Me.TimingSource.Location = New System.Drawing.Point(152, 82)
         Me.TimingSource.Name = "TimingSource"
-        Me.TimingSource.Size = New System.Drawing.Size(152, 21)
+        Me.TimingSource.Size = New System.Drawing.Size(145, 21)
         Me.TimingSource.TabIndex = 42
         Me.TimingSource.Text = "-"
         Me.TimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3376,9 +3498,9 @@ Partial Class OC12b
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
         Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
+        Me.PwmVoltage.Location = New System.Drawing.Point(225, 104)
         Me.PwmVoltage.Name = "PwmVoltage"
-        Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
+        Me.PwmVoltage.Size = New System.Drawing.Size(71, 21)
         Me.PwmVoltage.TabIndex = 46
         Me.PwmVoltage.Text = "-"
         Me.PwmVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3398,6 +3520,7 @@ Partial Class OC12b
         Me.lblPwmVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblPwmVoltage.valrevexDpName = "PwmVoltage"
         Me.lblPwmVoltage.valrevexGrpIndex = 1
+        Me.lblPwmVoltage.Visible = False
         '
         'PllVoltage
         '
@@ -3406,9 +3529,9 @@ Partial Class OC12b
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
         Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
+        Me.PllVoltage.Location = New System.Drawing.Point(152, 104)
         Me.PllVoltage.Name = "PllVoltage"
-        Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
+        Me.PllVoltage.Size = New System.Drawing.Size(71, 21)
         Me.PllVoltage.TabIndex = 45
         Me.PllVoltage.Text = "-"
         Me.PllVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3420,11 +3543,11 @@ Partial Class OC12b
         'lblPllVoltage
         '
         Me.lblPllVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPllVoltage.Location = New System.Drawing.Point(7, 110)
+        Me.lblPllVoltage.Location = New System.Drawing.Point(8, 104)
         Me.lblPllVoltage.Name = "lblPllVoltage"
-        Me.lblPllVoltage.Size = New System.Drawing.Size(73, 21)
+        Me.lblPllVoltage.Size = New System.Drawing.Size(144, 21)
         Me.lblPllVoltage.TabIndex = 43
-        Me.lblPllVoltage.Text = "Main PLL /"
+        Me.lblPllVoltage.Text = "Main PLL / PWM Voltage"
         Me.lblPllVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblPllVoltage.valrevexDpName = "PllVoltage"
         Me.lblPllVoltage.valrevexGrpIndex = 1
@@ -3436,9 +3559,9 @@ Partial Class OC12b
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
         Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
+        Me.Clk2kExtStatus.Location = New System.Drawing.Point(152, 148)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
-        Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kExtStatus.Size = New System.Drawing.Size(145, 21)
         Me.Clk2kExtStatus.TabIndex = 48
         Me.Clk2kExtStatus.Text = "-"
         Me.Clk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3450,9 +3573,9 @@ Partial Class OC12b
         'lblClk2kExtStatus
         '
         Me.lblClk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(7, 179)
+        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(8, 148)
         Me.lblClk2kExtStatus.Name = "lblClk2kExtStatus"
-        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(153, 21)
+        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblClk2kExtStatus.TabIndex = 47
         Me.lblClk2kExtStatus.Text = "External 2kHz"
         Me.lblClk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3468,9 +3591,9 @@ Partial Class OC12b
         Me.ByPassAlarm.ForeColor = System.Drawing.Color.Black
         Me.ByPassAlarm.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ByPassAlarm.ItemHeight = 13
-        Me.ByPassAlarm.Location = New System.Drawing.Point(136, 84)
+        Me.ByPassAlarm.Location = New System.Drawing.Point(152, 38)
         Me.ByPassAlarm.Name = "ByPassAlarm"
-        Me.ByPassAlarm.Size = New System.Drawing.Size(136, 21)
+        Me.ByPassAlarm.Size = New System.Drawing.Size(145, 21)
         Me.ByPassAlarm.TabIndex = 64
         Me.ByPassAlarm.valrevexDisableText = False
         Me.ByPassAlarm.valrevexDpAdditionalValue = Nothing
@@ -3482,9 +3605,9 @@ Partial Class OC12b
         'lblByPassAlarm
         '
         Me.lblByPassAlarm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblByPassAlarm.Location = New System.Drawing.Point(8, 84)
+        Me.lblByPassAlarm.Location = New System.Drawing.Point(8, 38)
         Me.lblByPassAlarm.Name = "lblByPassAlarm"
-        Me.lblByPassAlarm.Size = New System.Drawing.Size(136, 21)
+        Me.lblByPassAlarm.Size = New System.Drawing.Size(144, 21)
         Me.lblByPassAlarm.TabIndex = 63
         Me.lblByPassAlarm.Text = "Bypass Alarm Enable"
         Me.lblByPassAlarm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3500,9 +3623,9 @@ Partial Class OC12b
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
         Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
-        Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
+        Me.TraceFormat.Location = New System.Drawing.Point(152, 16)
         Me.TraceFormat.Name = "TraceFormat"
-        Me.TraceFormat.Size = New System.Drawing.Size(168, 21)
+        Me.TraceFormat.Size = New System.Drawing.Size(145, 21)
         Me.TraceFormat.TabIndex = 15
         Me.TraceFormat.valrevexDisableText = False
         Me.TraceFormat.valrevexDpAdditionalValue = Nothing
@@ -3514,9 +3637,9 @@ Partial Class OC12b
         'lblTraceFormat
         '
         Me.lblTraceFormat.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceFormat.Location = New System.Drawing.Point(7, 16)
+        Me.lblTraceFormat.Location = New System.Drawing.Point(8, 16)
         Me.lblTraceFormat.Name = "lblTraceFormat"
-        Me.lblTraceFormat.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceFormat.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceFormat.TabIndex = 14
         Me.lblTraceFormat.Text = "Format"
         Me.lblTraceFormat.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3526,27 +3649,29 @@ Partial Class OC12b
         'lblSsmMode
         '
         Me.lblSsmMode.Location = New System.Drawing.Point(8, 38)
-        Me.lblSsmMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblSsmMode.Text = "SsmMode"
+        Me.lblSsmMode.Size = New System.Drawing.Size(144, 21)
+        Me.lblSsmMode.Text = "SSM Mode"
         Me.lblSsmMode.Name = "lblSsmMode"
+        Me.lblSsmMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'SsmMode
         '
-        Me.SsmMode.Location = New System.Drawing.Point(8, 60)
-        Me.SsmMode.Size = New System.Drawing.Size(140, 20)
+        Me.SsmMode.Location = New System.Drawing.Point(152, 38)
+        Me.SsmMode.Size = New System.Drawing.Size(145, 21)
         Me.SsmMode.valrevexDpName = "SsmMode"
         Me.SsmMode.valrevexGrpIndex = 1
         Me.SsmMode.Name = "SsmMode"
+        Me.SsmMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'TraceWanted
         '
         Me.TraceWanted.BackColor = System.Drawing.SystemColors.Window
         Me.TraceWanted.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceWanted.ForeColor = System.Drawing.Color.Black
-        Me.TraceWanted.Location = New System.Drawing.Point(104, 62)
+        Me.TraceWanted.Location = New System.Drawing.Point(152, 60)
         Me.TraceWanted.MaxLength = 15
         Me.TraceWanted.Name = "TraceWanted"
-        Me.TraceWanted.Size = New System.Drawing.Size(168, 20)
+        Me.TraceWanted.Size = New System.Drawing.Size(145, 20)
         Me.TraceWanted.TabIndex = 19
         Me.TraceWanted.valrevexDisableText = False
         Me.TraceWanted.valrevexDpName = "TraceWanted"
@@ -3555,9 +3680,9 @@ Partial Class OC12b
         'lblTraceWanted
         '
         Me.lblTraceWanted.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceWanted.Location = New System.Drawing.Point(7, 60)
+        Me.lblTraceWanted.Location = New System.Drawing.Point(8, 60)
         Me.lblTraceWanted.Name = "lblTraceWanted"
-        Me.lblTraceWanted.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceWanted.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceWanted.TabIndex = 18
         Me.lblTraceWanted.Text = "Expected"
         Me.lblTraceWanted.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3567,18 +3692,32 @@ Partial Class OC12b
         'Label17
         '
         Me.Label17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.Location = New System.Drawing.Point(482, 15)
+        Me.Label17.Location = New System.Drawing.Point(384, 16)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(80, 14)
+        Me.Label17.Size = New System.Drawing.Size(134, 16)
         Me.Label17.TabIndex = 181
         Me.Label17.Text = "FAR END"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label25
         '
+        Me.Label25.Text = "STS-7"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label25.Location = New System.Drawing.Point(8, 227)
+        Me.Label25.Size = New System.Drawing.Size(64, 20)
+        Me.Label25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label25.BackColor = System.Drawing.SystemColors.Control
         '
         'Label22
         '
+        Me.Label22.Text = "STS-6"
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label22.Location = New System.Drawing.Point(8, 205)
+        Me.Label22.Size = New System.Drawing.Size(64, 20)
+        Me.Label22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label22.BackColor = System.Drawing.SystemColors.Control
         '
         'ValrevexCheckBox2
         '
@@ -3587,10 +3726,10 @@ Partial Class OC12b
         Me.ValrevexCheckBox2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ValrevexCheckBox2.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.ValrevexCheckBox2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexCheckBox2.Location = New System.Drawing.Point(338, 293)
+        Me.ValrevexCheckBox2.Location = New System.Drawing.Point(44, 281)
         Me.ValrevexCheckBox2.Name = "ValrevexCheckBox2"
         Me.ValrevexCheckBox2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ValrevexCheckBox2.Size = New System.Drawing.Size(82, 22)
+        Me.ValrevexCheckBox2.Size = New System.Drawing.Size(206, 21)
         Me.ValrevexCheckBox2.TabIndex = 325
         Me.ValrevexCheckBox2.Text = "Clear History"
         Me.ValrevexCheckBox2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3602,55 +3741,160 @@ Partial Class OC12b
         '
         'StsBypass
         '
+        Me.StsBypass.Location = New System.Drawing.Point(74, 359)
+        Me.StsBypass.Size = New System.Drawing.Size(64, 20)
+        Me.StsBypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsBypass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsBypass.Text = "-"
+        Me.StsBypass.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsBypass.ForeColor = System.Drawing.Color.Black
         '
         'Sts12
         '
+        Me.Sts12.Location = New System.Drawing.Point(74, 337)
+        Me.Sts12.Size = New System.Drawing.Size(64, 20)
+        Me.Sts12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts12.Text = "-"
+        Me.Sts12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts12.ForeColor = System.Drawing.Color.Black
         '
         'Sts11
         '
+        Me.Sts11.Location = New System.Drawing.Point(74, 315)
+        Me.Sts11.Size = New System.Drawing.Size(64, 20)
+        Me.Sts11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts11.Text = "-"
+        Me.Sts11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts11.ForeColor = System.Drawing.Color.Black
         '
         'Sts10
         '
+        Me.Sts10.Location = New System.Drawing.Point(74, 293)
+        Me.Sts10.Size = New System.Drawing.Size(64, 20)
+        Me.Sts10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts10.Text = "-"
+        Me.Sts10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts10.ForeColor = System.Drawing.Color.Black
         '
         'Sts9
         '
+        Me.Sts9.Location = New System.Drawing.Point(74, 271)
+        Me.Sts9.Size = New System.Drawing.Size(64, 20)
+        Me.Sts9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts9.Text = "-"
+        Me.Sts9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts9.ForeColor = System.Drawing.Color.Black
         '
         'Sts8
         '
+        Me.Sts8.Location = New System.Drawing.Point(74, 249)
+        Me.Sts8.Size = New System.Drawing.Size(64, 20)
+        Me.Sts8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts8.Text = "-"
+        Me.Sts8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts8.ForeColor = System.Drawing.Color.Black
         '
         'Sts7
         '
+        Me.Sts7.Location = New System.Drawing.Point(74, 227)
+        Me.Sts7.Size = New System.Drawing.Size(64, 20)
+        Me.Sts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts7.Text = "-"
+        Me.Sts7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts7.ForeColor = System.Drawing.Color.Black
         '
         'Sts6
         '
+        Me.Sts6.Location = New System.Drawing.Point(74, 205)
+        Me.Sts6.Size = New System.Drawing.Size(64, 20)
+        Me.Sts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts6.Text = "-"
+        Me.Sts6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts6.ForeColor = System.Drawing.Color.Black
         '
         'Sts5
         '
+        Me.Sts5.Location = New System.Drawing.Point(74, 183)
+        Me.Sts5.Size = New System.Drawing.Size(64, 20)
+        Me.Sts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts5.Text = "-"
+        Me.Sts5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts5.ForeColor = System.Drawing.Color.Black
         '
         'Sts4
         '
+        Me.Sts4.Location = New System.Drawing.Point(74, 161)
+        Me.Sts4.Size = New System.Drawing.Size(64, 20)
+        Me.Sts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts4.Text = "-"
+        Me.Sts4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts4.ForeColor = System.Drawing.Color.Black
         '
         'Sts3
         '
+        Me.Sts3.Location = New System.Drawing.Point(74, 139)
+        Me.Sts3.Size = New System.Drawing.Size(64, 20)
+        Me.Sts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts3.Text = "-"
+        Me.Sts3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts3.ForeColor = System.Drawing.Color.Black
         '
         'Sts2
         '
+        Me.Sts2.Location = New System.Drawing.Point(74, 117)
+        Me.Sts2.Size = New System.Drawing.Size(64, 20)
+        Me.Sts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts2.Text = "-"
+        Me.Sts2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts2.ForeColor = System.Drawing.Color.Black
         '
         'Sts1
         '
+        Me.Sts1.Location = New System.Drawing.Point(74, 95)
+        Me.Sts1.Size = New System.Drawing.Size(64, 20)
+        Me.Sts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts1.Text = "-"
+        Me.Sts1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts1.ForeColor = System.Drawing.Color.Black
         '
         'StsLine
         '
+        Me.StsLine.Location = New System.Drawing.Point(74, 73)
+        Me.StsLine.Size = New System.Drawing.Size(64, 20)
+        Me.StsLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsLine.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsLine.Text = "-"
+        Me.StsLine.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsLine.ForeColor = System.Drawing.Color.Black
         '
         'StsSection
         '
+        Me.StsSection.Location = New System.Drawing.Point(74, 51)
+        Me.StsSection.Size = New System.Drawing.Size(64, 20)
+        Me.StsSection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsSection.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsSection.Text = "-"
+        Me.StsSection.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsSection.ForeColor = System.Drawing.Color.Black
         '
         'OpticLevelFailAt
         '
         Me.OpticLevelFailAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelFailAt.Location = New System.Drawing.Point(140, 60)
+        Me.OpticLevelFailAt.Location = New System.Drawing.Point(152, 82)
         Me.OpticLevelFailAt.Name = "OpticLevelFailAt"
-        Me.OpticLevelFailAt.Size = New System.Drawing.Size(132, 21)
+        Me.OpticLevelFailAt.Size = New System.Drawing.Size(145, 21)
         Me.OpticLevelFailAt.TabIndex = 8
         Me.OpticLevelFailAt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.OpticLevelFailAt.valrevexDpName = "OpticLevelFailAt"
@@ -3659,9 +3903,9 @@ Partial Class OC12b
         'OpticLevelAlarmAt
         '
         Me.OpticLevelAlarmAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(140, 38)
+        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(152, 38)
         Me.OpticLevelAlarmAt.Name = "OpticLevelAlarmAt"
-        Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(132, 21)
+        Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(145, 21)
         Me.OpticLevelAlarmAt.TabIndex = 6
         Me.OpticLevelAlarmAt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.OpticLevelAlarmAt.valrevexDpName = "OpticLevelAlarmAt"
@@ -3669,45 +3913,122 @@ Partial Class OC12b
         '
         'CvPfe12
         '
+        Me.CvPfe12.Location = New System.Drawing.Point(452, 337)
+        Me.CvPfe12.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe12.Text = "-"
+        Me.CvPfe12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe12.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe12
         '
+        Me.BerPfe12.Location = New System.Drawing.Point(384, 337)
+        Me.BerPfe12.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe12.Text = "-"
+        Me.BerPfe12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe12.ForeColor = System.Drawing.Color.Black
         '
         'CvP12
         '
+        Me.CvP12.Location = New System.Drawing.Point(208, 337)
+        Me.CvP12.Size = New System.Drawing.Size(66, 20)
+        Me.CvP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP12.Text = "-"
+        Me.CvP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP12.ForeColor = System.Drawing.Color.Black
         '
         'BerP12
         '
+        Me.BerP12.Location = New System.Drawing.Point(140, 337)
+        Me.BerP12.Size = New System.Drawing.Size(66, 20)
+        Me.BerP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerP12.Text = "-"
+        Me.BerP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerP12.ForeColor = System.Drawing.Color.Black
         '
         'CvPfe11
         '
+        Me.CvPfe11.Location = New System.Drawing.Point(452, 315)
+        Me.CvPfe11.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe11.Text = "-"
+        Me.CvPfe11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe11.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe11
         '
+        Me.BerPfe11.Location = New System.Drawing.Point(384, 315)
+        Me.BerPfe11.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe11.Text = "-"
+        Me.BerPfe11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe11.ForeColor = System.Drawing.Color.Black
         '
         'CvP11
         '
+        Me.CvP11.Location = New System.Drawing.Point(208, 315)
+        Me.CvP11.Size = New System.Drawing.Size(66, 20)
+        Me.CvP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP11.Text = "-"
+        Me.CvP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP11.ForeColor = System.Drawing.Color.Black
         '
         'BerP11
         '
+        Me.BerP11.Location = New System.Drawing.Point(140, 315)
+        Me.BerP11.Size = New System.Drawing.Size(66, 20)
+        Me.BerP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerP11.Text = "-"
+        Me.BerP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerP11.ForeColor = System.Drawing.Color.Black
         '
         'CvPfe10
         '
+        Me.CvPfe10.Location = New System.Drawing.Point(452, 293)
+        Me.CvPfe10.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe10.Text = "-"
+        Me.CvPfe10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe10.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe10
         '
+        Me.BerPfe10.Location = New System.Drawing.Point(384, 293)
+        Me.BerPfe10.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe10.Text = "-"
+        Me.BerPfe10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe10.ForeColor = System.Drawing.Color.Black
         '
         'CvP10
         '
+        Me.CvP10.Location = New System.Drawing.Point(208, 293)
+        Me.CvP10.Size = New System.Drawing.Size(66, 20)
+        Me.CvP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP10.Text = "-"
+        Me.CvP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP10.ForeColor = System.Drawing.Color.Black
         '
         'BerP10
         '
         Me.BerP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP10.ForeColor = System.Drawing.Color.Black
         Me.BerP10.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP10.Location = New System.Drawing.Point(177, 272)
+        Me.BerP10.Location = New System.Drawing.Point(140, 293)
         Me.BerP10.Name = "BerP10"
-        Me.BerP10.Size = New System.Drawing.Size(70, 20)
+        Me.BerP10.Size = New System.Drawing.Size(66, 20)
         Me.BerP10.TabIndex = 279
         Me.BerP10.Text = "-"
         Me.BerP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3724,9 +4045,9 @@ Partial Class OC12b
         Me.CvPfe9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe9.ForeColor = System.Drawing.Color.Black
         Me.CvPfe9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe9.Location = New System.Drawing.Point(521, 253)
+        Me.CvPfe9.Location = New System.Drawing.Point(452, 271)
         Me.CvPfe9.Name = "CvPfe9"
-        Me.CvPfe9.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe9.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe9.TabIndex = 276
         Me.CvPfe9.Text = "-"
         Me.CvPfe9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3743,9 +4064,9 @@ Partial Class OC12b
         Me.BerPfe9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe9.ForeColor = System.Drawing.Color.Black
         Me.BerPfe9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe9.Location = New System.Drawing.Point(452, 253)
+        Me.BerPfe9.Location = New System.Drawing.Point(384, 271)
         Me.BerPfe9.Name = "BerPfe9"
-        Me.BerPfe9.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe9.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe9.TabIndex = 275
         Me.BerPfe9.Text = "-"
         Me.BerPfe9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3762,9 +4083,9 @@ Partial Class OC12b
         Me.CvP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP9.ForeColor = System.Drawing.Color.Black
         Me.CvP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP9.Location = New System.Drawing.Point(246, 253)
+        Me.CvP9.Location = New System.Drawing.Point(208, 271)
         Me.CvP9.Name = "CvP9"
-        Me.CvP9.Size = New System.Drawing.Size(76, 20)
+        Me.CvP9.Size = New System.Drawing.Size(66, 20)
         Me.CvP9.TabIndex = 272
         Me.CvP9.Text = "-"
         Me.CvP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3781,9 +4102,9 @@ Partial Class OC12b
         Me.BerP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP9.ForeColor = System.Drawing.Color.Black
         Me.BerP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP9.Location = New System.Drawing.Point(177, 253)
+        Me.BerP9.Location = New System.Drawing.Point(140, 271)
         Me.BerP9.Name = "BerP9"
-        Me.BerP9.Size = New System.Drawing.Size(70, 20)
+        Me.BerP9.Size = New System.Drawing.Size(66, 20)
         Me.BerP9.TabIndex = 271
         Me.BerP9.Text = "-"
         Me.BerP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3800,9 +4121,9 @@ Partial Class OC12b
         Me.CvPfe8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe8.ForeColor = System.Drawing.Color.Black
         Me.CvPfe8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe8.Location = New System.Drawing.Point(521, 234)
+        Me.CvPfe8.Location = New System.Drawing.Point(452, 249)
         Me.CvPfe8.Name = "CvPfe8"
-        Me.CvPfe8.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe8.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe8.TabIndex = 268
         Me.CvPfe8.Text = "-"
         Me.CvPfe8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3819,9 +4140,9 @@ Partial Class OC12b
         Me.BerPfe8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe8.ForeColor = System.Drawing.Color.Black
         Me.BerPfe8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe8.Location = New System.Drawing.Point(452, 234)
+        Me.BerPfe8.Location = New System.Drawing.Point(384, 249)
         Me.BerPfe8.Name = "BerPfe8"
-        Me.BerPfe8.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe8.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe8.TabIndex = 267
         Me.BerPfe8.Text = "-"
         Me.BerPfe8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3838,9 +4159,9 @@ Partial Class OC12b
         Me.CvP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP8.ForeColor = System.Drawing.Color.Black
         Me.CvP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP8.Location = New System.Drawing.Point(246, 234)
+        Me.CvP8.Location = New System.Drawing.Point(208, 249)
         Me.CvP8.Name = "CvP8"
-        Me.CvP8.Size = New System.Drawing.Size(76, 20)
+        Me.CvP8.Size = New System.Drawing.Size(66, 20)
         Me.CvP8.TabIndex = 264
         Me.CvP8.Text = "-"
         Me.CvP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3857,9 +4178,9 @@ Partial Class OC12b
         Me.BerP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP8.ForeColor = System.Drawing.Color.Black
         Me.BerP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP8.Location = New System.Drawing.Point(177, 234)
+        Me.BerP8.Location = New System.Drawing.Point(140, 249)
         Me.BerP8.Name = "BerP8"
-        Me.BerP8.Size = New System.Drawing.Size(70, 20)
+        Me.BerP8.Size = New System.Drawing.Size(66, 20)
         Me.BerP8.TabIndex = 263
         Me.BerP8.Text = "-"
         Me.BerP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3876,9 +4197,9 @@ Partial Class OC12b
         Me.CvPfe7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe7.ForeColor = System.Drawing.Color.Black
         Me.CvPfe7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe7.Location = New System.Drawing.Point(521, 215)
+        Me.CvPfe7.Location = New System.Drawing.Point(452, 227)
         Me.CvPfe7.Name = "CvPfe7"
-        Me.CvPfe7.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe7.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe7.TabIndex = 260
         Me.CvPfe7.Text = "-"
         Me.CvPfe7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3895,9 +4216,9 @@ Partial Class OC12b
         Me.BerPfe7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe7.ForeColor = System.Drawing.Color.Black
         Me.BerPfe7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe7.Location = New System.Drawing.Point(452, 215)
+        Me.BerPfe7.Location = New System.Drawing.Point(384, 227)
         Me.BerPfe7.Name = "BerPfe7"
-        Me.BerPfe7.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe7.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe7.TabIndex = 259
         Me.BerPfe7.Text = "-"
         Me.BerPfe7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3914,9 +4235,9 @@ Partial Class OC12b
         Me.CvP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP7.ForeColor = System.Drawing.Color.Black
         Me.CvP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP7.Location = New System.Drawing.Point(246, 215)
+        Me.CvP7.Location = New System.Drawing.Point(208, 227)
         Me.CvP7.Name = "CvP7"
-        Me.CvP7.Size = New System.Drawing.Size(76, 20)
+        Me.CvP7.Size = New System.Drawing.Size(66, 20)
         Me.CvP7.TabIndex = 256
         Me.CvP7.Text = "-"
         Me.CvP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3933,9 +4254,9 @@ Partial Class OC12b
         Me.BerP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP7.ForeColor = System.Drawing.Color.Black
         Me.BerP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP7.Location = New System.Drawing.Point(177, 215)
+        Me.BerP7.Location = New System.Drawing.Point(140, 227)
         Me.BerP7.Name = "BerP7"
-        Me.BerP7.Size = New System.Drawing.Size(70, 20)
+        Me.BerP7.Size = New System.Drawing.Size(66, 20)
         Me.BerP7.TabIndex = 255
         Me.BerP7.Text = "-"
         Me.BerP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3952,9 +4273,9 @@ Partial Class OC12b
         Me.CvPfe6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe6.ForeColor = System.Drawing.Color.Black
         Me.CvPfe6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe6.Location = New System.Drawing.Point(521, 196)
+        Me.CvPfe6.Location = New System.Drawing.Point(452, 205)
         Me.CvPfe6.Name = "CvPfe6"
-        Me.CvPfe6.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe6.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe6.TabIndex = 252
         Me.CvPfe6.Text = "-"
         Me.CvPfe6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3971,9 +4292,9 @@ Partial Class OC12b
         Me.BerPfe6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe6.ForeColor = System.Drawing.Color.Black
         Me.BerPfe6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe6.Location = New System.Drawing.Point(452, 196)
+        Me.BerPfe6.Location = New System.Drawing.Point(384, 205)
         Me.BerPfe6.Name = "BerPfe6"
-        Me.BerPfe6.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe6.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe6.TabIndex = 251
         Me.BerPfe6.Text = "-"
         Me.BerPfe6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3990,9 +4311,9 @@ Partial Class OC12b
         Me.CvP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP6.ForeColor = System.Drawing.Color.Black
         Me.CvP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP6.Location = New System.Drawing.Point(246, 196)
+        Me.CvP6.Location = New System.Drawing.Point(208, 205)
         Me.CvP6.Name = "CvP6"
-        Me.CvP6.Size = New System.Drawing.Size(76, 20)
+        Me.CvP6.Size = New System.Drawing.Size(66, 20)
         Me.CvP6.TabIndex = 248
         Me.CvP6.Text = "-"
         Me.CvP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4009,9 +4330,9 @@ Partial Class OC12b
         Me.BerP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP6.ForeColor = System.Drawing.Color.Black
         Me.BerP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP6.Location = New System.Drawing.Point(177, 196)
+        Me.BerP6.Location = New System.Drawing.Point(140, 205)
         Me.BerP6.Name = "BerP6"
-        Me.BerP6.Size = New System.Drawing.Size(70, 20)
+        Me.BerP6.Size = New System.Drawing.Size(66, 20)
         Me.BerP6.TabIndex = 247
         Me.BerP6.Text = "-"
         Me.BerP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4028,9 +4349,9 @@ Partial Class OC12b
         Me.CvPfe5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe5.ForeColor = System.Drawing.Color.Black
         Me.CvPfe5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe5.Location = New System.Drawing.Point(521, 177)
+        Me.CvPfe5.Location = New System.Drawing.Point(452, 183)
         Me.CvPfe5.Name = "CvPfe5"
-        Me.CvPfe5.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe5.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe5.TabIndex = 244
         Me.CvPfe5.Text = "-"
         Me.CvPfe5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4047,9 +4368,9 @@ Partial Class OC12b
         Me.BerPfe5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe5.ForeColor = System.Drawing.Color.Black
         Me.BerPfe5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe5.Location = New System.Drawing.Point(452, 177)
+        Me.BerPfe5.Location = New System.Drawing.Point(384, 183)
         Me.BerPfe5.Name = "BerPfe5"
-        Me.BerPfe5.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe5.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe5.TabIndex = 243
         Me.BerPfe5.Text = "-"
         Me.BerPfe5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4066,9 +4387,9 @@ Partial Class OC12b
         Me.CvP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP5.ForeColor = System.Drawing.Color.Black
         Me.CvP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP5.Location = New System.Drawing.Point(246, 177)
+        Me.CvP5.Location = New System.Drawing.Point(208, 183)
         Me.CvP5.Name = "CvP5"
-        Me.CvP5.Size = New System.Drawing.Size(76, 20)
+        Me.CvP5.Size = New System.Drawing.Size(66, 20)
         Me.CvP5.TabIndex = 240
         Me.CvP5.Text = "-"
         Me.CvP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4085,9 +4406,9 @@ Partial Class OC12b
         Me.BerP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP5.ForeColor = System.Drawing.Color.Black
         Me.BerP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP5.Location = New System.Drawing.Point(177, 177)
+        Me.BerP5.Location = New System.Drawing.Point(140, 183)
         Me.BerP5.Name = "BerP5"
-        Me.BerP5.Size = New System.Drawing.Size(70, 20)
+        Me.BerP5.Size = New System.Drawing.Size(66, 20)
         Me.BerP5.TabIndex = 239
         Me.BerP5.Text = "-"
         Me.BerP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4104,9 +4425,9 @@ Partial Class OC12b
         Me.CvPfe4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe4.ForeColor = System.Drawing.Color.Black
         Me.CvPfe4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe4.Location = New System.Drawing.Point(521, 158)
+        Me.CvPfe4.Location = New System.Drawing.Point(452, 161)
         Me.CvPfe4.Name = "CvPfe4"
-        Me.CvPfe4.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe4.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe4.TabIndex = 236
         Me.CvPfe4.Text = "-"
         Me.CvPfe4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4123,9 +4444,9 @@ Partial Class OC12b
         Me.BerPfe4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe4.ForeColor = System.Drawing.Color.Black
         Me.BerPfe4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe4.Location = New System.Drawing.Point(452, 158)
+        Me.BerPfe4.Location = New System.Drawing.Point(384, 161)
         Me.BerPfe4.Name = "BerPfe4"
-        Me.BerPfe4.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe4.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe4.TabIndex = 235
         Me.BerPfe4.Text = "-"
         Me.BerPfe4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4142,9 +4463,9 @@ Partial Class OC12b
         Me.CvP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP4.ForeColor = System.Drawing.Color.Black
         Me.CvP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP4.Location = New System.Drawing.Point(246, 158)
+        Me.CvP4.Location = New System.Drawing.Point(208, 161)
         Me.CvP4.Name = "CvP4"
-        Me.CvP4.Size = New System.Drawing.Size(76, 20)
+        Me.CvP4.Size = New System.Drawing.Size(66, 20)
         Me.CvP4.TabIndex = 232
         Me.CvP4.Text = "-"
         Me.CvP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4161,9 +4482,9 @@ Partial Class OC12b
         Me.BerP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP4.ForeColor = System.Drawing.Color.Black
         Me.BerP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP4.Location = New System.Drawing.Point(177, 158)
+        Me.BerP4.Location = New System.Drawing.Point(140, 161)
         Me.BerP4.Name = "BerP4"
-        Me.BerP4.Size = New System.Drawing.Size(70, 20)
+        Me.BerP4.Size = New System.Drawing.Size(66, 20)
         Me.BerP4.TabIndex = 231
         Me.BerP4.Text = "-"
         Me.BerP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4180,9 +4501,9 @@ Partial Class OC12b
         Me.CvPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe3.ForeColor = System.Drawing.Color.Black
         Me.CvPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe3.Location = New System.Drawing.Point(521, 139)
+        Me.CvPfe3.Location = New System.Drawing.Point(452, 139)
         Me.CvPfe3.Name = "CvPfe3"
-        Me.CvPfe3.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe3.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe3.TabIndex = 228
         Me.CvPfe3.Text = "-"
         Me.CvPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4199,9 +4520,9 @@ Partial Class OC12b
         Me.BerPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe3.ForeColor = System.Drawing.Color.Black
         Me.BerPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe3.Location = New System.Drawing.Point(452, 139)
+        Me.BerPfe3.Location = New System.Drawing.Point(384, 139)
         Me.BerPfe3.Name = "BerPfe3"
-        Me.BerPfe3.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe3.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe3.TabIndex = 227
         Me.BerPfe3.Text = "-"
         Me.BerPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4218,9 +4539,9 @@ Partial Class OC12b
         Me.CvP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP3.ForeColor = System.Drawing.Color.Black
         Me.CvP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP3.Location = New System.Drawing.Point(246, 139)
+        Me.CvP3.Location = New System.Drawing.Point(208, 139)
         Me.CvP3.Name = "CvP3"
-        Me.CvP3.Size = New System.Drawing.Size(76, 20)
+        Me.CvP3.Size = New System.Drawing.Size(66, 20)
         Me.CvP3.TabIndex = 224
         Me.CvP3.Text = "-"
         Me.CvP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4237,9 +4558,9 @@ Partial Class OC12b
         Me.BerP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP3.ForeColor = System.Drawing.Color.Black
         Me.BerP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP3.Location = New System.Drawing.Point(177, 139)
+        Me.BerP3.Location = New System.Drawing.Point(140, 139)
         Me.BerP3.Name = "BerP3"
-        Me.BerP3.Size = New System.Drawing.Size(70, 20)
+        Me.BerP3.Size = New System.Drawing.Size(66, 20)
         Me.BerP3.TabIndex = 223
         Me.BerP3.Text = "-"
         Me.BerP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4256,9 +4577,9 @@ Partial Class OC12b
         Me.CvPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe2.ForeColor = System.Drawing.Color.Black
         Me.CvPfe2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe2.Location = New System.Drawing.Point(521, 120)
+        Me.CvPfe2.Location = New System.Drawing.Point(452, 117)
         Me.CvPfe2.Name = "CvPfe2"
-        Me.CvPfe2.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe2.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe2.TabIndex = 220
         Me.CvPfe2.Text = "-"
         Me.CvPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4275,9 +4596,9 @@ Partial Class OC12b
         Me.BerPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe2.ForeColor = System.Drawing.Color.Black
         Me.BerPfe2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe2.Location = New System.Drawing.Point(452, 120)
+        Me.BerPfe2.Location = New System.Drawing.Point(384, 117)
         Me.BerPfe2.Name = "BerPfe2"
-        Me.BerPfe2.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe2.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe2.TabIndex = 219
         Me.BerPfe2.Text = "-"
         Me.BerPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4294,9 +4615,9 @@ Partial Class OC12b
         Me.CvP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP2.ForeColor = System.Drawing.Color.Black
         Me.CvP2.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP2.Location = New System.Drawing.Point(246, 120)
+        Me.CvP2.Location = New System.Drawing.Point(208, 117)
         Me.CvP2.Name = "CvP2"
-        Me.CvP2.Size = New System.Drawing.Size(76, 20)
+        Me.CvP2.Size = New System.Drawing.Size(66, 20)
         Me.CvP2.TabIndex = 216
         Me.CvP2.Text = "-"
         Me.CvP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4313,9 +4634,9 @@ Partial Class OC12b
         Me.BerP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP2.ForeColor = System.Drawing.Color.Black
         Me.BerP2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP2.Location = New System.Drawing.Point(177, 120)
+        Me.BerP2.Location = New System.Drawing.Point(140, 117)
         Me.BerP2.Name = "BerP2"
-        Me.BerP2.Size = New System.Drawing.Size(70, 20)
+        Me.BerP2.Size = New System.Drawing.Size(66, 20)
         Me.BerP2.TabIndex = 215
         Me.BerP2.Text = "-"
         Me.BerP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4332,9 +4653,9 @@ Partial Class OC12b
         Me.CvPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe1.ForeColor = System.Drawing.Color.Black
         Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
+        Me.CvPfe1.Location = New System.Drawing.Point(452, 95)
         Me.CvPfe1.Name = "CvPfe1"
-        Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe1.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe1.TabIndex = 212
         Me.CvPfe1.Text = "-"
         Me.CvPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4351,9 +4672,9 @@ Partial Class OC12b
         Me.BerPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe1.ForeColor = System.Drawing.Color.Black
         Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
+        Me.BerPfe1.Location = New System.Drawing.Point(384, 95)
         Me.BerPfe1.Name = "BerPfe1"
-        Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe1.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe1.TabIndex = 211
         Me.BerPfe1.Text = "-"
         Me.BerPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4370,9 +4691,9 @@ Partial Class OC12b
         Me.CvP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP1.ForeColor = System.Drawing.Color.Black
         Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP1.Location = New System.Drawing.Point(246, 101)
+        Me.CvP1.Location = New System.Drawing.Point(208, 95)
         Me.CvP1.Name = "CvP1"
-        Me.CvP1.Size = New System.Drawing.Size(76, 20)
+        Me.CvP1.Size = New System.Drawing.Size(66, 20)
         Me.CvP1.TabIndex = 208
         Me.CvP1.Text = "-"
         Me.CvP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4389,9 +4710,9 @@ Partial Class OC12b
         Me.BerP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP1.ForeColor = System.Drawing.Color.Black
         Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP1.Location = New System.Drawing.Point(177, 101)
+        Me.BerP1.Location = New System.Drawing.Point(140, 95)
         Me.BerP1.Name = "BerP1"
-        Me.BerP1.Size = New System.Drawing.Size(70, 20)
+        Me.BerP1.Size = New System.Drawing.Size(66, 20)
         Me.BerP1.TabIndex = 207
         Me.BerP1.Text = "-"
         Me.BerP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4407,564 +4728,755 @@ Partial Class OC12b
         Me.lblSTS12.Size = New System.Drawing.Size(140, 20)
         Me.lblSTS12.Text = "STS12"
         Me.lblSTS12.Name = "lblSTS12"
+        Me.lblSTS12.Visible = False
         '
         'lblSTS1
         '
-        Me.lblSTS1.Location = New System.Drawing.Point(8, 60)
-        Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
-        Me.lblSTS1.Text = "STS1"
+        Me.lblSTS1.Location = New System.Drawing.Point(8, 20)
+        Me.lblSTS1.Size = New System.Drawing.Size(40, 16)
+        Me.lblSTS1.Text = "STS"
         Me.lblSTS1.Name = "lblSTS1"
+        Me.lblSTS1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblStsNum12
         '
-        Me.lblStsNum12.Location = New System.Drawing.Point(8, 82)
-        Me.lblStsNum12.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum12.Text = "StsNum12"
+        Me.lblStsNum12.Location = New System.Drawing.Point(8, 291)
+        Me.lblStsNum12.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum12.Text = "12"
         Me.lblStsNum12.Name = "lblStsNum12"
+        Me.lblStsNum12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum12.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum12.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum11
         '
-        Me.lblStsNum11.Location = New System.Drawing.Point(8, 104)
-        Me.lblStsNum11.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum11.Text = "StsNum11"
+        Me.lblStsNum11.Location = New System.Drawing.Point(8, 268)
+        Me.lblStsNum11.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum11.Text = "11"
         Me.lblStsNum11.Name = "lblStsNum11"
+        Me.lblStsNum11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum11.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum11.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum10
         '
-        Me.lblStsNum10.Location = New System.Drawing.Point(8, 126)
-        Me.lblStsNum10.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum10.Text = "StsNum10"
+        Me.lblStsNum10.Location = New System.Drawing.Point(8, 245)
+        Me.lblStsNum10.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum10.Text = "10"
         Me.lblStsNum10.Name = "lblStsNum10"
+        Me.lblStsNum10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum10.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum10.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum9
         '
-        Me.lblStsNum9.Location = New System.Drawing.Point(8, 148)
-        Me.lblStsNum9.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum9.Text = "StsNum9"
+        Me.lblStsNum9.Location = New System.Drawing.Point(8, 222)
+        Me.lblStsNum9.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum9.Text = "9"
         Me.lblStsNum9.Name = "lblStsNum9"
+        Me.lblStsNum9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum9.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum9.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum8
         '
-        Me.lblStsNum8.Location = New System.Drawing.Point(8, 170)
-        Me.lblStsNum8.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum8.Text = "StsNum8"
+        Me.lblStsNum8.Location = New System.Drawing.Point(8, 199)
+        Me.lblStsNum8.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum8.Text = "8"
         Me.lblStsNum8.Name = "lblStsNum8"
+        Me.lblStsNum8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum8.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum8.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum7
         '
-        Me.lblStsNum7.Location = New System.Drawing.Point(8, 192)
-        Me.lblStsNum7.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum7.Text = "StsNum7"
+        Me.lblStsNum7.Location = New System.Drawing.Point(8, 176)
+        Me.lblStsNum7.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum7.Text = "7"
         Me.lblStsNum7.Name = "lblStsNum7"
+        Me.lblStsNum7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum7.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum7.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum6
         '
-        Me.lblStsNum6.Location = New System.Drawing.Point(8, 214)
-        Me.lblStsNum6.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum6.Text = "StsNum6"
+        Me.lblStsNum6.Location = New System.Drawing.Point(8, 153)
+        Me.lblStsNum6.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum6.Text = "6"
         Me.lblStsNum6.Name = "lblStsNum6"
+        Me.lblStsNum6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum6.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum6.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum5
         '
-        Me.lblStsNum5.Location = New System.Drawing.Point(8, 236)
-        Me.lblStsNum5.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum5.Text = "StsNum5"
+        Me.lblStsNum5.Location = New System.Drawing.Point(8, 130)
+        Me.lblStsNum5.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum5.Text = "5"
         Me.lblStsNum5.Name = "lblStsNum5"
+        Me.lblStsNum5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum5.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum5.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum4
         '
-        Me.lblStsNum4.Location = New System.Drawing.Point(8, 258)
-        Me.lblStsNum4.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum4.Text = "StsNum4"
+        Me.lblStsNum4.Location = New System.Drawing.Point(8, 107)
+        Me.lblStsNum4.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum4.Text = "4"
         Me.lblStsNum4.Name = "lblStsNum4"
+        Me.lblStsNum4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum4.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum4.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum3
         '
-        Me.lblStsNum3.Location = New System.Drawing.Point(158, 16)
-        Me.lblStsNum3.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum3.Text = "StsNum3"
+        Me.lblStsNum3.Location = New System.Drawing.Point(8, 84)
+        Me.lblStsNum3.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum3.Text = "3"
         Me.lblStsNum3.Name = "lblStsNum3"
+        Me.lblStsNum3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum3.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum3.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum2
         '
-        Me.lblStsNum2.Location = New System.Drawing.Point(158, 38)
-        Me.lblStsNum2.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum2.Text = "StsNum2"
+        Me.lblStsNum2.Location = New System.Drawing.Point(8, 61)
+        Me.lblStsNum2.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum2.Text = "2"
         Me.lblStsNum2.Name = "lblStsNum2"
+        Me.lblStsNum2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum2.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum1
         '
-        Me.lblStsNum1.Location = New System.Drawing.Point(158, 60)
-        Me.lblStsNum1.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsNum1.Text = "StsNum1"
+        Me.lblStsNum1.Location = New System.Drawing.Point(8, 38)
+        Me.lblStsNum1.Size = New System.Drawing.Size(40, 20)
+        Me.lblStsNum1.Text = "1"
         Me.lblStsNum1.Name = "lblStsNum1"
+        Me.lblStsNum1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblStsNum1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStsNum1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblStsNum1.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsType
         '
-        Me.lblStsType.Location = New System.Drawing.Point(158, 82)
-        Me.lblStsType.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsType.Text = "StsType"
+        Me.lblStsType.Location = New System.Drawing.Point(50, 20)
+        Me.lblStsType.Size = New System.Drawing.Size(110, 16)
+        Me.lblStsType.Text = "Type"
         Me.lblStsType.Name = "lblStsType"
+        Me.lblStsType.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblStsStatus
         '
-        Me.lblStsStatus.Location = New System.Drawing.Point(158, 104)
-        Me.lblStsStatus.Size = New System.Drawing.Size(140, 20)
-        Me.lblStsStatus.Text = "StsStatus"
+        Me.lblStsStatus.Location = New System.Drawing.Point(162, 20)
+        Me.lblStsStatus.Size = New System.Drawing.Size(84, 16)
+        Me.lblStsStatus.Text = "Status"
         Me.lblStsStatus.Name = "lblStsStatus"
+        Me.lblStsStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'StsType12
         '
-        Me.StsType12.Location = New System.Drawing.Point(158, 126)
-        Me.StsType12.Size = New System.Drawing.Size(140, 20)
+        Me.StsType12.Location = New System.Drawing.Point(50, 291)
+        Me.StsType12.Size = New System.Drawing.Size(110, 20)
         Me.StsType12.valrevexDpName = "StsType"
         Me.StsType12.valrevexDpArrayIndex = 11
         Me.StsType12.valrevexGrpIndex = 2
         Me.StsType12.Name = "StsType12"
+        Me.StsType12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType11
         '
-        Me.StsType11.Location = New System.Drawing.Point(158, 148)
-        Me.StsType11.Size = New System.Drawing.Size(140, 20)
+        Me.StsType11.Location = New System.Drawing.Point(50, 268)
+        Me.StsType11.Size = New System.Drawing.Size(110, 20)
         Me.StsType11.valrevexDpName = "StsType"
         Me.StsType11.valrevexDpArrayIndex = 10
         Me.StsType11.valrevexGrpIndex = 2
         Me.StsType11.Name = "StsType11"
+        Me.StsType11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType10
         '
-        Me.StsType10.Location = New System.Drawing.Point(158, 170)
-        Me.StsType10.Size = New System.Drawing.Size(140, 20)
+        Me.StsType10.Location = New System.Drawing.Point(50, 245)
+        Me.StsType10.Size = New System.Drawing.Size(110, 20)
         Me.StsType10.valrevexDpName = "StsType"
         Me.StsType10.valrevexDpArrayIndex = 9
         Me.StsType10.valrevexGrpIndex = 2
         Me.StsType10.Name = "StsType10"
+        Me.StsType10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType9
         '
-        Me.StsType9.Location = New System.Drawing.Point(158, 192)
-        Me.StsType9.Size = New System.Drawing.Size(140, 20)
+        Me.StsType9.Location = New System.Drawing.Point(50, 222)
+        Me.StsType9.Size = New System.Drawing.Size(110, 20)
         Me.StsType9.valrevexDpName = "StsType"
         Me.StsType9.valrevexDpArrayIndex = 8
         Me.StsType9.valrevexGrpIndex = 2
         Me.StsType9.Name = "StsType9"
+        Me.StsType9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType8
         '
-        Me.StsType8.Location = New System.Drawing.Point(158, 214)
-        Me.StsType8.Size = New System.Drawing.Size(140, 20)
+        Me.StsType8.Location = New System.Drawing.Point(50, 199)
+        Me.StsType8.Size = New System.Drawing.Size(110, 20)
         Me.StsType8.valrevexDpName = "StsType"
         Me.StsType8.valrevexDpArrayIndex = 7
         Me.StsType8.valrevexGrpIndex = 2
         Me.StsType8.Name = "StsType8"
+        Me.StsType8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType7
         '
-        Me.StsType7.Location = New System.Drawing.Point(158, 236)
-        Me.StsType7.Size = New System.Drawing.Size(140, 20)
+        Me.StsType7.Location = New System.Drawing.Point(50, 176)
+        Me.StsType7.Size = New System.Drawing.Size(110, 20)
         Me.StsType7.valrevexDpName = "StsType"
         Me.StsType7.valrevexDpArrayIndex = 6
         Me.StsType7.valrevexGrpIndex = 2
         Me.StsType7.Name = "StsType7"
+        Me.StsType7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType6
         '
-        Me.StsType6.Location = New System.Drawing.Point(158, 258)
-        Me.StsType6.Size = New System.Drawing.Size(140, 20)
+        Me.StsType6.Location = New System.Drawing.Point(50, 153)
+        Me.StsType6.Size = New System.Drawing.Size(110, 20)
         Me.StsType6.valrevexDpName = "StsType"
         Me.StsType6.valrevexDpArrayIndex = 5
         Me.StsType6.valrevexGrpIndex = 2
         Me.StsType6.Name = "StsType6"
+        Me.StsType6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType5
         '
-        Me.StsType5.Location = New System.Drawing.Point(308, 16)
-        Me.StsType5.Size = New System.Drawing.Size(140, 20)
+        Me.StsType5.Location = New System.Drawing.Point(50, 130)
+        Me.StsType5.Size = New System.Drawing.Size(110, 20)
         Me.StsType5.valrevexDpName = "StsType"
         Me.StsType5.valrevexDpArrayIndex = 4
         Me.StsType5.valrevexGrpIndex = 2
         Me.StsType5.Name = "StsType5"
+        Me.StsType5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType4
         '
-        Me.StsType4.Location = New System.Drawing.Point(308, 38)
-        Me.StsType4.Size = New System.Drawing.Size(140, 20)
+        Me.StsType4.Location = New System.Drawing.Point(50, 107)
+        Me.StsType4.Size = New System.Drawing.Size(110, 20)
         Me.StsType4.valrevexDpName = "StsType"
         Me.StsType4.valrevexDpArrayIndex = 3
         Me.StsType4.valrevexGrpIndex = 2
         Me.StsType4.Name = "StsType4"
+        Me.StsType4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType3
         '
-        Me.StsType3.Location = New System.Drawing.Point(308, 60)
-        Me.StsType3.Size = New System.Drawing.Size(140, 20)
+        Me.StsType3.Location = New System.Drawing.Point(50, 84)
+        Me.StsType3.Size = New System.Drawing.Size(110, 20)
         Me.StsType3.valrevexDpName = "StsType"
         Me.StsType3.valrevexDpArrayIndex = 2
         Me.StsType3.valrevexGrpIndex = 2
         Me.StsType3.Name = "StsType3"
+        Me.StsType3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType2
         '
-        Me.StsType2.Location = New System.Drawing.Point(308, 82)
-        Me.StsType2.Size = New System.Drawing.Size(140, 20)
+        Me.StsType2.Location = New System.Drawing.Point(50, 61)
+        Me.StsType2.Size = New System.Drawing.Size(110, 20)
         Me.StsType2.valrevexDpName = "StsType"
         Me.StsType2.valrevexDpArrayIndex = 1
         Me.StsType2.valrevexGrpIndex = 2
         Me.StsType2.Name = "StsType2"
+        Me.StsType2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsType1
         '
-        Me.StsType1.Location = New System.Drawing.Point(308, 104)
-        Me.StsType1.Size = New System.Drawing.Size(140, 20)
+        Me.StsType1.Location = New System.Drawing.Point(50, 38)
+        Me.StsType1.Size = New System.Drawing.Size(110, 20)
         Me.StsType1.valrevexDpName = "StsType"
         Me.StsType1.valrevexGrpIndex = 2
         Me.StsType1.Name = "StsType1"
+        Me.StsType1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'StsStatus12
         '
-        Me.StsStatus12.Location = New System.Drawing.Point(308, 126)
-        Me.StsStatus12.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus12.Location = New System.Drawing.Point(162, 291)
+        Me.StsStatus12.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus12.valrevexDpName = "StsStatus"
         Me.StsStatus12.valrevexDpArrayIndex = 11
         Me.StsStatus12.valrevexGrpIndex = 2
         Me.StsStatus12.Name = "StsStatus12"
+        Me.StsStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus12.Text = "-"
+        Me.StsStatus12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus12.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus11
         '
-        Me.StsStatus11.Location = New System.Drawing.Point(308, 148)
-        Me.StsStatus11.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus11.Location = New System.Drawing.Point(162, 268)
+        Me.StsStatus11.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus11.valrevexDpName = "StsStatus"
         Me.StsStatus11.valrevexDpArrayIndex = 10
         Me.StsStatus11.valrevexGrpIndex = 2
         Me.StsStatus11.Name = "StsStatus11"
+        Me.StsStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus11.Text = "-"
+        Me.StsStatus11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus11.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus10
         '
-        Me.StsStatus10.Location = New System.Drawing.Point(308, 170)
-        Me.StsStatus10.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus10.Location = New System.Drawing.Point(162, 245)
+        Me.StsStatus10.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus10.valrevexDpName = "StsStatus"
         Me.StsStatus10.valrevexDpArrayIndex = 9
         Me.StsStatus10.valrevexGrpIndex = 2
         Me.StsStatus10.Name = "StsStatus10"
+        Me.StsStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus10.Text = "-"
+        Me.StsStatus10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus10.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus9
         '
-        Me.StsStatus9.Location = New System.Drawing.Point(308, 192)
-        Me.StsStatus9.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus9.Location = New System.Drawing.Point(162, 222)
+        Me.StsStatus9.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus9.valrevexDpName = "StsStatus"
         Me.StsStatus9.valrevexDpArrayIndex = 8
         Me.StsStatus9.valrevexGrpIndex = 2
         Me.StsStatus9.Name = "StsStatus9"
+        Me.StsStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus9.Text = "-"
+        Me.StsStatus9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus9.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus8
         '
-        Me.StsStatus8.Location = New System.Drawing.Point(308, 214)
-        Me.StsStatus8.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus8.Location = New System.Drawing.Point(162, 199)
+        Me.StsStatus8.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus8.valrevexDpName = "StsStatus"
         Me.StsStatus8.valrevexDpArrayIndex = 7
         Me.StsStatus8.valrevexGrpIndex = 2
         Me.StsStatus8.Name = "StsStatus8"
+        Me.StsStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus8.Text = "-"
+        Me.StsStatus8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus8.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus7
         '
-        Me.StsStatus7.Location = New System.Drawing.Point(308, 236)
-        Me.StsStatus7.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus7.Location = New System.Drawing.Point(162, 176)
+        Me.StsStatus7.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus7.valrevexDpName = "StsStatus"
         Me.StsStatus7.valrevexDpArrayIndex = 6
         Me.StsStatus7.valrevexGrpIndex = 2
         Me.StsStatus7.Name = "StsStatus7"
+        Me.StsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus7.Text = "-"
+        Me.StsStatus7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus7.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus6
         '
-        Me.StsStatus6.Location = New System.Drawing.Point(308, 258)
-        Me.StsStatus6.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus6.Location = New System.Drawing.Point(162, 153)
+        Me.StsStatus6.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus6.valrevexDpName = "StsStatus"
         Me.StsStatus6.valrevexDpArrayIndex = 5
         Me.StsStatus6.valrevexGrpIndex = 2
         Me.StsStatus6.Name = "StsStatus6"
+        Me.StsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus6.Text = "-"
+        Me.StsStatus6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus6.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus5
         '
-        Me.StsStatus5.Location = New System.Drawing.Point(458, 16)
-        Me.StsStatus5.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus5.Location = New System.Drawing.Point(162, 130)
+        Me.StsStatus5.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus5.valrevexDpName = "StsStatus"
         Me.StsStatus5.valrevexDpArrayIndex = 4
         Me.StsStatus5.valrevexGrpIndex = 2
         Me.StsStatus5.Name = "StsStatus5"
+        Me.StsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus5.Text = "-"
+        Me.StsStatus5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus5.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus4
         '
-        Me.StsStatus4.Location = New System.Drawing.Point(458, 38)
-        Me.StsStatus4.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus4.Location = New System.Drawing.Point(162, 107)
+        Me.StsStatus4.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus4.valrevexDpName = "StsStatus"
         Me.StsStatus4.valrevexDpArrayIndex = 3
         Me.StsStatus4.valrevexGrpIndex = 2
         Me.StsStatus4.Name = "StsStatus4"
+        Me.StsStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus4.Text = "-"
+        Me.StsStatus4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus4.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus3
         '
-        Me.StsStatus3.Location = New System.Drawing.Point(458, 60)
-        Me.StsStatus3.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus3.Location = New System.Drawing.Point(162, 84)
+        Me.StsStatus3.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus3.valrevexDpName = "StsStatus"
         Me.StsStatus3.valrevexDpArrayIndex = 2
         Me.StsStatus3.valrevexGrpIndex = 2
         Me.StsStatus3.Name = "StsStatus3"
+        Me.StsStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus3.Text = "-"
+        Me.StsStatus3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus3.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus2
         '
-        Me.StsStatus2.Location = New System.Drawing.Point(458, 82)
-        Me.StsStatus2.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus2.Location = New System.Drawing.Point(162, 61)
+        Me.StsStatus2.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus2.valrevexDpName = "StsStatus"
         Me.StsStatus2.valrevexDpArrayIndex = 1
         Me.StsStatus2.valrevexGrpIndex = 2
         Me.StsStatus2.Name = "StsStatus2"
+        Me.StsStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus2.Text = "-"
+        Me.StsStatus2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus2.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus1
         '
-        Me.StsStatus1.Location = New System.Drawing.Point(458, 104)
-        Me.StsStatus1.Size = New System.Drawing.Size(140, 20)
+        Me.StsStatus1.Location = New System.Drawing.Point(162, 38)
+        Me.StsStatus1.Size = New System.Drawing.Size(84, 20)
         Me.StsStatus1.valrevexDpName = "StsStatus"
         Me.StsStatus1.valrevexGrpIndex = 2
         Me.StsStatus1.Name = "StsStatus1"
+        Me.StsStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsStatus1.Text = "-"
+        Me.StsStatus1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus1.ForeColor = System.Drawing.Color.Black
         '
         'ForceAisPath12
         '
-        Me.ForceAisPath12.Location = New System.Drawing.Point(458, 126)
-        Me.ForceAisPath12.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath12.Location = New System.Drawing.Point(354, 291)
+        Me.ForceAisPath12.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath12.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath12.valrevexDpArrayIndex = 11
         Me.ForceAisPath12.valrevexGrpIndex = 2
         Me.ForceAisPath12.Name = "ForceAisPath12"
+        Me.ForceAisPath12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath12
         '
-        Me.LoopbackPath12.Location = New System.Drawing.Point(458, 148)
-        Me.LoopbackPath12.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath12.Location = New System.Drawing.Point(248, 291)
+        Me.LoopbackPath12.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath12.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath12.valrevexDpArrayIndex = 11
         Me.LoopbackPath12.valrevexGrpIndex = 2
         Me.LoopbackPath12.Name = "LoopbackPath12"
+        Me.LoopbackPath12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath11
         '
-        Me.ForceAisPath11.Location = New System.Drawing.Point(458, 170)
-        Me.ForceAisPath11.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath11.Location = New System.Drawing.Point(354, 268)
+        Me.ForceAisPath11.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath11.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath11.valrevexDpArrayIndex = 10
         Me.ForceAisPath11.valrevexGrpIndex = 2
         Me.ForceAisPath11.Name = "ForceAisPath11"
+        Me.ForceAisPath11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath11
         '
-        Me.LoopbackPath11.Location = New System.Drawing.Point(458, 192)
-        Me.LoopbackPath11.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath11.Location = New System.Drawing.Point(248, 268)
+        Me.LoopbackPath11.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath11.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath11.valrevexDpArrayIndex = 10
         Me.LoopbackPath11.valrevexGrpIndex = 2
         Me.LoopbackPath11.Name = "LoopbackPath11"
+        Me.LoopbackPath11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath10
         '
-        Me.ForceAisPath10.Location = New System.Drawing.Point(458, 214)
-        Me.ForceAisPath10.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath10.Location = New System.Drawing.Point(354, 245)
+        Me.ForceAisPath10.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath10.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath10.valrevexDpArrayIndex = 9
         Me.ForceAisPath10.valrevexGrpIndex = 2
         Me.ForceAisPath10.Name = "ForceAisPath10"
+        Me.ForceAisPath10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath10
         '
-        Me.LoopbackPath10.Location = New System.Drawing.Point(458, 236)
-        Me.LoopbackPath10.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath10.Location = New System.Drawing.Point(248, 245)
+        Me.LoopbackPath10.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath10.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath10.valrevexDpArrayIndex = 9
         Me.LoopbackPath10.valrevexGrpIndex = 2
         Me.LoopbackPath10.Name = "LoopbackPath10"
+        Me.LoopbackPath10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath9
         '
-        Me.ForceAisPath9.Location = New System.Drawing.Point(458, 258)
-        Me.ForceAisPath9.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath9.Location = New System.Drawing.Point(354, 222)
+        Me.ForceAisPath9.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath9.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath9.valrevexDpArrayIndex = 8
         Me.ForceAisPath9.valrevexGrpIndex = 2
         Me.ForceAisPath9.Name = "ForceAisPath9"
+        Me.ForceAisPath9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath9
         '
-        Me.LoopbackPath9.Location = New System.Drawing.Point(608, 16)
-        Me.LoopbackPath9.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath9.Location = New System.Drawing.Point(248, 222)
+        Me.LoopbackPath9.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath9.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath9.valrevexDpArrayIndex = 8
         Me.LoopbackPath9.valrevexGrpIndex = 2
         Me.LoopbackPath9.Name = "LoopbackPath9"
+        Me.LoopbackPath9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath8
         '
-        Me.ForceAisPath8.Location = New System.Drawing.Point(608, 38)
-        Me.ForceAisPath8.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath8.Location = New System.Drawing.Point(354, 199)
+        Me.ForceAisPath8.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath8.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath8.valrevexDpArrayIndex = 7
         Me.ForceAisPath8.valrevexGrpIndex = 2
         Me.ForceAisPath8.Name = "ForceAisPath8"
+        Me.ForceAisPath8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath8
         '
-        Me.LoopbackPath8.Location = New System.Drawing.Point(608, 60)
-        Me.LoopbackPath8.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath8.Location = New System.Drawing.Point(248, 199)
+        Me.LoopbackPath8.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath8.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath8.valrevexDpArrayIndex = 7
         Me.LoopbackPath8.valrevexGrpIndex = 2
         Me.LoopbackPath8.Name = "LoopbackPath8"
+        Me.LoopbackPath8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath7
         '
-        Me.ForceAisPath7.Location = New System.Drawing.Point(608, 82)
-        Me.ForceAisPath7.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath7.Location = New System.Drawing.Point(354, 176)
+        Me.ForceAisPath7.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath7.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath7.valrevexDpArrayIndex = 6
         Me.ForceAisPath7.valrevexGrpIndex = 2
         Me.ForceAisPath7.Name = "ForceAisPath7"
+        Me.ForceAisPath7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath7
         '
-        Me.LoopbackPath7.Location = New System.Drawing.Point(608, 104)
-        Me.LoopbackPath7.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath7.Location = New System.Drawing.Point(248, 176)
+        Me.LoopbackPath7.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath7.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath7.valrevexDpArrayIndex = 6
         Me.LoopbackPath7.valrevexGrpIndex = 2
         Me.LoopbackPath7.Name = "LoopbackPath7"
+        Me.LoopbackPath7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath6
         '
-        Me.ForceAisPath6.Location = New System.Drawing.Point(608, 126)
-        Me.ForceAisPath6.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath6.Location = New System.Drawing.Point(354, 153)
+        Me.ForceAisPath6.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath6.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath6.valrevexDpArrayIndex = 5
         Me.ForceAisPath6.valrevexGrpIndex = 2
         Me.ForceAisPath6.Name = "ForceAisPath6"
+        Me.ForceAisPath6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath6
         '
-        Me.LoopbackPath6.Location = New System.Drawing.Point(608, 148)
-        Me.LoopbackPath6.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath6.Location = New System.Drawing.Point(248, 153)
+        Me.LoopbackPath6.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath6.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath6.valrevexDpArrayIndex = 5
         Me.LoopbackPath6.valrevexGrpIndex = 2
         Me.LoopbackPath6.Name = "LoopbackPath6"
+        Me.LoopbackPath6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath5
         '
-        Me.ForceAisPath5.Location = New System.Drawing.Point(608, 170)
-        Me.ForceAisPath5.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath5.Location = New System.Drawing.Point(354, 130)
+        Me.ForceAisPath5.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath5.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath5.valrevexDpArrayIndex = 4
         Me.ForceAisPath5.valrevexGrpIndex = 2
         Me.ForceAisPath5.Name = "ForceAisPath5"
+        Me.ForceAisPath5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath5
         '
-        Me.LoopbackPath5.Location = New System.Drawing.Point(608, 192)
-        Me.LoopbackPath5.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath5.Location = New System.Drawing.Point(248, 130)
+        Me.LoopbackPath5.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath5.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath5.valrevexDpArrayIndex = 4
         Me.LoopbackPath5.valrevexGrpIndex = 2
         Me.LoopbackPath5.Name = "LoopbackPath5"
+        Me.LoopbackPath5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath4
         '
-        Me.ForceAisPath4.Location = New System.Drawing.Point(608, 214)
-        Me.ForceAisPath4.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath4.Location = New System.Drawing.Point(354, 107)
+        Me.ForceAisPath4.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath4.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath4.valrevexDpArrayIndex = 3
         Me.ForceAisPath4.valrevexGrpIndex = 2
         Me.ForceAisPath4.Name = "ForceAisPath4"
+        Me.ForceAisPath4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath4
         '
-        Me.LoopbackPath4.Location = New System.Drawing.Point(608, 236)
-        Me.LoopbackPath4.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath4.Location = New System.Drawing.Point(248, 107)
+        Me.LoopbackPath4.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath4.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath4.valrevexDpArrayIndex = 3
         Me.LoopbackPath4.valrevexGrpIndex = 2
         Me.LoopbackPath4.Name = "LoopbackPath4"
+        Me.LoopbackPath4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath3
         '
-        Me.ForceAisPath3.Location = New System.Drawing.Point(608, 258)
-        Me.ForceAisPath3.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath3.Location = New System.Drawing.Point(354, 84)
+        Me.ForceAisPath3.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath3.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath3.valrevexDpArrayIndex = 2
         Me.ForceAisPath3.valrevexGrpIndex = 2
         Me.ForceAisPath3.Name = "ForceAisPath3"
+        Me.ForceAisPath3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath3
         '
-        Me.LoopbackPath3.Location = New System.Drawing.Point(758, 16)
-        Me.LoopbackPath3.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath3.Location = New System.Drawing.Point(248, 84)
+        Me.LoopbackPath3.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath3.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath3.valrevexDpArrayIndex = 2
         Me.LoopbackPath3.valrevexGrpIndex = 2
         Me.LoopbackPath3.Name = "LoopbackPath3"
+        Me.LoopbackPath3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'ForceAisPath2
         '
-        Me.ForceAisPath2.Location = New System.Drawing.Point(758, 38)
-        Me.ForceAisPath2.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath2.Location = New System.Drawing.Point(354, 61)
+        Me.ForceAisPath2.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath2.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath2.valrevexDpArrayIndex = 1
         Me.ForceAisPath2.valrevexGrpIndex = 2
         Me.ForceAisPath2.Name = "ForceAisPath2"
+        Me.ForceAisPath2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath2
         '
-        Me.LoopbackPath2.Location = New System.Drawing.Point(758, 60)
-        Me.LoopbackPath2.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath2.Location = New System.Drawing.Point(248, 61)
+        Me.LoopbackPath2.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath2.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath2.valrevexDpArrayIndex = 1
         Me.LoopbackPath2.valrevexGrpIndex = 2
         Me.LoopbackPath2.Name = "LoopbackPath2"
+        Me.LoopbackPath2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblForceAisPath
         '
-        Me.lblForceAisPath.Location = New System.Drawing.Point(758, 82)
-        Me.lblForceAisPath.Size = New System.Drawing.Size(140, 20)
-        Me.lblForceAisPath.Text = "ForceAisPath"
+        Me.lblForceAisPath.Location = New System.Drawing.Point(354, 20)
+        Me.lblForceAisPath.Size = New System.Drawing.Size(104, 16)
+        Me.lblForceAisPath.Text = "Force AIS"
         Me.lblForceAisPath.Name = "lblForceAisPath"
+        Me.lblForceAisPath.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ForceAisPath1
         '
-        Me.ForceAisPath1.Location = New System.Drawing.Point(758, 104)
-        Me.ForceAisPath1.Size = New System.Drawing.Size(140, 20)
+        Me.ForceAisPath1.Location = New System.Drawing.Point(354, 38)
+        Me.ForceAisPath1.Size = New System.Drawing.Size(104, 20)
         Me.ForceAisPath1.valrevexDpName = "ForceAisPath"
         Me.ForceAisPath1.valrevexGrpIndex = 2
         Me.ForceAisPath1.Name = "ForceAisPath1"
+        Me.ForceAisPath1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'LoopbackPath1
         '
-        Me.LoopbackPath1.Location = New System.Drawing.Point(758, 126)
-        Me.LoopbackPath1.Size = New System.Drawing.Size(140, 20)
+        Me.LoopbackPath1.Location = New System.Drawing.Point(248, 38)
+        Me.LoopbackPath1.Size = New System.Drawing.Size(104, 20)
         Me.LoopbackPath1.valrevexDpName = "LoopbackPath"
         Me.LoopbackPath1.valrevexGrpIndex = 2
         Me.LoopbackPath1.Name = "LoopbackPath1"
+        Me.LoopbackPath1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'SesP12
         '
+        Me.SesP12.Location = New System.Drawing.Point(330, 337)
+        Me.SesP12.Size = New System.Drawing.Size(52, 20)
+        Me.SesP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP12.Text = "-"
+        Me.SesP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP12.ForeColor = System.Drawing.Color.Black
         '
         'EsP12
         '
+        Me.EsP12.Location = New System.Drawing.Point(276, 337)
+        Me.EsP12.Size = New System.Drawing.Size(52, 20)
+        Me.EsP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP12.Text = "-"
+        Me.EsP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP12.ForeColor = System.Drawing.Color.Black
         '
         'SesP11
         '
+        Me.SesP11.Location = New System.Drawing.Point(330, 315)
+        Me.SesP11.Size = New System.Drawing.Size(52, 20)
+        Me.SesP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP11.Text = "-"
+        Me.SesP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP11.ForeColor = System.Drawing.Color.Black
         '
         'EsP11
         '
+        Me.EsP11.Location = New System.Drawing.Point(276, 315)
+        Me.EsP11.Size = New System.Drawing.Size(52, 20)
+        Me.EsP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP11.Text = "-"
+        Me.EsP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP11.ForeColor = System.Drawing.Color.Black
         '
         'SesP10
         '
+        Me.SesP10.Location = New System.Drawing.Point(330, 293)
+        Me.SesP10.Size = New System.Drawing.Size(52, 20)
+        Me.SesP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP10.Text = "-"
+        Me.SesP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP10.ForeColor = System.Drawing.Color.Black
         '
         'EsP10
         '
+        Me.EsP10.Location = New System.Drawing.Point(276, 293)
+        Me.EsP10.Size = New System.Drawing.Size(52, 20)
+        Me.EsP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP10.Text = "-"
+        Me.EsP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP10.ForeColor = System.Drawing.Color.Black
         '
         'SesP9
         '
@@ -4973,9 +5485,9 @@ Partial Class OC12b
         Me.SesP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP9.ForeColor = System.Drawing.Color.Black
         Me.SesP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP9.Location = New System.Drawing.Point(380, 253)
+        Me.SesP9.Location = New System.Drawing.Point(330, 271)
         Me.SesP9.Name = "SesP9"
-        Me.SesP9.Size = New System.Drawing.Size(60, 20)
+        Me.SesP9.Size = New System.Drawing.Size(52, 20)
         Me.SesP9.TabIndex = 274
         Me.SesP9.Text = "-"
         Me.SesP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4992,9 +5504,9 @@ Partial Class OC12b
         Me.EsP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP9.ForeColor = System.Drawing.Color.Black
         Me.EsP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP9.Location = New System.Drawing.Point(321, 253)
+        Me.EsP9.Location = New System.Drawing.Point(276, 271)
         Me.EsP9.Name = "EsP9"
-        Me.EsP9.Size = New System.Drawing.Size(60, 20)
+        Me.EsP9.Size = New System.Drawing.Size(52, 20)
         Me.EsP9.TabIndex = 273
         Me.EsP9.Text = "-"
         Me.EsP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -5011,9 +5523,9 @@ Partial Class OC12b
         Me.SesP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP8.ForeColor = System.Drawing.Color.Black
         Me.SesP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP8.Location = New System.Drawing.Point(380, 234)
+        Me.SesP8.Location = New System.Drawing.Point(330, 249)
         Me.SesP8.Name = "SesP8"
-        Me.SesP8.Size = New System.Drawing.Size(60, 20)
+        Me.SesP8.Size = New System.Drawing.Size(52, 20)
         Me.SesP8.TabIndex = 266
         Me.SesP8.Text = "-"
         Me.SesP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -5030,9 +5542,9 @@ Partial Class OC12b
         Me.EsP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP8.ForeColor = System.Drawing.Color.Black
         Me.EsP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP8.Location = New System.Drawing.Point(321, 234)
+        Me.EsP8.Location = New System.Drawing.Point(276, 249)
         Me.EsP8.Name = "EsP8"
-        Me.EsP8.Size = New System.Drawing.Size(60, 20)
+        Me.EsP8.Size = New System.Drawing.Size(52, 20)
         Me.EsP8.TabIndex = 265
         Me.EsP8.Text = "-"
         Me.EsP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -5049,9 +5561,9 @@ Partial Class OC12b
         Me.SesP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP7.ForeColor = System.Drawing.Color.Black
         Me.SesP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP7.Location = New System.Drawing.Point(380, 215)
+        Me.SesP7.Location = New System.Drawing.Point(330, 227)
         Me.SesP7.Name = "SesP7"
-        Me.SesP7.Size = New System.Drawing.Size(60, 20)
+        Me.SesP7.Size = New System.Drawing.Size(52, 20)
         Me.SesP7.TabIndex = 258
         Me.SesP7.Text = "-"
         Me.SesP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -5068,9 +5580,9 @@ Partial Class OC12b
         Me.EsP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP7.ForeColor = System.Drawing.Color.Black
         Me.EsP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP7.Location = New System.Drawing.Point(321, 215)
+        Me.EsP7.Location = New System.Drawing.Point(276, 227)
         Me.EsP7.Name = "EsP7"
-        Me.EsP7.Size = New System.Drawing.Size(60, 20)
+        Me.EsP7.Size = New System.Drawing.Size(52, 20)
         Me.EsP7.TabIndex = 257
         Me.EsP7.Text = "-"
         Me.EsP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -5082,9 +5594,13 @@ Partial Class OC12b
         '
         'OC12b
         '
+        Me.lblUnitName.Size = New System.Drawing.Size(644, 24)
+        Me.lblHelp.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.lblHelp.Location = New System.Drawing.Point(0, 582)
+        Me.lblHelp.Size = New System.Drawing.Size(644, 63)
         Me.Controls.Add(Me.MainTabControl)
         Me.Name = "OC12b"
-        Me.Size = New System.Drawing.Size(800, 560)
+        Me.Size = New System.Drawing.Size(644, 645)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.grpJIFport.ResumeLayout(False)
