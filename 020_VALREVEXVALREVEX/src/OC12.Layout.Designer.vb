@@ -4421,10 +4421,10 @@ Partial Class OC12
         Me.StsStatus12.valrevexDpArrayIndex = 11
         Me.StsStatus12.valrevexGrpIndex = 2
         Me.StsStatus12.Name = "StsStatus12"
-        Me.StsStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus12.Text = "-"
         Me.StsStatus12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus12.Text = "-"
         Me.StsStatus12.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus11
@@ -4435,10 +4435,10 @@ Partial Class OC12
         Me.StsStatus11.valrevexDpArrayIndex = 10
         Me.StsStatus11.valrevexGrpIndex = 2
         Me.StsStatus11.Name = "StsStatus11"
-        Me.StsStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus11.Text = "-"
         Me.StsStatus11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus11.Text = "-"
         Me.StsStatus11.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus10
@@ -4449,10 +4449,10 @@ Partial Class OC12
         Me.StsStatus10.valrevexDpArrayIndex = 9
         Me.StsStatus10.valrevexGrpIndex = 2
         Me.StsStatus10.Name = "StsStatus10"
-        Me.StsStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus10.Text = "-"
         Me.StsStatus10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus10.Text = "-"
         Me.StsStatus10.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus9
@@ -4463,10 +4463,10 @@ Partial Class OC12
         Me.StsStatus9.valrevexDpArrayIndex = 8
         Me.StsStatus9.valrevexGrpIndex = 2
         Me.StsStatus9.Name = "StsStatus9"
-        Me.StsStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus9.Text = "-"
         Me.StsStatus9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus9.Text = "-"
         Me.StsStatus9.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus8
@@ -4477,10 +4477,10 @@ Partial Class OC12
         Me.StsStatus8.valrevexDpArrayIndex = 7
         Me.StsStatus8.valrevexGrpIndex = 2
         Me.StsStatus8.Name = "StsStatus8"
-        Me.StsStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus8.Text = "-"
         Me.StsStatus8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus8.Text = "-"
         Me.StsStatus8.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus7
@@ -4491,10 +4491,10 @@ Partial Class OC12
         Me.StsStatus7.valrevexDpArrayIndex = 6
         Me.StsStatus7.valrevexGrpIndex = 2
         Me.StsStatus7.Name = "StsStatus7"
-        Me.StsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus7.Text = "-"
         Me.StsStatus7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus7.Text = "-"
         Me.StsStatus7.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus6
@@ -4505,10 +4505,10 @@ Partial Class OC12
         Me.StsStatus6.valrevexDpArrayIndex = 5
         Me.StsStatus6.valrevexGrpIndex = 2
         Me.StsStatus6.Name = "StsStatus6"
-        Me.StsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus6.Text = "-"
         Me.StsStatus6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus6.Text = "-"
         Me.StsStatus6.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus5
@@ -4519,10 +4519,10 @@ Partial Class OC12
         Me.StsStatus5.valrevexDpArrayIndex = 4
         Me.StsStatus5.valrevexGrpIndex = 2
         Me.StsStatus5.Name = "StsStatus5"
-        Me.StsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus5.Text = "-"
         Me.StsStatus5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus5.Text = "-"
         Me.StsStatus5.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus4
@@ -4533,10 +4533,10 @@ Partial Class OC12
         Me.StsStatus4.valrevexDpArrayIndex = 3
         Me.StsStatus4.valrevexGrpIndex = 2
         Me.StsStatus4.Name = "StsStatus4"
-        Me.StsStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus4.Text = "-"
         Me.StsStatus4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus4.Text = "-"
         Me.StsStatus4.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus3
@@ -4547,10 +4547,10 @@ Partial Class OC12
         Me.StsStatus3.valrevexDpArrayIndex = 2
         Me.StsStatus3.valrevexGrpIndex = 2
         Me.StsStatus3.Name = "StsStatus3"
-        Me.StsStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus3.Text = "-"
         Me.StsStatus3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus3.Text = "-"
         Me.StsStatus3.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus2
@@ -4561,10 +4561,10 @@ Partial Class OC12
         Me.StsStatus2.valrevexDpArrayIndex = 1
         Me.StsStatus2.valrevexGrpIndex = 2
         Me.StsStatus2.Name = "StsStatus2"
-        Me.StsStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus2.Text = "-"
         Me.StsStatus2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus2.Text = "-"
         Me.StsStatus2.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus1
@@ -4574,10 +4574,10 @@ Partial Class OC12
         Me.StsStatus1.valrevexDpName = "StsStatus"
         Me.StsStatus1.valrevexGrpIndex = 2
         Me.StsStatus1.Name = "StsStatus1"
-        Me.StsStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus1.Text = "-"
         Me.StsStatus1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus1.Text = "-"
         Me.StsStatus1.ForeColor = System.Drawing.Color.Black
         '
         'lblStsCbwSlot
@@ -4604,10 +4604,10 @@ Partial Class OC12
         Me.StsCbwSlot12.valrevexDpArrayIndex = 11
         Me.StsCbwSlot12.valrevexGrpIndex = 2
         Me.StsCbwSlot12.Name = "StsCbwSlot12"
-        Me.StsCbwSlot12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot12.Text = "-"
         Me.StsCbwSlot12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot12.Text = "-"
         Me.StsCbwSlot12.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw12
@@ -4618,10 +4618,10 @@ Partial Class OC12
         Me.StsCbw12.valrevexDpArrayIndex = 11
         Me.StsCbw12.valrevexGrpIndex = 2
         Me.StsCbw12.Name = "StsCbw12"
-        Me.StsCbw12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw12.Text = "-"
         Me.StsCbw12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw12.Text = "-"
         Me.StsCbw12.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot11
@@ -4632,10 +4632,10 @@ Partial Class OC12
         Me.StsCbwSlot11.valrevexDpArrayIndex = 10
         Me.StsCbwSlot11.valrevexGrpIndex = 2
         Me.StsCbwSlot11.Name = "StsCbwSlot11"
-        Me.StsCbwSlot11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot11.Text = "-"
         Me.StsCbwSlot11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot11.Text = "-"
         Me.StsCbwSlot11.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw11
@@ -4646,10 +4646,10 @@ Partial Class OC12
         Me.StsCbw11.valrevexDpArrayIndex = 10
         Me.StsCbw11.valrevexGrpIndex = 2
         Me.StsCbw11.Name = "StsCbw11"
-        Me.StsCbw11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw11.Text = "-"
         Me.StsCbw11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw11.Text = "-"
         Me.StsCbw11.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot10
@@ -4660,10 +4660,10 @@ Partial Class OC12
         Me.StsCbwSlot10.valrevexDpArrayIndex = 9
         Me.StsCbwSlot10.valrevexGrpIndex = 2
         Me.StsCbwSlot10.Name = "StsCbwSlot10"
-        Me.StsCbwSlot10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot10.Text = "-"
         Me.StsCbwSlot10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot10.Text = "-"
         Me.StsCbwSlot10.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw10
@@ -4674,10 +4674,10 @@ Partial Class OC12
         Me.StsCbw10.valrevexDpArrayIndex = 9
         Me.StsCbw10.valrevexGrpIndex = 2
         Me.StsCbw10.Name = "StsCbw10"
-        Me.StsCbw10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw10.Text = "-"
         Me.StsCbw10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw10.Text = "-"
         Me.StsCbw10.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot9
@@ -4688,10 +4688,10 @@ Partial Class OC12
         Me.StsCbwSlot9.valrevexDpArrayIndex = 8
         Me.StsCbwSlot9.valrevexGrpIndex = 2
         Me.StsCbwSlot9.Name = "StsCbwSlot9"
-        Me.StsCbwSlot9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot9.Text = "-"
         Me.StsCbwSlot9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot9.Text = "-"
         Me.StsCbwSlot9.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw9
@@ -4702,10 +4702,10 @@ Partial Class OC12
         Me.StsCbw9.valrevexDpArrayIndex = 8
         Me.StsCbw9.valrevexGrpIndex = 2
         Me.StsCbw9.Name = "StsCbw9"
-        Me.StsCbw9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw9.Text = "-"
         Me.StsCbw9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw9.Text = "-"
         Me.StsCbw9.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot8
@@ -4716,10 +4716,10 @@ Partial Class OC12
         Me.StsCbwSlot8.valrevexDpArrayIndex = 7
         Me.StsCbwSlot8.valrevexGrpIndex = 2
         Me.StsCbwSlot8.Name = "StsCbwSlot8"
-        Me.StsCbwSlot8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot8.Text = "-"
         Me.StsCbwSlot8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot8.Text = "-"
         Me.StsCbwSlot8.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw8
@@ -4730,10 +4730,10 @@ Partial Class OC12
         Me.StsCbw8.valrevexDpArrayIndex = 7
         Me.StsCbw8.valrevexGrpIndex = 2
         Me.StsCbw8.Name = "StsCbw8"
-        Me.StsCbw8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw8.Text = "-"
         Me.StsCbw8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw8.Text = "-"
         Me.StsCbw8.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot7
@@ -4744,10 +4744,10 @@ Partial Class OC12
         Me.StsCbwSlot7.valrevexDpArrayIndex = 6
         Me.StsCbwSlot7.valrevexGrpIndex = 2
         Me.StsCbwSlot7.Name = "StsCbwSlot7"
-        Me.StsCbwSlot7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot7.Text = "-"
         Me.StsCbwSlot7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot7.Text = "-"
         Me.StsCbwSlot7.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw7
@@ -4758,10 +4758,10 @@ Partial Class OC12
         Me.StsCbw7.valrevexDpArrayIndex = 6
         Me.StsCbw7.valrevexGrpIndex = 2
         Me.StsCbw7.Name = "StsCbw7"
-        Me.StsCbw7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw7.Text = "-"
         Me.StsCbw7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw7.Text = "-"
         Me.StsCbw7.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot6
@@ -4772,10 +4772,10 @@ Partial Class OC12
         Me.StsCbwSlot6.valrevexDpArrayIndex = 5
         Me.StsCbwSlot6.valrevexGrpIndex = 2
         Me.StsCbwSlot6.Name = "StsCbwSlot6"
-        Me.StsCbwSlot6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot6.Text = "-"
         Me.StsCbwSlot6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot6.Text = "-"
         Me.StsCbwSlot6.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw6
@@ -4786,10 +4786,10 @@ Partial Class OC12
         Me.StsCbw6.valrevexDpArrayIndex = 5
         Me.StsCbw6.valrevexGrpIndex = 2
         Me.StsCbw6.Name = "StsCbw6"
-        Me.StsCbw6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw6.Text = "-"
         Me.StsCbw6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw6.Text = "-"
         Me.StsCbw6.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot5
@@ -4800,10 +4800,10 @@ Partial Class OC12
         Me.StsCbwSlot5.valrevexDpArrayIndex = 4
         Me.StsCbwSlot5.valrevexGrpIndex = 2
         Me.StsCbwSlot5.Name = "StsCbwSlot5"
-        Me.StsCbwSlot5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot5.Text = "-"
         Me.StsCbwSlot5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot5.Text = "-"
         Me.StsCbwSlot5.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw5
@@ -4814,10 +4814,10 @@ Partial Class OC12
         Me.StsCbw5.valrevexDpArrayIndex = 4
         Me.StsCbw5.valrevexGrpIndex = 2
         Me.StsCbw5.Name = "StsCbw5"
-        Me.StsCbw5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw5.Text = "-"
         Me.StsCbw5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw5.Text = "-"
         Me.StsCbw5.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot4
@@ -4828,10 +4828,10 @@ Partial Class OC12
         Me.StsCbwSlot4.valrevexDpArrayIndex = 3
         Me.StsCbwSlot4.valrevexGrpIndex = 2
         Me.StsCbwSlot4.Name = "StsCbwSlot4"
-        Me.StsCbwSlot4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot4.Text = "-"
         Me.StsCbwSlot4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot4.Text = "-"
         Me.StsCbwSlot4.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw4
@@ -4842,10 +4842,10 @@ Partial Class OC12
         Me.StsCbw4.valrevexDpArrayIndex = 3
         Me.StsCbw4.valrevexGrpIndex = 2
         Me.StsCbw4.Name = "StsCbw4"
-        Me.StsCbw4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw4.Text = "-"
         Me.StsCbw4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw4.Text = "-"
         Me.StsCbw4.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot3
@@ -4856,10 +4856,10 @@ Partial Class OC12
         Me.StsCbwSlot3.valrevexDpArrayIndex = 2
         Me.StsCbwSlot3.valrevexGrpIndex = 2
         Me.StsCbwSlot3.Name = "StsCbwSlot3"
-        Me.StsCbwSlot3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot3.Text = "-"
         Me.StsCbwSlot3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot3.Text = "-"
         Me.StsCbwSlot3.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw3
@@ -4870,10 +4870,10 @@ Partial Class OC12
         Me.StsCbw3.valrevexDpArrayIndex = 2
         Me.StsCbw3.valrevexGrpIndex = 2
         Me.StsCbw3.Name = "StsCbw3"
-        Me.StsCbw3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw3.Text = "-"
         Me.StsCbw3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw3.Text = "-"
         Me.StsCbw3.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot2
@@ -4884,10 +4884,10 @@ Partial Class OC12
         Me.StsCbwSlot2.valrevexDpArrayIndex = 1
         Me.StsCbwSlot2.valrevexGrpIndex = 2
         Me.StsCbwSlot2.Name = "StsCbwSlot2"
-        Me.StsCbwSlot2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot2.Text = "-"
         Me.StsCbwSlot2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot2.Text = "-"
         Me.StsCbwSlot2.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw2
@@ -4898,10 +4898,10 @@ Partial Class OC12
         Me.StsCbw2.valrevexDpArrayIndex = 1
         Me.StsCbw2.valrevexGrpIndex = 2
         Me.StsCbw2.Name = "StsCbw2"
-        Me.StsCbw2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw2.Text = "-"
         Me.StsCbw2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw2.Text = "-"
         Me.StsCbw2.ForeColor = System.Drawing.Color.Black
         '
         'StsCbwSlot1
@@ -4911,10 +4911,10 @@ Partial Class OC12
         Me.StsCbwSlot1.valrevexDpName = "StsCbwSlot"
         Me.StsCbwSlot1.valrevexGrpIndex = 2
         Me.StsCbwSlot1.Name = "StsCbwSlot1"
-        Me.StsCbwSlot1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbwSlot1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbwSlot1.Text = "-"
         Me.StsCbwSlot1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbwSlot1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbwSlot1.Text = "-"
         Me.StsCbwSlot1.ForeColor = System.Drawing.Color.Black
         '
         'StsCbw1
@@ -4924,10 +4924,10 @@ Partial Class OC12
         Me.StsCbw1.valrevexDpName = "StsCbw"
         Me.StsCbw1.valrevexGrpIndex = 2
         Me.StsCbw1.Name = "StsCbw1"
-        Me.StsCbw1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsCbw1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsCbw1.Text = "-"
         Me.StsCbw1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsCbw1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsCbw1.Text = "-"
         Me.StsCbw1.ForeColor = System.Drawing.Color.Black
         '
         'ForceAisPath12

@@ -5013,10 +5013,10 @@ Partial Class OC12b
         Me.StsStatus12.valrevexDpArrayIndex = 11
         Me.StsStatus12.valrevexGrpIndex = 2
         Me.StsStatus12.Name = "StsStatus12"
-        Me.StsStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus12.Text = "-"
         Me.StsStatus12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus12.Text = "-"
         Me.StsStatus12.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus11
@@ -5027,10 +5027,10 @@ Partial Class OC12b
         Me.StsStatus11.valrevexDpArrayIndex = 10
         Me.StsStatus11.valrevexGrpIndex = 2
         Me.StsStatus11.Name = "StsStatus11"
-        Me.StsStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus11.Text = "-"
         Me.StsStatus11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus11.Text = "-"
         Me.StsStatus11.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus10
@@ -5041,10 +5041,10 @@ Partial Class OC12b
         Me.StsStatus10.valrevexDpArrayIndex = 9
         Me.StsStatus10.valrevexGrpIndex = 2
         Me.StsStatus10.Name = "StsStatus10"
-        Me.StsStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus10.Text = "-"
         Me.StsStatus10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus10.Text = "-"
         Me.StsStatus10.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus9
@@ -5055,10 +5055,10 @@ Partial Class OC12b
         Me.StsStatus9.valrevexDpArrayIndex = 8
         Me.StsStatus9.valrevexGrpIndex = 2
         Me.StsStatus9.Name = "StsStatus9"
-        Me.StsStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus9.Text = "-"
         Me.StsStatus9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus9.Text = "-"
         Me.StsStatus9.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus8
@@ -5069,10 +5069,10 @@ Partial Class OC12b
         Me.StsStatus8.valrevexDpArrayIndex = 7
         Me.StsStatus8.valrevexGrpIndex = 2
         Me.StsStatus8.Name = "StsStatus8"
-        Me.StsStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus8.Text = "-"
         Me.StsStatus8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus8.Text = "-"
         Me.StsStatus8.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus7
@@ -5083,10 +5083,10 @@ Partial Class OC12b
         Me.StsStatus7.valrevexDpArrayIndex = 6
         Me.StsStatus7.valrevexGrpIndex = 2
         Me.StsStatus7.Name = "StsStatus7"
-        Me.StsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus7.Text = "-"
         Me.StsStatus7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus7.Text = "-"
         Me.StsStatus7.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus6
@@ -5097,10 +5097,10 @@ Partial Class OC12b
         Me.StsStatus6.valrevexDpArrayIndex = 5
         Me.StsStatus6.valrevexGrpIndex = 2
         Me.StsStatus6.Name = "StsStatus6"
-        Me.StsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus6.Text = "-"
         Me.StsStatus6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus6.Text = "-"
         Me.StsStatus6.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus5
@@ -5111,10 +5111,10 @@ Partial Class OC12b
         Me.StsStatus5.valrevexDpArrayIndex = 4
         Me.StsStatus5.valrevexGrpIndex = 2
         Me.StsStatus5.Name = "StsStatus5"
-        Me.StsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus5.Text = "-"
         Me.StsStatus5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus5.Text = "-"
         Me.StsStatus5.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus4
@@ -5125,10 +5125,10 @@ Partial Class OC12b
         Me.StsStatus4.valrevexDpArrayIndex = 3
         Me.StsStatus4.valrevexGrpIndex = 2
         Me.StsStatus4.Name = "StsStatus4"
-        Me.StsStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus4.Text = "-"
         Me.StsStatus4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus4.Text = "-"
         Me.StsStatus4.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus3
@@ -5139,10 +5139,10 @@ Partial Class OC12b
         Me.StsStatus3.valrevexDpArrayIndex = 2
         Me.StsStatus3.valrevexGrpIndex = 2
         Me.StsStatus3.Name = "StsStatus3"
-        Me.StsStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus3.Text = "-"
         Me.StsStatus3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus3.Text = "-"
         Me.StsStatus3.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus2
@@ -5153,10 +5153,10 @@ Partial Class OC12b
         Me.StsStatus2.valrevexDpArrayIndex = 1
         Me.StsStatus2.valrevexGrpIndex = 2
         Me.StsStatus2.Name = "StsStatus2"
-        Me.StsStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus2.Text = "-"
         Me.StsStatus2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus2.Text = "-"
         Me.StsStatus2.ForeColor = System.Drawing.Color.Black
         '
         'StsStatus1
@@ -5166,10 +5166,10 @@ Partial Class OC12b
         Me.StsStatus1.valrevexDpName = "StsStatus"
         Me.StsStatus1.valrevexGrpIndex = 2
         Me.StsStatus1.Name = "StsStatus1"
-        Me.StsStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StsStatus1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.StsStatus1.Text = "-"
         Me.StsStatus1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsStatus1.Text = "-"
         Me.StsStatus1.ForeColor = System.Drawing.Color.Black
         '
         'ForceAisPath12

@@ -407,9 +407,9 @@ Partial Class OC48
         Me.grbOptics.Controls.Add(Me.lblOpticLevelFail)
         Me.grbOptics.Controls.Add(Me.lblOpticLevelAlm)
         Me.grbOptics.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbOptics.Location = New System.Drawing.Point(14, 3)
+        Me.grbOptics.Location = New System.Drawing.Point(8, 6)
         Me.grbOptics.Name = "grbOptics"
-        Me.grbOptics.Size = New System.Drawing.Size(280, 154)
+        Me.grbOptics.Size = New System.Drawing.Size(305, 151)
         Me.grbOptics.TabIndex = 440
         Me.grbOptics.TabStop = False
         Me.grbOptics.Text = " Fibre-Optic Transceiver"
@@ -421,9 +421,9 @@ Partial Class OC48
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
         Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SfpDistance.Location = New System.Drawing.Point(239, 127)
+        Me.SfpDistance.Location = New System.Drawing.Point(260, 126)
         Me.SfpDistance.Name = "SfpDistance"
-        Me.SfpDistance.Size = New System.Drawing.Size(33, 21)
+        Me.SfpDistance.Size = New System.Drawing.Size(34, 21)
         Me.SfpDistance.TabIndex = 17
         Me.SfpDistance.Text = "-"
         Me.SfpDistance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -439,9 +439,9 @@ Partial Class OC48
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
         Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.Wavelength.Location = New System.Drawing.Point(167, 127)
+        Me.Wavelength.Location = New System.Drawing.Point(224, 126)
         Me.Wavelength.Name = "Wavelength"
-        Me.Wavelength.Size = New System.Drawing.Size(70, 21)
+        Me.Wavelength.Size = New System.Drawing.Size(34, 21)
         Me.Wavelength.TabIndex = 16
         Me.Wavelength.Text = "-"
         Me.Wavelength.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -457,9 +457,9 @@ Partial Class OC48
         Me.FiberMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberMode.ForeColor = System.Drawing.Color.Black
         Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberMode.Location = New System.Drawing.Point(109, 127)
+        Me.FiberMode.Location = New System.Drawing.Point(188, 126)
         Me.FiberMode.Name = "FiberMode"
-        Me.FiberMode.Size = New System.Drawing.Size(56, 21)
+        Me.FiberMode.Size = New System.Drawing.Size(34, 21)
         Me.FiberMode.TabIndex = 15
         Me.FiberMode.Text = "-"
         Me.FiberMode.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -475,9 +475,9 @@ Partial Class OC48
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
         Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.XmtLevel.Location = New System.Drawing.Point(140, 104)
+        Me.XmtLevel.Location = New System.Drawing.Point(152, 104)
         Me.XmtLevel.Name = "XmtLevel"
-        Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
+        Me.XmtLevel.Size = New System.Drawing.Size(145, 21)
         Me.XmtLevel.TabIndex = 12
         Me.XmtLevel.Text = "-"
         Me.XmtLevel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -489,9 +489,9 @@ Partial Class OC48
         'lblXmtLvl
         '
         Me.lblXmtLvl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblXmtLvl.Location = New System.Drawing.Point(7, 104)
+        Me.lblXmtLvl.Location = New System.Drawing.Point(8, 104)
         Me.lblXmtLvl.Name = "lblXmtLvl"
-        Me.lblXmtLvl.Size = New System.Drawing.Size(135, 21)
+        Me.lblXmtLvl.Size = New System.Drawing.Size(144, 21)
         Me.lblXmtLvl.TabIndex = 11
         Me.lblXmtLvl.Text = "Optic Xmt Level"
         Me.lblXmtLvl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -501,9 +501,9 @@ Partial Class OC48
         'OpticLevelFailAt
         '
         Me.OpticLevelFailAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelFailAt.Location = New System.Drawing.Point(140, 60)
+        Me.OpticLevelFailAt.Location = New System.Drawing.Point(152, 60)
         Me.OpticLevelFailAt.Name = "OpticLevelFailAt"
-        Me.OpticLevelFailAt.Size = New System.Drawing.Size(132, 21)
+        Me.OpticLevelFailAt.Size = New System.Drawing.Size(145, 21)
         Me.OpticLevelFailAt.TabIndex = 8
         Me.OpticLevelFailAt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.OpticLevelFailAt.valrevexDpName = "OpticLevelFailAt"
@@ -512,9 +512,9 @@ Partial Class OC48
         'OpticLevelAlarmAt
         '
         Me.OpticLevelAlarmAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(140, 38)
+        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(152, 38)
         Me.OpticLevelAlarmAt.Name = "OpticLevelAlarmAt"
-        Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(132, 21)
+        Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(145, 21)
         Me.OpticLevelAlarmAt.TabIndex = 6
         Me.OpticLevelAlarmAt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.OpticLevelAlarmAt.valrevexDpName = "OpticLevelAlarmAt"
@@ -527,9 +527,9 @@ Partial Class OC48
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
         Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberRate.Location = New System.Drawing.Point(47, 127)
+        Me.FiberRate.Location = New System.Drawing.Point(152, 126)
         Me.FiberRate.Name = "FiberRate"
-        Me.FiberRate.Size = New System.Drawing.Size(60, 21)
+        Me.FiberRate.Size = New System.Drawing.Size(34, 21)
         Me.FiberRate.TabIndex = 14
         Me.FiberRate.Text = "-"
         Me.FiberRate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -541,9 +541,9 @@ Partial Class OC48
         'lblFotId
         '
         Me.lblFotId.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotId.Location = New System.Drawing.Point(7, 127)
+        Me.lblFotId.Location = New System.Drawing.Point(8, 126)
         Me.lblFotId.Name = "lblFotId"
-        Me.lblFotId.Size = New System.Drawing.Size(53, 21)
+        Me.lblFotId.Size = New System.Drawing.Size(144, 21)
         Me.lblFotId.TabIndex = 13
         Me.lblFotId.Text = "Type"
         Me.lblFotId.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -557,9 +557,9 @@ Partial Class OC48
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
         Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LaserCurrent.Location = New System.Drawing.Point(140, 82)
+        Me.LaserCurrent.Location = New System.Drawing.Point(152, 82)
         Me.LaserCurrent.Name = "LaserCurrent"
-        Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
+        Me.LaserCurrent.Size = New System.Drawing.Size(145, 21)
         Me.LaserCurrent.TabIndex = 10
         Me.LaserCurrent.Text = "-"
         Me.LaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -575,9 +575,9 @@ Partial Class OC48
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
         Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
-        Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
+        Me.OpticRcvLevel.Location = New System.Drawing.Point(152, 16)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
-        Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
+        Me.OpticRcvLevel.Size = New System.Drawing.Size(145, 21)
         Me.OpticRcvLevel.TabIndex = 4
         Me.OpticRcvLevel.Text = "-"
         Me.OpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -589,9 +589,9 @@ Partial Class OC48
         'lblOpticRcvLevel
         '
         Me.lblOpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(7, 16)
+        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(8, 16)
         Me.lblOpticRcvLevel.Name = "lblOpticRcvLevel"
-        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(135, 21)
+        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticRcvLevel.TabIndex = 3
         Me.lblOpticRcvLevel.Text = "Optic Receive Level"
         Me.lblOpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -601,9 +601,9 @@ Partial Class OC48
         'lblLaserCurrent
         '
         Me.lblLaserCurrent.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLaserCurrent.Location = New System.Drawing.Point(7, 82)
+        Me.lblLaserCurrent.Location = New System.Drawing.Point(8, 82)
         Me.lblLaserCurrent.Name = "lblLaserCurrent"
-        Me.lblLaserCurrent.Size = New System.Drawing.Size(135, 21)
+        Me.lblLaserCurrent.Size = New System.Drawing.Size(144, 21)
         Me.lblLaserCurrent.TabIndex = 9
         Me.lblLaserCurrent.Text = "Laser Current"
         Me.lblLaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -613,9 +613,9 @@ Partial Class OC48
         'lblOpticLevelFail
         '
         Me.lblOpticLevelFail.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelFail.Location = New System.Drawing.Point(7, 60)
+        Me.lblOpticLevelFail.Location = New System.Drawing.Point(8, 60)
         Me.lblOpticLevelFail.Name = "lblOpticLevelFail"
-        Me.lblOpticLevelFail.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelFail.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticLevelFail.TabIndex = 7
         Me.lblOpticLevelFail.Text = "Optic Level Fail @"
         Me.lblOpticLevelFail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -625,9 +625,9 @@ Partial Class OC48
         'lblOpticLevelAlm
         '
         Me.lblOpticLevelAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(7, 38)
+        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(8, 38)
         Me.lblOpticLevelAlm.Name = "lblOpticLevelAlm"
-        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(144, 21)
         Me.lblOpticLevelAlm.TabIndex = 5
         Me.lblOpticLevelAlm.Text = "Optic Level Alert @"
         Me.lblOpticLevelAlm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -636,18 +636,30 @@ Partial Class OC48
         '
         'tabSTS12_1
         '
+        Me.tabSTS12_1.Name = "tabSTS12_1"
+        Me.tabSTS12_1.Text = "STS-12 # 1"
+        Me.tabSTS12_1.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS12_1.Controls.Add(Me.StsContainer1)
         '
         'tabSTS12_2
         '
+        Me.tabSTS12_2.Name = "tabSTS12_2"
+        Me.tabSTS12_2.Text = "STS-12 # 2"
+        Me.tabSTS12_2.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS12_2.Controls.Add(Me.StsContainer2)
         '
         'tabSTS12_3
         '
+        Me.tabSTS12_3.Name = "tabSTS12_3"
+        Me.tabSTS12_3.Text = "STS-12 # 3"
+        Me.tabSTS12_3.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS12_3.Controls.Add(Me.StsContainer3)
         '
         'tabSTS12_4
         '
+        Me.tabSTS12_4.Name = "tabSTS12_4"
+        Me.tabSTS12_4.Text = "STS-12 # 4"
+        Me.tabSTS12_4.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS12_4.Controls.Add(Me.StsContainer4)
         '
         'ValrevexLabel39
@@ -657,9 +669,9 @@ Partial Class OC48
         Me.ValrevexLabel39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel39.ForeColor = System.Drawing.Color.Black
         Me.ValrevexLabel39.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ValrevexLabel39.Location = New System.Drawing.Point(152, 91)
+        Me.ValrevexLabel39.Location = New System.Drawing.Point(225, 82)
         Me.ValrevexLabel39.Name = "ValrevexLabel39"
-        Me.ValrevexLabel39.Size = New System.Drawing.Size(160, 21)
+        Me.ValrevexLabel39.Size = New System.Drawing.Size(71, 21)
         Me.ValrevexLabel39.TabIndex = 70
         Me.ValrevexLabel39.Text = "-"
         Me.ValrevexLabel39.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -677,9 +689,9 @@ Partial Class OC48
         Me.ByPassAlarm.ForeColor = System.Drawing.Color.Black
         Me.ByPassAlarm.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ByPassAlarm.ItemHeight = 13
-        Me.ByPassAlarm.Location = New System.Drawing.Point(136, 84)
+        Me.ByPassAlarm.Location = New System.Drawing.Point(152, 82)
         Me.ByPassAlarm.Name = "ByPassAlarm"
-        Me.ByPassAlarm.Size = New System.Drawing.Size(136, 21)
+        Me.ByPassAlarm.Size = New System.Drawing.Size(145, 21)
         Me.ByPassAlarm.TabIndex = 64
         Me.ByPassAlarm.valrevexDisableText = False
         Me.ByPassAlarm.valrevexDpAdditionalValue = Nothing
@@ -691,9 +703,9 @@ Partial Class OC48
         'lblByPassAlarm
         '
         Me.lblByPassAlarm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblByPassAlarm.Location = New System.Drawing.Point(8, 84)
+        Me.lblByPassAlarm.Location = New System.Drawing.Point(8, 82)
         Me.lblByPassAlarm.Name = "lblByPassAlarm"
-        Me.lblByPassAlarm.Size = New System.Drawing.Size(136, 21)
+        Me.lblByPassAlarm.Size = New System.Drawing.Size(144, 21)
         Me.lblByPassAlarm.TabIndex = 63
         Me.lblByPassAlarm.Text = "Bypass Alarm Enable"
         Me.lblByPassAlarm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -702,11 +714,14 @@ Partial Class OC48
         '
         'TopPllVoltage
         '
-        Me.TopPllVoltage.Location = New System.Drawing.Point(8, 16)
-        Me.TopPllVoltage.Size = New System.Drawing.Size(140, 20)
+        Me.TopPllVoltage.Location = New System.Drawing.Point(201, 104)
+        Me.TopPllVoltage.Size = New System.Drawing.Size(47, 21)
         Me.TopPllVoltage.valrevexDpName = "TopPllVoltage"
         Me.TopPllVoltage.valrevexGrpIndex = 1
         Me.TopPllVoltage.Name = "TopPllVoltage"
+        Me.TopPllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TopPllVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TopPllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblTopPllVoltage
         '
@@ -714,15 +729,16 @@ Partial Class OC48
         Me.lblTopPllVoltage.Size = New System.Drawing.Size(140, 20)
         Me.lblTopPllVoltage.Text = "TopPllVoltage"
         Me.lblTopPllVoltage.Name = "lblTopPllVoltage"
+        Me.lblTopPllVoltage.Visible = False
         '
         'TreatSsm0AsDus
         '
         Me.TreatSsm0AsDus.BackColor = System.Drawing.SystemColors.Window
         Me.TreatSsm0AsDus.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TreatSsm0AsDus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TreatSsm0AsDus.Location = New System.Drawing.Point(7, 22)
+        Me.TreatSsm0AsDus.Location = New System.Drawing.Point(8, 38)
         Me.TreatSsm0AsDus.Name = "TreatSsm0AsDus"
-        Me.TreatSsm0AsDus.Size = New System.Drawing.Size(305, 21)
+        Me.TreatSsm0AsDus.Size = New System.Drawing.Size(289, 21)
         Me.TreatSsm0AsDus.TabIndex = 87
         Me.TreatSsm0AsDus.Text = "Treat SSM=0 (QL unknown) as DUS"
         Me.TreatSsm0AsDus.UseVisualStyleBackColor = False
@@ -740,10 +756,10 @@ Partial Class OC48
         Me.BackplaneMode.ForeColor = System.Drawing.Color.Black
         Me.BackplaneMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BackplaneMode.ItemHeight = 13
-        Me.BackplaneMode.Location = New System.Drawing.Point(136, 62)
+        Me.BackplaneMode.Location = New System.Drawing.Point(152, 60)
         Me.BackplaneMode.MaxDropDownItems = 13
         Me.BackplaneMode.Name = "BackplaneMode"
-        Me.BackplaneMode.Size = New System.Drawing.Size(136, 21)
+        Me.BackplaneMode.Size = New System.Drawing.Size(145, 21)
         Me.BackplaneMode.TabIndex = 62
         Me.BackplaneMode.valrevexDisableText = False
         Me.BackplaneMode.valrevexDpAdditionalValue = Nothing
@@ -755,9 +771,9 @@ Partial Class OC48
         'lblBackplaneMode
         '
         Me.lblBackplaneMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBackplaneMode.Location = New System.Drawing.Point(8, 62)
+        Me.lblBackplaneMode.Location = New System.Drawing.Point(8, 60)
         Me.lblBackplaneMode.Name = "lblBackplaneMode"
-        Me.lblBackplaneMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblBackplaneMode.Size = New System.Drawing.Size(144, 21)
         Me.lblBackplaneMode.TabIndex = 61
         Me.lblBackplaneMode.Text = "Backplane Mode"
         Me.lblBackplaneMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -771,9 +787,9 @@ Partial Class OC48
         Me.SsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCbwRcv.ForeColor = System.Drawing.Color.Black
         Me.SsmCbwRcv.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SsmCbwRcv.Location = New System.Drawing.Point(144, 138)
+        Me.SsmCbwRcv.Location = New System.Drawing.Point(152, 148)
         Me.SsmCbwRcv.Name = "SsmCbwRcv"
-        Me.SsmCbwRcv.Size = New System.Drawing.Size(168, 21)
+        Me.SsmCbwRcv.Size = New System.Drawing.Size(145, 21)
         Me.SsmCbwRcv.TabIndex = 59
         Me.SsmCbwRcv.Text = "-"
         Me.SsmCbwRcv.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -784,6 +800,9 @@ Partial Class OC48
         '
         'StsTabControl
         '
+        Me.StsTabControl.Name = "StsTabControl"
+        Me.StsTabControl.Location = New System.Drawing.Point(0, 8)
+        Me.StsTabControl.Size = New System.Drawing.Size(631, 500)
         Me.StsTabControl.Controls.Add(Me.tabSTS12_1)
         Me.StsTabControl.Controls.Add(Me.tabSTS12_2)
         Me.StsTabControl.Controls.Add(Me.tabSTS12_3)
@@ -791,15 +810,27 @@ Partial Class OC48
         '
         'BerPt
         '
+        Me.BerPt.Location = New System.Drawing.Point(140, 359)
+        Me.BerPt.Size = New System.Drawing.Size(66, 20)
+        Me.BerPt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPt.Text = "-"
+        Me.BerPt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPt.ForeColor = System.Drawing.Color.Black
         '
         'BypassThreshold
         '
+        Me.BypassThreshold.Visible = False
         '
         'lblBypassThreshold
         '
+        Me.lblBypassThreshold.Visible = False
         '
         'StsBackupTabControl
         '
+        Me.StsBackupTabControl.Name = "StsBackupTabControl"
+        Me.StsBackupTabControl.Location = New System.Drawing.Point(24, 4)
+        Me.StsBackupTabControl.Size = New System.Drawing.Size(361, 492)
         Me.StsBackupTabControl.Controls.Add(Me.StsBackupTab1)
         Me.StsBackupTabControl.Controls.Add(Me.StsBackupTab2)
         Me.StsBackupTabControl.Controls.Add(Me.StsBackupTab3)
@@ -812,7 +843,7 @@ Partial Class OC48
         Me.StsBackupTab1.Name = "StsBackupTab1"
         Me.StsBackupTab1.Size = New System.Drawing.Size(353, 465)
         Me.StsBackupTab1.TabIndex = 0
-        Me.StsBackupTab1.Text = "AUG-4 # 1"
+        Me.StsBackupTab1.Text = "STS-12 # 1"
         Me.StsBackupTab1.UseVisualStyleBackColor = True
         '
         'StsBackupTab2
@@ -822,7 +853,7 @@ Partial Class OC48
         Me.StsBackupTab2.Name = "StsBackupTab2"
         Me.StsBackupTab2.Size = New System.Drawing.Size(353, 465)
         Me.StsBackupTab2.TabIndex = 1
-        Me.StsBackupTab2.Text = "AUG-4 # 2"
+        Me.StsBackupTab2.Text = "STS-12 # 2"
         Me.StsBackupTab2.UseVisualStyleBackColor = True
         Me.StsBackupTab2.Visible = False
         '
@@ -833,22 +864,25 @@ Partial Class OC48
         Me.StsBackupTab3.Name = "StsBackupTab3"
         Me.StsBackupTab3.Size = New System.Drawing.Size(353, 465)
         Me.StsBackupTab3.TabIndex = 2
-        Me.StsBackupTab3.Text = "AUG-4 # 3"
+        Me.StsBackupTab3.Text = "STS-12 # 3"
         Me.StsBackupTab3.UseVisualStyleBackColor = True
         Me.StsBackupTab3.Visible = False
         '
         'StsBackupTab4
         '
+        Me.StsBackupTab4.Controls.Add(Me.Label1)
         Me.StsBackupTab4.Location = New System.Drawing.Point(4, 23)
         Me.StsBackupTab4.Name = "StsBackupTab4"
         Me.StsBackupTab4.Size = New System.Drawing.Size(353, 465)
         Me.StsBackupTab4.TabIndex = 3
-        Me.StsBackupTab4.Text = "AUG-4 # 4"
+        Me.StsBackupTab4.Text = "STS-12 # 4"
         Me.StsBackupTab4.UseVisualStyleBackColor = True
         Me.StsBackupTab4.Visible = False
         '
         'ValrevexJIFportBackup
         '
+        Me.ValrevexJIFportBackup.Location = New System.Drawing.Point(45, 44)
+        Me.ValrevexJIFportBackup.Size = New System.Drawing.Size(501, 255)
         '
         'lblMainBoardTemp
         '
@@ -861,6 +895,7 @@ Partial Class OC48
         Me.lblMainBoardTemp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblMainBoardTemp.valrevexDpName = "MainBoardTemp"
         Me.lblMainBoardTemp.valrevexGrpIndex = 1
+        Me.lblMainBoardTemp.Visible = False
         '
         'OperationMode
         '
@@ -871,9 +906,9 @@ Partial Class OC48
         Me.OperationMode.ForeColor = System.Drawing.Color.Black
         Me.OperationMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.OperationMode.ItemHeight = 13
-        Me.OperationMode.Location = New System.Drawing.Point(136, 18)
+        Me.OperationMode.Location = New System.Drawing.Point(152, 16)
         Me.OperationMode.Name = "OperationMode"
-        Me.OperationMode.Size = New System.Drawing.Size(136, 21)
+        Me.OperationMode.Size = New System.Drawing.Size(145, 21)
         Me.OperationMode.TabIndex = 24
         Me.OperationMode.valrevexDisableText = False
         Me.OperationMode.valrevexDpAdditionalValue = Nothing
@@ -885,9 +920,9 @@ Partial Class OC48
         'lblOperationMode
         '
         Me.lblOperationMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOperationMode.Location = New System.Drawing.Point(8, 18)
+        Me.lblOperationMode.Location = New System.Drawing.Point(8, 16)
         Me.lblOperationMode.Name = "lblOperationMode"
-        Me.lblOperationMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblOperationMode.Size = New System.Drawing.Size(144, 21)
         Me.lblOperationMode.TabIndex = 23
         Me.lblOperationMode.Text = "Operation Mode"
         Me.lblOperationMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -897,9 +932,9 @@ Partial Class OC48
         'lblForceAis
         '
         Me.lblForceAis.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblForceAis.Location = New System.Drawing.Point(8, 40)
+        Me.lblForceAis.Location = New System.Drawing.Point(8, 38)
         Me.lblForceAis.Name = "lblForceAis"
-        Me.lblForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.lblForceAis.Size = New System.Drawing.Size(144, 21)
         Me.lblForceAis.TabIndex = 32
         Me.lblForceAis.Text = "Force AIS"
         Me.lblForceAis.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -917,44 +952,59 @@ Partial Class OC48
         Me.lblB3BerThreshold.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblB3BerThreshold.valrevexDpName = "B3BerThreshold"
         Me.lblB3BerThreshold.valrevexGrpIndex = 4
+        Me.lblB3BerThreshold.Visible = False
         '
         'ClearHistory
         '
-        Me.ClearHistory.Location = New System.Drawing.Point(8, 16)
-        Me.ClearHistory.Size = New System.Drawing.Size(140, 20)
+        Me.ClearHistory.Location = New System.Drawing.Point(44, 281)
+        Me.ClearHistory.Size = New System.Drawing.Size(206, 21)
         Me.ClearHistory.valrevexDpName = "ClearHistory"
         Me.ClearHistory.valrevexGrpIndex = 5
         Me.ClearHistory.Name = "ClearHistory"
         '
         'StsContainer1
         '
+        Me.StsContainer1.Location = New System.Drawing.Point(1, 3)
+        Me.StsContainer1.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer2
         '
+        Me.StsContainer2.Location = New System.Drawing.Point(1, 3)
+        Me.StsContainer2.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer3
         '
+        Me.StsContainer3.Location = New System.Drawing.Point(1, 3)
+        Me.StsContainer3.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer4
         '
+        Me.StsContainer4.Location = New System.Drawing.Point(1, 3)
+        Me.StsContainer4.Size = New System.Drawing.Size(617, 457)
         '
         'Label1
         '
         Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(18, 6)
+        Me.Label1.Location = New System.Drawing.Point(2, 2)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(59, 11)
+        Me.Label1.Size = New System.Drawing.Size(348, 462)
         Me.Label1.TabIndex = 167
-        Me.Label1.Text = "Port-X"
+        Me.Label1.Text = ""
         '
         'StsBckpContainer1
         '
+        Me.StsBckpContainer1.Location = New System.Drawing.Point(2, 2)
+        Me.StsBckpContainer1.Size = New System.Drawing.Size(348, 462)
         '
         'StsBckpContainer2
         '
+        Me.StsBckpContainer2.Location = New System.Drawing.Point(2, 2)
+        Me.StsBckpContainer2.Size = New System.Drawing.Size(348, 462)
         '
         'StsBckpContainer3
         '
+        Me.StsBckpContainer3.Location = New System.Drawing.Point(2, 2)
+        Me.StsBckpContainer3.Size = New System.Drawing.Size(348, 462)
         '
         'grbFirmware
         '
@@ -963,7 +1013,7 @@ Partial Class OC48
         Me.grbFirmware.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbFirmware.Location = New System.Drawing.Point(9, 19)
         Me.grbFirmware.Name = "grbFirmware"
-        Me.grbFirmware.Size = New System.Drawing.Size(616, 240)
+        Me.grbFirmware.Size = New System.Drawing.Size(616, 195)
         Me.grbFirmware.TabIndex = 443
         Me.grbFirmware.TabStop = False
         Me.grbFirmware.Text = " Firmware "
@@ -985,7 +1035,7 @@ Partial Class OC48
         Me.grbPackage1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbPackage1.Location = New System.Drawing.Point(24, 32)
         Me.grbPackage1.Name = "grbPackage1"
-        Me.grbPackage1.Size = New System.Drawing.Size(280, 191)
+        Me.grbPackage1.Size = New System.Drawing.Size(280, 151)
         Me.grbPackage1.TabIndex = 443
         Me.grbPackage1.TabStop = False
         Me.grbPackage1.Text = "Package 1"
@@ -998,9 +1048,9 @@ Partial Class OC48
         Me.Package1Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Version.ForeColor = System.Drawing.Color.Black
         Me.Package1Version.FormatToType = valrevexLabel.FormatType.none
-        Me.Package1Version.Location = New System.Drawing.Point(136, 20)
+        Me.Package1Version.Location = New System.Drawing.Point(158, 16)
         Me.Package1Version.Name = "Package1Version"
-        Me.Package1Version.Size = New System.Drawing.Size(132, 21)
+        Me.Package1Version.Size = New System.Drawing.Size(114, 21)
         Me.Package1Version.TabIndex = 4
         Me.Package1Version.Text = "-"
         Me.Package1Version.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1013,9 +1063,9 @@ Partial Class OC48
         '
         Me.lblPackage1Version.AccessibleRole = System.Windows.Forms.AccessibleRole.PageTabList
         Me.lblPackage1Version.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1Version.Location = New System.Drawing.Point(7, 20)
+        Me.lblPackage1Version.Location = New System.Drawing.Point(8, 16)
         Me.lblPackage1Version.Name = "lblPackage1Version"
-        Me.lblPackage1Version.Size = New System.Drawing.Size(115, 21)
+        Me.lblPackage1Version.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage1Version.TabIndex = 3
         Me.lblPackage1Version.Text = "Version"
         Me.lblPackage1Version.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1023,9 +1073,7 @@ Partial Class OC48
         Me.lblPackage1Version.valrevexGrpIndex = 11
         Me.lblPackage1Version.AccessibleRole = System.Windows.Forms.AccessibleRole.PageTabList
         Me.lblPackage1Version.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1Version.Location = New System.Drawing.Point(7, 20)
         Me.lblPackage1Version.Name = "lblPackage1Version"
-        Me.lblPackage1Version.Size = New System.Drawing.Size(115, 21)
         Me.lblPackage1Version.TabIndex = 3
         Me.lblPackage1Version.Text = "Version"
         Me.lblPackage1Version.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1049,7 +1097,7 @@ Partial Class OC48
         Me.grbPackage2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbPackage2.Location = New System.Drawing.Point(320, 32)
         Me.grbPackage2.Name = "grbPackage2"
-        Me.grbPackage2.Size = New System.Drawing.Size(280, 191)
+        Me.grbPackage2.Size = New System.Drawing.Size(280, 151)
         Me.grbPackage2.TabIndex = 444
         Me.grbPackage2.TabStop = False
         Me.grbPackage2.Text = "Package 2"
@@ -1062,9 +1110,9 @@ Partial Class OC48
         Me.Package2Version.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Version.ForeColor = System.Drawing.Color.Black
         Me.Package2Version.FormatToType = valrevexLabel.FormatType.none
-        Me.Package2Version.Location = New System.Drawing.Point(136, 20)
+        Me.Package2Version.Location = New System.Drawing.Point(158, 16)
         Me.Package2Version.Name = "Package2Version"
-        Me.Package2Version.Size = New System.Drawing.Size(132, 21)
+        Me.Package2Version.Size = New System.Drawing.Size(114, 21)
         Me.Package2Version.TabIndex = 4
         Me.Package2Version.Text = "-"
         Me.Package2Version.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1077,9 +1125,9 @@ Partial Class OC48
         '
         Me.lblPackage2Version.AccessibleRole = System.Windows.Forms.AccessibleRole.PageTabList
         Me.lblPackage2Version.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage2Version.Location = New System.Drawing.Point(7, 20)
+        Me.lblPackage2Version.Location = New System.Drawing.Point(8, 16)
         Me.lblPackage2Version.Name = "lblPackage2Version"
-        Me.lblPackage2Version.Size = New System.Drawing.Size(115, 21)
+        Me.lblPackage2Version.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage2Version.TabIndex = 3
         Me.lblPackage2Version.Text = "Version"
         Me.lblPackage2Version.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1109,9 +1157,9 @@ Partial Class OC48
         Me.Package1Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1Status.ForeColor = System.Drawing.Color.Black
         Me.Package1Status.FormatToType = valrevexLabel.FormatType.none
-        Me.Package1Status.Location = New System.Drawing.Point(136, 113)
+        Me.Package1Status.Location = New System.Drawing.Point(158, 104)
         Me.Package1Status.Name = "Package1Status"
-        Me.Package1Status.Size = New System.Drawing.Size(132, 21)
+        Me.Package1Status.Size = New System.Drawing.Size(114, 21)
         Me.Package1Status.TabIndex = 16
         Me.Package1Status.Text = "-"
         Me.Package1Status.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1123,9 +1171,9 @@ Partial Class OC48
         'lblPackage1Status
         '
         Me.lblPackage1Status.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1Status.Location = New System.Drawing.Point(8, 113)
+        Me.lblPackage1Status.Location = New System.Drawing.Point(8, 104)
         Me.lblPackage1Status.Name = "lblPackage1Status"
-        Me.lblPackage1Status.Size = New System.Drawing.Size(116, 21)
+        Me.lblPackage1Status.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage1Status.TabIndex = 15
         Me.lblPackage1Status.Text = "Status"
         Me.lblPackage1Status.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1139,9 +1187,9 @@ Partial Class OC48
         Me.Package2Status.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2Status.ForeColor = System.Drawing.Color.Black
         Me.Package2Status.FormatToType = valrevexLabel.FormatType.none
-        Me.Package2Status.Location = New System.Drawing.Point(136, 114)
+        Me.Package2Status.Location = New System.Drawing.Point(158, 104)
         Me.Package2Status.Name = "Package2Status"
-        Me.Package2Status.Size = New System.Drawing.Size(132, 21)
+        Me.Package2Status.Size = New System.Drawing.Size(114, 21)
         Me.Package2Status.TabIndex = 16
         Me.Package2Status.Text = "-"
         Me.Package2Status.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1153,9 +1201,9 @@ Partial Class OC48
         'lblPackage2Status
         '
         Me.lblPackage2Status.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage2Status.Location = New System.Drawing.Point(8, 114)
+        Me.lblPackage2Status.Location = New System.Drawing.Point(8, 104)
         Me.lblPackage2Status.Name = "lblPackage2Status"
-        Me.lblPackage2Status.Size = New System.Drawing.Size(116, 21)
+        Me.lblPackage2Status.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage2Status.TabIndex = 15
         Me.lblPackage2Status.Text = "Status"
         Me.lblPackage2Status.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1169,9 +1217,9 @@ Partial Class OC48
         Me.Package1CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC1.ForeColor = System.Drawing.Color.Black
         Me.Package1CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package1CRC1.Location = New System.Drawing.Point(136, 43)
+        Me.Package1CRC1.Location = New System.Drawing.Point(158, 38)
         Me.Package1CRC1.Name = "Package1CRC1"
-        Me.Package1CRC1.Size = New System.Drawing.Size(132, 21)
+        Me.Package1CRC1.Size = New System.Drawing.Size(114, 21)
         Me.Package1CRC1.TabIndex = 12
         Me.Package1CRC1.Text = "-"
         Me.Package1CRC1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1183,9 +1231,9 @@ Partial Class OC48
         'lblPackage1CRC1
         '
         Me.lblPackage1CRC1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1CRC1.Location = New System.Drawing.Point(7, 43)
+        Me.lblPackage1CRC1.Location = New System.Drawing.Point(8, 38)
         Me.lblPackage1CRC1.Name = "lblPackage1CRC1"
-        Me.lblPackage1CRC1.Size = New System.Drawing.Size(145, 21)
+        Me.lblPackage1CRC1.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage1CRC1.TabIndex = 11
         Me.lblPackage1CRC1.Text = "Checksum Micro code"
         Me.lblPackage1CRC1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1199,9 +1247,9 @@ Partial Class OC48
         Me.Package1CRC2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC2.ForeColor = System.Drawing.Color.Black
         Me.Package1CRC2.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package1CRC2.Location = New System.Drawing.Point(136, 66)
+        Me.Package1CRC2.Location = New System.Drawing.Point(158, 60)
         Me.Package1CRC2.Name = "Package1CRC2"
-        Me.Package1CRC2.Size = New System.Drawing.Size(132, 21)
+        Me.Package1CRC2.Size = New System.Drawing.Size(114, 21)
         Me.Package1CRC2.TabIndex = 10
         Me.Package1CRC2.Text = "-"
         Me.Package1CRC2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1214,9 +1262,9 @@ Partial Class OC48
         'lblPackage1CRC2
         '
         Me.lblPackage1CRC2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1CRC2.Location = New System.Drawing.Point(7, 66)
+        Me.lblPackage1CRC2.Location = New System.Drawing.Point(8, 60)
         Me.lblPackage1CRC2.Name = "lblPackage1CRC2"
-        Me.lblPackage1CRC2.Size = New System.Drawing.Size(137, 21)
+        Me.lblPackage1CRC2.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage1CRC2.TabIndex = 9
         Me.lblPackage1CRC2.Text = "Checksum XILINX#1"
         Me.lblPackage1CRC2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1224,9 +1272,7 @@ Partial Class OC48
         Me.lblPackage1CRC2.valrevexDpName = "Package1CRC"
         Me.lblPackage1CRC2.valrevexGrpIndex = 11
         Me.lblPackage1CRC2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1CRC2.Location = New System.Drawing.Point(7, 66)
         Me.lblPackage1CRC2.Name = "lblPackage1CRC2"
-        Me.lblPackage1CRC2.Size = New System.Drawing.Size(145, 21)
         Me.lblPackage1CRC2.TabIndex = 9
         Me.lblPackage1CRC2.Text = "Checksum XILINX#1"
         Me.lblPackage1CRC2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1241,9 +1287,9 @@ Partial Class OC48
         Me.Package1CRC3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package1CRC3.ForeColor = System.Drawing.Color.Black
         Me.Package1CRC3.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package1CRC3.Location = New System.Drawing.Point(136, 89)
+        Me.Package1CRC3.Location = New System.Drawing.Point(158, 82)
         Me.Package1CRC3.Name = "Package1CRC3"
-        Me.Package1CRC3.Size = New System.Drawing.Size(132, 21)
+        Me.Package1CRC3.Size = New System.Drawing.Size(114, 21)
         Me.Package1CRC3.TabIndex = 14
         Me.Package1CRC3.Text = "-"
         Me.Package1CRC3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1256,9 +1302,9 @@ Partial Class OC48
         'lblPackage1CRC3
         '
         Me.lblPackage1CRC3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage1CRC3.Location = New System.Drawing.Point(8, 89)
+        Me.lblPackage1CRC3.Location = New System.Drawing.Point(8, 82)
         Me.lblPackage1CRC3.Name = "lblPackage1CRC3"
-        Me.lblPackage1CRC3.Size = New System.Drawing.Size(144, 21)
+        Me.lblPackage1CRC3.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage1CRC3.TabIndex = 13
         Me.lblPackage1CRC3.Text = "Checksum XILINX#2"
         Me.lblPackage1CRC3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1273,9 +1319,9 @@ Partial Class OC48
         Me.Package2CRC3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC3.ForeColor = System.Drawing.Color.Black
         Me.Package2CRC3.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package2CRC3.Location = New System.Drawing.Point(136, 90)
+        Me.Package2CRC3.Location = New System.Drawing.Point(158, 82)
         Me.Package2CRC3.Name = "Package2CRC3"
-        Me.Package2CRC3.Size = New System.Drawing.Size(132, 21)
+        Me.Package2CRC3.Size = New System.Drawing.Size(114, 21)
         Me.Package2CRC3.TabIndex = 14
         Me.Package2CRC3.Text = "-"
         Me.Package2CRC3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1288,9 +1334,9 @@ Partial Class OC48
         'lblPackage2CRC3
         '
         Me.lblPackage2CRC3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage2CRC3.Location = New System.Drawing.Point(8, 90)
+        Me.lblPackage2CRC3.Location = New System.Drawing.Point(8, 82)
         Me.lblPackage2CRC3.Name = "lblPackage2CRC3"
-        Me.lblPackage2CRC3.Size = New System.Drawing.Size(136, 21)
+        Me.lblPackage2CRC3.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage2CRC3.TabIndex = 13
         Me.lblPackage2CRC3.Text = "Checksum XILINX#2"
         Me.lblPackage2CRC3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1305,9 +1351,9 @@ Partial Class OC48
         Me.Package2CRC1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC1.ForeColor = System.Drawing.Color.Black
         Me.Package2CRC1.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package2CRC1.Location = New System.Drawing.Point(136, 43)
+        Me.Package2CRC1.Location = New System.Drawing.Point(158, 38)
         Me.Package2CRC1.Name = "Package2CRC1"
-        Me.Package2CRC1.Size = New System.Drawing.Size(132, 21)
+        Me.Package2CRC1.Size = New System.Drawing.Size(114, 21)
         Me.Package2CRC1.TabIndex = 12
         Me.Package2CRC1.Text = "-"
         Me.Package2CRC1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1319,9 +1365,9 @@ Partial Class OC48
         'lblPackage2CRC1
         '
         Me.lblPackage2CRC1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage2CRC1.Location = New System.Drawing.Point(7, 43)
+        Me.lblPackage2CRC1.Location = New System.Drawing.Point(8, 38)
         Me.lblPackage2CRC1.Name = "lblPackage2CRC1"
-        Me.lblPackage2CRC1.Size = New System.Drawing.Size(137, 21)
+        Me.lblPackage2CRC1.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage2CRC1.TabIndex = 11
         Me.lblPackage2CRC1.Text = "Checksum Micro code"
         Me.lblPackage2CRC1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1335,9 +1381,9 @@ Partial Class OC48
         Me.Package2CRC2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Package2CRC2.ForeColor = System.Drawing.Color.Black
         Me.Package2CRC2.FormatToType = valrevexLabel.FormatType.Hexadecimal
-        Me.Package2CRC2.Location = New System.Drawing.Point(136, 66)
+        Me.Package2CRC2.Location = New System.Drawing.Point(158, 60)
         Me.Package2CRC2.Name = "Package2CRC2"
-        Me.Package2CRC2.Size = New System.Drawing.Size(132, 21)
+        Me.Package2CRC2.Size = New System.Drawing.Size(114, 21)
         Me.Package2CRC2.TabIndex = 10
         Me.Package2CRC2.Text = "-"
         Me.Package2CRC2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1350,9 +1396,9 @@ Partial Class OC48
         'lblPackage2CRC2
         '
         Me.lblPackage2CRC2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPackage2CRC2.Location = New System.Drawing.Point(7, 66)
+        Me.lblPackage2CRC2.Location = New System.Drawing.Point(8, 60)
         Me.lblPackage2CRC2.Name = "lblPackage2CRC2"
-        Me.lblPackage2CRC2.Size = New System.Drawing.Size(137, 21)
+        Me.lblPackage2CRC2.Size = New System.Drawing.Size(150, 21)
         Me.lblPackage2CRC2.TabIndex = 9
         Me.lblPackage2CRC2.Text = "Checksum XILINX#1"
         Me.lblPackage2CRC2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1405,10 +1451,10 @@ Partial Class OC48
         Me.Reboot2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.Reboot2.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Reboot2.ForeColor = System.Drawing.Color.Black
-        Me.Reboot2.Location = New System.Drawing.Point(90, 152)
+        Me.Reboot2.Location = New System.Drawing.Point(8, 126)
         Me.Reboot2.Name = "Reboot2"
         Me.Reboot2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Reboot2.Size = New System.Drawing.Size(106, 22)
+        Me.Reboot2.Size = New System.Drawing.Size(264, 21)
         Me.Reboot2.TabIndex = 317
         Me.Reboot2.Text = "Reboot"
         Me.Reboot2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1425,10 +1471,10 @@ Partial Class OC48
         Me.Reboot1.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.Reboot1.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Reboot1.ForeColor = System.Drawing.Color.Black
-        Me.Reboot1.Location = New System.Drawing.Point(90, 152)
+        Me.Reboot1.Location = New System.Drawing.Point(8, 126)
         Me.Reboot1.Name = "Reboot1"
         Me.Reboot1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Reboot1.Size = New System.Drawing.Size(106, 22)
+        Me.Reboot1.Size = New System.Drawing.Size(264, 21)
         Me.Reboot1.TabIndex = 318
         Me.Reboot1.Text = "Reboot"
         Me.Reboot1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1473,10 +1519,10 @@ Partial Class OC48
         Me.BootPackage1.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BootPackage1.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BootPackage1.ForeColor = System.Drawing.Color.Black
-        Me.BootPackage1.Location = New System.Drawing.Point(90, 152)
+        Me.BootPackage1.Location = New System.Drawing.Point(8, 126)
         Me.BootPackage1.Name = "BootPackage1"
         Me.BootPackage1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.BootPackage1.Size = New System.Drawing.Size(106, 22)
+        Me.BootPackage1.Size = New System.Drawing.Size(264, 21)
         Me.BootPackage1.TabIndex = 319
         Me.BootPackage1.Text = "Use this package"
         Me.BootPackage1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1494,10 +1540,10 @@ Partial Class OC48
         Me.BootPackage2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BootPackage2.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.BootPackage2.ForeColor = System.Drawing.Color.Black
-        Me.BootPackage2.Location = New System.Drawing.Point(90, 152)
+        Me.BootPackage2.Location = New System.Drawing.Point(8, 126)
         Me.BootPackage2.Name = "BootPackage2"
         Me.BootPackage2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.BootPackage2.Size = New System.Drawing.Size(106, 22)
+        Me.BootPackage2.Size = New System.Drawing.Size(264, 21)
         Me.BootPackage2.TabIndex = 318
         Me.BootPackage2.Text = "Use this package"
         Me.BootPackage2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1562,9 +1608,9 @@ Partial Class OC48
         Me.grbSync.Controls.Add(Me.Clk2kExtStatus)
         Me.grbSync.Controls.Add(Me.lblClk2kExtStatus)
         Me.grbSync.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSync.Location = New System.Drawing.Point(306, 3)
+        Me.grbSync.Location = New System.Drawing.Point(321, 6)
         Me.grbSync.Name = "grbSync"
-        Me.grbSync.Size = New System.Drawing.Size(320, 208)
+        Me.grbSync.Size = New System.Drawing.Size(305, 173)
         Me.grbSync.TabIndex = 34
         Me.grbSync.TabStop = False
         Me.grbSync.Text = " Synchronization"
@@ -1587,9 +1633,9 @@ Partial Class OC48
         Me.grbSonet.Controls.Add(Me.NmsMode)
         Me.grbSonet.Controls.Add(Me.lblNmsMode)
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSonet.Location = New System.Drawing.Point(306, 391)
+        Me.grbSonet.Location = New System.Drawing.Point(321, 358)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(320, 119)
+        Me.grbSonet.Size = New System.Drawing.Size(305, 151)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -1626,9 +1672,9 @@ Partial Class OC48
         Me.grbTrace.Controls.Add(Me.TraceWanted)
         Me.grbTrace.Controls.Add(Me.lblTraceWanted)
         Me.grbTrace.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbTrace.Location = New System.Drawing.Point(14, 160)
+        Me.grbTrace.Location = New System.Drawing.Point(8, 160)
         Me.grbTrace.Name = "grbTrace"
-        Me.grbTrace.Size = New System.Drawing.Size(280, 111)
+        Me.grbTrace.Size = New System.Drawing.Size(305, 107)
         Me.grbTrace.TabIndex = 13
         Me.grbTrace.TabStop = False
         Me.grbTrace.Text = " Section Trace "
@@ -1649,9 +1695,9 @@ Partial Class OC48
         Me.grbSSM.Controls.Add(Me.lblSsmMode)
         Me.grbSSM.Controls.Add(Me.SsmMode)
         Me.grbSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSSM.Location = New System.Drawing.Point(306, 214)
+        Me.grbSSM.Location = New System.Drawing.Point(321, 182)
         Me.grbSSM.Name = "grbSSM"
-        Me.grbSSM.Size = New System.Drawing.Size(320, 173)
+        Me.grbSSM.Size = New System.Drawing.Size(305, 173)
         Me.grbSSM.TabIndex = 49
         Me.grbSSM.TabStop = False
         Me.grbSSM.Text = " SSM"
@@ -1661,10 +1707,10 @@ Partial Class OC48
         Me.TraceRcv.BackColor = System.Drawing.SystemColors.Window
         Me.TraceRcv.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceRcv.ForeColor = System.Drawing.Color.Black
-        Me.TraceRcv.Location = New System.Drawing.Point(104, 83)
+        Me.TraceRcv.Location = New System.Drawing.Point(152, 82)
         Me.TraceRcv.MaxLength = 15
         Me.TraceRcv.Name = "TraceRcv"
-        Me.TraceRcv.Size = New System.Drawing.Size(168, 20)
+        Me.TraceRcv.Size = New System.Drawing.Size(145, 20)
         Me.TraceRcv.TabIndex = 21
         Me.TraceRcv.valrevexDisableText = False
         Me.TraceRcv.valrevexDpName = "TraceRcv"
@@ -1679,10 +1725,10 @@ Partial Class OC48
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
         Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
-        Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
+        Me.SsmInternal.Location = New System.Drawing.Point(152, 60)
         Me.SsmInternal.MaxDropDownItems = 10
         Me.SsmInternal.Name = "SsmInternal"
-        Me.SsmInternal.Size = New System.Drawing.Size(168, 21)
+        Me.SsmInternal.Size = New System.Drawing.Size(145, 21)
         Me.SsmInternal.TabIndex = 53
         Me.SsmInternal.valrevexDisableText = False
         Me.SsmInternal.valrevexDpAdditionalValue = Nothing
@@ -1700,10 +1746,10 @@ Partial Class OC48
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
         Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
-        Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
+        Me.Clk2kAdvance.Location = New System.Drawing.Point(152, 60)
         Me.Clk2kAdvance.MaxDropDownItems = 10
         Me.Clk2kAdvance.Name = "Clk2kAdvance"
-        Me.Clk2kAdvance.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kAdvance.Size = New System.Drawing.Size(145, 21)
         Me.Clk2kAdvance.TabIndex = 40
         Me.Clk2kAdvance.valrevexDisableText = False
         Me.Clk2kAdvance.valrevexDpAdditionalValue = Nothing
@@ -1721,10 +1767,10 @@ Partial Class OC48
         Me.SyncType.ForeColor = System.Drawing.Color.Black
         Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
-        Me.SyncType.Location = New System.Drawing.Point(160, 20)
+        Me.SyncType.Location = New System.Drawing.Point(152, 16)
         Me.SyncType.MaxDropDownItems = 10
         Me.SyncType.Name = "SyncType"
-        Me.SyncType.Size = New System.Drawing.Size(152, 21)
+        Me.SyncType.Size = New System.Drawing.Size(145, 21)
         Me.SyncType.TabIndex = 36
         Me.SyncType.valrevexDisableText = False
         Me.SyncType.valrevexDpAdditionalValue = Nothing
@@ -1742,10 +1788,10 @@ Partial Class OC48
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
         Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
-        Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
+        Me.SyncPriority.Location = New System.Drawing.Point(152, 38)
         Me.SyncPriority.MaxDropDownItems = 10
         Me.SyncPriority.Name = "SyncPriority"
-        Me.SyncPriority.Size = New System.Drawing.Size(152, 21)
+        Me.SyncPriority.Size = New System.Drawing.Size(145, 21)
         Me.SyncPriority.TabIndex = 38
         Me.SyncPriority.valrevexDisableText = False
         Me.SyncPriority.valrevexDpAdditionalValue = Nothing
@@ -1757,9 +1803,9 @@ Partial Class OC48
         'lblSignalStatus
         '
         Me.lblSignalStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 20)
+        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 38)
         Me.lblSignalStatus.Name = "lblSignalStatus"
-        Me.lblSignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblSignalStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblSignalStatus.TabIndex = 61
         Me.lblSignalStatus.Text = "Signal Status"
         Me.lblSignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1773,9 +1819,9 @@ Partial Class OC48
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
         Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
+        Me.SignalStatus.Location = New System.Drawing.Point(152, 38)
         Me.SignalStatus.Name = "SignalStatus"
-        Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.SignalStatus.Size = New System.Drawing.Size(145, 21)
         Me.SignalStatus.TabIndex = 62
         Me.SignalStatus.Text = "-"
         Me.SignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1791,9 +1837,9 @@ Partial Class OC48
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
         Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
+        Me.UnitStatus.Location = New System.Drawing.Point(152, 60)
         Me.UnitStatus.Name = "UnitStatus"
-        Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.UnitStatus.Size = New System.Drawing.Size(145, 21)
         Me.UnitStatus.TabIndex = 64
         Me.UnitStatus.Text = "-"
         Me.UnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1805,9 +1851,9 @@ Partial Class OC48
         'lblClk2kAdvance
         '
         Me.lblClk2kAdvance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kAdvance.Location = New System.Drawing.Point(7, 64)
+        Me.lblClk2kAdvance.Location = New System.Drawing.Point(8, 60)
         Me.lblClk2kAdvance.Name = "lblClk2kAdvance"
-        Me.lblClk2kAdvance.Size = New System.Drawing.Size(169, 21)
+        Me.lblClk2kAdvance.Size = New System.Drawing.Size(144, 21)
         Me.lblClk2kAdvance.TabIndex = 39
         Me.lblClk2kAdvance.Text = "Sync Advance"
         Me.lblClk2kAdvance.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1821,9 +1867,9 @@ Partial Class OC48
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
+        Me.UnitTemperature.Location = New System.Drawing.Point(152, 82)
         Me.UnitTemperature.Name = "UnitTemperature"
-        Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
+        Me.UnitTemperature.Size = New System.Drawing.Size(71, 21)
         Me.UnitTemperature.TabIndex = 68
         Me.UnitTemperature.Text = "-"
         Me.UnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1835,11 +1881,11 @@ Partial Class OC48
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 67)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 82)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
-        Me.lblUnitTemperature.Size = New System.Drawing.Size(168, 21)
+        Me.lblUnitTemperature.Size = New System.Drawing.Size(144, 21)
         Me.lblUnitTemperature.TabIndex = 67
-        Me.lblUnitTemperature.Text = "Top Board Temperature"
+        Me.lblUnitTemperature.Text = "Board Temp. Top / Main"
         Me.lblUnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblUnitTemperature.valrevexDpName = "TopBoardTemp"
         Me.lblUnitTemperature.valrevexGrpIndex = 1
@@ -1847,9 +1893,9 @@ Partial Class OC48
         'lblUnitStatus
         '
         Me.lblUnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 44)
+        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 60)
         Me.lblUnitStatus.Name = "lblUnitStatus"
-        Me.lblUnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblUnitStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblUnitStatus.TabIndex = 63
         Me.lblUnitStatus.Text = "Unit Status "
         Me.lblUnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1859,9 +1905,9 @@ Partial Class OC48
         'lblSyncType
         '
         Me.lblSyncType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncType.Location = New System.Drawing.Point(7, 20)
+        Me.lblSyncType.Location = New System.Drawing.Point(8, 16)
         Me.lblSyncType.Name = "lblSyncType"
-        Me.lblSyncType.Size = New System.Drawing.Size(169, 20)
+        Me.lblSyncType.Size = New System.Drawing.Size(144, 21)
         Me.lblSyncType.TabIndex = 35
         Me.lblSyncType.Text = "Node Type"
         Me.lblSyncType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1871,9 +1917,9 @@ Partial Class OC48
         'lblSyncPriority
         '
         Me.lblSyncPriority.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncPriority.Location = New System.Drawing.Point(7, 42)
+        Me.lblSyncPriority.Location = New System.Drawing.Point(8, 38)
         Me.lblSyncPriority.Name = "lblSyncPriority"
-        Me.lblSyncPriority.Size = New System.Drawing.Size(169, 21)
+        Me.lblSyncPriority.Size = New System.Drawing.Size(144, 21)
         Me.lblSyncPriority.TabIndex = 37
         Me.lblSyncPriority.Text = "Sync Priority"
         Me.lblSyncPriority.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1883,14 +1929,14 @@ Partial Class OC48
         'lblSsmReceive
         '
         Me.lblSsmReceive.Name = "lblSsmReceive"
-        Me.lblSsmReceive.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmReceive.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmReceive.TabIndex = 56
         Me.lblSsmReceive.Text = "Receive SSM"
         Me.lblSsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSsmReceive.valrevexDpName = "SsmReceive"
         Me.lblSsmReceive.valrevexGrpIndex = 1
         Me.lblSsmReceive.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmReceive.Location = New System.Drawing.Point(7, 92)
+        Me.lblSsmReceive.Location = New System.Drawing.Point(8, 104)
         Me.lblSsmReceive.Name = "lblSsmReceive"
         '
         'SsmTransmit
@@ -1900,9 +1946,9 @@ Partial Class OC48
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
         Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
+        Me.SsmTransmit.Location = New System.Drawing.Point(152, 82)
         Me.SsmTransmit.Name = "SsmTransmit"
-        Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
+        Me.SsmTransmit.Size = New System.Drawing.Size(145, 21)
         Me.SsmTransmit.TabIndex = 55
         Me.SsmTransmit.Text = "-"
         Me.SsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1914,9 +1960,9 @@ Partial Class OC48
         'lblSsmTransmit
         '
         Me.lblSsmTransmit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmTransmit.Location = New System.Drawing.Point(7, 69)
+        Me.lblSsmTransmit.Location = New System.Drawing.Point(8, 82)
         Me.lblSsmTransmit.Name = "lblSsmTransmit"
-        Me.lblSsmTransmit.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmTransmit.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmTransmit.TabIndex = 54
         Me.lblSsmTransmit.Text = "Transmit SSM"
         Me.lblSsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1930,9 +1976,9 @@ Partial Class OC48
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
         Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
+        Me.SsmReceive.Location = New System.Drawing.Point(152, 104)
         Me.SsmReceive.Name = "SsmReceive"
-        Me.SsmReceive.Size = New System.Drawing.Size(168, 21)
+        Me.SsmReceive.Size = New System.Drawing.Size(145, 21)
         Me.SsmReceive.TabIndex = 57
         Me.SsmReceive.Text = "-"
         Me.SsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1944,9 +1990,9 @@ Partial Class OC48
         'lblSsmInternal
         '
         Me.lblSsmInternal.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmInternal.Location = New System.Drawing.Point(7, 46)
+        Me.lblSsmInternal.Location = New System.Drawing.Point(8, 60)
         Me.lblSsmInternal.Name = "lblSsmInternal"
-        Me.lblSsmInternal.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmInternal.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmInternal.TabIndex = 52
         Me.lblSsmInternal.Text = "Force Transmit SSM"
         Me.lblSsmInternal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1960,9 +2006,9 @@ Partial Class OC48
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
         Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
+        Me.TraceXmt.Location = New System.Drawing.Point(152, 38)
         Me.TraceXmt.Name = "TraceXmt"
-        Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
+        Me.TraceXmt.Size = New System.Drawing.Size(145, 21)
         Me.TraceXmt.TabIndex = 17
         Me.TraceXmt.Text = "-"
         Me.TraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1974,9 +2020,9 @@ Partial Class OC48
         'lblTraceRcv
         '
         Me.lblTraceRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceRcv.Location = New System.Drawing.Point(7, 83)
+        Me.lblTraceRcv.Location = New System.Drawing.Point(8, 82)
         Me.lblTraceRcv.Name = "lblTraceRcv"
-        Me.lblTraceRcv.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceRcv.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceRcv.TabIndex = 20
         Me.lblTraceRcv.Text = "Received"
         Me.lblTraceRcv.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1986,9 +2032,9 @@ Partial Class OC48
         'lblTraceXmt
         '
         Me.lblTraceXmt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceXmt.Location = New System.Drawing.Point(7, 38)
+        Me.lblTraceXmt.Location = New System.Drawing.Point(8, 38)
         Me.lblTraceXmt.Name = "lblTraceXmt"
-        Me.lblTraceXmt.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceXmt.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceXmt.TabIndex = 16
         Me.lblTraceXmt.Text = "Transmit"
         Me.lblTraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2025,6 +2071,7 @@ Partial Class OC48
         Me.B1History.Location = New System.Drawing.Point(8, 38)
         Me.B1History.Size = New System.Drawing.Size(600, 300)
         Me.B1History.Name = "B1History"
+        Me.B1History.Visible = False
         '
         'grpB1Hist
         '
@@ -2034,9 +2081,9 @@ Partial Class OC48
         Me.grpB1Hist.Controls.Add(Me.B1CellPeriod)
         Me.grpB1Hist.Controls.Add(Me.lblB1CellPeriod)
         Me.grpB1Hist.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpB1Hist.Location = New System.Drawing.Point(70, 60)
+        Me.grpB1Hist.Location = New System.Drawing.Point(120, 40)
         Me.grpB1Hist.Name = "grpB1Hist"
-        Me.grpB1Hist.Size = New System.Drawing.Size(368, 284)
+        Me.grpB1Hist.Size = New System.Drawing.Size(394, 330)
         Me.grpB1Hist.TabIndex = 1
         Me.grpB1Hist.TabStop = False
         Me.grpB1Hist.Text = "Regenerator Section Layer Code Violation History"
@@ -2044,24 +2091,26 @@ Partial Class OC48
         'lblB1BerThreshold
         '
         Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 16)
-        Me.lblB1BerThreshold.Size = New System.Drawing.Size(140, 20)
-        Me.lblB1BerThreshold.Text = "B1BerThreshold"
+        Me.lblB1BerThreshold.Size = New System.Drawing.Size(144, 21)
+        Me.lblB1BerThreshold.Text = "B1 BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
+        Me.lblB1BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(8, 38)
-        Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(152, 16)
+        Me.B1BerThreshold.Size = New System.Drawing.Size(145, 21)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
         Me.B1BerThreshold.Name = "B1BerThreshold"
+        Me.B1BerThreshold.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(353, 418)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 126)
         Me.lblPmDataClear.Name = "lblPmDataClear"
-        Me.lblPmDataClear.Size = New System.Drawing.Size(128, 24)
+        Me.lblPmDataClear.Size = New System.Drawing.Size(144, 21)
         Me.lblPmDataClear.TabIndex = 305
         Me.lblPmDataClear.Text = "Clear Counters"
         Me.lblPmDataClear.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2077,9 +2126,9 @@ Partial Class OC48
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(452, 418)
+        Me.PmDataClear.Location = New System.Drawing.Point(152, 126)
         Me.PmDataClear.Name = "PmDataClear"
-        Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
+        Me.PmDataClear.Size = New System.Drawing.Size(145, 21)
         Me.PmDataClear.TabIndex = 306
         Me.PmDataClear.valrevexDisableText = False
         Me.PmDataClear.valrevexDpAdditionalValue = Nothing
@@ -2095,9 +2144,9 @@ Partial Class OC48
         Me.CvPt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPt.ForeColor = System.Drawing.Color.Black
         Me.CvPt.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPt.Location = New System.Drawing.Point(246, 418)
+        Me.CvPt.Location = New System.Drawing.Point(208, 359)
         Me.CvPt.Name = "CvPt"
-        Me.CvPt.Size = New System.Drawing.Size(76, 20)
+        Me.CvPt.Size = New System.Drawing.Size(66, 20)
         Me.CvPt.TabIndex = 304
         Me.CvPt.Text = "-"
         Me.CvPt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2108,33 +2157,47 @@ Partial Class OC48
         '
         'Label20
         '
-        Me.Label20.BackColor = System.Drawing.Color.Gainsboro
-        Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label20.BackColor = System.Drawing.SystemColors.Control
+        Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label20.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.Location = New System.Drawing.Point(521, 50)
+        Me.Label20.Location = New System.Drawing.Point(8, 227)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(76, 20)
+        Me.Label20.Size = New System.Drawing.Size(64, 20)
         Me.Label20.TabIndex = 196
-        Me.Label20.Text = "-"
-        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label20.Text = "STS-7"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label19
         '
-        Me.Label19.BackColor = System.Drawing.Color.Gainsboro
-        Me.Label19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label19.BackColor = System.Drawing.SystemColors.Control
+        Me.Label19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label19.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label19.Location = New System.Drawing.Point(452, 50)
+        Me.Label19.Location = New System.Drawing.Point(8, 205)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(70, 20)
+        Me.Label19.Size = New System.Drawing.Size(64, 20)
         Me.Label19.TabIndex = 195
-        Me.Label19.Text = "-"
-        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label19.Text = "STS-6"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'CvLfe
         '
+        Me.CvLfe.Location = New System.Drawing.Point(452, 73)
+        Me.CvLfe.Size = New System.Drawing.Size(66, 20)
+        Me.CvLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvLfe.Text = "-"
+        Me.CvLfe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvLfe.ForeColor = System.Drawing.Color.Black
         '
         'BerLfe
         '
+        Me.BerLfe.Location = New System.Drawing.Point(384, 73)
+        Me.BerLfe.Size = New System.Drawing.Size(66, 20)
+        Me.BerLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerLfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerLfe.Text = "-"
+        Me.BerLfe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerLfe.ForeColor = System.Drawing.Color.Black
         '
         'SesL
         '
@@ -2143,9 +2206,9 @@ Partial Class OC48
         Me.SesL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesL.ForeColor = System.Drawing.Color.Black
         Me.SesL.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesL.Location = New System.Drawing.Point(380, 69)
+        Me.SesL.Location = New System.Drawing.Point(330, 73)
         Me.SesL.Name = "SesL"
-        Me.SesL.Size = New System.Drawing.Size(60, 20)
+        Me.SesL.Size = New System.Drawing.Size(52, 20)
         Me.SesL.TabIndex = 202
         Me.SesL.Text = "-"
         Me.SesL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2161,9 +2224,9 @@ Partial Class OC48
         Me.EsL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsL.ForeColor = System.Drawing.Color.Black
         Me.EsL.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsL.Location = New System.Drawing.Point(321, 69)
+        Me.EsL.Location = New System.Drawing.Point(276, 73)
         Me.EsL.Name = "EsL"
-        Me.EsL.Size = New System.Drawing.Size(60, 20)
+        Me.EsL.Size = New System.Drawing.Size(52, 20)
         Me.EsL.TabIndex = 201
         Me.EsL.Text = "-"
         Me.EsL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2179,9 +2242,9 @@ Partial Class OC48
         Me.SesS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesS.ForeColor = System.Drawing.Color.Black
         Me.SesS.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesS.Location = New System.Drawing.Point(380, 50)
+        Me.SesS.Location = New System.Drawing.Point(330, 51)
         Me.SesS.Name = "SesS"
-        Me.SesS.Size = New System.Drawing.Size(60, 20)
+        Me.SesS.Size = New System.Drawing.Size(52, 20)
         Me.SesS.TabIndex = 194
         Me.SesS.Text = "-"
         Me.SesS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2197,9 +2260,9 @@ Partial Class OC48
         Me.EsS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsS.ForeColor = System.Drawing.Color.Black
         Me.EsS.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsS.Location = New System.Drawing.Point(321, 50)
+        Me.EsS.Location = New System.Drawing.Point(276, 51)
         Me.EsS.Name = "EsS"
-        Me.EsS.Size = New System.Drawing.Size(60, 20)
+        Me.EsS.Size = New System.Drawing.Size(52, 20)
         Me.EsS.TabIndex = 193
         Me.EsS.Text = "-"
         Me.EsS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2215,9 +2278,9 @@ Partial Class OC48
         Me.CvL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvL.ForeColor = System.Drawing.Color.Black
         Me.CvL.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvL.Location = New System.Drawing.Point(246, 69)
+        Me.CvL.Location = New System.Drawing.Point(208, 73)
         Me.CvL.Name = "CvL"
-        Me.CvL.Size = New System.Drawing.Size(76, 20)
+        Me.CvL.Size = New System.Drawing.Size(66, 20)
         Me.CvL.TabIndex = 200
         Me.CvL.Text = "-"
         Me.CvL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2233,9 +2296,9 @@ Partial Class OC48
         Me.BerPfe7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe7.ForeColor = System.Drawing.Color.Black
         Me.BerPfe7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe7.Location = New System.Drawing.Point(452, 215)
+        Me.BerPfe7.Location = New System.Drawing.Point(384, 227)
         Me.BerPfe7.Name = "BerPfe7"
-        Me.BerPfe7.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe7.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe7.TabIndex = 259
         Me.BerPfe7.Text = "-"
         Me.BerPfe7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2252,9 +2315,9 @@ Partial Class OC48
         Me.CvP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP7.ForeColor = System.Drawing.Color.Black
         Me.CvP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP7.Location = New System.Drawing.Point(246, 215)
+        Me.CvP7.Location = New System.Drawing.Point(208, 227)
         Me.CvP7.Name = "CvP7"
-        Me.CvP7.Size = New System.Drawing.Size(76, 20)
+        Me.CvP7.Size = New System.Drawing.Size(66, 20)
         Me.CvP7.TabIndex = 256
         Me.CvP7.Text = "-"
         Me.CvP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2271,9 +2334,9 @@ Partial Class OC48
         Me.BerP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP7.ForeColor = System.Drawing.Color.Black
         Me.BerP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP7.Location = New System.Drawing.Point(177, 215)
+        Me.BerP7.Location = New System.Drawing.Point(140, 227)
         Me.BerP7.Name = "BerP7"
-        Me.BerP7.Size = New System.Drawing.Size(70, 20)
+        Me.BerP7.Size = New System.Drawing.Size(66, 20)
         Me.BerP7.TabIndex = 255
         Me.BerP7.Text = "-"
         Me.BerP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2290,9 +2353,9 @@ Partial Class OC48
         Me.CvPfe6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe6.ForeColor = System.Drawing.Color.Black
         Me.CvPfe6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe6.Location = New System.Drawing.Point(521, 196)
+        Me.CvPfe6.Location = New System.Drawing.Point(452, 205)
         Me.CvPfe6.Name = "CvPfe6"
-        Me.CvPfe6.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe6.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe6.TabIndex = 252
         Me.CvPfe6.Text = "-"
         Me.CvPfe6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2309,9 +2372,9 @@ Partial Class OC48
         Me.BerPfe6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe6.ForeColor = System.Drawing.Color.Black
         Me.BerPfe6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe6.Location = New System.Drawing.Point(452, 196)
+        Me.BerPfe6.Location = New System.Drawing.Point(384, 205)
         Me.BerPfe6.Name = "BerPfe6"
-        Me.BerPfe6.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe6.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe6.TabIndex = 251
         Me.BerPfe6.Text = "-"
         Me.BerPfe6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2328,9 +2391,9 @@ Partial Class OC48
         Me.CvP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP6.ForeColor = System.Drawing.Color.Black
         Me.CvP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP6.Location = New System.Drawing.Point(246, 196)
+        Me.CvP6.Location = New System.Drawing.Point(208, 205)
         Me.CvP6.Name = "CvP6"
-        Me.CvP6.Size = New System.Drawing.Size(76, 20)
+        Me.CvP6.Size = New System.Drawing.Size(66, 20)
         Me.CvP6.TabIndex = 248
         Me.CvP6.Text = "-"
         Me.CvP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2347,9 +2410,9 @@ Partial Class OC48
         Me.BerP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP6.ForeColor = System.Drawing.Color.Black
         Me.BerP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP6.Location = New System.Drawing.Point(177, 196)
+        Me.BerP6.Location = New System.Drawing.Point(140, 205)
         Me.BerP6.Name = "BerP6"
-        Me.BerP6.Size = New System.Drawing.Size(70, 20)
+        Me.BerP6.Size = New System.Drawing.Size(66, 20)
         Me.BerP6.TabIndex = 247
         Me.BerP6.Text = "-"
         Me.BerP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2366,9 +2429,9 @@ Partial Class OC48
         Me.CvPfe5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe5.ForeColor = System.Drawing.Color.Black
         Me.CvPfe5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe5.Location = New System.Drawing.Point(521, 177)
+        Me.CvPfe5.Location = New System.Drawing.Point(452, 183)
         Me.CvPfe5.Name = "CvPfe5"
-        Me.CvPfe5.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe5.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe5.TabIndex = 244
         Me.CvPfe5.Text = "-"
         Me.CvPfe5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2385,9 +2448,9 @@ Partial Class OC48
         Me.BerPfe5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe5.ForeColor = System.Drawing.Color.Black
         Me.BerPfe5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe5.Location = New System.Drawing.Point(452, 177)
+        Me.BerPfe5.Location = New System.Drawing.Point(384, 183)
         Me.BerPfe5.Name = "BerPfe5"
-        Me.BerPfe5.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe5.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe5.TabIndex = 243
         Me.BerPfe5.Text = "-"
         Me.BerPfe5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2404,9 +2467,9 @@ Partial Class OC48
         Me.CvP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP5.ForeColor = System.Drawing.Color.Black
         Me.CvP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP5.Location = New System.Drawing.Point(246, 177)
+        Me.CvP5.Location = New System.Drawing.Point(208, 183)
         Me.CvP5.Name = "CvP5"
-        Me.CvP5.Size = New System.Drawing.Size(76, 20)
+        Me.CvP5.Size = New System.Drawing.Size(66, 20)
         Me.CvP5.TabIndex = 240
         Me.CvP5.Text = "-"
         Me.CvP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2423,9 +2486,9 @@ Partial Class OC48
         Me.BerP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP5.ForeColor = System.Drawing.Color.Black
         Me.BerP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP5.Location = New System.Drawing.Point(177, 177)
+        Me.BerP5.Location = New System.Drawing.Point(140, 183)
         Me.BerP5.Name = "BerP5"
-        Me.BerP5.Size = New System.Drawing.Size(70, 20)
+        Me.BerP5.Size = New System.Drawing.Size(66, 20)
         Me.BerP5.TabIndex = 239
         Me.BerP5.Text = "-"
         Me.BerP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2442,9 +2505,9 @@ Partial Class OC48
         Me.CvPfe4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe4.ForeColor = System.Drawing.Color.Black
         Me.CvPfe4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe4.Location = New System.Drawing.Point(521, 158)
+        Me.CvPfe4.Location = New System.Drawing.Point(452, 161)
         Me.CvPfe4.Name = "CvPfe4"
-        Me.CvPfe4.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe4.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe4.TabIndex = 236
         Me.CvPfe4.Text = "-"
         Me.CvPfe4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2461,9 +2524,9 @@ Partial Class OC48
         Me.BerPfe4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe4.ForeColor = System.Drawing.Color.Black
         Me.BerPfe4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe4.Location = New System.Drawing.Point(452, 158)
+        Me.BerPfe4.Location = New System.Drawing.Point(384, 161)
         Me.BerPfe4.Name = "BerPfe4"
-        Me.BerPfe4.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe4.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe4.TabIndex = 235
         Me.BerPfe4.Text = "-"
         Me.BerPfe4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2480,9 +2543,9 @@ Partial Class OC48
         Me.CvP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP4.ForeColor = System.Drawing.Color.Black
         Me.CvP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP4.Location = New System.Drawing.Point(246, 158)
+        Me.CvP4.Location = New System.Drawing.Point(208, 161)
         Me.CvP4.Name = "CvP4"
-        Me.CvP4.Size = New System.Drawing.Size(76, 20)
+        Me.CvP4.Size = New System.Drawing.Size(66, 20)
         Me.CvP4.TabIndex = 232
         Me.CvP4.Text = "-"
         Me.CvP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2499,9 +2562,9 @@ Partial Class OC48
         Me.BerP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP4.ForeColor = System.Drawing.Color.Black
         Me.BerP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP4.Location = New System.Drawing.Point(177, 158)
+        Me.BerP4.Location = New System.Drawing.Point(140, 161)
         Me.BerP4.Name = "BerP4"
-        Me.BerP4.Size = New System.Drawing.Size(70, 20)
+        Me.BerP4.Size = New System.Drawing.Size(66, 20)
         Me.BerP4.TabIndex = 231
         Me.BerP4.Text = "-"
         Me.BerP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2518,9 +2581,9 @@ Partial Class OC48
         Me.CvPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe3.ForeColor = System.Drawing.Color.Black
         Me.CvPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe3.Location = New System.Drawing.Point(521, 139)
+        Me.CvPfe3.Location = New System.Drawing.Point(452, 139)
         Me.CvPfe3.Name = "CvPfe3"
-        Me.CvPfe3.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe3.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe3.TabIndex = 228
         Me.CvPfe3.Text = "-"
         Me.CvPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2537,9 +2600,9 @@ Partial Class OC48
         Me.BerPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe3.ForeColor = System.Drawing.Color.Black
         Me.BerPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe3.Location = New System.Drawing.Point(452, 139)
+        Me.BerPfe3.Location = New System.Drawing.Point(384, 139)
         Me.BerPfe3.Name = "BerPfe3"
-        Me.BerPfe3.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe3.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe3.TabIndex = 227
         Me.BerPfe3.Text = "-"
         Me.BerPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2556,9 +2619,9 @@ Partial Class OC48
         Me.CvP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP3.ForeColor = System.Drawing.Color.Black
         Me.CvP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP3.Location = New System.Drawing.Point(246, 139)
+        Me.CvP3.Location = New System.Drawing.Point(208, 139)
         Me.CvP3.Name = "CvP3"
-        Me.CvP3.Size = New System.Drawing.Size(76, 20)
+        Me.CvP3.Size = New System.Drawing.Size(66, 20)
         Me.CvP3.TabIndex = 224
         Me.CvP3.Text = "-"
         Me.CvP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2575,9 +2638,9 @@ Partial Class OC48
         Me.BerP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP3.ForeColor = System.Drawing.Color.Black
         Me.BerP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP3.Location = New System.Drawing.Point(177, 139)
+        Me.BerP3.Location = New System.Drawing.Point(140, 139)
         Me.BerP3.Name = "BerP3"
-        Me.BerP3.Size = New System.Drawing.Size(70, 20)
+        Me.BerP3.Size = New System.Drawing.Size(66, 20)
         Me.BerP3.TabIndex = 223
         Me.BerP3.Text = "-"
         Me.BerP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2594,9 +2657,9 @@ Partial Class OC48
         Me.CvPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe2.ForeColor = System.Drawing.Color.Black
         Me.CvPfe2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe2.Location = New System.Drawing.Point(521, 120)
+        Me.CvPfe2.Location = New System.Drawing.Point(452, 117)
         Me.CvPfe2.Name = "CvPfe2"
-        Me.CvPfe2.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe2.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe2.TabIndex = 220
         Me.CvPfe2.Text = "-"
         Me.CvPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2613,9 +2676,9 @@ Partial Class OC48
         Me.BerPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe2.ForeColor = System.Drawing.Color.Black
         Me.BerPfe2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe2.Location = New System.Drawing.Point(452, 120)
+        Me.BerPfe2.Location = New System.Drawing.Point(384, 117)
         Me.BerPfe2.Name = "BerPfe2"
-        Me.BerPfe2.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe2.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe2.TabIndex = 219
         Me.BerPfe2.Text = "-"
         Me.BerPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2632,9 +2695,9 @@ Partial Class OC48
         Me.CvP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP2.ForeColor = System.Drawing.Color.Black
         Me.CvP2.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP2.Location = New System.Drawing.Point(246, 120)
+        Me.CvP2.Location = New System.Drawing.Point(208, 117)
         Me.CvP2.Name = "CvP2"
-        Me.CvP2.Size = New System.Drawing.Size(76, 20)
+        Me.CvP2.Size = New System.Drawing.Size(66, 20)
         Me.CvP2.TabIndex = 216
         Me.CvP2.Text = "-"
         Me.CvP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2651,9 +2714,9 @@ Partial Class OC48
         Me.BerP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP2.ForeColor = System.Drawing.Color.Black
         Me.BerP2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP2.Location = New System.Drawing.Point(177, 120)
+        Me.BerP2.Location = New System.Drawing.Point(140, 117)
         Me.BerP2.Name = "BerP2"
-        Me.BerP2.Size = New System.Drawing.Size(70, 20)
+        Me.BerP2.Size = New System.Drawing.Size(66, 20)
         Me.BerP2.TabIndex = 215
         Me.BerP2.Text = "-"
         Me.BerP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2670,9 +2733,9 @@ Partial Class OC48
         Me.CvPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe1.ForeColor = System.Drawing.Color.Black
         Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
+        Me.CvPfe1.Location = New System.Drawing.Point(452, 95)
         Me.CvPfe1.Name = "CvPfe1"
-        Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe1.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe1.TabIndex = 212
         Me.CvPfe1.Text = "-"
         Me.CvPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2689,9 +2752,9 @@ Partial Class OC48
         Me.BerPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe1.ForeColor = System.Drawing.Color.Black
         Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
+        Me.BerPfe1.Location = New System.Drawing.Point(384, 95)
         Me.BerPfe1.Name = "BerPfe1"
-        Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe1.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe1.TabIndex = 211
         Me.BerPfe1.Text = "-"
         Me.BerPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2708,9 +2771,9 @@ Partial Class OC48
         Me.CvP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP1.ForeColor = System.Drawing.Color.Black
         Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP1.Location = New System.Drawing.Point(246, 101)
+        Me.CvP1.Location = New System.Drawing.Point(208, 95)
         Me.CvP1.Name = "CvP1"
-        Me.CvP1.Size = New System.Drawing.Size(76, 20)
+        Me.CvP1.Size = New System.Drawing.Size(66, 20)
         Me.CvP1.TabIndex = 208
         Me.CvP1.Text = "-"
         Me.CvP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2727,9 +2790,9 @@ Partial Class OC48
         Me.BerP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP1.ForeColor = System.Drawing.Color.Black
         Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP1.Location = New System.Drawing.Point(177, 101)
+        Me.BerP1.Location = New System.Drawing.Point(140, 95)
         Me.BerP1.Name = "BerP1"
-        Me.BerP1.Size = New System.Drawing.Size(70, 20)
+        Me.BerP1.Size = New System.Drawing.Size(66, 20)
         Me.BerP1.TabIndex = 207
         Me.BerP1.Text = "-"
         Me.BerP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2741,35 +2804,85 @@ Partial Class OC48
         '
         'lblSTS12
         '
-        Me.lblSTS12.Location = New System.Drawing.Point(8, 16)
-        Me.lblSTS12.Size = New System.Drawing.Size(140, 20)
-        Me.lblSTS12.Text = "STS12"
+        Me.lblSTS12.Location = New System.Drawing.Point(8, 315)
+        Me.lblSTS12.Size = New System.Drawing.Size(64, 20)
+        Me.lblSTS12.Text = "STS-11"
         Me.lblSTS12.Name = "lblSTS12"
+        Me.lblSTS12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblSTS12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSTS12.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblSTS12.BackColor = System.Drawing.SystemColors.Control
         '
         'lblSTS1
         '
-        Me.lblSTS1.Location = New System.Drawing.Point(8, 38)
-        Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
-        Me.lblSTS1.Text = "STS1"
+        Me.lblSTS1.Location = New System.Drawing.Point(8, 293)
+        Me.lblSTS1.Size = New System.Drawing.Size(64, 20)
+        Me.lblSTS1.Text = "STS-10"
         Me.lblSTS1.Name = "lblSTS1"
+        Me.lblSTS1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblSTS1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSTS1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblSTS1.BackColor = System.Drawing.SystemColors.Control
         '
         'SesP12
         '
+        Me.SesP12.Location = New System.Drawing.Point(330, 337)
+        Me.SesP12.Size = New System.Drawing.Size(52, 20)
+        Me.SesP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP12.Text = "-"
+        Me.SesP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP12.ForeColor = System.Drawing.Color.Black
         '
         'EsP12
         '
+        Me.EsP12.Location = New System.Drawing.Point(276, 337)
+        Me.EsP12.Size = New System.Drawing.Size(52, 20)
+        Me.EsP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP12.Text = "-"
+        Me.EsP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP12.ForeColor = System.Drawing.Color.Black
         '
         'SesP11
         '
+        Me.SesP11.Location = New System.Drawing.Point(330, 315)
+        Me.SesP11.Size = New System.Drawing.Size(52, 20)
+        Me.SesP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP11.Text = "-"
+        Me.SesP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP11.ForeColor = System.Drawing.Color.Black
         '
         'EsP11
         '
+        Me.EsP11.Location = New System.Drawing.Point(276, 315)
+        Me.EsP11.Size = New System.Drawing.Size(52, 20)
+        Me.EsP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP11.Text = "-"
+        Me.EsP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP11.ForeColor = System.Drawing.Color.Black
         '
         'SesP10
         '
+        Me.SesP10.Location = New System.Drawing.Point(330, 293)
+        Me.SesP10.Size = New System.Drawing.Size(52, 20)
+        Me.SesP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SesP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SesP10.Text = "-"
+        Me.SesP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SesP10.ForeColor = System.Drawing.Color.Black
         '
         'EsP10
         '
+        Me.EsP10.Location = New System.Drawing.Point(276, 293)
+        Me.EsP10.Size = New System.Drawing.Size(52, 20)
+        Me.EsP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EsP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.EsP10.Text = "-"
+        Me.EsP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EsP10.ForeColor = System.Drawing.Color.Black
         '
         'SesP9
         '
@@ -2778,9 +2891,9 @@ Partial Class OC48
         Me.SesP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP9.ForeColor = System.Drawing.Color.Black
         Me.SesP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP9.Location = New System.Drawing.Point(380, 253)
+        Me.SesP9.Location = New System.Drawing.Point(330, 271)
         Me.SesP9.Name = "SesP9"
-        Me.SesP9.Size = New System.Drawing.Size(60, 20)
+        Me.SesP9.Size = New System.Drawing.Size(52, 20)
         Me.SesP9.TabIndex = 274
         Me.SesP9.Text = "-"
         Me.SesP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2797,9 +2910,9 @@ Partial Class OC48
         Me.EsP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP9.ForeColor = System.Drawing.Color.Black
         Me.EsP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP9.Location = New System.Drawing.Point(321, 253)
+        Me.EsP9.Location = New System.Drawing.Point(276, 271)
         Me.EsP9.Name = "EsP9"
-        Me.EsP9.Size = New System.Drawing.Size(60, 20)
+        Me.EsP9.Size = New System.Drawing.Size(52, 20)
         Me.EsP9.TabIndex = 273
         Me.EsP9.Text = "-"
         Me.EsP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2816,9 +2929,9 @@ Partial Class OC48
         Me.SesP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP8.ForeColor = System.Drawing.Color.Black
         Me.SesP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP8.Location = New System.Drawing.Point(380, 234)
+        Me.SesP8.Location = New System.Drawing.Point(330, 249)
         Me.SesP8.Name = "SesP8"
-        Me.SesP8.Size = New System.Drawing.Size(60, 20)
+        Me.SesP8.Size = New System.Drawing.Size(52, 20)
         Me.SesP8.TabIndex = 266
         Me.SesP8.Text = "-"
         Me.SesP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2835,9 +2948,9 @@ Partial Class OC48
         Me.EsP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP8.ForeColor = System.Drawing.Color.Black
         Me.EsP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP8.Location = New System.Drawing.Point(321, 234)
+        Me.EsP8.Location = New System.Drawing.Point(276, 249)
         Me.EsP8.Name = "EsP8"
-        Me.EsP8.Size = New System.Drawing.Size(60, 20)
+        Me.EsP8.Size = New System.Drawing.Size(52, 20)
         Me.EsP8.TabIndex = 265
         Me.EsP8.Text = "-"
         Me.EsP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2854,9 +2967,9 @@ Partial Class OC48
         Me.SesP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP7.ForeColor = System.Drawing.Color.Black
         Me.SesP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP7.Location = New System.Drawing.Point(380, 215)
+        Me.SesP7.Location = New System.Drawing.Point(330, 227)
         Me.SesP7.Name = "SesP7"
-        Me.SesP7.Size = New System.Drawing.Size(60, 20)
+        Me.SesP7.Size = New System.Drawing.Size(52, 20)
         Me.SesP7.TabIndex = 258
         Me.SesP7.Text = "-"
         Me.SesP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2873,9 +2986,9 @@ Partial Class OC48
         Me.EsP7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP7.ForeColor = System.Drawing.Color.Black
         Me.EsP7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP7.Location = New System.Drawing.Point(321, 215)
+        Me.EsP7.Location = New System.Drawing.Point(276, 227)
         Me.EsP7.Name = "EsP7"
-        Me.EsP7.Size = New System.Drawing.Size(60, 20)
+        Me.EsP7.Size = New System.Drawing.Size(52, 20)
         Me.EsP7.TabIndex = 257
         Me.EsP7.Text = "-"
         Me.EsP7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2892,9 +3005,9 @@ Partial Class OC48
         Me.SesP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP6.ForeColor = System.Drawing.Color.Black
         Me.SesP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP6.Location = New System.Drawing.Point(380, 196)
+        Me.SesP6.Location = New System.Drawing.Point(330, 205)
         Me.SesP6.Name = "SesP6"
-        Me.SesP6.Size = New System.Drawing.Size(60, 20)
+        Me.SesP6.Size = New System.Drawing.Size(52, 20)
         Me.SesP6.TabIndex = 250
         Me.SesP6.Text = "-"
         Me.SesP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2911,9 +3024,9 @@ Partial Class OC48
         Me.EsP6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP6.ForeColor = System.Drawing.Color.Black
         Me.EsP6.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP6.Location = New System.Drawing.Point(321, 196)
+        Me.EsP6.Location = New System.Drawing.Point(276, 205)
         Me.EsP6.Name = "EsP6"
-        Me.EsP6.Size = New System.Drawing.Size(60, 20)
+        Me.EsP6.Size = New System.Drawing.Size(52, 20)
         Me.EsP6.TabIndex = 249
         Me.EsP6.Text = "-"
         Me.EsP6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2930,9 +3043,9 @@ Partial Class OC48
         Me.SesP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP5.ForeColor = System.Drawing.Color.Black
         Me.SesP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP5.Location = New System.Drawing.Point(380, 177)
+        Me.SesP5.Location = New System.Drawing.Point(330, 183)
         Me.SesP5.Name = "SesP5"
-        Me.SesP5.Size = New System.Drawing.Size(60, 20)
+        Me.SesP5.Size = New System.Drawing.Size(52, 20)
         Me.SesP5.TabIndex = 242
         Me.SesP5.Text = "-"
         Me.SesP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2949,9 +3062,9 @@ Partial Class OC48
         Me.EsP5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP5.ForeColor = System.Drawing.Color.Black
         Me.EsP5.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP5.Location = New System.Drawing.Point(321, 177)
+        Me.EsP5.Location = New System.Drawing.Point(276, 183)
         Me.EsP5.Name = "EsP5"
-        Me.EsP5.Size = New System.Drawing.Size(60, 20)
+        Me.EsP5.Size = New System.Drawing.Size(52, 20)
         Me.EsP5.TabIndex = 241
         Me.EsP5.Text = "-"
         Me.EsP5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2968,9 +3081,9 @@ Partial Class OC48
         Me.SesP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP4.ForeColor = System.Drawing.Color.Black
         Me.SesP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP4.Location = New System.Drawing.Point(380, 158)
+        Me.SesP4.Location = New System.Drawing.Point(330, 161)
         Me.SesP4.Name = "SesP4"
-        Me.SesP4.Size = New System.Drawing.Size(60, 20)
+        Me.SesP4.Size = New System.Drawing.Size(52, 20)
         Me.SesP4.TabIndex = 234
         Me.SesP4.Text = "-"
         Me.SesP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2987,9 +3100,9 @@ Partial Class OC48
         Me.EsP4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP4.ForeColor = System.Drawing.Color.Black
         Me.EsP4.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP4.Location = New System.Drawing.Point(321, 158)
+        Me.EsP4.Location = New System.Drawing.Point(276, 161)
         Me.EsP4.Name = "EsP4"
-        Me.EsP4.Size = New System.Drawing.Size(60, 20)
+        Me.EsP4.Size = New System.Drawing.Size(52, 20)
         Me.EsP4.TabIndex = 233
         Me.EsP4.Text = "-"
         Me.EsP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3006,9 +3119,9 @@ Partial Class OC48
         Me.SesP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP3.ForeColor = System.Drawing.Color.Black
         Me.SesP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP3.Location = New System.Drawing.Point(380, 139)
+        Me.SesP3.Location = New System.Drawing.Point(330, 139)
         Me.SesP3.Name = "SesP3"
-        Me.SesP3.Size = New System.Drawing.Size(60, 20)
+        Me.SesP3.Size = New System.Drawing.Size(52, 20)
         Me.SesP3.TabIndex = 226
         Me.SesP3.Text = "-"
         Me.SesP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3025,9 +3138,9 @@ Partial Class OC48
         Me.EsP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP3.ForeColor = System.Drawing.Color.Black
         Me.EsP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP3.Location = New System.Drawing.Point(321, 139)
+        Me.EsP3.Location = New System.Drawing.Point(276, 139)
         Me.EsP3.Name = "EsP3"
-        Me.EsP3.Size = New System.Drawing.Size(60, 20)
+        Me.EsP3.Size = New System.Drawing.Size(52, 20)
         Me.EsP3.TabIndex = 225
         Me.EsP3.Text = "-"
         Me.EsP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3044,9 +3157,9 @@ Partial Class OC48
         Me.SesP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP2.ForeColor = System.Drawing.Color.Black
         Me.SesP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP2.Location = New System.Drawing.Point(380, 120)
+        Me.SesP2.Location = New System.Drawing.Point(330, 117)
         Me.SesP2.Name = "SesP2"
-        Me.SesP2.Size = New System.Drawing.Size(60, 20)
+        Me.SesP2.Size = New System.Drawing.Size(52, 20)
         Me.SesP2.TabIndex = 218
         Me.SesP2.Text = "-"
         Me.SesP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3063,9 +3176,9 @@ Partial Class OC48
         Me.EsP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP2.ForeColor = System.Drawing.Color.Black
         Me.EsP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP2.Location = New System.Drawing.Point(321, 120)
+        Me.EsP2.Location = New System.Drawing.Point(276, 117)
         Me.EsP2.Name = "EsP2"
-        Me.EsP2.Size = New System.Drawing.Size(60, 20)
+        Me.EsP2.Size = New System.Drawing.Size(52, 20)
         Me.EsP2.TabIndex = 217
         Me.EsP2.Text = "-"
         Me.EsP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3082,9 +3195,9 @@ Partial Class OC48
         Me.SesP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP1.ForeColor = System.Drawing.Color.Black
         Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesP1.Location = New System.Drawing.Point(380, 101)
+        Me.SesP1.Location = New System.Drawing.Point(330, 95)
         Me.SesP1.Name = "SesP1"
-        Me.SesP1.Size = New System.Drawing.Size(60, 20)
+        Me.SesP1.Size = New System.Drawing.Size(52, 20)
         Me.SesP1.TabIndex = 210
         Me.SesP1.Text = "-"
         Me.SesP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3101,9 +3214,9 @@ Partial Class OC48
         Me.EsP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP1.ForeColor = System.Drawing.Color.Black
         Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsP1.Location = New System.Drawing.Point(321, 101)
+        Me.EsP1.Location = New System.Drawing.Point(276, 95)
         Me.EsP1.Name = "EsP1"
-        Me.EsP1.Size = New System.Drawing.Size(60, 20)
+        Me.EsP1.Size = New System.Drawing.Size(52, 20)
         Me.EsP1.TabIndex = 209
         Me.EsP1.Text = "-"
         Me.EsP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3115,78 +3228,83 @@ Partial Class OC48
         '
         'lblPortX
         '
-        Me.lblPortX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPortX.Location = New System.Drawing.Point(18, 6)
+        Me.lblPortX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPortX.Location = New System.Drawing.Point(2, 21)
         Me.lblPortX.Name = "lblPortX"
-        Me.lblPortX.Size = New System.Drawing.Size(59, 11)
+        Me.lblPortX.Size = New System.Drawing.Size(58, 16)
         Me.lblPortX.TabIndex = 161
         Me.lblPortX.Text = "Port-X"
         Me.lblPortX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwF
         '
-        Me.lblCbwF.Location = New System.Drawing.Point(8, 16)
-        Me.lblCbwF.Size = New System.Drawing.Size(140, 20)
-        Me.lblCbwF.Text = "CbwF"
+        Me.lblCbwF.Location = New System.Drawing.Point(536, 4)
+        Me.lblCbwF.Size = New System.Drawing.Size(93, 14)
+        Me.lblCbwF.Text = "CBW-F"
         Me.lblCbwF.Name = "lblCbwF"
+        Me.lblCbwF.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwF.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwE
         '
-        Me.lblCbwE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwE.Location = New System.Drawing.Point(458, 6)
+        Me.lblCbwE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwE.Location = New System.Drawing.Point(441, 4)
         Me.lblCbwE.Name = "lblCbwE"
-        Me.lblCbwE.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwE.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwE.TabIndex = 166
         Me.lblCbwE.Text = "CBW-E"
         Me.lblCbwE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwD
         '
-        Me.lblCbwD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwD.Location = New System.Drawing.Point(362, 6)
+        Me.lblCbwD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwD.Location = New System.Drawing.Point(346, 4)
         Me.lblCbwD.Name = "lblCbwD"
-        Me.lblCbwD.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwD.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwD.TabIndex = 165
         Me.lblCbwD.Text = "CBW-D"
         Me.lblCbwD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwC
         '
-        Me.lblCbwC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwC.Location = New System.Drawing.Point(268, 6)
+        Me.lblCbwC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwC.Location = New System.Drawing.Point(251, 4)
         Me.lblCbwC.Name = "lblCbwC"
-        Me.lblCbwC.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwC.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwC.TabIndex = 164
         Me.lblCbwC.Text = "CBW-C"
         Me.lblCbwC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwB
         '
-        Me.lblCbwB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwB.Location = New System.Drawing.Point(173, 6)
+        Me.lblCbwB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwB.Location = New System.Drawing.Point(156, 4)
         Me.lblCbwB.Name = "lblCbwB"
-        Me.lblCbwB.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwB.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwB.TabIndex = 163
         Me.lblCbwB.Text = "CBW-B"
         Me.lblCbwB.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblCbwA
         '
-        Me.lblCbwA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCbwA.Location = New System.Drawing.Point(78, 6)
+        Me.lblCbwA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCbwA.Location = New System.Drawing.Point(61, 4)
         Me.lblCbwA.Name = "lblCbwA"
-        Me.lblCbwA.Size = New System.Drawing.Size(94, 11)
+        Me.lblCbwA.Size = New System.Drawing.Size(93, 14)
         Me.lblCbwA.TabIndex = 162
         Me.lblCbwA.Text = "CBW-A"
         Me.lblCbwA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CbwStatusF
         '
-        Me.CbwStatusF.Location = New System.Drawing.Point(8, 38)
-        Me.CbwStatusF.Size = New System.Drawing.Size(140, 20)
+        Me.CbwStatusF.Location = New System.Drawing.Point(536, 19)
+        Me.CbwStatusF.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusF.valrevexDpName = "CbwStatusF"
         Me.CbwStatusF.valrevexGrpIndex = 3
         Me.CbwStatusF.Name = "CbwStatusF"
+        Me.CbwStatusF.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CbwStatusF.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CbwStatusF.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CbwStatusE
         '
@@ -3195,9 +3313,9 @@ Partial Class OC48
         Me.CbwStatusE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusE.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusE.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusE.Location = New System.Drawing.Point(459, 21)
+        Me.CbwStatusE.Location = New System.Drawing.Point(441, 19)
         Me.CbwStatusE.Name = "CbwStatusE"
-        Me.CbwStatusE.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusE.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusE.TabIndex = 172
         Me.CbwStatusE.Text = "-"
         Me.CbwStatusE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3213,9 +3331,9 @@ Partial Class OC48
         Me.CbwStatusD.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusD.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusD.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusD.Location = New System.Drawing.Point(364, 21)
+        Me.CbwStatusD.Location = New System.Drawing.Point(346, 19)
         Me.CbwStatusD.Name = "CbwStatusD"
-        Me.CbwStatusD.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusD.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusD.TabIndex = 171
         Me.CbwStatusD.Text = "-"
         Me.CbwStatusD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3231,9 +3349,9 @@ Partial Class OC48
         Me.CbwStatusC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusC.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusC.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusC.Location = New System.Drawing.Point(269, 21)
+        Me.CbwStatusC.Location = New System.Drawing.Point(251, 19)
         Me.CbwStatusC.Name = "CbwStatusC"
-        Me.CbwStatusC.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusC.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusC.TabIndex = 170
         Me.CbwStatusC.Text = "-"
         Me.CbwStatusC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3249,9 +3367,9 @@ Partial Class OC48
         Me.CbwStatusB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusB.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusB.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusB.Location = New System.Drawing.Point(174, 21)
+        Me.CbwStatusB.Location = New System.Drawing.Point(156, 19)
         Me.CbwStatusB.Name = "CbwStatusB"
-        Me.CbwStatusB.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusB.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusB.TabIndex = 169
         Me.CbwStatusB.Text = "-"
         Me.CbwStatusB.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3267,9 +3385,9 @@ Partial Class OC48
         Me.CbwStatusA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CbwStatusA.ForeColor = System.Drawing.Color.Black
         Me.CbwStatusA.FormatToType = valrevexLabel.FormatType.Int
-        Me.CbwStatusA.Location = New System.Drawing.Point(79, 21)
+        Me.CbwStatusA.Location = New System.Drawing.Point(61, 19)
         Me.CbwStatusA.Name = "CbwStatusA"
-        Me.CbwStatusA.Size = New System.Drawing.Size(94, 21)
+        Me.CbwStatusA.Size = New System.Drawing.Size(93, 21)
         Me.CbwStatusA.TabIndex = 168
         Me.CbwStatusA.Text = "-"
         Me.CbwStatusA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3287,9 +3405,9 @@ Partial Class OC48
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
         Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
-        Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
+        Me.RestoreTime.Location = New System.Drawing.Point(152, 38)
         Me.RestoreTime.Name = "RestoreTime"
-        Me.RestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.RestoreTime.Size = New System.Drawing.Size(145, 21)
         Me.RestoreTime.TabIndex = 30
         Me.RestoreTime.valrevexDisableText = False
         Me.RestoreTime.valrevexDpAdditionalValue = Nothing
@@ -3301,9 +3419,9 @@ Partial Class OC48
         'lblRestoreTime
         '
         Me.lblRestoreTime.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 40)
+        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 38)
         Me.lblRestoreTime.Name = "lblRestoreTime"
-        Me.lblRestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.lblRestoreTime.Size = New System.Drawing.Size(144, 21)
         Me.lblRestoreTime.TabIndex = 29
         Me.lblRestoreTime.Text = "Restore Time"
         Me.lblRestoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3336,11 +3454,13 @@ Partial Class OC48
         '
         'tabSTS1Backup
         '
+        Me.tabSTS1Backup.Name = "tabSTS1Backup"
+        Me.tabSTS1Backup.Text = "STS"
+        Me.tabSTS1Backup.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS1Backup.Controls.Add(Me.StsBackupTabControl)
         '
         'TabTsiBackup
         '
-        Me.TabTsiBackup.Controls.Add(Me.Label1)
         Me.TabTsiBackup.Controls.Add(Me.TsiBackup)
         Me.TabTsiBackup.Controls.Add(Me.Label9)
         Me.TabTsiBackup.Controls.Add(Me.Label8)
@@ -3357,6 +3477,9 @@ Partial Class OC48
         '
         'TabJifportBackup
         '
+        Me.TabJifportBackup.Name = "TabJifportBackup"
+        Me.TabJifportBackup.Text = "JIFports"
+        Me.TabJifportBackup.BackColor = System.Drawing.SystemColors.Control
         Me.TabJifportBackup.Controls.Add(Me.ValrevexJIFportBackup)
         '
         'GroupBox4
@@ -3368,15 +3491,16 @@ Partial Class OC48
         Me.GroupBox4.TabIndex = 6
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = " Unit Monitor"
+        Me.GroupBox4.Visible = False
         '
         'AllowConfigTwo
         '
         Me.AllowConfigTwo.BackColor = System.Drawing.SystemColors.Window
         Me.AllowConfigTwo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AllowConfigTwo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 107)
+        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 104)
         Me.AllowConfigTwo.Name = "AllowConfigTwo"
-        Me.AllowConfigTwo.Size = New System.Drawing.Size(264, 21)
+        Me.AllowConfigTwo.Size = New System.Drawing.Size(289, 21)
         Me.AllowConfigTwo.TabIndex = 34
         Me.AllowConfigTwo.Text = "Use Two Config Images"
         Me.AllowConfigTwo.UseVisualStyleBackColor = False
@@ -3394,9 +3518,9 @@ Partial Class OC48
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
-        Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfig.Location = New System.Drawing.Point(152, 126)
         Me.ActiveConfig.Name = "ActiveConfig"
-        Me.ActiveConfig.Size = New System.Drawing.Size(136, 21)
+        Me.ActiveConfig.Size = New System.Drawing.Size(145, 21)
         Me.ActiveConfig.TabIndex = 33
         Me.ActiveConfig.valrevexDisableText = False
         Me.ActiveConfig.valrevexDpAdditionalValue = Nothing
@@ -3408,9 +3532,9 @@ Partial Class OC48
         'lblActiveConfig
         '
         Me.lblActiveConfig.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblActiveConfig.Location = New System.Drawing.Point(7, 131)
+        Me.lblActiveConfig.Location = New System.Drawing.Point(8, 126)
         Me.lblActiveConfig.Name = "lblActiveConfig"
-        Me.lblActiveConfig.Size = New System.Drawing.Size(137, 21)
+        Me.lblActiveConfig.Size = New System.Drawing.Size(144, 21)
         Me.lblActiveConfig.TabIndex = 32
         Me.lblActiveConfig.Text = "Active Config"
         Me.lblActiveConfig.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3420,11 +3544,11 @@ Partial Class OC48
         'lblLineOffset
         '
         Me.lblLineOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLineOffset.Location = New System.Drawing.Point(7, 156)
+        Me.lblLineOffset.Location = New System.Drawing.Point(8, 126)
         Me.lblLineOffset.Name = "lblLineOffset"
-        Me.lblLineOffset.Size = New System.Drawing.Size(41, 21)
+        Me.lblLineOffset.Size = New System.Drawing.Size(144, 21)
         Me.lblLineOffset.TabIndex = 436
-        Me.lblLineOffset.Text = "Line /"
+        Me.lblLineOffset.Text = "Line / Comp. Offset"
         Me.lblLineOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblLineOffset.valrevexDpName = "PPM offset"
         Me.lblLineOffset.valrevexGrpIndex = 1
@@ -3436,9 +3560,9 @@ Partial Class OC48
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
         Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.LineOffset.Location = New System.Drawing.Point(160, 156)
+        Me.LineOffset.Location = New System.Drawing.Point(152, 126)
         Me.LineOffset.Name = "LineOffset"
-        Me.LineOffset.Size = New System.Drawing.Size(72, 21)
+        Me.LineOffset.Size = New System.Drawing.Size(71, 21)
         Me.LineOffset.TabIndex = 65
         Me.LineOffset.Text = "-"
         Me.LineOffset.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3454,9 +3578,9 @@ Partial Class OC48
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
         Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.CompOffset.Location = New System.Drawing.Point(234, 156)
+        Me.CompOffset.Location = New System.Drawing.Point(225, 126)
         Me.CompOffset.Name = "CompOffset"
-        Me.CompOffset.Size = New System.Drawing.Size(78, 21)
+        Me.CompOffset.Size = New System.Drawing.Size(71, 21)
         Me.CompOffset.TabIndex = 66
         Me.CompOffset.Text = "-"
         Me.CompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3476,13 +3600,14 @@ Partial Class OC48
         Me.lblCompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblCompOffset.valrevexDpName = "CompanionOffset"
         Me.lblCompOffset.valrevexGrpIndex = 1
+        Me.lblCompOffset.Visible = False
         '
         'TsiMain
         '
         Me.TsiMain.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiMain.Location = New System.Drawing.Point(19, 43)
+        Me.TsiMain.Location = New System.Drawing.Point(2, 43)
         Me.TsiMain.Name = "TsiMain"
-        Me.TsiMain.Size = New System.Drawing.Size(538, 368)
+        Me.TsiMain.Size = New System.Drawing.Size(630, 488)
         Me.TsiMain.TabIndex = 173
         Me.TsiMain.valrevexCbwModeGrpIndex = 7
         Me.TsiMain.valrevexConfigTab = Global.VALREVEX.valrevexVtPortOC48.ConfigTabs.VC12
@@ -3492,9 +3617,9 @@ Partial Class OC48
         'TsiBackup
         '
         Me.TsiBackup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiBackup.Location = New System.Drawing.Point(19, 43)
+        Me.TsiBackup.Location = New System.Drawing.Point(2, 43)
         Me.TsiBackup.Name = "TsiBackup"
-        Me.TsiBackup.Size = New System.Drawing.Size(538, 379)
+        Me.TsiBackup.Size = New System.Drawing.Size(630, 460)
         Me.TsiBackup.TabIndex = 173
         Me.TsiBackup.valrevexCbwModeGrpIndex = 9
         Me.TsiBackup.valrevexConfigTab = Global.VALREVEX.valrevexVtPortOC48.ConfigTabs.tabTU
@@ -3519,19 +3644,16 @@ Partial Class OC48
         Me.grpVTinfo.Controls.Add(Me.lblVtStatus)
         Me.grpVTinfo.Controls.Add(Me.lblVtJifPortSlot)
         Me.grpVTinfo.Controls.Add(Me.lblVtJifPort)
-        Me.grpVTinfo.Controls.Add(Me.Label32)
-        Me.grpVTinfo.Controls.Add(Me.Label33)
-        Me.grpVTinfo.Controls.Add(Me.Label34)
         Me.grpVTinfo.Controls.Add(Me.Label36)
         Me.grpVTinfo.Controls.Add(Me.Label37)
         Me.grpVTinfo.Controls.Add(Me.Label38)
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
+        Me.grpVTinfo.Location = New System.Drawing.Point(66, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
         Me.grpVTinfo.Size = New System.Drawing.Size(501, 388)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
-        Me.grpVTinfo.Text = "TU Information for Port-X "
+        Me.grpVTinfo.Text = "VT Information for Port-X "
         '
         'ColumnChNums
         '
@@ -3554,6 +3676,7 @@ Partial Class OC48
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblvt.Visible = False
         '
         'VtJifPort
         '
@@ -3582,7 +3705,7 @@ Partial Class OC48
         Me.VtJifPortSlot.ColumnHeight = 0
         Me.VtJifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtJifPortSlot.ItemHeight = 12
-        Me.VtJifPortSlot.Location = New System.Drawing.Point(394, 30)
+        Me.VtJifPortSlot.Location = New System.Drawing.Point(403, 30)
         Me.VtJifPortSlot.Name = "VtJifPortSlot"
         Me.VtJifPortSlot.NumberOfRows = 28
         Me.VtJifPortSlot.ParentInfo = Nothing
@@ -3760,7 +3883,7 @@ Partial Class OC48
         'lblVtJifPortSlot
         '
         Me.lblVtJifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVtJifPortSlot.Location = New System.Drawing.Point(394, 14)
+        Me.lblVtJifPortSlot.Location = New System.Drawing.Point(403, 14)
         Me.lblVtJifPortSlot.Name = "lblVtJifPortSlot"
         Me.lblVtJifPortSlot.Size = New System.Drawing.Size(42, 17)
         Me.lblVtJifPortSlot.TabIndex = 192
@@ -3788,9 +3911,9 @@ Partial Class OC48
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfigR.Location = New System.Drawing.Point(152, 126)
         Me.ActiveConfigR.Name = "ActiveConfigR"
-        Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
+        Me.ActiveConfigR.Size = New System.Drawing.Size(145, 21)
         Me.ActiveConfigR.TabIndex = 60
         Me.ActiveConfigR.Text = "-"
         Me.ActiveConfigR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3803,9 +3926,9 @@ Partial Class OC48
         '
         Me.lblSsmCbwRcv.Enabled = False
         Me.lblSsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(6, 138)
+        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(8, 148)
         Me.lblSsmCbwRcv.Name = "lblSsmCbwRcv"
-        Me.lblSsmCbwRcv.Size = New System.Drawing.Size(146, 21)
+        Me.lblSsmCbwRcv.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmCbwRcv.TabIndex = 85
         Me.lblSsmCbwRcv.Text = "CBW Receive SSM"
         Me.lblSsmCbwRcv.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3819,9 +3942,9 @@ Partial Class OC48
         Me.SsmCompanion.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCompanion.ForeColor = System.Drawing.Color.Black
         Me.SsmCompanion.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmCompanion.Location = New System.Drawing.Point(144, 115)
+        Me.SsmCompanion.Location = New System.Drawing.Point(152, 126)
         Me.SsmCompanion.Name = "SsmCompanion"
-        Me.SsmCompanion.Size = New System.Drawing.Size(168, 21)
+        Me.SsmCompanion.Size = New System.Drawing.Size(145, 21)
         Me.SsmCompanion.TabIndex = 59
         Me.SsmCompanion.Text = "-"
         Me.SsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3833,9 +3956,9 @@ Partial Class OC48
         'lblSsmCompanion
         '
         Me.lblSsmCompanion.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCompanion.Location = New System.Drawing.Point(6, 115)
+        Me.lblSsmCompanion.Location = New System.Drawing.Point(8, 126)
         Me.lblSsmCompanion.Name = "lblSsmCompanion"
-        Me.lblSsmCompanion.Size = New System.Drawing.Size(146, 21)
+        Me.lblSsmCompanion.Size = New System.Drawing.Size(144, 21)
         Me.lblSsmCompanion.TabIndex = 58
         Me.lblSsmCompanion.Text = "Companion SSM"
         Me.lblSsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3844,24 +3967,30 @@ Partial Class OC48
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(8, 16)
-        Me.Label32.Size = New System.Drawing.Size(140, 20)
-        Me.Label32.Text = "Label32"
+        Me.Label32.Location = New System.Drawing.Point(8, 337)
+        Me.Label32.Size = New System.Drawing.Size(64, 20)
+        Me.Label32.Text = "STS-12"
         Me.Label32.Name = "Label32"
+        Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label32.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label32.BackColor = System.Drawing.SystemColors.Control
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(8, 38)
-        Me.Label33.Size = New System.Drawing.Size(140, 20)
-        Me.Label33.Text = "Label33"
+        Me.Label33.Location = New System.Drawing.Point(74, 33)
+        Me.Label33.Size = New System.Drawing.Size(64, 16)
+        Me.Label33.Text = "Status"
         Me.Label33.Name = "Label33"
+        Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(8, 60)
-        Me.Label34.Size = New System.Drawing.Size(140, 20)
-        Me.Label34.Text = "Label34"
+        Me.Label34.Location = New System.Drawing.Point(140, 16)
+        Me.Label34.Size = New System.Drawing.Size(242, 16)
+        Me.Label34.Text = "NEAR END"
         Me.Label34.Name = "Label34"
+        Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label35
         '
@@ -3872,6 +4001,7 @@ Partial Class OC48
         Me.Label35.TabIndex = 44
         Me.Label35.Text = "SPE-X"
         Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label35.Visible = False
         '
         'Label36
         '
@@ -3879,6 +4009,7 @@ Partial Class OC48
         Me.Label36.Size = New System.Drawing.Size(140, 20)
         Me.Label36.Text = "Label36"
         Me.Label36.Name = "Label36"
+        Me.Label36.Visible = False
         '
         'Label37
         '
@@ -3886,6 +4017,7 @@ Partial Class OC48
         Me.Label37.Size = New System.Drawing.Size(140, 20)
         Me.Label37.Text = "Label37"
         Me.Label37.Name = "Label37"
+        Me.Label37.Visible = False
         '
         'Label38
         '
@@ -3893,6 +4025,7 @@ Partial Class OC48
         Me.Label38.Size = New System.Drawing.Size(140, 20)
         Me.Label38.Text = "Label38"
         Me.Label38.Name = "Label38"
+        Me.Label38.Visible = False
         '
         'LoopbackModePoh
         '
@@ -3902,9 +4035,9 @@ Partial Class OC48
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(152, 16)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
-        Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
+        Me.LoopbackModePoh.Size = New System.Drawing.Size(145, 21)
         Me.LoopbackModePoh.TabIndex = 35
         Me.LoopbackModePoh.Text = "-"
         Me.LoopbackModePoh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3921,9 +4054,9 @@ Partial Class OC48
         Me.CvS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvS.ForeColor = System.Drawing.Color.Black
         Me.CvS.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvS.Location = New System.Drawing.Point(246, 50)
+        Me.CvS.Location = New System.Drawing.Point(208, 51)
         Me.CvS.Name = "CvS"
-        Me.CvS.Size = New System.Drawing.Size(76, 20)
+        Me.CvS.Size = New System.Drawing.Size(66, 20)
         Me.CvS.TabIndex = 192
         Me.CvS.Text = "-"
         Me.CvS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3939,9 +4072,9 @@ Partial Class OC48
         Me.BerL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerL.ForeColor = System.Drawing.Color.Black
         Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerL.Location = New System.Drawing.Point(177, 69)
+        Me.BerL.Location = New System.Drawing.Point(140, 73)
         Me.BerL.Name = "BerL"
-        Me.BerL.Size = New System.Drawing.Size(70, 20)
+        Me.BerL.Size = New System.Drawing.Size(66, 20)
         Me.BerL.TabIndex = 199
         Me.BerL.Text = "-"
         Me.BerL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3957,9 +4090,9 @@ Partial Class OC48
         Me.BerS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerS.ForeColor = System.Drawing.Color.Black
         Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerS.Location = New System.Drawing.Point(177, 50)
+        Me.BerS.Location = New System.Drawing.Point(140, 51)
         Me.BerS.Name = "BerS"
-        Me.BerS.Size = New System.Drawing.Size(70, 20)
+        Me.BerS.Size = New System.Drawing.Size(66, 20)
         Me.BerS.TabIndex = 191
         Me.BerS.Text = "-"
         Me.BerS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3970,33 +4103,39 @@ Partial Class OC48
         '
         'Label13
         '
-        Me.Label13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.Location = New System.Drawing.Point(10, 418)
+        Me.Label13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.Location = New System.Drawing.Point(8, 359)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(80, 18)
+        Me.Label13.Size = New System.Drawing.Size(64, 20)
         Me.Label13.TabIndex = 301
         Me.Label13.Text = "Bypass"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label13.BackColor = System.Drawing.SystemColors.Control
         '
         'Label14
         '
-        Me.Label14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.Location = New System.Drawing.Point(10, 69)
+        Me.Label14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(8, 73)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(70, 20)
+        Me.Label14.Size = New System.Drawing.Size(64, 20)
         Me.Label14.TabIndex = 197
         Me.Label14.Text = "MS"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label14.BackColor = System.Drawing.SystemColors.Control
         '
         'Label15
         '
-        Me.Label15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.Location = New System.Drawing.Point(10, 50)
+        Me.Label15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(8, 51)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(78, 20)
+        Me.Label15.Size = New System.Drawing.Size(64, 20)
         Me.Label15.TabIndex = 189
         Me.Label15.Text = "RS"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label15.BackColor = System.Drawing.SystemColors.Control
         '
         'tabError
         '
@@ -4036,33 +4175,38 @@ Partial Class OC48
         '
         'B3BerThreshold
         '
+        Me.B3BerThreshold.Visible = False
         '
         'Label11
         '
-        Me.Label11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.Location = New System.Drawing.Point(433, 23)
+        Me.Label11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.Location = New System.Drawing.Point(8, 183)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(48, 12)
+        Me.Label11.Size = New System.Drawing.Size(64, 20)
         Me.Label11.TabIndex = 307
-        Me.Label11.Text = "CV"
-        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label11.Text = "STS-5"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label11.BackColor = System.Drawing.SystemColors.Control
         '
         'Label10
         '
-        Me.Label10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.Location = New System.Drawing.Point(222, 23)
+        Me.Label10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.Location = New System.Drawing.Point(8, 161)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(48, 12)
+        Me.Label10.Size = New System.Drawing.Size(64, 20)
         Me.Label10.TabIndex = 308
-        Me.Label10.Text = "ES"
-        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label10.Text = "STS-4"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label10.BackColor = System.Drawing.SystemColors.Control
         '
         'Label9
         '
         Me.Label9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.Location = New System.Drawing.Point(78, 6)
+        Me.Label9.Location = New System.Drawing.Point(61, 4)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(94, 11)
+        Me.Label9.Size = New System.Drawing.Size(93, 14)
         Me.Label9.TabIndex = 168
         Me.Label9.Text = "CBW-A"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4070,9 +4214,9 @@ Partial Class OC48
         'Label8
         '
         Me.Label8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.Location = New System.Drawing.Point(173, 6)
+        Me.Label8.Location = New System.Drawing.Point(156, 4)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(94, 11)
+        Me.Label8.Size = New System.Drawing.Size(93, 14)
         Me.Label8.TabIndex = 169
         Me.Label8.Text = "CBW-B"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4080,9 +4224,9 @@ Partial Class OC48
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Location = New System.Drawing.Point(268, 6)
+        Me.Label7.Location = New System.Drawing.Point(251, 4)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(94, 11)
+        Me.Label7.Size = New System.Drawing.Size(93, 14)
         Me.Label7.TabIndex = 170
         Me.Label7.Text = "CBW-C"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4090,9 +4234,9 @@ Partial Class OC48
         'Label6
         '
         Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.Location = New System.Drawing.Point(362, 6)
+        Me.Label6.Location = New System.Drawing.Point(346, 4)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(94, 11)
+        Me.Label6.Size = New System.Drawing.Size(93, 14)
         Me.Label6.TabIndex = 171
         Me.Label6.Text = "CBW-D"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4100,49 +4244,55 @@ Partial Class OC48
         'Label5
         '
         Me.Label5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.Location = New System.Drawing.Point(458, 6)
+        Me.Label5.Location = New System.Drawing.Point(441, 4)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(94, 11)
+        Me.Label5.Size = New System.Drawing.Size(93, 14)
         Me.Label5.TabIndex = 172
         Me.Label5.Text = "CBW-E"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label4
         '
-        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(8, 387)
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(8, 139)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(82, 18)
+        Me.Label4.Size = New System.Drawing.Size(64, 20)
         Me.Label4.TabIndex = 338
-        Me.Label4.Text = "VC-4 # 16"
+        Me.Label4.Text = "STS-3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label4.BackColor = System.Drawing.SystemColors.Control
         '
         'Label3
         '
-        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(8, 367)
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(8, 117)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(82, 19)
+        Me.Label3.Size = New System.Drawing.Size(64, 20)
         Me.Label3.TabIndex = 330
-        Me.Label3.Text = "VC-4 # 15"
+        Me.Label3.Text = "STS-2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label3.BackColor = System.Drawing.SystemColors.Control
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 348)
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(8, 95)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(82, 18)
+        Me.Label2.Size = New System.Drawing.Size(64, 20)
         Me.Label2.TabIndex = 322
-        Me.Label2.Text = "VC-4 # 14"
+        Me.Label2.Text = "STS-1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label2.BackColor = System.Drawing.SystemColors.Control
         '
         'Label97
         '
         Me.Label97.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label97.Location = New System.Drawing.Point(380, 34)
+        Me.Label97.Location = New System.Drawing.Point(330, 33)
         Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(60, 14)
+        Me.Label97.Size = New System.Drawing.Size(52, 16)
         Me.Label97.TabIndex = 186
         Me.Label97.Text = "SES"
         Me.Label97.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4150,25 +4300,33 @@ Partial Class OC48
         'Label104
         '
         Me.Label104.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label104.Location = New System.Drawing.Point(321, 34)
+        Me.Label104.Location = New System.Drawing.Point(276, 33)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(60, 14)
+        Me.Label104.Size = New System.Drawing.Size(52, 16)
         Me.Label104.TabIndex = 185
         Me.Label104.Text = "ES"
         Me.Label104.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label105
         '
+        Me.Label105.Text = "BER"
+        Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label105.Location = New System.Drawing.Point(384, 33)
+        Me.Label105.Size = New System.Drawing.Size(66, 16)
         '
         'Label106
         '
+        Me.Label106.Text = "CV"
+        Me.Label106.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label106.Location = New System.Drawing.Point(452, 33)
+        Me.Label106.Size = New System.Drawing.Size(66, 16)
         '
         'Label107
         '
         Me.Label107.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label107.Location = New System.Drawing.Point(246, 34)
+        Me.Label107.Location = New System.Drawing.Point(208, 33)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(76, 14)
+        Me.Label107.Size = New System.Drawing.Size(66, 16)
         Me.Label107.TabIndex = 184
         Me.Label107.Text = "CV"
         Me.Label107.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4176,15 +4334,20 @@ Partial Class OC48
         'Label108
         '
         Me.Label108.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label108.Location = New System.Drawing.Point(177, 34)
+        Me.Label108.Location = New System.Drawing.Point(140, 33)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(70, 14)
+        Me.Label108.Size = New System.Drawing.Size(66, 16)
         Me.Label108.TabIndex = 183
         Me.Label108.Text = "BER"
         Me.Label108.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'grpPathErrors
         '
+        Me.grpPathErrors.Name = "grpPathErrors"
+        Me.grpPathErrors.Text = "SONET Errors"
+        Me.grpPathErrors.Location = New System.Drawing.Point(8, 8)
+        Me.grpPathErrors.Size = New System.Drawing.Size(526, 391)
+        Me.grpPathErrors.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpPathErrors.Controls.Add(Me.BerPt)
         Me.grpPathErrors.Controls.Add(Me.BypassThreshold)
         Me.grpPathErrors.Controls.Add(Me.lblBypassThreshold)
@@ -4308,10 +4471,13 @@ Partial Class OC48
         Me.grpPathErrors.Controls.Add(Me.CvP8)
         Me.grpPathErrors.Controls.Add(Me.BerP8)
         Me.grpPathErrors.Controls.Add(Me.CvPfe7)
+        Me.grpPathErrors.Controls.Add(Me.Label32)
+        Me.grpPathErrors.Controls.Add(Me.Label33)
+        Me.grpPathErrors.Controls.Add(Me.Label34)
         '
         'ValrevexHistOc121
         '
-        Me.ValrevexHistOc121.Location = New System.Drawing.Point(31, 28)
+        Me.ValrevexHistOc121.Location = New System.Drawing.Point(44, 28)
         Me.ValrevexHistOc121.Name = "ValrevexHistOc121"
         Me.ValrevexHistOc121.Size = New System.Drawing.Size(307, 218)
         Me.ValrevexHistOc121.TabIndex = 1
@@ -4331,9 +4497,9 @@ Partial Class OC48
         Me.B1CellPeriod.ForeColor = System.Drawing.Color.Black
         Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.none
         Me.B1CellPeriod.ItemHeight = 13
-        Me.B1CellPeriod.Location = New System.Drawing.Point(104, 250)
+        Me.B1CellPeriod.Location = New System.Drawing.Point(150, 256)
         Me.B1CellPeriod.Name = "B1CellPeriod"
-        Me.B1CellPeriod.Size = New System.Drawing.Size(84, 21)
+        Me.B1CellPeriod.Size = New System.Drawing.Size(100, 21)
         Me.B1CellPeriod.TabIndex = 208
         Me.B1CellPeriod.valrevexDisableText = False
         Me.B1CellPeriod.valrevexDpAdditionalValue = Nothing
@@ -4345,9 +4511,9 @@ Partial Class OC48
         'lblB1CellPeriod
         '
         Me.lblB1CellPeriod.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB1CellPeriod.Location = New System.Drawing.Point(32, 250)
+        Me.lblB1CellPeriod.Location = New System.Drawing.Point(44, 256)
         Me.lblB1CellPeriod.Name = "lblB1CellPeriod"
-        Me.lblB1CellPeriod.Size = New System.Drawing.Size(62, 21)
+        Me.lblB1CellPeriod.Size = New System.Drawing.Size(100, 21)
         Me.lblB1CellPeriod.TabIndex = 209
         Me.lblB1CellPeriod.Text = "Cell Period"
         Me.lblB1CellPeriod.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4381,33 +4547,50 @@ Partial Class OC48
         '
         'tabSTS1
         '
+        Me.tabSTS1.Name = "tabSTS1"
+        Me.tabSTS1.Text = "STS"
+        Me.tabSTS1.ToolTipText = "STS Information"
+        Me.tabSTS1.BackColor = System.Drawing.SystemColors.Control
         Me.tabSTS1.Controls.Add(Me.StsTabControl)
         '
         'NmsMode
         '
-        Me.NmsMode.Location = New System.Drawing.Point(8, 60)
-        Me.NmsMode.Size = New System.Drawing.Size(140, 20)
+        Me.NmsMode.Location = New System.Drawing.Point(152, 104)
+        Me.NmsMode.Size = New System.Drawing.Size(145, 21)
         Me.NmsMode.valrevexDpName = "NmsMode"
         Me.NmsMode.valrevexGrpIndex = 1
         Me.NmsMode.Name = "NmsMode"
+        Me.NmsMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'lblNmsMode
         '
-        Me.lblNmsMode.Location = New System.Drawing.Point(8, 82)
-        Me.lblNmsMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblNmsMode.Text = "NmsMode"
+        Me.lblNmsMode.Location = New System.Drawing.Point(8, 104)
+        Me.lblNmsMode.Size = New System.Drawing.Size(144, 21)
+        Me.lblNmsMode.Text = "NMS Mode"
         Me.lblNmsMode.Name = "lblNmsMode"
+        Me.lblNmsMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'TabJifport
         '
+        Me.TabJifport.Name = "TabJifport"
+        Me.TabJifport.Text = "JIFports"
+        Me.TabJifport.ToolTipText = "JIFport assignments for Port-X VTs"
+        Me.TabJifport.BackColor = System.Drawing.SystemColors.Control
         Me.TabJifport.Controls.Add(Me.grpJIFport)
         '
         'grpJIFport
         '
+        Me.grpJIFport.Name = "grpJIFport"
+        Me.grpJIFport.Text = "JIFport Assignments"
+        Me.grpJIFport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grpJIFport.Location = New System.Drawing.Point(57, 44)
+        Me.grpJIFport.Size = New System.Drawing.Size(519, 281)
         Me.grpJIFport.Controls.Add(Me.ValrevexJIFport)
         '
         'ValrevexJIFport
         '
+        Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
+        Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
         '
         'GroupBox2
         '
@@ -4417,9 +4600,9 @@ Partial Class OC48
         Me.GroupBox2.Controls.Add(Me.lblLoopbackMode)
         Me.GroupBox2.Controls.Add(Me.ForceAis)
         Me.GroupBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox2.Location = New System.Drawing.Point(14, 442)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 424)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(280, 68)
+        Me.GroupBox2.Size = New System.Drawing.Size(305, 63)
         Me.GroupBox2.TabIndex = 29
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = " Test"
@@ -4433,9 +4616,9 @@ Partial Class OC48
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
         Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
-        Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackMode.Location = New System.Drawing.Point(152, 16)
         Me.LoopbackMode.Name = "LoopbackMode"
-        Me.LoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.LoopbackMode.Size = New System.Drawing.Size(145, 21)
         Me.LoopbackMode.TabIndex = 31
         Me.LoopbackMode.valrevexDisableText = False
         Me.LoopbackMode.valrevexDpAdditionalValue = Nothing
@@ -4447,9 +4630,9 @@ Partial Class OC48
         'lblLoopbackMode
         '
         Me.lblLoopbackMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 17)
+        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 16)
         Me.lblLoopbackMode.Name = "lblLoopbackMode"
-        Me.lblLoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblLoopbackMode.Size = New System.Drawing.Size(144, 21)
         Me.lblLoopbackMode.TabIndex = 30
         Me.lblLoopbackMode.Text = "Loopback"
         Me.lblLoopbackMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4465,9 +4648,9 @@ Partial Class OC48
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
         Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
-        Me.ForceAis.Location = New System.Drawing.Point(136, 40)
+        Me.ForceAis.Location = New System.Drawing.Point(152, 38)
         Me.ForceAis.Name = "ForceAis"
-        Me.ForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.ForceAis.Size = New System.Drawing.Size(145, 21)
         Me.ForceAis.TabIndex = 33
         Me.ForceAis.valrevexDisableText = False
         Me.ForceAis.valrevexDpAdditionalValue = Nothing
@@ -4491,9 +4674,9 @@ Partial Class OC48
         Me.GroupBox1.Controls.Add(Me.lblActiveConfig)
         Me.GroupBox1.Controls.Add(Me.ActiveConfigR)
         Me.GroupBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox1.Location = New System.Drawing.Point(14, 274)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 270)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(280, 164)
+        Me.GroupBox1.Size = New System.Drawing.Size(305, 151)
         Me.GroupBox1.TabIndex = 22
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = " Setup - Miscellaneous"
@@ -4501,9 +4684,9 @@ Partial Class OC48
         'lblTimingSource
         '
         Me.lblTimingSource.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimingSource.Location = New System.Drawing.Point(7, 87)
+        Me.lblTimingSource.Location = New System.Drawing.Point(8, 82)
         Me.lblTimingSource.Name = "lblTimingSource"
-        Me.lblTimingSource.Size = New System.Drawing.Size(169, 21)
+        Me.lblTimingSource.Size = New System.Drawing.Size(144, 21)
         Me.lblTimingSource.TabIndex = 41
         Me.lblTimingSource.Text = "Timing Source"
         Me.lblTimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4517,9 +4700,9 @@ Partial Class OC48
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
         Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
-        Me.TimingSource.Location = New System.Drawing.Point(160, 87)
+        Me.TimingSource.Location = New System.Drawing.Point(152, 82)
         Me.TimingSource.Name = "TimingSource"
-        Me.TimingSource.Size = New System.Drawing.Size(152, 21)
+        Me.TimingSource.Size = New System.Drawing.Size(145, 21)
         Me.TimingSource.TabIndex = 42
         Me.TimingSource.Text = "-"
         Me.TimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4535,9 +4718,9 @@ Partial Class OC48
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
         Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
+        Me.PwmVoltage.Location = New System.Drawing.Point(250, 104)
         Me.PwmVoltage.Name = "PwmVoltage"
-        Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
+        Me.PwmVoltage.Size = New System.Drawing.Size(47, 21)
         Me.PwmVoltage.TabIndex = 46
         Me.PwmVoltage.Text = "-"
         Me.PwmVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4557,6 +4740,7 @@ Partial Class OC48
         Me.lblPwmVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblPwmVoltage.valrevexDpName = "PwmVoltage"
         Me.lblPwmVoltage.valrevexGrpIndex = 1
+        Me.lblPwmVoltage.Visible = False
         '
         'PllVoltage
         '
@@ -4565,9 +4749,9 @@ Partial Class OC48
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
         Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
+        Me.PllVoltage.Location = New System.Drawing.Point(152, 104)
         Me.PllVoltage.Name = "PllVoltage"
-        Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
+        Me.PllVoltage.Size = New System.Drawing.Size(47, 21)
         Me.PllVoltage.TabIndex = 45
         Me.PllVoltage.Text = "-"
         Me.PllVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4579,11 +4763,11 @@ Partial Class OC48
         'lblPllVoltage
         '
         Me.lblPllVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPllVoltage.Location = New System.Drawing.Point(7, 110)
+        Me.lblPllVoltage.Location = New System.Drawing.Point(8, 104)
         Me.lblPllVoltage.Name = "lblPllVoltage"
-        Me.lblPllVoltage.Size = New System.Drawing.Size(73, 21)
+        Me.lblPllVoltage.Size = New System.Drawing.Size(144, 21)
         Me.lblPllVoltage.TabIndex = 43
-        Me.lblPllVoltage.Text = "Main PLL /"
+        Me.lblPllVoltage.Text = "Main / Top PLL / PWM"
         Me.lblPllVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblPllVoltage.valrevexDpName = "PllVoltage"
         Me.lblPllVoltage.valrevexGrpIndex = 1
@@ -4595,9 +4779,9 @@ Partial Class OC48
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
         Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
+        Me.Clk2kExtStatus.Location = New System.Drawing.Point(152, 148)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
-        Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kExtStatus.Size = New System.Drawing.Size(145, 21)
         Me.Clk2kExtStatus.TabIndex = 48
         Me.Clk2kExtStatus.Text = "-"
         Me.Clk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4609,9 +4793,9 @@ Partial Class OC48
         'lblClk2kExtStatus
         '
         Me.lblClk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(7, 179)
+        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(8, 148)
         Me.lblClk2kExtStatus.Name = "lblClk2kExtStatus"
-        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(153, 21)
+        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(144, 21)
         Me.lblClk2kExtStatus.TabIndex = 47
         Me.lblClk2kExtStatus.Text = "External 2kHz"
         Me.lblClk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4627,9 +4811,9 @@ Partial Class OC48
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
         Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
-        Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
+        Me.TraceFormat.Location = New System.Drawing.Point(152, 16)
         Me.TraceFormat.Name = "TraceFormat"
-        Me.TraceFormat.Size = New System.Drawing.Size(168, 21)
+        Me.TraceFormat.Size = New System.Drawing.Size(145, 21)
         Me.TraceFormat.TabIndex = 15
         Me.TraceFormat.valrevexDisableText = False
         Me.TraceFormat.valrevexDpAdditionalValue = Nothing
@@ -4641,9 +4825,9 @@ Partial Class OC48
         'lblTraceFormat
         '
         Me.lblTraceFormat.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceFormat.Location = New System.Drawing.Point(7, 16)
+        Me.lblTraceFormat.Location = New System.Drawing.Point(8, 16)
         Me.lblTraceFormat.Name = "lblTraceFormat"
-        Me.lblTraceFormat.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceFormat.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceFormat.TabIndex = 14
         Me.lblTraceFormat.Text = "Format"
         Me.lblTraceFormat.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4653,27 +4837,29 @@ Partial Class OC48
         'lblSsmMode
         '
         Me.lblSsmMode.Location = New System.Drawing.Point(8, 16)
-        Me.lblSsmMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblSsmMode.Text = "SsmMode"
+        Me.lblSsmMode.Size = New System.Drawing.Size(144, 21)
+        Me.lblSsmMode.Text = "SSM Mode"
         Me.lblSsmMode.Name = "lblSsmMode"
+        Me.lblSsmMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'SsmMode
         '
-        Me.SsmMode.Location = New System.Drawing.Point(8, 38)
-        Me.SsmMode.Size = New System.Drawing.Size(140, 20)
+        Me.SsmMode.Location = New System.Drawing.Point(152, 16)
+        Me.SsmMode.Size = New System.Drawing.Size(145, 21)
         Me.SsmMode.valrevexDpName = "SsmMode"
         Me.SsmMode.valrevexGrpIndex = 1
         Me.SsmMode.Name = "SsmMode"
+        Me.SsmMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'TraceWanted
         '
         Me.TraceWanted.BackColor = System.Drawing.SystemColors.Window
         Me.TraceWanted.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceWanted.ForeColor = System.Drawing.Color.Black
-        Me.TraceWanted.Location = New System.Drawing.Point(104, 62)
+        Me.TraceWanted.Location = New System.Drawing.Point(152, 60)
         Me.TraceWanted.MaxLength = 15
         Me.TraceWanted.Name = "TraceWanted"
-        Me.TraceWanted.Size = New System.Drawing.Size(168, 20)
+        Me.TraceWanted.Size = New System.Drawing.Size(145, 20)
         Me.TraceWanted.TabIndex = 19
         Me.TraceWanted.valrevexDisableText = False
         Me.TraceWanted.valrevexDpName = "TraceWanted"
@@ -4682,9 +4868,9 @@ Partial Class OC48
         'lblTraceWanted
         '
         Me.lblTraceWanted.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceWanted.Location = New System.Drawing.Point(7, 60)
+        Me.lblTraceWanted.Location = New System.Drawing.Point(8, 60)
         Me.lblTraceWanted.Name = "lblTraceWanted"
-        Me.lblTraceWanted.Size = New System.Drawing.Size(105, 23)
+        Me.lblTraceWanted.Size = New System.Drawing.Size(144, 21)
         Me.lblTraceWanted.TabIndex = 18
         Me.lblTraceWanted.Text = "Expected"
         Me.lblTraceWanted.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4694,105 +4880,301 @@ Partial Class OC48
         'Label17
         '
         Me.Label17.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.Location = New System.Drawing.Point(482, 15)
+        Me.Label17.Location = New System.Drawing.Point(384, 16)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(80, 14)
+        Me.Label17.Size = New System.Drawing.Size(134, 16)
         Me.Label17.TabIndex = 181
         Me.Label17.Text = "FAR END"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label25
         '
+        Me.Label25.Text = "STS-9"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label25.Location = New System.Drawing.Point(8, 271)
+        Me.Label25.Size = New System.Drawing.Size(64, 20)
+        Me.Label25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label25.BackColor = System.Drawing.SystemColors.Control
         '
         'Label22
         '
+        Me.Label22.Text = "STS-8"
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label22.Location = New System.Drawing.Point(8, 249)
+        Me.Label22.Size = New System.Drawing.Size(64, 20)
+        Me.Label22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label22.BackColor = System.Drawing.SystemColors.Control
         '
         'StsBypass
         '
+        Me.StsBypass.Location = New System.Drawing.Point(74, 359)
+        Me.StsBypass.Size = New System.Drawing.Size(64, 20)
+        Me.StsBypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsBypass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsBypass.Text = "-"
+        Me.StsBypass.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsBypass.ForeColor = System.Drawing.Color.Black
         '
         'Sts12
         '
+        Me.Sts12.Location = New System.Drawing.Point(74, 337)
+        Me.Sts12.Size = New System.Drawing.Size(64, 20)
+        Me.Sts12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts12.Text = "-"
+        Me.Sts12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts12.ForeColor = System.Drawing.Color.Black
         '
         'Sts11
         '
+        Me.Sts11.Location = New System.Drawing.Point(74, 315)
+        Me.Sts11.Size = New System.Drawing.Size(64, 20)
+        Me.Sts11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts11.Text = "-"
+        Me.Sts11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts11.ForeColor = System.Drawing.Color.Black
         '
         'Sts10
         '
+        Me.Sts10.Location = New System.Drawing.Point(74, 293)
+        Me.Sts10.Size = New System.Drawing.Size(64, 20)
+        Me.Sts10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts10.Text = "-"
+        Me.Sts10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts10.ForeColor = System.Drawing.Color.Black
         '
         'Sts9
         '
+        Me.Sts9.Location = New System.Drawing.Point(74, 271)
+        Me.Sts9.Size = New System.Drawing.Size(64, 20)
+        Me.Sts9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts9.Text = "-"
+        Me.Sts9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts9.ForeColor = System.Drawing.Color.Black
         '
         'Sts8
         '
+        Me.Sts8.Location = New System.Drawing.Point(74, 249)
+        Me.Sts8.Size = New System.Drawing.Size(64, 20)
+        Me.Sts8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts8.Text = "-"
+        Me.Sts8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts8.ForeColor = System.Drawing.Color.Black
         '
         'Sts7
         '
+        Me.Sts7.Location = New System.Drawing.Point(74, 227)
+        Me.Sts7.Size = New System.Drawing.Size(64, 20)
+        Me.Sts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts7.Text = "-"
+        Me.Sts7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts7.ForeColor = System.Drawing.Color.Black
         '
         'Sts6
         '
+        Me.Sts6.Location = New System.Drawing.Point(74, 205)
+        Me.Sts6.Size = New System.Drawing.Size(64, 20)
+        Me.Sts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts6.Text = "-"
+        Me.Sts6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts6.ForeColor = System.Drawing.Color.Black
         '
         'Sts5
         '
+        Me.Sts5.Location = New System.Drawing.Point(74, 183)
+        Me.Sts5.Size = New System.Drawing.Size(64, 20)
+        Me.Sts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts5.Text = "-"
+        Me.Sts5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts5.ForeColor = System.Drawing.Color.Black
         '
         'Sts4
         '
+        Me.Sts4.Location = New System.Drawing.Point(74, 161)
+        Me.Sts4.Size = New System.Drawing.Size(64, 20)
+        Me.Sts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts4.Text = "-"
+        Me.Sts4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts4.ForeColor = System.Drawing.Color.Black
         '
         'Sts3
         '
+        Me.Sts3.Location = New System.Drawing.Point(74, 139)
+        Me.Sts3.Size = New System.Drawing.Size(64, 20)
+        Me.Sts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts3.Text = "-"
+        Me.Sts3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts3.ForeColor = System.Drawing.Color.Black
         '
         'Sts2
         '
+        Me.Sts2.Location = New System.Drawing.Point(74, 117)
+        Me.Sts2.Size = New System.Drawing.Size(64, 20)
+        Me.Sts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts2.Text = "-"
+        Me.Sts2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts2.ForeColor = System.Drawing.Color.Black
         '
         'Sts1
         '
+        Me.Sts1.Location = New System.Drawing.Point(74, 95)
+        Me.Sts1.Size = New System.Drawing.Size(64, 20)
+        Me.Sts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Sts1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Sts1.Text = "-"
+        Me.Sts1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Sts1.ForeColor = System.Drawing.Color.Black
         '
         'StsLine
         '
+        Me.StsLine.Location = New System.Drawing.Point(74, 73)
+        Me.StsLine.Size = New System.Drawing.Size(64, 20)
+        Me.StsLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsLine.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsLine.Text = "-"
+        Me.StsLine.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsLine.ForeColor = System.Drawing.Color.Black
         '
         'StsSection
         '
+        Me.StsSection.Location = New System.Drawing.Point(74, 51)
+        Me.StsSection.Size = New System.Drawing.Size(64, 20)
+        Me.StsSection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StsSection.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.StsSection.Text = "-"
+        Me.StsSection.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StsSection.ForeColor = System.Drawing.Color.Black
         '
         'CvPfe12
         '
+        Me.CvPfe12.Location = New System.Drawing.Point(452, 337)
+        Me.CvPfe12.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe12.Text = "-"
+        Me.CvPfe12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe12.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe12
         '
+        Me.BerPfe12.Location = New System.Drawing.Point(384, 337)
+        Me.BerPfe12.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe12.Text = "-"
+        Me.BerPfe12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe12.ForeColor = System.Drawing.Color.Black
         '
         'CvP12
         '
+        Me.CvP12.Location = New System.Drawing.Point(208, 337)
+        Me.CvP12.Size = New System.Drawing.Size(66, 20)
+        Me.CvP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP12.Text = "-"
+        Me.CvP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP12.ForeColor = System.Drawing.Color.Black
         '
         'BerP12
         '
+        Me.BerP12.Location = New System.Drawing.Point(140, 337)
+        Me.BerP12.Size = New System.Drawing.Size(66, 20)
+        Me.BerP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerP12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerP12.Text = "-"
+        Me.BerP12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerP12.ForeColor = System.Drawing.Color.Black
         '
         'CvPfe11
         '
+        Me.CvPfe11.Location = New System.Drawing.Point(452, 315)
+        Me.CvPfe11.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe11.Text = "-"
+        Me.CvPfe11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe11.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe11
         '
+        Me.BerPfe11.Location = New System.Drawing.Point(384, 315)
+        Me.BerPfe11.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe11.Text = "-"
+        Me.BerPfe11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe11.ForeColor = System.Drawing.Color.Black
         '
         'CvP11
         '
+        Me.CvP11.Location = New System.Drawing.Point(208, 315)
+        Me.CvP11.Size = New System.Drawing.Size(66, 20)
+        Me.CvP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP11.Text = "-"
+        Me.CvP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP11.ForeColor = System.Drawing.Color.Black
         '
         'BerP11
         '
+        Me.BerP11.Location = New System.Drawing.Point(140, 315)
+        Me.BerP11.Size = New System.Drawing.Size(66, 20)
+        Me.BerP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerP11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerP11.Text = "-"
+        Me.BerP11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerP11.ForeColor = System.Drawing.Color.Black
         '
         'CvPfe10
         '
+        Me.CvPfe10.Location = New System.Drawing.Point(452, 293)
+        Me.CvPfe10.Size = New System.Drawing.Size(66, 20)
+        Me.CvPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvPfe10.Text = "-"
+        Me.CvPfe10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvPfe10.ForeColor = System.Drawing.Color.Black
         '
         'BerPfe10
         '
+        Me.BerPfe10.Location = New System.Drawing.Point(384, 293)
+        Me.BerPfe10.Size = New System.Drawing.Size(66, 20)
+        Me.BerPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BerPfe10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BerPfe10.Text = "-"
+        Me.BerPfe10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BerPfe10.ForeColor = System.Drawing.Color.Black
         '
         'CvP10
         '
+        Me.CvP10.Location = New System.Drawing.Point(208, 293)
+        Me.CvP10.Size = New System.Drawing.Size(66, 20)
+        Me.CvP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CvP10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CvP10.Text = "-"
+        Me.CvP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CvP10.ForeColor = System.Drawing.Color.Black
         '
         'BerP10
         '
         Me.BerP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP10.ForeColor = System.Drawing.Color.Black
         Me.BerP10.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP10.Location = New System.Drawing.Point(177, 272)
+        Me.BerP10.Location = New System.Drawing.Point(140, 293)
         Me.BerP10.Name = "BerP10"
-        Me.BerP10.Size = New System.Drawing.Size(70, 20)
+        Me.BerP10.Size = New System.Drawing.Size(66, 20)
         Me.BerP10.TabIndex = 279
         Me.BerP10.Text = "-"
         Me.BerP10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4809,9 +5191,9 @@ Partial Class OC48
         Me.CvPfe9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe9.ForeColor = System.Drawing.Color.Black
         Me.CvPfe9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe9.Location = New System.Drawing.Point(521, 253)
+        Me.CvPfe9.Location = New System.Drawing.Point(452, 271)
         Me.CvPfe9.Name = "CvPfe9"
-        Me.CvPfe9.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe9.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe9.TabIndex = 276
         Me.CvPfe9.Text = "-"
         Me.CvPfe9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4828,9 +5210,9 @@ Partial Class OC48
         Me.BerPfe9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe9.ForeColor = System.Drawing.Color.Black
         Me.BerPfe9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe9.Location = New System.Drawing.Point(452, 253)
+        Me.BerPfe9.Location = New System.Drawing.Point(384, 271)
         Me.BerPfe9.Name = "BerPfe9"
-        Me.BerPfe9.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe9.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe9.TabIndex = 275
         Me.BerPfe9.Text = "-"
         Me.BerPfe9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4847,9 +5229,9 @@ Partial Class OC48
         Me.CvP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP9.ForeColor = System.Drawing.Color.Black
         Me.CvP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP9.Location = New System.Drawing.Point(246, 253)
+        Me.CvP9.Location = New System.Drawing.Point(208, 271)
         Me.CvP9.Name = "CvP9"
-        Me.CvP9.Size = New System.Drawing.Size(76, 20)
+        Me.CvP9.Size = New System.Drawing.Size(66, 20)
         Me.CvP9.TabIndex = 272
         Me.CvP9.Text = "-"
         Me.CvP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4866,9 +5248,9 @@ Partial Class OC48
         Me.BerP9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP9.ForeColor = System.Drawing.Color.Black
         Me.BerP9.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP9.Location = New System.Drawing.Point(177, 253)
+        Me.BerP9.Location = New System.Drawing.Point(140, 271)
         Me.BerP9.Name = "BerP9"
-        Me.BerP9.Size = New System.Drawing.Size(70, 20)
+        Me.BerP9.Size = New System.Drawing.Size(66, 20)
         Me.BerP9.TabIndex = 271
         Me.BerP9.Text = "-"
         Me.BerP9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4885,9 +5267,9 @@ Partial Class OC48
         Me.CvPfe8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe8.ForeColor = System.Drawing.Color.Black
         Me.CvPfe8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe8.Location = New System.Drawing.Point(521, 234)
+        Me.CvPfe8.Location = New System.Drawing.Point(452, 249)
         Me.CvPfe8.Name = "CvPfe8"
-        Me.CvPfe8.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe8.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe8.TabIndex = 268
         Me.CvPfe8.Text = "-"
         Me.CvPfe8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4904,9 +5286,9 @@ Partial Class OC48
         Me.BerPfe8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe8.ForeColor = System.Drawing.Color.Black
         Me.BerPfe8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe8.Location = New System.Drawing.Point(452, 234)
+        Me.BerPfe8.Location = New System.Drawing.Point(384, 249)
         Me.BerPfe8.Name = "BerPfe8"
-        Me.BerPfe8.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe8.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe8.TabIndex = 267
         Me.BerPfe8.Text = "-"
         Me.BerPfe8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4923,9 +5305,9 @@ Partial Class OC48
         Me.CvP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP8.ForeColor = System.Drawing.Color.Black
         Me.CvP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP8.Location = New System.Drawing.Point(246, 234)
+        Me.CvP8.Location = New System.Drawing.Point(208, 249)
         Me.CvP8.Name = "CvP8"
-        Me.CvP8.Size = New System.Drawing.Size(76, 20)
+        Me.CvP8.Size = New System.Drawing.Size(66, 20)
         Me.CvP8.TabIndex = 264
         Me.CvP8.Text = "-"
         Me.CvP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4942,9 +5324,9 @@ Partial Class OC48
         Me.BerP8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP8.ForeColor = System.Drawing.Color.Black
         Me.BerP8.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP8.Location = New System.Drawing.Point(177, 234)
+        Me.BerP8.Location = New System.Drawing.Point(140, 249)
         Me.BerP8.Name = "BerP8"
-        Me.BerP8.Size = New System.Drawing.Size(70, 20)
+        Me.BerP8.Size = New System.Drawing.Size(66, 20)
         Me.BerP8.TabIndex = 263
         Me.BerP8.Text = "-"
         Me.BerP8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4961,9 +5343,9 @@ Partial Class OC48
         Me.CvPfe7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe7.ForeColor = System.Drawing.Color.Black
         Me.CvPfe7.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe7.Location = New System.Drawing.Point(521, 215)
+        Me.CvPfe7.Location = New System.Drawing.Point(452, 227)
         Me.CvPfe7.Name = "CvPfe7"
-        Me.CvPfe7.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe7.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe7.TabIndex = 260
         Me.CvPfe7.Text = "-"
         Me.CvPfe7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4975,9 +5357,13 @@ Partial Class OC48
         '
         'OC48
         '
+        Me.lblUnitName.Size = New System.Drawing.Size(644, 24)
+        Me.lblHelp.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.lblHelp.Location = New System.Drawing.Point(0, 582)
+        Me.lblHelp.Size = New System.Drawing.Size(644, 63)
         Me.Controls.Add(Me.MainTabControl)
         Me.Name = "OC48"
-        Me.Size = New System.Drawing.Size(800, 560)
+        Me.Size = New System.Drawing.Size(644, 645)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.grpJIFport.ResumeLayout(False)
