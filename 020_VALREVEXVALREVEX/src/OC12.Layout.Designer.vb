@@ -1281,6 +1281,7 @@ Partial Class OC12
         '
         'CvLfe
         '
+        Me.CvLfe.Name = "CvLfe"
         Me.CvLfe.Location = New System.Drawing.Point(452, 73)
         Me.CvLfe.Size = New System.Drawing.Size(66, 20)
         Me.CvLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1291,6 +1292,7 @@ Partial Class OC12
         '
         'BerLfe
         '
+        Me.BerLfe.Name = "BerLfe"
         Me.BerLfe.Location = New System.Drawing.Point(384, 73)
         Me.BerLfe.Size = New System.Drawing.Size(66, 20)
         Me.BerLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1452,8 +1454,6 @@ Partial Class OC12
         Me.Label13.TabIndex = 301
         Me.Label13.Text = "Bypass"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label13.BackColor = System.Drawing.SystemColors.Control
         '
         'Label14
         '
@@ -1464,8 +1464,6 @@ Partial Class OC12
         Me.Label14.TabIndex = 197
         Me.Label14.Text = "MS"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label14.BackColor = System.Drawing.SystemColors.Control
         '
         'Label15
         '
@@ -1476,8 +1474,6 @@ Partial Class OC12
         Me.Label15.TabIndex = 189
         Me.Label15.Text = "RS"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label15.BackColor = System.Drawing.SystemColors.Control
         '
         'tabError
         '
@@ -1540,8 +1536,6 @@ Partial Class OC12
         Me.Label11.TabIndex = 307
         Me.Label11.Text = "STS-10"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label11.BackColor = System.Drawing.SystemColors.Control
         '
         'Label10
         '
@@ -1552,8 +1546,6 @@ Partial Class OC12
         Me.Label10.TabIndex = 308
         Me.Label10.Text = "STS-9"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label10.BackColor = System.Drawing.SystemColors.Control
         '
         'Label9
         '
@@ -1564,8 +1556,6 @@ Partial Class OC12
         Me.Label9.TabIndex = 168
         Me.Label9.Text = "STS-8"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label9.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label9.BackColor = System.Drawing.SystemColors.Control
         '
         'Label8
         '
@@ -1576,8 +1566,6 @@ Partial Class OC12
         Me.Label8.TabIndex = 169
         Me.Label8.Text = "STS-7"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label8.BackColor = System.Drawing.SystemColors.Control
         '
         'Label7
         '
@@ -1588,8 +1576,6 @@ Partial Class OC12
         Me.Label7.TabIndex = 170
         Me.Label7.Text = "STS-6"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label7.BackColor = System.Drawing.SystemColors.Control
         '
         'Label6
         '
@@ -1600,8 +1586,6 @@ Partial Class OC12
         Me.Label6.TabIndex = 171
         Me.Label6.Text = "STS-5"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label6.BackColor = System.Drawing.SystemColors.Control
         '
         'Label5
         '
@@ -1612,8 +1596,6 @@ Partial Class OC12
         Me.Label5.TabIndex = 172
         Me.Label5.Text = "STS-4"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label5.BackColor = System.Drawing.SystemColors.Control
         '
         'Label4
         '
@@ -1624,8 +1606,6 @@ Partial Class OC12
         Me.Label4.TabIndex = 338
         Me.Label4.Text = "STS-3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label4.BackColor = System.Drawing.SystemColors.Control
         '
         'Label3
         '
@@ -1636,8 +1616,6 @@ Partial Class OC12
         Me.Label3.TabIndex = 330
         Me.Label3.Text = "STS-2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label3.BackColor = System.Drawing.SystemColors.Control
         '
         'Label2
         '
@@ -1648,8 +1626,6 @@ Partial Class OC12
         Me.Label2.TabIndex = 322
         Me.Label2.Text = "STS-1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label2.BackColor = System.Drawing.SystemColors.Control
         '
         'Label97
         '
@@ -1675,6 +1651,7 @@ Partial Class OC12
         '
         Me.Label105.Text = "BER"
         Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label105.Name = "Label105"
         Me.Label105.Location = New System.Drawing.Point(384, 33)
         Me.Label105.Size = New System.Drawing.Size(66, 16)
         '
@@ -1682,6 +1659,7 @@ Partial Class OC12
         '
         Me.Label106.Text = "CV"
         Me.Label106.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label106.Name = "Label106"
         Me.Label106.Location = New System.Drawing.Point(452, 33)
         Me.Label106.Size = New System.Drawing.Size(66, 16)
         '
@@ -1950,6 +1928,7 @@ Partial Class OC12
         '
         'ValrevexJIFport
         '
+        Me.ValrevexJIFport.Name = "ValrevexJIFport"
         Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
         Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
         '
@@ -2319,6 +2298,7 @@ Partial Class OC12
         '
         Me.Label22.Text = "Status"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label22.Name = "Label22"
         Me.Label22.Location = New System.Drawing.Point(74, 33)
         Me.Label22.Size = New System.Drawing.Size(64, 16)
         '
@@ -2344,6 +2324,7 @@ Partial Class OC12
         '
         'StsBypass
         '
+        Me.StsBypass.Name = "StsBypass"
         Me.StsBypass.Location = New System.Drawing.Point(74, 359)
         Me.StsBypass.Size = New System.Drawing.Size(64, 20)
         Me.StsBypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2354,6 +2335,7 @@ Partial Class OC12
         '
         'Sts12
         '
+        Me.Sts12.Name = "Sts12"
         Me.Sts12.Location = New System.Drawing.Point(74, 337)
         Me.Sts12.Size = New System.Drawing.Size(64, 20)
         Me.Sts12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2364,6 +2346,7 @@ Partial Class OC12
         '
         'Sts11
         '
+        Me.Sts11.Name = "Sts11"
         Me.Sts11.Location = New System.Drawing.Point(74, 315)
         Me.Sts11.Size = New System.Drawing.Size(64, 20)
         Me.Sts11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2374,6 +2357,7 @@ Partial Class OC12
         '
         'Sts10
         '
+        Me.Sts10.Name = "Sts10"
         Me.Sts10.Location = New System.Drawing.Point(74, 293)
         Me.Sts10.Size = New System.Drawing.Size(64, 20)
         Me.Sts10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2384,6 +2368,7 @@ Partial Class OC12
         '
         'Sts9
         '
+        Me.Sts9.Name = "Sts9"
         Me.Sts9.Location = New System.Drawing.Point(74, 271)
         Me.Sts9.Size = New System.Drawing.Size(64, 20)
         Me.Sts9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2394,6 +2379,7 @@ Partial Class OC12
         '
         'Sts8
         '
+        Me.Sts8.Name = "Sts8"
         Me.Sts8.Location = New System.Drawing.Point(74, 249)
         Me.Sts8.Size = New System.Drawing.Size(64, 20)
         Me.Sts8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2404,6 +2390,7 @@ Partial Class OC12
         '
         'Sts7
         '
+        Me.Sts7.Name = "Sts7"
         Me.Sts7.Location = New System.Drawing.Point(74, 227)
         Me.Sts7.Size = New System.Drawing.Size(64, 20)
         Me.Sts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2414,6 +2401,7 @@ Partial Class OC12
         '
         'Sts6
         '
+        Me.Sts6.Name = "Sts6"
         Me.Sts6.Location = New System.Drawing.Point(74, 205)
         Me.Sts6.Size = New System.Drawing.Size(64, 20)
         Me.Sts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2424,6 +2412,7 @@ Partial Class OC12
         '
         'Sts5
         '
+        Me.Sts5.Name = "Sts5"
         Me.Sts5.Location = New System.Drawing.Point(74, 183)
         Me.Sts5.Size = New System.Drawing.Size(64, 20)
         Me.Sts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2434,6 +2423,7 @@ Partial Class OC12
         '
         'Sts4
         '
+        Me.Sts4.Name = "Sts4"
         Me.Sts4.Location = New System.Drawing.Point(74, 161)
         Me.Sts4.Size = New System.Drawing.Size(64, 20)
         Me.Sts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2444,6 +2434,7 @@ Partial Class OC12
         '
         'Sts3
         '
+        Me.Sts3.Name = "Sts3"
         Me.Sts3.Location = New System.Drawing.Point(74, 139)
         Me.Sts3.Size = New System.Drawing.Size(64, 20)
         Me.Sts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2454,6 +2445,7 @@ Partial Class OC12
         '
         'Sts2
         '
+        Me.Sts2.Name = "Sts2"
         Me.Sts2.Location = New System.Drawing.Point(74, 117)
         Me.Sts2.Size = New System.Drawing.Size(64, 20)
         Me.Sts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2464,6 +2456,7 @@ Partial Class OC12
         '
         'Sts1
         '
+        Me.Sts1.Name = "Sts1"
         Me.Sts1.Location = New System.Drawing.Point(74, 95)
         Me.Sts1.Size = New System.Drawing.Size(64, 20)
         Me.Sts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2474,6 +2467,7 @@ Partial Class OC12
         '
         'StsLine
         '
+        Me.StsLine.Name = "StsLine"
         Me.StsLine.Location = New System.Drawing.Point(74, 73)
         Me.StsLine.Size = New System.Drawing.Size(64, 20)
         Me.StsLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2484,6 +2478,7 @@ Partial Class OC12
         '
         'StsSection
         '
+        Me.StsSection.Name = "StsSection"
         Me.StsSection.Location = New System.Drawing.Point(74, 51)
         Me.StsSection.Size = New System.Drawing.Size(64, 20)
         Me.StsSection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2516,6 +2511,7 @@ Partial Class OC12
         '
         'CvPfe12
         '
+        Me.CvPfe12.Name = "CvPfe12"
         Me.CvPfe12.Location = New System.Drawing.Point(452, 337)
         Me.CvPfe12.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2526,6 +2522,7 @@ Partial Class OC12
         '
         'BerPfe12
         '
+        Me.BerPfe12.Name = "BerPfe12"
         Me.BerPfe12.Location = New System.Drawing.Point(384, 337)
         Me.BerPfe12.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2536,6 +2533,7 @@ Partial Class OC12
         '
         'CvP12
         '
+        Me.CvP12.Name = "CvP12"
         Me.CvP12.Location = New System.Drawing.Point(208, 337)
         Me.CvP12.Size = New System.Drawing.Size(66, 20)
         Me.CvP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2546,6 +2544,7 @@ Partial Class OC12
         '
         'BerP12
         '
+        Me.BerP12.Name = "BerP12"
         Me.BerP12.Location = New System.Drawing.Point(140, 337)
         Me.BerP12.Size = New System.Drawing.Size(66, 20)
         Me.BerP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2556,6 +2555,7 @@ Partial Class OC12
         '
         'CvPfe11
         '
+        Me.CvPfe11.Name = "CvPfe11"
         Me.CvPfe11.Location = New System.Drawing.Point(452, 315)
         Me.CvPfe11.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2566,6 +2566,7 @@ Partial Class OC12
         '
         'BerPfe11
         '
+        Me.BerPfe11.Name = "BerPfe11"
         Me.BerPfe11.Location = New System.Drawing.Point(384, 315)
         Me.BerPfe11.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2576,6 +2577,7 @@ Partial Class OC12
         '
         'CvP11
         '
+        Me.CvP11.Name = "CvP11"
         Me.CvP11.Location = New System.Drawing.Point(208, 315)
         Me.CvP11.Size = New System.Drawing.Size(66, 20)
         Me.CvP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2586,6 +2588,7 @@ Partial Class OC12
         '
         'BerP11
         '
+        Me.BerP11.Name = "BerP11"
         Me.BerP11.Location = New System.Drawing.Point(140, 315)
         Me.BerP11.Size = New System.Drawing.Size(66, 20)
         Me.BerP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2596,6 +2599,7 @@ Partial Class OC12
         '
         'CvPfe10
         '
+        Me.CvPfe10.Name = "CvPfe10"
         Me.CvPfe10.Location = New System.Drawing.Point(452, 293)
         Me.CvPfe10.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2606,6 +2610,7 @@ Partial Class OC12
         '
         'BerPfe10
         '
+        Me.BerPfe10.Name = "BerPfe10"
         Me.BerPfe10.Location = New System.Drawing.Point(384, 293)
         Me.BerPfe10.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2616,6 +2621,7 @@ Partial Class OC12
         '
         'CvP10
         '
+        Me.CvP10.Name = "CvP10"
         Me.CvP10.Location = New System.Drawing.Point(208, 293)
         Me.CvP10.Size = New System.Drawing.Size(66, 20)
         Me.CvP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4094,7 +4100,6 @@ Partial Class OC12
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblvt.Visible = False
         '
         'ColumnChNums
         '
@@ -4154,8 +4159,6 @@ Partial Class OC12
         Me.lblStsNum12.Name = "lblStsNum12"
         Me.lblStsNum12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum12.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum12.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum11
         '
@@ -4165,8 +4168,6 @@ Partial Class OC12
         Me.lblStsNum11.Name = "lblStsNum11"
         Me.lblStsNum11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum11.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum11.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum10
         '
@@ -4176,8 +4177,6 @@ Partial Class OC12
         Me.lblStsNum10.Name = "lblStsNum10"
         Me.lblStsNum10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum10.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum9
         '
@@ -4187,8 +4186,6 @@ Partial Class OC12
         Me.lblStsNum9.Name = "lblStsNum9"
         Me.lblStsNum9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum9.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum9.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum8
         '
@@ -4198,8 +4195,6 @@ Partial Class OC12
         Me.lblStsNum8.Name = "lblStsNum8"
         Me.lblStsNum8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum8.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum8.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum7
         '
@@ -4209,8 +4204,6 @@ Partial Class OC12
         Me.lblStsNum7.Name = "lblStsNum7"
         Me.lblStsNum7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum7.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum7.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum6
         '
@@ -4220,8 +4213,6 @@ Partial Class OC12
         Me.lblStsNum6.Name = "lblStsNum6"
         Me.lblStsNum6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum6.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum6.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum5
         '
@@ -4231,8 +4222,6 @@ Partial Class OC12
         Me.lblStsNum5.Name = "lblStsNum5"
         Me.lblStsNum5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum5.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum5.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum4
         '
@@ -4242,8 +4231,6 @@ Partial Class OC12
         Me.lblStsNum4.Name = "lblStsNum4"
         Me.lblStsNum4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum4.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum3
         '
@@ -4253,8 +4240,6 @@ Partial Class OC12
         Me.lblStsNum3.Name = "lblStsNum3"
         Me.lblStsNum3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum3.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum2
         '
@@ -4264,8 +4249,6 @@ Partial Class OC12
         Me.lblStsNum2.Name = "lblStsNum2"
         Me.lblStsNum2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum2.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum1
         '
@@ -4275,8 +4258,6 @@ Partial Class OC12
         Me.lblStsNum1.Name = "lblStsNum1"
         Me.lblStsNum1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum1.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsType
         '
@@ -5178,6 +5159,7 @@ Partial Class OC12
         '
         'SesP12
         '
+        Me.SesP12.Name = "SesP12"
         Me.SesP12.Location = New System.Drawing.Point(330, 337)
         Me.SesP12.Size = New System.Drawing.Size(52, 20)
         Me.SesP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5188,6 +5170,7 @@ Partial Class OC12
         '
         'EsP12
         '
+        Me.EsP12.Name = "EsP12"
         Me.EsP12.Location = New System.Drawing.Point(276, 337)
         Me.EsP12.Size = New System.Drawing.Size(52, 20)
         Me.EsP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5198,6 +5181,7 @@ Partial Class OC12
         '
         'SesP11
         '
+        Me.SesP11.Name = "SesP11"
         Me.SesP11.Location = New System.Drawing.Point(330, 315)
         Me.SesP11.Size = New System.Drawing.Size(52, 20)
         Me.SesP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5208,6 +5192,7 @@ Partial Class OC12
         '
         'EsP11
         '
+        Me.EsP11.Name = "EsP11"
         Me.EsP11.Location = New System.Drawing.Point(276, 315)
         Me.EsP11.Size = New System.Drawing.Size(52, 20)
         Me.EsP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5218,6 +5203,7 @@ Partial Class OC12
         '
         'SesP10
         '
+        Me.SesP10.Name = "SesP10"
         Me.SesP10.Location = New System.Drawing.Point(330, 293)
         Me.SesP10.Size = New System.Drawing.Size(52, 20)
         Me.SesP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5228,6 +5214,7 @@ Partial Class OC12
         '
         'EsP10
         '
+        Me.EsP10.Name = "EsP10"
         Me.EsP10.Location = New System.Drawing.Point(276, 293)
         Me.EsP10.Size = New System.Drawing.Size(52, 20)
         Me.EsP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -1012,8 +1012,6 @@ Partial Class OC12b
         Me.Label21.Name = "Label21"
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label21.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label21.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label21.BackColor = System.Drawing.SystemColors.Control
         '
         'Label23
         '
@@ -1023,8 +1021,6 @@ Partial Class OC12b
         Me.Label23.Name = "Label23"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label23.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label23.BackColor = System.Drawing.SystemColors.Control
         '
         'Label24
         '
@@ -1034,8 +1030,6 @@ Partial Class OC12b
         Me.Label24.Name = "Label24"
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label24.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label24.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label24.BackColor = System.Drawing.SystemColors.Control
         '
         'Label26
         '
@@ -1045,8 +1039,6 @@ Partial Class OC12b
         Me.Label26.Name = "Label26"
         Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label26.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label26.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label26.BackColor = System.Drawing.SystemColors.Control
         '
         'Label27
         '
@@ -1056,8 +1048,6 @@ Partial Class OC12b
         Me.Label27.Name = "Label27"
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label27.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label27.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label27.BackColor = System.Drawing.SystemColors.Control
         '
         'Label28
         '
@@ -1405,7 +1395,6 @@ Partial Class OC12b
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblvt.Visible = False
         '
         'VtJifPort
         '
@@ -2701,6 +2690,7 @@ Partial Class OC12b
         '
         'CvLfe
         '
+        Me.CvLfe.Name = "CvLfe"
         Me.CvLfe.Location = New System.Drawing.Point(452, 73)
         Me.CvLfe.Size = New System.Drawing.Size(66, 20)
         Me.CvLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2711,6 +2701,7 @@ Partial Class OC12b
         '
         'BerLfe
         '
+        Me.BerLfe.Name = "BerLfe"
         Me.BerLfe.Location = New System.Drawing.Point(384, 73)
         Me.BerLfe.Size = New System.Drawing.Size(66, 20)
         Me.BerLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2872,8 +2863,6 @@ Partial Class OC12b
         Me.Label13.TabIndex = 301
         Me.Label13.Text = "Bypass"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label13.BackColor = System.Drawing.SystemColors.Control
         '
         'Label14
         '
@@ -2884,8 +2873,6 @@ Partial Class OC12b
         Me.Label14.TabIndex = 197
         Me.Label14.Text = "MS"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label14.BackColor = System.Drawing.SystemColors.Control
         '
         'Label15
         '
@@ -2896,8 +2883,6 @@ Partial Class OC12b
         Me.Label15.TabIndex = 189
         Me.Label15.Text = "RS"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label15.BackColor = System.Drawing.SystemColors.Control
         '
         'tabError
         '
@@ -3032,8 +3017,6 @@ Partial Class OC12b
         Me.Label4.TabIndex = 338
         Me.Label4.Text = "STS-3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label4.BackColor = System.Drawing.SystemColors.Control
         '
         'Label3
         '
@@ -3044,8 +3027,6 @@ Partial Class OC12b
         Me.Label3.TabIndex = 330
         Me.Label3.Text = "STS-2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label3.BackColor = System.Drawing.SystemColors.Control
         '
         'Label2
         '
@@ -3056,8 +3037,6 @@ Partial Class OC12b
         Me.Label2.TabIndex = 322
         Me.Label2.Text = "STS-1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label2.BackColor = System.Drawing.SystemColors.Control
         '
         'Label97
         '
@@ -3083,6 +3062,7 @@ Partial Class OC12b
         '
         Me.Label105.Text = "BER"
         Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label105.Name = "Label105"
         Me.Label105.Location = New System.Drawing.Point(384, 33)
         Me.Label105.Size = New System.Drawing.Size(66, 16)
         '
@@ -3090,6 +3070,7 @@ Partial Class OC12b
         '
         Me.Label106.Text = "CV"
         Me.Label106.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label106.Name = "Label106"
         Me.Label106.Location = New System.Drawing.Point(452, 33)
         Me.Label106.Size = New System.Drawing.Size(66, 16)
         '
@@ -3360,6 +3341,7 @@ Partial Class OC12b
         '
         'ValrevexJIFport
         '
+        Me.ValrevexJIFport.Name = "ValrevexJIFport"
         Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
         Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
         '
@@ -3703,21 +3685,19 @@ Partial Class OC12b
         '
         Me.Label25.Text = "STS-7"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label25.Name = "Label25"
         Me.Label25.Location = New System.Drawing.Point(8, 227)
         Me.Label25.Size = New System.Drawing.Size(64, 20)
         Me.Label25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label25.BackColor = System.Drawing.SystemColors.Control
         '
         'Label22
         '
         Me.Label22.Text = "STS-6"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label22.Name = "Label22"
         Me.Label22.Location = New System.Drawing.Point(8, 205)
         Me.Label22.Size = New System.Drawing.Size(64, 20)
         Me.Label22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label22.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label22.BackColor = System.Drawing.SystemColors.Control
         '
         'ValrevexCheckBox2
         '
@@ -3741,6 +3721,7 @@ Partial Class OC12b
         '
         'StsBypass
         '
+        Me.StsBypass.Name = "StsBypass"
         Me.StsBypass.Location = New System.Drawing.Point(74, 359)
         Me.StsBypass.Size = New System.Drawing.Size(64, 20)
         Me.StsBypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3751,6 +3732,7 @@ Partial Class OC12b
         '
         'Sts12
         '
+        Me.Sts12.Name = "Sts12"
         Me.Sts12.Location = New System.Drawing.Point(74, 337)
         Me.Sts12.Size = New System.Drawing.Size(64, 20)
         Me.Sts12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3761,6 +3743,7 @@ Partial Class OC12b
         '
         'Sts11
         '
+        Me.Sts11.Name = "Sts11"
         Me.Sts11.Location = New System.Drawing.Point(74, 315)
         Me.Sts11.Size = New System.Drawing.Size(64, 20)
         Me.Sts11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3771,6 +3754,7 @@ Partial Class OC12b
         '
         'Sts10
         '
+        Me.Sts10.Name = "Sts10"
         Me.Sts10.Location = New System.Drawing.Point(74, 293)
         Me.Sts10.Size = New System.Drawing.Size(64, 20)
         Me.Sts10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3781,6 +3765,7 @@ Partial Class OC12b
         '
         'Sts9
         '
+        Me.Sts9.Name = "Sts9"
         Me.Sts9.Location = New System.Drawing.Point(74, 271)
         Me.Sts9.Size = New System.Drawing.Size(64, 20)
         Me.Sts9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3791,6 +3776,7 @@ Partial Class OC12b
         '
         'Sts8
         '
+        Me.Sts8.Name = "Sts8"
         Me.Sts8.Location = New System.Drawing.Point(74, 249)
         Me.Sts8.Size = New System.Drawing.Size(64, 20)
         Me.Sts8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3801,6 +3787,7 @@ Partial Class OC12b
         '
         'Sts7
         '
+        Me.Sts7.Name = "Sts7"
         Me.Sts7.Location = New System.Drawing.Point(74, 227)
         Me.Sts7.Size = New System.Drawing.Size(64, 20)
         Me.Sts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3811,6 +3798,7 @@ Partial Class OC12b
         '
         'Sts6
         '
+        Me.Sts6.Name = "Sts6"
         Me.Sts6.Location = New System.Drawing.Point(74, 205)
         Me.Sts6.Size = New System.Drawing.Size(64, 20)
         Me.Sts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3821,6 +3809,7 @@ Partial Class OC12b
         '
         'Sts5
         '
+        Me.Sts5.Name = "Sts5"
         Me.Sts5.Location = New System.Drawing.Point(74, 183)
         Me.Sts5.Size = New System.Drawing.Size(64, 20)
         Me.Sts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3831,6 +3820,7 @@ Partial Class OC12b
         '
         'Sts4
         '
+        Me.Sts4.Name = "Sts4"
         Me.Sts4.Location = New System.Drawing.Point(74, 161)
         Me.Sts4.Size = New System.Drawing.Size(64, 20)
         Me.Sts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3841,6 +3831,7 @@ Partial Class OC12b
         '
         'Sts3
         '
+        Me.Sts3.Name = "Sts3"
         Me.Sts3.Location = New System.Drawing.Point(74, 139)
         Me.Sts3.Size = New System.Drawing.Size(64, 20)
         Me.Sts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3851,6 +3842,7 @@ Partial Class OC12b
         '
         'Sts2
         '
+        Me.Sts2.Name = "Sts2"
         Me.Sts2.Location = New System.Drawing.Point(74, 117)
         Me.Sts2.Size = New System.Drawing.Size(64, 20)
         Me.Sts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3861,6 +3853,7 @@ Partial Class OC12b
         '
         'Sts1
         '
+        Me.Sts1.Name = "Sts1"
         Me.Sts1.Location = New System.Drawing.Point(74, 95)
         Me.Sts1.Size = New System.Drawing.Size(64, 20)
         Me.Sts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3871,6 +3864,7 @@ Partial Class OC12b
         '
         'StsLine
         '
+        Me.StsLine.Name = "StsLine"
         Me.StsLine.Location = New System.Drawing.Point(74, 73)
         Me.StsLine.Size = New System.Drawing.Size(64, 20)
         Me.StsLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3881,6 +3875,7 @@ Partial Class OC12b
         '
         'StsSection
         '
+        Me.StsSection.Name = "StsSection"
         Me.StsSection.Location = New System.Drawing.Point(74, 51)
         Me.StsSection.Size = New System.Drawing.Size(64, 20)
         Me.StsSection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3913,6 +3908,7 @@ Partial Class OC12b
         '
         'CvPfe12
         '
+        Me.CvPfe12.Name = "CvPfe12"
         Me.CvPfe12.Location = New System.Drawing.Point(452, 337)
         Me.CvPfe12.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3923,6 +3919,7 @@ Partial Class OC12b
         '
         'BerPfe12
         '
+        Me.BerPfe12.Name = "BerPfe12"
         Me.BerPfe12.Location = New System.Drawing.Point(384, 337)
         Me.BerPfe12.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3933,6 +3930,7 @@ Partial Class OC12b
         '
         'CvP12
         '
+        Me.CvP12.Name = "CvP12"
         Me.CvP12.Location = New System.Drawing.Point(208, 337)
         Me.CvP12.Size = New System.Drawing.Size(66, 20)
         Me.CvP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3943,6 +3941,7 @@ Partial Class OC12b
         '
         'BerP12
         '
+        Me.BerP12.Name = "BerP12"
         Me.BerP12.Location = New System.Drawing.Point(140, 337)
         Me.BerP12.Size = New System.Drawing.Size(66, 20)
         Me.BerP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3953,6 +3952,7 @@ Partial Class OC12b
         '
         'CvPfe11
         '
+        Me.CvPfe11.Name = "CvPfe11"
         Me.CvPfe11.Location = New System.Drawing.Point(452, 315)
         Me.CvPfe11.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3963,6 +3963,7 @@ Partial Class OC12b
         '
         'BerPfe11
         '
+        Me.BerPfe11.Name = "BerPfe11"
         Me.BerPfe11.Location = New System.Drawing.Point(384, 315)
         Me.BerPfe11.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3973,6 +3974,7 @@ Partial Class OC12b
         '
         'CvP11
         '
+        Me.CvP11.Name = "CvP11"
         Me.CvP11.Location = New System.Drawing.Point(208, 315)
         Me.CvP11.Size = New System.Drawing.Size(66, 20)
         Me.CvP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3983,6 +3985,7 @@ Partial Class OC12b
         '
         'BerP11
         '
+        Me.BerP11.Name = "BerP11"
         Me.BerP11.Location = New System.Drawing.Point(140, 315)
         Me.BerP11.Size = New System.Drawing.Size(66, 20)
         Me.BerP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3993,6 +3996,7 @@ Partial Class OC12b
         '
         'CvPfe10
         '
+        Me.CvPfe10.Name = "CvPfe10"
         Me.CvPfe10.Location = New System.Drawing.Point(452, 293)
         Me.CvPfe10.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4003,6 +4007,7 @@ Partial Class OC12b
         '
         'BerPfe10
         '
+        Me.BerPfe10.Name = "BerPfe10"
         Me.BerPfe10.Location = New System.Drawing.Point(384, 293)
         Me.BerPfe10.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4013,6 +4018,7 @@ Partial Class OC12b
         '
         'CvP10
         '
+        Me.CvP10.Name = "CvP10"
         Me.CvP10.Location = New System.Drawing.Point(208, 293)
         Me.CvP10.Size = New System.Drawing.Size(66, 20)
         Me.CvP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4746,8 +4752,6 @@ Partial Class OC12b
         Me.lblStsNum12.Name = "lblStsNum12"
         Me.lblStsNum12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum12.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum12.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum11
         '
@@ -4757,8 +4761,6 @@ Partial Class OC12b
         Me.lblStsNum11.Name = "lblStsNum11"
         Me.lblStsNum11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum11.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum11.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum10
         '
@@ -4768,8 +4770,6 @@ Partial Class OC12b
         Me.lblStsNum10.Name = "lblStsNum10"
         Me.lblStsNum10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum10.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum9
         '
@@ -4779,8 +4779,6 @@ Partial Class OC12b
         Me.lblStsNum9.Name = "lblStsNum9"
         Me.lblStsNum9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum9.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum9.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum8
         '
@@ -4790,8 +4788,6 @@ Partial Class OC12b
         Me.lblStsNum8.Name = "lblStsNum8"
         Me.lblStsNum8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum8.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum8.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum7
         '
@@ -4801,8 +4797,6 @@ Partial Class OC12b
         Me.lblStsNum7.Name = "lblStsNum7"
         Me.lblStsNum7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum7.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum7.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum6
         '
@@ -4812,8 +4806,6 @@ Partial Class OC12b
         Me.lblStsNum6.Name = "lblStsNum6"
         Me.lblStsNum6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum6.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum6.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum5
         '
@@ -4823,8 +4815,6 @@ Partial Class OC12b
         Me.lblStsNum5.Name = "lblStsNum5"
         Me.lblStsNum5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum5.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum5.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum4
         '
@@ -4834,8 +4824,6 @@ Partial Class OC12b
         Me.lblStsNum4.Name = "lblStsNum4"
         Me.lblStsNum4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum4.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum3
         '
@@ -4845,8 +4833,6 @@ Partial Class OC12b
         Me.lblStsNum3.Name = "lblStsNum3"
         Me.lblStsNum3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum3.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum2
         '
@@ -4856,8 +4842,6 @@ Partial Class OC12b
         Me.lblStsNum2.Name = "lblStsNum2"
         Me.lblStsNum2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum2.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsNum1
         '
@@ -4867,8 +4851,6 @@ Partial Class OC12b
         Me.lblStsNum1.Name = "lblStsNum1"
         Me.lblStsNum1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblStsNum1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStsNum1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblStsNum1.BackColor = System.Drawing.SystemColors.Control
         '
         'lblStsType
         '
@@ -5420,6 +5402,7 @@ Partial Class OC12b
         '
         'SesP12
         '
+        Me.SesP12.Name = "SesP12"
         Me.SesP12.Location = New System.Drawing.Point(330, 337)
         Me.SesP12.Size = New System.Drawing.Size(52, 20)
         Me.SesP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5430,6 +5413,7 @@ Partial Class OC12b
         '
         'EsP12
         '
+        Me.EsP12.Name = "EsP12"
         Me.EsP12.Location = New System.Drawing.Point(276, 337)
         Me.EsP12.Size = New System.Drawing.Size(52, 20)
         Me.EsP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5440,6 +5424,7 @@ Partial Class OC12b
         '
         'SesP11
         '
+        Me.SesP11.Name = "SesP11"
         Me.SesP11.Location = New System.Drawing.Point(330, 315)
         Me.SesP11.Size = New System.Drawing.Size(52, 20)
         Me.SesP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5450,6 +5435,7 @@ Partial Class OC12b
         '
         'EsP11
         '
+        Me.EsP11.Name = "EsP11"
         Me.EsP11.Location = New System.Drawing.Point(276, 315)
         Me.EsP11.Size = New System.Drawing.Size(52, 20)
         Me.EsP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5460,6 +5446,7 @@ Partial Class OC12b
         '
         'SesP10
         '
+        Me.SesP10.Name = "SesP10"
         Me.SesP10.Location = New System.Drawing.Point(330, 293)
         Me.SesP10.Size = New System.Drawing.Size(52, 20)
         Me.SesP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5470,6 +5457,7 @@ Partial Class OC12b
         '
         'EsP10
         '
+        Me.EsP10.Name = "EsP10"
         Me.EsP10.Location = New System.Drawing.Point(276, 293)
         Me.EsP10.Size = New System.Drawing.Size(52, 20)
         Me.EsP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -810,6 +810,7 @@ Partial Class OC48
         '
         'BerPt
         '
+        Me.BerPt.Name = "BerPt"
         Me.BerPt.Location = New System.Drawing.Point(140, 359)
         Me.BerPt.Size = New System.Drawing.Size(66, 20)
         Me.BerPt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -881,6 +882,7 @@ Partial Class OC48
         '
         'ValrevexJIFportBackup
         '
+        Me.ValrevexJIFportBackup.Name = "ValrevexJIFportBackup"
         Me.ValrevexJIFportBackup.Location = New System.Drawing.Point(45, 44)
         Me.ValrevexJIFportBackup.Size = New System.Drawing.Size(501, 255)
         '
@@ -964,21 +966,25 @@ Partial Class OC48
         '
         'StsContainer1
         '
+        Me.StsContainer1.Name = "StsContainer1"
         Me.StsContainer1.Location = New System.Drawing.Point(1, 3)
         Me.StsContainer1.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer2
         '
+        Me.StsContainer2.Name = "StsContainer2"
         Me.StsContainer2.Location = New System.Drawing.Point(1, 3)
         Me.StsContainer2.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer3
         '
+        Me.StsContainer3.Name = "StsContainer3"
         Me.StsContainer3.Location = New System.Drawing.Point(1, 3)
         Me.StsContainer3.Size = New System.Drawing.Size(617, 457)
         '
         'StsContainer4
         '
+        Me.StsContainer4.Name = "StsContainer4"
         Me.StsContainer4.Location = New System.Drawing.Point(1, 3)
         Me.StsContainer4.Size = New System.Drawing.Size(617, 457)
         '
@@ -993,16 +999,19 @@ Partial Class OC48
         '
         'StsBckpContainer1
         '
+        Me.StsBckpContainer1.Name = "StsBckpContainer1"
         Me.StsBckpContainer1.Location = New System.Drawing.Point(2, 2)
         Me.StsBckpContainer1.Size = New System.Drawing.Size(348, 462)
         '
         'StsBckpContainer2
         '
+        Me.StsBckpContainer2.Name = "StsBckpContainer2"
         Me.StsBckpContainer2.Location = New System.Drawing.Point(2, 2)
         Me.StsBckpContainer2.Size = New System.Drawing.Size(348, 462)
         '
         'StsBckpContainer3
         '
+        Me.StsBckpContainer3.Name = "StsBckpContainer3"
         Me.StsBckpContainer3.Location = New System.Drawing.Point(2, 2)
         Me.StsBckpContainer3.Size = New System.Drawing.Size(348, 462)
         '
@@ -2181,6 +2190,7 @@ Partial Class OC48
         '
         'CvLfe
         '
+        Me.CvLfe.Name = "CvLfe"
         Me.CvLfe.Location = New System.Drawing.Point(452, 73)
         Me.CvLfe.Size = New System.Drawing.Size(66, 20)
         Me.CvLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2191,6 +2201,7 @@ Partial Class OC48
         '
         'BerLfe
         '
+        Me.BerLfe.Name = "BerLfe"
         Me.BerLfe.Location = New System.Drawing.Point(384, 73)
         Me.BerLfe.Size = New System.Drawing.Size(66, 20)
         Me.BerLfe.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2810,8 +2821,6 @@ Partial Class OC48
         Me.lblSTS12.Name = "lblSTS12"
         Me.lblSTS12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSTS12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSTS12.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblSTS12.BackColor = System.Drawing.SystemColors.Control
         '
         'lblSTS1
         '
@@ -2821,11 +2830,10 @@ Partial Class OC48
         Me.lblSTS1.Name = "lblSTS1"
         Me.lblSTS1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSTS1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSTS1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.lblSTS1.BackColor = System.Drawing.SystemColors.Control
         '
         'SesP12
         '
+        Me.SesP12.Name = "SesP12"
         Me.SesP12.Location = New System.Drawing.Point(330, 337)
         Me.SesP12.Size = New System.Drawing.Size(52, 20)
         Me.SesP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2836,6 +2844,7 @@ Partial Class OC48
         '
         'EsP12
         '
+        Me.EsP12.Name = "EsP12"
         Me.EsP12.Location = New System.Drawing.Point(276, 337)
         Me.EsP12.Size = New System.Drawing.Size(52, 20)
         Me.EsP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2846,6 +2855,7 @@ Partial Class OC48
         '
         'SesP11
         '
+        Me.SesP11.Name = "SesP11"
         Me.SesP11.Location = New System.Drawing.Point(330, 315)
         Me.SesP11.Size = New System.Drawing.Size(52, 20)
         Me.SesP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2856,6 +2866,7 @@ Partial Class OC48
         '
         'EsP11
         '
+        Me.EsP11.Name = "EsP11"
         Me.EsP11.Location = New System.Drawing.Point(276, 315)
         Me.EsP11.Size = New System.Drawing.Size(52, 20)
         Me.EsP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2866,6 +2877,7 @@ Partial Class OC48
         '
         'SesP10
         '
+        Me.SesP10.Name = "SesP10"
         Me.SesP10.Location = New System.Drawing.Point(330, 293)
         Me.SesP10.Size = New System.Drawing.Size(52, 20)
         Me.SesP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2876,6 +2888,7 @@ Partial Class OC48
         '
         'EsP10
         '
+        Me.EsP10.Name = "EsP10"
         Me.EsP10.Location = New System.Drawing.Point(276, 293)
         Me.EsP10.Size = New System.Drawing.Size(52, 20)
         Me.EsP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -3676,7 +3689,6 @@ Partial Class OC48
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lblvt.Visible = False
         '
         'VtJifPort
         '
@@ -3973,8 +3985,6 @@ Partial Class OC48
         Me.Label32.Name = "Label32"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label32.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label32.BackColor = System.Drawing.SystemColors.Control
         '
         'Label33
         '
@@ -4110,8 +4120,6 @@ Partial Class OC48
         Me.Label13.TabIndex = 301
         Me.Label13.Text = "Bypass"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label13.BackColor = System.Drawing.SystemColors.Control
         '
         'Label14
         '
@@ -4122,8 +4130,6 @@ Partial Class OC48
         Me.Label14.TabIndex = 197
         Me.Label14.Text = "MS"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label14.BackColor = System.Drawing.SystemColors.Control
         '
         'Label15
         '
@@ -4134,8 +4140,6 @@ Partial Class OC48
         Me.Label15.TabIndex = 189
         Me.Label15.Text = "RS"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label15.BackColor = System.Drawing.SystemColors.Control
         '
         'tabError
         '
@@ -4186,8 +4190,6 @@ Partial Class OC48
         Me.Label11.TabIndex = 307
         Me.Label11.Text = "STS-5"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label11.BackColor = System.Drawing.SystemColors.Control
         '
         'Label10
         '
@@ -4198,8 +4200,6 @@ Partial Class OC48
         Me.Label10.TabIndex = 308
         Me.Label10.Text = "STS-4"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label10.BackColor = System.Drawing.SystemColors.Control
         '
         'Label9
         '
@@ -4260,8 +4260,6 @@ Partial Class OC48
         Me.Label4.TabIndex = 338
         Me.Label4.Text = "STS-3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label4.BackColor = System.Drawing.SystemColors.Control
         '
         'Label3
         '
@@ -4272,8 +4270,6 @@ Partial Class OC48
         Me.Label3.TabIndex = 330
         Me.Label3.Text = "STS-2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label3.BackColor = System.Drawing.SystemColors.Control
         '
         'Label2
         '
@@ -4284,8 +4280,6 @@ Partial Class OC48
         Me.Label2.TabIndex = 322
         Me.Label2.Text = "STS-1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label2.BackColor = System.Drawing.SystemColors.Control
         '
         'Label97
         '
@@ -4311,6 +4305,7 @@ Partial Class OC48
         '
         Me.Label105.Text = "BER"
         Me.Label105.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label105.Name = "Label105"
         Me.Label105.Location = New System.Drawing.Point(384, 33)
         Me.Label105.Size = New System.Drawing.Size(66, 16)
         '
@@ -4318,6 +4313,7 @@ Partial Class OC48
         '
         Me.Label106.Text = "CV"
         Me.Label106.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label106.Name = "Label106"
         Me.Label106.Location = New System.Drawing.Point(452, 33)
         Me.Label106.Size = New System.Drawing.Size(66, 16)
         '
@@ -4589,6 +4585,7 @@ Partial Class OC48
         '
         'ValrevexJIFport
         '
+        Me.ValrevexJIFport.Name = "ValrevexJIFport"
         Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
         Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
         '
@@ -4891,24 +4888,23 @@ Partial Class OC48
         '
         Me.Label25.Text = "STS-9"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label25.Name = "Label25"
         Me.Label25.Location = New System.Drawing.Point(8, 271)
         Me.Label25.Size = New System.Drawing.Size(64, 20)
         Me.Label25.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label25.BackColor = System.Drawing.SystemColors.Control
         '
         'Label22
         '
         Me.Label22.Text = "STS-8"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label22.Name = "Label22"
         Me.Label22.Location = New System.Drawing.Point(8, 249)
         Me.Label22.Size = New System.Drawing.Size(64, 20)
         Me.Label22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label22.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Label22.BackColor = System.Drawing.SystemColors.Control
         '
         'StsBypass
         '
+        Me.StsBypass.Name = "StsBypass"
         Me.StsBypass.Location = New System.Drawing.Point(74, 359)
         Me.StsBypass.Size = New System.Drawing.Size(64, 20)
         Me.StsBypass.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4919,6 +4915,7 @@ Partial Class OC48
         '
         'Sts12
         '
+        Me.Sts12.Name = "Sts12"
         Me.Sts12.Location = New System.Drawing.Point(74, 337)
         Me.Sts12.Size = New System.Drawing.Size(64, 20)
         Me.Sts12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4929,6 +4926,7 @@ Partial Class OC48
         '
         'Sts11
         '
+        Me.Sts11.Name = "Sts11"
         Me.Sts11.Location = New System.Drawing.Point(74, 315)
         Me.Sts11.Size = New System.Drawing.Size(64, 20)
         Me.Sts11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4939,6 +4937,7 @@ Partial Class OC48
         '
         'Sts10
         '
+        Me.Sts10.Name = "Sts10"
         Me.Sts10.Location = New System.Drawing.Point(74, 293)
         Me.Sts10.Size = New System.Drawing.Size(64, 20)
         Me.Sts10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4949,6 +4948,7 @@ Partial Class OC48
         '
         'Sts9
         '
+        Me.Sts9.Name = "Sts9"
         Me.Sts9.Location = New System.Drawing.Point(74, 271)
         Me.Sts9.Size = New System.Drawing.Size(64, 20)
         Me.Sts9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4959,6 +4959,7 @@ Partial Class OC48
         '
         'Sts8
         '
+        Me.Sts8.Name = "Sts8"
         Me.Sts8.Location = New System.Drawing.Point(74, 249)
         Me.Sts8.Size = New System.Drawing.Size(64, 20)
         Me.Sts8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4969,6 +4970,7 @@ Partial Class OC48
         '
         'Sts7
         '
+        Me.Sts7.Name = "Sts7"
         Me.Sts7.Location = New System.Drawing.Point(74, 227)
         Me.Sts7.Size = New System.Drawing.Size(64, 20)
         Me.Sts7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4979,6 +4981,7 @@ Partial Class OC48
         '
         'Sts6
         '
+        Me.Sts6.Name = "Sts6"
         Me.Sts6.Location = New System.Drawing.Point(74, 205)
         Me.Sts6.Size = New System.Drawing.Size(64, 20)
         Me.Sts6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4989,6 +4992,7 @@ Partial Class OC48
         '
         'Sts5
         '
+        Me.Sts5.Name = "Sts5"
         Me.Sts5.Location = New System.Drawing.Point(74, 183)
         Me.Sts5.Size = New System.Drawing.Size(64, 20)
         Me.Sts5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -4999,6 +5003,7 @@ Partial Class OC48
         '
         'Sts4
         '
+        Me.Sts4.Name = "Sts4"
         Me.Sts4.Location = New System.Drawing.Point(74, 161)
         Me.Sts4.Size = New System.Drawing.Size(64, 20)
         Me.Sts4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5009,6 +5014,7 @@ Partial Class OC48
         '
         'Sts3
         '
+        Me.Sts3.Name = "Sts3"
         Me.Sts3.Location = New System.Drawing.Point(74, 139)
         Me.Sts3.Size = New System.Drawing.Size(64, 20)
         Me.Sts3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5019,6 +5025,7 @@ Partial Class OC48
         '
         'Sts2
         '
+        Me.Sts2.Name = "Sts2"
         Me.Sts2.Location = New System.Drawing.Point(74, 117)
         Me.Sts2.Size = New System.Drawing.Size(64, 20)
         Me.Sts2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5029,6 +5036,7 @@ Partial Class OC48
         '
         'Sts1
         '
+        Me.Sts1.Name = "Sts1"
         Me.Sts1.Location = New System.Drawing.Point(74, 95)
         Me.Sts1.Size = New System.Drawing.Size(64, 20)
         Me.Sts1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5039,6 +5047,7 @@ Partial Class OC48
         '
         'StsLine
         '
+        Me.StsLine.Name = "StsLine"
         Me.StsLine.Location = New System.Drawing.Point(74, 73)
         Me.StsLine.Size = New System.Drawing.Size(64, 20)
         Me.StsLine.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5049,6 +5058,7 @@ Partial Class OC48
         '
         'StsSection
         '
+        Me.StsSection.Name = "StsSection"
         Me.StsSection.Location = New System.Drawing.Point(74, 51)
         Me.StsSection.Size = New System.Drawing.Size(64, 20)
         Me.StsSection.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5059,6 +5069,7 @@ Partial Class OC48
         '
         'CvPfe12
         '
+        Me.CvPfe12.Name = "CvPfe12"
         Me.CvPfe12.Location = New System.Drawing.Point(452, 337)
         Me.CvPfe12.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5069,6 +5080,7 @@ Partial Class OC48
         '
         'BerPfe12
         '
+        Me.BerPfe12.Name = "BerPfe12"
         Me.BerPfe12.Location = New System.Drawing.Point(384, 337)
         Me.BerPfe12.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5079,6 +5091,7 @@ Partial Class OC48
         '
         'CvP12
         '
+        Me.CvP12.Name = "CvP12"
         Me.CvP12.Location = New System.Drawing.Point(208, 337)
         Me.CvP12.Size = New System.Drawing.Size(66, 20)
         Me.CvP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5089,6 +5102,7 @@ Partial Class OC48
         '
         'BerP12
         '
+        Me.BerP12.Name = "BerP12"
         Me.BerP12.Location = New System.Drawing.Point(140, 337)
         Me.BerP12.Size = New System.Drawing.Size(66, 20)
         Me.BerP12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5099,6 +5113,7 @@ Partial Class OC48
         '
         'CvPfe11
         '
+        Me.CvPfe11.Name = "CvPfe11"
         Me.CvPfe11.Location = New System.Drawing.Point(452, 315)
         Me.CvPfe11.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5109,6 +5124,7 @@ Partial Class OC48
         '
         'BerPfe11
         '
+        Me.BerPfe11.Name = "BerPfe11"
         Me.BerPfe11.Location = New System.Drawing.Point(384, 315)
         Me.BerPfe11.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5119,6 +5135,7 @@ Partial Class OC48
         '
         'CvP11
         '
+        Me.CvP11.Name = "CvP11"
         Me.CvP11.Location = New System.Drawing.Point(208, 315)
         Me.CvP11.Size = New System.Drawing.Size(66, 20)
         Me.CvP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5129,6 +5146,7 @@ Partial Class OC48
         '
         'BerP11
         '
+        Me.BerP11.Name = "BerP11"
         Me.BerP11.Location = New System.Drawing.Point(140, 315)
         Me.BerP11.Size = New System.Drawing.Size(66, 20)
         Me.BerP11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5139,6 +5157,7 @@ Partial Class OC48
         '
         'CvPfe10
         '
+        Me.CvPfe10.Name = "CvPfe10"
         Me.CvPfe10.Location = New System.Drawing.Point(452, 293)
         Me.CvPfe10.Size = New System.Drawing.Size(66, 20)
         Me.CvPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5149,6 +5168,7 @@ Partial Class OC48
         '
         'BerPfe10
         '
+        Me.BerPfe10.Name = "BerPfe10"
         Me.BerPfe10.Location = New System.Drawing.Point(384, 293)
         Me.BerPfe10.Size = New System.Drawing.Size(66, 20)
         Me.BerPfe10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -5159,6 +5179,7 @@ Partial Class OC48
         '
         'CvP10
         '
+        Me.CvP10.Name = "CvP10"
         Me.CvP10.Location = New System.Drawing.Point(208, 293)
         Me.CvP10.Size = New System.Drawing.Size(66, 20)
         Me.CvP10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
