@@ -4,6 +4,8 @@ Partial Class OC12
     ' Laid out for OC12 in the style of its nearest sibling, Stm16 (controls of the same name take
     ' Stm16's settings, else OC3's or STM1's); the controls no sibling has are placed in the group their
     ' name belongs to, bound to the datapoint of their name.
+    ' Placed as in Stm16's boxes: caption/value rows in two columns on the Main tab, one row per STS on
+    ' the STS and Errors tabs; controls that no code uses and no datapoint binds are hidden.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.tabUnit = New System.Windows.Forms.TabPage()
