@@ -860,7 +860,7 @@ Partial Class OC12b
         Me.BackupTabs.Multiline = True
         Me.BackupTabs.Name = "BackupTabs"
         Me.BackupTabs.SelectedIndex = 0
-        Me.BackupTabs.Size = New System.Drawing.Size(600, 534)
+        Me.BackupTabs.Size = New System.Drawing.Size(634, 534)
         Me.BackupTabs.TabIndex = 0
         '
         'tabSTS1Backup
@@ -978,9 +978,9 @@ Partial Class OC12b
         'Label1
         '
         Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(18, 6)
+        Me.Label1.Location = New System.Drawing.Point(0, 24)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(59, 11)
+        Me.Label1.Size = New System.Drawing.Size(58, 14)
         Me.Label1.TabIndex = 167
         Me.Label1.Text = "Port-X"
         '
@@ -1325,12 +1325,12 @@ Partial Class OC12b
         'TsiBackup
         '
         Me.TsiBackup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiBackup.Location = New System.Drawing.Point(2, 43)
+        Me.TsiBackup.Location = New System.Drawing.Point(0, 43)
         Me.TsiBackup.Name = "TsiBackup"
         Me.TsiBackup.valrevexVtPortGrpIndex = 9
         Me.TsiBackup.valrevexSlotGrpIndex = 8
         Me.TsiBackup.valrevexCbwModeGrpIndex = 9
-        Me.TsiBackup.Size = New System.Drawing.Size(630, 448)
+        Me.TsiBackup.Size = New System.Drawing.Size(626, 460)
         Me.TsiBackup.TabIndex = 173
         '
         'grpVTinfo
@@ -2963,9 +2963,9 @@ Partial Class OC12b
         'Label9
         '
         Me.Label9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.Location = New System.Drawing.Point(78, 6)
+        Me.Label9.Location = New System.Drawing.Point(59, 24)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(94, 11)
+        Me.Label9.Size = New System.Drawing.Size(93, 14)
         Me.Label9.TabIndex = 168
         Me.Label9.Text = "CBW-A"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2973,9 +2973,9 @@ Partial Class OC12b
         'Label8
         '
         Me.Label8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.Location = New System.Drawing.Point(173, 6)
+        Me.Label8.Location = New System.Drawing.Point(154, 24)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(94, 11)
+        Me.Label8.Size = New System.Drawing.Size(93, 14)
         Me.Label8.TabIndex = 169
         Me.Label8.Text = "CBW-B"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2983,9 +2983,9 @@ Partial Class OC12b
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Location = New System.Drawing.Point(268, 6)
+        Me.Label7.Location = New System.Drawing.Point(249, 24)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(94, 11)
+        Me.Label7.Size = New System.Drawing.Size(93, 14)
         Me.Label7.TabIndex = 170
         Me.Label7.Text = "CBW-C"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2993,9 +2993,9 @@ Partial Class OC12b
         'Label6
         '
         Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.Location = New System.Drawing.Point(362, 6)
+        Me.Label6.Location = New System.Drawing.Point(344, 24)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(94, 11)
+        Me.Label6.Size = New System.Drawing.Size(93, 14)
         Me.Label6.TabIndex = 171
         Me.Label6.Text = "CBW-D"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3003,9 +3003,9 @@ Partial Class OC12b
         'Label5
         '
         Me.Label5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.Location = New System.Drawing.Point(458, 6)
+        Me.Label5.Location = New System.Drawing.Point(439, 24)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(94, 11)
+        Me.Label5.Size = New System.Drawing.Size(93, 14)
         Me.Label5.TabIndex = 172
         Me.Label5.Text = "CBW-E"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -3464,7 +3464,7 @@ Partial Class OC48
         Me.BackupTabs.Multiline = True
         Me.BackupTabs.Name = "BackupTabs"
         Me.BackupTabs.SelectedIndex = 0
-        Me.BackupTabs.Size = New System.Drawing.Size(600, 534)
+        Me.BackupTabs.Size = New System.Drawing.Size(634, 534)
         Me.BackupTabs.TabIndex = 0
         '
         'tabSTS1Backup
@@ -3632,9 +3632,9 @@ Partial Class OC48
         'TsiBackup
         '
         Me.TsiBackup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.TsiBackup.Location = New System.Drawing.Point(2, 43)
+        Me.TsiBackup.Location = New System.Drawing.Point(0, 43)
         Me.TsiBackup.Name = "TsiBackup"
-        Me.TsiBackup.Size = New System.Drawing.Size(630, 460)
+        Me.TsiBackup.Size = New System.Drawing.Size(626, 460)
         Me.TsiBackup.TabIndex = 173
         Me.TsiBackup.valrevexCbwModeGrpIndex = 9
         Me.TsiBackup.valrevexConfigTab = Global.VALREVEX.valrevexVtPortOC48.ConfigTabs.tabTU
@@ -4206,7 +4206,7 @@ Partial Class OC48
         'Label9
         '
         Me.Label9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.Location = New System.Drawing.Point(61, 4)
+        Me.Label9.Location = New System.Drawing.Point(59, 24)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(93, 14)
         Me.Label9.TabIndex = 168
@@ -4216,7 +4216,7 @@ Partial Class OC48
         'Label8
         '
         Me.Label8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.Location = New System.Drawing.Point(156, 4)
+        Me.Label8.Location = New System.Drawing.Point(154, 24)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(93, 14)
         Me.Label8.TabIndex = 169
@@ -4226,7 +4226,7 @@ Partial Class OC48
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Location = New System.Drawing.Point(251, 4)
+        Me.Label7.Location = New System.Drawing.Point(249, 24)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(93, 14)
         Me.Label7.TabIndex = 170
@@ -4236,7 +4236,7 @@ Partial Class OC48
         'Label6
         '
         Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.Location = New System.Drawing.Point(346, 4)
+        Me.Label6.Location = New System.Drawing.Point(344, 24)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(93, 14)
         Me.Label6.TabIndex = 171
@@ -4246,7 +4246,7 @@ Partial Class OC48
         'Label5
         '
         Me.Label5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.Location = New System.Drawing.Point(441, 4)
+        Me.Label5.Location = New System.Drawing.Point(439, 24)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(93, 14)
         Me.Label5.TabIndex = 172
