@@ -218,7 +218,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel3.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel3.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel3.Location = New System.Drawing.Point(128, 58)
 		Me.ValrevexLabel3.Name = "ValrevexLabel3"
 		Me.ValrevexLabel3.Size = New System.Drawing.Size(98, 21)
@@ -247,7 +247,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel2.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel2.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel2.Location = New System.Drawing.Point(128, 16)
 		Me.ValrevexLabel2.Name = "ValrevexLabel2"
 		Me.ValrevexLabel2.Size = New System.Drawing.Size(98, 21)
@@ -276,7 +276,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel1.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel1.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel1.Location = New System.Drawing.Point(128, 37)
 		Me.ValrevexLabel1.Name = "ValrevexLabel1"
 		Me.ValrevexLabel1.Size = New System.Drawing.Size(98, 21)
@@ -373,7 +373,7 @@ Partial Public Class STM1
 		Me.PathStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.PathStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PathStatus.ForeColor = System.Drawing.Color.Black
-		Me.PathStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.PathStatus.FormatToType = valrevexLabel.FormatType.None
 		Me.PathStatus.Location = New System.Drawing.Point(56, 72)
 		Me.PathStatus.Name = "PathStatus"
 		Me.PathStatus.Size = New System.Drawing.Size(73, 18)
@@ -400,7 +400,7 @@ Partial Public Class STM1
 		Me.MplexSectionStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.MplexSectionStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.MplexSectionStatus.ForeColor = System.Drawing.Color.Black
-		Me.MplexSectionStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.MplexSectionStatus.FormatToType = valrevexLabel.FormatType.None
 		Me.MplexSectionStatus.Location = New System.Drawing.Point(56, 55)
 		Me.MplexSectionStatus.Name = "MplexSectionStatus"
 		Me.MplexSectionStatus.Size = New System.Drawing.Size(73, 18)
@@ -417,7 +417,7 @@ Partial Public Class STM1
 		Me.RegSectionStatus.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.RegSectionStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.RegSectionStatus.ForeColor = System.Drawing.Color.Black
-		Me.RegSectionStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.RegSectionStatus.FormatToType = valrevexLabel.FormatType.None
 		Me.RegSectionStatus.Location = New System.Drawing.Point(56, 38)
 		Me.RegSectionStatus.Name = "RegSectionStatus"
 		Me.RegSectionStatus.Size = New System.Drawing.Size(73, 18)
@@ -452,7 +452,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel32.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel32.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel32.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel32.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel32.Location = New System.Drawing.Point(286, 72)
 		Me.ValrevexLabel32.Name = "ValrevexLabel32"
 		Me.ValrevexLabel32.Size = New System.Drawing.Size(48, 18)
@@ -469,7 +469,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel33.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel33.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel33.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel33.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel33.Location = New System.Drawing.Point(239, 72)
 		Me.ValrevexLabel33.Name = "ValrevexLabel33"
 		Me.ValrevexLabel33.Size = New System.Drawing.Size(48, 18)
@@ -486,7 +486,7 @@ Partial Public Class STM1
 		Me.B3FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B3FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B3FebeCount.ForeColor = System.Drawing.Color.Black
-		Me.B3FebeCount.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B3FebeCount.FormatToType = valrevexLabel.FormatType.None
 		Me.B3FebeCount.Location = New System.Drawing.Point(424, 72)
 		Me.B3FebeCount.Name = "B3FebeCount"
 		Me.B3FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -503,7 +503,7 @@ Partial Public Class STM1
 		Me.B3FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B3FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B3FebeBer.ForeColor = System.Drawing.Color.Black
-		Me.B3FebeBer.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B3FebeBer.FormatToType = valrevexLabel.FormatType.None
 		Me.B3FebeBer.Location = New System.Drawing.Point(360, 72)
 		Me.B3FebeBer.Name = "B3FebeBer"
 		Me.B3FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -520,7 +520,7 @@ Partial Public Class STM1
 		Me.B3Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B3Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B3Count.ForeColor = System.Drawing.Color.Black
-		Me.B3Count.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B3Count.FormatToType = valrevexLabel.FormatType.None
 		Me.B3Count.Location = New System.Drawing.Point(192, 72)
 		Me.B3Count.Name = "B3Count"
 		Me.B3Count.Size = New System.Drawing.Size(48, 18)
@@ -537,7 +537,7 @@ Partial Public Class STM1
 		Me.B3Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B3Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B3Ber.ForeColor = System.Drawing.Color.Black
-		Me.B3Ber.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B3Ber.FormatToType = valrevexLabel.FormatType.None
 		Me.B3Ber.Location = New System.Drawing.Point(128, 72)
 		Me.B3Ber.Name = "B3Ber"
 		Me.B3Ber.Size = New System.Drawing.Size(66, 18)
@@ -554,7 +554,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel39.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel39.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel39.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel39.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel39.Location = New System.Drawing.Point(286, 55)
 		Me.ValrevexLabel39.Name = "ValrevexLabel39"
 		Me.ValrevexLabel39.Size = New System.Drawing.Size(48, 18)
@@ -571,7 +571,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel40.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel40.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel40.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel40.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel40.Location = New System.Drawing.Point(239, 55)
 		Me.ValrevexLabel40.Name = "ValrevexLabel40"
 		Me.ValrevexLabel40.Size = New System.Drawing.Size(48, 18)
@@ -588,7 +588,7 @@ Partial Public Class STM1
 		Me.B2FebeCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B2FebeCount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B2FebeCount.ForeColor = System.Drawing.Color.Black
-		Me.B2FebeCount.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B2FebeCount.FormatToType = valrevexLabel.FormatType.None
 		Me.B2FebeCount.Location = New System.Drawing.Point(424, 55)
 		Me.B2FebeCount.Name = "B2FebeCount"
 		Me.B2FebeCount.Size = New System.Drawing.Size(48, 18)
@@ -605,7 +605,7 @@ Partial Public Class STM1
 		Me.B2FebeBer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B2FebeBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B2FebeBer.ForeColor = System.Drawing.Color.Black
-		Me.B2FebeBer.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B2FebeBer.FormatToType = valrevexLabel.FormatType.None
 		Me.B2FebeBer.Location = New System.Drawing.Point(360, 55)
 		Me.B2FebeBer.Name = "B2FebeBer"
 		Me.B2FebeBer.Size = New System.Drawing.Size(66, 18)
@@ -622,7 +622,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel43.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel43.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel43.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel43.Location = New System.Drawing.Point(286, 38)
 		Me.ValrevexLabel43.Name = "ValrevexLabel43"
 		Me.ValrevexLabel43.Size = New System.Drawing.Size(48, 18)
@@ -639,7 +639,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.ValrevexLabel45.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel45.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel45.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel45.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel45.Location = New System.Drawing.Point(239, 38)
 		Me.ValrevexLabel45.Name = "ValrevexLabel45"
 		Me.ValrevexLabel45.Size = New System.Drawing.Size(48, 18)
@@ -759,7 +759,7 @@ Partial Public Class STM1
 		Me.B2Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B2Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B2Count.ForeColor = System.Drawing.Color.Black
-		Me.B2Count.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B2Count.FormatToType = valrevexLabel.FormatType.None
 		Me.B2Count.Location = New System.Drawing.Point(192, 55)
 		Me.B2Count.Name = "B2Count"
 		Me.B2Count.Size = New System.Drawing.Size(48, 18)
@@ -776,7 +776,7 @@ Partial Public Class STM1
 		Me.B1Count.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B1Count.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B1Count.ForeColor = System.Drawing.Color.Black
-		Me.B1Count.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B1Count.FormatToType = valrevexLabel.FormatType.None
 		Me.B1Count.Location = New System.Drawing.Point(192, 38)
 		Me.B1Count.Name = "B1Count"
 		Me.B1Count.Size = New System.Drawing.Size(48, 18)
@@ -793,7 +793,7 @@ Partial Public Class STM1
 		Me.B2Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B2Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B2Ber.ForeColor = System.Drawing.Color.Black
-		Me.B2Ber.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B2Ber.FormatToType = valrevexLabel.FormatType.None
 		Me.B2Ber.Location = New System.Drawing.Point(128, 55)
 		Me.B2Ber.Name = "B2Ber"
 		Me.B2Ber.Size = New System.Drawing.Size(66, 18)
@@ -810,7 +810,7 @@ Partial Public Class STM1
 		Me.B1Ber.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.B1Ber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.B1Ber.ForeColor = System.Drawing.Color.Black
-		Me.B1Ber.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.B1Ber.FormatToType = valrevexLabel.FormatType.None
 		Me.B1Ber.Location = New System.Drawing.Point(128, 38)
 		Me.B1Ber.Name = "B1Ber"
 		Me.B1Ber.Size = New System.Drawing.Size(66, 18)
@@ -924,7 +924,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel5.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel5.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel5.Location = New System.Drawing.Point(134, 111)
 		Me.ValrevexLabel5.Name = "ValrevexLabel5"
 		Me.ValrevexLabel5.Size = New System.Drawing.Size(57, 21)
@@ -941,7 +941,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel4.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel4.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel4.Location = New System.Drawing.Point(134, 134)
 		Me.ValrevexLabel4.Name = "ValrevexLabel4"
 		Me.ValrevexLabel4.Size = New System.Drawing.Size(114, 21)
@@ -958,7 +958,7 @@ Partial Public Class STM1
 		Me.PllVoltage.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.PllVoltage.ForeColor = System.Drawing.Color.Black
-		Me.PllVoltage.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
 		Me.PllVoltage.Location = New System.Drawing.Point(191, 111)
 		Me.PllVoltage.Name = "PllVoltage"
 		Me.PllVoltage.Size = New System.Drawing.Size(57, 21)
@@ -1032,7 +1032,7 @@ Partial Public Class STM1
 		Me.SyncMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SyncMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.SyncMode.ForeColor = System.Drawing.Color.Black
-		Me.SyncMode.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.SyncMode.FormatToType = valrevexLabel.FormatType.None
 		Me.SyncMode.Location = New System.Drawing.Point(134, 88)
 		Me.SyncMode.Name = "SyncMode"
 		Me.SyncMode.Size = New System.Drawing.Size(114, 21)
@@ -1153,7 +1153,7 @@ Partial Public Class STM1
 		Me.FotId.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FotId.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FotId.ForeColor = System.Drawing.Color.Black
-		Me.FotId.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.FotId.FormatToType = valrevexLabel.FormatType.None
 		Me.FotId.Location = New System.Drawing.Point(48, 100)
 		Me.FotId.Name = "FotId"
 		Me.FotId.Size = New System.Drawing.Size(178, 21)
@@ -1205,7 +1205,7 @@ Partial Public Class STM1
 		Me.LaserCurrent.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
-		Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.LaserCurrent.FormatToType = valrevexLabel.FormatType.None
 		Me.LaserCurrent.Location = New System.Drawing.Point(128, 79)
 		Me.LaserCurrent.Name = "LaserCurrent"
 		Me.LaserCurrent.Size = New System.Drawing.Size(98, 21)
@@ -1222,7 +1222,7 @@ Partial Public Class STM1
 		Me.OpticRcvLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
-		Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.None
 		Me.OpticRcvLevel.Location = New System.Drawing.Point(128, 16)
 		Me.OpticRcvLevel.Name = "OpticRcvLevel"
 		Me.OpticRcvLevel.Size = New System.Drawing.Size(98, 21)
@@ -1302,7 +1302,7 @@ Partial Public Class STM1
 		Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
 		Me.UnitTemperature.Location = New System.Drawing.Point(120, 64)
 		Me.UnitTemperature.Name = "UnitTemperature"
 		Me.UnitTemperature.Size = New System.Drawing.Size(128, 21)
@@ -1319,7 +1319,7 @@ Partial Public Class STM1
 		Me.FotTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.FotTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FotTemperature.ForeColor = System.Drawing.Color.Black
-		Me.FotTemperature.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.FotTemperature.FormatToType = valrevexLabel.FormatType.None
 		Me.FotTemperature.Location = New System.Drawing.Point(120, 42)
 		Me.FotTemperature.Name = "FotTemperature"
 		Me.FotTemperature.Size = New System.Drawing.Size(128, 21)
@@ -1336,7 +1336,7 @@ Partial Public Class STM1
 		Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
 		Me.UnitStatus.Location = New System.Drawing.Point(120, 20)
 		Me.UnitStatus.Name = "UnitStatus"
 		Me.UnitStatus.Size = New System.Drawing.Size(128, 21)
@@ -1512,7 +1512,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel98.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel98.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel98.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel98.Location = New System.Drawing.Point(224, 30)
 		Me.ValrevexLabel98.Name = "ValrevexLabel98"
 		Me.ValrevexLabel98.Size = New System.Drawing.Size(85, 18)
@@ -1539,7 +1539,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel97.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel97.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel97.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel97.Location = New System.Drawing.Point(350, 30)
 		Me.ValrevexLabel97.Name = "ValrevexLabel97"
 		Me.ValrevexLabel97.Size = New System.Drawing.Size(85, 18)
@@ -2009,7 +2009,7 @@ Partial Public Class STM1
 		Me.ValrevexLabel6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.ValrevexLabel6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ValrevexLabel6.ForeColor = System.Drawing.Color.Black
-		Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.BoolOnOff
+		Me.ValrevexLabel6.FormatToType = valrevexLabel.FormatType.None
 		Me.ValrevexLabel6.Location = New System.Drawing.Point(143, 264)
 		Me.ValrevexLabel6.Name = "ValrevexLabel6"
 		Me.ValrevexLabel6.Size = New System.Drawing.Size(193, 21)

@@ -183,6 +183,17 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>The status labels show the served words and numbers as they are (no on/off format).</summary>
+        <Fact>
+        Public Sub STM1_StatusLabels_ShowTheServedValues()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM1")
+                Assert.Equal("OK", Find(Of Control)(screen, "RegSectionStatus").Text)
+                Assert.Equal("PRC", Find(Of Control)(screen, "ValrevexLabel1").Text)
+                Assert.Equal("38 C", Find(Of Control)(screen, "UnitTemperature").Text)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub STM1_RemoteUnit_LoopbackListHoldsOnlyTheRemoteLoopbacks()
             Using w As New UnitWindowOnStandIn()
