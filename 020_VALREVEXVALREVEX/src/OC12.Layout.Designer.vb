@@ -1850,6 +1850,8 @@ Partial Class OC12
         Me.valrevexTsi.Location = New System.Drawing.Point(8, 16)
         Me.valrevexTsi.Size = New System.Drawing.Size(760, 420)
         Me.valrevexTsi.Name = "valrevexTsi"
+        Me.valrevexTsi.dpname = "PortX"
+        Me.valrevexTsi.grpindex = 3
         '
         'NmsMode
         '

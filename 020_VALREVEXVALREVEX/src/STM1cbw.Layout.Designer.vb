@@ -2245,6 +2245,8 @@ Partial Class STM1cbw
         Me.ValrevexTsiSTM1a1.Location = New System.Drawing.Point(8, 16)
         Me.ValrevexTsiSTM1a1.Size = New System.Drawing.Size(760, 420)
         Me.ValrevexTsiSTM1a1.Name = "ValrevexTsiSTM1a1"
+        Me.ValrevexTsiSTM1a1.valrevexDpName = "PortX"
+        Me.ValrevexTsiSTM1a1.valrevexGrpIndex = 3
         '
         'lblXmtLvl
         '

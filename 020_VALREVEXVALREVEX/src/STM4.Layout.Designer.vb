@@ -1673,6 +1673,8 @@ Partial Class STM4
         Me.TsiMain.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.TsiMain.Location = New System.Drawing.Point(19, 43)
         Me.TsiMain.Name = "TsiMain"
+        Me.TsiMain.valrevexDpName = "PortX"
+        Me.TsiMain.valrevexGrpIndex = 7
         Me.TsiMain.Size = New System.Drawing.Size(538, 368)
         Me.TsiMain.TabIndex = 173
         '

@@ -289,6 +289,32 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The TSI grid (tab 2) of these screens is served its port, slot and CBW mode datapoints:
+        ''' CBW port A switched off in the grid is configured to the service (&amp;H81).
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-OC12", "valrevexTsi", 2, "CbwSlot")>
+        <InlineData("R1N2-STM4", "TsiMain", 6, "CbwPortCfg")>
+        <InlineData("R1N2-STM1CBW", "ValrevexTsiSTM1a1", 2, "CbwPort")>
+        Public Sub Tsi_CbwPortADisabled_IsConfigured(unitName As String, tsi As String, group As Integer, datapoint As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid = Find(Of Control)(screen, tsi)
+                Assert.True(grid.Enabled)
+                w.OpenSession()
+                Try
+                    Pick(Find(Of ComboBox)(grid, "cbwA"), "Disabled")
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("129", w.ServiceValue(group, datapoint))
+                Finally
+                    w.Restore(group, datapoint, "0")
+                End Try
+            End Using
+        End Sub
+
         <Fact>
         Public Sub OC12_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
             Using w As New UnitWindowOnStandIn()
