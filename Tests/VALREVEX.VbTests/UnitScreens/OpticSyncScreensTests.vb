@@ -315,6 +315,28 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>OC3's and STM1's TSI: Clear Table (its context menu) is configured as the one clear command.</summary>
+        <Theory>
+        <InlineData("R1N2-OC3", "valrevexTsiOc3")>
+        <InlineData("R1N2-STM1", "ValrevexTsiSTM11")>
+        Public Sub Tsi_ClearTable_IsConfigured(unitName As String, tsi As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim grid = Find(Of Control)(screen, tsi)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedTab = CType(grid.Parent, TabPage)
+                Application.DoEvents()
+                w.OpenSession()
+                Try
+                    Dim clear = grid.GetType().GetProperty("ClearTable", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                    CType(clear.GetValue(grid), MenuItem).PerformClick()
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("True", w.ServiceValue(1, "ClrTsiCfg"))
+                Finally
+                    w.Restore(1, "ClrTsiCfg", "False")
+                End Try
+            End Using
+        End Sub
+
         <Fact>
         Public Sub OC12_StsType_ShowsTheStsStatusOnlyForAVtStructuredSts()
             Using w As New UnitWindowOnStandIn()
