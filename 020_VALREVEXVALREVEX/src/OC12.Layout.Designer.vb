@@ -1893,6 +1893,8 @@ Partial Class OC12
         Me.valrevexTsi.Location = New System.Drawing.Point(19, 43)
         Me.valrevexTsi.Size = New System.Drawing.Size(492, 331)
         Me.valrevexTsi.Name = "valrevexTsi"
+        Me.valrevexTsi.dpname = "PortX"
+        Me.valrevexTsi.grpindex = 3
         '
         'NmsMode
         '

@@ -183,6 +183,17 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>The status labels show the served words and numbers as they are (no on/off format).</summary>
+        <Fact>
+        Public Sub STM1_StatusLabels_ShowTheServedValues()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM1")
+                Assert.Equal("OK", Find(Of Control)(screen, "RegSectionStatus").Text)
+                Assert.Equal("PRC", Find(Of Control)(screen, "ValrevexLabel1").Text)
+                Assert.Equal("38 C", Find(Of Control)(screen, "UnitTemperature").Text)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub STM1_RemoteUnit_LoopbackListHoldsOnlyTheRemoteLoopbacks()
             Using w As New UnitWindowOnStandIn()
@@ -275,6 +286,54 @@ Namespace UnitScreens
                 Pick(Find(Of ComboBox)(screen, "StsType7"), "Bulk")
                 Assert.True(Greyed(screen, "StsStatus7"))
                 Assert.False(Greyed(screen, "StsStatus6"))
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' The TSI grid (tab 2) of these screens is served its port, slot and CBW mode datapoints:
+        ''' CBW port A switched off in the grid is configured to the service (&amp;H81).
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-OC12", "valrevexTsi", 2, "CbwSlot")>
+        <InlineData("R1N2-STM4", "TsiMain", 6, "CbwPortCfg")>
+        <InlineData("R1N2-STM1CBW", "ValrevexTsiSTM1a1", 2, "CbwPort")>
+        Public Sub Tsi_CbwPortADisabled_IsConfigured(unitName As String, tsi As String, group As Integer, datapoint As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid = Find(Of Control)(screen, tsi)
+                Assert.True(grid.Enabled)
+                w.OpenSession()
+                Try
+                    Pick(Find(Of ComboBox)(grid, "cbwA"), "Disabled")
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("129", w.ServiceValue(group, datapoint))
+                Finally
+                    w.Restore(group, datapoint, "0")
+                End Try
+            End Using
+        End Sub
+
+        ''' <summary>OC3's and STM1's TSI: Clear Table (its context menu) is configured as the one clear command.</summary>
+        <Theory>
+        <InlineData("R1N2-OC3", "valrevexTsiOc3")>
+        <InlineData("R1N2-STM1", "ValrevexTsiSTM11")>
+        Public Sub Tsi_ClearTable_IsConfigured(unitName As String, tsi As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim grid = Find(Of Control)(screen, tsi)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedTab = CType(grid.Parent, TabPage)
+                Application.DoEvents()
+                w.OpenSession()
+                Try
+                    Dim clear = grid.GetType().GetProperty("ClearTable", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                    CType(clear.GetValue(grid), MenuItem).PerformClick()
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("True", w.ServiceValue(1, "ClrTsiCfg"))
+                Finally
+                    w.Restore(1, "ClrTsiCfg", "False")
+                End Try
             End Using
         End Sub
 
