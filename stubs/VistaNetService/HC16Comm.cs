@@ -7,8 +7,9 @@ using System.Collections;
 using System.Collections.Generic;
 using System.Linq;
 using System.Runtime.InteropServices;
-using System.Text;
 using System.Threading;
+using System.Xml;
+using System.Xml.Linq;
 
 namespace VistaNetService
 {
@@ -143,12 +144,14 @@ namespace VistaNetService
 		#region datapoints
 
 		/// <summary>Stores a value of a unit's datapoint. It needs a valid config session; a value whose
-		/// status is Alarm raises an alarm for the unit, another value of that datapoint clears it.</summary>
+		/// status is Alarm raises an alarm for the unit, another value of that datapoint clears it. The
+		/// value is logged as a Configuration activity of the unit (datapoint [item], value).</summary>
 		public void SetDatapointValue(string unitName, uint group, uint dp, uint item, int sessionID, string value)
 		{
 			lock (m_State.Sync)
 			{
-				if (m_State.ValidSession(sessionID) == null)
+				var session = m_State.ValidSession(sessionID);
+				if (session == null)
 					throw Error("No valid configuration session", E_ACCESSDENIED);
 				UnitData unit;
 				if (unitName == null || !m_State.Units.TryGetValue(unitName, out unit))
@@ -162,6 +165,7 @@ namespace VistaNetService
 				if (data.Allowed.Count != 0 && !data.Allowed.Any(a => a.Value == value))
 					throw Error("Value " + value + " not allowed for " + data.Name, E_INVALIDARG);
 				unit.Values[(int)group][(int)dp][item] = value;
+				m_State.AddActivity(2, string.Format("{0} [{1}]", data.Name, item), value, session.User, unit, 0);
 				m_State.InfoSignature++;
 				m_State.Changed();
 				foreach (var mon in m_State.Monitors.ToList())
@@ -175,14 +179,9 @@ namespace VistaNetService
 			}
 		}
 
-		/// <summary>Ends a configuration: the service logs it as a Configuration activity.</summary>
+		/// <summary>Ends a configuration; its values were logged as they were written.</summary>
 		public void ConfigureDone(bool updatePhysLoc)
 		{
-			lock (m_State.Sync)
-			{
-				var s = m_State.ValidSession(m_SessionID);
-				m_State.AddActivity(2, "Configuration done", updatePhysLoc ? "physical location updated" : "", s != null ? s.User : "", null, 0);
-			}
 		}
 
 		#endregion
@@ -367,8 +366,8 @@ namespace VistaNetService
 		#region discovery
 
 		/// <summary>Queues a discovery of a range (a ring or node name; "" = the whole network). The
-		/// network is the data file, so the service completes it at once: erase forgets the range's
-		/// nodes and units, a discovery finds the erased ones again.</summary>
+		/// service runs it later (see ServiceState.AddDiscovery): erase forgets the range's nodes and
+		/// units, a discovery finds the erased ones again.</summary>
 		public void QueueDiscovery(bool erase, bool rediscover, bool traffic, string range, int sessionID)
 		{
 			lock (m_State.Sync)
@@ -376,14 +375,11 @@ namespace VistaNetService
 				var s = m_State.ValidSession(sessionID);
 				if (s == null || !s.Discover)
 					throw Error("Discovery needs a discover-enabled session", E_ACCESSDENIED);
-				var found = erase ? m_State.Erase(range) : m_State.Discover(range);
 				var d = new DiscoveryData
 				{
-					ID = m_State.Discoveries.Count == 0 ? 1 : m_State.Discoveries.Max(x => x.ID) + 1, State = 2,
-					Nodes = found.Item1, Units = found.Item2, FailedNodes = 0, Progress = 100, Range = range ?? ""
+					ID = m_State.Discoveries.Count == 0 ? 1 : m_State.Discoveries.Max(x => x.ID) + 1, State = 0, Erase = erase, Range = range ?? ""
 				};
-				m_State.Discoveries.Add(d);
-				m_State.DiscoveryStateLastChanged = Math.Max(ServiceState.Now(), m_State.DiscoveryStateLastChanged + 1);
+				m_State.AddDiscovery(d);
 				m_State.AddActivity(erase ? 4u : 3u, erase ? "Erase" : "Discovery", (rediscover ? "rediscover " : "") + (traffic ? "traffic " : "") + d.Range, s.User, null, 0);
 			}
 		}
@@ -396,8 +392,7 @@ namespace VistaNetService
 				if (d == null)
 					throw Error("Unknown discovery " + id, E_INVALIDARG);
 				d.State = state;
-				m_State.DiscoveryStateLastChanged = Math.Max(ServiceState.Now(), m_State.DiscoveryStateLastChanged + 1);
-				m_State.Changed();
+				m_State.DiscoveryChanged();
 			}
 		}
 
@@ -534,23 +529,21 @@ namespace VistaNetService
 		public bool CDAXNodeScanInProgress { get { return false; } }
 		public int CDAXNodeScanUnitsDone { get { lock (m_State.Sync) return GetBool("CDAXNodeScanEnable") ? m_State.Units.Count : 0; } }
 
-		/// <summary>A summary of the service state for the debug window.</summary>
+		/// <summary>A summary of the service state for the debug window: elements with children are
+		/// shown as tree nodes, elements with text as their properties.</summary>
 		public string DebugXML
 		{
 			get
 			{
 				lock (m_State.Sync)
-				{
-					var sb = new StringBuilder();
-					sb.AppendFormat("<VistaNetService signature=\"{0}\">", m_State.Signature);
-					sb.AppendFormat("<Inventory entities=\"{0}\" units=\"{1}\" nodes=\"{2}\" rings=\"{3}\"/>", m_State.Entities.Count, m_State.Units.Count, m_State.Nodes.Count, m_State.Rings.Count);
-					sb.AppendFormat("<Alarms active=\"{0}\" total=\"{1}\"/>", m_State.Alarms.Count(a => a.ClearedAt == 0), m_State.Alarms.Count);
-					sb.AppendFormat("<Sessions count=\"{0}\"/><Connections count=\"{1}\"/>", m_State.Sessions.Count, m_State.Connections.Count);
-					foreach (var n in m_State.Nodes.Values)
-						sb.AppendFormat("<Node name=\"{0}\" maxHops=\"{1}\"/>", System.Security.SecurityElement.Escape(n.Entity.Name), n.MaxHops);
-					sb.Append("</VistaNetService>");
-					return sb.ToString();
-				}
+					return new XElement("VistaNetService",
+						new XElement("Signature", m_State.Signature),
+						new XElement("Inventory", new XElement("Entities", m_State.Entities.Count), new XElement("Units", m_State.Units.Count),
+							new XElement("Nodes", m_State.Nodes.Count), new XElement("Rings", m_State.Rings.Count)),
+						new XElement("Alarms", new XElement("Active", m_State.Alarms.Count(a => a.ClearedAt == 0)), new XElement("Total", m_State.Alarms.Count)),
+						new XElement("Sessions", m_State.Sessions.Count), new XElement("Connections", m_State.Connections.Count),
+						new XElement("Nodes", m_State.Nodes.Values.Select(n => new XElement(XmlConvert.EncodeLocalName(n.Entity.Name),
+							new XElement("ID", n.NodeID), new XElement("RightNodeID", n.RightNodeID), new XElement("MaxHops", n.MaxHops))))).ToString();
 			}
 		}
 

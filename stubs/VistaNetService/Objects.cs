@@ -6,6 +6,7 @@ using System.Collections;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
+using System.Net;
 using System.Runtime.InteropServices;
 
 namespace VistaNetService
@@ -812,17 +813,20 @@ namespace VistaNetService
 		public string get_Files(string hash) { return ""; }
 		public string get_Scopes(int ip) { return ""; }
 
-		/// <summary>Delivers the message to the other connections of this service (from = sender's
-		/// connection number; to = 0 for everyone).</summary>
+		/// <summary>Delivers the message to the peer at the address (to = its IPv4 address as an int in
+		/// network byte order; 0 = every peer). The one service here is this machine's (loopback): its
+		/// other connections get the message, from its address; a peer elsewhere is not reachable.</summary>
 		public void SendChatMessage(int to, bool isSystem, string nick, string msg)
 		{
+			var address = new IPAddress(BitConverter.GetBytes(to));
+			if (to != 0 && !IPAddress.IsLoopback(address))
+				throw CHC16Comm.Error("Peer " + address + " is not reachable", CHC16Comm.E_FAIL);
 			List<CHC16Comm> targets;
-			int from;
+			int from = BitConverter.ToInt32(IPAddress.Loopback.GetAddressBytes(), 0);
 			lock (m_State.Sync)
 			{
-				from = m_State.Connections.FindIndex(c => c.Synchro == this) + 1;
 				m_State.ChatLog.Add(Tuple.Create(from, msg));
-				targets = m_State.Connections.Where((c, i) => c.Synchro != this && (to == 0 || to == i + 1)).ToList();
+				targets = m_State.Connections.Where(c => c.Synchro != this).ToList();
 			}
 			foreach (var c in targets)
 				c.Synchro.RaiseChatMessage(from, (isSystem ? "" : nick + ": ") + msg);

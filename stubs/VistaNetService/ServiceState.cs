@@ -169,6 +169,7 @@ namespace VistaNetService
 		public int State;
 		public uint Units, Nodes, FailedNodes, Progress;
 		public string Range;
+		public bool Erase;
 	}
 
 	/// <summary>The service's state. Every change moves Signature and the stamp of what changed.</summary>
@@ -425,12 +426,13 @@ namespace VistaNetService
 			return Tuple.Create(nodes, units);
 		}
 
-		/// <summary>Finds the range's erased entities in the network again; returns the nodes and units found.</summary>
+		/// <summary>Finds the erased entities under the range (a known or erased ring or node) in the
+		/// network again; returns the nodes and units found.</summary>
 		public Tuple<uint, uint> Discover(string range)
 		{
 			uint nodes = 0, units = 0;
 			var erased = m_Erased.Select(x => x.Item1).ToList();
-			var found = string.IsNullOrEmpty(range) ? erased : RangeTops(range, erased).SelectMany(top => Subtree(top, erased)).Distinct().ToList();
+			var found = string.IsNullOrEmpty(range) ? erased : RangeTops(range, Entities.Concat(erased)).SelectMany(top => Subtree(top, erased)).Where(erased.Contains).Distinct().ToList();
 			foreach (var e in found)
 				{
 					var x = m_Erased.First(t => t.Item1 == e);
@@ -446,6 +448,42 @@ namespace VistaNetService
 				InventoryChanged();
 			}
 			return Tuple.Create(nodes, units);
+		}
+
+		Timer m_DiscoveryTimer;
+
+		/// <summary>Queues a discovery. The service runs one at a time, a step every quarter second:
+		/// queued, running (progress in quarters), then done with the range erased or discovered.
+		/// One that is stopped (or failed) meanwhile is left as it is.</summary>
+		public void AddDiscovery(DiscoveryData d)
+		{
+			Discoveries.Add(d);
+			DiscoveryChanged();
+			if (m_DiscoveryTimer == null)
+				m_DiscoveryTimer = new Timer(_ => { lock (Sync) DiscoveryStep(); }, null, 250, 250);
+		}
+
+		void DiscoveryStep()
+		{
+			var d = Discoveries.FirstOrDefault(x => x.State == 1) ?? Discoveries.FirstOrDefault(x => x.State == 0);
+			if (d == null)
+				return;
+			if (d.State == 0)
+				d.State = 1;
+			else if ((d.Progress += 25) >= 100)
+			{
+				var found = d.Erase ? Erase(d.Range) : Discover(d.Range);
+				d.Nodes = found.Item1;
+				d.Units = found.Item2;
+				d.State = 2;
+			}
+			DiscoveryChanged();
+		}
+
+		public void DiscoveryChanged()
+		{
+			DiscoveryStateLastChanged = Math.Max(Now(), DiscoveryStateLastChanged + 1);
+			Changed();
 		}
 
 		#endregion

@@ -182,7 +182,12 @@ namespace VALREVEX.Tests.Client
         var discovery = client.Server.Discoveries().Last();
         Assert.Equal(before + 1, client.Server.Discoveries().Count());
         Assert.Equal("Ring 2", discovery.Range);
-        Assert.Equal(0, main.StopDiscovery());  // the stand-in completes discoveries at once
+        // Stop Discovery stops it while it runs, and it stays stopped.
+        Func<DiscoveryState> discoveryState = () => client.Server.Discoveries().Single(d => d.ID == discovery.ID).State;
+        Assert.True(FormDriver.Pump(() => discoveryState() == DiscoveryState.Running));
+        Assert.True(main.StopDiscovery() >= 1);
+        FormDriver.Pump(() => false, 1500);
+        Assert.Equal(DiscoveryState.Stopped, discoveryState());
 
         // Alias: the service renames the node and the tree shows it.
         main.Tree.SelectedNode = client.TreeNodeOf("R1N2");
@@ -291,6 +296,15 @@ namespace VALREVEX.Tests.Client
 
           other.Synchro.SendChatMessage(0, false, "peer", "hi there");
           Assert.True(FormDriver.Pump(() => chat.History.Contains("hi there")));
+
+          // To one peer: the service on this machine, which both sides name by its address.
+          int from = 0;
+          other.Synchro.ChatMessage += (f, msg) => { if (msg.EndsWith("just you")) from = f; };
+          chat.SelectPeer("127.0.0.1");
+          chat.Send("just you");
+          Assert.True(FormDriver.Pump(() => from != 0));
+          other.Synchro.SendChatMessage(from, false, "peer", "answer");
+          Assert.True(FormDriver.Pump(() => chat.History.Contains("[127.0.0.1] peer: answer")));
           chat.Close();
           client.Engine.NetViewForm.Close();
         }

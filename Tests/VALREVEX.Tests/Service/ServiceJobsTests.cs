@@ -164,13 +164,14 @@ namespace VALREVEX.Tests.Service
 				server.QueueDiscovery(true, false, false, "R2N2", session);
 				try
 				{
+					Assert.True(WaitFor(() => server.GetEntityByID(111) == null));
 					var ex = Assert.Throws<Exception>(() => unit.Address);
 					Assert.Equal("could not get unit from server", ex.Message);
-					Assert.True(WaitFor(() => server.GetEntityByID(111) == null));
 				}
 				finally
 				{
-					server.QueueDiscovery(false, true, false, "R2N2", session);
+					// The ring's discovery finds the erased node under it.
+					server.QueueDiscovery(false, true, false, "Ring 2", session);
 					server.KillConfigSession();
 				}
 				Assert.True(WaitFor(() => server.GetEntityByID(111) != null));

@@ -20,7 +20,7 @@ namespace VALREVEX.Tests.Snapin
     [Collection("Client UI")]
     public class SnapInTests
     {
-        const int LogIn = 36, SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ResetSU = 46,
+        const int StopDiscovery = 32, LogIn = 36, SetAlias = -1, Rediscover = 42, OpenLeftUnitWindow = 44, OpenRightUnitWindow = 45, ResetSU = 46,
             SetMaxHops = 47, ClearYellow = 48, FindNode = 49;
 
         static Microsoft.ManagementConsole.View Select(ConsoleWindow window, VNNode node, string view)
@@ -153,6 +153,9 @@ namespace VALREVEX.Tests.Snapin
                 window.DoAction(ConsoleRun.Action(view, Rediscover));
 
                 Assert.Equal(before + 1, snapIn.m_Server.Discoveries().Count(d => d.Range == "Ring 1"));
+                var queued = snapIn.m_Server.Discoveries().Last(d => d.Range == "Ring 1");
+                window.DoAction(ConsoleRun.Action(view, StopDiscovery));
+                Assert.Equal(DiscoveryState.Stopped, snapIn.m_Server.Discoveries().Single(d => d.ID == queued.ID).State);
             }
         }
 
@@ -278,7 +281,7 @@ namespace VALREVEX.Tests.Snapin
 
                 ConsoleRun.Answer<TextInputBox>(() => window.DoAction(ConsoleRun.Action(view, SetMaxHops)), box => Answer(box, "5"));
 
-                Assert.Contains("<Node name=\"T1R1N1\" maxHops=\"5\"/>", snapIn.m_Server.DebugXML);
+                Assert.Equal("5", (string)System.Xml.Linq.XElement.Parse(snapIn.m_Server.DebugXML).Element("Nodes").Element("T1R1N1").Element("MaxHops"));
             }
         }
 

@@ -75,7 +75,11 @@ namespace VALREVEX.Tests.Views
                 tabs.SelectedTab = Find<TabPage>(debug, "tabPageService");
                 Application.DoEvents();
                 Find<Button>(debug, "buttonServiceRefresh").PerformClick();
-                Assert.Equal("VistaNetService", Find<TreeView>(debug, "treeService").Nodes[0].Text.Split(' ')[0]);
+                TreeView service = Find<TreeView>(debug, "treeService");
+                Assert.Equal("VistaNetService", service.Nodes[0].Text.Split(' ')[0]);
+                service.SelectedNode = service.Nodes[0];
+                Assert.Contains(Find<ListView>(debug, "listServiceProps").Items.Cast<ListViewItem>(),
+                    i => i.Text == "Connections" && int.Parse(i.SubItems[1].Text) > 0);
 
                 GUIDebug.AddMessage(() => new object[] { "snap-in test message" }, GUIDebug.Levels.Info);
                 Assert.True(WaitFor(() => Find<ListBox>(debug, "listProc").Items.Contains("Info")));

@@ -120,10 +120,12 @@ namespace VALREVEX.Tests.Views
                 INode left = map.LeftFibreNode(node);
 
                 map.GoToRightFibre();
-                Assert.Same(right ?? node, map.SelectedNode);
+                Assert.Equal("R2N3", map.SelectedNode.Name);
+                Assert.Same(right, map.SelectedNode);
                 map.SelectedNode = node;
                 map.GoToLeftFibre();
-                Assert.Same(left ?? node, map.SelectedNode);
+                Assert.Equal("R2N1", map.SelectedNode.Name);
+                Assert.Same(left, map.SelectedNode);
             }
         }
 
@@ -174,6 +176,26 @@ namespace VALREVEX.Tests.Views
                 Array table = log.GetConfigurationHistory();
                 Assert.Equal(10, table.GetLength(0));
                 Assert.Equal(activities.Count(a => a.Action == ActionType.Configuration), table.GetLength(1));
+            }
+        }
+
+        [Fact]
+        public void Log_ANodesConfigurationHistoryShowsAConfigurationOfItsUnit()
+        {
+            IUnit unit = (IUnit)m_Server.GetEntityByID(1003);
+            int group = unit.GroupIndexByName("Ports");
+            int dp = unit.DatapointIndexByName(group, "PortSpeed");
+            int session = m_Server.CreateConfigSession("", "operator", "operator", 600).Item1;
+            m_Server.SetDatapointValue((ulong)unit.PhysicalID, (uint)group, (uint)dp, 2, session, "100");
+            m_Server.ConfigureDone(false);
+            m_Server.KillConfigSession();
+
+            using (ConfigHistory log = View<ConfigHistory>(Node("R1N1")))
+            {
+                Array table = log.GetConfigurationHistory();
+                Assert.Contains(Enumerable.Range(0, table.GetLength(1)), i => (string)table.GetValue(1, i) == "operator"
+                    && (string)table.GetValue(3, i) == "1.1.4" && (string)table.GetValue(4, i) == "R1N1-GBE16"
+                    && (string)table.GetValue(5, i) == "PortSpeed [2]" && (string)table.GetValue(8, i) == "100");
             }
         }
 
