@@ -15,36 +15,36 @@ Partial Public Class valrevexTsiOC3a
     Public m_ConfigImage As valrevexVtPort.ConfigTabs
     Private PortAindex As Short
     Private PortBindex As Short
-    Private dpIndices() As Short
+    Private dpIndices(2) As Short
     'DP-Indices
     Private CbwPortIndex As Short
     Private SlotsAIndex, SlotsBIndex As Short
     Private StsTypeIndex As Short
     'Datapoint values
     'VtNow1-2, VtVal1-2: Format von public msW3TS (mit Zugriff auf Unterfelder) umgesetzt werden
-    Private VtNow(,) As Integer
-    Private VtVal(,) As Integer
-    Private CbwPortNow() As Integer
-    Private CbwPortVal() As Integer
+    Private VtNow(2, 27) As Integer
+    Private VtVal(2, 27) As Integer
+    Private CbwPortNow(1) As Integer
+    Private CbwPortVal(1) As Integer
     'SDH-Mapping, Slot: A-Nummer, StsType (0:WMK, 1:DS1, 2: DS3)
-    Private SlotsANow() As Integer
-    Private SlotsAVal() As Integer
-    Private SlotsBNow() As Integer
-    Private SlotsBVal() As Integer
+    Private SlotsANow(3) As Integer
+    Private SlotsAVal(3) As Integer
+    Private SlotsBNow(3) As Integer
+    Private SlotsBVal(3) As Integer
     'Bulk Changes
-    Private m_BulkConfig() As Integer
-    Private m_BulkUndo() As Integer
+    Private m_BulkConfig(2) As Integer
+    Private m_BulkUndo(2) As Integer
     'Disable Vt until Configure
-    Private DisableVt() As Boolean
+    Private DisableVt(2) As Boolean
     'Disable all Vt
     Private m_DisableTable As Boolean
     'Preserve up Vt28 on this side
-    Private PreserveVt28() As Boolean
-    Private PreserveSlot1() As Boolean
+    Private PreserveVt28(1) As Boolean
+    Private PreserveSlot1(1) As Boolean
 
     'Undo
-    Private UndoIndicesCollection As Collection
-    Private UndoValuesCollection As Collection
+    Private UndoIndicesCollection As New Collection
+    Private UndoValuesCollection As New Collection
     'Edited
     Private m_IsEdited As Boolean
 

@@ -3,9 +3,9 @@ Partial Public Class valrevexTsiOC3a
     Implements DatapointCustomControl
 
     'field variables
-    Dim StsTypeNow(), StsTypeVal() As Integer
+    Dim StsTypeNow(2), StsTypeVal(2) As Integer
     Dim bulkcolor As Color
-    Dim CbwSlotLabels, BulkLabels, CbwCombos As Collection
+    Dim CbwSlotLabels As New Collection, BulkLabels As New Collection, CbwCombos As New Collection
     Public Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
     Public Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
     '------- leave above line unchanged ------

@@ -157,7 +157,7 @@ Partial Public Class valrevexTsiOC3a
     '======================================================================
     '  Virtual tributary popup related events
     '======================================================================
-    Private Sub ClearVt_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearVt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearVt.Click
         Try
             Dim miParent As MenuItem = CType(sender, MenuItem)  'paired vt
             Dim cm As ContextMenu = miParent.GetContextMenu
@@ -205,7 +205,7 @@ Partial Public Class valrevexTsiOC3a
             RaiseEvent PassError(ex, Me.Name + ".ClearVt")
         End Try
     End Sub
-    Private Sub ClearPort_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearPort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearPort.Click
         Try
             Dim miParent As MenuItem = CType(sender, MenuItem)  'paired vt
             Dim cm As ContextMenu = miParent.GetContextMenu
@@ -247,7 +247,7 @@ Partial Public Class valrevexTsiOC3a
             RaiseEvent PassError(ex, Me.Name + ".ClearPort")
         End Try
     End Sub
-    Private Sub ClearTable_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearTable_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearTable.Click
         Dim miParent As MenuItem = CType(sender, MenuItem)
         Dim cm As ContextMenu = miParent.GetContextMenu
         Dim index As Integer = cm.SourceControl.TabIndex
@@ -278,7 +278,7 @@ Partial Public Class valrevexTsiOC3a
     '======================================================================
     ' STS follows (set)
     '======================================================================
-    Private Sub Sts_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Sts_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Sts1.Click, Sts2.Click, Sts3.Click
         Try
             Dim miparent, mi As MenuItem
             Dim cm As ContextMenu
@@ -310,7 +310,7 @@ Partial Public Class valrevexTsiOC3a
             RaiseEvent PassError(ex, Me.Name + ".SetSTS")
         End Try
     End Sub
-    Private Sub Hp_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Hp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HpX.Click, HpA.Click, HpB.Click
         Try
             Dim miparent, mi As MenuItem
             Dim cm As ContextMenu

@@ -3,6 +3,72 @@ Partial Public Class valrevexTsiOC3a
     Inherits System.Windows.Forms.UserControl
     Implements DatapointCustomControl
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+
+        ' The 3 x 28 VT cells (TabIndex 28 * port + vt, as Redraw and the menus decode it) in
+        ' columns X (58 px) and CBW-A/B (107 px), rows 11 px apart, as BulkA/B and DisplayCBW place them.
+        Dim i, j As Integer
+        Dim lbl As Label
+        Dim item As MenuItem
+        For i = 0 To 2
+            For j = 0 To 27
+                lbl = New Label
+                pnlTsi.Controls.Add(lbl)
+                lbl.Height = 12
+                lbl.Top = 1 + 11 * j
+                lbl.Width = IIf(i = 0, 58, 107)
+                lbl.Left = IIf(i = 0, 0, 58 + 107 * (i - 1))
+                lbl.TabIndex = 28 * i + j
+                lbl.BorderStyle = BorderStyle.FixedSingle
+                lbl.BackColor = Color.Gainsboro
+                lbl.TextAlign = ContentAlignment.MiddleCenter
+            Next
+        Next
+        ' Cells 0..83 get the VT handlers and menu, BulkA/B (84, 85) the bulk ones.
+        For Each ctrl As Control In pnlTsi.Controls
+            If ctrl.TabIndex < 84 Then
+                AddHandler ctrl.MouseEnter, AddressOf VtEnter
+                AddHandler ctrl.MouseLeave, AddressOf VtLeave
+                ctrl.ContextMenu = cmVtConfig
+            ElseIf ctrl.TabIndex < 86 Then
+                AddHandler ctrl.MouseEnter, AddressOf BulkEnter
+                AddHandler ctrl.MouseLeave, AddressOf BulkLeave
+                ctrl.ContextMenu = cmSpeConfig
+            End If
+        Next
+        For Each item In EditVT.MenuItems(0).MenuItems
+            AddHandler item.Click, AddressOf vt_Click
+        Next
+        For Each item In HpVt.MenuItems(0).MenuItems
+            AddHandler item.Click, AddressOf vthp_Click
+        Next
+        ' STS-1#2/#3 and CBW-A/B, cloned after the handlers so the clones carry them.
+        For i = 2 To 3
+            EditVT.MenuItems(EditVT.MenuItems.Add(vc1.CloneMenu)).Text = "STS-1#" & i
+            HpVt.MenuItems(HpVt.MenuItems.Add(hp1.CloneMenu)).Text = "CBW-" & Chr(63 + i)
+        Next
+        ' Four CBW slot labels per CBW (TabIndex 1000 + 4 * cbw + slot), placed by DisplayCBW.
+        For i = 0 To 7
+            lbl = New Label
+            pnlTsi.Controls.Add(lbl)
+            CbwSlotLabels.Add(lbl)
+            lbl.Top = 500
+            lbl.TabIndex = 1000 + i
+            lbl.BorderStyle = BorderStyle.FixedSingle
+            lbl.BackColor = Color.Silver
+            lbl.TextAlign = ContentAlignment.MiddleCenter
+            AddHandler lbl.MouseEnter, AddressOf SlotEnter
+            AddHandler lbl.MouseLeave, AddressOf SlotLeave
+            lbl.ContextMenu = cmSlotConfig
+        Next
+        BulkLabels.Add(BulkA)
+        BulkLabels.Add(BulkB)
+        CbwCombos.Add(cbwA)
+        CbwCombos.Add(cbwB)
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.pnlTsi = New System.Windows.Forms.Panel

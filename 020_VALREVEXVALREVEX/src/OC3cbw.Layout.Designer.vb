@@ -2005,6 +2005,8 @@ Partial Class OC3cbw
         Me.ValrevexTsiOC3a1.Location = New System.Drawing.Point(8, 16)
         Me.ValrevexTsiOC3a1.Size = New System.Drawing.Size(760, 420)
         Me.ValrevexTsiOC3a1.Name = "ValrevexTsiOC3a1"
+        Me.ValrevexTsiOC3a1.valrevexDpName = "PortX"
+        Me.ValrevexTsiOC3a1.valrevexGrpIndex = 3
         '
         'lblXmtLvl
         '

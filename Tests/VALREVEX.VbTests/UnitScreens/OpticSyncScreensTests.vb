@@ -297,6 +297,7 @@ Namespace UnitScreens
         <InlineData("R1N2-OC12", "valrevexTsi", 2, "CbwSlot")>
         <InlineData("R1N2-STM4", "TsiMain", 6, "CbwPortCfg")>
         <InlineData("R1N2-STM1CBW", "ValrevexTsiSTM1a1", 2, "CbwPort")>
+        <InlineData("R1N2-OC3CBW", "ValrevexTsiOC3a1", 2, "CbwPort")>
         Public Sub Tsi_CbwPortADisabled_IsConfigured(unitName As String, tsi As String, group As Integer, datapoint As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open(unitName)
