@@ -77,37 +77,6 @@ Partial Public Class CIO
 
 #End Region
 
-#Region "Configure unit validation"
-    Protected Overrides Sub ConfigureValidate(ByRef Cancel As Boolean, ByRef UpdatePhysLocation As Boolean)
-        Dim msg As String
-
-        Try
-            ' And binds tighter than OrElse, so this reads (Not UnitIsLocal And Rack.IsEdited)
-            ' OrElse Shelf.IsEdited OrElse Slot.IsEdited. A Rack edit alone prompts only for a
-            ' non-local unit, while a Shelf or Slot edit prompts for any unit. When none of these
-            ' applies, Cancel and UpdatePhysLocation keep the values the caller passed in.
-            If Not UnitIsLocal And Rack.IsEdited OrElse Shelf.IsEdited OrElse Slot.IsEdited Then
-                msg = "You are attempting to change Rack, Shelf, and/or Slot configuration. "
-                msg &= "This will cause the unit view to reload at the end of configuration and Undo function will not be available for all previous configurations for this unit in this session. "
-                msg &= "You will not be able to Undo last changes. Proceed?"
-                If MsgBox(msg, MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, _
-                          "Configure Rack, Shelf, Slot") = MsgBoxResult.Ok Then
-                    ' OK leaves Cancel as the caller passed it and only requests the physical
-                    ' location update.
-                    UpdatePhysLocation = True
-                Else
-                    Cancel = True
-                    UpdatePhysLocation = False
-                End If
-            End If
-        Catch ex As Exception
-            ' Any failure here lets the configuration go ahead, but never with a location update.
-            Cancel = False
-            UpdatePhysLocation = False
-        End Try
-    End Sub
-#End Region
-
 #Region "Configure Maintab index change"
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim index As Integer

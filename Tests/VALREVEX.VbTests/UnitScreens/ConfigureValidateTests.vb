@@ -36,6 +36,7 @@ Namespace UnitScreens
         <InlineData("R1N1-CDAXold")>
         <InlineData("R2N3-VID4")>
         <InlineData("R1N1-CDAXv3")>
+        <InlineData("R1N1-CIO")>
         <InlineData("R2N3-VIDEO_I")>
         <InlineData("R2N2-ET10")>
         <InlineData("R2N2-ETHR")>
