@@ -263,7 +263,7 @@ Partial Class IPSU
         Me.grbIpsuInfo.Controls.Add(Me.LocalIP)
         Me.grbIpsuInfo.Controls.Add(Me.lblLocalIP)
         Me.grbIpsuInfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.grbIpsuInfo.Location = New System.Drawing.Point(8, 324)
+        Me.grbIpsuInfo.Location = New System.Drawing.Point(8, 224)
         Me.grbIpsuInfo.Name = "grbIpsuInfo"
         Me.grbIpsuInfo.Size = New System.Drawing.Size(472, 78)
         Me.grbIpsuInfo.TabIndex = 10
@@ -273,7 +273,7 @@ Partial Class IPSU
         Me.LocalIP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocalIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalIP.ForeColor = System.Drawing.Color.Black
-        Me.LocalIP.FormatToType = valrevexLabel.FormatType.Int
+        Me.LocalIP.FormatToType = valrevexLabel.FormatType.None
         Me.LocalIP.Location = New System.Drawing.Point(120, 17)
         Me.LocalIP.Name = "LocalIP"
         Me.LocalIP.Size = New System.Drawing.Size(150, 21)
@@ -287,7 +287,7 @@ Partial Class IPSU
         Me.lblLocalIP.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLocalIP.Location = New System.Drawing.Point(7, 17)
         Me.lblLocalIP.Name = "lblLocalIP"
-        Me.lblLocalIP.Size = New System.Drawing.Size(121, 21)
+        Me.lblLocalIP.Size = New System.Drawing.Size(110, 21)
         Me.lblLocalIP.TabIndex = 48
         Me.lblLocalIP.Text = "Local IP"
         Me.lblLocalIP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -298,7 +298,7 @@ Partial Class IPSU
         Me.grbStatusServiceUnit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.grbStatusServiceUnit.Location = New System.Drawing.Point(8, 2)
         Me.grbStatusServiceUnit.Name = "grbStatusServiceUnit"
-        Me.grbStatusServiceUnit.Size = New System.Drawing.Size(230, 150)
+        Me.grbStatusServiceUnit.Size = New System.Drawing.Size(230, 50)
         Me.grbStatusServiceUnit.TabIndex = 9
         Me.grbStatusServiceUnit.TabStop = False
         Me.grbStatusServiceUnit.Text = " IP Service Unit"
@@ -322,10 +322,10 @@ Partial Class IPSU
         Me.SUAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SUAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SUAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.Int
-        Me.SUAlarm.Location = New System.Drawing.Point(120, 23)
+        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.None
+        Me.SUAlarm.Location = New System.Drawing.Point(8, 20)
         Me.SUAlarm.Name = "SUAlarm"
-        Me.SUAlarm.Size = New System.Drawing.Size(96, 21)
+        Me.SUAlarm.Size = New System.Drawing.Size(214, 21)
         Me.SUAlarm.TabIndex = 36
         Me.SUAlarm.Text = "-"
         Me.SUAlarm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -337,7 +337,7 @@ Partial Class IPSU
         Me.grbStatusNode.Controls.Add(Me.lblJIFAlarmStatus)
         Me.grbStatusNode.Controls.Add(Me.lblJmuxAlarmStatus)
         Me.grbStatusNode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.grbStatusNode.Location = New System.Drawing.Point(8, 154)
+        Me.grbStatusNode.Location = New System.Drawing.Point(8, 56)
         Me.grbStatusNode.Name = "grbStatusNode"
         Me.grbStatusNode.Size = New System.Drawing.Size(472, 164)
         Me.grbStatusNode.TabIndex = 8
@@ -391,7 +391,7 @@ Partial Class IPSU
         Me.GroupBox3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.GroupBox3.Location = New System.Drawing.Point(4, 250)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(218, 177)
+        Me.GroupBox3.Size = New System.Drawing.Size(270, 177)
         Me.GroupBox3.TabIndex = 10
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = " Network Setup"
@@ -409,7 +409,7 @@ Partial Class IPSU
         Me.lblIPSUDNSName.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblIPSUDNSName.Location = New System.Drawing.Point(7, 36)
         Me.lblIPSUDNSName.Name = "lblIPSUDNSName"
-        Me.lblIPSUDNSName.Size = New System.Drawing.Size(129, 21)
+        Me.lblIPSUDNSName.Size = New System.Drawing.Size(92, 21)
         Me.lblIPSUDNSName.TabIndex = 40
         Me.lblIPSUDNSName.Text = "DNS Name"
         Me.lblIPSUDNSName.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -418,7 +418,7 @@ Partial Class IPSU
         Me.DNSIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DNSIP.Location = New System.Drawing.Point(100, 128)
         Me.DNSIP.Name = "DNSIP"
-        Me.DNSIP.Size = New System.Drawing.Size(112, 21)
+        Me.DNSIP.Size = New System.Drawing.Size(161, 21)
         Me.DNSIP.TabIndex = 39
         Me.DNSIP.valrevexDisableBackColor = True
         Me.DNSIP.valrevexDpName = "DNS IP"
@@ -426,7 +426,7 @@ Partial Class IPSU
         Me.GatewayIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GatewayIP.Location = New System.Drawing.Point(100, 105)
         Me.GatewayIP.Name = "GatewayIP"
-        Me.GatewayIP.Size = New System.Drawing.Size(112, 21)
+        Me.GatewayIP.Size = New System.Drawing.Size(161, 21)
         Me.GatewayIP.TabIndex = 38
         Me.GatewayIP.valrevexDisableBackColor = True
         Me.GatewayIP.valrevexDpName = "Gateway IP"
@@ -434,7 +434,7 @@ Partial Class IPSU
         Me.SubnetMask.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SubnetMask.Location = New System.Drawing.Point(100, 82)
         Me.SubnetMask.Name = "SubnetMask"
-        Me.SubnetMask.Size = New System.Drawing.Size(112, 21)
+        Me.SubnetMask.Size = New System.Drawing.Size(161, 21)
         Me.SubnetMask.TabIndex = 37
         Me.SubnetMask.valrevexDisableBackColor = True
         Me.SubnetMask.valrevexDpName = "Subnet Mask"
@@ -442,7 +442,7 @@ Partial Class IPSU
         Me.LocalIPtoset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalIPtoset.Location = New System.Drawing.Point(100, 59)
         Me.LocalIPtoset.Name = "LocalIPtoset"
-        Me.LocalIPtoset.Size = New System.Drawing.Size(112, 21)
+        Me.LocalIPtoset.Size = New System.Drawing.Size(161, 21)
         Me.LocalIPtoset.TabIndex = 36
         Me.LocalIPtoset.valrevexDisableBackColor = True
         Me.LocalIPtoset.valrevexDpName = "Local IP to set"
@@ -450,7 +450,7 @@ Partial Class IPSU
         Me.lblDNSIP.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblDNSIP.Location = New System.Drawing.Point(7, 128)
         Me.lblDNSIP.Name = "lblDNSIP"
-        Me.lblDNSIP.Size = New System.Drawing.Size(129, 21)
+        Me.lblDNSIP.Size = New System.Drawing.Size(92, 21)
         Me.lblDNSIP.TabIndex = 34
         Me.lblDNSIP.Text = "DNS Server IP"
         Me.lblDNSIP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -459,7 +459,7 @@ Partial Class IPSU
         Me.lblGatewayIP.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblGatewayIP.Location = New System.Drawing.Point(7, 105)
         Me.lblGatewayIP.Name = "lblGatewayIP"
-        Me.lblGatewayIP.Size = New System.Drawing.Size(129, 21)
+        Me.lblGatewayIP.Size = New System.Drawing.Size(92, 21)
         Me.lblGatewayIP.TabIndex = 33
         Me.lblGatewayIP.Text = "Gateway IP"
         Me.lblGatewayIP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -468,7 +468,7 @@ Partial Class IPSU
         Me.lblSubnetMask.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSubnetMask.Location = New System.Drawing.Point(7, 82)
         Me.lblSubnetMask.Name = "lblSubnetMask"
-        Me.lblSubnetMask.Size = New System.Drawing.Size(129, 21)
+        Me.lblSubnetMask.Size = New System.Drawing.Size(92, 21)
         Me.lblSubnetMask.TabIndex = 32
         Me.lblSubnetMask.Text = "Subnet Mask"
         Me.lblSubnetMask.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -477,7 +477,7 @@ Partial Class IPSU
         Me.lblLocalIPtoset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLocalIPtoset.Location = New System.Drawing.Point(7, 59)
         Me.lblLocalIPtoset.Name = "lblLocalIPtoset"
-        Me.lblLocalIPtoset.Size = New System.Drawing.Size(129, 21)
+        Me.lblLocalIPtoset.Size = New System.Drawing.Size(92, 21)
         Me.lblLocalIPtoset.TabIndex = 31
         Me.lblLocalIPtoset.Text = "Local IP"
         Me.lblLocalIPtoset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1910,7 +1910,7 @@ Partial Class IPSU
         Me.lblPackage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPackage.Location = New System.Drawing.Point(7, 45)
         Me.lblPackage.Name = "lblPackage"
-        Me.lblPackage.Size = New System.Drawing.Size(121, 21)
+        Me.lblPackage.Size = New System.Drawing.Size(110, 21)
         Me.lblPackage.Text = "Package"
         Me.lblPackage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblPackage.valrevexDpName = "Package"

@@ -281,7 +281,7 @@ Partial Class OC3cbw
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
         Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.CompOffset.Location = New System.Drawing.Point(234, 156)
+        Me.CompOffset.Location = New System.Drawing.Point(122, 186)
         Me.CompOffset.Name = "CompOffset"
         Me.CompOffset.Size = New System.Drawing.Size(78, 21)
         Me.CompOffset.TabIndex = 66
@@ -295,9 +295,9 @@ Partial Class OC3cbw
         'lblCompOffset
         '
         Me.lblCompOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCompOffset.Location = New System.Drawing.Point(43, 156)
+        Me.lblCompOffset.Location = New System.Drawing.Point(8, 186)
         Me.lblCompOffset.Name = "lblCompOffset"
-        Me.lblCompOffset.Size = New System.Drawing.Size(113, 21)
+        Me.lblCompOffset.Size = New System.Drawing.Size(110, 21)
         Me.lblCompOffset.TabIndex = 439
         Me.lblCompOffset.Text = "Comp.Freq.Offset"
         Me.lblCompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -313,7 +313,7 @@ Partial Class OC3cbw
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
         Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
-        Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
+        Me.RestoreTime.Location = New System.Drawing.Point(122, 18)
         Me.RestoreTime.Name = "RestoreTime"
         Me.RestoreTime.Size = New System.Drawing.Size(136, 21)
         Me.RestoreTime.TabIndex = 30
@@ -327,9 +327,9 @@ Partial Class OC3cbw
         'lblRestoreTime
         '
         Me.lblRestoreTime.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 40)
+        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 18)
         Me.lblRestoreTime.Name = "lblRestoreTime"
-        Me.lblRestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.lblRestoreTime.Size = New System.Drawing.Size(110, 21)
         Me.lblRestoreTime.TabIndex = 29
         Me.lblRestoreTime.Text = "Restore Time"
         Me.lblRestoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -365,15 +365,15 @@ Partial Class OC3cbw
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
-        Me.grpVTinfo.Size = New System.Drawing.Size(501, 388)
+        Me.grpVTinfo.Size = New System.Drawing.Size(501, 422)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
         Me.grpVTinfo.Text = "TU Information for Port-X "
         '
         'EnumColumn1
         '
-        Me.EnumColumn1.Location = New System.Drawing.Point(8, 16)
-        Me.EnumColumn1.Size = New System.Drawing.Size(140, 20)
+        Me.EnumColumn1.Location = New System.Drawing.Point(266, 372)
+        Me.EnumColumn1.Size = New System.Drawing.Size(121, 20)
         Me.EnumColumn1.Name = "EnumColumn1"
         '
         'lblvt
@@ -381,7 +381,7 @@ Partial Class OC3cbw
         Me.lblvt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblvt.Location = New System.Drawing.Point(18, 14)
         Me.lblvt.Name = "lblvt"
-        Me.lblvt.Size = New System.Drawing.Size(27, 16)
+        Me.lblvt.Size = New System.Drawing.Size(23, 16)
         Me.lblvt.TabIndex = 301
         Me.lblvt.Text = "VT"
         Me.lblvt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -398,7 +398,7 @@ Partial Class OC3cbw
         Me.VtJifPort.NumberOfRows = 28
         Me.VtJifPort.ParentInfo = Nothing
         Me.VtJifPort.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtJifPort.Size = New System.Drawing.Size(42, 337)
+        Me.VtJifPort.Size = New System.Drawing.Size(40, 337)
         Me.VtJifPort.TabIndex = 185
         Me.VtJifPort.valrevexAppendRowNum = True
         Me.VtJifPort.valrevexDpName = "VtJifPort"
@@ -438,7 +438,7 @@ Partial Class OC3cbw
         Me.VtType.NumberOfRows = 28
         Me.VtType.ParentInfo = Nothing
         Me.VtType.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtType.Size = New System.Drawing.Size(78, 337)
+        Me.VtType.Size = New System.Drawing.Size(76, 337)
         Me.VtType.TabIndex = 183
         Me.VtType.valrevexAppendRowNum = True
         Me.VtType.valrevexDpName = "VtType"
@@ -459,7 +459,7 @@ Partial Class OC3cbw
         Me.VtTest.NumberOfRows = 28
         Me.VtTest.ParentInfo = Nothing
         Me.VtTest.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtTest.Size = New System.Drawing.Size(50, 337)
+        Me.VtTest.Size = New System.Drawing.Size(48, 337)
         Me.VtTest.TabIndex = 182
         Me.VtTest.valrevexAppendRowNum = True
         Me.VtTest.valrevexDpName = "VtTest"
@@ -479,7 +479,7 @@ Partial Class OC3cbw
         Me.VtRdi.NumberOfRows = 28
         Me.VtRdi.ParentInfo = Nothing
         Me.VtRdi.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtRdi.Size = New System.Drawing.Size(29, 337)
+        Me.VtRdi.Size = New System.Drawing.Size(27, 337)
         Me.VtRdi.TabIndex = 181
         Me.VtRdi.valrevexAppendRowNum = True
         Me.VtRdi.valrevexDpName = "VtRdi"
@@ -499,7 +499,7 @@ Partial Class OC3cbw
         Me.VtOnline.NumberOfRows = 28
         Me.VtOnline.ParentInfo = Nothing
         Me.VtOnline.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtOnline.Size = New System.Drawing.Size(72, 337)
+        Me.VtOnline.Size = New System.Drawing.Size(70, 337)
         Me.VtOnline.TabIndex = 180
         Me.VtOnline.valrevexAppendRowNum = True
         Me.VtOnline.valrevexDpName = "VtOnline"
@@ -520,7 +520,7 @@ Partial Class OC3cbw
         Me.VtStatus.NumberOfRows = 28
         Me.VtStatus.ParentInfo = Nothing
         Me.VtStatus.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.VtStatus.Size = New System.Drawing.Size(86, 337)
+        Me.VtStatus.Size = New System.Drawing.Size(83, 337)
         Me.VtStatus.TabIndex = 179
         Me.VtStatus.valrevexAppendRowNum = True
         Me.VtStatus.valrevexDpName = "VtStatus"
@@ -533,7 +533,7 @@ Partial Class OC3cbw
         Me.lblVtType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtType.Location = New System.Drawing.Point(276, 14)
         Me.lblVtType.Name = "lblVtType"
-        Me.lblVtType.Size = New System.Drawing.Size(78, 17)
+        Me.lblVtType.Size = New System.Drawing.Size(76, 16)
         Me.lblVtType.TabIndex = 190
         Me.lblVtType.Text = "Unit"
         Me.lblVtType.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -545,7 +545,7 @@ Partial Class OC3cbw
         Me.lblVtTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtTest.Location = New System.Drawing.Point(227, 14)
         Me.lblVtTest.Name = "lblVtTest"
-        Me.lblVtTest.Size = New System.Drawing.Size(50, 17)
+        Me.lblVtTest.Size = New System.Drawing.Size(48, 16)
         Me.lblVtTest.TabIndex = 189
         Me.lblVtTest.Text = "Test"
         Me.lblVtTest.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -557,7 +557,7 @@ Partial Class OC3cbw
         Me.lblVtRdi.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtRdi.Location = New System.Drawing.Point(199, 14)
         Me.lblVtRdi.Name = "lblVtRdi"
-        Me.lblVtRdi.Size = New System.Drawing.Size(29, 17)
+        Me.lblVtRdi.Size = New System.Drawing.Size(27, 16)
         Me.lblVtRdi.TabIndex = 188
         Me.lblVtRdi.Text = "RDI"
         Me.lblVtRdi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -569,7 +569,7 @@ Partial Class OC3cbw
         Me.lblVtOnline.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtOnline.Location = New System.Drawing.Point(130, 14)
         Me.lblVtOnline.Name = "lblVtOnline"
-        Me.lblVtOnline.Size = New System.Drawing.Size(72, 17)
+        Me.lblVtOnline.Size = New System.Drawing.Size(68, 16)
         Me.lblVtOnline.TabIndex = 187
         Me.lblVtOnline.Text = "On-Line"
         Me.lblVtOnline.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -581,7 +581,7 @@ Partial Class OC3cbw
         Me.lblVtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtStatus.Location = New System.Drawing.Point(42, 14)
         Me.lblVtStatus.Name = "lblVtStatus"
-        Me.lblVtStatus.Size = New System.Drawing.Size(86, 17)
+        Me.lblVtStatus.Size = New System.Drawing.Size(86, 16)
         Me.lblVtStatus.TabIndex = 186
         Me.lblVtStatus.Text = "Status"
         Me.lblVtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -593,7 +593,7 @@ Partial Class OC3cbw
         Me.lblVtJifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtJifPortSlot.Location = New System.Drawing.Point(394, 14)
         Me.lblVtJifPortSlot.Name = "lblVtJifPortSlot"
-        Me.lblVtJifPortSlot.Size = New System.Drawing.Size(42, 17)
+        Me.lblVtJifPortSlot.Size = New System.Drawing.Size(42, 16)
         Me.lblVtJifPortSlot.TabIndex = 192
         Me.lblVtJifPortSlot.Text = "Slot"
         Me.lblVtJifPortSlot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -605,7 +605,7 @@ Partial Class OC3cbw
         Me.lblVtJifPort.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVtJifPort.Location = New System.Drawing.Point(353, 14)
         Me.lblVtJifPort.Name = "lblVtJifPort"
-        Me.lblVtJifPort.Size = New System.Drawing.Size(48, 17)
+        Me.lblVtJifPort.Size = New System.Drawing.Size(40, 16)
         Me.lblVtJifPort.TabIndex = 191
         Me.lblVtJifPort.Text = "JIFport"
         Me.lblVtJifPort.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -660,7 +660,8 @@ Partial Class OC3cbw
         '
         'TabJifportBackup
         '
-        Me.TabJifportBackup.Controls.Add(Me.ValrevexJIFport1)
+        Me.TabJifportBackup.Controls.Add(Me.GroupBox4)
+        Me.GroupBox4.Controls.Add(Me.ValrevexJIFport1)
         Me.TabJifportBackup.Text = "JifportBackup"
         Me.TabJifportBackup.UseVisualStyleBackColor = True
         Me.TabJifportBackup.Name = "TabJifportBackup"
@@ -668,17 +669,17 @@ Partial Class OC3cbw
         'GroupBox4
         '
         Me.GroupBox4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox4.Location = New System.Drawing.Point(268, 112)
+        Me.GroupBox4.Location = New System.Drawing.Point(74, 44)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(224, 86)
+        Me.GroupBox4.Size = New System.Drawing.Size(517, 279)
         Me.GroupBox4.TabIndex = 6
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = " Unit Monitor"
+        Me.GroupBox4.Text = "JIFport"
         '
         'ValrevexJIFport1
         '
         Me.ValrevexJIFport1.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexJIFport1.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexJIFport1.Size = New System.Drawing.Size(501, 255)
         Me.ValrevexJIFport1.Name = "ValrevexJIFport1"
         '
         'GroupBox1
@@ -691,9 +692,9 @@ Partial Class OC3cbw
         Me.GroupBox1.Controls.Add(Me.ActiveConfigR)
         Me.GroupBox1.Controls.Add(Me.ValrevexHeader5)
         Me.GroupBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox1.Location = New System.Drawing.Point(14, 274)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 327)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(280, 164)
+        Me.GroupBox1.Size = New System.Drawing.Size(293, 118)
         Me.GroupBox1.TabIndex = 22
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = " Setup - Miscellaneous"
@@ -701,7 +702,7 @@ Partial Class OC3cbw
         'Label2
         '
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 348)
+        Me.Label2.Location = New System.Drawing.Point(8, 372)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(82, 18)
         Me.Label2.TabIndex = 322
@@ -711,7 +712,7 @@ Partial Class OC3cbw
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(8, 367)
+        Me.Label3.Location = New System.Drawing.Point(94, 372)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(82, 19)
         Me.Label3.TabIndex = 330
@@ -721,7 +722,7 @@ Partial Class OC3cbw
         'Label4
         '
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(8, 387)
+        Me.Label4.Location = New System.Drawing.Point(180, 372)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(82, 18)
         Me.Label4.TabIndex = 338
@@ -731,7 +732,7 @@ Partial Class OC3cbw
         'ValrevexHeader1
         '
         Me.ValrevexHeader1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader1.Location = New System.Drawing.Point(7, 44)
+        Me.ValrevexHeader1.Location = New System.Drawing.Point(8, 114)
         Me.ValrevexHeader1.Name = "ValrevexHeader1"
         Me.ValrevexHeader1.Size = New System.Drawing.Size(136, 21)
         Me.ValrevexHeader1.TabIndex = 54
@@ -749,7 +750,7 @@ Partial Class OC3cbw
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
-        Me.ValrevexComboBox1.Location = New System.Drawing.Point(160, 147)
+        Me.ValrevexComboBox1.Location = New System.Drawing.Point(131, 395)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
         Me.ValrevexComboBox1.Size = New System.Drawing.Size(66, 21)
         Me.ValrevexComboBox1.TabIndex = 345
@@ -769,7 +770,7 @@ Partial Class OC3cbw
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
-        Me.ValrevexComboBox2.Location = New System.Drawing.Point(160, 126)
+        Me.ValrevexComboBox2.Location = New System.Drawing.Point(201, 395)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
         Me.ValrevexComboBox2.Size = New System.Drawing.Size(66, 21)
         Me.ValrevexComboBox2.TabIndex = 312
@@ -782,16 +783,16 @@ Partial Class OC3cbw
         '
         'ValrevexComboBox3
         '
-        Me.ValrevexComboBox3.Location = New System.Drawing.Point(8, 38)
-        Me.ValrevexComboBox3.Size = New System.Drawing.Size(140, 20)
+        Me.ValrevexComboBox3.Location = New System.Drawing.Point(271, 395)
+        Me.ValrevexComboBox3.Size = New System.Drawing.Size(119, 21)
         Me.ValrevexComboBox3.valrevexDpName = "ValrevexComboBox3"
         Me.ValrevexComboBox3.valrevexGrpIndex = 5
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
         '
         'EnumColumn2
         '
-        Me.EnumColumn2.Location = New System.Drawing.Point(8, 60)
-        Me.EnumColumn2.Size = New System.Drawing.Size(140, 20)
+        Me.EnumColumn2.Location = New System.Drawing.Point(8, 395)
+        Me.EnumColumn2.Size = New System.Drawing.Size(119, 20)
         Me.EnumColumn2.Name = "EnumColumn2"
         '
         'Label5
@@ -806,8 +807,8 @@ Partial Class OC3cbw
         '
         'ValrevexTsiOC3a2
         '
-        Me.ValrevexTsiOC3a2.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexTsiOC3a2.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTsiOC3a2.Location = New System.Drawing.Point(19, 43)
+        Me.ValrevexTsiOC3a2.Size = New System.Drawing.Size(538, 368)
         Me.ValrevexTsiOC3a2.Name = "ValrevexTsiOC3a2"
         '
         'Label6
@@ -842,7 +843,6 @@ Partial Class OC3cbw
         '
         'TabMain
         '
-        Me.TabMain.Controls.Add(Me.GroupBox4)
         Me.TabMain.Controls.Add(Me.GroupBox1)
         Me.TabMain.Controls.Add(Me.grbSync)
         Me.TabMain.Controls.Add(Me.grbSonet)
@@ -883,7 +883,7 @@ Partial Class OC3cbw
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
-        Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfig.Location = New System.Drawing.Point(122, 90)
         Me.ActiveConfig.Name = "ActiveConfig"
         Me.ActiveConfig.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfig.TabIndex = 33
@@ -897,9 +897,9 @@ Partial Class OC3cbw
         'lblActiveConfig
         '
         Me.lblActiveConfig.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblActiveConfig.Location = New System.Drawing.Point(7, 131)
+        Me.lblActiveConfig.Location = New System.Drawing.Point(8, 90)
         Me.lblActiveConfig.Name = "lblActiveConfig"
-        Me.lblActiveConfig.Size = New System.Drawing.Size(137, 21)
+        Me.lblActiveConfig.Size = New System.Drawing.Size(110, 21)
         Me.lblActiveConfig.TabIndex = 32
         Me.lblActiveConfig.Text = "Active Config"
         Me.lblActiveConfig.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -911,7 +911,7 @@ Partial Class OC3cbw
         Me.AllowConfigTwo.BackColor = System.Drawing.SystemColors.Window
         Me.AllowConfigTwo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AllowConfigTwo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 107)
+        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 66)
         Me.AllowConfigTwo.Name = "AllowConfigTwo"
         Me.AllowConfigTwo.Size = New System.Drawing.Size(264, 21)
         Me.AllowConfigTwo.TabIndex = 34
@@ -929,7 +929,7 @@ Partial Class OC3cbw
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfigR.Location = New System.Drawing.Point(122, 90)
         Me.ActiveConfigR.Name = "ActiveConfigR"
         Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfigR.TabIndex = 60
@@ -947,9 +947,9 @@ Partial Class OC3cbw
         Me.SsmCompanion.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCompanion.ForeColor = System.Drawing.Color.Black
         Me.SsmCompanion.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmCompanion.Location = New System.Drawing.Point(144, 115)
+        Me.SsmCompanion.Location = New System.Drawing.Point(122, 114)
         Me.SsmCompanion.Name = "SsmCompanion"
-        Me.SsmCompanion.Size = New System.Drawing.Size(168, 21)
+        Me.SsmCompanion.Size = New System.Drawing.Size(140, 21)
         Me.SsmCompanion.TabIndex = 59
         Me.SsmCompanion.Text = "-"
         Me.SsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -961,9 +961,9 @@ Partial Class OC3cbw
         'lblSsmCompanion
         '
         Me.lblSsmCompanion.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCompanion.Location = New System.Drawing.Point(6, 115)
+        Me.lblSsmCompanion.Location = New System.Drawing.Point(8, 114)
         Me.lblSsmCompanion.Name = "lblSsmCompanion"
-        Me.lblSsmCompanion.Size = New System.Drawing.Size(146, 21)
+        Me.lblSsmCompanion.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmCompanion.TabIndex = 58
         Me.lblSsmCompanion.Text = "Companion SSM"
         Me.lblSsmCompanion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -972,7 +972,7 @@ Partial Class OC3cbw
         '
         'lblSFP_OEM
         '
-        Me.lblSFP_OEM.Location = New System.Drawing.Point(8, 16)
+        Me.lblSFP_OEM.Location = New System.Drawing.Point(8, 162)
         Me.lblSFP_OEM.Size = New System.Drawing.Size(140, 20)
         Me.lblSFP_OEM.Text = "SFP_OEM"
         Me.lblSFP_OEM.Name = "lblSFP_OEM"
@@ -985,7 +985,7 @@ Partial Class OC3cbw
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(122, 42)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
         Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackModePoh.TabIndex = 35
@@ -1001,14 +1001,14 @@ Partial Class OC3cbw
         '
         Me.grpJIFport.Controls.Add(Me.ValrevexJIFport)
         Me.grpJIFport.Location = New System.Drawing.Point(8, 16)
-        Me.grpJIFport.Size = New System.Drawing.Size(440, 300)
+        Me.grpJIFport.Size = New System.Drawing.Size(517, 279)
         Me.grpJIFport.Text = "JIFport"
         Me.grpJIFport.Name = "grpJIFport"
         '
         'ValrevexJIFport
         '
         Me.ValrevexJIFport.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexJIFport.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 255)
         Me.ValrevexJIFport.Name = "ValrevexJIFport"
         '
         'LoopbackMode
@@ -1020,7 +1020,7 @@ Partial Class OC3cbw
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
         Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
-        Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackMode.Location = New System.Drawing.Point(122, 42)
         Me.LoopbackMode.Name = "LoopbackMode"
         Me.LoopbackMode.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackMode.TabIndex = 31
@@ -1034,9 +1034,9 @@ Partial Class OC3cbw
         'lblLoopbackMode
         '
         Me.lblLoopbackMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 17)
+        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 42)
         Me.lblLoopbackMode.Name = "lblLoopbackMode"
-        Me.lblLoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblLoopbackMode.Size = New System.Drawing.Size(110, 21)
         Me.lblLoopbackMode.TabIndex = 30
         Me.lblLoopbackMode.Text = "Loopback"
         Me.lblLoopbackMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1052,7 +1052,7 @@ Partial Class OC3cbw
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
         Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
-        Me.ForceAis.Location = New System.Drawing.Point(136, 40)
+        Me.ForceAis.Location = New System.Drawing.Point(122, 90)
         Me.ForceAis.Name = "ForceAis"
         Me.ForceAis.Size = New System.Drawing.Size(136, 21)
         Me.ForceAis.TabIndex = 33
@@ -1066,9 +1066,9 @@ Partial Class OC3cbw
         'lblTimingSource
         '
         Me.lblTimingSource.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimingSource.Location = New System.Drawing.Point(7, 87)
+        Me.lblTimingSource.Location = New System.Drawing.Point(8, 90)
         Me.lblTimingSource.Name = "lblTimingSource"
-        Me.lblTimingSource.Size = New System.Drawing.Size(169, 21)
+        Me.lblTimingSource.Size = New System.Drawing.Size(110, 21)
         Me.lblTimingSource.TabIndex = 41
         Me.lblTimingSource.Text = "Timing Source"
         Me.lblTimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1082,9 +1082,9 @@ Partial Class OC3cbw
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
         Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
-        Me.TimingSource.Location = New System.Drawing.Point(160, 87)
+        Me.TimingSource.Location = New System.Drawing.Point(122, 90)
         Me.TimingSource.Name = "TimingSource"
-        Me.TimingSource.Size = New System.Drawing.Size(152, 21)
+        Me.TimingSource.Size = New System.Drawing.Size(140, 21)
         Me.TimingSource.TabIndex = 42
         Me.TimingSource.Text = "-"
         Me.TimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1100,7 +1100,7 @@ Partial Class OC3cbw
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
         Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
+        Me.PwmVoltage.Location = New System.Drawing.Point(122, 138)
         Me.PwmVoltage.Name = "PwmVoltage"
         Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
         Me.PwmVoltage.TabIndex = 46
@@ -1114,7 +1114,7 @@ Partial Class OC3cbw
         'lblPwmVoltage
         '
         Me.lblPwmVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPwmVoltage.Location = New System.Drawing.Point(69, 110)
+        Me.lblPwmVoltage.Location = New System.Drawing.Point(8, 138)
         Me.lblPwmVoltage.Name = "lblPwmVoltage"
         Me.lblPwmVoltage.Size = New System.Drawing.Size(91, 21)
         Me.lblPwmVoltage.TabIndex = 44
@@ -1130,7 +1130,7 @@ Partial Class OC3cbw
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
         Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
+        Me.PllVoltage.Location = New System.Drawing.Point(122, 114)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
         Me.PllVoltage.TabIndex = 45
@@ -1144,7 +1144,7 @@ Partial Class OC3cbw
         'lblPllVoltage
         '
         Me.lblPllVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPllVoltage.Location = New System.Drawing.Point(7, 110)
+        Me.lblPllVoltage.Location = New System.Drawing.Point(8, 114)
         Me.lblPllVoltage.Name = "lblPllVoltage"
         Me.lblPllVoltage.Size = New System.Drawing.Size(73, 21)
         Me.lblPllVoltage.TabIndex = 43
@@ -1160,9 +1160,9 @@ Partial Class OC3cbw
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
         Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
+        Me.Clk2kExtStatus.Location = New System.Drawing.Point(122, 210)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
-        Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kExtStatus.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kExtStatus.TabIndex = 48
         Me.Clk2kExtStatus.Text = "-"
         Me.Clk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1174,9 +1174,9 @@ Partial Class OC3cbw
         'lblClk2kExtStatus
         '
         Me.lblClk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(7, 179)
+        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(8, 210)
         Me.lblClk2kExtStatus.Name = "lblClk2kExtStatus"
-        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(153, 21)
+        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kExtStatus.TabIndex = 47
         Me.lblClk2kExtStatus.Text = "External 2kHz"
         Me.lblClk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1192,9 +1192,9 @@ Partial Class OC3cbw
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
         Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
-        Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
+        Me.TraceFormat.Location = New System.Drawing.Point(117, 18)
         Me.TraceFormat.Name = "TraceFormat"
-        Me.TraceFormat.Size = New System.Drawing.Size(168, 21)
+        Me.TraceFormat.Size = New System.Drawing.Size(140, 21)
         Me.TraceFormat.TabIndex = 15
         Me.TraceFormat.valrevexDisableText = False
         Me.TraceFormat.valrevexDpAdditionalValue = Nothing
@@ -1206,7 +1206,7 @@ Partial Class OC3cbw
         'lblTraceFormat
         '
         Me.lblTraceFormat.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceFormat.Location = New System.Drawing.Point(7, 16)
+        Me.lblTraceFormat.Location = New System.Drawing.Point(8, 18)
         Me.lblTraceFormat.Name = "lblTraceFormat"
         Me.lblTraceFormat.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceFormat.TabIndex = 14
@@ -1217,14 +1217,14 @@ Partial Class OC3cbw
         '
         'lblSsmMode
         '
-        Me.lblSsmMode.Location = New System.Drawing.Point(8, 16)
-        Me.lblSsmMode.Size = New System.Drawing.Size(140, 20)
+        Me.lblSsmMode.Location = New System.Drawing.Point(8, 18)
+        Me.lblSsmMode.Size = New System.Drawing.Size(110, 20)
         Me.lblSsmMode.Text = "SsmMode"
         Me.lblSsmMode.Name = "lblSsmMode"
         '
         'SsmMode
         '
-        Me.SsmMode.Location = New System.Drawing.Point(8, 38)
+        Me.SsmMode.Location = New System.Drawing.Point(122, 18)
         Me.SsmMode.Size = New System.Drawing.Size(140, 20)
         Me.SsmMode.valrevexDpName = "SsmMode"
         Me.SsmMode.valrevexGrpIndex = 1
@@ -1235,10 +1235,10 @@ Partial Class OC3cbw
         Me.TraceWanted.BackColor = System.Drawing.SystemColors.Window
         Me.TraceWanted.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceWanted.ForeColor = System.Drawing.Color.Black
-        Me.TraceWanted.Location = New System.Drawing.Point(104, 62)
+        Me.TraceWanted.Location = New System.Drawing.Point(117, 70)
         Me.TraceWanted.MaxLength = 15
         Me.TraceWanted.Name = "TraceWanted"
-        Me.TraceWanted.Size = New System.Drawing.Size(168, 20)
+        Me.TraceWanted.Size = New System.Drawing.Size(140, 21)
         Me.TraceWanted.TabIndex = 19
         Me.TraceWanted.valrevexDisableText = False
         Me.TraceWanted.valrevexDpName = "TraceWanted"
@@ -1247,7 +1247,7 @@ Partial Class OC3cbw
         'lblTraceWanted
         '
         Me.lblTraceWanted.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceWanted.Location = New System.Drawing.Point(7, 60)
+        Me.lblTraceWanted.Location = New System.Drawing.Point(8, 70)
         Me.lblTraceWanted.Name = "lblTraceWanted"
         Me.lblTraceWanted.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceWanted.TabIndex = 18
@@ -1274,7 +1274,7 @@ Partial Class OC3cbw
         'OpticLevelFailAt
         '
         Me.OpticLevelFailAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelFailAt.Location = New System.Drawing.Point(140, 60)
+        Me.OpticLevelFailAt.Location = New System.Drawing.Point(122, 66)
         Me.OpticLevelFailAt.Name = "OpticLevelFailAt"
         Me.OpticLevelFailAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelFailAt.TabIndex = 8
@@ -1285,7 +1285,7 @@ Partial Class OC3cbw
         'OpticLevelAlarmAt
         '
         Me.OpticLevelAlarmAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(140, 38)
+        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(122, 42)
         Me.OpticLevelAlarmAt.Name = "OpticLevelAlarmAt"
         Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelAlarmAt.TabIndex = 6
@@ -1300,9 +1300,9 @@ Partial Class OC3cbw
         Me.CvPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe3.ForeColor = System.Drawing.Color.Black
         Me.CvPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe3.Location = New System.Drawing.Point(521, 139)
+        Me.CvPfe3.Location = New System.Drawing.Point(521, 59)
         Me.CvPfe3.Name = "CvPfe3"
-        Me.CvPfe3.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe3.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe3.TabIndex = 228
         Me.CvPfe3.Text = "-"
         Me.CvPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1319,9 +1319,9 @@ Partial Class OC3cbw
         Me.BerPfe3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe3.ForeColor = System.Drawing.Color.Black
         Me.BerPfe3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerPfe3.Location = New System.Drawing.Point(452, 139)
+        Me.BerPfe3.Location = New System.Drawing.Point(452, 59)
         Me.BerPfe3.Name = "BerPfe3"
-        Me.BerPfe3.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe3.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe3.TabIndex = 227
         Me.BerPfe3.Text = "-"
         Me.BerPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1338,9 +1338,9 @@ Partial Class OC3cbw
         Me.CvP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP3.ForeColor = System.Drawing.Color.Black
         Me.CvP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvP3.Location = New System.Drawing.Point(246, 139)
+        Me.CvP3.Location = New System.Drawing.Point(246, 59)
         Me.CvP3.Name = "CvP3"
-        Me.CvP3.Size = New System.Drawing.Size(76, 20)
+        Me.CvP3.Size = New System.Drawing.Size(74, 19)
         Me.CvP3.TabIndex = 224
         Me.CvP3.Text = "-"
         Me.CvP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1357,9 +1357,9 @@ Partial Class OC3cbw
         Me.BerP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP3.ForeColor = System.Drawing.Color.Black
         Me.BerP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.BerP3.Location = New System.Drawing.Point(177, 139)
+        Me.BerP3.Location = New System.Drawing.Point(177, 59)
         Me.BerP3.Name = "BerP3"
-        Me.BerP3.Size = New System.Drawing.Size(70, 20)
+        Me.BerP3.Size = New System.Drawing.Size(68, 19)
         Me.BerP3.TabIndex = 223
         Me.BerP3.Text = "-"
         Me.BerP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1376,9 +1376,9 @@ Partial Class OC3cbw
         Me.CvPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe2.ForeColor = System.Drawing.Color.Black
         Me.CvPfe2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.CvPfe2.Location = New System.Drawing.Point(521, 120)
+        Me.CvPfe2.Location = New System.Drawing.Point(521, 40)
         Me.CvPfe2.Name = "CvPfe2"
-        Me.CvPfe2.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe2.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe2.TabIndex = 220
         Me.CvPfe2.Text = "-"
         Me.CvPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1395,9 +1395,9 @@ Partial Class OC3cbw
         Me.BerPfe2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe2.ForeColor = System.Drawing.Color.Black
         Me.BerPfe2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe2.Location = New System.Drawing.Point(452, 120)
+        Me.BerPfe2.Location = New System.Drawing.Point(452, 40)
         Me.BerPfe2.Name = "BerPfe2"
-        Me.BerPfe2.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe2.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe2.TabIndex = 219
         Me.BerPfe2.Text = "-"
         Me.BerPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1414,9 +1414,9 @@ Partial Class OC3cbw
         Me.CvP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP2.ForeColor = System.Drawing.Color.Black
         Me.CvP2.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP2.Location = New System.Drawing.Point(246, 120)
+        Me.CvP2.Location = New System.Drawing.Point(246, 40)
         Me.CvP2.Name = "CvP2"
-        Me.CvP2.Size = New System.Drawing.Size(76, 20)
+        Me.CvP2.Size = New System.Drawing.Size(74, 19)
         Me.CvP2.TabIndex = 216
         Me.CvP2.Text = "-"
         Me.CvP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1433,9 +1433,9 @@ Partial Class OC3cbw
         Me.BerP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP2.ForeColor = System.Drawing.Color.Black
         Me.BerP2.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP2.Location = New System.Drawing.Point(177, 120)
+        Me.BerP2.Location = New System.Drawing.Point(177, 40)
         Me.BerP2.Name = "BerP2"
-        Me.BerP2.Size = New System.Drawing.Size(70, 20)
+        Me.BerP2.Size = New System.Drawing.Size(68, 19)
         Me.BerP2.TabIndex = 215
         Me.BerP2.Text = "-"
         Me.BerP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1452,9 +1452,9 @@ Partial Class OC3cbw
         Me.CvPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe1.ForeColor = System.Drawing.Color.Black
         Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
+        Me.CvPfe1.Location = New System.Drawing.Point(521, 21)
         Me.CvPfe1.Name = "CvPfe1"
-        Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe1.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe1.TabIndex = 212
         Me.CvPfe1.Text = "-"
         Me.CvPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1471,9 +1471,9 @@ Partial Class OC3cbw
         Me.BerPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe1.ForeColor = System.Drawing.Color.Black
         Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
+        Me.BerPfe1.Location = New System.Drawing.Point(452, 21)
         Me.BerPfe1.Name = "BerPfe1"
-        Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe1.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe1.TabIndex = 211
         Me.BerPfe1.Text = "-"
         Me.BerPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1490,9 +1490,9 @@ Partial Class OC3cbw
         Me.CvP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP1.ForeColor = System.Drawing.Color.Black
         Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP1.Location = New System.Drawing.Point(246, 101)
+        Me.CvP1.Location = New System.Drawing.Point(246, 21)
         Me.CvP1.Name = "CvP1"
-        Me.CvP1.Size = New System.Drawing.Size(76, 20)
+        Me.CvP1.Size = New System.Drawing.Size(74, 19)
         Me.CvP1.TabIndex = 208
         Me.CvP1.Text = "-"
         Me.CvP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1509,9 +1509,9 @@ Partial Class OC3cbw
         Me.BerP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP1.ForeColor = System.Drawing.Color.Black
         Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP1.Location = New System.Drawing.Point(177, 101)
+        Me.BerP1.Location = New System.Drawing.Point(177, 21)
         Me.BerP1.Name = "BerP1"
-        Me.BerP1.Size = New System.Drawing.Size(70, 20)
+        Me.BerP1.Size = New System.Drawing.Size(68, 19)
         Me.BerP1.TabIndex = 207
         Me.BerP1.Text = "-"
         Me.BerP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1523,7 +1523,7 @@ Partial Class OC3cbw
         '
         'lblSTS1
         '
-        Me.lblSTS1.Location = New System.Drawing.Point(8, 16)
+        Me.lblSTS1.Location = New System.Drawing.Point(8, 18)
         Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
         Me.lblSTS1.Text = "STS1"
         Me.lblSTS1.Name = "lblSTS1"
@@ -1539,8 +1539,8 @@ Partial Class OC3cbw
         Me.grbTest.Controls.Add(Me.Sts2Loopback)
         Me.grbTest.Controls.Add(Me.Sts1ForceAis)
         Me.grbTest.Controls.Add(Me.Sts1Loopback)
-        Me.grbTest.Location = New System.Drawing.Point(8, 16)
-        Me.grbTest.Size = New System.Drawing.Size(440, 300)
+        Me.grbTest.Location = New System.Drawing.Point(8, 156)
+        Me.grbTest.Size = New System.Drawing.Size(620, 138)
         Me.grbTest.Text = "Test"
         Me.grbTest.Name = "grbTest"
         '
@@ -1557,17 +1557,17 @@ Partial Class OC3cbw
         Me.grbSetup.Controls.Add(Me.ststype1)
         Me.grbSetup.Controls.Add(Me.NmsMode)
         Me.grbSetup.Controls.Add(Me.lblNmsMode)
-        Me.grbSetup.Location = New System.Drawing.Point(8, 38)
-        Me.grbSetup.Size = New System.Drawing.Size(440, 300)
+        Me.grbSetup.Location = New System.Drawing.Point(8, 8)
+        Me.grbSetup.Size = New System.Drawing.Size(444, 144)
         Me.grbSetup.Text = "Setup"
         Me.grbSetup.Name = "grbSetup"
         '
         'lblForceAis
         '
         Me.lblForceAis.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblForceAis.Location = New System.Drawing.Point(8, 40)
+        Me.lblForceAis.Location = New System.Drawing.Point(8, 90)
         Me.lblForceAis.Name = "lblForceAis"
-        Me.lblForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.lblForceAis.Size = New System.Drawing.Size(110, 21)
         Me.lblForceAis.TabIndex = 32
         Me.lblForceAis.Text = "Force AIS"
         Me.lblForceAis.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1576,7 +1576,7 @@ Partial Class OC3cbw
         '
         'OpMode
         '
-        Me.OpMode.Location = New System.Drawing.Point(8, 16)
+        Me.OpMode.Location = New System.Drawing.Point(122, 18)
         Me.OpMode.Size = New System.Drawing.Size(140, 20)
         Me.OpMode.valrevexDpName = "OpMode"
         Me.OpMode.valrevexGrpIndex = 1
@@ -1584,15 +1584,15 @@ Partial Class OC3cbw
         '
         'lblOpMode
         '
-        Me.lblOpMode.Location = New System.Drawing.Point(8, 38)
-        Me.lblOpMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblOpMode.Text = "OpMode"
+        Me.lblOpMode.Location = New System.Drawing.Point(8, 18)
+        Me.lblOpMode.Size = New System.Drawing.Size(110, 20)
+        Me.lblOpMode.Text = "Operation Mode"
         Me.lblOpMode.Name = "lblOpMode"
         '
         'Sts3Stat
         '
-        Me.Sts3Stat.Location = New System.Drawing.Point(8, 16)
-        Me.Sts3Stat.Size = New System.Drawing.Size(140, 20)
+        Me.Sts3Stat.Location = New System.Drawing.Point(72, 110)
+        Me.Sts3Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts3Stat.valrevexDpName = "StsStat"
         Me.Sts3Stat.valrevexDpArrayIndex = 2
         Me.Sts3Stat.valrevexGrpIndex = 2
@@ -1600,8 +1600,8 @@ Partial Class OC3cbw
         '
         'Sts2Stat
         '
-        Me.Sts2Stat.Location = New System.Drawing.Point(8, 38)
-        Me.Sts2Stat.Size = New System.Drawing.Size(140, 20)
+        Me.Sts2Stat.Location = New System.Drawing.Point(72, 64)
+        Me.Sts2Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts2Stat.valrevexDpName = "StsStat"
         Me.Sts2Stat.valrevexDpArrayIndex = 1
         Me.Sts2Stat.valrevexGrpIndex = 2
@@ -1609,16 +1609,16 @@ Partial Class OC3cbw
         '
         'Sts1Stat
         '
-        Me.Sts1Stat.Location = New System.Drawing.Point(8, 60)
-        Me.Sts1Stat.Size = New System.Drawing.Size(140, 20)
+        Me.Sts1Stat.Location = New System.Drawing.Point(72, 18)
+        Me.Sts1Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts1Stat.valrevexDpName = "StsStat"
         Me.Sts1Stat.valrevexGrpIndex = 2
         Me.Sts1Stat.Name = "Sts1Stat"
         '
         'Sts3ForceAis
         '
-        Me.Sts3ForceAis.Location = New System.Drawing.Point(8, 82)
-        Me.Sts3ForceAis.Size = New System.Drawing.Size(140, 20)
+        Me.Sts3ForceAis.Location = New System.Drawing.Point(466, 110)
+        Me.Sts3ForceAis.Size = New System.Drawing.Size(72, 22)
         Me.Sts3ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts3ForceAis.valrevexDpArrayIndex = 2
         Me.Sts3ForceAis.valrevexGrpIndex = 2
@@ -1626,8 +1626,8 @@ Partial Class OC3cbw
         '
         'Sts3Loopback
         '
-        Me.Sts3Loopback.Location = New System.Drawing.Point(8, 104)
-        Me.Sts3Loopback.Size = New System.Drawing.Size(140, 20)
+        Me.Sts3Loopback.Location = New System.Drawing.Point(540, 110)
+        Me.Sts3Loopback.Size = New System.Drawing.Size(72, 22)
         Me.Sts3Loopback.valrevexDpName = "StsLoopback"
         Me.Sts3Loopback.valrevexDpArrayIndex = 2
         Me.Sts3Loopback.valrevexGrpIndex = 2
@@ -1635,8 +1635,8 @@ Partial Class OC3cbw
         '
         'Sts2ForceAis
         '
-        Me.Sts2ForceAis.Location = New System.Drawing.Point(8, 126)
-        Me.Sts2ForceAis.Size = New System.Drawing.Size(140, 20)
+        Me.Sts2ForceAis.Location = New System.Drawing.Point(466, 64)
+        Me.Sts2ForceAis.Size = New System.Drawing.Size(72, 22)
         Me.Sts2ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts2ForceAis.valrevexDpArrayIndex = 1
         Me.Sts2ForceAis.valrevexGrpIndex = 2
@@ -1644,8 +1644,8 @@ Partial Class OC3cbw
         '
         'Sts2Loopback
         '
-        Me.Sts2Loopback.Location = New System.Drawing.Point(8, 148)
-        Me.Sts2Loopback.Size = New System.Drawing.Size(140, 20)
+        Me.Sts2Loopback.Location = New System.Drawing.Point(540, 64)
+        Me.Sts2Loopback.Size = New System.Drawing.Size(72, 22)
         Me.Sts2Loopback.valrevexDpName = "StsLoopback"
         Me.Sts2Loopback.valrevexDpArrayIndex = 1
         Me.Sts2Loopback.valrevexGrpIndex = 2
@@ -1653,16 +1653,16 @@ Partial Class OC3cbw
         '
         'Sts1ForceAis
         '
-        Me.Sts1ForceAis.Location = New System.Drawing.Point(8, 170)
-        Me.Sts1ForceAis.Size = New System.Drawing.Size(140, 20)
+        Me.Sts1ForceAis.Location = New System.Drawing.Point(466, 18)
+        Me.Sts1ForceAis.Size = New System.Drawing.Size(72, 22)
         Me.Sts1ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts1ForceAis.valrevexGrpIndex = 2
         Me.Sts1ForceAis.Name = "Sts1ForceAis"
         '
         'Sts1Loopback
         '
-        Me.Sts1Loopback.Location = New System.Drawing.Point(8, 192)
-        Me.Sts1Loopback.Size = New System.Drawing.Size(140, 20)
+        Me.Sts1Loopback.Location = New System.Drawing.Point(540, 18)
+        Me.Sts1Loopback.Size = New System.Drawing.Size(72, 22)
         Me.Sts1Loopback.valrevexDpName = "StsLoopback"
         Me.Sts1Loopback.valrevexGrpIndex = 2
         Me.Sts1Loopback.Name = "Sts1Loopback"
@@ -1735,99 +1735,99 @@ Partial Class OC3cbw
         '
         'lblStatus
         '
-        Me.lblStatus.Location = New System.Drawing.Point(8, 16)
-        Me.lblStatus.Size = New System.Drawing.Size(140, 20)
-        Me.lblStatus.Text = "Status"
+        Me.lblStatus.Location = New System.Drawing.Point(82, 31)
+        Me.lblStatus.Size = New System.Drawing.Size(94, 17)
+        Me.lblStatus.Text = "STATUS"
         Me.lblStatus.Name = "lblStatus"
         '
         'lblNearEnd
         '
-        Me.lblNearEnd.Location = New System.Drawing.Point(8, 38)
-        Me.lblNearEnd.Size = New System.Drawing.Size(140, 20)
-        Me.lblNearEnd.Text = "NearEnd"
+        Me.lblNearEnd.Location = New System.Drawing.Point(200, 12)
+        Me.lblNearEnd.Size = New System.Drawing.Size(96, 17)
+        Me.lblNearEnd.Text = "NEAR END"
         Me.lblNearEnd.Name = "lblNearEnd"
         '
         'lblFCv
         '
-        Me.lblFCv.Location = New System.Drawing.Point(8, 60)
-        Me.lblFCv.Size = New System.Drawing.Size(140, 20)
-        Me.lblFCv.Text = "FCv"
+        Me.lblFCv.Location = New System.Drawing.Point(521, 31)
+        Me.lblFCv.Size = New System.Drawing.Size(76, 17)
+        Me.lblFCv.Text = "CV"
         Me.lblFCv.Name = "lblFCv"
         '
         'lblFBer
         '
-        Me.lblFBer.Location = New System.Drawing.Point(8, 82)
-        Me.lblFBer.Size = New System.Drawing.Size(140, 20)
-        Me.lblFBer.Text = "FBer"
+        Me.lblFBer.Location = New System.Drawing.Point(452, 31)
+        Me.lblFBer.Size = New System.Drawing.Size(68, 17)
+        Me.lblFBer.Text = "BER"
         Me.lblFBer.Name = "lblFBer"
         '
         'lblLine
         '
-        Me.lblLine.Location = New System.Drawing.Point(8, 104)
-        Me.lblLine.Size = New System.Drawing.Size(140, 20)
+        Me.lblLine.Location = New System.Drawing.Point(10, 69)
+        Me.lblLine.Size = New System.Drawing.Size(70, 20)
         Me.lblLine.Text = "Line"
         Me.lblLine.Name = "lblLine"
         '
         'lblSection
         '
-        Me.lblSection.Location = New System.Drawing.Point(8, 126)
-        Me.lblSection.Size = New System.Drawing.Size(140, 20)
+        Me.lblSection.Location = New System.Drawing.Point(10, 50)
+        Me.lblSection.Size = New System.Drawing.Size(71, 19)
         Me.lblSection.Text = "Section"
         Me.lblSection.Name = "lblSection"
         '
         'lblFarEnd
         '
-        Me.lblFarEnd.Location = New System.Drawing.Point(8, 148)
-        Me.lblFarEnd.Size = New System.Drawing.Size(140, 20)
-        Me.lblFarEnd.Text = "FarEnd"
+        Me.lblFarEnd.Location = New System.Drawing.Point(482, 12)
+        Me.lblFarEnd.Size = New System.Drawing.Size(80, 17)
+        Me.lblFarEnd.Text = "FAR END"
         Me.lblFarEnd.Name = "lblFarEnd"
         '
         'lblEs
         '
-        Me.lblEs.Location = New System.Drawing.Point(8, 170)
-        Me.lblEs.Size = New System.Drawing.Size(140, 20)
-        Me.lblEs.Text = "Es"
+        Me.lblEs.Location = New System.Drawing.Point(321, 31)
+        Me.lblEs.Size = New System.Drawing.Size(58, 17)
+        Me.lblEs.Text = "ES"
         Me.lblEs.Name = "lblEs"
         '
         'lblSes
         '
-        Me.lblSes.Location = New System.Drawing.Point(8, 192)
-        Me.lblSes.Size = New System.Drawing.Size(140, 20)
-        Me.lblSes.Text = "Ses"
+        Me.lblSes.Location = New System.Drawing.Point(380, 31)
+        Me.lblSes.Size = New System.Drawing.Size(60, 17)
+        Me.lblSes.Text = "SES"
         Me.lblSes.Name = "lblSes"
         '
         'lblCV
         '
-        Me.lblCV.Location = New System.Drawing.Point(8, 214)
-        Me.lblCV.Size = New System.Drawing.Size(140, 20)
+        Me.lblCV.Location = New System.Drawing.Point(246, 31)
+        Me.lblCV.Size = New System.Drawing.Size(74, 17)
         Me.lblCV.Text = "CV"
         Me.lblCV.Name = "lblCV"
         '
         'lblBer
         '
-        Me.lblBer.Location = New System.Drawing.Point(8, 236)
-        Me.lblBer.Size = New System.Drawing.Size(140, 20)
-        Me.lblBer.Text = "Ber"
+        Me.lblBer.Location = New System.Drawing.Point(177, 31)
+        Me.lblBer.Size = New System.Drawing.Size(68, 17)
+        Me.lblBer.Text = "BER"
         Me.lblBer.Name = "lblBer"
         '
         'lblSts3
         '
-        Me.lblSts3.Location = New System.Drawing.Point(8, 38)
+        Me.lblSts3.Location = New System.Drawing.Point(8, 68)
         Me.lblSts3.Size = New System.Drawing.Size(140, 20)
         Me.lblSts3.Text = "Sts3"
         Me.lblSts3.Name = "lblSts3"
         '
         'lblSts2
         '
-        Me.lblSts2.Location = New System.Drawing.Point(8, 60)
+        Me.lblSts2.Location = New System.Drawing.Point(8, 43)
         Me.lblSts2.Size = New System.Drawing.Size(140, 20)
         Me.lblSts2.Text = "Sts2"
         Me.lblSts2.Name = "lblSts2"
         '
         'BerLfeL
         '
-        Me.BerLfeL.Location = New System.Drawing.Point(8, 258)
-        Me.BerLfeL.Size = New System.Drawing.Size(140, 20)
+        Me.BerLfeL.Location = New System.Drawing.Point(452, 69)
+        Me.BerLfeL.Size = New System.Drawing.Size(68, 20)
         Me.BerLfeL.valrevexDpName = "BerLfeL"
         Me.BerLfeL.valrevexGrpIndex = 6
         Me.BerLfeL.Name = "BerLfeL"
@@ -1839,9 +1839,9 @@ Partial Class OC3cbw
         Me.SesP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP3.ForeColor = System.Drawing.Color.Black
         Me.SesP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP3.Location = New System.Drawing.Point(380, 139)
+        Me.SesP3.Location = New System.Drawing.Point(380, 59)
         Me.SesP3.Name = "SesP3"
-        Me.SesP3.Size = New System.Drawing.Size(60, 20)
+        Me.SesP3.Size = New System.Drawing.Size(60, 19)
         Me.SesP3.TabIndex = 226
         Me.SesP3.Text = "-"
         Me.SesP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1858,9 +1858,9 @@ Partial Class OC3cbw
         Me.EsP3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP3.ForeColor = System.Drawing.Color.Black
         Me.EsP3.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP3.Location = New System.Drawing.Point(321, 139)
+        Me.EsP3.Location = New System.Drawing.Point(321, 59)
         Me.EsP3.Name = "EsP3"
-        Me.EsP3.Size = New System.Drawing.Size(60, 20)
+        Me.EsP3.Size = New System.Drawing.Size(58, 19)
         Me.EsP3.TabIndex = 225
         Me.EsP3.Text = "-"
         Me.EsP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1877,9 +1877,9 @@ Partial Class OC3cbw
         Me.SesP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP2.ForeColor = System.Drawing.Color.Black
         Me.SesP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.SesP2.Location = New System.Drawing.Point(380, 120)
+        Me.SesP2.Location = New System.Drawing.Point(380, 40)
         Me.SesP2.Name = "SesP2"
-        Me.SesP2.Size = New System.Drawing.Size(60, 20)
+        Me.SesP2.Size = New System.Drawing.Size(60, 19)
         Me.SesP2.TabIndex = 218
         Me.SesP2.Text = "-"
         Me.SesP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1896,9 +1896,9 @@ Partial Class OC3cbw
         Me.EsP2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP2.ForeColor = System.Drawing.Color.Black
         Me.EsP2.FormatToType = valrevexLabel.FormatType.NONE
-        Me.EsP2.Location = New System.Drawing.Point(321, 120)
+        Me.EsP2.Location = New System.Drawing.Point(321, 40)
         Me.EsP2.Name = "EsP2"
-        Me.EsP2.Size = New System.Drawing.Size(60, 20)
+        Me.EsP2.Size = New System.Drawing.Size(58, 19)
         Me.EsP2.TabIndex = 217
         Me.EsP2.Text = "-"
         Me.EsP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1915,9 +1915,9 @@ Partial Class OC3cbw
         Me.SesP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP1.ForeColor = System.Drawing.Color.Black
         Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesP1.Location = New System.Drawing.Point(380, 101)
+        Me.SesP1.Location = New System.Drawing.Point(380, 21)
         Me.SesP1.Name = "SesP1"
-        Me.SesP1.Size = New System.Drawing.Size(60, 20)
+        Me.SesP1.Size = New System.Drawing.Size(60, 19)
         Me.SesP1.TabIndex = 210
         Me.SesP1.Text = "-"
         Me.SesP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1934,9 +1934,9 @@ Partial Class OC3cbw
         Me.EsP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP1.ForeColor = System.Drawing.Color.Black
         Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsP1.Location = New System.Drawing.Point(321, 101)
+        Me.EsP1.Location = New System.Drawing.Point(321, 21)
         Me.EsP1.Name = "EsP1"
-        Me.EsP1.Size = New System.Drawing.Size(60, 20)
+        Me.EsP1.Size = New System.Drawing.Size(58, 19)
         Me.EsP1.TabIndex = 209
         Me.EsP1.Text = "-"
         Me.EsP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1948,15 +1948,15 @@ Partial Class OC3cbw
         '
         'CvLfeS
         '
-        Me.CvLfeS.Location = New System.Drawing.Point(158, 16)
-        Me.CvLfeS.Size = New System.Drawing.Size(140, 20)
-        Me.CvLfeS.Text = "CvLfeS"
+        Me.CvLfeS.Location = New System.Drawing.Point(521, 50)
+        Me.CvLfeS.Size = New System.Drawing.Size(76, 19)
+        Me.CvLfeS.Text = "-"
         Me.CvLfeS.Name = "CvLfeS"
         '
         'lblB3BerThreshold
         '
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB3BerThreshold.Location = New System.Drawing.Point(289, 447)
+        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 308)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
         Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
         Me.lblB3BerThreshold.TabIndex = 309
@@ -1967,9 +1967,9 @@ Partial Class OC3cbw
         '
         'BerLfeS
         '
-        Me.BerLfeS.Location = New System.Drawing.Point(158, 38)
-        Me.BerLfeS.Size = New System.Drawing.Size(140, 20)
-        Me.BerLfeS.Text = "BerLfeS"
+        Me.BerLfeS.Location = New System.Drawing.Point(452, 50)
+        Me.BerLfeS.Size = New System.Drawing.Size(68, 19)
+        Me.BerLfeS.Text = "-"
         Me.BerLfeS.Name = "BerLfeS"
         '
         'clrHist
@@ -1979,7 +1979,7 @@ Partial Class OC3cbw
         Me.clrHist.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.clrHist.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.clrHist.ForeColor = System.Drawing.Color.Black
-        Me.clrHist.Location = New System.Drawing.Point(254, 250)
+        Me.clrHist.Location = New System.Drawing.Point(162, 322)
         Me.clrHist.Name = "clrHist"
         Me.clrHist.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.clrHist.Size = New System.Drawing.Size(82, 21)
@@ -1994,24 +1994,24 @@ Partial Class OC3cbw
         '
         'CvLfeL
         '
-        Me.CvLfeL.Location = New System.Drawing.Point(158, 60)
-        Me.CvLfeL.Size = New System.Drawing.Size(140, 20)
+        Me.CvLfeL.Location = New System.Drawing.Point(521, 69)
+        Me.CvLfeL.Size = New System.Drawing.Size(76, 20)
         Me.CvLfeL.valrevexDpName = "CvLfeL"
         Me.CvLfeL.valrevexGrpIndex = 6
         Me.CvLfeL.Name = "CvLfeL"
         '
         'ValrevexTsiOC3a1
         '
-        Me.ValrevexTsiOC3a1.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexTsiOC3a1.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTsiOC3a1.Location = New System.Drawing.Point(19, 43)
+        Me.ValrevexTsiOC3a1.Size = New System.Drawing.Size(538, 368)
         Me.ValrevexTsiOC3a1.Name = "ValrevexTsiOC3a1"
         '
         'lblXmtLvl
         '
         Me.lblXmtLvl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblXmtLvl.Location = New System.Drawing.Point(7, 104)
+        Me.lblXmtLvl.Location = New System.Drawing.Point(8, 114)
         Me.lblXmtLvl.Name = "lblXmtLvl"
-        Me.lblXmtLvl.Size = New System.Drawing.Size(135, 21)
+        Me.lblXmtLvl.Size = New System.Drawing.Size(110, 21)
         Me.lblXmtLvl.TabIndex = 11
         Me.lblXmtLvl.Text = "Optic Xmt Level"
         Me.lblXmtLvl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2025,7 +2025,7 @@ Partial Class OC3cbw
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
         Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberRate.Location = New System.Drawing.Point(47, 127)
+        Me.FiberRate.Location = New System.Drawing.Point(65, 138)
         Me.FiberRate.Name = "FiberRate"
         Me.FiberRate.Size = New System.Drawing.Size(60, 21)
         Me.FiberRate.TabIndex = 14
@@ -2043,7 +2043,7 @@ Partial Class OC3cbw
         Me.FiberMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberMode.ForeColor = System.Drawing.Color.Black
         Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberMode.Location = New System.Drawing.Point(109, 127)
+        Me.FiberMode.Location = New System.Drawing.Point(129, 138)
         Me.FiberMode.Name = "FiberMode"
         Me.FiberMode.Size = New System.Drawing.Size(56, 21)
         Me.FiberMode.TabIndex = 15
@@ -2061,7 +2061,7 @@ Partial Class OC3cbw
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
         Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.Wavelength.Location = New System.Drawing.Point(167, 127)
+        Me.Wavelength.Location = New System.Drawing.Point(189, 138)
         Me.Wavelength.Name = "Wavelength"
         Me.Wavelength.Size = New System.Drawing.Size(70, 21)
         Me.Wavelength.TabIndex = 16
@@ -2079,7 +2079,7 @@ Partial Class OC3cbw
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
         Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SfpDistance.Location = New System.Drawing.Point(239, 127)
+        Me.SfpDistance.Location = New System.Drawing.Point(263, 138)
         Me.SfpDistance.Name = "SfpDistance"
         Me.SfpDistance.Size = New System.Drawing.Size(33, 21)
         Me.SfpDistance.TabIndex = 17
@@ -2097,7 +2097,7 @@ Partial Class OC3cbw
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
         Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.XmtLevel.Location = New System.Drawing.Point(140, 104)
+        Me.XmtLevel.Location = New System.Drawing.Point(122, 114)
         Me.XmtLevel.Name = "XmtLevel"
         Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
         Me.XmtLevel.TabIndex = 12
@@ -2111,7 +2111,7 @@ Partial Class OC3cbw
         'lblLineOffset
         '
         Me.lblLineOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLineOffset.Location = New System.Drawing.Point(7, 156)
+        Me.lblLineOffset.Location = New System.Drawing.Point(8, 162)
         Me.lblLineOffset.Name = "lblLineOffset"
         Me.lblLineOffset.Size = New System.Drawing.Size(41, 21)
         Me.lblLineOffset.TabIndex = 436
@@ -2127,7 +2127,7 @@ Partial Class OC3cbw
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
         Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.LineOffset.Location = New System.Drawing.Point(160, 156)
+        Me.LineOffset.Location = New System.Drawing.Point(122, 162)
         Me.LineOffset.Name = "LineOffset"
         Me.LineOffset.Size = New System.Drawing.Size(72, 21)
         Me.LineOffset.TabIndex = 65
@@ -2150,7 +2150,7 @@ Partial Class OC3cbw
         '
         'CbwASsm
         '
-        Me.CbwASsm.Location = New System.Drawing.Point(8, 60)
+        Me.CbwASsm.Location = New System.Drawing.Point(122, 137)
         Me.CbwASsm.Size = New System.Drawing.Size(140, 20)
         Me.CbwASsm.valrevexDpName = "CbwASsm"
         Me.CbwASsm.valrevexGrpIndex = 1
@@ -2158,7 +2158,7 @@ Partial Class OC3cbw
         '
         'CbwBSsm
         '
-        Me.CbwBSsm.Location = New System.Drawing.Point(8, 82)
+        Me.CbwBSsm.Location = New System.Drawing.Point(122, 137)
         Me.CbwBSsm.Size = New System.Drawing.Size(140, 20)
         Me.CbwBSsm.valrevexDpName = "CbwBSsm"
         Me.CbwBSsm.valrevexGrpIndex = 1
@@ -2166,23 +2166,23 @@ Partial Class OC3cbw
         '
         'CompSSm
         '
-        Me.CompSSm.Location = New System.Drawing.Point(8, 104)
+        Me.CompSSm.Location = New System.Drawing.Point(122, 137)
         Me.CompSSm.Size = New System.Drawing.Size(140, 20)
-        Me.CompSSm.Text = "CompSSm"
+        Me.CompSSm.Text = "-"
         Me.CompSSm.Name = "CompSSm"
         '
         'lblRcvASsm
         '
-        Me.lblRcvASsm.Location = New System.Drawing.Point(8, 126)
-        Me.lblRcvASsm.Size = New System.Drawing.Size(140, 20)
-        Me.lblRcvASsm.Text = "RcvASsm"
+        Me.lblRcvASsm.Location = New System.Drawing.Point(8, 137)
+        Me.lblRcvASsm.Size = New System.Drawing.Size(110, 20)
+        Me.lblRcvASsm.Text = "CBW-A Rcv SSM"
         Me.lblRcvASsm.Name = "lblRcvASsm"
         '
         'lblRcvBSsm
         '
-        Me.lblRcvBSsm.Location = New System.Drawing.Point(8, 148)
-        Me.lblRcvBSsm.Size = New System.Drawing.Size(140, 20)
-        Me.lblRcvBSsm.Text = "RcvBSsm"
+        Me.lblRcvBSsm.Location = New System.Drawing.Point(8, 137)
+        Me.lblRcvBSsm.Size = New System.Drawing.Size(110, 20)
+        Me.lblRcvBSsm.Text = "CBW-B Rcv SSM"
         Me.lblRcvBSsm.Name = "lblRcvBSsm"
         '
         'grbSync
@@ -2206,9 +2206,9 @@ Partial Class OC3cbw
         Me.grbSync.Controls.Add(Me.lblSyncType)
         Me.grbSync.Controls.Add(Me.lblSyncPriority)
         Me.grbSync.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSync.Location = New System.Drawing.Point(306, 3)
+        Me.grbSync.Location = New System.Drawing.Point(316, 4)
         Me.grbSync.Name = "grbSync"
-        Me.grbSync.Size = New System.Drawing.Size(320, 208)
+        Me.grbSync.Size = New System.Drawing.Size(270, 238)
         Me.grbSync.TabIndex = 34
         Me.grbSync.TabStop = False
         Me.grbSync.Text = " Synchronization"
@@ -2238,9 +2238,9 @@ Partial Class OC3cbw
         Me.grbSonet.Controls.Add(Me.lblPmDataClear)
         Me.grbSonet.Controls.Add(Me.PmDataClear)
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSonet.Location = New System.Drawing.Point(306, 391)
+        Me.grbSonet.Location = New System.Drawing.Point(592, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(320, 119)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 339)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -2264,9 +2264,9 @@ Partial Class OC3cbw
         Me.grbOptics.Controls.Add(Me.lblOpticLevelFail)
         Me.grbOptics.Controls.Add(Me.lblOpticLevelAlm)
         Me.grbOptics.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbOptics.Location = New System.Drawing.Point(14, 3)
+        Me.grbOptics.Location = New System.Drawing.Point(6, 4)
         Me.grbOptics.Name = "grbOptics"
-        Me.grbOptics.Size = New System.Drawing.Size(280, 154)
+        Me.grbOptics.Size = New System.Drawing.Size(304, 189)
         Me.grbOptics.TabIndex = 440
         Me.grbOptics.TabStop = False
         Me.grbOptics.Text = " Fibre-Optic Transceiver"
@@ -2283,11 +2283,11 @@ Partial Class OC3cbw
         Me.MainTabControl.Controls.Add(Me.TabConfig)
         Me.MainTabControl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MainTabControl.ItemSize = New System.Drawing.Size(42, 18)
-        Me.MainTabControl.Location = New System.Drawing.Point(0, 24)
+        Me.MainTabControl.Location = New System.Drawing.Point(0, 34)
         Me.MainTabControl.Name = "MainTabControl"
         Me.MainTabControl.SelectedIndex = 0
         Me.MainTabControl.ShowToolTips = True
-        Me.MainTabControl.Size = New System.Drawing.Size(642, 560)
+        Me.MainTabControl.Size = New System.Drawing.Size(970, 560)
         Me.MainTabControl.TabIndex = 2
         Me.MainTabControl.Visible = False
         '
@@ -2302,9 +2302,9 @@ Partial Class OC3cbw
         Me.grbTrace.Controls.Add(Me.lblTraceRcv)
         Me.grbTrace.Controls.Add(Me.lblTraceXmt)
         Me.grbTrace.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbTrace.Location = New System.Drawing.Point(14, 160)
+        Me.grbTrace.Location = New System.Drawing.Point(6, 197)
         Me.grbTrace.Name = "grbTrace"
-        Me.grbTrace.Size = New System.Drawing.Size(280, 111)
+        Me.grbTrace.Size = New System.Drawing.Size(293, 126)
         Me.grbTrace.TabIndex = 13
         Me.grbTrace.TabStop = False
         Me.grbTrace.Text = " Section Trace "
@@ -2327,9 +2327,9 @@ Partial Class OC3cbw
         Me.grbSSM.Controls.Add(Me.SsmReceive)
         Me.grbSSM.Controls.Add(Me.lblSsmInternal)
         Me.grbSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSSM.Location = New System.Drawing.Point(306, 214)
+        Me.grbSSM.Location = New System.Drawing.Point(316, 246)
         Me.grbSSM.Name = "grbSSM"
-        Me.grbSSM.Size = New System.Drawing.Size(320, 173)
+        Me.grbSSM.Size = New System.Drawing.Size(270, 166)
         Me.grbSSM.TabIndex = 49
         Me.grbSSM.TabStop = False
         Me.grbSSM.Text = " SSM"
@@ -2339,10 +2339,10 @@ Partial Class OC3cbw
         Me.TraceRcv.BackColor = System.Drawing.SystemColors.Window
         Me.TraceRcv.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceRcv.ForeColor = System.Drawing.Color.Black
-        Me.TraceRcv.Location = New System.Drawing.Point(104, 83)
+        Me.TraceRcv.Location = New System.Drawing.Point(117, 96)
         Me.TraceRcv.MaxLength = 15
         Me.TraceRcv.Name = "TraceRcv"
-        Me.TraceRcv.Size = New System.Drawing.Size(168, 20)
+        Me.TraceRcv.Size = New System.Drawing.Size(140, 21)
         Me.TraceRcv.TabIndex = 21
         Me.TraceRcv.valrevexDisableText = False
         Me.TraceRcv.valrevexDpName = "TraceRcv"
@@ -2357,10 +2357,10 @@ Partial Class OC3cbw
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
         Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
-        Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
+        Me.SsmInternal.Location = New System.Drawing.Point(122, 42)
         Me.SsmInternal.MaxDropDownItems = 10
         Me.SsmInternal.Name = "SsmInternal"
-        Me.SsmInternal.Size = New System.Drawing.Size(168, 21)
+        Me.SsmInternal.Size = New System.Drawing.Size(140, 21)
         Me.SsmInternal.TabIndex = 53
         Me.SsmInternal.valrevexDisableText = False
         Me.SsmInternal.valrevexDpAdditionalValue = Nothing
@@ -2378,10 +2378,10 @@ Partial Class OC3cbw
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
         Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
-        Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
+        Me.Clk2kAdvance.Location = New System.Drawing.Point(122, 66)
         Me.Clk2kAdvance.MaxDropDownItems = 10
         Me.Clk2kAdvance.Name = "Clk2kAdvance"
-        Me.Clk2kAdvance.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kAdvance.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kAdvance.TabIndex = 40
         Me.Clk2kAdvance.valrevexDisableText = False
         Me.Clk2kAdvance.valrevexDpAdditionalValue = Nothing
@@ -2399,10 +2399,10 @@ Partial Class OC3cbw
         Me.SyncType.ForeColor = System.Drawing.Color.Black
         Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
-        Me.SyncType.Location = New System.Drawing.Point(160, 20)
+        Me.SyncType.Location = New System.Drawing.Point(122, 18)
         Me.SyncType.MaxDropDownItems = 10
         Me.SyncType.Name = "SyncType"
-        Me.SyncType.Size = New System.Drawing.Size(152, 21)
+        Me.SyncType.Size = New System.Drawing.Size(140, 21)
         Me.SyncType.TabIndex = 36
         Me.SyncType.valrevexDisableText = False
         Me.SyncType.valrevexDpAdditionalValue = Nothing
@@ -2420,10 +2420,10 @@ Partial Class OC3cbw
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
         Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
-        Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
+        Me.SyncPriority.Location = New System.Drawing.Point(122, 42)
         Me.SyncPriority.MaxDropDownItems = 10
         Me.SyncPriority.Name = "SyncPriority"
-        Me.SyncPriority.Size = New System.Drawing.Size(152, 21)
+        Me.SyncPriority.Size = New System.Drawing.Size(140, 21)
         Me.SyncPriority.TabIndex = 38
         Me.SyncPriority.valrevexDisableText = False
         Me.SyncPriority.valrevexDpAdditionalValue = Nothing
@@ -2435,9 +2435,9 @@ Partial Class OC3cbw
         'lblSignalStatus
         '
         Me.lblSignalStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 20)
+        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 66)
         Me.lblSignalStatus.Name = "lblSignalStatus"
-        Me.lblSignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblSignalStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblSignalStatus.TabIndex = 61
         Me.lblSignalStatus.Text = "Signal Status"
         Me.lblSignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2451,9 +2451,9 @@ Partial Class OC3cbw
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
         Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
+        Me.SignalStatus.Location = New System.Drawing.Point(122, 66)
         Me.SignalStatus.Name = "SignalStatus"
-        Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.SignalStatus.Size = New System.Drawing.Size(140, 21)
         Me.SignalStatus.TabIndex = 62
         Me.SignalStatus.Text = "-"
         Me.SignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2469,7 +2469,7 @@ Partial Class OC3cbw
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
         Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
-        Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
+        Me.OpticRcvLevel.Location = New System.Drawing.Point(122, 18)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
         Me.OpticRcvLevel.TabIndex = 4
@@ -2483,9 +2483,9 @@ Partial Class OC3cbw
         'lblOpticRcvLevel
         '
         Me.lblOpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(7, 16)
+        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(8, 18)
         Me.lblOpticRcvLevel.Name = "lblOpticRcvLevel"
-        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(135, 21)
+        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticRcvLevel.TabIndex = 3
         Me.lblOpticRcvLevel.Text = "Optic Receive Level"
         Me.lblOpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2499,7 +2499,7 @@ Partial Class OC3cbw
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
         Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LaserCurrent.Location = New System.Drawing.Point(140, 82)
+        Me.LaserCurrent.Location = New System.Drawing.Point(122, 90)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
         Me.LaserCurrent.TabIndex = 10
@@ -2513,9 +2513,9 @@ Partial Class OC3cbw
         'lblLaserCurrent
         '
         Me.lblLaserCurrent.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLaserCurrent.Location = New System.Drawing.Point(7, 82)
+        Me.lblLaserCurrent.Location = New System.Drawing.Point(8, 90)
         Me.lblLaserCurrent.Name = "lblLaserCurrent"
-        Me.lblLaserCurrent.Size = New System.Drawing.Size(135, 21)
+        Me.lblLaserCurrent.Size = New System.Drawing.Size(110, 21)
         Me.lblLaserCurrent.TabIndex = 9
         Me.lblLaserCurrent.Text = "Laser Current"
         Me.lblLaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2525,7 +2525,7 @@ Partial Class OC3cbw
         'lblFotId
         '
         Me.lblFotId.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotId.Location = New System.Drawing.Point(7, 127)
+        Me.lblFotId.Location = New System.Drawing.Point(8, 138)
         Me.lblFotId.Name = "lblFotId"
         Me.lblFotId.Size = New System.Drawing.Size(53, 21)
         Me.lblFotId.TabIndex = 13
@@ -2541,9 +2541,9 @@ Partial Class OC3cbw
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
         Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
+        Me.UnitStatus.Location = New System.Drawing.Point(122, 138)
         Me.UnitStatus.Name = "UnitStatus"
-        Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.UnitStatus.Size = New System.Drawing.Size(140, 21)
         Me.UnitStatus.TabIndex = 64
         Me.UnitStatus.Text = "-"
         Me.UnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2555,9 +2555,9 @@ Partial Class OC3cbw
         'lblClk2kAdvance
         '
         Me.lblClk2kAdvance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kAdvance.Location = New System.Drawing.Point(7, 64)
+        Me.lblClk2kAdvance.Location = New System.Drawing.Point(8, 66)
         Me.lblClk2kAdvance.Name = "lblClk2kAdvance"
-        Me.lblClk2kAdvance.Size = New System.Drawing.Size(169, 21)
+        Me.lblClk2kAdvance.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kAdvance.TabIndex = 39
         Me.lblClk2kAdvance.Text = "Sync Advance"
         Me.lblClk2kAdvance.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2571,9 +2571,9 @@ Partial Class OC3cbw
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
+        Me.UnitTemperature.Location = New System.Drawing.Point(122, 185)
         Me.UnitTemperature.Name = "UnitTemperature"
-        Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
+        Me.UnitTemperature.Size = New System.Drawing.Size(140, 21)
         Me.UnitTemperature.TabIndex = 68
         Me.UnitTemperature.Text = "-"
         Me.UnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2585,9 +2585,9 @@ Partial Class OC3cbw
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 67)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 185)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
-        Me.lblUnitTemperature.Size = New System.Drawing.Size(168, 21)
+        Me.lblUnitTemperature.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitTemperature.TabIndex = 67
         Me.lblUnitTemperature.Text = "Top Board Temperature"
         Me.lblUnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2597,9 +2597,9 @@ Partial Class OC3cbw
         'lblUnitStatus
         '
         Me.lblUnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 44)
+        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 138)
         Me.lblUnitStatus.Name = "lblUnitStatus"
-        Me.lblUnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblUnitStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitStatus.TabIndex = 63
         Me.lblUnitStatus.Text = "Unit Status "
         Me.lblUnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2609,9 +2609,9 @@ Partial Class OC3cbw
         'lblOpticLevelFail
         '
         Me.lblOpticLevelFail.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelFail.Location = New System.Drawing.Point(7, 60)
+        Me.lblOpticLevelFail.Location = New System.Drawing.Point(8, 66)
         Me.lblOpticLevelFail.Name = "lblOpticLevelFail"
-        Me.lblOpticLevelFail.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelFail.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelFail.TabIndex = 7
         Me.lblOpticLevelFail.Text = "Optic Level Fail @"
         Me.lblOpticLevelFail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2621,9 +2621,9 @@ Partial Class OC3cbw
         'lblOpticLevelAlm
         '
         Me.lblOpticLevelAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(7, 38)
+        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(8, 42)
         Me.lblOpticLevelAlm.Name = "lblOpticLevelAlm"
-        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelAlm.TabIndex = 5
         Me.lblOpticLevelAlm.Text = "Optic Level Alert @"
         Me.lblOpticLevelAlm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2633,9 +2633,9 @@ Partial Class OC3cbw
         'lblSyncType
         '
         Me.lblSyncType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncType.Location = New System.Drawing.Point(7, 20)
+        Me.lblSyncType.Location = New System.Drawing.Point(8, 18)
         Me.lblSyncType.Name = "lblSyncType"
-        Me.lblSyncType.Size = New System.Drawing.Size(169, 20)
+        Me.lblSyncType.Size = New System.Drawing.Size(110, 20)
         Me.lblSyncType.TabIndex = 35
         Me.lblSyncType.Text = "Node Type"
         Me.lblSyncType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2645,9 +2645,9 @@ Partial Class OC3cbw
         'lblSyncPriority
         '
         Me.lblSyncPriority.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncPriority.Location = New System.Drawing.Point(7, 42)
+        Me.lblSyncPriority.Location = New System.Drawing.Point(8, 42)
         Me.lblSyncPriority.Name = "lblSyncPriority"
-        Me.lblSyncPriority.Size = New System.Drawing.Size(169, 21)
+        Me.lblSyncPriority.Size = New System.Drawing.Size(110, 21)
         Me.lblSyncPriority.TabIndex = 37
         Me.lblSyncPriority.Text = "Sync Priority"
         Me.lblSyncPriority.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2657,14 +2657,14 @@ Partial Class OC3cbw
         'lblSsmReceive
         '
         Me.lblSsmReceive.Name = "lblSsmReceive"
-        Me.lblSsmReceive.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmReceive.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmReceive.TabIndex = 56
         Me.lblSsmReceive.Text = "Receive SSM"
         Me.lblSsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSsmReceive.valrevexDpName = "SsmReceive"
         Me.lblSsmReceive.valrevexGrpIndex = 1
         Me.lblSsmReceive.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmReceive.Location = New System.Drawing.Point(7, 92)
+        Me.lblSsmReceive.Location = New System.Drawing.Point(8, 90)
         Me.lblSsmReceive.Name = "lblSsmReceive"
         '
         'SsmTransmit
@@ -2674,9 +2674,9 @@ Partial Class OC3cbw
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
         Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
+        Me.SsmTransmit.Location = New System.Drawing.Point(122, 66)
         Me.SsmTransmit.Name = "SsmTransmit"
-        Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
+        Me.SsmTransmit.Size = New System.Drawing.Size(140, 21)
         Me.SsmTransmit.TabIndex = 55
         Me.SsmTransmit.Text = "-"
         Me.SsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2688,9 +2688,9 @@ Partial Class OC3cbw
         'lblSsmTransmit
         '
         Me.lblSsmTransmit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmTransmit.Location = New System.Drawing.Point(7, 69)
+        Me.lblSsmTransmit.Location = New System.Drawing.Point(8, 66)
         Me.lblSsmTransmit.Name = "lblSsmTransmit"
-        Me.lblSsmTransmit.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmTransmit.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmTransmit.TabIndex = 54
         Me.lblSsmTransmit.Text = "Transmit SSM"
         Me.lblSsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2704,9 +2704,9 @@ Partial Class OC3cbw
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
         Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
+        Me.SsmReceive.Location = New System.Drawing.Point(122, 90)
         Me.SsmReceive.Name = "SsmReceive"
-        Me.SsmReceive.Size = New System.Drawing.Size(168, 21)
+        Me.SsmReceive.Size = New System.Drawing.Size(140, 21)
         Me.SsmReceive.TabIndex = 57
         Me.SsmReceive.Text = "-"
         Me.SsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2718,9 +2718,9 @@ Partial Class OC3cbw
         'lblSsmInternal
         '
         Me.lblSsmInternal.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmInternal.Location = New System.Drawing.Point(7, 46)
+        Me.lblSsmInternal.Location = New System.Drawing.Point(8, 42)
         Me.lblSsmInternal.Name = "lblSsmInternal"
-        Me.lblSsmInternal.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmInternal.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmInternal.TabIndex = 52
         Me.lblSsmInternal.Text = "Force Transmit SSM"
         Me.lblSsmInternal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2734,9 +2734,9 @@ Partial Class OC3cbw
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
         Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
+        Me.TraceXmt.Location = New System.Drawing.Point(117, 44)
         Me.TraceXmt.Name = "TraceXmt"
-        Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
+        Me.TraceXmt.Size = New System.Drawing.Size(140, 21)
         Me.TraceXmt.TabIndex = 17
         Me.TraceXmt.Text = "-"
         Me.TraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2748,7 +2748,7 @@ Partial Class OC3cbw
         'lblTraceRcv
         '
         Me.lblTraceRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceRcv.Location = New System.Drawing.Point(7, 83)
+        Me.lblTraceRcv.Location = New System.Drawing.Point(8, 96)
         Me.lblTraceRcv.Name = "lblTraceRcv"
         Me.lblTraceRcv.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceRcv.TabIndex = 20
@@ -2760,7 +2760,7 @@ Partial Class OC3cbw
         'lblTraceXmt
         '
         Me.lblTraceXmt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceXmt.Location = New System.Drawing.Point(7, 38)
+        Me.lblTraceXmt.Location = New System.Drawing.Point(8, 44)
         Me.lblTraceXmt.Name = "lblTraceXmt"
         Me.lblTraceXmt.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceXmt.TabIndex = 16
@@ -2796,7 +2796,7 @@ Partial Class OC3cbw
         'B1History
         '
         Me.B1History.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6})
-        Me.B1History.Location = New System.Drawing.Point(8, 16)
+        Me.B1History.Location = New System.Drawing.Point(319, 18)
         Me.B1History.Size = New System.Drawing.Size(600, 300)
         Me.B1History.Name = "B1History"
         '
@@ -2808,9 +2808,9 @@ Partial Class OC3cbw
         Me.grpB1Hist.Controls.Add(Me.B1CellPeriod)
         Me.grpB1Hist.Controls.Add(Me.lblB1CellPeriod)
         Me.grpB1Hist.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpB1Hist.Location = New System.Drawing.Point(70, 60)
+        Me.grpB1Hist.Location = New System.Drawing.Point(8, 8)
         Me.grpB1Hist.Name = "grpB1Hist"
-        Me.grpB1Hist.Size = New System.Drawing.Size(368, 284)
+        Me.grpB1Hist.Size = New System.Drawing.Size(927, 349)
         Me.grpB1Hist.TabIndex = 1
         Me.grpB1Hist.TabStop = False
         Me.grpB1Hist.Text = "Regenerator Section Layer Code Violation History"
@@ -2840,15 +2840,15 @@ Partial Class OC3cbw
         Me.grpSTS.Controls.Add(Me.CvS)
         Me.grpSTS.Controls.Add(Me.BerL)
         Me.grpSTS.Controls.Add(Me.BerS)
-        Me.grpSTS.Location = New System.Drawing.Point(8, 16)
-        Me.grpSTS.Size = New System.Drawing.Size(440, 300)
+        Me.grpSTS.Location = New System.Drawing.Point(8, 8)
+        Me.grpSTS.Size = New System.Drawing.Size(605, 95)
         Me.grpSTS.Text = "STS"
         Me.grpSTS.Name = "grpSTS"
         '
         'ValrevexHeader6
         '
         Me.ValrevexHeader6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader6.Location = New System.Drawing.Point(8, 134)
+        Me.ValrevexHeader6.Location = New System.Drawing.Point(8, 257)
         Me.ValrevexHeader6.Name = "ValrevexHeader6"
         Me.ValrevexHeader6.Size = New System.Drawing.Size(136, 21)
         Me.ValrevexHeader6.TabIndex = 49
@@ -2860,7 +2860,7 @@ Partial Class OC3cbw
         'ValrevexHeader4
         '
         Me.ValrevexHeader4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader4.Location = New System.Drawing.Point(7, 126)
+        Me.ValrevexHeader4.Location = New System.Drawing.Point(8, 233)
         Me.ValrevexHeader4.Name = "ValrevexHeader4"
         Me.ValrevexHeader4.Size = New System.Drawing.Size(153, 21)
         Me.ValrevexHeader4.TabIndex = 314
@@ -2872,7 +2872,7 @@ Partial Class OC3cbw
         'ValrevexHeader5
         '
         Me.ValrevexHeader5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader5.Location = New System.Drawing.Point(7, 58)
+        Me.ValrevexHeader5.Location = New System.Drawing.Point(8, 42)
         Me.ValrevexHeader5.Name = "ValrevexHeader5"
         Me.ValrevexHeader5.Size = New System.Drawing.Size(118, 21)
         Me.ValrevexHeader5.TabIndex = 62
@@ -2883,21 +2883,21 @@ Partial Class OC3cbw
         '
         'lblLoopbackPath
         '
-        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 60)
+        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 162)
         Me.lblLoopbackPath.Size = New System.Drawing.Size(140, 20)
-        Me.lblLoopbackPath.Text = "LoopbackPath"
+        Me.lblLoopbackPath.Text = "Loopback"
         Me.lblLoopbackPath.Name = "lblLoopbackPath"
         '
         'lblB1BerThreshold
         '
-        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 82)
-        Me.lblB1BerThreshold.Size = New System.Drawing.Size(140, 20)
-        Me.lblB1BerThreshold.Text = "B1BerThreshold"
+        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 209)
+        Me.lblB1BerThreshold.Size = New System.Drawing.Size(110, 20)
+        Me.lblB1BerThreshold.Text = "Section BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(8, 104)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 209)
         Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
@@ -2906,9 +2906,9 @@ Partial Class OC3cbw
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(353, 418)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 281)
         Me.lblPmDataClear.Name = "lblPmDataClear"
-        Me.lblPmDataClear.Size = New System.Drawing.Size(128, 24)
+        Me.lblPmDataClear.Size = New System.Drawing.Size(110, 24)
         Me.lblPmDataClear.TabIndex = 305
         Me.lblPmDataClear.Text = "Clear Counters"
         Me.lblPmDataClear.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2924,7 +2924,7 @@ Partial Class OC3cbw
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(452, 418)
+        Me.PmDataClear.Location = New System.Drawing.Point(122, 281)
         Me.PmDataClear.Name = "PmDataClear"
         Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
         Me.PmDataClear.TabIndex = 306
@@ -2962,7 +2962,7 @@ Partial Class OC3cbw
         Me.EsL.FormatToType = valrevexLabel.FormatType.Int
         Me.EsL.Location = New System.Drawing.Point(321, 69)
         Me.EsL.Name = "EsL"
-        Me.EsL.Size = New System.Drawing.Size(60, 20)
+        Me.EsL.Size = New System.Drawing.Size(58, 20)
         Me.EsL.TabIndex = 201
         Me.EsL.Text = "-"
         Me.EsL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2980,7 +2980,7 @@ Partial Class OC3cbw
         Me.SesS.FormatToType = valrevexLabel.FormatType.Int
         Me.SesS.Location = New System.Drawing.Point(380, 50)
         Me.SesS.Name = "SesS"
-        Me.SesS.Size = New System.Drawing.Size(60, 20)
+        Me.SesS.Size = New System.Drawing.Size(60, 19)
         Me.SesS.TabIndex = 194
         Me.SesS.Text = "-"
         Me.SesS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2998,7 +2998,7 @@ Partial Class OC3cbw
         Me.EsS.FormatToType = valrevexLabel.FormatType.Int
         Me.EsS.Location = New System.Drawing.Point(321, 50)
         Me.EsS.Name = "EsS"
-        Me.EsS.Size = New System.Drawing.Size(60, 20)
+        Me.EsS.Size = New System.Drawing.Size(58, 19)
         Me.EsS.TabIndex = 193
         Me.EsS.Text = "-"
         Me.EsS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3016,7 +3016,7 @@ Partial Class OC3cbw
         Me.CvL.FormatToType = valrevexLabel.FormatType.Int
         Me.CvL.Location = New System.Drawing.Point(246, 69)
         Me.CvL.Name = "CvL"
-        Me.CvL.Size = New System.Drawing.Size(76, 20)
+        Me.CvL.Size = New System.Drawing.Size(74, 20)
         Me.CvL.TabIndex = 200
         Me.CvL.Text = "-"
         Me.CvL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3034,7 +3034,7 @@ Partial Class OC3cbw
         Me.CvS.FormatToType = valrevexLabel.FormatType.Int
         Me.CvS.Location = New System.Drawing.Point(246, 50)
         Me.CvS.Name = "CvS"
-        Me.CvS.Size = New System.Drawing.Size(76, 20)
+        Me.CvS.Size = New System.Drawing.Size(74, 19)
         Me.CvS.TabIndex = 192
         Me.CvS.Text = "-"
         Me.CvS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3052,7 +3052,7 @@ Partial Class OC3cbw
         Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerL.Location = New System.Drawing.Point(177, 69)
         Me.BerL.Name = "BerL"
-        Me.BerL.Size = New System.Drawing.Size(70, 20)
+        Me.BerL.Size = New System.Drawing.Size(68, 20)
         Me.BerL.TabIndex = 199
         Me.BerL.Text = "-"
         Me.BerL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3070,7 +3070,7 @@ Partial Class OC3cbw
         Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerS.Location = New System.Drawing.Point(177, 50)
         Me.BerS.Name = "BerS"
-        Me.BerS.Size = New System.Drawing.Size(70, 20)
+        Me.BerS.Size = New System.Drawing.Size(68, 19)
         Me.BerS.TabIndex = 191
         Me.BerS.Text = "-"
         Me.BerS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3105,7 +3105,7 @@ Partial Class OC3cbw
         '
         'B3BerThreshold
         '
-        Me.B3BerThreshold.Location = New System.Drawing.Point(8, 16)
+        Me.B3BerThreshold.Location = New System.Drawing.Point(370, 84)
         Me.B3BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B3BerThreshold.valrevexDpName = "B3BerThreshold"
         Me.B3BerThreshold.valrevexGrpIndex = 1
@@ -3113,7 +3113,7 @@ Partial Class OC3cbw
         '
         'StsLine
         '
-        Me.StsLine.Location = New System.Drawing.Point(8, 60)
+        Me.StsLine.Location = New System.Drawing.Point(226, 84)
         Me.StsLine.Size = New System.Drawing.Size(140, 20)
         Me.StsLine.valrevexDpName = "LineStatus"
         Me.StsLine.valrevexGrpIndex = 1
@@ -3121,24 +3121,24 @@ Partial Class OC3cbw
         '
         'StsSection
         '
-        Me.StsSection.Location = New System.Drawing.Point(8, 82)
-        Me.StsSection.Size = New System.Drawing.Size(140, 20)
+        Me.StsSection.Location = New System.Drawing.Point(82, 84)
+        Me.StsSection.Size = New System.Drawing.Size(140, 19)
         Me.StsSection.valrevexDpName = "SectionStatus"
         Me.StsSection.valrevexGrpIndex = 1
         Me.StsSection.Name = "StsSection"
         '
         'Sts1
         '
-        Me.Sts1.Location = New System.Drawing.Point(8, 101)
-        Me.Sts1.Size = New System.Drawing.Size(165, 20)
+        Me.Sts1.Location = New System.Drawing.Point(82, 21)
+        Me.Sts1.Size = New System.Drawing.Size(94, 19)
         Me.Sts1.valrevexDpName = "StsStatus"
         Me.Sts1.valrevexGrpIndex = 1
         Me.Sts1.Name = "Sts1"
         '
         'Sts2
         '
-        Me.Sts2.Location = New System.Drawing.Point(8, 120)
-        Me.Sts2.Size = New System.Drawing.Size(165, 20)
+        Me.Sts2.Location = New System.Drawing.Point(82, 40)
+        Me.Sts2.Size = New System.Drawing.Size(94, 19)
         Me.Sts2.valrevexDpName = "StsStatus"
         Me.Sts2.valrevexDpArrayIndex = 1
         Me.Sts2.valrevexGrpIndex = 1
@@ -3146,8 +3146,8 @@ Partial Class OC3cbw
         '
         'Sts3
         '
-        Me.Sts3.Location = New System.Drawing.Point(8, 139)
-        Me.Sts3.Size = New System.Drawing.Size(165, 20)
+        Me.Sts3.Location = New System.Drawing.Point(82, 59)
+        Me.Sts3.Size = New System.Drawing.Size(94, 19)
         Me.Sts3.valrevexDpName = "StsStatus"
         Me.Sts3.valrevexDpArrayIndex = 2
         Me.Sts3.valrevexGrpIndex = 1
@@ -3179,14 +3179,14 @@ Partial Class OC3cbw
         Me.grpPathErrors.Controls.Add(Me.SesP1)
         Me.grpPathErrors.Controls.Add(Me.EsP1)
         Me.grpPathErrors.Controls.Add(Me.B3BerThreshold)
-        Me.grpPathErrors.Location = New System.Drawing.Point(8, 320)
-        Me.grpPathErrors.Size = New System.Drawing.Size(620, 165)
+        Me.grpPathErrors.Location = New System.Drawing.Point(8, 107)
+        Me.grpPathErrors.Size = New System.Drawing.Size(605, 112)
         Me.grpPathErrors.Text = "PathErrors"
         Me.grpPathErrors.Name = "grpPathErrors"
         '
         'ValrevexHistOc121
         '
-        Me.ValrevexHistOc121.Location = New System.Drawing.Point(31, 28)
+        Me.ValrevexHistOc121.Location = New System.Drawing.Point(8, 18)
         Me.ValrevexHistOc121.Name = "ValrevexHistOc121"
         Me.ValrevexHistOc121.Size = New System.Drawing.Size(307, 218)
         Me.ValrevexHistOc121.TabIndex = 1
@@ -3206,7 +3206,7 @@ Partial Class OC3cbw
         Me.B1CellPeriod.ForeColor = System.Drawing.Color.Black
         Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.none
         Me.B1CellPeriod.ItemHeight = 13
-        Me.B1CellPeriod.Location = New System.Drawing.Point(104, 250)
+        Me.B1CellPeriod.Location = New System.Drawing.Point(74, 322)
         Me.B1CellPeriod.Name = "B1CellPeriod"
         Me.B1CellPeriod.Size = New System.Drawing.Size(84, 21)
         Me.B1CellPeriod.TabIndex = 208
@@ -3220,7 +3220,7 @@ Partial Class OC3cbw
         'lblB1CellPeriod
         '
         Me.lblB1CellPeriod.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB1CellPeriod.Location = New System.Drawing.Point(32, 250)
+        Me.lblB1CellPeriod.Location = New System.Drawing.Point(8, 322)
         Me.lblB1CellPeriod.Name = "lblB1CellPeriod"
         Me.lblB1CellPeriod.Size = New System.Drawing.Size(62, 21)
         Me.lblB1CellPeriod.TabIndex = 209
@@ -3247,28 +3247,28 @@ Partial Class OC3cbw
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(8, 82)
+        Me.Label36.Location = New System.Drawing.Point(8, 118)
         Me.Label36.Size = New System.Drawing.Size(140, 20)
         Me.Label36.Text = "Label36"
         Me.Label36.Name = "Label36"
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(8, 104)
+        Me.Label37.Location = New System.Drawing.Point(152, 118)
         Me.Label37.Size = New System.Drawing.Size(140, 20)
         Me.Label37.Text = "Label37"
         Me.Label37.Name = "Label37"
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(8, 126)
+        Me.Label38.Location = New System.Drawing.Point(296, 118)
         Me.Label38.Size = New System.Drawing.Size(140, 20)
         Me.Label38.Text = "Label38"
         Me.Label38.Name = "Label38"
         '
         'ststype3
         '
-        Me.ststype3.Location = New System.Drawing.Point(8, 148)
+        Me.ststype3.Location = New System.Drawing.Point(152, 68)
         Me.ststype3.Size = New System.Drawing.Size(140, 20)
         Me.ststype3.valrevexDpName = "StsType"
         Me.ststype3.valrevexDpArrayIndex = 2
@@ -3277,7 +3277,7 @@ Partial Class OC3cbw
         '
         'ststype2
         '
-        Me.ststype2.Location = New System.Drawing.Point(8, 170)
+        Me.ststype2.Location = New System.Drawing.Point(152, 43)
         Me.ststype2.Size = New System.Drawing.Size(140, 20)
         Me.ststype2.valrevexDpName = "StsType"
         Me.ststype2.valrevexDpArrayIndex = 1
@@ -3286,7 +3286,7 @@ Partial Class OC3cbw
         '
         'ststype1
         '
-        Me.ststype1.Location = New System.Drawing.Point(8, 192)
+        Me.ststype1.Location = New System.Drawing.Point(152, 18)
         Me.ststype1.Size = New System.Drawing.Size(140, 20)
         Me.ststype1.valrevexDpName = "StsType"
         Me.ststype1.valrevexGrpIndex = 2
@@ -3294,7 +3294,7 @@ Partial Class OC3cbw
         '
         'NmsMode
         '
-        Me.NmsMode.Location = New System.Drawing.Point(8, 214)
+        Me.NmsMode.Location = New System.Drawing.Point(152, 93)
         Me.NmsMode.Size = New System.Drawing.Size(140, 20)
         Me.NmsMode.valrevexDpName = "NmsMode"
         Me.NmsMode.valrevexGrpIndex = 2
@@ -3302,7 +3302,7 @@ Partial Class OC3cbw
         '
         'lblNmsMode
         '
-        Me.lblNmsMode.Location = New System.Drawing.Point(8, 236)
+        Me.lblNmsMode.Location = New System.Drawing.Point(8, 93)
         Me.lblNmsMode.Size = New System.Drawing.Size(140, 20)
         Me.lblNmsMode.Text = "NmsMode"
         Me.lblNmsMode.Name = "lblNmsMode"
@@ -3317,6 +3317,7 @@ Partial Class OC3cbw
         'OC3cbw
         '
         Me.Controls.Add(Me.MainTabControl)
+        Me.lblHelp.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Name = "OC3cbw"
         Me.Size = New System.Drawing.Size(800, 560)
         Me.TabJifport.ResumeLayout(False)

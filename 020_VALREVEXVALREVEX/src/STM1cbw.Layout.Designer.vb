@@ -282,9 +282,9 @@ Partial Class STM1cbw
         Me.GroupBox1.Controls.Add(Me.RestoreTime)
         Me.GroupBox1.Controls.Add(Me.lblRestoreTime)
         Me.GroupBox1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox1.Location = New System.Drawing.Point(14, 274)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 304)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(280, 164)
+        Me.GroupBox1.Size = New System.Drawing.Size(280, 118)
         Me.GroupBox1.TabIndex = 22
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = " Setup - Miscellaneous"
@@ -292,7 +292,7 @@ Partial Class STM1cbw
         'Label2
         '
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 348)
+        Me.Label2.Location = New System.Drawing.Point(8, 364)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(82, 18)
         Me.Label2.TabIndex = 322
@@ -302,7 +302,7 @@ Partial Class STM1cbw
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(8, 367)
+        Me.Label3.Location = New System.Drawing.Point(94, 364)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(82, 19)
         Me.Label3.TabIndex = 330
@@ -312,7 +312,7 @@ Partial Class STM1cbw
         'Label4
         '
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(8, 387)
+        Me.Label4.Location = New System.Drawing.Point(180, 364)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(82, 18)
         Me.Label4.TabIndex = 338
@@ -328,7 +328,7 @@ Partial Class STM1cbw
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
-        Me.ValrevexComboBox1.Location = New System.Drawing.Point(160, 147)
+        Me.ValrevexComboBox1.Location = New System.Drawing.Point(152, 387)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
         Me.ValrevexComboBox1.Size = New System.Drawing.Size(66, 21)
         Me.ValrevexComboBox1.TabIndex = 345
@@ -342,7 +342,7 @@ Partial Class STM1cbw
         'ValrevexHeader1
         '
         Me.ValrevexHeader1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader1.Location = New System.Drawing.Point(7, 44)
+        Me.ValrevexHeader1.Location = New System.Drawing.Point(8, 114)
         Me.ValrevexHeader1.Name = "ValrevexHeader1"
         Me.ValrevexHeader1.Size = New System.Drawing.Size(136, 21)
         Me.ValrevexHeader1.TabIndex = 54
@@ -360,7 +360,7 @@ Partial Class STM1cbw
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
-        Me.ValrevexComboBox2.Location = New System.Drawing.Point(160, 126)
+        Me.ValrevexComboBox2.Location = New System.Drawing.Point(222, 387)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
         Me.ValrevexComboBox2.Size = New System.Drawing.Size(66, 21)
         Me.ValrevexComboBox2.TabIndex = 312
@@ -381,8 +381,8 @@ Partial Class STM1cbw
         '
         'ValrevexTsiStm1a3
         '
-        Me.ValrevexTsiStm1a3.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexTsiStm1a3.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTsiStm1a3.Location = New System.Drawing.Point(19, 43)
+        Me.ValrevexTsiStm1a3.Size = New System.Drawing.Size(381, 232)
         Me.ValrevexTsiStm1a3.Name = "ValrevexTsiStm1a3"
         '
         'Label5
@@ -418,7 +418,7 @@ Partial Class STM1cbw
         '
         'EnumColumn2
         '
-        Me.EnumColumn2.Location = New System.Drawing.Point(8, 60)
+        Me.EnumColumn2.Location = New System.Drawing.Point(8, 387)
         Me.EnumColumn2.Size = New System.Drawing.Size(140, 20)
         Me.EnumColumn2.Name = "EnumColumn2"
         '
@@ -437,7 +437,7 @@ Partial Class STM1cbw
         '
         'ValrevexComboBox3
         '
-        Me.ValrevexComboBox3.Location = New System.Drawing.Point(8, 38)
+        Me.ValrevexComboBox3.Location = New System.Drawing.Point(292, 387)
         Me.ValrevexComboBox3.Size = New System.Drawing.Size(140, 20)
         Me.ValrevexComboBox3.valrevexDpName = "ValrevexComboBox3"
         Me.ValrevexComboBox3.valrevexGrpIndex = 5
@@ -462,7 +462,7 @@ Partial Class STM1cbw
         'ValrevexTIFport2
         '
         Me.ValrevexTIFport2.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexTIFport2.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTIFport2.Size = New System.Drawing.Size(360, 255)
         Me.ValrevexTIFport2.Name = "ValrevexTIFport2"
         '
         'ActiveConfig
@@ -474,7 +474,7 @@ Partial Class STM1cbw
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
-        Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfig.Location = New System.Drawing.Point(122, 90)
         Me.ActiveConfig.Name = "ActiveConfig"
         Me.ActiveConfig.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfig.TabIndex = 33
@@ -488,9 +488,9 @@ Partial Class STM1cbw
         'lblActiveConfig
         '
         Me.lblActiveConfig.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblActiveConfig.Location = New System.Drawing.Point(7, 131)
+        Me.lblActiveConfig.Location = New System.Drawing.Point(8, 90)
         Me.lblActiveConfig.Name = "lblActiveConfig"
-        Me.lblActiveConfig.Size = New System.Drawing.Size(137, 21)
+        Me.lblActiveConfig.Size = New System.Drawing.Size(110, 21)
         Me.lblActiveConfig.TabIndex = 32
         Me.lblActiveConfig.Text = "Active Config"
         Me.lblActiveConfig.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -502,7 +502,7 @@ Partial Class STM1cbw
         Me.AllowConfigTwo.BackColor = System.Drawing.SystemColors.Window
         Me.AllowConfigTwo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AllowConfigTwo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 107)
+        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 66)
         Me.AllowConfigTwo.Name = "AllowConfigTwo"
         Me.AllowConfigTwo.Size = New System.Drawing.Size(264, 21)
         Me.AllowConfigTwo.TabIndex = 34
@@ -520,7 +520,7 @@ Partial Class STM1cbw
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfigR.Location = New System.Drawing.Point(122, 90)
         Me.ActiveConfigR.Name = "ActiveConfigR"
         Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfigR.TabIndex = 60
@@ -533,7 +533,7 @@ Partial Class STM1cbw
         '
         'EnumColumn1
         '
-        Me.EnumColumn1.Location = New System.Drawing.Point(8, 16)
+        Me.EnumColumn1.Location = New System.Drawing.Point(266, 364)
         Me.EnumColumn1.Size = New System.Drawing.Size(140, 20)
         Me.EnumColumn1.Name = "EnumColumn1"
         '
@@ -545,7 +545,7 @@ Partial Class STM1cbw
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(122, 42)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
         Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackModePoh.TabIndex = 35
@@ -559,7 +559,7 @@ Partial Class STM1cbw
         '
         'tugtype3
         '
-        Me.tugtype3.Location = New System.Drawing.Point(8, 16)
+        Me.tugtype3.Location = New System.Drawing.Point(152, 91)
         Me.tugtype3.Size = New System.Drawing.Size(140, 20)
         Me.tugtype3.valrevexDpName = "TugType"
         Me.tugtype3.valrevexDpArrayIndex = 2
@@ -604,9 +604,9 @@ Partial Class STM1cbw
         Me.grbSync.Controls.Add(Me.lblCompOffset)
         Me.grbSync.Controls.Add(Me.CompOffset)
         Me.grbSync.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSync.Location = New System.Drawing.Point(306, 3)
+        Me.grbSync.Location = New System.Drawing.Point(316, 4)
         Me.grbSync.Name = "grbSync"
-        Me.grbSync.Size = New System.Drawing.Size(320, 208)
+        Me.grbSync.Size = New System.Drawing.Size(270, 238)
         Me.grbSync.TabIndex = 34
         Me.grbSync.TabStop = False
         Me.grbSync.Text = " Synchronization"
@@ -634,9 +634,9 @@ Partial Class STM1cbw
         Me.grbSonet.Controls.Add(Me.lblOpMode)
         Me.grbSonet.Controls.Add(Me.lblB3BerThreshold)
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSonet.Location = New System.Drawing.Point(306, 391)
+        Me.grbSonet.Location = New System.Drawing.Point(656, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(320, 119)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 291)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -659,9 +659,9 @@ Partial Class STM1cbw
         Me.grbOptics.Controls.Add(Me.SfpDistance)
         Me.grbOptics.Controls.Add(Me.XmtLevel)
         Me.grbOptics.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbOptics.Location = New System.Drawing.Point(14, 3)
+        Me.grbOptics.Location = New System.Drawing.Point(6, 4)
         Me.grbOptics.Name = "grbOptics"
-        Me.grbOptics.Size = New System.Drawing.Size(280, 154)
+        Me.grbOptics.Size = New System.Drawing.Size(304, 166)
         Me.grbOptics.TabIndex = 440
         Me.grbOptics.TabStop = False
         Me.grbOptics.Text = " Fibre-Optic Transceiver"
@@ -678,11 +678,11 @@ Partial Class STM1cbw
         Me.MainTabControl.Controls.Add(Me.TabConfig)
         Me.MainTabControl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MainTabControl.ItemSize = New System.Drawing.Size(42, 18)
-        Me.MainTabControl.Location = New System.Drawing.Point(0, 24)
+        Me.MainTabControl.Location = New System.Drawing.Point(0, 34)
         Me.MainTabControl.Name = "MainTabControl"
         Me.MainTabControl.SelectedIndex = 0
         Me.MainTabControl.ShowToolTips = True
-        Me.MainTabControl.Size = New System.Drawing.Size(642, 560)
+        Me.MainTabControl.Size = New System.Drawing.Size(970, 560)
         Me.MainTabControl.TabIndex = 2
         Me.MainTabControl.Visible = False
         '
@@ -697,9 +697,9 @@ Partial Class STM1cbw
         Me.grbTrace.Controls.Add(Me.TraceWanted)
         Me.grbTrace.Controls.Add(Me.lblTraceWanted)
         Me.grbTrace.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbTrace.Location = New System.Drawing.Point(14, 160)
+        Me.grbTrace.Location = New System.Drawing.Point(6, 174)
         Me.grbTrace.Name = "grbTrace"
-        Me.grbTrace.Size = New System.Drawing.Size(280, 111)
+        Me.grbTrace.Size = New System.Drawing.Size(265, 126)
         Me.grbTrace.TabIndex = 13
         Me.grbTrace.TabStop = False
         Me.grbTrace.Text = " Section Trace "
@@ -717,9 +717,9 @@ Partial Class STM1cbw
         Me.grbSSM.Controls.Add(Me.SsmCbwRcv)
         Me.grbSSM.Controls.Add(Me.lblSsmCbwRcv)
         Me.grbSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSSM.Location = New System.Drawing.Point(306, 214)
+        Me.grbSSM.Location = New System.Drawing.Point(316, 246)
         Me.grbSSM.Name = "grbSSM"
-        Me.grbSSM.Size = New System.Drawing.Size(320, 173)
+        Me.grbSSM.Size = New System.Drawing.Size(334, 141)
         Me.grbSSM.TabIndex = 49
         Me.grbSSM.TabStop = False
         Me.grbSSM.Text = " SSM"
@@ -729,10 +729,10 @@ Partial Class STM1cbw
         Me.TraceRcv.BackColor = System.Drawing.SystemColors.Window
         Me.TraceRcv.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceRcv.ForeColor = System.Drawing.Color.Black
-        Me.TraceRcv.Location = New System.Drawing.Point(104, 83)
+        Me.TraceRcv.Location = New System.Drawing.Point(117, 96)
         Me.TraceRcv.MaxLength = 15
         Me.TraceRcv.Name = "TraceRcv"
-        Me.TraceRcv.Size = New System.Drawing.Size(168, 20)
+        Me.TraceRcv.Size = New System.Drawing.Size(140, 21)
         Me.TraceRcv.TabIndex = 21
         Me.TraceRcv.valrevexDisableText = False
         Me.TraceRcv.valrevexDpName = "TraceRcv"
@@ -747,10 +747,10 @@ Partial Class STM1cbw
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
         Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
-        Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
+        Me.SsmInternal.Location = New System.Drawing.Point(122, 41)
         Me.SsmInternal.MaxDropDownItems = 10
         Me.SsmInternal.Name = "SsmInternal"
-        Me.SsmInternal.Size = New System.Drawing.Size(168, 21)
+        Me.SsmInternal.Size = New System.Drawing.Size(140, 21)
         Me.SsmInternal.TabIndex = 53
         Me.SsmInternal.valrevexDisableText = False
         Me.SsmInternal.valrevexDpAdditionalValue = Nothing
@@ -768,10 +768,10 @@ Partial Class STM1cbw
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
         Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
-        Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
+        Me.Clk2kAdvance.Location = New System.Drawing.Point(122, 66)
         Me.Clk2kAdvance.MaxDropDownItems = 10
         Me.Clk2kAdvance.Name = "Clk2kAdvance"
-        Me.Clk2kAdvance.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kAdvance.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kAdvance.TabIndex = 40
         Me.Clk2kAdvance.valrevexDisableText = False
         Me.Clk2kAdvance.valrevexDpAdditionalValue = Nothing
@@ -789,10 +789,10 @@ Partial Class STM1cbw
         Me.SyncType.ForeColor = System.Drawing.Color.Black
         Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
-        Me.SyncType.Location = New System.Drawing.Point(160, 20)
+        Me.SyncType.Location = New System.Drawing.Point(122, 18)
         Me.SyncType.MaxDropDownItems = 10
         Me.SyncType.Name = "SyncType"
-        Me.SyncType.Size = New System.Drawing.Size(152, 21)
+        Me.SyncType.Size = New System.Drawing.Size(140, 21)
         Me.SyncType.TabIndex = 36
         Me.SyncType.valrevexDisableText = False
         Me.SyncType.valrevexDpAdditionalValue = Nothing
@@ -810,10 +810,10 @@ Partial Class STM1cbw
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
         Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
-        Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
+        Me.SyncPriority.Location = New System.Drawing.Point(122, 42)
         Me.SyncPriority.MaxDropDownItems = 10
         Me.SyncPriority.Name = "SyncPriority"
-        Me.SyncPriority.Size = New System.Drawing.Size(152, 21)
+        Me.SyncPriority.Size = New System.Drawing.Size(140, 21)
         Me.SyncPriority.TabIndex = 38
         Me.SyncPriority.valrevexDisableText = False
         Me.SyncPriority.valrevexDpAdditionalValue = Nothing
@@ -825,9 +825,9 @@ Partial Class STM1cbw
         'lblSignalStatus
         '
         Me.lblSignalStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 20)
+        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 66)
         Me.lblSignalStatus.Name = "lblSignalStatus"
-        Me.lblSignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblSignalStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblSignalStatus.TabIndex = 61
         Me.lblSignalStatus.Text = "Signal Status"
         Me.lblSignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -841,9 +841,9 @@ Partial Class STM1cbw
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
         Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
+        Me.SignalStatus.Location = New System.Drawing.Point(122, 66)
         Me.SignalStatus.Name = "SignalStatus"
-        Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.SignalStatus.Size = New System.Drawing.Size(140, 21)
         Me.SignalStatus.TabIndex = 62
         Me.SignalStatus.Text = "-"
         Me.SignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -859,7 +859,7 @@ Partial Class STM1cbw
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
         Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
-        Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
+        Me.OpticRcvLevel.Location = New System.Drawing.Point(122, 18)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
         Me.OpticRcvLevel.TabIndex = 4
@@ -873,9 +873,9 @@ Partial Class STM1cbw
         'lblOpticRcvLevel
         '
         Me.lblOpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(7, 16)
+        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(8, 18)
         Me.lblOpticRcvLevel.Name = "lblOpticRcvLevel"
-        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(135, 21)
+        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticRcvLevel.TabIndex = 3
         Me.lblOpticRcvLevel.Text = "Optic Receive Level"
         Me.lblOpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -889,7 +889,7 @@ Partial Class STM1cbw
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
         Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LaserCurrent.Location = New System.Drawing.Point(140, 82)
+        Me.LaserCurrent.Location = New System.Drawing.Point(122, 90)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
         Me.LaserCurrent.TabIndex = 10
@@ -903,9 +903,9 @@ Partial Class STM1cbw
         'lblLaserCurrent
         '
         Me.lblLaserCurrent.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLaserCurrent.Location = New System.Drawing.Point(7, 82)
+        Me.lblLaserCurrent.Location = New System.Drawing.Point(8, 90)
         Me.lblLaserCurrent.Name = "lblLaserCurrent"
-        Me.lblLaserCurrent.Size = New System.Drawing.Size(135, 21)
+        Me.lblLaserCurrent.Size = New System.Drawing.Size(110, 21)
         Me.lblLaserCurrent.TabIndex = 9
         Me.lblLaserCurrent.Text = "Laser Current"
         Me.lblLaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -915,7 +915,7 @@ Partial Class STM1cbw
         'lblFotId
         '
         Me.lblFotId.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotId.Location = New System.Drawing.Point(7, 127)
+        Me.lblFotId.Location = New System.Drawing.Point(8, 138)
         Me.lblFotId.Name = "lblFotId"
         Me.lblFotId.Size = New System.Drawing.Size(53, 21)
         Me.lblFotId.TabIndex = 13
@@ -931,9 +931,9 @@ Partial Class STM1cbw
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
         Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
+        Me.UnitStatus.Location = New System.Drawing.Point(122, 138)
         Me.UnitStatus.Name = "UnitStatus"
-        Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.UnitStatus.Size = New System.Drawing.Size(140, 21)
         Me.UnitStatus.TabIndex = 64
         Me.UnitStatus.Text = "-"
         Me.UnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -945,9 +945,9 @@ Partial Class STM1cbw
         'lblClk2kAdvance
         '
         Me.lblClk2kAdvance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kAdvance.Location = New System.Drawing.Point(7, 64)
+        Me.lblClk2kAdvance.Location = New System.Drawing.Point(8, 66)
         Me.lblClk2kAdvance.Name = "lblClk2kAdvance"
-        Me.lblClk2kAdvance.Size = New System.Drawing.Size(169, 21)
+        Me.lblClk2kAdvance.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kAdvance.TabIndex = 39
         Me.lblClk2kAdvance.Text = "Sync Advance"
         Me.lblClk2kAdvance.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -961,9 +961,9 @@ Partial Class STM1cbw
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
+        Me.UnitTemperature.Location = New System.Drawing.Point(122, 185)
         Me.UnitTemperature.Name = "UnitTemperature"
-        Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
+        Me.UnitTemperature.Size = New System.Drawing.Size(140, 21)
         Me.UnitTemperature.TabIndex = 68
         Me.UnitTemperature.Text = "-"
         Me.UnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -975,9 +975,9 @@ Partial Class STM1cbw
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 67)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 185)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
-        Me.lblUnitTemperature.Size = New System.Drawing.Size(168, 21)
+        Me.lblUnitTemperature.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitTemperature.TabIndex = 67
         Me.lblUnitTemperature.Text = "Top Board Temperature"
         Me.lblUnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -987,9 +987,9 @@ Partial Class STM1cbw
         'lblUnitStatus
         '
         Me.lblUnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 44)
+        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 138)
         Me.lblUnitStatus.Name = "lblUnitStatus"
-        Me.lblUnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblUnitStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitStatus.TabIndex = 63
         Me.lblUnitStatus.Text = "Unit Status "
         Me.lblUnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -999,9 +999,9 @@ Partial Class STM1cbw
         'lblOpticLevelFail
         '
         Me.lblOpticLevelFail.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelFail.Location = New System.Drawing.Point(7, 60)
+        Me.lblOpticLevelFail.Location = New System.Drawing.Point(8, 66)
         Me.lblOpticLevelFail.Name = "lblOpticLevelFail"
-        Me.lblOpticLevelFail.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelFail.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelFail.TabIndex = 7
         Me.lblOpticLevelFail.Text = "Optic Level Fail @"
         Me.lblOpticLevelFail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1011,9 +1011,9 @@ Partial Class STM1cbw
         'lblOpticLevelAlm
         '
         Me.lblOpticLevelAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(7, 38)
+        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(8, 42)
         Me.lblOpticLevelAlm.Name = "lblOpticLevelAlm"
-        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelAlm.TabIndex = 5
         Me.lblOpticLevelAlm.Text = "Optic Level Alert @"
         Me.lblOpticLevelAlm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1023,9 +1023,9 @@ Partial Class STM1cbw
         'lblSyncType
         '
         Me.lblSyncType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncType.Location = New System.Drawing.Point(7, 20)
+        Me.lblSyncType.Location = New System.Drawing.Point(8, 18)
         Me.lblSyncType.Name = "lblSyncType"
-        Me.lblSyncType.Size = New System.Drawing.Size(169, 20)
+        Me.lblSyncType.Size = New System.Drawing.Size(110, 20)
         Me.lblSyncType.TabIndex = 35
         Me.lblSyncType.Text = "Node Type"
         Me.lblSyncType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1035,9 +1035,9 @@ Partial Class STM1cbw
         'lblSyncPriority
         '
         Me.lblSyncPriority.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncPriority.Location = New System.Drawing.Point(7, 42)
+        Me.lblSyncPriority.Location = New System.Drawing.Point(8, 42)
         Me.lblSyncPriority.Name = "lblSyncPriority"
-        Me.lblSyncPriority.Size = New System.Drawing.Size(169, 21)
+        Me.lblSyncPriority.Size = New System.Drawing.Size(110, 21)
         Me.lblSyncPriority.TabIndex = 37
         Me.lblSyncPriority.Text = "Sync Priority"
         Me.lblSyncPriority.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1047,14 +1047,14 @@ Partial Class STM1cbw
         'lblSsmReceive
         '
         Me.lblSsmReceive.Name = "lblSsmReceive"
-        Me.lblSsmReceive.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmReceive.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmReceive.TabIndex = 56
         Me.lblSsmReceive.Text = "Receive SSM"
         Me.lblSsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSsmReceive.valrevexDpName = "SsmReceive"
         Me.lblSsmReceive.valrevexGrpIndex = 1
         Me.lblSsmReceive.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmReceive.Location = New System.Drawing.Point(7, 92)
+        Me.lblSsmReceive.Location = New System.Drawing.Point(8, 89)
         Me.lblSsmReceive.Name = "lblSsmReceive"
         '
         'SsmTransmit
@@ -1064,9 +1064,9 @@ Partial Class STM1cbw
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
         Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
+        Me.SsmTransmit.Location = New System.Drawing.Point(122, 65)
         Me.SsmTransmit.Name = "SsmTransmit"
-        Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
+        Me.SsmTransmit.Size = New System.Drawing.Size(140, 21)
         Me.SsmTransmit.TabIndex = 55
         Me.SsmTransmit.Text = "-"
         Me.SsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1078,9 +1078,9 @@ Partial Class STM1cbw
         'lblSsmTransmit
         '
         Me.lblSsmTransmit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmTransmit.Location = New System.Drawing.Point(7, 69)
+        Me.lblSsmTransmit.Location = New System.Drawing.Point(8, 65)
         Me.lblSsmTransmit.Name = "lblSsmTransmit"
-        Me.lblSsmTransmit.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmTransmit.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmTransmit.TabIndex = 54
         Me.lblSsmTransmit.Text = "Transmit SSM"
         Me.lblSsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1094,9 +1094,9 @@ Partial Class STM1cbw
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
         Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
+        Me.SsmReceive.Location = New System.Drawing.Point(122, 89)
         Me.SsmReceive.Name = "SsmReceive"
-        Me.SsmReceive.Size = New System.Drawing.Size(168, 21)
+        Me.SsmReceive.Size = New System.Drawing.Size(140, 21)
         Me.SsmReceive.TabIndex = 57
         Me.SsmReceive.Text = "-"
         Me.SsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1108,9 +1108,9 @@ Partial Class STM1cbw
         'lblSsmInternal
         '
         Me.lblSsmInternal.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmInternal.Location = New System.Drawing.Point(7, 46)
+        Me.lblSsmInternal.Location = New System.Drawing.Point(8, 41)
         Me.lblSsmInternal.Name = "lblSsmInternal"
-        Me.lblSsmInternal.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmInternal.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmInternal.TabIndex = 52
         Me.lblSsmInternal.Text = "Force Transmit SSM"
         Me.lblSsmInternal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1124,9 +1124,9 @@ Partial Class STM1cbw
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
         Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
+        Me.TraceXmt.Location = New System.Drawing.Point(117, 44)
         Me.TraceXmt.Name = "TraceXmt"
-        Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
+        Me.TraceXmt.Size = New System.Drawing.Size(140, 21)
         Me.TraceXmt.TabIndex = 17
         Me.TraceXmt.Text = "-"
         Me.TraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1138,7 +1138,7 @@ Partial Class STM1cbw
         'lblTraceRcv
         '
         Me.lblTraceRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceRcv.Location = New System.Drawing.Point(7, 83)
+        Me.lblTraceRcv.Location = New System.Drawing.Point(8, 96)
         Me.lblTraceRcv.Name = "lblTraceRcv"
         Me.lblTraceRcv.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceRcv.TabIndex = 20
@@ -1150,7 +1150,7 @@ Partial Class STM1cbw
         'lblTraceXmt
         '
         Me.lblTraceXmt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceXmt.Location = New System.Drawing.Point(7, 38)
+        Me.lblTraceXmt.Location = New System.Drawing.Point(8, 44)
         Me.lblTraceXmt.Name = "lblTraceXmt"
         Me.lblTraceXmt.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceXmt.TabIndex = 16
@@ -1192,7 +1192,7 @@ Partial Class STM1cbw
         'B1History
         '
         Me.B1History.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6})
-        Me.B1History.Location = New System.Drawing.Point(8, 16)
+        Me.B1History.Location = New System.Drawing.Point(319, 18)
         Me.B1History.Size = New System.Drawing.Size(600, 300)
         Me.B1History.Name = "B1History"
         '
@@ -1204,9 +1204,9 @@ Partial Class STM1cbw
         Me.grpB1Hist.Controls.Add(Me.lblB1CellPeriod)
         Me.grpB1Hist.Controls.Add(Me.clrHist)
         Me.grpB1Hist.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpB1Hist.Location = New System.Drawing.Point(70, 60)
+        Me.grpB1Hist.Location = New System.Drawing.Point(8, 8)
         Me.grpB1Hist.Name = "grpB1Hist"
-        Me.grpB1Hist.Size = New System.Drawing.Size(368, 284)
+        Me.grpB1Hist.Size = New System.Drawing.Size(927, 349)
         Me.grpB1Hist.TabIndex = 1
         Me.grpB1Hist.TabStop = False
         Me.grpB1Hist.Text = "Regenerator Section Layer Code Violation History"
@@ -1236,28 +1236,28 @@ Partial Class STM1cbw
         Me.grpSTS.Controls.Add(Me.CvLfeL)
         Me.grpSTS.Controls.Add(Me.lblSection)
         Me.grpSTS.Controls.Add(Me.lblLine)
-        Me.grpSTS.Location = New System.Drawing.Point(8, 16)
-        Me.grpSTS.Size = New System.Drawing.Size(440, 300)
+        Me.grpSTS.Location = New System.Drawing.Point(8, 8)
+        Me.grpSTS.Size = New System.Drawing.Size(605, 95)
         Me.grpSTS.Text = "STS"
         Me.grpSTS.Name = "grpSTS"
         '
         'lblLoopbackPath
         '
-        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 60)
+        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 162)
         Me.lblLoopbackPath.Size = New System.Drawing.Size(140, 20)
-        Me.lblLoopbackPath.Text = "LoopbackPath"
+        Me.lblLoopbackPath.Text = "Loopback"
         Me.lblLoopbackPath.Name = "lblLoopbackPath"
         '
         'lblB1BerThreshold
         '
-        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 82)
-        Me.lblB1BerThreshold.Size = New System.Drawing.Size(140, 20)
-        Me.lblB1BerThreshold.Text = "B1BerThreshold"
+        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 209)
+        Me.lblB1BerThreshold.Size = New System.Drawing.Size(110, 20)
+        Me.lblB1BerThreshold.Text = "RS BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(8, 104)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 209)
         Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
@@ -1266,9 +1266,9 @@ Partial Class STM1cbw
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(353, 418)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 233)
         Me.lblPmDataClear.Name = "lblPmDataClear"
-        Me.lblPmDataClear.Size = New System.Drawing.Size(128, 24)
+        Me.lblPmDataClear.Size = New System.Drawing.Size(110, 24)
         Me.lblPmDataClear.TabIndex = 305
         Me.lblPmDataClear.Text = "Clear Counters"
         Me.lblPmDataClear.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1284,7 +1284,7 @@ Partial Class STM1cbw
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(452, 418)
+        Me.PmDataClear.Location = New System.Drawing.Point(122, 233)
         Me.PmDataClear.Name = "PmDataClear"
         Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
         Me.PmDataClear.TabIndex = 306
@@ -1322,7 +1322,7 @@ Partial Class STM1cbw
         Me.EsL.FormatToType = valrevexLabel.FormatType.Int
         Me.EsL.Location = New System.Drawing.Point(321, 69)
         Me.EsL.Name = "EsL"
-        Me.EsL.Size = New System.Drawing.Size(60, 20)
+        Me.EsL.Size = New System.Drawing.Size(58, 20)
         Me.EsL.TabIndex = 201
         Me.EsL.Text = "-"
         Me.EsL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1340,7 +1340,7 @@ Partial Class STM1cbw
         Me.SesS.FormatToType = valrevexLabel.FormatType.Int
         Me.SesS.Location = New System.Drawing.Point(380, 50)
         Me.SesS.Name = "SesS"
-        Me.SesS.Size = New System.Drawing.Size(60, 20)
+        Me.SesS.Size = New System.Drawing.Size(60, 19)
         Me.SesS.TabIndex = 194
         Me.SesS.Text = "-"
         Me.SesS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1358,7 +1358,7 @@ Partial Class STM1cbw
         Me.EsS.FormatToType = valrevexLabel.FormatType.Int
         Me.EsS.Location = New System.Drawing.Point(321, 50)
         Me.EsS.Name = "EsS"
-        Me.EsS.Size = New System.Drawing.Size(60, 20)
+        Me.EsS.Size = New System.Drawing.Size(58, 19)
         Me.EsS.TabIndex = 193
         Me.EsS.Text = "-"
         Me.EsS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1376,7 +1376,7 @@ Partial Class STM1cbw
         Me.CvL.FormatToType = valrevexLabel.FormatType.Int
         Me.CvL.Location = New System.Drawing.Point(246, 69)
         Me.CvL.Name = "CvL"
-        Me.CvL.Size = New System.Drawing.Size(76, 20)
+        Me.CvL.Size = New System.Drawing.Size(74, 20)
         Me.CvL.TabIndex = 200
         Me.CvL.Text = "-"
         Me.CvL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1394,7 +1394,7 @@ Partial Class STM1cbw
         Me.CvS.FormatToType = valrevexLabel.FormatType.Int
         Me.CvS.Location = New System.Drawing.Point(246, 50)
         Me.CvS.Name = "CvS"
-        Me.CvS.Size = New System.Drawing.Size(76, 20)
+        Me.CvS.Size = New System.Drawing.Size(74, 19)
         Me.CvS.TabIndex = 192
         Me.CvS.Text = "-"
         Me.CvS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1412,7 +1412,7 @@ Partial Class STM1cbw
         Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerL.Location = New System.Drawing.Point(177, 69)
         Me.BerL.Name = "BerL"
-        Me.BerL.Size = New System.Drawing.Size(70, 20)
+        Me.BerL.Size = New System.Drawing.Size(68, 20)
         Me.BerL.TabIndex = 199
         Me.BerL.Text = "-"
         Me.BerL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1430,7 +1430,7 @@ Partial Class STM1cbw
         Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerS.Location = New System.Drawing.Point(177, 50)
         Me.BerS.Name = "BerS"
-        Me.BerS.Size = New System.Drawing.Size(70, 20)
+        Me.BerS.Size = New System.Drawing.Size(68, 19)
         Me.BerS.TabIndex = 191
         Me.BerS.Text = "-"
         Me.BerS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1478,7 +1478,7 @@ Partial Class STM1cbw
         '
         'B3BerThreshold
         '
-        Me.B3BerThreshold.Location = New System.Drawing.Point(8, 16)
+        Me.B3BerThreshold.Location = New System.Drawing.Point(370, 84)
         Me.B3BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B3BerThreshold.valrevexDpName = "B3BerThreshold"
         Me.B3BerThreshold.valrevexGrpIndex = 6
@@ -1496,14 +1496,14 @@ Partial Class STM1cbw
         Me.grpPathErrors.Controls.Add(Me.BerP1)
         Me.grpPathErrors.Controls.Add(Me.SesP1)
         Me.grpPathErrors.Controls.Add(Me.EsP1)
-        Me.grpPathErrors.Location = New System.Drawing.Point(8, 320)
-        Me.grpPathErrors.Size = New System.Drawing.Size(620, 130)
+        Me.grpPathErrors.Location = New System.Drawing.Point(8, 107)
+        Me.grpPathErrors.Size = New System.Drawing.Size(605, 112)
         Me.grpPathErrors.Text = "PathErrors"
         Me.grpPathErrors.Name = "grpPathErrors"
         '
         'ValrevexHistOc121
         '
-        Me.ValrevexHistOc121.Location = New System.Drawing.Point(31, 28)
+        Me.ValrevexHistOc121.Location = New System.Drawing.Point(8, 18)
         Me.ValrevexHistOc121.Name = "ValrevexHistOc121"
         Me.ValrevexHistOc121.Size = New System.Drawing.Size(307, 218)
         Me.ValrevexHistOc121.TabIndex = 1
@@ -1523,7 +1523,7 @@ Partial Class STM1cbw
         Me.B1CellPeriod.ForeColor = System.Drawing.Color.Black
         Me.B1CellPeriod.FormatToType = valrevexComboBox.FormatType.none
         Me.B1CellPeriod.ItemHeight = 13
-        Me.B1CellPeriod.Location = New System.Drawing.Point(104, 250)
+        Me.B1CellPeriod.Location = New System.Drawing.Point(74, 322)
         Me.B1CellPeriod.Name = "B1CellPeriod"
         Me.B1CellPeriod.Size = New System.Drawing.Size(84, 21)
         Me.B1CellPeriod.TabIndex = 208
@@ -1537,7 +1537,7 @@ Partial Class STM1cbw
         'lblB1CellPeriod
         '
         Me.lblB1CellPeriod.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB1CellPeriod.Location = New System.Drawing.Point(32, 250)
+        Me.lblB1CellPeriod.Location = New System.Drawing.Point(8, 322)
         Me.lblB1CellPeriod.Name = "lblB1CellPeriod"
         Me.lblB1CellPeriod.Size = New System.Drawing.Size(62, 21)
         Me.lblB1CellPeriod.TabIndex = 209
@@ -1586,7 +1586,7 @@ Partial Class STM1cbw
         Me.grpJIFport.Controls.Add(Me.Tifport2Rate)
         Me.grpJIFport.Controls.Add(Me.Tifport1Rate)
         Me.grpJIFport.Location = New System.Drawing.Point(8, 16)
-        Me.grpJIFport.Size = New System.Drawing.Size(440, 300)
+        Me.grpJIFport.Size = New System.Drawing.Size(530, 285)
         Me.grpJIFport.Text = "JIFport"
         Me.grpJIFport.Name = "grpJIFport"
         '
@@ -1599,7 +1599,7 @@ Partial Class STM1cbw
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
         Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
-        Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackMode.Location = New System.Drawing.Point(122, 42)
         Me.LoopbackMode.Name = "LoopbackMode"
         Me.LoopbackMode.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackMode.TabIndex = 31
@@ -1613,9 +1613,9 @@ Partial Class STM1cbw
         'lblLoopbackMode
         '
         Me.lblLoopbackMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 17)
+        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 42)
         Me.lblLoopbackMode.Name = "lblLoopbackMode"
-        Me.lblLoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblLoopbackMode.Size = New System.Drawing.Size(110, 21)
         Me.lblLoopbackMode.TabIndex = 30
         Me.lblLoopbackMode.Text = "Loopback"
         Me.lblLoopbackMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1631,7 +1631,7 @@ Partial Class STM1cbw
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
         Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
-        Me.ForceAis.Location = New System.Drawing.Point(136, 40)
+        Me.ForceAis.Location = New System.Drawing.Point(122, 90)
         Me.ForceAis.Name = "ForceAis"
         Me.ForceAis.Size = New System.Drawing.Size(136, 21)
         Me.ForceAis.TabIndex = 33
@@ -1645,9 +1645,9 @@ Partial Class STM1cbw
         'lblTimingSource
         '
         Me.lblTimingSource.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimingSource.Location = New System.Drawing.Point(7, 87)
+        Me.lblTimingSource.Location = New System.Drawing.Point(8, 90)
         Me.lblTimingSource.Name = "lblTimingSource"
-        Me.lblTimingSource.Size = New System.Drawing.Size(169, 21)
+        Me.lblTimingSource.Size = New System.Drawing.Size(110, 21)
         Me.lblTimingSource.TabIndex = 41
         Me.lblTimingSource.Text = "Timing Source"
         Me.lblTimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1661,9 +1661,9 @@ Partial Class STM1cbw
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
         Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
-        Me.TimingSource.Location = New System.Drawing.Point(160, 87)
+        Me.TimingSource.Location = New System.Drawing.Point(122, 90)
         Me.TimingSource.Name = "TimingSource"
-        Me.TimingSource.Size = New System.Drawing.Size(152, 21)
+        Me.TimingSource.Size = New System.Drawing.Size(140, 21)
         Me.TimingSource.TabIndex = 42
         Me.TimingSource.Text = "-"
         Me.TimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1679,7 +1679,7 @@ Partial Class STM1cbw
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
         Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
+        Me.PwmVoltage.Location = New System.Drawing.Point(122, 138)
         Me.PwmVoltage.Name = "PwmVoltage"
         Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
         Me.PwmVoltage.TabIndex = 46
@@ -1693,7 +1693,7 @@ Partial Class STM1cbw
         'lblPwmVoltage
         '
         Me.lblPwmVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPwmVoltage.Location = New System.Drawing.Point(69, 110)
+        Me.lblPwmVoltage.Location = New System.Drawing.Point(8, 138)
         Me.lblPwmVoltage.Name = "lblPwmVoltage"
         Me.lblPwmVoltage.Size = New System.Drawing.Size(91, 21)
         Me.lblPwmVoltage.TabIndex = 44
@@ -1709,7 +1709,7 @@ Partial Class STM1cbw
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
         Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
+        Me.PllVoltage.Location = New System.Drawing.Point(122, 114)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
         Me.PllVoltage.TabIndex = 45
@@ -1723,7 +1723,7 @@ Partial Class STM1cbw
         'lblPllVoltage
         '
         Me.lblPllVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPllVoltage.Location = New System.Drawing.Point(7, 110)
+        Me.lblPllVoltage.Location = New System.Drawing.Point(8, 114)
         Me.lblPllVoltage.Name = "lblPllVoltage"
         Me.lblPllVoltage.Size = New System.Drawing.Size(73, 21)
         Me.lblPllVoltage.TabIndex = 43
@@ -1739,9 +1739,9 @@ Partial Class STM1cbw
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
         Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
+        Me.Clk2kExtStatus.Location = New System.Drawing.Point(122, 210)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
-        Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kExtStatus.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kExtStatus.TabIndex = 48
         Me.Clk2kExtStatus.Text = "-"
         Me.Clk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1753,9 +1753,9 @@ Partial Class STM1cbw
         'lblClk2kExtStatus
         '
         Me.lblClk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(7, 179)
+        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(8, 210)
         Me.lblClk2kExtStatus.Name = "lblClk2kExtStatus"
-        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(153, 21)
+        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kExtStatus.TabIndex = 47
         Me.lblClk2kExtStatus.Text = "External 2kHz"
         Me.lblClk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1771,9 +1771,9 @@ Partial Class STM1cbw
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
         Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
-        Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
+        Me.TraceFormat.Location = New System.Drawing.Point(117, 18)
         Me.TraceFormat.Name = "TraceFormat"
-        Me.TraceFormat.Size = New System.Drawing.Size(168, 21)
+        Me.TraceFormat.Size = New System.Drawing.Size(140, 21)
         Me.TraceFormat.TabIndex = 15
         Me.TraceFormat.valrevexDisableText = False
         Me.TraceFormat.valrevexDpAdditionalValue = Nothing
@@ -1785,7 +1785,7 @@ Partial Class STM1cbw
         'lblTraceFormat
         '
         Me.lblTraceFormat.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceFormat.Location = New System.Drawing.Point(7, 16)
+        Me.lblTraceFormat.Location = New System.Drawing.Point(8, 18)
         Me.lblTraceFormat.Name = "lblTraceFormat"
         Me.lblTraceFormat.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceFormat.TabIndex = 14
@@ -1799,10 +1799,10 @@ Partial Class STM1cbw
         Me.TraceWanted.BackColor = System.Drawing.SystemColors.Window
         Me.TraceWanted.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceWanted.ForeColor = System.Drawing.Color.Black
-        Me.TraceWanted.Location = New System.Drawing.Point(104, 62)
+        Me.TraceWanted.Location = New System.Drawing.Point(117, 70)
         Me.TraceWanted.MaxLength = 15
         Me.TraceWanted.Name = "TraceWanted"
-        Me.TraceWanted.Size = New System.Drawing.Size(168, 20)
+        Me.TraceWanted.Size = New System.Drawing.Size(140, 21)
         Me.TraceWanted.TabIndex = 19
         Me.TraceWanted.valrevexDisableText = False
         Me.TraceWanted.valrevexDpName = "TraceWanted"
@@ -1811,7 +1811,7 @@ Partial Class STM1cbw
         'lblTraceWanted
         '
         Me.lblTraceWanted.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceWanted.Location = New System.Drawing.Point(7, 60)
+        Me.lblTraceWanted.Location = New System.Drawing.Point(8, 70)
         Me.lblTraceWanted.Name = "lblTraceWanted"
         Me.lblTraceWanted.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceWanted.TabIndex = 18
@@ -1822,15 +1822,15 @@ Partial Class STM1cbw
         '
         'Sts1
         '
-        Me.Sts1.Location = New System.Drawing.Point(8, 101)
-        Me.Sts1.Size = New System.Drawing.Size(165, 20)
+        Me.Sts1.Location = New System.Drawing.Point(82, 21)
+        Me.Sts1.Size = New System.Drawing.Size(94, 19)
         Me.Sts1.valrevexDpName = "Sts1"
         Me.Sts1.valrevexGrpIndex = 6
         Me.Sts1.Name = "Sts1"
         '
         'StsLine
         '
-        Me.StsLine.Location = New System.Drawing.Point(8, 60)
+        Me.StsLine.Location = New System.Drawing.Point(226, 84)
         Me.StsLine.Size = New System.Drawing.Size(140, 20)
         Me.StsLine.valrevexDpName = "StsLine"
         Me.StsLine.valrevexGrpIndex = 6
@@ -1838,8 +1838,8 @@ Partial Class STM1cbw
         '
         'StsSection
         '
-        Me.StsSection.Location = New System.Drawing.Point(8, 82)
-        Me.StsSection.Size = New System.Drawing.Size(140, 20)
+        Me.StsSection.Location = New System.Drawing.Point(82, 84)
+        Me.StsSection.Size = New System.Drawing.Size(140, 19)
         Me.StsSection.valrevexDpName = "StsSection"
         Me.StsSection.valrevexGrpIndex = 6
         Me.StsSection.Name = "StsSection"
@@ -1847,7 +1847,7 @@ Partial Class STM1cbw
         'OpticLevelFailAt
         '
         Me.OpticLevelFailAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelFailAt.Location = New System.Drawing.Point(140, 60)
+        Me.OpticLevelFailAt.Location = New System.Drawing.Point(122, 66)
         Me.OpticLevelFailAt.Name = "OpticLevelFailAt"
         Me.OpticLevelFailAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelFailAt.TabIndex = 8
@@ -1858,7 +1858,7 @@ Partial Class STM1cbw
         'OpticLevelAlarmAt
         '
         Me.OpticLevelAlarmAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(140, 38)
+        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(122, 42)
         Me.OpticLevelAlarmAt.Name = "OpticLevelAlarmAt"
         Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelAlarmAt.TabIndex = 6
@@ -1873,9 +1873,9 @@ Partial Class STM1cbw
         Me.CvPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvPfe1.ForeColor = System.Drawing.Color.Black
         Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
+        Me.CvPfe1.Location = New System.Drawing.Point(521, 21)
         Me.CvPfe1.Name = "CvPfe1"
-        Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe1.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe1.TabIndex = 212
         Me.CvPfe1.Text = "-"
         Me.CvPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1892,9 +1892,9 @@ Partial Class STM1cbw
         Me.BerPfe1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerPfe1.ForeColor = System.Drawing.Color.Black
         Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
+        Me.BerPfe1.Location = New System.Drawing.Point(452, 21)
         Me.BerPfe1.Name = "BerPfe1"
-        Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe1.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe1.TabIndex = 211
         Me.BerPfe1.Text = "-"
         Me.BerPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1911,9 +1911,9 @@ Partial Class STM1cbw
         Me.CvP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvP1.ForeColor = System.Drawing.Color.Black
         Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.CvP1.Location = New System.Drawing.Point(246, 101)
+        Me.CvP1.Location = New System.Drawing.Point(246, 21)
         Me.CvP1.Name = "CvP1"
-        Me.CvP1.Size = New System.Drawing.Size(76, 20)
+        Me.CvP1.Size = New System.Drawing.Size(74, 19)
         Me.CvP1.TabIndex = 208
         Me.CvP1.Text = "-"
         Me.CvP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1930,9 +1930,9 @@ Partial Class STM1cbw
         Me.BerP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerP1.ForeColor = System.Drawing.Color.Black
         Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
-        Me.BerP1.Location = New System.Drawing.Point(177, 101)
+        Me.BerP1.Location = New System.Drawing.Point(177, 21)
         Me.BerP1.Name = "BerP1"
-        Me.BerP1.Size = New System.Drawing.Size(70, 20)
+        Me.BerP1.Size = New System.Drawing.Size(68, 19)
         Me.BerP1.TabIndex = 207
         Me.BerP1.Text = "-"
         Me.BerP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1944,7 +1944,7 @@ Partial Class STM1cbw
         '
         'lblSTS1
         '
-        Me.lblSTS1.Location = New System.Drawing.Point(8, 16)
+        Me.lblSTS1.Location = New System.Drawing.Point(8, 18)
         Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
         Me.lblSTS1.Text = "STS1"
         Me.lblSTS1.Name = "lblSTS1"
@@ -1956,8 +1956,8 @@ Partial Class STM1cbw
         Me.grbTest.Controls.Add(Me.Vc4Loopback)
         Me.grbTest.Controls.Add(Me.Vc4ForceAis)
         Me.grbTest.Controls.Add(Me.lblForceAisPath)
-        Me.grbTest.Location = New System.Drawing.Point(8, 16)
-        Me.grbTest.Size = New System.Drawing.Size(440, 300)
+        Me.grbTest.Location = New System.Drawing.Point(314, 8)
+        Me.grbTest.Size = New System.Drawing.Size(156, 140)
         Me.grbTest.Text = "Test"
         Me.grbTest.Name = "grbTest"
         '
@@ -1971,17 +1971,17 @@ Partial Class STM1cbw
         Me.grbSetup.Controls.Add(Me.tugtype2)
         Me.grbSetup.Controls.Add(Me.tugtype1)
         Me.grbSetup.Controls.Add(Me.lblTugType)
-        Me.grbSetup.Location = New System.Drawing.Point(8, 38)
-        Me.grbSetup.Size = New System.Drawing.Size(440, 300)
+        Me.grbSetup.Location = New System.Drawing.Point(8, 8)
+        Me.grbSetup.Size = New System.Drawing.Size(300, 119)
         Me.grbSetup.Text = "Setup"
         Me.grbSetup.Name = "grbSetup"
         '
         'lblForceAis
         '
         Me.lblForceAis.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblForceAis.Location = New System.Drawing.Point(8, 40)
+        Me.lblForceAis.Location = New System.Drawing.Point(8, 90)
         Me.lblForceAis.Name = "lblForceAis"
-        Me.lblForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.lblForceAis.Size = New System.Drawing.Size(110, 21)
         Me.lblForceAis.TabIndex = 32
         Me.lblForceAis.Text = "Force AIS"
         Me.lblForceAis.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1990,7 +1990,7 @@ Partial Class STM1cbw
         '
         'OpMode
         '
-        Me.OpMode.Location = New System.Drawing.Point(8, 16)
+        Me.OpMode.Location = New System.Drawing.Point(122, 18)
         Me.OpMode.Size = New System.Drawing.Size(140, 20)
         Me.OpMode.valrevexDpName = "OpMode"
         Me.OpMode.valrevexGrpIndex = 1
@@ -1998,14 +1998,14 @@ Partial Class STM1cbw
         '
         'lblOpMode
         '
-        Me.lblOpMode.Location = New System.Drawing.Point(8, 38)
-        Me.lblOpMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblOpMode.Text = "OpMode"
+        Me.lblOpMode.Location = New System.Drawing.Point(8, 18)
+        Me.lblOpMode.Size = New System.Drawing.Size(110, 20)
+        Me.lblOpMode.Text = "Operation Mode"
         Me.lblOpMode.Name = "lblOpMode"
         '
         'Vc4Stat
         '
-        Me.Vc4Stat.Location = New System.Drawing.Point(8, 16)
+        Me.Vc4Stat.Location = New System.Drawing.Point(8, 18)
         Me.Vc4Stat.Size = New System.Drawing.Size(140, 20)
         Me.Vc4Stat.valrevexDpName = "Vc4Stat"
         Me.Vc4Stat.valrevexGrpIndex = 2
@@ -2079,71 +2079,71 @@ Partial Class STM1cbw
         '
         'lblStatus
         '
-        Me.lblStatus.Location = New System.Drawing.Point(8, 16)
-        Me.lblStatus.Size = New System.Drawing.Size(140, 20)
-        Me.lblStatus.Text = "Status"
+        Me.lblStatus.Location = New System.Drawing.Point(82, 31)
+        Me.lblStatus.Size = New System.Drawing.Size(94, 17)
+        Me.lblStatus.Text = "STATUS"
         Me.lblStatus.Name = "lblStatus"
         '
         'lblNearEnd
         '
-        Me.lblNearEnd.Location = New System.Drawing.Point(8, 38)
-        Me.lblNearEnd.Size = New System.Drawing.Size(140, 20)
-        Me.lblNearEnd.Text = "NearEnd"
+        Me.lblNearEnd.Location = New System.Drawing.Point(200, 12)
+        Me.lblNearEnd.Size = New System.Drawing.Size(96, 17)
+        Me.lblNearEnd.Text = "NEAR END"
         Me.lblNearEnd.Name = "lblNearEnd"
         '
         'lblFCv
         '
-        Me.lblFCv.Location = New System.Drawing.Point(8, 60)
-        Me.lblFCv.Size = New System.Drawing.Size(140, 20)
-        Me.lblFCv.Text = "FCv"
+        Me.lblFCv.Location = New System.Drawing.Point(521, 31)
+        Me.lblFCv.Size = New System.Drawing.Size(76, 17)
+        Me.lblFCv.Text = "CV"
         Me.lblFCv.Name = "lblFCv"
         '
         'lblFBer
         '
-        Me.lblFBer.Location = New System.Drawing.Point(8, 82)
-        Me.lblFBer.Size = New System.Drawing.Size(140, 20)
-        Me.lblFBer.Text = "FBer"
+        Me.lblFBer.Location = New System.Drawing.Point(452, 31)
+        Me.lblFBer.Size = New System.Drawing.Size(68, 17)
+        Me.lblFBer.Text = "BER"
         Me.lblFBer.Name = "lblFBer"
         '
         'lblFarEnd
         '
-        Me.lblFarEnd.Location = New System.Drawing.Point(8, 148)
-        Me.lblFarEnd.Size = New System.Drawing.Size(140, 20)
-        Me.lblFarEnd.Text = "FarEnd"
+        Me.lblFarEnd.Location = New System.Drawing.Point(482, 12)
+        Me.lblFarEnd.Size = New System.Drawing.Size(80, 17)
+        Me.lblFarEnd.Text = "FAR END"
         Me.lblFarEnd.Name = "lblFarEnd"
         '
         'lblEs
         '
-        Me.lblEs.Location = New System.Drawing.Point(8, 170)
-        Me.lblEs.Size = New System.Drawing.Size(140, 20)
-        Me.lblEs.Text = "Es"
+        Me.lblEs.Location = New System.Drawing.Point(321, 31)
+        Me.lblEs.Size = New System.Drawing.Size(58, 17)
+        Me.lblEs.Text = "ES"
         Me.lblEs.Name = "lblEs"
         '
         'lblSes
         '
-        Me.lblSes.Location = New System.Drawing.Point(8, 192)
-        Me.lblSes.Size = New System.Drawing.Size(140, 20)
-        Me.lblSes.Text = "Ses"
+        Me.lblSes.Location = New System.Drawing.Point(380, 31)
+        Me.lblSes.Size = New System.Drawing.Size(60, 17)
+        Me.lblSes.Text = "SES"
         Me.lblSes.Name = "lblSes"
         '
         'lblCV
         '
-        Me.lblCV.Location = New System.Drawing.Point(8, 214)
-        Me.lblCV.Size = New System.Drawing.Size(140, 20)
+        Me.lblCV.Location = New System.Drawing.Point(246, 31)
+        Me.lblCV.Size = New System.Drawing.Size(74, 17)
         Me.lblCV.Text = "CV"
         Me.lblCV.Name = "lblCV"
         '
         'lblBer
         '
-        Me.lblBer.Location = New System.Drawing.Point(8, 236)
-        Me.lblBer.Size = New System.Drawing.Size(140, 20)
-        Me.lblBer.Text = "Ber"
+        Me.lblBer.Location = New System.Drawing.Point(177, 31)
+        Me.lblBer.Size = New System.Drawing.Size(68, 17)
+        Me.lblBer.Text = "BER"
         Me.lblBer.Name = "lblBer"
         '
         'BerLfeL
         '
-        Me.BerLfeL.Location = New System.Drawing.Point(8, 258)
-        Me.BerLfeL.Size = New System.Drawing.Size(140, 20)
+        Me.BerLfeL.Location = New System.Drawing.Point(452, 69)
+        Me.BerLfeL.Size = New System.Drawing.Size(68, 20)
         Me.BerLfeL.valrevexDpName = "BerLfeL"
         Me.BerLfeL.valrevexGrpIndex = 6
         Me.BerLfeL.Name = "BerLfeL"
@@ -2155,9 +2155,9 @@ Partial Class STM1cbw
         Me.SesP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SesP1.ForeColor = System.Drawing.Color.Black
         Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.SesP1.Location = New System.Drawing.Point(380, 101)
+        Me.SesP1.Location = New System.Drawing.Point(380, 21)
         Me.SesP1.Name = "SesP1"
-        Me.SesP1.Size = New System.Drawing.Size(60, 20)
+        Me.SesP1.Size = New System.Drawing.Size(60, 19)
         Me.SesP1.TabIndex = 210
         Me.SesP1.Text = "-"
         Me.SesP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2174,9 +2174,9 @@ Partial Class STM1cbw
         Me.EsP1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EsP1.ForeColor = System.Drawing.Color.Black
         Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
-        Me.EsP1.Location = New System.Drawing.Point(321, 101)
+        Me.EsP1.Location = New System.Drawing.Point(321, 21)
         Me.EsP1.Name = "EsP1"
-        Me.EsP1.Size = New System.Drawing.Size(60, 20)
+        Me.EsP1.Size = New System.Drawing.Size(58, 19)
         Me.EsP1.TabIndex = 209
         Me.EsP1.Text = "-"
         Me.EsP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2188,15 +2188,15 @@ Partial Class STM1cbw
         '
         'CvLfeS
         '
-        Me.CvLfeS.Location = New System.Drawing.Point(158, 16)
-        Me.CvLfeS.Size = New System.Drawing.Size(140, 20)
-        Me.CvLfeS.Text = "CvLfeS"
+        Me.CvLfeS.Location = New System.Drawing.Point(521, 50)
+        Me.CvLfeS.Size = New System.Drawing.Size(76, 19)
+        Me.CvLfeS.Text = "-"
         Me.CvLfeS.Name = "CvLfeS"
         '
         'lblB3BerThreshold
         '
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB3BerThreshold.Location = New System.Drawing.Point(289, 447)
+        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 260)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
         Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
         Me.lblB3BerThreshold.TabIndex = 309
@@ -2207,9 +2207,9 @@ Partial Class STM1cbw
         '
         'BerLfeS
         '
-        Me.BerLfeS.Location = New System.Drawing.Point(158, 38)
-        Me.BerLfeS.Size = New System.Drawing.Size(140, 20)
-        Me.BerLfeS.Text = "BerLfeS"
+        Me.BerLfeS.Location = New System.Drawing.Point(452, 50)
+        Me.BerLfeS.Size = New System.Drawing.Size(68, 19)
+        Me.BerLfeS.Text = "-"
         Me.BerLfeS.Name = "BerLfeS"
         '
         'clrHist
@@ -2219,7 +2219,7 @@ Partial Class STM1cbw
         Me.clrHist.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.clrHist.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.clrHist.ForeColor = System.Drawing.Color.Black
-        Me.clrHist.Location = New System.Drawing.Point(254, 250)
+        Me.clrHist.Location = New System.Drawing.Point(162, 322)
         Me.clrHist.Name = "clrHist"
         Me.clrHist.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.clrHist.Size = New System.Drawing.Size(82, 21)
@@ -2234,24 +2234,24 @@ Partial Class STM1cbw
         '
         'CvLfeL
         '
-        Me.CvLfeL.Location = New System.Drawing.Point(158, 60)
-        Me.CvLfeL.Size = New System.Drawing.Size(140, 20)
+        Me.CvLfeL.Location = New System.Drawing.Point(521, 69)
+        Me.CvLfeL.Size = New System.Drawing.Size(76, 20)
         Me.CvLfeL.valrevexDpName = "CvLfeL"
         Me.CvLfeL.valrevexGrpIndex = 6
         Me.CvLfeL.Name = "CvLfeL"
         '
         'ValrevexTsiSTM1a1
         '
-        Me.ValrevexTsiSTM1a1.Location = New System.Drawing.Point(8, 16)
-        Me.ValrevexTsiSTM1a1.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTsiSTM1a1.Location = New System.Drawing.Point(19, 43)
+        Me.ValrevexTsiSTM1a1.Size = New System.Drawing.Size(381, 232)
         Me.ValrevexTsiSTM1a1.Name = "ValrevexTsiSTM1a1"
         '
         'lblXmtLvl
         '
         Me.lblXmtLvl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblXmtLvl.Location = New System.Drawing.Point(7, 104)
+        Me.lblXmtLvl.Location = New System.Drawing.Point(8, 114)
         Me.lblXmtLvl.Name = "lblXmtLvl"
-        Me.lblXmtLvl.Size = New System.Drawing.Size(135, 21)
+        Me.lblXmtLvl.Size = New System.Drawing.Size(110, 21)
         Me.lblXmtLvl.TabIndex = 11
         Me.lblXmtLvl.Text = "Optic Xmt Level"
         Me.lblXmtLvl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2265,7 +2265,7 @@ Partial Class STM1cbw
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
         Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberRate.Location = New System.Drawing.Point(47, 127)
+        Me.FiberRate.Location = New System.Drawing.Point(65, 138)
         Me.FiberRate.Name = "FiberRate"
         Me.FiberRate.Size = New System.Drawing.Size(60, 21)
         Me.FiberRate.TabIndex = 14
@@ -2283,7 +2283,7 @@ Partial Class STM1cbw
         Me.FiberMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberMode.ForeColor = System.Drawing.Color.Black
         Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberMode.Location = New System.Drawing.Point(109, 127)
+        Me.FiberMode.Location = New System.Drawing.Point(129, 138)
         Me.FiberMode.Name = "FiberMode"
         Me.FiberMode.Size = New System.Drawing.Size(56, 21)
         Me.FiberMode.TabIndex = 15
@@ -2301,7 +2301,7 @@ Partial Class STM1cbw
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
         Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.Wavelength.Location = New System.Drawing.Point(167, 127)
+        Me.Wavelength.Location = New System.Drawing.Point(189, 138)
         Me.Wavelength.Name = "Wavelength"
         Me.Wavelength.Size = New System.Drawing.Size(70, 21)
         Me.Wavelength.TabIndex = 16
@@ -2319,7 +2319,7 @@ Partial Class STM1cbw
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
         Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SfpDistance.Location = New System.Drawing.Point(239, 127)
+        Me.SfpDistance.Location = New System.Drawing.Point(263, 138)
         Me.SfpDistance.Name = "SfpDistance"
         Me.SfpDistance.Size = New System.Drawing.Size(33, 21)
         Me.SfpDistance.TabIndex = 17
@@ -2337,7 +2337,7 @@ Partial Class STM1cbw
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
         Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.XmtLevel.Location = New System.Drawing.Point(140, 104)
+        Me.XmtLevel.Location = New System.Drawing.Point(122, 114)
         Me.XmtLevel.Name = "XmtLevel"
         Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
         Me.XmtLevel.TabIndex = 12
@@ -2351,7 +2351,7 @@ Partial Class STM1cbw
         'lblLineOffset
         '
         Me.lblLineOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLineOffset.Location = New System.Drawing.Point(7, 156)
+        Me.lblLineOffset.Location = New System.Drawing.Point(8, 162)
         Me.lblLineOffset.Name = "lblLineOffset"
         Me.lblLineOffset.Size = New System.Drawing.Size(41, 21)
         Me.lblLineOffset.TabIndex = 436
@@ -2367,7 +2367,7 @@ Partial Class STM1cbw
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
         Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.LineOffset.Location = New System.Drawing.Point(160, 156)
+        Me.LineOffset.Location = New System.Drawing.Point(122, 162)
         Me.LineOffset.Name = "LineOffset"
         Me.LineOffset.Size = New System.Drawing.Size(72, 21)
         Me.LineOffset.TabIndex = 65
@@ -2390,40 +2390,40 @@ Partial Class STM1cbw
         '
         'ValrevexTsiStm1a2
         '
-        Me.ValrevexTsiStm1a2.Location = New System.Drawing.Point(8, 500)
-        Me.ValrevexTsiStm1a2.Size = New System.Drawing.Size(760, 420)
+        Me.ValrevexTsiStm1a2.Location = New System.Drawing.Point(410, 43)
+        Me.ValrevexTsiStm1a2.Size = New System.Drawing.Size(381, 232)
         Me.ValrevexTsiStm1a2.Name = "ValrevexTsiStm1a2"
         '
         'lblTug1
         '
-        Me.lblTug1.Location = New System.Drawing.Point(8, 38)
+        Me.lblTug1.Location = New System.Drawing.Point(8, 41)
         Me.lblTug1.Size = New System.Drawing.Size(140, 20)
         Me.lblTug1.Text = "Tug1"
         Me.lblTug1.Name = "lblTug1"
         '
         'lblTug2
         '
-        Me.lblTug2.Location = New System.Drawing.Point(8, 60)
+        Me.lblTug2.Location = New System.Drawing.Point(8, 66)
         Me.lblTug2.Size = New System.Drawing.Size(140, 20)
         Me.lblTug2.Text = "Tug2"
         Me.lblTug2.Name = "lblTug2"
         '
         'lblTug3
         '
-        Me.lblTug3.Location = New System.Drawing.Point(8, 82)
+        Me.lblTug3.Location = New System.Drawing.Point(8, 91)
         Me.lblTug3.Size = New System.Drawing.Size(140, 20)
         Me.lblTug3.Text = "Tug3"
         Me.lblTug3.Name = "lblTug3"
         '
         'ValrevexStm4Nms1
         '
-        Me.ValrevexStm4Nms1.Location = New System.Drawing.Point(8, 440)
+        Me.ValrevexStm4Nms1.Location = New System.Drawing.Point(19, 280)
         Me.ValrevexStm4Nms1.Size = New System.Drawing.Size(266, 55)
         Me.ValrevexStm4Nms1.Name = "ValrevexStm4Nms1"
         '
         'ValrevexTIFport1
         '
-        Me.ValrevexTIFport1.Location = New System.Drawing.Point(32, 22)
+        Me.ValrevexTIFport1.Location = New System.Drawing.Point(8, 18)
         Me.ValrevexTIFport1.Name = "ValrevexTIFport1"
         Me.ValrevexTIFport1.Size = New System.Drawing.Size(360, 255)
         Me.ValrevexTIFport1.TabIndex = 0
@@ -2438,7 +2438,7 @@ Partial Class STM1cbw
         '
         'Tifport3Rate
         '
-        Me.Tifport3Rate.Location = New System.Drawing.Point(8, 16)
+        Me.Tifport3Rate.Location = New System.Drawing.Point(374, 70)
         Me.Tifport3Rate.Size = New System.Drawing.Size(140, 20)
         Me.Tifport3Rate.valrevexDpName = "TifRate"
         Me.Tifport3Rate.valrevexDpArrayIndex = 2
@@ -2447,7 +2447,7 @@ Partial Class STM1cbw
         '
         'Tifport2Rate
         '
-        Me.Tifport2Rate.Location = New System.Drawing.Point(8, 38)
+        Me.Tifport2Rate.Location = New System.Drawing.Point(374, 44)
         Me.Tifport2Rate.Size = New System.Drawing.Size(140, 20)
         Me.Tifport2Rate.valrevexDpName = "TifRate"
         Me.Tifport2Rate.valrevexDpArrayIndex = 1
@@ -2456,7 +2456,7 @@ Partial Class STM1cbw
         '
         'Tifport1Rate
         '
-        Me.Tifport1Rate.Location = New System.Drawing.Point(8, 60)
+        Me.Tifport1Rate.Location = New System.Drawing.Point(374, 18)
         Me.Tifport1Rate.Size = New System.Drawing.Size(140, 20)
         Me.Tifport1Rate.valrevexDpName = "TifRate"
         Me.Tifport1Rate.valrevexGrpIndex = 4
@@ -2464,7 +2464,7 @@ Partial Class STM1cbw
         '
         'tugtype2
         '
-        Me.tugtype2.Location = New System.Drawing.Point(8, 104)
+        Me.tugtype2.Location = New System.Drawing.Point(152, 66)
         Me.tugtype2.Size = New System.Drawing.Size(140, 20)
         Me.tugtype2.valrevexDpName = "TugType"
         Me.tugtype2.valrevexDpArrayIndex = 1
@@ -2473,7 +2473,7 @@ Partial Class STM1cbw
         '
         'tugtype1
         '
-        Me.tugtype1.Location = New System.Drawing.Point(8, 126)
+        Me.tugtype1.Location = New System.Drawing.Point(152, 41)
         Me.tugtype1.Size = New System.Drawing.Size(140, 20)
         Me.tugtype1.valrevexDpName = "TugType"
         Me.tugtype1.valrevexGrpIndex = 2
@@ -2481,21 +2481,21 @@ Partial Class STM1cbw
         '
         'lblTugType
         '
-        Me.lblTugType.Location = New System.Drawing.Point(8, 148)
+        Me.lblTugType.Location = New System.Drawing.Point(152, 18)
         Me.lblTugType.Size = New System.Drawing.Size(140, 20)
         Me.lblTugType.Text = "TugType"
         Me.lblTugType.Name = "lblTugType"
         '
         'lblVc4Status
         '
-        Me.lblVc4Status.Location = New System.Drawing.Point(8, 38)
-        Me.lblVc4Status.Size = New System.Drawing.Size(140, 20)
+        Me.lblVc4Status.Location = New System.Drawing.Point(8, 41)
+        Me.lblVc4Status.Size = New System.Drawing.Size(80, 16)
         Me.lblVc4Status.Text = "Vc4Status"
         Me.lblVc4Status.Name = "lblVc4Status"
         '
         'Vc4Loopback
         '
-        Me.Vc4Loopback.Location = New System.Drawing.Point(8, 60)
+        Me.Vc4Loopback.Location = New System.Drawing.Point(8, 64)
         Me.Vc4Loopback.Size = New System.Drawing.Size(140, 20)
         Me.Vc4Loopback.valrevexDpName = "Vc4Loopback"
         Me.Vc4Loopback.valrevexGrpIndex = 2
@@ -2503,7 +2503,7 @@ Partial Class STM1cbw
         '
         'Vc4ForceAis
         '
-        Me.Vc4ForceAis.Location = New System.Drawing.Point(8, 82)
+        Me.Vc4ForceAis.Location = New System.Drawing.Point(8, 89)
         Me.Vc4ForceAis.Size = New System.Drawing.Size(140, 20)
         Me.Vc4ForceAis.valrevexDpName = "Vc4ForceAis"
         Me.Vc4ForceAis.valrevexGrpIndex = 2
@@ -2511,7 +2511,7 @@ Partial Class STM1cbw
         '
         'lblForceAisPath
         '
-        Me.lblForceAisPath.Location = New System.Drawing.Point(8, 104)
+        Me.lblForceAisPath.Location = New System.Drawing.Point(8, 114)
         Me.lblForceAisPath.Size = New System.Drawing.Size(140, 20)
         Me.lblForceAisPath.Text = "ForceAisPath"
         Me.lblForceAisPath.Name = "lblForceAisPath"
@@ -2519,9 +2519,9 @@ Partial Class STM1cbw
         'lblBackplaneMode
         '
         Me.lblBackplaneMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBackplaneMode.Location = New System.Drawing.Point(8, 62)
+        Me.lblBackplaneMode.Location = New System.Drawing.Point(8, 42)
         Me.lblBackplaneMode.Name = "lblBackplaneMode"
-        Me.lblBackplaneMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblBackplaneMode.Size = New System.Drawing.Size(110, 21)
         Me.lblBackplaneMode.TabIndex = 61
         Me.lblBackplaneMode.Text = "Backplane Mode"
         Me.lblBackplaneMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2537,7 +2537,7 @@ Partial Class STM1cbw
         Me.BackplaneMode.ForeColor = System.Drawing.Color.Black
         Me.BackplaneMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BackplaneMode.ItemHeight = 13
-        Me.BackplaneMode.Location = New System.Drawing.Point(136, 62)
+        Me.BackplaneMode.Location = New System.Drawing.Point(122, 42)
         Me.BackplaneMode.MaxDropDownItems = 13
         Me.BackplaneMode.Name = "BackplaneMode"
         Me.BackplaneMode.Size = New System.Drawing.Size(136, 21)
@@ -2551,38 +2551,38 @@ Partial Class STM1cbw
         '
         'lblCompSsm
         '
-        Me.lblCompSsm.Location = New System.Drawing.Point(8, 16)
-        Me.lblCompSsm.Size = New System.Drawing.Size(140, 20)
-        Me.lblCompSsm.Text = "CompSsm"
+        Me.lblCompSsm.Location = New System.Drawing.Point(8, 18)
+        Me.lblCompSsm.Size = New System.Drawing.Size(110, 20)
+        Me.lblCompSsm.Text = "Companion SSM"
         Me.lblCompSsm.Name = "lblCompSsm"
         '
         'CompSsm
         '
-        Me.CompSsm.Location = New System.Drawing.Point(8, 104)
+        Me.CompSsm.Location = New System.Drawing.Point(122, 18)
         Me.CompSsm.Size = New System.Drawing.Size(140, 20)
-        Me.CompSsm.Text = "CompSSm"
+        Me.CompSsm.Text = "-"
         Me.CompSsm.Name = "CompSSm"
         '
         'lblSection
         '
-        Me.lblSection.Location = New System.Drawing.Point(8, 126)
-        Me.lblSection.Size = New System.Drawing.Size(140, 20)
-        Me.lblSection.Text = "Section"
+        Me.lblSection.Location = New System.Drawing.Point(10, 50)
+        Me.lblSection.Size = New System.Drawing.Size(71, 19)
+        Me.lblSection.Text = "RS"
         Me.lblSection.Name = "lblSection"
         '
         'lblLine
         '
-        Me.lblLine.Location = New System.Drawing.Point(8, 104)
-        Me.lblLine.Size = New System.Drawing.Size(140, 20)
-        Me.lblLine.Text = "Line"
+        Me.lblLine.Location = New System.Drawing.Point(10, 69)
+        Me.lblLine.Size = New System.Drawing.Size(70, 20)
+        Me.lblLine.Text = "MS"
         Me.lblLine.Name = "lblLine"
         '
         'lblCompOffset
         '
         Me.lblCompOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCompOffset.Location = New System.Drawing.Point(43, 156)
+        Me.lblCompOffset.Location = New System.Drawing.Point(8, 186)
         Me.lblCompOffset.Name = "lblCompOffset"
-        Me.lblCompOffset.Size = New System.Drawing.Size(113, 21)
+        Me.lblCompOffset.Size = New System.Drawing.Size(110, 21)
         Me.lblCompOffset.TabIndex = 439
         Me.lblCompOffset.Text = "Comp.Freq.Offset"
         Me.lblCompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2596,7 +2596,7 @@ Partial Class STM1cbw
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
         Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.CompOffset.Location = New System.Drawing.Point(234, 156)
+        Me.CompOffset.Location = New System.Drawing.Point(122, 186)
         Me.CompOffset.Name = "CompOffset"
         Me.CompOffset.Size = New System.Drawing.Size(78, 21)
         Me.CompOffset.TabIndex = 66
@@ -2616,7 +2616,7 @@ Partial Class STM1cbw
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
         Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
-        Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
+        Me.RestoreTime.Location = New System.Drawing.Point(122, 18)
         Me.RestoreTime.Name = "RestoreTime"
         Me.RestoreTime.Size = New System.Drawing.Size(136, 21)
         Me.RestoreTime.TabIndex = 30
@@ -2630,9 +2630,9 @@ Partial Class STM1cbw
         'lblRestoreTime
         '
         Me.lblRestoreTime.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 40)
+        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 18)
         Me.lblRestoreTime.Name = "lblRestoreTime"
-        Me.lblRestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.lblRestoreTime.Size = New System.Drawing.Size(110, 21)
         Me.lblRestoreTime.TabIndex = 29
         Me.lblRestoreTime.Text = "Restore Time"
         Me.lblRestoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2668,7 +2668,7 @@ Partial Class STM1cbw
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
-        Me.grpVTinfo.Size = New System.Drawing.Size(501, 388)
+        Me.grpVTinfo.Size = New System.Drawing.Size(501, 414)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
         Me.grpVTinfo.Text = "TU Information for Port-X "
@@ -2705,7 +2705,7 @@ Partial Class STM1cbw
         Me.TuTifPort.NumberOfRows = 21
         Me.TuTifPort.ParentInfo = Nothing
         Me.TuTifPort.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuTifPort.Size = New System.Drawing.Size(42, 316)
+        Me.TuTifPort.Size = New System.Drawing.Size(40, 316)
         Me.TuTifPort.TabIndex = 635
         Me.TuTifPort.valrevexAppendRowNum = True
         Me.TuTifPort.valrevexDpName = "TuTifPort"
@@ -2725,7 +2725,7 @@ Partial Class STM1cbw
         Me.TuType.NumberOfRows = 21
         Me.TuType.ParentInfo = Nothing
         Me.TuType.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuType.Size = New System.Drawing.Size(72, 316)
+        Me.TuType.Size = New System.Drawing.Size(70, 316)
         Me.TuType.TabIndex = 633
         Me.TuType.valrevexAppendRowNum = True
         Me.TuType.valrevexDpName = "TuType"
@@ -2746,7 +2746,7 @@ Partial Class STM1cbw
         Me.TuTest.NumberOfRows = 21
         Me.TuTest.ParentInfo = Nothing
         Me.TuTest.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuTest.Size = New System.Drawing.Size(50, 316)
+        Me.TuTest.Size = New System.Drawing.Size(48, 316)
         Me.TuTest.TabIndex = 632
         Me.TuTest.valrevexAppendRowNum = True
         Me.TuTest.valrevexDpName = "TuTest"
@@ -2766,7 +2766,7 @@ Partial Class STM1cbw
         Me.TuRdi.NumberOfRows = 21
         Me.TuRdi.ParentInfo = Nothing
         Me.TuRdi.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuRdi.Size = New System.Drawing.Size(29, 316)
+        Me.TuRdi.Size = New System.Drawing.Size(27, 316)
         Me.TuRdi.TabIndex = 631
         Me.TuRdi.valrevexAppendRowNum = True
         Me.TuRdi.valrevexDpName = "TuRdi"
@@ -2786,7 +2786,7 @@ Partial Class STM1cbw
         Me.TuOnline.NumberOfRows = 21
         Me.TuOnline.ParentInfo = Nothing
         Me.TuOnline.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuOnline.Size = New System.Drawing.Size(72, 316)
+        Me.TuOnline.Size = New System.Drawing.Size(70, 316)
         Me.TuOnline.TabIndex = 630
         Me.TuOnline.valrevexAppendRowNum = True
         Me.TuOnline.valrevexDpName = "TuOnline"
@@ -2807,7 +2807,7 @@ Partial Class STM1cbw
         Me.TuStatus.NumberOfRows = 21
         Me.TuStatus.ParentInfo = Nothing
         Me.TuStatus.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuStatus.Size = New System.Drawing.Size(80, 316)
+        Me.TuStatus.Size = New System.Drawing.Size(77, 316)
         Me.TuStatus.TabIndex = 629
         Me.TuStatus.valrevexAppendRowNum = True
         Me.TuStatus.valrevexDpName = "TuStatus"
@@ -2820,7 +2820,7 @@ Partial Class STM1cbw
         Me.lblTuTifPort.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTifPort.Location = New System.Drawing.Point(336, 28)
         Me.lblTuTifPort.Name = "lblTuTifPort"
-        Me.lblTuTifPort.Size = New System.Drawing.Size(48, 17)
+        Me.lblTuTifPort.Size = New System.Drawing.Size(40, 16)
         Me.lblTuTifPort.TabIndex = 641
         Me.lblTuTifPort.Text = "TIFport"
         Me.lblTuTifPort.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2832,7 +2832,7 @@ Partial Class STM1cbw
         Me.lblTu.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTu.Location = New System.Drawing.Point(12, 28)
         Me.lblTu.Name = "lblTu"
-        Me.lblTu.Size = New System.Drawing.Size(33, 16)
+        Me.lblTu.Size = New System.Drawing.Size(24, 16)
         Me.lblTu.TabIndex = 643
         Me.lblTu.Text = "TU-1"
         Me.lblTu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2853,7 +2853,7 @@ Partial Class STM1cbw
         Me.lblTuType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuType.Location = New System.Drawing.Point(265, 28)
         Me.lblTuType.Name = "lblTuType"
-        Me.lblTuType.Size = New System.Drawing.Size(72, 17)
+        Me.lblTuType.Size = New System.Drawing.Size(70, 16)
         Me.lblTuType.TabIndex = 640
         Me.lblTuType.Text = "Unit"
         Me.lblTuType.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2865,7 +2865,7 @@ Partial Class STM1cbw
         Me.lblTuTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTest.Location = New System.Drawing.Point(216, 28)
         Me.lblTuTest.Name = "lblTuTest"
-        Me.lblTuTest.Size = New System.Drawing.Size(50, 17)
+        Me.lblTuTest.Size = New System.Drawing.Size(48, 16)
         Me.lblTuTest.TabIndex = 639
         Me.lblTuTest.Text = "Test"
         Me.lblTuTest.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2877,7 +2877,7 @@ Partial Class STM1cbw
         Me.lblTuRdi.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuRdi.Location = New System.Drawing.Point(188, 28)
         Me.lblTuRdi.Name = "lblTuRdi"
-        Me.lblTuRdi.Size = New System.Drawing.Size(29, 17)
+        Me.lblTuRdi.Size = New System.Drawing.Size(27, 16)
         Me.lblTuRdi.TabIndex = 638
         Me.lblTuRdi.Text = "RDI"
         Me.lblTuRdi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2889,7 +2889,7 @@ Partial Class STM1cbw
         Me.lblTuOnline.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuOnline.Location = New System.Drawing.Point(119, 28)
         Me.lblTuOnline.Name = "lblTuOnline"
-        Me.lblTuOnline.Size = New System.Drawing.Size(72, 17)
+        Me.lblTuOnline.Size = New System.Drawing.Size(68, 16)
         Me.lblTuOnline.TabIndex = 637
         Me.lblTuOnline.Text = "On-Line"
         Me.lblTuOnline.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2901,7 +2901,7 @@ Partial Class STM1cbw
         Me.lblTuStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuStatus.Location = New System.Drawing.Point(37, 28)
         Me.lblTuStatus.Name = "lblTuStatus"
-        Me.lblTuStatus.Size = New System.Drawing.Size(80, 17)
+        Me.lblTuStatus.Size = New System.Drawing.Size(80, 16)
         Me.lblTuStatus.TabIndex = 636
         Me.lblTuStatus.Text = "Status"
         Me.lblTuStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2913,7 +2913,7 @@ Partial Class STM1cbw
         Me.lblTuTifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTifPortSlot.Location = New System.Drawing.Point(377, 28)
         Me.lblTuTifPortSlot.Name = "lblTuTifPortSlot"
-        Me.lblTuTifPortSlot.Size = New System.Drawing.Size(42, 17)
+        Me.lblTuTifPortSlot.Size = New System.Drawing.Size(42, 16)
         Me.lblTuTifPortSlot.TabIndex = 642
         Me.lblTuTifPortSlot.Text = "Slot"
         Me.lblTuTifPortSlot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2926,7 +2926,7 @@ Partial Class STM1cbw
         Me.SsmCbwRcv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCbwRcv.ForeColor = System.Drawing.Color.Black
-        Me.SsmCbwRcv.Location = New System.Drawing.Point(144, 138)
+        Me.SsmCbwRcv.Location = New System.Drawing.Point(158, 113)
         Me.SsmCbwRcv.Name = "SsmCbwRcv"
         Me.SsmCbwRcv.Size = New System.Drawing.Size(168, 21)
         Me.SsmCbwRcv.TabIndex = 59
@@ -2937,7 +2937,7 @@ Partial Class STM1cbw
         '
         Me.lblSsmCbwRcv.Enabled = False
         Me.lblSsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(6, 138)
+        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(8, 113)
         Me.lblSsmCbwRcv.Name = "lblSsmCbwRcv"
         Me.lblSsmCbwRcv.Size = New System.Drawing.Size(146, 21)
         Me.lblSsmCbwRcv.TabIndex = 85
@@ -2973,6 +2973,7 @@ Partial Class STM1cbw
         'STM1cbw
         '
         Me.Controls.Add(Me.MainTabControl)
+        Me.lblHelp.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Name = "STM1cbw"
         Me.Size = New System.Drawing.Size(800, 560)
         Me.BackupTabs.ResumeLayout(False)

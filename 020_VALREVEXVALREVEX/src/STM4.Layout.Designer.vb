@@ -475,7 +475,7 @@ Partial Class STM4
         'lblLineOffset
         '
         Me.lblLineOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLineOffset.Location = New System.Drawing.Point(7, 156)
+        Me.lblLineOffset.Location = New System.Drawing.Point(8, 162)
         Me.lblLineOffset.Name = "lblLineOffset"
         Me.lblLineOffset.Size = New System.Drawing.Size(41, 21)
         Me.lblLineOffset.TabIndex = 436
@@ -491,7 +491,7 @@ Partial Class STM4
         Me.FiberRate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberRate.ForeColor = System.Drawing.Color.Black
         Me.FiberRate.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberRate.Location = New System.Drawing.Point(47, 127)
+        Me.FiberRate.Location = New System.Drawing.Point(65, 138)
         Me.FiberRate.Name = "FiberRate"
         Me.FiberRate.Size = New System.Drawing.Size(60, 21)
         Me.FiberRate.TabIndex = 14
@@ -509,7 +509,7 @@ Partial Class STM4
         Me.FiberMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FiberMode.ForeColor = System.Drawing.Color.Black
         Me.FiberMode.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.FiberMode.Location = New System.Drawing.Point(109, 127)
+        Me.FiberMode.Location = New System.Drawing.Point(129, 138)
         Me.FiberMode.Name = "FiberMode"
         Me.FiberMode.Size = New System.Drawing.Size(56, 21)
         Me.FiberMode.TabIndex = 15
@@ -527,7 +527,7 @@ Partial Class STM4
         Me.Wavelength.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wavelength.ForeColor = System.Drawing.Color.Black
         Me.Wavelength.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.Wavelength.Location = New System.Drawing.Point(167, 127)
+        Me.Wavelength.Location = New System.Drawing.Point(189, 138)
         Me.Wavelength.Name = "Wavelength"
         Me.Wavelength.Size = New System.Drawing.Size(70, 21)
         Me.Wavelength.TabIndex = 16
@@ -547,10 +547,10 @@ Partial Class STM4
         Me.SsmInternal.ForeColor = System.Drawing.Color.Black
         Me.SsmInternal.FormatToType = valrevexComboBox.FormatType.None
         Me.SsmInternal.ItemHeight = 13
-        Me.SsmInternal.Location = New System.Drawing.Point(144, 46)
+        Me.SsmInternal.Location = New System.Drawing.Point(122, 18)
         Me.SsmInternal.MaxDropDownItems = 10
         Me.SsmInternal.Name = "SsmInternal"
-        Me.SsmInternal.Size = New System.Drawing.Size(168, 21)
+        Me.SsmInternal.Size = New System.Drawing.Size(140, 21)
         Me.SsmInternal.TabIndex = 53
         Me.SsmInternal.valrevexDisableText = False
         Me.SsmInternal.valrevexDpAdditionalValue = Nothing
@@ -562,9 +562,9 @@ Partial Class STM4
         'lblSsmInternal
         '
         Me.lblSsmInternal.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmInternal.Location = New System.Drawing.Point(7, 46)
+        Me.lblSsmInternal.Location = New System.Drawing.Point(8, 18)
         Me.lblSsmInternal.Name = "lblSsmInternal"
-        Me.lblSsmInternal.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmInternal.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmInternal.TabIndex = 52
         Me.lblSsmInternal.Text = "Force Transmit SSM"
         Me.lblSsmInternal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -599,7 +599,7 @@ Partial Class STM4
         Me.LineOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineOffset.ForeColor = System.Drawing.Color.Black
         Me.LineOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.LineOffset.Location = New System.Drawing.Point(160, 156)
+        Me.LineOffset.Location = New System.Drawing.Point(122, 162)
         Me.LineOffset.Name = "LineOffset"
         Me.LineOffset.Size = New System.Drawing.Size(72, 21)
         Me.LineOffset.TabIndex = 65
@@ -755,84 +755,84 @@ Partial Class STM4
         'lblVc4Tug1
         '
         Me.lblVc4Tug1.Location = New System.Drawing.Point(154, 176)
-        Me.lblVc4Tug1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4Tug1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4Tug1.Text = "TUG-3 #1"
         Me.lblVc4Tug1.Name = "lblVc4Tug1"
         '
         'lblVc3Tug1
         '
         Me.lblVc3Tug1.Location = New System.Drawing.Point(154, 130)
-        Me.lblVc3Tug1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3Tug1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3Tug1.Text = "TUG-3 #1"
         Me.lblVc3Tug1.Name = "lblVc3Tug1"
         '
         'lblVc2Tug1
         '
         Me.lblVc2Tug1.Location = New System.Drawing.Point(154, 84)
-        Me.lblVc2Tug1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2Tug1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2Tug1.Text = "TUG-3 #1"
         Me.lblVc2Tug1.Name = "lblVc2Tug1"
         '
         'lblVc1Tug1
         '
         Me.lblVc1Tug1.Location = New System.Drawing.Point(154, 38)
-        Me.lblVc1Tug1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1Tug1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1Tug1.Text = "TUG-3 #1"
         Me.lblVc1Tug1.Name = "lblVc1Tug1"
         '
         'lblVc4Tug3
         '
         Me.lblVc4Tug3.Location = New System.Drawing.Point(310, 176)
-        Me.lblVc4Tug3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4Tug3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4Tug3.Text = "TUG-3 #3"
         Me.lblVc4Tug3.Name = "lblVc4Tug3"
         '
         'lblVc4Tug2
         '
         Me.lblVc4Tug2.Location = New System.Drawing.Point(232, 176)
-        Me.lblVc4Tug2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4Tug2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4Tug2.Text = "TUG-3 #2"
         Me.lblVc4Tug2.Name = "lblVc4Tug2"
         '
         'lblVc3Tug3
         '
         Me.lblVc3Tug3.Location = New System.Drawing.Point(310, 130)
-        Me.lblVc3Tug3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3Tug3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3Tug3.Text = "TUG-3 #3"
         Me.lblVc3Tug3.Name = "lblVc3Tug3"
         '
         'lblVc3Tug2
         '
         Me.lblVc3Tug2.Location = New System.Drawing.Point(232, 130)
-        Me.lblVc3Tug2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3Tug2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3Tug2.Text = "TUG-3 #2"
         Me.lblVc3Tug2.Name = "lblVc3Tug2"
         '
         'lblVc2Tug3
         '
         Me.lblVc2Tug3.Location = New System.Drawing.Point(310, 84)
-        Me.lblVc2Tug3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2Tug3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2Tug3.Text = "TUG-3 #3"
         Me.lblVc2Tug3.Name = "lblVc2Tug3"
         '
         'lblVc2Tug2
         '
         Me.lblVc2Tug2.Location = New System.Drawing.Point(232, 84)
-        Me.lblVc2Tug2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2Tug2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2Tug2.Text = "TUG-3 #2"
         Me.lblVc2Tug2.Name = "lblVc2Tug2"
         '
         'lblVc1Tug3
         '
         Me.lblVc1Tug3.Location = New System.Drawing.Point(310, 38)
-        Me.lblVc1Tug3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1Tug3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1Tug3.Text = "TUG-3 #3"
         Me.lblVc1Tug3.Name = "lblVc1Tug3"
         '
         'lblVc1Tug2
         '
         Me.lblVc1Tug2.Location = New System.Drawing.Point(232, 38)
-        Me.lblVc1Tug2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1Tug2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1Tug2.Text = "TUG-3 #2"
         Me.lblVc1Tug2.Name = "lblVc1Tug2"
         '
@@ -871,7 +871,7 @@ Partial Class STM4
         Me.XmtLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtLevel.ForeColor = System.Drawing.Color.Black
         Me.XmtLevel.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.XmtLevel.Location = New System.Drawing.Point(140, 104)
+        Me.XmtLevel.Location = New System.Drawing.Point(122, 114)
         Me.XmtLevel.Name = "XmtLevel"
         Me.XmtLevel.Size = New System.Drawing.Size(132, 21)
         Me.XmtLevel.TabIndex = 12
@@ -896,7 +896,7 @@ Partial Class STM4
         '
         Me.lblBypassBerThreshold.Font = New Font("Tahoma", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.lblBypassBerThreshold.Location = New System.Drawing.Point(10, 471)
-        Me.lblBypassBerThreshold.Size = New System.Drawing.Size(160, 24)
+        Me.lblBypassBerThreshold.Size = New System.Drawing.Size(141, 24)
         Me.lblBypassBerThreshold.TabIndex = 311
         Me.lblBypassBerThreshold.Text = "Bypass BER Threshold"
         '
@@ -957,8 +957,8 @@ Partial Class STM4
         'lblBkplaneMode
         '
         Me.lblBkplaneMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBkplaneMode.Location = New System.Drawing.Point(8, 62)
-        Me.lblBkplaneMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblBkplaneMode.Location = New System.Drawing.Point(8, 66)
+        Me.lblBkplaneMode.Size = New System.Drawing.Size(110, 21)
         Me.lblBkplaneMode.TabIndex = 61
         Me.lblBkplaneMode.Text = "Backplane Mode"
         '
@@ -971,7 +971,7 @@ Partial Class STM4
         Me.BackplaneMode.ForeColor = System.Drawing.Color.Black
         Me.BackplaneMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.BackplaneMode.ItemHeight = 13
-        Me.BackplaneMode.Location = New System.Drawing.Point(136, 62)
+        Me.BackplaneMode.Location = New System.Drawing.Point(122, 66)
         Me.BackplaneMode.MaxDropDownItems = 13
         Me.BackplaneMode.Name = "BackplaneMode"
         Me.BackplaneMode.Size = New System.Drawing.Size(136, 21)
@@ -986,8 +986,8 @@ Partial Class STM4
         'lblCompSsm
         '
         Me.lblCompSsm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCompSsm.Location = New System.Drawing.Point(6, 115)
-        Me.lblCompSsm.Size = New System.Drawing.Size(146, 21)
+        Me.lblCompSsm.Location = New System.Drawing.Point(8, 90)
+        Me.lblCompSsm.Size = New System.Drawing.Size(110, 21)
         Me.lblCompSsm.TabIndex = 58
         Me.lblCompSsm.Text = "Companion SSM"
         '
@@ -995,8 +995,8 @@ Partial Class STM4
         '
         Me.CompSsm.BackColor = System.Drawing.SystemColors.Control
         Me.CompSsm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CompSsm.Location = New System.Drawing.Point(144, 115)
-        Me.CompSsm.Size = New System.Drawing.Size(168, 21)
+        Me.CompSsm.Location = New System.Drawing.Point(122, 90)
+        Me.CompSsm.Size = New System.Drawing.Size(140, 21)
         Me.CompSsm.TabIndex = 59
         Me.CompSsm.Text = "-"
         Me.CompSsm.valrevexDpName = "CompSsm"
@@ -1004,7 +1004,7 @@ Partial Class STM4
         '
         'BackplaneMode2
         '
-        Me.BackplaneMode2.Location = New System.Drawing.Point(136, 155)
+        Me.BackplaneMode2.Location = New System.Drawing.Point(8, 186)
         Me.BackplaneMode2.Size = New System.Drawing.Size(136, 21)
         Me.BackplaneMode2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BackplaneMode2.Text = "-"
@@ -1020,7 +1020,7 @@ Partial Class STM4
         Me.CompOffset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompOffset.ForeColor = System.Drawing.Color.Black
         Me.CompOffset.FormatToType = valrevexLabel.FormatType.None
-        Me.CompOffset.Location = New System.Drawing.Point(234, 156)
+        Me.CompOffset.Location = New System.Drawing.Point(122, 186)
         Me.CompOffset.Name = "CompOffset"
         Me.CompOffset.Size = New System.Drawing.Size(78, 21)
         Me.CompOffset.TabIndex = 66
@@ -1034,9 +1034,9 @@ Partial Class STM4
         'lblCompOffset
         '
         Me.lblCompOffset.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCompOffset.Location = New System.Drawing.Point(43, 156)
+        Me.lblCompOffset.Location = New System.Drawing.Point(8, 186)
         Me.lblCompOffset.Name = "lblCompOffset"
-        Me.lblCompOffset.Size = New System.Drawing.Size(113, 21)
+        Me.lblCompOffset.Size = New System.Drawing.Size(110, 21)
         Me.lblCompOffset.TabIndex = 439
         Me.lblCompOffset.Text = "Comp.Freq.Offset"
         Me.lblCompOffset.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1052,7 +1052,7 @@ Partial Class STM4
         Me.RestoreTime.ForeColor = System.Drawing.Color.Black
         Me.RestoreTime.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.RestoreTime.ItemHeight = 13
-        Me.RestoreTime.Location = New System.Drawing.Point(136, 40)
+        Me.RestoreTime.Location = New System.Drawing.Point(122, 42)
         Me.RestoreTime.Name = "RestoreTime"
         Me.RestoreTime.Size = New System.Drawing.Size(136, 21)
         Me.RestoreTime.TabIndex = 30
@@ -1066,9 +1066,9 @@ Partial Class STM4
         'lblRestoreTime
         '
         Me.lblRestoreTime.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 40)
+        Me.lblRestoreTime.Location = New System.Drawing.Point(8, 42)
         Me.lblRestoreTime.Name = "lblRestoreTime"
-        Me.lblRestoreTime.Size = New System.Drawing.Size(136, 21)
+        Me.lblRestoreTime.Size = New System.Drawing.Size(110, 21)
         Me.lblRestoreTime.TabIndex = 29
         Me.lblRestoreTime.Text = "Restore Time"
         Me.lblRestoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1092,7 +1092,7 @@ Partial Class STM4
         Me.lblTu.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTu.Location = New System.Drawing.Point(12, 28)
         Me.lblTu.Name = "lblTu"
-        Me.lblTu.Size = New System.Drawing.Size(38, 16)
+        Me.lblTu.Size = New System.Drawing.Size(24, 16)
         Me.lblTu.TabIndex = 643
         Me.lblTu.Text = "TU-1"
         Me.lblTu.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1109,7 +1109,7 @@ Partial Class STM4
         Me.TuType.NumberOfRows = 21
         Me.TuType.ParentInfo = Nothing
         Me.TuType.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuType.Size = New System.Drawing.Size(92, 316)
+        Me.TuType.Size = New System.Drawing.Size(90, 316)
         Me.TuType.TabIndex = 633
         Me.TuType.valrevexAppendRowNum = True
         Me.TuType.valrevexDpName = "TuType"
@@ -1130,7 +1130,7 @@ Partial Class STM4
         Me.TuTest.NumberOfRows = 21
         Me.TuTest.ParentInfo = Nothing
         Me.TuTest.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuTest.Size = New System.Drawing.Size(50, 316)
+        Me.TuTest.Size = New System.Drawing.Size(48, 316)
         Me.TuTest.TabIndex = 632
         Me.TuTest.valrevexAppendRowNum = True
         Me.TuTest.valrevexDpName = "TuTest"
@@ -1150,7 +1150,7 @@ Partial Class STM4
         Me.TuRdi.NumberOfRows = 21
         Me.TuRdi.ParentInfo = Nothing
         Me.TuRdi.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuRdi.Size = New System.Drawing.Size(38, 316)
+        Me.TuRdi.Size = New System.Drawing.Size(36, 316)
         Me.TuRdi.TabIndex = 631
         Me.TuRdi.valrevexAppendRowNum = True
         Me.TuRdi.valrevexDpName = "TuRdi"
@@ -1170,7 +1170,7 @@ Partial Class STM4
         Me.TuOnline.NumberOfRows = 21
         Me.TuOnline.ParentInfo = Nothing
         Me.TuOnline.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuOnline.Size = New System.Drawing.Size(72, 316)
+        Me.TuOnline.Size = New System.Drawing.Size(70, 316)
         Me.TuOnline.TabIndex = 630
         Me.TuOnline.valrevexAppendRowNum = True
         Me.TuOnline.valrevexDpName = "TuOnline"
@@ -1191,7 +1191,7 @@ Partial Class STM4
         Me.TuStatus.NumberOfRows = 21
         Me.TuStatus.ParentInfo = Nothing
         Me.TuStatus.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuStatus.Size = New System.Drawing.Size(100, 316)
+        Me.TuStatus.Size = New System.Drawing.Size(98, 316)
         Me.TuStatus.TabIndex = 629
         Me.TuStatus.valrevexAppendRowNum = True
         Me.TuStatus.valrevexDpName = "TuStatus"
@@ -1204,7 +1204,7 @@ Partial Class STM4
         Me.lblTuType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuType.Location = New System.Drawing.Point(295, 28)
         Me.lblTuType.Name = "lblTuType"
-        Me.lblTuType.Size = New System.Drawing.Size(92, 17)
+        Me.lblTuType.Size = New System.Drawing.Size(89, 16)
         Me.lblTuType.TabIndex = 640
         Me.lblTuType.Text = "Unit"
         Me.lblTuType.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1216,7 +1216,7 @@ Partial Class STM4
         Me.lblTuTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTest.Location = New System.Drawing.Point(246, 28)
         Me.lblTuTest.Name = "lblTuTest"
-        Me.lblTuTest.Size = New System.Drawing.Size(50, 17)
+        Me.lblTuTest.Size = New System.Drawing.Size(48, 16)
         Me.lblTuTest.TabIndex = 639
         Me.lblTuTest.Text = "Test"
         Me.lblTuTest.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1228,7 +1228,7 @@ Partial Class STM4
         Me.lblTuRdi.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuRdi.Location = New System.Drawing.Point(209, 28)
         Me.lblTuRdi.Name = "lblTuRdi"
-        Me.lblTuRdi.Size = New System.Drawing.Size(38, 17)
+        Me.lblTuRdi.Size = New System.Drawing.Size(36, 16)
         Me.lblTuRdi.TabIndex = 638
         Me.lblTuRdi.Text = "RDI"
         Me.lblTuRdi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1240,7 +1240,7 @@ Partial Class STM4
         Me.lblTuOnline.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuOnline.Location = New System.Drawing.Point(138, 28)
         Me.lblTuOnline.Name = "lblTuOnline"
-        Me.lblTuOnline.Size = New System.Drawing.Size(72, 17)
+        Me.lblTuOnline.Size = New System.Drawing.Size(70, 16)
         Me.lblTuOnline.TabIndex = 637
         Me.lblTuOnline.Text = "On-Line"
         Me.lblTuOnline.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1252,7 +1252,7 @@ Partial Class STM4
         Me.lblTuStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuStatus.Location = New System.Drawing.Point(37, 28)
         Me.lblTuStatus.Name = "lblTuStatus"
-        Me.lblTuStatus.Size = New System.Drawing.Size(100, 17)
+        Me.lblTuStatus.Size = New System.Drawing.Size(100, 16)
         Me.lblTuStatus.TabIndex = 636
         Me.lblTuStatus.Text = "Status"
         Me.lblTuStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1271,7 +1271,7 @@ Partial Class STM4
         Me.TuTifPort.NumberOfRows = 21
         Me.TuTifPort.ParentInfo = Nothing
         Me.TuTifPort.SelectedRowColor = System.Drawing.Color.LightYellow
-        Me.TuTifPort.Size = New System.Drawing.Size(49, 316)
+        Me.TuTifPort.Size = New System.Drawing.Size(47, 316)
         Me.TuTifPort.TabIndex = 635
         Me.TuTifPort.valrevexAppendRowNum = True
         Me.TuTifPort.valrevexDpName = "TuTifPort"
@@ -1304,7 +1304,7 @@ Partial Class STM4
         Me.lblTuTifPortSlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTifPortSlot.Location = New System.Drawing.Point(434, 28)
         Me.lblTuTifPortSlot.Name = "lblTuTifPortSlot"
-        Me.lblTuTifPortSlot.Size = New System.Drawing.Size(49, 17)
+        Me.lblTuTifPortSlot.Size = New System.Drawing.Size(49, 16)
         Me.lblTuTifPortSlot.TabIndex = 642
         Me.lblTuTifPortSlot.Text = "Slot"
         Me.lblTuTifPortSlot.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1316,7 +1316,7 @@ Partial Class STM4
         Me.lblTuTifPort.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTuTifPort.Location = New System.Drawing.Point(385, 28)
         Me.lblTuTifPort.Name = "lblTuTifPort"
-        Me.lblTuTifPort.Size = New System.Drawing.Size(51, 17)
+        Me.lblTuTifPort.Size = New System.Drawing.Size(48, 16)
         Me.lblTuTifPort.TabIndex = 641
         Me.lblTuTifPort.Text = "TIFport"
         Me.lblTuTifPort.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1329,7 +1329,7 @@ Partial Class STM4
         Me.SsmCbwRcv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmCbwRcv.ForeColor = System.Drawing.Color.Black
-        Me.SsmCbwRcv.Location = New System.Drawing.Point(144, 138)
+        Me.SsmCbwRcv.Location = New System.Drawing.Point(158, 114)
         Me.SsmCbwRcv.Name = "SsmCbwRcv"
         Me.SsmCbwRcv.Size = New System.Drawing.Size(168, 21)
         Me.SsmCbwRcv.TabIndex = 59
@@ -1340,7 +1340,7 @@ Partial Class STM4
         '
         Me.lblSsmCbwRcv.Enabled = False
         Me.lblSsmCbwRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(6, 138)
+        Me.lblSsmCbwRcv.Location = New System.Drawing.Point(8, 114)
         Me.lblSsmCbwRcv.Name = "lblSsmCbwRcv"
         Me.lblSsmCbwRcv.Size = New System.Drawing.Size(146, 21)
         Me.lblSsmCbwRcv.TabIndex = 85
@@ -1419,7 +1419,7 @@ Partial Class STM4
         Me.ActiveConfig.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfig.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ActiveConfig.ItemHeight = 13
-        Me.ActiveConfig.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfig.Location = New System.Drawing.Point(122, 138)
         Me.ActiveConfig.Name = "ActiveConfig"
         Me.ActiveConfig.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfig.TabIndex = 33
@@ -1433,9 +1433,9 @@ Partial Class STM4
         'lblActiveConfig
         '
         Me.lblActiveConfig.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblActiveConfig.Location = New System.Drawing.Point(7, 131)
+        Me.lblActiveConfig.Location = New System.Drawing.Point(8, 138)
         Me.lblActiveConfig.Name = "lblActiveConfig"
-        Me.lblActiveConfig.Size = New System.Drawing.Size(137, 21)
+        Me.lblActiveConfig.Size = New System.Drawing.Size(110, 21)
         Me.lblActiveConfig.TabIndex = 32
         Me.lblActiveConfig.Text = "Active Config"
         Me.lblActiveConfig.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1447,7 +1447,7 @@ Partial Class STM4
         Me.AllowConfigTwo.BackColor = System.Drawing.SystemColors.Window
         Me.AllowConfigTwo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AllowConfigTwo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 107)
+        Me.AllowConfigTwo.Location = New System.Drawing.Point(8, 114)
         Me.AllowConfigTwo.Name = "AllowConfigTwo"
         Me.AllowConfigTwo.Size = New System.Drawing.Size(264, 21)
         Me.AllowConfigTwo.TabIndex = 34
@@ -1465,7 +1465,7 @@ Partial Class STM4
         Me.ActiveConfigR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveConfigR.ForeColor = System.Drawing.Color.Black
         Me.ActiveConfigR.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.ActiveConfigR.Location = New System.Drawing.Point(136, 131)
+        Me.ActiveConfigR.Location = New System.Drawing.Point(8, 162)
         Me.ActiveConfigR.Name = "ActiveConfigR"
         Me.ActiveConfigR.Size = New System.Drawing.Size(136, 21)
         Me.ActiveConfigR.TabIndex = 60
@@ -1483,7 +1483,7 @@ Partial Class STM4
         Me.SfpDistance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SfpDistance.ForeColor = System.Drawing.Color.Black
         Me.SfpDistance.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SfpDistance.Location = New System.Drawing.Point(239, 127)
+        Me.SfpDistance.Location = New System.Drawing.Point(263, 138)
         Me.SfpDistance.Name = "SfpDistance"
         Me.SfpDistance.Size = New System.Drawing.Size(33, 21)
         Me.SfpDistance.TabIndex = 17
@@ -1685,7 +1685,7 @@ Partial Class STM4
         Me.TifportRate3.ForeColor = System.Drawing.Color.Black
         Me.TifportRate3.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate3.ItemHeight = 13
-        Me.TifportRate3.Location = New System.Drawing.Point(133, 203)
+        Me.TifportRate3.Location = New System.Drawing.Point(374, 68)
         Me.TifportRate3.Name = "TifportRate3"
         Me.TifportRate3.Size = New System.Drawing.Size(59, 21)
         Me.TifportRate3.TabIndex = 49
@@ -1706,7 +1706,7 @@ Partial Class STM4
         Me.TifportRate2.ForeColor = System.Drawing.Color.Black
         Me.TifportRate2.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate2.ItemHeight = 13
-        Me.TifportRate2.Location = New System.Drawing.Point(133, 177)
+        Me.TifportRate2.Location = New System.Drawing.Point(374, 43)
         Me.TifportRate2.Name = "TifportRate2"
         Me.TifportRate2.Size = New System.Drawing.Size(59, 21)
         Me.TifportRate2.TabIndex = 48
@@ -1727,7 +1727,7 @@ Partial Class STM4
         Me.TifportRate1.ForeColor = System.Drawing.Color.Black
         Me.TifportRate1.FormatToType = valrevexComboBox.FormatType.None
         Me.TifportRate1.ItemHeight = 13
-        Me.TifportRate1.Location = New System.Drawing.Point(133, 151)
+        Me.TifportRate1.Location = New System.Drawing.Point(374, 18)
         Me.TifportRate1.Name = "TifportRate1"
         Me.TifportRate1.Size = New System.Drawing.Size(59, 21)
         Me.TifportRate1.TabIndex = 47
@@ -1740,7 +1740,7 @@ Partial Class STM4
         '
         'TIFportMain
         '
-        Me.TIFportMain.Location = New System.Drawing.Point(56, 42)
+        Me.TIFportMain.Location = New System.Drawing.Point(8, 18)
         Me.TIFportMain.Name = "TIFportMain"
         Me.TIFportMain.Size = New System.Drawing.Size(360, 255)
         Me.TIFportMain.TabIndex = 2
@@ -1820,56 +1820,56 @@ Partial Class STM4
         'lblVc4TugB3
         '
         Me.lblVc4TugB3.Location = New System.Drawing.Point(228, 176)
-        Me.lblVc4TugB3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4TugB3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4TugB3.Text = "TUG-3 #3"
         Me.lblVc4TugB3.Name = "lblVc4TugB3"
         '
         'lblVc4TugB2
         '
         Me.lblVc4TugB2.Location = New System.Drawing.Point(150, 176)
-        Me.lblVc4TugB2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4TugB2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4TugB2.Text = "TUG-3 #2"
         Me.lblVc4TugB2.Name = "lblVc4TugB2"
         '
         'lblVc3TugB3
         '
         Me.lblVc3TugB3.Location = New System.Drawing.Point(228, 130)
-        Me.lblVc3TugB3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3TugB3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3TugB3.Text = "TUG-3 #3"
         Me.lblVc3TugB3.Name = "lblVc3TugB3"
         '
         'lblVc3TugB2
         '
         Me.lblVc3TugB2.Location = New System.Drawing.Point(150, 130)
-        Me.lblVc3TugB2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3TugB2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3TugB2.Text = "TUG-3 #2"
         Me.lblVc3TugB2.Name = "lblVc3TugB2"
         '
         'lblVc2TugB3
         '
         Me.lblVc2TugB3.Location = New System.Drawing.Point(228, 84)
-        Me.lblVc2TugB3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2TugB3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2TugB3.Text = "TUG-3 #3"
         Me.lblVc2TugB3.Name = "lblVc2TugB3"
         '
         'lblVc2TugB2
         '
         Me.lblVc2TugB2.Location = New System.Drawing.Point(150, 84)
-        Me.lblVc2TugB2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2TugB2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2TugB2.Text = "TUG-3 #2"
         Me.lblVc2TugB2.Name = "lblVc2TugB2"
         '
         'lblVc1TugB3
         '
         Me.lblVc1TugB3.Location = New System.Drawing.Point(228, 38)
-        Me.lblVc1TugB3.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1TugB3.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1TugB3.Text = "TUG-3 #3"
         Me.lblVc1TugB3.Name = "lblVc1TugB3"
         '
         'lblVc1TugB2
         '
         Me.lblVc1TugB2.Location = New System.Drawing.Point(150, 38)
-        Me.lblVc1TugB2.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1TugB2.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1TugB2.Text = "TUG-3 #2"
         Me.lblVc1TugB2.Name = "lblVc1TugB2"
         '
@@ -1911,28 +1911,28 @@ Partial Class STM4
         'lblVc1TugB1
         '
         Me.lblVc1TugB1.Location = New System.Drawing.Point(72, 38)
-        Me.lblVc1TugB1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc1TugB1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc1TugB1.Text = "TUG-3 #1"
         Me.lblVc1TugB1.Name = "lblVc1TugB1"
         '
         'lblVc2TugB1
         '
         Me.lblVc2TugB1.Location = New System.Drawing.Point(72, 84)
-        Me.lblVc2TugB1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc2TugB1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc2TugB1.Text = "TUG-3 #1"
         Me.lblVc2TugB1.Name = "lblVc2TugB1"
         '
         'lblVc3TugB1
         '
         Me.lblVc3TugB1.Location = New System.Drawing.Point(72, 130)
-        Me.lblVc3TugB1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc3TugB1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc3TugB1.Text = "TUG-3 #1"
         Me.lblVc3TugB1.Name = "lblVc3TugB1"
         '
         'lblVc4TugB1
         '
         Me.lblVc4TugB1.Location = New System.Drawing.Point(72, 176)
-        Me.lblVc4TugB1.Size = New System.Drawing.Size(76, 16)
+        Me.lblVc4TugB1.Size = New System.Drawing.Size(76, 14)
         Me.lblVc4TugB1.Text = "TUG-3 #1"
         Me.lblVc4TugB1.Name = "lblVc4TugB1"
         '
@@ -1999,14 +1999,14 @@ Partial Class STM4
         Me.grpJIFportB.Controls.Add(Me.TifportRateB1)
         Me.grpJIFportB.Controls.Add(Me.TIFportBackup)
         Me.grpJIFportB.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpJIFportB.Location = New System.Drawing.Point(74, 44)
-        Me.grpJIFportB.Size = New System.Drawing.Size(472, 339)
+        Me.grpJIFportB.Location = New System.Drawing.Point(8, 16)
+        Me.grpJIFportB.Size = New System.Drawing.Size(530, 285)
         Me.grpJIFportB.TabIndex = 176
         Me.grpJIFportB.Text = "TIFport Assignments"
         '
         'TifportRateB3
         '
-        Me.TifportRateB3.Location = New System.Drawing.Point(8, 16)
+        Me.TifportRateB3.Location = New System.Drawing.Point(374, 66)
         Me.TifportRateB3.Size = New System.Drawing.Size(140, 20)
         Me.TifportRateB3.valrevexDpName = "TuTifportRate"
         Me.TifportRateB3.valrevexDpArrayIndex = 2
@@ -2015,7 +2015,7 @@ Partial Class STM4
         '
         'TifportRateB2
         '
-        Me.TifportRateB2.Location = New System.Drawing.Point(8, 38)
+        Me.TifportRateB2.Location = New System.Drawing.Point(374, 42)
         Me.TifportRateB2.Size = New System.Drawing.Size(140, 20)
         Me.TifportRateB2.valrevexDpName = "TuTifportRate"
         Me.TifportRateB2.valrevexDpArrayIndex = 1
@@ -2024,7 +2024,7 @@ Partial Class STM4
         '
         'TifportRateB1
         '
-        Me.TifportRateB1.Location = New System.Drawing.Point(8, 60)
+        Me.TifportRateB1.Location = New System.Drawing.Point(374, 18)
         Me.TifportRateB1.Size = New System.Drawing.Size(140, 20)
         Me.TifportRateB1.valrevexDpName = "TuTifportRate"
         Me.TifportRateB1.valrevexGrpIndex = 8
@@ -2032,7 +2032,7 @@ Partial Class STM4
         '
         'TIFportBackup
         '
-        Me.TIFportBackup.Location = New System.Drawing.Point(56, 42)
+        Me.TIFportBackup.Location = New System.Drawing.Point(8, 18)
         Me.TIFportBackup.Name = "TIFportBackup"
         Me.TIFportBackup.Size = New System.Drawing.Size(360, 255)
         Me.TIFportBackup.TabIndex = 2
@@ -2053,7 +2053,7 @@ Partial Class STM4
         Me.LoopbackModePoh.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoopbackModePoh.ForeColor = System.Drawing.Color.Black
         Me.LoopbackModePoh.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LoopbackModePoh.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackModePoh.Location = New System.Drawing.Point(122, 18)
         Me.LoopbackModePoh.Name = "LoopbackModePoh"
         Me.LoopbackModePoh.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackModePoh.TabIndex = 35
@@ -2070,10 +2070,10 @@ Partial Class STM4
         Me.TraceWanted.BackColor = System.Drawing.SystemColors.Window
         Me.TraceWanted.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceWanted.ForeColor = System.Drawing.Color.Black
-        Me.TraceWanted.Location = New System.Drawing.Point(104, 62)
+        Me.TraceWanted.Location = New System.Drawing.Point(117, 70)
         Me.TraceWanted.MaxLength = 15
         Me.TraceWanted.Name = "TraceWanted"
-        Me.TraceWanted.Size = New System.Drawing.Size(168, 20)
+        Me.TraceWanted.Size = New System.Drawing.Size(140, 21)
         Me.TraceWanted.TabIndex = 19
         Me.TraceWanted.valrevexDisableText = False
         Me.TraceWanted.valrevexDpName = "TraceWanted"
@@ -2082,7 +2082,7 @@ Partial Class STM4
         'lblTraceWanted
         '
         Me.lblTraceWanted.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceWanted.Location = New System.Drawing.Point(7, 60)
+        Me.lblTraceWanted.Location = New System.Drawing.Point(8, 70)
         Me.lblTraceWanted.Name = "lblTraceWanted"
         Me.lblTraceWanted.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceWanted.TabIndex = 18
@@ -2100,7 +2100,7 @@ Partial Class STM4
         Me.Sts3.FormatToType = valrevexLabel.FormatType.None
         Me.Sts3.Location = New System.Drawing.Point(82, 139)
         Me.Sts3.Name = "Sts3"
-        Me.Sts3.Size = New System.Drawing.Size(96, 20)
+        Me.Sts3.Size = New System.Drawing.Size(94, 19)
         Me.Sts3.TabIndex = 222
         Me.Sts3.Text = "-"
         Me.Sts3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2119,7 +2119,7 @@ Partial Class STM4
         Me.Sts2.FormatToType = valrevexLabel.FormatType.None
         Me.Sts2.Location = New System.Drawing.Point(82, 120)
         Me.Sts2.Name = "Sts2"
-        Me.Sts2.Size = New System.Drawing.Size(96, 20)
+        Me.Sts2.Size = New System.Drawing.Size(94, 19)
         Me.Sts2.TabIndex = 214
         Me.Sts2.Text = "-"
         Me.Sts2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2138,7 +2138,7 @@ Partial Class STM4
         Me.Sts1.FormatToType = valrevexLabel.FormatType.None
         Me.Sts1.Location = New System.Drawing.Point(82, 101)
         Me.Sts1.Name = "Sts1"
-        Me.Sts1.Size = New System.Drawing.Size(96, 20)
+        Me.Sts1.Size = New System.Drawing.Size(94, 19)
         Me.Sts1.TabIndex = 206
         Me.Sts1.Text = "-"
         Me.Sts1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2156,7 +2156,7 @@ Partial Class STM4
         Me.StsLine.FormatToType = valrevexLabel.FormatType.None
         Me.StsLine.Location = New System.Drawing.Point(82, 69)
         Me.StsLine.Name = "StsLine"
-        Me.StsLine.Size = New System.Drawing.Size(96, 20)
+        Me.StsLine.Size = New System.Drawing.Size(94, 20)
         Me.StsLine.TabIndex = 198
         Me.StsLine.Text = "-"
         Me.StsLine.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2174,7 +2174,7 @@ Partial Class STM4
         Me.StsSection.FormatToType = valrevexLabel.FormatType.None
         Me.StsSection.Location = New System.Drawing.Point(82, 50)
         Me.StsSection.Name = "StsSection"
-        Me.StsSection.Size = New System.Drawing.Size(96, 20)
+        Me.StsSection.Size = New System.Drawing.Size(94, 19)
         Me.StsSection.TabIndex = 190
         Me.StsSection.Text = "-"
         Me.StsSection.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2186,7 +2186,7 @@ Partial Class STM4
         'OpticLevelFailAt
         '
         Me.OpticLevelFailAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelFailAt.Location = New System.Drawing.Point(140, 60)
+        Me.OpticLevelFailAt.Location = New System.Drawing.Point(122, 66)
         Me.OpticLevelFailAt.Name = "OpticLevelFailAt"
         Me.OpticLevelFailAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelFailAt.TabIndex = 8
@@ -2197,7 +2197,7 @@ Partial Class STM4
         'OpticLevelAlarmAt
         '
         Me.OpticLevelAlarmAt.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(140, 38)
+        Me.OpticLevelAlarmAt.Location = New System.Drawing.Point(122, 42)
         Me.OpticLevelAlarmAt.Name = "OpticLevelAlarmAt"
         Me.OpticLevelAlarmAt.Size = New System.Drawing.Size(132, 21)
         Me.OpticLevelAlarmAt.TabIndex = 6
@@ -2214,7 +2214,7 @@ Partial Class STM4
         Me.CvPfe3.FormatToType = valrevexLabel.FormatType.NONE
         Me.CvPfe3.Location = New System.Drawing.Point(521, 139)
         Me.CvPfe3.Name = "CvPfe3"
-        Me.CvPfe3.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe3.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe3.TabIndex = 228
         Me.CvPfe3.Text = "-"
         Me.CvPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2233,7 +2233,7 @@ Partial Class STM4
         Me.BerPfe3.FormatToType = valrevexLabel.FormatType.NONE
         Me.BerPfe3.Location = New System.Drawing.Point(452, 139)
         Me.BerPfe3.Name = "BerPfe3"
-        Me.BerPfe3.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe3.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe3.TabIndex = 227
         Me.BerPfe3.Text = "-"
         Me.BerPfe3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2252,7 +2252,7 @@ Partial Class STM4
         Me.CvP3.FormatToType = valrevexLabel.FormatType.NONE
         Me.CvP3.Location = New System.Drawing.Point(246, 139)
         Me.CvP3.Name = "CvP3"
-        Me.CvP3.Size = New System.Drawing.Size(76, 20)
+        Me.CvP3.Size = New System.Drawing.Size(74, 19)
         Me.CvP3.TabIndex = 224
         Me.CvP3.Text = "-"
         Me.CvP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2271,7 +2271,7 @@ Partial Class STM4
         Me.BerP3.FormatToType = valrevexLabel.FormatType.NONE
         Me.BerP3.Location = New System.Drawing.Point(177, 139)
         Me.BerP3.Name = "BerP3"
-        Me.BerP3.Size = New System.Drawing.Size(70, 20)
+        Me.BerP3.Size = New System.Drawing.Size(68, 19)
         Me.BerP3.TabIndex = 223
         Me.BerP3.Text = "-"
         Me.BerP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2290,7 +2290,7 @@ Partial Class STM4
         Me.CvPfe2.FormatToType = valrevexLabel.FormatType.NONE
         Me.CvPfe2.Location = New System.Drawing.Point(521, 120)
         Me.CvPfe2.Name = "CvPfe2"
-        Me.CvPfe2.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe2.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe2.TabIndex = 220
         Me.CvPfe2.Text = "-"
         Me.CvPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2309,7 +2309,7 @@ Partial Class STM4
         Me.BerPfe2.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe2.Location = New System.Drawing.Point(452, 120)
         Me.BerPfe2.Name = "BerPfe2"
-        Me.BerPfe2.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe2.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe2.TabIndex = 219
         Me.BerPfe2.Text = "-"
         Me.BerPfe2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2328,7 +2328,7 @@ Partial Class STM4
         Me.CvP2.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP2.Location = New System.Drawing.Point(246, 120)
         Me.CvP2.Name = "CvP2"
-        Me.CvP2.Size = New System.Drawing.Size(76, 20)
+        Me.CvP2.Size = New System.Drawing.Size(74, 19)
         Me.CvP2.TabIndex = 216
         Me.CvP2.Text = "-"
         Me.CvP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2347,7 +2347,7 @@ Partial Class STM4
         Me.BerP2.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP2.Location = New System.Drawing.Point(177, 120)
         Me.BerP2.Name = "BerP2"
-        Me.BerP2.Size = New System.Drawing.Size(70, 20)
+        Me.BerP2.Size = New System.Drawing.Size(68, 19)
         Me.BerP2.TabIndex = 215
         Me.BerP2.Text = "-"
         Me.BerP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2366,7 +2366,7 @@ Partial Class STM4
         Me.CvPfe1.FormatToType = valrevexLabel.FormatType.Int
         Me.CvPfe1.Location = New System.Drawing.Point(521, 101)
         Me.CvPfe1.Name = "CvPfe1"
-        Me.CvPfe1.Size = New System.Drawing.Size(76, 20)
+        Me.CvPfe1.Size = New System.Drawing.Size(76, 19)
         Me.CvPfe1.TabIndex = 212
         Me.CvPfe1.Text = "-"
         Me.CvPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2385,7 +2385,7 @@ Partial Class STM4
         Me.BerPfe1.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerPfe1.Location = New System.Drawing.Point(452, 101)
         Me.BerPfe1.Name = "BerPfe1"
-        Me.BerPfe1.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe1.Size = New System.Drawing.Size(68, 19)
         Me.BerPfe1.TabIndex = 211
         Me.BerPfe1.Text = "-"
         Me.BerPfe1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2404,7 +2404,7 @@ Partial Class STM4
         Me.CvP1.FormatToType = valrevexLabel.FormatType.Int
         Me.CvP1.Location = New System.Drawing.Point(246, 101)
         Me.CvP1.Name = "CvP1"
-        Me.CvP1.Size = New System.Drawing.Size(76, 20)
+        Me.CvP1.Size = New System.Drawing.Size(74, 19)
         Me.CvP1.TabIndex = 208
         Me.CvP1.Text = "-"
         Me.CvP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2423,7 +2423,7 @@ Partial Class STM4
         Me.BerP1.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerP1.Location = New System.Drawing.Point(177, 101)
         Me.BerP1.Name = "BerP1"
-        Me.BerP1.Size = New System.Drawing.Size(70, 20)
+        Me.BerP1.Size = New System.Drawing.Size(68, 19)
         Me.BerP1.TabIndex = 207
         Me.BerP1.Text = "-"
         Me.BerP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2437,7 +2437,7 @@ Partial Class STM4
         '
         Me.lblSTS1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSTS1.Location = New System.Drawing.Point(8, 101)
-        Me.lblSTS1.Size = New System.Drawing.Size(82, 20)
+        Me.lblSTS1.Size = New System.Drawing.Size(73, 19)
         Me.lblSTS1.TabIndex = 205
         Me.lblSTS1.Text = "VC-4 # 1"
         '
@@ -2451,8 +2451,8 @@ Partial Class STM4
         Me.grbTest.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbTest.TabIndex = 29
         Me.grbTest.Text = " Test"
-        Me.grbTest.Location = New System.Drawing.Point(14, 464)
-        Me.grbTest.Size = New System.Drawing.Size(280, 68)
+        Me.grbTest.Location = New System.Drawing.Point(656, 126)
+        Me.grbTest.Size = New System.Drawing.Size(266, 70)
         '
         'grbSetup
         '
@@ -2472,15 +2472,15 @@ Partial Class STM4
         Me.grbSetup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbSetup.TabIndex = 22
         Me.grbSetup.Text = " Setup - Miscellaneous"
-        Me.grbSetup.Location = New System.Drawing.Point(14, 274)
-        Me.grbSetup.Size = New System.Drawing.Size(280, 186)
+        Me.grbSetup.Location = New System.Drawing.Point(6, 304)
+        Me.grbSetup.Size = New System.Drawing.Size(280, 214)
         '
         'lblForceAis
         '
         Me.lblForceAis.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblForceAis.Location = New System.Drawing.Point(8, 40)
+        Me.lblForceAis.Location = New System.Drawing.Point(8, 42)
         Me.lblForceAis.Name = "lblForceAis"
-        Me.lblForceAis.Size = New System.Drawing.Size(136, 21)
+        Me.lblForceAis.Size = New System.Drawing.Size(110, 21)
         Me.lblForceAis.TabIndex = 32
         Me.lblForceAis.Text = "Force AIS"
         Me.lblForceAis.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2491,7 +2491,7 @@ Partial Class STM4
         '
         Me.OpMode.BackColor = System.Drawing.SystemColors.Window
         Me.OpMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpMode.Location = New System.Drawing.Point(136, 18)
+        Me.OpMode.Location = New System.Drawing.Point(122, 18)
         Me.OpMode.Size = New System.Drawing.Size(136, 21)
         Me.OpMode.TabIndex = 24
         Me.OpMode.valrevexDpName = "OpMode"
@@ -2501,7 +2501,7 @@ Partial Class STM4
         '
         Me.lblOpMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblOpMode.Location = New System.Drawing.Point(8, 18)
-        Me.lblOpMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblOpMode.Size = New System.Drawing.Size(110, 21)
         Me.lblOpMode.TabIndex = 23
         Me.lblOpMode.Text = "Operation Mode"
         '
@@ -2595,32 +2595,32 @@ Partial Class STM4
         'lblStatus
         '
         Me.lblStatus.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStatus.Location = New System.Drawing.Point(82, 34)
-        Me.lblStatus.Size = New System.Drawing.Size(96, 14)
+        Me.lblStatus.Location = New System.Drawing.Point(82, 31)
+        Me.lblStatus.Size = New System.Drawing.Size(94, 17)
         Me.lblStatus.TabIndex = 182
         Me.lblStatus.Text = "STATUS"
         '
         'lblNearEnd
         '
         Me.lblNearEnd.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.lblNearEnd.Location = New System.Drawing.Point(200, 15)
-        Me.lblNearEnd.Size = New System.Drawing.Size(96, 14)
+        Me.lblNearEnd.Location = New System.Drawing.Point(200, 12)
+        Me.lblNearEnd.Size = New System.Drawing.Size(96, 17)
         Me.lblNearEnd.TabIndex = 180
         Me.lblNearEnd.Text = "NEAR END"
         '
         'lblFCv
         '
         Me.lblFCv.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFCv.Location = New System.Drawing.Point(521, 34)
-        Me.lblFCv.Size = New System.Drawing.Size(76, 14)
+        Me.lblFCv.Location = New System.Drawing.Point(521, 31)
+        Me.lblFCv.Size = New System.Drawing.Size(76, 17)
         Me.lblFCv.TabIndex = 188
         Me.lblFCv.Text = "CV"
         '
         'lblFBer
         '
         Me.lblFBer.Font = New Font("Tahoma", 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFBer.Location = New System.Drawing.Point(452, 34)
-        Me.lblFBer.Size = New System.Drawing.Size(70, 14)
+        Me.lblFBer.Location = New System.Drawing.Point(452, 31)
+        Me.lblFBer.Size = New System.Drawing.Size(68, 17)
         Me.lblFBer.TabIndex = 187
         Me.lblFBer.Text = "BER"
         '
@@ -2636,47 +2636,47 @@ Partial Class STM4
         '
         Me.lblSection.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSection.Location = New System.Drawing.Point(10, 50)
-        Me.lblSection.Size = New System.Drawing.Size(78, 20)
+        Me.lblSection.Size = New System.Drawing.Size(71, 19)
         Me.lblSection.TabIndex = 189
         Me.lblSection.Text = "RS"
         '
         'lblFarEnd
         '
         Me.lblFarEnd.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFarEnd.Location = New System.Drawing.Point(482, 15)
-        Me.lblFarEnd.Size = New System.Drawing.Size(80, 14)
+        Me.lblFarEnd.Location = New System.Drawing.Point(482, 12)
+        Me.lblFarEnd.Size = New System.Drawing.Size(80, 17)
         Me.lblFarEnd.TabIndex = 181
         Me.lblFarEnd.Text = "FAR END"
         '
         'lblEs
         '
         Me.lblEs.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEs.Location = New System.Drawing.Point(321, 34)
-        Me.lblEs.Size = New System.Drawing.Size(60, 14)
+        Me.lblEs.Location = New System.Drawing.Point(321, 31)
+        Me.lblEs.Size = New System.Drawing.Size(58, 17)
         Me.lblEs.TabIndex = 185
         Me.lblEs.Text = "ES"
         '
         'lblSes
         '
         Me.lblSes.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSes.Location = New System.Drawing.Point(380, 34)
-        Me.lblSes.Size = New System.Drawing.Size(60, 14)
+        Me.lblSes.Location = New System.Drawing.Point(380, 31)
+        Me.lblSes.Size = New System.Drawing.Size(60, 17)
         Me.lblSes.TabIndex = 186
         Me.lblSes.Text = "SES"
         '
         'lblCV
         '
         Me.lblCV.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblCV.Location = New System.Drawing.Point(246, 34)
-        Me.lblCV.Size = New System.Drawing.Size(76, 14)
+        Me.lblCV.Location = New System.Drawing.Point(246, 31)
+        Me.lblCV.Size = New System.Drawing.Size(74, 17)
         Me.lblCV.TabIndex = 184
         Me.lblCV.Text = "CV"
         '
         'lblBer
         '
         Me.lblBer.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBer.Location = New System.Drawing.Point(177, 34)
-        Me.lblBer.Size = New System.Drawing.Size(70, 14)
+        Me.lblBer.Location = New System.Drawing.Point(177, 31)
+        Me.lblBer.Size = New System.Drawing.Size(68, 17)
         Me.lblBer.TabIndex = 183
         Me.lblBer.Text = "BER"
         '
@@ -2684,7 +2684,7 @@ Partial Class STM4
         '
         Me.lblSts3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSts3.Location = New System.Drawing.Point(8, 139)
-        Me.lblSts3.Size = New System.Drawing.Size(82, 18)
+        Me.lblSts3.Size = New System.Drawing.Size(73, 18)
         Me.lblSts3.TabIndex = 221
         Me.lblSts3.Text = "VC-4 # 3"
         '
@@ -2692,7 +2692,7 @@ Partial Class STM4
         '
         Me.lblSts2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSts2.Location = New System.Drawing.Point(8, 120)
-        Me.lblSts2.Size = New System.Drawing.Size(82, 18)
+        Me.lblSts2.Size = New System.Drawing.Size(73, 18)
         Me.lblSts2.TabIndex = 213
         Me.lblSts2.Text = "VC-4 # 2"
         '
@@ -2701,7 +2701,7 @@ Partial Class STM4
         Me.BerLfeL.BackColor = System.Drawing.SystemColors.Control
         Me.BerLfeL.Font = New Font("Tahoma", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.BerLfeL.Location = New System.Drawing.Point(452, 69)
-        Me.BerLfeL.Size = New System.Drawing.Size(70, 20)
+        Me.BerLfeL.Size = New System.Drawing.Size(68, 20)
         Me.BerLfeL.TabIndex = 203
         Me.BerLfeL.Text = "-"
         Me.BerLfeL.valrevexDpName = "BerLfe"
@@ -2716,7 +2716,7 @@ Partial Class STM4
         Me.SesP3.FormatToType = valrevexLabel.FormatType.NONE
         Me.SesP3.Location = New System.Drawing.Point(380, 139)
         Me.SesP3.Name = "SesP3"
-        Me.SesP3.Size = New System.Drawing.Size(60, 20)
+        Me.SesP3.Size = New System.Drawing.Size(60, 19)
         Me.SesP3.TabIndex = 226
         Me.SesP3.Text = "-"
         Me.SesP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2735,7 +2735,7 @@ Partial Class STM4
         Me.EsP3.FormatToType = valrevexLabel.FormatType.NONE
         Me.EsP3.Location = New System.Drawing.Point(321, 139)
         Me.EsP3.Name = "EsP3"
-        Me.EsP3.Size = New System.Drawing.Size(60, 20)
+        Me.EsP3.Size = New System.Drawing.Size(58, 19)
         Me.EsP3.TabIndex = 225
         Me.EsP3.Text = "-"
         Me.EsP3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2754,7 +2754,7 @@ Partial Class STM4
         Me.SesP2.FormatToType = valrevexLabel.FormatType.NONE
         Me.SesP2.Location = New System.Drawing.Point(380, 120)
         Me.SesP2.Name = "SesP2"
-        Me.SesP2.Size = New System.Drawing.Size(60, 20)
+        Me.SesP2.Size = New System.Drawing.Size(60, 19)
         Me.SesP2.TabIndex = 218
         Me.SesP2.Text = "-"
         Me.SesP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2773,7 +2773,7 @@ Partial Class STM4
         Me.EsP2.FormatToType = valrevexLabel.FormatType.NONE
         Me.EsP2.Location = New System.Drawing.Point(321, 120)
         Me.EsP2.Name = "EsP2"
-        Me.EsP2.Size = New System.Drawing.Size(60, 20)
+        Me.EsP2.Size = New System.Drawing.Size(58, 19)
         Me.EsP2.TabIndex = 217
         Me.EsP2.Text = "-"
         Me.EsP2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2792,7 +2792,7 @@ Partial Class STM4
         Me.SesP1.FormatToType = valrevexLabel.FormatType.Int
         Me.SesP1.Location = New System.Drawing.Point(380, 101)
         Me.SesP1.Name = "SesP1"
-        Me.SesP1.Size = New System.Drawing.Size(60, 20)
+        Me.SesP1.Size = New System.Drawing.Size(60, 19)
         Me.SesP1.TabIndex = 210
         Me.SesP1.Text = "-"
         Me.SesP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2811,7 +2811,7 @@ Partial Class STM4
         Me.EsP1.FormatToType = valrevexLabel.FormatType.Int
         Me.EsP1.Location = New System.Drawing.Point(321, 101)
         Me.EsP1.Name = "EsP1"
-        Me.EsP1.Size = New System.Drawing.Size(60, 20)
+        Me.EsP1.Size = New System.Drawing.Size(58, 19)
         Me.EsP1.TabIndex = 209
         Me.EsP1.Text = "-"
         Me.EsP1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2826,7 +2826,7 @@ Partial Class STM4
         Me.CvLfeS.BackColor = System.Drawing.Color.Gainsboro
         Me.CvLfeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CvLfeS.Location = New System.Drawing.Point(521, 50)
-        Me.CvLfeS.Size = New System.Drawing.Size(76, 20)
+        Me.CvLfeS.Size = New System.Drawing.Size(76, 19)
         Me.CvLfeS.TabIndex = 196
         Me.CvLfeS.Text = "-"
         '
@@ -2835,7 +2835,7 @@ Partial Class STM4
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblB3BerThreshold.Location = New System.Drawing.Point(289, 447)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
-        Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
+        Me.lblB3BerThreshold.Size = New System.Drawing.Size(160, 24)
         Me.lblB3BerThreshold.TabIndex = 309
         Me.lblB3BerThreshold.Text = "VC-4 Path BER Threshold"
         Me.lblB3BerThreshold.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2847,7 +2847,7 @@ Partial Class STM4
         Me.BerLfeS.BackColor = System.Drawing.Color.Gainsboro
         Me.BerLfeS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BerLfeS.Location = New System.Drawing.Point(452, 50)
-        Me.BerLfeS.Size = New System.Drawing.Size(70, 20)
+        Me.BerLfeS.Size = New System.Drawing.Size(68, 19)
         Me.BerLfeS.TabIndex = 195
         Me.BerLfeS.Text = "-"
         '
@@ -2885,9 +2885,9 @@ Partial Class STM4
         'lblXmtLvl
         '
         Me.lblXmtLvl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblXmtLvl.Location = New System.Drawing.Point(7, 104)
+        Me.lblXmtLvl.Location = New System.Drawing.Point(8, 114)
         Me.lblXmtLvl.Name = "lblXmtLvl"
-        Me.lblXmtLvl.Size = New System.Drawing.Size(135, 21)
+        Me.lblXmtLvl.Size = New System.Drawing.Size(110, 21)
         Me.lblXmtLvl.TabIndex = 11
         Me.lblXmtLvl.Text = "Optic Xmt Level"
         Me.lblXmtLvl.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2903,7 +2903,7 @@ Partial Class STM4
         Me.BerPt.FormatToType = valrevexLabel.FormatType.None
         Me.BerPt.Location = New System.Drawing.Point(177, 418)
         Me.BerPt.Name = "BerPt"
-        Me.BerPt.Size = New System.Drawing.Size(70, 20)
+        Me.BerPt.Size = New System.Drawing.Size(68, 20)
         Me.BerPt.TabIndex = 313
         Me.BerPt.Text = "-"
         Me.BerPt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2921,7 +2921,7 @@ Partial Class STM4
         Me.StsBypass.FormatToType = valrevexLabel.FormatType.None
         Me.StsBypass.Location = New System.Drawing.Point(82, 418)
         Me.StsBypass.Name = "StsBypass"
-        Me.StsBypass.Size = New System.Drawing.Size(96, 20)
+        Me.StsBypass.Size = New System.Drawing.Size(94, 20)
         Me.StsBypass.TabIndex = 302
         Me.StsBypass.Text = "-"
         Me.StsBypass.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2934,7 +2934,7 @@ Partial Class STM4
         '
         Me.lblStsBypass.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStsBypass.Location = New System.Drawing.Point(10, 418)
-        Me.lblStsBypass.Size = New System.Drawing.Size(80, 18)
+        Me.lblStsBypass.Size = New System.Drawing.Size(71, 18)
         Me.lblStsBypass.TabIndex = 301
         Me.lblStsBypass.Text = "Bypass"
         '
@@ -2965,7 +2965,7 @@ Partial Class STM4
         Me.Sts4.FormatToType = valrevexLabel.FormatType.None
         Me.Sts4.Location = New System.Drawing.Point(82, 158)
         Me.Sts4.Name = "Sts4"
-        Me.Sts4.Size = New System.Drawing.Size(96, 20)
+        Me.Sts4.Size = New System.Drawing.Size(94, 20)
         Me.Sts4.TabIndex = 230
         Me.Sts4.Text = "-"
         Me.Sts4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3003,7 +3003,7 @@ Partial Class STM4
         Me.EsP4.FormatToType = valrevexLabel.FormatType.NONE
         Me.EsP4.Location = New System.Drawing.Point(321, 158)
         Me.EsP4.Name = "EsP4"
-        Me.EsP4.Size = New System.Drawing.Size(60, 20)
+        Me.EsP4.Size = New System.Drawing.Size(58, 20)
         Me.EsP4.TabIndex = 233
         Me.EsP4.Text = "-"
         Me.EsP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3041,7 +3041,7 @@ Partial Class STM4
         Me.BerPfe4.FormatToType = valrevexLabel.FormatType.NONE
         Me.BerPfe4.Location = New System.Drawing.Point(452, 158)
         Me.BerPfe4.Name = "BerPfe4"
-        Me.BerPfe4.Size = New System.Drawing.Size(70, 20)
+        Me.BerPfe4.Size = New System.Drawing.Size(68, 20)
         Me.BerPfe4.TabIndex = 235
         Me.BerPfe4.Text = "-"
         Me.BerPfe4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3060,7 +3060,7 @@ Partial Class STM4
         Me.CvP4.FormatToType = valrevexLabel.FormatType.NONE
         Me.CvP4.Location = New System.Drawing.Point(246, 158)
         Me.CvP4.Name = "CvP4"
-        Me.CvP4.Size = New System.Drawing.Size(76, 20)
+        Me.CvP4.Size = New System.Drawing.Size(74, 20)
         Me.CvP4.TabIndex = 232
         Me.CvP4.Text = "-"
         Me.CvP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3079,7 +3079,7 @@ Partial Class STM4
         Me.BerP4.FormatToType = valrevexLabel.FormatType.NONE
         Me.BerP4.Location = New System.Drawing.Point(177, 158)
         Me.BerP4.Name = "BerP4"
-        Me.BerP4.Size = New System.Drawing.Size(70, 20)
+        Me.BerP4.Size = New System.Drawing.Size(68, 20)
         Me.BerP4.TabIndex = 231
         Me.BerP4.Text = "-"
         Me.BerP4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3093,7 +3093,7 @@ Partial Class STM4
         '
         Me.lblSts4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSts4.Location = New System.Drawing.Point(8, 158)
-        Me.lblSts4.Size = New System.Drawing.Size(82, 18)
+        Me.lblSts4.Size = New System.Drawing.Size(73, 18)
         Me.lblSts4.TabIndex = 229
         Me.lblSts4.Text = "VC-4 # 4"
         '
@@ -3250,7 +3250,7 @@ Partial Class STM4
         '
         Me.BypassStatus.BackColor = System.Drawing.SystemColors.Window
         Me.BypassStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BypassStatus.Location = New System.Drawing.Point(136, 84)
+        Me.BypassStatus.Location = New System.Drawing.Point(122, 90)
         Me.BypassStatus.Size = New System.Drawing.Size(136, 21)
         Me.BypassStatus.TabIndex = 64
         Me.BypassStatus.valrevexDpName = "BypassStatus"
@@ -3259,8 +3259,8 @@ Partial Class STM4
         'lblBypassStatus
         '
         Me.lblBypassStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBypassStatus.Location = New System.Drawing.Point(8, 84)
-        Me.lblBypassStatus.Size = New System.Drawing.Size(136, 21)
+        Me.lblBypassStatus.Location = New System.Drawing.Point(8, 90)
+        Me.lblBypassStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblBypassStatus.TabIndex = 63
         Me.lblBypassStatus.Text = "Bypass Alarm Enable"
         '
@@ -3268,8 +3268,8 @@ Partial Class STM4
         '
         Me.TopTemp.BackColor = System.Drawing.SystemColors.Control
         Me.TopTemp.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopTemp.Location = New System.Drawing.Point(152, 91)
-        Me.TopTemp.Size = New System.Drawing.Size(160, 21)
+        Me.TopTemp.Location = New System.Drawing.Point(122, 90)
+        Me.TopTemp.Size = New System.Drawing.Size(140, 21)
         Me.TopTemp.TabIndex = 70
         Me.TopTemp.Text = "-"
         Me.TopTemp.valrevexDpName = "TopTemp"
@@ -3278,8 +3278,8 @@ Partial Class STM4
         'lblTopTemp
         '
         Me.lblTopTemp.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTopTemp.Location = New System.Drawing.Point(8, 91)
-        Me.lblTopTemp.Size = New System.Drawing.Size(200, 21)
+        Me.lblTopTemp.Location = New System.Drawing.Point(8, 90)
+        Me.lblTopTemp.Size = New System.Drawing.Size(110, 21)
         Me.lblTopTemp.TabIndex = 69
         Me.lblTopTemp.Text = "Main Board Temperature"
         '
@@ -3322,9 +3322,9 @@ Partial Class STM4
         Me.grbSync.Controls.Add(Me.Clk2kExtStatus)
         Me.grbSync.Controls.Add(Me.lblClk2kExtStatus)
         Me.grbSync.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSync.Location = New System.Drawing.Point(306, 3)
+        Me.grbSync.Location = New System.Drawing.Point(316, 4)
         Me.grbSync.Name = "grbSync"
-        Me.grbSync.Size = New System.Drawing.Size(320, 208)
+        Me.grbSync.Size = New System.Drawing.Size(270, 238)
         Me.grbSync.TabIndex = 34
         Me.grbSync.TabStop = False
         Me.grbSync.Text = " Synchronization"
@@ -3340,9 +3340,9 @@ Partial Class STM4
         Me.grbSonet.Controls.Add(Me.lblUnitTemperature)
         Me.grbSonet.Controls.Add(Me.lblUnitStatus)
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSonet.Location = New System.Drawing.Point(306, 391)
+        Me.grbSonet.Location = New System.Drawing.Point(656, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(320, 119)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 118)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -3365,9 +3365,9 @@ Partial Class STM4
         Me.grbOptics.Controls.Add(Me.lblOpticLevelFail)
         Me.grbOptics.Controls.Add(Me.lblOpticLevelAlm)
         Me.grbOptics.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbOptics.Location = New System.Drawing.Point(14, 3)
+        Me.grbOptics.Location = New System.Drawing.Point(6, 4)
         Me.grbOptics.Name = "grbOptics"
-        Me.grbOptics.Size = New System.Drawing.Size(280, 154)
+        Me.grbOptics.Size = New System.Drawing.Size(304, 166)
         Me.grbOptics.TabIndex = 440
         Me.grbOptics.TabStop = False
         Me.grbOptics.Text = " Fibre-Optic Transceiver"
@@ -3384,11 +3384,11 @@ Partial Class STM4
         Me.MainTabControl.Controls.Add(Me.tabConfig)
         Me.MainTabControl.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MainTabControl.ItemSize = New System.Drawing.Size(42, 18)
-        Me.MainTabControl.Location = New System.Drawing.Point(0, 24)
+        Me.MainTabControl.Location = New System.Drawing.Point(0, 34)
         Me.MainTabControl.Name = "MainTabControl"
         Me.MainTabControl.SelectedIndex = 0
         Me.MainTabControl.ShowToolTips = True
-        Me.MainTabControl.Size = New System.Drawing.Size(642, 560)
+        Me.MainTabControl.Size = New System.Drawing.Size(970, 560)
         Me.MainTabControl.TabIndex = 2
         '
         'grbTrace
@@ -3402,9 +3402,9 @@ Partial Class STM4
         Me.grbTrace.Controls.Add(Me.TraceFormat)
         Me.grbTrace.Controls.Add(Me.lblTraceFormat)
         Me.grbTrace.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbTrace.Location = New System.Drawing.Point(14, 160)
+        Me.grbTrace.Location = New System.Drawing.Point(6, 174)
         Me.grbTrace.Name = "grbTrace"
-        Me.grbTrace.Size = New System.Drawing.Size(280, 111)
+        Me.grbTrace.Size = New System.Drawing.Size(265, 126)
         Me.grbTrace.TabIndex = 13
         Me.grbTrace.TabStop = False
         Me.grbTrace.Text = " Section Trace "
@@ -3422,9 +3422,9 @@ Partial Class STM4
         Me.grbSSM.Controls.Add(Me.lblSsmTransmit)
         Me.grbSSM.Controls.Add(Me.SsmReceive)
         Me.grbSSM.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grbSSM.Location = New System.Drawing.Point(306, 214)
+        Me.grbSSM.Location = New System.Drawing.Point(316, 246)
         Me.grbSSM.Name = "grbSSM"
-        Me.grbSSM.Size = New System.Drawing.Size(320, 173)
+        Me.grbSSM.Size = New System.Drawing.Size(334, 142)
         Me.grbSSM.TabIndex = 49
         Me.grbSSM.TabStop = False
         Me.grbSSM.Text = " SSM"
@@ -3434,10 +3434,10 @@ Partial Class STM4
         Me.TraceRcv.BackColor = System.Drawing.SystemColors.Window
         Me.TraceRcv.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceRcv.ForeColor = System.Drawing.Color.Black
-        Me.TraceRcv.Location = New System.Drawing.Point(104, 83)
+        Me.TraceRcv.Location = New System.Drawing.Point(117, 96)
         Me.TraceRcv.MaxLength = 15
         Me.TraceRcv.Name = "TraceRcv"
-        Me.TraceRcv.Size = New System.Drawing.Size(168, 20)
+        Me.TraceRcv.Size = New System.Drawing.Size(140, 21)
         Me.TraceRcv.TabIndex = 21
         Me.TraceRcv.valrevexDisableText = False
         Me.TraceRcv.valrevexDpName = "TraceRcv"
@@ -3452,10 +3452,10 @@ Partial Class STM4
         Me.Clk2kAdvance.ForeColor = System.Drawing.Color.Black
         Me.Clk2kAdvance.FormatToType = valrevexComboBox.FormatType.None
         Me.Clk2kAdvance.ItemHeight = 13
-        Me.Clk2kAdvance.Location = New System.Drawing.Point(160, 64)
+        Me.Clk2kAdvance.Location = New System.Drawing.Point(122, 66)
         Me.Clk2kAdvance.MaxDropDownItems = 10
         Me.Clk2kAdvance.Name = "Clk2kAdvance"
-        Me.Clk2kAdvance.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kAdvance.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kAdvance.TabIndex = 40
         Me.Clk2kAdvance.valrevexDisableText = False
         Me.Clk2kAdvance.valrevexDpAdditionalValue = Nothing
@@ -3473,10 +3473,10 @@ Partial Class STM4
         Me.SyncType.ForeColor = System.Drawing.Color.Black
         Me.SyncType.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncType.ItemHeight = 13
-        Me.SyncType.Location = New System.Drawing.Point(160, 20)
+        Me.SyncType.Location = New System.Drawing.Point(122, 18)
         Me.SyncType.MaxDropDownItems = 10
         Me.SyncType.Name = "SyncType"
-        Me.SyncType.Size = New System.Drawing.Size(152, 21)
+        Me.SyncType.Size = New System.Drawing.Size(140, 21)
         Me.SyncType.TabIndex = 36
         Me.SyncType.valrevexDisableText = False
         Me.SyncType.valrevexDpAdditionalValue = Nothing
@@ -3494,10 +3494,10 @@ Partial Class STM4
         Me.SyncPriority.ForeColor = System.Drawing.Color.Black
         Me.SyncPriority.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncPriority.ItemHeight = 13
-        Me.SyncPriority.Location = New System.Drawing.Point(160, 42)
+        Me.SyncPriority.Location = New System.Drawing.Point(122, 42)
         Me.SyncPriority.MaxDropDownItems = 10
         Me.SyncPriority.Name = "SyncPriority"
-        Me.SyncPriority.Size = New System.Drawing.Size(152, 21)
+        Me.SyncPriority.Size = New System.Drawing.Size(140, 21)
         Me.SyncPriority.TabIndex = 38
         Me.SyncPriority.valrevexDisableText = False
         Me.SyncPriority.valrevexDpAdditionalValue = Nothing
@@ -3509,9 +3509,9 @@ Partial Class STM4
         'lblSignalStatus
         '
         Me.lblSignalStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 20)
+        Me.lblSignalStatus.Location = New System.Drawing.Point(8, 18)
         Me.lblSignalStatus.Name = "lblSignalStatus"
-        Me.lblSignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblSignalStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblSignalStatus.TabIndex = 61
         Me.lblSignalStatus.Text = "Signal Status"
         Me.lblSignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3525,9 +3525,9 @@ Partial Class STM4
         Me.SignalStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignalStatus.ForeColor = System.Drawing.Color.Black
         Me.SignalStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.SignalStatus.Location = New System.Drawing.Point(152, 21)
+        Me.SignalStatus.Location = New System.Drawing.Point(122, 18)
         Me.SignalStatus.Name = "SignalStatus"
-        Me.SignalStatus.Size = New System.Drawing.Size(160, 21)
+        Me.SignalStatus.Size = New System.Drawing.Size(140, 21)
         Me.SignalStatus.TabIndex = 62
         Me.SignalStatus.Text = "-"
         Me.SignalStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3543,7 +3543,7 @@ Partial Class STM4
         Me.OpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpticRcvLevel.ForeColor = System.Drawing.Color.Black
         Me.OpticRcvLevel.FormatToType = valrevexLabel.FormatType.Int
-        Me.OpticRcvLevel.Location = New System.Drawing.Point(140, 16)
+        Me.OpticRcvLevel.Location = New System.Drawing.Point(122, 18)
         Me.OpticRcvLevel.Name = "OpticRcvLevel"
         Me.OpticRcvLevel.Size = New System.Drawing.Size(132, 21)
         Me.OpticRcvLevel.TabIndex = 4
@@ -3557,9 +3557,9 @@ Partial Class STM4
         'lblOpticRcvLevel
         '
         Me.lblOpticRcvLevel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(7, 16)
+        Me.lblOpticRcvLevel.Location = New System.Drawing.Point(8, 18)
         Me.lblOpticRcvLevel.Name = "lblOpticRcvLevel"
-        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(135, 21)
+        Me.lblOpticRcvLevel.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticRcvLevel.TabIndex = 3
         Me.lblOpticRcvLevel.Text = "Optic Receive Level"
         Me.lblOpticRcvLevel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3573,7 +3573,7 @@ Partial Class STM4
         Me.LaserCurrent.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LaserCurrent.ForeColor = System.Drawing.Color.Black
         Me.LaserCurrent.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.LaserCurrent.Location = New System.Drawing.Point(140, 82)
+        Me.LaserCurrent.Location = New System.Drawing.Point(122, 90)
         Me.LaserCurrent.Name = "LaserCurrent"
         Me.LaserCurrent.Size = New System.Drawing.Size(132, 21)
         Me.LaserCurrent.TabIndex = 10
@@ -3587,9 +3587,9 @@ Partial Class STM4
         'lblLaserCurrent
         '
         Me.lblLaserCurrent.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLaserCurrent.Location = New System.Drawing.Point(7, 82)
+        Me.lblLaserCurrent.Location = New System.Drawing.Point(8, 90)
         Me.lblLaserCurrent.Name = "lblLaserCurrent"
-        Me.lblLaserCurrent.Size = New System.Drawing.Size(135, 21)
+        Me.lblLaserCurrent.Size = New System.Drawing.Size(110, 21)
         Me.lblLaserCurrent.TabIndex = 9
         Me.lblLaserCurrent.Text = "Laser Current"
         Me.lblLaserCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3599,7 +3599,7 @@ Partial Class STM4
         'lblFotId
         '
         Me.lblFotId.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFotId.Location = New System.Drawing.Point(7, 127)
+        Me.lblFotId.Location = New System.Drawing.Point(8, 138)
         Me.lblFotId.Name = "lblFotId"
         Me.lblFotId.Size = New System.Drawing.Size(53, 21)
         Me.lblFotId.TabIndex = 13
@@ -3615,9 +3615,9 @@ Partial Class STM4
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
         Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitStatus.Location = New System.Drawing.Point(152, 44)
+        Me.UnitStatus.Location = New System.Drawing.Point(122, 42)
         Me.UnitStatus.Name = "UnitStatus"
-        Me.UnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.UnitStatus.Size = New System.Drawing.Size(140, 21)
         Me.UnitStatus.TabIndex = 64
         Me.UnitStatus.Text = "-"
         Me.UnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3629,9 +3629,9 @@ Partial Class STM4
         'lblClk2kAdvance
         '
         Me.lblClk2kAdvance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kAdvance.Location = New System.Drawing.Point(7, 64)
+        Me.lblClk2kAdvance.Location = New System.Drawing.Point(8, 66)
         Me.lblClk2kAdvance.Name = "lblClk2kAdvance"
-        Me.lblClk2kAdvance.Size = New System.Drawing.Size(169, 21)
+        Me.lblClk2kAdvance.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kAdvance.TabIndex = 39
         Me.lblClk2kAdvance.Text = "Sync Advance"
         Me.lblClk2kAdvance.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3645,9 +3645,9 @@ Partial Class STM4
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(152, 67)
+        Me.UnitTemperature.Location = New System.Drawing.Point(122, 66)
         Me.UnitTemperature.Name = "UnitTemperature"
-        Me.UnitTemperature.Size = New System.Drawing.Size(160, 21)
+        Me.UnitTemperature.Size = New System.Drawing.Size(140, 21)
         Me.UnitTemperature.TabIndex = 68
         Me.UnitTemperature.Text = "-"
         Me.UnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3659,9 +3659,9 @@ Partial Class STM4
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 67)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 66)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
-        Me.lblUnitTemperature.Size = New System.Drawing.Size(168, 21)
+        Me.lblUnitTemperature.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitTemperature.TabIndex = 67
         Me.lblUnitTemperature.Text = "Top Board Temperature"
         Me.lblUnitTemperature.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3671,9 +3671,9 @@ Partial Class STM4
         'lblUnitStatus
         '
         Me.lblUnitStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 44)
+        Me.lblUnitStatus.Location = New System.Drawing.Point(8, 42)
         Me.lblUnitStatus.Name = "lblUnitStatus"
-        Me.lblUnitStatus.Size = New System.Drawing.Size(160, 21)
+        Me.lblUnitStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitStatus.TabIndex = 63
         Me.lblUnitStatus.Text = "Unit Status "
         Me.lblUnitStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3683,9 +3683,9 @@ Partial Class STM4
         'lblOpticLevelFail
         '
         Me.lblOpticLevelFail.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelFail.Location = New System.Drawing.Point(7, 60)
+        Me.lblOpticLevelFail.Location = New System.Drawing.Point(8, 66)
         Me.lblOpticLevelFail.Name = "lblOpticLevelFail"
-        Me.lblOpticLevelFail.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelFail.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelFail.TabIndex = 7
         Me.lblOpticLevelFail.Text = "Optic Level Fail @"
         Me.lblOpticLevelFail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3695,9 +3695,9 @@ Partial Class STM4
         'lblOpticLevelAlm
         '
         Me.lblOpticLevelAlm.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(7, 38)
+        Me.lblOpticLevelAlm.Location = New System.Drawing.Point(8, 42)
         Me.lblOpticLevelAlm.Name = "lblOpticLevelAlm"
-        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(137, 21)
+        Me.lblOpticLevelAlm.Size = New System.Drawing.Size(110, 21)
         Me.lblOpticLevelAlm.TabIndex = 5
         Me.lblOpticLevelAlm.Text = "Optic Level Alert @"
         Me.lblOpticLevelAlm.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3707,9 +3707,9 @@ Partial Class STM4
         'lblSyncType
         '
         Me.lblSyncType.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncType.Location = New System.Drawing.Point(7, 20)
+        Me.lblSyncType.Location = New System.Drawing.Point(8, 18)
         Me.lblSyncType.Name = "lblSyncType"
-        Me.lblSyncType.Size = New System.Drawing.Size(169, 20)
+        Me.lblSyncType.Size = New System.Drawing.Size(110, 20)
         Me.lblSyncType.TabIndex = 35
         Me.lblSyncType.Text = "Node Type"
         Me.lblSyncType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3719,9 +3719,9 @@ Partial Class STM4
         'lblSyncPriority
         '
         Me.lblSyncPriority.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSyncPriority.Location = New System.Drawing.Point(7, 42)
+        Me.lblSyncPriority.Location = New System.Drawing.Point(8, 42)
         Me.lblSyncPriority.Name = "lblSyncPriority"
-        Me.lblSyncPriority.Size = New System.Drawing.Size(169, 21)
+        Me.lblSyncPriority.Size = New System.Drawing.Size(110, 21)
         Me.lblSyncPriority.TabIndex = 37
         Me.lblSyncPriority.Text = "Sync Priority"
         Me.lblSyncPriority.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3731,14 +3731,14 @@ Partial Class STM4
         'lblSsmReceive
         '
         Me.lblSsmReceive.Name = "lblSsmReceive"
-        Me.lblSsmReceive.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmReceive.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmReceive.TabIndex = 56
         Me.lblSsmReceive.Text = "Receive SSM"
         Me.lblSsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblSsmReceive.valrevexDpName = "SsmReceive"
         Me.lblSsmReceive.valrevexGrpIndex = 1
         Me.lblSsmReceive.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmReceive.Location = New System.Drawing.Point(7, 92)
+        Me.lblSsmReceive.Location = New System.Drawing.Point(8, 66)
         Me.lblSsmReceive.Name = "lblSsmReceive"
         '
         'SsmTransmit
@@ -3748,9 +3748,9 @@ Partial Class STM4
         Me.SsmTransmit.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmTransmit.ForeColor = System.Drawing.Color.Black
         Me.SsmTransmit.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmTransmit.Location = New System.Drawing.Point(144, 69)
+        Me.SsmTransmit.Location = New System.Drawing.Point(122, 42)
         Me.SsmTransmit.Name = "SsmTransmit"
-        Me.SsmTransmit.Size = New System.Drawing.Size(168, 21)
+        Me.SsmTransmit.Size = New System.Drawing.Size(140, 21)
         Me.SsmTransmit.TabIndex = 55
         Me.SsmTransmit.Text = "-"
         Me.SsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3762,9 +3762,9 @@ Partial Class STM4
         'lblSsmTransmit
         '
         Me.lblSsmTransmit.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSsmTransmit.Location = New System.Drawing.Point(7, 69)
+        Me.lblSsmTransmit.Location = New System.Drawing.Point(8, 42)
         Me.lblSsmTransmit.Name = "lblSsmTransmit"
-        Me.lblSsmTransmit.Size = New System.Drawing.Size(145, 21)
+        Me.lblSsmTransmit.Size = New System.Drawing.Size(110, 21)
         Me.lblSsmTransmit.TabIndex = 54
         Me.lblSsmTransmit.Text = "Transmit SSM"
         Me.lblSsmTransmit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3778,9 +3778,9 @@ Partial Class STM4
         Me.SsmReceive.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SsmReceive.ForeColor = System.Drawing.Color.Black
         Me.SsmReceive.FormatToType = valrevexLabel.FormatType.None
-        Me.SsmReceive.Location = New System.Drawing.Point(144, 92)
+        Me.SsmReceive.Location = New System.Drawing.Point(122, 66)
         Me.SsmReceive.Name = "SsmReceive"
-        Me.SsmReceive.Size = New System.Drawing.Size(168, 21)
+        Me.SsmReceive.Size = New System.Drawing.Size(140, 21)
         Me.SsmReceive.TabIndex = 57
         Me.SsmReceive.Text = "-"
         Me.SsmReceive.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -3796,9 +3796,9 @@ Partial Class STM4
         Me.TraceXmt.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TraceXmt.ForeColor = System.Drawing.Color.Black
         Me.TraceXmt.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.TraceXmt.Location = New System.Drawing.Point(104, 40)
+        Me.TraceXmt.Location = New System.Drawing.Point(117, 44)
         Me.TraceXmt.Name = "TraceXmt"
-        Me.TraceXmt.Size = New System.Drawing.Size(168, 21)
+        Me.TraceXmt.Size = New System.Drawing.Size(140, 21)
         Me.TraceXmt.TabIndex = 17
         Me.TraceXmt.Text = "-"
         Me.TraceXmt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3810,7 +3810,7 @@ Partial Class STM4
         'lblTraceRcv
         '
         Me.lblTraceRcv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceRcv.Location = New System.Drawing.Point(7, 83)
+        Me.lblTraceRcv.Location = New System.Drawing.Point(8, 96)
         Me.lblTraceRcv.Name = "lblTraceRcv"
         Me.lblTraceRcv.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceRcv.TabIndex = 20
@@ -3822,7 +3822,7 @@ Partial Class STM4
         'lblTraceXmt
         '
         Me.lblTraceXmt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceXmt.Location = New System.Drawing.Point(7, 38)
+        Me.lblTraceXmt.Location = New System.Drawing.Point(8, 44)
         Me.lblTraceXmt.Name = "lblTraceXmt"
         Me.lblTraceXmt.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceXmt.TabIndex = 16
@@ -3946,7 +3946,7 @@ Partial Class STM4
         '
         Me.lblB1BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblB1BerThreshold.Location = New System.Drawing.Point(10, 447)
-        Me.lblB1BerThreshold.Size = New System.Drawing.Size(160, 24)
+        Me.lblB1BerThreshold.Size = New System.Drawing.Size(141, 24)
         Me.lblB1BerThreshold.TabIndex = 307
         Me.lblB1BerThreshold.Text = "RS BER Threshold"
         '
@@ -3965,7 +3965,7 @@ Partial Class STM4
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPmDataClear.Location = New System.Drawing.Point(353, 418)
         Me.lblPmDataClear.Name = "lblPmDataClear"
-        Me.lblPmDataClear.Size = New System.Drawing.Size(128, 24)
+        Me.lblPmDataClear.Size = New System.Drawing.Size(98, 24)
         Me.lblPmDataClear.TabIndex = 305
         Me.lblPmDataClear.Text = "Clear Counters"
         Me.lblPmDataClear.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4019,7 +4019,7 @@ Partial Class STM4
         Me.EsL.FormatToType = valrevexLabel.FormatType.Int
         Me.EsL.Location = New System.Drawing.Point(321, 69)
         Me.EsL.Name = "EsL"
-        Me.EsL.Size = New System.Drawing.Size(60, 20)
+        Me.EsL.Size = New System.Drawing.Size(58, 20)
         Me.EsL.TabIndex = 201
         Me.EsL.Text = "-"
         Me.EsL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4037,7 +4037,7 @@ Partial Class STM4
         Me.SesS.FormatToType = valrevexLabel.FormatType.Int
         Me.SesS.Location = New System.Drawing.Point(380, 50)
         Me.SesS.Name = "SesS"
-        Me.SesS.Size = New System.Drawing.Size(60, 20)
+        Me.SesS.Size = New System.Drawing.Size(60, 19)
         Me.SesS.TabIndex = 194
         Me.SesS.Text = "-"
         Me.SesS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4055,7 +4055,7 @@ Partial Class STM4
         Me.EsS.FormatToType = valrevexLabel.FormatType.Int
         Me.EsS.Location = New System.Drawing.Point(321, 50)
         Me.EsS.Name = "EsS"
-        Me.EsS.Size = New System.Drawing.Size(60, 20)
+        Me.EsS.Size = New System.Drawing.Size(58, 19)
         Me.EsS.TabIndex = 193
         Me.EsS.Text = "-"
         Me.EsS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4073,7 +4073,7 @@ Partial Class STM4
         Me.CvL.FormatToType = valrevexLabel.FormatType.Int
         Me.CvL.Location = New System.Drawing.Point(246, 69)
         Me.CvL.Name = "CvL"
-        Me.CvL.Size = New System.Drawing.Size(76, 20)
+        Me.CvL.Size = New System.Drawing.Size(74, 20)
         Me.CvL.TabIndex = 200
         Me.CvL.Text = "-"
         Me.CvL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4091,7 +4091,7 @@ Partial Class STM4
         Me.CvS.FormatToType = valrevexLabel.FormatType.Int
         Me.CvS.Location = New System.Drawing.Point(246, 50)
         Me.CvS.Name = "CvS"
-        Me.CvS.Size = New System.Drawing.Size(76, 20)
+        Me.CvS.Size = New System.Drawing.Size(74, 19)
         Me.CvS.TabIndex = 192
         Me.CvS.Text = "-"
         Me.CvS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4109,7 +4109,7 @@ Partial Class STM4
         Me.BerL.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerL.Location = New System.Drawing.Point(177, 69)
         Me.BerL.Name = "BerL"
-        Me.BerL.Size = New System.Drawing.Size(70, 20)
+        Me.BerL.Size = New System.Drawing.Size(68, 20)
         Me.BerL.TabIndex = 199
         Me.BerL.Text = "-"
         Me.BerL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4127,7 +4127,7 @@ Partial Class STM4
         Me.BerS.FormatToType = valrevexLabel.FormatType.TwoDecimals
         Me.BerS.Location = New System.Drawing.Point(177, 50)
         Me.BerS.Name = "BerS"
-        Me.BerS.Size = New System.Drawing.Size(70, 20)
+        Me.BerS.Size = New System.Drawing.Size(68, 19)
         Me.BerS.TabIndex = 191
         Me.BerS.Text = "-"
         Me.BerS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4342,7 +4342,7 @@ Partial Class STM4
         Me.grpJIFport.Controls.Add(Me.TIFportMain)
         Me.grpJIFport.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpJIFport.Location = New System.Drawing.Point(74, 44)
-        Me.grpJIFport.Size = New System.Drawing.Size(472, 339)
+        Me.grpJIFport.Size = New System.Drawing.Size(530, 285)
         Me.grpJIFport.TabIndex = 175
         Me.grpJIFport.Text = "TIFport Assignments"
         '
@@ -4381,7 +4381,7 @@ Partial Class STM4
         Me.LoopbackMode.ForeColor = System.Drawing.Color.Black
         Me.LoopbackMode.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.LoopbackMode.ItemHeight = 13
-        Me.LoopbackMode.Location = New System.Drawing.Point(136, 17)
+        Me.LoopbackMode.Location = New System.Drawing.Point(122, 18)
         Me.LoopbackMode.Name = "LoopbackMode"
         Me.LoopbackMode.Size = New System.Drawing.Size(136, 21)
         Me.LoopbackMode.TabIndex = 31
@@ -4395,9 +4395,9 @@ Partial Class STM4
         'lblLoopbackMode
         '
         Me.lblLoopbackMode.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 17)
+        Me.lblLoopbackMode.Location = New System.Drawing.Point(8, 18)
         Me.lblLoopbackMode.Name = "lblLoopbackMode"
-        Me.lblLoopbackMode.Size = New System.Drawing.Size(136, 21)
+        Me.lblLoopbackMode.Size = New System.Drawing.Size(110, 21)
         Me.lblLoopbackMode.TabIndex = 30
         Me.lblLoopbackMode.Text = "Loopback"
         Me.lblLoopbackMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4413,7 +4413,7 @@ Partial Class STM4
         Me.ForceAis.ForeColor = System.Drawing.Color.Black
         Me.ForceAis.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.ForceAis.ItemHeight = 13
-        Me.ForceAis.Location = New System.Drawing.Point(136, 40)
+        Me.ForceAis.Location = New System.Drawing.Point(122, 42)
         Me.ForceAis.Name = "ForceAis"
         Me.ForceAis.Size = New System.Drawing.Size(136, 21)
         Me.ForceAis.TabIndex = 33
@@ -4427,9 +4427,9 @@ Partial Class STM4
         'lblTimingSource
         '
         Me.lblTimingSource.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTimingSource.Location = New System.Drawing.Point(7, 87)
+        Me.lblTimingSource.Location = New System.Drawing.Point(8, 90)
         Me.lblTimingSource.Name = "lblTimingSource"
-        Me.lblTimingSource.Size = New System.Drawing.Size(169, 21)
+        Me.lblTimingSource.Size = New System.Drawing.Size(110, 21)
         Me.lblTimingSource.TabIndex = 41
         Me.lblTimingSource.Text = "Timing Source"
         Me.lblTimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4443,9 +4443,9 @@ Partial Class STM4
         Me.TimingSource.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimingSource.ForeColor = System.Drawing.Color.Black
         Me.TimingSource.FormatToType = valrevexLabel.FormatType.None
-        Me.TimingSource.Location = New System.Drawing.Point(160, 87)
+        Me.TimingSource.Location = New System.Drawing.Point(122, 90)
         Me.TimingSource.Name = "TimingSource"
-        Me.TimingSource.Size = New System.Drawing.Size(152, 21)
+        Me.TimingSource.Size = New System.Drawing.Size(140, 21)
         Me.TimingSource.TabIndex = 42
         Me.TimingSource.Text = "-"
         Me.TimingSource.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4461,7 +4461,7 @@ Partial Class STM4
         Me.PwmVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PwmVoltage.ForeColor = System.Drawing.Color.Black
         Me.PwmVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PwmVoltage.Location = New System.Drawing.Point(234, 110)
+        Me.PwmVoltage.Location = New System.Drawing.Point(122, 138)
         Me.PwmVoltage.Name = "PwmVoltage"
         Me.PwmVoltage.Size = New System.Drawing.Size(78, 21)
         Me.PwmVoltage.TabIndex = 46
@@ -4475,7 +4475,7 @@ Partial Class STM4
         'lblPwmVoltage
         '
         Me.lblPwmVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPwmVoltage.Location = New System.Drawing.Point(69, 110)
+        Me.lblPwmVoltage.Location = New System.Drawing.Point(8, 138)
         Me.lblPwmVoltage.Name = "lblPwmVoltage"
         Me.lblPwmVoltage.Size = New System.Drawing.Size(91, 21)
         Me.lblPwmVoltage.TabIndex = 44
@@ -4491,7 +4491,7 @@ Partial Class STM4
         Me.PllVoltage.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PllVoltage.ForeColor = System.Drawing.Color.Black
         Me.PllVoltage.FormatToType = valrevexLabel.FormatType.None
-        Me.PllVoltage.Location = New System.Drawing.Point(160, 110)
+        Me.PllVoltage.Location = New System.Drawing.Point(122, 114)
         Me.PllVoltage.Name = "PllVoltage"
         Me.PllVoltage.Size = New System.Drawing.Size(72, 21)
         Me.PllVoltage.TabIndex = 45
@@ -4505,7 +4505,7 @@ Partial Class STM4
         'lblPllVoltage
         '
         Me.lblPllVoltage.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPllVoltage.Location = New System.Drawing.Point(7, 110)
+        Me.lblPllVoltage.Location = New System.Drawing.Point(8, 114)
         Me.lblPllVoltage.Name = "lblPllVoltage"
         Me.lblPllVoltage.Size = New System.Drawing.Size(73, 21)
         Me.lblPllVoltage.TabIndex = 43
@@ -4521,9 +4521,9 @@ Partial Class STM4
         Me.Clk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Clk2kExtStatus.ForeColor = System.Drawing.Color.Black
         Me.Clk2kExtStatus.FormatToType = valrevexLabel.FormatType.None
-        Me.Clk2kExtStatus.Location = New System.Drawing.Point(160, 179)
+        Me.Clk2kExtStatus.Location = New System.Drawing.Point(122, 210)
         Me.Clk2kExtStatus.Name = "Clk2kExtStatus"
-        Me.Clk2kExtStatus.Size = New System.Drawing.Size(152, 21)
+        Me.Clk2kExtStatus.Size = New System.Drawing.Size(140, 21)
         Me.Clk2kExtStatus.TabIndex = 48
         Me.Clk2kExtStatus.Text = "-"
         Me.Clk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -4535,9 +4535,9 @@ Partial Class STM4
         'lblClk2kExtStatus
         '
         Me.lblClk2kExtStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(7, 179)
+        Me.lblClk2kExtStatus.Location = New System.Drawing.Point(8, 210)
         Me.lblClk2kExtStatus.Name = "lblClk2kExtStatus"
-        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(153, 21)
+        Me.lblClk2kExtStatus.Size = New System.Drawing.Size(110, 21)
         Me.lblClk2kExtStatus.TabIndex = 47
         Me.lblClk2kExtStatus.Text = "External 2kHz"
         Me.lblClk2kExtStatus.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -4553,9 +4553,9 @@ Partial Class STM4
         Me.TraceFormat.ForeColor = System.Drawing.Color.Black
         Me.TraceFormat.FormatToType = ValrevexControls.valrevexComboBox.FormatType.None
         Me.TraceFormat.ItemHeight = 13
-        Me.TraceFormat.Location = New System.Drawing.Point(104, 18)
+        Me.TraceFormat.Location = New System.Drawing.Point(117, 18)
         Me.TraceFormat.Name = "TraceFormat"
-        Me.TraceFormat.Size = New System.Drawing.Size(168, 21)
+        Me.TraceFormat.Size = New System.Drawing.Size(140, 21)
         Me.TraceFormat.TabIndex = 15
         Me.TraceFormat.valrevexDisableText = False
         Me.TraceFormat.valrevexDpAdditionalValue = Nothing
@@ -4567,7 +4567,7 @@ Partial Class STM4
         'lblTraceFormat
         '
         Me.lblTraceFormat.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTraceFormat.Location = New System.Drawing.Point(7, 16)
+        Me.lblTraceFormat.Location = New System.Drawing.Point(8, 18)
         Me.lblTraceFormat.Name = "lblTraceFormat"
         Me.lblTraceFormat.Size = New System.Drawing.Size(105, 23)
         Me.lblTraceFormat.TabIndex = 14
@@ -4579,6 +4579,7 @@ Partial Class STM4
         'STM4
         '
         Me.Controls.Add(Me.MainTabControl)
+        Me.lblHelp.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Name = "STM4"
         Me.Size = New System.Drawing.Size(800, 560)
         Me.grpVTinfo.ResumeLayout(False)
