@@ -63,7 +63,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
         Me.ActualBC96.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ActualBC96.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActualBC96.ForeColor = System.Drawing.Color.Black
-        Me.ActualBC96.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        Me.ActualBC96.FormatToType = valrevexLabel.FormatType.None
         Me.ActualBC96.Location = New System.Drawing.Point(142, 60)
         Me.ActualBC96.Name = "ActualBC96"
         Me.ActualBC96.Size = New System.Drawing.Size(80, 21)
@@ -110,7 +110,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
         Me.AIS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.AIS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AIS.ForeColor = System.Drawing.Color.Black
-        Me.AIS.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        Me.AIS.FormatToType = valrevexLabel.FormatType.None
         Me.AIS.Location = New System.Drawing.Point(142, 60)
         Me.AIS.Name = "AIS"
         Me.AIS.Size = New System.Drawing.Size(80, 21)
@@ -157,7 +157,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
         Me.UnitTemperature.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
-        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        Me.UnitTemperature.FormatToType = valrevexLabel.FormatType.None
         Me.UnitTemperature.Location = New System.Drawing.Point(104, 62)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(128, 22)
@@ -175,7 +175,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
         Me.TestMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TestMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestMode.ForeColor = System.Drawing.Color.Black
-        Me.TestMode.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        Me.TestMode.FormatToType = valrevexLabel.FormatType.None
         Me.TestMode.Location = New System.Drawing.Point(104, 39)
         Me.TestMode.Name = "TestMode"
         Me.TestMode.Size = New System.Drawing.Size(128, 22)
@@ -193,7 +193,7 @@ Partial Public Class CIO : Inherits UnitBaseControl
         Me.UnitAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitAlarm.ForeColor = System.Drawing.Color.Black
-        Me.UnitAlarm.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        Me.UnitAlarm.FormatToType = valrevexLabel.FormatType.None
         Me.UnitAlarm.Location = New System.Drawing.Point(104, 17)
         Me.UnitAlarm.Name = "UnitAlarm"
         Me.UnitAlarm.Size = New System.Drawing.Size(128, 21)

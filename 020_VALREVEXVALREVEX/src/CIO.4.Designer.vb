@@ -481,7 +481,7 @@ Partial Class CIO
         Me.ForeignAlert4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ForeignAlert4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForeignAlert4.ForeColor = System.Drawing.Color.Black
-        Me.ForeignAlert4.FormatToType = valrevexLabel.FormatType.Int
+        Me.ForeignAlert4.FormatToType = valrevexLabel.FormatType.None
         Me.ForeignAlert4.Location = New System.Drawing.Point(368, 102)
         Me.ForeignAlert4.Name = "ForeignAlert4"
         Me.ForeignAlert4.Size = New System.Drawing.Size(88, 21)
@@ -499,7 +499,7 @@ Partial Class CIO
         Me.UnitIOBoard4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitIOBoard4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitIOBoard4.ForeColor = System.Drawing.Color.Black
-        Me.UnitIOBoard4.FormatToType = valrevexLabel.FormatType.Int
+        Me.UnitIOBoard4.FormatToType = valrevexLabel.FormatType.None
         Me.UnitIOBoard4.Location = New System.Drawing.Point(368, 79)
         Me.UnitIOBoard4.Name = "UnitIOBoard4"
         Me.UnitIOBoard4.Size = New System.Drawing.Size(88, 21)
@@ -517,7 +517,7 @@ Partial Class CIO
         Me.FarIoBoardType4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarIoBoardType4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarIoBoardType4.ForeColor = System.Drawing.Color.Black
-        Me.FarIoBoardType4.FormatToType = valrevexLabel.FormatType.Int
+        Me.FarIoBoardType4.FormatToType = valrevexLabel.FormatType.None
         Me.FarIoBoardType4.Location = New System.Drawing.Point(368, 56)
         Me.FarIoBoardType4.Name = "FarIoBoardType4"
         Me.FarIoBoardType4.Size = New System.Drawing.Size(88, 21)
@@ -535,7 +535,7 @@ Partial Class CIO
         Me.IoBoardType4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IoBoardType4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IoBoardType4.ForeColor = System.Drawing.Color.Black
-        Me.IoBoardType4.FormatToType = valrevexLabel.FormatType.Int
+        Me.IoBoardType4.FormatToType = valrevexLabel.FormatType.None
         Me.IoBoardType4.Location = New System.Drawing.Point(368, 33)
         Me.IoBoardType4.Name = "IoBoardType4"
         Me.IoBoardType4.Size = New System.Drawing.Size(88, 21)
@@ -564,7 +564,7 @@ Partial Class CIO
         Me.ForeignAlert3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ForeignAlert3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForeignAlert3.ForeColor = System.Drawing.Color.Black
-        Me.ForeignAlert3.FormatToType = valrevexLabel.FormatType.Int
+        Me.ForeignAlert3.FormatToType = valrevexLabel.FormatType.None
         Me.ForeignAlert3.Location = New System.Drawing.Point(280, 102)
         Me.ForeignAlert3.Name = "ForeignAlert3"
         Me.ForeignAlert3.Size = New System.Drawing.Size(88, 21)
@@ -582,7 +582,7 @@ Partial Class CIO
         Me.UnitIOBoard3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitIOBoard3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitIOBoard3.ForeColor = System.Drawing.Color.Black
-        Me.UnitIOBoard3.FormatToType = valrevexLabel.FormatType.Int
+        Me.UnitIOBoard3.FormatToType = valrevexLabel.FormatType.None
         Me.UnitIOBoard3.Location = New System.Drawing.Point(280, 79)
         Me.UnitIOBoard3.Name = "UnitIOBoard3"
         Me.UnitIOBoard3.Size = New System.Drawing.Size(88, 21)
@@ -600,7 +600,7 @@ Partial Class CIO
         Me.FarIoBoardType3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarIoBoardType3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarIoBoardType3.ForeColor = System.Drawing.Color.Black
-        Me.FarIoBoardType3.FormatToType = valrevexLabel.FormatType.Int
+        Me.FarIoBoardType3.FormatToType = valrevexLabel.FormatType.None
         Me.FarIoBoardType3.Location = New System.Drawing.Point(280, 56)
         Me.FarIoBoardType3.Name = "FarIoBoardType3"
         Me.FarIoBoardType3.Size = New System.Drawing.Size(88, 21)
@@ -618,7 +618,7 @@ Partial Class CIO
         Me.IoBoardType3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IoBoardType3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IoBoardType3.ForeColor = System.Drawing.Color.Black
-        Me.IoBoardType3.FormatToType = valrevexLabel.FormatType.Int
+        Me.IoBoardType3.FormatToType = valrevexLabel.FormatType.None
         Me.IoBoardType3.Location = New System.Drawing.Point(280, 33)
         Me.IoBoardType3.Name = "IoBoardType3"
         Me.IoBoardType3.Size = New System.Drawing.Size(88, 21)
@@ -647,7 +647,7 @@ Partial Class CIO
         Me.ForeignAlert2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ForeignAlert2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForeignAlert2.ForeColor = System.Drawing.Color.Black
-        Me.ForeignAlert2.FormatToType = valrevexLabel.FormatType.Int
+        Me.ForeignAlert2.FormatToType = valrevexLabel.FormatType.None
         Me.ForeignAlert2.Location = New System.Drawing.Point(192, 102)
         Me.ForeignAlert2.Name = "ForeignAlert2"
         Me.ForeignAlert2.Size = New System.Drawing.Size(88, 21)
@@ -665,7 +665,7 @@ Partial Class CIO
         Me.UnitIOBoard2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitIOBoard2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitIOBoard2.ForeColor = System.Drawing.Color.Black
-        Me.UnitIOBoard2.FormatToType = valrevexLabel.FormatType.Int
+        Me.UnitIOBoard2.FormatToType = valrevexLabel.FormatType.None
         Me.UnitIOBoard2.Location = New System.Drawing.Point(192, 79)
         Me.UnitIOBoard2.Name = "UnitIOBoard2"
         Me.UnitIOBoard2.Size = New System.Drawing.Size(88, 21)
@@ -683,7 +683,7 @@ Partial Class CIO
         Me.FarIoBoardType2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarIoBoardType2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarIoBoardType2.ForeColor = System.Drawing.Color.Black
-        Me.FarIoBoardType2.FormatToType = valrevexLabel.FormatType.Int
+        Me.FarIoBoardType2.FormatToType = valrevexLabel.FormatType.None
         Me.FarIoBoardType2.Location = New System.Drawing.Point(192, 56)
         Me.FarIoBoardType2.Name = "FarIoBoardType2"
         Me.FarIoBoardType2.Size = New System.Drawing.Size(88, 21)
@@ -701,7 +701,7 @@ Partial Class CIO
         Me.IoBoardType2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IoBoardType2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IoBoardType2.ForeColor = System.Drawing.Color.Black
-        Me.IoBoardType2.FormatToType = valrevexLabel.FormatType.Int
+        Me.IoBoardType2.FormatToType = valrevexLabel.FormatType.None
         Me.IoBoardType2.Location = New System.Drawing.Point(192, 33)
         Me.IoBoardType2.Name = "IoBoardType2"
         Me.IoBoardType2.Size = New System.Drawing.Size(88, 21)
@@ -730,7 +730,7 @@ Partial Class CIO
         Me.ForeignAlert1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ForeignAlert1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForeignAlert1.ForeColor = System.Drawing.Color.Black
-        Me.ForeignAlert1.FormatToType = valrevexLabel.FormatType.Int
+        Me.ForeignAlert1.FormatToType = valrevexLabel.FormatType.None
         Me.ForeignAlert1.Location = New System.Drawing.Point(104, 102)
         Me.ForeignAlert1.Name = "ForeignAlert1"
         Me.ForeignAlert1.Size = New System.Drawing.Size(88, 21)
@@ -748,7 +748,7 @@ Partial Class CIO
         Me.UnitIOBoard1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitIOBoard1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitIOBoard1.ForeColor = System.Drawing.Color.Black
-        Me.UnitIOBoard1.FormatToType = valrevexLabel.FormatType.Int
+        Me.UnitIOBoard1.FormatToType = valrevexLabel.FormatType.None
         Me.UnitIOBoard1.Location = New System.Drawing.Point(104, 79)
         Me.UnitIOBoard1.Name = "UnitIOBoard1"
         Me.UnitIOBoard1.Size = New System.Drawing.Size(88, 21)
@@ -766,7 +766,7 @@ Partial Class CIO
         Me.FarIoBoardType1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.FarIoBoardType1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FarIoBoardType1.ForeColor = System.Drawing.Color.Black
-        Me.FarIoBoardType1.FormatToType = valrevexLabel.FormatType.Int
+        Me.FarIoBoardType1.FormatToType = valrevexLabel.FormatType.None
         Me.FarIoBoardType1.Location = New System.Drawing.Point(104, 56)
         Me.FarIoBoardType1.Name = "FarIoBoardType1"
         Me.FarIoBoardType1.Size = New System.Drawing.Size(88, 21)
@@ -784,7 +784,7 @@ Partial Class CIO
         Me.IoBoardType1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IoBoardType1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IoBoardType1.ForeColor = System.Drawing.Color.Black
-        Me.IoBoardType1.FormatToType = valrevexLabel.FormatType.Int
+        Me.IoBoardType1.FormatToType = valrevexLabel.FormatType.None
         Me.IoBoardType1.Location = New System.Drawing.Point(104, 33)
         Me.IoBoardType1.Name = "IoBoardType1"
         Me.IoBoardType1.Size = New System.Drawing.Size(88, 21)

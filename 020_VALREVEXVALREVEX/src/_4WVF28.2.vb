@@ -79,7 +79,7 @@ Partial Public Class _4WVF28
         Me.OffHookPattern2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OffHookPattern2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OffHookPattern2.ForeColor = System.Drawing.Color.Black
-        Me.OffHookPattern2.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.OffHookPattern2.FormatToType = valrevexComboBox.FormatType.None
         Me.OffHookPattern2.Location = New System.Drawing.Point(124, 63)
         Me.OffHookPattern2.MaxDropDownItems = 5
         Me.OffHookPattern2.Name = "OffHookPattern2"
@@ -116,7 +116,7 @@ Partial Public Class _4WVF28
         Me.OnHookPattern2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OnHookPattern2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OnHookPattern2.ForeColor = System.Drawing.Color.Black
-        Me.OnHookPattern2.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.OnHookPattern2.FormatToType = valrevexComboBox.FormatType.None
         Me.OnHookPattern2.Location = New System.Drawing.Point(124, 41)
         Me.OnHookPattern2.MaxDropDownItems = 5
         Me.OnHookPattern2.Name = "OnHookPattern2"
@@ -153,7 +153,7 @@ Partial Public Class _4WVF28
         Me.SignallingType2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SignallingType2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SignallingType2.ForeColor = System.Drawing.Color.Black
-        Me.SignallingType2.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.SignallingType2.FormatToType = valrevexComboBox.FormatType.None
         Me.SignallingType2.Location = New System.Drawing.Point(124, 19)
         Me.SignallingType2.MaxDropDownItems = 5
         Me.SignallingType2.Name = "SignallingType2"
@@ -359,7 +359,7 @@ Partial Public Class _4WVF28
         Me.PCMcode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.PCMcode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PCMcode3.ForeColor = System.Drawing.Color.Black
-        Me.PCMcode3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.PCMcode3.FormatToType = valrevexComboBox.FormatType.None
         Me.PCMcode3.Location = New System.Drawing.Point(118, 43)
         Me.PCMcode3.MaxDropDownItems = 5
         Me.PCMcode3.Name = "PCMcode3"
@@ -392,7 +392,7 @@ Partial Public Class _4WVF28
         Me.Channel3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Channel3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Channel3.ForeColor = System.Drawing.Color.Black
-        Me.Channel3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.Channel3.FormatToType = valrevexComboBox.FormatType.None
         Me.Channel3.Location = New System.Drawing.Point(118, 19)
         Me.Channel3.MaxDropDownItems = 26
         Me.Channel3.Name = "Channel3"
@@ -530,7 +530,7 @@ Partial Public Class _4WVF28
         Me.cb1kHz0dBmTone3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.cb1kHz0dBmTone3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cb1kHz0dBmTone3.ForeColor = System.Drawing.Color.Black
-        Me.cb1kHz0dBmTone3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.cb1kHz0dBmTone3.FormatToType = valrevexComboBox.FormatType.None
         Me.cb1kHz0dBmTone3.Location = New System.Drawing.Point(124, 39)
         Me.cb1kHz0dBmTone3.MaxDropDownItems = 5
         Me.cb1kHz0dBmTone3.Name = "cb1kHz0dBmTone3"
@@ -565,7 +565,7 @@ Partial Public Class _4WVF28
         Me.Loopback3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Loopback3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loopback3.ForeColor = System.Drawing.Color.Black
-        Me.Loopback3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.Loopback3.FormatToType = valrevexComboBox.FormatType.None
         Me.Loopback3.Location = New System.Drawing.Point(124, 16)
         Me.Loopback3.MaxDropDownItems = 5
         Me.Loopback3.Name = "Loopback3"
@@ -600,7 +600,7 @@ Partial Public Class _4WVF28
         Me.XmtSigTestMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.XmtSigTestMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XmtSigTestMode3.ForeColor = System.Drawing.Color.Black
-        Me.XmtSigTestMode3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.XmtSigTestMode3.FormatToType = valrevexComboBox.FormatType.None
         Me.XmtSigTestMode3.Location = New System.Drawing.Point(124, 62)
         Me.XmtSigTestMode3.MaxDropDownItems = 5
         Me.XmtSigTestMode3.Name = "XmtSigTestMode3"
@@ -637,7 +637,7 @@ Partial Public Class _4WVF28
         Me.RcvSigTestMode3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.RcvSigTestMode3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvSigTestMode3.ForeColor = System.Drawing.Color.Black
-        Me.RcvSigTestMode3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.RcvSigTestMode3.FormatToType = valrevexComboBox.FormatType.None
         Me.RcvSigTestMode3.Location = New System.Drawing.Point(124, 85)
         Me.RcvSigTestMode3.MaxDropDownItems = 5
         Me.RcvSigTestMode3.Name = "RcvSigTestMode3"
@@ -772,7 +772,7 @@ Partial Public Class _4WVF28
         Me.OffHookPattern3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.OffHookPattern3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OffHookPattern3.ForeColor = System.Drawing.Color.Black
-        Me.OffHookPattern3.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.OffHookPattern3.FormatToType = valrevexComboBox.FormatType.None
         Me.OffHookPattern3.Location = New System.Drawing.Point(124, 63)
         Me.OffHookPattern3.MaxDropDownItems = 5
         Me.OffHookPattern3.Name = "OffHookPattern3"

@@ -64,6 +64,56 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        <Theory>
+        <InlineData("R2N1-HS", "Addressable", "Disabled")>
+        <InlineData("R2N1-2WVF", "clrSigTest", "Enabled")>
+        <InlineData("R2N1-4WVF08", "Addressable1", "Disabled")>
+        <InlineData("R2N1-64K_G703", "EnableChannelMismatch", "Enabled")>
+        <InlineData("R2N1-NX64", "EnableChannelMismatch", "Enabled")>
+        <InlineData("R2N1-LS", "PrbsReset", "Enabled")>
+        <InlineData("R2N1-DTT", "TripCircuitEnabledR2", "Enabled")>
+        <InlineData("R2N1-DTTR", "FetConfig4", "Enabled")>
+        <InlineData("R2N1-DTTX", "AckButton", "Enabled")>
+        Public Sub UnitWindow_ATickedCheckBox_IsConfiguredAndReadBack(unitName As String, control As String, ticked As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen As Control = w.Open(unitName)
+                Dim check As CheckBox = Find(Of CheckBox)(screen, control)
+                Dim dp As Object = check
+                Dim group As Integer = CInt(dp.valrevexGrpIndex) - 1
+                Dim name As String = CStr(dp.valrevexDpName)
+                Dim item As Integer = CInt(dp.valrevexDpArrayIndex)
+                Dim shown As String = w.ServiceValue(group, name, item)
+                w.OpenSession()
+                Try
+                    check.Checked = Not check.Checked
+                    Assert.True(CType(check, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(ticked, w.ServiceValue(group, name, item))
+                Finally
+                    w.Restore(group, name, shown, item)
+                End Try
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub NX64_ChannelGridSlot_IsConfiguredAndReadBack()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("LOCAL-NX64")   ' the grid is read-only on a remote unit
+                w.OpenSession()
+                Try
+                    Pick(Find(Of ComboBox)(screen, "Rate"), "128 kb/s")   ' tag 2: two slots
+                    Dim slot2 = Find(Of ComboBox)(Find(Of Control)(screen, "Channels"), "Channel2")
+                    slot2.SelectedIndex = 5
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("5", w.ServiceValue(0, "Channel", 1))
+                    Assert.Equal("-", w.ServiceValue(0, "Channel", 2))
+                Finally
+                    w.Restore(0, "Channel", "-", 1)
+                    w.Restore(0, "Rate", "56")
+                End Try
+            End Using
+        End Sub
+
         ' ---- The rules of the screens' handlers ----
 
         <Fact>
