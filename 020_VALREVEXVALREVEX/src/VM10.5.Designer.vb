@@ -507,7 +507,7 @@ Partial Public Class VM10
         JvtStatus7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus7L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus7L.ForeColor = System.Drawing.Color.Black
-        JvtStatus7L.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        JvtStatus7L.FormatToType = valrevexLabel.FormatType.None
         JvtStatus7L.Location = New System.Drawing.Point(111, 325)
         JvtStatus7L.Name = "JvtStatus7L"
         JvtStatus7L.Size = New System.Drawing.Size(74, 19)
@@ -625,7 +625,7 @@ Partial Public Class VM10
         JvtStatus6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus6L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus6L.ForeColor = System.Drawing.Color.Black
-        JvtStatus6L.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        JvtStatus6L.FormatToType = valrevexLabel.FormatType.None
         JvtStatus6L.Location = New System.Drawing.Point(111, 278)
         JvtStatus6L.Name = "JvtStatus6L"
         JvtStatus6L.Size = New System.Drawing.Size(74, 19)
@@ -743,7 +743,7 @@ Partial Public Class VM10
         JvtStatus5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         JvtStatus5L.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         JvtStatus5L.ForeColor = System.Drawing.Color.Black
-        JvtStatus5L.FormatToType = valrevexLabel.FormatType.Hexadecimal
+        JvtStatus5L.FormatToType = valrevexLabel.FormatType.None
         JvtStatus5L.Location = New System.Drawing.Point(111, 231)
         JvtStatus5L.Name = "JvtStatus5L"
         JvtStatus5L.Size = New System.Drawing.Size(74, 19)

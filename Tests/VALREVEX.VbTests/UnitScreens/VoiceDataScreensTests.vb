@@ -67,6 +67,7 @@ Namespace UnitScreens
         <Theory>
         <InlineData("R2N1-HS", "Addressable", "Disabled")>
         <InlineData("R2N1-2WVF", "clrSigTest", "Enabled")>
+        <InlineData("R2N1-4WVF", "Addressable", "Disabled")>
         <InlineData("R2N1-4WVF08", "Addressable1", "Disabled")>
         <InlineData("R2N1-64K_G703", "EnableChannelMismatch", "Enabled")>
         <InlineData("R2N1-NX64", "EnableChannelMismatch", "Enabled")>
