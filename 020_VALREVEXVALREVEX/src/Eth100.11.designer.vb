@@ -191,7 +191,7 @@ Partial Class Eth100
         Me.Lineportmode2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Lineportmode2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Lineportmode2.ForeColor = System.Drawing.Color.Black
-        Me.Lineportmode2.FormatToType = ValrevexLabel.FormatType.Int
+        Me.Lineportmode2.FormatToType = ValrevexLabel.FormatType.None
         Me.Lineportmode2.Location = New System.Drawing.Point(48, 16)
         Me.Lineportmode2.Name = "Lineportmode2"
         Me.Lineportmode2.Size = New System.Drawing.Size(12, 12)
@@ -209,7 +209,7 @@ Partial Class Eth100
         Me.Topology2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Topology2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Topology2.ForeColor = System.Drawing.Color.Black
-        Me.Topology2.FormatToType = ValrevexLabel.FormatType.Int
+        Me.Topology2.FormatToType = ValrevexLabel.FormatType.None
         Me.Topology2.Location = New System.Drawing.Point(32, 16)
         Me.Topology2.Name = "Topology2"
         Me.Topology2.Size = New System.Drawing.Size(12, 12)

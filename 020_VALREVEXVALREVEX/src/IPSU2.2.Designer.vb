@@ -642,7 +642,7 @@ Partial Public Class IPSU2
         Me.TbosStatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TbosStatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbosStatusR.ForeColor = System.Drawing.Color.Black
-        Me.TbosStatusR.FormatToType = Defs.valrevexLabel.FormatType.Int
+        Me.TbosStatusR.FormatToType = Defs.valrevexLabel.FormatType.None
         Me.TbosStatusR.Location = New System.Drawing.Point(72, 20)
         Me.TbosStatusR.Name = "TbosStatusR"
         Me.TbosStatusR.Size = New System.Drawing.Size(88, 21)

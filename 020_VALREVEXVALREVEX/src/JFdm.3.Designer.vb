@@ -429,7 +429,7 @@ Partial Class JFdm
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.UnitStatus.Location = New System.Drawing.Point(102, 18)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(110, 21)
@@ -1021,7 +1021,7 @@ Partial Class JFdm
         Me.vs6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs6.ForeColor = System.Drawing.Color.Black
-        Me.vs6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs6.Location = New System.Drawing.Point(88, 16)
         Me.vs6.Name = "vs6"
         Me.vs6.Size = New System.Drawing.Size(10, 10)
@@ -1040,7 +1040,7 @@ Partial Class JFdm
         Me.vs4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs4.ForeColor = System.Drawing.Color.Black
-        Me.vs4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs4.Location = New System.Drawing.Point(56, 16)
         Me.vs4.Name = "vs4"
         Me.vs4.Size = New System.Drawing.Size(10, 10)
@@ -1059,7 +1059,7 @@ Partial Class JFdm
         Me.vs2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs2.ForeColor = System.Drawing.Color.Black
-        Me.vs2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs2.Location = New System.Drawing.Point(24, 16)
         Me.vs2.Name = "vs2"
         Me.vs2.Size = New System.Drawing.Size(10, 10)
@@ -1078,7 +1078,7 @@ Partial Class JFdm
         Me.vs7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs7.ForeColor = System.Drawing.Color.Black
-        Me.vs7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs7.Location = New System.Drawing.Point(104, 16)
         Me.vs7.Name = "vs7"
         Me.vs7.Size = New System.Drawing.Size(10, 10)
@@ -1097,7 +1097,7 @@ Partial Class JFdm
         Me.vs5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs5.ForeColor = System.Drawing.Color.Black
-        Me.vs5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs5.Location = New System.Drawing.Point(72, 16)
         Me.vs5.Name = "vs5"
         Me.vs5.Size = New System.Drawing.Size(10, 10)
@@ -1116,7 +1116,7 @@ Partial Class JFdm
         Me.vs3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs3.ForeColor = System.Drawing.Color.Black
-        Me.vs3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs3.Location = New System.Drawing.Point(40, 16)
         Me.vs3.Name = "vs3"
         Me.vs3.Size = New System.Drawing.Size(10, 10)
@@ -1135,7 +1135,7 @@ Partial Class JFdm
         Me.vs1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.vs1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.vs1.ForeColor = System.Drawing.Color.Black
-        Me.vs1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.vs1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.vs1.Location = New System.Drawing.Point(8, 16)
         Me.vs1.Name = "vs1"
         Me.vs1.Size = New System.Drawing.Size(10, 10)
@@ -1882,7 +1882,7 @@ Partial Class JFdm
         Me.VtStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus7.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus7.Location = New System.Drawing.Point(76, 164)
         Me.VtStatus7.Name = "VtStatus7"
         Me.VtStatus7.Size = New System.Drawing.Size(90, 21)
@@ -1900,7 +1900,7 @@ Partial Class JFdm
         Me.VtStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus6.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus6.Location = New System.Drawing.Point(76, 143)
         Me.VtStatus6.Name = "VtStatus6"
         Me.VtStatus6.Size = New System.Drawing.Size(90, 21)
@@ -1918,7 +1918,7 @@ Partial Class JFdm
         Me.VtStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus5.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus5.Location = New System.Drawing.Point(76, 122)
         Me.VtStatus5.Name = "VtStatus5"
         Me.VtStatus5.Size = New System.Drawing.Size(90, 21)
@@ -1936,7 +1936,7 @@ Partial Class JFdm
         Me.VtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus4.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus4.Location = New System.Drawing.Point(76, 101)
         Me.VtStatus4.Name = "VtStatus4"
         Me.VtStatus4.Size = New System.Drawing.Size(90, 21)
@@ -1954,7 +1954,7 @@ Partial Class JFdm
         Me.VtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus3.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus3.Location = New System.Drawing.Point(76, 80)
         Me.VtStatus3.Name = "VtStatus3"
         Me.VtStatus3.Size = New System.Drawing.Size(90, 21)
@@ -1972,7 +1972,7 @@ Partial Class JFdm
         Me.VtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus2.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus2.Location = New System.Drawing.Point(76, 59)
         Me.VtStatus2.Name = "VtStatus2"
         Me.VtStatus2.Size = New System.Drawing.Size(90, 21)
@@ -1990,7 +1990,7 @@ Partial Class JFdm
         Me.VtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus1.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.VtStatus1.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.VtStatus1.Location = New System.Drawing.Point(76, 38)
         Me.VtStatus1.Name = "VtStatus1"
         Me.VtStatus1.Size = New System.Drawing.Size(90, 21)
@@ -2538,7 +2538,7 @@ Partial Class JFdm
         Me.SuperGroup2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SuperGroup2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SuperGroup2.ForeColor = System.Drawing.Color.Black
-        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.SuperGroup2.Location = New System.Drawing.Point(180, 16)
         Me.SuperGroup2.Name = "SuperGroup2"
         Me.SuperGroup2.Size = New System.Drawing.Size(140, 21)
@@ -2661,7 +2661,7 @@ Partial Class JFdm
         Me.RcvOpStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvOpStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvOpStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.RcvOpStatus.Location = New System.Drawing.Point(300, 175)
         Me.RcvOpStatus.Name = "RcvOpStatus"
         Me.RcvOpStatus.Size = New System.Drawing.Size(94, 21)

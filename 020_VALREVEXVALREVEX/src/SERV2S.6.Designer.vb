@@ -762,7 +762,7 @@ Partial Public Class SERV2S
         Me.DeclaredState4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DeclaredState4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeclaredState4.ForeColor = System.Drawing.Color.Black
-        Me.DeclaredState4.FormatToType = valrevexLabel.FormatType.Int
+        Me.DeclaredState4.FormatToType = valrevexLabel.FormatType.None
         Me.DeclaredState4.Location = New System.Drawing.Point(241, 116)
         Me.DeclaredState4.Name = "DeclaredState4"
         Me.DeclaredState4.Size = New System.Drawing.Size(58, 20)
@@ -781,7 +781,7 @@ Partial Public Class SERV2S
         Me.ExtInput4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExtInput4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExtInput4.ForeColor = System.Drawing.Color.Black
-        Me.ExtInput4.FormatToType = valrevexLabel.FormatType.Int
+        Me.ExtInput4.FormatToType = valrevexLabel.FormatType.None
         Me.ExtInput4.Location = New System.Drawing.Point(131, 116)
         Me.ExtInput4.Name = "ExtInput4"
         Me.ExtInput4.Size = New System.Drawing.Size(58, 20)

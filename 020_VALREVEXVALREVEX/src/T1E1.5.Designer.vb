@@ -639,7 +639,7 @@ Partial Class T1E1
         Me.PrbsStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus7.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.PrbsStatus7.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PrbsStatus7.Location = New System.Drawing.Point(587, 116)
         Me.PrbsStatus7.Name = "PrbsStatus7"
         Me.PrbsStatus7.Size = New System.Drawing.Size(32, 21)
@@ -658,7 +658,7 @@ Partial Class T1E1
         Me.PrbsStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus6.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.PrbsStatus6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PrbsStatus6.Location = New System.Drawing.Point(506, 116)
         Me.PrbsStatus6.Name = "PrbsStatus6"
         Me.PrbsStatus6.Size = New System.Drawing.Size(32, 21)
@@ -677,7 +677,7 @@ Partial Class T1E1
         Me.PrbsStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrbsStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrbsStatus5.ForeColor = System.Drawing.Color.Black
-        Me.PrbsStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
+        Me.PrbsStatus5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
         Me.PrbsStatus5.Location = New System.Drawing.Point(425, 116)
         Me.PrbsStatus5.Name = "PrbsStatus5"
         Me.PrbsStatus5.Size = New System.Drawing.Size(32, 21)

@@ -892,7 +892,7 @@ Partial Public Class Vid4
         Me.ValrevexComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.ValrevexComboBox2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
         Me.ValrevexComboBox2.Location = New System.Drawing.Point(92, 17)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
@@ -937,7 +937,7 @@ Partial Public Class Vid4
         Me.SyncMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.SyncMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncMode.ForeColor = System.Drawing.Color.Black
-        Me.SyncMode.FormatToType = valrevexComboBox.FormatType.PadWithZero
+        Me.SyncMode.FormatToType = valrevexComboBox.FormatType.None
         Me.SyncMode.ItemHeight = 13
         Me.SyncMode.Location = New System.Drawing.Point(402, 17)
         Me.SyncMode.MaxDropDownItems = 15

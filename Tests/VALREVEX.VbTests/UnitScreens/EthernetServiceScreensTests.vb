@@ -45,7 +45,7 @@ Namespace UnitScreens
         <InlineData("R2N2-IPSU", "IPSU", "OpticRate", "OC-3", "OC-12")>
         <InlineData("R2N2-IPSU2", "IPSU2", "SentinelMode", "Off", "Monitor")>
         <InlineData("R2N2-ETH100", "Eth100", "AgingTime", "300", "600")>
-        <InlineData("R2N2-ETH1000", "Eth1000", "FrameMode", "Value A", "Value B")>
+        <InlineData("R2N2-ETH1000", "Eth1000", "FrameMode", "Standard", "Jumbo")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
@@ -196,6 +196,24 @@ Namespace UnitScreens
                 topology.Text = "Off"
                 Assert.True(DisableText(right))
                 Assert.True(DisableText(left))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub Eth100_PortAssignedUnticked_IsConfiguredAsFalse()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH100")
+                Dim assigned = Find(Of CheckBox)(screen, "Assigned1")
+                ShowPageOf(assigned)
+                Assert.True(assigned.Checked)
+                w.OpenSession()
+                Try
+                    assigned.Checked = False
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("False", w.ServiceValue(4, "PortAssigned", 1))
+                Finally
+                    w.Restore(4, "PortAssigned", "True", 1)
+                End Try
             End Using
         End Sub
 

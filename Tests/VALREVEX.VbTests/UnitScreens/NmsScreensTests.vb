@@ -282,6 +282,19 @@ Namespace UnitScreens
         ' ---- Evolution ----
 
         <Fact>
+        Public Sub Evolution_EuMacAddresses_AreShownInTheirBoxes()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-EVOLUTION")
+                For Each name In {"LocalEuMacAddress", "RemoteEuMacAddress"}
+                    Dim mac = Find(Of Control)(screen, name)
+                    ShowPageOf(mac)
+                    Dim shown = String.Join(":", Enumerable.Range(1, 6).Select(Function(i) Find(Of TextBox)(mac, "Quad" & i).Text))
+                    Assert.Equal(w.ServiceValue(0, name), shown)
+                Next
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub Evolution_UntaggedLan_LocksTheVlanId()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R1N2-EVOLUTION")

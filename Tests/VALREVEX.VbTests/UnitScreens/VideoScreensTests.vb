@@ -20,6 +20,7 @@ Namespace UnitScreens
         <InlineData("R2N3-VM10", "VM10", "Sync", "Internal", "Line Right")>
         <InlineData("R2N3-VIDEO_O", "VIDEO_O", "VideoSourceBoot", "BNC", "Y/C")>
         <InlineData("R2N3-VIDEO_I", "VIDEO_I", "VideoSourceForce", "BNC", "Y/C")>
+        <InlineData("R2N3-VID4", "Vid4", "ValrevexComboBox2", "Off", "On")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
