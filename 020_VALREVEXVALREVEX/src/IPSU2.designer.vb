@@ -330,7 +330,7 @@ Partial Class IPSU2
         Me.IpsuTime.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IpsuTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IpsuTime.ForeColor = System.Drawing.Color.Black
-        Me.IpsuTime.FormatToType = valrevexLabel.FormatType.ToTime
+        Me.IpsuTime.FormatToType = valrevexLabel.FormatType.UTCToTime
         Me.IpsuTime.Location = New System.Drawing.Point(326, 43)
         Me.IpsuTime.Name = "IpsuTime"
         Me.IpsuTime.Size = New System.Drawing.Size(132, 21)
@@ -360,7 +360,7 @@ Partial Class IPSU2
         Me.IpsuDate.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.IpsuDate.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IpsuDate.ForeColor = System.Drawing.Color.Black
-        Me.IpsuDate.FormatToType = valrevexLabel.FormatType.ToDate
+        Me.IpsuDate.FormatToType = valrevexLabel.FormatType.UTCToDate
         Me.IpsuDate.Location = New System.Drawing.Point(326, 17)
         Me.IpsuDate.Name = "IpsuDate"
         Me.IpsuDate.Size = New System.Drawing.Size(132, 21)
