@@ -147,7 +147,7 @@ Partial Public Class CDAX
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusP.Location = New System.Drawing.Point(430, 40)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(104, 18)
@@ -177,7 +177,7 @@ Partial Public Class CDAX
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusQ.Location = New System.Drawing.Point(320, 40)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(104, 18)
@@ -207,7 +207,7 @@ Partial Public Class CDAX
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusR.Location = New System.Drawing.Point(210, 40)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(104, 18)
@@ -237,7 +237,7 @@ Partial Public Class CDAX
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusS.Location = New System.Drawing.Point(100, 40)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(104, 18)

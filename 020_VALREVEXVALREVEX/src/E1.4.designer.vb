@@ -55,7 +55,7 @@ Partial Public Class E1
         Me.E1StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusQ.FormatToType = ValrevexLabel.FormatType.None
+        Me.E1StatusQ.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusQ.Location = New System.Drawing.Point(294, 50)
         Me.E1StatusQ.Name = "E1StatusQ"
         Me.E1StatusQ.Size = New System.Drawing.Size(90, 21)
@@ -108,7 +108,7 @@ Partial Public Class E1
         Me.E1StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusR.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusR.FormatToType = ValrevexLabel.FormatType.None
+        Me.E1StatusR.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusR.Location = New System.Drawing.Point(198, 50)
         Me.E1StatusR.Name = "E1StatusR"
         Me.E1StatusR.Size = New System.Drawing.Size(90, 21)
@@ -180,7 +180,7 @@ Partial Public Class E1
         Me.E1StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.E1StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1StatusS.ForeColor = System.Drawing.Color.Black
-        Me.E1StatusS.FormatToType = ValrevexLabel.FormatType.None
+        Me.E1StatusS.FormatToType = ValrevexLabel.FormatType.Hexadecimal
         Me.E1StatusS.Location = New System.Drawing.Point(102, 50)
         Me.E1StatusS.Name = "E1StatusS"
         Me.E1StatusS.Size = New System.Drawing.Size(90, 21)

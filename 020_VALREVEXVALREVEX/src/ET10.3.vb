@@ -272,7 +272,7 @@ Partial Public Class ET10
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.None
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7.Location = New System.Drawing.Point(106, 168)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(74, 21)
@@ -397,7 +397,7 @@ Partial Public Class ET10
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.None
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6.Location = New System.Drawing.Point(106, 147)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(74, 21)
@@ -522,7 +522,7 @@ Partial Public Class ET10
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.None
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5.Location = New System.Drawing.Point(106, 126)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(74, 21)
@@ -647,7 +647,7 @@ Partial Public Class ET10
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.None
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4.Location = New System.Drawing.Point(106, 105)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(74, 21)
@@ -772,7 +772,7 @@ Partial Public Class ET10
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.None
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3.Location = New System.Drawing.Point(106, 84)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(74, 21)

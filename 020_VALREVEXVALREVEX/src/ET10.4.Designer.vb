@@ -402,7 +402,7 @@ Partial Class ET10
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
+        Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.UnitStatus.Location = New System.Drawing.Point(88, 14)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(120, 21)
@@ -431,7 +431,7 @@ Partial Class ET10
         Me.Paddleboard.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Paddleboard.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Paddleboard.ForeColor = System.Drawing.Color.Black
-        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.None
+        Me.Paddleboard.FormatToType = valrevexLabel.FormatType.Int
         Me.Paddleboard.Location = New System.Drawing.Point(88, 35)
         Me.Paddleboard.Name = "Paddleboard"
         Me.Paddleboard.Size = New System.Drawing.Size(120, 21)

@@ -44,7 +44,7 @@ Partial Public Class ET10
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.None
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Int
         Me.Status2.Location = New System.Drawing.Point(106, 63)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(74, 21)
@@ -165,7 +165,7 @@ Partial Public Class ET10
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.None
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Int
         Me.Status1.Location = New System.Drawing.Point(106, 42)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(74, 21)

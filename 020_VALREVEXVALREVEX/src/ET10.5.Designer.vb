@@ -209,7 +209,7 @@ Partial Class ET10
         Me.LocStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocStatus.ForeColor = System.Drawing.Color.Black
-        Me.LocStatus.FormatToType = valrevexLabel.FormatType.None
+        Me.LocStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.LocStatus.Location = New System.Drawing.Point(134, 35)
         Me.LocStatus.Name = "LocStatus"
         Me.LocStatus.Size = New System.Drawing.Size(108, 21)
@@ -226,7 +226,7 @@ Partial Class ET10
         Me.LocStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocStatus1.ForeColor = System.Drawing.Color.Black
-        Me.LocStatus1.FormatToType = valrevexLabel.FormatType.None
+        Me.LocStatus1.FormatToType = valrevexLabel.FormatType.Int
         Me.LocStatus1.Location = New System.Drawing.Point(134, 35)
         Me.LocStatus1.Name = "LocStatus1"
         Me.LocStatus1.Size = New System.Drawing.Size(108, 21)
@@ -243,7 +243,7 @@ Partial Class ET10
         Me.CompStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CompStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompStatus.ForeColor = System.Drawing.Color.Black
-        Me.CompStatus.FormatToType = valrevexLabel.FormatType.None
+        Me.CompStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.CompStatus.Location = New System.Drawing.Point(134, 56)
         Me.CompStatus.Name = "CompStatus"
         Me.CompStatus.Size = New System.Drawing.Size(108, 21)
@@ -280,7 +280,7 @@ Partial Class ET10
         Me.StStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StStatus.ForeColor = System.Drawing.Color.Black
-        Me.StStatus.FormatToType = valrevexLabel.FormatType.None
+        Me.StStatus.FormatToType = valrevexLabel.FormatType.Int
         Me.StStatus.Location = New System.Drawing.Point(128, 98)
         Me.StStatus.Name = "StStatus"
         Me.StStatus.Size = New System.Drawing.Size(114, 21)

@@ -53,7 +53,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.None
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status7.Location = New System.Drawing.Point(106, 168)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(74, 21)
@@ -178,7 +178,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.None
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status6.Location = New System.Drawing.Point(106, 147)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(74, 21)
@@ -303,7 +303,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.None
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status5.Location = New System.Drawing.Point(106, 126)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(74, 21)
@@ -428,7 +428,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.None
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status4.Location = New System.Drawing.Point(106, 105)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(74, 21)
@@ -553,7 +553,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.None
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status3.Location = New System.Drawing.Point(106, 84)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(74, 21)
@@ -678,7 +678,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.None
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status2.Location = New System.Drawing.Point(106, 63)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(74, 21)
@@ -799,7 +799,7 @@ Partial Public Class ETHR : Inherits UnitBaseControl
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.None
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.Status1.Location = New System.Drawing.Point(106, 42)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(74, 21)

@@ -561,7 +561,7 @@ Partial Public Class Eth100
         Me.SlotStatusR6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusR6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusR6.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusR6.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SlotStatusR6.FormatToType = ValrevexControls.valrevexLabel.FormatType.Hexadecimal
         Me.SlotStatusR6.Location = New System.Drawing.Point(36, 145)
         Me.SlotStatusR6.Name = "SlotStatusR6"
         Me.SlotStatusR6.Size = New System.Drawing.Size(86, 19)
@@ -579,7 +579,7 @@ Partial Public Class Eth100
         Me.SlotStatusR5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusR5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusR5.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusR5.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SlotStatusR5.FormatToType = ValrevexControls.valrevexLabel.FormatType.Hexadecimal
         Me.SlotStatusR5.Location = New System.Drawing.Point(36, 126)
         Me.SlotStatusR5.Name = "SlotStatusR5"
         Me.SlotStatusR5.Size = New System.Drawing.Size(86, 19)
@@ -597,7 +597,7 @@ Partial Public Class Eth100
         Me.SlotStatusR4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusR4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusR4.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusR4.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SlotStatusR4.FormatToType = ValrevexControls.valrevexLabel.FormatType.Hexadecimal
         Me.SlotStatusR4.Location = New System.Drawing.Point(36, 107)
         Me.SlotStatusR4.Name = "SlotStatusR4"
         Me.SlotStatusR4.Size = New System.Drawing.Size(86, 19)
@@ -615,7 +615,7 @@ Partial Public Class Eth100
         Me.SlotStatusR3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusR3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusR3.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusR3.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SlotStatusR3.FormatToType = ValrevexControls.valrevexLabel.FormatType.Hexadecimal
         Me.SlotStatusR3.Location = New System.Drawing.Point(36, 88)
         Me.SlotStatusR3.Name = "SlotStatusR3"
         Me.SlotStatusR3.Size = New System.Drawing.Size(86, 19)
@@ -739,7 +739,7 @@ Partial Public Class Eth100
         Me.SlotStatusR2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusR2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusR2.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusR2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SlotStatusR2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Hexadecimal
         Me.SlotStatusR2.Location = New System.Drawing.Point(36, 69)
         Me.SlotStatusR2.Name = "SlotStatusR2"
         Me.SlotStatusR2.Size = New System.Drawing.Size(86, 19)

@@ -80,7 +80,7 @@ Partial Public Class Eth100
         Me.SlotStatusL6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL6.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL6.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL6.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL6.Location = New System.Drawing.Point(36, 144)
         Me.SlotStatusL6.Name = "SlotStatusL6"
         Me.SlotStatusL6.Size = New System.Drawing.Size(86, 20)
@@ -98,7 +98,7 @@ Partial Public Class Eth100
         Me.SlotStatusL5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL5.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL5.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL5.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL5.Location = New System.Drawing.Point(36, 124)
         Me.SlotStatusL5.Name = "SlotStatusL5"
         Me.SlotStatusL5.Size = New System.Drawing.Size(86, 20)
@@ -116,7 +116,7 @@ Partial Public Class Eth100
         Me.SlotStatusL4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL4.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL4.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL4.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL4.Location = New System.Drawing.Point(36, 104)
         Me.SlotStatusL4.Name = "SlotStatusL4"
         Me.SlotStatusL4.Size = New System.Drawing.Size(86, 20)
@@ -134,7 +134,7 @@ Partial Public Class Eth100
         Me.SlotStatusL3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL3.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL3.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL3.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL3.Location = New System.Drawing.Point(36, 84)
         Me.SlotStatusL3.Name = "SlotStatusL3"
         Me.SlotStatusL3.Size = New System.Drawing.Size(86, 20)
@@ -248,7 +248,7 @@ Partial Public Class Eth100
         Me.SlotStatusL2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL2.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL2.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL2.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL2.Location = New System.Drawing.Point(36, 64)
         Me.SlotStatusL2.Name = "SlotStatusL2"
         Me.SlotStatusL2.Size = New System.Drawing.Size(86, 20)
@@ -310,7 +310,7 @@ Partial Public Class Eth100
         Me.SlotStatusL1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SlotStatusL1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SlotStatusL1.ForeColor = System.Drawing.Color.Black
-        Me.SlotStatusL1.FormatToType = valrevexLabel.FormatType.None
+        Me.SlotStatusL1.FormatToType = valrevexLabel.FormatType.Int
         Me.SlotStatusL1.Location = New System.Drawing.Point(36, 44)
         Me.SlotStatusL1.Name = "SlotStatusL1"
         Me.SlotStatusL1.Size = New System.Drawing.Size(86, 20)

@@ -747,7 +747,7 @@ Partial Class Eth1000
 		Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.None
+		Me.UnitStatus.FormatToType = valrevexLabel.FormatType.Hexadecimal
 		Me.UnitStatus.Location = New System.Drawing.Point(120, 14)
 		Me.UnitStatus.Name = "UnitStatus"
 		Me.UnitStatus.Size = New System.Drawing.Size(176, 18)

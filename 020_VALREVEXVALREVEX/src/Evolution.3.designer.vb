@@ -133,7 +133,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel87.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel87.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel87.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel87.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel87.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel87.Location = New System.Drawing.Point(80, 37)
         Me.ValrevexLabel87.Name = "ValrevexLabel87"
         Me.ValrevexLabel87.Size = New System.Drawing.Size(41, 21)
@@ -171,7 +171,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel86.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel86.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel86.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel86.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel86.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel86.Location = New System.Drawing.Point(40, 17)
         Me.ValrevexLabel86.Name = "ValrevexLabel86"
         Me.ValrevexLabel86.Size = New System.Drawing.Size(41, 21)
@@ -186,7 +186,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel13.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel13.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel13.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel13.Location = New System.Drawing.Point(192, 277)
         Me.ValrevexLabel13.Name = "ValrevexLabel13"
         Me.ValrevexLabel13.Size = New System.Drawing.Size(41, 21)
@@ -201,7 +201,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel85.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel85.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel85.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel85.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel85.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel85.Location = New System.Drawing.Point(40, 37)
         Me.ValrevexLabel85.Name = "ValrevexLabel85"
         Me.ValrevexLabel85.Size = New System.Drawing.Size(41, 21)
@@ -216,7 +216,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel14.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel14.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel14.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel14.Location = New System.Drawing.Point(192, 257)
         Me.ValrevexLabel14.Name = "ValrevexLabel14"
         Me.ValrevexLabel14.Size = New System.Drawing.Size(41, 21)
@@ -231,7 +231,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel84.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel84.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel84.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel84.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel84.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel84.Location = New System.Drawing.Point(80, 57)
         Me.ValrevexLabel84.Name = "ValrevexLabel84"
         Me.ValrevexLabel84.Size = New System.Drawing.Size(41, 21)
@@ -246,7 +246,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel15.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel15.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel15.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel15.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel15.Location = New System.Drawing.Point(232, 277)
         Me.ValrevexLabel15.Name = "ValrevexLabel15"
         Me.ValrevexLabel15.Size = New System.Drawing.Size(41, 21)
@@ -261,7 +261,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel83.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel83.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel83.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel83.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel83.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel83.Location = New System.Drawing.Point(80, 77)
         Me.ValrevexLabel83.Name = "ValrevexLabel83"
         Me.ValrevexLabel83.Size = New System.Drawing.Size(41, 21)
@@ -276,7 +276,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel16.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel16.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel16.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel16.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel16.Location = New System.Drawing.Point(232, 257)
         Me.ValrevexLabel16.Name = "ValrevexLabel16"
         Me.ValrevexLabel16.Size = New System.Drawing.Size(41, 21)
@@ -291,7 +291,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel82.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel82.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel82.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel82.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel82.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel82.Location = New System.Drawing.Point(40, 57)
         Me.ValrevexLabel82.Name = "ValrevexLabel82"
         Me.ValrevexLabel82.Size = New System.Drawing.Size(41, 21)
@@ -306,7 +306,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel89.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel89.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel89.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel89.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel89.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel89.Location = New System.Drawing.Point(192, 237)
         Me.ValrevexLabel89.Name = "ValrevexLabel89"
         Me.ValrevexLabel89.Size = New System.Drawing.Size(41, 21)
@@ -321,7 +321,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel81.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel81.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel81.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel81.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel81.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel81.Location = New System.Drawing.Point(40, 77)
         Me.ValrevexLabel81.Name = "ValrevexLabel81"
         Me.ValrevexLabel81.Size = New System.Drawing.Size(41, 21)
@@ -336,7 +336,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel90.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel90.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel90.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel90.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel90.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel90.Location = New System.Drawing.Point(192, 217)
         Me.ValrevexLabel90.Name = "ValrevexLabel90"
         Me.ValrevexLabel90.Size = New System.Drawing.Size(41, 21)
@@ -351,7 +351,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel80.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel80.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel80.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel80.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel80.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel80.Location = New System.Drawing.Point(80, 97)
         Me.ValrevexLabel80.Name = "ValrevexLabel80"
         Me.ValrevexLabel80.Size = New System.Drawing.Size(41, 21)
@@ -366,7 +366,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel91.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel91.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel91.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel91.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel91.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel91.Location = New System.Drawing.Point(232, 237)
         Me.ValrevexLabel91.Name = "ValrevexLabel91"
         Me.ValrevexLabel91.Size = New System.Drawing.Size(41, 21)
@@ -381,7 +381,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel79.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel79.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel79.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel79.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel79.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel79.Location = New System.Drawing.Point(80, 117)
         Me.ValrevexLabel79.Name = "ValrevexLabel79"
         Me.ValrevexLabel79.Size = New System.Drawing.Size(41, 21)
@@ -396,7 +396,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel92.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel92.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel92.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel92.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel92.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel92.Location = New System.Drawing.Point(232, 217)
         Me.ValrevexLabel92.Name = "ValrevexLabel92"
         Me.ValrevexLabel92.Size = New System.Drawing.Size(41, 21)
@@ -411,7 +411,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel78.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel78.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel78.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel78.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel78.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel78.Location = New System.Drawing.Point(40, 97)
         Me.ValrevexLabel78.Name = "ValrevexLabel78"
         Me.ValrevexLabel78.Size = New System.Drawing.Size(41, 21)
@@ -426,7 +426,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel93.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel93.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel93.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel93.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel93.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel93.Location = New System.Drawing.Point(192, 197)
         Me.ValrevexLabel93.Name = "ValrevexLabel93"
         Me.ValrevexLabel93.Size = New System.Drawing.Size(41, 21)
@@ -441,7 +441,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel77.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel77.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel77.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel77.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel77.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel77.Location = New System.Drawing.Point(40, 117)
         Me.ValrevexLabel77.Name = "ValrevexLabel77"
         Me.ValrevexLabel77.Size = New System.Drawing.Size(41, 21)
@@ -456,7 +456,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel94.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel94.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel94.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel94.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel94.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel94.Location = New System.Drawing.Point(192, 177)
         Me.ValrevexLabel94.Name = "ValrevexLabel94"
         Me.ValrevexLabel94.Size = New System.Drawing.Size(41, 21)
@@ -471,7 +471,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel76.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel76.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel76.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel76.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel76.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel76.Location = New System.Drawing.Point(80, 137)
         Me.ValrevexLabel76.Name = "ValrevexLabel76"
         Me.ValrevexLabel76.Size = New System.Drawing.Size(41, 21)
@@ -486,7 +486,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel95.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel95.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel95.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel95.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel95.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel95.Location = New System.Drawing.Point(232, 197)
         Me.ValrevexLabel95.Name = "ValrevexLabel95"
         Me.ValrevexLabel95.Size = New System.Drawing.Size(41, 21)
@@ -501,7 +501,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel75.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel75.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel75.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel75.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel75.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel75.Location = New System.Drawing.Point(80, 157)
         Me.ValrevexLabel75.Name = "ValrevexLabel75"
         Me.ValrevexLabel75.Size = New System.Drawing.Size(41, 21)
@@ -516,7 +516,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel96.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel96.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel96.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel96.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel96.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel96.Location = New System.Drawing.Point(232, 177)
         Me.ValrevexLabel96.Name = "ValrevexLabel96"
         Me.ValrevexLabel96.Size = New System.Drawing.Size(41, 21)
@@ -531,7 +531,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel74.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel74.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel74.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel74.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel74.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel74.Location = New System.Drawing.Point(40, 137)
         Me.ValrevexLabel74.Name = "ValrevexLabel74"
         Me.ValrevexLabel74.Size = New System.Drawing.Size(41, 21)
@@ -546,7 +546,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel97.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel97.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel97.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel97.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel97.Location = New System.Drawing.Point(192, 157)
         Me.ValrevexLabel97.Name = "ValrevexLabel97"
         Me.ValrevexLabel97.Size = New System.Drawing.Size(41, 21)
@@ -561,7 +561,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel73.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel73.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel73.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel73.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel73.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel73.Location = New System.Drawing.Point(40, 157)
         Me.ValrevexLabel73.Name = "ValrevexLabel73"
         Me.ValrevexLabel73.Size = New System.Drawing.Size(41, 21)
@@ -576,7 +576,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel98.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel98.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel98.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel98.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel98.Location = New System.Drawing.Point(192, 137)
         Me.ValrevexLabel98.Name = "ValrevexLabel98"
         Me.ValrevexLabel98.Size = New System.Drawing.Size(41, 21)
@@ -591,7 +591,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel72.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel72.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel72.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel72.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel72.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel72.Location = New System.Drawing.Point(80, 177)
         Me.ValrevexLabel72.Name = "ValrevexLabel72"
         Me.ValrevexLabel72.Size = New System.Drawing.Size(41, 21)
@@ -606,7 +606,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel99.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel99.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel99.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel99.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel99.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel99.Location = New System.Drawing.Point(232, 157)
         Me.ValrevexLabel99.Name = "ValrevexLabel99"
         Me.ValrevexLabel99.Size = New System.Drawing.Size(41, 21)
@@ -621,7 +621,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel71.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel71.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel71.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel71.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel71.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel71.Location = New System.Drawing.Point(80, 197)
         Me.ValrevexLabel71.Name = "ValrevexLabel71"
         Me.ValrevexLabel71.Size = New System.Drawing.Size(41, 21)
@@ -636,7 +636,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel100.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel100.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel100.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel100.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel100.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel100.Location = New System.Drawing.Point(232, 137)
         Me.ValrevexLabel100.Name = "ValrevexLabel100"
         Me.ValrevexLabel100.Size = New System.Drawing.Size(41, 21)
@@ -651,7 +651,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel70.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel70.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel70.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel70.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel70.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel70.Location = New System.Drawing.Point(40, 177)
         Me.ValrevexLabel70.Name = "ValrevexLabel70"
         Me.ValrevexLabel70.Size = New System.Drawing.Size(41, 21)
@@ -666,7 +666,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel101.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel101.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel101.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel101.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel101.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel101.Location = New System.Drawing.Point(192, 117)
         Me.ValrevexLabel101.Name = "ValrevexLabel101"
         Me.ValrevexLabel101.Size = New System.Drawing.Size(41, 21)
@@ -681,7 +681,7 @@ Partial Public Class Evolution
         Me.ValrevexLabel69.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel69.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel69.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel69.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel69.FormatToType = valrevexLabel.FormatType.Hexadecimal
         Me.ValrevexLabel69.Location = New System.Drawing.Point(40, 197)
         Me.ValrevexLabel69.Name = "ValrevexLabel69"
         Me.ValrevexLabel69.Size = New System.Drawing.Size(41, 21)
@@ -696,6 +696,6 @@ Partial Public Class Evolution
         Me.ValrevexLabel102.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ValrevexLabel102.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValrevexLabel102.ForeColor = System.Drawing.Color.Black
-        Me.ValrevexLabel102.FormatToType = valrevexLabel.FormatType.None
+        Me.ValrevexLabel102.FormatToType = valrevexLabel.FormatType.Hexadecimal
     End Sub
 End Class

@@ -390,7 +390,7 @@ Partial Class IPSU2
         Me.LocalIP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.LocalIP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalIP.ForeColor = System.Drawing.Color.Black
-        Me.LocalIP.FormatToType = valrevexLabel.FormatType.None
+        Me.LocalIP.FormatToType = valrevexLabel.FormatType.Int
         Me.LocalIP.Location = New System.Drawing.Point(120, 17)
         Me.LocalIP.Name = "LocalIP"
         Me.LocalIP.Size = New System.Drawing.Size(150, 21)
@@ -460,7 +460,7 @@ Partial Class IPSU2
         Me.SentinelAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SentinelAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SentinelAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.None
+        Me.SentinelAlarm.FormatToType = valrevexLabel.FormatType.Int
         Me.SentinelAlarm.Location = New System.Drawing.Point(120, 47)
         Me.SentinelAlarm.Name = "SentinelAlarm"
         Me.SentinelAlarm.Size = New System.Drawing.Size(96, 21)
@@ -556,7 +556,7 @@ Partial Class IPSU2
         Me.SUAlarm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SUAlarm.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SUAlarm.ForeColor = System.Drawing.Color.Black
-        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.None
+        Me.SUAlarm.FormatToType = valrevexLabel.FormatType.Int
         Me.SUAlarm.Location = New System.Drawing.Point(120, 23)
         Me.SUAlarm.Name = "SUAlarm"
         Me.SUAlarm.Size = New System.Drawing.Size(96, 21)
@@ -645,7 +645,7 @@ Partial Class IPSU2
         Me.ShelfPower.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ShelfPower.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShelfPower.ForeColor = System.Drawing.Color.Black
-        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.None
+        Me.ShelfPower.FormatToType = valrevexLabel.FormatType.Int
         Me.ShelfPower.Location = New System.Drawing.Point(120, 136)
         Me.ShelfPower.Name = "ShelfPower"
         Me.ShelfPower.Size = New System.Drawing.Size(96, 21)
@@ -675,7 +675,7 @@ Partial Class IPSU2
         Me.ChanAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
+        Me.ChanAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Int
         Me.ChanAlarmStatusRight.Location = New System.Drawing.Point(308, 100)
         Me.ChanAlarmStatusRight.Name = "ChanAlarmStatusRight"
         Me.ChanAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -693,7 +693,7 @@ Partial Class IPSU2
         Me.JIFAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
+        Me.JIFAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Int
         Me.JIFAlarmStatusRight.Location = New System.Drawing.Point(308, 76)
         Me.JIFAlarmStatusRight.Name = "JIFAlarmStatusRight"
         Me.JIFAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -711,7 +711,7 @@ Partial Class IPSU2
         Me.JmuxAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
+        Me.JmuxAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Int
         Me.JmuxAlarmStatusRight.Location = New System.Drawing.Point(308, 52)
         Me.JmuxAlarmStatusRight.Name = "JmuxAlarmStatusRight"
         Me.JmuxAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -729,7 +729,7 @@ Partial Class IPSU2
         Me.SyncAlarmStatusRight.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusRight.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusRight.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.None
+        Me.SyncAlarmStatusRight.FormatToType = valrevexLabel.FormatType.Int
         Me.SyncAlarmStatusRight.Location = New System.Drawing.Point(308, 28)
         Me.SyncAlarmStatusRight.Name = "SyncAlarmStatusRight"
         Me.SyncAlarmStatusRight.Size = New System.Drawing.Size(150, 21)
@@ -747,7 +747,7 @@ Partial Class IPSU2
         Me.ChanAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ChanAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChanAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
+        Me.ChanAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Int
         Me.ChanAlarmStatusLeft.Location = New System.Drawing.Point(120, 100)
         Me.ChanAlarmStatusLeft.Name = "ChanAlarmStatusLeft"
         Me.ChanAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -765,7 +765,7 @@ Partial Class IPSU2
         Me.JIFAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JIFAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JIFAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
+        Me.JIFAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Int
         Me.JIFAlarmStatusLeft.Location = New System.Drawing.Point(120, 76)
         Me.JIFAlarmStatusLeft.Name = "JIFAlarmStatusLeft"
         Me.JIFAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -783,7 +783,7 @@ Partial Class IPSU2
         Me.JmuxAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.JmuxAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JmuxAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
+        Me.JmuxAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Int
         Me.JmuxAlarmStatusLeft.Location = New System.Drawing.Point(120, 52)
         Me.JmuxAlarmStatusLeft.Name = "JmuxAlarmStatusLeft"
         Me.JmuxAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)
@@ -801,7 +801,7 @@ Partial Class IPSU2
         Me.SyncAlarmStatusLeft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SyncAlarmStatusLeft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SyncAlarmStatusLeft.ForeColor = System.Drawing.Color.Black
-        Me.SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.None
+        Me.SyncAlarmStatusLeft.FormatToType = valrevexLabel.FormatType.Int
         Me.SyncAlarmStatusLeft.Location = New System.Drawing.Point(120, 28)
         Me.SyncAlarmStatusLeft.Name = "SyncAlarmStatusLeft"
         Me.SyncAlarmStatusLeft.Size = New System.Drawing.Size(150, 21)

@@ -429,7 +429,7 @@ Partial Class JFdm
         Me.UnitStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.UnitStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitStatus.ForeColor = System.Drawing.Color.Black
-        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.UnitStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.UnitStatus.Location = New System.Drawing.Point(102, 18)
         Me.UnitStatus.Name = "UnitStatus"
         Me.UnitStatus.Size = New System.Drawing.Size(110, 21)
@@ -2538,7 +2538,7 @@ Partial Class JFdm
         Me.SuperGroup2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.SuperGroup2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SuperGroup2.ForeColor = System.Drawing.Color.Black
-        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.SuperGroup2.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.SuperGroup2.Location = New System.Drawing.Point(180, 16)
         Me.SuperGroup2.Name = "SuperGroup2"
         Me.SuperGroup2.Size = New System.Drawing.Size(140, 21)
@@ -2661,7 +2661,7 @@ Partial Class JFdm
         Me.RcvOpStatus.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.RcvOpStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RcvOpStatus.ForeColor = System.Drawing.Color.Black
-        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
+        Me.RcvOpStatus.FormatToType = ValrevexControls.valrevexLabel.FormatType.Int
         Me.RcvOpStatus.Location = New System.Drawing.Point(300, 175)
         Me.RcvOpStatus.Name = "RcvOpStatus"
         Me.RcvOpStatus.Size = New System.Drawing.Size(94, 21)

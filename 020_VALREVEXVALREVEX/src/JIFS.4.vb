@@ -339,7 +339,7 @@ Partial Public Class JIFS
         Me.StatusP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusP.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusP.ForeColor = System.Drawing.Color.Black
-        Me.StatusP.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusP.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusP.Location = New System.Drawing.Point(402, 25)
         Me.StatusP.Name = "StatusP"
         Me.StatusP.Size = New System.Drawing.Size(98, 21)
@@ -491,7 +491,7 @@ Partial Public Class JIFS
         Me.StatusQ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusQ.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusQ.ForeColor = System.Drawing.Color.Black
-        Me.StatusQ.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusQ.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusQ.Location = New System.Drawing.Point(301, 25)
         Me.StatusQ.Name = "StatusQ"
         Me.StatusQ.Size = New System.Drawing.Size(98, 21)
@@ -643,7 +643,7 @@ Partial Public Class JIFS
         Me.StatusR.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusR.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusR.ForeColor = System.Drawing.Color.Black
-        Me.StatusR.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusR.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusR.Location = New System.Drawing.Point(200, 25)
         Me.StatusR.Name = "StatusR"
         Me.StatusR.Size = New System.Drawing.Size(98, 21)

@@ -78,7 +78,7 @@ Partial Public Class JIFS
         Me.StatusS.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.StatusS.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StatusS.ForeColor = System.Drawing.Color.Black
-        Me.StatusS.FormatToType = valrevexLabel.FormatType.None
+        Me.StatusS.FormatToType = valrevexLabel.FormatType.Int
         Me.StatusS.Location = New System.Drawing.Point(99, 25)
         Me.StatusS.Name = "StatusS"
         Me.StatusS.Size = New System.Drawing.Size(98, 21)

@@ -257,7 +257,7 @@ Partial Public Class JifE1
         Me.VtStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus7.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus7.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus7.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus7.Location = New System.Drawing.Point(70, 160)
         Me.VtStatus7.Name = "VtStatus7"
         Me.VtStatus7.Size = New System.Drawing.Size(90, 21)
@@ -272,7 +272,7 @@ Partial Public Class JifE1
         Me.VtStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus6.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus6.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus6.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus6.Location = New System.Drawing.Point(70, 139)
         Me.VtStatus6.Name = "VtStatus6"
         Me.VtStatus6.Size = New System.Drawing.Size(90, 21)
@@ -287,7 +287,7 @@ Partial Public Class JifE1
         Me.VtStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus5.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus5.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus5.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus5.Location = New System.Drawing.Point(70, 118)
         Me.VtStatus5.Name = "VtStatus5"
         Me.VtStatus5.Size = New System.Drawing.Size(90, 21)
@@ -302,7 +302,7 @@ Partial Public Class JifE1
         Me.VtStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus4.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus4.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus4.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus4.Location = New System.Drawing.Point(70, 97)
         Me.VtStatus4.Name = "VtStatus4"
         Me.VtStatus4.Size = New System.Drawing.Size(90, 21)
@@ -317,7 +317,7 @@ Partial Public Class JifE1
         Me.VtStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus3.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus3.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus3.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus3.Location = New System.Drawing.Point(70, 76)
         Me.VtStatus3.Name = "VtStatus3"
         Me.VtStatus3.Size = New System.Drawing.Size(90, 21)
@@ -332,7 +332,7 @@ Partial Public Class JifE1
         Me.VtStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus2.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus2.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus2.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus2.Location = New System.Drawing.Point(70, 55)
         Me.VtStatus2.Name = "VtStatus2"
         Me.VtStatus2.Size = New System.Drawing.Size(90, 21)
@@ -347,7 +347,7 @@ Partial Public Class JifE1
         Me.VtStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.VtStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VtStatus1.ForeColor = System.Drawing.Color.Black
-        Me.VtStatus1.FormatToType = valrevexLabel.FormatType.None
+        Me.VtStatus1.FormatToType = valrevexLabel.FormatType.Int
         Me.VtStatus1.Location = New System.Drawing.Point(70, 34)
         Me.VtStatus1.Name = "VtStatus1"
         Me.VtStatus1.Size = New System.Drawing.Size(90, 21)

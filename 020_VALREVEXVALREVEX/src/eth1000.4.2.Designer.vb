@@ -551,7 +551,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus8.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus8.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus8.Location = New System.Drawing.Point( 116, 195)
 		Me.SecurityStatus8.Name = "SecurityStatus8"
 		Me.SecurityStatus8.Size = New System.Drawing.Size( 76, 21)
@@ -566,7 +566,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus7.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus7.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus7.Location = New System.Drawing.Point( 116, 174)
 		Me.SecurityStatus7.Name = "SecurityStatus7"
 		Me.SecurityStatus7.Size = New System.Drawing.Size( 76, 21)
@@ -581,7 +581,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus6.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus6.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus6.Location = New System.Drawing.Point( 116, 153)
 		Me.SecurityStatus6.Name = "SecurityStatus6"
 		Me.SecurityStatus6.Size = New System.Drawing.Size( 76, 21)
@@ -596,7 +596,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus5.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus5.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus5.Location = New System.Drawing.Point( 116, 132)
 		Me.SecurityStatus5.Name = "SecurityStatus5"
 		Me.SecurityStatus5.Size = New System.Drawing.Size( 76, 21)
@@ -611,7 +611,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus4.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus4.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus4.Location = New System.Drawing.Point( 116, 111)
 		Me.SecurityStatus4.Name = "SecurityStatus4"
 		Me.SecurityStatus4.Size = New System.Drawing.Size( 76, 21)
@@ -626,7 +626,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus3.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus3.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus3.Location = New System.Drawing.Point( 116, 90)
 		Me.SecurityStatus3.Name = "SecurityStatus3"
 		Me.SecurityStatus3.Size = New System.Drawing.Size( 76, 21)
@@ -641,7 +641,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus2.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus2.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus2.Location = New System.Drawing.Point( 116, 69)
 		Me.SecurityStatus2.Name = "SecurityStatus2"
 		Me.SecurityStatus2.Size = New System.Drawing.Size( 76, 21)
@@ -656,7 +656,7 @@ Partial Public Class Eth1000
 		Me.SecurityStatus1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.SecurityStatus1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType( 0,Byte))
 		Me.SecurityStatus1.ForeColor = System.Drawing.Color.Black
-		Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.None
+		Me.SecurityStatus1.FormatToType = valrevexLabel.FormatType.Int
 		Me.SecurityStatus1.Location = New System.Drawing.Point( 116, 48)
 		Me.SecurityStatus1.Name = "SecurityStatus1"
 		Me.SecurityStatus1.Size = New System.Drawing.Size( 76, 21)

@@ -183,7 +183,7 @@ Partial Public Class pTie
         Me.Status7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7.ForeColor = System.Drawing.Color.Black
-        Me.Status7.FormatToType = valrevexLabel.FormatType.None
+        Me.Status7.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7.Location = New System.Drawing.Point(116, 171)
         Me.Status7.Name = "Status7"
         Me.Status7.Size = New System.Drawing.Size(60, 21)
@@ -285,7 +285,7 @@ Partial Public Class pTie
         Me.Status6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6.ForeColor = System.Drawing.Color.Black
-        Me.Status6.FormatToType = valrevexLabel.FormatType.None
+        Me.Status6.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6.Location = New System.Drawing.Point(116, 150)
         Me.Status6.Name = "Status6"
         Me.Status6.Size = New System.Drawing.Size(60, 21)
@@ -387,7 +387,7 @@ Partial Public Class pTie
         Me.Status5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5.ForeColor = System.Drawing.Color.Black
-        Me.Status5.FormatToType = valrevexLabel.FormatType.None
+        Me.Status5.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5.Location = New System.Drawing.Point(116, 129)
         Me.Status5.Name = "Status5"
         Me.Status5.Size = New System.Drawing.Size(60, 21)
@@ -507,7 +507,7 @@ Partial Public Class pTie
         Me.Status4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4.ForeColor = System.Drawing.Color.Black
-        Me.Status4.FormatToType = valrevexLabel.FormatType.None
+        Me.Status4.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4.Location = New System.Drawing.Point(116, 108)
         Me.Status4.Name = "Status4"
         Me.Status4.Size = New System.Drawing.Size(60, 21)
@@ -574,7 +574,7 @@ Partial Public Class pTie
         Me.Status3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3.ForeColor = System.Drawing.Color.Black
-        Me.Status3.FormatToType = valrevexLabel.FormatType.None
+        Me.Status3.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3.Location = New System.Drawing.Point(116, 87)
         Me.Status3.Name = "Status3"
         Me.Status3.Size = New System.Drawing.Size(60, 21)
@@ -656,7 +656,7 @@ Partial Public Class pTie
         Me.Status2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status2.ForeColor = System.Drawing.Color.Black
-        Me.Status2.FormatToType = valrevexLabel.FormatType.None
+        Me.Status2.FormatToType = valrevexLabel.FormatType.Int
         Me.Status2.Location = New System.Drawing.Point(116, 66)
         Me.Status2.Name = "Status2"
         Me.Status2.Size = New System.Drawing.Size(60, 21)
@@ -737,7 +737,7 @@ Partial Public Class pTie
         Me.Status1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status1.ForeColor = System.Drawing.Color.Black
-        Me.Status1.FormatToType = valrevexLabel.FormatType.None
+        Me.Status1.FormatToType = valrevexLabel.FormatType.Int
         Me.Status1.Location = New System.Drawing.Point(116, 45)
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(60, 21)

@@ -349,7 +349,7 @@ Partial Class pTie
         Me.TieCable7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable7.ForeColor = System.Drawing.Color.Black
-        Me.TieCable7.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable7.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable7.Location = New System.Drawing.Point(418, 35)
         Me.TieCable7.Name = "TieCable7"
         Me.TieCable7.Size = New System.Drawing.Size(54, 21)
@@ -368,7 +368,7 @@ Partial Class pTie
         Me.TieCable6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable6.ForeColor = System.Drawing.Color.Black
-        Me.TieCable6.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable6.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable6.Location = New System.Drawing.Point(362, 35)
         Me.TieCable6.Name = "TieCable6"
         Me.TieCable6.Size = New System.Drawing.Size(54, 21)
@@ -387,7 +387,7 @@ Partial Class pTie
         Me.TieCable5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable5.ForeColor = System.Drawing.Color.Black
-        Me.TieCable5.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable5.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable5.Location = New System.Drawing.Point(306, 35)
         Me.TieCable5.Name = "TieCable5"
         Me.TieCable5.Size = New System.Drawing.Size(54, 21)
@@ -406,7 +406,7 @@ Partial Class pTie
         Me.TieCable4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable4.ForeColor = System.Drawing.Color.Black
-        Me.TieCable4.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable4.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable4.Location = New System.Drawing.Point(250, 35)
         Me.TieCable4.Name = "TieCable4"
         Me.TieCable4.Size = New System.Drawing.Size(54, 21)
@@ -425,7 +425,7 @@ Partial Class pTie
         Me.TieCable3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable3.ForeColor = System.Drawing.Color.Black
-        Me.TieCable3.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable3.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable3.Location = New System.Drawing.Point(194, 35)
         Me.TieCable3.Name = "TieCable3"
         Me.TieCable3.Size = New System.Drawing.Size(54, 21)
@@ -444,7 +444,7 @@ Partial Class pTie
         Me.TieCable2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable2.ForeColor = System.Drawing.Color.Black
-        Me.TieCable2.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable2.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable2.Location = New System.Drawing.Point(138, 35)
         Me.TieCable2.Name = "TieCable2"
         Me.TieCable2.Size = New System.Drawing.Size(54, 21)
@@ -463,7 +463,7 @@ Partial Class pTie
         Me.TieCable1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TieCable1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TieCable1.ForeColor = System.Drawing.Color.Black
-        Me.TieCable1.FormatToType = valrevexLabel.FormatType.None
+        Me.TieCable1.FormatToType = valrevexLabel.FormatType.Int
         Me.TieCable1.Location = New System.Drawing.Point(82, 35)
         Me.TieCable1.Name = "TieCable1"
         Me.TieCable1.Size = New System.Drawing.Size(54, 21)
@@ -799,7 +799,7 @@ Partial Class pTie
         Me.Status7a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status7a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status7a.ForeColor = System.Drawing.Color.Black
-        Me.Status7a.FormatToType = valrevexLabel.FormatType.None
+        Me.Status7a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status7a.Location = New System.Drawing.Point(69, 175)
         Me.Status7a.Name = "Status7a"
         Me.Status7a.Size = New System.Drawing.Size(63, 21)
@@ -818,7 +818,7 @@ Partial Class pTie
         Me.Status6a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status6a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status6a.ForeColor = System.Drawing.Color.Black
-        Me.Status6a.FormatToType = valrevexLabel.FormatType.None
+        Me.Status6a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status6a.Location = New System.Drawing.Point(69, 154)
         Me.Status6a.Name = "Status6a"
         Me.Status6a.Size = New System.Drawing.Size(63, 21)
@@ -837,7 +837,7 @@ Partial Class pTie
         Me.Status5a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status5a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status5a.ForeColor = System.Drawing.Color.Black
-        Me.Status5a.FormatToType = valrevexLabel.FormatType.None
+        Me.Status5a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status5a.Location = New System.Drawing.Point(69, 133)
         Me.Status5a.Name = "Status5a"
         Me.Status5a.Size = New System.Drawing.Size(63, 21)
@@ -856,7 +856,7 @@ Partial Class pTie
         Me.Status4a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status4a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status4a.ForeColor = System.Drawing.Color.Black
-        Me.Status4a.FormatToType = valrevexLabel.FormatType.None
+        Me.Status4a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status4a.Location = New System.Drawing.Point(69, 112)
         Me.Status4a.Name = "Status4a"
         Me.Status4a.Size = New System.Drawing.Size(63, 21)
@@ -875,7 +875,7 @@ Partial Class pTie
         Me.Status3a.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Status3a.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Status3a.ForeColor = System.Drawing.Color.Black
-        Me.Status3a.FormatToType = valrevexLabel.FormatType.None
+        Me.Status3a.FormatToType = valrevexLabel.FormatType.Int
         Me.Status3a.Location = New System.Drawing.Point(69, 91)
         Me.Status3a.Name = "Status3a"
     End Sub
