@@ -172,10 +172,11 @@ Partial Public Class T1NMS
     Private Sub showCancelForm()
 
         Dim CancelForm As CancelDlg = New CancelDlg
-        ' The worker is started before ShowDialog and receives the dialog as its argument, so
-        ' DoWork can close it when the download ends. ShowDialog blocks here until the worker
-        ' closes the dialog or the user presses Cancel.
-        AlrmDownload_BackgroundWorker1.RunWorkerAsync(CancelForm)
+        ' The worker is started once the dialog is shown (its handle exists, so DoWork's
+        ' BeginInvoke can close it when the download ends) and receives the dialog as its
+        ' argument. ShowDialog blocks here until the worker closes the dialog or the user
+        ' presses Cancel.
+        AddHandler CancelForm.Shown, Sub(sender, e) AlrmDownload_BackgroundWorker1.RunWorkerAsync(CancelForm)
         CancelForm.SetText("Download is in Progress, Press Cancel to abort this operation")
         CancelForm.ShowDialog()
         ' Requests cancellation once the dialog returns. DoWork checks CancellationPending
