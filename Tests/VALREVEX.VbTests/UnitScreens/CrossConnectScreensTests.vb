@@ -55,24 +55,6 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        <Fact>
-        Public Sub CIO_TickedInvertBox_IsConfiguredAndReadBack()
-            Using w As New UnitWindowOnStandIn()
-                Dim screen As Control = w.Open("R1N1-CIO")
-                Dim invert As CheckBox = Find(Of CheckBox)(screen, "CctMode2")
-                ShowPageOf(invert)
-                Assert.False(invert.Checked)   ' Normal
-                w.OpenSession()
-                Try
-                    invert.Checked = True
-                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
-                    Assert.Equal("Inverted", w.ServiceValue(0, "Cct Mode", 1))
-                Finally
-                    w.Restore(0, "Cct Mode", "Normal", 1)
-                End Try
-            End Using
-        End Sub
-
         ' ---- The rules of the screens' code and handlers ----
 
         <Fact>

@@ -75,10 +75,12 @@ Namespace UnitScreens
         <InlineData("R2N1-DTT", "TripCircuitEnabledR2", "Enabled")>
         <InlineData("R2N1-DTTR", "FetConfig4", "Enabled")>
         <InlineData("R2N1-DTTX", "AckButton", "Enabled")>
+        <InlineData("R1N1-CIO", "CctMode2", "Inverted")>
         Public Sub UnitWindow_ATickedCheckBox_IsConfiguredAndReadBack(unitName As String, control As String, ticked As String)
             Using w As New UnitWindowOnStandIn()
                 Dim screen As Control = w.Open(unitName)
                 Dim check As CheckBox = Find(Of CheckBox)(screen, control)
+                ShowPageOf(check)
                 Dim dp As Object = check
                 Dim group As Integer = CInt(dp.valrevexGrpIndex) - 1
                 Dim name As String = CStr(dp.valrevexDpName)
