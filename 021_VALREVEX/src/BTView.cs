@@ -54,10 +54,26 @@ namespace VALREVEX
             get { return PeersListView.Items.Cast<ListViewItem>().Select(i => i.Text).ToArray(); }
         }
 
+        private ChatForm m_Chat;
+
+        /// <summary>
+        /// The client's chat window; without a client engine (the snap-in) one of this window's own
+        /// on the opener's synchro, shown as the engine's ShowChat does.
+        /// </summary>
         private void OpenChat()
         {
-            if (PeersListView.SelectedItems.Count == 0 || CH7Engine.Engine == null) return;
-            ChatForm chat = CH7Engine.Engine.ShowChat();
+            if (PeersListView.SelectedItems.Count == 0) return;
+            ChatForm chat;
+            if (CH7Engine.Engine != null)
+                chat = CH7Engine.Engine.ShowChat();
+            else
+            {
+                if (m_Chat == null || m_Chat.IsDisposed) m_Chat = new ChatForm(m_H7System.Synchro);
+                m_Chat.Show();
+                if (m_Chat.WindowState == FormWindowState.Minimized) m_Chat.WindowState = FormWindowState.Normal;
+                m_Chat.BringToFront();
+                chat = m_Chat;
+            }
             if (chat != null)
                 chat.SelectPeer((string)PeersListView.SelectedItems[0].Tag);
         }

@@ -286,10 +286,12 @@ namespace VALREVEX.Tests.Snapin
         }
 
         [Fact]
-        public void ActiveServices_Action_ListsThePeersOfTheSnapInsServer()
+        public void ActiveServices_Action_ListsThePeersOfTheSnapInsServerAndChatsWithOne()
         {
             VNSnapIn snapIn = ConsoleRun.Start();
             using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            using (var log = new TextLogProvider(null))
+            using (var peer = new global::VALREVEX.Service.Data.COM.Server(log))
             {
                 var view = Select(window, ConsoleRun.Node(snapIn, "R1N2"), "Node");
 
@@ -298,6 +300,18 @@ namespace VALREVEX.Tests.Snapin
                 BTView services = Application.OpenForms.OfType<BTView>().Single(f => !f.InvokeRequired);
                 Assert.NotEmpty(services.Peers);
                 Assert.Equal(snapIn.m_Server.Synchro.RemotePeers, services.Peers);
+
+                // Chat with the selected peer (the service on this machine, 127.0.0.1) through the snap-in's server.
+                string received = null;
+                peer.Synchro.ChatMessage += (from, msg) => received = msg;
+                var list = (ListView)services.Controls["PeersListView"];
+                list.Items.Cast<ListViewItem>().Single(i => i.Text == "127.0.0.1").Selected = true;
+                ((Button)services.Controls["ChatButton"]).PerformClick();
+                ChatForm chat = Application.OpenForms.OfType<ChatForm>().Single(f => !f.InvokeRequired);
+                chat.Send("hello from the console");
+                Assert.True(WaitFor(() => received != null && received.EndsWith(": hello from the console")));
+                Assert.Contains("> 127.0.0.1: hello from the console", chat.History);
+                chat.Close();
                 services.Close();
             }
         }
