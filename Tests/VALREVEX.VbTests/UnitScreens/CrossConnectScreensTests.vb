@@ -238,6 +238,35 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' A column's port mode change writes the mode and the port's bulk datapoint (the one the
+        ''' column's datapoint names in its InitDpName: the priority setup, then the clear, 8 = all
+        ''' channels cleared); both are read back.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N1-CDAX", "Share Drop")>
+        <InlineData("R1N1-CDAXold", "Non PDH")>
+        <InlineData("R1N1-CDAXv3", "Share Drop")>
+        Public Sub PortModeChange_IsConfiguredAndReadBack(unitName As String, mode As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim column = Find(Of Control)(screen, "PortSColumn")
+                ShowPageOf(column)
+                Dim portMode = Find(Of ComboBox)(column, "PortModeComboBox")
+                Assert.Equal("T1", portMode.Text)
+                w.OpenSession()
+                Try
+                    Pick(portMode, mode)
+                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(mode, w.ServiceValue(2, "XpMode", 0))
+                    Assert.Equal("8", w.ServiceValue(2, "PortBulk", 0))
+                Finally
+                    w.Restore(2, "XpMode", "T1", 0)
+                    w.Restore(2, "PortBulk", "0", 0)
+                End Try
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
