@@ -55,6 +55,36 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' Issue 31: the Form C relay options are the bits of the served masks (valrevexFormCRelay);
+        ''' a picked option is configured to the masks and read back through another connection.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N1-CDAX")>
+        <InlineData("R1N1-CDAXv3")>
+        Public Sub FormCRelay_ShowsTheServedOptions_AndConfiguresAPickedOne(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim alarmMinor = Find(Of RadioButton)(screen, "CdaxAlarm2")
+                ShowPageOf(alarmMinor)
+                Assert.True(Find(Of RadioButton)(screen, "CdaxAlarm1").Checked)   ' Major
+                Assert.True(Find(Of RadioButton)(screen, "CdaxAlert2").Checked)   ' Minor
+                Assert.True(Find(Of RadioButton)(screen, "AuxAlarm3").Checked)    ' Off
+
+                w.OpenSession()
+                Try
+                    alarmMinor.Checked = True
+                    Assert.Equal(ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(CStr(&H4000), w.ServiceValue(15, "Mask_Major"))
+                    Assert.Equal(CStr(&H1048 Or &H80), w.ServiceValue(15, "Mask_Minor"))
+                    Assert.True(alarmMinor.Checked)
+                Finally
+                    w.Restore(15, "Mask_Major", CStr(&H4080))
+                    w.Restore(15, "Mask_Minor", CStr(&H1048))
+                End Try
+            End Using
+        End Sub
+
         ' ---- The rules of the screens' code and handlers ----
 
         <Fact>
