@@ -44,6 +44,7 @@ namespace VistaNetService
 		public string Units;
 		public string Description;
 		public ushort NumberOfItems;
+		/// <summary>The value of every item, or one per item separated by ';'.</summary>
 		public string Default;
 		public List<AllowedValue> Allowed = new List<AllowedValue>();
 		public bool UsedForTraffic;
@@ -338,7 +339,7 @@ namespace VistaNetService
 				u.TypeName = UnitTypes[u.TypeID].Name;
 				u.NodeID = Nodes.ContainsKey(u.NodeName) ? Nodes[u.NodeName].NodeID : 0;
 				foreach (var g in UnitTypes[u.TypeID].Groups)
-					u.Values.Add(g.Datapoints.Select(d => Enumerable.Repeat(d.Default, d.NumberOfItems).ToArray()).ToList());
+					u.Values.Add(g.Datapoints.Select(d => d.Default.Contains(';') ? d.Default.Split(';') : Enumerable.Repeat(d.Default, d.NumberOfItems).ToArray()).ToList());
 				Units[r[0]] = u;
 			}
 			foreach (var r in section("alarms"))
