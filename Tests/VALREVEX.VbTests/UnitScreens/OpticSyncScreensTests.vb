@@ -316,6 +316,42 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' CBW port A of the TSI grid (tab 2) put in a slot mode: a free slot is connected to a free bulk
+        ''' STS-1 through the slot's context menu (menu paths of item indices, one per opening), configured
+        ''' and read back, and Undo puts the free slot back. OC12's grid draws a slot as a label (TabIndex
+        ''' 999 + slot), OC12b's and OC48's as a row of the port's slot column; OC48's mode change leaves
+        ''' the slots VT structured, so slot 4's structure is set to a bulk STS-1 first.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-OC12", "valrevexTsi", "cbwA", "CBW-4", "", 2, "0", 2, "SpePort", 0, "25", "15")>
+        <InlineData("R1N2-OC12B", "TsiMain", "CbwCombo", "CbwDig", "PortSlot", 2, "0", 1, "SlotA", 1, "0", "255")>
+        <InlineData("R1N2-OC48", "TsiMain", "CbwCombo", "CBW3", "PortSlot", 4, "0/2;2/1/0/0", 1, "SlotA", 3, "257", "255")>
+        Public Sub Tsi_FreeCbwSlot_IsConnectedToABulkSts1_AndUndone(unitName As String, tsi As String, combo As String, mode As String, slotColumn As String, row As Integer,
+                                                                     menuPaths As String, group As Integer, datapoint As String, item As Integer, connected As String, free As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid = Find(Of Control)(screen, tsi)
+                Dim port = If(slotColumn = "", grid, Find(Of Control)(grid, "PortA"))
+                Pick(Find(Of ComboBox)(port, combo), mode)
+                Dim slot As Object = If(slotColumn = "", Find(Of Control)(grid, "pnlTsi").Controls.Cast(Of Control)().Single(Function(c) c.TabIndex = 999 + row), Find(Of Control)(port, slotColumn))
+                w.OpenSession()
+                Try
+                    For Each path In menuPaths.Split(";"c)
+                        ClickMenuPath(OpenContextMenu(CType(slot, Control), If(slotColumn = "", 1, CInt(slot.ItemHeight * (row - 0.5)))), path)
+                    Next
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal(connected, w.ServiceValue(group, datapoint, item))
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Undo())
+                    Assert.Equal(free, w.ServiceValue(group, datapoint, item))
+                Finally
+                    w.Restore(group, datapoint, free, item)
+                End Try
+            End Using
+        End Sub
+
         ''' <summary>OC3's and STM1's TSI: Clear Table (its context menu) is configured as the one clear command.</summary>
         <Theory>
         <InlineData("R1N2-OC3", "valrevexTsiOc3")>

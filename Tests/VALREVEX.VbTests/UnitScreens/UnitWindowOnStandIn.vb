@@ -115,6 +115,33 @@ Namespace UnitScreens
             GetType(ComboBox).GetMethod("OnDropDown", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cb, New Object() {EventArgs.Empty})
         End Sub
 
+        ''' <summary>
+        ''' Right-clicks c at height y (a grid notes the row) and opens its context menu there, as the
+        ''' user does: the menu's Popup runs with c as its source control.
+        ''' </summary>
+        Public Function OpenContextMenu(c As Control, y As Integer) As ContextMenu
+            Dim flags = System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance
+            GetType(Control).GetMethod("OnMouseDown", flags).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 1, y, 0)})
+            GetType(ContextMenu).GetField("src_control", flags).SetValue(c.ContextMenu, c)
+            GetType(ContextMenu).GetMethod("OnPopup", flags).Invoke(c.ContextMenu, New Object() {EventArgs.Empty})
+            Return c.ContextMenu
+        End Function
+
+        ''' <summary>Follows a menu path ("2/1/0": item indices), opening each submenu on the way, and clicks its last item.</summary>
+        Public Sub ClickMenuPath(menu As Menu, path As String)
+            Dim indices = path.Split("/"c)
+            For i As Integer = 0 To indices.Length - 1
+                Dim item = menu.MenuItems(CInt(indices(i)))
+                Assert.True(item.Enabled, item.Text & " is not offered")
+                If i < indices.Length - 1 Then
+                    GetType(MenuItem).GetMethod("OnPopup", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(item, New Object() {EventArgs.Empty})
+                Else
+                    item.PerformClick()
+                End If
+                menu = item
+            Next
+        End Sub
+
         Public Function Items(cb As ComboBox) As String()
             Return cb.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
         End Function
