@@ -210,10 +210,12 @@ Public Class NX64F
         ' addressing is checked. The overlay follows the same visibility.
         If m_UnitVersion >= 4 Then
             EnableChannelMismatch.Enabled = True
+            EnableChannelMismatch.valrevexDisableText = False
             EnableChannelMismatch.Visible = Addressable.Checked
             EnableChannelMismatch2.Visible = EnableChannelMismatch.Visible
         Else
             EnableChannelMismatch.Enabled = False
+            EnableChannelMismatch.valrevexDisableText = True
             EnableChannelMismatch.Visible = False
             EnableChannelMismatch2.Visible = False
         End If

@@ -71,6 +71,7 @@ Namespace UnitScreens
         <InlineData("R2N1-4WVF08", "Addressable1", "Disabled")>
         <InlineData("R2N1-64K_G703", "EnableChannelMismatch", "Enabled")>
         <InlineData("R2N1-NX64", "EnableChannelMismatch", "Enabled")>
+        <InlineData("R2N1-NX64F", "EnableChannelMismatch", "Enabled")>
         <InlineData("R2N1-LS", "PrbsReset", "Enabled")>
         <InlineData("R2N1-DTT", "TripCircuitEnabledR2", "Enabled")>
         <InlineData("R2N1-DTTR", "FetConfig4", "Enabled")>
