@@ -355,26 +355,22 @@ Partial Class OC3cbw
         Me.grpVTinfo.Controls.Add(Me.lblVtStatus)
         Me.grpVTinfo.Controls.Add(Me.lblVtJifPortSlot)
         Me.grpVTinfo.Controls.Add(Me.lblVtJifPort)
-        Me.grpVTinfo.Controls.Add(Me.Label2)
-        Me.grpVTinfo.Controls.Add(Me.Label3)
-        Me.grpVTinfo.Controls.Add(Me.Label4)
-        Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox1)
-        Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox2)
         Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox3)
         Me.grpVTinfo.Controls.Add(Me.EnumColumn2)
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
-        Me.grpVTinfo.Size = New System.Drawing.Size(501, 422)
+        Me.grpVTinfo.Size = New System.Drawing.Size(501, 378)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
-        Me.grpVTinfo.Text = "TU Information for Port-X "
+        Me.grpVTinfo.Text = "VT Information for Port-X "
         '
         'EnumColumn1
         '
         Me.EnumColumn1.Location = New System.Drawing.Point(266, 372)
         Me.EnumColumn1.Size = New System.Drawing.Size(121, 20)
         Me.EnumColumn1.Name = "EnumColumn1"
+        Me.EnumColumn1.Visible = False
         '
         'lblvt
         '
@@ -702,31 +698,31 @@ Partial Class OC3cbw
         'Label2
         '
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 372)
+        Me.Label2.Location = New System.Drawing.Point(10, 21)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(82, 18)
+        Me.Label2.Size = New System.Drawing.Size(70, 19)
         Me.Label2.TabIndex = 322
-        Me.Label2.Text = "VC-4 # 14"
+        Me.Label2.Text = "STS-1 # 1"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(94, 372)
+        Me.Label3.Location = New System.Drawing.Point(10, 40)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(82, 19)
+        Me.Label3.Size = New System.Drawing.Size(70, 19)
         Me.Label3.TabIndex = 330
-        Me.Label3.Text = "VC-4 # 15"
+        Me.Label3.Text = "STS-1 # 2"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label4
         '
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.Location = New System.Drawing.Point(180, 372)
+        Me.Label4.Location = New System.Drawing.Point(10, 59)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(82, 18)
+        Me.Label4.Size = New System.Drawing.Size(70, 19)
         Me.Label4.TabIndex = 338
-        Me.Label4.Text = "VC-4 # 16"
+        Me.Label4.Text = "STS-1 # 3"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'ValrevexHeader1
@@ -750,9 +746,9 @@ Partial Class OC3cbw
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
-        Me.ValrevexComboBox1.Location = New System.Drawing.Point(131, 395)
+        Me.ValrevexComboBox1.Location = New System.Drawing.Point(122, 282)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
-        Me.ValrevexComboBox1.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox1.Size = New System.Drawing.Size(140, 21)
         Me.ValrevexComboBox1.TabIndex = 345
         Me.ValrevexComboBox1.valrevexDisableText = False
         Me.ValrevexComboBox1.valrevexDpAdditionalValue = Nothing
@@ -770,9 +766,9 @@ Partial Class OC3cbw
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
-        Me.ValrevexComboBox2.Location = New System.Drawing.Point(201, 395)
+        Me.ValrevexComboBox2.Location = New System.Drawing.Point(122, 210)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
-        Me.ValrevexComboBox2.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox2.Size = New System.Drawing.Size(140, 21)
         Me.ValrevexComboBox2.TabIndex = 312
         Me.ValrevexComboBox2.valrevexDisableText = False
         Me.ValrevexComboBox2.valrevexDpAdditionalValue = Nothing
@@ -788,12 +784,14 @@ Partial Class OC3cbw
         Me.ValrevexComboBox3.valrevexDpName = "ValrevexComboBox3"
         Me.ValrevexComboBox3.valrevexGrpIndex = 5
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
+        Me.ValrevexComboBox3.Visible = False
         '
         'EnumColumn2
         '
         Me.EnumColumn2.Location = New System.Drawing.Point(8, 395)
         Me.EnumColumn2.Size = New System.Drawing.Size(119, 20)
         Me.EnumColumn2.Name = "EnumColumn2"
+        Me.EnumColumn2.Visible = False
         '
         'Label5
         '
@@ -1525,11 +1523,15 @@ Partial Class OC3cbw
         '
         Me.lblSTS1.Location = New System.Drawing.Point(8, 18)
         Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
-        Me.lblSTS1.Text = "STS1"
+        Me.lblSTS1.Text = "STS-1 # 1"
         Me.lblSTS1.Name = "lblSTS1"
         '
         'grbTest
         '
+        Me.grbTest.Controls.Add(Me.lblLoopbackPath)
+        Me.grbTest.Controls.Add(Me.Label38)
+        Me.grbTest.Controls.Add(Me.Label37)
+        Me.grbTest.Controls.Add(Me.Label36)
         Me.grbTest.Controls.Add(Me.Sts3Stat)
         Me.grbTest.Controls.Add(Me.Sts2Stat)
         Me.grbTest.Controls.Add(Me.Sts1Stat)
@@ -1539,8 +1541,8 @@ Partial Class OC3cbw
         Me.grbTest.Controls.Add(Me.Sts2Loopback)
         Me.grbTest.Controls.Add(Me.Sts1ForceAis)
         Me.grbTest.Controls.Add(Me.Sts1Loopback)
-        Me.grbTest.Location = New System.Drawing.Point(8, 156)
-        Me.grbTest.Size = New System.Drawing.Size(620, 138)
+        Me.grbTest.Location = New System.Drawing.Point(8, 133)
+        Me.grbTest.Size = New System.Drawing.Size(444, 112)
         Me.grbTest.Text = "Test"
         Me.grbTest.Name = "grbTest"
         '
@@ -1549,16 +1551,13 @@ Partial Class OC3cbw
         Me.grbSetup.Controls.Add(Me.lblSTS1)
         Me.grbSetup.Controls.Add(Me.lblSts3)
         Me.grbSetup.Controls.Add(Me.lblSts2)
-        Me.grbSetup.Controls.Add(Me.Label36)
-        Me.grbSetup.Controls.Add(Me.Label37)
-        Me.grbSetup.Controls.Add(Me.Label38)
         Me.grbSetup.Controls.Add(Me.ststype3)
         Me.grbSetup.Controls.Add(Me.ststype2)
         Me.grbSetup.Controls.Add(Me.ststype1)
         Me.grbSetup.Controls.Add(Me.NmsMode)
         Me.grbSetup.Controls.Add(Me.lblNmsMode)
         Me.grbSetup.Location = New System.Drawing.Point(8, 8)
-        Me.grbSetup.Size = New System.Drawing.Size(444, 144)
+        Me.grbSetup.Size = New System.Drawing.Size(444, 121)
         Me.grbSetup.Text = "Setup"
         Me.grbSetup.Name = "grbSetup"
         '
@@ -1591,7 +1590,7 @@ Partial Class OC3cbw
         '
         'Sts3Stat
         '
-        Me.Sts3Stat.Location = New System.Drawing.Point(72, 110)
+        Me.Sts3Stat.Location = New System.Drawing.Point(112, 82)
         Me.Sts3Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts3Stat.valrevexDpName = "StsStat"
         Me.Sts3Stat.valrevexDpArrayIndex = 2
@@ -1600,7 +1599,7 @@ Partial Class OC3cbw
         '
         'Sts2Stat
         '
-        Me.Sts2Stat.Location = New System.Drawing.Point(72, 64)
+        Me.Sts2Stat.Location = New System.Drawing.Point(112, 58)
         Me.Sts2Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts2Stat.valrevexDpName = "StsStat"
         Me.Sts2Stat.valrevexDpArrayIndex = 1
@@ -1609,7 +1608,7 @@ Partial Class OC3cbw
         '
         'Sts1Stat
         '
-        Me.Sts1Stat.Location = New System.Drawing.Point(72, 18)
+        Me.Sts1Stat.Location = New System.Drawing.Point(112, 34)
         Me.Sts1Stat.Size = New System.Drawing.Size(80, 20)
         Me.Sts1Stat.valrevexDpName = "StsStat"
         Me.Sts1Stat.valrevexGrpIndex = 2
@@ -1617,8 +1616,8 @@ Partial Class OC3cbw
         '
         'Sts3ForceAis
         '
-        Me.Sts3ForceAis.Location = New System.Drawing.Point(466, 110)
-        Me.Sts3ForceAis.Size = New System.Drawing.Size(72, 22)
+        Me.Sts3ForceAis.Location = New System.Drawing.Point(200, 82)
+        Me.Sts3ForceAis.Size = New System.Drawing.Size(110, 22)
         Me.Sts3ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts3ForceAis.valrevexDpArrayIndex = 2
         Me.Sts3ForceAis.valrevexGrpIndex = 2
@@ -1626,8 +1625,8 @@ Partial Class OC3cbw
         '
         'Sts3Loopback
         '
-        Me.Sts3Loopback.Location = New System.Drawing.Point(540, 110)
-        Me.Sts3Loopback.Size = New System.Drawing.Size(72, 22)
+        Me.Sts3Loopback.Location = New System.Drawing.Point(318, 82)
+        Me.Sts3Loopback.Size = New System.Drawing.Size(110, 22)
         Me.Sts3Loopback.valrevexDpName = "StsLoopback"
         Me.Sts3Loopback.valrevexDpArrayIndex = 2
         Me.Sts3Loopback.valrevexGrpIndex = 2
@@ -1635,8 +1634,8 @@ Partial Class OC3cbw
         '
         'Sts2ForceAis
         '
-        Me.Sts2ForceAis.Location = New System.Drawing.Point(466, 64)
-        Me.Sts2ForceAis.Size = New System.Drawing.Size(72, 22)
+        Me.Sts2ForceAis.Location = New System.Drawing.Point(200, 58)
+        Me.Sts2ForceAis.Size = New System.Drawing.Size(110, 22)
         Me.Sts2ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts2ForceAis.valrevexDpArrayIndex = 1
         Me.Sts2ForceAis.valrevexGrpIndex = 2
@@ -1644,8 +1643,8 @@ Partial Class OC3cbw
         '
         'Sts2Loopback
         '
-        Me.Sts2Loopback.Location = New System.Drawing.Point(540, 64)
-        Me.Sts2Loopback.Size = New System.Drawing.Size(72, 22)
+        Me.Sts2Loopback.Location = New System.Drawing.Point(318, 58)
+        Me.Sts2Loopback.Size = New System.Drawing.Size(110, 22)
         Me.Sts2Loopback.valrevexDpName = "StsLoopback"
         Me.Sts2Loopback.valrevexDpArrayIndex = 1
         Me.Sts2Loopback.valrevexGrpIndex = 2
@@ -1653,16 +1652,16 @@ Partial Class OC3cbw
         '
         'Sts1ForceAis
         '
-        Me.Sts1ForceAis.Location = New System.Drawing.Point(466, 18)
-        Me.Sts1ForceAis.Size = New System.Drawing.Size(72, 22)
+        Me.Sts1ForceAis.Location = New System.Drawing.Point(200, 34)
+        Me.Sts1ForceAis.Size = New System.Drawing.Size(110, 22)
         Me.Sts1ForceAis.valrevexDpName = "StsForceAis"
         Me.Sts1ForceAis.valrevexGrpIndex = 2
         Me.Sts1ForceAis.Name = "Sts1ForceAis"
         '
         'Sts1Loopback
         '
-        Me.Sts1Loopback.Location = New System.Drawing.Point(540, 18)
-        Me.Sts1Loopback.Size = New System.Drawing.Size(72, 22)
+        Me.Sts1Loopback.Location = New System.Drawing.Point(318, 34)
+        Me.Sts1Loopback.Size = New System.Drawing.Size(110, 22)
         Me.Sts1Loopback.valrevexDpName = "StsLoopback"
         Me.Sts1Loopback.valrevexGrpIndex = 2
         Me.Sts1Loopback.Name = "Sts1Loopback"
@@ -1814,14 +1813,14 @@ Partial Class OC3cbw
         '
         Me.lblSts3.Location = New System.Drawing.Point(8, 68)
         Me.lblSts3.Size = New System.Drawing.Size(140, 20)
-        Me.lblSts3.Text = "Sts3"
+        Me.lblSts3.Text = "STS-1 # 3"
         Me.lblSts3.Name = "lblSts3"
         '
         'lblSts2
         '
         Me.lblSts2.Location = New System.Drawing.Point(8, 43)
         Me.lblSts2.Size = New System.Drawing.Size(140, 20)
-        Me.lblSts2.Text = "Sts2"
+        Me.lblSts2.Text = "STS-1 # 2"
         Me.lblSts2.Name = "lblSts2"
         '
         'BerLfeL
@@ -1956,14 +1955,14 @@ Partial Class OC3cbw
         'lblB3BerThreshold
         '
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 308)
+        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 282)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
-        Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
+        Me.lblB3BerThreshold.Size = New System.Drawing.Size(110, 21)
         Me.lblB3BerThreshold.TabIndex = 309
-        Me.lblB3BerThreshold.Text = "VC-4 Path BER Threshold"
+        Me.lblB3BerThreshold.Text = "STS-1 Path BER Threshold"
         Me.lblB3BerThreshold.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblB3BerThreshold.valrevexDpName = "B3BerThreshold"
-        Me.lblB3BerThreshold.valrevexGrpIndex = 4
+        Me.lblB3BerThreshold.valrevexGrpIndex = 1
         '
         'BerLfeS
         '
@@ -2217,6 +2216,8 @@ Partial Class OC3cbw
         '
         'grbSonet
         '
+        Me.grbSonet.Controls.Add(Me.ValrevexComboBox2)
+        Me.grbSonet.Controls.Add(Me.ValrevexComboBox1)
         Me.grbSonet.Controls.Add(Me.ValrevexHeader1)
         Me.grbSonet.Controls.Add(Me.LoopbackModePoh)
         Me.grbSonet.Controls.Add(Me.LoopbackMode)
@@ -2234,7 +2235,6 @@ Partial Class OC3cbw
         Me.grbSonet.Controls.Add(Me.lblUnitStatus)
         Me.grbSonet.Controls.Add(Me.ValrevexHeader6)
         Me.grbSonet.Controls.Add(Me.ValrevexHeader4)
-        Me.grbSonet.Controls.Add(Me.lblLoopbackPath)
         Me.grbSonet.Controls.Add(Me.lblB1BerThreshold)
         Me.grbSonet.Controls.Add(Me.B1BerThreshold)
         Me.grbSonet.Controls.Add(Me.lblPmDataClear)
@@ -2242,7 +2242,7 @@ Partial Class OC3cbw
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbSonet.Location = New System.Drawing.Point(592, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(270, 339)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 313)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -2573,7 +2573,7 @@ Partial Class OC3cbw
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(122, 185)
+        Me.UnitTemperature.Location = New System.Drawing.Point(122, 162)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(140, 21)
         Me.UnitTemperature.TabIndex = 68
@@ -2587,7 +2587,7 @@ Partial Class OC3cbw
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 185)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 162)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
         Me.lblUnitTemperature.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitTemperature.TabIndex = 67
@@ -2850,7 +2850,7 @@ Partial Class OC3cbw
         'ValrevexHeader6
         '
         Me.ValrevexHeader6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader6.Location = New System.Drawing.Point(8, 257)
+        Me.ValrevexHeader6.Location = New System.Drawing.Point(8, 234)
         Me.ValrevexHeader6.Name = "ValrevexHeader6"
         Me.ValrevexHeader6.Size = New System.Drawing.Size(136, 21)
         Me.ValrevexHeader6.TabIndex = 49
@@ -2862,9 +2862,9 @@ Partial Class OC3cbw
         'ValrevexHeader4
         '
         Me.ValrevexHeader4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValrevexHeader4.Location = New System.Drawing.Point(8, 233)
+        Me.ValrevexHeader4.Location = New System.Drawing.Point(8, 210)
         Me.ValrevexHeader4.Name = "ValrevexHeader4"
-        Me.ValrevexHeader4.Size = New System.Drawing.Size(153, 21)
+        Me.ValrevexHeader4.Size = New System.Drawing.Size(110, 21)
         Me.ValrevexHeader4.TabIndex = 314
         Me.ValrevexHeader4.Text = "Line BER Threshold"
         Me.ValrevexHeader4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2885,21 +2885,21 @@ Partial Class OC3cbw
         '
         'lblLoopbackPath
         '
-        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 162)
-        Me.lblLoopbackPath.Size = New System.Drawing.Size(140, 20)
+        Me.lblLoopbackPath.Location = New System.Drawing.Point(318, 14)
+        Me.lblLoopbackPath.Size = New System.Drawing.Size(110, 18)
         Me.lblLoopbackPath.Text = "Loopback"
         Me.lblLoopbackPath.Name = "lblLoopbackPath"
         '
         'lblB1BerThreshold
         '
-        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 209)
+        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 186)
         Me.lblB1BerThreshold.Size = New System.Drawing.Size(110, 20)
         Me.lblB1BerThreshold.Text = "Section BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 209)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 186)
         Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
@@ -2908,7 +2908,7 @@ Partial Class OC3cbw
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 281)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 258)
         Me.lblPmDataClear.Name = "lblPmDataClear"
         Me.lblPmDataClear.Size = New System.Drawing.Size(110, 24)
         Me.lblPmDataClear.TabIndex = 305
@@ -2926,7 +2926,7 @@ Partial Class OC3cbw
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(122, 281)
+        Me.PmDataClear.Location = New System.Drawing.Point(122, 258)
         Me.PmDataClear.Name = "PmDataClear"
         Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
         Me.PmDataClear.TabIndex = 306
@@ -3157,6 +3157,9 @@ Partial Class OC3cbw
         '
         'grpPathErrors
         '
+        Me.grpPathErrors.Controls.Add(Me.Label4)
+        Me.grpPathErrors.Controls.Add(Me.Label3)
+        Me.grpPathErrors.Controls.Add(Me.Label2)
         Me.grpPathErrors.Controls.Add(Me.Sts3)
         Me.grpPathErrors.Controls.Add(Me.Sts2)
         Me.grpPathErrors.Controls.Add(Me.Sts1)
@@ -3249,23 +3252,23 @@ Partial Class OC3cbw
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(8, 118)
-        Me.Label36.Size = New System.Drawing.Size(140, 20)
-        Me.Label36.Text = "Label36"
+        Me.Label36.Location = New System.Drawing.Point(8, 34)
+        Me.Label36.Size = New System.Drawing.Size(100, 20)
+        Me.Label36.Text = "STS-1 # 1"
         Me.Label36.Name = "Label36"
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(152, 118)
-        Me.Label37.Size = New System.Drawing.Size(140, 20)
-        Me.Label37.Text = "Label37"
+        Me.Label37.Location = New System.Drawing.Point(8, 58)
+        Me.Label37.Size = New System.Drawing.Size(100, 20)
+        Me.Label37.Text = "STS-1 # 2"
         Me.Label37.Name = "Label37"
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(296, 118)
-        Me.Label38.Size = New System.Drawing.Size(140, 20)
-        Me.Label38.Text = "Label38"
+        Me.Label38.Location = New System.Drawing.Point(8, 82)
+        Me.Label38.Size = New System.Drawing.Size(100, 20)
+        Me.Label38.Text = "STS-1 # 3"
         Me.Label38.Name = "Label38"
         '
         'ststype3
@@ -3306,7 +3309,7 @@ Partial Class OC3cbw
         '
         Me.lblNmsMode.Location = New System.Drawing.Point(8, 93)
         Me.lblNmsMode.Size = New System.Drawing.Size(140, 20)
-        Me.lblNmsMode.Text = "NmsMode"
+        Me.lblNmsMode.Text = "NMS Mode"
         Me.lblNmsMode.Name = "lblNmsMode"
         '
         'TabJifport

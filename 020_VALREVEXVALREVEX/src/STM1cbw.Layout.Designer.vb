@@ -621,7 +621,6 @@ Partial Class STM1cbw
         Me.grbSonet.Controls.Add(Me.UnitTemperature)
         Me.grbSonet.Controls.Add(Me.lblUnitTemperature)
         Me.grbSonet.Controls.Add(Me.lblUnitStatus)
-        Me.grbSonet.Controls.Add(Me.lblLoopbackPath)
         Me.grbSonet.Controls.Add(Me.lblB1BerThreshold)
         Me.grbSonet.Controls.Add(Me.B1BerThreshold)
         Me.grbSonet.Controls.Add(Me.lblPmDataClear)
@@ -636,7 +635,7 @@ Partial Class STM1cbw
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbSonet.Location = New System.Drawing.Point(656, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(270, 291)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 267)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -961,7 +960,7 @@ Partial Class STM1cbw
         Me.UnitTemperature.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitTemperature.ForeColor = System.Drawing.Color.Black
         Me.UnitTemperature.FormatToType = ValrevexControls.valrevexLabel.FormatType.None
-        Me.UnitTemperature.Location = New System.Drawing.Point(122, 185)
+        Me.UnitTemperature.Location = New System.Drawing.Point(122, 162)
         Me.UnitTemperature.Name = "UnitTemperature"
         Me.UnitTemperature.Size = New System.Drawing.Size(140, 21)
         Me.UnitTemperature.TabIndex = 68
@@ -975,7 +974,7 @@ Partial Class STM1cbw
         'lblUnitTemperature
         '
         Me.lblUnitTemperature.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 185)
+        Me.lblUnitTemperature.Location = New System.Drawing.Point(8, 162)
         Me.lblUnitTemperature.Name = "lblUnitTemperature"
         Me.lblUnitTemperature.Size = New System.Drawing.Size(110, 21)
         Me.lblUnitTemperature.TabIndex = 67
@@ -1243,21 +1242,21 @@ Partial Class STM1cbw
         '
         'lblLoopbackPath
         '
-        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 162)
-        Me.lblLoopbackPath.Size = New System.Drawing.Size(140, 20)
+        Me.lblLoopbackPath.Location = New System.Drawing.Point(8, 42)
+        Me.lblLoopbackPath.Size = New System.Drawing.Size(110, 20)
         Me.lblLoopbackPath.Text = "Loopback"
         Me.lblLoopbackPath.Name = "lblLoopbackPath"
         '
         'lblB1BerThreshold
         '
-        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 209)
+        Me.lblB1BerThreshold.Location = New System.Drawing.Point(8, 186)
         Me.lblB1BerThreshold.Size = New System.Drawing.Size(110, 20)
         Me.lblB1BerThreshold.Text = "RS BER Threshold"
         Me.lblB1BerThreshold.Name = "lblB1BerThreshold"
         '
         'B1BerThreshold
         '
-        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 209)
+        Me.B1BerThreshold.Location = New System.Drawing.Point(122, 186)
         Me.B1BerThreshold.Size = New System.Drawing.Size(140, 20)
         Me.B1BerThreshold.valrevexDpName = "B1BerThreshold"
         Me.B1BerThreshold.valrevexGrpIndex = 1
@@ -1266,7 +1265,7 @@ Partial Class STM1cbw
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 233)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 210)
         Me.lblPmDataClear.Name = "lblPmDataClear"
         Me.lblPmDataClear.Size = New System.Drawing.Size(110, 24)
         Me.lblPmDataClear.TabIndex = 305
@@ -1284,7 +1283,7 @@ Partial Class STM1cbw
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(122, 233)
+        Me.PmDataClear.Location = New System.Drawing.Point(122, 210)
         Me.PmDataClear.Name = "PmDataClear"
         Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
         Me.PmDataClear.TabIndex = 306
@@ -1472,8 +1471,8 @@ Partial Class STM1cbw
         Me.TabVT.Name = "TabVT"
         Me.TabVT.Size = New System.Drawing.Size(496, 375)
         Me.TabVT.TabIndex = 4
-        Me.TabVT.Text = "VT Status"
-        Me.TabVT.ToolTipText = "VT Information for Port-X"
+        Me.TabVT.Text = "TU Status"
+        Me.TabVT.ToolTipText = "TU Information for Port-X"
         Me.TabVT.Visible = False
         '
         'B3BerThreshold
@@ -1568,14 +1567,14 @@ Partial Class STM1cbw
         '
         Me.tabSTS1.Controls.Add(Me.grbTest)
         Me.tabSTS1.Controls.Add(Me.grbSetup)
-        Me.tabSTS1.Text = "STS1"
+        Me.tabSTS1.Text = "VC-4"
         Me.tabSTS1.UseVisualStyleBackColor = True
         Me.tabSTS1.Name = "TabSTS1"
         '
         'TabJifport
         '
         Me.TabJifport.Controls.Add(Me.grpJIFport)
-        Me.TabJifport.Text = "Jifport"
+        Me.TabJifport.Text = "TIFports"
         Me.TabJifport.UseVisualStyleBackColor = True
         Me.TabJifport.Name = "TabJifport"
         '
@@ -1587,7 +1586,7 @@ Partial Class STM1cbw
         Me.grpJIFport.Controls.Add(Me.Tifport1Rate)
         Me.grpJIFport.Location = New System.Drawing.Point(8, 16)
         Me.grpJIFport.Size = New System.Drawing.Size(530, 285)
-        Me.grpJIFport.Text = "JIFport"
+        Me.grpJIFport.Text = "TIFport Assignments"
         Me.grpJIFport.Name = "grpJIFport"
         '
         'LoopbackMode
@@ -1946,18 +1945,19 @@ Partial Class STM1cbw
         '
         Me.lblSTS1.Location = New System.Drawing.Point(8, 18)
         Me.lblSTS1.Size = New System.Drawing.Size(140, 20)
-        Me.lblSTS1.Text = "STS1"
+        Me.lblSTS1.Text = "VC-4"
         Me.lblSTS1.Name = "lblSTS1"
         '
         'grbTest
         '
+        Me.grbTest.Controls.Add(Me.lblLoopbackPath)
         Me.grbTest.Controls.Add(Me.Vc4Stat)
         Me.grbTest.Controls.Add(Me.lblVc4Status)
         Me.grbTest.Controls.Add(Me.Vc4Loopback)
         Me.grbTest.Controls.Add(Me.Vc4ForceAis)
         Me.grbTest.Controls.Add(Me.lblForceAisPath)
         Me.grbTest.Location = New System.Drawing.Point(314, 8)
-        Me.grbTest.Size = New System.Drawing.Size(156, 140)
+        Me.grbTest.Size = New System.Drawing.Size(270, 96)
         Me.grbTest.Text = "Test"
         Me.grbTest.Name = "grbTest"
         '
@@ -2005,7 +2005,7 @@ Partial Class STM1cbw
         '
         'Vc4Stat
         '
-        Me.Vc4Stat.Location = New System.Drawing.Point(8, 18)
+        Me.Vc4Stat.Location = New System.Drawing.Point(122, 18)
         Me.Vc4Stat.Size = New System.Drawing.Size(140, 20)
         Me.Vc4Stat.valrevexDpName = "Vc4Stat"
         Me.Vc4Stat.valrevexGrpIndex = 2
@@ -2196,7 +2196,7 @@ Partial Class STM1cbw
         'lblB3BerThreshold
         '
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 260)
+        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 234)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
         Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
         Me.lblB3BerThreshold.TabIndex = 309
@@ -2400,21 +2400,21 @@ Partial Class STM1cbw
         '
         Me.lblTug1.Location = New System.Drawing.Point(8, 41)
         Me.lblTug1.Size = New System.Drawing.Size(140, 20)
-        Me.lblTug1.Text = "Tug1"
+        Me.lblTug1.Text = "TUG-3 #1"
         Me.lblTug1.Name = "lblTug1"
         '
         'lblTug2
         '
         Me.lblTug2.Location = New System.Drawing.Point(8, 66)
         Me.lblTug2.Size = New System.Drawing.Size(140, 20)
-        Me.lblTug2.Text = "Tug2"
+        Me.lblTug2.Text = "TUG-3 #2"
         Me.lblTug2.Name = "lblTug2"
         '
         'lblTug3
         '
         Me.lblTug3.Location = New System.Drawing.Point(8, 91)
         Me.lblTug3.Size = New System.Drawing.Size(140, 20)
-        Me.lblTug3.Text = "Tug3"
+        Me.lblTug3.Text = "TUG-3 #3"
         Me.lblTug3.Name = "lblTug3"
         '
         'ValrevexStm4Nms1
@@ -2485,19 +2485,19 @@ Partial Class STM1cbw
         '
         Me.lblTugType.Location = New System.Drawing.Point(152, 18)
         Me.lblTugType.Size = New System.Drawing.Size(140, 20)
-        Me.lblTugType.Text = "TugType"
+        Me.lblTugType.Text = "Type"
         Me.lblTugType.Name = "lblTugType"
         '
         'lblVc4Status
         '
-        Me.lblVc4Status.Location = New System.Drawing.Point(8, 41)
-        Me.lblVc4Status.Size = New System.Drawing.Size(80, 16)
-        Me.lblVc4Status.Text = "Vc4Status"
+        Me.lblVc4Status.Location = New System.Drawing.Point(8, 18)
+        Me.lblVc4Status.Size = New System.Drawing.Size(110, 20)
+        Me.lblVc4Status.Text = "Status"
         Me.lblVc4Status.Name = "lblVc4Status"
         '
         'Vc4Loopback
         '
-        Me.Vc4Loopback.Location = New System.Drawing.Point(8, 64)
+        Me.Vc4Loopback.Location = New System.Drawing.Point(122, 42)
         Me.Vc4Loopback.Size = New System.Drawing.Size(140, 20)
         Me.Vc4Loopback.valrevexDpName = "Vc4Loopback"
         Me.Vc4Loopback.valrevexGrpIndex = 2
@@ -2505,7 +2505,7 @@ Partial Class STM1cbw
         '
         'Vc4ForceAis
         '
-        Me.Vc4ForceAis.Location = New System.Drawing.Point(8, 89)
+        Me.Vc4ForceAis.Location = New System.Drawing.Point(122, 66)
         Me.Vc4ForceAis.Size = New System.Drawing.Size(140, 20)
         Me.Vc4ForceAis.valrevexDpName = "Vc4ForceAis"
         Me.Vc4ForceAis.valrevexGrpIndex = 2
@@ -2513,9 +2513,9 @@ Partial Class STM1cbw
         '
         'lblForceAisPath
         '
-        Me.lblForceAisPath.Location = New System.Drawing.Point(8, 114)
-        Me.lblForceAisPath.Size = New System.Drawing.Size(140, 20)
-        Me.lblForceAisPath.Text = "ForceAisPath"
+        Me.lblForceAisPath.Location = New System.Drawing.Point(8, 66)
+        Me.lblForceAisPath.Size = New System.Drawing.Size(110, 20)
+        Me.lblForceAisPath.Text = "Force VC-4 AIS"
         Me.lblForceAisPath.Name = "lblForceAisPath"
         '
         'lblBackplaneMode
