@@ -159,7 +159,6 @@ Partial Public Class SERV2
         '
         Me.grbCraftInterfaceMode.Controls.Add(Me.ChangePassword)
         Me.grbCraftInterfaceMode.Controls.Add(Me.CraftInterfaceMode)
-        Me.grbCraftInterfaceMode.Enabled = False
         Me.grbCraftInterfaceMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.grbCraftInterfaceMode.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.grbCraftInterfaceMode.Location = New System.Drawing.Point(388, 279)
