@@ -23,7 +23,11 @@ Namespace UnitScreens
             Dim tabs As TabControl = CType(page.Parent, TabControl)
             If tabs.SelectedTab Is page Then Exit Sub
             tabs.SelectedTab = CType(page, TabPage)
-            ' The screen reads the new page's datapoints on its next refresh tick (1 s).
+            WaitForRefresh()
+        End Sub
+
+        ''' <summary>The screen reads its page's datapoints on its next refresh tick (1 s).</summary>
+        Private Shared Sub WaitForRefresh()
             Dim until As Date = Date.Now.AddMilliseconds(2500)
             Do While Date.Now < until
                 Application.DoEvents()
@@ -45,6 +49,7 @@ Namespace UnitScreens
         <InlineData("R2N2-IPSU", "IPSU", "OpticRate", "OC-3", "OC-12")>
         <InlineData("R2N2-IPSU2", "IPSU2", "SentinelMode", "Off", "Monitor")>
         <InlineData("R2N2-ETH100", "Eth100", "AgingTime", "300", "600")>
+        <InlineData("R2N2-ETH100", "Eth100", "DfltSource", "Low", "High")>
         <InlineData("R2N2-ETH1000", "Eth1000", "FrameMode", "Standard", "Jumbo")>
         Public Sub UnitWindow_OpensTheScreen_ShowsAValue_AndConfiguresAChange(unitName As String, screenName As String, control As String, shown As String, changed As String)
             Using w As New UnitWindowOnStandIn()
@@ -69,6 +74,53 @@ Namespace UnitScreens
                     Assert.Equal(changed, cb.Text)
                 Finally
                     w.Restore(group, name, shown, item)
+                End Try
+            End Using
+        End Sub
+
+        ''' <summary>Issue 31: SERV2's Craft Interface Mode (also on the SERV units it opens for) shows the service's mode; a confirmed pick reads back.</summary>
+        <Theory>
+        <InlineData("R2N2-SERV2")>
+        <InlineData("R1N1-SERV")>
+        Public Sub SERV2_CraftInterfaceMode_ShowsTheModeAndConfiguresThePick(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim standard = Find(Of RadioButton)(screen, "CraftInterfaceModeStd")
+                ShowPageOf(standard)
+                Assert.True(standard.Checked)
+                w.OpenSession()
+                Try
+                    Dim confirm = AnswerBox("Craft Interface Mode Change", "OK")
+                    Find(Of RadioButton)(screen, "CraftInterfaceModeRest").Checked = True
+                    Assert.Contains("Restricted Mode", confirm())
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("Restricted", w.ServiceValue(0, "Craft Interface Mode"))
+                Finally
+                    w.Restore(0, "Craft Interface Mode", "Standard")
+                End Try
+            End Using
+        End Sub
+
+        ''' <summary>Issue 31: Eth1000's QVLAN filter shows the picked port's filter word; a changed box is configured to that port's item.</summary>
+        <Fact>
+        Public Sub Eth1000_QvFilter_ShowsThePortsFilterAndConfiguresAChange()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                Dim filter = Find(Of Control)(screen, "ValrevexGbeQvFilter1")
+                ShowPageOf(filter)
+                CType(Find(Of Control)(screen, "PortSelect3").Controls(2), RadioButton).Checked = True
+                Dim tagged = Find(Of CheckBox)(filter, "AllowTagged")
+                ' Served 2: untagged frames allowed, tagged frames refused.
+                Assert.True(Find(Of CheckBox)(filter, "AllowUntagged").Checked)
+                Assert.False(tagged.Checked)
+                w.OpenSession()
+                Try
+                    tagged.Checked = True
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("0", w.ServiceValue(2, "QvFilterMode", 2))
+                    Assert.Equal("2", w.ServiceValue(2, "QvFilterMode", 1))
+                Finally
+                    w.Restore(2, "QvFilterMode", "2", 2)
                 End Try
             End Using
         End Sub
@@ -214,6 +266,22 @@ Namespace UnitScreens
                 Finally
                     w.Restore(4, "PortAssigned", "True", 1)
                 End Try
+            End Using
+        End Sub
+
+        ''' <summary>Issue 31: the statistics show the counters of the port picked (each port its own group; the uplink's is 40).</summary>
+        <Theory>
+        <InlineData("Port3", "3000")>
+        <InlineData("Port10", "10000")>
+        Public Sub Eth100_PortStatistics_ShowTheCountersOfThePortPicked(port As String, packetsIn As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH100")
+                Dim counter = Find(Of Control)(screen, "PktsIn0")
+                ShowPageOf(counter)
+                Find(Of RadioButton)(screen, port).Checked = True
+                WaitForRefresh()
+                Assert.Equal(packetsIn, counter.Text)
+                Assert.Equal("0", Find(Of Control)(screen, "AlignmentErrors0").Text)
             End Using
         End Sub
 

@@ -276,6 +276,25 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>Issue 31: Show VT draws the JVT's data table (108 bytes) in its superframe grid.</summary>
+        <Fact>
+        Public Sub JifE1_ShowVtDrawsTheJvtsDataTable()
+            Using w As New UnitWindowOnStandIn()
+                Dim s As Global.VALREVEX.VALREVEX.JifE1 = OpenScreen(Of Global.VALREVEX.VALREVEX.JifE1)(w, "JIFE1")
+                Dim grid As Control = Find(Of Control)(s, "jvtData1")
+                Find(Of TabControl)(s, "MainTabControl").SelectedTab = Find(Of TabPage)(s, "TabJvtData")
+                ' The page's datapoints are read on the screen's next refresh tick (1 s).
+                Dim until As Date = Date.Now.AddMilliseconds(2500)
+                Do While Date.Now < until
+                    Application.DoEvents()
+                    System.Threading.Thread.Sleep(50)
+                Loop
+                Assert.True(grid.Visible)
+                Assert.Equal("0", Find(Of Control)(grid, "B1F1R1").Text)
+                Assert.Equal("0", Find(Of Control)(grid, "B3F4R9").Text)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub pTie_ShowsTheUnitAndConfiguresASlot()
             Using w As New UnitWindowOnStandIn()
