@@ -89,9 +89,8 @@ Partial Public Class T1NMS
             System.Console.WriteLine("the isdownload status is" & isdownloadEnabled)
             ' The download runs only when the checkbox was captured in Configure and the
             ' configure succeeded. The flag is then cleared, so each download needs a fresh
-            ' Configure. The client's unit window reports a write that went through as NoChange
-            ' ("the values only need to be read again"), so that counts as success too.
-            If isdownloadEnabled AndAlso (result = ConfigureResult.Success OrElse result = ConfigureResult.NoChange) Then
+            ' Configure.
+            If isdownloadEnabled AndAlso result = ConfigureResult.Success Then
                 showCancelForm()
             End If
 

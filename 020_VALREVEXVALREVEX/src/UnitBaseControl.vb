@@ -786,11 +786,13 @@ Public Partial Class UnitBaseControl
                 Next
 
                 Select Case result
-                    Case ConfigureResult.Failed
+                    Case ConfigureResult.Failed, ConfigureResult.Success
+                        ' A send that went through (or failed part way) keeps the entry Configure
+                        ' pushed, so Undo writes the old values back; nothing is left to configure.
                         Me.m_CanConfig = False
-                    Case ConfigureResult.Success, ConfigureResult.Cancelled
-                        ' A successful send removes the entry Configure pushed, from both stacks; so
-                        ' does a cancelled one, which wrote nothing (the controls took their values back).
+                    Case ConfigureResult.Cancelled
+                        ' A cancelled send wrote nothing (the controls took their values back): the
+                        ' entry Configure pushed is removed, from both stacks.
                         Me.m_UndoIndicesCollection.Remove(Me.m_UndoIndicesCollection.Count)
                         Me.m_UndoBothSidesCollection.Remove(Me.m_UndoBothSidesCollection.Count)
                 End Select

@@ -600,20 +600,17 @@ Public Class valrevexDatapointBase
         ' since CancelChanges() is used only within the Insert window in popup, after
         ' an unsuccessful write transaction....
         Try
-            ' A failed write only clears the edited flag. A completed write drops the undo entry
-            ' that Configure pushed. A cancelled one (nothing written) puts back the baseline and
-            ' undo entry that Configure moved, and the edit stays pending.
+            ' A completed (or failed) write only clears the edited flag: the new value is the
+            ' baseline and the undo entry that Configure pushed stays for Undo. A cancelled one
+            ' (nothing written) puts back the baseline and undo entry that Configure moved, and
+            ' the edit stays pending.
             If m_IsEdited Then
                 Select Case Result
-                    Case ConfigureResult.valrevexConfigureFailed
+                    Case ConfigureResult.valrevexConfigureFailed, ConfigureResult.valrevexConfigureCompleted
                         m_IsEdited = False
                     Case ConfigureResult.Cancelled
                         DoUndo()
                         m_IsEdited = True
-                    Case ConfigureResult.valrevexConfigureCompleted
-                        If UndoValuesCollection.Count > 0 Then
-                            UndoValuesCollection.Remove(UndoValuesCollection.Count)
-                        End If
                 End Select
             End If
         Catch

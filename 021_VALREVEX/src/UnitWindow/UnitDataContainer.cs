@@ -222,9 +222,7 @@ namespace VALREVEX
 			if (indices == null || values == null)
 				return ConfigureResult.NoChange;
 			ConfigureResult result = Write(indices, values, screen.UpdatePhysLocation);
-			// A write that went through leaves the screen's undo entry and reads the values again
-			// (NoChange: "only need to be read again"); Success would drop the undo entry.
-			screen.ConfigureDone(result == ConfigureResult.Success ? ConfigureResult.NoChange : result);
+			screen.ConfigureDone(result);
 			// A confirmed Rack/Shelf/Slot change reloads the view, as its prompt says (no Undo then).
 			if (result == ConfigureResult.Success && screen.UpdatePhysLocation)
 				RefreshView();

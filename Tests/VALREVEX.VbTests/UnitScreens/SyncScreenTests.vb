@@ -100,24 +100,20 @@ Namespace UnitScreens
             Assert.Equal(New Object() {CULng(SyncRight), 0, ModeIndex(), 0, "Internal"}, rows(1))
         End Sub
 
-        <Fact>
-        Public Sub ConfigureDone_SuccessDropsTheUndoEntry_FailedKeepsItAndEndsTheEdit()
+        <Theory>
+        <InlineData(ConfigureResult.Success)>
+        <InlineData(ConfigureResult.Failed)>
+        Public Sub ConfigureDone_SuccessOrFailed_KeepsTheUndoEntryAndEndsTheEdit(result As ConfigureResult)
             Dim mode = Find(Of ComboBox)("Mode")
             mode.SelectedIndex = mode.Items.IndexOf("Internal")
             ConfigureRows(False)
-            Assert.True(m_Host.CanUndo)
-            m_Host.ConfigureDone(ConfigureResult.Success)
-            Assert.False(m_Host.CanUndo)
-
-            mode.SelectedIndex = mode.Items.IndexOf("Line")
-            ConfigureRows(False)
-            m_Host.ConfigureDone(ConfigureResult.Failed)
+            m_Host.ConfigureDone(result)
             Assert.True(m_Host.CanUndo)
             Assert.False(m_Host.CanConfigure)
 
             Dim indices As Array = Nothing, values As Array = Nothing
             m_Host.Undo(indices, values)
-            Assert.Equal("Internal", CStr(values.GetValue(0)))
+            Assert.Equal("Bits", CStr(values.GetValue(0)))
             Assert.False(m_Host.CanUndo)
         End Sub
 

@@ -58,6 +58,12 @@ Namespace UnitScreens
                     Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
                     Assert.Equal(changed, w.ServiceValue(group, name, item))
                     Assert.Equal(changed, cb.Text)
+                    ' Issue 30: the configured value shows unedited; Undo, not Configure, is offered and writes the old value back.
+                    Assert.False(CType(cb, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+                    Assert.NotEqual(Drawing.Color.Wheat, cb.BackColor)
+                    Assert.False(w.Main.UnitView.Screen.CanConfigure)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Undo())
+                    Assert.Equal(shown, w.ServiceValue(group, name, item))
                 Finally
                     w.Restore(group, name, shown, item)
                 End Try
@@ -92,6 +98,8 @@ Namespace UnitScreens
                     Assert.True(CType(check, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
                     Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
                     Assert.Equal(ticked, w.ServiceValue(group, name, item))
+                    Assert.False(CType(check, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+                    Assert.True(w.Main.UnitView.Screen.CanUndo)
                 Finally
                     w.Restore(group, name, shown, item)
                 End Try
