@@ -583,17 +583,17 @@ Partial Public Class valrevexChTblJifsNoMode
         'Not sure if this is correct action on timeout... but will send Undo on Nak and Timeout
         Try
             If Me.m_IsEdited Then
-                ' On Nak the grid's edit marks and the edit state are dropped. On Ack the newest
+                ' On Ack the grid's edit marks and the edit state are dropped. On Nak the newest
                 ' undo values entry is removed.
                 Select Case Result
-                    Case ConfigureResult.Nak
+                    Case ConfigureResult.Ack
                         If Me.ForceColumn.Enabled Then Me.ForceColumn.CancelEdited()
                         If Me.PriorityColumn.Enabled Then Me.PriorityColumn.CancelEdited()
                         Me.cmdClrTbls.Checked = False
                         System.Windows.Forms.Application.DoEvents() 'Required after checkbox value change
                         Me.m_BulkPriority = 0
                         Me.m_IsEdited = False
-                    Case ConfigureResult.Ack
+                    Case ConfigureResult.Nak
                         'Remove undo command from stack
                         If Me.UndoValuesCollection.Count > 0 Then
                             Me.UndoValuesCollection.Remove(Me.UndoValuesCollection.Count)

@@ -674,11 +674,11 @@ Public Class valrevexGbePriority
             If m_IsEdited = True Then
 
                 Select Case Result
-                    Case ConfigureResult.Okay
-                        ' Okay removes the newest undo values entry; Quiet only clears the edited
-                        ' flag.
+                    Case ConfigureResult.Failed
+                        ' Failed removes the newest undo values entry; Okay and Quiet only clear the
+                        ' edited flag.
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
-                    Case ConfigureResult.Quiet
+                    Case ConfigureResult.Quiet, ConfigureResult.Okay
                         m_IsEdited = False
                 End Select
 

@@ -666,7 +666,7 @@ Public Class valrevexGbeLearn
     ''' <summary>
     ''' Builds configuration rows for every pending change and pushes matching undo rows. It changes
     ''' neither the Val arrays nor m_IsEdited, so RefreshFromArray keeps ignoring data until Cancel,
-    ''' Undo or ConfigureDone(Undone) clears the flag.
+    ''' Undo or ConfigureDone(Undone or Success) clears the flag.
     ''' </summary>
     Private Sub Configure(ByVal BothSides As Boolean, ByRef ConfigValues As System.Array, ByRef ConfigIndices As System.Array) Implements DatapointCustomControl.Configure
 
@@ -897,9 +897,9 @@ Public Class valrevexGbeLearn
             '//   First check if we are even edited - if not there is nothing to do
             If m_IsEdited Then
                 Select Case Result
-                    Case ConfigureResult.Undone
+                    Case ConfigureResult.Undone, ConfigureResult.Success
                         m_IsEdited = False
-                    Case ConfigureResult.Complete
+                    Case ConfigureResult.Failed
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
                 End Select
             End If
@@ -1403,7 +1403,7 @@ Public Class valrevexGbeLearn
     ''' <summary>
     ''' Returns True as soon as any pending value differs from the device value. When none differs
     ''' it returns the current m_IsEdited, so a flag that is already set stays set here. Only
-    ''' Cancel, Undo, ConfigureDone(Undone) and Init clear it.
+    ''' Cancel, Undo, ConfigureDone(Undone or Success) and Init clear it.
     ''' </summary>
     Private Function checkForConfig() As Boolean
         ' Verifies that some value has been changed from the start - this

@@ -518,13 +518,13 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
 
             If m_IsEdited = True Then
 
-                ' After a mismatch, the edit flag is cleared. This lets the next RefreshFromArray
-                ' overwrite the pending values with fresh data.
-                If Result = ConfigureResult.MismatchResults Then
+                ' After a configure that went through, the edit flag is cleared. This lets the next
+                ' RefreshFromArray overwrite the pending values with fresh data.
+                If Result = ConfigureResult.SuccessAndRefresh Then
 
                     m_IsEdited = False
 
-                ElseIf Result = ConfigureResult.SuccessAndRefresh Then
+                ElseIf Result = ConfigureResult.MismatchResults Then
 
                     'clear config and undo counts.  no need to redraw
 

@@ -1192,10 +1192,9 @@ Imports System.ComponentModel
         Try
             If Not m_IsEdited Then Exit Sub
             Select Case Result
-                Case ConfigureResult.aborted : m_IsEdited = False : Exit Sub
-                Case ConfigureResult.success
-                    If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                Case ConfigureResult.aborted, ConfigureResult.success : m_IsEdited = False : Exit Sub
                 Case ConfigureResult.timeout
+                    If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
                 Case ConfigureResult.waiting
             End Select
 

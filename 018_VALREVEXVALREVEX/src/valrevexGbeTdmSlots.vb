@@ -477,11 +477,11 @@ Partial Public Class valrevexGbeTdmSlots
         Try
             If Not m_IsEdited Then Exit Sub
             Select Case Result
-                ' A canceled configure drops the edited flag but leaves Now unchanged, so
-                ' highlighted cells stay until the next refresh replaces them.
-                Case ConfigureResult.Canceled
+                ' A configure that went through (or a canceled one) drops the edited flag but leaves
+                ' Now unchanged, so highlighted cells stay until the next refresh replaces them.
+                Case ConfigureResult.Canceled, ConfigureResult.Success
                     m_IsEdited = False
-                Case ConfigureResult.Success
+                Case ConfigureResult.Failed
                     If UndoValuesCollection.Count > 0 Then
                         'Undo values are the current ConfigValues that were just written to a configure
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)

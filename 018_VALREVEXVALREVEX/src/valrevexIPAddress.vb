@@ -532,9 +532,9 @@ Public Class valrevexIPAddress
             If Me.Enabled Then
                 Base.ConfigureDone(Result)
 
-                ' Only a result equal to 2 clears the checkbox edit flag. Other results keep the
-                ' checkbox colored as edited.
-                If Result = 2 Then
+                ' Success (or a result equal to 2) clears the checkbox edit flag. Other results keep
+                ' the checkbox colored as edited.
+                If Result = 2 OrElse Result = ConfigureResult.Success Then
                     m_CheckedChanged = False
                 End If
 

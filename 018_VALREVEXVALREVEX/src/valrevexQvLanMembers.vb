@@ -323,13 +323,12 @@ Public Class valrevexQvLanMembers
             If Not m_IsEdited Then Exit Sub
             Select Case Result
                 ' Clears the edited flag only and leaves the undo stacks alone.
-                Case ConfigureResult.PartialSuccess
-                    'User decided not to configure if error occurred.
-                    'Values have already been changed.
+                Case ConfigureResult.Success
+                    'Configure is ok. Values have already been changed.
                     m_IsEdited = False
 
-                Case ConfigureResult.Success
-                    'Configure is ok. We can remove the item from the undo stack.
+                Case ConfigureResult.PartialSuccess
+                    'Error occurred. We can remove the item from the undo stack.
                     If (UndoValuesCollection.Count > 0) Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If

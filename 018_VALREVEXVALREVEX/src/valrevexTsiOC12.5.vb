@@ -379,7 +379,7 @@ Partial Public Class valrevexTsiOC12
             If Not m_IsEdited Then Exit Sub
 
             Select Case Result
-                Case ConfigureResult.AccessDenied
+                Case ConfigureResult.Success
                     ' The edit flag is cleared but VtNow is kept, so the next refresh replaces the
                     ' screen with device values.
                     m_IsEdited = False

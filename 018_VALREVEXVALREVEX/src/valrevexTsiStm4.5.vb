@@ -774,9 +774,9 @@ Partial Public Class valrevexTsiStm4
         If m_IsEdited = True Then
             Select Case Result
 
-                ' A failed configure clears the bulk codes and the column edit marks and ends
-                ' editing.
-                Case Is = ConfigureResult.Failed
+                ' A configure that went through clears the bulk codes and the column edit marks
+                ' and ends editing; a failed one drops its undo values.
+                Case Is = ConfigureResult.Success
                     Dim PortCtl, PortIndex As Integer
 
                     'Reset Bulk VT config flags
@@ -793,7 +793,7 @@ Partial Public Class valrevexTsiStm4
                     DisableTable = False
                     m_IsEdited = False
 
-                Case Is = ConfigureResult.Succeeded
+                Case Is = ConfigureResult.Failed
                     If UndoValuesCollection.Count > 0 Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
