@@ -303,6 +303,37 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' Issue 30: the 018 controls whose ConfigureDone took its end-edit branch under a failure name
+        ''' (TsiStm4, TsiOC12; IPAddress's own check-box flag): after a configure that went through the
+        ''' control shows unedited, and Undo writes the old value back to the service.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-STM4", "TsiMain", 6, "CbwPortCfg", "0")>
+        <InlineData("R1N2-OC12", "valrevexTsi", 2, "CbwSlot", "0")>
+        <InlineData("R2N2-IPSU", "LocalIPtoset", 2, "Local IP to set", "192.168.10.10")>
+        Public Sub ConfigureThatWentThrough_LeavesTheControlUnedited_AndUndoWritesTheOldValue(unitName As String, control As String, group As Integer, datapoint As String, old As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim ctl = Find(Of Control)(w.Open(unitName), control)
+                ShowPageOf(ctl)
+                w.OpenSession()
+                Try
+                    Select Case control
+                        Case "LocalIPtoset" : Find(Of TextBox)(ctl, "Quad4").Text = "11"
+                        Case Else : Pick(Find(Of ComboBox)(ctl, "cbwA"), "Disabled")
+                    End Select
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.NotEqual(old, w.ServiceValue(group, datapoint))
+                    Assert.False(CType(ctl, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
+                    Assert.NotEqual(Drawing.Color.Wheat, ctl.BackColor)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Undo())
+                    Assert.Equal(old, w.ServiceValue(group, datapoint))
+                Finally
+                    w.Restore(group, datapoint, old)
+                End Try
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
