@@ -226,9 +226,9 @@ Namespace Global.VALREVEX
             RefreshView()
         End Sub
 
-        ''' <summary>A completed write drops the undo entry Configure kept, as the other controls do.</summary>
+        ''' <summary>A failed write drops the undo entry Configure kept, as the other controls do.</summary>
         Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements Global.VALREVEX.VALREVEX.DatapointCustomControl.ConfigureDone
-            If Result = ConfigureResult.valrevexConfigureCompleted AndAlso m_UndoCollection.Count > 0 Then
+            If Result = ConfigureResult.valrevexConfigureFailed AndAlso m_UndoCollection.Count > 0 Then
                 m_UndoCollection.Remove(m_UndoCollection.Count)
             End If
         End Sub
