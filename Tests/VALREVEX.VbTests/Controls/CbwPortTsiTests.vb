@@ -60,7 +60,7 @@ Namespace Controls
                 Assert.Equal(Of Integer)(1, CInt(indices.GetValue(1, 1)))
                 Assert.False(ctrl.IsEdited)
 
-                ctrl.ConfigureDone(ConfigureResult.Failed)
+                ctrl.ConfigureDone(ConfigureResult.Success)
                 ctrl.Undo(values, indices)
                 Assert.Equal(Of Integer)(Free, CInt(values.GetValue(0)))
                 Assert.Equal(Of Integer)(&H206, CInt(values.GetValue(1)))
