@@ -888,7 +888,7 @@ Public Class valrevexGbeLearn
         End Try
     End Function
     ''' <summary>
-    ''' On Undone the edit flag is cleared. On Complete the newest undo values entry is dropped.
+    ''' On Undone or Success the edit flag is cleared. On Failed the newest undo values entry is dropped.
     ''' Nothing happens when the control is not edited.
     ''' </summary>
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone

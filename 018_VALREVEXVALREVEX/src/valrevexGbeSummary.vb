@@ -1184,8 +1184,8 @@ Imports System.ComponentModel
 
 
     ''' <summary>
-    ''' Aborted clears the edit flag, and success drops the newest undo values set. Timeout and
-    ''' waiting leave everything unchanged.
+    ''' Aborted and success clear the edit flag, and timeout (Failed) drops the newest undo values set.
+    ''' Waiting leaves everything unchanged.
     ''' </summary>
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
 
