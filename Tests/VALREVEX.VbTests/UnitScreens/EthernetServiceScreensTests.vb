@@ -26,15 +26,6 @@ Namespace UnitScreens
             WaitForRefresh()
         End Sub
 
-        ''' <summary>The screen reads its page's datapoints on its next refresh tick (1 s).</summary>
-        Private Shared Sub WaitForRefresh()
-            Dim until As Date = Date.Now.AddMilliseconds(2500)
-            Do While Date.Now < until
-                Application.DoEvents()
-                System.Threading.Thread.Sleep(50)
-            Loop
-        End Sub
-
         Private Shared Function DisableText(ctrl As Control) As Boolean
             Dim dp As Object = ctrl
             Return CBool(dp.valrevexDisableText)

@@ -283,12 +283,7 @@ Namespace UnitScreens
                 Dim s As Global.VALREVEX.VALREVEX.JifE1 = OpenScreen(Of Global.VALREVEX.VALREVEX.JifE1)(w, "JIFE1")
                 Dim grid As Control = Find(Of Control)(s, "jvtData1")
                 Find(Of TabControl)(s, "MainTabControl").SelectedTab = Find(Of TabPage)(s, "TabJvtData")
-                ' The page's datapoints are read on the screen's next refresh tick (1 s).
-                Dim until As Date = Date.Now.AddMilliseconds(2500)
-                Do While Date.Now < until
-                    Application.DoEvents()
-                    System.Threading.Thread.Sleep(50)
-                Loop
+                WaitForRefresh()
                 Assert.True(grid.Visible)
                 Assert.Equal("0", Find(Of Control)(grid, "B1F1R1").Text)
                 Assert.Equal("0", Find(Of Control)(grid, "B3F4R9").Text)

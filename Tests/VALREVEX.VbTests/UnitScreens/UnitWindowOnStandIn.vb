@@ -94,9 +94,18 @@ Namespace UnitScreens
 
     ''' <summary>
     ''' What a person does on a unit screen in the screen tests: find a control, pick a combo box item,
-    ''' open a combo box's list, read its items.
+    ''' open a combo box's list, read its items, wait for the screen's refresh.
     ''' </summary>
     Public Module ScreenInput
+
+        ''' <summary>The screen reads its page's datapoints on its next refresh tick (1 s).</summary>
+        Public Sub WaitForRefresh()
+            Dim until As Date = Date.Now.AddMilliseconds(2500)
+            Do While Date.Now < until
+                Application.DoEvents()
+                System.Threading.Thread.Sleep(50)
+            Loop
+        End Sub
 
         Public Function Find(Of T As Control)(parent As Control, name As String) As T
             Return UnitWindowOnStandIn.Find(Of T)(parent, name)
