@@ -1217,7 +1217,7 @@ Partial Class OC3cbw
         '
         Me.lblSsmMode.Location = New System.Drawing.Point(8, 18)
         Me.lblSsmMode.Size = New System.Drawing.Size(110, 20)
-        Me.lblSsmMode.Text = "SsmMode"
+        Me.lblSsmMode.Text = "SSM Mode"
         Me.lblSsmMode.Name = "lblSsmMode"
         '
         'SsmMode
@@ -3186,7 +3186,7 @@ Partial Class OC3cbw
         Me.grpPathErrors.Controls.Add(Me.B3BerThreshold)
         Me.grpPathErrors.Location = New System.Drawing.Point(8, 107)
         Me.grpPathErrors.Size = New System.Drawing.Size(605, 112)
-        Me.grpPathErrors.Text = "PathErrors"
+        Me.grpPathErrors.Text = "STS-1 Path"
         Me.grpPathErrors.Name = "grpPathErrors"
         '
         'ValrevexHistOc121
@@ -3315,7 +3315,7 @@ Partial Class OC3cbw
         'TabJifport
         '
         Me.TabJifport.Controls.Add(Me.grpJIFport)
-        Me.TabJifport.Text = "Jifport"
+        Me.TabJifport.Text = "JIFports"
         Me.TabJifport.UseVisualStyleBackColor = True
         Me.TabJifport.Name = "TabJifport"
         '

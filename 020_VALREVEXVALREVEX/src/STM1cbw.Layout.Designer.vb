@@ -292,21 +292,21 @@ Partial Class STM1cbw
         'Label2
         '
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(8, 364)
+        Me.Label2.Location = New System.Drawing.Point(10, 21)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(82, 18)
+        Me.Label2.Size = New System.Drawing.Size(70, 19)
         Me.Label2.TabIndex = 322
-        Me.Label2.Text = "VC-4 # 14"
+        Me.Label2.Text = "VC-4"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(94, 364)
+        Me.Label3.Location = New System.Drawing.Point(8, 210)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(82, 19)
+        Me.Label3.Size = New System.Drawing.Size(110, 21)
         Me.Label3.TabIndex = 330
-        Me.Label3.Text = "VC-4 # 15"
+        Me.Label3.Text = "MS BER Threshold"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label4
@@ -314,6 +314,7 @@ Partial Class STM1cbw
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(180, 364)
         Me.Label4.Name = "Label4"
+        Me.Label4.Visible = False
         Me.Label4.Size = New System.Drawing.Size(82, 18)
         Me.Label4.TabIndex = 338
         Me.Label4.Text = "VC-4 # 16"
@@ -328,9 +329,9 @@ Partial Class STM1cbw
         Me.ValrevexComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox1.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox1.ItemHeight = 13
-        Me.ValrevexComboBox1.Location = New System.Drawing.Point(152, 387)
+        Me.ValrevexComboBox1.Location = New System.Drawing.Point(122, 258)
         Me.ValrevexComboBox1.Name = "ValrevexComboBox1"
-        Me.ValrevexComboBox1.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox1.Size = New System.Drawing.Size(140, 21)
         Me.ValrevexComboBox1.TabIndex = 345
         Me.ValrevexComboBox1.valrevexDisableText = False
         Me.ValrevexComboBox1.valrevexDpAdditionalValue = Nothing
@@ -360,9 +361,9 @@ Partial Class STM1cbw
         Me.ValrevexComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ValrevexComboBox2.FormatToType = valrevexComboBox.FormatType.None
         Me.ValrevexComboBox2.ItemHeight = 13
-        Me.ValrevexComboBox2.Location = New System.Drawing.Point(222, 387)
+        Me.ValrevexComboBox2.Location = New System.Drawing.Point(122, 210)
         Me.ValrevexComboBox2.Name = "ValrevexComboBox2"
-        Me.ValrevexComboBox2.Size = New System.Drawing.Size(66, 21)
+        Me.ValrevexComboBox2.Size = New System.Drawing.Size(140, 21)
         Me.ValrevexComboBox2.TabIndex = 312
         Me.ValrevexComboBox2.valrevexDisableText = False
         Me.ValrevexComboBox2.valrevexDpAdditionalValue = Nothing
@@ -421,6 +422,7 @@ Partial Class STM1cbw
         Me.EnumColumn2.Location = New System.Drawing.Point(8, 387)
         Me.EnumColumn2.Size = New System.Drawing.Size(140, 20)
         Me.EnumColumn2.Name = "EnumColumn2"
+        Me.EnumColumn2.Visible = False
         '
         'GroupBox2
         '
@@ -442,6 +444,7 @@ Partial Class STM1cbw
         Me.ValrevexComboBox3.valrevexDpName = "ValrevexComboBox3"
         Me.ValrevexComboBox3.valrevexGrpIndex = 5
         Me.ValrevexComboBox3.Name = "ValrevexComboBox3"
+        Me.ValrevexComboBox3.Visible = False
         '
         'ValrevexComboBox4
         '
@@ -536,6 +539,7 @@ Partial Class STM1cbw
         Me.EnumColumn1.Location = New System.Drawing.Point(266, 364)
         Me.EnumColumn1.Size = New System.Drawing.Size(140, 20)
         Me.EnumColumn1.Name = "EnumColumn1"
+        Me.EnumColumn1.Visible = False
         '
         'LoopbackModePoh
         '
@@ -613,6 +617,9 @@ Partial Class STM1cbw
         '
         'grbSonet
         '
+        Me.grbSonet.Controls.Add(Me.Label3)
+        Me.grbSonet.Controls.Add(Me.ValrevexComboBox2)
+        Me.grbSonet.Controls.Add(Me.ValrevexComboBox1)
         Me.grbSonet.Controls.Add(Me.ValrevexHeader1)
         Me.grbSonet.Controls.Add(Me.LoopbackModePoh)
         Me.grbSonet.Controls.Add(Me.lblSignalStatus)
@@ -635,7 +642,7 @@ Partial Class STM1cbw
         Me.grbSonet.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grbSonet.Location = New System.Drawing.Point(656, 4)
         Me.grbSonet.Name = "grbSonet"
-        Me.grbSonet.Size = New System.Drawing.Size(270, 267)
+        Me.grbSonet.Size = New System.Drawing.Size(270, 291)
         Me.grbSonet.TabIndex = 60
         Me.grbSonet.TabStop = False
         Me.grbSonet.Text = " Monitor"
@@ -1237,7 +1244,7 @@ Partial Class STM1cbw
         Me.grpSTS.Controls.Add(Me.lblLine)
         Me.grpSTS.Location = New System.Drawing.Point(8, 8)
         Me.grpSTS.Size = New System.Drawing.Size(605, 95)
-        Me.grpSTS.Text = "STS"
+        Me.grpSTS.Text = "Signal Status"
         Me.grpSTS.Name = "grpSTS"
         '
         'lblLoopbackPath
@@ -1265,7 +1272,7 @@ Partial Class STM1cbw
         'lblPmDataClear
         '
         Me.lblPmDataClear.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 210)
+        Me.lblPmDataClear.Location = New System.Drawing.Point(8, 234)
         Me.lblPmDataClear.Name = "lblPmDataClear"
         Me.lblPmDataClear.Size = New System.Drawing.Size(110, 24)
         Me.lblPmDataClear.TabIndex = 305
@@ -1283,7 +1290,7 @@ Partial Class STM1cbw
         Me.PmDataClear.ForeColor = System.Drawing.Color.Black
         Me.PmDataClear.FormatToType = valrevexComboBox.FormatType.None
         Me.PmDataClear.ItemHeight = 13
-        Me.PmDataClear.Location = New System.Drawing.Point(122, 210)
+        Me.PmDataClear.Location = New System.Drawing.Point(122, 234)
         Me.PmDataClear.Name = "PmDataClear"
         Me.PmDataClear.Size = New System.Drawing.Size(96, 21)
         Me.PmDataClear.TabIndex = 306
@@ -1485,6 +1492,8 @@ Partial Class STM1cbw
         '
         'grpPathErrors
         '
+        Me.grpPathErrors.Controls.Add(Me.Label2)
+        Me.grpPathErrors.Controls.Add(Me.Label4)
         Me.grpPathErrors.Controls.Add(Me.B3BerThreshold)
         Me.grpPathErrors.Controls.Add(Me.Sts1)
         Me.grpPathErrors.Controls.Add(Me.StsLine)
@@ -1497,7 +1506,7 @@ Partial Class STM1cbw
         Me.grpPathErrors.Controls.Add(Me.EsP1)
         Me.grpPathErrors.Location = New System.Drawing.Point(8, 107)
         Me.grpPathErrors.Size = New System.Drawing.Size(605, 112)
-        Me.grpPathErrors.Text = "PathErrors"
+        Me.grpPathErrors.Text = "VC-4 Path"
         Me.grpPathErrors.Name = "grpPathErrors"
         '
         'ValrevexHistOc121
@@ -2196,14 +2205,14 @@ Partial Class STM1cbw
         'lblB3BerThreshold
         '
         Me.lblB3BerThreshold.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 234)
+        Me.lblB3BerThreshold.Location = New System.Drawing.Point(8, 258)
         Me.lblB3BerThreshold.Name = "lblB3BerThreshold"
-        Me.lblB3BerThreshold.Size = New System.Drawing.Size(200, 24)
+        Me.lblB3BerThreshold.Size = New System.Drawing.Size(110, 21)
         Me.lblB3BerThreshold.TabIndex = 309
         Me.lblB3BerThreshold.Text = "VC-4 Path BER Threshold"
         Me.lblB3BerThreshold.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblB3BerThreshold.valrevexDpName = "B3BerThreshold"
-        Me.lblB3BerThreshold.valrevexGrpIndex = 4
+        Me.lblB3BerThreshold.valrevexGrpIndex = 1
         '
         'BerLfeS
         '
@@ -2643,11 +2652,6 @@ Partial Class STM1cbw
         '
         'grpVTinfo
         '
-        Me.grpVTinfo.Controls.Add(Me.Label2)
-        Me.grpVTinfo.Controls.Add(Me.Label3)
-        Me.grpVTinfo.Controls.Add(Me.Label4)
-        Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox1)
-        Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox2)
         Me.grpVTinfo.Controls.Add(Me.EnumColumn2)
         Me.grpVTinfo.Controls.Add(Me.ValrevexComboBox3)
         Me.grpVTinfo.Controls.Add(Me.EnumColumn1)
@@ -2670,7 +2674,7 @@ Partial Class STM1cbw
         Me.grpVTinfo.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpVTinfo.Location = New System.Drawing.Point(70, 27)
         Me.grpVTinfo.Name = "grpVTinfo"
-        Me.grpVTinfo.Size = New System.Drawing.Size(501, 414)
+        Me.grpVTinfo.Size = New System.Drawing.Size(501, 370)
         Me.grpVTinfo.TabIndex = 3
         Me.grpVTinfo.TabStop = False
         Me.grpVTinfo.Text = "TU Information for Port-X "

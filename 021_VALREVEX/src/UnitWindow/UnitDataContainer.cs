@@ -220,7 +220,11 @@ namespace VALREVEX
 			Array indices = null, values = null;
 			screen.Configure(BothSides, ref indices, ref values);
 			if (indices == null || values == null)
+			{
+				// The screen may have rolled back edits it refused: the tools show what it reports now.
+				UpdateTools();
 				return ConfigureResult.NoChange;
+			}
 			ConfigureResult result = Write(indices, values, screen.UpdatePhysLocation);
 			screen.ConfigureDone(result);
 			// A confirmed Rack/Shelf/Slot change reloads the view, as its prompt says (no Undo then).

@@ -178,6 +178,24 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>Issue 36: a configure that the screen's check rolls back leaves nothing to write, and the toolbar says so.</summary>
+        <Fact>
+        Public Sub FXO_ReceiveLevelOutsideTheUnitsRange_RolledBackAndConfigureNoLongerOffered()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N1-FXO")
+                Dim level = Find(Of NumericUpDown)(screen, "RcvLevel")   ' -20.0 to 2.0 dB
+                Dim tools = Find(Of ToolStrip)(w.Main, "UnitTools")
+                w.OpenSession()
+                level.Value = 50D
+                Application.DoEvents()
+                Assert.True(tools.Items(0).Enabled)
+                Assert.Equal(Global.VALREVEX.ConfigureResult.NoChange, w.Main.UnitView.Configure(False))
+                Assert.Equal(-20D, level.Value)
+                Assert.False(tools.Items(0).Enabled)   ' Configuration
+                Assert.False(tools.Items(2).Enabled)   ' Cancel
+            End Using
+        End Sub
+
         <Fact>
         Public Sub _2WVF_OptionAbove4_EnablesTheSignallingControls()
             Using w As New UnitWindowOnStandIn()
