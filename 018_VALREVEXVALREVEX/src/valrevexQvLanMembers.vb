@@ -454,7 +454,7 @@ System.ComponentModel.Description("The datapoint name from units.xml this contro
         End Get
         Set(ByVal Value As Integer)
             Try
-                If Not Value Then grpindex = 0 Else Me.grpindex = CType(Value, Short)
+                If Value = 0 Then grpindex = 0 Else Me.grpindex = CType(Value, Short)
                 If Not Me.h7datapoint Is Nothing Then Me.Init(Me.myUnit, Nothing)
 
             Catch
