@@ -363,8 +363,13 @@ namespace VALREVEX.Service.Data.COM
         /// </summary>
         private IList<IGroup> CreateGroups()
         {
-            return H7Unit.Groups.Cast<CH7Group>().Select(g => Group.Create(g)).ToList();
+            var groups = new GroupList();
+            groups.AddRange(H7Unit.Groups.Cast<CH7Group>().Select(g => Group.Create(g)));
+            return groups;
         }
+
+        /// <summary>The groups list, also the IGroupCollection that the controls take it as (valrevexGbeSecCount.Init).</summary>
+        private sealed class GroupList : List<IGroup>, IGroupCollection { }
 
         /// <summary>
         /// The unit's fibre format: the system format looked up for an SDH or a non-SDH unit.
