@@ -3,10 +3,13 @@
 ''' MAC pages (PortSelect1-4) did not ship. A column of port buttons 1-8 (plus 9 and 10 on the
 ''' statistics page, SelectType "Stats"); picking one sets SelectedPort (1-based, -1 = none) and raises
 ''' OnPortSelectChanged with the 0-based index and whether that port is enabled. A port that is not
-''' enabled (PortEnabled) cannot be picked from its button.
+''' enabled (PortEnabled) cannot be picked from its button. Its page reads it as a datapoint control of
+''' its group (valrevexGrpIndex, 1-based): Paddleboard follows the group's "PaddleBoard" (Eth1000's
+''' flipPorta enables the port detail boxes only for a "86498-" paddleboard).
 ''' </summary>
 Public Class valrevexGbePortSelect
     Inherits System.Windows.Forms.UserControl
+    Implements DatapointCustomControl
 
     Public Delegate Sub PortSelectChangedHandler(ByVal Idx As Integer, ByVal Enabled As Boolean)
     Public Event OnPortSelectChanged As PortSelectChangedHandler
@@ -74,6 +77,85 @@ Public Class valrevexGbePortSelect
             End If
         End Set
     End Property
+
+    Private m_PaddleboardIndex As Integer = -1
+    Private Event PassError As PassErrorHandler Implements valrevexCustomControl.OnError
+    Public Event OnHelpDescriptionChange As HelpChangeHandler Implements valrevexCustomControl.OnHelpDescriptionChange
+    Private Event OnValueChange As ValueChangeHandler Implements DatapointCustomControl.OnValueChanged
+
+    Private ReadOnly Property ControlType As DatapointCustomControlTypes Implements valrevexCustomControl.ControlType
+        Get
+            Return DatapointCustomControlTypes.valrevexLabel
+        End Get
+    End Property
+
+    Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements valrevexCustomControl.Init
+        Try
+            m_PaddleboardIndex = CType(Obj, Service.Data.IUnit).Groups()(valrevexGrpIndex - 1).DatapointIndexByName("PaddleBoard")
+            If Data IsNot Nothing Then RefreshFromArray(Data)
+        Catch ex As Exception
+            RaiseEvent PassError(ex, Name & ".Init")
+        End Try
+    End Sub
+
+    ''' <summary>A new paddleboard is taken as a new pick of the selected port, so the page redraws it.</summary>
+    Private Sub RefreshFromArray(ByVal Va As Array) Implements DatapointCustomControl.RefreshFromArray
+        If Va Is Nothing OrElse m_PaddleboardIndex < 0 Then Exit Sub
+        Dim value As String = CStr(CType(Va.GetValue(m_PaddleboardIndex), Array).GetValue(0))
+        If value = Paddleboard Then Exit Sub
+        Paddleboard = value
+        If m_SelectedPort > 0 Then SelectedPort = m_SelectedPort
+    End Sub
+
+    Private ReadOnly Property Access As DatapointAccess Implements DatapointCustomControl.Access
+        Get
+            Return DatapointAccess.Read
+        End Get
+    End Property
+
+    Private ReadOnly Property GroupIndex As Integer Implements DatapointCustomControl.GroupIndex
+        Get
+            Return valrevexGrpIndex
+        End Get
+    End Property
+
+    Private ReadOnly Property IsEdited As Boolean Implements DatapointCustomControl.IsEdited
+        Get
+            Return False
+        End Get
+    End Property
+
+    Private ReadOnly Property DatapointAndArrayIndices As Array Implements DatapointCustomControl.DatapointAndArrayIndices
+        Get
+            Return Nothing
+        End Get
+    End Property
+
+    Private ReadOnly Property UndoCount As Short Implements DatapointCustomControl.UndoCount
+        Get
+            Return 0
+        End Get
+    End Property
+
+    Private Function ConfigureCount(ByVal BothSides As Boolean) As Short Implements DatapointCustomControl.ConfigureCount
+        Return 0
+    End Function
+
+    Private Sub Configure(ByVal BothSides As Boolean, ByRef Values As Array, ByRef ArrayIndices As Array) Implements DatapointCustomControl.Configure
+        Values = Nothing
+        ArrayIndices = Nothing
+    End Sub
+
+    Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
+    End Sub
+
+    Private Sub Undo(ByRef Values As Array, ByRef ArrayIndices As Array) Implements DatapointCustomControl.Undo
+        Values = Nothing
+        ArrayIndices = Nothing
+    End Sub
+
+    Private Sub Cancel() Implements DatapointCustomControl.Cancel
+    End Sub
 
     Private Sub BuildButtons()
         Controls.Clear()
