@@ -1008,6 +1008,9 @@ Partial Class OC3cbw
         Me.ValrevexJIFport.Location = New System.Drawing.Point(8, 16)
         Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 255)
         Me.ValrevexJIFport.Name = "ValrevexJIFport"
+        Me.ValrevexJIFport.valrevexDpName = "VtAssign"
+        Me.ValrevexJIFport.valrevexGrpIndex = 1
+        Me.ValrevexJIFport.valrevexUnitType = valrevexJIFport.UnitType.OC3cbw
         '
         'LoopbackMode
         '

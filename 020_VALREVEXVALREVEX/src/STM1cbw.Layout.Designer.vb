@@ -2395,6 +2395,7 @@ Partial Class STM1cbw
         Me.ValrevexTsiStm1a2.Location = New System.Drawing.Point(410, 43)
         Me.ValrevexTsiStm1a2.Size = New System.Drawing.Size(381, 232)
         Me.ValrevexTsiStm1a2.Name = "ValrevexTsiStm1a2"
+        Me.ValrevexTsiStm1a2.Visible = False
         '
         'lblTug1
         '
@@ -2422,6 +2423,8 @@ Partial Class STM1cbw
         Me.ValrevexStm4Nms1.Location = New System.Drawing.Point(19, 280)
         Me.ValrevexStm4Nms1.Size = New System.Drawing.Size(266, 55)
         Me.ValrevexStm4Nms1.Name = "ValrevexStm4Nms1"
+        Me.ValrevexStm4Nms1.valrevexDpName = "NmsMode"
+        Me.ValrevexStm4Nms1.valrevexGrpIndex = 2
         '
         'ValrevexTIFport1
         '
