@@ -2425,6 +2425,7 @@ Partial Class STM1cbw
         Me.ValrevexStm4Nms1.Name = "ValrevexStm4Nms1"
         Me.ValrevexStm4Nms1.valrevexDpName = "NmsMode"
         Me.ValrevexStm4Nms1.valrevexGrpIndex = 2
+        Me.ValrevexStm4Nms1.valrevexUnitType = valrevexStm4Nms.NmsUnitType.STM1
         '
         'ValrevexTIFport1
         '
