@@ -38,7 +38,7 @@ Namespace UnitScreens
         <Theory>
         <InlineData("ValrevexGbeLatency1=2 ms,ValrevexGbeLatency2=Local(R),ValrevexGbeLatency3=20:09:01,ValrevexGbeLatency4=3 ms,ValrevexGbePortInfo1=48.00")>
         <InlineData("ValrevexGbeTdmSlots1=2,ValrevexGbeTdmIn1=")>
-        <InlineData("ValrevexGbeLineL=,ValrevexGbeLineR=")>
+        <InlineData("ValrevexGbeLineL=OK,ValrevexGbeLineR=")>
         <InlineData("ValrevexGbeStats1=20")>
         <InlineData("ValrevexGbeTraffPassed1=45")>
         <InlineData("ValrevexGbeTraffLost1=45")>
@@ -68,12 +68,14 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
-        ''' Line Setup: pipe 1's SPE slot 2 unassigned from its context menu; MAC: port 1's first static
+        ''' Line Setup: pipe 1's SPE slot 2 unassigned from its context menu; Line Monitor: pipe 1's H4
+        ''' test digit stepped up with a click on its column header; MAC: port 1's first static
         ''' address deleted with the screen's Delete button. Configured, read back by another
         ''' connection, then undone.
         ''' </summary>
         <Theory>
         <InlineData("ValrevexGbeTdmSlots1", 0, "Tdm1AssignSts", 1, "-", "Assigned")>
+        <InlineData("ValrevexGbeLineL", 4, "H4Xmt_2", 0, "1X", "0X")>
         <InlineData("ValrevexGbeMacAllowed1", 6, "MacAddr", 0, "00:00:00:00:00:00", "00:0A:5C:20:11:01")>
         Public Sub Edit_IsConfigured_AndUndone(control As String, group As Integer, datapoint As String, item As Integer, edited As String, served As String)
             Using w As New UnitWindowOnStandIn()
@@ -82,7 +84,10 @@ Namespace UnitScreens
                 ShowPageOf(ctl)
                 w.OpenSession()
                 Try
-                    If control = "ValrevexGbeTdmSlots1" Then
+                    If control = "ValrevexGbeLineL" Then
+                        Dim flags = System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance
+                        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(Find(Of Control)(ctl, "cmdIncH4"), New Object() {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+                    ElseIf control = "ValrevexGbeTdmSlots1" Then
                         Dim slot = Find(Of Label)(ctl, "AssignedSts1_2")
                         Assert.Equal("2", slot.Text)
                         ClickMenuPath(OpenContextMenu(slot, 1), "0")
@@ -99,7 +104,7 @@ Namespace UnitScreens
                     Assert.Equal(served, w.ServiceValue(group, datapoint, item))
                 Finally
                     w.Restore(group, datapoint, served, item)
-                    If control <> "ValrevexGbeTdmSlots1" Then w.Restore(group, "QvId", "1", item)
+                    If control = "ValrevexGbeMacAllowed1" Then w.Restore(group, "QvId", "1", item)
                 End Try
             End Using
         End Sub
