@@ -1823,6 +1823,12 @@ Partial Class OC12
         Me.ValrevexHistOc121.Name = "ValrevexHistOc121"
         Me.ValrevexHistOc121.Size = New System.Drawing.Size(307, 218)
         Me.ValrevexHistOc121.TabIndex = 1
+        Me.ValrevexHistOc121.valrevexDpCellCurrent = "CellCurrent"
+        Me.ValrevexHistOc121.valrevexDpCellLast = "CellLast"
+        Me.ValrevexHistOc121.valrevexDpCellPeriod = "CellPeriod"
+        Me.ValrevexHistOc121.valrevexDpCellTime = "CellTime"
+        Me.ValrevexHistOc121.valrevexDpName = "CellHistory"
+        Me.ValrevexHistOc121.valrevexGrpIndex = 5
         '
         'B1CellPeriod
         '

@@ -290,7 +290,7 @@ namespace VistaNetService
 					foreach (var a in r[9].Split('|'))
 					{
 						var p = a.Split('=');
-						dp.Allowed.Add(new AllowedValue { Value = p[0], Status = p.Length > 1 ? int.Parse(p[1]) : 0, Tag = tag++, Description = p.Length > 2 ? p[2] : p[0] });
+						dp.Allowed.Add(new AllowedValue { Value = p[0], Status = p.Length > 1 ? int.Parse(p[1]) : 0, Tag = p.Length > 3 ? byte.Parse(p[3]) : tag++, Description = p.Length > 2 ? p[2] : p[0] });
 					}
 				}
 				UnitTypes[uint.Parse(r[0])].Groups[int.Parse(r[1])].Datapoints.Add(dp);
