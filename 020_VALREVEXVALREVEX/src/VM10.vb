@@ -122,6 +122,12 @@ Partial Public Class VM10
         Set(value As Global.VALREVEX.Service.Data.IUnit)
             Try
                 MainTabControl.Visible = False
+                ' As JIF: the table gets a VT group only when a slot button is checked on the Show VT
+                ' tab (the designer's checked Jvt1L would leave it on group 0).
+                jvtDataTable.valrevexGrpIndex = 0
+                For Each rb As RadioButton In VTSlotRadioButtons
+                    rb.Checked = False
+                Next
                 MyBase.Unit = value
                 If value Is Nothing Then Exit Property
                 MainTabControl_SelectedIndexChanged(Nothing, Nothing)
