@@ -3346,6 +3346,9 @@ Partial Class OC12b
         Me.ValrevexJIFport.Name = "ValrevexJIFport"
         Me.ValrevexJIFport.Location = New System.Drawing.Point(9, 18)
         Me.ValrevexJIFport.Size = New System.Drawing.Size(501, 256)
+        Me.ValrevexJIFport.valrevexDpName = "VtAssign"
+        Me.ValrevexJIFport.valrevexGrpIndex = 1
+        Me.ValrevexJIFport.valrevexUnitType = valrevexJIFport.UnitType.OC12
         '
         'GroupBox2
         '

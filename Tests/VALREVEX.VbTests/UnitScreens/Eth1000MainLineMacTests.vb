@@ -13,20 +13,6 @@ Namespace UnitScreens
     Public Class Eth1000MainLineMacTests
 
         ''' <summary>Shows the page that holds ctrl (and the outer page of a nested tab control).</summary>
-        Private Shared Sub ShowPageOf(ctrl As Control)
-            Dim page As Control = ctrl
-            Do Until TypeOf page Is TabPage AndAlso TypeOf page.Parent.Parent IsNot TabPage
-                page = page.Parent
-            Loop
-            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-            page = ctrl
-            Do Until TypeOf page Is TabPage
-                page = page.Parent
-            Loop
-            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-            WaitForRefresh()
-        End Sub
-
         Private Shared Function Texts(ctrl As Control) As IEnumerable(Of String)
             Return ctrl.Controls.Cast(Of Control)().SelectMany(Function(c) {c.Text}.Concat(Texts(c)))
         End Function

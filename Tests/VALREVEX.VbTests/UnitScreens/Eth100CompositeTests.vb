@@ -8,15 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class Eth100CompositeTests
 
-        Private Shared Sub ShowPageOf(ctrl As Control)
-            Dim page As Control = ctrl
-            Do Until TypeOf page Is TabPage
-                page = page.Parent
-            Loop
-            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-            WaitForRefresh()
-        End Sub
-
         ''' <summary>The texts of a control's cells (children with TabIndex below count), in TabIndex order.</summary>
         Private Shared Function Cells(ctrl As Control, count As Integer) As String()
             Return ctrl.Controls.Cast(Of Control)().Where(Function(c) c.TabIndex < count).OrderBy(Function(c) c.TabIndex).Select(Function(c) c.Text).ToArray()

@@ -64,6 +64,7 @@ Namespace UnitScreens
         ''' </summary>
         <Theory>
         <InlineData("R1N2-OC12")>
+        <InlineData("R1N2-OC12B")>
         <InlineData("R1N2-OC48")>
         <InlineData("R1N2-OC3CBW")>
         Public Sub JifPort_VtUnassignedByRightClick_IsConfiguredAndUndone(unitName As String)

@@ -8,19 +8,6 @@ Namespace UnitScreens
     <Xunit.Collection("Unit screens")>
     Public Class OverheadTestByteHistoryTests
 
-        Private Shared Sub ShowPageOf(ctrl As Control)
-            Dim pages As New List(Of TabPage)
-            Dim c As Control = ctrl
-            Do Until c Is Nothing
-                If TypeOf c Is TabPage Then pages.Insert(0, CType(c, TabPage))
-                c = c.Parent
-            Loop
-            For Each page In pages
-                CType(page.Parent, TabControl).SelectedTab = page
-            Next
-            WaitForRefresh()
-        End Sub
-
         ''' <summary>
         ''' The panel shows the service's NMS location and channel bytes; an orderwire byte ticked on
         ''' the (remote) unit is configured, read back and undone.

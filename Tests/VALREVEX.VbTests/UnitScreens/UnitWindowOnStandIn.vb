@@ -107,6 +107,20 @@ Namespace UnitScreens
             Loop
         End Sub
 
+        ''' <summary>Shows the tab page (and every page around it) that holds the control, as a user clicks them, and waits for the refresh.</summary>
+        Public Sub ShowPageOf(ctrl As Control)
+            Dim pages As New List(Of TabPage)
+            Dim c As Control = ctrl
+            Do Until c Is Nothing
+                If TypeOf c Is TabPage Then pages.Insert(0, CType(c, TabPage))
+                c = c.Parent
+            Loop
+            For Each page In pages
+                CType(page.Parent, TabControl).SelectedTab = page
+            Next
+            WaitForRefresh()
+        End Sub
+
         Public Function Find(Of T As Control)(parent As Control, name As String) As T
             Return UnitWindowOnStandIn.Find(Of T)(parent, name)
         End Function
