@@ -92,7 +92,7 @@ Public Class valrevexGbePortSelect
     Private Sub Init(ByVal Obj As Object, ByVal Data As Array) Implements valrevexCustomControl.Init
         Try
             m_PaddleboardIndex = CType(Obj, Service.Data.IUnit).Groups()(valrevexGrpIndex - 1).DatapointIndexByName("PaddleBoard")
-            If Data IsNot Nothing Then RefreshFromArray(Data)
+            RefreshFromArray(Data)
         Catch ex As Exception
             RaiseEvent PassError(ex, Name & ".Init")
         End Try

@@ -12,7 +12,6 @@ Namespace UnitScreens
     <Collection("Unit screens")>
     Public Class Eth1000MainLineMacTests
 
-        ''' <summary>Shows the page that holds ctrl (and the outer page of a nested tab control).</summary>
         Private Shared Function Texts(ctrl As Control) As IEnumerable(Of String)
             Return ctrl.Controls.Cast(Of Control)().SelectMany(Function(c) {c.Text}.Concat(Texts(c)))
         End Function

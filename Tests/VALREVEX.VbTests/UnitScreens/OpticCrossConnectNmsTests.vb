@@ -17,12 +17,7 @@ Namespace UnitScreens
         Private Shared Function ShowPageOf(screen As Control, name As String, errors As List(Of String)) As Control
             Dim c = Find(Of Control)(screen, name)
             AddHandler CType(c, Global.VALREVEX.VALREVEX.valrevexCustomControl).OnError, Sub(ex, comment) errors.Add(comment & ": " & ex.Message)
-            Dim page As Control = c
-            While Not TypeOf page Is TabPage
-                page = page.Parent
-            End While
-            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-            WaitForRefresh()
+            ScreenInput.ShowPageOf(c)
             Return c
         End Function
 
