@@ -48,6 +48,38 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' Issue 39: each screen keeps one cache of its slot or port assignment that every tab's alerts write,
+        ''' so the page keeps its table and its port buttons after every other tab has been shown.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N1-CDAX", "Show VT")>
+        <InlineData("R1N1-CDAXv3", "Show VT")>
+        <InlineData("R2N2-E1", "Show TU-12")>
+        <InlineData("R2N2-DS1Q", "Show VT")>
+        <InlineData("R2N2-JIFS", "Show VT")>
+        <InlineData("R2N2-JIFE1", "Show VT")>
+        Public Sub ThePageKeepsItsPortsAfterTheOtherTabs(unit As String, page As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim main As TabControl = Find(Of TabControl)(w.Open(unit), "MainTabControl")
+                Dim tab As TabPage = main.TabPages.Cast(Of TabPage)().Single(Function(p) p.Text = page)
+                ShowPageOf(tab)
+                Dim ports As String() = EnabledPorts(tab)
+                Assert.NotEmpty(ports)
+                For Each other As TabPage In Descendants(main).OfType(Of TabPage)().Where(Function(p) p IsNot tab AndAlso Not Descendants(tab).Contains(p)).ToArray()
+                    ShowPageOf(other)
+                Next
+                ShowPageOf(tab)
+                Assert.Null(w.Main.UnitView.LastError)
+                Assert.Equal(ports, EnabledPorts(tab))
+                Assert.True(Descendants(tab).Any(Function(c) c.Visible AndAlso (TypeOf c Is Global.VALREVEX.VALREVEX.valrevexJvtData OrElse TypeOf c Is Global.VALREVEX.VALREVEX.valrevexTtuData)))
+            End Using
+        End Sub
+
+        Private Shared Function EnabledPorts(tab As TabPage) As String()
+            Return Descendants(tab).OfType(Of RadioButton)().Where(Function(b) b.Enabled).Select(Function(b) b.Name).OrderBy(Function(n) n).ToArray()
+        End Function
+
         ''' <summary>The data table the page shows (T1E1's page holds a VT and a TU-12 one, one shown per mode).</summary>
         Private Shared Function ShownTable(tab As TabPage) As Control
             Return Descendants(tab).Single(Function(c) c.Visible AndAlso (TypeOf c Is Global.VALREVEX.VALREVEX.valrevexJvtData OrElse TypeOf c Is Global.VALREVEX.VALREVEX.valrevexTtuData))
