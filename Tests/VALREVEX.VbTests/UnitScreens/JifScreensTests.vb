@@ -113,7 +113,8 @@ Namespace UnitScreens
 
                 Dim items = slotP.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()
                 Assert.DoesNotContain("Slot #6", items)
-                Assert.Equal(7, items.Count)
+                ' Nor R's Slot #1, which the service has assigned.
+                Assert.Equal(6, items.Count)
                 ' The channel with the slot keeps it in its own list.
                 DropDown(slotQ)
                 Assert.Contains("Slot #6", slotQ.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
@@ -137,8 +138,8 @@ Namespace UnitScreens
                 Assert.True(Disabled(Find(Of Control)(s, "StatusQ")))
                 Assert.True(Disabled(Find(Of Control)(s, "StatusP")))
 
-                slotQ.SelectedIndex = slotQ.Items.IndexOf("Slot #1")
-                slotP.SelectedIndex = slotP.Items.IndexOf("Slot #2")
+                slotQ.SelectedIndex = slotQ.Items.IndexOf("Slot #5")
+                slotP.SelectedIndex = slotP.Items.IndexOf("Slot #6")
 
                 Assert.False(Disabled(Find(Of Control)(s, "StatusQ")))
                 Assert.False(Disabled(Find(Of Control)(s, "XmtByteQ")))
@@ -146,8 +147,8 @@ Namespace UnitScreens
                 ' The receive byte also needs its receive test checked.
                 Assert.Equal(Not Find(Of CheckBox)(s, "RcvTestP").Checked, Disabled(Find(Of Control)(s, "RcvByteP")))
                 Dim itemsS = Find(Of ComboBox)(s, "SlotS").Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()
-                Assert.DoesNotContain("Slot #1", itemsS)
-                Assert.DoesNotContain("Slot #2", itemsS)
+                Assert.DoesNotContain("Slot #5", itemsS)
+                Assert.DoesNotContain("Slot #6", itemsS)
             End Using
         End Sub
 

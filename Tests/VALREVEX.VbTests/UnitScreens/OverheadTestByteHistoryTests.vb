@@ -46,11 +46,11 @@ Namespace UnitScreens
 
         ''' <summary>
         ''' The test-byte box shows the byte the service transmits; another byte picked is configured,
-        ''' read back and undone. On E1 and JIFE1 a row is active only once a slot names its VT (picked
-        ''' first, as the user does); JFDM's rows 1 and 2 are the VTs the service has assigned.
+        ''' read back and undone. On JIFE1 a row is active only once a slot names its VT (picked first, as
+        ''' the user does); E1's row S and JFDM's rows 1 and 2 are the VTs the service has assigned.
         ''' </summary>
         <Theory>
-        <InlineData("R2N2-E1", "XmtByteS", "SlotS", "Slot #1")>
+        <InlineData("R2N2-E1", "XmtByteS", Nothing, Nothing)>
         <InlineData("R2N2-JFDM", "XmtByte1", Nothing, Nothing)>
         <InlineData("R2N2-JIFE1", "XmtByte1", "SlotS", " 1, 2")>
         Public Sub XmtByte_ShowsTheTestByte_AndAnotherByteIsConfiguredAndUndone(unitName As String, control As String, slot As String, slotItem As String)

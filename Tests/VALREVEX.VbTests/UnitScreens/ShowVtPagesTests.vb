@@ -17,7 +17,7 @@ Namespace UnitScreens
         <InlineData("R2N2-JIFS", "Show VT", "JvtQ")>
         <InlineData("R2N2-JIFS2", "Show VT", "JvtP")>
         <InlineData("R2N2-T1E1", "Show VT/TU", "rbSlot3")>
-        <InlineData("R2N2-E1", "Show TU-12", "JvtQ")>
+        <InlineData("R2N2-E1", "Show TU-12", "JvtR")>
         <InlineData("R2N2-PTIE", "Show TU-12", "Jvt3")>
         <InlineData("R2N3-VM10", "Show VT", "Jvt7R")>
         <InlineData("R1N1-CDAX", "Show VT", "JvtSlot7")>
