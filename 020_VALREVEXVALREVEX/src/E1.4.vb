@@ -575,17 +575,16 @@ Partial Public Class E1
     End Sub
 
     ''' <summary>
-    ''' A slot taken by one channel is no longer offered by the other three (the rule of the
-    ''' DropDown handlers). A channel showing the same slot keeps it in its list.
+    ''' Rebuilds the other three channels' lists with their DropDown handlers, so a slot taken by
+    ''' cb is no longer offered there and a slot cb gave up is offered again. Their shown slots stay
+    ''' and no change is raised on them.
     ''' </summary>
     Private Sub AssignSlot(ByVal cb As valrevexComboBox)
         Try
-            If cb.Text = "-" OrElse cb.Text = "" Then Exit Sub
-            For Each other As valrevexComboBox In SlotComboboxesArray
-                If other IsNot cb AndAlso other.Text <> cb.Text AndAlso other.Items.Contains(cb.Text) Then
-                    other.Items.Remove(cb.Text)
-                End If
-            Next
+            If cb IsNot SlotS Then SlotS_DropDown(Nothing, Nothing)
+            If cb IsNot SlotR Then SlotR_DropDown(Nothing, Nothing)
+            If cb IsNot SlotQ Then SlotQ_DropDown(Nothing, Nothing)
+            If cb IsNot SlotP Then SlotP_DropDown(Nothing, Nothing)
         Catch ex As Exception : TransferError(ex, Name & ".AssignSlot")
         End Try
     End Sub

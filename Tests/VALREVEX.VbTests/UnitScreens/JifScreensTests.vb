@@ -138,8 +138,8 @@ Namespace UnitScreens
                 Assert.True(Disabled(Find(Of Control)(s, "StatusQ")))
                 Assert.True(Disabled(Find(Of Control)(s, "StatusP")))
 
-                slotQ.SelectedIndex = slotQ.Items.IndexOf("Slot #5")
-                slotP.SelectedIndex = slotP.Items.IndexOf("Slot #6")
+                slotQ.SelectedIndex = slotQ.Items.IndexOf("Slot #1")
+                slotP.SelectedIndex = slotP.Items.IndexOf("Slot #2")
 
                 Assert.False(Disabled(Find(Of Control)(s, "StatusQ")))
                 Assert.False(Disabled(Find(Of Control)(s, "XmtByteQ")))
@@ -147,8 +147,8 @@ Namespace UnitScreens
                 ' The receive byte also needs its receive test checked.
                 Assert.Equal(Not Find(Of CheckBox)(s, "RcvTestP").Checked, Disabled(Find(Of Control)(s, "RcvByteP")))
                 Dim itemsS = Find(Of ComboBox)(s, "SlotS").Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()
-                Assert.DoesNotContain("Slot #5", itemsS)
-                Assert.DoesNotContain("Slot #6", itemsS)
+                Assert.DoesNotContain("Slot #1", itemsS)
+                Assert.DoesNotContain("Slot #2", itemsS)
             End Using
         End Sub
 
