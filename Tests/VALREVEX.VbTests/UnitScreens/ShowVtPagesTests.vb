@@ -76,7 +76,7 @@ Namespace UnitScreens
                 ShowPageOf(tab)
                 Assert.Null(w.Main.UnitView.LastError)
                 Assert.Equal(ports, EnabledPorts(tab))
-                Assert.True(Descendants(tab).Any(Function(c) c.Visible AndAlso (TypeOf c Is Global.VALREVEX.VALREVEX.valrevexJvtData OrElse TypeOf c Is Global.VALREVEX.VALREVEX.valrevexTtuData)))
+                Assert.NotNull(ShownTable(tab))
             End Using
         End Sub
 
