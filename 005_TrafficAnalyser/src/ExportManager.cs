@@ -77,7 +77,14 @@ namespace TrafficAnalyser
 
         private static void StartExport(object exportItems) 
         {
-            ExportItemsToExcel((IEnumerable<ExportItem>)exportItems);
+            try
+            {
+                ExportItemsToExcel((IEnumerable<ExportItem>)exportItems);
+            }
+            catch (Exception ex)
+            {
+                MessageBox.Show(ex.Message);
+            }
         }
 
         public static void ExportItemsToExcel(IEnumerable<ExportItem> items)
