@@ -252,9 +252,9 @@ namespace TrafficAnalyser
                 }
             }
 
-            // Set after each change, so the button follows whether the selector returns a
-            // selection collection.
-            btnGenerateReport.IsEnabled = selectorUnitsPorts.SelectedItems != null;
+            // Set after each change, so the button follows whether any unit or port type is
+            // selected.
+            btnGenerateReport.IsEnabled = selectorUnitsPorts.SelectedItems != null && ((System.Collections.IList)selectorUnitsPorts.SelectedItems).Count > 0;
         }
 
 
