@@ -484,7 +484,7 @@ namespace TrafficAnalyser
             }
 
             // determine availability of generate report button
-            btnGenerateReport.IsEnabled = items.Count > 1;
+            btnGenerateReport.IsEnabled = items.Count > 1 || !m_ReportAnalyser.ShowStsList;
 
             // if we should not continue
             if (btnGenerateReport.IsEnabled)
@@ -532,7 +532,21 @@ namespace TrafficAnalyser
         /// </summary>
         private void StsSelectionChanged(object sender, SelectionChangedEventArgs e)
         {
+            // store items
+            IList items = selectorSts.SelectedItems;
+            m_SelectedStses.Clear();
 
+            // get all selected items
+            if (items != null)
+            {
+                foreach (KeyValuePair<int, string> pair in items)
+                {
+                    m_SelectedStses.Add(pair.Key);
+                }
+            }
+
+            // enable report generate button
+            btnGenerateReport.IsEnabled = m_SelectedStses.Count > 0;
         }
 
         /// <summary>
