@@ -283,7 +283,7 @@ namespace TrafficAnalyser
                                 case 1: return CbwModes.SPE_Drop;
                                 case 3: return CbwModes.SPE_Tie;
                                 default:
-                                    switch (this.Mode & 184) // 0b10111000 to mask CBW bits
+                                    switch (this.Mode & 248) // 0b11111000 to mask CBW bits
                                     {
                                         // Oc48 has no CBW_3; the mask value 72 sets bit 6 and
                                         // gives CBW_24, which only Oc48 decodes.
