@@ -198,10 +198,9 @@ namespace TrafficAnalyser
                     for (int i = 1; i < this.EtherPorts.Count; i++)
                     {
                         // Null entries are skipped, so the list may have gaps.
-                        if (this.EtherPorts[i] != null)
+                        if (this.EtherPorts[i] != null && this.EtherPorts[i].Assigned == false)
                         {
-                            // Unlike the single-port boards, the Assigned flag is not checked
-                            // here.
+                            // As on the single-port boards, assigned ports are skipped.
                             if (i > 0 && i < 5)
                             {
                                 if (GetModuleType(this.ModuleAValue) == ModuleTypes.Valid)
