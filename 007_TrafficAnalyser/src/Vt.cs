@@ -189,6 +189,8 @@ namespace TrafficAnalyser
             {
                 // 7 is the "no JIF port" pattern, except on newer OC-3, where it is 0x1F. SPE JIF
                 // units check only the low three bits, and other types are never assigned.
+                if (JifPortValue == -1)
+                    return false;
                 switch (ParentUnitType)
                 {
                     case Unit.UnitTypes.Oc1:
