@@ -139,10 +139,9 @@ namespace TrafficAnalyser
                             columnsTotalWidth += (float) column.Width.DisplayValue;
                         }
                     }
-                    // Shrinks only when the visible columns exceed the full page width, but then
-                    // fits them to the width inside the margins, so tables between those two
-                    // widths keep scale 1.
-                    if (columnsTotalWidth > PageSize.Width)
+                    // Shrinks when the visible columns exceed the width inside the margins, and
+                    // then fits them to that width.
+                    if (columnsTotalWidth > PageSize.Width - 2*PageMargin)
                     {
                         return (PageSize.Width - 2*PageMargin)/columnsTotalWidth;
                     }
