@@ -72,7 +72,7 @@ namespace TrafficAnalyser
                     var bounds = VisualTreeHelper.GetDescendantBounds(mPrintItem.VisualData);
                     // The bitmap is sized to the page area below the header, so anything of the
                     // visual beyond that is cut off.
-                    var rtb = new RenderTargetBitmap((int) Width, (int) (Height - HeaderHeight - 5), 120d,
+                    var rtb = new RenderTargetBitmap((int) Width, (int) (Height - HeaderHeight - 5), 96d,
                                                      96d, PixelFormats.Pbgra32);
 
                     var dv = new DrawingVisual();
@@ -99,14 +99,16 @@ namespace TrafficAnalyser
                     var columnsAmount = mPrintItem.GridData.Columns.Count(column => column.Visibility == Visibility.Visible);
 
                     var arr = new System.Drawing.RectangleF[columnsAmount];
-                    // Indexed by DisplayIndex, so visibility follows the on-screen column order;
-                    // the row cells below are looked up with the same index and so must be stored
-                    // in display order.
+                    // Indexed by DisplayIndex, so columns print in the on-screen order; a row
+                    // holds its values in collection order (each column binds "[index]"), so
+                    // valueIndex maps a display position to the column's value in the row.
                     var validColumn = new bool[mPrintItem.GridData.Columns.Count];
+                    var valueIndex = new int[mPrintItem.GridData.Columns.Count];
                     var validColumnIndex = 0;
-                    foreach (DataGridColumn column in mPrintItem.GridData.Columns)
+                    foreach (DataGridColumn column in mPrintItem.GridData.Columns.OrderBy(c => c.DisplayIndex))
                     {
                         validColumn[column.DisplayIndex] = column.Visibility == Visibility.Visible;
+                        valueIndex[column.DisplayIndex] = mPrintItem.GridData.Columns.IndexOf(column);
                         if (validColumn[column.DisplayIndex])
                         {
                             // Each visible column starts at the right edge of the previous visible
@@ -151,7 +153,7 @@ namespace TrafficAnalyser
                         {
                             if (validColumn[j])
                             {
-                                var cellData = row[j];
+                                var cellData = row[valueIndex[j]];
                                 arr[validColumnIndex].Y = (float) pos.Y;
                                 //drawing cell border
                                 dc.DrawRectangle(null, new Pen(Brushes.Black, 1),
