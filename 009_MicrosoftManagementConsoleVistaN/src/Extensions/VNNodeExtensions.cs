@@ -233,7 +233,7 @@ namespace Microsoft.ManagementConsole.VistaNET.Extensions
 					// when paths are off, are flattened so their children attach directly to
 					// currNode.
 					bool showPort = (child_left.ParentRelPosition % 1000) >= 100;
-					if (!showPath || showPort)
+					if (!showPath || !showPort)
 					{
 						AddChildren(currNode, child.Children, showPath, ref count, false);
 						continue;
