@@ -549,7 +549,7 @@ namespace Microsoft.ManagementConsole.VistaNET
                 {
                     case VALREVEX.TreeNodeTypes.nodeType:
                         // If it exists then maintenance and discovery complete
-                        VALREVEX.Service.Data.IPhysicalEntity ipeNode = Data.LeftMost();
+                        VALREVEX.Service.Data.IPhysicalEntity ipeNode = child.Data.LeftMost();
                         
                         if (ipeNode.OperationalState == VALREVEX.Service.Enums.EntityOperState.up)
                         {
