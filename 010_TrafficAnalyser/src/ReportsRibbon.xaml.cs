@@ -417,9 +417,8 @@ namespace TrafficAnalyser
         {
             try
             {
-                // LoadFrom resolves a relative path, so the plug-in library is looked up relative
-                // to the current directory.
-                var reportAssembly = Assembly.LoadFrom("ReportAnalyser.dll");
+                // The plug-in library is looked up in the application's base directory.
+                var reportAssembly = Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ReportAnalyser.dll"));
                 Type[] types = reportAssembly.GetTypes();
 
                 // Every concrete subclass of ReportAnalyserBase is created through its public
