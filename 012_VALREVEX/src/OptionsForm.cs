@@ -613,10 +613,9 @@ namespace VALREVEX
 
                     foreach (var r in network.Rings)
                     {
-                        string ringName = r.DisplayName.Trim();
-                        // Trim fails first on a null DisplayName, so the null test here never
-                        // decides anything. Only an empty or blank name falls back to the default
-                        // name.
+                        string ringName = r.DisplayName != null ? r.DisplayName.Trim() : null;
+                        // A null DisplayName is not trimmed and stays null. A null, empty or blank
+                        // name falls back to the default name.
                         if (ringName == null || ringName == "")
                         {
                             ringName = (network.Name == "T1MX" ? "Group " : "Ring ") + r.Number.ToString();
@@ -628,7 +627,7 @@ namespace VALREVEX
 
                         foreach (var node in r.Nodes)
                         {
-                            string nodeName = node.DisplayName.Trim();
+                            string nodeName = node.DisplayName != null ? node.DisplayName.Trim() : null;
                             if (nodeName == null || nodeName == "")
                             {
                                 nodeName = "Node " + node.Number.ToString();
