@@ -561,6 +561,7 @@ namespace VALREVEX
             // 
             // RemoteAddressComboBox
             // 
+            this.RemoteAddressComboBox.DisplayMember = "Key";
             this.RemoteAddressComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed;
             this.RemoteAddressComboBox.FormattingEnabled = true;
             this.RemoteAddressComboBox.IntegralHeight = false;
