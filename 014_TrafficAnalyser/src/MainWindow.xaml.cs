@@ -139,7 +139,7 @@ namespace TrafficAnalyser
 
                 else
                 {
-                    this.WindowState = (WindowState)appWindowStatus;
+                    this.WindowState = ((WindowState)appWindowStatus == WindowState.Minimized) ? WindowState.Normal : (WindowState)appWindowStatus;
                     // Stored values of 0 or less leave the XAML defaults in place.
                     this.Top = ((appTop > 0) ? appTop : this.Top);
                     this.Left = ((appLeft > 0) ? appLeft : this.Left);
