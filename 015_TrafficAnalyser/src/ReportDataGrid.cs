@@ -317,10 +317,10 @@ namespace TrafficAnalyser
         {
             foreach (DataGridColumn dataGridColumn in Columns)
             {
-                // The header is matched with Contains, not equality, because a node counter title
-                // may carry an alias suffix, e.g. "Hits [edge1]" still matches "Hits". The first
-                // matching column wins.
-                if (dataGridColumn.Header.ToString().Contains(column.Header))
+                // The header is matched as the plain header or the plain header with an alias
+                // suffix, because a node counter title may carry one, e.g. "Hits [edge1]" still
+                // matches "Hits". The first matching column wins.
+                if (HeaderMatches(dataGridColumn.Header.ToString(), column))
                 {
                     dataGridColumn.Header = GetColumnHeader(column);
                     // Setting the width to 0 before Auto forces a new measure. Setting Auto alone
@@ -346,13 +346,19 @@ namespace TrafficAnalyser
             }
         }
 
+        private static bool HeaderMatches(string header, Column column)
+        {
+            return header == column.Header
+                || (header.StartsWith(column.Header + " [", StringComparison.Ordinal) && header.EndsWith("]", StringComparison.Ordinal));
+        }
+
         private void UpdateColumnVisibility(Column column, bool isVisible)
         {
             foreach (DataGridColumn dataGridColumn in Columns)
             {
-                // Same Contains matching as in UpdateColumnTitle, so a column whose title has an
+                // Same matching as in UpdateColumnTitle, so a column whose title has an
                 // alias suffix is still found. Only the first match is changed and reported.
-                if (dataGridColumn.Header.ToString().Contains(column.Header))
+                if (HeaderMatches(dataGridColumn.Header.ToString(), column))
                 {
                     dataGridColumn.Visibility = isVisible ? Visibility.Visible : Visibility.Hidden;
                     OnColumnCheckedChanged(column, isVisible);
