@@ -64,7 +64,8 @@ namespace TrafficAnalyser
         public void UpdateFilteredData(string inputText)
         {
             var activeDocument = this.ActiveDocument as ReportViewDocument;
-            activeDocument.UpdateFilteredData(inputText);
+            if (activeDocument != null)
+                activeDocument.UpdateFilteredData(inputText);
         }
 
         /// <summary>
