@@ -123,10 +123,10 @@ namespace VALREVEX
                         {
                             System.Xml.Serialization.XmlSerializer writer = new System.Xml.Serialization.XmlSerializer(typeof(ExternalNetworkStructure.Network));
 
-                            // Writes to the path chosen in the Browse dialog, which m_FileName
-                            // mirrors. StreamWriter creates the file or overwrites an existing
+                            // Writes to m_FileName, the path last chosen in the Browse dialog.
+                            // StreamWriter creates the file or overwrites an existing
                             // one.
-                            System.IO.StreamWriter file = new System.IO.StreamWriter(SaveInventoryFileDialog.FileName);
+                            System.IO.StreamWriter file = new System.IO.StreamWriter(m_FileName);
                             writer.Serialize(file, network);
                             file.Close();
                         }
