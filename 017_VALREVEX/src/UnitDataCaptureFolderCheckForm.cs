@@ -856,8 +856,12 @@ catch (Exception x2)
                         break;
                 }
             }
-            catch
+            catch (Exception x)
             {
+                if (m_CurState == WizState.Scan && !bgwScan.IsBusy)
+                {
+                    bgwScan_RunWorkerCompleted(this, new RunWorkerCompletedEventArgs(new CheckResult(false, x.GetType().ToString() + ": " + x.Message), null, false));
+                }
                 this.tabControlMain.SelectedTab = tabResults;
             }
         }
