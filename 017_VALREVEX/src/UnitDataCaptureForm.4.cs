@@ -19,6 +19,7 @@ namespace VALREVEX
             {
                 MessageBox.Show("Error: Could not contact VistaNetService. Please restart VistaNET and VistaNetService. If the error persists, please contact technical support.");
                 this.Close();
+                return;
             }
             try
             {
@@ -68,11 +69,16 @@ namespace VALREVEX
                     LaunchCapture(Queue.State.Running);
                 }
             }
-            catch
+            catch (Exception ex)
             {
-                // Any failure while loading discards the loaded queue for an empty one. That empty
-                // queue is what FormClosing later saves.
-                m_Queue = new Queue();
+                // A failure while loading keeps the saved queue, also when it fails before the
+                // queue is read; an empty queue is used only when none was saved. That queue is
+                // what FormClosing later saves.
+                MessageBox.Show("Error while loading Unit Capture: " + ex.Message);
+                if (m_Queue == null)
+                {
+                    m_Queue = Queue.Load() ?? new Queue();
+                }
             }
             finally
             {
