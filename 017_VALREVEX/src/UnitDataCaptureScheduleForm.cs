@@ -399,14 +399,14 @@ namespace VALREVEX
             try
             {
                 UnhookFormChangedEvents();
-                m_Enabled = checkEnable.Checked;
+                UnitCapture.Schedule.FrequencyType frequency;
                 try
                 {
-                    m_Schedule.Frequency = (UnitCapture.Schedule.FrequencyType)comboFrequency.SelectedIndex;
+                    frequency = (UnitCapture.Schedule.FrequencyType)comboFrequency.SelectedIndex;
                 }
                 catch
                 {
-                    m_Schedule.Frequency = (UnitCapture.Schedule.FrequencyType)0;
+                    frequency = (UnitCapture.Schedule.FrequencyType)0;
                 }
                 // An empty selection (-1) or an out-of-range index is stored as 0. All fields are
                 // stored whatever the frequency.
@@ -430,11 +430,7 @@ namespace VALREVEX
                 // Takes the date from datePicker and the hour and minute from timePicker, with
                 // seconds zeroed. For recurring frequencies the date comes from a hidden picker.
                 scheduleTime = new DateTime(scheduleDate.Year,scheduleDate.Month, scheduleDate.Day, scheduleTime.Hour,scheduleTime.Minute, 0);
-                m_Schedule.DayOfWeek = dayOfWeek;
-                m_Schedule.WeekOfMonth = weekOfMonth;
-                m_Schedule.MonthOfYear = monthOfYear;
-                m_Schedule.Time = scheduleTime;
-                if (m_Schedule.Frequency == UnitCapture.Schedule.FrequencyType.Once)
+                if (checkEnable.Checked && frequency == UnitCapture.Schedule.FrequencyType.Once)
                 {
                     // Because seconds are zeroed, a time in the current minute already counts as
                     // past. At 10:30:15, choosing 10:30 is rejected.
@@ -447,6 +443,12 @@ namespace VALREVEX
                         return;
                     }
                 }
+                m_Enabled = checkEnable.Checked;
+                m_Schedule.Frequency = frequency;
+                m_Schedule.DayOfWeek = dayOfWeek;
+                m_Schedule.WeekOfMonth = weekOfMonth;
+                m_Schedule.MonthOfYear = monthOfYear;
+                m_Schedule.Time = scheduleTime;
             }
             catch
             {
