@@ -462,10 +462,10 @@ namespace VALREVEX {
 
 			bytesSel	 = BitConverter.GetBytes(m_BrushSelected.Color.ToArgb());
 			bytesWheat = BitConverter.GetBytes(Color.Wheat.ToArgb());
-			// Bytes 1 to 3 are the colour channels of the ARGB value in little-endian order and
-			// byte 0 is alpha, so alpha keeps the selected colour's value. Each channel halves
+			// Bytes 0 to 2 are the colour channels of the ARGB value in little-endian order and
+			// byte 3 is alpha, so alpha keeps the selected colour's value. Each channel halves
 			// before adding, so the sum can never pass 255.
-			for (int i=1; i <= 3; ++i) {
+			for (int i=0; i <= 2; ++i) {
 				bytesSel[i] = (byte)((bytesSel[i]/2)+(bytesWheat[i]/2));
 			}
 			mixedCol	= Color.FromArgb(BitConverter.ToInt32(bytesSel,0));
