@@ -941,7 +941,7 @@ namespace VALREVEX
             // V1.23 NMS cannt be edited if channel is used for hairpin
             if (m_NmsChanIndex == chanNum)
             {
-                m_NmsChanIndex = -1;
+                SetNmsChannelIndex(-1);
             }
 
             if (m_UnitPdhMode == UnitPdhMode.E1)
@@ -1009,6 +1009,7 @@ namespace VALREVEX
             {
                 foreach (var t in m_Channels)
                 {
+                    t.SetNmsMode(false);
                     t.Value = (short) (t.Value & 0x001F);
                     t.Store();
                 }
@@ -1050,7 +1051,7 @@ namespace VALREVEX
                 foreach (var t in m_Channels)
                 {
                     if (t.Index >= m_NumOfChan) break;
-                    if (t.Edited) t.Store();
+                    if (t.Edited || t.NmsEdited) t.Store();
                     m_Slots[t.Slot].KnownAsUsed = true;
                 }
                 m_NmsChanPrevIndex = m_NmsChanIndex;
