@@ -25,8 +25,8 @@ namespace VALREVEX
     {
       /// <summary>
       /// These values must match the column order in the XAML. Save and PrintPage switch on each
-      /// column's DisplayIndex as if it were a ColumnIndex, so reordering the columns changes which
-      /// field lands under which header.
+      /// column's position in Columns as if it were a ColumnIndex, and write the columns in
+      /// display order.
       /// </summary>
       StartedAt = 0,
       User,
@@ -125,7 +125,7 @@ namespace VALREVEX
       {
         get 
         {
-          TimeSpan duration = new TimeSpan(0);
+          TimeSpan duration = m_EndedAt - m_StartedAt;
 
           if (duration.TotalMinutes < 1)      // if less than 1 min
           return ((int)duration.TotalSeconds).ToString() + " sec";
@@ -495,14 +495,14 @@ namespace VALREVEX
 
               // Calculate order of columns in display
               var visibleColumns = new List<Tuple<int, string>>();
-              foreach (DataGridColumn col in this.myDataGrid.Columns)
+              foreach (DataGridColumn col in this.myDataGrid.Columns.OrderBy(c => c.DisplayIndex))
               {
                 if (col.Visibility == System.Windows.Visibility.Visible)
-                  visibleColumns.Add(Tuple.Create(col.DisplayIndex, col.Header.ToString()));
+                  visibleColumns.Add(Tuple.Create(this.myDataGrid.Columns.IndexOf(col), col.Header.ToString()));
               }
 
-              // Details gets a DisplayIndex one past the largest visible one. It therefore sorts
-              // last and never matches a ColumnIndex case. With all ten columns visible it is 10.
+              // Details gets an index one past the largest visible one. It is added last and
+              // never matches a ColumnIndex case. With all ten columns visible it is 10.
               int DetailsColIdx = visibleColumns.Max(c => c.Item1) + 1;
               visibleColumns.Add(Tuple.Create(DetailsColIdx, "Details"));
 
@@ -550,7 +550,7 @@ namespace VALREVEX
                     if (HtmlFormat)
                     {
                       string Style = "";
-                      // Details cells wrap in a narrow, smaller column. Display index 0 is the
+                      // Details cells wrap in a narrow, smaller column. Column index 0 is the
                       // Time column, which is kept on one line.
                       if (visibleCol.Item1 == DetailsColIdx) Style = "word-wrap:break-word;font-size:smaller;max-width:200px";
                       else if (visibleCol.Item1 == 0) Style = "white-space:nowrap";
@@ -783,7 +783,7 @@ namespace VALREVEX
           var visibleColumns = new List<Tuple<int, string, float>>();
           float totalDividedWidth = 0;
 
-          foreach (DataGridColumn col in myDataGrid.Columns)
+          foreach (DataGridColumn col in myDataGrid.Columns.OrderBy(c => c.DisplayIndex))
           {
             if (col.Visibility == System.Windows.Visibility.Visible)
             {
@@ -854,8 +854,9 @@ namespace VALREVEX
 
           int displayItemCount = 0;
           // Ordinary cells are measured up to a quarter of the page height. Details may grow to
-          // the full page height.
+          // the space left below the headers.
           float MaxDetailsHeight = PageHeight * 0.25f;
+          float FreshPageSpace = ev.MarginBounds.Bottom - CurTopY;
           while (m_GridItemCurrIndex < myDataGridItemList.Count)
           {
             // Calculate heights of current row item
@@ -868,15 +869,15 @@ namespace VALREVEX
             // this is a bit of a fudge, but should be OK only needing to update two places if Activities change.
 
             int colIdx = 0;
-            foreach (DataGridColumn col in myDataGrid.Columns)
+            foreach (DataGridColumn col in myDataGrid.Columns.OrderBy(c => c.DisplayIndex))
             {
               if (col.Visibility == System.Windows.Visibility.Visible)
               {
                 string itemText = "";
 
-                // The mapping here must match the switch in Save. Both rely on DisplayIndex
-                // equalling ColumnIndex.
-                switch (col.DisplayIndex)
+                // The mapping here must match the switch in Save. Both rely on the column's
+                // position in Columns equalling ColumnIndex.
+                switch (myDataGrid.Columns.IndexOf(col))
                 {
                   case (int)ColumnIndex.Action: itemText = current.ActionAsString; break;
                   case (int)ColumnIndex.StartedAt: itemText = current.StartedAt.ToString(); break;
@@ -906,7 +907,7 @@ namespace VALREVEX
                               : Regex.Replace(current.Details.Trim(), @"[\r\n]+", " | ");
 
             // Get display height, determine if this item will fit on page
-            currItemHeight = Math.Max(currItemHeight, ev.Graphics.MeasureString(detailsText, DetailsFont, new SizeF(visibleColumns[colIdx].Item3, PageHeight), m_PrintSf).Height);
+            currItemHeight = Math.Min(Math.Max(currItemHeight, ev.Graphics.MeasureString(detailsText, DetailsFont, new SizeF(visibleColumns[colIdx].Item3, FreshPageSpace), m_PrintSf).Height), FreshPageSpace);
             rowFontList.Add(DetailsFont);
             rowTextList.Add(detailsText);
             // A row that does not fit leaves m_GridItemCurrIndex unchanged, so the next page
@@ -926,7 +927,8 @@ namespace VALREVEX
             CurTopY += currItemHeight;
             m_GridItemCurrIndex++;
           }
-          // If no row fits on a fresh page, the job ends here without printing the rest.
+          // A row is cut to the space below the headers, so only a page without such space
+          // ends the job here.
           displayItemCount = pageItemText.Count;
           bool DoPrint = true;
 
