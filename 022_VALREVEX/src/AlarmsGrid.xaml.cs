@@ -305,7 +305,8 @@ namespace VALREVEX
                         // Times before 1900 stand for an absent set or clear time, which is the
                         // DateTime default in timeline rows. They are written as empty cells.
                         StoreItem(ref tw, ae.SetTime.Year < 1900 ? "" : ae.SetTime.ToString(), WriteHtml);
-                        StoreItem(ref tw, ae.ClearTime.Year < 1900 ? "" : ae.ClearTime.ToString(), WriteHtml);
+                        if (myDataGrid.Columns[(int)ColumnIndex.ClearTime].Visibility == Visibility.Visible)
+                            StoreItem(ref tw, ae.ClearTime.Year < 1900 ? "" : ae.ClearTime.ToString(), WriteHtml);
 
                         if (ShowSets)
                             StoreItem(ref tw, ae.Sets, WriteHtml);
@@ -328,7 +329,11 @@ namespace VALREVEX
                     tw.Close();
                 }
             }
-            catch { }
+            catch (Exception ex)
+            {
+                if (OnError != null)
+                    OnError(ex);
+            }
         }
 
         public void Print(string Header)
@@ -551,9 +556,12 @@ namespace VALREVEX
                         ev.Graphics.DrawString(ae.SetTime.Year < 1900 ? "" : ae.SetTime.ToString(), ru, Brushes.Black, colWinRect[i], m_PrintSf);
                         i++;
 
-                        colWinRect[i].Y = yPt;
-                        ev.Graphics.DrawString(ae.ClearTime.Year < 1900 ? "" : ae.ClearTime.ToString(), ru, Brushes.Black, colWinRect[i], m_PrintSf);
-                        i++;
+                        if (myDataGrid.Columns[(int)ColumnIndex.ClearTime].Visibility == Visibility.Visible)
+                        {
+                            colWinRect[i].Y = yPt;
+                            ev.Graphics.DrawString(ae.ClearTime.Year < 1900 ? "" : ae.ClearTime.ToString(), ru, Brushes.Black, colWinRect[i], m_PrintSf);
+                            i++;
+                        }
 
                         if (ShowSets)
                         {
