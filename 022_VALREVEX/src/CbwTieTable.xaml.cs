@@ -174,7 +174,7 @@ namespace VALREVEX
                         RingNumTie, NodeNumTie, default(Sides), default(CbwPortLetters)));
 
             // Selects the new row so Delete acts on it.
-            dgCbwTies.SelectedIndex = m_CbwTieEntries.Count - 1;
+            dgCbwTies.SelectedItem = m_CbwTieEntries[m_CbwTieEntries.Count - 1];
 
             btnApply.IsEnabled = true;
             UpdateMenuAvailability();
@@ -227,9 +227,9 @@ namespace VALREVEX
 
         private void btnDelete_Click(object sender, RoutedEventArgs e)
         {
-            // Needs a selected row. SelectedIndex -1 would make RemoveAt throw, and Delete is
+            // Needs a selected row. The selected item itself is removed, and Delete is
             // disabled when nothing is selected.
-            m_CbwTieEntries.RemoveAt(dgCbwTies.SelectedIndex);
+            m_CbwTieEntries.Remove(dgCbwTies.SelectedItem as CbwTieTableItem);
 
             btnDelete.IsEnabled = (dgCbwTies.SelectedItem != null);
             btnApply.IsEnabled = true;
