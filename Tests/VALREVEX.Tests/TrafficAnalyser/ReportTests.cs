@@ -126,6 +126,14 @@ namespace VALREVEX.Tests.Analyser
             }, rows);
         }
 
+        /// <summary>On an OC-48, Mode 72 (bit 6 with bit 3) is a CBW-24 port; Mode 8 stays CBW-12.</summary>
+        [Fact]
+        public void AtrByBandwidthLine_Oc48Mode72_IsCbw24()
+        {
+            Assert.Equal(CbwPort.CbwModes.CBW_24, new CbwPort { ParentUnitType = Unit.UnitTypes.Oc48, Mode = 72 }.CbwMode);
+            Assert.Equal(CbwPort.CbwModes.CBW_12, new CbwPort { ParentUnitType = Unit.UnitTypes.Oc48, Mode = 8 }.CbwMode);
+        }
+
         [Fact]
         public void DropVtUtilization_CountsAssignedAndFreeDropVtsForThePieChart()
         {
@@ -136,6 +144,16 @@ namespace VALREVEX.Tests.Analyser
             // The pie chart plots the column named by the report title.
             Assert.Equal(report.GetReportTitle(), report.GetColumns()[1].Header);
             Assert.Equal(new[] { new object[] { "Assigned", 3 }, new object[] { "Free", 6 } }, rows);
+        }
+
+        /// <summary>A drop VT whose VtAssign is missing keeps JifPortValue -1, the empty value: free, on no JIF port.</summary>
+        [Fact]
+        public void DropVtUtilization_DropVtWithoutVtAssign_CountsAsFree()
+        {
+            var vt = new VT { ParentUnitType = Unit.UnitTypes.Oc3, ParentUnitOption = 5, IsDrop = true };
+
+            Assert.False(vt.JifPortVtAssigned);
+            Assert.Equal(-1, vt.JifPort);
         }
 
         [Fact]
@@ -180,6 +198,16 @@ namespace VALREVEX.Tests.Analyser
                 new object[] { Alpha, "oc3-102", "OC-3", "JIF", 4, "1, 2, 3, 4" },
                 new object[] { Alpha, "104", "4W VF", "Channel", 2, "" }
             }, rows);
+        }
+
+        /// <summary>An Ether 1000 (-94 paddleboard, valid module A) offers its ports 1 to 4 except the assigned one.</summary>
+        [Fact]
+        public void AvailablePorts_EtherUnit_OffersOnlyUnassignedPorts()
+        {
+            var ether = new EtherUnit(401) { TypeID = 41, PaddleboardValue = 180, ModuleAValue = 40 };
+            ether.EtherPorts = Enumerable.Range(0, 5).Select(i => new EtherPort { ID = i, Assigned = i == 2 }).ToList();
+
+            Assert.Equal(new[] { 1, 3, 4 }, ether.GetAvailableEtherPorts().Select(p => p.ID).ToArray());
         }
 
         [Fact]
