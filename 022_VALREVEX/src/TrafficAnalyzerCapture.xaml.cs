@@ -989,7 +989,7 @@ namespace VALREVEX {
                     }
                     else
                     {
-                        WindowState = (WindowState)windowState;
+                        WindowState = (windowState == (int)WindowState.Minimized) ? WindowState.Normal : (WindowState)windowState;
                         System.Drawing.Rectangle workingArea = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea;
                         Top = ((top < workingArea.Top) ? workingArea.Top : top);
                         Left = ((left < workingArea.Left) ? workingArea.Left : left);
