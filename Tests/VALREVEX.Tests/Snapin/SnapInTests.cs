@@ -6,6 +6,7 @@ using System.Windows.Forms;
 using Microsoft.ManagementConsole;
 using Microsoft.ManagementConsole.Host;
 using Microsoft.ManagementConsole.VistaNET;
+using Microsoft.ManagementConsole.VistaNET.Extensions;
 using VALREVEX.Service.Data;
 using VALREVEX.Service.Enums;
 using VALREVEX.Service.Extensions;
@@ -87,6 +88,23 @@ namespace VALREVEX.Tests.Snapin
                 Assert.Equal((int)TreeNodeImages.Yellow2, ConsoleRun.Node(snapIn, "OC192 [R1.N2.U1]").ImageIndex);
                 Assert.Equal("Local - CSSU at COM1", ConsoleRun.Node(snapIn, "Local").Text);
                 Assert.Equal(42, window.ScopeTree.ImageList.Images.Count);
+            }
+        }
+
+        [Fact]
+        public void ScopeTree_WithPathsShown_GivesTheVisiblePortsTheirOwnNodes()
+        {
+            VNSnapIn snapIn = ConsoleRun.Start();
+            using (ConsoleWindow window = ConsoleRun.Show(snapIn))
+            {
+                // R1N1-GBE16-P1 (1503) stands at 1101, a visible port: a node of its own under its unit only when paths are shown.
+                Func<VNNode> port = () => ConsoleRun.All(snapIn.RootNode).FirstOrDefault(n => n.Data != null && n.Data.LeftMost().PhysicalID == 1503);
+                Assert.Null(port());
+
+                ((VNNode)snapIn.RootNode).Refresh(true);
+
+                Assert.NotNull(port());
+                Assert.Equal(1003, ((VNNode)port().Parent).Data.LeftMost().PhysicalID);
             }
         }
 
