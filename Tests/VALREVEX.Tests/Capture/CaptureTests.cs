@@ -138,6 +138,25 @@ namespace VALREVEX.Tests.Capture
 		}
 
 		[Fact]
+		public void NodeForm_NamesARingAndANodeWithoutADisplayNameByTheirNumbers()
+		{
+			OptionsUi.OnUiThread(() =>
+			{
+				var ring = new Ring { Number = 3 };
+				ring.Nodes.Add(new Node { Number = 5 });
+				var network = new Network { Name = "SONET" };
+				network.Rings.Add(ring);
+				using (var form = new UnitDataCaptureNodeForm { Networks = new System.Collections.Generic.List<Network> { network } })
+				{
+					form.Show();
+					var tree = OptionsUi.Find<TreeView>(form, "TreeView");
+					Assert.Equal(new[] { "Node 5" }, Leaves(tree.Nodes).ToArray());
+					Assert.Equal("Ring 3", tree.Nodes[0].Nodes[0].Text);
+				}
+			});
+		}
+
+		[Fact]
 		public void CaptureOverMoreNodesThanLicensed_IsCutToTheLicensedOnes_WithTheWarning()
 		{
 			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
