@@ -278,6 +278,51 @@ namespace VALREVEX.Tests.Client
     }
 
     [Fact]
+    public void RemoteConnectionTakesTheAddressOfThePickedXPortOrTheTypedOne()
+    {
+      ClientBehindLicence.Run(client =>
+      {
+        client.Engine.ShowPortConnections();
+        var form = client.Engine.PortsForm;
+        uint picked, typed;
+        using (new FormDriver().On<PortConnectionsEditForm>(f =>
+        {
+          f.Type = "Remote";
+          f.XPortFound(System.Net.IPAddress.Parse("192.0.2.7"), 0x00204A0B0C0DUL);
+          ((ComboBox)FormDriver.Field(f, "RemoteAddressComboBox")).SelectedIndex = 0;
+          ((Button)FormDriver.Field(f, "OK_Button")).PerformClick();
+        }))
+        {
+          picked = form.AddConnection();
+        }
+        using (new FormDriver().On<PortConnectionsEditForm>(f =>
+        {
+          f.Type = "Remote";
+          f.RemoteAddress = "198.51.100.4";
+          ((Button)FormDriver.Field(f, "OK_Button")).PerformClick();
+        }))
+        {
+          typed = form.AddConnection();
+        }
+        try
+        {
+          Assert.StartsWith("IP=192.0.2.7;", form.AddressOf(picked));
+          Assert.StartsWith("IP=198.51.100.4;", form.AddressOf(typed));
+        }
+        finally
+        {
+          foreach (var port in new[] { picked, typed })
+          {
+            form.SelectPort(port);
+            using (new FormDriver().OnMessageBox(DialogResult.Yes))
+              form.RemoveConnection();
+          }
+          form.Close();
+        }
+      });
+    }
+
+    [Fact]
     public void ActiveServicesListsThePeersAndChatSendsAndShowsMessages()
     {
       ClientBehindLicence.Run(client =>
