@@ -87,6 +87,33 @@ namespace VALREVEX.Tests.Capture
 		}
 
 		[Fact]
+		public void LoadError_IsShown_AndKeepsTheSavedQueue()
+		{
+			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
+			{
+				using (var log = new TextLogProvider(null))
+				using (var service = OptionsUi.Connect(log))
+				{
+					var server = Licenced(service, 10);
+					var queue = new Queue();
+					queue.AddCapture(NewCapture(server, "Queued", Definition.DataToSaveType.UCFOnly, "R1N1"));
+					Queue.Save(queue);
+					// An empty capture entry in the save file makes the capture list fail to load.
+					var file = SaveFile.Load();
+					file.Captures.Add(null);
+					SaveFile.Save(file);
+
+					var form = new UnitDataCaptureForm(server);
+					var asked = new System.Collections.Generic.List<string>();
+					OptionsUi.Run(() => form.Show(), () => OptionsUi.AnswerMessage(DialogResult.OK, asked));
+					form.Close();
+					Assert.Contains("Error while loading Unit Capture", asked.Single());
+					Assert.Equal(new[] { "Queued" }, Queue.Load().CaptureQueue.Select(d => d.Name).ToArray());
+				}
+			}));
+		}
+
+		[Fact]
 		public void DefineCapture_NodesPickedInTheNodeForm_IsSavedAndReloaded()
 		{
 			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
@@ -391,6 +418,51 @@ namespace VALREVEX.Tests.Capture
 			Assert.True(done.IsDue(now.AddDays(1)));
 			done.Scheduled = false;
 			Assert.False(done.IsDue(now.AddDays(1)));
+		}
+
+		[Fact]
+		public void ScheduleDialog_UnschedulesAOneTimeCaptureWhoseTimeHasPassed()
+		{
+			OptionsUi.OnUiThread(() => WithCaptureFiles(output =>
+			{
+				using (var log = new TextLogProvider(null))
+				using (var service = OptionsUi.Connect(log))
+				{
+					var server = Licenced(service, 10);
+					var capture = NewCapture(server, "Once", Definition.DataToSaveType.UCFOnly, "R1N1");
+					capture.Scheduled = true;
+					capture.Schedule = new Schedule { Frequency = Schedule.FrequencyType.Once, Time = DateTime.Now.AddDays(-1) };
+					var file = SaveFile.Load();
+					file.Captures.Add(capture);
+					SaveFile.Save(file);
+
+					var form = new UnitDataCaptureForm(server);
+					form.Show();
+					OptionsUi.Get<ListView>(form, "listViewCaptures").Items[0].Selected = true;
+					var asked = new System.Collections.Generic.List<string>();
+					// A message box is answered, and the dialog it leaves open is then cancelled.
+					using (new FormDriver().On<Form>(f =>
+					{
+						if (!FormDriver.IsMessageBox(f))
+							return;
+						asked.Add(FormDriver.MessageText(f));
+						f.DialogResult = DialogResult.OK;
+						var dialog = OptionsUi.Open<UnitDataCaptureScheduleForm>();
+						dialog.BeginInvoke(new Action(() => OptionsUi.Close(dialog, DialogResult.Cancel)));
+					}))
+					{
+						OptionsUi.Run(() => Click(form, "buttonSchedule_Click"),
+							OptionsUi.On<UnitDataCaptureScheduleForm>(f =>
+							{
+								OptionsUi.Find<CheckBox>(f, "checkEnable").Checked = false;
+								OptionsUi.Click(OptionsUi.Find<Button>(f, "buttonOK"));
+							}));
+					}
+					form.Close();
+					Assert.Empty(asked);
+					Assert.False(SaveFile.Load().Captures.Single().Scheduled);
+				}
+			}));
 		}
 
 		[Fact]
