@@ -46,6 +46,22 @@ namespace VALREVEX.Tests.Support
         }
 
         [Fact]
+        public void DropPort_PtmAssignedToNmsChannel_TakesPtmAndDropsNms()
+        {
+            var port = new DropPort(1, UnitPdhMode.E1);
+            port.Enabled = true;
+            port.NumberOfChannels = 31;
+            port.SetNmsChannelIndex(4);
+            Assert.Equal(PortChannelMode.NMS, port.Channel(4).Mode);
+
+            port.AssignPtmChannel(4, HairPinMode.JvtPdhE1, 2, 6, 0, false);
+            Assert.Equal(-1, port.GetNmsChannelIndex());
+            Assert.Equal(PortChannelMode.PTM, port.Channel(4).Mode);
+            Assert.Equal(PtmChannels.A, port.Channel(4).PtmChannel);
+            Assert.True(port.Channel(4).Edited);
+        }
+
+        [Fact]
         public void Vt_HairpinnedToCbwPort_ShowsPortLetter_AndRestores()
         {
             var vt = new C_Vt(0);
