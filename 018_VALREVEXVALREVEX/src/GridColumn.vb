@@ -623,12 +623,12 @@ Partial Public Class GridColumn
       m_BrushSelReadOnly.Color = ListColor
     End If
 
-    ' On a little-endian machine the ToArgb bytes run B, G, R, A. Indices 1 to 3 therefore average
-    ' green, red and alpha, and blue keeps the selected value. For example, Yellow gives ARGB 254,
-    ' 249, 238, 0. Halving before adding keeps each sum at 254 or less, so CByte cannot overflow.
+    ' On a little-endian machine the ToArgb bytes run B, G, R, A. Indices 0 to 2 therefore average
+    ' blue, green and red, and alpha keeps the selected value. For example, Yellow gives ARGB 255,
+    ' 249, 238, 89. Halving before adding keeps each sum at 254 or less, so CByte cannot overflow.
     Dim bSelColor() As Byte = BitConverter.GetBytes(m_BrushSelected.Color.ToArgb)
     Dim bColor() As Byte = BitConverter.GetBytes(Color.Wheat.ToArgb)
-    For i As Integer = 1 To 3
+    For i As Integer = 0 To 2
       'the byte of EditBrush is half the following halfs:
       'Selected color
       'wheat color
