@@ -1,4 +1,4 @@
-' Issue 15: ChTblJifs2, the channel table JIFS shows for a unit whose lower option is above 1
+' ChTblJifs2, the channel table JIFS shows for a unit whose lower option is above 1
 ' (JIFS names it as Global.VALREVEX.ChTblJifs2 and nothing defined it). Written from JIFS's use:
 ' a holder of the 018 channel table without modes (valrevexChTblJifsNoMode), whose child JIFS
 ' registers in the port's collection; valrevexJifsNoModeGrpIndex is that table's group, and

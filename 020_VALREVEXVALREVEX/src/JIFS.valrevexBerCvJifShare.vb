@@ -1,4 +1,4 @@
-' Issue 15: valrevexBerCvJifShare, the BER / CV field JIFS shows for a unit whose lower option is
+' valrevexBerCvJifShare, the BER / CV field JIFS shows for a unit whose lower option is
 ' above 1 (JIFS names it as Global.VALREVEX.valrevexBerCvJifShare and nothing defined it).
 ' Written from the properties JIFS's designer sets: a read-only label of group valrevexGrpIndex
 ' that shows, for port valrevexPortIndex, the item of the error datapoint (valrevexDpErrorInfo,

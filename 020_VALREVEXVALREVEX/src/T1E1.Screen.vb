@@ -1,4 +1,4 @@
-' Issue 15: T1E1 had no Sub New (nothing called its InitializeComponent or registered its
+' T1E1 had no Sub New (nothing called its InitializeComponent or registered its
 ' datapoint controls), no Unit override and no handlers for its port rows. They are written here
 ' the way the sibling screens JIFTIE, E1 and JIF do them. T1E1.vb and T1E1.2.vb stay out of the
 ' build (see readme-screens-15.md).

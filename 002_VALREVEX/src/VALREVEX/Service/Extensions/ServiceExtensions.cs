@@ -68,7 +68,7 @@ namespace VALREVEX.Service.Extensions
 			}
 		}
 
-		/// <summary>The alias, else the name; withName adds the name to an alias (the capture's log, issue 7).</summary>
+		/// <summary>The alias, else the name; withName adds the name to an alias (the capture's log).</summary>
 		public static string DisplayName(this IPhysicalEntity e, bool withName = false)
 		{
 			if (string.IsNullOrWhiteSpace(e.Alias))
