@@ -4,7 +4,7 @@ Imports VALREVEX.VALREVEX
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The cross-connect unit screens (issue 10) in the client's unit window on the service
+    ''' The cross-connect unit screens in the client's unit window on the service
     ''' stand-in (units R1N1-*): each opens for its unit, shows the unit's values, and a change made
     ''' in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>
@@ -56,7 +56,7 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
-        ''' Issue 31: the Form C relay options are the bits of the served masks (valrevexFormCRelay);
+        ''' The Form C relay options are the bits of the served masks (valrevexFormCRelay);
         ''' a picked option is configured to the masks and read back through another connection.
         ''' </summary>
         <Theory>

@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 35: the DS0 Channels tables of the CDAX, JIF and JIFS units in the client's unit window
+    ''' The DS0 Channels tables of the CDAX, JIF and JIFS units in the client's unit window
     ''' on the service stand-in: each port's table, picked by its radio button as the user does, is
     ''' enabled, raises no error and shows the service's channels; a channel edit made through the
     ''' table's own menu or button is configured, read back through another connection and undone.

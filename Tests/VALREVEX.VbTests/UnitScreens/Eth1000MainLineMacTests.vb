@@ -4,7 +4,7 @@ Imports Xunit
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 34: the Eth1000 screen's Main, Line Setup, Line Monitor, Port Statistics, Passed, Lost and
+    ''' The Eth1000 screen's Main, Line Setup, Line Monitor, Port Statistics, Passed, Lost and
     ''' MAC pages on the stand-in unit R2N2-ETH1000: their composite controls are enabled, take Init
     ''' without an error and show the served values; the TDM slots and the static MAC table configure
     ''' an edit and undo it.

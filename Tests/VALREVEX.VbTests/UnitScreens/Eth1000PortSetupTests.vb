@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 34: Eth1000's Port Setup and Port Details pages (R2N2-ETH1000 on the service stand-in): their
+    ''' Eth1000's Port Setup and Port Details pages (R2N2-ETH1000 on the service stand-in): their
     ''' composite controls are enabled by the screen's own rules, show the service's values, and an edit on
     ''' the page is configured, read back through a second connection and undone.
     ''' </summary>

@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 34: Eth1000's VLAN and Advanced pages on the stand-in unit R2N2-ETH1000. The port picked on
+    ''' Eth1000's VLAN and Advanced pages on the stand-in unit R2N2-ETH1000. The port picked on
     ''' the VLANs page and its Port_Mode decide which composite controls the screen shows (Q-Trunk: QVLAN
     ''' members; QinP-Trunk: ranges and includes on the inner-tag tab; P-Trunk: D-PVLAN members); each
     ''' shown control is enabled, shows the service's values, and an edit in it is configured, read back

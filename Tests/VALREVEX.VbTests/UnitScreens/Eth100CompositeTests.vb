@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 34: Eth100's composite controls on the stand-in unit R2N2-ETH100 (type 808): Port Details'
+    ''' Eth100's composite controls on the stand-in unit R2N2-ETH100 (type 808): Port Details'
     ''' QVLAN static memberships (group port + 20) and SFP status (group port + 30) follow the port
     ''' picked; the Passed and Lost pages show the queue counters of groups 16 and 17.
     ''' </summary>

@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The Ethernet and service unit screens (issue 11) in the client's unit window on the service
+    ''' The Ethernet and service unit screens in the client's unit window on the service
     ''' stand-in (units R2N2-*): each opens for its unit, shows the unit's values, and a change made
     ''' in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>
@@ -69,7 +69,7 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>Issue 31: SERV2's Craft Interface Mode (also on the SERV units it opens for) shows the service's mode; a confirmed pick reads back.</summary>
+        ''' <summary>SERV2's Craft Interface Mode (also on the SERV units it opens for) shows the service's mode; a confirmed pick reads back.</summary>
         <Theory>
         <InlineData("R2N2-SERV2")>
         <InlineData("R1N1-SERV")>
@@ -92,7 +92,7 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>Issue 31: Eth1000's QVLAN filter shows the picked port's filter word; a changed box is configured to that port's item.</summary>
+        ''' <summary>Eth1000's QVLAN filter shows the picked port's filter word; a changed box is configured to that port's item.</summary>
         <Fact>
         Public Sub Eth1000_QvFilter_ShowsThePortsFilterAndConfiguresAChange()
             Using w As New UnitWindowOnStandIn()
@@ -260,7 +260,7 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>Issue 31: the statistics show the counters of the port picked (each port its own group; the uplink's is 40).</summary>
+        ''' <summary>The statistics show the counters of the port picked (each port its own group; the uplink's is 40).</summary>
         <Theory>
         <InlineData("Port3", "3000")>
         <InlineData("Port10", "10000")>
@@ -295,7 +295,7 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
-        ''' Issue 30: the 018 controls whose ConfigureDone took its end-edit branch under a failure name
+        ''' The 018 controls whose ConfigureDone took its end-edit branch under a failure name
         ''' (TsiStm4, TsiOC12; IPAddress's own check-box flag): after a configure that went through the
         ''' control shows unedited, and Undo writes the old value back to the service.
         ''' </summary>

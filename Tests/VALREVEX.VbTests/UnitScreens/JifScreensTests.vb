@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 15: the T1/E1 and JIF unit screens, each opened by the client's unit window on its
+    ''' The T1/E1 and JIF unit screens, each opened by the client's unit window on its
     ''' unit of the service stand-in (R2N2-JIFTIE ... R2N2-T1E1): the screen shows the unit's
     ''' values, a slot chosen in it is configured to the stand-in and reads back, and the rule its
     ''' handlers carry holds.
@@ -277,7 +277,7 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>Issue 31: Show VT draws the JVT's data table (108 bytes) in its superframe grid.</summary>
+        ''' <summary>Show VT draws the JVT's data table (108 bytes) in its superframe grid.</summary>
         <Fact>
         Public Sub JifE1_ShowVtDrawsTheJvtsDataTable()
             Using w As New UnitWindowOnStandIn()

@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The unit screens of issue 14 (NMSProto, T1NMS, Evolution2, Evolution) in the client's unit window
+    ''' The unit screens (NMSProto, T1NMS, Evolution2, Evolution) in the client's unit window
     ''' on the service stand-in (units R1N2-NMSPROTO, R1N2-T1NMS, R1N2-EVOLUTION2, R1N2-EVOLUTION): each opens for its unit, shows the unit's values,
     ''' and a change made in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>

@@ -3,7 +3,7 @@ Imports System.Reflection
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 35: the NMS location of the SDH units' Cross-Connect tab, the JIFport grid of the CBW SONET
+    ''' The NMS location of the SDH units' Cross-Connect tab, the JIFport grid of the CBW SONET
     ''' units and the CBW ports' slot/TU/VT columns of the STM-16 and OC-48 TSIs, each shown, edited
     ''' through the unit window, configured, read back through a second connection and undone.
     ''' </summary>

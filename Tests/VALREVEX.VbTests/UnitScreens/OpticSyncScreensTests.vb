@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The optic and sync unit screens (issue 13) in the client's unit window on the service
+    ''' The optic and sync unit screens in the client's unit window on the service
     ''' stand-in (units R1N2-*): each opens for its unit, shows the unit's values, and a change made
     ''' in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>

@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 35: the overhead allocation panel of the service units, the test-byte boxes of E1, JFDM
+    ''' The overhead allocation panel of the service units, the test-byte boxes of E1, JFDM
     ''' and JIFE1 and the B1 history table of the optic units, each on its unit's screen in the
     ''' client's unit window on the service stand-in.
     ''' </summary>

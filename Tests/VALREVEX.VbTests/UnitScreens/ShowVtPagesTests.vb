@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 35: the Show VT and Show TU-12 pages. Their data table (valrevexJvtData or
+    ''' The Show VT and Show TU-12 pages. Their data table (valrevexJvtData or
     ''' valrevexTtuData) gets a port's group only when a port button of the page is checked; after the
     ''' pick the table is enabled and shows the data table the service holds in that port's group.
     ''' </summary>
@@ -49,7 +49,7 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
-        ''' Issue 39: each screen keeps one cache of its slot or port assignment that every tab's alerts write,
+        ''' Each screen keeps one cache of its slot or port assignment that every tab's alerts write,
         ''' so the page keeps its table and its port buttons after every other tab has been shown.
         ''' </summary>
         <Theory>

@@ -3,7 +3,7 @@ Imports VALREVEX.VALREVEX
 Namespace UnitScreens
 
     ''' <summary>
-    ''' Issue 12: the video unit screens, each opened by the client's unit window on its unit of the
+    ''' The video unit screens, each opened by the client's unit window on its unit of the
     ''' service stand-in (R2N3-OCUDP, R2N3-VM40, ...): the screen shows the unit's values, a change
     ''' made in it is configured to the stand-in and reads back; then the rules its handlers carry.
     ''' </summary>

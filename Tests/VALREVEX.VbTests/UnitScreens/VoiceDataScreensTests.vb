@@ -1,7 +1,7 @@
 Namespace UnitScreens
 
     ''' <summary>
-    ''' The voice and data channel unit screens (issue 16) in the client's unit window on the
+    ''' The voice and data channel unit screens in the client's unit window on the
     ''' service stand-in (units R2N1-*): each opens for its unit, shows the unit's values, and a
     ''' change made in it is configured to the stand-in; then the rules its handlers carry.
     ''' </summary>
@@ -58,7 +58,7 @@ Namespace UnitScreens
                     Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
                     Assert.Equal(changed, w.ServiceValue(group, name, item))
                     Assert.Equal(changed, cb.Text)
-                    ' Issue 30: the configured value shows unedited; Undo, not Configure, is offered and writes the old value back.
+                    ' The configured value shows unedited; Undo, not Configure, is offered and writes the old value back.
                     Assert.False(CType(cb, Global.VALREVEX.VALREVEX.DatapointCustomControl).IsEdited)
                     Assert.NotEqual(Drawing.Color.Wheat, cb.BackColor)
                     Assert.False(w.Main.UnitView.Screen.CanConfigure)
@@ -178,7 +178,7 @@ Namespace UnitScreens
             End Using
         End Sub
 
-        ''' <summary>Issue 36: a configure that the screen's check rolls back leaves nothing to write, and the toolbar says so.</summary>
+        ''' <summary>A configure that the screen's check rolls back leaves nothing to write, and the toolbar says so.</summary>
         <Fact>
         Public Sub FXO_ReceiveLevelOutsideTheUnitsRange_RolledBackAndConfigureNoLongerOffered()
             Using w As New UnitWindowOnStandIn()
