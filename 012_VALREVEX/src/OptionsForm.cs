@@ -437,8 +437,8 @@ namespace VALREVEX
 
     }
 
-    // The capture node check-tree below (Networks ... TreeView_Load) is UnitDataCaptureNodeForm's logic
-    // (issue "Unit data capture"); the form itself is 017_VALREVEX/src/UnitDataCaptureNodeForm.cs.
+    // The capture node check-tree below (Networks ... TreeView_Load) is UnitDataCaptureNodeForm's logic;
+    // the form itself is 017_VALREVEX/src/UnitDataCaptureNodeForm.cs.
     public partial class UnitDataCaptureNodeForm
     {
         public List<UnitCapture.Network> Networks { get; set; }

@@ -3,8 +3,8 @@ using System.Collections.Generic;
 namespace VALREVEX.UnitCapture
 {
     // The capture selection (network / ring / node with a check state), with only the members the
-    // node check-tree code in OptionsForm.cs uses. The rest of the UnitCapture model comes with the
-    // issue "Unit data capture"; these classes are partial so that it can extend them.
+    // node check-tree code in OptionsForm.cs uses. The rest of the UnitCapture model is in
+    // UnitCapture/; these classes are partial so that it can extend them.
 
     public partial class Network
     {

@@ -5,7 +5,7 @@ using System.Windows.Forms;
 namespace VALREVEX
 {
     /// <summary>
-    /// Unit data capture and the traffic-analyser capture in the main window (issue "Unit data capture"):
+    /// Unit data capture and the traffic-analyser capture in the main window:
     /// the Network menu's "Traffic Capture..." (TrafficAnalyzerCapture, WPF) and "Save Unit Data to
     /// File..." (UnitDataCaptureForm), and the scheduler that queues the saved captures when due.
     /// </summary>

@@ -78,7 +78,7 @@ namespace VALREVEX
             if (m_Engine != null && m_Engine.BTSynchro != null)
                 m_Engine.BTSynchro.ChatMessage += BTSynchro_ChatMessage;
 
-            // The views of the selected entity (issue "Main window views").
+            // The views of the selected entity.
             m_MainControl = new MainControl { Dock = DockStyle.Fill };
             MainPanel.Controls.Add(m_MainControl);
             m_MainControl.H7System = m_H7System;

@@ -3,7 +3,7 @@ using System.Linq;
 
 namespace VALREVEX.UnitCapture
 {
-    // The rest of the capture selection (issue "Unit data capture"): the members the capture forms use
+    // The rest of the capture selection: the members the capture forms use
     // beyond those of UnitCapture.Selection.cs (OptionsForm's check-tree). Copies are deep, so a form can
     // work on a copy and hand it back only on OK.
 

@@ -8,7 +8,7 @@ using VALREVEX.Service.Extensions;
 namespace VALREVEX
 {
 	/// <summary>
-	/// MainForm's unit window (issue "Unit screens host"): the unit view (UnitDataContainer) in
+	/// MainForm's unit window: the unit view (UnitDataContainer) in
 	/// MainControl's CustomTab / CustomViewContainer, opened for the selected unit, the left or
 	/// right unit of the selection, or the companion of the unit shown.
 	/// </summary>

@@ -1,4 +1,4 @@
-// Support of the unit data capture tests (issue "Unit data capture"): the stand-in connection with a
+// Support of the unit data capture tests: the stand-in connection with a
 // Traffic Analyzer licence count set in the test's own stand-in state, the capture files kept apart from
 // the user's, and the capture window driven on its own UI thread.
 using System;

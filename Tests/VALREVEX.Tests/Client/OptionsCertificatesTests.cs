@@ -1,4 +1,4 @@
-// Options dialog, Certificates tab (issue "Options dialog and the login dialogs"), run from
+// Options dialog, Certificates tab, run from
 // CH7Engine.ShowOptions(tab) on the service stand-in, behind the licence check. The restart task
 // goes to the Task Scheduler stand-in (stubs/TaskScheduler).
 using System;

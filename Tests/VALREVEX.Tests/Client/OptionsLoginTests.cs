@@ -1,4 +1,4 @@
-// The login dialogs (issue "Options dialog and the login dialogs"): SessionDlg on the service
+// The login dialogs: SessionDlg on the service
 // stand-in. The stand-in binds no licence PIN, so SessionDlg's PIN check refuses every login; the
 // login dialog itself is run behind that check, as GetSessionID shows it after its checks.
 using System;

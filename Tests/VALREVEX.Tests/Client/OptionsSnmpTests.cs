@@ -1,4 +1,4 @@
-// Options dialog, SNMP tab (issue "Options dialog and the login dialogs"), run from
+// Options dialog, SNMP tab, run from
 // CH7Engine.ShowOptions(tab) on the service stand-in, behind the licence check.
 using System;
 using System.Linq;

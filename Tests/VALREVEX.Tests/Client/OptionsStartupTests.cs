@@ -1,4 +1,4 @@
-// Options dialog, Startup and System tabs (issue "Options dialog and the login dialogs"), run from
+// Options dialog, Startup and System tabs, run from
 // CH7Engine.ShowOptions(tab) on the service stand-in, behind the licence check.
 using System;
 using System.Collections.Generic;

@@ -1,4 +1,4 @@
-// Support of the Options dialog and login dialog tests (issue "Options dialog and the login dialogs"):
+// Support of the Options dialog and login dialog tests:
 // the stand-in connection as CEntry makes it, and a driver for the modal dialogs the code under test
 // shows (steps run from a WinForms timer inside the dialog's own message loop).
 using System;

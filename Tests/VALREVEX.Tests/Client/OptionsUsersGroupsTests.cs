@@ -1,4 +1,4 @@
-// Options dialog, Users and Groups tabs (issue "Options dialog and the login dialogs"), run from
+// Options dialog, Users and Groups tabs, run from
 // CH7Engine.ShowOptions(tab) on the service stand-in, behind the licence check.
 using System;
 using System.Collections.Generic;

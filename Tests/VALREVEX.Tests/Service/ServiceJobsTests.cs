@@ -1,5 +1,4 @@
-// The jobs of the service data layer (issue "Service contracts, the 002 data layer and the service
-// stand-in"), each run through COM.Server as CEntry creates it, on the VistaNetService stand-in.
+// The jobs of the service data layer, each run through COM.Server as CEntry creates it, on the VistaNetService stand-in.
 using System;
 using System.IO;
 using System.Linq;

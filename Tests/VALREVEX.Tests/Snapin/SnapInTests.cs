@@ -16,7 +16,7 @@ namespace VALREVEX.Tests.Snapin
 {
     /// <summary>
     /// The console snap-in (009) run from the console stand-in's host on the service stand-in: one
-    /// test per job of the issue "Console snap-in (009)".
+    /// test per job of the snap-in.
     /// </summary>
     [Collection("Client UI")]
     public class SnapInTests

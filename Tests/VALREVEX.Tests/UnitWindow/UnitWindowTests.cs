@@ -1,4 +1,4 @@
-// The unit window (issue "Unit screens host"): MainForm opens the VB unit screen named by a unit on
+// The unit window: MainForm opens the VB unit screen named by a unit on
 // the service stand-in (MainForm created with the stand-in server, as CH7Engine does after the
 // licence check; the configuration session is opened directly, behind the login dialog's PIN check).
 using System;

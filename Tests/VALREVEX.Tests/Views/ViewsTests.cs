@@ -11,7 +11,7 @@ using Xunit;
 namespace VALREVEX.Tests.Views
 {
     /// <summary>
-    /// The views of the main area (issue "Main window views") on the service stand-in, created with
+    /// The views of the main area on the service stand-in, created with
     /// the stand-in server as CEntry hands it on after the licence check. WPF panels do not run
     /// under Mono: their tests check what the view reads from the server and hands the panel.
     /// </summary>
