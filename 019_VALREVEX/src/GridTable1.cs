@@ -293,11 +293,11 @@ namespace VALREVEX
                 {
                     // The fill is inset by one pixel so the grid lines on either side are not
                     // overdrawn.
-                    Gfx.FillRectangle(m_BrushSelected, new Rectangle((int)(X + 1), (int)(Y + 1), (int)(m_CellWidth - 2), (int)(m_ItemHeight - 1)));
+                    Gfx.FillRectangle(m_BrushSelected, new Rectangle(X + 1, Y + 1, m_CellWidth - 2, m_ItemHeight - 1));
                 }
                 else
                 {
-                    Gfx.FillRectangle(Brushes.Gainsboro, new Rectangle((int)(X + 1), (int)(Y + 1), (int)(m_CellWidth - 2), (int)(m_ItemHeight - 1)));
+                    Gfx.FillRectangle(Brushes.Gainsboro, new Rectangle(X + 1, Y + 1, m_CellWidth - 2, m_ItemHeight - 1));
                 }
                 PaintTextAt(Gfx, Pos.Y, Pos.X, X, Y);
                 Gfx.Dispose();

@@ -817,7 +817,7 @@ namespace VALREVEX
                     if (!myChan.Edited) // don't refresh channels editted 
                     {
                         // Get the channel data
-                        myChan.Value = (short)(Convert.ToInt16(Data.GetValue(j)));
+                        myChan.Value = Convert.ToInt16(Data.GetValue(j));
                         if (!CheckFirstOnly || j == 0)
                         {
                             if (myChan.Edited) retVal = true;
