@@ -42,7 +42,7 @@ namespace Microsoft.ManagementConsole.VistaNET
                     var node = PrimaryEntity as INode;
                     if (node != null && node.Type() == PathType.TL1)
                     {
-                        return ImageIndex != 0 && ImageIndex != 25;
+                        return ImageIndex != (int)TreeNodeImages.GreenQuestion && ImageIndex != (int)TreeNodeImages.RedBlueBigX;
                     }
                 }
                 catch
@@ -206,7 +206,7 @@ namespace Microsoft.ManagementConsole.VistaNET
                     var node = PrimaryEntity as INode;
                     if (node != null && node.Type() == PathType.TL1)
                     {
-                        return ImageIndex != 0 && ImageIndex != 25;
+                        return ImageIndex != (int)TreeNodeImages.GreenQuestion && ImageIndex != (int)TreeNodeImages.RedBlueBigX;
                     }
                 }
                 catch
