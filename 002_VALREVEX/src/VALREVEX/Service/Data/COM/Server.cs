@@ -641,7 +641,7 @@ namespace VALREVEX.Service.Data.COM
 										// defines those entities.
 										if (this.m_Physical.ContainsKey(entityState.PhysicalID))
 										{
-											var entity = (IPhysicalEntity)this.m_Physical[entityState.PhysicalID];
+											var entity = this.m_Physical[entityState.PhysicalID];
 											entity.OperationalState = entityState.OperationalStatus;
 											entity.AlarmStatus = entityState.AlarmStatus;
 										}
