@@ -37,7 +37,7 @@ namespace VALREVEX
         /// </summary>
         void PrintPage(object sender, System.Drawing.Printing.PrintPageEventArgs ev) 
         {
-            IUserGroup group = m_Groups[comboGroups.SelectedIndex] as IUserGroup;
+            IUserGroup group = m_Groups[comboGroups.SelectedIndex];
 
             Font printFontRegular = new Font("Tahoma", 9);      // membership items
             Font printFontBold = new Font("Tahoma", 9, FontStyle.Bold);
@@ -229,7 +229,7 @@ namespace VALREVEX
             {
                 this.Cursor = Cursors.WaitCursor;
 
-                IUserGroup group = m_Groups[comboGroups.SelectedIndex] as IUserGroup;
+                IUserGroup group = m_Groups[comboGroups.SelectedIndex];
 
                 // The group is only written when the value differs, which avoids a server call
                 // when the box is set to match the loaded state.
