@@ -342,7 +342,7 @@ namespace VALREVEX
 
                                                 var cap_node = new global::VALREVEX.UnitCapture.Node();
                                                 cap_node.Checked = false;
-                                                cap_node.Number = (int)(scNode2.NodeNo());
+                                                cap_node.Number = scNode2.NodeNo();
                                                 cap_node.DisplayName = nodeName;
 
                                                 // The licence match uses the network Name (not

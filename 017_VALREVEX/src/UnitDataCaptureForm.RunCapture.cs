@@ -381,7 +381,7 @@ namespace VALREVEX
                                                 extRing = new ExternalNetworkStructure.Ring
                                                 {
                                                     ID = h7_ring.ID,
-                                                    Number = (byte)h7_ring.RingNo(),
+                                                    Number = h7_ring.RingNo(),
                                                     Alias = h7_ring.Alias,
                                                     Type = GetNodeIDType(h7_ring.ID),
                                                     Timestamp = capture_datetime
