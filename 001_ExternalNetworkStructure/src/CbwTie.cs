@@ -15,7 +15,7 @@ namespace ExternalNetworkStructure
         /// </summary>
         public CbwTie()
         {
-            this.NodeID = (ulong)0;
+            this.NodeID = 0;
             this.CbwPortNear = 0;
             this.CbwPortTie = 0;
             this.SideNear = 0;

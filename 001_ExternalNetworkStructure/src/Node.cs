@@ -18,18 +18,18 @@ namespace ExternalNetworkStructure
         /// </summary>
         public Node()
         {
-            this.ID = (ulong)0;
+            this.ID = 0;
             this.Number = 0;
             this.Alias = string.Empty;
-            this.RightNodeID = (ulong)0;
-            this.MasterNodeID = (ulong)0;
-            this.LeftStatus = (ulong)0;
-            this.RightStatus = (ulong)0;
+            this.RightNodeID = 0;
+            this.MasterNodeID = 0;
+            this.LeftStatus = 0;
+            this.RightStatus = 0;
             this.Timestamp = new DateTime(0);
-            this.LeftOpticID = (ulong)0;
-            this.RightOpticID = (ulong)0;
-            this.LeftSyncID = (ulong)0;
-            this.RightSyncID = (ulong)0;
+            this.LeftOpticID = 0;
+            this.RightOpticID = 0;
+            this.LeftSyncID = 0;
+            this.RightSyncID = 0;
             this.NodeTies = new List<NodeTie>();
             this.Units = new List<Unit>();
         }

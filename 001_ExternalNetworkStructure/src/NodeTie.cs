@@ -16,7 +16,7 @@ namespace ExternalNetworkStructure
         /// </summary>
         public NodeTie()
         {
-            this.NodeID = (ulong)0;
+            this.NodeID = 0;
             this.UnitIdNear = 0;
             this.PortIdNear = 0;
             this.UnitIdFar = 0;

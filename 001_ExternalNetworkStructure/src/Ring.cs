@@ -18,7 +18,7 @@ namespace ExternalNetworkStructure
         /// </summary>
         public Ring()
         {
-            this.ID = (ulong)0;
+            this.ID = 0;
             this.Number = 0;
             this.Alias = string.Empty;
             this.Type = 0;

@@ -18,14 +18,14 @@ namespace ExternalNetworkStructure
         /// </summary>
         public Unit()
         {
-            this.ID = (ulong)0;
+            this.ID = 0;
             this.Alias = string.Empty;
             this.Type = string.Empty;
             this.TypeID = 0;
             this.Address = string.Empty;
-            this.Subpath = (ulong)0;
+            this.Subpath = 0;
             this.Option = 0;
-            this.SerialNumber = (ulong)0;
+            this.SerialNumber = 0;
             this.Side = 0;
             this.Version = 0;
             this.UsedForTM = false;
