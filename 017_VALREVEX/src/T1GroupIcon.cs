@@ -33,7 +33,7 @@ namespace VALREVEX
         private string m_BriefText;
         private Point m_Center;
         private bool m_HasAlias;
-        private bool m_Drug;
+        private bool m_Dragging;
         private bool m_UnsoundStatus;
         private bool m_UnsoundInfo;
         int m_BoxTop, m_BriefHeight, m_BriefWidth;
@@ -140,8 +140,8 @@ namespace VALREVEX
 
         public bool Dragging
         {
-            get { return m_Drug; }
-            set { m_Drug = value; }
+            get { return m_Dragging; }
+            set { m_Dragging = value; }
         }
 
         public bool UnsoundStatus
@@ -169,7 +169,7 @@ namespace VALREVEX
         {
             // While dragging, the stored position is left alone so the ring's saved coordinates do
             // not snap the icon back.
-            if (!m_Drug)
+            if (!m_Dragging)
             {
                 if (m_Ring == null) return;
                 // Unsaved moves made by the user take priority over the ring's stored coordinates.
