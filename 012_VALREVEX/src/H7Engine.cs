@@ -252,7 +252,7 @@ namespace VALREVEX
             BTSynchro = null;
             if (H7System != null)
             {
-                ((IDisposable)H7System).Dispose();
+                H7System.Dispose();
                 H7System = null;
             }
         }

@@ -1980,7 +1980,7 @@ namespace VALREVEX.VALREVEXDebug
 				monitor.MessageFired 		-= this.MonitorMessageHandler;
 				monitor.EndpointDataRead 	-= this.MonitorReadHandler;
 				monitor.EndpointDataWrite 	-= this.MonitorWriteHandler;
-				((IDisposable)monitor).Dispose();
+				monitor.Dispose();
 			}
 			m_Monitors.Clear();
 		}
