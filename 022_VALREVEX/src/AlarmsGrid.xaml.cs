@@ -211,7 +211,7 @@ namespace VALREVEX
                     myDataGrid.Columns[(int)ColumnIndex.Timeline].Visibility = Visibility.Visible;
                     // The sort runs after both halves of each pair are added, so set and clear
                     // rows interleave in time order. Non-timeline rows keep the enumeration order.
-                    entries.Sort(delegate(AlarmEntry ha1, AlarmEntry h2) { return (ha1.Timeline.CompareTo(h2.Timeline)); });
+                    entries.Sort(delegate(AlarmEntry h1, AlarmEntry h2) { return (h1.Timeline.CompareTo(h2.Timeline)); });
                 }
                 else
                 {
