@@ -145,8 +145,8 @@ namespace TrafficAnalyser
                                 {
                                     // Level picks the creator first; type only refines the choice
                                     // for JIF and ETH levels.
-                                    var unitLevel = Unit.UnitLevelByUnitTypeID((int)externalUnit.TypeID);
-                                    var unitType = Unit.UnitTypeByUnitTypeID((int)externalUnit.TypeID);
+                                    var unitLevel = Unit.UnitLevelByUnitTypeID(externalUnit.TypeID);
+                                    var unitType = Unit.UnitTypeByUnitTypeID(externalUnit.TypeID);
                                     Unit unit = null;
 
                                     switch (unitLevel)

@@ -23,7 +23,7 @@ namespace TrafficAnalyser
                               {
                                   Side = externalUnit.Side,
                                   Alias = externalUnit.Alias,
-                                  TypeID = (int) externalUnit.TypeID,
+                                  TypeID = externalUnit.TypeID,
                                   Subpath = new Subpath(externalUnit.Subpath),
                                   Option = externalUnit.Option,
                                   SerialNumber = externalUnit.SerialNumber,
@@ -51,7 +51,7 @@ namespace TrafficAnalyser
                             {
                                 Side = externalUnit.Side,
                                 Alias = externalUnit.Alias,
-                                TypeID = (int) externalUnit.TypeID,
+                                TypeID = externalUnit.TypeID,
                                 Subpath = new Subpath(externalUnit.Subpath),
                                 Option = externalUnit.Option,
                                 SerialNumber = externalUnit.SerialNumber,
@@ -118,7 +118,7 @@ namespace TrafficAnalyser
                                {
                                    Side = externalUnit.Side,
                                    Alias = externalUnit.Alias,
-                                   TypeID = (int) externalUnit.TypeID,
+                                   TypeID = externalUnit.TypeID,
                                    Subpath = new Subpath(externalUnit.Subpath),
                                    Option = externalUnit.Option,
                                    SerialNumber = externalUnit.SerialNumber,
@@ -150,7 +150,7 @@ namespace TrafficAnalyser
                           {
                               Side = externalUnit.Side,
                               Alias = externalUnit.Alias,
-                              TypeID = (int) externalUnit.TypeID,
+                              TypeID = externalUnit.TypeID,
                               Subpath = new Subpath(externalUnit.Subpath),
                               Option = externalUnit.Option,
                               SerialNumber = externalUnit.SerialNumber,
@@ -180,7 +180,7 @@ namespace TrafficAnalyser
                             {
                                 Side = externalUnit.Side,
                                 Alias = externalUnit.Alias,
-                                TypeID = (int) externalUnit.TypeID,
+                                TypeID = externalUnit.TypeID,
                                 Subpath = new Subpath(externalUnit.Subpath),
                                 Option = externalUnit.Option,
                                 SerialNumber = externalUnit.SerialNumber,
@@ -241,7 +241,7 @@ namespace TrafficAnalyser
                              {
                                  Side = externalUnit.Side,
                                  Alias = externalUnit.Alias,
-                                 TypeID = (int) externalUnit.TypeID,
+                                 TypeID = externalUnit.TypeID,
                                  Subpath = new Subpath(externalUnit.Subpath),
                                  Option = externalUnit.Option,
                                  SerialNumber = externalUnit.SerialNumber,
@@ -262,7 +262,7 @@ namespace TrafficAnalyser
                        {
                            Side = externalUnit.Side,
                            Alias = externalUnit.Alias,
-                           TypeID = (int) externalUnit.TypeID,
+                           TypeID = externalUnit.TypeID,
                            Subpath = new Subpath(externalUnit.Subpath),
                            Option = externalUnit.Option,
                            SerialNumber = externalUnit.SerialNumber,
@@ -289,7 +289,7 @@ namespace TrafficAnalyser
                               {
                                   Side = externalUnit.Side,
                                   Alias = externalUnit.Alias,
-                                  TypeID = (int) externalUnit.TypeID,
+                                  TypeID = externalUnit.TypeID,
                                   Subpath = new Subpath(externalUnit.Subpath),
                                   Option = externalUnit.Option,
                                   SerialNumber = externalUnit.SerialNumber,
