@@ -140,7 +140,7 @@ namespace TrafficAnalyser
         {
             // The selector returns the list's SelectedItems, which is an IList, so the count can
             // be read.
-            var selectedItems = (System.Collections.IList)selectorNodes.SelectedItems;
+            var selectedItems = selectorNodes.SelectedItems;
             var noneSelected = selectedItems == null || selectedItems.Count < 1;
 
             // A node change makes the earlier unit or port choice invalid, so that list is cleared
@@ -197,7 +197,7 @@ namespace TrafficAnalyser
 
         private void RingsSelectionChanged(object sender, SelectionChangedEventArgs e)
         {
-            System.Collections.IList selectedItems = (System.Collections.IList)selectorRings.SelectedItems;
+            System.Collections.IList selectedItems = selectorRings.SelectedItems;
             bool noneSelected = selectedItems == null || selectedItems.Count < 1;
 
             // A ring change invalidates the node list; clearing ItemsSource fires
@@ -254,7 +254,7 @@ namespace TrafficAnalyser
 
             // Set after each change, so the button follows whether any unit or port type is
             // selected.
-            btnGenerateReport.IsEnabled = selectorUnitsPorts.SelectedItems != null && ((System.Collections.IList)selectorUnitsPorts.SelectedItems).Count > 0;
+            btnGenerateReport.IsEnabled = selectorUnitsPorts.SelectedItems != null && selectorUnitsPorts.SelectedItems.Count > 0;
         }
 
 
