@@ -150,11 +150,9 @@ namespace TrafficAnalyser
                                 reporter.Calculate(m_Rings, frmWizard.GetParameters());
                         }
 
-                        // The data must be a List<List<object>>. Any other type throws
-                        // InvalidCastException, which the handler below reports.
                         if (dialogResult.HasValue && dialogResult.Value)
                             return new ReportViewDocument(reporter.ReportType, reporter.GetReportTitle(), reporter.Category.ToString(), reporter.Name)
-                            { RingAlias = reporter.RingAlias, ReportColumns = reporter.GetColumns(), ReportData = (List<List<object>>)reporter.GetDataItems() };
+                            { RingAlias = reporter.RingAlias, ReportColumns = reporter.GetColumns(), ReportData = reporter.GetDataItems() };
                     }
                 }
             }
