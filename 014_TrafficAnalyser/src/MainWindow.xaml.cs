@@ -130,9 +130,8 @@ namespace TrafficAnalyser
                 double appHeight = TrafficAnalyser.Registry.MainUI.Height;
                 int appWindowStatus = TrafficAnalyser.Registry.MainUI.WindowState;
 
-                // The WindowState enum stores Maximized as 2. A maximized window keeps its XAML
-                // bounds and ignores the stored ones.
-                if (appWindowStatus == 2)
+                // A maximized window keeps its XAML bounds and ignores the stored ones.
+                if (appWindowStatus == (int)WindowState.Maximized)
                 {
                     this.WindowState = WindowState.Maximized;
                 }
