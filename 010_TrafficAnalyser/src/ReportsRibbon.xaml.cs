@@ -188,7 +188,7 @@ namespace TrafficAnalyser
                 {
                     // When the tab is currently visible, the selection is moved to index 1, the
                     // Reports tab, before the visibility change.
-                    SelectedIndex = 1;
+                    SelectedIndex = (int)MainRibbonTabs.Reports;
                 }
 
                 // Hidden rather than Collapsed keeps the tab's space in the tab row.
