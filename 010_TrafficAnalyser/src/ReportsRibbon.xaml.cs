@@ -520,9 +520,8 @@ namespace TrafficAnalyser
 
             // The incoming click args are reused and their RoutedEvent changed, so OriginalSource
             // still points at the report button whose Tag holds the report instance.
-            var reportArgs = e;
-            reportArgs.RoutedEvent = ReportButtonClickedEvent;
-            RaiseEvent(reportArgs);
+            e.RoutedEvent = ReportButtonClickedEvent;
+            RaiseEvent(e);
         }
 
         private void ButtonAbout_Click(object sender, RoutedEventArgs e)
@@ -534,9 +533,8 @@ namespace TrafficAnalyser
 
             // The click args are reused in the same way, so the About event keeps the menu button
             // as its source.
-            var eventArgs = e;
-            eventArgs.RoutedEvent = AboutButtonClickedEvent;
-            RaiseEvent(eventArgs);
+            e.RoutedEvent = AboutButtonClickedEvent;
+            RaiseEvent(e);
         }
 
         private void RibbonTabSelectionChanged(object sender, SelectionChangedEventArgs e)
