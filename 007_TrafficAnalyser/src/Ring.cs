@@ -72,8 +72,7 @@ namespace TrafficAnalyser
         public OpticUnit.OpticRates OpticRate
         {
             // A single rate is returned only when every non-null node agrees; mixed rates, no
-            // nodes, or a null dictionary give Invalid. The flag named allTheSame is actually set
-            // when a node differs, so it means the opposite of its name.
+            // nodes, or a null dictionary give Invalid.
             get
             {
                 if (Nodes != null)
@@ -85,16 +84,16 @@ namespace TrafficAnalyser
                     if (opticRates.Count() > 0)
                     {
                         // Make sure they are all the same...
-                        bool allTheSame = false;
+                        bool anyDiffers = false;
                         var opticRate = opticRates[0];
                         foreach (var or in opticRates)
                         {
                             if (opticRate != or)
-                                allTheSame = true;
+                                anyDiffers = true;
                         }
 
                         // If all the same, return the first one...
-                        if (!allTheSame)
+                        if (!anyDiffers)
                             return opticRate;
                     }
                 }
