@@ -454,7 +454,7 @@ Public Property valrevexDpName() As String
                 If VtNow(TsiNumVal, ArrayIndex) <> Value Then
                     m_IsEdited = True
                     VtNow(TsiNumVal, ArrayIndex) = Value
-                    ' ##  bug 5088  Issue 11
+                    ' ##  bug 5088
                     'RefreshFromArray optimizes by not redrawing when controlToConfigure is set
                     ' therefore need to redraw if user changes spot on both side control
                     Redraw()
