@@ -647,7 +647,7 @@ Public Class TsiSTM16
                         ' still scanned.
                         For i = 1 To Me.PortSlotColumns.GetUpperBound(0)
                             For vc4IntIndex = 0 To Me.PortSlotColumns(i).NumberOfRows - 1
-                                Dim pSlotInt As CSlotSdh = CType(Me.PortSlotColumns(i).Slot(vc4IntIndex), CSlotSdh)
+                                Dim pSlotInt As CSlotSdh = Me.PortSlotColumns(i).Slot(vc4IntIndex)
 
                                 If Not (pSlotInt Is Nothing) Then
                                     If pSlotInt.SlotType = SlotTypesSdh.Part_Of_Vc4_4c AndAlso _
@@ -699,7 +699,7 @@ Public Class TsiSTM16
 
                         For i = 1 To Me.PortSlotColumns.GetUpperBound(0)
                             For vc4IntIndex = 0 To Me.PortSlotColumns(i).NumberOfRows - 1
-                                Dim pSlotInt As CSlotSdh = CType(Me.PortSlotColumns(i).Slot(vc4IntIndex), CSlotSdh)
+                                Dim pSlotInt As CSlotSdh = Me.PortSlotColumns(i).Slot(vc4IntIndex)
 
                                 If Not (pSlotInt Is Nothing) Then
                                     If pSlotInt.SlotType = SlotTypesSdh.Part_Of_Vc4 AndAlso _
@@ -835,7 +835,7 @@ Public Class TsiSTM16
             Dim slotIndex As Integer
 
             For slotIndex = 0 To CInt(Me.PortSlotColumns(portIndex).NumberOfRows - 1)
-                pOtherSlot = CType(Me.PortSlotColumns(portIndex).Slot(slotIndex), CSlotSdh)
+                pOtherSlot = Me.PortSlotColumns(portIndex).Slot(slotIndex)
                 If Not (pOtherSlot Is Nothing) Then
                     Select Case pOtherSlot.SlotType
                         Case SlotTypesSdh.Part_Of_Vc4_4c
@@ -897,7 +897,7 @@ Public Class TsiSTM16
 
             sMenu = Nothing
             For slotIndex = 0 To CInt(Me.PortSlotColumns(destPort).NumberOfRows - 1)
-                pSlotSts = CType(Me.PortSlotColumns(destPort).Slot(slotIndex), CSlotSdh)
+                pSlotSts = Me.PortSlotColumns(destPort).Slot(slotIndex)
                 If Not (pSlotSts Is Nothing) Then
                     Select Case pSlotSts.SlotType
                         Case SlotTypesSdh.Part_Of_Vc4_4c
@@ -1124,7 +1124,7 @@ Public Class TsiSTM16
             ' Both ends are written so that each points at the other. Row 5 of Port A hairpinned
             ' to Port C TU-12 #7 gives column 3, TU 6 pointing at (1, 4), and column 1, TU 4
             ' pointing at (3, 6).
-            Me.PortTuColumns(srcPort).AssignTu(dstPort, True, pTuConnect.valrevexPortIndex, CInt(srcTuIndex), 0)
+            Me.PortTuColumns(srcPort).AssignTu(dstPort, True, pTuConnect.valrevexPortIndex, srcTuIndex, 0)
             pTuConnect.AssignTu(srcTuIndex, True, srcPort, dstPort, 0)
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name + ".HpTu_Click")
@@ -1269,8 +1269,8 @@ Public Class TsiSTM16
                 Me.PortSlotColumns(pSlotAug1.valrevexPortIndex).Restore()
 
                 pSlot = Nothing
-                For sIndex = 0 To CInt(Me.PortSlotColumns(pSlotAug1.valrevexPortIndex).NumberOfSlots - 1)
-                    pSlot = CType(Me.PortSlotColumns(pSlotAug1.valrevexPortIndex).Slot(sIndex), CSlotSdh)
+                For sIndex = 0 To Me.PortSlotColumns(pSlotAug1.valrevexPortIndex).NumberOfSlots - 1
+                    pSlot = Me.PortSlotColumns(pSlotAug1.valrevexPortIndex).Slot(sIndex)
 
                     If Not pSlot Is Nothing Then
                         If pSlot.Hairpinned Then
@@ -1321,7 +1321,7 @@ Public Class TsiSTM16
             Dim sIndex As Integer = pSlot.ClickedRow - 1
             Dim pSlotSts As CSlotSdh
 
-            pSlotSts = pSlot.Slot(CInt(sIndex))
+            pSlotSts = pSlot.Slot(sIndex)
 
             If Not pSlotSts Is Nothing Then
                 ' Unlike ClearHairpinnedSlot, this unassigns the partner without checking the
@@ -1337,7 +1337,7 @@ Public Class TsiSTM16
             End If
 
             ' False keeps the slot type and clears only the assignment.
-            pSlot.UnassignSlot(CInt(sIndex), False)
+            pSlot.UnassignSlot(sIndex, False)
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name + ".ClearCbwSlot_Click")
         End Try
@@ -1352,8 +1352,8 @@ Public Class TsiSTM16
 
             ' Covers every row, including rows 13 to 24 on ports D and E. Slot types are kept.
             For sIndex = 0 To CInt(pSlot.NumberOfRows - 1)
-                ClearHairpinnedSlot(pSlot.Slot(CInt(sIndex)), False)
-                pSlot.UnassignSlot(CInt(sIndex), False)
+                ClearHairpinnedSlot(pSlot.Slot(sIndex), False)
+                pSlot.UnassignSlot(sIndex, False)
             Next
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name + ".ClearCbwPort_Click")
@@ -1729,9 +1729,9 @@ Public Class TsiSTM16
                 ' Entry 0 has no slot column.
                 If pSlt Is Nothing Then Continue For
 
-                If CType(pSlt, valrevexSlotStm16).valrevexPortIndex <> portOrig Then
-                    For slotIndex = 0 To CInt(pSlt.NumberOfSlots - 1)
-                        pZts = CType(pSlt.Slot(slotIndex), CSlotSdh)
+                If pSlt.valrevexPortIndex <> portOrig Then
+                    For slotIndex = 0 To pSlt.NumberOfSlots - 1
+                        pZts = pSlt.Slot(slotIndex)
 
                         If Not pZts Is Nothing Then
                             If pZts.Vc4 = Vc4 AndAlso pZts.Tug3 = Tug3 Then
