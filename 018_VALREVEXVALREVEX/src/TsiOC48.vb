@@ -700,7 +700,7 @@ Public Class TsiOC48
                     If Me.ConnectCBW.MenuItems(i).Enabled Then
                         For CbwPort As Integer = 1 To Me.PortSlotColumns.GetUpperBound(0)
                             For CbwSlot As Integer = 0 To Me.PortSlotColumns(CbwPort).NumberOfRows - 1
-                                TestSlot = CType(Me.PortSlotColumns(CbwPort).Slot(CbwSlot), C_Slot)
+                                TestSlot = Me.PortSlotColumns(CbwPort).Slot(CbwSlot)
                                 If TestSlot.SlotType = SlotTypes.OC12C Then
                                     If TestSlot.Sts3 = STS3Start Then
                                         Me.ConnectCBW.MenuItems(i).Enabled = False
@@ -756,7 +756,7 @@ Public Class TsiOC48
                     If pMenu.MenuItems(index).Enabled Then
                         For CbwPort As Integer = 1 To Me.PortSlotColumns.GetUpperBound(0)
                             For CbwSlot As Integer = 0 To Me.PortSlotColumns(CbwPort).NumberOfRows - 1
-                                TestSlot = CType(Me.PortSlotColumns(CbwPort).Slot(CbwSlot), C_Slot)
+                                TestSlot = Me.PortSlotColumns(CbwPort).Slot(CbwSlot)
                                 If TestSlot.SlotType = SlotTypes.OC3C Then
 
                                     If TestSlot.Sts3 = (StsIndex + index) Then
@@ -867,7 +867,7 @@ Public Class TsiOC48
                             AddressOf CBW_Port_Click))
 
 
-                        Dim pSlot As C_Slot = CType(PortSlotColumns(CbwPort + 1).Slot(0), C_Slot)
+                        Dim pSlot As C_Slot = PortSlotColumns(CbwPort + 1).Slot(0)
 
                         Me.HairpinCBW.MenuItems(CbwPort).Enabled = (Not pSlot.Assigned) And pSlot.SlotType = pTsi.Slot(0).SlotType
 
