@@ -208,14 +208,14 @@ Public Class valrevexChTblJifs
                     ' Rows 0 to 23 hold force, 24 to 47 priority and 48 to 71 mode, each paired
                     ' with channel 0 to 23. Datapoint indices are published one higher than the
                     ' lookup results, and SetValue subtracts one when matching.
-                    Ind.SetValue(CType(dpForceIndex + 1, Integer), n, 0)
-                    Ind.SetValue(CType(n, Integer), n, 1)
+                    Ind.SetValue(dpForceIndex + 1, n, 0)
+                    Ind.SetValue(n, n, 1)
 
-                    Ind.SetValue(CType(dpPriorityIndex + 1, Integer), 24 + n, 0)
-                    Ind.SetValue(CType(n, Integer), 24 + n, 1)
+                    Ind.SetValue(dpPriorityIndex + 1, 24 + n, 0)
+                    Ind.SetValue(n, 24 + n, 1)
 
-                    Ind.SetValue(CType(dpModeIndex + 1, Integer), 48 + n, 0)
-                    Ind.SetValue(CType(n, Integer), 48 + n, 1)
+                    Ind.SetValue(dpModeIndex + 1, 48 + n, 0)
+                    Ind.SetValue(n, 48 + n, 1)
                 Next
 
                 DpIndices = Ind
@@ -235,7 +235,7 @@ Public Class valrevexChTblJifs
     '------------------------------------------------------------------------------------
     Private ReadOnly Property Access() As DatapointAccess Implements DatapointCustomControl.Access
         Get
-            Return CType(DatapointAccess.ReadWriteAccess, DatapointAccess)
+            Return DatapointAccess.ReadWriteAccess
         End Get
     End Property
 
@@ -467,7 +467,7 @@ Public Class valrevexChTblJifs
             For n As Integer = 0 To 23
                 If CBool(ForceNow(n)) <> ForceVal(n) Then
 
-                    ConfigIndices.SetValue(CType(dpForceIndex, Integer), i, 0)
+                    ConfigIndices.SetValue(dpForceIndex, i, 0)
                     ConfigIndices.SetValue(CObj(n), i, 1)
                     ConfigValues.SetValue(ForceNow(n), i)
 
@@ -481,16 +481,16 @@ Public Class valrevexChTblJifs
             If (m_PortIndex >= 0) AndAlso (m_PortIndex < 3) Then
 
                 If BulkMode <> "" Then
-                    ConfigIndices.SetValue(CType(dpBulkModeIndex, Integer), i, 0)
-                    ConfigIndices.SetValue(CType(0, Integer), i, 1)
-                    ConfigValues.SetValue(CType(BulkMode, String), i)
+                    ConfigIndices.SetValue(dpBulkModeIndex, i, 0)
+                    ConfigIndices.SetValue(0, i, 1)
+                    ConfigValues.SetValue(BulkMode, i)
 
                     i = i + 1
                 End If
                 If BulkPriority <> "" Then
-                    ConfigIndices.SetValue(CType(dpBulkPriorityIndex, Integer), i, 0)
-                    ConfigIndices.SetValue(CType(0, Integer), i, 1)
-                    ConfigValues.SetValue(CType(BulkPriority, String), i)
+                    ConfigIndices.SetValue(dpBulkPriorityIndex, i, 0)
+                    ConfigIndices.SetValue(0, i, 1)
+                    ConfigValues.SetValue(BulkPriority, i)
 
                     i = i + 1
                 End If
@@ -512,8 +512,8 @@ Public Class valrevexChTblJifs
                             ' SetChanMode carries mode and priority in one value, so a channel
                             ' whose mode and priority both changed needs only one entry. This is
                             ' why the counting functions subtract NewPriCnt.
-                            ConfigIndices.SetValue(CType(dpSetModeIndex, Integer), i, 0)
-                            ConfigIndices.SetValue(CType(n, Integer), i, 1)
+                            ConfigIndices.SetValue(dpSetModeIndex, i, 0)
+                            ConfigIndices.SetValue(n, i, 1)
                             Dim data As Integer = 0
                             If OpMode = True And OpPriority = True Then
                                 ' Value packing: Left priority adds 2, Drop adds 1, PTM adds 5 and
@@ -570,8 +570,8 @@ Public Class valrevexChTblJifs
             ' cmdClrTbls.Checked is True whenever ClearChTable is set, because the change handler
             ' keeps them equal.
             If ClearChTable Then
-                ConfigIndices.SetValue(CType(dpClrChanTblIndex, Integer), i, 0)
-                ConfigIndices.SetValue(CType(0, Integer), i, 1)
+                ConfigIndices.SetValue(dpClrChanTblIndex, i, 0)
+                ConfigIndices.SetValue(0, i, 1)
                 ConfigValues.SetValue(cmdClrTbls.Checked, i)
 
                 i = i + 1
@@ -582,8 +582,8 @@ Public Class valrevexChTblJifs
 
             For n As Integer = 0 To 23
                 If ForceVal(n) <> ForceNow(n) Then
-                    PortIndices.SetValue(CType(dpForceIndex, Integer), i, 0)
-                    PortIndices.SetValue(CType(n, Integer), i, 1)
+                    PortIndices.SetValue(dpForceIndex, i, 0)
+                    PortIndices.SetValue(n, i, 1)
 
                     PortValues.SetValue(ForceVal(n), i)
 
@@ -593,16 +593,16 @@ Public Class valrevexChTblJifs
 
             If (m_PortIndex >= 0) AndAlso (m_PortIndex < 3) Then
                 If UndoMode <> "" Then
-                    PortIndices.SetValue(CType(dpBulkModeIndex, Integer), i, 0)
-                    PortIndices.SetValue(CType(0, Integer), i, 1)
-                    PortValues.SetValue(CType(UndoMode, String), i)
+                    PortIndices.SetValue(dpBulkModeIndex, i, 0)
+                    PortIndices.SetValue(0, i, 1)
+                    PortValues.SetValue(UndoMode, i)
 
                     i = i + 1
                 End If
                 If UndoPriority <> "" Then
-                    PortIndices.SetValue(CType(dpBulkPriorityIndex, Integer), i, 0)
-                    PortIndices.SetValue(CType(0, Integer), i, 1)
-                    PortValues.SetValue(CType(UndoPriority, String), i)
+                    PortIndices.SetValue(dpBulkPriorityIndex, i, 0)
+                    PortIndices.SetValue(0, i, 1)
+                    PortValues.SetValue(UndoPriority, i)
 
                     i = i + 1
                 End If
@@ -620,8 +620,8 @@ Public Class valrevexChTblJifs
                         End If
 
                         If (OpMode = True) Or (OpPriority = True) Then
-                            PortIndices.SetValue(CType(dpSetModeIndex, Integer), i, 0)
-                            PortIndices.SetValue(CType(n, Integer), i, 1)
+                            PortIndices.SetValue(dpSetModeIndex, i, 0)
+                            PortIndices.SetValue(n, i, 1)
                             Dim data As Int32 = 0
 
                             ' An undo entry always packs the original priority and mode, so one
