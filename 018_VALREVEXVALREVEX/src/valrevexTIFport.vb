@@ -414,7 +414,7 @@ Public Class valrevexTIFport
                 ' gives (5, 0) to (5, 20).
                 array = System.Array.CreateInstance(System.Type.GetType("System.Int32"), 21, 2)
                 For index As Integer = 0 To 20 Step 1
-                    array.SetValue(CType(dpindex + 1, Integer), i, 0)
+                    array.SetValue(dpindex + 1, i, 0)
                     array.SetValue(index, i, 1)
                     i += 1
                 Next
@@ -676,13 +676,13 @@ Public Class valrevexTIFport
                     ' VtValBeforeChange differences, so j indexes both array pairs in step.
                     For i = 0 To VtVal.Length - 1
                         If VtVal(i) <> VtValBeforeChange(i) Then
-                            ConfigIndices.SetValue(CType(dpindex, Integer), j, 0)
-                            ConfigIndices.SetValue(CType(i, Integer), j, 1)
-                            ConfigValues.SetValue(CType(VtVal(i), Integer), j)
+                            ConfigIndices.SetValue(dpindex, j, 0)
+                            ConfigIndices.SetValue(i, j, 1)
+                            ConfigValues.SetValue(VtVal(i), j)
 
-                            configIndicesUndo.SetValue(CType(dpindex, Integer), j, 0)
-                            configIndicesUndo.SetValue(CType(i, Integer), j, 1)
-                            configValuesUndo.SetValue(CType(VtValBeforeChange(i), Integer), j)
+                            configIndicesUndo.SetValue(dpindex, j, 0)
+                            configIndicesUndo.SetValue(i, j, 1)
+                            configValuesUndo.SetValue(VtValBeforeChange(i), j)
 
                             j += 1
                         End If
