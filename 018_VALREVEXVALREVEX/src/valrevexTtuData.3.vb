@@ -359,7 +359,7 @@ Public Property valrevexCh1Color() As Color
                 For Row As Integer = 0 To 3
                     For Frame As Integer = 0 To 3
                         TtuMap(16 * Block + 4 * Row + Frame) =
-                          CInt(16 * Block + 4 * Row + Frame + Offset)
+                          16 * Block + 4 * Row + Frame + Offset
                     Next
                 Next
             Next
@@ -367,12 +367,12 @@ Public Property valrevexCh1Color() As Color
                 For Row As Integer = 0 To 2
                     For Frame As Integer = 0 To 3
                         TtuMap(16 * Block + 4 * Row + Frame) =
-                            CInt(16 * Block + 4 * Row + Frame + Offset)
+                            16 * Block + 4 * Row + Frame + Offset
                     Next
                 Next
                 For Row As Integer = 3 To 3
                     For Frame As Integer = 0 To 3
-                        TtuMap(16 * Block + 4 * Row + Frame) = CInt(Frame)
+                        TtuMap(16 * Block + 4 * Row + Frame) = Frame
                     Next
                 Next
             Next
