@@ -833,7 +833,7 @@ Public Class valrevexJIFport
                 ' instead. For the other unit types the text is never changed, so CInt(Text) stays
                 ' valid. The same split is repeated in Cancel, SetValue, CheckForJifPortConfig and
                 ' VT_MouseEnter.
-                buttonIndex = CInt(vtBut.TabIndex)
+                buttonIndex = vtBut.TabIndex
             Else
                 buttonIndex = CInt(vtBut.Text)
             End If
@@ -916,7 +916,7 @@ Public Class valrevexJIFport
                     ' Get the Button Index
                     ' 6/19/2009
                     If (m_UnitType = UnitType.OC3cbw) Or (m_UnitType = UnitType.OC12) Or (m_UnitType = UnitType.OC48) Then
-                        i = CInt(vtBut.TabIndex) - 1
+                        i = vtBut.TabIndex - 1
                     Else
                         i = CInt(vtBut.Text) - 1
                     End If
@@ -1020,7 +1020,7 @@ Public Class valrevexJIFport
             ' This local hides the VtVal field. Here it holds the 1-based button number.
             Dim VtVal As Integer = 0
             If (m_UnitType = UnitType.OC3cbw) Or (m_UnitType = UnitType.OC12) Or (m_UnitType = UnitType.OC48) Then
-                VtVal = CInt(lbl.TabIndex)
+                VtVal = lbl.TabIndex
             Else
                 VtVal = CInt(lbl.Text)
             End If
