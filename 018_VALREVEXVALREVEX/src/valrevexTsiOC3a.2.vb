@@ -129,8 +129,8 @@ Partial Public Class valrevexTsiOC3a
             SlotsBIndex = CType(grp.DatapointIndexByName("SlotsB"), Short)
             StsTypeIndex = CType(grp.DatapointIndexByName("StsTypeX"), Short)
             dpIndices(0) = CType(dpindex - 1, Short)
-            dpIndices(1) = CShort(PortAindex)
-            dpIndices(2) = CShort(PortBindex)
+            dpIndices(1) = PortAindex
+            dpIndices(2) = PortBindex
 
             'Work around for tt-Layer Hotfix message (Mantis 2281)
             Array.Clear(DisableVt, 0, DisableVt.Length)
@@ -435,7 +435,7 @@ Partial Public Class valrevexTsiOC3a
                     ' 16 = 18.
                     m_BulkConfig(i) += (msb And 96) / 2
                 End If
-                resi += CType(conVal, Short)
+                resi += conVal
             Next
             'Collect Port attributes
             For i = 0 To 1
