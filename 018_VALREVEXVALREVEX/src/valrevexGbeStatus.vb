@@ -342,7 +342,7 @@ Partial Public Class valrevexGbeStatus
                 Dim myIndex As Integer = ctrl.TabIndex
                 If myIndex < 8 Then
                     myPort = ""
-                    Dim I As Integer = CInt(myIndex)
+                    Dim I As Integer = myIndex
                     Dim myLabel As Label = CType(ctrl, Label)
                     ' The checks run in this order: a port that is not enabled shows "not
                     ' available", whatever the device reports. An unassigned port is checked next,
