@@ -1484,7 +1484,7 @@ Public Class valrevexCrossConnectOld
         Try
             If Row < 0 Then RaiseEvent OnHelpDescriptionChange("") : Return
             Dim raiseEventPtmRowOutOfScope As Boolean = True
-            Dim stHelpString As String = ("Port " + GetPortLetter(CInt(m_PortNumber)))
+            Dim stHelpString As String = ("Port " + GetPortLetter(m_PortNumber))
             ' Index 0 (the first allowed mode) is reported as not connected, as is no selection.
             If PortModeComboBox.SelectedIndex <= 0 Then
                 stHelpString += (" is not connected.")
