@@ -567,7 +567,7 @@ Public Class valrevexMAC
                 Dim odatenobjekt As System.Windows.Forms.IDataObject = System.Windows.Forms.Clipboard.GetDataObject
                 ' A clipboard without text gives no data here, so ToString throws. The error goes
                 ' to PassError and Base.Value is left unchanged.
-                Dim str As String = DirectCast(odatenobjekt.GetData("System.String").ToString, String)
+                Dim str As String = odatenobjekt.GetData("System.String").ToString
 
                 ' Testen ob wirklich eine MAC - Adresse in der Zwischenablage ist
                 ' Pruefen ob das Format stimmt !
