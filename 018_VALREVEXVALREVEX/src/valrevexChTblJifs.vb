@@ -465,7 +465,7 @@ Public Class valrevexChTblJifs
             i = 0
             ' Go through the valrevex grid to see what has been changed
             For n As Integer = 0 To 23
-                If CBool(ForceNow(n)) <> ForceVal(n) Then
+                If ForceNow(n) <> ForceVal(n) Then
 
                     ConfigIndices.SetValue(dpForceIndex, i, 0)
                     ConfigIndices.SetValue(CObj(n), i, 1)
@@ -505,7 +505,7 @@ Public Class valrevexChTblJifs
 
                         OpPriority = False
                         If BulkPriority = "" Then
-                            OpPriority = (CBool(PriorityNow(n)) <> PriorityVal(n))
+                            OpPriority = (PriorityNow(n) <> PriorityVal(n))
                         End If
 
                         If OpMode = True Or OpPriority = True Then
@@ -616,7 +616,7 @@ Public Class valrevexChTblJifs
 
                         OpPriority = False
                         If UndoPriority = "" Then
-                            OpPriority = (CBool(PriorityNow(n)) <> PriorityVal(n))
+                            OpPriority = (PriorityNow(n) <> PriorityVal(n))
                         End If
 
                         If (OpMode = True) Or (OpPriority = True) Then
@@ -681,7 +681,7 @@ Public Class valrevexChTblJifs
                 ' for every port.
                 If (m_PortIndex >= 0) AndAlso (m_PortIndex < 3) Then
                     For icnt As Integer = 0 To 23
-                        If CBool(ForceNow(icnt)) <> ForceVal(icnt) Then
+                        If ForceNow(icnt) <> ForceVal(icnt) Then
                             c = c + 1
                         End If
 
@@ -767,7 +767,7 @@ Public Class valrevexChTblJifs
                     ModChanged = False
                     For icnt As Integer = 0 To 23
 
-                        If ForceVal(icnt) <> CBool(ForceNow(icnt)) Then
+                        If ForceVal(icnt) <> ForceNow(icnt) Then
                             c += 1
                         End If
 
@@ -781,7 +781,7 @@ Public Class valrevexChTblJifs
                             ptri += 1
                         End If
 
-                        If CBool(PriorityNow(icnt)) <> PriorityVal(icnt) Then
+                        If PriorityNow(icnt) <> PriorityVal(icnt) Then
                             pri_cnt = pri_cnt + 1
                             PChanged = True
                         End If
