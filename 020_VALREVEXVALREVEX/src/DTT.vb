@@ -20,9 +20,9 @@ Partial Public Class DTT
                 ' Only children and grandchildren of each tab's group boxes are registered. A
                 ' control nested one level deeper, or placed directly on a tab, is never passed to
                 ' AddDpControl.
-                For Each oGyneControl As Control In oControl.Controls
-                    AddDpControl(oGyneControl, tagIndex)
-                    For Each oContainedControl As Control In oGyneControl.Controls
+                For Each oChildControl As Control In oControl.Controls
+                    AddDpControl(oChildControl, tagIndex)
+                    For Each oContainedControl As Control In oChildControl.Controls
                         AddDpControl(oContainedControl, tagIndex)
                     Next
                 Next
