@@ -492,26 +492,26 @@ Partial Public Class Eth1000
         Try
             ' Only direct children are visited; controls nested inside panels keep their old
             ' index.
-            For Each buchControl As Control In mygrpbox.Controls
+            For Each ctl As Control In mygrpbox.Controls
 
-                If TypeOf buchControl Is valrevexLabel Then
-                    Dim newIdx As valrevexLabel = CType(buchControl, valrevexLabel)
+                If TypeOf ctl Is valrevexLabel Then
+                    Dim newIdx As valrevexLabel = CType(ctl, valrevexLabel)
                     newIdx.valrevexDpArrayIndex = idx
 
-                ElseIf TypeOf buchControl Is valrevexHeader Then
-                    Dim newIdx As valrevexHeader = CType(buchControl, valrevexHeader)
+                ElseIf TypeOf ctl Is valrevexHeader Then
+                    Dim newIdx As valrevexHeader = CType(ctl, valrevexHeader)
                     newIdx.valrevexDpArrayIndex = idx
 
-                ElseIf TypeOf buchControl Is valrevexComboBox Then
-                    Dim newIdx As valrevexComboBox = CType(buchControl, valrevexComboBox)
+                ElseIf TypeOf ctl Is valrevexComboBox Then
+                    Dim newIdx As valrevexComboBox = CType(ctl, valrevexComboBox)
                     newIdx.valrevexDpArrayIndex = idx
 
-                ElseIf TypeOf buchControl Is valrevexCheckBox Then
-                    Dim newIdx As valrevexCheckBox = CType(buchControl, valrevexCheckBox)
+                ElseIf TypeOf ctl Is valrevexCheckBox Then
+                    Dim newIdx As valrevexCheckBox = CType(ctl, valrevexCheckBox)
                     newIdx.valrevexDpArrayIndex = idx
 
-                ElseIf TypeOf buchControl Is valrevexSpinBoxInt Then
-                    Dim newIdx As valrevexSpinBoxInt = CType(buchControl, valrevexSpinBoxInt)
+                ElseIf TypeOf ctl Is valrevexSpinBoxInt Then
+                    Dim newIdx As valrevexSpinBoxInt = CType(ctl, valrevexSpinBoxInt)
                     newIdx.valrevexDpArrayIndex = idx
 
                 End If
