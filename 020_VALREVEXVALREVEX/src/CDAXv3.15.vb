@@ -137,29 +137,29 @@ Public Partial Class CDAXv3
       Try
 
         'Find channel name
-        Dim riacb As valrevexCrossConnect = DirectCast(Me.cmPort.SourceControl.Parent, valrevexCrossConnect)
+        Dim xconn As valrevexCrossConnect = DirectCast(Me.cmPort.SourceControl.Parent, valrevexCrossConnect)
         ' Get index of clicked port
-        Dim clickedPort As Integer = riacb.valrevexDpArrayIndex
+        Dim clickedPort As Integer = xconn.valrevexDpArrayIndex
         ' Find clicked row
-        Dim clickedRow As Integer = riacb.ClickedRow
+        Dim clickedRow As Integer = xconn.ClickedRow
         ' ClickedRow is 1-based, and channel arrays are indexed with ClickedRow - 1.
         Dim chanLabel As String = "Ch " & clickedRow.ToString()
         ' Chr(83) is "S", so column indexes 0 to 3 map to ports S, R, Q, P. The hairpin and PTM
         ' menus rely on the same order.
         Dim portLetter = "Port " & Chr(83 - clickedPort)
-        Dim selectedChan = riacb.Port.Channel(riacb.ClickedRow - 1)
+        Dim selectedChan = xconn.Port.Channel(xconn.ClickedRow - 1)
 
         Dim assignedChansExist = False
         ' Under new firmware, any reserved channel on the clicked port blocks connecting the whole
         ' port.
-        For ichanstat As Integer = 0 To riacb.Port.NumberOfChannels - 1
+        For ichanstat As Integer = 0 To xconn.Port.NumberOfChannels - 1
           If ChanReservedStatus(clickedPort, ichanstat) <> ChannelReservedType.None Then
             assignedChansExist = True
             Exit For
           End If
         Next
 
-        Dim ds1PortNotReady As Boolean = (riacb.Port.State <> DropPortState.None)
+        Dim ds1PortNotReady As Boolean = (xconn.Port.State <> DropPortState.None)
         ' True only with new E1 firmware, PXP mode, and Single or Dual_REDCG protection.
         Dim enableMenusConnectingDs1ToSameDs1 = (UsingNewE1Firmware) And (m_PdhMode = UnitPdhMode.PXPMode) And ((m_UnitE1Protection = UnitE1Protection.E1_dt1) Or (m_UnitE1Protection = UnitE1Protection.E1_dt2))
         ' The timing source is compared case-insensitively.
@@ -175,7 +175,7 @@ Public Partial Class CDAXv3
         Dim disableAddsToNms As Boolean = False
         ' Blocks only when the unit is remote, not TIF/JIF-timed, and the port already has an NMS
         ' channel.
-        disableAddsToNms = (((Not m_IsLocal And Not (isD63ClkE1Port)) And (riacb.Port.GetNmsChannelIndex >= 0)))
+        disableAddsToNms = (((Not m_IsLocal And Not (isD63ClkE1Port)) And (xconn.Port.GetNmsChannelIndex >= 0)))
         Dim isV1Ready As Boolean = (System.Linq.Enumerable.Contains(m_AssignedSlots, True))
 
         ' Set menu text
@@ -203,7 +203,7 @@ Public Partial Class CDAXv3
 
         ' Set menu text
         Me.SetToNMS.Text = "Set " & portLetter & ", " & chanLabel & " to NMS"
-        Me.SetToNMS.Enabled = riacb.PdhModeAny And (m_IsLocal Or isD63ClkE1Port) And Not disableAddsToNms
+        Me.SetToNMS.Enabled = xconn.PdhModeAny And (m_IsLocal Or isD63ClkE1Port) And Not disableAddsToNms
         ' Chr(171) and Chr(187) give « and » in the usual Western code page.
         Me.SetToCleared.Text = "Set " & portLetter & ", " & chanLabel & " as " & Chr(171) & "Clear" & Chr(187) & " Channel"
         Me.SetToCleared.Checked = selectedChan.DMode = ChannelDataMode.Clear
@@ -227,26 +227,26 @@ Public Partial Class CDAXv3
           Me.SetAllToCleared.Visible = True
           Me.MenuClearedSeperator.Visible = True
 
-          Me.ResetAllCleared.Enabled = (riacb.PdhModeAny And riacb.Port.ClearedChanCount > 0)
+          Me.ResetAllCleared.Enabled = (xconn.PdhModeAny And xconn.Port.ClearedChanCount > 0)
           ' Only an assigned DS0 or undefined channel that is not PRBS can be marked cleared.
-          Me.SetToCleared.Enabled = riacb.PdhModeAny And selectedChan.Assigned And (selectedChan.Mode = PortChannelMode.JifPort Or selectedChan.Mode = PortChannelMode.JifPort) And (selectedChan.PrbsMode = ChannelPrbsMode.NonPrbs)
-          Me.SetAllToCleared.Enabled = riacb.PdhModeAny And riacb.Port.NumberOfChannels <> riacb.Port.ClearedChanCount
+          Me.SetToCleared.Enabled = xconn.PdhModeAny And selectedChan.Assigned And (selectedChan.Mode = PortChannelMode.JifPort Or selectedChan.Mode = PortChannelMode.JifPort) And (selectedChan.PrbsMode = ChannelPrbsMode.NonPrbs)
+          Me.SetAllToCleared.Enabled = xconn.PdhModeAny And xconn.Port.NumberOfChannels <> xconn.Port.ClearedChanCount
         End If
 
         Me.SetToPRBS.Text = "Set " & portLetter & ", " & chanLabel & " as PRBS Channel"
-        Me.SetToPRBS.Enabled = riacb.PdhModeAny And Not selectedChan.Mode = PortChannelMode.NMS
+        Me.SetToPRBS.Enabled = xconn.PdhModeAny And Not selectedChan.Mode = PortChannelMode.NMS
         Me.SetToPRBS.Checked = selectedChan.PrbsMode = ChannelPrbsMode.Prbs
 
         Me.SetAllToPRBS.Text = "Set " & portLetter & " Channels as PRBS Channels"
-        Me.SetAllToPRBS.Enabled = riacb.PdhModeAny
+        Me.SetAllToPRBS.Enabled = xconn.PdhModeAny
 
         Me.ResetAllPRBS.Text = "Reset " & portLetter & " Channels from PRBS Channels"
-        Me.ResetAllPRBS.Enabled = riacb.PdhModeAny
+        Me.ResetAllPRBS.Enabled = xconn.PdhModeAny
 
         Me.ClearTable.Enabled = (Not enableMenusConnectingDs1ToSameDs1) And (Not disableAddsToThisDs1)
 
         ' PTM hairpin items appear for port S, or for port R in same-DS1 mode.
-        If riacb.Port.PortNumber = 0 Or (riacb.Port.PortNumber = 1 And enableMenusConnectingDs1ToSameDs1) Then
+        If xconn.Port.PortNumber = 0 Or (xconn.Port.PortNumber = 1 And enableMenusConnectingDs1ToSameDs1) Then
           Me.HpPtmChA.Visible = True
           Me.HpPtmChB.Visible = True
           ' Columns 2 and 3 are ports Q and P. Each drop counts only when it is in Ethernet or PTM
@@ -271,7 +271,7 @@ Public Partial Class CDAXv3
           Me.PtmSiteChA.Enabled = ptmdropBenabled And ptmdropAenabled And Not disableAddsToThisDs1
           Me.PtmSiteChB.Enabled = Me.PtmSiteChA.Enabled
 
-          Me.HpPtmChA.Enabled = (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1 Or (riacb.SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop And enableMenusConnectingDs1ToSameDs1)) And (Me.EndPtmPortQChA.Enabled Or Me.EndPtmPortPChA.Enabled Or Me.PtmSiteChA.Enabled) And Not disableAddsToThisDs1
+          Me.HpPtmChA.Enabled = (xconn.SelectedPortMode = valrevexCrossConnect.UnitPortModes.T1E1 Or (xconn.SelectedPortMode = valrevexCrossConnect.UnitPortModes.ShareDrop And enableMenusConnectingDs1ToSameDs1)) And (Me.EndPtmPortQChA.Enabled Or Me.EndPtmPortPChA.Enabled Or Me.PtmSiteChA.Enabled) And Not disableAddsToThisDs1
           Me.HpPtmChB.Enabled = Me.HpPtmChA.Enabled
         Else
           Me.HpPtmChA.Visible = False
@@ -376,13 +376,13 @@ Public Partial Class CDAXv3
     Private Sub SetAvailablePorts(ByVal menu As System.Windows.Forms.MenuItem, ByVal CheckChannels As Boolean)
       Try
         ' Find channel name
-        Dim riacb As valrevexCrossConnect = DirectCast(menu.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
+        Dim xconn As valrevexCrossConnect = DirectCast(menu.GetContextMenu.SourceControl.Parent, valrevexCrossConnect)
         ' The menu needs one item per column, indexed like xConnectCols.
         For iPort As Integer = 0 To Me.xConnectCols.Length - 1
           ' Checks run in this order and the first match decides. Port-level hairpins need a Ready
           ' target. Channel hairpins accept any state except SyncLoss and need at least one free
           ' channel.
-          If riacb.valrevexDpArrayIndex = iPort Then
+          If xconn.valrevexDpArrayIndex = iPort Then
             ' Disabled this port
             menu.MenuItems(iPort).Enabled = False
           ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.None Then
@@ -391,7 +391,7 @@ Public Partial Class CDAXv3
           ElseIf xConnectCols(iPort).SelectedPortMode = valrevexCrossConnect.UnitPortModes.BITS Then
             ' Disabled an unused port
             menu.MenuItems(iPort).Enabled = False
-          ElseIf GetHairPinMode(riacb, xConnectCols(iPort)) = HairPinMode.None Then
+          ElseIf GetHairPinMode(xconn, xConnectCols(iPort)) = HairPinMode.None Then
             menu.MenuItems(iPort).Enabled = False
           ElseIf Not CheckChannels Then
             menu.MenuItems(iPort).Enabled = (xConnectCols(iPort).Port.State = DropPortState.None)
@@ -399,7 +399,7 @@ Public Partial Class CDAXv3
             menu.MenuItems(iPort).Enabled = xConnectCols(iPort).Port.State <> DropPortState.Disabled
             If menu.MenuItems(iPort).Enabled Then
               ' This port have to be checked about available control or not
-              SetAvailableChans(menu.MenuItems(iPort), iPort, riacb.valrevexDpArrayIndex)
+              SetAvailableChans(menu.MenuItems(iPort), iPort, xconn.valrevexDpArrayIndex)
 
               ' Check channel menu created
               Dim enabled As Boolean = False
