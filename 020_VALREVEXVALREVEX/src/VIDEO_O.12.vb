@@ -356,49 +356,49 @@ Partial Public Class VIDEO_O
   '  Bit Rate | Frame Rate NTSC | Interlaced => Adjusted Bit Rate
   Private Function AdjustBitRate(ByVal tagBitRate As Integer, ByVal tagFrameRate As Integer, ByVal tagInterlaced As Integer) As Integer
     AdjustBitRate = Nothing   'Fool the compiler about not taking a value set to the Result variable
-    Dim mydui As Integer = 0
+    Dim tmpBitRateVal As Integer = 0
     Select Case tagInterlaced         'Mode
       Case 1    'TV  Enabled
         Select Case tagFrameRate
           Case 0   ' 12
-            mydui = Math.Max(Math.Min(tagBitRate, 1), 0)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 1), 0)
           Case 1   ' 15
-            mydui = Math.Max(Math.Min(tagBitRate, 2), 0)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 2), 0)
           Case 2   ' 20
-            mydui = Math.Max(Math.Min(tagBitRate, 3), 1)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 3), 1)
           Case 3   ' 24
-            mydui = Math.Max(Math.Min(tagBitRate, 5), 2)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 5), 2)
           Case 4   ' 25
-            mydui = Math.Max(Math.Min(tagBitRate, 7), 3)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 7), 3)
           Case 5   ' 29.97
-            mydui = Math.Max(Math.Min(tagBitRate, 10), 4)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 10), 4)
           Case 6   ' 30
-            mydui = Math.Max(Math.Min(tagBitRate, 12), 5)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 12), 5)
           Case 7   ' 50
-            mydui = Math.Max(Math.Min(tagBitRate, 15), 6)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 15), 6)
         End Select
       Case 2
         Select Case tagFrameRate
           Case 0   ' 12
-            mydui = 1
+            tmpBitRateVal = 1
           Case 1   ' 15
-            mydui = Math.Max(Math.Min(tagBitRate, 2), 0)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 2), 0)
           Case 2   ' 20
-            mydui = Math.Max(Math.Min(tagBitRate, 3), 0)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 3), 0)
           Case 3   ' 24
-            mydui = Math.Max(Math.Min(tagBitRate, 4), 1)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 4), 1)
           Case 4   ' 25
-            mydui = Math.Max(Math.Min(tagBitRate, 6), 2)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 6), 2)
           Case 5   ' 29.97
-            mydui = Math.Max(Math.Min(tagBitRate, 7), 3)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 7), 3)
           Case 6   ' 30
-            mydui = Math.Max(Math.Min(tagBitRate, 9), 4)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 9), 4)
           Case 7   ' 50
-            mydui = Math.Max(Math.Min(tagBitRate, 12), 5)
+            tmpBitRateVal = Math.Max(Math.Min(tagBitRate, 12), 5)
         End Select
     End Select
     ' Every branch above keeps the tag within 0..15, so one of these cases always matches.
-    Select Case mydui
+    Select Case tmpBitRateVal
       Case 0
         Return 15
       Case 1
@@ -438,54 +438,54 @@ Partial Public Class VIDEO_O
   '  Frame Rate NTSC | Bit Rate | Interlaced => Adjusted Frame Rate
   Private Function AdjustFrameRate(ByVal tagBitRate As Integer, ByVal tagFrameRate As Integer, ByVal tagInterlaced As Integer) As Integer
     AdjustFrameRate = Nothing   'Fool the compiler about not taking a value set to the Result variable
-    Dim mydui As Integer = 0
+    Dim tmpFrameRateVal As Integer = 0
     Select Case tagInterlaced         'Mode
       Case 1    'TV  Enabled
         Select Case tagBitRate
           Case 0   ' 26
-            mydui = Math.Max(Math.Min(tagFrameRate, 1), 0)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 1), 0)
           Case 1   ' 54
-            mydui = Math.Max(Math.Min(tagFrameRate, 2), 0)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 2), 0)
           Case 2   ' 106
-            mydui = Math.Max(Math.Min(tagFrameRate, 3), 1)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 3), 1)
           Case 3   ' 214
-            mydui = Math.Max(Math.Min(tagFrameRate, 4), 2)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 4), 2)
           Case 4   ' 426
-            mydui = Math.Max(Math.Min(tagFrameRate, 5), 3)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 5), 3)
           Case 5   ' 7.7
-            mydui = Math.Max(Math.Min(tagFrameRate, 6), 3)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 6), 3)
           Case 6, 7   ' 2S
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 4)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 4)
           Case 8, 9, 10   ' 6S
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 5)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 5)
           Case 11, 12   ' 24S
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 6)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 6)
           Case 13, 14, 15  '48S
-            mydui = 7
+            tmpFrameRateVal = 7
         End Select
       Case 2
         Select Case tagBitRate
           Case 0   ' 46
-            mydui = Math.Max(Math.Min(tagFrameRate, 2), 1)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 2), 1)
           Case 1   ' 116S
-            mydui = Math.Max(Math.Min(tagFrameRate, 3), 0)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 3), 0)
           Case 2   ' 4S
-            mydui = Math.Max(Math.Min(tagFrameRate, 4), 1)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 4), 1)
           Case 3   ' 12S
-            mydui = Math.Max(Math.Min(tagFrameRate, 5), 2)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 5), 2)
           Case 4   ' 25S
-            mydui = Math.Max(Math.Min(tagFrameRate, 6), 3)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 6), 3)
           Case 5, 6  ' 1.6min
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 4)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 4)
           Case 7   ' 3.6min
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 5)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 5)
           Case 8, 9  ' 9.5min
-            mydui = Math.Max(Math.Min(tagFrameRate, 7), 6)
+            tmpFrameRateVal = Math.Max(Math.Min(tagFrameRate, 7), 6)
           Case 10, 11, 12, 13, 14, 15  'Not available
-            mydui = 7
+            tmpFrameRateVal = 7
         End Select
     End Select
-    Select Case mydui
+    Select Case tmpFrameRateVal
       Case 0
         Return 7
       Case 1
