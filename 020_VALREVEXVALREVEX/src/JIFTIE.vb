@@ -569,13 +569,13 @@ Partial Public Class JIFTIE
     Private Sub RefreshJvtDataSlots()
         Try
             Dim bUnassigned As Boolean = True
-            Dim be5 As Byte
+            Dim vttu As Byte
             For i As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
                 Dim jvtRb As RadioButton = VTSlotRadioButtons(i)
-                be5 = Me(i)
+                vttu = Me(i)
                 ' A button is enabled only when its channel is assigned and Me(i) is 255 or
                 ' between 1 and 28. 0 and 29 to 254 disable it.
-                jvtRb.Enabled = m_AssignedSlots(i) AndAlso ((be5 = 255) OrElse ((be5 > 0) AndAlso (be5 < 29)))
+                jvtRb.Enabled = m_AssignedSlots(i) AndAlso ((vttu = 255) OrElse ((vttu > 0) AndAlso (vttu < 29)))
                 If jvtRb.Checked Then
                     If jvtRb.Enabled Then
                         bUnassigned = False
