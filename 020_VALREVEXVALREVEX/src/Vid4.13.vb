@@ -134,17 +134,17 @@ Partial Public Class Vid4
                     ' The port is disabled exactly when the multiplier is above 0, so 1 disables
                     ' it and 0 enables it. Only the multiplier is read here; whether Broadcast is
                     ' selected is checked in AssignedModeChanged.
-                    FarVportBrdcMB1.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultMB1), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcMB1.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultMB1.Value, 0D) > 0)
                 Case "FarVnaMultMB2"
-                    FarVportBrdcMB2.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultMB2), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcMB2.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultMB2.Value, 0D) > 0)
                 Case "FarVnaMultSB1"
-                    FarVportBrdcSB1.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultSB1), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcSB1.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultSB1.Value, 0D) > 0)
                 Case "FarVnaMultSB2"
-                    FarVportBrdcSB2.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultSB2), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcSB2.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultSB2.Value, 0D) > 0)
                 Case "FarVnaMultSB3"
-                    FarVportBrdcSB3.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultSB3), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcSB3.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultSB3.Value, 0D) > 0)
                 Case "FarVnaMultSB4"
-                    FarVportBrdcSB4.valrevexDisableText = (Decimal.Compare(CDec(CType((Me.FarVnaMultSB4), NumericUpDown).Value), 0D) > 0)
+                    FarVportBrdcSB4.valrevexDisableText = (Decimal.Compare(Me.FarVnaMultSB4.Value, 0D) > 0)
             End Select
         Catch
         End Try
@@ -171,17 +171,17 @@ Partial Public Class Vid4
                     ' The echo group is enabled only while its Group Enabled box is checked. A
                     ' checkbox whose name matches none of these strings falls through with no
                     ' effect.
-                    EchoGroupMB1.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupMB1.valrevexDisableText = (Not sndrVALREVEX.Checked)
                 Case "GroupEnabledMB2"
-                    EchoGroupMB2.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupMB2.valrevexDisableText = (Not sndrVALREVEX.Checked)
                 Case "GroupEnabledSB1"
-                    EchoGroupSB1.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupSB1.valrevexDisableText = (Not sndrVALREVEX.Checked)
                 Case "GroupEnabledSB2"
-                    EchoGroupSB2.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupSB2.valrevexDisableText = (Not sndrVALREVEX.Checked)
                 Case "GroupEnabledSB3"
-                    EchoGroupSB3.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupSB3.valrevexDisableText = (Not sndrVALREVEX.Checked)
                 Case "GroupEnabledSB4"
-                    EchoGroupSB4.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                    EchoGroupSB4.valrevexDisableText = (Not sndrVALREVEX.Checked)
             End Select
         Catch
         End Try
@@ -203,7 +203,7 @@ Partial Public Class Vid4
             ' When the group is hidden, both are disabled regardless of the checkbox.
             If isVisible Then
                 myCheckBox.valrevexDisableText = False
-                mySpinBox.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
+                mySpinBox.valrevexDisableText = Not myCheckBox.Checked
             Else
                 myCheckBox.valrevexDisableText = True
                 mySpinBox.valrevexDisableText = True
@@ -615,21 +615,21 @@ Partial Public Class Vid4
                     Case "UpdatePeriodicSB1"
                         ' The period field is enabled and the period group box shown together,
                         ' both following the checked state.
-                        pUpdatePeriodSB1.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                        pUpdatePeriodSB1.valrevexDisableText = (Not sndrVALREVEX.Checked)
                         'Enable/Disable UpdatePeriodGrbBox according to UpdatePeriod checkbox
-                        grbUpdatePeriodSB1.Visible = CType(sndrVALREVEX, CheckBox).Checked
+                        grbUpdatePeriodSB1.Visible = sndrVALREVEX.Checked
                     Case "UpdatePeriodicSB2"
-                        pUpdatePeriodSB2.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                        pUpdatePeriodSB2.valrevexDisableText = (Not sndrVALREVEX.Checked)
                         'Enable/Disable UpdatePeriodGrbBox according to UpdatePeriod checkbox
-                        grbUpdatePeriodSB2.Visible = CType(sndrVALREVEX, CheckBox).Checked
+                        grbUpdatePeriodSB2.Visible = sndrVALREVEX.Checked
                     Case "UpdatePeriodicSB3"
-                        pUpdatePeriodSB3.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                        pUpdatePeriodSB3.valrevexDisableText = (Not sndrVALREVEX.Checked)
                         'Enable/Disable UpdatePeriodGrbBox according to UpdatePeriod checkbox
-                        grbUpdatePeriodSB3.Visible = CType(sndrVALREVEX, CheckBox).Checked
+                        grbUpdatePeriodSB3.Visible = sndrVALREVEX.Checked
                     Case "UpdatePeriodicSB4"
-                        pUpdatePeriodSB4.valrevexDisableText = (Not CType(sndrVALREVEX, CheckBox).Checked)
+                        pUpdatePeriodSB4.valrevexDisableText = (Not sndrVALREVEX.Checked)
                         'Enable/Disable UpdatePeriodGrbBox according to UpdatePeriod checkbox
-                        grbUpdatePeriodSB4.Visible = CType(sndrVALREVEX, CheckBox).Checked
+                        grbUpdatePeriodSB4.Visible = sndrVALREVEX.Checked
                 End Select
             End If
         Catch
