@@ -31,17 +31,17 @@ Partial Public Class VIDEO_O
                 Case "GroupEnabledMB1"
                     ' Each echo group can be edited only while its matching group-enabled box is
                     ' checked.
-                    EchoGroupMB1.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupMB1.valrevexDisableText = Not c.Checked
                 Case "GroupEnabledMB2"
-                    EchoGroupMB2.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupMB2.valrevexDisableText = Not c.Checked
                 Case "GroupEnabledSB1"
-                    EchoGroupSB1.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupSB1.valrevexDisableText = Not c.Checked
                 Case "GroupEnabledSB2"
-                    EchoGroupSB2.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupSB2.valrevexDisableText = Not c.Checked
                 Case "GroupEnabledSB3"
-                    EchoGroupSB3.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupSB3.valrevexDisableText = Not c.Checked
                 Case "GroupEnabledSB4"
-                    EchoGroupSB4.valrevexDisableText = Not CType(c, CheckBox).Checked
+                    EchoGroupSB4.valrevexDisableText = Not c.Checked
                 Case Else
                     'do nothing
             End Select
@@ -75,7 +75,7 @@ Partial Public Class VIDEO_O
                 myCheckBox.valrevexDisableText = False
                 ' This mirrors the checkbox state at the moment the area is shown, so a later
                 ' change to the checkbox needs its own handler to follow it.
-                mySpinBox.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
+                mySpinBox.valrevexDisableText = Not myCheckBox.Checked
             Else
                 myCheckBox.valrevexDisableText = True
                 mySpinBox.valrevexDisableText = True
@@ -473,20 +473,20 @@ Partial Public Class VIDEO_O
 
                 Select Case myCheckBox.Name
                     Case "UpdatePeriodicSB1"
-                        pUpdatePeriodSB1.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
+                        pUpdatePeriodSB1.valrevexDisableText = Not myCheckBox.Checked
                         ' Showing the period group raises VisibleChanged, and
                         ' grbUpdatePeriod_VisibleChanged refreshes the radio texts when it is
                         ' attached to that group.
-                        grbUpdatePeriodSB1.Visible = CType(myCheckBox, CheckBox).Checked
+                        grbUpdatePeriodSB1.Visible = myCheckBox.Checked
                     Case "UpdatePeriodicSB2"
-                        pUpdatePeriodSB2.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
-                        grbUpdatePeriodSB2.Visible = CType(myCheckBox, CheckBox).Checked
+                        pUpdatePeriodSB2.valrevexDisableText = Not myCheckBox.Checked
+                        grbUpdatePeriodSB2.Visible = myCheckBox.Checked
                     Case "UpdatePeriodicSB3"
-                        pUpdatePeriodSB3.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
-                        grbUpdatePeriodSB3.Visible = CType(myCheckBox, CheckBox).Checked
+                        pUpdatePeriodSB3.valrevexDisableText = Not myCheckBox.Checked
+                        grbUpdatePeriodSB3.Visible = myCheckBox.Checked
                     Case "UpdatePeriodicSB4"
-                        pUpdatePeriodSB4.valrevexDisableText = Not CType(myCheckBox, CheckBox).Checked
-                        grbUpdatePeriodSB4.Visible = CType(myCheckBox, CheckBox).Checked
+                        pUpdatePeriodSB4.valrevexDisableText = Not myCheckBox.Checked
+                        grbUpdatePeriodSB4.Visible = myCheckBox.Checked
                 End Select
             End If
         Catch
