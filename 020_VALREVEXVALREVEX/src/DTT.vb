@@ -132,7 +132,7 @@ Partial Public Class DTT
             If RcvAddress.valrevexDisableText OrElse RcvAddress.Text = "" OrElse RcvAddress.Text = "-" Then
                 RcvAddress.Visible = True
                 AIS.Visible = False
-            ElseIf CInt(RcvAddress.Text) = CInt(4096) Then
+            ElseIf CInt(RcvAddress.Text) = 4096 Then
                 RcvAddress.Visible = False
                 AIS.Visible = True
             Else
