@@ -18,8 +18,8 @@ Partial Public Class Evolution
     Me.SetCollectionsNumber(Me.MainTabControl.TabPages.Count)
     'End VALREVEX-333
 
-    Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "OpticLevelAlarm", CInt(0), AddressOf OnOpticLevelAlarmAlert), 0)
-    Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "OpticLevelFailAlarm", CInt(0), AddressOf OnOpticLevelFailAlert), 0)
+    Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "OpticLevelAlarm", 0, AddressOf OnOpticLevelAlarmAlert), 0)
+    Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "OpticLevelFailAlarm", 0, AddressOf OnOpticLevelFailAlert), 0)
     ' CbwEnable is watched for both 0 and 1, so OnCbwEnabledAlert runs whichever state arrives.
     Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "CbwEnable", 0, AddressOf OnCbwEnabledAlert), 0)
     Me.AddDpControl(New ValrevexControls.valrevexAlert(1, "CbwEnable", 1, AddressOf OnCbwEnabledAlert), 0)
