@@ -309,7 +309,7 @@ Partial Public Class Eth100
         Dim sbrush As Brush
         Try
 
-            Dim LineSpeed As String = CStr(LinePortMode.Text)
+            Dim LineSpeed As String = LinePortMode.Text
             Dim OpsNum As Integer
             If LineSpeed.EndsWith("3") Then
                 OpsNum = 3
