@@ -558,11 +558,11 @@ Public Partial Class UnitBaseControl
                                     ' variants fill all four columns.
                                     If CBool(dp.Access And ValrevexAccess.Update) Then
                                         IndicesArray.SetValue(CULng(0), cfgNum, 0)
-                                        IndicesArray.SetValue(CType(&H7FFFFFFF, ValrevexIDs), cfgNum, 1)
+                                        IndicesArray.SetValue(ValrevexIDs.UpdateGroup, cfgNum, 1)
                                         IndicesArray.SetValue(1, cfgNum, 2)
                                         IndicesArray.SetValue(0, cfgNum, 3)
                                     Else
-                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, CType(0, ValrevexIDs), CULng(Me.m_UnitCompanion.PhysicalID)), cfgNum, 0)
+                                        IndicesArray.SetValue(IIf(Me.m_UnitCompanion Is Nothing, ValrevexIDs.NoUnit, CULng(Me.m_UnitCompanion.PhysicalID)), cfgNum, 0)
                                         IndicesArray.SetValue(grp, cfgNum, 1)
                                         IndicesArray.SetValue(dpIndex, cfgNum, 2)
                                         IndicesArray.SetValue(ArInd, cfgNum, 3)
@@ -680,7 +680,7 @@ Public Partial Class UnitBaseControl
                                     NumOfUnds += 1
                                     If CBool(dpCtrl.Access And ValrevexAccess.Update) Then
                                         IndicesArray.SetValue(CULng(0), NumOfUnds, 0)
-                                        IndicesArray.SetValue(CType(&H7FFFFFFF, ValrevexIDs), NumOfUnds, 1)
+                                        IndicesArray.SetValue(ValrevexIDs.UpdateGroup, NumOfUnds, 1)
                                         IndicesArray.SetValue(1, NumOfUnds, 2)
                                         IndicesArray.SetValue(0, NumOfUnds, 3)
                                     Else
