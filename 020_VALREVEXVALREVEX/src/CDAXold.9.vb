@@ -16,7 +16,7 @@ Partial Public Class CDAXold
             If m_PortFormatTie(Index) <> boolTrue Then
                 m_PortFormatTie(Index) = boolTrue
                 ' Only if we are selected tab, do we want to update the Tie's Text DisableText.
-                If MainTabControl.SelectedIndex = 4 Then
+                If MainTabControl.SelectedIndex = TabPageKey.Ties Then
                     Select Case Index
                         Case 0 : TieCableS.valrevexDisableText = Not CBool(Value)
                         Case 1 : TieCableR.valrevexDisableText = Not CBool(Value)
@@ -264,7 +264,7 @@ Partial Public Class CDAXold
             ' tab (index 2) is showing.
             If m_AssignedPorts(Index) <> boolTrue Then
                 m_AssignedPorts(Index) = boolTrue
-                If Me.MainTabControl.SelectedIndex = 2 Then
+                If Me.MainTabControl.SelectedIndex = TabPageKey.CDAXchnls Then
                     RefreshDS0RadioButtons()
                 End If
             End If
@@ -328,7 +328,7 @@ Partial Public Class CDAXold
             End If
 
             ' The collection index is resynced only while the DS0 tab is showing.
-            If Me.MainTabControl.SelectedIndex = 2 Then
+            If Me.MainTabControl.SelectedIndex = TabPageKey.CDAXchnls Then
                 ' In order to update the Data Controls DisableText values.
                 If m_DS0PortCheckedIndex < 0 Then
                     Me.SelectedCollectionIndex = 2
@@ -412,7 +412,7 @@ Partial Public Class CDAXold
             m_VTSlotCheckedIndex = grpIndex - 6
             ' The data table and alerts are regrouped only while the JVT tab (index 5) is showing.
             ' On other tabs only the checked index is recorded.
-            If Me.MainTabControl.SelectedIndex = 5 Then ' JVT Tab
+            If Me.MainTabControl.SelectedIndex = TabPageKey.JvtData Then ' JVT Tab
                 ' Update the Data Controls Group Index and the Data Tables DisableText
                 jvtDataTable.valrevexGrpIndex = grpIndex
                 Dim idx As Integer

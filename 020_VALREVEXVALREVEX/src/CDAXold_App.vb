@@ -101,7 +101,7 @@ Partial Public Class CDAXold
             ' only while tab 3 is selected; UpdateT1Ports also reads the stored flag.
             If m_PdhTimingDisable <> bval Then
                 m_PdhTimingDisable = bval
-                If MainTabControl.SelectedIndex = 3 Then
+                If MainTabControl.SelectedIndex = TabPageKey.T1Ports Then
                     ' A PDH timing combo is disabled when its port is not T1, timing is disabled,
                     ' or the port's T1 bits are enabled.
                     PdhTimingS.valrevexDisableText = Not m_PortFormatT1(0) Or m_PdhTimingDisable Or m_PortT1BitsEnabled(0)
@@ -123,7 +123,7 @@ Partial Public Class CDAXold
             ' tab 3 is selected.
             If m_PortFormatT1(Index) <> bval Then
                 m_PortFormatT1(Index) = bval
-                If MainTabControl.SelectedIndex = 3 Then
+                If MainTabControl.SelectedIndex = TabPageKey.T1Ports Then
                     UpdateT1Ports(Index)
                 End If
             End If
@@ -138,7 +138,7 @@ Partial Public Class CDAXold
             ' Same rule as T1PortModeAlert, for the T1 bits flag.
             If m_PortT1BitsEnabled(Index) <> bval Then
                 m_PortT1BitsEnabled(Index) = bval
-                If MainTabControl.SelectedIndex = 3 Then
+                If MainTabControl.SelectedIndex = TabPageKey.T1Ports Then
                     UpdateT1Ports(Index)
                 End If
             End If
