@@ -89,7 +89,7 @@ Public Class NX64
             If PortInterface.Text = "" Then Exit Sub
             ' Only allowed values whose tag equals the tag of the current Designation text are
             ' listed. The list is cleared only when the datapoint has allowed values.
-            Dim tagZx As Integer = PortInterface.ValueTag(PortInterface.Text)
+            Dim interfaceTag As Integer = PortInterface.ValueTag(PortInterface.Text)
             Dim dp As Service.Data.IDatapoint = Unit.DatapointByName(Me.ControlLinesChange.valrevexGrpIndex - 1, _
                ControlLinesChange.valrevexDpName)
             If (Not dp Is Nothing) Then
@@ -101,7 +101,7 @@ Public Class NX64
                 For ii = 0 To vals.Length - 1
                     Dim val As Integer = Convert.ToInt32(tags.GetValue(ii))
                     Dim value As Object = vals.GetValue(ii)
-                    If tagZx = val Then
+                    If interfaceTag = val Then
                         ControlLinesChange.Items.Add(value)
                     End If
                 Next
