@@ -1023,14 +1023,14 @@ Public Partial Class UnitBaseControl
                 Dim Temp As Boolean()
                 Try
                     If Me.m_ClearedPathElements Is Nothing Then
-                        ReDim Temp(CInt(Me.m_PathElements.GetUpperBound(0)))
+                        ReDim Temp(Me.m_PathElements.GetUpperBound(0))
                     Else
                         Temp = CType(Me.m_ClearedPathElements.Clone(), Boolean())
                     End If
 
                     Dim I As Integer
                     Temp(Pos) = True
-                    For I = 0 To CInt(Me.m_PathElements.GetUpperBound(0))
+                    For I = 0 To Me.m_PathElements.GetUpperBound(0)
                         If Me.m_PathElements(I) > 0 And Not Temp(I) Then
                             ret = True
                             Me.m_ClearedPathElements = Temp
@@ -1622,7 +1622,7 @@ Public Partial Class UnitBaseControl
             Dim RightMargin As Single = ev.MarginBounds.Right
             m_PrintSf.Alignment = StringAlignment.Near
             ev.Graphics.DrawString("VistaNET: " & Me.AsString(), m_HeaderFont, Brushes.Black, LeftMargin, CType(ev.MarginBounds.Top, Single), m_PrintSf)
-            Dim headerRect As New RectangleF(LeftMargin, CType(ev.MarginBounds.Top, Single), RightMargin - LeftMargin, CType(m_HeaderFont.GetHeight(ev.Graphics), Single))
+            Dim headerRect As New RectangleF(LeftMargin, CType(ev.MarginBounds.Top, Single), RightMargin - LeftMargin, m_HeaderFont.GetHeight(ev.Graphics))
             m_PrintSf.Alignment = StringAlignment.Far
             ev.Graphics.DrawString(Now.ToString("G"), m_HeaderFont, Brushes.Black, headerRect, m_PrintSf)
             ev.Graphics.DrawLine(m_PrintPen, LeftMargin, headerRect.Bottom, RightMargin, headerRect.Bottom)
