@@ -115,7 +115,7 @@ Partial Public Class JIFS
       ' With no usable selection, the first selectable slot is checked instead.
       If dis Then
         m_VTSlotCheckedIndex = -1
-        For ix As Integer = 0 To CInt(VTSlotRadioButtons.GetUpperBound(0))
+        For ix As Integer = 0 To VTSlotRadioButtons.GetUpperBound(0)
           Dim rb As RadioButton = VTSlotRadioButtons(ix)
           If rb.Enabled Then
             rb.Checked = True
