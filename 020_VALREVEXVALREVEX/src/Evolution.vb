@@ -37,22 +37,22 @@ Partial Public Class Evolution
         Case 1 'Main
           For Each ctl1 As Control In oPage.Controls
             For Each ctl3 As Control In ctl1.Controls
-              Me.AddDpControl(ctl3, CInt(i))
+              Me.AddDpControl(ctl3, i)
             Next
           Next
           'VALREVEX-333
           For Each vtsPage As TabPage In TabVts.TabPages
             ' Nested test tabs and their controls down to four levels go into collection 1;
             ' anything deeper is not refreshed.
-            Me.AddDpControl(vtsPage, CInt(i))
+            Me.AddDpControl(vtsPage, i)
             For Each ctl0 As Control In vtsPage.Controls
-              Me.AddDpControl(ctl0, CInt(i))
+              Me.AddDpControl(ctl0, i)
               For Each ctl1 As Control In ctl0.Controls
-                Me.AddDpControl(ctl1, CInt(i))
+                Me.AddDpControl(ctl1, i)
                 For Each ctl2 As Control In ctl1.Controls
-                  Me.AddDpControl(ctl2, CInt(i))
+                  Me.AddDpControl(ctl2, i)
                   For Each ctl3 As Control In ctl2.Controls
-                    Me.AddDpControl(ctl3, CInt(i))
+                    Me.AddDpControl(ctl3, i)
                   Next
 
                 Next
@@ -63,16 +63,16 @@ Partial Public Class Evolution
         Case 2 'Lan Ports
           'VALREVEX-333
           For Each oPage0 As TabPage In Me.TabLans.TabPages
-            Me.AddDpControl(oPage0, CInt(i))
+            Me.AddDpControl(oPage0, i)
             For Each ctl0 As Control In oPage0.Controls
 
-              Me.AddDpControl(ctl0, CInt(i))
+              Me.AddDpControl(ctl0, i)
 
               For Each ctl1 As Control In ctl0.Controls
-                Me.AddDpControl(ctl1, CInt(i))
+                Me.AddDpControl(ctl1, i)
 
                 For Each ctl2 As Control In ctl1.Controls
-                  Me.AddDpControl(ctl2, CInt(i))
+                  Me.AddDpControl(ctl2, i)
                 Next
 
               Next
@@ -82,9 +82,9 @@ Partial Public Class Evolution
         Case 3 'Wis
           For Each ctl1 As Control In oPage.Controls
             For Each ctl2 As Control In ctl1.Controls
-              Me.AddDpControl(ctl2, CInt(i))
+              Me.AddDpControl(ctl2, i)
               For Each ctl3 As Control In ctl2.Controls
-                Me.AddDpControl(ctl3, CInt(i))
+                Me.AddDpControl(ctl3, i)
               Next
             Next
           Next
@@ -94,7 +94,7 @@ Partial Public Class Evolution
           ' children.
           For Each ctl1 As Control In oPage.Controls
             For Each ctl2 As Control In ctl1.Controls
-              Me.AddDpControl(ctl2, CInt(i))
+              Me.AddDpControl(ctl2, i)
             Next
           Next
       End Select
