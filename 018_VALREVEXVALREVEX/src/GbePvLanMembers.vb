@@ -237,13 +237,20 @@ Partial Public Class GbePvLanMembers
     ''' <summary>
     ''' When disposing is False, nothing here is released.
     ''' </summary>
-    Protected Overloads Sub Dispose(ByVal disposing As Boolean)
-
-        ' Both conditions are needed: disposing is False when the call does not come from an
-        ' explicit Dispose, and components can be Nothing.
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
-        End If
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' Both conditions are needed: disposing is False when the call does not come from an
+            ' explicit Dispose, and components can be Nothing.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+            If disposing Then
+                BoldFont.Dispose()
+                NormalFont.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
 
