@@ -129,8 +129,8 @@ Public Class TsiOC12
     '====================================================================================================
     Public Sub RefreshPortView()
 
-        ' Exceptions here are swallowed without PassError, so a failure silently stops the refresh
-        ' of the remaining columns.
+        ' Exceptions here are reported through PassError; a failure stops the refresh of the
+        ' remaining columns.
         Try
             For Each vtPort As valrevexVtPort In PortVTColumns
                 vtPort.RefreshView()
@@ -140,6 +140,7 @@ Public Class TsiOC12
                 PortSlotColumns(i).RefreshView()
             Next
         Catch ex As Exception
+            RaiseEvent PassError(ex, Me.Name & ".RefreshPortView")
         End Try
 
     End Sub
