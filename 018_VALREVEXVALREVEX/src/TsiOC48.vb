@@ -380,7 +380,9 @@ Public Class TsiOC48
 
                         Me.Sts3.MenuItems(i).Text = "STS-1 #" & (i + 1)
 
-                        AddHandler Me.Sts3.MenuItems(i).Click, AddressOf ConnectPort_Click
+                        If i = 0 Then
+                            AddHandler Me.Sts3.MenuItems(i).Click, AddressOf ConnectPort_Click
+                        End If
                     Next
                 End If
 
@@ -635,6 +637,9 @@ Public Class TsiOC48
                         AndAlso ((pTsi.CbwMode = CbwModes.OC36) Or (pTsi.CbwMode = CbwModes.OC48))
                 Me.PartOfSTS12c.Text = "Part of STS-12c SPE (with slots " & _
                     Slot + 2 & " to " & Slot + 12 & ")"
+            Else
+                Me.PartOfSTS3c.Checked = False
+                Me.PartOfSTS12c.Checked = False
             End If
 
             If Me.PartOfSTS12c.Checked Then
