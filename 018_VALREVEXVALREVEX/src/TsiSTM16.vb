@@ -593,6 +593,9 @@ Public Class TsiSTM16
                    ((pSlotPort.CbwMode = CbwModesSdh.AugN1And1And4) Or (pSlotPort.CbwMode = CbwModesSdh.SlotN1x1to12))
 
                 Me.PartOfVc4_4c.Text = "Part of VC-4-4c (with slots " + CStr(slotIndex + 2) + " to " + CStr(slotIndex + 12) + ")"
+            Else
+                Me.PartOfVc4.Checked = False
+                Me.PartOfVc4_4c.Checked = False
             End If
 
             If Me.PartOfVc4_4c.Checked Then
