@@ -45,6 +45,7 @@ Public Class GridTable
 
       m_BrushSelected = New SolidBrush(Color.Yellow)
       m_BoldFont = New Font(Font, FontStyle.Bold)
+      Me.GridSize = New Point(m_NumberOfCols, m_NumberOfRows)
    End Sub
 
    <DescriptionAttribute(""), _
@@ -73,7 +74,7 @@ Public Class GridTable
          Return P
       End Get
       Set(ByVal Value As Point)
-         If m_NumberOfCols = Value.X AndAlso m_NumberOfRows = Value.Y Then Exit Property
+         If m_NumberOfCols = Value.X AndAlso m_NumberOfRows = Value.Y AndAlso m_CellTexts IsNot Nothing Then Exit Property
 
          Dim OldCellTexts(,) As String
 
@@ -251,6 +252,7 @@ Public Class GridTable
          ' This draws outside a paint cycle, so only this cell is updated and the control is not
          ' invalidated.
          G = CreateGraphics()
+         Try
          If ((m_PaintSelection) AndAlso (Me.IsSelected(Pos.Y, Pos.X))) Then
             ' The fill is inset by one pixel so the grid lines around the cell stay intact.
             G.FillRectangle(m_BrushSelected, New Rectangle(x + 1, y + 1, m_CellWidth - 2, m_ItemHeight - 1))
@@ -260,7 +262,9 @@ Public Class GridTable
 
          Me.PaintTextAt(G, Pos.Y, Pos.X, x, y)
 
-         G.Dispose()
+         Finally
+            G.Dispose()
+         End Try
       Catch
       End Try
    End Sub
@@ -290,6 +294,7 @@ Public Class GridTable
          m_BoldFont = New Font(Font, FontStyle.Bold)
       Catch
       End Try
+      MyBase.OnFontChanged(e)
    End Sub
 
    Private Sub Column_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MouseEnter
@@ -379,8 +384,8 @@ Public Class GridTable
       If (m_CellWidth = 0) OrElse (m_ItemHeight = 0) Then Return New Point(0, 0)
 
       ' This maps a pixel to a 1-based cell. With 20-pixel cells, X from 0 to 19 gives column 1,
-      ' and X of 20 gives column 2 because 20/20 + 0.51 rounds to 2.
-      Return New Point(CInt(X / m_CellWidth + 0.51), CInt(Y / m_ItemHeight + 0.51))
+      ' and X of 20 gives column 2.
+      Return New Point(CInt(System.Math.Floor(X / m_CellWidth)) + 1, CInt(System.Math.Floor(Y / m_ItemHeight)) + 1)
    End Function
 
    Private Function CellForeBrush(ByVal Row As Integer, ByVal Col As Integer) As Brush
