@@ -76,7 +76,7 @@ Partial Public Class valrevexGbeInRateLimit
 
         If m_IsEdited Then
             ' This is only a scratch buffer. Just the first idxDat entries are copied into Values.
-            DatapointItems = System.Array.CreateInstance(System.Type.GetType("System.Object"), 38)
+            DatapointItems = System.Array.CreateInstance(System.Type.GetType("System.Object"), 192)
             idxDat = 0    'Starts at 0
 
             For i = 0 To 2
@@ -154,7 +154,7 @@ Partial Public Class valrevexGbeInRateLimit
         Dim DatapointIndices As Object
 
         If m_IsEdited Then
-            DatapointIndices = System.Array.CreateInstance(System.Type.GetType("System.Object"), 126, 2)
+            DatapointIndices = System.Array.CreateInstance(System.Type.GetType("System.Object"), 192, 2)
             idxVal = 0
 
             For i = 0 To 2
