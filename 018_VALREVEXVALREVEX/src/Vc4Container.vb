@@ -543,9 +543,8 @@ Public Class Vc4Container
                             End If
                         End If
                     Next
-                ' Only value 1 re-enables row 4. Values above 2 leave row 4 as it was, while rows
-                ' 2 and 3 re-enable on any value other than 2.
-                Case 1
+                ' Any value other than 2 re-enables row 4, as rows 2 and 3 do.
+                Case Else
                     '4_Status_valrevexDisableText = False
                     If Not m_Vc4StatusArray(3) Is Nothing Then m_Vc4StatusArray(3).valrevexDisableText = False
                     'enable TUG-3 labels and comboboxes #10 to 12
