@@ -113,11 +113,12 @@ Public Class valrevexAlert
     Private Sub RefreshFromArray(ByVal Va As Array) Implements DatapointCustomControl.RefreshFromArray
         Try
             ' The alert runs only when Base.GetValueFromArray reports a change. Any exception
-            ' here is swallowed and is not passed to PassError.
+            ' here is passed to PassError.
             If Base.GetValueFromArray(Va) Then
                 ValueChangeAlert.Invoke(Me, Base.Value, Base.DpArrayIndex)
             End If
-        Catch
+        Catch ex As Exception
+            RaiseEvent PassError(ex, "valrevexAlert.RefreshFromArray")
         End Try
     End Sub
 
