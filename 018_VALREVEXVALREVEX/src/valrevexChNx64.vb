@@ -376,6 +376,9 @@ Partial Public Class valrevexChNx64
                     If UndoValuesCollection.Count > 0 Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                    End If
 
                 Case ConfigureResult.InProgress
             End Select
@@ -461,7 +464,9 @@ Partial Public Class valrevexChNx64
             ' the baseline and the selection.
             For Indx As Integer = 0 To 11
                 m_PrevVal(Indx) = ""
+                RemoveHandler m_ChannelComboBoxArray(Indx).SelectedIndexChanged, AddressOf Channel_SelectedIndexChanged
                 m_ChannelComboBoxArray(Indx).SelectedIndex = -1
+                AddHandler m_ChannelComboBoxArray(Indx).SelectedIndexChanged, AddressOf Channel_SelectedIndexChanged
             Next
         Catch
         End Try
