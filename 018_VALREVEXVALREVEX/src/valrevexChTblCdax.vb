@@ -817,8 +817,11 @@ Public Class valrevexChTblCdax
                     '-- Remove the last object in the collection
                     '   this has been added in IDatapointCustomControl_Configure subroutine
                     If UndoValuesCollection.Count > 0 Then
-                        ' Drops the undo values set that Configure stored for this write.
+                        ' Drops the undo values and indices sets that Configure stored for this write.
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                    End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                     End If
                 Else    ' ConfigureResult.Cancelled
 
@@ -903,6 +906,8 @@ Public Class valrevexChTblCdax
                         If pbulkVal <> " " Then
                             If pbulkVal <> "-" Then
                                 PriorityNow(ArrayIndex) = pbulkVal
+                                '-- refresh bulk priority selection back to default
+                                m_BulkPriority = 0
 
                                 ' This is where you check that you need to update the display.
                                 If PriorityNow(ArrayIndex) <> PriorityVal(ArrayIndex) Then
@@ -1231,8 +1236,8 @@ Public Class valrevexChTblCdax
                     Return True
                 End If
             Next
-            ' When no row differs, the current flag is returned unchanged.
-            Return m_IsEdited
+            ' When no row differs, no change is pending.
+            Return False
         Catch
             Return m_IsEdited
         End Try
