@@ -519,6 +519,7 @@ Public Class valrevexCheckBox
         Try
             If Me.Enabled Then
                 RemoveHandler Me.CheckedChanged, AddressOf valrevexCheckedChanged
+                Try
                 ' Programmatic changes to Checked run with the handler detached, so showing a
                 ' value never writes it back. Checked is true only when the value's text equals
                 ' allowed value 0. Write-only or inactive controls, a Nothing value and an empty
@@ -535,7 +536,9 @@ Public Class valrevexCheckBox
                 End If
                 Me.BackColor = GetBackColor()
                 Me.Refresh()
+                Finally
                 AddHandler Me.CheckedChanged, AddressOf valrevexCheckedChanged
+                End Try
             Else
                 If Me.Checked Then
                     RemoveHandler Me.CheckedChanged, AddressOf valrevexCheckedChanged
