@@ -718,7 +718,11 @@ Imports VALREVEX.Service.Extensions
                 Dim i As Integer
                 For i = 0 To Items.Count - 1
                     If Items(i).ToString = s Then
-                        Base.Value = s
+                        If Base.dpunits IsNot Nothing AndAlso Base.dpunits <> "" Then
+                            Base.Value = s.Replace(Base.dpunits, "")
+                        Else
+                            Base.Value = s
+                        End If
                         containedInCB = True
                         Exit For
                     End If
@@ -855,6 +859,7 @@ Imports VALREVEX.Service.Extensions
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
         Try
+            MyBase.OnGotFocus(e)
             ' A read-only or inactive control hands focus to the next tab stop, wrapping
             ' around. If the control has no top-level parent, the call throws and the
             ' exception is swallowed.
