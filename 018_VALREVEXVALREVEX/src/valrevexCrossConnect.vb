@@ -823,7 +823,7 @@ Public Class valrevexCrossConnect
                 If ArrayIndex = m_Port.PortNumber Then
                     NmsChan = CType(Value, Int32) - 1
                     If Not m_Port.GetNmsChannelIndex = NmsChan Then
-                        OldNmsChan = m_Port.GetNmsPrevIndex
+                        OldNmsChan = m_Port.GetNmsChannelIndex
                         m_Port.SetNmsChannelIndex(NmsChan, True)
                         If OldNmsChan >= 0 Then
                             ' Grid row 0 is the port or bulk row, so channel n is shown on row n +
@@ -1791,7 +1791,7 @@ Public Class valrevexCrossConnect
                 Select Case m_Port.State
                 Case DropPortState.BulkClear, DropPortState.OffClear
                 Case Else
-                    For I = 0 To NewNumOfChannels - 1
+                    For I = 0 To Math.Max(PrevNumOfChannels, NewNumOfChannels) - 1
                         If m_Port.Channel(I).Mode = PortChannelMode.NMS Then
                             If m_Port.Channel(I).Edited = True Then m_Port.RestoreChannel(I)
                             If EraseChannelData Then
@@ -1915,8 +1915,10 @@ Public Class valrevexCrossConnect
         Dim IsDual          As Boolean
         Dim I               As Int32
         Dim tagPos          As Int32
+        Dim PrevText        As String = PortModeComboBox.Text
 
         Try
+            RemoveHandler PortModeComboBox.TextChanged, AddressOf PortModeComboBox_SelectedIndexChanged
             PortModeComboBox.Items.Clear()
             PortModeComboBox.SelectedIndex = -1
 
@@ -1965,8 +1967,18 @@ Public Class valrevexCrossConnect
                 tagPos = Convert.ToInt32(m_PortModeTagArray(I))
                 If tagPos <= 10 AndAlso IncludeItems(tagPos) = True Then PortModeComboBox.Items.Add(m_PortModesArray(I))
             Next
+
+            ' The previous selection is kept when the rebuilt list still offers it.
+            If PortModeComboBox.Items.Contains(PrevText) Then
+                PortModeComboBox.SelectedIndex = PortModeComboBox.Items.IndexOf(PrevText)
+            End If
         Catch ex As System.Exception
             RaiseEvent PassError(ex, Me.Name & ".FillPortModesComboBox")
+        Finally
+            AddHandler PortModeComboBox.TextChanged, AddressOf PortModeComboBox_SelectedIndexChanged
+            If Not PortModeComboBox.Text = PrevText Then
+                PortModeComboBox_SelectedIndexChanged(PortModeComboBox, EventArgs.Empty)
+            End If
         End Try
     End Sub
 
