@@ -497,9 +497,13 @@ Public Class valrevexCrossConnectOld
                             ' Configure call are discarded.
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
                 End Select
             End If
         Catch ex As System.Exception
+            RaiseEvent PassError(ex, Me.Name + ".ConfigureDone")
         End Try
     End Sub
 
