@@ -262,15 +262,18 @@ Public Class valrevexDatePicker
                 ' does not write back into Base.Value, raise OnValueChange or re-enter ReDraw. It
                 ' is re-attached at 245, so every path between these lines must reach that line.
                 RemoveHandler ValueChanged, AddressOf valrevexValueChanged
-                ' A missing or non-positive stored value shows today's date without storing it. A
-                ' stored value outside the Int64 range throws here, and the catch leaves the
-                ' displayed date unchanged.
-                If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
-                    Value = Date.Now
-                Else
-                    Value = Convert.ToDateTime(Base.Value)
-                End If
-                AddHandler ValueChanged, AddressOf valrevexValueChanged
+                Try
+                    ' A missing or non-positive stored value shows today's date without storing it. A
+                    ' stored value outside the Int64 range throws here, and the catch leaves the
+                    ' displayed date unchanged.
+                    If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                        Value = Date.Now
+                    Else
+                        Value = New DateTime(Convert.ToInt64(Base.Value))
+                    End If
+                Finally
+                    AddHandler ValueChanged, AddressOf valrevexValueChanged
+                End Try
                 If Base.isMouseOver Then
                     GetHelp()
                 End If
@@ -308,18 +311,19 @@ Public Class valrevexDatePicker
             End If
         Catch ex As Exception
         End Try
+        MyBase.OnGotFocus(e)
 
     End Sub
     Private Sub valrevexValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.ValueChanged
         Try
             Dim mydate As DateTime = New DateTime(0)
             mydate = Value
-            ' If the date's TypeDescriptor converter cannot produce a ULong, 255 is stored in
-            ' place of the date.
+            ' If the date's TypeDescriptor converter cannot produce a ULong, the date's ticks are
+            ' stored as a ULong.
             If TypeDescriptor.GetConverter(mydate).CanConvertTo(GetType(ULong)) Then
                 Base.Value = TypeDescriptor.GetConverter(mydate).ConvertTo(mydate, GetType(ULong))
             Else
-                Base.Value = 255
+                Base.Value = CULng(mydate.Ticks)
             End If
             ' Listeners are notified after Base.Value is updated and before ReDraw, so they read
             ' the new value. ReDraw then resets the shown date from Base.Value.
