@@ -585,6 +585,11 @@ Public Class valrevexFormCRelay
                     UndoValuesCollection.Remove(i)
                 Next
             End If
+            If (UndoIndicesCollection.Count > 0) Then
+                For i As Integer = UndoIndicesCollection.Count To 1 Step -1
+                    UndoIndicesCollection.Remove(i)
+                Next
+            End If
 
         Catch
         End Try
