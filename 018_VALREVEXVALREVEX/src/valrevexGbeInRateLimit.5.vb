@@ -179,10 +179,11 @@ Partial Public Class valrevexGbeInRateLimit
                         m_IsEdited = False
 
                     Case ConfigureResult.ReadNeeded
-                        ' A read-needed result drops only the newest undo values entry, and the
-                        ' edited flag stays set.
+                        ' A read-needed result drops the newest undo values and indices entries,
+                        ' and the edited flag stays set.
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                         End If
                 End Select
             End If
