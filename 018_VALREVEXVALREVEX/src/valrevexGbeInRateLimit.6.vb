@@ -104,7 +104,7 @@ Partial Public Class valrevexGbeInRateLimit
                             RemoveHandler b.CheckedChanged, AddressOf Me.LimitBroad_CheckedChanged
                             EnableCheckbox(b, Not IsNotActive, False)
                             b.Checked = LimitBroadNow(res, m_Port) = "Enabled"
-                            If dpLimitUni1 Is Nothing OrElse LimitBroadNow(res, m_Port) Is Nothing Then
+                            If dpLimitBroad1 Is Nothing OrElse LimitBroadNow(res, m_Port) Is Nothing Then
                                 b.Tag = ""
                             Else
                                 Select Case res
