@@ -375,9 +375,9 @@ Public Class valrevexGbeIntruder
                     Case ConfigureResult.Done
                         m_IsEdited = False
                     Case ConfigureResult.Undo
-                        ' Only the values collection is popped here; the indices collection keeps
-                        ' its entry.
+                        ' Both collections are popped here, so values and indices stay paired.
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 End Select
             End If
         Catch ex As Exception
@@ -557,7 +557,7 @@ Public Class valrevexGbeIntruder
                             ' cancelled.
                             If ClrIntruderNow(tabInd) <> ClrIntruderVal(tabInd) Then
                                 lbl1.BackColor = Color.Wheat
-                                lbl1.ForeColor = SystemColors.Control
+                                lbl1.ForeColor = Color.Black
                             Else
                                 ' An all-zero address means no intruder on this port. Only a real
                                 ' address can turn the label red, and only when the port's alarm
