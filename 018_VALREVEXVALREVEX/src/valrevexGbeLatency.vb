@@ -79,6 +79,7 @@ Public Class valrevexGbeLatency
 
 #Region " Control Properties "
     Private m_Initialized As Boolean = False
+    Private m_DisabledByInit As Boolean = False
 
     <System.ComponentModel.Description("The subscription group index for this datapoint"), _
         System.ComponentModel.DefaultValue(0), _
@@ -224,14 +225,20 @@ Public Class valrevexGbeLatency
             FarthestUnitL.BackColor = System.Drawing.SystemColors.Control
             FarthestUnitR.BackColor = System.Drawing.SystemColors.Control
 
+            If m_DisabledByInit Then
+                Me.Enabled = True
+                m_DisabledByInit = False
+            End If
+
             ' Runs before m_Initialized is set. RefreshFromArray checks only Enabled, so the first
             ' draw happens here.
             If Not (Data Is Nothing) Then RefreshFromArray(Data)
             m_Initialized = True
 
         Catch ex As System.Exception
-            ' A disabled control ignores every later RefreshFromArray. Nothing in this class
+            ' A disabled control ignores every later RefreshFromArray. A later successful Init
             ' enables it again.
+            m_DisabledByInit = True
             Me.Enabled = False
             RaiseEvent OnError(ex, Me.Name & ".Init")
         End Try
