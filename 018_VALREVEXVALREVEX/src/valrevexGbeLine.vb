@@ -479,7 +479,7 @@ Public Class valrevexGbeLine
     End Property
     Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
-            Dim dpCounter As Integer = 4 * 3 * 1
+            Dim dpCounter As Integer = 4 * 2 * 1
 
             Try
                 Dim tmpArray As Array
@@ -736,6 +736,9 @@ Public Class valrevexGbeLine
             ElseIf Result = ConfigureResult.Failed Then
                 If UndoValuesCollection.Count > 0 Then
                     UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                End If
+                If UndoIndicesCollection.Count > 0 Then
+                    UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 End If
             End If
 
@@ -1411,7 +1414,7 @@ Public Class valrevexGbeLine
                                                     ' shown as "27".
                                                     Dim myNewH4 As Integer = CType(("&H" + mySub), Integer)
                                                     myNewH4 = myNewH4 + (16 * m_SelectedTdm)
-                                                    If myNewH4 < 10 Then
+                                                    If myNewH4 < 16 Then
                                                         lb.Text = "0" + Hex(myNewH4)
                                                     Else
                                                         lb.Text = Hex(myNewH4)
@@ -1497,6 +1500,7 @@ Public Class valrevexGbeLine
                 End If
             Next
         Catch ex As Exception
+            RaiseEvent PassError(ex, Me.Name & ".Redraw")
         End Try
     End Sub
 
