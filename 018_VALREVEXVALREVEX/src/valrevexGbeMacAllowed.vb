@@ -543,6 +543,9 @@ Public Class valrevexGbeMacAllowed
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
 
                 End Select
                 ' The selection is cleared for every result, but only when an edit was pending.
@@ -922,9 +925,9 @@ Public Class valrevexGbeMacAllowed
                 End If
                 index = index + 1
             End While
-            ' With no slot differing, the previous m_IsEdited is returned. An edit that restores
-            ' every slot therefore leaves the control marked as edited.
-            Return (m_IsEdited)
+            ' With no slot differing, False is returned. An edit that restores
+            ' every slot therefore clears the edited mark.
+            Return (False)
         Catch
             Return (False)
         End Try
