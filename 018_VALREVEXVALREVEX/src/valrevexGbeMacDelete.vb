@@ -475,6 +475,7 @@ Public Class valrevexGbeMacDelete
                     Case ConfigureResult.ConfigureFailure
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                         End If
                 End Select
             End If
