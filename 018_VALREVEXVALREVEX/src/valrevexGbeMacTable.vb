@@ -252,7 +252,7 @@ Public Class valrevexGbeMacTable
             m_FirmwareVersion = value
 
             'Increase the width of the table if the PVLAN is enabled.
-            If m_FirmwareVersion > 63 And m_PvlanMode = "Enabled" Then
+            If (m_UnitOption > 1 OrElse m_FirmwareVersion > 63) And m_PvlanMode = "Enabled" Then
                 ' The QVLAN column starts at Left 312 and is 60 wide. A width of 312 clips it
                 ' off completely, and 372 = 312 + 60 shows it.
                 Width = 372
@@ -756,10 +756,10 @@ Public Class valrevexGbeMacTable
                 Case Else
                     ' A marked row whose address has changed hands its mark to a row that
                     ' still holds the old address, through SelectNew.
-                    If (MacAddrNow((m_Index + idx) Mod 46) <> SelectedMac((m_Index + idx) Mod 46)) And MacSelected((m_Index + idx) Mod 46) Then
-                        SelectNew((m_Index + idx) Mod 46 + 1, SelectedMac((m_Index + idx) Mod 46))
-                        MacSelected((m_Index + idx) Mod 46) = False
-                        SelectedMac((m_Index + idx) Mod 46) = m_MacZero
+                    If (MacAddrNow((m_Index + idx) Mod 46) <> SelectedMac(idx)) And MacSelected(idx) Then
+                        SelectNew((m_Index + idx) Mod 46 + 1, SelectedMac(idx))
+                        MacSelected(idx) = False
+                        SelectedMac(idx) = m_MacZero
                     End If
             End Select
         Next
@@ -794,17 +794,17 @@ Public Class valrevexGbeMacTable
             idx = idx Mod 23
             ' Only entries typed "Dynamic" can be marked. Any other type shows a message box
             ' instead.
-            If MacTypeNow(idx) = "Dynamic" Then
+            If MacTypeNow((m_Index + idx) Mod 46) = "Dynamic" Then
                 MacSelected(idx) = Not MacSelected(idx)
                 If MacSelected(idx) Then
-                    SelectedMac(idx) = MacAddrNow(idx)
+                    SelectedMac(idx) = MacAddrNow((m_Index + idx) Mod 46)
                 Else
                     SelectedMac(idx) = ""
                 End If
                 ' The row is repainted first, so it already shows "-" on Wheat when
                 ' OnMacSelected reports the new state.
                 ReDraw()
-                RaiseEvent OnMacSelected(idx, MacAddrNow(idx), MacSelected(idx))
+                RaiseEvent OnMacSelected(idx, MacAddrNow((m_Index + idx) Mod 46), MacSelected(idx))
             Else
                 MsgBox("Use Static MAC Table Setup for deleting Static MAC addresses.", MsgBoxStyle.Exclamation, "Cannot Delete")
             End If
