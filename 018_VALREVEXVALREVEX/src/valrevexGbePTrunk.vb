@@ -31,11 +31,11 @@ Public Class valrevexGbePTrunk
         Dim Vidctrl As NumericUpDown
         Dim lblVid As Label
 
-        ' Builds 130 controls: indices 0 to 59 are the VID spinners, 60 to 129 are number labels.
-        ' Spinners get TabIndex 1 to 60 and labels 101 to 170. Redraw and CellValueChanged map
+        ' Builds 120 controls: indices 0 to 59 are the VID spinners, 60 to 119 are number labels.
+        ' Spinners get TabIndex 1 to 60 and labels 101 to 160. Redraw and CellValueChanged map
         ' TabIndex - 1 back to a trunk index, so no other control here may take a TabIndex below
         ' 61.
-        For idx = 0 To 129
+        For idx = 0 To 119
             Select Case idx
                 Case Is < 60
                     Vidctrl = New NumericUpDown
@@ -183,9 +183,8 @@ Public Class valrevexGbePTrunk
 
     Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
-            ' Allocates 121 rows but fills only the first 60. The remaining rows keep the Int16
-            ' default of 0.
-            Dim members As Int32 = 4 * 30 + 1
+            ' Allocates one row per trunk, four columns of fifteen, and fills all 60.
+            Dim members As Int32 = 4 * 15
             Try
                 Dim ArrayIndices As System.Array = Array.CreateInstance(System.Type.GetType("System.Int16"), members, 2)
                 Dim BinsetIndex As Int32 = 0
@@ -289,6 +288,14 @@ Public Class valrevexGbePTrunk
             ' If nothing passed the checks, no output is returned and all edits are rolled back to
             ' the last received values.
             If BinsetIndex > 0 Then
+                If BinsetIndex < members Then
+                    Dim sentIndices As System.Array = Array.CreateInstance(Type.GetType("System.Int16"), BinsetIndex, 2)
+                    Dim sentValues As System.Array = Array.CreateInstance(System.Type.GetType("System.Object"), BinsetIndex)
+                    Array.Copy(ConfigIndices, sentIndices, BinsetIndex * 2)
+                    Array.Copy(ConfigValues, sentValues, BinsetIndex)
+                    ConfigIndices = sentIndices
+                    ConfigValues = sentValues
+                End If
                 BinsetIndex = 0
                 idx = 0
                 Do
@@ -356,6 +363,7 @@ Public Class valrevexGbePTrunk
                         m_IsEdited = False
                     Case ConfigureResult.valrevexCrFailed
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 End Select
             End If
         Catch ex As Exception
@@ -464,8 +472,12 @@ Public Class valrevexGbePTrunk
                 Select Case idx
                     Case Is < 60
                         Vidctrl = CType(ctrl, NumericUpDown)
-                        RemoveHandler Vidctrl.TextChanged, AddressOf CellValueChanged
-                        Vidctrl.Value = VidNow(idx)
+                        RemoveHandler Vidctrl.ValueChanged, AddressOf CellValueChanged
+                        Try
+                            Vidctrl.Value = VidNow(idx)
+                        Finally
+                            AddHandler Vidctrl.ValueChanged, AddressOf CellValueChanged
+                        End Try
                         Vidctrl.Tag = dpVid.Description
                         ' VIDs of 4000 or less are shown bold; values in the reserved range above
                         ' 4000 are shown in normal weight.
@@ -486,7 +498,6 @@ Public Class valrevexGbePTrunk
                             End If
                             Vidctrl.BackColor = SystemColors.Window
                         End If
-                        AddHandler Vidctrl.TextChanged, AddressOf CellValueChanged
                 End Select
             Next
         Catch myex As Exception
