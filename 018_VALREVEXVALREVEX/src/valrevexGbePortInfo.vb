@@ -442,6 +442,7 @@ Public Class valrevexGbePortInfo
             dpTdm4Assign = grp.Datapoints(Tdm4AssignIndex)
 
             ' Initialize the custom control
+            Me.Enabled = True
             Clr_Bkgrnd()
             If Data IsNot Nothing Then
                 RefreshFromArray(Data)
@@ -1319,7 +1320,8 @@ Public Class valrevexGbePortInfo
         lblUsageOutPeak.MouseEnter, lblPort.MouseEnter, lblDrop.MouseEnter, lblTop.MouseEnter
         ' Header help always uses the left-side datapoint descriptions for both sides. These
         ' fields are set by Init.
-        Dim myText As String
+        Dim myText As String = ""
+        Try
         If sender Is lblStatus Then
             myText = dpStatusL.Description
         ElseIf sender Is lblBer Then
@@ -1345,6 +1347,8 @@ Public Class valrevexGbePortInfo
         Else
             myText = "Usage data for top drop port"
         End If
+        Catch
+        End Try
         RaiseEvent OnHelpDescriptionChange(myText)
     End Sub
     Private Sub Title_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblNode.MouseLeave, lblRing.MouseLeave, lblStatus.MouseLeave, _
