@@ -358,11 +358,11 @@ Public Class valrevexGbePortStatus
         ' Statuses not listed below leave the previous colours in place.
         Select Case myDp.ValueStatus(Text)
             Case DatapointValueStatus.Alarm
-                BackColor = Color.Lime
-                ForeColor = Color.Black
-            Case DatapointValueStatus.Configuring
                 BackColor = Color.Red
                 ForeColor = Color.Yellow
+            Case DatapointValueStatus.Configuring
+                BackColor = Color.Lime
+                ForeColor = Color.Black
             Case DatapointValueStatus.Critical
                 BackColor = Color.Orange
                 ForeColor = Color.Black
