@@ -473,11 +473,14 @@ Public Class valrevexGbePvlanInclude
                         ' set edited to false for this control
                         m_IsEdited = False
                         Exit Sub
-                    ' Only the values stack is popped here, and m_IsEdited stays set.
+                    ' Both undo stacks are popped here, and m_IsEdited stays set.
                     Case ConfigureResult.Discard
                         If UndoValuesCollection.Count > 0 Then
                             ' set rollbacks
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                         End If
                         ' edited flag will be cleared from within undo
                 End Select
@@ -716,8 +719,7 @@ Public Class valrevexGbePvlanInclude
                 grp.CheckBoxColor = SystemColors.Window
             End If
             Redraw()
-            ' checkForConfig never clears a set flag: when nothing differs it returns the current
-            ' m_IsEdited.
+            ' checkForConfig clears the flag when nothing differs.
             m_IsEdited = checkForConfig()
             If m_IsEdited Then RaiseEvent OnValueChange()
             RaiseEvent UpdateIncludes(idx, IncludeNow(idx))
@@ -736,7 +738,7 @@ Public Class valrevexGbePvlanInclude
                 End If
                 i += 1
             Loop Until i > 59
-            Return m_IsEdited
+            Return False
         Catch ex As Exception
             Return False
         End Try
