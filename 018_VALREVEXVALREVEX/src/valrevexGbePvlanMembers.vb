@@ -326,6 +326,9 @@ Partial Public Class valrevexGbePvlanMembers
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
                     Case Else
                 End Select
             End If
