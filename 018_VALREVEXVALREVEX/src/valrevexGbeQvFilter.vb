@@ -452,7 +452,7 @@ Public Class valrevexGbeQvFilter
                 Dim Loop0 As Integer
                 For Loop0 = 0 To 7
                     ArrTemp.SetValue(QfModeIndex + 1, Idxloop, 0)
-                    ArrTemp.SetValue(1, Idxloop, 1)
+                    ArrTemp.SetValue(Loop0, Idxloop, 1)
                     Idxloop = Idxloop + 1
                 Next
 
@@ -631,11 +631,12 @@ Public Class valrevexGbeQvFilter
                     ' RefreshFromArray, which runs now that the flag is clear.
                     m_IsEdited = False
                     Redraw()
-                ' Drops the newest undo value array, the one pushed by the Configure that was
+                ' Drops the newest undo entry, the one pushed by the Configure that was
                 ' rejected. The edited flag stays set, so the edits remain pending.
                 Case ConfigureResult.Rejected
                     If (UndoValuesCollection.Count > 0) Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                     End If
                 Case ConfigureResult.Submitted
                 Case Else
