@@ -577,9 +577,9 @@ Public Class valrevexGbeQvInclude
           Return True
         End If
       Next idx
-      ' With no differing slot this keeps the current flag, so once set it stays True even after
-      ' every cell is toggled back.
-      Return m_IsEdited
+      ' With no differing slot nothing is pending, so the flag clears once every cell is toggled
+      ' back.
+      Return False
     Catch
       Return False
     End Try
