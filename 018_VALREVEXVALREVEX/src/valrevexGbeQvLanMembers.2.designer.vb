@@ -1015,7 +1015,7 @@ Partial Class valrevexGbeQvLanMembers
         Me.Qvlan29.Location = New System.Drawing.Point(207, 235)
         Me.Qvlan29.Name = "Qvlan29"
         Me.Qvlan29.Size = New System.Drawing.Size(58, 21)
-        Me.Qvlan29.TabIndex = 39
+        Me.Qvlan29.TabIndex = 29
         Me.Qvlan29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Qvlan28
