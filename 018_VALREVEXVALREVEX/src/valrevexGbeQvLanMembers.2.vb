@@ -129,8 +129,13 @@ Partial Public Class valrevexGbeQvLanMembers
             AddHandler upDown.SelectedItemChanged, AddressOf SelectedItemChanged
             AddHandler upDown.MouseEnter, AddressOf QVlan_MouseEnter
             ' Move uses the same handler as MouseEnter, so the hover feedback is also refreshed
-            ' when the picker is repositioned.
-            AddHandler upDown.Move, AddressOf QVlan_MouseEnter
+            ' when the picker is repositioned under the pointer.
+            AddHandler upDown.Move, Sub(s As Object, e As EventArgs)
+                                        Dim picker As Control = CType(s, Control)
+                                        If picker.ClientRectangle.Contains(picker.PointToClient(MousePosition)) Then
+                                            QVlan_MouseEnter(s, e)
+                                        End If
+                                    End Sub
             AddHandler upDown.MouseLeave, AddressOf Cell_MouseLeave
         Next
 
@@ -210,12 +215,16 @@ Partial Public Class valrevexGbeQvLanMembers
 
     'UserControl overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Only the designer's component container is released here. The base class handles the
-        ' rest.
+        ' The designer's component container and the two fonts are released here. The base class
+        ' handles the rest.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
         MyBase.Dispose(disposing)
+        If disposing Then
+            BoldFont.Dispose()
+            NormalFont.Dispose()
+        End If
     End Sub
 
 End Class
