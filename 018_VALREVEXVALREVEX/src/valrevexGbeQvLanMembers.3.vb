@@ -554,6 +554,9 @@ Partial Public Class valrevexGbeQvLanMembers
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
                 End Select
             End If
         Catch
