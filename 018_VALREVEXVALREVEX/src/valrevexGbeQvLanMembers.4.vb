@@ -149,12 +149,12 @@ Implements DatapointCustomControl
             ' when slot 0 has an ID.
             If m_UnitOption < 2 And m_FirmwareVersion < 64 Then
                 Dim QvidZero As Integer = QVLanNow(0)
-                ' Indexed by TabIndex, which runs 1 to 50, so the array needs 51 entries.
+                ' Indexed by slot, which is TabIndex - 1 and runs 0 to 49.
                 Dim Actives(50) As Boolean
                 If QvidZero > 0 Then
                     Dim UpDown As Windows.Forms.DomainUpDown
                     For Each UpDown In DomainUpDownArray
-                        Actives(UpDown.TabIndex) = Not (UpDown.Text = "-")
+                        Actives(UpDown.TabIndex - 1) = Not (UpDown.Text = "-")
                     Next
                     For idx As Integer = 1 To 49
                         If Actives(idx) Then
