@@ -662,7 +662,7 @@ Public Class valrevexGbeQvRange
             Dim outstr As String
             ' Empty or non-numeric text throws here and is reported through PassError instead of a
             ' message box.
-            If (CType(txt.Text, Integer) <= 4000) Then
+            If (CType(txt.Text, Integer) >= 1) And (CType(txt.Text, Integer) <= 4000) Then
                 QVidNow(indx) = CType(txt.Text, Integer)
                 If (QVidNow(indx) <> QVidVal(indx)) Then
                     txt.BackColor = System.Drawing.Color.Wheat
@@ -703,7 +703,7 @@ Public Class valrevexGbeQvRange
             Dim indx As Integer = 2 * isrc + 1
             Dim outstr As String
 
-            If (CType(txt.Text, Integer) <= 4000) Then
+            If (CType(txt.Text, Integer) >= 1) And (CType(txt.Text, Integer) <= 4000) Then
                 QVidNow(indx) = CType(txt.Text, Integer)
                 If (QVidNow(indx) <> QVidVal(indx)) Then
                     txt.BackColor = System.Drawing.Color.Wheat
@@ -794,7 +794,8 @@ Public Class valrevexGbeQvRange
         Dim OutStr As String
         Dim Txt As DomainUpDown = CType(sender, DomainUpDown)
         Dim isrc As Integer = m_Base + Txt.TabIndex
-        Dim vid As Integer = CType(Txt.Text, Integer)
+        Dim vid As Integer
+        Integer.TryParse(Txt.Text, vid)
         If (IncludeVal(isrc) = "Include") Then
             ' Slot numbers are shown one-based.
             OutStr = "Current low VID for QVLAN slot #" + (isrc + 1).ToString + " is " + vid.ToString
@@ -808,7 +809,8 @@ Public Class valrevexGbeQvRange
         Dim OutStr As String
         Dim Txt As DomainUpDown = CType(sender, DomainUpDown)
         Dim isrc As Integer = m_Base + (Txt.TabIndex - 13)
-        Dim vid As Integer = CType(Txt.Text, Integer)
+        Dim vid As Integer
+        Integer.TryParse(Txt.Text, vid)
         If (IncludeVal(isrc) = "Include") Then
             OutStr = "Current high VID for QVLAN slot #" + (isrc + 1).ToString + " is " + vid.ToString
         Else
