@@ -79,6 +79,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
                     lblTemp.TextAlign = ContentAlignment.MiddleCenter
                     AddHandler lblTemp.MouseEnter, AddressOf LblEnter
                     AddHandler lblTemp.MouseLeave, AddressOf CellLeave
+                    lblTemp.ContextMenuStrip = Me.cmCountMenu
             End Select
         Next
 
@@ -528,8 +529,14 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
 
                     'clear config and undo counts.  no need to redraw
 
+                    m_IsEdited = False
+
                     If UndoValuesCollection.Count > 0 Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                    End If
+
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                     End If
 
                 End If
