@@ -257,6 +257,7 @@ Public Class valrevexGbeSfpStatus
             ' or SfpStatus sees the complete new set.
             For i = 0 To 7
                 AssignedVal(i) = ar1AS.GetValue(i)
+                m_PortEnabled(i) = AssignedVal(i)
                 LanTypeVal(i) = ar1LT.GetValue(i)
                 SfpStatusVal(i) = ar1SS.GetValue(i)
             Next i
