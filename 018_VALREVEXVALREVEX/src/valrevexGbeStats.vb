@@ -378,6 +378,7 @@ Public Class valrevexGbeStats
             dpJabbers = grp.Datapoints.Item(JabbersIndex)
             dpAlignError = grp.Datapoints.Item(AlignErrorIndex)
             dpFcsError = grp.Datapoints.Item(FcsErrorIndex)
+            Enabled = True
 
             If Not Data Is Nothing Then
                 RefreshFromArray(Data)
@@ -389,9 +390,9 @@ Public Class valrevexGbeStats
             m_Initialized = True
 
         Catch ex As Exception
-            ' Once disabled, RefreshFromArray returns without drawing, and this class never sets
-            ' Enabled back to True. m_Initialized keeps its previous value because its assignment
-            ' was not reached.
+            ' Once disabled, RefreshFromArray returns without drawing until a later Init succeeds
+            ' and sets Enabled back to True. m_Initialized keeps its previous value because its
+            ' assignment was not reached.
             Enabled = False
             RaiseEvent PassError(ex, Name & ".Init")
         End Try
