@@ -434,7 +434,7 @@ Imports System.ComponentModel
 
             Dim Row As Int32
             Dim i As Int32
-            Dim TempValues As Object = System.Array.CreateInstance(Type.GetType("System.Object"), 34)
+            Dim TempValues As Object = System.Array.CreateInstance(Type.GetType("System.Object"), 42)
 
             Row = 0
 
@@ -657,14 +657,14 @@ Imports System.ComponentModel
                 '- Array(24,0) = Datapoint index of IngressMonPort (0) (current IngressMonPort)
                 '- Array(24,1) = ArrayIndex
                 ary(Row, 0) = IngressMonPortIndex + 1
-                ary(Row, 1) = Column
+                ary(Row, 1) = 0
                 Row = Row + 1
 
                 '                EgressMonPort
                 '- Array(25,0) = Datapoint index of EgressMonPort (0) (current EgressMonPort)
                 '- Array(25,1) = ArrayIndex
                 ary(Row, 0) = EgressMonPortIndex + 1
-                ary(Row, 1) = Column
+                ary(Row, 1) = 0
                 Row = Row + 1
 
 
@@ -775,7 +775,7 @@ Imports System.ComponentModel
                 PortTypeNow(Value) = PortTypeVal(Value)
             Next
             IngressMonPortNow = IngressMonPortVal
-            EgressMonPortNow = IngressMonPortNow
+            EgressMonPortNow = EgressMonPortVal
 
             Redraw()
 
@@ -1195,6 +1195,7 @@ Imports System.ComponentModel
                 Case ConfigureResult.aborted, ConfigureResult.success : m_IsEdited = False : Exit Sub
                 Case ConfigureResult.timeout
                     If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                    If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 Case ConfigureResult.waiting
             End Select
 
@@ -1885,6 +1886,7 @@ Imports System.ComponentModel
                 If MsgBox(msg, MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Port mode change warning") <> MsgBoxResult.Ok Then
 
                     PortTypeNow(Channel) = PortTypeVal(Channel)
+                    If PortTypeVal(Channel).Contains("P-Trunk") Then VlanIdNow(Channel) = VlanIdVal(Channel)
                     m_IsEdited = checkForConfig(ColumnIndex.PortStatus, Channel)
                     Redraw()
 
@@ -1940,7 +1942,7 @@ Imports System.ComponentModel
 
         ' After a pick, focus moves to the next tab stop, wrapping at the end, so the closed VLAN
         ' combo no longer has focus.
-        Me.SelectNextControl(Me, True, True, True, True)
+        Me.SelectNextControl(Combo, True, True, True, True)
 
     End Sub
 
@@ -2094,7 +2096,7 @@ Imports System.ComponentModel
 
                 Select Case gRow
 
-                    Case 6
+                    Case ColumnIndex.IngressMonPort
 
                         cbk = ctlT1
                         If Icompon <> myport Then
