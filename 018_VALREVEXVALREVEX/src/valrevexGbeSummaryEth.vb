@@ -610,9 +610,9 @@ Partial Public Class valrevexGbeSummaryEth
 
             Select Case portCol
                 Case 0 'type
-                    ' Unlike Redraw, the type is not trimmed here. A padded type matches no case
-                    ' and the help text stops at the port name.
-                    Select Case UCase(LanTypeVal(fieldNum))
+                    ' As in Redraw, the type is trimmed here, so a padded type still matches
+                    ' its case.
+                    Select Case UCase(Trim(LanTypeVal(fieldNum)))
                         Case "DMI"
                             text += " SFP type: " & sender.text
                         Case "SFP"
@@ -624,7 +624,7 @@ Partial Public Class valrevexGbeSummaryEth
                     End Select
 
                 Case 1   'receive level, Mode, 
-                    Select Case UCase(LanTypeVal(fieldNum))
+                    Select Case UCase(Trim(LanTypeVal(fieldNum)))
                         Case "DMI"
                             text += " Rcv Level: " & sender.text
                         Case "SFP"
@@ -636,7 +636,7 @@ Partial Public Class valrevexGbeSummaryEth
                     End Select
 
                 Case 2  ' current status, Speed
-                    Select Case UCase(LanTypeVal(fieldNum))
+                    Select Case UCase(Trim(LanTypeVal(fieldNum)))
                         Case "DMI"
                             text += " Rate: " & sender.text
                         Case "SFP"
