@@ -295,7 +295,7 @@ Partial Public Class valrevexGbeTdmIn
             Const pvMax As Int32 = 63 - 1
 
             Total = 0
-            Dim Vals As Object = Array.CreateInstance(Type.GetType("System.Object"), (pvMax + 1) * 2, 2)
+            Dim Vals As Object = Array.CreateInstance(Type.GetType("System.Object"), (4 * (StsMax + 1)) + (4 * (pvMax + 1)), 2)
 
             For j = 0 To 3 Step 1
                 Select Case j
@@ -1239,6 +1239,12 @@ Partial Public Class valrevexGbeTdmIn
                 End If
             Next
             For myIndex = 0 To 62
+                If myIndex >= m_Total1 Then ClrSlot(0, myIndex)
+                If myIndex >= m_Total2 Then ClrSlot(1, myIndex)
+                If myIndex >= m_Total3 Then ClrSlot(2, myIndex)
+                If myIndex >= m_Total4 Then ClrSlot(3, myIndex)
+            Next
+            For myIndex = 0 To 62
                 ColorPvid(0, myIndex)
                 ColorPvid(1, myIndex)
                 ColorPvid(2, myIndex)
@@ -1876,7 +1882,7 @@ Partial Public Class valrevexGbeTdmIn
     Private Function AnyStsAssigned(ByVal Tdm As Integer) As Boolean
         Dim myIndex As Integer
         For myIndex = 0 To 24 - 1
-            If StsAssigned(myIndex) Then
+            If TdmAssignStsNow(Tdm, myIndex) Then
                 Return True
             End If
         Next
@@ -1985,7 +1991,7 @@ Partial Public Class valrevexGbeTdmIn
                         End If
                     End If
                 Next
-                If Not myLabel Is Nothing Then
+                If Not myLabel Is Nothing AndAlso state Then
                     myLabel.ContextMenu = cmPvid
                 End If
             Next
@@ -2037,9 +2043,9 @@ Partial Public Class valrevexGbeTdmIn
                     NewTdm = 3
                     myTab -= (3 * (24))
             End Select
-            ' Slots above PortModeVal are reported as not applicable. Otherwise the text reports
+            ' Slot indices at or above PortModeVal are reported as not applicable. Otherwise the text reports
             ' Val, the value read from the unit, not a pending edit.
-            If myTab > Me.PortModeVal Then
+            If myTab >= Me.PortModeVal Then
                 myText = "Not applicable to the selected Line Port Mode"
             Else
                 myText = "SPE Slot #" & CStr(myTab + 1)
