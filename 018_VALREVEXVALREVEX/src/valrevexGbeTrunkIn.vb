@@ -442,6 +442,9 @@ Partial Public Class valrevexGbeTrunkIn
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
                     Case Else
                 End Select
             End If
