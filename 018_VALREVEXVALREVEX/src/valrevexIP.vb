@@ -238,9 +238,9 @@ Public Class valrevexIP
     Public Sub SetValue(ByVal DatapointIndex As Short, ByVal ArrayIndex As Short, ByVal Value As Object)
         If Me.Enabled AndAlso Not Base.IsReadOnly Then
             Try
-                ' Equal string forms skip the write. If Base.Value or Value is Nothing, ToString
+                ' Equal string forms skip the write. If Value is Nothing, ToString
                 ' throws and the catch drops the call.
-                If Base.Value.ToString <> Value.ToString Then
+                If Base.Value Is Nothing OrElse Base.Value.ToString <> Value.ToString Then
                     Base.SetValue(DatapointIndex, ArrayIndex, Value)
                     ReDraw()
                 End If
@@ -417,6 +417,12 @@ Public Class valrevexIP
 				bTextChanged = True
 			End If
 
+			' drop leading zeros, e.g. "05" becomes "5"
+			If valrevexTextBox.Text.Length > 1 AndAlso valrevexTextBox.Text.StartsWith("0") Then
+				valrevexTextBox.Text = Val(valrevexTextBox.Text).ToString
+				valrevexTextBox.SelectionStart = valrevexTextBox.Text.Length
+			End If
+
 			' Three digits move focus to the next box. Quad4 has no next box, so SelectNextTextBox
 			' does nothing for it.
 			If valrevexTextBox.Text.Length = 3 Then
@@ -574,6 +580,7 @@ Public Class valrevexIP
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         Try
             ' A read-only control hands focus on to the next control in the tab order of the
             ' top-level form.
