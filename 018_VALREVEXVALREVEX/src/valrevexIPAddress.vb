@@ -461,6 +461,7 @@ Public Class valrevexIPAddress
             ' The checkbox handler is attached only when the checkbox is shown. UpdateDHCPChecked
             ' attaches it again after each sync.
             If m_ShowCheckBox Then
+                RemoveHandler DHCP.CheckedChanged, AddressOf valrevexCheckedChanged
                 AddHandler DHCP.CheckedChanged, AddressOf valrevexCheckedChanged
             Else
                 RemoveHandler DHCP.CheckedChanged, AddressOf valrevexCheckedChanged
