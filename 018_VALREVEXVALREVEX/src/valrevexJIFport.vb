@@ -750,11 +750,14 @@ Public Class valrevexJIFport
     Private Sub JIFport_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlJIFport.Paint
         Dim x As Integer
         Dim y As Integer
+        Dim grPath As Graphics = Nothing
+        Dim myPen As Pen = Nothing
+        Dim grTypeface As StringFormat = Nothing
 
         Try
             ' The panel's own Graphics is created here and disposed at the end of this method.
-            Dim grPath As Graphics = pnlJIFport.CreateGraphics
-            Dim myPen As New Pen(System.Drawing.Color.Black, 1)
+            grPath = pnlJIFport.CreateGraphics
+            myPen = New Pen(System.Drawing.Color.Black, 1)
 
             'draws a rectangle by creating a line to define it x-range, y-range, width, and height 
             grPath.FillRectangle(Brushes.Gainsboro, jpX, jpY, jpW, jpH)
@@ -780,7 +783,7 @@ Public Class valrevexJIFport
             Next
 
             ' Write the path labels and slot labels into the grid
-            Dim grTypeface As StringFormat = New StringFormat()
+            grTypeface = New StringFormat()
 
             'Set Aligntment of stringFormat obe set to DrawString method
             'StringFormat.Alignbment rebresents the horixontal alinhment 
@@ -806,6 +809,10 @@ Public Class valrevexJIFport
             grPath.Dispose()
 
         Catch Exception As Exception
+        Finally
+            If grTypeface IsNot Nothing Then grTypeface.Dispose()
+            If myPen IsNot Nothing Then myPen.Dispose()
+            If grPath IsNot Nothing Then grPath.Dispose()
         End Try
 
     End Sub
@@ -945,7 +952,7 @@ Public Class valrevexJIFport
                         y = 0
                     End If
                     If (m_UnitType = UnitType.OC3cbw) Or (m_UnitType = UnitType.OC12) Or (m_UnitType = UnitType.OC48) Then
-                        VtVal(i) = ((VtVal(i) And 128) + ((y * 8) + x)) And 31
+                        VtVal(i) = (VtVal(i) And 128) + (((y * 8) + x) And 31)
                     Else
                         ' Calculate the VT value from the JIFport, slot number
                         VtVal(i) = ((y * 8) + x) And 31
@@ -1009,6 +1016,7 @@ Public Class valrevexJIFport
                     ' DoDragDrop blocks until the drop finishes, so pnlJIFport_DragDrop runs while
                     ' VT still refers to this button.
                     VT.DoDragDrop(VT.Text, DragDropEffects.Move)
+                    m_IsEdited = CheckForJifPortConfig()
                 End If
             End If
         Catch
@@ -1151,7 +1159,7 @@ Public Class valrevexJIFport
 
             If ((x > (jpX + 1)) And (x < (jpX + jpW))) And ((y > jpY) And (y < (jpY + jpH))) Then
                 ' X = 3 normalized X = 383 - 95 = 3; X=1 TO width
-                JIFportNumber = CInt(e.Data.GetData(DataFormats.Text))
+                Integer.TryParse(CStr(e.Data.GetData(DataFormats.Text)), JIFportNumber)
                 ' Y = 24  normalized Y = 174 - 150 = 24; Y = 1 TO height
                 scratch = (x - jpX) \ 38
                 ' Same cell arithmetic as CheckForJifPortConfig. Example: a drop at panel (210,
