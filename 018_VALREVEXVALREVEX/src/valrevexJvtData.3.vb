@@ -84,6 +84,8 @@ Partial Public Class valrevexJvtData
                     MakeEth10()
                 Case JifModes.CDAX
                     MakeCDAX()
+                Case JifModes.T1E1
+                    MakeT1E1()
             End Select
             If m_Initialized Then Reset()
         End Set
@@ -233,7 +235,7 @@ Partial Public Class valrevexJvtData
                     MakeEth10()
                 Case JifModes.CDAX
                     MakeCDAX()
-                ' T1E1 is mapped only here, because the valrevexJifMode setter has no T1E1 case.
+                ' T1E1 has its own map.
                 Case JifModes.T1E1
                     MakeT1E1()
             End Select
@@ -280,7 +282,7 @@ Partial Public Class valrevexJvtData
                         ' so TabIndex 87 is coloured as V5.
                         If V5LocIndex >= 0 Then
                             V5Arr = GroupData.GetValue(V5LocIndex)
-                            V5 = CInt(V5Arr.GetValue(V5LocIndex))
+                            V5 = CInt(V5Arr.GetValue(0))
                         End If
                 End Select
 
@@ -306,18 +308,18 @@ Partial Public Class valrevexJvtData
                                 Select Case uCell.TabIndex
                                     Case curV5 + 1
                                         uCell.ForeColor = V5Color
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style And (Not FontStyle.Bold)))
+                                        SetCellBold(uCell, False)
                                     ' curPsfr and curCh1 already hold TabIndex values, so no + 1
                                     ' is added here.
                                     Case curPsfr(1), curPsfr(2), curPsfr(3), curPsfr(4)
                                         uCell.ForeColor = PsfrColor
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style Or FontStyle.Bold))
+                                        SetCellBold(uCell, True)
                                     Case curCh1(1), curCh1(2), curCh1(3), curCh1(4)
                                         uCell.ForeColor = Ch1Color
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style Or FontStyle.Bold))
+                                        SetCellBold(uCell, True)
                                     Case Else
                                         uCell.ForeColor = Color.Black
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style And (Not FontStyle.Bold)))
+                                        SetCellBold(uCell, False)
                                 End Select
                                 ' Reapplies CellEnter to a hovered cell after its colour and font
                                 ' were reset above.
@@ -339,10 +341,10 @@ Partial Public Class valrevexJvtData
                                 Select Case uCell.TabIndex
                                     Case curV5 + 1
                                         uCell.ForeColor = V5Color
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style And (Not FontStyle.Bold)))
+                                        SetCellBold(uCell, False)
                                     Case Else
                                         uCell.ForeColor = Color.Black
-                                        uCell.Font = New Font(uCell.Font, (uCell.Font.Style And (Not FontStyle.Bold)))
+                                        SetCellBold(uCell, False)
                                 End Select
 
                             Catch
@@ -355,15 +357,21 @@ Partial Public Class valrevexJvtData
                 ' Set after the loops, so these two labels keep the V1 and V2 colours whatever the
                 ' loop gave them.
                 B1F1R1.ForeColor = V1Color
-                B1F1R1.Font = New Font(B1F1R1.Font, B1F1R1.Font.Style Or FontStyle.Bold)
+                SetCellBold(B1F1R1, True)
                 B1F2R1.ForeColor = V2Color
-                B1F2R1.Font = New Font(B1F2R1.Font, B1F2R1.Font.Style Or FontStyle.Bold)
+                SetCellBold(B1F2R1, True)
 
             End If
 
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".RefreshFromArray")
         End Try
+    End Sub
+
+    Private Sub SetCellBold(ByVal cell As Label, ByVal bold As Boolean)
+        Dim style As FontStyle = cell.Font.Style And (Not FontStyle.Bold)
+        If bold Then style = style Or FontStyle.Bold
+        If cell.Font.Style <> style Then cell.Font = New Font(cell.Font, style)
     End Sub
 
 
