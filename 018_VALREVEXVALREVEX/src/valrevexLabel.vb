@@ -391,13 +391,13 @@ Public Class valrevexLabel
                     Case FormatType.ToDate
                         ' A value whose integer conversion is zero or negative shows today's
                         ' date instead.
-                        If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                        If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             dis = DateTime.Now.ToString("MMMM dd, yyyy")
                         Else
                             dis = Convert.ToDateTime(Base.Value).ToString("MMMM dd, yyyy")
                         End If
                     Case FormatType.ToTime
-                        If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                        If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             ' TimeSpan text includes fractional seconds, for example
                             ' "14:05:09.1234567".
                             dis = DateTime.Now.TimeOfDay.ToString
@@ -405,7 +405,7 @@ Public Class valrevexLabel
                             dis = Convert.ToDateTime(Base.Value).TimeOfDay.ToString
                         End If
                     Case FormatType.ToHourDiff
-                        If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                        If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             dis = "0"
                         Else
                             ' Unrounded hours since the value, so 90 minutes ago shows "1.5".
@@ -414,14 +414,14 @@ Public Class valrevexLabel
                             dis = diff.ToString
                         End If
                     Case FormatType.ToMinDiff
-                        If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                        If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             dis = "0"
                         Else
                             Dim diff As Double = (DateTime.Now.Subtract(Convert.ToDateTime(Base.Value)).TotalMinutes)
                             dis = diff.ToString
                         End If
                     Case FormatType.UTCToDate
-                        If Base.Value IsNot Nothing OrElse Convert.ToString(Base.Value) <> "" Then
+                        If Base.Value IsNot Nothing AndAlso Convert.ToString(Base.Value) <> "" Then
                             ' ToLocalTime treats a DateTime of unspecified kind as UTC.
                             dis = Convert.ToDateTime(Base.Value).ToLocalTime.ToString("MMMM dd, yyyy")
                         End If
@@ -466,6 +466,8 @@ Public Class valrevexLabel
 
 
         Catch
+            RemoveHandler TextChanged, AddressOf Me.valrevexTextChanged
+            AddHandler TextChanged, AddressOf Me.valrevexTextChanged
         End Try
     End Sub
     ''' <summary>
