@@ -322,7 +322,7 @@ Public Class valrevexMAC
         If Me.Enabled AndAlso Not (Me.Base.IsReadOnly) Then
             Try
                 'in order to avoid unnecessary screen updates we must check if the value really has changed!
-                If Base.Value.ToString <> Value.ToString Then
+                If Base.Value Is Nothing OrElse Base.Value.ToString <> Value.ToString Then
                     Base.SetValue(DatapointIndex, ArrayIndex, Value)
                     'Update it
                     ReDraw()
@@ -548,7 +548,7 @@ Public Class valrevexMAC
                     TextBox.SelectAll()
                 End If
             End If
-            If bNext Then
+            If bNext AndAlso Not (Me.Base.IsReadOnly) Then
                 ' Every accepted keystroke writes the whole address back to Base and raises
                 ' OnValueChange, not only the last one.
                 Base.Value = GetMacFromTextBoxes
@@ -611,7 +611,7 @@ Public Class valrevexMAC
                 End If
             End If
             ReDraw()
-            RaiseEvent OnValueChange()
+            If bNext Then RaiseEvent OnValueChange()
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".Paste")
         End Try
@@ -793,6 +793,7 @@ Public Class valrevexMAC
     ''' keep the focus itself.
     ''' </summary>
     Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+        MyBase.OnGotFocus(e)
         Try
             If Me.Base.IsReadOnly Then
                 Me.TopLevelControl.SelectNextControl(Me, True, True, True, True)
