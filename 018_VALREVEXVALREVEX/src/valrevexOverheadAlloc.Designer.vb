@@ -64,7 +64,7 @@ Partial Class valrevexOverheadAlloc
 		'NmsModeComboBox
 		'
 		Me.NmsModeComboBox.BackColor = System.Drawing.SystemColors.Window
-		Me.NmsModeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+		Me.NmsModeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.NmsModeComboBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.NmsModeComboBox.ForeColor = System.Drawing.Color.Black
 		Me.NmsModeComboBox.ItemHeight = 13
