@@ -371,12 +371,12 @@ Public Class valrevexOverheadAlloc
 			' NMS Location ComboBox
 			If Me.NmsModeComboBox.SelectedIndex <> m_NMSLocPrevIndex Then
 				ArrayIndices.SetValue(m_dpNmsLocIndex, itemCount, 0)
-				ArrayIndices.SetValue(0, itemCount, 1)
+				ArrayIndices.SetValue(m_dpArrayIndex, itemCount, 1)
 				Values.SetValue(Me.NmsModeComboBox.Text, itemCount)
 
 				ArrUndoIndex.SetValue(m_dpNmsLocIndex, itemCount, 0)
-				ArrUndoIndex.SetValue(0, itemCount, 1)
-				ArrUndoValues.SetValue(Me.NmsModeComboBox.Items(m_NMSLocPrevIndex), itemCount)
+				ArrUndoIndex.SetValue(m_dpArrayIndex, itemCount, 1)
+				ArrUndoValues.SetValue(If(m_NMSLocPrevIndex >= 0, Me.NmsModeComboBox.Items(m_NMSLocPrevIndex), Nothing), itemCount)
 
 				itemCount += 1
 			End If
@@ -452,6 +452,9 @@ Public Class valrevexOverheadAlloc
 						'not allways sent to use undo before!!!
 						If UndoValuesCollection.Count > 0 Then
 							UndoValuesCollection.Remove(UndoValuesCollection.Count)
+						End If
+						If UndoIndicesCollection.Count > 0 Then
+							UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
 						End If
 				End Select
 			End If
@@ -551,9 +554,10 @@ Public Class valrevexOverheadAlloc
 			If _DpIndex = m_dpNmsLocIndex Then
 				If Not m_IsLocal Then Exit Sub
 				sIndex = System.Array.IndexOf(m_NMSLocValueArray, Value.ToString())
+				sIndex = sIndex Mod 2
 				If m_NMSLocPrevIndex = sIndex Then Exit Sub
 
-				Me.NmsModeComboBox.SelectedIndex = sIndex Mod 2
+				Me.NmsModeComboBox.SelectedIndex = sIndex
 				m_IsEdited = True
 				UpdateComboBoxView()
 			ElseIf _DpIndex = m_dpNMSBytesIndex Then
