@@ -614,7 +614,7 @@ Public Class valrevexOverheadAllocS
                 E1ComboBox.valrevexDisableText = True
                 lblE2.Enabled = False           ' un show E2
                 E2ComboBox.valrevexDisableText = True
-                lblR1.Enabled = True                 ' show R1
+                lblR1.Enabled = IsSonet                 ' show R1
                 R1ComboBox.valrevexDisableText = Not IsSonet
                 lblR2.Enabled = IsSonet                 ' Show R2
                 R2ComboBox.valrevexDisableText = Not IsSonet
