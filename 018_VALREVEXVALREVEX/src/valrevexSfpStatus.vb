@@ -696,6 +696,7 @@ Public Class valrevexSfpStatus
                     Else
                         SfpRcvLevel.Text = "-"
                         SfpRcvLevel.BackColor = SystemColors.Control
+                        SfpRcvLevel.ForeColor = Color.Black
                         SfpRcvLevel.Tag = "disabled"
                         lblSfpRcvLevel.Tag = "disabled"
                     End If
