@@ -30,6 +30,7 @@ Public Class valrevexSpinBoxInt
                 ' If the clipboard holds no string, GetData returns Nothing and ToString throws.
                 ' Non-numeric text makes CInt throw. Both cases are reported as ".Paste".
                 Dim strData As String = Clipboard.GetDataObject().GetData("System.String").ToString()
+                If Not CheckRange(CInt(strData)) Then Exit Sub
                 Base.Value = CInt(strData)
                 Me.ReDraw()
                 RaiseEvent OnValueChange()
@@ -359,15 +360,18 @@ Public Class valrevexSpinBoxInt
             ' With the handler detached, showing the server value does not write back into
             ' Base.Value, does not raise OnValueChange and is not reverted by the range check.
             RemoveHandler ValueChanged, AddressOf valrevexValueChanged 'avoid RaiseEvent OnValueChange() event being called
-            If Not Base.CtrlIsNotActive Then
-                Me.Value = CInt(Base.Value)
-            Else
-                ' An inactive control shows 0, drawn in the system control colour, instead of the
-                ' server value.
-                Me.Value = 0D
-                Me.ForeColor = SystemColors.Control
-            End If
-            AddHandler ValueChanged, AddressOf valrevexValueChanged
+            Try
+                If Not Base.CtrlIsNotActive Then
+                    Me.Value = CInt(Base.Value)
+                Else
+                    ' An inactive control shows 0, drawn in the system control colour, instead of the
+                    ' server value.
+                    Me.Value = 0D
+                    Me.ForeColor = SystemColors.Control
+                End If
+            Finally
+                AddHandler ValueChanged, AddressOf valrevexValueChanged
+            End Try
 
             ' Help text is refreshed only while the pointer is over the control.
             If Base.isMouseOver Then GetHelp() 'Update the quick HELP if mouse is over
@@ -404,6 +408,7 @@ Public Class valrevexSpinBoxInt
     End Function
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         Try
             ' Read-only or inactive controls hand focus to the next tab stop, wrapping at the end,
             ' so the user never edits them. If the control has no top-level parent the call throws
