@@ -256,6 +256,7 @@ Public Class valrevexSpinBoxText
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         ' An inactive or read-only control hands focus straight on to the next tab stop, so it
         ' cannot be used from the keyboard.
         If Base.IsReadOnly = True OrElse Base.CtrlIsNotActive = True Then
@@ -352,7 +353,7 @@ Public Class valrevexSpinBoxText
         AddHandler TextChanged, AddressOf valrevexTextChanged
     End Sub
 
-    Private Sub valrevexSpinBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, Me.Leave
+    Private Sub valrevexSpinBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, Me.MouseLeave
         RaiseEvent OnHelpDescriptionChange("")
         isMouseOver = False
     End Sub
@@ -418,6 +419,8 @@ Public Class valrevexSpinBoxText
                 ' A pasted value goes straight into Base, not through an item. The handler stays
                 ' unhooked during ReDraw, so the change event is raised here instead.
                 Dim Dat As String = CType(Clipboard.GetDataObject.GetData("System.String"), String)
+                If Base.dpunits IsNot Nothing Then Dat = Replace(Dat, Base.dpunits, "")
+                If Items.Count > 0 AndAlso Not Items.Contains(Dat & Base.dpunits) Then Exit Sub
                 Base.Value = Dat
                 ReDraw()
                 RaiseEvent OnValueChange()
