@@ -35,7 +35,7 @@ Partial Public Class valrevexSpinBoxDec
                 ' If the clipboard holds no string, GetData returns Nothing, ToString throws, and
                 ' the error goes to the host.
                 Dim x As String = Clipboard.GetDataObject().GetData("System.String").ToString
-                If IsNumeric(x) Then
+                If IsNumeric(x) AndAlso CheckRange(CSng(x)) Then
                     Base.Value = CType(x, Decimal)
                     Call ReDraw()
                 End If
@@ -140,9 +140,9 @@ Partial Public Class valrevexSpinBoxDec
         Set(ByVal value As Boolean)
             Try
                 Base.CtrlIsNotActive = value
-                ' Increment 0 makes the spin buttons do nothing. An active control steps by 0.1.
-                Me.ReadOnly = Base.CtrlIsNotActive
-                If value = True Then
+                ' Increment 0 makes the spin buttons do nothing. An active, writable control steps by 0.1.
+                Me.ReadOnly = Base.CtrlIsNotActive OrElse Base.IsReadOnly
+                If Me.ReadOnly Then
                     Me.Increment = 0
 
                 Else
@@ -243,9 +243,9 @@ Partial Public Class valrevexSpinBoxDec
                 MyBase.BackColor = Base.GetDisabledBackColor
             Else
                 If Me.Enabled = True Then
-                    ' The datapoint's own access decides the read-only state and the spin step.
-                    Me.ReadOnly = Base.IsReadOnly
-                    If Base.IsReadOnly = True Then
+                    ' The datapoint's access and the inactive flag decide the read-only state and the spin step.
+                    Me.ReadOnly = Base.IsReadOnly OrElse Base.CtrlIsNotActive
+                    If Me.ReadOnly Then
                         Me.Increment = 0
                     Else
                         Me.Increment = 0.1
@@ -365,7 +365,7 @@ Partial Public Class valrevexSpinBoxDec
     ' ONGOTFOCUS()
     ' ============================================================================
     Protected Overloads Overrides Sub OnGotFocus(ByVal e As EventArgs)
-
+        MyBase.OnGotFocus(e)
         Try
             ' Read-only or inactive controls pass focus on to the next tab stop, moving forward
             ' and wrapping, so the user can never land in them.
@@ -393,13 +393,16 @@ Partial Public Class valrevexSpinBoxDec
             ' The display is set from Base without the handler, so no range check runs and
             ' OnValueChange is not raised. Removal and re-adding must stay paired.
             RemoveHandler ValueChanged, AddressOf valrevexValueChanged
-            ' An inactive control always shows 0, whatever the datapoint holds.
-            If Not Base.CtrlIsNotActive AndAlso IsNumeric(Base.Value) Then
-                Me.Value = CDec(Base.Value)
-            Else
-                Me.Value = 0
-            End If
-            AddHandler ValueChanged, AddressOf valrevexValueChanged
+            Try
+                ' An inactive control always shows 0, whatever the datapoint holds.
+                If Not Base.CtrlIsNotActive AndAlso IsNumeric(Base.Value) Then
+                    Me.Value = CDec(Base.Value)
+                Else
+                    Me.Value = 0
+                End If
+            Finally
+                AddHandler ValueChanged, AddressOf valrevexValueChanged
+            End Try
 
             ' Refresh the help line only while the pointer is over the control, so a redraw does
             ' not overwrite help shown for another control.
