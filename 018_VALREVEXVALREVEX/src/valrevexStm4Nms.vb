@@ -503,6 +503,9 @@ Public Class valrevexStm4Nms
                     If UndoValuesCollection.Count > 0 Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                    End If
             End Select
 
 
@@ -792,9 +795,9 @@ Public Class valrevexStm4Nms
                             ' another.
                             assigned_exists = False
                             For j As Integer = 0 To 2
-                                ' For STM16, TUG-3 j of VC-4 i is looked up at Tug3TypeIsTu3(i +
-                                ' j).
-                                cmNms.MenuItems(2).MenuItems(i).MenuItems(j).Enabled = (Not Tug3TypeIsTu3(i + j))
+                                ' For STM16, TUG-3 j of VC-4 i is looked up at Tug3TypeIsTu3(i *
+                                ' 3 + j).
+                                cmNms.MenuItems(2).MenuItems(i).MenuItems(j).Enabled = (Not Tug3TypeIsTu3(i * 3 + j))
                                 If cmNms.MenuItems(2).MenuItems(i).MenuItems(j).Enabled Then
                                     assigned_exists = True
                                 End If
