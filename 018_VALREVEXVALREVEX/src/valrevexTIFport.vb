@@ -614,7 +614,32 @@ Public Class valrevexTIFport
                 x = button.TabIndex - 1
                 MoveVT(button, Me.Slot(x), Me.JIFport(x))
                 SetBackColor(button, x)
+                If m_UnitType = valrevexTIFport.UnitType.STM1 And ((VtVal(x) And &H20) <> 0) Then
+                    button.BackColor = System.Drawing.Color.LightSteelBlue
+                End If
             Next
+            If m_UnitType = valrevexTIFport.UnitType.STM1 Then
+                VtNms = VtNmsOld
+                VtAssigned = VtAssignedOld
+                RemoveHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
+                cbNMS.Text = VtNms
+                AddHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
+                If cbNMS.Enabled = True Then
+                    cbNMS.BackColor = SystemColors.Window
+                Else
+                    cbNMS.BackColor = SystemColors.Control
+                End If
+                If cbNMS.Text = "-" Then
+                    ckAssigned.Enabled = False
+                    ckAssigned.BackColor = SystemColors.Control
+                Else
+                    RemoveHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
+                    ckAssigned.Enabled = True
+                    ckAssigned.Checked = VtAssigned
+                    ckAssigned.BackColor = SystemColors.Window
+                    AddHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
+                End If
+            End If
         Catch e As Exception
             RaiseEvent PassError(e, ".Cancel")
         End Try
@@ -1042,11 +1067,14 @@ Public Class valrevexTIFport
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub JIFport_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlJIFport.Paint
+        Dim g As Graphics = Nothing
+        Dim p As Pen = Nothing
+        Dim sf As StringFormat = Nothing
         Try
             ' This Graphics is created here rather than taken from e, so this handler owns it and
             ' disposes it at the end.
-            Dim g As Graphics = pnlJIFport.CreateGraphics
-            Dim p As New Pen(Color.Black, 1)
+            g = pnlJIFport.CreateGraphics
+            p = New Pen(Color.Black, 1)
             g.FillRectangle(Brushes.Gainsboro, jpX, jpY, jpW, jpH)
             ' JIF port frame, lines
             g.DrawRectangle(p, jpX, jpY, jpW, jpH)
@@ -1060,7 +1088,7 @@ Public Class valrevexTIFport
                 ' Column lines fall every 28 pixels, at 168, 196 and so on up to 308.
                 g.DrawLine(p, 140 + CSng(196 * (o / 7)), 105, 140 + CSng(196 * (o / 7)), 180)
             Next
-            Dim sf As New StringFormat
+            sf = New StringFormat
             sf.Alignment = StringAlignment.Center
 
 
@@ -1075,8 +1103,11 @@ Public Class valrevexTIFport
             g.DrawString("Slots", pnlJIFport.Font, Brushes.Black, New RectangleF(220, 75, 35, 15), sf)
             g.DrawString("Mode", pnlJIFport.Font, Brushes.Black, New RectangleF(70, 90, 80, 15), sf)
             g.DrawString("TIFports", pnlJIFport.Font, Brushes.Black, New RectangleF(-15, 137, 80, 15), sf)
-            g.Dispose()
         Catch
+        Finally
+            If Not sf Is Nothing Then sf.Dispose()
+            If Not p Is Nothing Then p.Dispose()
+            If Not g Is Nothing Then g.Dispose()
         End Try
 
     End Sub
@@ -1109,15 +1140,13 @@ Public Class valrevexTIFport
                 'We Pick up the destination. We start looking, finding what not to pick up. Compute desired place and check for majic dups.
                 newLeft = (28 * slotIndex) + jpX + 2
                 newTop = (25 * JIFport) + jpY + 2
-                ' When another button already occupies the target, it is passed to VT_MouseDown
-                ' with no mouse arguments. That skips the right-click branch, points the VT field
-                ' at the occupant and starts a drag of it. The moving button is still placed on
-                ' the target.
+                ' When another button already occupies the target, it is sent back to its home
+                ' position. The moving button is still placed on the target.
                 For Each b As Button In VtButtonsArray
                     If ((newLeft = b.Left) And _
                         (newTop = b.Top) And _
                         (Not b.Name = button.Name)) Then
-                        VT_MouseDown(b, Nothing)
+                        MoveTuToEmptySlot(b.TabIndex - 1)
                         Exit For
                     End If
                 Next
@@ -1268,6 +1297,7 @@ Public Class valrevexTIFport
             End If
             ' The button text is the drag payload.
             VT.DoDragDrop(VT.Text, DragDropEffects.Move)
+            m_IsEdited = CheckForJifPortConfig()
         Catch
         End Try
 
@@ -1353,7 +1383,7 @@ Public Class valrevexTIFport
         End Try
     End Sub
 
-    Private Sub Assigned_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.MouseEnter, ckAssigned.MouseEnter
+    Private Sub Assigned_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckAssigned.MouseEnter
         Try
             Dim s As String = ""
             s = "Check this box if the NMS TU IS terminated by a TIF level unit ANYWHERE in this ring."
@@ -1404,7 +1434,7 @@ Public Class valrevexTIFport
             If ((cursorX > jpX) And (cursorX < (jpX + jpW)) And (cursorY > jpY) And (cursorY < (jpY + jpH))) Then
                 'Decide if the TU is in range of the grid?
                 Dim index As Integer
-                index = CType(e.Data.GetData(System.Windows.Forms.DataFormats.Text), Integer)
+                Integer.TryParse(CStr(e.Data.GetData(System.Windows.Forms.DataFormats.Text)), index)
                 ' Example: a cursor at (230, 140) gives slot (230 - 140) \ 28 = 3 and TIFport (140
                 ' - 105) \ 25 = 1.
                 x = (cursorX - jpX) \ 28
