@@ -405,9 +405,9 @@ Partial Public Class valrevexTextBox
                 Else
                     Base.Value = SClip.Substring(0, Me.MaxLength)
                 End If
+                RaiseEvent OnValueChange()
             End If
             ReDraw()    'invalidate text box
-            RaiseEvent OnValueChange()
 
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name + ".Paste")
@@ -415,6 +415,7 @@ Partial Public Class valrevexTextBox
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         ' A read-only datapoint passes focus on to the next tab stop in the form, wrapping at
         ' the end, so the caret never rests here.
         If Base.IsReadOnly Then
