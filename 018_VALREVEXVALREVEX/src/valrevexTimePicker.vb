@@ -296,13 +296,16 @@ Partial Public Class valrevexTimePicker
             ' OnValueChange as if the user had edited the time. The handler is attached again
             ' straight after.
             RemoveHandler ValueChanged, AddressOf valrevexValueChanged
-            ' An empty, zero or negative stored value shows the current time.
-            If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
-                Me.Value = Date.Now
-            Else
-                Me.Value = Convert.ToDateTime(Base.Value)
-            End If
-            AddHandler ValueChanged, AddressOf valrevexValueChanged
+            Try
+                ' An empty, zero or negative stored value shows the current time.
+                If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
+                    Me.Value = Date.Now
+                Else
+                    Me.Value = Convert.ToDateTime(Base.Value)
+                End If
+            Finally
+                AddHandler ValueChanged, AddressOf valrevexValueChanged
+            End Try
             ' Help is refreshed only while the pointer is over the control.
             If Base.isMouseOver Then GetHelp()
 
@@ -332,6 +335,7 @@ Partial Public Class valrevexTimePicker
 
 #Region "overrides"
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         Try
             If Base.IsReadOnly Or _
                 Base.CtrlIsNotActive Then
