@@ -544,8 +544,8 @@ xit:
             HpVt.Enabled = False
             EditVT.Enabled = False
         Else
-            HpVt.Enabled = True
-            EditVT.Enabled = True
+            HpVt.Enabled = (Not DisableVt(col)) And (Not DisableTable)
+            EditVT.Enabled = (Not DisableVt(col)) And (Not DisableTable)
 
         End If
 
@@ -555,8 +555,8 @@ xit:
             EditVT.Enabled = False
 
         End If
-        HpPort.Enabled = True
-        DropSts.Enabled = True
+        HpPort.Enabled = Not DisableTable
+        DropSts.Enabled = Not DisableTable
 
         ' A whole-port hairpin or drop needs every VT in the source column to be free.
         For x As Integer = 0 To 27
