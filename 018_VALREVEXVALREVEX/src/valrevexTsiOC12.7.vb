@@ -92,7 +92,9 @@ Partial Public Class valrevexTsiOC12
                     ncol = (VtNow(grp + 1, j) And &H3F00S) / &H100S
                     nvt = (VtNow(grp + 1, j) And &H3FS) - 1S
                     If ((ncol >= 0 And ncol < 7) And (nvt >= 0 And nvt < 29)) Then
-                        VtNow(ncol, nvt) = &HFFFF
+                        If (VtNow(ncol, nvt) And &H7F7F) <> &H7F7F And (VtNow(ncol, nvt) And &H4000) <> 0 Then
+                            VtNow(ncol, nvt) = &HFFFF
+                        End If
                     End If
                 End If
                 If ((VtVal(grp + 1, j) And &H7F7F) = &H7F7F) Then 'If this Vt was previously disabled
@@ -179,10 +181,11 @@ Partial Public Class valrevexTsiOC12
             End Select
 
             If lcbw.StartsWith("CBW") Then
-                ' All twelve SPE ports revert to their installed values, not only those on this
-                ' trib.
+                ' SPE ports installed on this trib revert to their installed values.
                 For i = 0 To 11                         'For each SPE port that requested signals from this trib, 
-                    SpeNow(i) = SpeVal(i)               'Accept the GR303 CBW switch and re-instate the original value
+                    If (SpeVal(i) And &H7) = grp + 1 Then
+                        SpeNow(i) = SpeVal(i)           'Accept the GR303 CBW switch and re-instate the original value
+                    End If
                 Next i
 
                 ' A result of &H8 means a CBW code with bit 0 clear. Then only flag bits are set
@@ -352,12 +355,11 @@ Partial Public Class valrevexTsiOC12
             Else                                     'Otherwise, it was disabled by user command; do not re-enable that SPE port
                 bulkcolor = Color.Gainsboro           'Light Grey
             End If
-            ' m_IsEdited is only set here and never cleared, so when no port differs it keeps the
-            ' value left by an earlier handler. OnValueChange can fire twice in one click.
+            ' m_IsEdited is recomputed from the full configuration below, and OnValueChange
+            ' fires once per click.
             For i As Integer = 0 To 11                      'If the current value of any SPE is different than its last installed...
                 If SpeNow(i) <> SpeVal(i) Then
                     m_IsEdited = True
-                    RaiseEvent OnValueChange()
                     bulkcolor = Color.Wheat
                     Exit For
                 End If
@@ -365,6 +367,7 @@ Partial Public Class valrevexTsiOC12
 
             Redraw(False)
 
+            m_IsEdited = checkForConfig()
             If m_IsEdited = True Then
                 DisableVt(vside) = False
                 RaiseEvent OnValueChange()
