@@ -242,7 +242,7 @@ Public Class valrevexTsiOC12b
             Dim cont As Integer      'numbers of rows in Array
             Try
 
-                cont = 208
+                cont = 7 * NumOfVTs + 6
 
                 Indices = System.Array.CreateInstance(System.Type.GetType("System.Int32"), cont, 2)
                 Dim index As Integer = 0
@@ -257,7 +257,7 @@ Public Class valrevexTsiOC12b
                 Next
 
                 For i As Integer = 0 To 5
-                    Indices.SetValue(Me.m_CbwModeIndex, index, 0) 'starting index
+                    Indices.SetValue(Me.m_CbwModeIndex + 1, index, 0) 'starting index
                     Indices.SetValue(i, index, 1) 'channel
                     index += 1
                 Next
@@ -428,7 +428,7 @@ Public Class valrevexTsiOC12b
 
                             ' If this values has just become unedited, update the display
                             If OldEdited Then
-                                If i < 1 OrElse (Me(i) = CbwModes.VT15 Or Me(i) = CbwModes.StaticTie) Then
+                                If i < 1 OrElse (Me(i - 1) = CbwModes.VT15 Or Me(i - 1) = CbwModes.StaticTie) Then
                                     UpdateVtRowView(i, j)
                                 End If
                             End If
@@ -589,6 +589,8 @@ Public Class valrevexTsiOC12b
         Catch ex As Exception
             ' Report errors back to the container application
             RaiseEvent PassError(ex, Me.Name & ".Configure")
+            ConfigValues = Nothing
+            ConfigIndices = Nothing
 
         End Try
 
@@ -770,7 +772,7 @@ Public Class valrevexTsiOC12b
             ' coincide, the port case wins as the first match.
             Select Case (DatapointIndex - 1)
                 Case Me.m_PortIndices(0), m_PortIndices(1), m_PortIndices(2), m_PortIndices(3), m_PortIndices(4), m_PortIndices(5), m_PortIndices(6)
-                    portIndex = DatapointIndex - 1
+                    portIndex = Array.IndexOf(m_PortIndices, DatapointIndex - 1)
                 Case m_CbwModeIndex
                     ' A value not among the allowed modes gives -1 and clears that combo's
                     ' selection. ArrayIndex 0..5 picks the combo, port A first.
@@ -1087,6 +1089,7 @@ Public Class valrevexTsiOC12b
         Try
             PortColumns(portIndex)(vtIndex + 1) = m_Vts(portIndex, vtIndex).ToString(SelectedCbwMode(portIndex), False)
             PortColumns(portIndex).RowEdited(vtIndex + 1) = m_Vts(portIndex, vtIndex).Edited
+            If m_Vts(portIndex, vtIndex).Edited Then m_IsEdited = True
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".UpdateVtRowView")
         End Try
@@ -2036,7 +2039,6 @@ Public Class valrevexTsiOC12b
                             vt.Enabled = False
                         Next
                         sts = False
-                        Exit Do
                     End If
                 End If
                 ' Next deactivate any assigned Vts in vt Menu Item
