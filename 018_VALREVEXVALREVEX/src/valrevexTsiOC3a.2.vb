@@ -374,10 +374,10 @@ Partial Public Class valrevexTsiOC3a
                 GetConfigureCount = 0
                 Exit Function
             End If
-            ' Disabling the table is reported as exactly one entry, the write to the init
-            ' datapoint. m_BulkConfig and the preserve flags are left as they are on this path.
+            ' Disabling the table is reported as the write to the init datapoint plus the changed
+            ' port and slot entries. m_BulkConfig and the preserve flags are left as they are on this path.
             If m_DisableTable = True Then
-                GetConfigureCount = 1
+                GetConfigureCount = 1S + GetPortSlotCount()
                 Exit Function
             End If
             ' 255 means "no bulk command" for this VC. Configure then sends the changed entries
@@ -469,10 +469,13 @@ Partial Public Class valrevexTsiOC3a
 
             'Collect SlotsA-/B-entries
             For i = 0 To 3
-                If SlotsANow(i) <> SlotsAVal(i) Then resi += 1
+                If SlotsANow(i) <> SlotsAVal(i) AndAlso (i > 0 Or PreserveVt28(0) = False) Then resi += 1
             Next
             For i = 0 To 3
-                If SlotsBNow(i) <> SlotsBVal(i) Then resi += 1
+                If SlotsBNow(i) <> SlotsBVal(i) AndAlso (i > 0 Or PreserveVt28(1) = False) Then resi += 1
+            Next
+            For i = 1 To 2
+                If m_BulkConfig(i) <> 255 AndAlso PreserveSlot1(i - 1) Then resi -= 2S
             Next
             GetConfigureCount = resi
         Catch
@@ -480,6 +483,19 @@ Partial Public Class valrevexTsiOC3a
             ' for entries.
             Return 0
         End Try
+    End Function
+
+    'Number of changed port and slot entries that Configure writes
+    Private Function GetPortSlotCount() As Short
+        Dim cnt As Short = 0
+        For i = 0 To 1
+            If CbwPortNow(i) <> CbwPortVal(i) Then cnt += 1S
+        Next
+        For i = 0 To 3
+            If SlotsANow(i) <> SlotsAVal(i) AndAlso (i > 0 Or PreserveVt28(0) = False) Then cnt += 1S
+            If SlotsBNow(i) <> SlotsBVal(i) AndAlso (i > 0 Or PreserveVt28(1) = False) Then cnt += 1S
+        Next
+        Return cnt
     End Function
 
     'Get number of undos
