@@ -297,7 +297,7 @@ Partial Public Class valrevexTsiOC3a
                 OutLine = "-"
                 If col > 0 Then
                     If CbwPortNow(col - 1) = 2 Then
-                        OutLine = "-"
+                        OutLine = "-*"
                     End If
                 End If
             Else
@@ -314,7 +314,9 @@ Partial Public Class valrevexTsiOC3a
 
                         ' A hairpin counts as valid only when the far end points back here: a
                         ' cleared far end appends " #", any other value appends " ?".
-                        If VtNow(cbw, ts - 1) = &HFF Then ' hairpin destination is clear
+                        If ts < 1 OrElse ts > 28 Then
+                            Ques = True
+                        ElseIf VtNow(cbw, ts - 1) = &HFF Then ' hairpin destination is clear
                             Hash = True
                         ElseIf VtNow(cbw, ts - 1) <> selfSrc Then
                             Ques = True
