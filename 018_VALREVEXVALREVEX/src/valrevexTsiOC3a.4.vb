@@ -99,8 +99,8 @@ Partial Public Class valrevexTsiOC3a
             RaiseEvent OnHelpDescriptionChange(ts & hs)
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".CbwEnter")
+            RaiseEvent OnHelpDescriptionChange("")
         End Try
-        RaiseEvent OnHelpDescriptionChange("")
     End Sub
     Private Sub CbwLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbwB.MouseLeave, cbwA.MouseLeave
         '=============================================================
