@@ -333,7 +333,7 @@ Partial Public Class valrevexTsiOC3a
             Next
             For j As Integer = 0 To 27
                 VtNow(vtno, j) = 128 + 32 * port + j + 1
-                If VtNow(port, j) <> VtVal(port, j) Then
+                If VtNow(vtno, j) <> VtVal(vtno, j) Then
                     bulkcolor = Color.Wheat
                 End If
             Next
