@@ -141,7 +141,7 @@ Partial Public Class valrevexTsiOC3a
                     Next
                 Case 1
                     For slot = 0 To 3
-                        spe = (SlotsANow(slot) And &HC) / 4
+                        spe = (SlotsBNow(slot) And &HC) / 4
                         If spe = port + 1 Then
                             SlotsBNow(slot) = SlotsBVal(slot)    ' if was been reassigned, put it back
                         End If
