@@ -382,6 +382,9 @@ Public Property valrevexDpName() As String
         If UndoValuesCollection.Count > 0 Then
           UndoValuesCollection.Remove(UndoValuesCollection.Count)
         End If
+        If UndoIndicesCollection.Count > 0 Then
+          UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+        End If
 
     End Select
   End Sub
@@ -469,8 +472,8 @@ Public Property valrevexDpName() As String
     Public Sub Reset()
         For i As Integer = 0 To 20
             For j As Integer = 0 To 2
-                VtVal(0, i) = (i Mod 21) + 21 * j
-                VtNow(0, i) = (i Mod 21) + 21 * j
+                VtVal(j, i) = i * 3 + j
+                VtNow(j, i) = i * 3 + j
             Next
         Next i
         For k As Integer = 1 To 2
@@ -483,7 +486,7 @@ Public Property valrevexDpName() As String
     Public Sub ResetData()
         For i As Integer = 0 To 20
             For j As Integer = 0 To 2
-                VtVal(0, i) = (i Mod 21) + 21 * j
+                VtVal(j, i) = i * 3 + j
             Next
         Next i
         For k As Integer = 1 To 2
