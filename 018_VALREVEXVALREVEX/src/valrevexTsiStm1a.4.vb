@@ -482,8 +482,8 @@ Partial Public Class valrevexTsiStm1a
 
     ''' <summary>
     ''' Returns the number of entries Configure will write and sets BulkConfig as a side effect. The
-    ''' result is 0 when nothing is edited or on any exception. It is 1 when DisableTable is set,
-    ''' and BulkConfig is then left as it was. The largest possible count, 3*21+2+4+4 = 73, fits in
+    ''' result is 0 when nothing is edited or on any exception. When DisableTable is set it counts one
+    ''' init entry plus the slot and port changes, and BulkConfig is then left as it was. The largest possible count, 3*21+2+4+4 = 73, fits in
     ''' Int16.
     ''' </summary>
     Private Function GetConfigureCount() As Int16
@@ -505,8 +505,8 @@ Partial Public Class valrevexTsiStm1a
             If Not m_IsEdited Then
                 Return CShort(0)
             ElseIf DisableTable Then
-                Return CShort(1)
-            End If
+                GetConfigureCount = 1
+            Else
 
             For Port = 0 To 2
                 ' 255 marks a row that is written TU by TU.
@@ -633,6 +633,7 @@ Partial Public Class valrevexTsiStm1a
 
 
             Next Port
+            End If
 
             ' Ports
             For Port = 0 To 1
