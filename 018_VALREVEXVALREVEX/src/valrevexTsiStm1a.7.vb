@@ -232,7 +232,7 @@ ByVal e As System.EventArgs) Handles ClearTu.Click
                 ' When the target row equals the source row, this loop writes a link from each
                 ' cell to itself.
                 TuNow(col, ci) = &H80 + row * 32 + ci
-                If TuNow(row, ci) <> TuVal(row, ci) Then
+                If TuNow(col, ci) <> TuVal(col, ci) Then
                     bulkcolor = Color.Wheat
                 End If
             Next
@@ -631,14 +631,13 @@ ByVal e As System.EventArgs) Handles ClearTu.Click
                     End If
                     If Not (TuNow(row + 1, ci) = &HFF) And Not ((TuNow(row + 1, ci) And &H80) = &H0) Then
                         Dim r As Integer = CInt((TuNow(row + 1, ci) And &H60) / &H20)
-                        ' In this handler the low five bits are read as a one-based column, so 1
-                        ' is subtracted here and added back when writing. For example, &HA6 gives
-                        ' row 1, column 5.
-                        Dim c As Integer = (TuNow(row + 1, ci) And &H1F) - 1
+                        ' The low five bits are read as a zero-based column. For example, &HA6
+                        ' gives row 1, column 6.
+                        Dim c As Integer = (TuNow(row + 1, ci) And &H1F)
                         ' The partner is written back only when the decoded row is inside the
                         ' table. Otherwise, if this is column 20, the link is dropped.
                         If r < 3 Then
-                            TuNow(r, c) = &H80 + 32 * (row + 1) + ci + 1
+                            TuNow(r, c) = &H80 + 32 * (row + 1) + ci
                         ElseIf ci = 20 Then
                             TuNow(row + 1, ci) = &HFF
                         End If
@@ -659,11 +658,11 @@ ByVal e As System.EventArgs) Handles ClearTu.Click
                         End If
                 End Select
                 For ci As Integer = 0 To 20
-                    ' Partners are emptied before the row itself, using the same one-based column
-                    ' decoding.
+                    ' Partners are emptied before the row itself, reading the low five bits as a
+                    ' zero-based column.
                     If Not (TuNow(row + 1, ci) = &HFF) And Not ((TuNow(row + 1, ci) And &H80) = &H0) Then
                         Dim r As Integer = CInt((TuNow(row + 1, ci) And &H60) / &H20)
-                        Dim c As Integer = (TuNow(row + 1, ci) And &H1F) - 1
+                        Dim c As Integer = (TuNow(row + 1, ci) And &H1F)
                         If Not (TuNow(r, c) = &HFF) And Not ((TuNow(r, c) And &H80) = &H0) Then
                             TuNow(r, c) = &HFF
                         End If
