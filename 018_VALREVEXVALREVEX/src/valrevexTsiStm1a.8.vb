@@ -43,7 +43,6 @@ Partial Public Class valrevexTsiStm1a
             ' stsmode alone does not mark the control edited.
             If SlotsANow(portnum) <> SlotsAVal(portnum) Or SlotsBNow(portnum) <> SlotsBVal(portnum) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
             Redraw()
@@ -439,7 +438,7 @@ Partial Public Class valrevexTsiStm1a
 					If ((TuNow(port, tu) And &H80) = 0) Then
 						x = (TuNow(port, tu) And &H3F) Mod 3
 						If tug = x Then
-							x0 = (TuNow(port, tu) And &H1F) \ 3
+							x0 = (TuNow(port, tu) And &H3F) \ 3
 							tunum(x0) = 100* port+tu    'Tu=x0, port=port (x=tug remaining bits)
 						End If
 					End If
