@@ -25,8 +25,8 @@ Partial Public Class valrevexTsiStm1a
             Else
 
                 Select Case port
-                    Case 1 : CbwSlotFree = (SlotsANow(port - 1) = 255)
-                    Case 2 : CbwSlotFree = (SlotsBNow(port - 1) = 255)
+                    Case 1 : CbwSlotFree = (SlotsANow(slot) = 255)
+                    Case 2 : CbwSlotFree = (SlotsBNow(slot) = 255)
                 End Select
 
             End If
