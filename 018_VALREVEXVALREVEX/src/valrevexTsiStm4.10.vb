@@ -108,7 +108,7 @@ Partial Public Class valrevexTsiStm4
             AssignSlot(tuport, 0, &H8180 + 16 * (port + 1) + tu)
             AssignSlot(port, tu, &H8180 + 16 * (tuport + 1) + 0)
 
-            If SlotEdited(port, tu) Or SlotEdited(tuport, tu) Then
+            If SlotEdited(port, tu) Or SlotEdited(tuport, 0) Then
                 Me.m_IsEdited = True
                 Me.BulkVtConfig(port + 1) = 255
             End If
@@ -415,7 +415,7 @@ Partial Public Class valrevexTsiStm4
             ' Slot 0 is only cleared when bit 0 of the cbw's CbwPortNow entry is set. Higher slots
             ' are always cleared.
             If slot > 0 Or (Me.CbwPortNow(cbw) And &H1) = 1 Then
-                ForceSlot(cbw + 1, slot, &HFFFF)
+                ForceSlot(cbw, slot, &HFFFF)
             End If
 
         Catch ex As Exception
