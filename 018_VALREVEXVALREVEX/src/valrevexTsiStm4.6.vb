@@ -885,14 +885,14 @@ Partial Public Class valrevexTsiStm4
 
     ''' <summary>
     ''' Encodes bit 14, plus port + 1 in bits 8 to 13, plus the TU. For example, nearPort 0 and
-    ''' nearTu 5 give 16384 + 256 + 5 = 16645. Returns True when the far TU's masked value differs
+    ''' nearTu 5 give 16384 + 256 + 5 = 16645. Returns True when the far TU's masked value matches
     ''' from that encoding. Neither far index is range-checked and there is no Try, so a bad farPort
     ''' or farTu throws to the caller.
     ''' </summary>
     Private ReadOnly Property ValidTuHpConnection(ByVal nearPort As Integer, ByVal nearTu As Integer, ByVal farPort As Integer, ByVal farTu As Integer) As Boolean
         Get
             Dim nearConnVal As Integer = 16384 + ((nearPort + 1) << 8) + nearTu
-            Return (VtNow(farPort, farTu) And 32639) <> (nearConnVal And 32639)
+            Return (VtNow(farPort, farTu) And 32639) = (nearConnVal And 32639)
         End Get
     End Property
 
