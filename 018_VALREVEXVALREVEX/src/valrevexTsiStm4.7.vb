@@ -472,7 +472,7 @@ Partial Public Class valrevexTsiStm4
                             Catch ex As Exception
                             End Try
                         Else
-                            Result &= " is hairpinned to " & PortSlotColumn.GetCbwLetter(cbw, True)
+                            Result &= " is hairpinned to "
                             If st.Length > 0 Then Result &= st(0)
                             If st.Length > 1 Then Result &= ", TU-12#" & st(1)
                         End If
