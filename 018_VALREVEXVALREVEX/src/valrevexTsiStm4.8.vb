@@ -17,7 +17,7 @@ Partial Public Class valrevexTsiStm4
 			Dim c As ComboBox = CType(sender, ComboBox)
 			' Returns -1 when the sender is not one of the CBW combos.
 			Dim CbwPort As Integer = Array.IndexOf(CbwCombos, c)
-            Dim Msg As String = PortSlotColumn.GetCbwLetter(CbwPort, True) & " = " & c.Text & vbCrLf
+            Dim Msg As String = PortSlotColumn.GetCbwLetter(CbwPort + 1, True) & " = " & c.Text & vbCrLf
             ' Text not listed here leaves only the header line.
             Select Case c.Text
                 Case "Disabled" : Msg &= "This configurable bandwidth (CBW) port is disabled."
@@ -37,7 +37,7 @@ Partial Public Class valrevexTsiStm4
 			RaiseEvent OnHelpDescriptionChange("")
 		End Try
 	End Sub
-	Private Sub CbwLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbwA.MouseLeave, cbwB.MouseLeave
+	Private Sub CbwLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbwA.MouseLeave, cbwB.MouseLeave, cbwC.MouseLeave, cbwD.MouseLeave, cbwE.MouseLeave
 		RaiseEvent OnHelpDescriptionChange("")
 	End Sub
 
