@@ -725,7 +725,7 @@ Partial Class CDAX
         Me.lblSfpVendorRevisionP.TabIndex = 191
         Me.lblSfpVendorRevisionP.Text = "/Rev"
         Me.lblSfpVendorRevisionP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblSfpVendorRevisionP.valrevexDpName = "SfpVendorPartQ"
+        Me.lblSfpVendorRevisionP.valrevexDpName = "SfpVendorRevisionP"
         Me.lblSfpVendorRevisionP.valrevexGrpIndex = 15
         Me.lblSfpVendorRevisionP.Visible = False
         '
