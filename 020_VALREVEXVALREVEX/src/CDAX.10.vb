@@ -191,7 +191,7 @@ Partial Public Class CDAX
             ' Each Awake entry is swapped to the current tail and the tail then moves down one, so
             ' several Awake entries collect at the end. This step runs after the timing-mode move,
             ' so an Awake entry takes the final position.
-            For i As Integer = IndicesArray.GetLowerBound(0) To ub - 1
+            For i As Integer = ub To IndicesArray.GetLowerBound(0) Step -1
                 If CInt(IndicesArray.GetValue(i, 2)) = dwpIndexSleep OrElse CInt(IndicesArray.GetValue(i, 2)) = dwpIndexWake Then
                     If ValuesArray.GetValue(i).ToString = "Awake" Then
                         SwapValues(i, ub, IndicesArray, ValuesArray)
