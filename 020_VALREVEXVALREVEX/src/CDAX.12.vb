@@ -206,14 +206,12 @@ Partial Public Class CDAX
             End If
             ' If no box has a group index yet, the cached arrays are left unchanged.
             If dp IsNot Nothing Then
-                If PrbsTestValuesArray IsNot Nothing Then System.Array.Clear(PrbsTestValuesArray, 0, PrbsTestValuesArray.Length)
-                If PrbsTestTagsArray IsNot Nothing Then System.Array.Clear(PrbsTestTagsArray, 0, PrbsTestTagsArray.Length)
                 PrbsTestValuesArray = dp.AllowedValues
                 PrbsTestTagsArray = dp.AllowedTags
             End If
         Catch ex As Exception
             PrbsTestValuesArray = Nothing
-            PrbsTestValuesArray = Nothing
+            PrbsTestTagsArray = Nothing
             TransferError(ex, Me.Name & ".FillRcvCtrlModeArray")
         End Try
     End Sub
