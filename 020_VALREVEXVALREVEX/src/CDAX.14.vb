@@ -24,8 +24,8 @@ Partial Public Class CDAX
                     End If
                 End If
             Next i
-            ' A button checked by this fallback does not set m_DS0PortCheckedIndex in this
-            ' method, so the collection choice below still sees -1.
+            ' A button checked by this fallback sets m_DS0PortCheckedIndex through
+            ' Jvt_CheckedChanged, so the collection choice below follows it.
             If NoneChecked Then
                 m_DS0PortCheckedIndex = -1
                 For Each rb In DS0PortRadioButtons
@@ -550,7 +550,7 @@ Partial Public Class CDAX
                     If i > 0 Then
                         PtmSiteChA.MenuItems.Add(PtmSiteChACh1.CloneMenu)
                     End If
-                    AddHandler PtmSiteChA.MenuItems(i).Click, AddressOf PtmSiteChACh_Click
+                    If i = 0 Then AddHandler PtmSiteChA.MenuItems(i).Click, AddressOf PtmSiteChACh_Click
                     PtmSiteChA.MenuItems(i).Text = "Ports Q&&P, Ch " & (i + 1).ToString
                 Next
             End If
@@ -567,7 +567,7 @@ Partial Public Class CDAX
                     If i > 0 Then
                         PtmSiteChB.MenuItems.Add(PtmSiteChBCh1.CloneMenu)
                     End If
-                    AddHandler PtmSiteChB.MenuItems(i).Click, AddressOf PtmSiteChBCh_Click
+                    If i = 0 Then AddHandler PtmSiteChB.MenuItems(i).Click, AddressOf PtmSiteChBCh_Click
                     PtmSiteChB.MenuItems(i).Text = "Ports Q&&P, Ch " & (i + 1).ToString
                 Next
             End If
