@@ -6,7 +6,7 @@ Partial Class CDAX
         If disposing Then
             If Not components Is Nothing Then
                 components.Dispose()
-                Dispose()
+                components = Nothing
             End If
             If Not cmSlot Is Nothing Then
                 cmSlot.Dispose()
