@@ -495,6 +495,8 @@ Partial Public Class CDAXv3
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             TransferError(ex, "MainTab Changed")
+            If Not currentTabPage Is Nothing Then currentTabPage.Visible = True
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -530,7 +532,10 @@ Partial Public Class CDAXv3
                             xConnect.PaddleboardType = Me.m_PaddleboardType
                         Next
                     Case 3  'T1
-                        Me.UpdateT1Ports(0)
+                        Dim upti As Integer
+                        For upti = 0 To 3
+                            Me.UpdateT1Ports(upti)
+                        Next
                     Case 4  'SFP's
                         ShowHideSfpControls(0)
                         ShowHideSfpControls(1)
