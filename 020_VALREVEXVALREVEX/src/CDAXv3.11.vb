@@ -30,7 +30,7 @@ Partial Public Class CDAXv3
                 'slot types: 0 = absent, 1 = NotRespond, 2 = Fixed,
                 '3 = locally managed (not yet configured), 4 = T1, 5 = N64, 6 = E1
 
-                isPresent = (slotType > 0 And slotType < 4)
+                isPresent = (slotType >= 0 And slotType < 4)
                 ' Indexes 0 to 6 map to the controls numbered 1 to 7; any other index changes
                 ' nothing.
                 Select Case thisControl.valrevexDpArrayIndex
@@ -335,7 +335,8 @@ Partial Public Class CDAXv3
 
                 TimingModeDrop.Checked = False
             End If
-        Catch
+        Catch ex As Exception
+            TransferError(ex, String.Concat(Me.Name, ".UpdateTimingAndPDH"))
         End Try
 
 
