@@ -743,7 +743,7 @@ Partial Public Class CDAXv3
             End If
         Catch ex As Exception
             PrbsTestValuesArray = Nothing
-            PrbsTestValuesArray = Nothing
+            PrbsTestTagsArray = Nothing
             TransferError(ex, Name & ".FillRcvCtrlModeArray")
         End Try
     End Sub
