@@ -513,8 +513,9 @@ Public Partial Class CDAXv3
           For i As Integer = 0 To rowCount - 1
             If i > 0 Then
               Me.PtmSiteChA.MenuItems.Add(Me.PtmSiteChACh1.CloneMenu())
+            Else
+              AddHandler Me.PtmSiteChA.MenuItems(i).Click, AddressOf Me.PtmSiteChACh_Click
             End If
-            AddHandler Me.PtmSiteChA.MenuItems(i).Click, AddressOf Me.PtmSiteChACh_Click
             ' "&&" shows a literal ampersand instead of a mnemonic.
             Me.PtmSiteChA.MenuItems(i).Text = "Ports " + "Q&&P" + ", " & "Ch " & (i + 1).ToString
           Next
@@ -548,8 +549,9 @@ Public Partial Class CDAXv3
           For i As Integer = 0 To rowCount - 1
             If i > 0 Then
               Me.PtmSiteChB.MenuItems.Add(Me.PtmSiteChBCh1.CloneMenu())
+            Else
+              AddHandler Me.PtmSiteChB.MenuItems(i).Click, AddressOf Me.PtmSiteChBCh_Click
             End If
-            AddHandler Me.PtmSiteChB.MenuItems(i).Click, AddressOf Me.PtmSiteChBCh_Click
             Me.PtmSiteChB.MenuItems(i).Text = "Ports " + "Q&&P" + ", " & "Ch " & (i + 1).ToString
           Next
         End If
