@@ -96,7 +96,7 @@ Partial Public Class CDAXv3
         Me.lblSfpVendorRevisionP.TabIndex = 191
         Me.lblSfpVendorRevisionP.Text = "/Rev"
         Me.lblSfpVendorRevisionP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblSfpVendorRevisionP.valrevexDpName = "SfpVendorPartQ"
+        Me.lblSfpVendorRevisionP.valrevexDpName = "SfpVendorPartP"
         Me.lblSfpVendorRevisionP.valrevexGrpIndex = 15
         Me.lblSfpVendorRevisionP.Visible = False
         Me.lblSfpVendorPartNumP.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
