@@ -6,7 +6,6 @@ Partial Class CDAXv3
   Protected Overrides Sub Dispose(ByVal disposing As Boolean)
     If disposing AndAlso components IsNot Nothing Then
       components.Dispose()
-      Dispose()
     End If
     MyBase.Dispose(disposing)
   End Sub
