@@ -107,23 +107,29 @@ Partial Public Class DS1Q
             ' front of the non-"-" block, so "-" entries land just before it.
             Dim i As Integer = IndicesArray.GetUpperBound(0)
             'Move all non-empty non-"-" entries for JvtSlots to the end of arrays:
-            For j As Integer = IndicesArray.GetLowerBound(0) To i - 1
+            Dim j As Integer = IndicesArray.GetLowerBound(0)
+            Do While j <= i
                 ' Column 2 of each index row holds the datapoint index. It is compared with the
                 ' JvtSlot datapoint index of group 0.
                 Dim DpIndex As Integer = IndicesArray.GetValue(j, 2)
                 If DpIndex = JI AndAlso ValuesArray.GetValue(j).ToString <> "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i = i - 1
+                Else
+                    j = j + 1
                 End If
-            Next
+            Loop
             'Move all "-" entries for JvtSlots to the end of arrays:
-            For j As Integer = IndicesArray.GetLowerBound(0) To i - 1
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= i
                 Dim DpIndex As Integer = IndicesArray.GetValue(j, 2)
                 If DpIndex = JI AndAlso ValuesArray.GetValue(j).ToString = "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i = i - 1
+                Else
+                    j = j + 1
                 End If
-            Next
+            Loop
         Catch EX As Exception
             TransferError(EX, Name & ".SortConfig")
         End Try
