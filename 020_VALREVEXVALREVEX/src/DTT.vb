@@ -96,18 +96,20 @@ Partial Public Class DTT
 
 #Region " Control's events "
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim tp As TabPage = Nothing
         Try
             Dim selIndex As Integer = MainTabControl.SelectedIndex
-            Dim tp As TabPage = MainTabControl.TabPages.Item(selIndex)
+            tp = MainTabControl.TabPages.Item(selIndex)
             ' The page is hidden while the collection switches, so it is not redrawn half loaded.
             tp.Visible = False
             Me.Cursor = Cursors.WaitCursor
             SelectedCollectionIndex = selIndex
-            Me.Cursor = Cursors.Default
-            tp.Visible = True
 
         Catch ex As Exception
             TransferError(ex, Name & "MainTabControl_SelectedIndexChanged")
+        Finally
+            Me.Cursor = Cursors.Default
+            If tp IsNot Nothing Then tp.Visible = True
         End Try
     End Sub
 
