@@ -122,26 +122,32 @@ Partial Public Class E1
             incr = IndicesArray.GetUpperBound(0)
 
             ' Pass one pushes JvtSlot rows with a real slot to the last free position, shrinking
-            ' incr so later swaps land in front of them. The For bound is computed once, from the
-            ' starting incr.
-            For j = IndicesArray.GetLowerBound(0) To incr - 1
+            ' incr so later swaps land in front of them. The loop bound follows the current incr,
+            ' and a row swapped in is checked again before moving on.
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= incr
                 If CInt(IndicesArray.GetValue(j, 2)) = SlotIdx Then
                     If ValuesArray.GetValue(j).ToString <> "-" Then
                         SwapValues(j, incr, IndicesArray, ValuesArray)
                         incr -= 1
+                        Continue Do
                     End If
                 End If
-            Next
+                j += 1
+            Loop
             ' empty slot at the end 
-            For i = IndicesArray.GetLowerBound(0) To incr - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= incr
                 ' Pass two packs the "-" rows just in front of the rows placed by pass one.
                 If CInt(IndicesArray.GetValue(i, 2)) = SlotIdx Then
                     If ValuesArray.GetValue(i).ToString = "-" Then
                         SwapValues(i, incr, IndicesArray, ValuesArray)
                         incr -= 1
+                        Continue Do
                     End If
                 End If
-            Next
+                i += 1
+            Loop
         Catch ex As Exception : TransferError(ex, Name & ".SortConfig")
         End Try
     End Sub
