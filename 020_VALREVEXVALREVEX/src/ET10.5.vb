@@ -147,20 +147,26 @@ Partial Public Class ET10
             ' The first pass moves each write that sets a slot assigned into the last free row and
             ' shrinks the tail. For example, with rows 0 to 5 and an assignment at row 1, it goes
             ' to row 5, and the next one found goes to row 4.
-            For i = IndicesArray.GetLowerBound(0) To maxIndex - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= maxIndex
                 If CType(IndicesArray.GetValue(i, 2), Integer) = dpIndex AndAlso CType(ValuesArray.GetValue(i), Boolean) Then
                     SwapValues(i, maxIndex, IndicesArray, ValuesArray)
                     maxIndex -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
             ' The second pass puts the slot clears just ahead of the assignments, so releases come
             ' before new assignments in the array.
-            For j = IndicesArray.GetLowerBound(0) To maxIndex - 1
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= maxIndex
                 If CType(IndicesArray.GetValue(j, 2), Integer) = dpIndex AndAlso Not CType(ValuesArray.GetValue(j), Boolean) Then
                     SwapValues(j, maxIndex, IndicesArray, ValuesArray)
                     maxIndex -= 1
+                Else
+                    j += 1
                 End If
-            Next
+            Loop
         Catch ex As Exception
             TransferError(ex, Me.Name & ".SortConfig")
         End Try
@@ -544,9 +550,9 @@ Partial Public Class ET10
             PortSel.Items.Clear()
             For i As Integer = 0 To allowedValues.Length - 1
                 Dim s As String = allowedValues.GetValue(i).ToString
-                ' Values tagged 4 or higher are listed only for unit versions above 5. Lower tags
+                ' Values tagged 4 or higher are listed only for unit versions 5 and above. Lower tags
                 ' are always listed. The list is rebuilt on every drop-down.
-                If dp.ValueTag(s) < 4 Or Unit.Version > 5 Then
+                If dp.ValueTag(s) < 4 Or Unit.Version >= 5 Then
                     PortSel.Items.Add(s)
                 End If
             Next
