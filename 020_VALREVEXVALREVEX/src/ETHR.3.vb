@@ -118,19 +118,25 @@ Partial Public Class ETHR : Inherits UnitBaseControl
             ' Example: take rows [T, X, F, Y], where T and F are assignment rows set True and
             ' False. This pass swaps T with Y, giving [Y, X, F, T]. The next pass finds nothing
             ' before F, so F stays ahead of T.
-            For i = IndicesArray.GetLowerBound(0) To lastIndex - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= lastIndex
                 If CInt(IndicesArray.GetValue(i, 2)) = AssignedIndex AndAlso CBool(ValuesArray.GetValue(i)) Then
                     SwapValues(i, lastIndex, IndicesArray, ValuesArray)
                     lastIndex -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
 
-            For i = IndicesArray.GetLowerBound(0) To lastIndex - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= lastIndex
                 If CInt(IndicesArray.GetValue(i, 2)) = AssignedIndex AndAlso Not CBool(ValuesArray.GetValue(i)) Then
                     SwapValues(i, lastIndex, IndicesArray, ValuesArray)
                     lastIndex -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
         Catch ex As Exception
             TransferError(ex, Name & ".SortConfig")
         End Try
