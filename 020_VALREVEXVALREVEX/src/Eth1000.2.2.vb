@@ -13,6 +13,7 @@ Partial Public Class Eth1000
 			Return MyBase.Unit
 		End Get
 		Set(ByVal Value As Service.Data.IUnit)
+			Dim blnLoaded As Boolean = False
 			Try
 				' The tabs and clear buttons are hidden while the new unit loads, so nothing
 				' can be clicked against a half-loaded unit.
@@ -62,12 +63,14 @@ Partial Public Class Eth1000
 				clrMacTbl.Visible = True
 				clrCounters.Visible = True
 				cmdSetDefaults.Visible = True
+				blnLoaded = True
 
 			Catch ex As Exception
+				TransferError(ex, "Unit set")
 			Finally
-				' This runs even if loading throws, because the Catch swallows the error, so a
-				' failing unit still shows its tabs.
-				MainTabControl.Visible = Value IsNot Nothing
+				' The tabs are shown only when the unit finished loading; a failing unit keeps
+				' them hidden.
+				MainTabControl.Visible = blnLoaded
 			End Try
 		End Set
 	End Property
