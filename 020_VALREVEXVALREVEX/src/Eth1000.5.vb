@@ -16,9 +16,10 @@ Partial Public Class Eth1000
     Inherits UnitBaseControl
 
     Private Sub MainTabControl_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+        Dim Tab As TabPage = Nothing
         Try
             Dim SelTab As Integer = MainTabControl.SelectedIndex
-            Dim Tab As TabPage = MainTabControl.TabPages(SelTab)
+            Tab = MainTabControl.TabPages(SelTab)
             ' The page is hidden while its views refresh, and the wait cursor shows during that
             ' time.
             Tab.Visible = False
@@ -112,6 +113,8 @@ Partial Public Class Eth1000
             Exit Sub
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If Tab IsNot Nothing Then Tab.Visible = True
             TransferError(ex, "MainTab Changed")
         End Try
     End Sub
@@ -285,7 +288,7 @@ Partial Public Class Eth1000
                 ' The filter state is recorded only while tab 5 is shown.
                 QvFilter_En(Index) = CStr(Value) = "Enabled"
                 ' Only the member controls of the currently selected port are redrawn.
-                If PortSelect3.SelectedPort > -1 AndAlso Index = PortSelect3.SelectedPort Then
+                If PortSelect3.SelectedPort > -1 AndAlso Index = PortSelect3.SelectedPort - 1 Then
                     QvFilter_CheckedChanged(QvFilter_En(Index))
                     Select Case Index
                         Case 0
