@@ -41,8 +41,8 @@ Partial Public Class Eth1000
         ElseIf ValrevexGbeSfpStatus1.SfpStatus(pIndex).ToUpper = "MISSING" Or ValrevexGbeSfpStatus1.SfpStatus(pIndex).ToUpper = "DEAD" Then
             grbSfpStatus.Visible = True
             grbPortConfig.Visible = False
-            ValrevexSfpStatus1.SfpMissing = True
-            ValrevexSfpStatus1.SfpDead = False
+            ValrevexSfpStatus1.SfpMissing = ValrevexGbeSfpStatus1.SfpStatus(pIndex).ToUpper = "MISSING"
+            ValrevexSfpStatus1.SfpDead = ValrevexGbeSfpStatus1.SfpStatus(pIndex).ToUpper = "DEAD"
 
         Else
             ' Reached when the type is not recognized and the status is neither MISSING nor
@@ -540,7 +540,7 @@ Partial Public Class Eth1000
                     rq = QvInclude1
             End Select
             ' cPort is 1-based, while PortMode takes the 0-based index.
-            If cPort > -1 Then ValrevexGbeQvFilter1.PortMode(cPort - 1) = tlabel.Text
+            If cPort > 0 Then ValrevexGbeQvFilter1.PortMode(cPort - 1) = tlabel.Text
             ' Mode names are matched exactly. Any other text hides every member view, as
             ' P-Access does.
             Select Case tlabel.Text
