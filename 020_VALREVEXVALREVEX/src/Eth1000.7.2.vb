@@ -78,7 +78,7 @@ Partial Public Class Eth1000
                If PortSelect1.PortEnabled(4) Then PortSelect1.SelectedPort = 5
             ElseIf xPos > 77 And xPos < 90 Then
                If PortSelect1.PortEnabled(5) Then PortSelect1.SelectedPort = 6
-            ElseIf xPos > 91 And xPos < 102 Then
+            ElseIf xPos > 89 And xPos < 102 Then
                If PortSelect1.PortEnabled(6) Then PortSelect1.SelectedPort = 7
             ElseIf xPos > 101 And xPos < 114 Then
                If PortSelect1.PortEnabled(7) Then PortSelect1.SelectedPort = 8
