@@ -517,8 +517,8 @@ Imports VALREVEX.Service.Extensions
 			GbePvLanMembers8.UnitOption = m_UnitOption
 
 			' This test comes first, so any unit with an option above 1 or firmware of 64 or
-			' lower takes this branch before the firmware test below.
-			If m_UnitOption > 1 OrElse m_FirmwareVersion <= 64 Then
+			' above takes this branch before the firmware test below.
+			If m_UnitOption > 1 OrElse m_FirmwareVersion >= 64 Then
 				' This is a new chip with a big mac table and QVID command
 				grbPortType.Visible = True
 				grbPortType.BringToFront()
