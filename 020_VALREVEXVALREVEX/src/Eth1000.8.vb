@@ -189,7 +189,7 @@ Partial Public Class Eth1000
                         clrQvMembers.valrevexDisableText = True
                         grbPvlanMembers.Visible = False
                         lblDfltQvid.Visible = True
-                        ShowOnlyOne(selectedPortIndex - 1)
+                        ShowOnlyOne(-1)
                         pvidGroup.SendToBack()
 
                         lblVlanNote1.Visible = False
@@ -216,7 +216,7 @@ Partial Public Class Eth1000
                         grbQVLanStaticMembers.BringToFront()
                         grbPvlanMembers.Visible = False
                         lblDfltQvid.Visible = True
-                        ShowOnlyOne(selectedPortIndex - 1)
+                        ShowOnlyOne(-1)
                         pvidGroup.SendToBack()
 
 
@@ -632,7 +632,7 @@ Partial Public Class Eth1000
                     If PortSelect1.PortEnabled(4) Then PortSelect1.SelectedPort = 5
                 ElseIf ((xR > 77) And (xR < 90)) Then
                     If PortSelect1.PortEnabled(5) Then PortSelect1.SelectedPort = 6
-                ElseIf ((xR > 91) And (xR < 102)) Then
+                ElseIf ((xR > 89) And (xR < 102)) Then
                     If PortSelect1.PortEnabled(6) Then PortSelect1.SelectedPort = 7
                 ElseIf ((xR > 101) And (xR < 114)) Then
                     If PortSelect1.PortEnabled(7) Then PortSelect1.SelectedPort = 8
