@@ -12,7 +12,7 @@ Partial Public Class Eth1000 : Inherits UnitBaseControl
 
     ' Initialize flip control groups
     Private Sub flipGrp1(ByVal grpnum As Int32)
-        ' Any error is swallowed here, and Finally restores the cursor either way.
+        ' Any error is reported here, and Finally restores the cursor either way.
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -34,7 +34,8 @@ Partial Public Class Eth1000 : Inherits UnitBaseControl
             ' with 3 MAC tabs gives 4.
             Dim TabIndex As Integer = Me.MainTabControl.TabPages.IndexOf(Me.TabTraffPass) + Me.MacTabControl.TabCount - 1
             ResetCollection(TabIndex, False)
-        Catch
+        Catch ex As Exception
+            TransferError(ex, Me.Name & ".flipGrp1")
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -110,8 +111,8 @@ Partial Public Class Eth1000 : Inherits UnitBaseControl
             End If
             ' &H28 is 40, which flipGrp maps to clrTdm1Counts; pipes 2 to 4 use 41 to 43.
             flipGrp(&H28)
-            ' This is set after flipGrp and is set even if flipGrp failed, because flipGrp
-            ' swallows its errors.
+            ' This is set after flipGrp and is skipped if flipGrp fails, because flipGrp
+            ' passes its errors on.
             Me.grbTdmSelect.Tag = 1
         Catch ex As Exception
             TransferError(ex, Me.Name & ".Tdm1_CheckedChanged")
@@ -179,6 +180,7 @@ Partial Public Class Eth1000 : Inherits UnitBaseControl
             Dim TabIndex As Integer = Me.MainTabControl.TabPages.IndexOf(Me.TabTraffLost) + Me.MacTabControl.TabCount - 1
             ResetCollection(TabIndex, False)
         Catch
+            Throw
         Finally
             Me.Cursor = Cursors.Default
         End Try
