@@ -160,6 +160,8 @@ Partial Public Class Eth1000
             lblHelp.Text = ""          'clear help text on tab change
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If t IsNot Nothing Then t.Visible = True
             TransferError(ex, "MacTab Changed")
         End Try
     End Sub
@@ -708,7 +710,11 @@ Partial Public Class Eth1000
         ' idx is -1 either when no slot is free or, in edit mode, when none is selected. Both
         ' cases return here with the edit box still shown.
         If idx = -1 Then
-            MsgBox("Allowed MAC address table is full." & vbCrLf & "Please delete one or more MAC addresses and retry add operation.", vbOKOnly, "Warning")
+            If GbeAddressToAdd1.EditMode Then
+                MsgBox("Select destination slot to edit", vbOKOnly, "Warning")
+            Else
+                MsgBox("Allowed MAC address table is full." & vbCrLf & "Please delete one or more MAC addresses and retry add operation.", vbOKOnly, "Warning")
+            End If
             Return
         ElseIf NewAddr.ToUpper = "FF:FF:FF:FF:FF:FF" Then
             MsgBox("Broadcast address is not allowed for this port", vbOKOnly, "Warning")
