@@ -28,6 +28,8 @@ Partial Public Class Eth1000
         End Get
         Set(ByVal value As Service.Data.IUnit)
 
+            Dim Loaded As Boolean = False
+
             Try
 
                 ' If value is Nothing or loading throws, these controls stay hidden. Finally
@@ -90,12 +92,14 @@ Partial Public Class Eth1000
                 ' again here.
                 cmdSetDefaults.Visible = True
 
-            Catch ex As Exception
+                Loaded = True
 
+            Catch ex As Exception
+                TransferError(ex, Name & ".Unit")
             Finally
 
-                ' The tab control is shown for any non-null unit, even if loading threw partway.
-                MainTabControl.Visible = (value IsNot Nothing)
+                ' The tab control is shown only for a non-null unit that loaded completely.
+                MainTabControl.Visible = Loaded
 
             End Try
 
@@ -202,14 +206,17 @@ Partial Public Class Eth1000
                 Dim GrpIndex As Integer = Unit.DatapointIndexByName(LinePortMode.valrevexGrpIndex, LinePortMode.valrevexDpName)
                 Dim I As Integer
 
-                For I = IndicesArray.GetLowerBound(0) To (UpperBd - 1)
+                I = IndicesArray.GetLowerBound(0)
+                Do While I < UpperBd
 
                     If CInt(IndicesArray.GetValue(I, 2)) = GrpIndex Then
                         SwapValues(I, UpperBd, IndicesArray, ValuesArray)
                         UpperBd = UpperBd - 1
+                    Else
+                        I = I + 1
                     End If
 
-                Next I
+                Loop
 
             End If
 
@@ -535,7 +542,7 @@ Partial Public Class Eth1000
             Next
 
             Dim I = 0
-            ' The first Nothing value marks the end of the filled rows.
+            ' ValsCnt holds the number of filled rows.
             For I = 0 To ValuesArraytmp.Length - 1
                 If ValuesArraytmp.GetValue(I) Is Nothing Then
                     cntID = I
@@ -543,10 +550,10 @@ Partial Public Class Eth1000
                 End If
             Next I
 
-            ValuesArray = System.Array.CreateInstance(System.Type.GetType("System.Object"), cntID)
-            IndicesArray = System.Array.CreateInstance(System.Type.GetType("System.Object"), cntID, 4)
+            ValuesArray = System.Array.CreateInstance(System.Type.GetType("System.Object"), ValsCnt)
+            IndicesArray = System.Array.CreateInstance(System.Type.GetType("System.Object"), ValsCnt, 4)
 
-            For I = 0 To cntID - 1
+            For I = 0 To ValsCnt - 1
                 ValuesArray.SetValue(ValuesArraytmp.GetValue(I), I)
                 IndicesArray.SetValue(tmpIndicesArray.GetValue(I, 0), I, 0)
                 IndicesArray.SetValue(tmpIndicesArray.GetValue(I, 1), I, 1)
