@@ -157,7 +157,7 @@ Partial Public Class Eth100
             If Unit Is Nothing Then Exit Sub
             I = MainTabControl.SelectedIndex
             'test if disabled tab
-            If DisablePortTabs AndAlso MainTabControl.SelectedIndex >= 3 Then
+            If DisablePortTabs AndAlso MainTabControl.SelectedIndex >= 3 AndAlso MainTabControl.SelectedIndex <= 5 Then
                 MsgBox("This tab is locked out in network mode.  " & _
                 "Please upgrade firmware in selected Ether-100 Unit.  This tab can still be used in local mode.", _
                 MsgBoxStyle.Exclamation, "Firmware update required")
@@ -180,7 +180,7 @@ Partial Public Class Eth100
                         If NumSlots1.Text = "-" Then
                             ShowCbw(1)
                         Else
-                            ShowCbw(NumSlots1.ValueTag(NumSlots.Text))
+                            ShowCbw(NumSlots1.ValueTag(NumSlots1.Text))
                         End If
                     End If
                 Case MainTabControl.TabPages.IndexOf(TabMacTable)
@@ -217,6 +217,8 @@ Partial Public Class Eth100
             lblHelp.Text = ""
 
         Catch ex As Exception
+            Cursor = Cursors.Default
+            If SelectTab IsNot Nothing Then SelectTab.Visible = True
             TransferError(ex, "MainTab Changed")
         End Try
     End Sub
