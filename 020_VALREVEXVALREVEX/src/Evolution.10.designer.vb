@@ -184,6 +184,7 @@ Partial Public Class Evolution
         Me.LanForcePriority2.ValuesToKeep = Nothing
         Me.LanForcePriority2.valrevexDisableText = False
         Me.LanForcePriority2.valrevexDpAdditionalValue = Nothing
+        Me.LanForcePriority2.valrevexDpArrayIndex = 1
         Me.LanForcePriority2.valrevexDpMax = 0
         Me.LanForcePriority2.valrevexDpMin = 0
         Me.LanForcePriority2.valrevexDpName = "LanForcePriority"
