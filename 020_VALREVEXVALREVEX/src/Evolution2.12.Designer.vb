@@ -629,7 +629,7 @@ Partial Public Class Evolution2
         Me.lblLanPortStatusLan1.TabIndex = 89
         Me.lblLanPortStatusLan1.Text = "Status"
         Me.lblLanPortStatusLan1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblLanPortStatusLan1.valrevexDpName = "LanPortStatus"
+        Me.lblLanPortStatusLan1.valrevexDpName = "LanSignalStatus"
         Me.lblLanPortStatusLan1.valrevexGrpIndex = 1
         '
         'grbBasicLan1
