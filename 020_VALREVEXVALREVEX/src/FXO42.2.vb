@@ -68,7 +68,10 @@ Public Class FXO42
 
             selectedTabPage.Visible = True
 
-        Catch
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If Me.MainTabControl.SelectedTab IsNot Nothing Then Me.MainTabControl.SelectedTab.Visible = True
+            TransferError(ex, Me.Name & "MainTabControl_SelectedIndexChanged")
         End Try
     End Sub
 
