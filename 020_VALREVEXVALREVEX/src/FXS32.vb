@@ -120,9 +120,9 @@ Protected Overrides Property Unit() As IUnit
 	End Sub
 
 	Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
+		Dim DisplayPg As TabPage = Nothing
 		Try
 			Dim i As Integer
-			Dim DisplayPg As TabPage
 
 			i = MainTabControl.SelectedIndex
 			DisplayPg = MainTabControl.TabPages(i)
@@ -138,7 +138,10 @@ Protected Overrides Property Unit() As IUnit
 			DisplayPg.Visible = True
 
 
-		Catch
+		Catch ex As Exception
+			Cursor = Cursors.Default
+			If DisplayPg IsNot Nothing Then DisplayPg.Visible = True
+			TransferError(ex, Me.Name + "MainTabControl_SelectedIndexChanged")
 		End Try
 	End Sub
 
