@@ -229,7 +229,8 @@ Partial Public Class IPSU
     Private Sub LocalIP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim Ipaddr As Integer = 0
-            If LocalIP.Text <> "" Then Ipaddr = BitConverter.ToInt32(IPAddress.Parse(LocalIP.Text).GetAddressBytes, 0)
+            Dim ParsedAddr As IPAddress = Nothing
+            If LocalIP.Text <> "" AndAlso IPAddress.TryParse(LocalIP.Text, ParsedAddr) Then Ipaddr = BitConverter.ToInt32(ParsedAddr.GetAddressBytes, 0)
             WebButton.Enabled = (Ipaddr <> 0) AndAlso _
                 (Ipaddr <> 127 + 256 * 65536)
         Catch
