@@ -98,19 +98,23 @@ Partial Public Class JDS1
       Dim jvtIndex As Integer = Unit.DatapointIndexByName(0, "JvtSlot")
       Dim iLast As Integer = IndicesArray.GetUpperBound(0)
       ' A VB For evaluates its limit once, so decrementing iLast marks the tail already filled
-      ' but does not shorten this loop.
-      For i As Integer = IndicesArray.GetLowerBound(0) To iLast - 1
+      ' but does not shorten this loop, so the loop leaves once it passes iLast.
+      For i As Integer = IndicesArray.GetLowerBound(0) To iLast
+        If i > iLast Then Exit For
         If CInt(IndicesArray.GetValue(i, 2)) = jvtIndex AndAlso ValuesArray.GetValue(i).ToString <> "-" Then
           SwapValues(i, iLast, IndicesArray, ValuesArray)
           iLast -= 1
+          i -= 1
         End If
       Next
       ' The second pass stops short of the rows the first pass filled, so "-" rows land just
       ' before them.
-      For i As Integer = IndicesArray.GetLowerBound(0) To iLast - 1
+      For i As Integer = IndicesArray.GetLowerBound(0) To iLast
+        If i > iLast Then Exit For
         If CInt(IndicesArray.GetValue(i, 2)) = jvtIndex AndAlso ValuesArray.GetValue(i).ToString = "-" Then
           SwapValues(i, iLast, IndicesArray, ValuesArray)
           iLast -= 1
+          i -= 1
         End If
       Next
     Catch ex As Exception
