@@ -49,20 +49,23 @@ Partial Class JFdm
 
     ''' <summary>
     ''' The base class fills the arrays first. SortConfig then reorders them in place, and because
-    ''' they are passed ByRef the caller gets the new order. Any exception here is swallowed.
+    ''' they are passed ByRef the caller gets the new order. Any exception here is reported through
+    ''' TransferError.
     ''' </summary>
     Protected Overrides Sub Configure(ByVal BothSides As Boolean, ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array)
         Try
             MyBase.Configure(BothSides, IndicesArray, ValuesArray)
             SortConfig(IndicesArray, ValuesArray)
-        Catch
+        Catch ex As Exception
+            TransferError(ex, Name & ".Configure")
         End Try
     End Sub
     Protected Overrides Sub Undo(ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array)
         Try
             MyBase.Undo(IndicesArray, ValuesArray)
             SortConfig(IndicesArray, ValuesArray)
-        Catch
+        Catch ex As Exception
+            TransferError(ex, Name & ".Undo")
         End Try
     End Sub
 
@@ -105,22 +108,28 @@ Partial Class JFdm
             Dim j, k, i As Integer
 
             j = IndicesArray.GetUpperBound(0)
-            ' The loop bound is taken once from j. Lowering j only shrinks the tail that is still
-            ' free for swaps.
-            For i = IndicesArray.GetLowerBound(0) To j - 1
+            ' The scan stops where the tail of moved rows begins, and a row swapped in is checked
+            ' again before moving on.
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= j
                 If (CInt(IndicesArray.GetValue(i, 2)) = desiredassigned AndAlso ValuesArray.GetValue(i).ToString <> "-") Then
                     SwapValues(i, j, IndicesArray, ValuesArray)
                     j -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
             ' j carries over from the first pass, so "-" rows land just in front of the rows
             ' already moved.
-            For k = IndicesArray.GetLowerBound(0) To j - 1
+            k = IndicesArray.GetLowerBound(0)
+            Do While k <= j
                 If CInt(IndicesArray.GetValue(k, 2)) = desiredassigned AndAlso ValuesArray.GetValue(k).ToString = "-" Then
                     SwapValues(k, j, IndicesArray, ValuesArray)
                     j -= 1
+                Else
+                    k += 1
                 End If
-            Next
+            Loop
 
         Catch ex As Exception
             TransferError(ex, Name & ".SortConfig")
@@ -175,10 +184,11 @@ Partial Class JFdm
 
 #Region " Event Handlers"
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim t As TabPage = Nothing
         Try
             Dim j As Integer = MainTabControl.SelectedIndex
             Cursor = Cursors.WaitCursor
-            Dim t As TabPage = MainTabControl.TabPages(j)
+            t = MainTabControl.TabPages(j)
             ' The page stays hidden while it is refilled, then is shown again once the refresh is
             ' done.
             t.Visible = False
@@ -199,6 +209,8 @@ Partial Class JFdm
             t.Visible = True
             Cursor = Cursors.Default
         Catch ex As Exception
+            If t IsNot Nothing Then t.Visible = True
+            Cursor = Cursors.Default
             TransferError(ex, "MainTab Changed")
         End Try
     End Sub
