@@ -145,8 +145,8 @@ Public Class JIF
     '//some configuration of slots not allowed when slots are already assigned.
     '//slots must be unassigned as first configure occurs, then reassigned at end
     Protected Overrides Sub Configure(ByVal BothSides As Boolean, ByRef IndicesArray As System.Array, ByRef ValuesArray As System.Array)
-        ' The base class sends the configuration first. Only then are the same arrays regrouped by
-        ' SortConfig.
+        ' The base class builds the arrays first. Only then are the same arrays regrouped by
+        ' SortConfig, before they are sent.
         Try
             '//send configuration/control it
             MyBase.Configure(BothSides, IndicesArray, ValuesArray)
@@ -215,26 +215,31 @@ Public Class JIF
             upperbound = IndicesArray.GetUpperBound(0)
 
             '//check for and access from assigned to unassigned first
-            For i = IndicesArray.GetLowerBound(0) To upperbound - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= upperbound
                 ' An assign is any JvtSlot row whose value is not "-". It is swapped to the
                 ' current tail and the tail then shrinks by one, so the assigns collect at the
                 ' end.
                 If CInt(IndicesArray.GetValue(i, 2)) = jvtSlotIndex AndAlso ValuesArray.GetValue(i).ToString <> "-" Then
                     SwapValues(i, upperbound, IndicesArray, ValuesArray)
                     upperbound -= 1
+                Else
+                    i += 1
                 End If
 
-            Next
+            Loop
             '//then find all unassigns (what are left) and push towards the end
-            For j = IndicesArray.GetLowerBound(0) To upperbound - 1
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= upperbound
                 ' Only unassigns can still match here, because the assigns already sit beyond
                 ' upperbound. They are packed just ahead of the assigns.
                 If CInt(IndicesArray.GetValue(j, 2)) = jvtSlotIndex AndAlso ValuesArray.GetValue(j).ToString = "-" Then
                     SwapValues(j, upperbound, IndicesArray, ValuesArray)
                     upperbound -= 1
-
+                Else
+                    j += 1
                 End If
-            Next
+            Loop
 
         Catch ex As Exception
             TransferError(ex, Me.Name & ".SortConfig")
