@@ -75,20 +75,26 @@ Partial Public Class JifE1
             E1Selected = Unit.DatapointIndexByName(0, "E1Selected")
             i = IndicesArray.GetUpperBound(0) 'note: 0 index is not used since it is a command and a command does not have an index.
             'loop through and move command strings to end of the array for proper sequence
-            For j = IndicesArray.GetLowerBound(0) To i - 1
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= i
                 If CInt(IndicesArray.GetValue(j, 2)) = E1Selected AndAlso ValuesArray.GetValue(j).ToString <> "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i -= 1
+                Else
+                    j += 1
                 End If
-            Next
+            Loop
             ' Scans only the rows in front of the tail left by the first pass, so the "-" entries
             ' land just before the entries already moved there.
-            For j = IndicesArray.GetLowerBound(0) To i - 1
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= i
                 If CInt(IndicesArray.GetValue(j, 2)) = E1Selected AndAlso ValuesArray.GetValue(j).ToString = "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i -= 1
+                Else
+                    j += 1
                 End If
-            Next
+            Loop
         Catch ex As Exception
             TransferError(ex, Name & ".SortConfig")
         End Try
@@ -342,7 +348,7 @@ Partial Public Class JifE1
                 If pos > 0 Then
                     fpsnum = CInt(SlotS.Text.Substring(pos + 1)) - 1
                 Else
-                    pos = -1
+                    fpsnum = -1
                 End If
             End If
             If SlotR.Text = " -, -" Then
