@@ -162,25 +162,27 @@ Partial Public Class JIFS
 
                 ' First pass. Each "JvtSlot" row with a real slot value is swapped into the
                 ' last unsorted row, and that row is then left out of the unsorted range.
-                For aux As Integer = IndicesArray.GetLowerBound(0) To ubound - 1
-                    If CInt(IndicesArray.GetValue(aux, 2)) = index Then
-                        If ValuesArray.GetValue(aux).ToString() <> "-" Then
-                            Me.SwapValues(aux, ubound, IndicesArray, ValuesArray)
-                            ubound -= 1
-                        End If
+                Dim aux As Integer = IndicesArray.GetLowerBound(0)
+                Do While aux <= ubound
+                    If CInt(IndicesArray.GetValue(aux, 2)) = index AndAlso ValuesArray.GetValue(aux).ToString() <> "-" Then
+                        Me.SwapValues(aux, ubound, IndicesArray, ValuesArray)
+                        ubound -= 1
+                    Else
+                        aux += 1
                     End If
-                Next
+                Loop
 
                 ' Second pass. The "-" (cleared slot) rows are packed just before the rows
                 ' placed by the first pass.
-                For aux As Integer = IndicesArray.GetLowerBound(0) To ubound - 1
-                    If CInt(IndicesArray.GetValue(aux, 2)) = index Then
-                        If ValuesArray.GetValue(aux).ToString() = "-" Then
-                            Me.SwapValues(aux, ubound, IndicesArray, ValuesArray)
-                            ubound -= 1
-                        End If
+                aux = IndicesArray.GetLowerBound(0)
+                Do While aux <= ubound
+                    If CInt(IndicesArray.GetValue(aux, 2)) = index AndAlso ValuesArray.GetValue(aux).ToString() = "-" Then
+                        Me.SwapValues(aux, ubound, IndicesArray, ValuesArray)
+                        ubound -= 1
+                    Else
+                        aux += 1
                     End If
-                Next
+                Loop
             End If
         Catch ex As Exception
             Me.TransferError(ex, Me.Name & ".SortConfig")
