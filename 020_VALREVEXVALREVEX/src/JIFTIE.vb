@@ -173,22 +173,26 @@ Partial Public Class JIFTIE
             Dim lIndex As Integer = IndicesArray.GetUpperBound(0)
             ' First pass: each assigned slot is swapped to the current tail, and the tail then
             ' moves up one row.
-            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex - 1
-                If CInt(IndicesArray.GetValue(i, 2)) = bJvtSLot Then
-                    If ValuesArray.GetValue(i).ToString <> "-" Then
-                        SwapValues(i, lIndex, IndicesArray, ValuesArray)
-                        lIndex -= 1
-                    End If
+            Dim i As Integer = IndicesArray.GetLowerBound(0)
+            Do While i <= lIndex
+                If CInt(IndicesArray.GetValue(i, 2)) = bJvtSLot AndAlso ValuesArray.GetValue(i).ToString <> "-" Then
+                    SwapValues(i, lIndex, IndicesArray, ValuesArray)
+                    lIndex -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
             ' Second pass: releases are packed just ahead of the assignments placed by the first
             ' pass.
-            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex - 1
+            i = IndicesArray.GetLowerBound(0)
+            Do While i <= lIndex
                 If CInt(IndicesArray.GetValue(i, 2)) = bJvtSLot AndAlso ValuesArray.GetValue(i).ToString = "-" Then
                     SwapValues(i, lIndex, IndicesArray, ValuesArray)
                     lIndex -= 1
+                Else
+                    i += 1
                 End If
-            Next
+            Loop
         Catch ex As Exception
             Me.TransferError(ex, Me.Name & ".SortConfig")
         End Try
