@@ -459,6 +459,7 @@ Partial Public Class JifE1
         AddHandler Jvt5.CheckedChanged, AddressOf Jvt_CheckedChanged
         AddHandler Jvt6.CheckedChanged, AddressOf Jvt_CheckedChanged
         AddHandler Jvt7.CheckedChanged, AddressOf Jvt_CheckedChanged
+        HideAllSlots()
     End Sub
 
     ''' <summary>
