@@ -77,6 +77,9 @@ Public Class NMSProto
 
     Private Sub Loopback_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Loopback.MouseClick
 
+        If Me.Unit Is Nothing Then
+            Return
+        End If
         Me.RichTextBox2.Text = Me.Unit.Option.ToString
 
     End Sub
