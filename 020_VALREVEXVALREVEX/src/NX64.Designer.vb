@@ -740,7 +740,7 @@ Partial Class NX64
         Me.lblPortInterface.TabIndex = 25
         Me.lblPortInterface.Text = "Designation"
         Me.lblPortInterface.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblPortInterface.valrevexDpName = "PortMode"
+        Me.lblPortInterface.valrevexDpName = "PortInterface"
         Me.lblPortInterface.valrevexGrpIndex = 1
         '
         'grbChannelSetup
