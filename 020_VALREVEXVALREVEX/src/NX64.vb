@@ -236,8 +236,8 @@ Public Class NX64
             If Unit Is Nothing Then Exit Sub
             UpdateenableChannelMismatch()
 
-            ' Below version 8, every address field stays disabled whatever the checkbox state.
-            If m_UnitVersion < 8 Then
+            ' Below version 7, every address field stays disabled whatever the checkbox state.
+            If m_UnitVersion < 7 Then
                 lblMyAddress.Enabled = False
                 lblFarAddress.Enabled = False
                 lblRcvdAddress.Enabled = False
