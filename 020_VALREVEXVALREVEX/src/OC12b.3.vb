@@ -126,7 +126,7 @@ Partial Public Class OC12b
                             ' found is moved.
                             SwapValues(j, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Else
-                            SwapValues(j, i, IndicesArray, ValuesArray)
+                            SwapValues(j, IndicesArray.GetUpperBound(0), IndicesArray, ValuesArray)
                         End If
                         Exit For
                     Else
@@ -154,7 +154,7 @@ Partial Public Class OC12b
             '
             If AllowConfigTwo.Checked Then
                 i = IndicesArray.GetUpperBound(0)
-                For j = IndicesArray.GetLowerBound(0) To i - 1
+                For j = IndicesArray.GetLowerBound(0) To i
                     If CInt(IndicesArray.GetValue(j, 2)) = ConfigPoint Then
                         ' On undo the ActiveConfig row is always moved to the first row, whether
                         ' or not it was pasted.
@@ -249,7 +249,7 @@ Partial Public Class OC12b
                                     If (val And &H7I) <> &H7I Then
                                         Dim slot As Integer = (val And &H7I) - 1
                                         Dim port As Integer = (val And &HF0I) >> 4
-                                        If ((slot < 6) AndAlso (port < 12)) Then
+                                        If ((slot >= 0) AndAlso (slot < 6) AndAlso (port < 12)) Then
                                             indexes(slot, port) = Data.Item(fRcv).ArrayIndex
                                             experimental(slot, port) = True
                                         End If
