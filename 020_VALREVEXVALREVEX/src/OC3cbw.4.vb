@@ -262,10 +262,10 @@ Partial Public Class OC3cbw
 #Region " MainTabControl "
 
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim CurrentTab As TabPage = Nothing
         Try
             If Unit Is Nothing Then Exit Sub
             Dim ix As Int32 = MainTabControl.SelectedIndex
-            Dim CurrentTab As TabPage
             Cursor = Cursors.WaitCursor
             CurrentTab = MainTabControl.TabPages(ix)
             ' The page is hidden during the refresh so partial updates are not drawn.
@@ -302,6 +302,8 @@ Partial Public Class OC3cbw
             CurrentTab.Visible = True
             Cursor = Cursors.Default
         Catch ex As Exception
+            If CurrentTab IsNot Nothing Then CurrentTab.Visible = True
+            Cursor = Cursors.Default
             TransferError(ex, Me.Name & ".MainTabControl_SelectedIndexChanged")
         End Try
     End Sub
