@@ -118,7 +118,7 @@ Partial Public Class OC48
             Dim indexActiveConfig As Integer = Unit.DatapointIndexByName(0, "ActiveConfig")
             If AllowConfigTwo.Checked = True Then
                 Dim iCount As Integer = IndicesArray.GetUpperBound(0)
-                For i As Integer = IndicesArray.GetLowerBound(0) To iCount - 1
+                For i As Integer = IndicesArray.GetLowerBound(0) To iCount
                     If (CInt(IndicesArray.GetValue(i, 2)) = indexActiveConfig) Then
                         SwapValues(i, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Exit For
@@ -137,9 +137,10 @@ Partial Public Class OC48
             Dim index1 As Integer = Unit.DatapointIndexByName(1, "Commit")
             Dim index2 As Integer = Unit.DatapointIndexByName(8, "Commit")
             Dim iCount As Integer = IndicesArray.GetUpperBound(0)
-            ' The For bound is read once on entry, so lowering iCount inside the loop does not
-            ' shorten the scan. It only moves the next swap target one row up.
+            ' The For bound is read once on entry, so the scan stops explicitly when it reaches
+            ' the rows already moved to the tail. Lowering iCount moves the next swap target one row up.
             For i As Integer = IndicesArray.GetLowerBound(0) To iCount - 1
+                If i >= iCount Then Exit For
                 If CInt(IndicesArray.GetValue(i, 2)) = index1 Or CInt(IndicesArray.GetValue(i, 2)) = index2 Then
                     SwapValues(i, iCount, IndicesArray, ValuesArray)
                     iCount = iCount - 1
