@@ -173,8 +173,8 @@ Partial Public Class OC48
             If m_Sts3Type(Index) <> vType3 Then
                 m_Sts3Type(Index) = vType3
                 If Me.MainTabControl.SelectedIndex = 5 Then
-                    ' Refreshes three consecutive STS entries starting at Index.
-                    For i As Integer = Index To Index + 2 'update stsStatus view
+                    ' Refreshes the three consecutive STS entries of group Index.
+                    For i As Integer = Index * 3 To Index * 3 + 2 'update stsStatus view
                         UpdateStsStatusView(i)
                     Next
                 End If
