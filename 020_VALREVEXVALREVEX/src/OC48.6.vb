@@ -255,7 +255,7 @@ Partial Public Class OC48
         ElseIf Wavelength.Text.Contains("131") Then
             ' Units below version 5 get a plain 1310 nm description. Version 5 and later treat
             ' it as a CWDM channel.
-            If Unit.Version < 5 Then
+            If Unit Is Nothing OrElse Unit.Version < 5 Then
                 lblHelp.Text = "This SFP module is specified for 1310 nm"
             Else
                 lblHelp.Text = "This SFP module is specified for CWDM channel at 1310 nm"
@@ -285,7 +285,7 @@ Partial Public Class OC48
         ElseIf Wavelength.Text.Contains("155") Then
             ' As with 1310 nm, units below version 5 get a plain 1550 nm description rather
             ' than the CWDM channel with its colour.
-            If Unit.Version < 5 Then
+            If Unit Is Nothing OrElse Unit.Version < 5 Then
                 lblHelp.Text = "This SFP module is specified for 1550 nm"
             Else
                 lblHelp.Text = "This SFP module is specified for CWDM channel at 1550 nm (Yellow)"
