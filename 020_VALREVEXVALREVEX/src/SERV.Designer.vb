@@ -3,7 +3,7 @@ Partial Class SERV
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
-            components.Dispose() : Dispose()
+            components.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
