@@ -6,7 +6,6 @@ Partial Class SERV2
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
-            Me.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
