@@ -69,6 +69,7 @@ Partial Public Class SERV2S
                     Package1UnitMode.SelectedItem = "Secured"
                 Else
                     MyBase.Cancel()
+                    Return
                 End If
             End If
 
@@ -464,6 +465,7 @@ Partial Public Class SERV2S
 
                 ' Security Config - enable and mark as active
                 lblSecurityConfig.Enabled = True
+                SyncStatus.Enabled = True
                 SyncStatus.valrevexDisableText = False
                 lblRadiusStatus.Enabled = True
                 PrimaryRadius.valrevexDisableText = False
@@ -561,13 +563,13 @@ Partial Public Class SERV2S
                 m_IsSecureActivated = m_OldSecureActivated
 
                 'The unit has been reset, so use the new secure activated status
-                If SW_Phase > 2 Then
+                If yy > 101 Then
                     m_IsSecureActivated = m_NewSecureActivated
 
-                ElseIf SW_Release > 2 Then
+                ElseIf yy = 101 AndAlso SW_Phase > 2 Then
                     m_IsSecureActivated = m_NewSecureActivated
 
-                ElseIf yy > 101 Then
+                ElseIf yy = 101 AndAlso SW_Phase = 2 AndAlso SW_Release > 2 Then
                     m_IsSecureActivated = m_NewSecureActivated
 
                 End If
