@@ -124,12 +124,12 @@ Partial Public Class SERV2S
 
                     Me.RearEtherPortLocalIP.Visible = False
                     Me.RearEtherPortSubnetMask.Visible = False
-                    Me.RearEtherPortGatewayIP.Visible = True
-                    Me.RearEtherPortDNSServerIP.Visible = True
+                    Me.RearEtherPortGatewayIP.Visible = False
+                    Me.RearEtherPortDNSServerIP.Visible = False
                     Me.RearEtherPortLocalIPR.Visible = True
                     Me.RearEtherPortSubnetMaskR.Visible = True
-                    Me.RearEtherPortGatewayIPR.Visible = False
-                    Me.RearEtherPortDNSServerIPR.Visible = False
+                    Me.RearEtherPortGatewayIPR.Visible = True
+                    Me.RearEtherPortDNSServerIPR.Visible = True
                 Case 1
                     ' As on the front port, only tag 1 unlocks the manual rear address fields.
                     Me.RearEtherPortLocalIP.valrevexDisableText = False
