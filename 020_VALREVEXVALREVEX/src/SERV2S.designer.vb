@@ -7,7 +7,6 @@ Partial Class SERV2S
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
-            Me.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
