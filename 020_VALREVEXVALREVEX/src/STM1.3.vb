@@ -56,12 +56,15 @@ Partial Public Class STM1
             DefaultTab = MainTabControl.TabPages(DefaultTabIndex)
             ' The page is hidden while refreshing and shown again afterwards.
             DefaultTab.Visible = False
-            SelectedCollectionIndex = DefaultTabIndex
-            If DefaultTabIndex = 0 Then
-                UpdateOpticLevelReceivedBackColor()
-            End If
-            DefaultTab.Visible = True
-            Cursor = Cursors.Default
+            Try
+                SelectedCollectionIndex = DefaultTabIndex
+                If DefaultTabIndex = 0 Then
+                    UpdateOpticLevelReceivedBackColor()
+                End If
+            Finally
+                DefaultTab.Visible = True
+                Cursor = Cursors.Default
+            End Try
 
         Catch ex As Exception
             TransferError(ex, "MainTab Changed")
