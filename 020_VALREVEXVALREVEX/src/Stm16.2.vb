@@ -333,24 +333,27 @@ Partial Public Class Stm16
             i = IndicesArray.GetUpperBound(0)
 
             ' First put the Commit Datapoints last
-            For j = IndicesArray.GetLowerBound(0) To i - 1
-                ' Visual Basic evaluates the For end once, so lowering i does not shorten the
-                ' loop; it only moves the next swap target toward the front. For example, with
-                ' rows 0 to 4 and Commit at rows 1 and 3, the Commit entries end at rows 4 and 3.
-                ' The row at the upper bound is never tested itself.
+            j = IndicesArray.GetLowerBound(0)
+            Do While j <= i
+                ' The row swapped in from i is tested again before j moves on, and i drops after
+                ' each swap, so all Commit entries end behind every other row, the upper bound
+                ' included.
                 If CInt(IndicesArray.GetValue(j, 2)) = CommitDPIndexTab Or CInt(IndicesArray.GetValue(j, 2)) = CommitDPIndexVC4 Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i -= 1
+                Else
+                    j += 1
                 End If
-            Next
+            Loop
+            Dim LastConfigRow As Integer = i
 
             ' Find ActiveConfig Datapoint Index
             Dim ActiveConfigDPIndex As Integer = Unit.DatapointIndexByName(0, "ActiveConfig")
             If AllowConfigTwo.Checked Then
                 i = IndicesArray.GetUpperBound(0)
                 ' Here i drops by one for each row that doesn't match, so when ActiveConfig is
-                ' found, i equals the upper bound minus the rows already passed. With bounds 0 to
-                ' 5 and ActiveConfig at row 2, the non-pasted target is row 3. The loop stops at
+                ' found, i equals the upper bound minus the rows already passed. The non-pasted
+                ' target is the last row before the Commit entries. The loop stops at
                 ' the first match, and a row at the upper bound is never examined.
                 For j = IndicesArray.GetLowerBound(0) To i - 1
                     If CInt(IndicesArray.GetValue(j, 2)) = ActiveConfigDPIndex Then
@@ -361,7 +364,7 @@ Partial Public Class Stm16
                             SwapValues(j, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Else
                             ' Put the activeConfig DP as last in line
-                            SwapValues(j, i, IndicesArray, ValuesArray)
+                            SwapValues(j, LastConfigRow, IndicesArray, ValuesArray)
                         End If
                         Exit For
                     End If
@@ -459,6 +462,12 @@ Partial Public Class Stm16
                     UpdateLineFreqBackColor(m_LineFreqStatus, LineOffset)
                     UpdateLineFreqBackColor(m_CompFreqStatus, CompOffset)
                     UpdateOpticLevelReceivedBackColor()
+
+                Case 2
+                    ' Tsi
+                    For i As Integer = 0 To 15
+                        TsiMain.SetVc4TypeIsTug3(i, m_Vc4Type(i))
+                    Next
 
                 Case 5
                     ' Stm1 tabs
