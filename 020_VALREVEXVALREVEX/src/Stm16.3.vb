@@ -611,9 +611,9 @@ Partial Public Class Stm16
                 BootPackage1.Visible = False
                 BootPackage1.valrevexDisableText = True
             Else
-                ' Because of the OrElse, this comes down to version < 1 or sub-version < 98. For
+                ' This comes down to version < 1, or version 1 with sub-version < 98. For
                 ' example, 1.97 hides Boot and shows a greyed Reboot, while 1.98 shows Boot.
-                If (m_Package2Version < 1) OrElse (m_Package2Version > 0 And m_Package2SubVersion < 98) Then
+                If (m_Package2Version < 1) OrElse (m_Package2Version = 1 And m_Package2SubVersion < 98) Then
                     BootPackage1.Visible = False
                     BootPackage1.valrevexDisableText = True
                     Reboot1.Visible = True
