@@ -215,7 +215,7 @@ Partial Public Class T1E1
         Me.lblLocCV.TabIndex = 84
         Me.lblLocCV.Text = "CV Count"
         Me.lblLocCV.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblLocCV.valrevexDpName = "Bip2Ber"
+        Me.lblLocCV.valrevexDpName = "Bip2Count"
         Me.lblLocCV.valrevexGrpIndex = 1
         Me.lblStatus.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.Location = New System.Drawing.Point(6, 49)
