@@ -110,7 +110,7 @@ Public Class T1E1
             Return False
         End Try
 
-        Return True
+        Return FillxmtCombosSAVE
 
     End Function
 
