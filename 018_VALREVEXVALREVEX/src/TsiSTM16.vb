@@ -331,7 +331,9 @@ Public Class TsiSTM16
                             Me.Vc4.MenuItems.Add(Me.Tug3.CloneMenu)
                         End If
                         Me.Vc4.MenuItems(i).Text = "TUG-3 #" + CStr(i + 1)
-                        AddHandler Me.Vc4.MenuItems(i).Click, AddressOf ConnectPort_Click
+                        If i = 0 Then
+                            AddHandler Me.Vc4.MenuItems(i).Click, AddressOf ConnectPort_Click
+                        End If
                     Next
                 End If
 
