@@ -313,7 +313,7 @@ Partial Public Class valrevexTsiStm1a
 
                 If col > 0 Then
                     If CbwPortNow(col - 1) = 2 Then
-                        result = "-"
+                        result = "-*"
                     End If
                 End If
 
