@@ -451,7 +451,6 @@ Partial Public Class valrevexTsiOC3a
             End If
             If (SlotsANow(0) <> SlotsAVal(0)) Or (SlotsBNow(0) <> SlotsBVal(0)) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
 
@@ -498,7 +497,6 @@ Partial Public Class valrevexTsiOC3a
             End If
             If (SlotsANow(0) <> SlotsAVal(0)) Or (SlotsBNow(0) <> SlotsBVal(0)) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
 
@@ -534,7 +532,6 @@ Partial Public Class valrevexTsiOC3a
             End If
             If (SlotsANow(0) <> SlotsAVal(0)) Or (SlotsBNow(0) <> SlotsBVal(0)) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
 
@@ -590,7 +587,6 @@ Partial Public Class valrevexTsiOC3a
             End If
             If (SlotsANow(0) <> SlotsAVal(0)) Or (SlotsBNow(0) <> SlotsBVal(0)) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
 
@@ -826,7 +822,6 @@ Partial Public Class valrevexTsiOC3a
             ' the control as changed.
             If (SlotsANow(slot) <> SlotsAVal(slot)) Or (SlotsBNow(slot) <> SlotsBVal(slot)) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
             Me.Redraw()
