@@ -44,9 +44,8 @@ Partial Public Class valrevexTsiOC3a
             End If
             If Not SlotsANow(slot) = SlotsAVal(slot) Or Not SlotsBNow(slot) = SlotsBVal(slot) Then
                 m_IsEdited = True
-                ' A host can get OnValueChange twice for one click, here and after Redraw, and
-                ' again on later clicks while the flag stays set.
-                RaiseEvent OnValueChange()
+                ' The host gets OnValueChange after Redraw, and again on later clicks while the
+                ' flag stays set.
                 bulkcolor = Color.Wheat
             End If
             Redraw()
@@ -95,7 +94,6 @@ Partial Public Class valrevexTsiOC3a
             End If
             If Not SlotsANow(thisslot) = SlotsAVal(thisslot) Or Not SlotsBNow(thisslot) = SlotsBVal(thisslot) Then
                 m_IsEdited = True
-                RaiseEvent OnValueChange()
                 bulkcolor = Color.Wheat
             End If
             Redraw()
