@@ -53,6 +53,31 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' On the STM-16 the NMS menu's TU-12 items follow VcTugTypeIsTu3 VC-4 by VC-4, three TUG-3s each:
+        ''' with entry 4 (VC-4 #2, TUG-3 #2) holding TU-3s, that item is not offered and VC-4 #3, TUG-3 #3
+        ''' (entry 8) still is.
+        ''' </summary>
+        <Fact>
+        Public Sub Nms_Stm16TugHoldingTu3s_IsNotOfferedForTu12()
+            Using w As New UnitWindowOnStandIn()
+                Dim errors As New List(Of String)
+                Dim control = ShowPageOf(w.Open("R1N2-STM16"), "NMSMain", errors)
+                ' The unit's refresh as the service sends it, with that entry read as True (the
+                ' datapoint is read-only).
+                Dim group = w.Unit.Groups()(1)
+                Dim data = group.DatapointsValues()
+                Dim tugTypes = CType(CType(data.GetValue(group.DatapointIndexByName("VcTugTypeIsTu3")), Array).Clone(), Array)
+                tugTypes.SetValue("True", 4)
+                data.SetValue(tugTypes, group.DatapointIndexByName("VcTugTypeIsTu3"))
+                CType(control, Global.VALREVEX.VALREVEX.DatapointCustomControl).RefreshFromArray(data)
+                Dim tu12 = OpenContextMenu(Find(Of Label)(control, "nmsMode"), 1).MenuItems(2)
+                Assert.False(tu12.MenuItems(1).MenuItems(1).Enabled)
+                Assert.True(tu12.MenuItems(2).MenuItems(2).Enabled)
+                Assert.Empty(errors)
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' The JIFport grid (valrevexJIFport on VtAssign, group 1) shows the served VT 1 on JIFport 1,
         ''' slot 1 (0) and VT 2 on JIFport 2, slot 2 (9); a right-click on VT 1 unassigns it (7), which is
         ''' configured and read back; Undo puts it back on the grid.
