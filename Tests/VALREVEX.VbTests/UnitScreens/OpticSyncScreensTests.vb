@@ -317,6 +317,44 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' OC3cbw's TSI grid (tab 2): CBW port A switched off and the table cleared (Clear All VT
+        ''' Connections) are configured together, the port (&amp;H81) and the clear on the table's init
+        ''' datapoint (VtBulk).
+        ''' </summary>
+        <Fact>
+        Public Sub OC3cbw_TsiCleared_WithCbwPortADisabled_ConfiguresBoth()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC3CBW")
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid = Find(Of Control)(screen, "ValrevexTsiOC3a1")
+                Dim errors As New List(Of String)
+                AddHandler CType(grid, Global.VALREVEX.VALREVEX.valrevexCustomControl).OnError, Sub(ex, comment) errors.Add(comment & ": " & ex.Message)
+                Dim cells As New List(Of Control)
+                Dim collect As Action(Of Control) = Sub(c)
+                                                        cells.Add(c)
+                                                        For Each child As Control In c.Controls
+                                                            collect(child)
+                                                        Next
+                                                    End Sub
+                collect(grid)
+                Dim vt1 = cells.First(Function(c) c.TabIndex = 0 AndAlso c.ContextMenu IsNot Nothing AndAlso c.ContextMenu.MenuItems.Count = 9)
+                w.OpenSession()
+                Try
+                    Pick(Find(Of ComboBox)(grid, "cbwA"), "Disabled")
+                    ClickMenuPath(OpenContextMenu(vt1, 1), "8")
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("129", w.ServiceValue(2, "CbwPort"))
+                    Assert.Equal("1", w.ServiceValue(2, "VtBulk"))
+                    Assert.Empty(errors)
+                Finally
+                    w.Restore(2, "CbwPort", "0")
+                    w.Restore(2, "VtBulk", "0")
+                End Try
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' CBW port A of the TSI grid (tab 2) put in a slot mode: a free slot is connected to a free bulk
         ''' STS-1 through the slot's context menu (menu paths of item indices, one per opening), configured
         ''' and read back, and Undo puts the free slot back. OC12's grid draws a slot as a label (TabIndex
