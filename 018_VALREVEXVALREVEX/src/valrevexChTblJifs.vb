@@ -851,9 +851,12 @@ Public Class valrevexChTblJifs
                         m_IsEdited = False
                     Case ConfigureResult.Cancelled
                         If UndoValuesCollection.Count > 0 Then
-                            ' Drops the undo values array that Configure pushed for the attempt
-                            ' that was cancelled.
+                            ' Drops the undo values and indices arrays that Configure pushed for
+                            ' the attempt that was cancelled.
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                         End If
 
                 End Select
