@@ -608,7 +608,7 @@ Public Class valrevexCrossConnectOld
                     If ArrayIndex = m_Port.PortNumber Then
                         Dim NmsChanIndex As Integer = CInt(Value) - 1
                         If m_Port.GetNmsChannelIndex <> NmsChanIndex Then
-                            Dim PrevChanIndex As Integer = m_Port.GetNmsPrevIndex
+                            Dim PrevChanIndex As Integer = m_Port.GetNmsChannelIndex
                             m_Port.SetNmsChannelIndex(NmsChanIndex, True)
                             If PrevChanIndex >= 0 Then
                                 ' Grid rows are 1-based because row 0 is the block (whole-port)
