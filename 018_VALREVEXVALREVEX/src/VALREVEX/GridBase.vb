@@ -86,7 +86,7 @@ Public MustInherit Class GridBase
   ''' </summary>
   Protected Function RowFromY(Y As Integer) As Integer
     If m_ItemHeight = 0 Then Return 0
-    Return Math.Min(m_NumberOfRows, CInt(Y / m_ItemHeight + 0.51))
+    Return Math.Min(m_NumberOfRows, CInt(Math.Floor(Y / m_ItemHeight)) + 1)
   End Function
   Protected Function BackBrush(CustomColor As CustomColors) As Brush
     If m_EnableCustomColors Then
