@@ -1238,6 +1238,7 @@ Public Class valrevexIPAddress
     'LastEdit:      
     '=========================================================
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         Try
             ' A read-only control passes focus on, moving forward through tab stops, into nested
             ' controls, and wrapping at the end.
