@@ -943,6 +943,12 @@ Public Class valrevexIPAddress
                 Changed = True
             End If
 
+            ' drop leading zeros, e.g. "05" becomes "5"
+            If myTextbox.Text.Length > 1 AndAlso myTextbox.Text.StartsWith("0") Then
+                myTextbox.Text = Val(myTextbox.Text).ToString
+                myTextbox.SelectionStart = myTextbox.Text.Length
+            End If
+
             ' A third digit advances focus to the next quad. Quad4 has no successor and keeps
             ' focus.
             If myTextbox.Text.Length = 3 Then
