@@ -120,6 +120,21 @@ Namespace Controls
         End Sub
 
         <Fact>
+        Public Sub DatePicker_ShowsStoredDate_ConfiguresPickedDate()
+            Dim grp As StandInGroup = Nothing
+            Dim stored As New Date(2024, 3, 5), picked As New Date(2025, 6, 7)
+            Dim unit = MakeUnit(New StandInDatapoint("Installed", Nothing, "0", CStr(stored.Ticks)), grp)
+            Dim dtp As New valrevexDatePicker()
+            dtp.valrevexDpName = "Installed" : dtp.valrevexGrpIndex = 1 : dtp.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = dtp
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal(stored, dtp.Value)
+
+            dtp.Value = picked
+            CheckConfigureAndUndo(ctrl, picked.Ticks, stored.Ticks)
+        End Sub
+
+        <Fact>
         Public Sub Label_ShowsValueAndFollowsRefresh_WithoutEdits()
             Dim grp As StandInGroup = Nothing
             Dim dp As New StandInDatapoint("Status", Nothing, "0", "Alarm")
