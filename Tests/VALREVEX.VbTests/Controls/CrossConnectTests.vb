@@ -45,6 +45,63 @@ Namespace Controls
             End Using
         End Sub
 
+        <Fact>
+        Public Sub Undo_AfterANoChangeConfigure_GivesEachWriteItsOwnChannel()
+            Dim grp As New StandInGroup()
+            grp.Points.Add(New StandInDatapoint("XpMode", {"Off", "Drop"}, "Drop", "Drop"))
+            grp.Points.Add(New StandInDatapoint("NmsChan", Nothing, "0", "0"))
+            grp.Points.Add(New StandInDatapoint("ChanBulk", Nothing, "0", "0"))
+            grp.Points.Add(New StandInDatapoint("ChanP0", Nothing, Enumerable.Repeat("0", 24).ToArray()) With {.DpInitName = "ChanBulk"})
+            Dim unit As New StandInUnit()
+            unit.GroupList.Add(grp)
+
+            Using xc As New valrevexCrossConnectOld()
+                xc.valrevexDpName = "ChanP0" : xc.valrevexGrpIndex = 1
+                Dim ctrl As DatapointCustomControl = xc
+                ctrl.Init(unit, grp.Data())
+                Dim values As Array = Nothing, indices As Array = Nothing
+                Dim channelOf = Function(ix As Array) Enumerable.Range(0, ix.GetLength(0)).Where(Function(i) CInt(ix.GetValue(i, 0)) = 3).Select(Function(i) CInt(ix.GetValue(i, 1))).Single()
+
+                xc.AssignChannel(3, 2, 4, Global.VALREVEX.HairPinMode.None)
+                ctrl.Configure(False, values, indices)
+                ctrl.ConfigureDone(ConfigureResult.Done)
+                xc.AssignChannel(5, 2, 6, Global.VALREVEX.HairPinMode.None)
+                ctrl.Configure(False, values, indices)
+                ctrl.ConfigureDone(ConfigureResult.NoChange)
+                ctrl.Configure(False, values, indices)
+                ctrl.ConfigureDone(ConfigureResult.Done)
+
+                ctrl.Undo(values, indices)
+                Assert.Equal(Of Integer)(5, channelOf(indices))
+                ctrl.Undo(values, indices)
+                Assert.Equal(Of Integer)(3, channelOf(indices))
+            End Using
+        End Sub
+
+        <Fact>
+        Public Sub PortMode_KeptWhenTheSlotsChangeAfterLoading()
+            Dim grp As New StandInGroup()
+            grp.Points.Add(New StandInDatapoint("XpMode", {"Off", "T1", "T1 Drop", "E1 Drop", "BITS", "BITS E1", "Optic", "Share Drop"}, "Share Drop", "Share Drop"))
+            grp.Points.Add(New StandInDatapoint("NmsChan", Nothing, "0", "0"))
+            grp.Points.Add(New StandInDatapoint("PortBulk", Nothing, "0", "0"))
+            grp.Points.Add(New StandInDatapoint("ChanP0", Nothing, Enumerable.Repeat("0", 24).ToArray()) With {.DpInitName = "PortBulk"})
+            Dim unit As New StandInUnit()
+            unit.GroupList.Add(grp)
+
+            Using xc As New valrevexCrossConnect()
+                xc.valrevexDpName = "ChanP0" : xc.valrevexGrpIndex = 1
+                Dim ctrl As DatapointCustomControl = xc
+                ctrl.Init(unit, grp.Data())
+                Dim portMode = xc.Controls.Find("PortModeComboBox", True).OfType(Of ComboBox)().Single()
+                Assert.Equal(valrevexCrossConnect.UnitPortModes.ShareDrop, xc.SelectedPortMode)
+
+                xc.SlotsAssigned = True
+                Assert.Equal("Share Drop", portMode.Text)
+                Assert.Equal(valrevexCrossConnect.UnitPortModes.ShareDrop, xc.SelectedPortMode)
+                Assert.False(ctrl.IsEdited)
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
