@@ -289,11 +289,12 @@ Partial Public Class CDAX
     End Sub
 
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim selectedTab As TabPage = Nothing
         Try
             If Unit Is Nothing Then Exit Sub
             Dim idx As Integer = MainTabControl.SelectedIndex
             Cursor = Cursors.WaitCursor
-            Dim selectedTab As TabPage = MainTabControl.TabPages(idx)
+            selectedTab = MainTabControl.TabPages(idx)
             ' The tab is hidden while its controls are rebuilt, and DoEvents lets the hide paint
             ' before the work starts.
             selectedTab.Visible = False
@@ -352,6 +353,8 @@ Partial Public Class CDAX
             Cursor = Cursors.Default
         Catch ex As Exception
             TransferError(ex, "MainTab Changed")
+            If selectedTab IsNot Nothing Then selectedTab.Visible = True
+            Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -377,7 +380,9 @@ Partial Public Class CDAX
                             cx.PaddleboardType = m_PaddleboardType
                         Next
                     Case 3
-                        UpdateT1Ports(0)
+                        For i As Integer = 0 To 3
+                            UpdateT1Ports(i)
+                        Next
                     Case 4
                         ShowHideSfpControls(0) : ShowHideSfpControls(1)
                     Case 6
