@@ -164,12 +164,12 @@ Partial Public Class CDAXold
             Dim opModeSleepIndex As Integer = Unit.DatapointIndexByName(0, "OpModeSleep")
             Dim opModeAwakeIndex As Integer = Unit.DatapointIndexByName(0, "OpModeAwake")
             upbound = IndicesArray.GetUpperBound(0)
-            ' The For bound is evaluated once, so lowering upbound only moves the swap target.
+            ' The rows are scanned from the end, so an entry already moved is not met again.
             ' Each "Awake" entry is swapped into the current last row, and the tail then
             ' shrinks by one. With rows 0 to 4 and Awake at rows 1 and 3, they end up in rows
             ' 4 and 3. This pass runs after the timing mode pass, so Awake entries take the
             ' final rows.
-            For i = IndicesArray.GetLowerBound(0) To upbound - 1
+            For i = upbound To IndicesArray.GetLowerBound(0) Step -1
                 If CInt(IndicesArray.GetValue(i, 2)) = opModeSleepIndex OrElse CInt(IndicesArray.GetValue(i, 2)) = opModeAwakeIndex Then
                     If ValuesArray.GetValue(i).ToString = "Awake" Then
                         SwapValues(i, upbound, IndicesArray, ValuesArray)
@@ -287,13 +287,14 @@ Partial Public Class CDAXold
 #Region "MainTab"
 
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim selectedTabPage As TabPage = Nothing
         Try
             'selected tab index
             If Unit Is Nothing Then Exit Sub
 
             Dim tabIndex As Integer = MainTabControl.SelectedIndex
             Cursor = Cursors.WaitCursor
-            Dim selectedTabPage As TabPage = MainTabControl.TabPages.Item(tabIndex)
+            selectedTabPage = MainTabControl.TabPages.Item(tabIndex)
             ' The page is hidden while it is rebuilt, and DoEvents lets the hide take effect
             ' before the refresh runs.
             selectedTabPage.Visible = False
@@ -345,6 +346,8 @@ Partial Public Class CDAXold
             Cursor = Cursors.Default
         Catch ex As Exception
             TransferError(ex, "MainTab Changed")
+            If selectedTabPage IsNot Nothing Then selectedTabPage.Visible = True
+            Cursor = Cursors.Default
         End Try
     End Sub
 
