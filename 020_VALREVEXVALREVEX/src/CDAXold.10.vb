@@ -317,13 +317,13 @@ Partial Public Class CDAXold
 		Try
 			If Me.PtmSiteChA.MenuItems.Count <= 1 Then
 				Dim i As Int32
-				' Builds 24 channel entries: the original item plus 23 clones. Each one gets
-				' the Click handler, only on the first build.
+				' Builds 24 channel entries: the original item plus 23 clones. The original
+				' gets the Click handler, and each clone carries it over, only on the first build.
 				For i = 0 To 23
 					If i > 0 Then
 						Me.PtmSiteChA.MenuItems.Add(PtmSiteChACh1.CloneMenu)
 					End If
-					AddHandler PtmSiteChA.MenuItems(i).Click, AddressOf PtmSiteChACh_Click
+					If i = 0 Then AddHandler PtmSiteChA.MenuItems(i).Click, AddressOf PtmSiteChACh_Click
 					' "&&" shows a literal ampersand, because a single "&" marks a mnemonic
 					' key in menu text.
 					PtmSiteChA.MenuItems(i).Text = "Ports Q&&P, Ch " & CStr(i + 1)
@@ -344,7 +344,7 @@ Partial Public Class CDAXold
 					If i > 0 Then
 						Me.PtmSiteChB.MenuItems.Add(PtmSiteChBCh1.CloneMenu)
 					End If
-					AddHandler PtmSiteChB.MenuItems(i).Click, AddressOf PtmSiteChBCh_Click
+					If i = 0 Then AddHandler PtmSiteChB.MenuItems(i).Click, AddressOf PtmSiteChBCh_Click
 					PtmSiteChB.MenuItems(i).Text = "Ports Q&&P, Ch " & CStr(i + 1)
 				Next
 			End If
