@@ -197,16 +197,20 @@ Partial Public Class pTie
                 slotIndices.Add(Global.VALREVEX.Service.Extensions.EntityExtensions.DatapointIndexByName(Unit, 0, "JvtSlot" & n))
             Next
             Dim lIndex As Integer = IndicesArray.GetUpperBound(0)
-            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex - 1
+            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex
+                If i > lIndex Then Exit For
                 If slotIndices.Contains(CInt(IndicesArray.GetValue(i, 2))) AndAlso ValuesArray.GetValue(i).ToString <> "-" Then
                     SwapValues(i, lIndex, IndicesArray, ValuesArray)
                     lIndex -= 1
+                    i -= 1
                 End If
             Next
-            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex - 1
+            For i As Integer = IndicesArray.GetLowerBound(0) To lIndex
+                If i > lIndex Then Exit For
                 If slotIndices.Contains(CInt(IndicesArray.GetValue(i, 2))) AndAlso ValuesArray.GetValue(i).ToString = "-" Then
                     SwapValues(i, lIndex, IndicesArray, ValuesArray)
                     lIndex -= 1
+                    i -= 1
                 End If
             Next
         Catch ex As Exception
