@@ -468,7 +468,7 @@ Partial Class T1E1
         Me.lblFarCV.TabIndex = 108
         Me.lblFarCV.Text = "Far CV Count"
         Me.lblFarCV.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblFarCV.valrevexDpName = "Bip2Feber"
+        Me.lblFarCV.valrevexDpName = "Bip2FebeCount"
         Me.lblFarCV.valrevexGrpIndex = 1
         '
         'lblRTest
