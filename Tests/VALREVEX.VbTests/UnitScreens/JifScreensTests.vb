@@ -152,6 +152,31 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' A slot moved from one channel to another: the change list sent to the unit frees it (the
+        ''' giving channel's "-") before the taking channel is assigned it.
+        ''' </summary>
+        <Theory>
+        <InlineData("DS1Q", "SlotQ", "SlotS")>
+        <InlineData("E1", "SlotR", "SlotS")>
+        Public Sub ASlotMovedToAnotherChannel_IsFreedBeforeItIsTaken(model As String, giver As String, taker As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim s As Control = w.Open("R2N2-" & model)
+                Dim fromCb As ComboBox = Find(Of ComboBox)(s, giver)
+                Dim toCb As ComboBox = Find(Of ComboBox)(s, taker)
+                Dim slot As String = fromCb.Text
+                Assert.NotEqual("-", slot)
+                Pick(fromCb, "-")
+                DropDown(toCb)
+                Pick(toCb, slot)
+                Dim indices As Array = Nothing, values As Array = Nothing
+                CType(s, Global.VALREVEX.IUnitCustomControl).Configure(False, indices, values)
+                Dim rowOf = Function(cb As ComboBox, value As String) Enumerable.Range(0, values.Length).First(
+                    Function(r) values.GetValue(r).ToString() = value AndAlso CInt(indices.GetValue(r, 3)) = CInt(CallByName(cb, "valrevexDpArrayIndex", CallType.Get)))
+                Assert.True(rowOf(fromCb, "-") < rowOf(toCb, slot))
+            End Using
+        End Sub
+
         <Fact>
         Public Sub JDS1_ShowsTheUnitAndConfiguresASlot()
             Using w As New UnitWindowOnStandIn()
