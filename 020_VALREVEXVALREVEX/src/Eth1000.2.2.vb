@@ -382,11 +382,12 @@ Partial Public Class Eth1000
 	End Sub
 
 	Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+		Dim TabImIn As TabPage = Nothing
 		Try
 			Dim i As Integer = MainTabControl.SelectedIndex
-			Dim TabImIn As TabPage = MainTabControl.TabPages(i)
-			' The page is hidden while it is repopulated and shown again at the end. An
-			' exception leaves it hidden, because the Catch does not restore it.
+			TabImIn = MainTabControl.TabPages(i)
+			' The page is hidden while it is repopulated and shown again at the end. On an
+			' exception the Catch restores it and the cursor.
 			TabImIn.Visible = False
 			Me.Cursor = Cursors.WaitCursor
 			ValrevexGbeMacAllowed1.SelectedIndex = -1
@@ -455,6 +456,8 @@ Partial Public Class Eth1000
 			TabImIn.Visible = True
 			lblHelp.Text = ""
 		Catch ex As Exception
+			Me.Cursor = Cursors.Default
+			If TabImIn IsNot Nothing Then TabImIn.Visible = True
 			TransferError(ex, "MainTab Changed")
 		End Try
 	End Sub
