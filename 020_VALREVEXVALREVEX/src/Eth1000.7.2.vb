@@ -172,7 +172,8 @@ Partial Public Class Eth1000
          tmp = MainTabControl.TabPages.IndexOf(TabTraffPass) + MacTabControl.TabCount - 1
          ResetCollection(tmp, False)
 
-      Catch
+      Catch ex As Exception
+         TransferError(ex, Name & ".flipGrp1")
       Finally
          Cursor = Cursors.Default
       End Try
@@ -264,7 +265,8 @@ Partial Public Class Eth1000
          ' This uses the same offset rule as flipGrp1, applied to TabTraffLost.
          tmp = MainTabControl.TabPages.IndexOf(TabTraffLost) + MacTabControl.TabCount - 1
          ResetCollection(tmp, False)
-      Catch
+      Catch ex As Exception
+         TransferError(ex, Name & ".flipGrp")
       Finally
          Cursor = Cursors.Default
       End Try
