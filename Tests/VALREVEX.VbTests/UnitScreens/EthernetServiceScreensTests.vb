@@ -191,6 +191,35 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The configure batch is sorted so the slot assignments (JvtSlotAssigned True) are sent
+        ''' after the other writes: two assignments at the front and two other writes end up
+        ''' as the other writes, then the assignments.
+        ''' </summary>
+        <Theory>
+        <InlineData("R2N2-ET10")>
+        <InlineData("R2N2-ETHR")>
+        Public Sub ET10_SortConfig_PutsTheSlotAssignmentsLast(unitName As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Dim assigned As Integer = Global.VALREVEX.Service.Extensions.EntityExtensions.DatapointIndexByName(w.Unit, 0, "JvtSlotAssigned")
+                Dim indices As Array = Array.CreateInstance(GetType(Object), 4, 4)
+                Dim values As Array = Array.CreateInstance(GetType(Object), 4)
+                Dim rows = {assigned, assigned, assigned + 1, assigned + 2}
+                Dim vals As Object() = {True, True, "1", "2"}
+                For r As Integer = 0 To 3
+                    indices.SetValue(r, r, 0)
+                    indices.SetValue(0, r, 1)
+                    indices.SetValue(rows(r), r, 2)
+                    indices.SetValue(r, r, 3)
+                    values.SetValue(vals(r), r)
+                Next
+                screen.GetType().GetMethod("SortConfig", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(screen, New Object() {indices, values})
+                Assert.Equal({False, False, True, True}, Enumerable.Range(0, 4).Select(Function(r) CInt(indices.GetValue(r, 2)) = assigned).ToArray())
+                Assert.Equal({False, False, True, True}, Enumerable.Range(0, 4).Select(Function(r) TypeOf values.GetValue(r) Is Boolean).ToArray())
+            End Using
+        End Sub
+
         <Fact>
         Public Sub IPSU_OpticRate_SetsTheOverheadAllocationsRate()
             Using w As New UnitWindowOnStandIn()
