@@ -334,11 +334,13 @@ Partial Public Class OC12b
     End Sub
 
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim CurrentTab As TabPage = Nothing
         Try
             If Unit Is Nothing Then Exit Sub	' Do not waste time
             Dim idx As Integer = MainTabControl.SelectedIndex
             Me.Cursor = Cursors.WaitCursor
-            With MainTabControl.TabPages.Item(idx)
+            CurrentTab = MainTabControl.TabPages.Item(idx)
+            With CurrentTab
                 ' The page stays hidden while its controls are refreshed and is shown again at the
                 ' end.
                 .Visible = False
@@ -378,6 +380,8 @@ Partial Public Class OC12b
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            If CurrentTab IsNot Nothing Then CurrentTab.Visible = True
+            Me.Cursor = Cursors.Default
             TransferError(ex, "MainTab Changed")
         End Try
     End Sub
