@@ -146,10 +146,9 @@ Partial Public Class OC3cbw
                         If m_ActiveConfigPasted Then
                             SwapValues(i, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Else
-                            ' k tracks the row mirrored from the end. With bounds 0..9, a
-                            ' match at row 2 has k = 7, so rows 2 and 7 are exchanged. A
-                            ' pasted ActiveConfig goes to the first row instead.
-                            SwapValues(i, k, IndicesArray, ValuesArray)
+                            ' A non-pasted ActiveConfig goes to the last row. A pasted
+                            ' ActiveConfig goes to the first row instead.
+                            SwapValues(i, IndicesArray.GetUpperBound(0), IndicesArray, ValuesArray)
                         End If
                         Exit For
                     End If
@@ -171,7 +170,7 @@ Partial Public Class OC3cbw
 
             If AllowConfigTwo.Checked Then
                 k = IndicesArray.GetUpperBound(0)
-                For i = IndicesArray.GetLowerBound(0) To k - 1
+                For i = IndicesArray.GetLowerBound(0) To k
                     If CInt(IndicesArray.GetValue(i, 2)) = j Then
                         ' Undo always moves the ActiveConfig row to the first position,
                         ' whether or not it was pasted.
