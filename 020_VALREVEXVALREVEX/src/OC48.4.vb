@@ -137,15 +137,18 @@ Partial Public Class OC48
             Dim index1 As Integer = Unit.DatapointIndexByName(1, "Commit")
             Dim index2 As Integer = Unit.DatapointIndexByName(8, "Commit")
             Dim iCount As Integer = IndicesArray.GetUpperBound(0)
-            ' The For bound is read once on entry, so the scan stops explicitly when it reaches
-            ' the rows already moved to the tail. Lowering iCount moves the next swap target one row up.
-            For i As Integer = IndicesArray.GetLowerBound(0) To iCount - 1
-                If i >= iCount Then Exit For
-                If CInt(IndicesArray.GetValue(i, 2)) = index1 Or CInt(IndicesArray.GetValue(i, 2)) = index2 Then
-                    SwapValues(i, iCount, IndicesArray, ValuesArray)
+            ' The scan stops when it reaches the rows already moved to the tail, and the row
+            ' swapped in from iCount is tested again. Lowering iCount moves the next swap target one row up.
+            Dim row As Integer = IndicesArray.GetLowerBound(0)
+            Do While row <= iCount
+                If CInt(IndicesArray.GetValue(row, 2)) = index1 Or CInt(IndicesArray.GetValue(row, 2)) = index2 Then
+                    SwapValues(row, iCount, IndicesArray, ValuesArray)
                     iCount = iCount - 1
+                Else
+                    row += 1
                 End If
-            Next
+            Loop
+            Dim lastConfigRow As Integer = iCount
 
             'When Generating AllowConfig 0 for this time,
             'the first object by index should be ActiveConfig
@@ -161,7 +164,7 @@ Partial Public Class OC48
                             SwapValues(i, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                             Exit For
                         Else
-                            SwapValues(i, iCount, IndicesArray, ValuesArray)
+                            SwapValues(i, lastConfigRow, IndicesArray, ValuesArray)
                             Exit For
                         End If
                     End If
@@ -221,11 +224,12 @@ Partial Public Class OC48
     End Sub
 
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim t As TabPage = Nothing
         Try
             If Unit Is Nothing Then Return
             Dim index As Integer = MainTabControl.SelectedIndex
             Me.Cursor = Cursors.WaitCursor
-            Dim t As TabPage = MainTabControl.TabPages.Item(index)
+            t = MainTabControl.TabPages.Item(index)
             ' The page is hidden while it is refreshed so it is redrawn once at the end.
             t.Visible = False
 
@@ -249,6 +253,8 @@ Partial Public Class OC48
             t.Visible = True
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            If t IsNot Nothing Then t.Visible = True
+            Me.Cursor = Cursors.Default
             TransferError(ex, "MainTab Changed")
         End Try
     End Sub
