@@ -306,7 +306,7 @@ Partial Public Class Stm16
             Dim j As Integer
             If AllowConfigTwo.Checked Then
                 i = IndicesArray.GetUpperBound(0)
-                For j = IndicesArray.GetLowerBound(0) To i - 1
+                For j = IndicesArray.GetLowerBound(0) To i
                     ' Column 2 of IndicesArray holds the datapoint index compared against the name
                     ' lookups. If no row matches, the order is left unchanged.
                     If CInt(IndicesArray.GetValue(j, 2)) = ActiveConfigDPIndex Then
@@ -433,6 +433,7 @@ Partial Public Class Stm16
     ''' Event handler for main tabs
     ''' </summary>
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim OpenTab As TabPage = Nothing
         Try
             ' The setter calls this handler with Nothing arguments, so it must not use sender or
             ' e.
@@ -440,7 +441,7 @@ Partial Public Class Stm16
             Dim NewIndex As Integer = MainTabControl.SelectedIndex
 
             Me.Cursor = Cursors.WaitCursor
-            Dim OpenTab As TabPage = MainTabControl.TabPages.Item(NewIndex)
+            OpenTab = MainTabControl.TabPages.Item(NewIndex)
             ' Invoke the form and set properties
             OpenTab.Visible = False
             ' This selects the datapoint collection registered under the same tab position.
@@ -484,6 +485,8 @@ Partial Public Class Stm16
             OpenTab.Visible = True
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            If OpenTab IsNot Nothing Then OpenTab.Visible = True
+            Me.Cursor = Cursors.Default
             TransferError(ex, "MainTab Changed")
         End Try
 
