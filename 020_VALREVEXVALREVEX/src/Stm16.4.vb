@@ -34,11 +34,11 @@ Partial Public Class Stm16
                 BootPackage2.Visible = False
                 BootPackage2.valrevexDisableText = True
             Else
-                ' Boot stays hidden unless package 1 is at version 1 or later with subversion 98
-                ' or higher. Version 1 with subversion 97 hides it, 1 with 98 shows it, and 0 with
-                ' 99 hides it.
+                ' Boot stays hidden unless package 1 is above version 1, or at version 1 with
+                ' subversion 98 or higher. Version 1 with subversion 97 hides it, 1 with 98 shows it,
+                ' and 0 with 99 hides it.
                 If (m_Package1Version < 1) OrElse _
-                   ((m_Package1Version > 0) And (m_Package1SubVersion < 98)) Then
+                   ((m_Package1Version = 1) And (m_Package1SubVersion < 98)) Then
                     BootPackage2.Visible = False
                     BootPackage2.valrevexDisableText = True
                     Reboot2.Visible = False
