@@ -290,6 +290,45 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' OC48's STS-3 type alert (tab 5; the unit reports it, it is read-only) of STS-3 group 1
+        ''' refreshes that group's three STS-1 labels, Sts4 to Sts6.
+        ''' </summary>
+        <Fact>
+        Public Sub OC48_Sts3TypeOfGroup1_GreysThatGroupsStsLabels()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-OC48")
+                Dim tabs = Find(Of TabControl)(screen, "MainTabControl")
+                tabs.SelectedIndex = 5
+                WaitForRefresh()
+                Assert.False(Greyed(screen, "Sts6"))
+                CObj(screen).OnSts3TypeErrorAlert(Nothing, 2, 1)
+                Assert.True(Greyed(screen, "Sts4"))
+                Assert.True(Greyed(screen, "Sts6"))
+                Assert.False(Greyed(screen, "Sts7"))
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' Stm16 offers Boot for a package while the other package is at version 2 or later,
+        ''' whatever its sub-version (Boot is held back only below version 1, or at version 1 with
+        ''' sub-version below 98). The unit reports both versions (read-only); each version alert
+        ''' reruns its own package's status, which reads the other package's version.
+        ''' </summary>
+        <Theory>
+        <InlineData("OnPackage2VersionAlert", "OnPackage1VersionAlert", "BootPackage1", "Reboot1")>
+        <InlineData("OnPackage1VersionAlert", "OnPackage2VersionAlert", "BootPackage2", "Reboot2")>
+        Public Sub Stm16_OtherPackageAtVersion2_OffersBoot(firstAlert As String, secondAlert As String, boot As String, reboot As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R1N2-STM16")
+                ShowPageOf(Find(Of Control)(screen, boot))
+                CallByName(screen, firstAlert, CallType.Method, Nothing, 2, 0)
+                CallByName(screen, secondAlert, CallType.Method, Nothing, 2, 0)
+                Assert.True(Find(Of Control)(screen, boot).Visible)
+                Assert.False(Find(Of Control)(screen, reboot).Visible)
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' The TSI grid (tab 2) of these screens is served its port, slot and CBW mode datapoints:
         ''' CBW port A switched off in the grid is configured to the service (&amp;H81).
         ''' </summary>
