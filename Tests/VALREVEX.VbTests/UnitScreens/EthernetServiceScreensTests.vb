@@ -154,6 +154,19 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        <Fact>
+        Public Sub SERV2S_RearPortDhcpAddressOnly_ShowsTheReadOnlyAddresses_AsTheFrontPort()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-SERV2S")
+                Dim dhcp = Find(Of ComboBox)(screen, "RearEtherPortDHCP")
+                ShowPageOf(dhcp)
+                Pick(dhcp, "DHCP Address Only")
+                Assert.True(Find(Of Control)(screen, "RearEtherPortLocalIPR").Visible)
+                Assert.True(Find(Of Control)(screen, "RearEtherPortGatewayIPR").Visible)
+                Assert.False(Find(Of Control)(screen, "RearEtherPortGatewayIP").Visible)
+            End Using
+        End Sub
+
         <Theory>
         <InlineData("R2N2-SERV2", "95")>
         <InlineData("R2N2-SERV2", "north")>
