@@ -45,12 +45,13 @@ Partial Public Class valrevexTtuData
         End Get
         Set(ByVal Value As TifModes)
             TifMode = Value
-            ' Only E1 and TIE build the map here; Init builds it for all three modes.
             Select Case Value
                 Case TifModes.E1
                     MakeE1()
                 Case TifModes.TIE
                     MakeTie()
+                Case TifModes.T1E1
+                    MakeT1E1()
             End Select
             ' After Init a mode change blanks the cells, which stay blank until the next refresh.
             If m_Initialized Then
@@ -294,9 +295,9 @@ Public Property valrevexCh1Color() As Color
                     Next
                 End If
                 B1F1R1.ForeColor = V1Color
-                B1F1R1.Font = New Font(B1F1R1.Font, B1F1R1.Font.Style Or FontStyle.Bold)
+                If Not B1F1R1.Font.Bold Then B1F1R1.Font = New Font(B1F1R1.Font, B1F1R1.Font.Style Or FontStyle.Bold)
                 B1F2R1.ForeColor = V2Color
-                B1F2R1.Font = New Font(B1F2R1.Font, B1F2R1.Font.Style Or FontStyle.Bold)
+                If Not B1F2R1.Font.Bold Then B1F2R1.Font = New Font(B1F2R1.Font, B1F2R1.Font.Style Or FontStyle.Bold)
             End If
         Catch ex As Exception
             RaiseEvent PassError(ex, "TU Data")
