@@ -436,12 +436,15 @@ Public Class valrevexSpinBoxInt
             If Base.CtrlIsNotActive OrElse (Not CheckRange(Me.Value)) Then
                 'if it's not, reset to last value and do not configure
                 RemoveHandler ValueChanged, AddressOf valrevexValueChanged
-                Me.Value = CInt(Base.Value)
-                Me.Text = Me.Value.ToString
-                ' A pending edit keeps its marker colours. They are reset only when nothing is
-                ' edited.
-                If Not Base.IsEdited Then Base.SetBackAndForeColor()
-                AddHandler ValueChanged, AddressOf valrevexValueChanged
+                Try
+                    Me.Value = CInt(Base.Value)
+                    Me.Text = Me.Value.ToString
+                    ' A pending edit keeps its marker colours. They are reset only when nothing is
+                    ' edited.
+                    If Not Base.IsEdited Then Base.SetBackAndForeColor()
+                Finally
+                    AddHandler ValueChanged, AddressOf valrevexValueChanged
+                End Try
             Else
                 'Value is ok, set it...
                 Base.Value = System.Convert.ToInt32(Me.Value)
