@@ -461,20 +461,23 @@ Partial Public Class valrevexSpinBoxDec
                 ' notify the host twice.
                 RemoveHandler ValueChanged, AddressOf valrevexValueChanged
 
-                If IsNumeric(Base.Value) Then
-                    Me.Value = CDec(Base.Value)
-                Else
-                    Me.Value = 0
-                End If
-                ' Rewriting Text refreshes the display even when Value ends up equal to what it
-                ' already was.
-                Me.Text = Me.Value.ToString
-                ' While an edit is pending, its colour is kept. Only an unedited control is
-                ' repainted to the normal colours.
-                If Not Base.IsEdited Then
-                    Base.SetBackAndForeColor()
-                End If
-                AddHandler ValueChanged, AddressOf valrevexValueChanged
+                Try
+                    If IsNumeric(Base.Value) Then
+                        Me.Value = CDec(Base.Value)
+                    Else
+                        Me.Value = 0
+                    End If
+                    ' Rewriting Text refreshes the display even when Value ends up equal to what it
+                    ' already was.
+                    Me.Text = Me.Value.ToString
+                    ' While an edit is pending, its colour is kept. Only an unedited control is
+                    ' repainted to the normal colours.
+                    If Not Base.IsEdited Then
+                        Base.SetBackAndForeColor()
+                    End If
+                Finally
+                    AddHandler ValueChanged, AddressOf valrevexValueChanged
+                End Try
             End If
             ' Any committed change ends typing mode, so ConfigureCount falls back to Base.
             If Me.isTyping = True Then
