@@ -103,6 +103,24 @@ Namespace Controls
         End Sub
 
         <Fact>
+        Public Sub SpinBoxInt_ServerValueAboveMaximum_LaterChangesAreStillReported()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Level", Nothing, "0", "150"), grp)
+            Dim spin As New valrevexSpinBoxInt()
+            spin.valrevexDpName = "Level" : spin.valrevexGrpIndex = 1 : spin.valrevexDpArrayIndex = 1
+            spin.valrevexDpMin = 0 : spin.valrevexDpMax = 100
+            spin.Maximum = 100
+            Dim ctrl As DatapointCustomControl = spin
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+
+            spin.Value = 20
+            Assert.True(changes >= 1)
+            Assert.True(ctrl.IsEdited)
+        End Sub
+
+        <Fact>
         Public Sub TextBox_ShowsValue_ReportsChange_ConfiguresAndUndoes()
             Dim grp As StandInGroup = Nothing
             Dim unit = MakeUnit(New StandInDatapoint("Name", Nothing, "", "North"), grp)
@@ -149,6 +167,32 @@ Namespace Controls
             Assert.Equal("OK", lbl.Text)
             Assert.False(ctrl.IsEdited)
             Assert.Equal(Of Integer)(0, ctrl.ConfigureCount(False))
+        End Sub
+
+        <Fact>
+        Public Sub Label_DateFormat_ShowsTheStoredDate()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("Installed", Nothing, "0", "2024-03-05 14:30:00"), grp)
+            Dim lbl As New valrevexLabel()
+            lbl.valrevexDpName = "Installed" : lbl.valrevexGrpIndex = 1 : lbl.valrevexDpArrayIndex = 1
+            lbl.FormatToType = valrevexLabel.FormatType.ToDate
+            Dim ctrl As DatapointCustomControl = lbl
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal(New DateTime(2024, 3, 5).ToString("MMMM dd, yyyy"), lbl.Text)
+        End Sub
+
+        <Fact>
+        Public Sub JvtData_JifModeWithV5Location_ShowsTheTable()
+            Dim grp As StandInGroup = Nothing
+            Dim unit = MakeUnit(New StandInDatapoint("JvtDataTable", Nothing, Enumerable.Repeat("26", 144).ToArray()), grp)
+            grp.Points.Add(New StandInDatapoint("JvtV5Loc", Nothing, "0"))
+            Dim jvt As New valrevexJvtData()
+            jvt.valrevexDpName = "JvtDataTable" : jvt.valrevexGrpIndex = 1 : jvt.valrevexDpV5Location = "JvtV5Loc"
+            jvt.valrevexJifMode = valrevexJvtData.JifModes.JIF
+            Dim ctrl As DatapointCustomControl = jvt
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal("1A", jvt.Controls.Find("B1F1R1", True).Single().Text)
+            Assert.Equal("1A", jvt.Controls.Find("B3F4R9", True).Single().Text)
         End Sub
 
     End Class
