@@ -1370,7 +1370,7 @@ Public Class valrevexGbeLine
                                                     ' with F below it. Example: stored "3X" gives
                                                     ' 3*16+15 = 63, shown as "3F".
                                                     Dim myNewH4 As Integer = 16 * (CType(("&H" & mySub), Integer)) + 15
-                                                    If myNewH4 < 10 Then
+                                                    If myNewH4 < 16 Then
                                                         lb.Text = "0" + Hex(myNewH4)
                                                     Else
                                                         lb.Text = Hex(myNewH4)
