@@ -769,10 +769,10 @@ Public Class valrevexGbeMacTable
         Dim i As Integer
         ' Find a non-selected row with the matching MAC.
         For i = 0 To 22
-            ' The first unselected, non-empty row in entries 0 to 22 that holds myMac takes
+            ' The first unselected, non-empty row of the shown section that holds myMac takes
             ' the mark. If none matches, nothing is marked.
-            If (MacAddrNow(i) <> m_MacZero) AndAlso _
-                ((MacAddrNow(i) = myMac) And _
+            If (MacAddrNow((m_Index + i) Mod 46) <> m_MacZero) AndAlso _
+                ((MacAddrNow((m_Index + i) Mod 46) = myMac) And _
                 (Not MacSelected(i))) Then
                 MacSelected(i) = True
                 SelectedMac(i) = myMac
