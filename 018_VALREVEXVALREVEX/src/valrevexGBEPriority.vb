@@ -675,9 +675,10 @@ Public Class valrevexGbePriority
 
                 Select Case Result
                     Case ConfigureResult.Failed
-                        ' Failed removes the newest undo values entry; Okay and Quiet only clear the
-                        ' edited flag.
+                        ' Failed removes the newest undo values and indices entries; Okay and Quiet
+                        ' only clear the edited flag.
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                     Case ConfigureResult.Quiet, ConfigureResult.Okay
                         m_IsEdited = False
                 End Select
