@@ -388,10 +388,12 @@ Public Class valrevexGbeEType
                     ' again.
                     Case ConfigureResult.ConfigureAccepted
                         m_IsEdited = False
-                    ' Rejected drops the undo values entry that Configure pushed for this attempt.
+                    ' Rejected drops the undo values and indices entries that Configure pushed for
+                    ' this attempt.
                     Case ConfigureResult.ConfigureRejected
                         ' Remove undo actions
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 End Select
             End If
         Catch e As Exception
