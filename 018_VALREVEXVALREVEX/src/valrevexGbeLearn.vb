@@ -888,7 +888,7 @@ Public Class valrevexGbeLearn
         End Try
     End Function
     ''' <summary>
-    ''' On Undone or Success the edit flag is cleared. On Failed the newest undo values entry is dropped.
+    ''' On Undone or Success the edit flag is cleared. On Failed the newest undo values and indices entries are dropped.
     ''' Nothing happens when the control is not edited.
     ''' </summary>
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
@@ -901,6 +901,7 @@ Public Class valrevexGbeLearn
                         m_IsEdited = False
                     Case ConfigureResult.Failed
                         If UndoValuesCollection.Count > 0 Then UndoValuesCollection.Remove(UndoValuesCollection.Count)
+                        If UndoIndicesCollection.Count > 0 Then UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                 End Select
             End If
 
