@@ -486,6 +486,9 @@ Partial Public Class valrevexGbeTdmSlots
                         'Undo values are the current ConfigValues that were just written to a configure
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                    End If
             End Select
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".ConfigureDone")
