@@ -608,9 +608,9 @@ Public Class valrevexGbeEType
                     Return True
                 End If
             Next
-            ' If no slot differs, the current flag is kept. Selecting the original value again
-            ' therefore leaves the control edited until Cancel, Undo or an accepted configure.
-            Return m_IsEdited
+            ' If no slot differs, nothing is pending. Selecting the original value again therefore
+            ' clears the edited flag.
+            Return False
         Catch
             Return False
         End Try
