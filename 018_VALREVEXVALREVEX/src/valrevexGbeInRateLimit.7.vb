@@ -42,8 +42,8 @@ Implements DatapointCustomControl
 
     ''' <summary>
     ''' Returns True at the first current value that differs from its stored value. If nothing
-    ''' differs, it returns the previous m_IsEdited, so once set, the flag is not cleared by
-    ''' reverting an edit. Any exception gives False.
+    ''' differs, it returns False, so reverting every edit clears the flag. Any exception gives
+    ''' False.
     ''' </summary>
     Private Function checkForConfig() As Boolean
         Try
@@ -61,7 +61,7 @@ Implements DatapointCustomControl
                     Next
                 Next
             Next
-            Return m_IsEdited
+            Return False
 
         Catch ex As Exception
             Return False
