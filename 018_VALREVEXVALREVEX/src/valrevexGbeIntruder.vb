@@ -661,7 +661,7 @@ Public Class valrevexGbeIntruder
                     Return True
                 End If
             Next
-            Return m_IsEdited
+            Return False
         Catch
             Return False
         End Try
