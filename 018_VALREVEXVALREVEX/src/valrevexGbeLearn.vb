@@ -1403,8 +1403,8 @@ Public Class valrevexGbeLearn
 
     ''' <summary>
     ''' Returns True as soon as any pending value differs from the device value. When none differs
-    ''' it returns the current m_IsEdited, so a flag that is already set stays set here. Only
-    ''' Cancel, Undo, ConfigureDone(Undone or Success) and Init clear it.
+    ''' it returns False, so reverting every edit clears the flag, as do Cancel, Undo,
+    ''' ConfigureDone(Undone or Success) and Init.
     ''' </summary>
     Private Function checkForConfig() As Boolean
         ' Verifies that some value has been changed from the start - this
@@ -1418,7 +1418,7 @@ Public Class valrevexGbeLearn
                 If PortModeNow(i) <> PortModeVal(i) Then Return True
                 If LearnLimitNow(i) <> LearnLimitVal(i) Then Return True
             Next
-            Return m_IsEdited
+            Return False
         Catch
             Return False
         End Try
