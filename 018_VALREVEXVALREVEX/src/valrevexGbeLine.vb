@@ -1628,8 +1628,8 @@ Public Class valrevexGbeLine
                 H4Xmt_1Now(m_SelectedTdm) = "x" + Hex(MyNewH4)
             End If
             Redraw()
-            ' checkForConfig keeps the flag set once edited, so stepping back to the original
-            ' digit still leaves the control edited.
+            ' checkForConfig clears the flag when nothing differs, so stepping back to the
+            ' original digit leaves the control unedited.
             m_IsEdited = checkForConfig()
             If m_IsEdited Then RaiseEvent OnValueChange()
         Catch ex As Exception
@@ -1638,8 +1638,7 @@ Public Class valrevexGbeLine
     End Sub
     ''' <summary>
     ''' Returns True when any working H4 value differs from its read-back value. Otherwise it
-    ''' returns the current flag, so it never clears an edit that is already set. Any exception
-    ''' yields False.
+    ''' returns False, so reverting every edit clears the flag. Any exception yields False.
     ''' </summary>
     Private Function checkForConfig() As Boolean
         Try
@@ -1649,7 +1648,7 @@ Public Class valrevexGbeLine
             For i As Integer = 0 To 3
                 If H4Xmt_2Now(i) <> H4Xmt_2Val(i) Then Return True
             Next i
-            Return m_IsEdited
+            Return False
         Catch
             Return False
         End Try
