@@ -520,8 +520,8 @@ Public Class valrevexGbePTrunk
                 Vidctrl.BackColor = SystemColors.Window
             End If
             Redraw()
-            ' This only sets the flag. Reverting every cell by hand leaves it set, and Cancel, a
-            ' successful ConfigureDone or Undo clears it.
+            ' Reverting every cell by hand clears the flag, as do Cancel, a successful
+            ' ConfigureDone or Undo.
             m_IsEdited = checkForConfig()
             If m_IsEdited Then
                 RaiseEvent OnValueChange()
@@ -566,9 +566,8 @@ Public Class valrevexGbePTrunk
                 If VidNow(idx) <> VidVal(idx) Then Return True
                 idx += 1
             Loop Until idx > 59
-            ' This is reached only when nothing differs, and it keeps the existing flag rather
-            ' than clearing it.
-            Return m_IsEdited
+            ' This is reached only when nothing differs, so nothing is pending.
+            Return False
         Catch
             Return False
         End Try
