@@ -924,10 +924,8 @@ Public Class valrevexGbeQvFilter
                     Return (True)
                 End If
             Next i
-            ' Returning the current flag makes it sticky. Once set, it stays set even after every
-            ' port is toggled back to its device value, until Cancel, Undo,
-            ' ConfigureDone(Complete) or Init clears it.
-            Return (m_IsEdited)
+            ' With every port back at its device value nothing is pending, so the flag clears.
+            Return (False)
         Catch
             Return (False)
         End Try
