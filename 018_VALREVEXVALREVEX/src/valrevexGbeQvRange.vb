@@ -782,9 +782,9 @@ Public Class valrevexGbeQvRange
             For cnt = 0 To 49
                 If QVidNow(cnt) <> QVidVal(cnt) Then Return True
             Next
-            ' Once set, m_IsEdited stays True even if every value is typed back to its loaded
-            ' value. Only Cancel, ConfigureDone or Undo clear it.
-            Return m_IsEdited
+            ' With every value typed back to its loaded value nothing is pending, so the flag
+            ' clears.
+            Return False
         Catch
             Return False
         End Try
