@@ -839,9 +839,9 @@ Partial Public Class valrevexGbeTrunkIn
                     Return True
                 End If
             Next
-            ' Once m_IsEdited is true it stays true, even if every slot is set back to its
-            ' original state.
-            Return m_IsEdited
+            ' With every slot set back to its original state nothing is pending, so the flag
+            ' clears.
+            Return False
         Catch
             Return False
         End Try
