@@ -94,6 +94,31 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' Line Monitor: pipe 1's transmitted H4 byte is shown as two hex digits, for the test digit
+        ''' of set _1 (firmware below 32: digit A gives 0A) and of set _2 (the served "0X" gives 0F).
+        ''' </summary>
+        <Theory>
+        <InlineData(0, "H4Xmt_1", "xA", "x0", "0A")>
+        <InlineData(64, "H4Xmt_2", "0X", "0X", "0F")>
+        Public Sub LineMonitor_H4Byte_IsShownAsTwoHexDigits(firmware As Integer, datapoint As String, stored As String, served As String, shown As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                Dim line = Find(Of Global.VALREVEX.VALREVEX.valrevexGbeLine)(screen, "ValrevexGbeLineL")
+                ShowPageOf(line)
+                w.OpenSession()
+                Try
+                    line.FirmwareVersion = firmware
+                    line.UnitOption = 0
+                    w.Restore(4, datapoint, stored)
+                    WaitForRefresh()
+                    Assert.Contains(shown, Texts(line))
+                Finally
+                    w.Restore(4, datapoint, served)
+                End Try
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
