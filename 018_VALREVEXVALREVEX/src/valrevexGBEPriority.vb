@@ -378,6 +378,7 @@ Public Class valrevexGbePriority
 
             ' Cleared first because RefreshFromArray ignores data while an edit is pending.
             m_IsEdited = False
+            Me.Enabled = True
             If Data IsNot Nothing Then RefreshFromArray(Data)
 
         Catch ex As Exception
