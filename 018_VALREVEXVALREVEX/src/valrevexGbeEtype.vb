@@ -223,6 +223,7 @@ Public Class valrevexGbeEType
             ' This is cleared before the initial refresh, because RefreshFromArray does nothing
             ' while edits are pending.
             m_IsEdited = False
+            Me.Enabled = True
             If Data IsNot Nothing Then RefreshFromArray(Data)
         Catch ex As Exception
             ' A failed init leaves the control disabled, and RefreshFromArray then ignores all
