@@ -344,6 +344,7 @@ Partial Public Class valrevexGbeInRateLimit
 
             'for the initialization the datapoint is set to non edited
             m_IsEdited = False
+            Me.Enabled = True
             ' With no Data, the values are not loaded and the Now/Val arrays keep whatever they
             ' held before.
             If Not Data Is Nothing Then
