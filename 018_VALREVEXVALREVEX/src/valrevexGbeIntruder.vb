@@ -266,6 +266,7 @@ Public Class valrevexGbeIntruder
 
             m_IsEdited = False
 
+            Enabled = True
             If Data IsNot Nothing Then RefreshFromArray(Data)
         Catch ex As Exception
             Enabled = False
