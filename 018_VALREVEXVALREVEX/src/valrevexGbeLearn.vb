@@ -603,6 +603,7 @@ Public Class valrevexGbeLearn
             ' Cleared before RefreshFromArray, which ignores data while the control is edited.
             m_IsEdited = False 'Initially not edited
 
+            Me.Enabled = True
             If Not (Data Is Nothing) Then
                 RefreshFromArray(Data)
             End If
