@@ -571,6 +571,7 @@ Public Class valrevexGbeLine
             ' Cleared before the first refresh because RefreshFromArray skips while edits are
             ' pending.
             m_IsEdited = False
+            Me.Enabled = True
             If Data Is Nothing = False Then
                 RefreshFromArray(Data)
             End If
