@@ -364,6 +364,7 @@ Public Class valrevexGbeMacAllowed
             dpQvid = GroupObj.Datapoints.Item(dpQvidindex)
             dpConflict = GroupObj.Datapoints.Item(dpConflictIndex)
 
+            Me.Enabled = True
             If Not Data Is Nothing Then
                 RefreshFromArray(Data)
             End If
