@@ -325,6 +325,7 @@ Public Class valrevexGbeMacDelete
             dpCommitIndex = CShort(group.DatapointIndexByName(CommitName))
             dpMacAddr = group.Datapoints(dpMacAddrindex)
 
+            Me.Enabled = True
             If Data IsNot Nothing Then RefreshFromArray(Data)
 
         Catch ex As Exception
