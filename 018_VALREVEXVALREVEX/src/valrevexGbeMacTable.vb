@@ -448,6 +448,7 @@ Public Class valrevexGbeMacTable
             m_ConfigInProgress = False
             m_cfgInProgress = 0
 
+            Enabled = True
             ' RefreshFromArray needs the indices resolved above, so this call must stay last.
             If Not Data Is Nothing Then
                 RefreshFromArray(Data)
