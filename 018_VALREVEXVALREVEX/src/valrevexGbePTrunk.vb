@@ -218,12 +218,13 @@ Public Class valrevexGbePTrunk
     Private Sub Init(ByVal Obj As Object, ByVal Data As System.Array) Implements valrevexCustomControl.Init
         Try
             Dim myunit As IUnit = Obj
-            ' grpindex is one-based. If any lookup here throws, the control stays disabled.
+            ' grpindex is one-based. If any lookup here throws, the control stays disabled until a later Init succeeds.
             Dim mygroup As IGroup = myunit.Groups(grpindex - 1)
             VidIndex = mygroup.DatapointIndexByName(VidName)
             ConflictIndex = mygroup.DatapointIndexByName(ConflictName)
             dpVid = mygroup.Datapoints(VidIndex)
             m_IsEdited = False
+            Me.Enabled = True
             If Data IsNot Nothing Then
                 RefreshFromArray(Data)
             End If
