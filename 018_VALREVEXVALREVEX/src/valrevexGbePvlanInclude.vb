@@ -293,12 +293,13 @@ Public Class valrevexGbePvlanInclude
         Try
             Dim Unit As IUnit = Obj
             ' Any failure disables the control. RefreshFromArray requires Enabled, so a control
-            ' that failed Init ignores all later device data.
+            ' that failed Init ignores device data until a later Init succeeds.
             Dim Group As IGroup = Unit.Groups(Me.grpindex - 1)
             Me.IncludeIndex = Group.DatapointIndexByName(Me.dpName)
             dpInclude = Group.Datapoints(Me.IncludeIndex)
             ' Make sure to indicate unedited control
             Me.m_IsEdited = False
+            Me.Enabled = True
             If Not (Data Is Nothing) Then
                 ' Chain the data to ourselves
                 Call RefreshFromArray(Data)
