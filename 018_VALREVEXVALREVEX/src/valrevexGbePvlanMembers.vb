@@ -229,6 +229,7 @@ Partial Public Class valrevexGbePvlanMembers
 
             m_IsEdited = False
 
+            Me.Enabled = True
             If Not Data Is Nothing Then
                 RefreshFromArray(Data)
             End If
