@@ -492,6 +492,7 @@ Public Class valrevexGbeQvFilter
             If (QfModeIndex > -1) Then
                 'Update the control state from the contents of the 
                 m_IsEdited = False
+                Me.Enabled = True
                 ' The edited flag was just cleared, so this refresh is not skipped.
                 If (Not Data Is Nothing) Then
                     RefreshFromArray(Data)
