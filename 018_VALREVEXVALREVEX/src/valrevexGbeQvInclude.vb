@@ -251,6 +251,7 @@ Public Class valrevexGbeQvInclude
       'Set base properties
       m_IsEdited = False 'Flag for unsaved data
 
+      Me.Enabled = True
       If Data IsNot Nothing Then
         RefreshFromArray(Data)
       End If
