@@ -388,6 +388,7 @@ Partial Public Class valrevexGbeQvLanMembers
 
             m_IsEdited = False
 
+            Enabled = True
             If Not Data Is Nothing Then
                 DatapointCustomControl_RefreshFromArray(Data)
             End If
