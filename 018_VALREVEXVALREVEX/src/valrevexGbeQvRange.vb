@@ -296,6 +296,7 @@ Public Class valrevexGbeQvRange
                 Me.dpQVid = g.Datapoints(Me.QVidIndex)
                 m_IsEdited = False
 
+                Me.Enabled = True
                 If Not (Data Is Nothing) Then
                     RefreshFromArray(Data)
                 End If
