@@ -306,6 +306,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
             ' Update the control using the array containing current value(s) of
             ' the datapoint(s) passed by the caller.
 
+            Me.Enabled = True
             If Data Is Nothing Then
                 'nop
             Else
