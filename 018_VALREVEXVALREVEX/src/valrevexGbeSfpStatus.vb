@@ -212,6 +212,7 @@ Public Class valrevexGbeSfpStatus
             Next i
             '
             m_IsEdited = False
+            Enabled = True
             If Not Data Is Nothing Then RefreshFromArray(Data)
         Catch ex As Exception
             ' Any failure here disables the control. RefreshFromArray then exits at once, so
