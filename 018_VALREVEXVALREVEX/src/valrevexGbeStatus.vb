@@ -188,6 +188,7 @@ Partial Public Class valrevexGbeStatus
             ' every assigned port, so Init must succeed before such a port can be drawn.
             dpPortStatus = myGroup.Datapoints(PortStatusIndex)
             m_IsEdited = False
+            Me.Enabled = True
             If Data IsNot Nothing Then
                 RefreshFromArray(Data)
             End If
