@@ -740,6 +740,7 @@ Imports System.ComponentModel
             m_IsEdited = False
 
 
+            Me.Enabled = True
             ' With no data, the grid keeps its current values until the first refresh.
             If Not (Data Is Nothing) Then
                 RefreshFromArray(Data)
