@@ -289,6 +289,7 @@ Partial Public Class valrevexGbeSummaryEth
             'set IsEdited to False now that the data is loaded into the control
             m_IsEdited = False
 
+            Enabled = True
             ' The indices above and the m_IsEdited reset must come first, because RefreshFromArray
             ' reads the indices and does nothing while m_IsEdited is True.
             If (Data IsNot Nothing) Then
@@ -296,8 +297,8 @@ Partial Public Class valrevexGbeSummaryEth
             End If
 
         Catch ex As Exception
-            ' After a failed Init the control stays disabled. RefreshFromArray then skips every
-            ' update without raising an error.
+            ' After a failed Init the control stays disabled until a later Init succeeds.
+            ' RefreshFromArray then skips every update without raising an error.
             Enabled = False
             RaiseEvent PassError(ex, Name + ".Init")
         End Try
