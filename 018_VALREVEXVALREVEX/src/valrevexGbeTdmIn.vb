@@ -489,6 +489,7 @@ Partial Public Class valrevexGbeTdmIn
             ' Cleared before the refresh, because RefreshFromArray does nothing while m_IsEdited
             ' is set.
             m_IsEdited = False
+            Me.Enabled = True
             If Not Data Is Nothing Then
                 RefreshFromArray(Data)
             End If
