@@ -247,6 +247,7 @@ Partial Public Class valrevexGbeTdmSlots
             dpPortMode = agroup.Datapoints(PortModeIndex)
 
             m_IsEdited = False
+            Me.Enabled = True
             ' m_IsEdited is cleared first so that RefreshFromArray accepts the initial data.
             If Not Data Is Nothing Then RefreshFromArray(Data)
         Catch ex As Exception
