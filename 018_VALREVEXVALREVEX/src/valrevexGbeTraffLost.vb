@@ -291,6 +291,7 @@ Public Class valrevexGbeTraffLost
             dpLineLeft = Grp.Datapoints(LineLeftIndex)
             dpLineRight = Grp.Datapoints(LineRightIndex)
 
+            Me.Enabled = True
             ' If we have a data values to restore.
             If Not Data Is Nothing Then
                 ' The datapoint indices are resolved first because ReDraw reads the data array at
@@ -299,7 +300,7 @@ Public Class valrevexGbeTraffLost
             End If
         Catch ex As Exception
             ' While the control is disabled, valrevexRefreshFromArray ignores every later update, so a
-            ' failed Init leaves the grid without values for the life of the control.
+            ' failed Init leaves the grid without values until a later Init succeeds.
             Me.Enabled = False
             RaiseEvent PassError(ex, Me.Name + ".Init")
         End Try
