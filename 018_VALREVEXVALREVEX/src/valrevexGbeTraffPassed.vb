@@ -300,10 +300,11 @@ Public Class valrevexGbeTraffPassed
             dpLineLeft = G.Datapoints(LineLeftIndex)
             dpLineRight = G.Datapoints(LineRightIndex)
 
+            Me.Enabled = True
             If Not Data Is Nothing Then RefreshFromArray(Data)                  'refresh form display from data array
         Catch ex As Exception
-            ' Once disabled, RefreshFromArray skips every redraw. Nothing in this control sets
-            ' Enabled back to True.
+            ' Once disabled, RefreshFromArray skips every redraw until a later Init succeeds and
+            ' sets Enabled back to True.
             Me.Enabled = False                                                  'custom object error
             RaiseEvent PassError(ex, Me.Name & ".Init")                         'The Error event with object and method name
         End Try
