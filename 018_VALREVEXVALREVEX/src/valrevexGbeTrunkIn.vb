@@ -294,6 +294,7 @@ Partial Public Class valrevexGbeTrunkIn
             dpAssigned1 = group.Datapoints.Item(Trunk1AssignIndex) 'we'll use this later, when assigning pvid slots
 
             m_IsEdited = False
+            Me.Enabled = True
             If Data IsNot Nothing Then
                 RefreshFromArray(Data)
             End If
