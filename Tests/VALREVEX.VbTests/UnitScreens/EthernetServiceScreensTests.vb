@@ -116,6 +116,26 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>Eth1000's QVLAN filter takes a pasted port's filter word (port 3) and configures it to that port's item.</summary>
+        <Fact>
+        Public Sub Eth1000_QvFilter_TakesAPastedPortsFilterAndConfiguresIt()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                ShowPageOf(Find(Of Control)(screen, "ValrevexGbeQvFilter1"))
+                w.OpenSession()
+                Try
+                    Dim grp = w.Unit.Groups()(2)
+                    Dim items As New List(Of Global.VALREVEX.InventoryItem) From {
+                        New Global.VALREVEX.InventoryItem With {.GroupIndex = 2, .GroupName = grp.Name, .DatapointIndex = grp.DatapointIndexByName("QvFilterMode"), .DatapointName = "QvFilterMode", .ArrayIndex = 2, .Value = "0"}}
+                    CType(screen, Global.VALREVEX.IUnitCustomControl).Paste(0, 0, items)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("0", w.ServiceValue(2, "QvFilterMode", 2))
+                Finally
+                    w.Restore(2, "QvFilterMode", "2", 2)
+                End Try
+            End Using
+        End Sub
+
         ' ---- The rules of the screens' handlers ----
 
         <Fact>
