@@ -62,6 +62,31 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>Port Summary: a port's learned-address count offers its Clear menu, and the clear is configured to the port's item.</summary>
+        <Fact>
+        Public Sub LearnCount_ClearFromItsMenu_IsConfigured()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                Find(Of TabControl)(screen, "MainTabControl").SelectedTab = Find(Of TabPage)(screen, "TabSummary")
+                WaitForRefresh()
+                Dim count = Find(Of Control)(Find(Of Control)(screen, "ValrevexGbeSecCount1"), "LearnCount2")
+                Dim menu = count.ContextMenuStrip
+                Assert.NotNull(menu)
+                w.OpenSession()
+                Try
+                    ' As a right click opens it: the menu notes the count as its source, then shows.
+                    GetType(ContextMenuStrip).GetMethod("SetSourceControl", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(menu, New Object() {count})
+                    menu.Show(count, New Drawing.Point(1, 1))
+                    menu.Items(0).PerformClick()
+                    menu.Close()
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("True", w.ServiceValue(3, "MacPortClr", 1))
+                Finally
+                    w.Restore(3, "MacPortClr", "False", 1)
+                End Try
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
