@@ -332,6 +332,9 @@ Public Class valrevexQvLanMembers
                     If (UndoValuesCollection.Count > 0) Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                    End If
             End Select
         Catch
 
