@@ -49,6 +49,9 @@ Partial Public Class valrevexTsiStm1a
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
+                        If UndoIndicesCollection.Count > 0 Then
+                            UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                        End If
                     Case ConfigureResult.ApplyError
                         'Probably don't need to do anything here, just let the post_qadbp4_show
                         'Exit early error messages do the work.
