@@ -797,6 +797,9 @@ Partial Public Class valrevexTsiStm4
                     If UndoValuesCollection.Count > 0 Then
                         UndoValuesCollection.Remove(UndoValuesCollection.Count)
                     End If
+                    If UndoIndicesCollection.Count > 0 Then
+                        UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
+                    End If
             End Select
 
         End If
