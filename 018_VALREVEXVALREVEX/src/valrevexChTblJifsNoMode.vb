@@ -598,6 +598,9 @@ Partial Public Class valrevexChTblJifsNoMode
                         If Me.UndoValuesCollection.Count > 0 Then
                             Me.UndoValuesCollection.Remove(Me.UndoValuesCollection.Count)
                         End If
+                        If Me.UndoIndicesCollection.Count > 0 Then
+                            Me.UndoIndicesCollection.Remove(Me.UndoIndicesCollection.Count)
+                        End If
                 End Select
             End If
         Catch
