@@ -97,11 +97,11 @@ Partial Public Class STM1cbw : Inherits UnitBaseControl
                 k = IndicesArray.GetUpperBound(0)
                 For i = IndicesArray.GetLowerBound(0) To k - 1
                     If CInt(IndicesArray.GetValue(i, 2)) = j Then
-                        ' A pasted ActiveConfig goes first, else to the row mirrored from the end.
+                        ' A pasted ActiveConfig goes first, else to the last row.
                         If m_ActiveConfigPasted Then
                             SwapValues(i, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Else
-                            SwapValues(i, k, IndicesArray, ValuesArray)
+                            SwapValues(i, IndicesArray.GetUpperBound(0), IndicesArray, ValuesArray)
                         End If
                         Exit For
                     End If
@@ -121,7 +121,7 @@ Partial Public Class STM1cbw : Inherits UnitBaseControl
 
             If AllowConfigTwo.Checked Then
                 k = IndicesArray.GetUpperBound(0)
-                For i = IndicesArray.GetLowerBound(0) To k - 1
+                For i = IndicesArray.GetLowerBound(0) To k
                     If CInt(IndicesArray.GetValue(i, 2)) = j Then
                         SwapValues(i, IndicesArray.GetLowerBound(0), IndicesArray, ValuesArray)
                         Exit For
