@@ -77,6 +77,36 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The rows a configure sends keep the other settings first, then the slot releases, then
+        ''' the slot assignments (a slot is freed before another channel takes it).
+        ''' </summary>
+        <Theory>
+        <InlineData("JIF", "SlotS|SlotR", "PriorityS|PriorityR|ThreshS")>
+        <InlineData("JIFTIE", "SlotS|SlotR", "PriorityS|PriorityR|ThreshS")>
+        Public Sub ConfigureSendsTheSlotAssignmentsLast(model As String, slots As String, settings As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim s As Control = w.Open("R2N2-" & model)
+                Dim n As Integer = 0
+                For Each name In slots.Split("|"c)
+                    n += 1
+                    Pick(Find(Of ComboBox)(s, name), "Slot #" & n)
+                Next
+                For Each name In settings.Split("|"c)
+                    Dim cb As ComboBox = Find(Of ComboBox)(s, name)
+                    Pick(cb, Items(cb).First(Function(i) i <> cb.Text AndAlso i <> "-"))
+                Next
+                Dim indices As Array = Nothing, values As Array = Nothing
+                CType(s, Global.VALREVEX.IUnitCustomControl).Configure(False, indices, values)
+                Dim slot As Integer = w.Unit.Groups()(0).DatapointIndexByName("JvtSlot")
+                Dim ranks As New List(Of Integer)
+                For i As Integer = 0 To values.Length - 1
+                    ranks.Add(If(CInt(indices.GetValue(i, 2)) <> slot, 0, If(values.GetValue(i).ToString = "-", 1, 2)))
+                Next
+                Assert.Equal(ranks.OrderBy(Function(r) r), ranks)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub JIF_ASlotHeldByAnotherChannelIsNotOffered()
             Using w As New UnitWindowOnStandIn()
