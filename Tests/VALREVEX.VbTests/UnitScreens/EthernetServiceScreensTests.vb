@@ -270,6 +270,19 @@ Namespace UnitScreens
         End Sub
 
         <Fact>
+        Public Sub IPSU_LocalIpThatIsNotAnAddress_DisablesTheWebButton()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-IPSU")
+                Dim localIP = Find(Of Control)(screen, "LocalIP")
+                Dim web = Find(Of Button)(screen, "WebButton")
+                localIP.Text = "192.168.10.10"
+                Assert.True(web.Enabled)
+                localIP.Text = "-"
+                Assert.False(web.Enabled)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub IPSU2_Dhcp_DisablesTheAddressesToSet()
             Using w As New UnitWindowOnStandIn()
                 Dim screen = w.Open("R2N2-IPSU2")
