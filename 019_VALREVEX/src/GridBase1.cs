@@ -202,9 +202,9 @@ namespace VALREVEX
             // caught here.
             if (m_ItemHeight == 0) return 0;
             // Rows are numbered from 1 and the result is capped at m_NumberOfRows. With ItemHeight
-            // 20, Y 0 gives 1.01, so row 1; Y 19 gives 1.96, still row 1; Y 20 gives 2.01, so row
-            // 2. There is no lower bound, so a Y well above the control can give 0 or less.
-            return System.Math.Min(m_NumberOfRows, (int)((float)Y / (float)m_ItemHeight + 1.01));
+            // 20, Y 0 to 19 give row 1 and Y 20 gives row 2. There is no lower bound, so a Y above
+            // the control gives 0 or less.
+            return System.Math.Min(m_NumberOfRows, (int)System.Math.Floor((float)Y / (float)m_ItemHeight) + 1);
         }
         /// <summary>
         /// determine background color based on custom color
