@@ -456,9 +456,9 @@ namespace VALREVEX
             if (m_CellWidth == 0 || m_ItemHeight == 0)
                 return new Point(0, 0);
             // Maps client pixels to a 1-based (column, row) point. With X = 45 and a cell width of
-            // 20, 45/20 + 1.01 = 3.26, which truncates to column 3. The point (0,0) is used
-            // elsewhere to mean "no cell".
-            return new Point((int)((float)X / (float)m_CellWidth + 1.01), (int)((float)Y / (float)m_ItemHeight + 1.01));
+            // 20, 45/20 = 2.25 floors to 2, so column 3. The point (0,0) is used elsewhere to mean
+            // "no cell".
+            return new Point((int)System.Math.Floor((float)X / (float)m_CellWidth) + 1, (int)System.Math.Floor((float)Y / (float)m_ItemHeight) + 1);
         }
 
         private Brush CellForeBrush(int Row, int Col)
