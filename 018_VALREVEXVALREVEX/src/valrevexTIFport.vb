@@ -560,29 +560,8 @@ Public Class valrevexTIFport
                         ' The NMS values read here become the baseline that CheckForJifPortConfig
                         ' compares against.
                         VtNmsOld = VtNms
-                        If cbNMS.Enabled = True Then
-                            cbNMS.BackColor = SystemColors.Window
-                        Else
-                            cbNMS.BackColor = SystemColors.Control
-                        End If
-                        ' The handler is detached so this programmatic text change is not taken as
-                        ' a user choice that would rewrite bits and raise OnValueChange.
-                        RemoveHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
-                        cbNMS.Text = VtNms
-                        AddHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
-
                         VtAssignedOld = VtAssigned
-                        If cbNMS.Text = "-" Then
-                            ckAssigned.Enabled = False
-                            ckAssigned.BackColor = SystemColors.Control
-                        Else
-                            ' Detached for the same reason as the combo box handler above.
-                            RemoveHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
-                            ckAssigned.Enabled = True
-                            ckAssigned.Checked = VtAssigned
-                            ckAssigned.BackColor = SystemColors.Window
-                            AddHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
-                        End If
+                        ShowNms()
                     End If
                 End If
             End If
@@ -621,30 +600,40 @@ Public Class valrevexTIFport
             If m_UnitType = valrevexTIFport.UnitType.STM1 Then
                 VtNms = VtNmsOld
                 VtAssigned = VtAssignedOld
-                RemoveHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
-                cbNMS.Text = VtNms
-                AddHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
-                If cbNMS.Enabled = True Then
-                    cbNMS.BackColor = SystemColors.Window
-                Else
-                    cbNMS.BackColor = SystemColors.Control
-                End If
-                If cbNMS.Text = "-" Then
-                    ckAssigned.Enabled = False
-                    ckAssigned.BackColor = SystemColors.Control
-                Else
-                    RemoveHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
-                    ckAssigned.Enabled = True
-                    ckAssigned.Checked = VtAssigned
-                    ckAssigned.BackColor = SystemColors.Window
-                    AddHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
-                End If
+                ShowNms()
             End If
         Catch e As Exception
             RaiseEvent PassError(e, ".Cancel")
         End Try
 
         m_IsEdited = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows VtNms in the NMS combo box and VtAssigned in the Assigned check box (STM1)
+    ''' </summary>
+    Private Sub ShowNms()
+        If cbNMS.Enabled = True Then
+            cbNMS.BackColor = SystemColors.Window
+        Else
+            cbNMS.BackColor = SystemColors.Control
+        End If
+        ' The handler is detached so this programmatic text change is not taken as
+        ' a user choice that would rewrite bits and raise OnValueChange.
+        RemoveHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
+        cbNMS.Text = VtNms
+        AddHandler cbNMS.SelectedValueChanged, AddressOf cbNMS_SelectedValueChanged
+        If cbNMS.Text = "-" Then
+            ckAssigned.Enabled = False
+            ckAssigned.BackColor = SystemColors.Control
+        Else
+            ' Detached for the same reason as the combo box handler above.
+            RemoveHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
+            ckAssigned.Enabled = True
+            ckAssigned.Checked = VtAssigned
+            ckAssigned.BackColor = SystemColors.Window
+            AddHandler ckAssigned.CheckedChanged, AddressOf ckAssigned_CheckedChanged
+        End If
     End Sub
 
     ''' <summary>
