@@ -64,10 +64,11 @@ Partial Public Class T1NMS
         End Select
     End Sub
     Private Sub MainTabControl_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainTabControl.SelectedIndexChanged
+        Dim CurrentTab As TabPage = Nothing
         Try
             Dim index As Integer = MainTabControl.SelectedIndex
             'makes the current tab invisible
-            Dim CurrentTab As TabPage = MainTabControl.TabPages(index)
+            CurrentTab = MainTabControl.TabPages(index)
             CurrentTab.Visible = False
             Cursor = Cursors.WaitCursor
             SelectedCollectionIndex = index
@@ -77,8 +78,9 @@ Partial Public Class T1NMS
         Catch
             ' ignore canceled
         Finally
-            ' Restores the cursor even when setting SelectedCollectionIndex throws.
+            ' Restores the cursor and the tab visibility even when setting SelectedCollectionIndex throws.
             Cursor = Cursors.Default
+            If CurrentTab IsNot Nothing Then CurrentTab.Visible = True
         End Try
     End Sub
 
@@ -207,7 +209,7 @@ Partial Public Class T1NMS
 
             ' Text that is not a number makes CType throw. The Catch below then reports it,
             ' and no file is written.
-            Dim NonDownloadedAlarms As Integer = CType(NonDownloadedAlarm.Text.ToString, Integer)
+            Dim NonDownloadedAlarms As Integer = CType(CStr(NonDownloadedAlarm.Invoke(New Func(Of String)(Function() NonDownloadedAlarm.Text))), Integer)
             Dim slots As Integer = 10
             ' This is a ceiling division into batches of ten. For example, 23 alarms gives 2
             ' full batches plus a remainder of 3, so 3 loops. 20 alarms gives exactly 2 loops.
@@ -280,13 +282,15 @@ Partial Public Class T1NMS
             Next i
             My.Computer.FileSystem.WriteAllText(path, "</body></HTML>" & vbCrLf, True)
 
-            CancelForm = e.Argument
-            ' The dialog belongs to the UI thread, so Close is marshalled with BeginInvoke
-            ' rather than called from the worker thread. It is reached after a normal finish
-            ' and after a cancelled loop exit.
-            CancelForm.BeginInvoke(New MethodInvoker(AddressOf CancelForm.Close))
         Catch ex As Exception
             TransferError(ex, "Download alarms")
+        Finally
+            CancelForm = e.Argument
+            e.Result = CancelForm
+            ' The dialog belongs to the UI thread, so Close is marshalled with BeginInvoke
+            ' rather than called from the worker thread. It is reached after a normal finish,
+            ' after a cancelled loop exit and after a failure.
+            CancelForm.BeginInvoke(New MethodInvoker(AddressOf CancelForm.Close))
         End Try
 
         Cursor.Current = Cursors.Default
@@ -301,6 +305,8 @@ Partial Public Class T1NMS
             ' The path is built the same way as in DoWork, so both must change together. This
             ' message is shown whether the run finished, was cancelled, or failed.
             MessageBox.Show(String.Format("The NMS Alarm Download Process is Complete NOW. Alarm Report is in: {0}{1}", appDataFolder, logFileFolder), "NMS Download Results", MessageBoxButtons.OK)
+            Dim dlg As CancelDlg = TryCast(e.Result, CancelDlg)
+            If dlg IsNot Nothing Then dlg.Dispose()
         Catch
         End Try
     End Sub
