@@ -34,23 +34,25 @@ Public Class TUG3
 #Region "Events"
 
     Private Sub tab_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim loc_tab_page As TabPage = Nothing
         Try
             Dim loc_current_tab_page As Integer = tabMain.SelectedIndex
 
-            Dim loc_tab_page As TabPage
             loc_tab_page = tabMain.TabPages(loc_current_tab_page)
             loc_tab_page.Visible = False
 
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
 
             SelectedCollectionIndex = loc_current_tab_page
-            Me.Cursor = Windows.Forms.Cursors.Default
 
-            loc_tab_page.Visible = True
+            ' This runs only when the switch above succeeds.
+            lblHelp.Text = ""
         Catch ex As Exception
+            TransferError(ex, Me.Name & "tab_SelectedIndexChanged")
+        Finally
+            Me.Cursor = Windows.Forms.Cursors.Default
+            If loc_tab_page IsNot Nothing Then loc_tab_page.Visible = True
         End Try
-        ' This runs even when the switch above throws.
-        lblHelp.Text = ""
     End Sub
 
 #End Region
