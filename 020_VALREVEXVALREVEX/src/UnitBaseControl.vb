@@ -179,6 +179,7 @@ Public Partial Class UnitBaseControl
                 End If
 
             Catch
+                Return False
             End Try
             Return True
         End Get
@@ -1628,7 +1629,9 @@ Public Partial Class UnitBaseControl
             ev.Graphics.DrawLine(m_PrintPen, LeftMargin, headerRect.Bottom, RightMargin, headerRect.Bottom)
 
             ' The image is placed one header height below the rule.
-            ev.Graphics.DrawImage(Me.CaptureImage(), LeftMargin, headerRect.Bottom + headerRect.Height)
+            Using capturedImage As Drawing.Image = Me.CaptureImage()
+                ev.Graphics.DrawImage(capturedImage, LeftMargin, headerRect.Bottom + headerRect.Height)
+            End Using
 
         Catch ex As Exception
             ev.Graphics.DrawString(ex.ToString(), m_HeaderFont, Brushes.Black, ev.MarginBounds.Left, CType((ev.MarginBounds.Top + 20), Single))
