@@ -77,9 +77,14 @@ Partial Public Class FXO42
             Dim CurrentTabPage As System.Windows.Forms.TabPage = MainTabControl.TabPages(index)
             CurrentTabPage.Visible = False
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
-            SelectedCollectionIndex = index
-            Me.Cursor = Windows.Forms.Cursors.Default
-            CurrentTabPage.Visible = True
+            Try
+                SelectedCollectionIndex = index
+            Catch ex As Exception
+                TransferError(ex, Me.Name & "MainTabControl_SelectedIndexChanged")
+            Finally
+                Me.Cursor = Windows.Forms.Cursors.Default
+                CurrentTabPage.Visible = True
+            End Try
         Catch
         End Try
     End Sub
