@@ -174,7 +174,7 @@ Partial Public Class VIDEO_I
     ''' The sender must be a NumericUpDown, or DirectCast throws. Each case re-applies the rule that
     ''' a zero value disables the matching port combo.
     ''' </summary>
-    Private Sub FarVnaBrdcPortEnable(sender As Object, e As EventArgs) Handles FarVnaMultMB1.ValueChanged, FarVnaMultMB2.ValueChanged, FarVnaMultSB1.ValueChanged
+    Private Sub FarVnaBrdcPortEnable(sender As Object, e As EventArgs) Handles FarVnaNumMB1.ValueChanged, FarVnaNumMB2.ValueChanged, FarVnaNumSB1.ValueChanged, FarVnaMultMB1.ValueChanged, FarVnaMultMB2.ValueChanged, FarVnaMultSB1.ValueChanged
         Select Case DirectCast(sender, NumericUpDown).Name
             Case "FarVnaNumMB1"
                 FarVportVnaMB1.Enabled = Not FarVnaNumMB1.Value = 0 AndAlso GroupEnabledMB1.Checked
