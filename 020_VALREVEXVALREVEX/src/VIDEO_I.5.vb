@@ -446,7 +446,7 @@ Partial Public Class VIDEO_I
         Me.lblMotionMessageVportBrdc.TabIndex = 219
         Me.lblMotionMessageVportBrdc.Text = "Port"
         Me.lblMotionMessageVportBrdc.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblMotionMessageVportBrdc.valrevexDpName = "VideoInputStatus"
+        Me.lblMotionMessageVportBrdc.valrevexDpName = "MotionMessageVport"
         Me.lblMotionMessageVportBrdc.valrevexGrpIndex = 1
         '
         'lblMotionMessageGroup
