@@ -57,12 +57,13 @@ Partial Public Class VIDEO_I
 
     End Sub
     Private Sub AddControls(ByVal ctrl As Control, ByVal tabIndex As Integer)
-        ' A failing child ends registration of its remaining siblings without any report.
-        Try
-            For Each lSubControl As Control In ctrl.Controls
+        ' A failing child is reported and its remaining siblings are still registered.
+        For Each lSubControl As Control In ctrl.Controls
+            Try
                 AddDpControl(lSubControl, tabIndex)
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+                TransferError(ex, "Add control")
+            End Try
+        Next
     End Sub
 End Class
