@@ -344,7 +344,8 @@ Partial Public Class VIDEO_O
         For d As Integer = 1 To myIndentCount
           myIndentString &= " "
         Next
-        If myLine.Text <> "" AndAlso myLine.Text.Length <= 32 Then myLine.Text = myIndentString & myLine.Text
+        Dim myText As String = myLine.Text.TrimStart(" "c)
+        If myText <> "" AndAlso myText.Length <= 32 Then myLine.Text = myIndentString & myText
       End If
     Catch
     End Try
