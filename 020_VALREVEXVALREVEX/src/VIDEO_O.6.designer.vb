@@ -584,7 +584,7 @@ Partial Public Class VIDEO_O
     Me.lblClosedCaption.TabIndex = 44
     Me.lblClosedCaption.Text = "Closed Caption"
     Me.lblClosedCaption.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-    Me.lblClosedCaption.valrevexDpName = "SyncMode"
+    Me.lblClosedCaption.valrevexDpName = "ClosedCaptionEnabled"
     Me.lblClosedCaption.valrevexGrpIndex = 1
     '
     'BNCEnabled
