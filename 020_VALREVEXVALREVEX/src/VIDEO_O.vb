@@ -45,6 +45,7 @@ Partial Public Class VIDEO_O
             ' Runs only after every tab's controls are registered.
             Call AddTagsToUpdatePeriod()
         Catch Ex As Exception
+            TransferError(Ex, "Create control")
 
         End Try
     End Sub
