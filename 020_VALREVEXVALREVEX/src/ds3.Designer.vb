@@ -839,7 +839,7 @@ Partial Class ds3
         Me.ValrevexHeader10.TabIndex = 49
         Me.ValrevexHeader10.Text = "Loopback"
         Me.ValrevexHeader10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ValrevexHeader10.valrevexDpName = "PrbsPattern"
+        Me.ValrevexHeader10.valrevexDpName = "Loopback"
         Me.ValrevexHeader10.valrevexGrpIndex = 1
         '
         'ValrevexComboBox4
