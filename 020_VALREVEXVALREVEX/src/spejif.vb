@@ -48,7 +48,10 @@ Public Class spejif
 
             'Now its safe to enable that tab group
             selectedTab.Visible = True
-        Catch
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            selectedTab.Visible = True
+            TransferError(ex, Me.Name & "tab_SelectedIndexChanged")
         End Try
         Me.lblHelp.Text = ""
     End Sub
