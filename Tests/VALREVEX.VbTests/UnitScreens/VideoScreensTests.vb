@@ -167,6 +167,20 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        <Fact>
+        Public Sub VIDEO_O_CaptionIndentChanged_ReplacesTheLinesIndent()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N3-VIDEO_O")
+                Dim cc1 = Find(Of Control)(screen, "CC1")
+                ShowPageOf(cc1)
+                Assert.Equal("0", cc1.Text)
+                Dim indent = Find(Of Control)(screen, "CC1Left")
+                indent.Text = "3"
+                indent.Text = "5"
+                Assert.Equal("     0", cc1.Text)
+            End Using
+        End Sub
+
         ' ---- VIDEO_I ----
 
         <Fact>
