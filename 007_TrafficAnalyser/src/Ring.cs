@@ -223,7 +223,7 @@ namespace TrafficAnalyser
         /// <summary>
         /// Same sides as GetSides, keyed by their integer enum values for use as a selection list.
         /// </summary>
-        public Dictionary<int, string> GetSidesa()
+        public Dictionary<int, string> GetSidesDictionary()
         {
             var sidesDictionary = new Dictionary<int, string>();
 

@@ -74,23 +74,23 @@ namespace TrafficAnalyser
 
         public override DocumentPage GetPage(int pageNumber)
         {
-            var curretItem = GetCurretItem(pageNumber);
-            if (curretItem != null)
+            var currentItem = GetCurrentItem(pageNumber);
+            if (currentItem != null)
             {
                 // Turns the page number into the item's first row. Example: item starting on page
                 // 4 with 53 rows per page, page 6 starts at row 106.
-                var currentRow = (pageNumber - curretItem.FirstPageInBatch)*curretItem.ItemsPerPage;
+                var currentRow = (pageNumber - currentItem.FirstPageInBatch)*currentItem.ItemsPerPage;
                 // The last page of an item holds only the remaining rows.
-                var numOfItems = Math.Min(curretItem.ItemsPerPage, curretItem.TotalItems - currentRow);
-                var page = new PrintReportPage(curretItem, currentRow, pageNumber,
-                                               numOfItems, curretItem.ItemFont.Height, curretItem.WidthCoefficient)
+                var numOfItems = Math.Min(currentItem.ItemsPerPage, currentItem.TotalItems - currentRow);
+                var page = new PrintReportPage(currentItem, currentRow, pageNumber,
+                                               numOfItems, currentItem.ItemFont.Height, currentItem.WidthCoefficient)
                                {
                                    Width = PageSize.Width,
                                    Height = PageSize.Height,
                                    Margin = new Thickness(PageMargin),
-                                   MaxItemsPerPage = curretItem.ItemsPerPage,
+                                   MaxItemsPerPage = currentItem.ItemsPerPage,
                                    PageMargin = PageMargin,
-                                   HeaderHeight = HeaderHeight, ItemFont = curretItem.ItemFont
+                                   HeaderHeight = HeaderHeight, ItemFont = currentItem.ItemFont
                                };
 
                 // Measure and Arrange must run before the page is handed over, or it has no layout
@@ -104,7 +104,7 @@ namespace TrafficAnalyser
             return null;
         }
 
-        private PrintItem GetCurretItem(int pageNumber)
+        private PrintItem GetCurrentItem(int pageNumber)
         {
             foreach (var item in mDataToPrint)
             {

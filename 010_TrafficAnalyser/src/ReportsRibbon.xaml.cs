@@ -18,9 +18,9 @@ namespace TrafficAnalyser
         // Used for events
 
         // columns
-        public delegate void ColumntVisibilityEventHandler(object sender, ColumnVisibilityChangedEventArgs e);
+        public delegate void ColumnVisibilityChangedEventHandler(object sender, ColumnVisibilityChangedEventArgs e);
         private static readonly RoutedEvent ColumnVisibilityChangedEvent = EventManager.RegisterRoutedEvent(
-              "ColumnVisibilityChanged", RoutingStrategy.Bubble, typeof(ColumntVisibilityEventHandler), typeof(ReportsRibbon));
+              "ColumnVisibilityChanged", RoutingStrategy.Bubble, typeof(ColumnVisibilityChangedEventHandler), typeof(ReportsRibbon));
 
         // export
         public delegate void ExportEventHandler(object sender, ExportEventArgs e);
@@ -113,7 +113,7 @@ namespace TrafficAnalyser
             };
         }
 
-        public event ColumntVisibilityEventHandler ColumnVisibilityChanged
+        public event ColumnVisibilityChangedEventHandler ColumnVisibilityChanged
         {
             add { AddHandler(ColumnVisibilityChangedEvent, value); }
             remove { RemoveHandler(ColumnVisibilityChangedEvent, value); }
