@@ -92,14 +92,14 @@ namespace TrafficAnalyser
             dynamic ExcelApp = null;
             dynamic ExcelWorkBook = null;
             dynamic ExcelWorkSheet = null;
-            dynamic BeginnigCellRange = null;
-            dynamic EndCellRange = null;
+            dynamic TableRange = null;
+            dynamic HeaderRange = null;
 
             Object[,] Data ;
             int RowsCount;
             int ColumnsCalculated;
-            int CellsRangeEnd;
-            int ColumnsForBold;
+            int LastRow;
+            int LastColumn;
 
 
             try
@@ -125,8 +125,8 @@ namespace TrafficAnalyser
                     RowsCount = ((Array)Data).GetLength(0);
                     ColumnsCalculated = ((Array)Data).GetLength(1);
                     // Excel cells are 1-based, so the last row index equals RowsCount.
-                    CellsRangeEnd = 1 + RowsCount - 1;
-                    ColumnsForBold = 1 + ColumnsCalculated - 1;
+                    LastRow = 1 + RowsCount - 1;
+                    LastColumn = 1 + ColumnsCalculated - 1;
 
                     if (RowsCount == 0 || ColumnsCalculated == 0) 
                     {
@@ -135,27 +135,27 @@ namespace TrafficAnalyser
                         return;
                     }
 
-                    BeginnigCellRange = ExcelWorkSheet.Range[ExcelWorkSheet.Cells[1, 1], ExcelWorkSheet.Cells[CellsRangeEnd, ColumnsForBold]];
+                    TableRange = ExcelWorkSheet.Range[ExcelWorkSheet.Cells[1, 1], ExcelWorkSheet.Cells[LastRow, LastColumn]];
                     // Text format is set before Value2 so Excel stores values as given instead of
                     // converting numbers or dates.
-                    BeginnigCellRange.NumberFormat = "@";
-                    BeginnigCellRange.Value2 = Data;
+                    TableRange.NumberFormat = "@";
+                    TableRange.Value2 = Data;
 
                     // Indexes 1 to 4 select the four edge borders; LineStyle 1 is a continuous
                     // line.
                     for (int i = 1; i <= 4; i++)
                     {
-                        BeginnigCellRange.Borders[i].LineStyle = 1;
+                        TableRange.Borders[i].LineStyle = 1;
                     }
                     
-                    BeginnigCellRange.EntireColumn.AutoFit();
+                    TableRange.EntireColumn.AutoFit();
 
-                    EndCellRange = ExcelWorkSheet.Range[ExcelWorkSheet.Cells[1, 1], ExcelWorkSheet.Cells[1, ColumnsForBold]];
+                    HeaderRange = ExcelWorkSheet.Range[ExcelWorkSheet.Cells[1, 1], ExcelWorkSheet.Cells[1, LastColumn]];
 
-                    EndCellRange.Font.Bold = true;
+                    HeaderRange.Font.Bold = true;
                     // Excel reads Color as BGR: 189*65536 + 129*256 + 78 = 12419406, so blue 189,
                     // green 129, red 78.
-                    EndCellRange.Interior.Color = 189 * (int)Math.Pow(16, 4) + 129 * (int)Math.Pow(16, 2) + 78;
+                    HeaderRange.Interior.Color = 189 * (int)Math.Pow(16, 4) + 129 * (int)Math.Pow(16, 2) + 78;
                 }
 
                 ExcelApp.ScreenUpdating = true;
@@ -164,16 +164,16 @@ namespace TrafficAnalyser
             finally 
             {
                 // Only COM objects are released; a managed automation server (the Excel stand-in) is not one.
-                if (BeginnigCellRange != null && System.Runtime.InteropServices.Marshal.IsComObject(BeginnigCellRange)) 
+                if (TableRange != null && System.Runtime.InteropServices.Marshal.IsComObject(TableRange)) 
                 {
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(BeginnigCellRange);
-                    BeginnigCellRange = null;
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(TableRange);
+                    TableRange = null;
                 }
 
-                if (EndCellRange != null && System.Runtime.InteropServices.Marshal.IsComObject(EndCellRange)) 
+                if (HeaderRange != null && System.Runtime.InteropServices.Marshal.IsComObject(HeaderRange)) 
                 {
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(EndCellRange);
-                    EndCellRange = null;
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(HeaderRange);
+                    HeaderRange = null;
                 }
 
                 if (ExcelWorkSheet != null && System.Runtime.InteropServices.Marshal.IsComObject(ExcelWorkSheet))

@@ -51,13 +51,13 @@ namespace TrafficAnalyser
         protected override void OnRender(DrawingContext dc)
         {
             var pos = new Point(0, 0);
-            var fontFamily = new Typeface(ItemFont.FontFamily.Name);
-            dc.DrawText(MakeText(mPrintItem.Title, fontFamily, 12), pos);
-            var sizeString = MakeText(String.Format("{0}   Page {1}", DateTime.Now, mCurrentPageNumber + 1), fontFamily,
+            var typeface = new Typeface(ItemFont.FontFamily.Name);
+            dc.DrawText(MakeText(mPrintItem.Title, typeface, 12), pos);
+            var dateAndPageText = MakeText(String.Format("{0}   Page {1}", DateTime.Now, mCurrentPageNumber + 1), typeface,
                                       12);
             // Right-aligns the date and page number, leaving room for both margins.
-            pos.X = Width - sizeString.Width - PageMargin*2;
-            dc.DrawText(sizeString, pos);
+            pos.X = Width - dateAndPageText.Width - PageMargin*2;
+            dc.DrawText(dateAndPageText, pos);
             pos.X = 0;
             pos.Y += HeaderHeight;
             dc.DrawLine(new Pen(Brushes.Black, 1), pos, new Point(Width, pos.Y));
@@ -98,7 +98,7 @@ namespace TrafficAnalyser
 
                     var columnsAmount = mPrintItem.GridData.Columns.Count(column => column.Visibility == Visibility.Visible);
 
-                    var arr = new System.Drawing.RectangleF[columnsAmount];
+                    var cellBounds = new System.Drawing.RectangleF[columnsAmount];
                     // Indexed by DisplayIndex, so columns print in the on-screen order; a row
                     // holds its values in collection order (each column binds "[index]"), so
                     // valueIndex maps a display position to the column's value in the row.
@@ -113,27 +113,27 @@ namespace TrafficAnalyser
                         {
                             // Each visible column starts at the right edge of the previous visible
                             // one, giving contiguous cells from x = 0.
-                            arr[validColumnIndex].X = validColumnIndex == 0 ? 0 : arr[validColumnIndex - 1].Right;
-                            arr[validColumnIndex].Y = (float) pos.Y;
+                            cellBounds[validColumnIndex].X = validColumnIndex == 0 ? 0 : cellBounds[validColumnIndex - 1].Right;
+                            cellBounds[validColumnIndex].Y = (float) pos.Y;
                             // Widths are scaled by the same coefficient used to size the font, so
                             // text and cells shrink together.
-                            arr[validColumnIndex].Width = (float) (column.ActualWidth*mWidthCoefficient);
-                            arr[validColumnIndex].Height = mItemHeight;
+                            cellBounds[validColumnIndex].Width = (float) (column.ActualWidth*mWidthCoefficient);
+                            cellBounds[validColumnIndex].Height = mItemHeight;
 
                             //drawing cell border
                             dc.DrawRectangle(Brushes.Gray, new Pen(Brushes.Black, 1),
-                                             new Rect(arr[validColumnIndex].X,
-                                                      arr[validColumnIndex].Y,
-                                                      arr[validColumnIndex].Width,
-                                                      arr[validColumnIndex].Height));
+                                             new Rect(cellBounds[validColumnIndex].X,
+                                                      cellBounds[validColumnIndex].Y,
+                                                      cellBounds[validColumnIndex].Width,
+                                                      cellBounds[validColumnIndex].Height));
 
                             //drawing cell text
-                            var cellText = MakeText(column.Header.ToString(), fontFamily, (int) ItemFont.Size);
+                            var cellText = MakeText(column.Header.ToString(), typeface, (int) ItemFont.Size);
                             dc.DrawText(cellText,
                                         new Point(
-                                            (arr[validColumnIndex].Width - cellText.Width)/2d + arr[validColumnIndex].X,
-                                            (arr[validColumnIndex].Height - cellText.Height)/2d +
-                                            arr[validColumnIndex].Y));
+                                            (cellBounds[validColumnIndex].Width - cellText.Width)/2d + cellBounds[validColumnIndex].X,
+                                            (cellBounds[validColumnIndex].Height - cellText.Height)/2d +
+                                            cellBounds[validColumnIndex].Y));
                             validColumnIndex++;
                         }
                     }
@@ -147,30 +147,30 @@ namespace TrafficAnalyser
                         var row = (List<object>) mPrintItem.GridData.Items[i];
                         // Every row is placed just below the previous one: the rectangles are
                         // reused and their Y is moved down each pass.
-                        pos.Y = arr[0].Bottom;
+                        pos.Y = cellBounds[0].Bottom;
                         validColumnIndex = 0;
                         for (var j = 0; j < row.Count; j++)
                         {
                             if (validColumn[j])
                             {
                                 var cellData = row[valueIndex[j]];
-                                arr[validColumnIndex].Y = (float) pos.Y;
+                                cellBounds[validColumnIndex].Y = (float) pos.Y;
                                 //drawing cell border
                                 dc.DrawRectangle(null, new Pen(Brushes.Black, 1),
-                                                 new Rect(arr[validColumnIndex].X,
-                                                          arr[validColumnIndex].Y,
-                                                          arr[validColumnIndex].Width,
-                                                          arr[validColumnIndex].Height));
+                                                 new Rect(cellBounds[validColumnIndex].X,
+                                                          cellBounds[validColumnIndex].Y,
+                                                          cellBounds[validColumnIndex].Width,
+                                                          cellBounds[validColumnIndex].Height));
                                 //drawing cell text
-                                var cellText = MakeText(cellData, fontFamily, (int) ItemFont.Size);
+                                var cellText = MakeText(cellData, typeface, (int) ItemFont.Size);
                                 // Cell text is left-aligned with a 1-unit inset and centred
                                 // vertically; the header text is centred both ways.
                                 dc.DrawText(cellText,
                                             new Point
                                                 {
-                                                    X = arr[validColumnIndex].X + 1,
-                                                    Y = (arr[validColumnIndex].Height - cellText.Height)/2d +
-                                                        arr[validColumnIndex].Y
+                                                    X = cellBounds[validColumnIndex].X + 1,
+                                                    Y = (cellBounds[validColumnIndex].Height - cellText.Height)/2d +
+                                                        cellBounds[validColumnIndex].Y
                                                 });
                                 validColumnIndex++;
                             }
@@ -181,7 +181,7 @@ namespace TrafficAnalyser
         }
 
         private static FormattedText MakeText(object valueToText,
-                                              Typeface fontFamily, int fontSize)
+                                              Typeface typeface, int fontSize)
         {
             // A null cell value prints as an empty cell rather than failing in the conversion.
             string str = String.Empty;
@@ -193,7 +193,7 @@ namespace TrafficAnalyser
             return new FormattedText(str,
                                      System.Globalization.CultureInfo.CurrentCulture,
                                      FlowDirection.LeftToRight,
-                                     fontFamily, fontSize, Brushes.Black);
+                                     typeface, fontSize, Brushes.Black);
         }
     }
 }

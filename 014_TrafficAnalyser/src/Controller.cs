@@ -211,18 +211,18 @@ namespace TrafficAnalyser
                         }
                     }
 
-                    string sb = "Inventory Loaded. The following Rings are available: ";
+                    string summary = "Inventory Loaded. The following Rings are available: ";
 
                     // The summary lists every ring loaded so far, ordered by RingNumber rather
                     // than by dictionary key.
                     foreach (KeyValuePair<ulong, Ring> ring in m_Rings.OrderBy(key => key.Value.RingNumber))
                     {
                         if (ring.Value != null)
-                            sb += string.Format("\n - Ring {0}", ring.Value.RingNumber);
+                            summary += string.Format("\n - Ring {0}", ring.Value.RingNumber);
                     }
 
                     dataLoaded = true;
-                    System.Windows.Forms.MessageBox.Show(sb, "Traffic Analyser", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information);
+                    System.Windows.Forms.MessageBox.Show(summary, "Traffic Analyser", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information);
                 }
             }
             catch (System.InvalidOperationException ex)

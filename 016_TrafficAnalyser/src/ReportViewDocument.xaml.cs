@@ -15,7 +15,7 @@ namespace TrafficAnalyser
     {
         #region Member Variables
 
-        private string m_ReportAlias;
+        private string m_RingAlias;
         private string m_ReportClassName;
         private string m_ReportTitle;
         private bool m_ShowRingAlias;
@@ -172,12 +172,12 @@ namespace TrafficAnalyser
 
         public string RingAlias
         {
-            get { return m_ReportAlias; }
+            get { return m_RingAlias; }
             set
             {
-                if (m_ReportAlias != value)
+                if (m_RingAlias != value)
                 {
-                    m_ReportAlias = value;
+                    m_RingAlias = value;
                     UpdateTitle();
                 }
             }
