@@ -122,8 +122,8 @@ namespace TrafficAnalyser
                     ExcelWorkSheet = ExcelWorkBook.Sheets.Add();
 
                     Data = item.PreparedData;
-                    RowsCount = ((Array)Data).GetLength(0);
-                    ColumnsCalculated = ((Array)Data).GetLength(1);
+                    RowsCount = Data.GetLength(0);
+                    ColumnsCalculated = Data.GetLength(1);
                     // Excel cells are 1-based, so the last row index equals RowsCount.
                     LastRow = 1 + RowsCount - 1;
                     LastColumn = 1 + ColumnsCalculated - 1;

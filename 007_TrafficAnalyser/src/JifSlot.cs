@@ -80,7 +80,7 @@ namespace TrafficAnalyser
           case Unit.UnitTypes.Vm10:
           {
             if( Assigned ) 
-              return (int)ID;
+              return ID;
             break;
           }
           case Unit.UnitTypes.JifDs1:

@@ -176,7 +176,7 @@ namespace TrafficAnalyser
             }
             set
             {
-				_mSubpath &= (ulong)~((ulong)BitMasks.VtMask << (int)BitStartPositions.VtStart);
+				_mSubpath &= ~((ulong)BitMasks.VtMask << (int)BitStartPositions.VtStart);
                 _mSubpath |= (ulong)(value & (int)BitMasks.VtMask)<<(int)BitStartPositions.VtStart;
             }
         }
@@ -188,7 +188,7 @@ namespace TrafficAnalyser
             }
             set
             {
-				_mSubpath &= (ulong)~((ulong)BitMasks.XVtMask << (int)BitStartPositions.XVtStart);
+				_mSubpath &= ~((ulong)BitMasks.XVtMask << (int)BitStartPositions.XVtStart);
              _mSubpath |= (ulong)(value & (int)BitMasks.XVtMask)<<(int)BitStartPositions.XVtStart;
             }
         }
@@ -201,13 +201,13 @@ namespace TrafficAnalyser
 		public static ulong Pack(byte level, byte side, byte cbw, byte jif, byte vt, byte xvt, byte channel)
 		{
 			ulong newSubpath = (ulong) 0;
-			newSubpath |= (ulong) (channel & (ulong)BitMasks.ChannelMask) << (int) BitStartPositions.ChannelStart;
-			newSubpath |= (ulong) (xvt & (ulong)BitMasks.XVtMask) << (int) BitStartPositions.XVtStart;
-			newSubpath |= (ulong) (vt & (ulong)BitMasks.VtMask) << (int) BitStartPositions.VtStart;
-			newSubpath |= (ulong) (jif & (ulong)BitMasks.JifMask) << (int) BitStartPositions.JifStart;
-			newSubpath |= (ulong) (cbw & (ulong)BitMasks.CbwMask) << (int) BitStartPositions.CbwStart;
-			newSubpath |= (ulong) (side & (ulong)BitMasks.SideMask) << (int) BitStartPositions.SideStart;
-			newSubpath |= (ulong) (level & (ulong)BitMasks.LevelMask);
+			newSubpath |= (channel & (ulong)BitMasks.ChannelMask) << (int) BitStartPositions.ChannelStart;
+			newSubpath |= (xvt & (ulong)BitMasks.XVtMask) << (int) BitStartPositions.XVtStart;
+			newSubpath |= (vt & (ulong)BitMasks.VtMask) << (int) BitStartPositions.VtStart;
+			newSubpath |= (jif & (ulong)BitMasks.JifMask) << (int) BitStartPositions.JifStart;
+			newSubpath |= (cbw & (ulong)BitMasks.CbwMask) << (int) BitStartPositions.CbwStart;
+			newSubpath |= (side & (ulong)BitMasks.SideMask) << (int) BitStartPositions.SideStart;
+			newSubpath |= (level & (ulong)BitMasks.LevelMask);
 			return newSubpath;
 		}
 		/// <summary>

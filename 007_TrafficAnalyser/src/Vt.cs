@@ -316,7 +316,7 @@ namespace TrafficAnalyser
                     case Unit.UnitTypes.Oc3:
                         if (ParentUnitOption > 3 && Hairpinned)
                         {
-                            int subPort = ((int)Value & 96) >> 5;
+                            int subPort = (Value & 96) >> 5;
                             if (subPort >= 0 && subPort < 3)
                                 return subPort;
                             else
@@ -329,7 +329,7 @@ namespace TrafficAnalyser
                         {
                             // Example: a Value of 0x4305 is hairpinned, and (0x4305 & 16128) >> 8
                             // gives port 3.
-                            int subPort = ((int)Value & 16128) >> 8;
+                            int subPort = (Value & 16128) >> 8;
                             if (subPort < 7)
                                 return subPort;
                             else
@@ -340,7 +340,7 @@ namespace TrafficAnalyser
                     case Unit.UnitTypes.Oc48:
                         if (Hairpinned)
                         {
-                            int subPort = ((int)Value & 3840) >> 8;
+                            int subPort = (Value & 3840) >> 8;
                             if (subPort < 7)
                                 return subPort;
                             else
@@ -378,14 +378,14 @@ namespace TrafficAnalyser
                         {
                             if (Assigned && !Hairpinned)
                             {
-                                int subPort = ((int)Value & 96) >> 5;
+                                int subPort = (Value & 96) >> 5;
                                 if (subPort >= 0 && subPort < 3)
                                     return subPort;
                             }
                         }
                         else if (Assigned && !Hairpinned)
                         {
-                            int subPort = ((int)Value & 96) >> 5;
+                            int subPort = (Value & 96) >> 5;
                             if (subPort >= 0 && subPort < 3)
                                 return subPort;
                         }
@@ -397,7 +397,7 @@ namespace TrafficAnalyser
                             // OC-12 skips the Assigned check here, but an unassigned value gives
                             // (0x7F7F & 16128) >> 8 = 63, which the less-than-12 limit turns into
                             // -1.
-                            int sts1 = ((int)Value & 16128) >> 8;
+                            int sts1 = (Value & 16128) >> 8;
                             if (sts1 < 12)
                                 return sts1;
                         }
@@ -409,7 +409,7 @@ namespace TrafficAnalyser
                             // On OC-48 only bits 10 and 11 hold the STS-1 within its STS-3 (0 to
                             // 2); bits 8 and 9 hold the STS-3 and are read by Sts3.
                             // Sts1.Sts1FromCbwVt combines the two.
-                            int sts1 = ((int)Value & 3072) >> 10;
+                            int sts1 = (Value & 3072) >> 10;
                             if (sts1 < 3)
                                 return sts1;
                         }
@@ -436,7 +436,7 @@ namespace TrafficAnalyser
                             // Example: a Value of 0x0E07 has (0x0E07 & 768) >> 8 = 2 as its STS-3
                             // and (0x0E07 & 3072) >> 10 = 3 as its STS-1, which is not below 3, so
                             // Sts1 gives -1.
-                            int sts3 = ((int)Value & 768) >> 8;
+                            int sts3 = (Value & 768) >> 8;
                             if (sts3 < 4)
                                 return sts3;
                         }
@@ -471,21 +471,21 @@ namespace TrafficAnalyser
                 switch (ParentUnitType)
                 {
                     case Unit.UnitTypes.Oc1:
-                        return (int)ID;
+                        return ID;
 
                     case Unit.UnitTypes.Oc3:
                         if (ParentUnitOption > 3)
                         {
                             if (Assigned)
                             {
-                                int subPort = ((int)Value & 31);
+                                int subPort = (Value & 31);
                                 if (subPort > 0 && subPort < 29)
                                     return subPort - 1;
                             }
                         }
                         else
                         {
-                            int subPort = ((int)Value & 31);
+                            int subPort = (Value & 31);
                             if (subPort > 0 && subPort < 29)
                                 return subPort - 1;
                         }
@@ -494,7 +494,7 @@ namespace TrafficAnalyser
                     case Unit.UnitTypes.Oc12:
                         if (Assigned)
                         {
-                            int subPort = ((int)Value & 31);
+                            int subPort = (Value & 31);
                             if (subPort > 0 && subPort < 29)
                                 return subPort - 1;
                         }
@@ -503,7 +503,7 @@ namespace TrafficAnalyser
                     case Unit.UnitTypes.Oc48:
                         if (Assigned)
                         {
-                            int subPort = ((int)Value & 31);
+                            int subPort = (Value & 31);
                             if (subPort > 0 && subPort < 29)
                                 return subPort - 1;
                         }
