@@ -207,21 +207,21 @@ namespace TrafficAnalyser
           Subpath subpath = new Subpath( childUnit.Subpath.Value );
           byte dontCare = 0;
           byte dontCare1 = 0;
-          byte byte3 = 0;
-          byte byte4 = 0;
-          byte byte5 = 0;
+          byte cbw = 0;
+          byte jif = 0;
+          byte vt = 0;
           byte dontCare2 = 0;
           byte dontCare3 = 0;
-          subpath.Unpack( ref dontCare, ref dontCare1, ref byte3, ref byte4, ref byte5, ref dontCare2, ref dontCare3 );
+          subpath.Unpack( ref dontCare, ref dontCare1, ref cbw, ref jif, ref vt, ref dontCare2, ref dontCare3 );
 
           // The channel's own side field is replaced so that DS0 jif units are looked up on side 2
           // first and then side 1. This yields up to two parents in that order.
-          ulong fullSubpath = Subpath.Pack( 6, 2, byte3, byte4, byte5, 0, 0 );
+          ulong fullSubpath = Subpath.Pack( 6, 2, cbw, jif, vt, 0, 0 );
           Unit parentUnit = FindUnitBySubpath( ds0JifUnits, fullSubpath );
           if( parentUnit != null )
             parentUnitList.Add( parentUnit );
 
-          fullSubpath = Subpath.Pack( 6, 1, byte3, byte4, byte5, 0, 0 );
+          fullSubpath = Subpath.Pack( 6, 1, cbw, jif, vt, 0, 0 );
           parentUnit = FindUnitBySubpath( ds0JifUnits, fullSubpath );
           if( parentUnit != null )
             parentUnitList.Add( parentUnit );
