@@ -167,8 +167,7 @@ namespace TrafficAnalyser
       // The leading 6 and the two trailing zeros are fixed fields of a jif subpath. Only side,
       // cbw, jif port and VT vary.
       ulong fullSubpath = Subpath.Pack( 6, side, cbw, jif_port, vt, 0, 0 );
-      JifUnit foundJifUnit = FindUnitBySubpath( units, fullSubpath ) as JifUnit;
-      return foundJifUnit;
+      return FindUnitBySubpath( units, fullSubpath ) as JifUnit;
     }
 
     /// <summary>
