@@ -164,9 +164,9 @@ namespace TrafficAnalyser
       byte jif_port = (byte)( ( speDropVt != null ) ? ( speDropVt.JifPort + 1 ) : ( dropVt.JifPort + 1 ) );
       byte vt = (byte)( dropVt.ID + 1 );
 
-      // The leading 6 and the two trailing zeros are fixed fields of a jif subpath. Only side,
+      // The VT level and the two trailing zeros are fixed fields of a jif subpath. Only side,
       // cbw, jif port and VT vary.
-      ulong fullSubpath = Subpath.Pack( 6, side, cbw, jif_port, vt, 0, 0 );
+      ulong fullSubpath = Subpath.Pack( (byte)Subpath.PathLevel.plVt, side, cbw, jif_port, vt, 0, 0 );
       return FindUnitBySubpath( units, fullSubpath ) as JifUnit;
     }
 
@@ -213,14 +213,14 @@ namespace TrafficAnalyser
           byte dontCare3 = 0;
           subpath.Unpack( ref dontCare, ref dontCare1, ref cbw, ref jif, ref vt, ref dontCare2, ref dontCare3 );
 
-          // The channel's own side field is replaced so that DS0 jif units are looked up on side 2
-          // first and then side 1. This yields up to two parents in that order.
-          ulong fullSubpath = Subpath.Pack( 6, 2, cbw, jif, vt, 0, 0 );
+          // The channel's own side field is replaced so that DS0 jif units are looked up on the left
+          // side first and then the right. This yields up to two parents in that order.
+          ulong fullSubpath = Subpath.Pack( (byte)Subpath.PathLevel.plVt, (byte)Sides.Left, cbw, jif, vt, 0, 0 );
           Unit parentUnit = FindUnitBySubpath( ds0JifUnits, fullSubpath );
           if( parentUnit != null )
             parentUnitList.Add( parentUnit );
 
-          fullSubpath = Subpath.Pack( 6, 1, cbw, jif, vt, 0, 0 );
+          fullSubpath = Subpath.Pack( (byte)Subpath.PathLevel.plVt, (byte)Sides.Right, cbw, jif, vt, 0, 0 );
           parentUnit = FindUnitBySubpath( ds0JifUnits, fullSubpath );
           if( parentUnit != null )
             parentUnitList.Add( parentUnit );
