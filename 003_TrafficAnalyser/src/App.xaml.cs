@@ -6,7 +6,7 @@ namespace TrafficAnalyser {
     public partial class App : System.Windows.Application {
         
         /// <summary>
-        /// Startup window comes from App.xaml's StartupUri, so the MainUI assembly must load.
+        /// Startup window comes from App.xaml's StartupUri, MainWindow.xaml in this (TrafficAnalyser) assembly.
         /// </summary>
         public App() {
         }

@@ -370,7 +370,7 @@ namespace TrafficAnalyser
         }
 
         /// <summary>
-        /// When window is going to close, tell main window if it's try sucessfull.
+        /// When window is going to close, tell the main window whether Generate Report was chosen (DialogResult).
         /// </summary>
         private void Window_Closing(object sender, CancelEventArgs e)
         {

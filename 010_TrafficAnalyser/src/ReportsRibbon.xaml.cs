@@ -12,7 +12,7 @@ using TrafficAnalyser.Helpers;
 
 namespace TrafficAnalyser
 {
-    // Interaction logic for ReportsRibbonxaml
+    // Interaction logic for ReportsRibbon.xaml
     public partial class ReportsRibbon
     {
         // Used for events

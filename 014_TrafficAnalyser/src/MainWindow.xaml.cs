@@ -186,7 +186,7 @@ namespace TrafficAnalyser
         }
 
         /// <summary>
-        /// Determines whether QuickView and Export tabs are visible (based on the total number of reports loaded i.e. if at least one report is generated, then both tabs are visible, otherwise they are hidden).
+        /// Determines whether the View and Print/Export tabs are visible (based on the total number of reports loaded i.e. if at least one report is generated, then both tabs are visible, otherwise they are hidden).
         /// </summary>
         private void UpdateTabsVisibility()
         {
