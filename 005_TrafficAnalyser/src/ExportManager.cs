@@ -108,7 +108,7 @@ namespace TrafficAnalyser
                 // interop assembly.
                 ExcelApp = Microsoft.VisualBasic.Interaction.CreateObject("Excel.Application", string.Empty);
                 ExcelApp.ScreenUpdating = false;
-                ExcelWorkBook = ExcelApp.workbooks.Add();
+                ExcelWorkBook = ExcelApp.Workbooks.Add();
                 // Leaves exactly one sheet. Sheets.Add inserts before the active sheet, so each
                 // grid's sheet lands in front of the previous one.
                 while (ExcelWorkBook.Sheets.Count > 1)

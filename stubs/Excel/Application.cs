@@ -1,8 +1,8 @@
 // Stand-in for Microsoft Excel's automation server (ProgId "Excel.Application"), which this machine
 // lacks (see README). It keeps the workbooks the caller builds in memory and, when the caller makes
 // Excel visible, writes each workbook to an .xlsx file through ClosedXML instead of showing it.
-// Only the members TrafficAnalyser's ExportManager calls exist; member names follow the caller
-// (late binding), e.g. "workbooks".
+// Only the members TrafficAnalyser's ExportManager calls exist, under Excel's own names (late
+// binding).
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -22,12 +22,12 @@ namespace Excel
 
         public Application()
         {
-            workbooks = new Workbooks();
+            Workbooks = new Workbooks();
         }
 
         public bool ScreenUpdating { get; set; }
 
-        public Workbooks workbooks { get; private set; }
+        public Workbooks Workbooks { get; private set; }
 
         /// <summary>
         /// Making the application visible "shows" its workbooks: each one not yet written is saved.
@@ -40,7 +40,7 @@ namespace Excel
                 m_Visible = value;
                 if (value)
                 {
-                    foreach (Workbook workbook in workbooks.Items)
+                    foreach (Workbook workbook in Workbooks.Items)
                     {
                         if (workbook.FullName == null)
                             workbook.SaveAs(NewFileName());

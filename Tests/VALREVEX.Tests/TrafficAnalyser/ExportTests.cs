@@ -29,7 +29,7 @@ namespace VALREVEX.Tests.Analyser
 
                 dynamic excelApp = Microsoft.VisualBasic.Interaction.CreateObject("Excel.Application", string.Empty);
                 excelApp.ScreenUpdating = false;
-                dynamic workBook = excelApp.workbooks.Add();
+                dynamic workBook = excelApp.Workbooks.Add();
                 while (workBook.Sheets.Count > 1)
                 {
                     workBook.Sheets[1].Delete();
