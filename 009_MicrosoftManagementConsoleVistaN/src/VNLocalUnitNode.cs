@@ -68,16 +68,16 @@ namespace Microsoft.ManagementConsole.VistaNET {
         /// </summary>
         public override string LocalText {
             get {
-                string color = null;
+                string text = null;
                 IUnit u = PrimaryEntity as IUnit;
                 if (u != null) {
-                    color = PrimaryEntity.ModelName;
+                    text = PrimaryEntity.ModelName;
                     int baseCode = u.BaseCodeNumber();
                     if (baseCode == 86434 || baseCode == 86486) {
-                        color = string.Format("{0} at {1}", color, u.DiscoveryAddress());
+                        text = string.Format("{0} at {1}", text, u.DiscoveryAddress());
                     }
                 }
-                return color;
+                return text;
 
             }
 
