@@ -73,7 +73,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
                 if (u != null) {
                     text = PrimaryEntity.ModelName;
                     int baseCode = u.BaseCodeNumber();
-                    if (baseCode == 86434 || baseCode == 86486) {
+                    if (baseCode == (int)UnitBaseCodeTypes.N10D10 || baseCode == (int)UnitBaseCodeTypes.A100G) {
                         text = string.Format("{0} at {1}", text, u.DiscoveryAddress());
                     }
                 }
@@ -178,7 +178,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
             if (Data != null && Data.Left != null)
             {
                 IUnit u = Data.Left as IUnit;
-                if (u != null && u.BaseCodeNumber() == 86434 && u.DisplayOption() == 11 && u.FirmwareStep() == 2)
+                if (u != null && u.BaseCodeNumber() == (int)UnitBaseCodeTypes.N10D10 && u.DisplayOption() == 11 && u.FirmwareStep() == 2)
                 {
                     IPhysicalEntity pp = Data.Parent.LeftMost();
                     // The parent entity name is expected to start with a numeric port row before
@@ -239,7 +239,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
             
             IUnit u = (IUnit)Data.Left;
             if ((u != null)
-            && (u.BaseCodeNumber() == 86434
+            && (u.BaseCodeNumber() == (int)UnitBaseCodeTypes.N10D10
             && (u.DisplayOption() == 11
             && (u.FirmwareStep() == 2)
             ))
@@ -274,7 +274,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
             
             IUnit u = Data.Left as IUnit;
             if ((u != null) 
-            && (u.BaseCodeNumber() == 86434 
+            && (u.BaseCodeNumber() == (int)UnitBaseCodeTypes.N10D10 
             && (u.DisplayOption() == 11 
             && (u.FirmwareStep() == 2)))) {
                 IPhysicalEntity pp = Data.Parent.LeftMost();
