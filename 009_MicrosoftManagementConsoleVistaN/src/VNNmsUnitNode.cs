@@ -200,9 +200,7 @@ namespace Microsoft.ManagementConsole.VistaNET
 
                 if (unit != null)
                 {
-                    string sUnitCaption = GetUnitCaption(unit, GetCompoundAlias());
-
-                    return sUnitCaption;
+                    return GetUnitCaption(unit, GetCompoundAlias());
                 }
             }
             catch

@@ -66,8 +66,7 @@ namespace VALREVEX.Service.Data
                 // the setter lets errors through.
                 try
                 {
-                    var f = m_hc16com.FibreDataFormat;
-                    return (FibreFormats)f;
+                    return (FibreFormats)m_hc16com.FibreDataFormat;
                 }
                 catch { }
                 return FibreFormats.Invalid;
@@ -264,8 +263,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.Signature;
-                    return sig;
+                    return m_hc16com.Signature;
                 }
                 catch { }
                 return 0;
@@ -278,8 +276,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.InventorySignature;
-                    return sig;
+                    return m_hc16com.InventorySignature;
                 }
                 catch { }
                 return 0;
@@ -292,8 +289,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.ActiveAlarmSignature;
-                    return sig;
+                    return m_hc16com.ActiveAlarmSignature;
                 }
                 catch { }
                 return 0;
@@ -306,8 +302,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.ActivitySignature;
-                    return sig;
+                    return m_hc16com.ActivitySignature;
                 }
                 catch { }
                 return 0;
@@ -320,8 +315,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.AlarmLogSignature;
-                    return sig;
+                    return m_hc16com.AlarmLogSignature;
                 }
                 catch { }
                 return 0;
@@ -334,8 +328,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.AlarmHistorySignature;
-                    return sig;
+                    return m_hc16com.AlarmHistorySignature;
                 }
                 catch { }
                 return 0;
@@ -348,8 +341,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.InfoSignature;
-                    return sig;
+                    return m_hc16com.InfoSignature;
                 }
                 catch { }
                 return 0;
@@ -362,8 +354,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.LocalConnectionSignature;
-                    return sig;
+                    return m_hc16com.LocalConnectionSignature;
                 }
                 catch { }
                 return 0;
@@ -376,8 +367,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.VsaLicenseSignature;
-                    return sig;
+                    return m_hc16com.VsaLicenseSignature;
                 }
                 catch { }
                 return 0;
@@ -390,8 +380,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.StatusBarSignature;
-                    return sig;
+                    return m_hc16com.StatusBarSignature;
                 }
                 catch { }
                 return 0;
@@ -404,8 +393,7 @@ namespace VALREVEX.Service.Data
             {
                 try
                 {
-                    var sig = m_hc16com.ErrorMessageSignature;
-                    return sig;
+                    return m_hc16com.ErrorMessageSignature;
                 }
                 catch { }
                 return 0;

@@ -909,8 +909,7 @@ namespace VALREVEX.Service.Data.COM
 		#region Historical activities
 		public IEnumerable<IActivity> HistoricalActivities(UInt64 StartNodeID, UInt64 EndNodeID, DateTime StartDate, DateTime EndDate)
 		{
-			List<IActivity> act = new List<IActivity>(m_hc16com.get_HistoricalActivities(StartNodeID, EndNodeID, StartDate, EndDate).Cast<CH7Activity>().Select(v => Activity.Create(v)));
-			return act;
+			return new List<IActivity>(m_hc16com.get_HistoricalActivities(StartNodeID, EndNodeID, StartDate, EndDate).Cast<CH7Activity>().Select(v => Activity.Create(v)));
 		}
 		#endregion
 
