@@ -123,9 +123,9 @@ namespace VALREVEX.Service.Data
                 CbwTies = s.SplitVector2().Select(a => new CbwTieItem()
                 {
                     SideNear = (PathSide)Convert.ToInt32(a[0]),
-                    CbwPortNear = (Int32)Convert.ToInt32(a[1]),
+                    CbwPortNear = Convert.ToInt32(a[1]),
                     SideTie = (PathSide)Convert.ToInt32(a[2]),
-                    CbwPortTie = (Int32)Convert.ToInt32(a[3])
+                    CbwPortTie = Convert.ToInt32(a[3])
                 }
                 );
             }

@@ -26,8 +26,8 @@ namespace VALREVEX.Service.Data.COM
 			m_Server = server;
 			m_H7TreeNode = h7TreeNode;
 
-			this.ID = (ulong)m_H7TreeNode.ID;
-			this.NodeID = (ulong)m_H7TreeNode.NodeID;
+			this.ID = m_H7TreeNode.ID;
+			this.NodeID = m_H7TreeNode.NodeID;
 		}
 
 		/// <summary>
@@ -103,7 +103,7 @@ namespace VALREVEX.Service.Data.COM
 				// Unit IDs are read from COM once and cached; later changes on the server side are
 				// not seen.
 				if (m_LeftUnitID == null)
-					m_LeftUnitID = (ulong)m_H7TreeNode.LeftUnitID;
+					m_LeftUnitID = m_H7TreeNode.LeftUnitID;
 				return m_LeftUnitID.Value;
 			}
 		}
@@ -118,7 +118,7 @@ namespace VALREVEX.Service.Data.COM
 			get
 			{
 				if (m_RightUnitID == null)
-					m_RightUnitID = (ulong)m_H7TreeNode.RightUnitID;
+					m_RightUnitID = m_H7TreeNode.RightUnitID;
 				return m_RightUnitID.Value;
 			}
 		}
@@ -146,7 +146,7 @@ namespace VALREVEX.Service.Data.COM
 
 		public ulong AlternateTreeNodeID
 		{
-			get { return (ulong)m_H7TreeNode.AlternateTreeNodeID; }
+			get { return m_H7TreeNode.AlternateTreeNodeID; }
 		}
 
 		/// <summary>
