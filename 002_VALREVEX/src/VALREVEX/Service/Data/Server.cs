@@ -30,7 +30,7 @@ namespace VALREVEX.Service.Data
         /// Raised on whatever thread the service callback arrives on. Handlers that touch controls
         /// must marshal to the UI thread.
         /// </summary>
-        private void m_h7System_GroupDataChanged()
+        private void m_hc16com_GroupDataChanged()
         {
             if (GroupDataChanged != null)
             {
@@ -42,7 +42,7 @@ namespace VALREVEX.Service.Data
         /// The connection ID, state and error code are dropped, and subscribers only learn that
         /// something changed.
         /// </summary>
-        private void m_h7System_ModemStateChanged(int ConnectionID, int ConnectionState, int error)
+        private void m_hc16com_ModemStateChanged(int ConnectionID, int ConnectionState, int error)
         {
             if (ModemStateChanged != null)
             {
@@ -50,7 +50,7 @@ namespace VALREVEX.Service.Data
             }
         }
 
-        private void m_h7System_ServiceStoped()
+        private void m_hc16com_ServiceStoped()
         {
             // Set before Application.Exit so the watcher loop ends and suppresses its error
             // message.
@@ -575,7 +575,7 @@ namespace VALREVEX.Service.Data
                     MessageBox.Show(msg, "Shutdown", MessageBoxButtons.OK);
                     try
                     {
-                        m_h7System_ServiceStoped();
+                        m_hc16com_ServiceStoped();
                     }
                     catch {}
                 }

@@ -18,9 +18,9 @@ namespace VALREVEX.Service.Data.COM
 			LogFile = LogProvider;
 			m_Physical = new System.Collections.Generic.Dictionary<int, IPhysicalEntity>();
 
-			m_hc16com.ModemStateChanged += m_h7System_ModemStateChanged;
-			m_hc16com.ServiceStoped += m_h7System_ServiceStoped;
-			m_hc16com.TextToConsole += m_h7System_TextToConsole;
+			m_hc16com.ModemStateChanged += m_hc16com_ModemStateChanged;
+			m_hc16com.ServiceStoped += m_hc16com_ServiceStoped;
+			m_hc16com.TextToConsole += m_hc16com_TextToConsole;
 
 			m_Passport = new Passport(m_hc16com.Passport);
 			m_Synchro = new Synchro(m_hc16com.Synchro);
@@ -97,9 +97,9 @@ namespace VALREVEX.Service.Data.COM
 				m_Passport.Dispose();
 			if (m_hc16com != null)
 			{
-				m_hc16com.ModemStateChanged -= m_h7System_ModemStateChanged;
-				m_hc16com.ServiceStoped -= m_h7System_ServiceStoped;
-				m_hc16com.TextToConsole -= m_h7System_TextToConsole;
+				m_hc16com.ModemStateChanged -= m_hc16com_ModemStateChanged;
+				m_hc16com.ServiceStoped -= m_hc16com_ServiceStoped;
+				m_hc16com.TextToConsole -= m_hc16com_TextToConsole;
 				if (System.Runtime.InteropServices.Marshal.IsComObject(m_hc16com))
 					System.Runtime.InteropServices.Marshal.ReleaseComObject(m_hc16com);
 			}

@@ -46,7 +46,7 @@ namespace VALREVEX.Service.Data.COM
 
 		#region Modem State Changed
 
-		private void m_h7System_ModemStateChanged(int ConnectionID, int ConnectionState, int error)
+		private void m_hc16com_ModemStateChanged(int ConnectionID, int ConnectionState, int error)
 		{
 			if (ModemStateChanged != null) ModemStateChanged(ConnectionID, ConnectionState, error);
 		}
@@ -58,7 +58,7 @@ namespace VALREVEX.Service.Data.COM
 		/// <summary>
 		/// Marks shutdown so the poll loop exits, then ends the Windows Forms message loop.
 		/// </summary>
-		private void m_h7System_ServiceStoped()
+		private void m_hc16com_ServiceStoped()
 		{
 			m_Shutdown = true;
 			System.Windows.Forms.Application.Exit();
@@ -68,7 +68,7 @@ namespace VALREVEX.Service.Data.COM
 
 		#region Text for Console
 
-		private void m_h7System_TextToConsole(string ch)
+		private void m_hc16com_TextToConsole(string ch)
 		{
 			if (TextToConsole != null) TextToConsole(ch);
 		}
