@@ -342,35 +342,35 @@ namespace Microsoft.ManagementConsole.VistaNET {
         /// is added only when a name or alias is already present.
         /// </summary>
         public override string WindowCaption(bool side) {
-            string color = NodeText;
+            string caption = NodeText;
             string alias = Alias;
             if (!string.IsNullOrWhiteSpace(alias)) {
-                if (string.IsNullOrWhiteSpace(color))
-                    color = alias;
+                if (string.IsNullOrWhiteSpace(caption))
+                    caption = alias;
                 else
-                    color = string.Format("{0} ({1})", alias, color);
+                    caption = string.Format("{0} ({1})", alias, caption);
             }
 
             string mode = ModeText;
-            if (!string.IsNullOrWhiteSpace(mode) && !string.IsNullOrWhiteSpace(color))
-                color = string.Format("{0} [{1}]", color, mode);
+            if (!string.IsNullOrWhiteSpace(mode) && !string.IsNullOrWhiteSpace(caption))
+                caption = string.Format("{0} [{1}]", caption, mode);
 
             string path = ShortPathElements;
             if (!string.IsNullOrWhiteSpace(path)) {
-                color = string.Format("{0} [{1}]", color, path);
+                caption = string.Format("{0} [{1}]", caption, path);
             }
 
             string alternate = AlternateNodeText;
             if (!string.IsNullOrWhiteSpace(alternate)) {
-                color = string.Format("{0} [{1}]", color, alternate);
+                caption = string.Format("{0} [{1}]", caption, alternate);
             }
 
             IUnit unit = PrimaryEntity as IUnit;
             if (unit != null) {
-                color = string.Format("{0} - {1} at {2}", color, unit.ModelName, unit.DiscoveryAddress());
+                caption = string.Format("{0} - {1} at {2}", caption, unit.ModelName, unit.DiscoveryAddress());
             }
 
-            return color;
+            return caption;
         }
 
         /// <summary>
