@@ -26,8 +26,8 @@ namespace Microsoft.ManagementConsole.VistaNET {
         /// </summary>
         protected override void AddActions() {
             base.AddActions();
-            this.ModeActionsPaneItems.Add(new Action("Set Alias mode", "Set Alias", -1, -1));
-            this.ActionsPaneItems.Add(new Action("Set Alias action","Set Alias", -1, -1));
+            this.ModeActionsPaneItems.Add(new Action("Set Alias mode", "Set Alias", -1, VNActions.SetAlias));
+            this.ActionsPaneItems.Add(new Action("Set Alias action","Set Alias", -1, VNActions.SetAlias));
 
         }
     }

@@ -60,23 +60,23 @@ namespace Microsoft.ManagementConsole.VistaNET {
         /// </summary>
         protected virtual void AddActions() {
             this.ActionsPaneItems.Clear();
-            // The last numbers are the action tags; OnAction tells the actions apart by these
+            // The last arguments are the action tags; OnAction tells the actions apart by these
             // values. The actions show no image (-1).
-            this.ActionsPaneItems.Add(new Action("Start Discovery", "Discover Units", -1, 31));
-            this.ActionsPaneItems.Add(new Action("Stop Discovery", "Stop Units Discovery", -1, 32));
+            this.ActionsPaneItems.Add(new Action("Start Discovery", "Discover Units", -1, VNActions.StartDiscovery));
+            this.ActionsPaneItems.Add(new Action("Stop Discovery", "Stop Units Discovery", -1, VNActions.StopDiscovery));
             this.ActionsPaneItems.Add(new ActionSeparator());
-            this.ActionsPaneItems.Add(new Action("Collapse Tree", "Collapse Tree from Selection", -1, 33));
-            this.ActionsPaneItems.Add(new Action("Expand Tree", "Expand Tree from Selection", -1, 34));
-            this.ActionsPaneItems.Add(new Action("Expand to Units with Alarms", "Expand Units with Alarms", -1, 35));
+            this.ActionsPaneItems.Add(new Action("Collapse Tree", "Collapse Tree from Selection", -1, VNActions.CollapseTree));
+            this.ActionsPaneItems.Add(new Action("Expand Tree", "Expand Tree from Selection", -1, VNActions.ExpandTree));
+            this.ActionsPaneItems.Add(new Action("Expand to Units with Alarms", "Expand Units with Alarms", -1, VNActions.ExpandToAlarms));
             this.ActionsPaneItems.Add(new ActionSeparator());
-            this.ActionsPaneItems.Add(new Action("Log In", "Toggle User Session", -1, 36));
-            this.ActionsPaneItems.Add(new Action("Active Services", "Display Active Services", -1, 37));
-            this.ActionsPaneItems.Add(new Action("Connections", "Display Serial, XPort and Modem Connections", -1, 38));
+            this.ActionsPaneItems.Add(new Action("Log In", "Toggle User Session", -1, VNActions.LogIn));
+            this.ActionsPaneItems.Add(new Action("Active Services", "Display Active Services", -1, VNActions.ActiveServices));
+            this.ActionsPaneItems.Add(new Action("Connections", "Display Serial, XPort and Modem Connections", -1, VNActions.Connections));
             this.ActionsPaneItems.Add(new ActionSeparator());
             // File menu items
-            this.ActionsPaneItems.Add(new Action("Print", "Print", -1, 39));
-            this.ActionsPaneItems.Add(new Action("Save", "Save", -1, 40));
-            this.ActionsPaneItems.Add(new Action("Restore", "Restore", -1, 41));
+            this.ActionsPaneItems.Add(new Action("Print", "Print", -1, VNActions.Print));
+            this.ActionsPaneItems.Add(new Action("Save", "Save", -1, VNActions.Save));
+            this.ActionsPaneItems.Add(new Action("Restore", "Restore", -1, VNActions.Restore));
         }
 
         /// <summary>
