@@ -89,20 +89,20 @@ namespace VALREVEX.Service.Data
 
         public string[][] DatapointsValues()
         {
-            string[][] hErg;
+            string[][] result;
 
             string str1 = m_H7Group.DatapointsValues;
             if (str1 != null)
             {
                 // Records are split on newline, fields on tab; "a\tb\nc" gives [["a","b"],["c"]].
                 // An empty string still yields one record holding one empty field.
-                hErg = m_H7Group.DatapointsValues.Split(m_RecordSeperator).Select(m_View => m_View.Split(m_FieldSeperator)).ToArray();
+                result = m_H7Group.DatapointsValues.Split(m_RecordSeperator).Select(record => record.Split(m_FieldSeperator)).ToArray();
             }
             else
             {
-                hErg = null;
+                result = null;
             }
-            return hErg;
+            return result;
         } 
 		#endregion
 	}
