@@ -117,22 +117,22 @@ namespace VALREVEX
 
             topMargin += (lineHeight * 1.2f);
 
-            // An Array of PermissionnItems.
+            // An Array of PermissionItems.
             var permissions = group.WritePermissions.Select(
-                permission => new PermissionnItem(
+                permission => new PermissionItem(
                     GetTypeName(m_TypeNames, permission.UnitType),
                     permission
                 )
             );
-            var allPemissions = permissions.ToArray();
+            var allPermissions = permissions.ToArray();
 
             // Rows use the smaller permissions font height from here on, not the header line
             // height.
             lineHeight = printFontPermissions.GetHeight(ev.Graphics);
 
-            while (m_CurrentPrintIndex < allPemissions.Length)
+            while (m_CurrentPrintIndex < allPermissions.Length)
             {
-                var p = allPemissions[m_CurrentPrintIndex];
+                var p = allPermissions[m_CurrentPrintIndex];
 
                 string nodeIdName = "";
                 INode node = m_H7System.NodeByID(p.NodeID);

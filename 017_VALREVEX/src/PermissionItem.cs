@@ -6,9 +6,9 @@ namespace VALREVEX
     /// One printed row of OptionsForm's group permissions: the unit type's display name and the
     /// write permission it stands for.
     /// </summary>
-    public class PermissionnItem
+    public class PermissionItem
     {
-        public PermissionnItem(string unitTypeName, WritePermission permission)
+        public PermissionItem(string unitTypeName, WritePermission permission)
         {
             UnitTypeName = unitTypeName;
             NodeID = permission.NodeID;
