@@ -547,12 +547,12 @@ Public Class TsiOC48
                 menu.MenuItems(i).Enabled = False
             ElseIf Not CheckVts Then
                 ' A whole-port hairpin needs the far column to be in OnBusVtUnassignedCell. A
-                ' single VT also accepts VtUnasignedCell, and in that case each far VT that is
+                ' single VT also accepts VtUnassignedCell, and in that case each far VT that is
                 ' already assigned is greyed out.
                 menu.MenuItems(i).Enabled = (Me.PortVTColumns(i).State = DropPortState.OnBusVtUnassignedCell)
             Else
                 menu.MenuItems(i).Enabled = (Me.PortVTColumns(i).State = DropPortState.OnBusVtUnassignedCell) Or _
-                        (Me.PortVTColumns(i).State = DropPortState.VtUnasignedCell)
+                        (Me.PortVTColumns(i).State = DropPortState.VtUnassignedCell)
 
                 If menu.MenuItems(i).Enabled Then
                     For j As Integer = 0 To menu.MenuItems(i).MenuItems.Count - 1

@@ -1271,7 +1271,7 @@ Public Class valrevexCrossConnect
         Try
             ' Only normal channels with slot 1 to 7 are checked, against m_AssignedSlots(slot -
             ' 1). Anything else counts as assigned.
-            If Not (Channel Is Nothing) And (Channel.Mode = PortChannelMode.Noraml) Then
+            If Not (Channel Is Nothing) And (Channel.Mode = PortChannelMode.Normal) Then
                 Index = Channel.Slot
                 If Index > 0 And Index < 8 Then
                     bOk = m_AssignedSlots(Index - 1)
@@ -2119,7 +2119,7 @@ Public Class valrevexCrossConnect
                                 description = description + vbCrLf + "This channel is set to carry a robbed (signaling) bit."
                             End If
                         End If
-                        If (channel.Mode = PortChannelMode.Noraml) AndAlso (Not IsSlotAssigned(channel)) Then
+                        If (channel.Mode = PortChannelMode.Normal) AndAlso (Not IsSlotAssigned(channel)) Then
                             description = description + vbLf + vbCr + String.Format("*ERROR: Slot {0} is not assigned on the Main tab.", channel.Slot)
                         End If
                     End If

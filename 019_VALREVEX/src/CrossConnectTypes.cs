@@ -432,7 +432,7 @@ namespace VALREVEX
         NMS,
         PTM,
         // Names the cross-connect controls use for the same modes.
-        Noraml = JifPort,
+        Normal = JifPort,
         PotsHairPinned = HairPin,
         PtmHairPinned = PTM,
         PtmData = PTM
@@ -465,7 +465,7 @@ namespace VALREVEX
 
     public delegate void VtOnSlot1ChangedHandler(bool newVal, bool isEdited);
 
-    public delegate void ModeVisibilityEventHangler(bool visible);
+    public delegate void ModeVisibilityEventHandler(bool visible);
 
     public delegate void CellEventHandler(Point Pos);
 
@@ -536,7 +536,7 @@ namespace VALREVEX
         NmsAssigned = 8,
         // The OC-48 / STM-16 TSIs' names of the VT/TU column states.
         OnBusVtUnassignedCell = Connected,
-        VtUnasignedCell = Available,
+        VtUnassignedCell = Available,
         NotUsedDropState = Connected,
         TU12DropState = Available
     }

@@ -37,7 +37,7 @@ Namespace Controls
                 AddHandler vtCtrl.OnValueChanged, Sub() changes += 1
                 vtCtrl.Init(unit, vtGrp.Data())
                 Assert.Equal("2,3,6", portX(2))
-                Assert.Equal(Global.VALREVEX.DropPortState.VtUnasignedCell, portX.State)
+                Assert.Equal(Global.VALREVEX.DropPortState.VtUnassignedCell, portX.State)
 
                 portX.AssignVt(0, False, (0 << 2) + 3, 9)     ' VT 1 to STS-3 #4, STS-1 #1, VT 10
                 Assert.Equal("4,1,10", portX(1))
