@@ -64,7 +64,7 @@ namespace VALREVEX
 
             m_Ring = ring;
             // The ring number is truncated to a byte, so 300 would show as R44.
-            m_RingNum = (byte)m_Ring.RingNo();
+            m_RingNum = m_Ring.RingNo();
             m_RingID = m_Ring.ID;
             m_BriefText = LocRM.GetString("R") + m_RingNum;
             // Setting Text before GetStatus and sizing is fine because the label falls back to the

@@ -45,7 +45,7 @@ namespace VALREVEX
 				tw.WriteLine(versionstring);
 				tw.WriteLine(unit.ModelName);
 				tw.WriteLine((int)unit.TypeID());
-				tw.WriteLine((int)unit.Option());
+				tw.WriteLine(unit.Option());
 				tw.WriteLine(unit.Address);
 				tw.WriteLine(data.Count);
 				tw.WriteLine("=".PadRight(16, '='));

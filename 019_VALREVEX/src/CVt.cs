@@ -23,16 +23,16 @@ namespace VALREVEX
         /// Low 5 bits hold a 1-based tributary; 1..28 gives 0..27, while 0 and 29..31 give -1.
         /// Example: raw 0x0005 gives Vt 4.
         /// </summary>
-        public int Vt { get { int d = (int)(m_Data & 0x1f); return (d > 0 && d < 29 ? d - 1 : -1); } }
-        public int PrevVt { get { int d = (int)(m_OldData & 0x1f); return (d > 0 && d < 29 ? d - 1 : -1); } }
+        public int Vt { get { int d = m_Data & 0x1f; return (d > 0 && d < 29 ? d - 1 : -1); } }
+        public int PrevVt { get { int d = m_OldData & 0x1f; return (d > 0 && d < 29 ? d - 1 : -1); } }
         /// <summary>
         /// Bits 8..13 are a port when the loop-back bit 0x4000 is set and an STS number otherwise,
         /// so Port and Sts never both return a value.
         /// </summary>
-        public int Port { get { if (Hairpinned) { int p = (int)((m_Data & 0x3f00) >> 8); return (p < 7 ? p : -1); } return -1; } }
-        public int PrevPort { get { if (PrevHairpinned) { int p = (int)((m_OldData & 0x3f00) >> 8); return (p < 7 ? p : -1); } return -1; } }
-        public int Sts { get { if (!Hairpinned) { int s = (int)((m_Data & 0x3f00) >> 8); return (s < 12 ? s : -1); } return -1; } }
-        public int PrevSts { get { if (!PrevHairpinned) { int s = (int)((m_OldData & 0x3f00) >> 8); return (s < 12 ? s : -1); } return -1; } }
+        public int Port { get { if (Hairpinned) { int p = (m_Data & 0x3f00) >> 8; return (p < 7 ? p : -1); } return -1; } }
+        public int PrevPort { get { if (PrevHairpinned) { int p = (m_OldData & 0x3f00) >> 8; return (p < 7 ? p : -1); } return -1; } }
+        public int Sts { get { if (!Hairpinned) { int s = (m_Data & 0x3f00) >> 8; return (s < 12 ? s : -1); } return -1; } }
+        public int PrevSts { get { if (!PrevHairpinned) { int s = (m_OldData & 0x3f00) >> 8; return (s < 12 ? s : -1); } return -1; } }
         public UInt16 Value { get { return m_Data; } set { m_Data = value; } }
         public UInt16 PrevValue { get { return m_OldData; } }
         public bool Edited { get { return ((m_Data & 0x7f7f) == (m_OldData & 0x7f7f) ? false : true); } }

@@ -104,7 +104,7 @@ namespace VALREVEX
                 {
                     // Hairpin layout: bits 0-3 give the slot and bits 4-6 give the port. For
                     // example, 0x93 decodes to port 1, slot 3.
-                    int slot = (int)(m_Data & 0xf);
+                    int slot = m_Data & 0xf;
                     // Slot values 12 to 15 fit in the four bits but are reported as -1.
                     if (slot < 12)      // 0x0C = slot 11 ( zero based )
                         return slot;
@@ -125,7 +125,7 @@ namespace VALREVEX
 
                 if (PrevHairpinned == true)
                 {
-                    int slot = (int)(m_OldData & 0xf);
+                    int slot = m_OldData & 0xf;
                     if (slot < 12)      // 0x0C = slot 11 ( zero based )
                         return slot;
                 }
@@ -147,7 +147,7 @@ namespace VALREVEX
                 {
                     // Bits 4-6 give a port from 0 to 7. Only 0 to 5 are returned, and 6 or 7 give
                     // -1.
-                    int port = (int)((m_Data & 0x70) >> 4);
+                    int port = (m_Data & 0x70) >> 4;
                     if (port < 6)
                         return port;
                 }
@@ -169,7 +169,7 @@ namespace VALREVEX
                 if (PrevHairpinned == true)
                 {
                     // Same port decode as Port, applied to the stored value.
-                    int port = (int)((m_OldData & 0x70) >> 4);
+                    int port = (m_OldData & 0x70) >> 4;
                     if (port < 6)
                         return port;
                 }
@@ -192,7 +192,7 @@ namespace VALREVEX
                 {
                     // When the slot is not hairpinned, bits 4-5 give the TUG-3. A raw 3 is outside
                     // 0 to 2, so it gives -1.
-                    int tug3 = (int)((m_Data & 0x30) >> 4);
+                    int tug3 = (m_Data & 0x30) >> 4;
                     if (tug3 < 3)
                         return tug3;
                 }
@@ -215,9 +215,9 @@ namespace VALREVEX
                 {
                     // The VC-4 number is spread across bits: bit 0 is worth 4, bit 3 is worth 8,
                     // and bits 1-2 add 0 to 3. For example, 0x0B gives 4 + 8 + 1 = 13.
-                    int vc4 = (int)(m_Data & 0x01) * 4;
-                    vc4 += ((int)(m_Data & 0x08) >> 3) * 8;
-                    vc4 += (int)(m_Data & 0x06) >> 1;
+                    int vc4 = (m_Data & 0x01) * 4;
+                    vc4 += ((m_Data & 0x08) >> 3) * 8;
+                    vc4 += (m_Data & 0x06) >> 1;
 
                     if (vc4 < 16)
                         return vc4;

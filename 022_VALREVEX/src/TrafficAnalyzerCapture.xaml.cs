@@ -1038,7 +1038,7 @@ namespace VALREVEX {
                 m_Writer.WriteLine("VUX 2 - VistaNET Unit Data Exchange File, version 2");
                 m_Writer.WriteLine(unit.ModelName);
                 m_Writer.WriteLine((int)unit.TypeID());
-                m_Writer.WriteLine((int)unit.Option());
+                m_Writer.WriteLine(unit.Option());
                 m_Writer.WriteLine(unit.Address);
                 m_Writer.WriteLine(data.Count);
                 m_Writer.WriteLine("=".PadRight(16, '='));

@@ -370,7 +370,7 @@ namespace VALREVEX
 				writer.WriteLine("VUX 2 - VistaNET Unit Data Exchange File, version 2");
 				writer.WriteLine(unit.ModelName);
 				writer.WriteLine((int)unit.TypeID());
-				writer.WriteLine((int)unit.Option());
+				writer.WriteLine(unit.Option());
 				writer.WriteLine(unit.Address);
 				writer.WriteLine(data.Count);
 				writer.WriteLine("=".PadRight(16, '='));
