@@ -406,7 +406,7 @@ namespace VALREVEX
                 }
                 catch
                 {
-                    frequency = (UnitCapture.Schedule.FrequencyType)0;
+                    frequency = UnitCapture.Schedule.FrequencyType.Once;
                 }
                 // An empty selection (-1) or an out-of-range index is stored as 0. All fields are
                 // stored whatever the frequency.
