@@ -118,7 +118,7 @@ namespace VALREVEX
                     this.Cursor = Cursors.WaitCursor;
                     if (m_H7System != null)
                     {
-                        ExternalNetworkStructure.Network network = StoreRings2();
+                        ExternalNetworkStructure.Network network = StoreRings();
                         if (network != null)
                         {
                             System.Xml.Serialization.XmlSerializer writer = new System.Xml.Serialization.XmlSerializer(typeof(ExternalNetworkStructure.Network));
@@ -175,7 +175,7 @@ namespace VALREVEX
         /// 
         /// </summary>
         /// <returns></returns>
-        private ExternalNetworkStructure.Network StoreRings2()
+        private ExternalNetworkStructure.Network StoreRings()
         {
             try
             {

@@ -798,18 +798,18 @@ namespace VALREVEX {
                                                                           DatapointName = c.datapoint.value.Name,
                                                                           Value = c.datapoint.value.Value(i)
                                                                       });
-                        string m_Path1 = h7Unit.ModelName;
-                        string m_Path2 = h7Unit.Alias;
-                        string m_Path3 = h7Unit.GetShortPathElements();
+                        string modelName = h7Unit.ModelName;
+                        string alias = h7Unit.Alias;
+                        string shortPath = h7Unit.GetShortPathElements();
 
-                        var filePath = m_Path1; 
-                        if (!String.IsNullOrWhiteSpace(m_Path2))
+                        var filePath = modelName; 
+                        if (!String.IsNullOrWhiteSpace(alias))
                         {
-                            filePath = m_Path2 + " [" + filePath + "]";
+                            filePath = alias + " [" + filePath + "]";
                         }
-                        if (!String.IsNullOrWhiteSpace(m_Path3))
+                        if (!String.IsNullOrWhiteSpace(shortPath))
                         {
-                            filePath = filePath + " [" + m_Path3 + "]";
+                            filePath = filePath + " [" + shortPath + "]";
                         }
                         // The three replacements keep the name valid as a file name. Slashes
                         // become "-", colons become ", ", and any other character outside word
