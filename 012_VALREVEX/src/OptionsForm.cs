@@ -583,7 +583,7 @@ namespace VALREVEX
             // number in the low bits. SONET gives 2, T1MX gives 3, any other name gives 1.
             // Example: T1MX, ring 4, node 7 gives 0x30400007. Ring numbers of 256 or more overlap
             // the network bits, and node numbers of 0x100000 or more overlap the ring bits.
-            nodeId  = (uint)((network.Name == "SONET" ? 2 : network.Name == "T1MX" ? 3 : 1) << 28);
+            nodeId  = (uint)((int)(network.Name == "SONET" ? PathType.SonetSdh : network.Name == "T1MX" ? PathType.T1Path : PathType.Legacy) << 28);
             nodeId |= (uint)(ring.Number << 20);
             nodeId |= (uint)node.Number;
             return nodeId;

@@ -1133,7 +1133,7 @@ namespace VALREVEX
                                                     // and ring number share one cached Network object,
                                                     // so one file holds everything collected for that
                                                     // key.
-                                                    var ring_slave = extRing.Type == 3;
+                                                    var ring_slave = extRing.Type == (uint)PathType.T1Path;
                                                     var prefix = ring_slave ? "G" : "R";
 
                                                     // The file name joins the prefix, ring number,

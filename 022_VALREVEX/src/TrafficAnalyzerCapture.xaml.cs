@@ -497,7 +497,7 @@ namespace VALREVEX {
                         // A ring whose ID type is 3 is filed as a T1MX group, and every other type
                         // as a SONET ring. This choice sets both the folder name and the
                         // "Group"/"Ring" prefix.
-                        bool isT1MXRing = (inventoryRing.Type == 3);
+                        bool isT1MXRing = (inventoryRing.Type == (uint)PathType.T1Path);
                         var path2 = (isT1MXRing ? "Group " : "Ring ") + h7Ring.RingNo();
                         if (!String.IsNullOrWhiteSpace(h7Ring.Alias))
                         {
