@@ -1,4 +1,0 @@
-Partial Class Vid4
-    Inherits UnitBaseControl
-
-End Class

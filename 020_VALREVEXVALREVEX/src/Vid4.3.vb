@@ -1,4 +1,0 @@
-Partial Public Class Vid4
-    Inherits UnitBaseControl
-
-End Class
