@@ -1,3 +1,0 @@
-Partial Public Class VIDEO_I
-
-End Class
