@@ -1,4 +1,0 @@
-Option Strict Off
-
-Partial Public Class VM10
-End Class

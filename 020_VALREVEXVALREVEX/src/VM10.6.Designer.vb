@@ -1,4 +1,0 @@
-Partial Class VM10
-    Inherits UnitBaseControl
-
-End Class

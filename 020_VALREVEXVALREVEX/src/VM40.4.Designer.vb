@@ -1,4 +1,0 @@
-Partial Class VM40
-    Inherits UnitBaseControl
-
-End Class
