@@ -72,7 +72,7 @@ Public Partial Class UnitBaseControl
                 ' The configure rows address the unit as the server does: by its physical ID
                 ' (IServer.SetDatapointValue looks the unit up with GetEntityByID).
                 m_UnitId = CULng(Me.m_Unit.PhysicalID)
-                m_UnitOption = CInt(Me.m_Unit.Option)
+                m_UnitOption = Me.m_Unit.Option
                 m_UnitType = m_Unit.ModelName
 
                 m_Local = m_Unit.IsLocal
