@@ -6,11 +6,11 @@ Partial Public Class Vid4
 
     Private Sub grbUpdatePeriod_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            Dim I As GroupBox = CType(sender, GroupBox)
-            If I.Visible Then
+            Dim grb As GroupBox = CType(sender, GroupBox)
+            If grb.Visible Then
                 ' Only the four named groups map to a sub-board; any other name does nothing, and
                 ' hiding a group changes nothing.
-                Select Case I.Name
+                Select Case grb.Name
                     Case "grbUpdatePeriodSB1"
                         UpdatePeriodicUpdateValues(1)
                     Case "grbUpdatePeriodSB2"
