@@ -143,7 +143,7 @@ Partial Public Class GbePvLanMembers
                 ' The row index must mean the same row in m_VidNamesArray, m_IncludeChecksArray
                 ' and m_VidConflictExists. Only the labels array's bound is checked here.
                 m_VidNamesArray(index).valrevexDisableText = Not m_IncludeChecksArray(index).Checked
-                Dim DataPoint As valrevexLabel = CType(m_VidNamesArray(index), valrevexLabel)
+                Dim DataPoint As valrevexLabel = m_VidNamesArray(index)
                 ' A row whose include box is unchecked skips all styling below. It keeps whatever
                 ' font and colour it last had, shown greyed out.
                 If Not DataPoint.valrevexDisableText Then

@@ -282,10 +282,10 @@ Partial Public Class GbePvLanMembers
     ''' Both fonts are built once per panel and reused, so highlighting an entry does not create a
     ''' new Font each time. The two match in face, size and unit and differ only in style.
     ''' </summary>
-    Private BoldFont As New Font("Tahoma", CType(8.25!, Single), System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Private BoldFont As New Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     ''' <summary>
     ''' The regular counterpart of BoldFont, used to turn highlighting back off.
     ''' </summary>
-    Private NormalFont As New Font("Tahoma", CType(8.25!, Single), System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Private NormalFont As New Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
 End Class

@@ -49,7 +49,7 @@ Public Class valrevexGbePortStatus
 
     <Description("The subscription group index for this datapoint"), _
      Category("_VistaNET"), _
-     DefaultValue(CInt(0))> _
+     DefaultValue(0)> _
     Public Property valrevexGrpIndex() As Integer
         Get
             Dim tempVal As Integer = grpindex

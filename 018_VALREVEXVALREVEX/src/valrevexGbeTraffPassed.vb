@@ -108,7 +108,7 @@ Public Class valrevexGbeTraffPassed
     ''' </remarks>
     <System.ComponentModel.Description("The subscription group index for this datapoint"), _
      System.ComponentModel.Category("_VistaNET"), _
-     System.ComponentModel.DefaultValue(CInt(0))> _
+     System.ComponentModel.DefaultValue(0)> _
      Public Property valrevexGrpIndex() As Integer
         Get
             Return grpindex                                 'return property value

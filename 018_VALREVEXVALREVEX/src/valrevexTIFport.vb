@@ -462,7 +462,7 @@ Public Class valrevexTIFport
         Try
             o = CType(Obj, IUnit)
             If o Is Nothing Then Exit Sub
-            If (Not CType(o, IUnit) Is Nothing) Then
+            If (Not o Is Nothing) Then
                 ' NOTE: grpindex is 1-based, DatapointIndexByName assumes a 0-based index
                 dpindex = o.DatapointIndexByName(grpindex - 1, dpname)
                 ' With vciuseInitDp, the datapoint named by InitDpName is looked up. Otherwise, or
@@ -478,9 +478,8 @@ Public Class valrevexTIFport
                     initdpindex = -1
                 End If
 
-            ' Only a local unit may change the NMS TU. The cast throws when the unit does not
-            ' implement IPhysicalEntity, which disables the control.
-            If Not CType(o, IUnit).IsLocal Then
+            ' Only a local unit may change the NMS TU.
+            If Not o.IsLocal Then
                 Me.cbNMS.Enabled = False
             End If
 

@@ -64,7 +64,7 @@ Partial Public Class valrevexTextBox
             Return i
         End Get
         Set(ByVal newValue As Integer)
-            Base.DpArrayIndex = CType(newValue, Integer)
+            Base.DpArrayIndex = newValue
         End Set
     End Property
 
@@ -464,7 +464,7 @@ Public Class valrevexTextLabel
             Return Base.DpArrayIndex
         End Get
         Set(ByVal newValue As Integer)
-            Base.DpArrayIndex = CType(newValue, Integer)
+            Base.DpArrayIndex = newValue
         End Set
     End Property
 

@@ -187,7 +187,7 @@ Namespace Controls
         Public Sub DeleteGroupData() Implements IUnit.DeleteGroupData
         End Sub
         Public Function GetGroupData(group As Integer) As String()() Implements IUnit.GetGroupData
-            Return CType(GroupList(group), IGroup).DatapointsValues()
+            Return GroupList(group).DatapointsValues()
         End Function
         Public Function Groups() As IList(Of IGroup) Implements IUnit.Groups
             Return GroupList
