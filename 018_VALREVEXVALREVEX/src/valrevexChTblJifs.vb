@@ -195,7 +195,6 @@ Public Class valrevexChTblJifs
     '---------------------------------------------------------------------------------------------------------
     Private ReadOnly Property DatapointAndArrayIndices() As System.Array Implements DatapointCustomControl.DatapointAndArrayIndices
         Get
-            Dim DpIndices As System.Array
             Dim Ind As System.Array = Nothing
             Dim Size As Integer
 
@@ -218,8 +217,7 @@ Public Class valrevexChTblJifs
                     Ind.SetValue(n, 48 + n, 1)
                 Next
 
-                DpIndices = Ind
-                Return DpIndices
+                Return Ind
 
             Catch ex As Exception
                 RaiseEvent PassError(ex, Me.Name & ".DpAndArrayIndices")

@@ -52,8 +52,7 @@ Public Class valrevexGbePortStatus
      DefaultValue(0)> _
     Public Property valrevexGrpIndex() As Integer
         Get
-            Dim tempVal As Integer = grpindex
-            Return tempVal
+            Return grpindex
         End Get
         Set(ByVal value As Integer)
             grpindex = value

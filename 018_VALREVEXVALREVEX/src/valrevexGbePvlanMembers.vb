@@ -300,8 +300,7 @@ Partial Public Class valrevexGbePvlanMembers
         Try
             If Not m_IsEdited Then Return 0
 
-            Dim rcount As Short = 0
-            Return rcount
+            Return 0
 
         Catch ex As Exception
         End Try
@@ -313,8 +312,7 @@ Partial Public Class valrevexGbePvlanMembers
     Private Function GetUndoCount() As Short
 
         If Not m_IsEdited Then Return 0
-        Dim rcount As Short = 0
-        Return rcount
+        Return 0
     End Function
     Private Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try

@@ -338,7 +338,6 @@ Public Class valrevexGbeQvInclude
   Private Function GetConfigureCount() As Short
     Try
       If Not m_IsEdited Then Return 0
-      Dim CntUX As Short = 0
 
       'this is Tx!
       Dim r As Integer
@@ -349,9 +348,8 @@ Public Class valrevexGbeQvInclude
           CntX = CntX + 1
         End If
       Next r
-      CntUX = CntUX + CntX
 
-      Return CntUX
+      Return CntX
     Catch
     End Try
     Return 0
@@ -361,7 +359,6 @@ Public Class valrevexGbeQvInclude
     If Not m_IsEdited Then
       Return 0
     End If
-    Dim CntOX As Short = 0
 
     'this is Tx!
     Dim r As Integer
@@ -372,9 +369,8 @@ Public Class valrevexGbeQvInclude
         CntX = CntX + 1
       End If
     Next r
-    CntOX = CntOX + CntX
 
-    Return CntOX
+    Return CntX
   End Function
 
   Public Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone

@@ -461,7 +461,6 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
             ' are currently selected for configuration.
 
             Dim port As Integer
-            Dim tmp As Short = 0
             Dim ChangeCount As Short = 0
 
             For port = 0 To 7
@@ -471,9 +470,7 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
             Next
 
             ' The result is the number of ports with a pending clear, from 0 to 8.
-            tmp = tmp + ChangeCount
-
-            Return tmp
+            Return ChangeCount
         Catch
 
         End Try
@@ -493,7 +490,6 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
         End If
 
         Dim port As Integer
-        Dim tmp As Short = 0
         Dim ChangeCount As Short = 0
 
         For port = 0 To 7
@@ -502,9 +498,8 @@ Public Class valrevexGbeSecCount : Inherits UserControl : Implements DatapointCu
             End If
         Next
 
-        tmp = tmp + ChangeCount
 
-        Return tmp
+        Return ChangeCount
 
     End Function
 

@@ -62,8 +62,7 @@ Imports VALREVEX.Service.Extensions
         Try
             ' A failed cast goes to the host through PassError and leaves the previous unit in
             ' place. Data is not used.
-            Dim unit As IUnit = DirectCast(Obj, IUnit)
-            m_Unit = unit
+            m_Unit = DirectCast(Obj, IUnit)
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".Init")
         End Try

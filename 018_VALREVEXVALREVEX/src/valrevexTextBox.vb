@@ -50,8 +50,7 @@ Partial Public Class valrevexTextBox
 
     <category("_VistaNET"), Description("The datapoint name from units.xml this control binds to")> Public Property valrevexDpName() As String
         Get
-            Dim S As String = Base.dpname
-            Return S
+            Return Base.dpname
         End Get
         Set(ByVal newValue As String)
             Base.dpname = newValue
@@ -60,8 +59,7 @@ Partial Public Class valrevexTextBox
 
     <category("_VistaNET"), DefaultValue(0), Description("The array index of the datapoint this control binds to")> Public Property valrevexDpArrayIndex() As Integer
         Get
-            Dim i As Integer = Base.DpArrayIndex
-            Return i
+            Return Base.DpArrayIndex
         End Get
         Set(ByVal newValue As Integer)
             Base.DpArrayIndex = newValue
@@ -70,8 +68,7 @@ Partial Public Class valrevexTextBox
 
     <category("_VistaNET"), DefaultValue(0), Description("The subscription group index for this datapoint")> Public Property valrevexGrpIndex() As Integer
         Get
-            Dim i As Integer = Base.GroupIndex
-            Return i
+            Return Base.GroupIndex
         End Get
         Set(ByVal newValue As Integer)
             Base.GroupIndex = newValue
@@ -80,8 +77,7 @@ Partial Public Class valrevexTextBox
 
     <category("_VistaNET"), DefaultValue(0), Description("The datapoint value can be taken only from specified group or from any available")> Public Property valrevexSpareGroupIndex() As Integer
         Get
-            Dim i As Integer = Base.SpareGroupIndex
-            Return i
+            Return Base.SpareGroupIndex
         End Get
         Set(ByVal newValue As Integer)
             Base.SpareGroupIndex = newValue

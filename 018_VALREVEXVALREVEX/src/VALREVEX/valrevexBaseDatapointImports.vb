@@ -532,8 +532,7 @@ Public Class valrevexDatapointBase
                     ' 4294967295.
                     If IsUInt AndAlso VarType(currVal) = Microsoft.VisualBasic.VariantType.Integer AndAlso CInt(currVal) < 0 Then
                         Dim un As UInt32 = BitConverter.ToUInt32(BitConverter.GetBytes(CInt(currVal)), 0)
-                        Dim lng As Int64 = Convert.ToInt64(un)
-                        currVal = lng
+                        currVal = Convert.ToInt64(un)
                     End If
                 Catch
                 End Try
