@@ -15,7 +15,7 @@ Public Class valrevexTsiOC12b
     ''' 28 rows × 12 px = 336. Redraw divides this by 3, 4, 6 or 12 so the slots fill the same
     ''' height (112, 84, 56 or 28 px).
     ''' </summary>
-    Private Const ColumnHeight As Integer = 28 * 12
+    Private Const ColumnHeight As Integer = NumOfVTs * ColItemHeight
     Private Const ColItemHeight As Integer = 12
     ''' <summary>
     ''' 72 px is the full column width from the designer. 36 px is used when the port column shares
