@@ -68,7 +68,7 @@ Partial Public Class valrevexGbeTrunkIn
             newLabel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             newLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
             newLabel.BorderStyle = BorderStyle.Fixed3D
-            AddHandler newLabel.MouseEnter, AddressOf LabelkEnter
+            AddHandler newLabel.MouseEnter, AddressOf LabelEnter
             AddHandler newLabel.MouseLeave, AddressOf CellLeave
             ' All 60 labels share one menu; handlers use SourceControl to learn which label was
             ' clicked.
@@ -857,7 +857,7 @@ Partial Public Class valrevexGbeTrunkIn
     End Sub
 
 
-    Private Sub LabelkEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LabelEnter(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim s As String
         Dim lbl As Label = CType(sender, Label)
 

@@ -553,7 +553,7 @@ Public Class valrevexIP
     ''' Only the control's own MouseLeave clears the help text. The child boxes and labels only set
     ''' it on enter.
     ''' </summary>
-    Private Sub valrevexAPIddressMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
+    Private Sub valrevexIPAddressMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         Try
             Base.isMouseOver = False
             RaiseEvent OnHelpDescriptionChange("")

@@ -1194,7 +1194,7 @@ Public Class valrevexIPAddress
     'Created:       
     'LastEdit:      
     '=========================================================
-    Private Sub valrevexAPIddressMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
+    Private Sub valrevexIPAddressMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         Try
             Base.isMouseOver = False
             ' Leaving the control clears the container's help text.
