@@ -533,9 +533,9 @@ Public Class valrevexIPAddress
             If Me.Enabled Then
                 Base.ConfigureDone(Result)
 
-                ' Success (or a result equal to 2) clears the checkbox edit flag. Other results keep
-                ' the checkbox colored as edited.
-                If Result = 2 OrElse Result = ConfigureResult.Success Then
+                ' Success or Cancelled clears the checkbox edit flag. Other results keep the
+                ' checkbox colored as edited.
+                If Result = ConfigureResult.Cancelled OrElse Result = ConfigureResult.Success Then
                     m_CheckedChanged = False
                 End If
 

@@ -237,9 +237,9 @@ Partial Public Class valrevexTsiOC3a
                 If m_DisableTable Then
                     ConfigIndices(n, 0) = initdpindex
                     ConfigIndices(n, 1) = 0
-                    ' Bit 128 is set when m_ConfigImage is 1. The low bit separates the
+                    ' Bit 128 is set when m_ConfigImage is Backup. The low bit separates the
                     ' stay-in-table write (129/1) from the bulk-mode write (128/0).
-                    If m_ConfigImage = 1 Then
+                    If m_ConfigImage = valrevexVtPort.ConfigTabs.Backup Then
                         ConfigValues(n) = 129
                     Else
                         ConfigValues(n) = 1
@@ -257,7 +257,7 @@ Partial Public Class valrevexTsiOC3a
                                 ' A bulk change is always a pair on the init datapoint: element 0
                                 ' sets the mode and element 1 carries the bulk code. This is why
                                 ' the count adds 2 per bulk VC.
-                                If m_ConfigImage = 1 Then
+                                If m_ConfigImage = valrevexVtPort.ConfigTabs.Backup Then
                                     ConfigValues(n) = 128
                                 Else
                                     ConfigValues(n) = 0
@@ -316,7 +316,7 @@ Partial Public Class valrevexTsiOC3a
                     If m_BulkUndo(i) <> 255 Then
                         UndoArrayIndices(n, 0) = initdpindex
                         UndoArrayIndices(n, 1) = 0
-                        If m_ConfigImage = 1 Then
+                        If m_ConfigImage = valrevexVtPort.ConfigTabs.Backup Then
                             UndoValues(n) = 128
                         Else
                             UndoValues(n) = 0
