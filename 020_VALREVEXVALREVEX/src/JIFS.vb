@@ -255,7 +255,7 @@ Public Class JIFS
         Me.m_ErrorFieldsBerCvs(14) = Me.FarCntQ2
         Me.m_ErrorFieldsBerCvs(15) = Me.FarCntP2
 
-        ' The handlers the two AddHandler fragments (JIFS.2.vb, JIFS.3.vb) attached; each Mode
+        ' The handlers the two AddHandler fragments (JIFS.NewWithOutputHandlers.vb, JIFS.NewWithSlotHandlers.vb) attached; each Mode
         ' handler reads its Mode label, so it is attached to that label's TextChanged.
         AddHandler ModeP.TextChanged, AddressOf ModeP_Changed
         AddHandler RcvP.TextChanged, AddressOf Rcv_TextChanged

@@ -1,6 +1,6 @@
 ' T1E1 had no Sub New (nothing called its InitializeComponent or registered its
 ' datapoint controls), no Unit override and no handlers for its port rows. They are written here
-' the way the sibling screens JIFTIE, E1 and JIF do them. T1E1.vb and T1E1.2.vb stay out of the
+' the way the sibling screens JIFTIE, E1 and JIF do them. T1E1.vb and T1E1.LineCodeDropDown.vb stay out of the
 ' build (see readme-screens-15.md).
 Partial Public Class T1E1
     Inherits UnitBaseControl
@@ -206,7 +206,7 @@ Partial Public Class T1E1
     End Sub
 
     ''' <summary>
-    ''' As T1E1.2.vb's LineCode_DropDown (left out of the build: it asks the host's product
+    ''' As T1E1.LineCodeDropDown.vb's LineCode_DropDown (left out of the build: it asks the host's product
     ''' description), the line-code choices are rebuilt on every drop-down from what the unit is:
     ''' of the datapoint's allowed values, one that names a mode (T1 or E1, as UnitMode_TextChanged
     ''' reads it) is offered only while the unit is in that mode; the others always are, and the

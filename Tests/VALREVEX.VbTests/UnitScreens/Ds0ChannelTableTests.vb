@@ -102,7 +102,7 @@ Namespace UnitScreens
         ''' <summary>
         ''' JIFS (option 1) shows valrevexChTblJifs, JIFS2 (option 2) the tables without modes
         ''' (valrevexChTblJifsNoMode in ChTblJifs2); the screen disables the other kind
-        ''' (JIFS.7.vb UpdateDs0ChannelTabFields). "Set all channels Right" of the priority menu is
+        ''' (JIFS.Screen.vb UpdateDs0ChannelTabFields). "Set all channels Right" of the priority menu is
         ''' configured as one bulk write (ChTblJifs: MultiPriority "Right" at item 0; NoMode: code 4 at
         ''' the port's item of the priority's init datapoint), read back and undone (ChTblJifs: bulk
         ''' "Left"; NoMode: each channel's priority back to Left).

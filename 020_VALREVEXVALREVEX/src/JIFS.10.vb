@@ -1,5 +1,0 @@
-Partial Public Class JIFS
-
-    Inherits UnitBaseControl
-
-End Class

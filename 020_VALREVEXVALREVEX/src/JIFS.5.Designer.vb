@@ -1,3 +1,0 @@
-Partial Public Class JIFS
-
-End Class
