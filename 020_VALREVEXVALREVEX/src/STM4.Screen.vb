@@ -1,4 +1,4 @@
-' STM4's members that its New and STM4.3.vb name and that no file held (the alert handlers New passes
+' STM4's members that its New and STM4.StsAndConfigHandlers.vb name and that no file held (the alert handlers New passes
 ' with AddressOf, the main tab handler, and the handlers of the events no code joined), written as its
 ' siblings Stm16, OC48, OC12b and OC3cbw have them.
 Imports VALREVEX.Service.Data

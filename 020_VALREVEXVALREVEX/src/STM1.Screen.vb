@@ -289,7 +289,7 @@ End Class
 
 Namespace Global.VALREVEX.Service.Enums
 
-  ' The section and path status tags the STM-1 screen compares against (STM1.3.vb, the other copy of
+  ' The section and path status tags the STM-1 screen compares against (STM1.ScreenOlderCopy.vb, the other copy of
   ' these handlers, tests the same tags as 3, 4 and 7: loss of signal, misconnection, unequipped).
   Public Enum eSectionStatus As Short
     Loss = 3

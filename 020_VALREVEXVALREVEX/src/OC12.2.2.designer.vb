@@ -1,4 +1,0 @@
-Partial Class OC12
-    Inherits UnitBaseControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class OC12
-    Inherits UnitBaseControl
-
-End Class

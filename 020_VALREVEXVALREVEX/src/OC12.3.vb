@@ -1,3 +1,0 @@
-Partial Public Class OC12
-
-End Class

@@ -1,7 +1,0 @@
-Imports valrevexObjects.Labels
-Imports valrevexObjects.UDTs
-
-Partial Class OC12
-    Inherits UnitBaseControl
-
-End Class

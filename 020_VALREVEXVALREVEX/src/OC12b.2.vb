@@ -1,3 +1,0 @@
-Partial Public Class OC12b
-
-End Class

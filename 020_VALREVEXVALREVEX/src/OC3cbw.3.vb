@@ -1,4 +1,0 @@
-Partial Public Class OC3cbw
-    Inherits UnitBaseControl
-
-End Class

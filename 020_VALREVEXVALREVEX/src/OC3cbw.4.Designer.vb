@@ -1,6 +1,0 @@
-Imports ValrevexControls
-
-Partial Public Class OC3cbw
-    Inherits UnitBaseControl
-
-End Class

@@ -1,3 +1,0 @@
-Partial Class Stm16
-    Inherits UnitBaseControl
-End Class

@@ -1,4 +1,0 @@
-Partial Class STM1
-    Inherits UnitBaseControl
-
-End Class
