@@ -230,11 +230,11 @@ Partial Public Class OC12b
                 Dim fRcv As Integer
                 Dim aItem As InventoryItem
                 Dim rcvList As New List(Of InventoryItem)
-                Dim experimental(,) As Boolean
+                Dim slotPortUsed(,) As Boolean
                 Dim indexes(,) As Integer
 
                 flen = 0
-                ReDim experimental(5, 11)
+                ReDim slotPortUsed(5, 11)
                 ReDim indexes(5, 11)
                 For fRcv = 0 To Data.Count - 1
                     With Data.Item(fRcv)
@@ -251,7 +251,7 @@ Partial Public Class OC12b
                                         Dim port As Integer = (val And &HF0I) >> 4
                                         If ((slot >= 0) AndAlso (slot < 6) AndAlso (port < 12)) Then
                                             indexes(slot, port) = Data.Item(fRcv).ArrayIndex
-                                            experimental(slot, port) = True
+                                            slotPortUsed(slot, port) = True
                                         End If
                                     End If
                                     ' SpePort items never reach the base paste; they are replaced
@@ -270,7 +270,7 @@ Partial Public Class OC12b
                             Throw New Exception("Conversion index mismatch")
                         End If
                         Dim idx As String = "255"
-                        If (experimental(i, j) AndAlso Not CBW(i)) Then
+                        If (slotPortUsed(i, j) AndAlso Not CBW(i)) Then
                             idx = indexes(i, j)
                         End If
                         ' Emits all 72 CBWSlots entries (SlotA..SlotF, ports 0-11), in slot-major

@@ -294,31 +294,31 @@ Partial Public Class OC3cbw
     Private Sub StsPath_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sts1.TextChanged, Sts2.TextChanged, Sts3.TextChanged
         Try
             Dim StsCtl As valrevexLabel = CType(sender, valrevexLabel)
-            Dim erroneousDisableProtectionReq As Boolean
-            Dim erroneousDisableFwFe As Boolean
+            Dim disableBerCv As Boolean
+            Dim disableFarEnd As Boolean
             ' A disabled path disables all four error-threshold fields. Otherwise the path tag
             ' decides: below 3 disables BER/CV, and below 5 disables the far-end pair. For
             ' example, tag 3 enables BER/CV but not the far-end fields, and tag 5 enables all
             ' four. Empty text on an enabled path leaves all four enabled.
-            Dim sisableState As Boolean = StsCtl.valrevexDisableText
+            Dim disableState As Boolean = StsCtl.valrevexDisableText
 
-            erroneousDisableProtectionReq = sisableState
-            erroneousDisableFwFe = sisableState
+            disableBerCv = disableState
+            disableFarEnd = disableState
 
-            If Not sisableState AndAlso StsCtl.Text <> "" Then
+            If Not disableState AndAlso StsCtl.Text <> "" Then
                 Dim StsPath As Integer = StsCtl.ValueTag(StsCtl.Text)
-                erroneousDisableProtectionReq = StsPath < 3
-                erroneousDisableFwFe = StsPath < 5
+                disableBerCv = StsPath < 3
+                disableFarEnd = StsPath < 5
             End If
 
 
             Select Case StsCtl.valrevexDpArrayIndex
                 Case 0
 
-                    Me.BerP1.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.CvP1.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.BerPfe1.valrevexDisableText = erroneousDisableFwFe
-                    Me.CvPfe1.valrevexDisableText = erroneousDisableFwFe
+                    Me.BerP1.valrevexDisableText = disableBerCv
+                    Me.CvP1.valrevexDisableText = disableBerCv
+                    Me.BerPfe1.valrevexDisableText = disableFarEnd
+                    Me.CvPfe1.valrevexDisableText = disableFarEnd
 
                     ' ES/SES follow only the disable flag, never the path tag.
                     Me.EsP1.valrevexDisableText = StsCtl.valrevexDisableText
@@ -327,20 +327,20 @@ Partial Public Class OC3cbw
 
                 Case 1
 
-                    Me.BerP2.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.CvP2.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.BerPfe2.valrevexDisableText = erroneousDisableFwFe
-                    Me.CvPfe2.valrevexDisableText = erroneousDisableFwFe
+                    Me.BerP2.valrevexDisableText = disableBerCv
+                    Me.CvP2.valrevexDisableText = disableBerCv
+                    Me.BerPfe2.valrevexDisableText = disableFarEnd
+                    Me.CvPfe2.valrevexDisableText = disableFarEnd
 
                     Me.EsP2.valrevexDisableText = StsCtl.valrevexDisableText
                     Me.SesP2.valrevexDisableText = StsCtl.valrevexDisableText
 
                 Case 2
 
-                    Me.BerP3.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.CvP3.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.BerPfe3.valrevexDisableText = erroneousDisableFwFe
-                    Me.CvPfe3.valrevexDisableText = erroneousDisableFwFe
+                    Me.BerP3.valrevexDisableText = disableBerCv
+                    Me.CvP3.valrevexDisableText = disableBerCv
+                    Me.BerPfe3.valrevexDisableText = disableFarEnd
+                    Me.CvPfe3.valrevexDisableText = disableFarEnd
 
                     Me.EsP3.valrevexDisableText = StsCtl.valrevexDisableText
                     Me.SesP3.valrevexDisableText = StsCtl.valrevexDisableText

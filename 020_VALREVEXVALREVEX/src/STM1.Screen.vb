@@ -128,9 +128,9 @@ Partial Public Class STM1
 
   Public Sub OnOpticLevelFailAlert(sender As valrevexAlert, ByVal Value As Object, Index As Int32)
     Try
-      Dim newAlharm As Boolean = CBool(Value)
-      If m_OpticLevelFailAlarm = newAlharm Then Exit Sub
-      m_OpticLevelFailAlarm = newAlharm
+      Dim newAlarm As Boolean = CBool(Value)
+      If m_OpticLevelFailAlarm = newAlarm Then Exit Sub
+      m_OpticLevelFailAlarm = newAlarm
       If MainTabControl.SelectedIndex = 0 Then UpdateOpticLevelReceivedBackColor()
     Catch ex As Exception
       TransferError(ex, Me.Name & ".OnSlotAssignedAlert")

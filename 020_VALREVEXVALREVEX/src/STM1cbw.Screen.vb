@@ -654,21 +654,21 @@ Partial Public Class STM1cbw : Inherits UnitBaseControl
         Try
             Dim StsCtl As valrevexLabel = CType(sender, valrevexLabel)
             Dim disableState As Boolean = StsCtl.valrevexDisableText
-            Dim erroneousDisableProtectionReq As Boolean = disableState
-            Dim erroneousDisableFwFe As Boolean = disableState
+            Dim disableBerCv As Boolean = disableState
+            Dim disableFarEnd As Boolean = disableState
 
             If Not disableState AndAlso StsCtl.Text <> "" Then
                 Dim StsPath As Integer = StsCtl.ValueTag(StsCtl.Text)
-                erroneousDisableProtectionReq = StsPath < 3
-                erroneousDisableFwFe = StsPath < 5
+                disableBerCv = StsPath < 3
+                disableFarEnd = StsPath < 5
             End If
 
             Select Case StsCtl.valrevexDpArrayIndex
                 Case 0
-                    Me.BerP1.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.CvP1.valrevexDisableText = erroneousDisableProtectionReq
-                    Me.BerPfe1.valrevexDisableText = erroneousDisableFwFe
-                    Me.CvPfe1.valrevexDisableText = erroneousDisableFwFe
+                    Me.BerP1.valrevexDisableText = disableBerCv
+                    Me.CvP1.valrevexDisableText = disableBerCv
+                    Me.BerPfe1.valrevexDisableText = disableFarEnd
+                    Me.CvPfe1.valrevexDisableText = disableFarEnd
                     Me.EsP1.valrevexDisableText = StsCtl.valrevexDisableText
                     Me.SesP1.valrevexDisableText = StsCtl.valrevexDisableText
             End Select
