@@ -46,7 +46,7 @@ Partial Public Class JIFS
         Me.LocCntS2.Location = New System.Drawing.Point(156, 236)
         Me.LocCntS2.Name = "LocCntS2"
         Me.LocCntS2.Size = New System.Drawing.Size(41, 21)
-        Me.LocCntS2.TabIndex = c_grbMode_Height_with_Evol_Mode
+        Me.LocCntS2.TabIndex = 64
         Me.LocCntS2.Text = "-"
         Me.LocCntS2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LocCntS2.valrevexDisableText = True
@@ -64,7 +64,7 @@ Partial Public Class JIFS
         Me.LocCntS.Location = New System.Drawing.Point(156, 236)
         Me.LocCntS.Name = "LocCntS"
         Me.LocCntS.Size = New System.Drawing.Size(41, 21)
-        Me.LocCntS.TabIndex = c_grbMode_Height_with_Evol_Mode
+        Me.LocCntS.TabIndex = 64
         Me.LocCntS.Text = "-"
         Me.LocCntS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LocCntS.valrevexDisableBackColor = False
@@ -432,7 +432,7 @@ Partial Public Class JIFS
         Me.SoyR.MaxDropDownItems = 15
         Me.SoyR.Name = "SoyR"
         Me.SoyR.Size = New System.Drawing.Size(98, 21)
-        Me.SoyR.TabIndex = c_grbMode_Height_without_Evol_Mode
+        Me.SoyR.TabIndex = 40
         Me.SoyR.Text = "-"
         Me.SoyR.ValuesToDiscard = Nothing
         Me.SoyR.ValuesToKeep = Nothing
