@@ -32,7 +32,7 @@ Partial Public Class OC12b
                 Dim allowEnh As Boolean = False
                 If TypeOf value Is IUnit Then
                     ' Member Variables
-                    m_Local = CType(value, IUnit).IsLocal()
+                    m_Local = value.IsLocal()
                     m_BackupAllowed = H7System.BackupAllowed
                     ' Units at version 72 or later get the TreatSsm0AsDus control. On older units
                     ' TreatSsm0AsDus2 is brought in front of it.
