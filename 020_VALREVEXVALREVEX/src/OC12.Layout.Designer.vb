@@ -1,4 +1,4 @@
-' OC12's InitializeComponent, which no file held (shared/VB.md point 4).
+' OC12's InitializeComponent, which no file held.
 Partial Class OC12
 
     ' Laid out for OC12 in the style of its nearest sibling, Stm16 (controls of the same name take

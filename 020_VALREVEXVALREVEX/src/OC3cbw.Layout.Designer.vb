@@ -1,4 +1,4 @@
-' OC3cbw's InitializeComponent, which no file held (shared/VB.md point 4).
+' OC3cbw's InitializeComponent, which no file held.
 Partial Class OC3cbw
 
     ' Laid out for OC3cbw in the style of its nearest sibling, Stm16 (controls of the same name take

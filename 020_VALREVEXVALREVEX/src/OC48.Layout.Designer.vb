@@ -1,4 +1,4 @@
-' OC48's InitializeComponent, which no file held (shared/VB.md point 4).
+' OC48's InitializeComponent, which no file held.
 Partial Class OC48
 
     ' Laid out for OC48 in the style of its nearest sibling, Stm16 (controls of the same name take

@@ -1,4 +1,4 @@
-' STM1cbw's InitializeComponent, which no file held (shared/VB.md point 4).
+' STM1cbw's InitializeComponent, which no file held.
 Partial Class STM1cbw
 
     ' Laid out for STM1cbw in the style of its SONET twin OC3cbw (itself laid out from Stm16): controls of

@@ -1,4 +1,4 @@
-' STM4's InitializeComponent, which no file held (shared/VB.md point 4).
+' STM4's InitializeComponent, which no file held.
 Partial Class STM4
 
     ' Laid out for STM4 in the style of its nearest sibling, Stm16 (controls of the same name take
