@@ -152,7 +152,7 @@ Partial Public Class Eth100
     AddHandler LUseInPk.TextChanged, AddressOf LUseInPk_TextChanged
     AddHandler RUseOutPk.TextChanged, AddressOf RUseOutPk_TextChanged
     AddHandler LUseOutPk.TextChanged, AddressOf LUseOutPk_TextChanged
-    ' Joined from the second Sub New (Eth100.5.vb).
+    ' Joined from the second Sub New (Eth100.RatesDistModes.vb).
     ' MouseEnter handlers are attached here rather than by Handles clauses. If a Handles
     ' clause were also added for one of these, that handler would run twice per event.
     AddHandler LanMode8.MouseEnter, AddressOf LanMode8_MouseEnter

@@ -1,3 +1,0 @@
-Partial Class Eth100
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Eth100
-    Inherits UnitBaseControl
-
-End Class

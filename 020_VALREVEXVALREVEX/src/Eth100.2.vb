@@ -1,2 +1,0 @@
-Partial Public Class Eth100
-End Class

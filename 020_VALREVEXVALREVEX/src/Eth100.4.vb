@@ -1,4 +1,0 @@
-Partial Public Class Eth100
-    Inherits UnitBaseControl
-
-End Class

@@ -1,5 +1,0 @@
-Option Explicit On
-
-Partial Public Class Eth100
-
-End Class
