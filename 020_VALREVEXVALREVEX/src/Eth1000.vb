@@ -184,7 +184,7 @@ Partial Public Class Eth1000
 
             AddHandler Me.PortType.TextChanged, New EventHandler(AddressOf Me.PortType_TextChanged)
             AddHandler Me.PortTypeM.TextChanged, New EventHandler(AddressOf Me.PortTypeM_TextChanged)
-            ' Joined from Eth1000.3.vb's Sub New (left out of the build).
+            ' Joined from Eth1000.Repeat.New.vb's Sub New (left out of the build).
             ' Handlers are attached only after InitializeComponent, because the controls do not exist
             ' until then, and values the designer sets do not raise these handlers. Adding a Handles
             ' clause for any of these events would make its handler run twice.

@@ -623,7 +623,7 @@ Partial Public Class Eth1000
 
 
 	' OnFirmwareVersionChanged and OnVidConflictExistsChanged, which New registers, stand only in the
-	' older copy of the class (Eth1000.5.vb, left out of the build); taken from there.
+	' older copy of the class (Eth1000.Old.UnitChangesAndLineSetup.vb, left out of the build); taken from there.
     Private Sub OnFirmwareVersionChanged(ByVal sender As valrevexAlert, ByVal Value As Object, ByVal Index As Integer)
         Try
             Dim FirmVer As Integer = CInt(Value)

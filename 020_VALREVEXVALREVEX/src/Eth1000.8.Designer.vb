@@ -1,4 +1,0 @@
-Partial Class Eth1000
-    Inherits UnitBaseControl
-
-End Class
