@@ -80,7 +80,7 @@ Partial Public Class ETHR
             iTab += 1
         Next
         AddHandler MainTabControl.SelectedIndexChanged, AddressOf MainTabControl_SelectedIndexChanged
-        ' Joined from the second Sub New (ETHR.2.vb, left out of the build).
+        ' Joined from the second Sub New (ETHR.Repeat.New.vb, left out of the build).
         ' All seven channel rows share one handler for received bytes and one for status, so a
         ' change to either handler affects every row.
         AddHandler RcvByte7.TextChanged, AddressOf Rcv_TextChanged

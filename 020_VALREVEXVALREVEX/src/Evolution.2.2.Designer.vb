@@ -1,4 +1,0 @@
-Partial Class Evolution
-    Inherits UnitBaseControl
-
-End Class
