@@ -64,7 +64,7 @@ Namespace UnitScreens
                 Dim main As TabControl = Find(Of TabControl)(w.Open(unit), "MainTabControl")
                 Dim tab As TabPage = main.TabPages.Cast(Of TabPage)().Single(Function(p) p.Text = page)
                 Dim others As TabPage() = Descendants(main).OfType(Of TabPage)().Where(Function(p) p IsNot tab AndAlso Not tab.Contains(p)).ToArray()
-                ' JifE1 applies its E1 selection to the VT buttons when the page is shown again (JIFE1.5.vb:177).
+                ' JifE1 applies its E1 selection to the VT buttons when the page is shown again (JifE1.ConfigureAndSlotHandlers.vb:177).
                 ShowPageOf(tab)
                 ShowPageOf(others(0))
                 ShowPageOf(tab)

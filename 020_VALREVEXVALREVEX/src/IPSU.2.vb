@@ -1,2 +1,0 @@
-Partial Class IPSU
-End Class
