@@ -365,7 +365,7 @@ Partial Public Class ETHR
             ' selected. On any other tab, only the slot index is recorded.
             If Me.MainTabControl.SelectedIndex = 2 Then
                 jvtDataTable.valrevexGrpIndex = grpIndex
-                ResetCollection(2, True)
+                ResetCollection(DP_PAGE.VT_DATA, True)
             End If
         End If
     End Sub

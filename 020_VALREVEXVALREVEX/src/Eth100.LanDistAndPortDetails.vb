@@ -194,7 +194,7 @@ Partial Public Class Eth100
                 Select Case Me.MainTabControl.SelectedIndex
                     Case 3
                         UpdatePortStatusBackColor(Index, Not CBool(Value))
-                    Case 4
+                    Case PortTabNumbers.PortDetails
                         UpdatePtDetailsOnAlrmEnbled(Index)
                     Case Else
                         Exit Sub
@@ -380,9 +380,9 @@ Partial Public Class Eth100
         Try
             If Not Unit Is Nothing Then
                 Select Case Me.MainTabControl.SelectedIndex
-                    Case 4
+                    Case PortTabNumbers.PortDetails
                         CheckPorts(Index, Index)
-                    Case 5
+                    Case PortTabNumbers.PortStats
                         UpdatePtStatOnPortAssigned(Index)
                     Case Else
                         Exit Sub

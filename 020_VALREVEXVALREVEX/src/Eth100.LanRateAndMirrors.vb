@@ -92,13 +92,13 @@ Partial Public Class Eth100
                         Case 8
                             UpdateLanRate(LanRate8, Assigned8.valrevexDisableText Or Not Assigned8.Checked, Index)
                     End Select
-                Case 5
+                Case PortTabNumbers.PortStats
                     ' An Index outside PortStatRadioButtons throws, and the exception is reported
                     ' through TransferError.
                     If PortStatRadioButtons(Index).Checked Then
                         ConfigStatsDisplay(Index)
                     End If
-                Case 4
+                Case PortTabNumbers.PortDetails
             End Select
         Catch ex As Exception
             TransferError(ex, Name & ".OnPortSelectChanged")
