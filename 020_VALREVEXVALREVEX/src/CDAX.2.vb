@@ -1,4 +1,0 @@
-Partial Public Class CDAX
-    Inherits UnitBaseControl
-
-End Class

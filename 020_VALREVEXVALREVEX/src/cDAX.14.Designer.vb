@@ -1,4 +1,0 @@
-Partial Class CDAX
-    Inherits UnitBaseControl
-
-End Class

@@ -1,5 +1,0 @@
-Imports System.Windows.Forms
-
-Partial Public Class CDAX
-    Inherits UnitBaseControl
-End Class
