@@ -1,8 +1,0 @@
-Imports ValrevexControls
-
-Partial Class CDAXv3
-#Region "Properties"
-
-#End Region
-
-End Class

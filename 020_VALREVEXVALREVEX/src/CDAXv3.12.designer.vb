@@ -1,3 +1,0 @@
-Partial Class CDAXv3
-    Inherits UnitBaseControl
-End Class
