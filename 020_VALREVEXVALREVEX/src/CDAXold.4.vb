@@ -1,4 +1,0 @@
-Partial Public Class CDAXold
-    Inherits UnitBaseControl
-
-End Class
