@@ -1,3 +1,0 @@
-Partial Class CIO
-
-End Class
