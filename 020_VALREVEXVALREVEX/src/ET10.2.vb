@@ -1,4 +1,0 @@
-Partial Public Class ET10
-
-
-End Class

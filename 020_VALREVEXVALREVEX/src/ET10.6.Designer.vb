@@ -1,4 +1,0 @@
-Partial Class ET10
-    Inherits UnitBaseControl
-
-End Class
