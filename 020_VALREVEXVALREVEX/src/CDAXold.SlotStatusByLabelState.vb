@@ -19,7 +19,7 @@ Partial Public Class CDAXold
         SlotStatus7.TextChanged
 
         ' The colour comes from NumericValue, not the displayed text.
-        Select Case CType(CType(sender, Object), valrevexLabel).NumericValue
+        Select Case CType(sender, valrevexLabel).NumericValue
             Case valrevexLabel.valrevexLabelStates.In_Sync
                 CType(sender, valrevexLabel).BackColor = Color.Lime
             Case valrevexLabel.valrevexLabelStates.Out_of_Sync

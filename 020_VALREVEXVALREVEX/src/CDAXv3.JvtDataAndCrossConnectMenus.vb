@@ -355,7 +355,7 @@ Public Partial Class CDAXv3
           ' The clones are named R, Q, P so that menu index matches the xConnectCols index used by
           ' SetAvailablePorts.
           For i As Integer = 1 To 3
-            Dim newMenu As MenuItem = Me.HpCh.MenuItems(Me.HpCh.MenuItems.Add(CType(Me.hp1.CloneMenu(), MenuItem)))
+            Dim newMenu As MenuItem = Me.HpCh.MenuItems(Me.HpCh.MenuItems.Add(Me.hp1.CloneMenu()))
             newMenu.Text = "Port " + Chr(83 - i)
           Next
         End If
@@ -439,7 +439,7 @@ Public Partial Class CDAXv3
         ' The menu must have at least as many items as m_AssignedSlots. Slot numbers passed to
         ' ports are 1-based.
         For slot As Integer = 0 To m_AssignedSlots.GetUpperBound(0)
-          Dim item As System.Windows.Forms.MenuItem = CType(menu.MenuItems(slot), System.Windows.Forms.MenuItem)
+          Dim item As System.Windows.Forms.MenuItem = menu.MenuItems(slot)
           item.Enabled = m_AssignedSlots(slot)
           If item.Enabled Then
             isParentMenu = item.IsParent
