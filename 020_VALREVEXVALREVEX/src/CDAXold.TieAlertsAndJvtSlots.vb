@@ -181,10 +181,10 @@ Partial Public Class CDAXold
                     ' channel is unassigned together with it. A far end outside ports 0 to 3 or
                     ' below channel 0 is skipped without error.
                     If xPtmChan.Mode = PortChannelMode.Ptm AndAlso Not xPtmChan.PtmTerminate Then
-                        Dim porty As Integer = xPtmChan.ToPort - 1
+                        Dim farPort As Integer = xPtmChan.ToPort - 1
                         Dim chan As Integer = xPtmChan.ToChan - 1
-                        If porty >= 0 And porty < 4 And chan >= 0 Then
-                            Me.xConnectCols(porty).UnassignChannel(chan)
+                        If farPort >= 0 And farPort < 4 And chan >= 0 Then
+                            Me.xConnectCols(farPort).UnassignChannel(chan)
                         End If
                         Me.xConnectCols(port).UnassignChannel(ch)
                     Else
@@ -195,10 +195,10 @@ Partial Public Class CDAXold
                     ' end goes first.
                     Me.xConnectCols(port).RestoreChannel(ch)
                     If xPtmChan.Mode = PortChannelMode.Ptm AndAlso Not xPtmChan.PtmTerminate Then
-                        Dim porty As Integer = xPtmChan.ToPort - 1
+                        Dim farPort As Integer = xPtmChan.ToPort - 1
                         Dim chan As Integer = xPtmChan.ToChan - 1
-                        If porty >= 0 And porty < 4 And chan >= 0 Then
-                            Me.xConnectCols(porty).RestoreChannel(chan)
+                        If farPort >= 0 And farPort < 4 And chan >= 0 Then
+                            Me.xConnectCols(farPort).RestoreChannel(chan)
                         End If
                     End If
                 End If
@@ -211,41 +211,41 @@ Partial Public Class CDAXold
             If port >= 0 And port < 4 Then
                 Dim msg As String = "Port " & valrevexCrossConnectOld.GetPortLetter(port) & ", Ch " & ch
                 ' ch is one-based here, so Channel(ch - 1) is the matching entry.
-                Dim portyChan As PortChannel = Me.xConnectCols(port).Port.Channel(ch - 1)
+                Dim thisChan As PortChannel = Me.xConnectCols(port).Port.Channel(ch - 1)
                 ' Only ports 0, 2 and 3 get a route description. Port 1, and channels that are
                 ' neither ChA nor ChB, show only the "Port x, Ch n" prefix.
-                If portyChan.PtmChannel = PtmChannels.A Then
+                If thisChan.PtmChannel = PtmChannels.A Then
                     Select Case port
-                        Case 0 : msg &= " is receiving data from Port P, Ch " & portyChan.ToChan & " and sending data to Port Q, Ch " & portyChan.ToChan & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
-                        Case 2 : msg &= " is receiving data from Port S, Ch " & portyChan.ToChan & " and sending data to Port P, Ch " & ch & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                        Case 0 : msg &= " is receiving data from Port P, Ch " & thisChan.ToChan & " and sending data to Port Q, Ch " & thisChan.ToChan & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                        Case 2 : msg &= " is receiving data from Port S, Ch " & thisChan.ToChan & " and sending data to Port P, Ch " & ch & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                         Case 3 ' Port P
                             ' For port P the sending channel is two hops away. Follow
                             ' ToPort/ToChan to the next channel and take its ToChan. With ToPort 2
                             ' and ToChan 5, column 1 channel 4 is read. The channel stays 0 if the
                             ' link is out of range.
-                            Dim p As Integer = portyChan.ToPort - 1
-                            Dim c As Integer = portyChan.ToChan - 1
+                            Dim p As Integer = thisChan.ToPort - 1
+                            Dim c As Integer = thisChan.ToChan - 1
                             Dim chanS As Integer = 0
                             If p >= 0 And p < 4 And c >= 0 Then
-                                Dim portySChan As PortChannel = Me.xConnectCols(p).Port.Channel(c)
-                                chanS = portySChan.ToChan
+                                Dim nextChan As PortChannel = Me.xConnectCols(p).Port.Channel(c)
+                                chanS = nextChan.ToChan
                             End If
-                            msg &= " is receiving data from Port Q, Ch " & portyChan.ToChan & " and sending data to Port S, Ch " & chanS & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                            msg &= " is receiving data from Port Q, Ch " & thisChan.ToChan & " and sending data to Port S, Ch " & chanS & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                     End Select
-                ElseIf portyChan.PtmChannel = PtmChannels.B Then
+                ElseIf thisChan.PtmChannel = PtmChannels.B Then
                     Select Case port
-                        Case 0 : msg &= " is receiving data from Port Q, Ch " & portyChan.ToChan & " and sending data to Port P, Ch " & portyChan.ToChan & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                        Case 0 : msg &= " is receiving data from Port Q, Ch " & thisChan.ToChan & " and sending data to Port P, Ch " & thisChan.ToChan & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                         Case 2 ' Port Q
-                            Dim p As Integer = portyChan.ToPort - 1
-                            Dim c As Integer = portyChan.ToChan - 1
+                            Dim p As Integer = thisChan.ToPort - 1
+                            Dim c As Integer = thisChan.ToChan - 1
                             Dim chanS As Integer = 0
                             If p >= 0 And p < 4 And c >= 0 Then
-                                Dim portySChan As PortChannel = Me.xConnectCols(p).Port.Channel(c)
-                                chanS = portySChan.ToChan
+                                Dim nextChan As PortChannel = Me.xConnectCols(p).Port.Channel(c)
+                                chanS = nextChan.ToChan
                             End If
-                            msg &= " is receiving data from Port P, Ch " & portyChan.ToChan & " and sending data to Port S, Ch " & chanS & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                            msg &= " is receiving data from Port P, Ch " & thisChan.ToChan & " and sending data to Port S, Ch " & chanS & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
 
-                        Case 3 : msg &= " is receiving data from Port S, Ch " & portyChan.ToChan & " and sending data to Port Q, Ch " & ch & ". Used as a Channel " & portyChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
+                        Case 3 : msg &= " is receiving data from Port S, Ch " & thisChan.ToChan & " and sending data to Port Q, Ch " & ch & ". Used as a Channel " & thisChan.PtmChannel.ToString & " for an intermediate Data-PTM unit."
                     End Select
                 End If
                 Me.lblHelp.Text = msg

@@ -523,7 +523,7 @@ Public Partial Class CDAXv3
         SetAvailableChansFor2Ports(Me.PtmSiteChA, 2, 3)
         ' Only ever disabled here. Re-enabling happens when cmPort_Popup sets PtmSiteChA.Enabled
         ' again.
-        If (System.Linq.Enumerable.All(System.Linq.Enumerable.OfType(Of MenuItem)(Me.PtmSiteChA.MenuItems), AddressOf IsMenuItenDisabled)) Then
+        If (System.Linq.Enumerable.All(System.Linq.Enumerable.OfType(Of MenuItem)(Me.PtmSiteChA.MenuItems), AddressOf IsMenuItemDisabled)) Then
 
           Me.PtmSiteChA.Enabled = False
         End If
@@ -535,7 +535,7 @@ Public Partial Class CDAXv3
     ''' <summary>
     ''' A channel item that cannot be picked; the PTM site menus are disabled when every item is.
     ''' </summary>
-    Private Function IsMenuItenDisabled(ByVal item As MenuItem) As Boolean
+    Private Function IsMenuItemDisabled(ByVal item As MenuItem) As Boolean
       Return Not item.Enabled
     End Function
 
@@ -558,7 +558,7 @@ Public Partial Class CDAXv3
         SetAvailableChansFor2Ports(Me.PtmSiteChB, 2, 3)
         ' Only ever disabled here. Re-enabling happens when cmPort_Popup sets PtmSiteChB.Enabled
         ' again.
-        If (System.Linq.Enumerable.All(System.Linq.Enumerable.OfType(Of MenuItem)(Me.PtmSiteChB.MenuItems), AddressOf IsMenuItenDisabled)) Then
+        If (System.Linq.Enumerable.All(System.Linq.Enumerable.OfType(Of MenuItem)(Me.PtmSiteChB.MenuItems), AddressOf IsMenuItemDisabled)) Then
 
           Me.PtmSiteChB.Enabled = False
         End If

@@ -29,7 +29,7 @@ Partial Public Class CDAXv3
 
             ' Channel A maps to cross connect channel 0 and channel B maps to 1. The IIf result is
             ' boxed, so it must be cast back to Integer under Option Strict.
-            Dim chan100G As Integer = CType(IIf(ptm_chan = PtmChan.A, 0, 1), Integer) 'cross connect channel (0 or 1)
+            Dim ptmChanIndex As Integer = CType(IIf(ptm_chan = PtmChan.A, 0, 1), Integer) 'cross connect channel (0 or 1)
             ' Only the two terminate types set the terminate flag; Intermediate passes False to
             ' all three assignments.
             Dim is_terminate As Boolean = ptm_type = PtmType.TerminateQ Or ptm_type = PtmType.TerminateP
@@ -57,17 +57,17 @@ Partial Public Class CDAXv3
 
                 ' Q and P always use QPchan on their own side, so only the far end of each link
                 ' varies.
-                xConnectCols(SRport).AssignPtmChannel(SRchan, pad_port, QPchan, GetHairPinMode(xConnectCols(SRport), xConnectCols(pad_port)), chan100G, is_terminate)
-                xConnectCols(2).AssignPtmChannel(QPchan, m_port, m_chan, GetHairPinMode(xConnectCols(2), xConnectCols(m_port)), chan100G, is_terminate)
-                xConnectCols(3).AssignPtmChannel(QPchan, d_port, d_chan, GetHairPinMode(xConnectCols(3), xConnectCols(d_port)), chan100G, is_terminate)
+                xConnectCols(SRport).AssignPtmChannel(SRchan, pad_port, QPchan, GetHairPinMode(xConnectCols(SRport), xConnectCols(pad_port)), ptmChanIndex, is_terminate)
+                xConnectCols(2).AssignPtmChannel(QPchan, m_port, m_chan, GetHairPinMode(xConnectCols(2), xConnectCols(m_port)), ptmChanIndex, is_terminate)
+                xConnectCols(3).AssignPtmChannel(QPchan, d_port, d_chan, GetHairPinMode(xConnectCols(3), xConnectCols(d_port)), ptmChanIndex, is_terminate)
 
             Else 'PtmType.TerminateQ, PtmType.TerminateP
                 ' For terminate paths the pad port comes from the type, not the channel: P uses
                 ' port 3 and Q uses port 2. The two assignments below make one link in both
                 ' directions.
                 Dim pad_port As Integer = CType(IIf(ptm_type = PtmType.TerminateP, 3, 2), Integer) 'pad port number (port 3 or port 2)
-                xConnectCols(SRport).AssignPtmChannel(SRchan, pad_port, QPchan, GetHairPinMode(xConnectCols(SRport), xConnectCols(pad_port)), chan100G, is_terminate)
-                xConnectCols(pad_port).AssignPtmChannel(QPchan, SRport, SRchan, GetHairPinMode(xConnectCols(pad_port), xConnectCols(SRport)), chan100G, is_terminate)
+                xConnectCols(SRport).AssignPtmChannel(SRchan, pad_port, QPchan, GetHairPinMode(xConnectCols(SRport), xConnectCols(pad_port)), ptmChanIndex, is_terminate)
+                xConnectCols(pad_port).AssignPtmChannel(QPchan, SRport, SRchan, GetHairPinMode(xConnectCols(pad_port), xConnectCols(SRport)), ptmChanIndex, is_terminate)
 
             End If
         Catch ex As Exception
