@@ -29,158 +29,158 @@ Partial Public Class CIO : Inherits UnitBaseControl
             If Not f.Enabled OrElse f.Text = "" Then Exit Sub
 
             'Is the select value 1?
-            Dim bB As Boolean = (f.ValueTag(f.Text) = 1)
+            Dim disableRow As Boolean = (f.ValueTag(f.Text) = 1)
 
-            ' bB is True only when the tag of the selected text equals 1, and any other tag clears
+            ' disableRow is True only when the tag of the selected text equals 1, and any other tag clears
             ' the grey. valrevexDpArrayIndex 0 to 15 maps to circuit 1 to 16, and any other index
             ' changes nothing.
             Select Case f.valrevexDpArrayIndex
-                ' Each case sets the same six input-side fields of its own circuit from one bB, so
+                ' Each case sets the same six input-side fields of its own circuit from one disableRow, so
                 ' the row greys or clears as a whole.
                 Case 0
                     '******* line 1
-                    ExtInput1.valrevexDisableText = bB
+                    ExtInput1.valrevexDisableText = disableRow
 
-                    CctMode1.valrevexDisableText = bB
-                    InputStatus1.valrevexDisableText = bB
-                    CctDelay1.valrevexDisableText = bB
-                    XmtStatus1.valrevexDisableText = bB
-                    AlertEnable1.valrevexDisableText = bB
+                    CctMode1.valrevexDisableText = disableRow
+                    InputStatus1.valrevexDisableText = disableRow
+                    CctDelay1.valrevexDisableText = disableRow
+                    XmtStatus1.valrevexDisableText = disableRow
+                    AlertEnable1.valrevexDisableText = disableRow
                 Case 1
                     '******* line 2
-                    ExtInput2.valrevexDisableText = bB
+                    ExtInput2.valrevexDisableText = disableRow
 
-                    CctMode2.valrevexDisableText = bB
-                    InputStatus2.valrevexDisableText = bB
-                    CctDelay2.valrevexDisableText = bB
-                    XmtStatus2.valrevexDisableText = bB
-                    AlertEnable2.valrevexDisableText = bB
+                    CctMode2.valrevexDisableText = disableRow
+                    InputStatus2.valrevexDisableText = disableRow
+                    CctDelay2.valrevexDisableText = disableRow
+                    XmtStatus2.valrevexDisableText = disableRow
+                    AlertEnable2.valrevexDisableText = disableRow
                 Case 2
                     '******* line 3
-                    ExtInput3.valrevexDisableText = bB
+                    ExtInput3.valrevexDisableText = disableRow
 
-                    CctMode3.valrevexDisableText = bB
-                    InputStatus3.valrevexDisableText = bB
-                    CctDelay3.valrevexDisableText = bB
-                    XmtStatus3.valrevexDisableText = bB
-                    AlertEnable3.valrevexDisableText = bB
+                    CctMode3.valrevexDisableText = disableRow
+                    InputStatus3.valrevexDisableText = disableRow
+                    CctDelay3.valrevexDisableText = disableRow
+                    XmtStatus3.valrevexDisableText = disableRow
+                    AlertEnable3.valrevexDisableText = disableRow
                 Case 3
                     '******* line 4
-                    ExtInput4.valrevexDisableText = bB
+                    ExtInput4.valrevexDisableText = disableRow
 
-                    CctMode4.valrevexDisableText = bB
-                    InputStatus4.valrevexDisableText = bB
-                    CctDelay4.valrevexDisableText = bB
-                    XmtStatus4.valrevexDisableText = bB
-                    AlertEnable4.valrevexDisableText = bB
+                    CctMode4.valrevexDisableText = disableRow
+                    InputStatus4.valrevexDisableText = disableRow
+                    CctDelay4.valrevexDisableText = disableRow
+                    XmtStatus4.valrevexDisableText = disableRow
+                    AlertEnable4.valrevexDisableText = disableRow
                 Case 4
                     '******* line 5
-                    ExtInput5.valrevexDisableText = bB
+                    ExtInput5.valrevexDisableText = disableRow
 
-                    CctMode5.valrevexDisableText = bB
-                    InputStatus5.valrevexDisableText = bB
-                    CctDelay5.valrevexDisableText = bB
-                    XmtStatus5.valrevexDisableText = bB
-                    AlertEnable5.valrevexDisableText = bB
+                    CctMode5.valrevexDisableText = disableRow
+                    InputStatus5.valrevexDisableText = disableRow
+                    CctDelay5.valrevexDisableText = disableRow
+                    XmtStatus5.valrevexDisableText = disableRow
+                    AlertEnable5.valrevexDisableText = disableRow
                 Case 5
                     '******* line 6
-                    ExtInput6.valrevexDisableText = bB
+                    ExtInput6.valrevexDisableText = disableRow
 
-                    CctMode6.valrevexDisableText = bB
-                    InputStatus6.valrevexDisableText = bB
-                    CctDelay6.valrevexDisableText = bB
-                    XmtStatus6.valrevexDisableText = bB
-                    AlertEnable6.valrevexDisableText = bB
+                    CctMode6.valrevexDisableText = disableRow
+                    InputStatus6.valrevexDisableText = disableRow
+                    CctDelay6.valrevexDisableText = disableRow
+                    XmtStatus6.valrevexDisableText = disableRow
+                    AlertEnable6.valrevexDisableText = disableRow
                 Case 6
                     '******* line 7
-                    ExtInput7.valrevexDisableText = bB
+                    ExtInput7.valrevexDisableText = disableRow
 
-                    CctMode7.valrevexDisableText = bB
-                    InputStatus7.valrevexDisableText = bB
-                    CctDelay7.valrevexDisableText = bB
-                    XmtStatus7.valrevexDisableText = bB
-                    AlertEnable7.valrevexDisableText = bB
+                    CctMode7.valrevexDisableText = disableRow
+                    InputStatus7.valrevexDisableText = disableRow
+                    CctDelay7.valrevexDisableText = disableRow
+                    XmtStatus7.valrevexDisableText = disableRow
+                    AlertEnable7.valrevexDisableText = disableRow
                 Case 7
                     '******* line 8
-                    ExtInput8.valrevexDisableText = bB
+                    ExtInput8.valrevexDisableText = disableRow
 
-                    CctMode8.valrevexDisableText = bB
-                    InputStatus8.valrevexDisableText = bB
-                    CctDelay8.valrevexDisableText = bB
-                    XmtStatus8.valrevexDisableText = bB
-                    AlertEnable8.valrevexDisableText = bB
+                    CctMode8.valrevexDisableText = disableRow
+                    InputStatus8.valrevexDisableText = disableRow
+                    CctDelay8.valrevexDisableText = disableRow
+                    XmtStatus8.valrevexDisableText = disableRow
+                    AlertEnable8.valrevexDisableText = disableRow
                 Case 8
                     '******* line 9
-                    ExtInput9.valrevexDisableText = bB
+                    ExtInput9.valrevexDisableText = disableRow
 
-                    CctMode9.valrevexDisableText = bB
-                    InputStatus9.valrevexDisableText = bB
-                    CctDelay9.valrevexDisableText = bB
-                    XmtStatus9.valrevexDisableText = bB
-                    AlertEnable9.valrevexDisableText = bB
+                    CctMode9.valrevexDisableText = disableRow
+                    InputStatus9.valrevexDisableText = disableRow
+                    CctDelay9.valrevexDisableText = disableRow
+                    XmtStatus9.valrevexDisableText = disableRow
+                    AlertEnable9.valrevexDisableText = disableRow
                 Case 9
                     '******* line 10
-                    ExtInput10.valrevexDisableText = bB
+                    ExtInput10.valrevexDisableText = disableRow
 
-                    CctMode10.valrevexDisableText = bB
-                    InputStatus10.valrevexDisableText = bB
-                    CctDelay10.valrevexDisableText = bB
-                    XmtStatus10.valrevexDisableText = bB
-                    AlertEnable10.valrevexDisableText = bB
+                    CctMode10.valrevexDisableText = disableRow
+                    InputStatus10.valrevexDisableText = disableRow
+                    CctDelay10.valrevexDisableText = disableRow
+                    XmtStatus10.valrevexDisableText = disableRow
+                    AlertEnable10.valrevexDisableText = disableRow
                 Case 10
                     '******* line 11
-                    ExtInput11.valrevexDisableText = bB
+                    ExtInput11.valrevexDisableText = disableRow
 
-                    CctMode11.valrevexDisableText = bB
-                    InputStatus11.valrevexDisableText = bB
-                    CctDelay11.valrevexDisableText = bB
-                    XmtStatus11.valrevexDisableText = bB
-                    AlertEnable11.valrevexDisableText = bB
+                    CctMode11.valrevexDisableText = disableRow
+                    InputStatus11.valrevexDisableText = disableRow
+                    CctDelay11.valrevexDisableText = disableRow
+                    XmtStatus11.valrevexDisableText = disableRow
+                    AlertEnable11.valrevexDisableText = disableRow
                 Case 11
                     '******* line 12
-                    ExtInput12.valrevexDisableText = bB
+                    ExtInput12.valrevexDisableText = disableRow
 
-                    CctMode12.valrevexDisableText = bB
-                    InputStatus12.valrevexDisableText = bB
-                    CctDelay12.valrevexDisableText = bB
-                    XmtStatus12.valrevexDisableText = bB
-                    AlertEnable12.valrevexDisableText = bB
+                    CctMode12.valrevexDisableText = disableRow
+                    InputStatus12.valrevexDisableText = disableRow
+                    CctDelay12.valrevexDisableText = disableRow
+                    XmtStatus12.valrevexDisableText = disableRow
+                    AlertEnable12.valrevexDisableText = disableRow
                 Case 12
                     '******* line 13
-                    ExtInput13.valrevexDisableText = bB
+                    ExtInput13.valrevexDisableText = disableRow
 
-                    CctMode13.valrevexDisableText = bB
-                    InputStatus13.valrevexDisableText = bB
-                    CctDelay13.valrevexDisableText = bB
-                    XmtStatus13.valrevexDisableText = bB
-                    AlertEnable13.valrevexDisableText = bB
+                    CctMode13.valrevexDisableText = disableRow
+                    InputStatus13.valrevexDisableText = disableRow
+                    CctDelay13.valrevexDisableText = disableRow
+                    XmtStatus13.valrevexDisableText = disableRow
+                    AlertEnable13.valrevexDisableText = disableRow
                 Case 13
                     '******* line 14
-                    ExtInput14.valrevexDisableText = bB
+                    ExtInput14.valrevexDisableText = disableRow
 
-                    CctMode14.valrevexDisableText = bB
-                    InputStatus14.valrevexDisableText = bB
-                    CctDelay14.valrevexDisableText = bB
-                    XmtStatus14.valrevexDisableText = bB
-                    AlertEnable14.valrevexDisableText = bB
+                    CctMode14.valrevexDisableText = disableRow
+                    InputStatus14.valrevexDisableText = disableRow
+                    CctDelay14.valrevexDisableText = disableRow
+                    XmtStatus14.valrevexDisableText = disableRow
+                    AlertEnable14.valrevexDisableText = disableRow
                 Case 14
                     '******* line 15
-                    ExtInput15.valrevexDisableText = bB
+                    ExtInput15.valrevexDisableText = disableRow
 
-                    CctMode15.valrevexDisableText = bB
-                    InputStatus15.valrevexDisableText = bB
-                    CctDelay15.valrevexDisableText = bB
-                    XmtStatus15.valrevexDisableText = bB
-                    AlertEnable15.valrevexDisableText = bB
+                    CctMode15.valrevexDisableText = disableRow
+                    InputStatus15.valrevexDisableText = disableRow
+                    CctDelay15.valrevexDisableText = disableRow
+                    XmtStatus15.valrevexDisableText = disableRow
+                    AlertEnable15.valrevexDisableText = disableRow
                 Case 15
                     '******* line 16
-                    ExtInput16.valrevexDisableText = bB
+                    ExtInput16.valrevexDisableText = disableRow
 
-                    CctMode16.valrevexDisableText = bB
-                    InputStatus16.valrevexDisableText = bB
-                    CctDelay16.valrevexDisableText = bB
-                    XmtStatus16.valrevexDisableText = bB
-                    AlertEnable16.valrevexDisableText = bB
+                    CctMode16.valrevexDisableText = disableRow
+                    InputStatus16.valrevexDisableText = disableRow
+                    CctDelay16.valrevexDisableText = disableRow
+                    XmtStatus16.valrevexDisableText = disableRow
+                    AlertEnable16.valrevexDisableText = disableRow
             End Select
 
         Catch ex As Exception
@@ -204,139 +204,139 @@ Partial Public Class CIO : Inherits UnitBaseControl
             If Not f.Enabled OrElse f.Text = "" Then Exit Sub
 
             'Is the select value 1?
-            Dim bB As Boolean = (f.ValueTag(f.Text) = 1)
+            Dim disableRow As Boolean = (f.ValueTag(f.Text) = 1)
 
             ' Index 0 to 15 selects circuit 1 to 16. A tag of 1 greys the row, and any other tag
             ' enables it.
             Select Case f.valrevexDpArrayIndex
                 Case 0
                     '******* line 1
-                    OutputStatus1.valrevexDisableText = bB
+                    OutputStatus1.valrevexDisableText = disableRow
 
-                    CctFailMode1.valrevexDisableText = bB
-                    CctModeOut1.valrevexDisableText = bB
-                    CctDelayOut1.valrevexDisableText = bB
-                    RcvStatus1.valrevexDisableText = bB 'Always last input on
+                    CctFailMode1.valrevexDisableText = disableRow
+                    CctModeOut1.valrevexDisableText = disableRow
+                    CctDelayOut1.valrevexDisableText = disableRow
+                    RcvStatus1.valrevexDisableText = disableRow 'Always last input on
                 Case 1
                     '******* line 2
-                    OutputStatus2.valrevexDisableText = bB
+                    OutputStatus2.valrevexDisableText = disableRow
 
-                    CctFailMode2.valrevexDisableText = bB
-                    CctModeOut2.valrevexDisableText = bB
-                    CctDelayOut2.valrevexDisableText = bB
-                    RcvStatus2.valrevexDisableText = bB 'Always last input on
+                    CctFailMode2.valrevexDisableText = disableRow
+                    CctModeOut2.valrevexDisableText = disableRow
+                    CctDelayOut2.valrevexDisableText = disableRow
+                    RcvStatus2.valrevexDisableText = disableRow 'Always last input on
                 Case 2
                     '******* line 3
-                    OutputStatus3.valrevexDisableText = bB
+                    OutputStatus3.valrevexDisableText = disableRow
 
-                    CctFailMode3.valrevexDisableText = bB
-                    CctModeOut3.valrevexDisableText = bB
-                    CctDelayOut3.valrevexDisableText = bB
-                    RcvStatus3.valrevexDisableText = bB 'Always last input on
+                    CctFailMode3.valrevexDisableText = disableRow
+                    CctModeOut3.valrevexDisableText = disableRow
+                    CctDelayOut3.valrevexDisableText = disableRow
+                    RcvStatus3.valrevexDisableText = disableRow 'Always last input on
                 Case 3
                     '******* line 4
-                    OutputStatus4.valrevexDisableText = bB
+                    OutputStatus4.valrevexDisableText = disableRow
 
-                    CctFailMode4.valrevexDisableText = bB
-                    CctModeOut4.valrevexDisableText = bB
-                    CctDelayOut4.valrevexDisableText = bB
-                    RcvStatus4.valrevexDisableText = bB 'Always last input on
+                    CctFailMode4.valrevexDisableText = disableRow
+                    CctModeOut4.valrevexDisableText = disableRow
+                    CctDelayOut4.valrevexDisableText = disableRow
+                    RcvStatus4.valrevexDisableText = disableRow 'Always last input on
                 Case 4
                     '******* line 5
-                    OutputStatus5.valrevexDisableText = bB
+                    OutputStatus5.valrevexDisableText = disableRow
 
-                    CctFailMode5.valrevexDisableText = bB
-                    CctModeOut5.valrevexDisableText = bB
-                    CctDelayOut5.valrevexDisableText = bB
-                    RcvStatus5.valrevexDisableText = bB 'Always last input on
+                    CctFailMode5.valrevexDisableText = disableRow
+                    CctModeOut5.valrevexDisableText = disableRow
+                    CctDelayOut5.valrevexDisableText = disableRow
+                    RcvStatus5.valrevexDisableText = disableRow 'Always last input on
                 Case 5
                     '******* line 6
-                    OutputStatus6.valrevexDisableText = bB
+                    OutputStatus6.valrevexDisableText = disableRow
 
-                    CctFailMode6.valrevexDisableText = bB
-                    CctModeOut6.valrevexDisableText = bB
-                    CctDelayOut6.valrevexDisableText = bB
-                    RcvStatus6.valrevexDisableText = bB 'Always last input on
+                    CctFailMode6.valrevexDisableText = disableRow
+                    CctModeOut6.valrevexDisableText = disableRow
+                    CctDelayOut6.valrevexDisableText = disableRow
+                    RcvStatus6.valrevexDisableText = disableRow 'Always last input on
                 Case 6
                     '******* line 7
-                    OutputStatus7.valrevexDisableText = bB
+                    OutputStatus7.valrevexDisableText = disableRow
 
-                    CctFailMode7.valrevexDisableText = bB
-                    CctModeOut7.valrevexDisableText = bB
-                    CctDelayOut7.valrevexDisableText = bB
-                    RcvStatus7.valrevexDisableText = bB 'Always last input on
+                    CctFailMode7.valrevexDisableText = disableRow
+                    CctModeOut7.valrevexDisableText = disableRow
+                    CctDelayOut7.valrevexDisableText = disableRow
+                    RcvStatus7.valrevexDisableText = disableRow 'Always last input on
                 Case 7
                     '******* line 8
-                    OutputStatus8.valrevexDisableText = bB
+                    OutputStatus8.valrevexDisableText = disableRow
 
-                    CctFailMode8.valrevexDisableText = bB
-                    CctModeOut8.valrevexDisableText = bB
-                    CctDelayOut8.valrevexDisableText = bB
-                    RcvStatus8.valrevexDisableText = bB 'Always last input on
+                    CctFailMode8.valrevexDisableText = disableRow
+                    CctModeOut8.valrevexDisableText = disableRow
+                    CctDelayOut8.valrevexDisableText = disableRow
+                    RcvStatus8.valrevexDisableText = disableRow 'Always last input on
                 Case 8
                     '******* line 9
-                    OutputStatus9.valrevexDisableText = bB
+                    OutputStatus9.valrevexDisableText = disableRow
 
-                    CctFailMode9.valrevexDisableText = bB
-                    CctModeOut9.valrevexDisableText = bB
-                    CctDelayOut9.valrevexDisableText = bB
-                    RcvStatus9.valrevexDisableText = bB 'Always last input on
+                    CctFailMode9.valrevexDisableText = disableRow
+                    CctModeOut9.valrevexDisableText = disableRow
+                    CctDelayOut9.valrevexDisableText = disableRow
+                    RcvStatus9.valrevexDisableText = disableRow 'Always last input on
                 Case 9
                     '******* line 10
-                    OutputStatus10.valrevexDisableText = bB
+                    OutputStatus10.valrevexDisableText = disableRow
 
-                    CctFailMode10.valrevexDisableText = bB
-                    CctModeOut10.valrevexDisableText = bB
-                    CctDelayOut10.valrevexDisableText = bB
-                    RcvStatus10.valrevexDisableText = bB 'Always last input on
+                    CctFailMode10.valrevexDisableText = disableRow
+                    CctModeOut10.valrevexDisableText = disableRow
+                    CctDelayOut10.valrevexDisableText = disableRow
+                    RcvStatus10.valrevexDisableText = disableRow 'Always last input on
                 Case 10
                     '******* line 11
-                    OutputStatus11.valrevexDisableText = bB
+                    OutputStatus11.valrevexDisableText = disableRow
 
-                    CctFailMode11.valrevexDisableText = bB
-                    CctModeOut11.valrevexDisableText = bB
-                    CctDelayOut11.valrevexDisableText = bB
-                    RcvStatus11.valrevexDisableText = bB 'Always last input on
+                    CctFailMode11.valrevexDisableText = disableRow
+                    CctModeOut11.valrevexDisableText = disableRow
+                    CctDelayOut11.valrevexDisableText = disableRow
+                    RcvStatus11.valrevexDisableText = disableRow 'Always last input on
                 Case 11
                     '******* line 12
-                    OutputStatus12.valrevexDisableText = bB
+                    OutputStatus12.valrevexDisableText = disableRow
 
-                    CctFailMode12.valrevexDisableText = bB
-                    CctModeOut12.valrevexDisableText = bB
-                    CctDelayOut12.valrevexDisableText = bB
-                    RcvStatus12.valrevexDisableText = bB 'Always last input on
+                    CctFailMode12.valrevexDisableText = disableRow
+                    CctModeOut12.valrevexDisableText = disableRow
+                    CctDelayOut12.valrevexDisableText = disableRow
+                    RcvStatus12.valrevexDisableText = disableRow 'Always last input on
                 Case 12
                     '******* line 13
-                    OutputStatus13.valrevexDisableText = bB
+                    OutputStatus13.valrevexDisableText = disableRow
 
-                    CctFailMode13.valrevexDisableText = bB
-                    CctModeOut13.valrevexDisableText = bB
-                    CctDelayOut13.valrevexDisableText = bB
-                    RcvStatus13.valrevexDisableText = bB 'Always last input on
+                    CctFailMode13.valrevexDisableText = disableRow
+                    CctModeOut13.valrevexDisableText = disableRow
+                    CctDelayOut13.valrevexDisableText = disableRow
+                    RcvStatus13.valrevexDisableText = disableRow 'Always last input on
                 Case 13
                     '******* line 14
-                    OutputStatus14.valrevexDisableText = bB
+                    OutputStatus14.valrevexDisableText = disableRow
 
-                    CctFailMode14.valrevexDisableText = bB
-                    CctModeOut14.valrevexDisableText = bB
-                    CctDelayOut14.valrevexDisableText = bB
-                    RcvStatus14.valrevexDisableText = bB 'Always last input on
+                    CctFailMode14.valrevexDisableText = disableRow
+                    CctModeOut14.valrevexDisableText = disableRow
+                    CctDelayOut14.valrevexDisableText = disableRow
+                    RcvStatus14.valrevexDisableText = disableRow 'Always last input on
                 Case 14
                     '******* line 15
-                    OutputStatus15.valrevexDisableText = bB
+                    OutputStatus15.valrevexDisableText = disableRow
 
-                    CctFailMode15.valrevexDisableText = bB
-                    CctModeOut15.valrevexDisableText = bB
-                    CctDelayOut15.valrevexDisableText = bB
-                    RcvStatus15.valrevexDisableText = bB 'Always last input on
+                    CctFailMode15.valrevexDisableText = disableRow
+                    CctModeOut15.valrevexDisableText = disableRow
+                    CctDelayOut15.valrevexDisableText = disableRow
+                    RcvStatus15.valrevexDisableText = disableRow 'Always last input on
                 Case 15
                     '******* line 16
-                    OutputStatus16.valrevexDisableText = bB
+                    OutputStatus16.valrevexDisableText = disableRow
 
-                    CctFailMode16.valrevexDisableText = bB
-                    CctModeOut16.valrevexDisableText = bB
-                    CctDelayOut16.valrevexDisableText = bB
-                    RcvStatus16.valrevexDisableText = bB 'Always last input on
+                    CctFailMode16.valrevexDisableText = disableRow
+                    CctModeOut16.valrevexDisableText = disableRow
+                    CctDelayOut16.valrevexDisableText = disableRow
+                    RcvStatus16.valrevexDisableText = disableRow 'Always last input on
             End Select
 
         Catch ex As Exception

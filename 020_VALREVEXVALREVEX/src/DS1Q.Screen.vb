@@ -102,7 +102,7 @@ Partial Public Class DS1Q
         Try
             ' With no index or value array there is nothing to reorder.
             If IndicesArray Is Nothing OrElse ValuesArray Is Nothing Then Exit Sub
-            Dim JI As Integer = Unit.DatapointIndexByName(0, "JvtSlot")
+            Dim jvtSlotIndex As Integer = Unit.DatapointIndexByName(0, "JvtSlot")
             ' i marks the start of the tail block already filled. The second pass only scans in
             ' front of the non-"-" block, so "-" entries land just before it.
             Dim i As Integer = IndicesArray.GetUpperBound(0)
@@ -112,7 +112,7 @@ Partial Public Class DS1Q
                 ' Column 2 of each index row holds the datapoint index. It is compared with the
                 ' JvtSlot datapoint index of group 0.
                 Dim DpIndex As Integer = IndicesArray.GetValue(j, 2)
-                If DpIndex = JI AndAlso ValuesArray.GetValue(j).ToString <> "-" Then
+                If DpIndex = jvtSlotIndex AndAlso ValuesArray.GetValue(j).ToString <> "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i = i - 1
                 Else
@@ -123,7 +123,7 @@ Partial Public Class DS1Q
             j = IndicesArray.GetLowerBound(0)
             Do While j <= i
                 Dim DpIndex As Integer = IndicesArray.GetValue(j, 2)
-                If DpIndex = JI AndAlso ValuesArray.GetValue(j).ToString = "-" Then
+                If DpIndex = jvtSlotIndex AndAlso ValuesArray.GetValue(j).ToString = "-" Then
                     SwapValues(j, i, IndicesArray, ValuesArray)
                     i = i - 1
                 Else
