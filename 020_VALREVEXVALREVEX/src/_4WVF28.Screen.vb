@@ -148,31 +148,31 @@ Partial Public Class _4WVF28
             If HookPattern.Text = "" Then Exit Sub
             Dim dp As IDatapoint = Unit.DatapointByName(HookPattern.valrevexGrpIndex - 1, HookPattern.valrevexDpName)
             If Not dp Is Nothing Then
-                Dim VA As Array = dp.AllowedValues
+                Dim values As Array = dp.AllowedValues
                 Dim tags As Array = dp.AllowedTags
-                If (Not VA Is Nothing) And (Not tags Is Nothing) Then
+                If (Not values Is Nothing) And (Not tags Is Nothing) Then
                     HookPattern.Items.Clear()
                     Dim x As Integer
                     ' m_IsSdh is set by the Unit setter, so the filter follows the unit that is
                     ' currently loaded.
                     If m_IsSdh Then
                         ' SDH
-                        For x = 0 To VA.GetUpperBound(0)
+                        For x = 0 To values.GetUpperBound(0)
                             ' On SDH only values tagged 1, 6, 11 or 16 are offered; every other
                             ' tag is dropped.
                             Select Case Convert.ToInt32(tags.GetValue(x))
                                 Case 1, 6, 11, 16
-                                    HookPattern.Items.Add(VA.GetValue(x))
+                                    HookPattern.Items.Add(values.GetValue(x))
                             End Select
                         Next
                     Else
-                        For x = 0 To VA.GetUpperBound(0)
+                        For x = 0 To values.GetUpperBound(0)
                             Dim tagint As Integer = Convert.ToInt32(tags.GetValue(x))
                             Select Case tagint
                                 ' Outside SDH, every value except those tagged 3 is offered.
                                 Case 3
                                 Case Else
-                                    HookPattern.Items.Add(VA.GetValue(x))
+                                    HookPattern.Items.Add(values.GetValue(x))
                             End Select
                         Next
                     End If
