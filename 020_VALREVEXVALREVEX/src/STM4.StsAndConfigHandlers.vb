@@ -288,9 +288,9 @@ Partial Public Class STM4
                 For i As Integer = 0 To UBound(Values)
                     ' Values tagged 2 or more are offered only when the unit is local, and tags 0
                     ' and 1 are always offered. Tags must be at least as long as Values. Or does
-                    ' not short-circuit, so the cast to IPhysicalEntity runs for every entry. If
-                    ' that cast fails, the list stays cleared because the exception is swallowed.
-                    If Tags(i) < 2 Or CType(Unit, IUnit).IsLocal Then
+                    ' not short-circuit, so IsLocal is read for every entry. If that read
+                    ' fails, the list stays cleared because the exception is swallowed.
+                    If Tags(i) < 2 Or Unit.IsLocal Then
                         cbo.Items.Add(CStr(Values(i)))
                     End If
                 Next
