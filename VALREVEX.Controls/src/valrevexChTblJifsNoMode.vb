@@ -553,8 +553,7 @@ Partial Public Class valrevexChTblJifsNoMode
     End Function
 
     ''' <summary>
-    ''' Counts one per changed force and one per changed priority. For ports outside 0 to 3 it
-    ''' returns 0.
+    ''' Counts one per changed force and, for ports 0 to 3 only, one per changed priority.
     ''' </summary>
     Private Function GetUndoCount() As Integer
         Try
@@ -563,11 +562,13 @@ Partial Public Class valrevexChTblJifsNoMode
             End If
 
             Dim changeCount As Integer = 0
+            For i As Integer = 0 To 23
+                If Me.ForceNow(i) <> Me.ForceVal(i) Then
+                    changeCount += 1
+                End If
+            Next
             If Me.m_PortIndex >= 0 AndAlso Me.m_PortIndex < 4 Then
                 For i As Integer = 0 To 23
-                    If Me.ForceNow(i) <> Me.ForceVal(i) Then
-                        changeCount += 1
-                    End If
                     If Me.PriorityNow(i) <> Me.PriorityVal(i) Then
                         changeCount += 1
                     End If

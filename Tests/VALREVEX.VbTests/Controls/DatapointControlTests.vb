@@ -195,6 +195,44 @@ Namespace Controls
             Assert.Equal("1A", jvt.Controls.Find("B3F4R9", True).Single().Text)
         End Sub
 
+        ''' <summary>
+        ''' The channel table without modes on a port past the four DS0 ports (index 4, datapoint
+        ''' letter O): a channel forced by a paste (the screen's Paste hands each value to the control's
+        ''' SetValue) is configured without an error, and its undo turns the force off again.
+        ''' </summary>
+        <Fact>
+        Public Sub ChTblJifsNoMode_ForceOnPort4_ConfiguresAndUndoes()
+            Dim grp As New StandInGroup()
+            For Each dp In {"ChanTypeO=FXS", "ChanStatusO=OK", "ChanOnlineO=True", "ChanAisO=False", "ChanForceO=False", "ChanPriorityO=True"}
+                grp.Points.Add(New StandInDatapoint(dp.Split("="c)(0), Nothing, Enumerable.Repeat(dp.Split("="c)(1), 24).ToArray()))
+            Next
+            grp.Points.Add(New StandInDatapoint("ClrChanTables", Nothing, "False"))
+            grp.Points.Add(New StandInDatapoint("JvtOnline", Nothing, Enumerable.Repeat("True", 5).ToArray()))
+            grp.Points.Add(New StandInDatapoint("JvtMode", Nothing, Enumerable.Repeat("2", 5).ToArray()))   ' share drop
+            grp.Points.Add(New StandInDatapoint("JvtSlotAssigned", Nothing, Enumerable.Repeat("True", 5).ToArray()))
+            Dim unit As New StandInUnit()
+            unit.GroupList.Add(grp)
+            Dim table As New valrevexChTblJifsNoMode()
+            table.valrevexGrpIndex = 1 : table.PortIndex = 4
+            Dim ctrl As DatapointCustomControl = table
+            Dim errors As New List(Of String)
+            AddHandler ctrl.OnError, Sub(ex, comment) errors.Add(comment & ": " & ex.Message)
+            ctrl.Init(unit, grp.Data())
+
+            ' ChanForceO is datapoint 4, one-based 5 as DatapointAndArrayIndices lists it.
+            GetType(valrevexChTblJifsNoMode).GetMethod("SetValue", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(table, New Object() {5S, 1S, "True"})
+            Assert.True(ctrl.IsEdited)
+            Dim values As Array = Nothing, indices As Array = Nothing
+            ctrl.Configure(False, values, indices)
+            Assert.Equal(True, values.GetValue(0))
+            Assert.Empty(errors)
+            Assert.Equal(Of Integer)(1, ctrl.UndoCount)
+            ctrl.Undo(values, indices)
+            Assert.Equal(False, values.GetValue(0))
+            Assert.Equal(Of Integer)(4, CInt(indices.GetValue(0, 0)))   ' ChanForceO
+            Assert.Equal(Of Integer)(1, CInt(indices.GetValue(0, 1)))   ' channel 2
+        End Sub
+
     End Class
 
 End Namespace
