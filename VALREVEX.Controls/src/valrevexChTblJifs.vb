@@ -1714,8 +1714,8 @@ Public Class valrevexChTblJifs
                 RaiseEvent OnValueChange()
             Else
                 cmdClrTbls.BackColor = SystemColors.Control
-                ' The flag is rechecked only when already set. checkForChanConfig then returns
-                ' True, so the flag stays set.
+                ' The flag is rechecked only when already set, and clears when no channel edit
+                ' remains.
                 If m_IsEdited Then m_IsEdited = checkForChanConfig()
             End If
         Catch
@@ -1737,9 +1737,8 @@ Public Class valrevexChTblJifs
                 End If
             Next
 
-            ' With no differences, the current m_IsEdited is returned. The result is therefore
-            ' never False while the flag is already set.
-            Return m_IsEdited
+            ' With no differences, no change is pending.
+            Return False
 
         Catch
             Return m_IsEdited

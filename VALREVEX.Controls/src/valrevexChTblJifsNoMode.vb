@@ -1155,6 +1155,8 @@ Partial Public Class valrevexChTblJifsNoMode
                 ' Left is stored as True and maps to bulk value 5.
                 Me.m_BulkPriority = Me.GetBulkPriorityValue(True)
                 RaiseEvent OnValueChange()
+            Else
+                Me.m_BulkPriority = 0
             End If
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".LeftAll_Click")
@@ -1175,6 +1177,8 @@ Partial Public Class valrevexChTblJifsNoMode
                 ' Right is stored as False and maps to bulk value 4.
                 Me.m_BulkPriority = Me.GetBulkPriorityValue(False)
                 RaiseEvent OnValueChange()
+            Else
+                Me.m_BulkPriority = 0
             End If
         Catch ex As Exception
             RaiseEvent PassError(ex, Me.Name & ".RightAll_Click")
@@ -1257,9 +1261,8 @@ Partial Public Class valrevexChTblJifsNoMode
                 End If
             Next
 
-            ' When nothing differs, the current m_IsEdited is returned unchanged, so this check
-            ' never turns the flag from true to false.
-            Return Me.m_IsEdited
+            ' When nothing differs, no change is pending.
+            Return False
         Catch
             Return Me.m_IsEdited
         End Try

@@ -136,6 +136,27 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' Checking a JIFS or JIFS2 table's "Clear channel tables" box and unchecking it again, with no
+        ''' channel edit, leaves the table unedited (ChTblJifs2 holds the table without modes).
+        ''' </summary>
+        <Theory>
+        <InlineData("R2N2-JIFS", "DS0ChannelsS", "JvtS1")>
+        <InlineData("R2N2-JIFS2", "DS0ChannelsR2", "JvtR1")>
+        Public Sub Jifs_ClearTablesCheckedAndUnchecked_LeavesNoEdit(unitName As String, table As String, radio As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                PickPort(screen, radio)
+                Dim t = Find(Of Control)(screen, table)
+                Dim ctrl = CType(If(TypeOf t Is Global.VALREVEX.VALREVEX.DatapointCustomControl, t, t.Controls(0)), Global.VALREVEX.VALREVEX.DatapointCustomControl)
+                Dim clear = Find(Of CheckBox)(t, "cmdClrTbls")
+                clear.Checked = True
+                Assert.True(ctrl.IsEdited)
+                clear.Checked = False
+                Assert.False(ctrl.IsEdited)
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' JIF's three tables (valrevexChTblJif, read-only channels) show their ports' channels; the
         ''' table's one edit, "Clear JVT-Q Channel Table", is configured as True at the port's item of
         ''' ClrChanTable. The control keeps no undo for it (UndoCount 0), so Undo writes nothing back.
