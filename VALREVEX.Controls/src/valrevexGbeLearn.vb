@@ -1233,8 +1233,8 @@ Public Class valrevexGbeLearn
                     myCheck.CheckBoxColor = SystemColors.Window
                 End If
                 Redraw()
-                ' Because checkForConfig keeps a set flag, OnValueChange is raised on every later
-                ' change, including one that restores the device value.
+                ' checkForConfig clears the flag once every setting is back at its device value, and
+                ' OnValueChange is then not raised.
                 m_IsEdited = checkForConfig()
                 If m_IsEdited Then RaiseEvent OnValueChange()
             Else
