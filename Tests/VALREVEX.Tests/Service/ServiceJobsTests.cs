@@ -88,6 +88,18 @@ namespace VALREVEX.Tests.Service
 		}
 
 		[Fact]
+		public void RefreshOfAUnitNotYetReadFetchesTheUnitAndItsGroupData()
+		{
+			using (var log = new TextLogProvider(null))
+			using (var server = Connect(log))
+			{
+				var unit = (IUnit)server.GetEntityByID(1003);
+				unit.RefreshSubscription(0);
+				Assert.NotNull(unit.GetGroupData(0));
+			}
+		}
+
+		[Fact]
 		public void ConfigSessionOpensAndIsKilled()
 		{
 			using (var log = new TextLogProvider(null))

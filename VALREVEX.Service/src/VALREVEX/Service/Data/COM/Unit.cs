@@ -274,14 +274,14 @@ namespace VALREVEX.Service.Data.COM
 
 
         /// <summary>
-        /// Reads m_H7Unit directly rather than through H7Unit, so it needs the unit to have been
-        /// fetched first. With a null result the stored data stays unchanged.
+        /// Goes through H7Unit, which fetches the unit from the service on first use. With a null
+        /// result the stored data stays unchanged.
         /// </summary>
         public void RefreshSubscription(int group)
         {
             GUIDebug.AddMessage(() => new object[] {"Refreshing:", Type, Side, group}, GUIDebug.Levels.ExtraDebug);
-            m_H7Unit.RefreshSubscription(group);
-            string groupData = m_H7Unit.DatapointsValues(group);
+            H7Unit.RefreshSubscription(group);
+            string groupData = H7Unit.DatapointsValues(group);
             if (null != groupData)
             {
                 // Each record keeps every field, so "a\tb\nc" becomes [["a","b"],["c"]]. A
