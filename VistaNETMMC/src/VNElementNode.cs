@@ -61,7 +61,7 @@ namespace Microsoft.ManagementConsole.VistaNET {
 
         public override VALREVEX.TreeNodeTypes TreeNodeType {
 			get {
-				return global::VALREVEX.TreeNodeTypes.RingElement;
+				return global::VALREVEX.TreeNodeTypes.PathElement;
 			}
 		}
 
