@@ -312,7 +312,7 @@ namespace VALREVEX.Service.Data.COM
 		public IPhysicalEntity GetEntityByID(Int32 PhysicalID)
 		{
 			// Locked so the lookup does not race with the poll thread swapping m_Physical. The
-			// dictionary is null until the first inventory load succeeds.
+			// dictionary is empty until the first inventory load succeeds.
 			lock (this)
 			{
 				if (m_Physical.ContainsKey(PhysicalID)) return m_Physical[PhysicalID];
