@@ -69,7 +69,7 @@ Partial Public Class valrevexTsiStm1a
 
         Dim NumSlots As Integer
         Dim slot As Integer
-        NumSlots = 6 - ((CbwPortNow(port - 2) And 48) \ 16)
+        NumSlots = Math.Min(6 - ((CbwPortNow(port - 2) And 48) \ 16), 4)
 
         For slot = 0 To NumSlots - 1
             ' Slot 0 counts only when bit 0 is set, as in CbwSlotOccupied.

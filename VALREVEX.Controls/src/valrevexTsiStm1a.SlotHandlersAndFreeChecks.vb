@@ -356,9 +356,9 @@ Partial Public Class valrevexTsiStm1a
 						End If
 					End If
 				Next
-				' This is the slot count. For example, &H28 gives 6 - 2 = 4 slots (0..3) and &H08
-				' gives 6 slots. When the mode is zero in bits 4-5, the scan reaches index 5.
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				' This is the slot count. For example, &H28 gives 6 - 2 = 4 slots (0..3). &H08 would
+				' give 6, but a port holds only the four slots 0..3, so the scan stops there.
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					' Mode 8 has bit 0 clear, so slot 0 is not an SDH slot and the scan starts at
 					' 1.
@@ -377,7 +377,7 @@ Partial Public Class valrevexTsiStm1a
 					Next	
 				End If
 			ElseIf x0=9 'Sdh Mode
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					For s =0 To x - 1
                         If (SlotsANow(s) And &H80) = 0 Then 
@@ -465,7 +465,7 @@ Partial Public Class valrevexTsiStm1a
 						End If
 					End If
 				Next
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					For s =1 To x - 1
                         If (SlotsANow(s) And &H80) = 0 Then 
@@ -482,7 +482,7 @@ Partial Public Class valrevexTsiStm1a
 					Next	
 				End If
 			ElseIf x0=9 Then 'Sdh Mode
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					For s =0 To x - 1
                         If (SlotsANow(s) And &H80) = 0 Then 
@@ -636,7 +636,7 @@ Partial Public Class valrevexTsiStm1a
 						End If
 					End If
 				Next
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					For s =1 To x - 1
                         If (SlotsANow(s) And &H80) = 0 Then 
@@ -653,7 +653,7 @@ Partial Public Class valrevexTsiStm1a
 					Next	
 				End If
 			ElseIf x0=9 Then 'Sdh Mode
-				x = 6 - (CbwPortNow(port-1) And &H30)\16 'cbw port card mode
+				x = Math.Min(6 - (CbwPortNow(port-1) And &H30)\16, 4) 'cbw port card mode
 				If port = 1 Then
 					For s =0 To x - 1
                         If (SlotsANow(s) And &H80) = 0 Then 
@@ -763,7 +763,7 @@ private Function SpeStsFree(tug As Integer) As Boolean
 					End If
 				End If
 			Next
-			x = 6 - ((CbwPortNow(port - 1) And &H30) \ &H10) 'Card mode figure	
+			x = Math.Min(6 - ((CbwPortNow(port - 1) And &H30) \ &H10), 4) 'Card mode figure	
 			If port = 1 Then
 				For s = 1 To x - 1
 					If (SlotsANow(s) And &H80) = 0 Then 
@@ -780,7 +780,7 @@ private Function SpeStsFree(tug As Integer) As Boolean
 				Next
 			End If
 		ElseIf x0 = 9 Then 'CbwModeSdh
-			x = 6 - ((CbwPortNow(port - 1) And &H30) \ &H10) 'Card mode figure
+			x = Math.Min(6 - ((CbwPortNow(port - 1) And &H30) \ &H10), 4) 'Card mode figure
 			If port = 1 Then
 				For s = 0 To x - 1
 					If (SlotsANow(s) And &H80) = 0 Then 
@@ -858,7 +858,7 @@ Private Function CbwAnySlotFree(port As Integer) As Boolean
     If (CbwPortNow(port - 1) And &H8) = 0 Then Return False
 	
     Dim s As Integer
-	Dim x As Integer = 6 - (CbwPortNow(port - 1) And &H30) \ &H10
+	Dim x As Integer = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ &H10, 4)
 	For s = 0 To x - 1
 		If (CbwPortNow(port - 1) And &H1) = 1 Or s>0 Then
 			Select Case port
