@@ -144,7 +144,7 @@ Partial Public Class CDAXv3
             ' channel on the partner E1 is assigned as PTM.
             If Port = 3 AndAlso m_UnitE1Protection = UnitE1Protection.E1_RingMaster AndAlso _
               (PortChan.Mode <> PortChannelMode.PTM) AndAlso (PortChan.Assigned = False) AndAlso _
-              (OtherE1.Assigned AndAlso OtherE1.Mode = PortChannelMode.PTM) Then
+              (Not (OtherE1 Is Nothing) AndAlso OtherE1.Assigned AndAlso OtherE1.Mode = PortChannelMode.PTM) Then
                 Return ChannelReservedType.Reserved
             End If
 
@@ -197,7 +197,7 @@ Partial Public Class CDAXv3
 
             ' From here on, every returned cell carries the edited state of the partner's PTM
             ' channel, so a port 3 cell also shows edits made on that partner.
-            If (m_UnitE1Protection = UnitE1Protection.E1_RingMaster) AndAlso (Port = 3) AndAlso (OtherE1.Mode = PortChannelMode.PTM) Then
+            If (m_UnitE1Protection = UnitE1Protection.E1_RingMaster) AndAlso (Port = 3) AndAlso Not (OtherE1 Is Nothing) AndAlso (OtherE1.Mode = PortChannelMode.PTM) Then
                 bPortEEdited = OtherE1.Edited
             End If
 

@@ -250,6 +250,27 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' E1 Ring Master: a free channel of the fourth cross-connect column (index 3), whose partner
+        ''' column (index 2) has no port, is drawn and offered as a plain free channel.
+        ''' </summary>
+        <Fact>
+        Public Sub CDAXv3_RingMaster_FreeChannelWithoutAPartnerPort_IsNotReserved()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = CType(w.Open("R1N1-CDAXv3"), CDAXv3)
+                Dim column = Find(Of valrevexCrossConnect)(screen, "PortPColumn")
+                ShowPageOf(column)
+                Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                GetType(CDAXv3).GetField("m_PdhMode", flags).SetValue(screen, Global.VALREVEX.UnitPdhMode.E1)
+                GetType(CDAXv3).GetField("m_UnitE1Protection", flags).SetValue(screen, Global.VALREVEX.UnitE1Protection.E1_RingMaster)
+                GetType(valrevexCrossConnect).GetField("m_Port", flags).SetValue(Find(Of valrevexCrossConnect)(screen, "PortQColumn"), Nothing)
+                Assert.False(column.Port.Channel(0).Assigned)
+
+                Assert.Equal(CDAXv3.ChannelReservedType.None, screen.ChanReservedStatus(3, 0))
+                Assert.Null(screen.CrossConnectCellFormatOverride(3, 0))
+            End Using
+        End Sub
+
         <Theory>
         <InlineData("R1N1-CDAX")>
         <InlineData("R1N1-CDAXold")>
