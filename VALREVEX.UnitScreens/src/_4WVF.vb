@@ -311,6 +311,7 @@ Public Partial Class _4WVF
             DisableCtrlAndColor(Channel2)
 
             grbSignallingSetup.Enabled = True
+            SignallingType.Enabled = True
 
             'grbVFSetup
             lblCh2VF.Enabled = False
@@ -360,6 +361,7 @@ Public Partial Class _4WVF
             DisableCtrlAndColor(Channel2)
 
             grbSignallingSetup.Enabled = True
+            SignallingType.Enabled = True
 
             'grbVFSetup
             lblCh2VF.Enabled = False
@@ -410,6 +412,7 @@ Public Partial Class _4WVF
             DisableCtrlAndColor(Channel2)
 
             grbSignallingSetup.Enabled = True
+            SignallingType.Enabled = True
 
             'grbVFSetup
             lblCh2VF.Enabled = False
@@ -504,6 +507,7 @@ Public Partial Class _4WVF
             Channel2.Enabled = True
 
             grbSignallingSetup.Enabled = True
+            SignallingType.Enabled = True
             lblSignallingType.Enabled = True
 
             'grbVFSetup
@@ -553,6 +557,7 @@ Public Partial Class _4WVF
             Channel2.Enabled = True
 
             grbSignallingSetup.Enabled = True
+            SignallingType.Enabled = True
 
             'grbVFSetup
             lblCh2VF.Enabled = True

@@ -345,6 +345,30 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The window keeps the screen for the next unit of its kind: after an option 4 unit (no
+        ''' signalling setup), an option 5 unit gets its signalling type to configure.
+        ''' </summary>
+        <Fact>
+        Public Sub _4WVF_Option5UnitAfterAnOption4Unit_EnablesTheSignallingType()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N1-4WVF")   ' option 4
+                Dim signalling = Find(Of Control)(screen, "SignallingType")
+                Assert.False(signalling.Enabled)
+
+                Dim option5 As New Global.VALREVEX.VbTests.Controls.StandInUnit()
+                Dim oid = w.Unit.VendorType.ToString().Replace(".216.4.", ".216.5.")
+                GetType(Global.VALREVEX.VbTests.Controls.StandInUnit).GetField("_VendorType", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(option5, New Lextm.SharpSnmpLib.ObjectIdentifier(oid))
+                option5.GroupList.AddRange(w.Unit.Groups())
+                ' As the window moves to the next unit: the unit is set, then the screen woken.
+                CType(screen, Global.VALREVEX.IUnitCustomControl).Unit = option5
+                CType(screen, Global.VALREVEX.IUnitCustomControl).Awake()
+                Application.DoEvents()
+
+                Assert.True(signalling.Enabled)
+            End Using
+        End Sub
+
         <Fact>
         Public Sub DTT_TripCircuitEnabled_EnablesThatCircuitsSettings()
             Using w As New UnitWindowOnStandIn()
