@@ -24,8 +24,8 @@ Public Class JIFS
         ' ports 0 to 3.
         Dim num_pages_0 As Integer = Me.MainTabControl.TabPages.Count
 
-        ' One collection for each tab plus one for each port. With three tabs, the port
-        ' collections are 3 to 6.
+        ' One collection for each tab plus one for each port. With four tabs, the port
+        ' collections are 4 to 7.
         SetCollectionsNumber(num_pages_0 + 4)
 
         ' The sleep-mode alert is registered only with the first tab's collection.
