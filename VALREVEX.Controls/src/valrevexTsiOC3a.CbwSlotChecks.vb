@@ -53,8 +53,9 @@ Partial Public Class valrevexTsiOC3a
         'see if any slots are free
         Dim ne As Integer
         ' The slot count comes from the two slot-enable bits divided by &H10. For example, masked
-        ' bits of &H20 give ne = 6 - 2 = 4, so slots 0-3 are scanned.
-        ne = 6 - (CbwPortNow(port - 1) And (CbwPortCommand.ct1SlotEnable Or CbwPortCommand.ct2SlotEnable)) \ &H10
+        ' bits of &H20 give ne = 6 - 2 = 4, so slots 0-3 are scanned. Masked bits of 0 or &H10
+        ' would give 6 or 5, but a port holds only the four slots 0-3, so the scan stops there.
+        ne = Math.Min(6 - (CbwPortNow(port - 1) And (CbwPortCommand.ct1SlotEnable Or CbwPortCommand.ct2SlotEnable)) \ &H10, 4)
         For i As Integer = 0 To ne - 1
             ' Slot 0 counts only when the port type bits equal ctSlot1VT, while later slots always
             ' count. The value 255 marks a vacant slot.
@@ -121,7 +122,7 @@ Partial Public Class valrevexTsiOC3a
         'port is enabled slots can be added 
         'see if any slots are occupied
         Dim ne As Integer
-        ne = 6 - (CbwPortNow(port - 2) And (CbwPortCommand.ct1SlotEnable Or CbwPortCommand.ct2SlotEnable)) \ &H10
+        ne = Math.Min(6 - (CbwPortNow(port - 2) And (CbwPortCommand.ct1SlotEnable Or CbwPortCommand.ct2SlotEnable)) \ &H10, 4)
         For i As Integer = 0 To ne - 1
             If ((CbwPortNow(port - 2) And CbwPortCommand.ctPortType) = CbwPortCommand.ctSlot1VT) Or i > 0 Then
                 Select Case port

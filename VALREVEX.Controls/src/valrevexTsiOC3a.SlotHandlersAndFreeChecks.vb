@@ -472,10 +472,10 @@ Partial Public Class valrevexTsiOC3a
                         End If
                     Next
 
-                    ' Bits &H30 of the port mode set how many slots are checked: 0 gives 6, &H10
-                    ' gives 5, &H20 gives 4, &H30 gives 3. A VT drop checks slots 1 up to that
-                    ' count minus one; a VT tie also checks slot 0.
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    ' Bits &H30 of the port mode set how many slots are checked: &H20 gives 4,
+                    ' &H30 gives 3, and 0 or &H10 (6 or 5) stop at the port's four slots. A VT drop
+                    ' checks slots 1 up to that count minus one; a VT tie also checks slot 0.
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 1 To thisvt - 1
@@ -494,7 +494,7 @@ Partial Public Class valrevexTsiOC3a
                     End Select
 
                 Case 9  '  vt Tie
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 0 To thisvt - 1
@@ -581,7 +581,7 @@ Partial Public Class valrevexTsiOC3a
                         End If
                     Next
 
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 1 To thisvt - 1
@@ -599,7 +599,7 @@ Partial Public Class valrevexTsiOC3a
                             Next
                     End Select
                 Case 9  ' vt Tie
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 0 To thisvt - 1
@@ -775,7 +775,7 @@ Partial Public Class valrevexTsiOC3a
                             End If
                         End If
                     Next
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 1 To thisvt - 1
@@ -793,7 +793,7 @@ Partial Public Class valrevexTsiOC3a
                             Next
                     End Select
                 Case 9  ' vt Tie
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 0 To thisvt - 1
@@ -911,7 +911,7 @@ Partial Public Class valrevexTsiOC3a
                         End If
                     Next
 
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 1 To thisvt - 1
@@ -929,7 +929,7 @@ Partial Public Class valrevexTsiOC3a
                             Next
                     End Select
                 Case 9  ' vt Tie
-                    thisvt = 6 - (CbwPortNow(port - 1) And &H30) \ 16
+                    thisvt = Math.Min(6 - (CbwPortNow(port - 1) And &H30) \ 16, 4)
                     Select Case port
                         Case 1
                             For thisslot = 0 To thisvt - 1
