@@ -340,7 +340,7 @@ Partial Public Class GridColumn
       m_RowTexts(i) = Nothing
       m_RowEdited(i) = False
       m_RowReadOnly(i) = False
-      If m_RowColors IsNot Nothing Then
+      If m_EnableCustomColors Then
         m_RowColors(i) = CustomColors.Column
       End If
       m_CustomCells(i) = Nothing

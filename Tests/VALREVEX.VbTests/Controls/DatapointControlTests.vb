@@ -182,6 +182,17 @@ Namespace Controls
         End Sub
 
         <Fact>
+        Public Sub GridColumn_RowsAddedWhileColoursOff_ResetClearsEveryRow()
+            Dim col As New GridColumn()
+            col.EnableCustomColors = True
+            col.EnableCustomColors = False
+            col.NumberOfRows = 4
+            col(4) = "Alarm"
+            col.Reset()
+            Assert.Null(col(4))
+        End Sub
+
+        <Fact>
         Public Sub JvtData_JifModeWithV5Location_ShowsTheTable()
             Dim grp As StandInGroup = Nothing
             Dim unit = MakeUnit(New StandInDatapoint("JvtDataTable", Nothing, Enumerable.Repeat("26", 144).ToArray()), grp)
