@@ -389,12 +389,12 @@ Public Class valrevexLabel
                     Case FormatType.Trim
                         dis = CType(Base.Value, String).Trim
                     Case FormatType.ToDate
-                        ' A value whose integer conversion is zero or negative shows today's
-                        ' date instead.
+                        ' A number is a count of ticks, as the date picker stores it. Zero or a
+                        ' negative number shows today's date instead.
                         If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             dis = DateTime.Now.ToString("MMMM dd, yyyy")
                         Else
-                            dis = Convert.ToDateTime(Base.Value).ToString("MMMM dd, yyyy")
+                            dis = If(IsNumeric(Base.Value), New DateTime(Convert.ToInt64(Base.Value)), Convert.ToDateTime(Base.Value)).ToString("MMMM dd, yyyy")
                         End If
                     Case FormatType.ToTime
                         If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
@@ -402,7 +402,7 @@ Public Class valrevexLabel
                             ' "14:05:09.1234567".
                             dis = DateTime.Now.TimeOfDay.ToString
                         Else
-                            dis = Convert.ToDateTime(Base.Value).TimeOfDay.ToString
+                            dis = If(IsNumeric(Base.Value), New DateTime(Convert.ToInt64(Base.Value)), Convert.ToDateTime(Base.Value)).TimeOfDay.ToString
                         End If
                     Case FormatType.ToHourDiff
                         If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
@@ -410,14 +410,14 @@ Public Class valrevexLabel
                         Else
                             ' Unrounded hours since the value, so 90 minutes ago shows "1.5".
                             ' A time in the future gives a negative number.
-                            Dim diff As Double = (DateTime.Now.Subtract(Convert.ToDateTime(Base.Value)).TotalHours)
+                            Dim diff As Double = (DateTime.Now.Subtract(If(IsNumeric(Base.Value), New DateTime(Convert.ToInt64(Base.Value)), Convert.ToDateTime(Base.Value))).TotalHours)
                             dis = diff.ToString
                         End If
                     Case FormatType.ToMinDiff
                         If Base.Value Is Nothing OrElse (IsNumeric(Base.Value) AndAlso Convert.ToInt64(Base.Value) <= 0) Then
                             dis = "0"
                         Else
-                            Dim diff As Double = (DateTime.Now.Subtract(Convert.ToDateTime(Base.Value)).TotalMinutes)
+                            Dim diff As Double = (DateTime.Now.Subtract(If(IsNumeric(Base.Value), New DateTime(Convert.ToInt64(Base.Value)), Convert.ToDateTime(Base.Value))).TotalMinutes)
                             dis = diff.ToString
                         End If
                     Case FormatType.UTCToDate

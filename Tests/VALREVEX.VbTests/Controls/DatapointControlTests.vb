@@ -181,6 +181,21 @@ Namespace Controls
             Assert.Equal(New DateTime(2024, 3, 5).ToString("MMMM dd, yyyy"), lbl.Text)
         End Sub
 
+        <Theory>
+        <InlineData(valrevexLabel.FormatType.ToDate)>
+        <InlineData(valrevexLabel.FormatType.ToTime)>
+        Public Sub Label_DateAndTimeFormats_ShowADateStoredAsTicks(format As valrevexLabel.FormatType)
+            Dim grp As StandInGroup = Nothing
+            Dim stored As New DateTime(2024, 3, 5, 14, 30, 0)
+            Dim unit = MakeUnit(New StandInDatapoint("Installed", Nothing, "0", CStr(stored.Ticks)), grp)
+            Dim lbl As New valrevexLabel()
+            lbl.valrevexDpName = "Installed" : lbl.valrevexGrpIndex = 1 : lbl.valrevexDpArrayIndex = 1
+            lbl.FormatToType = format
+            Dim ctrl As DatapointCustomControl = lbl
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal(If(format = valrevexLabel.FormatType.ToDate, stored.ToString("MMMM dd, yyyy"), stored.TimeOfDay.ToString()), lbl.Text)
+        End Sub
+
         <Fact>
         Public Sub GridColumn_RowsAddedWhileColoursOff_ResetClearsEveryRow()
             Dim col As New GridColumn()
