@@ -297,11 +297,12 @@ Partial Public Class valrevexTimePicker
             ' straight after.
             RemoveHandler ValueChanged, AddressOf valrevexValueChanged
             Try
-                ' An empty, zero or negative stored value shows the current time.
+                ' The stored value is a count of ticks. An empty, zero or negative one shows the
+                ' current time.
                 If Base.Value Is Nothing OrElse Convert.ToInt64(Base.Value) <= 0 Then
                     Me.Value = Date.Now
                 Else
-                    Me.Value = Convert.ToDateTime(Base.Value)
+                    Me.Value = New DateTime(Convert.ToInt64(Base.Value))
                 End If
             Finally
                 AddHandler ValueChanged, AddressOf valrevexValueChanged
@@ -351,7 +352,7 @@ Partial Public Class valrevexTimePicker
 #Region "valrevexDatapoint events"
     Private Sub valrevexValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ValueChanged
         Try
-            Base.Value = Convert.ToUInt64(Value)
+            Base.Value = CULng(Value.Ticks)
             RaiseEvent OnValueChange()
             If Base.isMouseOver Then GetHelp()
         Catch

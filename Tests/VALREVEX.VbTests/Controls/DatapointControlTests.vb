@@ -153,6 +153,24 @@ Namespace Controls
         End Sub
 
         <Fact>
+        Public Sub TimePicker_ShowsStoredTime_ConfiguresPickedTime()
+            Dim grp As StandInGroup = Nothing
+            Dim stored As New Date(2024, 3, 5, 8, 15, 0), picked As New Date(2024, 3, 5, 17, 40, 0)
+            Dim unit = MakeUnit(New StandInDatapoint("StartTime", Nothing, "0", CStr(stored.Ticks)), grp)
+            Dim tp As New valrevexTimePicker()
+            tp.valrevexDpName = "StartTime" : tp.valrevexGrpIndex = 1 : tp.valrevexDpArrayIndex = 1
+            Dim ctrl As DatapointCustomControl = tp
+            Dim changes As Integer = 0
+            AddHandler ctrl.OnValueChanged, Sub() changes += 1
+            ctrl.Init(unit, grp.Data())
+            Assert.Equal(stored, tp.Value)
+
+            tp.Value = picked
+            Assert.Equal(Of Integer)(1, changes)
+            CheckConfigureAndUndo(ctrl, picked.Ticks, stored.Ticks)
+        End Sub
+
+        <Fact>
         Public Sub Label_ShowsValueAndFollowsRefresh_WithoutEdits()
             Dim grp As StandInGroup = Nothing
             Dim dp As New StandInDatapoint("Status", Nothing, "0", "Alarm")
