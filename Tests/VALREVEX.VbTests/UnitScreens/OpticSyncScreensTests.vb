@@ -356,17 +356,20 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
-        ''' STM1cbw's TSI grid (tab 2) served CBW port A in slot mode with slot 1 allowed and bits 4-5 clear
-        ''' (9, a count of six slots where the port holds four) and every slot free: slot 1's context menu
-        ''' opens without an error, offering to connect the slot and not to clear the port.
+        ''' STM1cbw's and OC3cbw's TSI grids (tab 2) served CBW port A in slot mode with slot 1 allowed and
+        ''' bits 4-5 clear (9, a count of six slots where the port holds four), every slot free and, on
+        ''' OC3cbw, STS-1 #1 bulk: slot 1's context menu opens without an error, offering to connect the
+        ''' slot and not to clear the port.
         ''' </summary>
-        <Fact>
-        Public Sub STM1cbw_TsiCbwPortCountingSixSlots_SlotMenuOpens()
+        <Theory>
+        <InlineData("R1N2-STM1CBW", "ValrevexTsiSTM1a1")>
+        <InlineData("R1N2-OC3CBW", "ValrevexTsiOC3a1")>
+        Public Sub CbwTsi_PortCountingSixSlots_SlotMenuOpens(unitName As String, gridName As String)
             Using w As New UnitWindowOnStandIn()
-                Dim screen = w.Open("R1N2-STM1CBW")
+                Dim screen = w.Open(unitName)
                 Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
                 Application.DoEvents()
-                Dim grid = Find(Of Control)(screen, "ValrevexTsiSTM1a1")
+                Dim grid = Find(Of Control)(screen, gridName)
                 Dim errors As New List(Of String)
                 AddHandler CType(grid, Global.VALREVEX.VALREVEX.valrevexCustomControl).OnError, Sub(ex, comment) errors.Add(comment & ": " & ex.Message)
                 Dim group = w.Unit.Groups()(2)
@@ -374,37 +377,11 @@ Namespace UnitScreens
                 Dim cbwPort = CType(CType(data.GetValue(group.DatapointIndexByName("CbwPort")), Array).Clone(), Array)
                 cbwPort.SetValue("9", 0)
                 data.SetValue(cbwPort, group.DatapointIndexByName("CbwPort"))
-                CType(grid, Global.VALREVEX.VALREVEX.DatapointCustomControl).RefreshFromArray(data)
-                Dim slot1 = Find(Of Control)(grid, "pnlTsi").Controls.Cast(Of Control)().Single(Function(c) c.TabIndex = 1000)
-                Dim menu = OpenContextMenu(slot1, 1)
-                Assert.Empty(errors)
-                Assert.True(menu.MenuItems(0).Enabled)     ' Connect CBW-A, Slot 1 to
-                Assert.False(menu.MenuItems(3).Enabled)    ' Clear CBW-A
-            End Using
-        End Sub
-
-        ''' <summary>
-        ''' OC3cbw's TSI grid (tab 2) served CBW port A in slot mode with slot 1 allowed and bits 4-5 clear
-        ''' (9, a count of six slots where the port holds four), every slot free and STS-1 #1 bulk: slot 1's
-        ''' context menu opens without an error, offering to connect the slot and not to clear the port.
-        ''' </summary>
-        <Fact>
-        Public Sub OC3cbw_TsiCbwPortCountingSixSlots_SlotMenuOpens()
-            Using w As New UnitWindowOnStandIn()
-                Dim screen = w.Open("R1N2-OC3CBW")
-                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
-                Application.DoEvents()
-                Dim grid = Find(Of Control)(screen, "ValrevexTsiOC3a1")
-                Dim errors As New List(Of String)
-                AddHandler CType(grid, Global.VALREVEX.VALREVEX.valrevexCustomControl).OnError, Sub(ex, comment) errors.Add(comment & ": " & ex.Message)
-                Dim group = w.Unit.Groups()(2)
-                Dim data = group.DatapointsValues()
-                Dim cbwPort = CType(CType(data.GetValue(group.DatapointIndexByName("CbwPort")), Array).Clone(), Array)
-                cbwPort.SetValue("9", 0)
-                data.SetValue(cbwPort, group.DatapointIndexByName("CbwPort"))
-                Dim stsType = CType(CType(data.GetValue(group.DatapointIndexByName("StsTypeX")), Array).Clone(), Array)
-                stsType.SetValue("0", 0)
-                data.SetValue(stsType, group.DatapointIndexByName("StsTypeX"))
+                If unitName = "R1N2-OC3CBW" Then
+                    Dim stsType = CType(CType(data.GetValue(group.DatapointIndexByName("StsTypeX")), Array).Clone(), Array)
+                    stsType.SetValue("0", 0)
+                    data.SetValue(stsType, group.DatapointIndexByName("StsTypeX"))
+                End If
                 CType(grid, Global.VALREVEX.VALREVEX.DatapointCustomControl).RefreshFromArray(data)
                 Dim slot1 = Find(Of Control)(grid, "pnlTsi").Controls.Cast(Of Control)().Single(Function(c) c.TabIndex = 1000)
                 Dim menu = OpenContextMenu(slot1, 1)
