@@ -890,7 +890,7 @@ namespace VALREVEX {
                         i++;
                     }
                     // go back one position when we break out of the loop because we miss the next item in the original list
-                    if (added && (i == itemsUCF.Count || index != itemsUCF[i-1].GroupIndex))
+                    if (added && (i == itemsUCF.Count || index != itemsUCF[i].GroupIndex))
                         i--;
                 }
                 // ... but ignore if there are no datapoints in the group
