@@ -430,9 +430,10 @@ Partial Public Class valrevexChTblJifsNoMode
             Next
             'Now the priorities (DS0 only)
             If Me.m_PortIndex >= 0 AndAlso Me.m_PortIndex < 4 Then
-                If Me.m_BulkPriority > 0 Then
+                If Me.m_BulkPriority > 0 AndAlso Me.m_dpBulkIndex >= 0 Then
                     ' The bulk entry goes to the init datapoint found in Init, with the port
-                    ' number as its array index. The value is 4 for Right or 5 for Left.
+                    ' number as its array index. The value is 4 for Right or 5 for Left. Without
+                    ' an init datapoint each changed channel is written.
                     ConfigIndices.SetValue(Me.m_dpBulkIndex, idx, 0)
                     ConfigIndices.SetValue(Me.m_PortIndex, idx, 1)
                     ConfigValues.SetValue(Me.m_BulkPriority, idx)
@@ -504,7 +505,7 @@ Partial Public Class valrevexChTblJifsNoMode
             Next
             If Me.m_PortIndex >= 0 AndAlso Me.m_PortIndex < 4 Then
                 'Ds0 only
-                If Me.m_BulkPriority > 0 Then
+                If Me.m_BulkPriority > 0 AndAlso Me.m_dpBulkIndex >= 0 Then
                     changeCount += 1
                 Else
                     Dim firstRow As Integer = 0
@@ -518,11 +519,12 @@ Partial Public Class valrevexChTblJifsNoMode
                             firstRow += 1
                         End If
                     Next
-                    ' If all 24 pending priorities agree and at least one differs from the
-                    ' received value, the change counts as one bulk entry. Example: received all
-                    ' Left except Ch5 Right; setting only Ch5 to Left gives cnt = 0 and firstRow =
-                    ' 1, so one bulk entry with value 5 is sent instead of a per-channel write.
-                    If firstRow > 0 AndAlso cnt = 0 Then
+                    ' If all 24 pending priorities agree, at least one differs from the received
+                    ' value and Init found the init datapoint, the change counts as one bulk
+                    ' entry. Example: received all Left except Ch5 Right; setting only Ch5 to Left
+                    ' gives cnt = 0 and firstRow = 1, so one bulk entry with value 5 is sent
+                    ' instead of a per-channel write.
+                    If firstRow > 0 AndAlso cnt = 0 AndAlso Me.m_dpBulkIndex >= 0 Then
                         firstRow = 1   'All values changed for all 24 channels.. send as bulk change
                         Me.m_BulkPriority = Me.GetBulkPriorityValue(Me.PriorityNow(0))
                     End If

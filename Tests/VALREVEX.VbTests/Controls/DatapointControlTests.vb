@@ -277,6 +277,45 @@ Namespace Controls
             Assert.Equal(Of Integer)(1, CInt(indices.GetValue(0, 1)))   ' channel 2
         End Sub
 
+        ''' <summary>
+        ''' The channel table without modes on port 0 (letter S) whose priority datapoint names no init
+        ''' datapoint, so there is no bulk datapoint: "Set all channels Right" of the priority menu, or a
+        ''' paste of Left into channel 5, the one Right channel, so that all 24 agree, is configured on
+        ''' the priority datapoint (ChanPriorityS, index 5), one entry per changed channel.
+        ''' </summary>
+        <Theory>
+        <InlineData(-1, 24)>
+        <InlineData(4, 1)>
+        Public Sub ChTblJifsNoMode_AllPrioritiesEqualWithoutInitDatapoint_AreConfiguredPerChannel(rightChannel As Integer, writes As Integer)
+            Dim priorities = Enumerable.Repeat("True", 24).ToArray()
+            If rightChannel >= 0 Then priorities(rightChannel) = "False"
+            Dim grp As New StandInGroup()
+            For Each dp In {"ChanTypeS=FXS", "ChanStatusS=OK", "ChanOnlineS=True", "ChanAisS=False", "ChanForceS=False"}
+                grp.Points.Add(New StandInDatapoint(dp.Split("="c)(0), Nothing, Enumerable.Repeat(dp.Split("="c)(1), 24).ToArray()))
+            Next
+            grp.Points.Add(New StandInDatapoint("ChanPriorityS", Nothing, priorities))
+            grp.Points.Add(New StandInDatapoint("ClrChanTables", Nothing, "False"))
+            grp.Points.Add(New StandInDatapoint("JvtOnline", Nothing, Enumerable.Repeat("True", 4).ToArray()))
+            grp.Points.Add(New StandInDatapoint("JvtMode", Nothing, Enumerable.Repeat("2", 4).ToArray()))   ' share drop
+            grp.Points.Add(New StandInDatapoint("JvtSlotAssigned", Nothing, Enumerable.Repeat("True", 4).ToArray()))
+            Dim unit As New StandInUnit()
+            unit.GroupList.Add(grp)
+            Dim table As New valrevexChTblJifsNoMode()
+            table.valrevexGrpIndex = 1 : table.PortIndex = 0
+            Dim ctrl As DatapointCustomControl = table
+            ctrl.Init(unit, grp.Data())
+
+            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            If rightChannel < 0 Then
+                CType(GetType(valrevexChTblJifsNoMode).GetProperty("cmPriority", flags).GetValue(table), System.Windows.Forms.ContextMenu).MenuItems(4).PerformClick()
+            Else
+                GetType(valrevexChTblJifsNoMode).GetMethod("SetValue", flags).Invoke(table, New Object() {6S, CShort(rightChannel), "True"})
+            End If
+            Dim values As Array = Nothing, indices As Array = Nothing
+            ctrl.Configure(False, values, indices)
+            Assert.Equal(Enumerable.Repeat(5, writes), Enumerable.Range(0, values.Length).Select(Function(i) CInt(indices.GetValue(i, 0))))
+        End Sub
+
     End Class
 
 End Namespace
