@@ -528,7 +528,7 @@ Partial Public Class CDAXv3
                     ' ToPort and ToChan are 1-based, so they are compared with clickedCol + 1 and
                     ' chan + 1. This decides whether the partner channel's own links are cleared
                     ' before it is set to NMS.
-                    If tempPortChan.Assigned And (tempPortChan.Mode <> PortChannelMode.PTM) And (tempPortChan.ToPort <> (clickedCol + 1)) And (tempPortChan.ToChan <> (chan + 1)) Then
+                    If tempPortChan.Assigned And (tempPortChan.Mode <> PortChannelMode.PTM) And ((tempPortChan.ToPort <> (clickedCol + 1)) Or (tempPortChan.ToChan <> (chan + 1))) Then
                         ClearHairpinnedChannel(xConnectCols(tempCol).Port.Channel(chan), tempCol)
                     End If
                     ' With desynchronous protection, the partner channel is always set to NMS,

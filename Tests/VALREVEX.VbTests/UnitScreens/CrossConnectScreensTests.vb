@@ -271,6 +271,40 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' Desynchronous protection in mixed PDH mode on new E1 firmware, local unit, port P in T1 (an E3
+        ''' paddle board offers it): setting a channel of port P (column 3) to NMS also sets the partner
+        ''' column's channel to NMS; that channel was hairpinned to the same channel number of the first
+        ''' column, and the hairpin's far end is cleared.
+        ''' </summary>
+        <Fact>
+        Public Sub CDAXv3_Desynchronous_SetToNms_ClearsThePartnerChannelsHairpinFarEnd()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = CType(w.Open("R1N1-CDAXv3"), CDAXv3)
+                Dim column = Find(Of valrevexCrossConnect)(screen, "PortPColumn")
+                ShowPageOf(column)
+                column.PaddleboardType = valrevexCrossConnect.PaddleBoardTypes._91
+                Pick(Find(Of ComboBox)(column, "PortModeComboBox"), "Share Drop")
+                Pick(Find(Of ComboBox)(column, "PortModeComboBox"), "T1")
+                Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                GetType(CDAXv3).GetField("m_IsLocal", flags).SetValue(screen, True)
+                GetType(CDAXv3).GetField("m_UnitOption", flags).SetValue(screen, 21)
+                GetType(CDAXv3).GetField("m_FlashVersion", flags).SetValue(screen, 2)
+                GetType(CDAXv3).GetField("m_PdhMode", flags).SetValue(screen, Global.VALREVEX.UnitPdhMode.vcMixedPdh)
+                GetType(CDAXv3).GetField("m_UnitE1Protection", flags).SetValue(screen, Global.VALREVEX.UnitE1Protection.DESYNCHRONOUS)
+                Dim partner = Find(Of valrevexCrossConnect)(screen, "PortQColumn")
+                Dim farEnd = Find(Of valrevexCrossConnect)(screen, "PortSColumn")
+                partner.AssignChannel(0, 0, 0, Global.VALREVEX.HairPinMode.PdhToPdh)
+                farEnd.AssignChannel(0, 2, 0, Global.VALREVEX.HairPinMode.PdhToPdh)
+                Assert.Equal(Global.VALREVEX.PortChannelMode.HairPin, partner.Port.Channel(0).Mode)
+
+                ClickMenuPath(OpenContextMenu(Find(Of GridColumn)(column, "PortColumn"), 1), "10")
+
+                Assert.Equal(Global.VALREVEX.PortChannelMode.NMS, partner.Port.Channel(0).Mode)
+                Assert.False(farEnd.Port.Channel(0).Assigned)
+            End Using
+        End Sub
+
         <Theory>
         <InlineData("R1N1-CDAX")>
         <InlineData("R1N1-CDAXold")>
