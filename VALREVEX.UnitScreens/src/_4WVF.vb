@@ -137,15 +137,18 @@ Public Partial Class _4WVF
 
                 End If
 
-                MyBase.Unit = value
-
                 ' The Digital loopback choice is kept only for option 4 units at version 38 or
                 ' newer. Every other option, and a Nothing unit (version still -1), has it
-                ' removed.
+                ' removed. It is set before MyBase.Unit, which fills the lists on an awake screen.
                 If version < m_ver206 OrElse pvOptionCode <> 4 Then
                     cbLoopback.ValueToRemoveInNms = "Digital"
                     cbLoopback2.ValueToRemoveInNms = "Digital"
+                Else
+                    cbLoopback.ValueToRemoveInNms = ""
+                    cbLoopback2.ValueToRemoveInNms = ""
                 End If
+
+                MyBase.Unit = value
 
                 ' Exit Try still runs the Finally block, which keeps MainPanel hidden for a
                 ' Nothing unit.

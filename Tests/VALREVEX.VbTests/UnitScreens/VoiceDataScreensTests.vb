@@ -369,6 +369,34 @@ Namespace UnitScreens
             End Using
         End Sub
 
+        ''' <summary>
+        ''' The window keeps the screen for the next unit of its kind: on a remote unit an option 5 unit
+        ''' offers no Digital loopback, and the option 4 unit (version 38) after it offers it again.
+        ''' </summary>
+        <Fact>
+        Public Sub _4WVF_Option4UnitAfterAnOption5Unit_OffersTheDigitalLoopback()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = CType(w.Open("R2N1-4WVF"), Global.VALREVEX.IUnitCustomControl)   ' option 4
+                Dim option4 = w.Unit
+                Dim loopback = Find(Of ComboBox)(CType(screen, Control), "cbLoopback")
+                Dim option5 As New Global.VALREVEX.VbTests.Controls.StandInUnit()
+                Dim oid = option4.VendorType.ToString().Replace(".216.4.", ".216.5.")
+                GetType(Global.VALREVEX.VbTests.Controls.StandInUnit).GetField("_VendorType", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(option5, New Lextm.SharpSnmpLib.ObjectIdentifier(oid))
+                option5.GroupList.AddRange(option4.Groups())
+
+                ' As the window moves to the next unit: the unit is set, then the screen woken.
+                screen.Unit = option5
+                screen.Awake()
+                Application.DoEvents()
+                Assert.DoesNotContain("Digital", Items(loopback))
+
+                screen.Unit = option4
+                screen.Awake()
+                Application.DoEvents()
+                Assert.Contains("Digital", Items(loopback))
+            End Using
+        End Sub
+
         <Fact>
         Public Sub DTT_TripCircuitEnabled_EnablesThatCircuitsSettings()
             Using w As New UnitWindowOnStandIn()
