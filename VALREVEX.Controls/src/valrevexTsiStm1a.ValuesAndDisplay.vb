@@ -35,7 +35,7 @@ Partial Public Class valrevexTsiStm1a
 
     ''' <summary>
     ''' Acts only while an edit is pending. Applied makes the current settings the baseline, lifting
-    ''' TU greying and clearing the edited flag. Cancelled drops the newest undo value snapshot.
+    ''' TU greying and clearing the edited flag. Cancelled and ApplyError drop the newest undo entry.
     ''' </summary>
     Public Sub ConfigureDone(ByVal Result As ConfigureResult) Implements DatapointCustomControl.ConfigureDone
         Try
@@ -45,16 +45,13 @@ Partial Public Class valrevexTsiStm1a
                         Array.Clear(DisableTu, 0, DisableTu.Length)
                         DisableTable = False
                         m_IsEdited = False
-                    Case ConfigureResult.Cancelled
+                    Case ConfigureResult.Cancelled, ConfigureResult.ApplyError
                         If UndoValuesCollection.Count > 0 Then
                             UndoValuesCollection.Remove(UndoValuesCollection.Count)
                         End If
                         If UndoIndicesCollection.Count > 0 Then
                             UndoIndicesCollection.Remove(UndoIndicesCollection.Count)
                         End If
-                    Case ConfigureResult.ApplyError
-                        'Probably don't need to do anything here, just let the post_qadbp4_show
-                        'Exit early error messages do the work.
                 End Select
             End If
         Catch ex As System.Exception

@@ -356,6 +356,33 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' A configure of the TSI grid (tab 2) reported as failed leaves the edit pending and drops the
+        ''' undo entry it pushed, from both stacks, so a later Undo sends nothing of the failed write.
+        ''' </summary>
+        <Theory>
+        <InlineData("R1N2-OC12", "valrevexTsi")>
+        <InlineData("R1N2-STM4", "TsiMain")>
+        <InlineData("R1N2-STM1CBW", "ValrevexTsiSTM1a1")>
+        <InlineData("R1N2-OC3CBW", "ValrevexTsiOC3a1")>
+        Public Sub Tsi_FailedConfigure_DropsItsUndoEntry(unitName As String, tsi As String)
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open(unitName)
+                Find(Of TabControl)(screen, "MainTabControl").SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid = Find(Of Control)(screen, tsi)
+                Dim ctrl = CType(grid, Global.VALREVEX.VALREVEX.DatapointCustomControl)
+                Pick(Find(Of ComboBox)(grid, "cbwA"), "Disabled")
+                Dim values As Array = Nothing, indices As Array = Nothing
+                ctrl.Configure(False, values, indices)
+                Assert.NotEqual(Of Short)(0, ctrl.UndoCount)
+                ctrl.ConfigureDone(Global.VALREVEX.ConfigureResult.Failed)
+                Assert.True(ctrl.IsEdited)
+                ctrl.Undo(values, indices)
+                Assert.Null(values)
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' STM1cbw's and OC3cbw's TSI grids (tab 2) served CBW port A in slot mode with slot 1 allowed and
         ''' bits 4-5 clear (9, a count of six slots where the port holds four), every slot free and, on
         ''' OC3cbw, STS-1 #1 bulk: slot 1's context menu opens without an error, offering to connect the
