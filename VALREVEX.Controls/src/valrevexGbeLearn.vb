@@ -1340,8 +1340,8 @@ Public Class valrevexGbeLearn
             ' tempVal holds the committed Value before the typed Text is parsed. A Text that is
             ' not a whole number, such as "-" or letters, is put back to that value in the catch.
             tempVal = Convert.ToInt32(myNumeric.Value)
-            ' The limit is taken from Text, so it follows typing before the control checks it
-            ' against 0 to 255.
+            ' The limit is taken from Text. Reading Value above has already held typed Text to the
+            ' control's 0 to 255 range (300 becomes 255), so the limit stored is in range.
             myVal = CInt(myNumeric.Text)
             LearnLimitNow(Col) = myVal
             If LearnLimitNow(Col) <> LearnLimitVal(Col) Then
