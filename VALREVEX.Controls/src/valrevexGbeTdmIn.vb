@@ -1722,15 +1722,21 @@ Partial Public Class valrevexGbeTdmIn
     Public Sub Clear_Extra_Slots(ByVal NumSlots As Integer)
         Try
             ' nslots starts at 99, so the first call with any count up to 24 takes this branch.
-            ' Only colours and the display are refreshed; the assignment arrays are not changed.
+            ' Slots from NumSlots on are unassigned, which marks the control edited when they
+            ' were assigned.
             If NumSlots < nslots Then
                 Dim slot As Integer
                 For tdm As Integer = 0 To 4 - 1
                     For slot = NumSlots To 24 - 1
+                        TdmAssignStsNow(tdm, slot) = False
                         ColorSts(tdm, slot)
                     Next
                 Next
                 Redraw()
+                m_IsEdited = checkForConfig()
+                If m_IsEdited Then
+                    RaiseEvent OnValueChange()
+                End If
             End If
             ' The stored count is what the STS popup passes on to AnyLeft.
             nslots = NumSlots

@@ -1042,10 +1042,13 @@ Partial Public Class valrevexGbeTdmSlots
                 Dim tdm As Integer, i As Integer
                 For tdm = 0 To 3
                     For i = NumSlots To 23
+                        TdmAssignStsNow(tdm, i) = False
                         ColorSts(tdm, i)
                     Next
                 Next
                 Redraw()
+                m_IsEdited = checkForConfig()
+                If m_IsEdited Then RaiseEvent OnValueChange()
             End If
             nslots = NumSlots
         Catch ex As Exception

@@ -95,6 +95,31 @@ Namespace UnitScreens
         End Sub
 
         ''' <summary>
+        ''' Line Setup: a smaller SPE slot count (Clear_Extra_Slots, as a port mode change calls it)
+        ''' unassigns pipe 1's slot 2, beyond the count, and the unassignment is configured.
+        ''' </summary>
+        <Fact>
+        Public Sub TdmSlots_SmallerSlotCount_UnassignsTheSlotsBeyond()
+            Using w As New UnitWindowOnStandIn()
+                Dim screen = w.Open("R2N2-ETH1000")
+                Dim ctl = Find(Of Global.VALREVEX.VALREVEX.valrevexGbeTdmSlots)(screen, "ValrevexGbeTdmSlots1")
+                ShowPageOf(ctl)
+                Dim slot = Find(Of Label)(ctl, "AssignedSts1_2")
+                Assert.Equal("2", slot.Text)
+                Assert.False(w.Main.UnitView.Screen.CanConfigure)     ' the screen's own count unassigns nothing
+                w.OpenSession()
+                Try
+                    ctl.Clear_Extra_Slots(1)
+                    Assert.Equal("-", slot.Text)
+                    Assert.Equal(Global.VALREVEX.ConfigureResult.Success, w.Main.UnitView.Configure(False))
+                    Assert.Equal("-", w.ServiceValue(0, "Tdm1AssignSts", 1))
+                Finally
+                    w.Restore(0, "Tdm1AssignSts", "Assigned", 1)
+                End Try
+            End Using
+        End Sub
+
+        ''' <summary>
         ''' Line Monitor: pipe 1's transmitted H4 byte is shown as two hex digits, for the test digit
         ''' of set _1 (firmware below 32: digit A gives 0A) and of set _2 (the served "0X" gives 0F).
         ''' </summary>
