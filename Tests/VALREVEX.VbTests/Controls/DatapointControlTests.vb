@@ -240,22 +240,34 @@ Namespace Controls
         End Sub
 
         ''' <summary>
+        ''' A unit whose one group serves the channel table without modes on the port of the datapoint
+        ''' letter: 24 FXS channels, online, not forced, with the given priorities (True is Left), and
+        ''' that many JVTs online in share drop with a slot.
+        ''' </summary>
+        Private Shared Function NoModeTableUnit(letter As String, jvts As Integer, priorities As String()) As StandInUnit
+            Dim grp As New StandInGroup()
+            For Each dp In {"ChanType=FXS", "ChanStatus=OK", "ChanOnline=True", "ChanAis=False", "ChanForce=False"}
+                grp.Points.Add(New StandInDatapoint(dp.Split("="c)(0) & letter, Nothing, Enumerable.Repeat(dp.Split("="c)(1), 24).ToArray()))
+            Next
+            grp.Points.Add(New StandInDatapoint("ChanPriority" & letter, Nothing, priorities))
+            grp.Points.Add(New StandInDatapoint("ClrChanTables", Nothing, "False"))
+            grp.Points.Add(New StandInDatapoint("JvtOnline", Nothing, Enumerable.Repeat("True", jvts).ToArray()))
+            grp.Points.Add(New StandInDatapoint("JvtMode", Nothing, Enumerable.Repeat("2", jvts).ToArray()))   ' share drop
+            grp.Points.Add(New StandInDatapoint("JvtSlotAssigned", Nothing, Enumerable.Repeat("True", jvts).ToArray()))
+            Dim unit As New StandInUnit()
+            unit.GroupList.Add(grp)
+            Return unit
+        End Function
+
+        ''' <summary>
         ''' The channel table without modes on a port past the four DS0 ports (index 4, datapoint
         ''' letter O): a channel forced by a paste (the screen's Paste hands each value to the control's
         ''' SetValue) is configured without an error, and its undo turns the force off again.
         ''' </summary>
         <Fact>
         Public Sub ChTblJifsNoMode_ForceOnPort4_ConfiguresAndUndoes()
-            Dim grp As New StandInGroup()
-            For Each dp In {"ChanTypeO=FXS", "ChanStatusO=OK", "ChanOnlineO=True", "ChanAisO=False", "ChanForceO=False", "ChanPriorityO=True"}
-                grp.Points.Add(New StandInDatapoint(dp.Split("="c)(0), Nothing, Enumerable.Repeat(dp.Split("="c)(1), 24).ToArray()))
-            Next
-            grp.Points.Add(New StandInDatapoint("ClrChanTables", Nothing, "False"))
-            grp.Points.Add(New StandInDatapoint("JvtOnline", Nothing, Enumerable.Repeat("True", 5).ToArray()))
-            grp.Points.Add(New StandInDatapoint("JvtMode", Nothing, Enumerable.Repeat("2", 5).ToArray()))   ' share drop
-            grp.Points.Add(New StandInDatapoint("JvtSlotAssigned", Nothing, Enumerable.Repeat("True", 5).ToArray()))
-            Dim unit As New StandInUnit()
-            unit.GroupList.Add(grp)
+            Dim unit = NoModeTableUnit("O", 5, Enumerable.Repeat("True", 24).ToArray())
+            Dim grp = CType(unit.GroupList(0), StandInGroup)
             Dim table As New valrevexChTblJifsNoMode()
             table.valrevexGrpIndex = 1 : table.PortIndex = 4
             Dim ctrl As DatapointCustomControl = table
@@ -289,17 +301,8 @@ Namespace Controls
         Public Sub ChTblJifsNoMode_AllPrioritiesEqualWithoutInitDatapoint_AreConfiguredPerChannel(rightChannel As Integer, writes As Integer)
             Dim priorities = Enumerable.Repeat("True", 24).ToArray()
             If rightChannel >= 0 Then priorities(rightChannel) = "False"
-            Dim grp As New StandInGroup()
-            For Each dp In {"ChanTypeS=FXS", "ChanStatusS=OK", "ChanOnlineS=True", "ChanAisS=False", "ChanForceS=False"}
-                grp.Points.Add(New StandInDatapoint(dp.Split("="c)(0), Nothing, Enumerable.Repeat(dp.Split("="c)(1), 24).ToArray()))
-            Next
-            grp.Points.Add(New StandInDatapoint("ChanPriorityS", Nothing, priorities))
-            grp.Points.Add(New StandInDatapoint("ClrChanTables", Nothing, "False"))
-            grp.Points.Add(New StandInDatapoint("JvtOnline", Nothing, Enumerable.Repeat("True", 4).ToArray()))
-            grp.Points.Add(New StandInDatapoint("JvtMode", Nothing, Enumerable.Repeat("2", 4).ToArray()))   ' share drop
-            grp.Points.Add(New StandInDatapoint("JvtSlotAssigned", Nothing, Enumerable.Repeat("True", 4).ToArray()))
-            Dim unit As New StandInUnit()
-            unit.GroupList.Add(grp)
+            Dim unit = NoModeTableUnit("S", 4, priorities)
+            Dim grp = CType(unit.GroupList(0), StandInGroup)
             Dim table As New valrevexChTblJifsNoMode()
             table.valrevexGrpIndex = 1 : table.PortIndex = 0
             Dim ctrl As DatapointCustomControl = table

@@ -18,6 +18,22 @@ Namespace UnitScreens
             Application.DoEvents()
         End Sub
 
+        ''' <summary>A stand-in option 5 4WVF unit that holds the groups of the given option 4 unit.</summary>
+        Private Shared Function Option5UnitLike(option4 As Global.VALREVEX.Service.Data.IUnit) As Global.VALREVEX.VbTests.Controls.StandInUnit
+            Dim option5 As New Global.VALREVEX.VbTests.Controls.StandInUnit()
+            Dim oid = option4.VendorType.ToString().Replace(".216.4.", ".216.5.")
+            GetType(Global.VALREVEX.VbTests.Controls.StandInUnit).GetField("_VendorType", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(option5, New Lextm.SharpSnmpLib.ObjectIdentifier(oid))
+            option5.GroupList.AddRange(option4.Groups())
+            Return option5
+        End Function
+
+        ''' <summary>As the window moves to the next unit of the screen's kind: the unit is set, then the screen woken.</summary>
+        Private Shared Sub ShowNextUnit(screen As Control, unit As Global.VALREVEX.Service.Data.IUnit)
+            CType(screen, Global.VALREVEX.IUnitCustomControl).Unit = unit
+            CType(screen, Global.VALREVEX.IUnitCustomControl).Awake()
+            Application.DoEvents()
+        End Sub
+
         <Theory>
         <InlineData("R2N1-PLVF", "PLVF", "Loopback", "None", "Local")>
         <InlineData("R2N1-ATUX", "ATUX", "TimerMode1", "0-5 V", "4-20 mA")>
@@ -356,14 +372,7 @@ Namespace UnitScreens
                 Dim signalling = Find(Of Control)(screen, "SignallingType")
                 Assert.False(signalling.Enabled)
 
-                Dim option5 As New Global.VALREVEX.VbTests.Controls.StandInUnit()
-                Dim oid = w.Unit.VendorType.ToString().Replace(".216.4.", ".216.5.")
-                GetType(Global.VALREVEX.VbTests.Controls.StandInUnit).GetField("_VendorType", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(option5, New Lextm.SharpSnmpLib.ObjectIdentifier(oid))
-                option5.GroupList.AddRange(w.Unit.Groups())
-                ' As the window moves to the next unit: the unit is set, then the screen woken.
-                CType(screen, Global.VALREVEX.IUnitCustomControl).Unit = option5
-                CType(screen, Global.VALREVEX.IUnitCustomControl).Awake()
-                Application.DoEvents()
+                ShowNextUnit(screen, Option5UnitLike(w.Unit))
 
                 Assert.True(signalling.Enabled)
             End Using
@@ -376,23 +385,14 @@ Namespace UnitScreens
         <Fact>
         Public Sub _4WVF_Option4UnitAfterAnOption5Unit_OffersTheDigitalLoopback()
             Using w As New UnitWindowOnStandIn()
-                Dim screen = CType(w.Open("R2N1-4WVF"), Global.VALREVEX.IUnitCustomControl)   ' option 4
+                Dim screen = w.Open("R2N1-4WVF")   ' option 4
                 Dim option4 = w.Unit
-                Dim loopback = Find(Of ComboBox)(CType(screen, Control), "cbLoopback")
-                Dim option5 As New Global.VALREVEX.VbTests.Controls.StandInUnit()
-                Dim oid = option4.VendorType.ToString().Replace(".216.4.", ".216.5.")
-                GetType(Global.VALREVEX.VbTests.Controls.StandInUnit).GetField("_VendorType", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(option5, New Lextm.SharpSnmpLib.ObjectIdentifier(oid))
-                option5.GroupList.AddRange(option4.Groups())
+                Dim loopback = Find(Of ComboBox)(screen, "cbLoopback")
 
-                ' As the window moves to the next unit: the unit is set, then the screen woken.
-                screen.Unit = option5
-                screen.Awake()
-                Application.DoEvents()
+                ShowNextUnit(screen, Option5UnitLike(option4))
                 Assert.DoesNotContain("Digital", Items(loopback))
 
-                screen.Unit = option4
-                screen.Awake()
-                Application.DoEvents()
+                ShowNextUnit(screen, option4)
                 Assert.Contains("Digital", Items(loopback))
             End Using
         End Sub
